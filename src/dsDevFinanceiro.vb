@@ -1,0 +1,4 @@
+Partial Class dsDevFinanceiro
+
+
+End Class

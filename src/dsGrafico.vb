@@ -1,0 +1,6 @@
+Partial Public Class dsGrafico
+    Partial Class extratoDataTable
+
+    End Class
+
+End Class

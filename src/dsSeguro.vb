@@ -1,0 +1,4 @@
+Option Explicit On
+
+Partial Class dsSeguro
+End Class

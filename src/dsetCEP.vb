@@ -1,0 +1,3 @@
+Partial Class dsetCEP
+
+End Class

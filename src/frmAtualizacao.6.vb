@@ -1,0 +1,766 @@
+Imports System
+Imports System.Data.SqlClient
+Imports System.Data.OleDb
+Imports System.Data.DataSet
+
+Partial Public Class frmAtualizacao
+    Inherits System.Windows.Forms.Form
+
+
+    ''' <summary>
+    ''' Upgrades the database from 317 to 318. It stores wc_versaotroca as the version and adds a
+    ''' payment-proof entry to digital_doc.
+    ''' </summary>
+    Public Function atualiza_versao_317_318(ByVal wc_versaotroca As String) As Boolean
+
+        Dim cmd_Grava1 As New OleDbCommand
+        cmd_Grava1.Connection = cn
+        ' The statement has no WHERE, so every row in parametros receives the new version.
+        cmd_Grava1.CommandText = "update parametros set versao=@pversao"
+        ' OLE DB binds parameters by position, not by name. The single parameter added here fills
+        ' the one placeholder in the UPDATE.
+        cmd_Grava1.Parameters.Add("pversao", OleDbType.VarChar)
+        cmd_Grava1.Parameters("pversao").Value = wc_versaotroca
+
+        Dim cmd_Grava2 As New OleDbCommand
+        cmd_Grava2.Connection = cn
+        Dim trans As OleDbTransaction
+        Try
+            ' If the connection cannot be opened, the method returns False before any transaction
+            ' exists, so nothing needs rolling back.
+            abrir_cn()
+        Catch spe As Exception
+            If cn.State = ConnectionState.Open Then
+                cn.Close()
+            End If
+            Return False
+        End Try
+        trans = cn.BeginTransaction()
+        cmd_Grava1.Transaction = trans
+        ' Every command run on cn while trans is pending must carry trans. OLE DB rejects a
+        ' command on that connection that lacks the pending transaction.
+        cmd_Grava2.Transaction = trans
+        Try
+
+            ' The version is written inside the same transaction as the schema changes. A later
+            ' failure rolls it back too, so the database keeps its old version and the step can
+            ' run again.
+            cmd_Grava1.ExecuteNonQuery()
+
+            cmd_Grava2.CommandText = "insert into digital_doc (descricao,tipouso,ordem) values ('COMPROV. PAGAMENTO',7,1)"
+            cmd_Grava2.ExecuteNonQuery()
+
+            trans.Commit()
+
+            cn.Close()
+
+            Return True
+        Catch spe As Exception
+            ' This undoes every statement in the step, including the version update. The
+            ' connection is then closed and False tells the caller the step did not apply.
+            trans.Rollback()
+            If cn.State = ConnectionState.Open Then
+                cn.Close()
+            End If
+            Return False
+        End Try
+
+    End Function
+
+    ''' <summary>
+    ''' Upgrades from 318 to 319. It adds franquiapadrao and impactobonus with 0 filled in, sets the
+    ''' support address in parametros and adds payment form 7.
+    ''' </summary>
+    Public Function atualiza_versao_318_319(ByVal wc_versaotroca As String) As Boolean
+
+        Dim cmd_Grava1 As New OleDbCommand
+        cmd_Grava1.Connection = cn
+        cmd_Grava1.CommandText = "update parametros set versao=@pversao"
+        cmd_Grava1.Parameters.Add("pversao", OleDbType.VarChar)
+        cmd_Grava1.Parameters("pversao").Value = wc_versaotroca
+
+        Dim cmd_Grava2 As New OleDbCommand
+        cmd_Grava2.Connection = cn
+        Dim trans As OleDbTransaction
+        Try
+            abrir_cn()
+        Catch spe As Exception
+            If cn.State = ConnectionState.Open Then
+                cn.Close()
+            End If
+            Return False
+        End Try
+        trans = cn.BeginTransaction()
+        cmd_Grava1.Transaction = trans
+        cmd_Grava2.Transaction = trans
+        Try
+
+            cmd_Grava1.ExecuteNonQuery()
+
+            cmd_Grava2.CommandText = "alter table seg_itenscobertura add franquiapadrao single default 0"
+            cmd_Grava2.ExecuteNonQuery()
+
+            ' The DEFAULT in the ALTER covers only rows inserted later. Without this update,
+            ' existing rows keep NULL in franquiapadrao.
+            cmd_Grava2.CommandText = "update seg_itenscobertura set franquiapadrao=0"
+            cmd_Grava2.ExecuteNonQuery()
+
+            cmd_Grava2.CommandText = "alter table sinistro_processo add impactobonus tinyint default 0"
+            cmd_Grava2.ExecuteNonQuery()
+
+            cmd_Grava2.CommandText = "update sinistro_processo set impactobonus=0"
+            cmd_Grava2.ExecuteNonQuery()
+
+            ' Like the version update, this has no WHERE and overwrites suporte on every
+            ' parametros row.
+            cmd_Grava2.CommandText = "update parametros set suporte='suporte@suporte.example'"
+            cmd_Grava2.ExecuteNonQuery()
+
+            cmd_Grava2.CommandText = "insert into apoioformapag (codigo,descricao) values (7,'F.C.')"
+            cmd_Grava2.ExecuteNonQuery()
+
+            trans.Commit()
+
+            cn.Close()
+
+            Return True
+        Catch spe As Exception
+            trans.Rollback()
+            If cn.State = ConnectionState.Open Then
+                cn.Close()
+            End If
+            Return False
+        End Try
+
+    End Function
+
+    ''' <summary>
+    ''' Upgrades from 319 to 320. Only the version changes.
+    ''' </summary>
+    Public Function atualiza_versao_319_320(ByVal wc_versaotroca As String) As Boolean
+
+        Dim cmd_Grava1 As New OleDbCommand
+        cmd_Grava1.Connection = cn
+        cmd_Grava1.CommandText = "update parametros set versao=@pversao"
+        cmd_Grava1.Parameters.Add("pversao", OleDbType.VarChar)
+        cmd_Grava1.Parameters("pversao").Value = wc_versaotroca
+
+        Dim trans As OleDbTransaction
+        Try
+            abrir_cn()
+        Catch spe As Exception
+            If cn.State = ConnectionState.Open Then
+                cn.Close()
+            End If
+            Return False
+        End Try
+        trans = cn.BeginTransaction()
+        cmd_Grava1.Transaction = trans
+        Try
+
+            cmd_Grava1.ExecuteNonQuery()
+
+            trans.Commit()
+
+            cn.Close()
+
+            Return True
+        Catch spe As Exception
+            trans.Rollback()
+            If cn.State = ConnectionState.Open Then
+                cn.Close()
+            End If
+            Return False
+        End Try
+
+    End Function
+
+    ''' <summary>
+    ''' Upgrades from 320 to 321. It adds visivel to seg_proposta, with 0 filled in for existing
+    ''' rows.
+    ''' </summary>
+    Public Function atualiza_versao_320_321(ByVal wc_versaotroca As String) As Boolean
+
+        Dim cmd_Grava1 As New OleDbCommand
+        cmd_Grava1.Connection = cn
+        cmd_Grava1.CommandText = "update parametros set versao=@pversao"
+        cmd_Grava1.Parameters.Add("pversao", OleDbType.VarChar)
+        cmd_Grava1.Parameters("pversao").Value = wc_versaotroca
+
+        Dim cmd_Grava2 As New OleDbCommand
+        cmd_Grava2.Connection = cn
+        Dim trans As OleDbTransaction
+        Try
+            abrir_cn()
+        Catch spe As Exception
+            If cn.State = ConnectionState.Open Then
+                cn.Close()
+            End If
+            Return False
+        End Try
+        trans = cn.BeginTransaction()
+        cmd_Grava1.Transaction = trans
+        cmd_Grava2.Transaction = trans
+        Try
+
+            cmd_Grava1.ExecuteNonQuery()
+
+            cmd_Grava2.CommandText = "alter table seg_proposta add visivel tinyint default 0"
+            cmd_Grava2.ExecuteNonQuery()
+
+            cmd_Grava2.CommandText = "update seg_proposta set visivel=0"
+            cmd_Grava2.ExecuteNonQuery()
+
+            trans.Commit()
+
+            cn.Close()
+
+            Return True
+        Catch spe As Exception
+            trans.Rollback()
+            If cn.State = ConnectionState.Open Then
+                cn.Close()
+            End If
+            Return False
+        End Try
+
+    End Function
+
+    ''' <summary>
+    ''' Upgrades from 321 to 322. Only the version changes.
+    ''' </summary>
+    Public Function atualiza_versao_321_322(ByVal wc_versaotroca As String) As Boolean
+
+        Dim cmd_Grava1 As New OleDbCommand
+        cmd_Grava1.Connection = cn
+        cmd_Grava1.CommandText = "update parametros set versao=@pversao"
+        cmd_Grava1.Parameters.Add("pversao", OleDbType.VarChar)
+        cmd_Grava1.Parameters("pversao").Value = wc_versaotroca
+
+        Dim trans As OleDbTransaction
+        Try
+            abrir_cn()
+        Catch spe As Exception
+            If cn.State = ConnectionState.Open Then
+                cn.Close()
+            End If
+            Return False
+        End Try
+        trans = cn.BeginTransaction()
+        cmd_Grava1.Transaction = trans
+        Try
+
+            cmd_Grava1.ExecuteNonQuery()
+
+            trans.Commit()
+
+            cn.Close()
+
+            Return True
+        Catch spe As Exception
+            trans.Rollback()
+            If cn.State = ConnectionState.Open Then
+                cn.Close()
+            End If
+            Return False
+        End Try
+
+    End Function
+
+    ''' <summary>
+    ''' Upgrades from 322 to 323. Only the version changes.
+    ''' </summary>
+    Public Function atualiza_versao_322_323(ByVal wc_versaotroca As String) As Boolean
+
+        Dim cmd_Grava1 As New OleDbCommand
+        cmd_Grava1.Connection = cn
+        cmd_Grava1.CommandText = "update parametros set versao=@pversao"
+        cmd_Grava1.Parameters.Add("pversao", OleDbType.VarChar)
+        cmd_Grava1.Parameters("pversao").Value = wc_versaotroca
+
+        Dim trans As OleDbTransaction
+        Try
+            abrir_cn()
+        Catch spe As Exception
+            If cn.State = ConnectionState.Open Then
+                cn.Close()
+            End If
+            Return False
+        End Try
+        trans = cn.BeginTransaction()
+        cmd_Grava1.Transaction = trans
+        Try
+
+            cmd_Grava1.ExecuteNonQuery()
+
+            trans.Commit()
+
+            cn.Close()
+
+            Return True
+        Catch spe As Exception
+            trans.Rollback()
+            If cn.State = ConnectionState.Open Then
+                cn.Close()
+            End If
+            Return False
+        End Try
+
+    End Function
+
+    ''' <summary>
+    ''' Upgrades from 323 to 324. It adds codigofipe and valorfipe to seg_itensauto, adds one
+    ''' permission option and two help entries, and removes type rows with a NULL tipocarta. It also
+    ''' sets a NULL tipocarta on letters to 0.
+    ''' </summary>
+    Public Function atualiza_versao_323_324(ByVal wc_versaotroca As String) As Boolean
+
+        Dim cmd_Grava1 As New OleDbCommand
+        cmd_Grava1.Connection = cn
+        cmd_Grava1.CommandText = "update parametros set versao=@pversao"
+        cmd_Grava1.Parameters.Add("pversao", OleDbType.VarChar)
+        cmd_Grava1.Parameters("pversao").Value = wc_versaotroca
+
+        Dim cmd_Grava2 As New OleDbCommand
+        cmd_Grava2.Connection = cn
+        Dim cmd_Grava3 As New OleDbCommand
+        cmd_Grava3.Connection = cn
+
+        Dim cmd_Grava4 As New OleDbCommand
+        cmd_Grava4.Connection = cn
+        Dim cmd_Grava5 As New OleDbCommand
+        cmd_Grava5.Connection = cn
+        Dim cmd_Grava6 As New OleDbCommand
+        cmd_Grava6.Connection = cn
+
+        Dim ds As New DataSet
+
+        ' The DataSet tables are created before the connection is opened. Only the loads below
+        ' need cn.
+        criar_tabela("apoiotipocarta", ds)
+        criar_tabela("cartas", ds)
+
+        Dim trans As OleDbTransaction
+
+        Try
+            abrir_cn()
+        Catch spe As Exception
+            If cn.State = ConnectionState.Open Then
+                cn.Close()
+            End If
+            Return False
+        End Try
+
+        ' Both tables are read after the connection opens but before BeginTransaction, so the
+        ' loops below work from this snapshot and never re-read rows they change.
+        carrega_tabela("apoiotipocarta", "apoiotipocarta", "tipocarta", ds)
+
+        'carrega cartas
+        carrega_tabela("cartas", "cartas", "codcarta", ds)
+
+
+        trans = cn.BeginTransaction()
+        cmd_Grava1.Transaction = trans
+        cmd_Grava2.Transaction = trans
+        cmd_Grava3.Transaction = trans
+
+        cmd_Grava4.Transaction = trans
+        cmd_Grava5.Transaction = trans
+        cmd_Grava6.Transaction = trans
+
+        Try
+
+            cmd_Grava1.ExecuteNonQuery()
+
+            cmd_Grava2.CommandText = "alter table seg_itensauto add codigofipe double default 0,valorfipe double default 0"
+            cmd_Grava2.ExecuteNonQuery()
+
+            ' Both new columns are filled in one statement, since the ALTER default leaves
+            ' existing rows NULL.
+            cmd_Grava2.CommandText = "update seg_itensauto set codigofipe=0,valorfipe=0"
+            cmd_Grava2.ExecuteNonQuery()
+
+            cmd_Grava3.CommandText = "insert into acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (10,86,'','SEGUROS INATIVADOS')"
+            cmd_Grava3.ExecuteNonQuery()
+
+            cmd_Grava4.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmSegurosInativos','0226','Relatorio de Seguros Inativados')"
+            cmd_Grava4.ExecuteNonQuery()
+
+            cmd_Grava4.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmBuscaPlaca','0227','Buscar Placa em Frotas')"
+            cmd_Grava4.ExecuteNonQuery()
+
+            'limpa apoiotipocarta
+            cmd_Grava5.CommandText = "delete from apoiotipocarta where codtipocarta=@pcodtipocarta"
+            ' The parameter is added once, outside the loop. Each pass only overwrites its value,
+            ' so the command never gains a second parameter.
+            cmd_Grava5.Parameters.Add("pcodtipocarta", OleDbType.Integer)
+            For i As Integer = 0 To ds.Tables("apoiotipocarta").Rows.Count - 1
+                With ds.Tables("apoiotipocarta").Rows(i)
+                    ' A type row whose tipocarta is NULL is deleted by its codtipocarta. Rows with
+                    ' a value are kept, and an empty table leaves the loop with nothing to do.
+                    If IsDBNull(.Item("tipocarta")) Then
+                        cmd_Grava5.Parameters("pcodtipocarta").Value = .Item("codtipocarta")
+                        cmd_Grava5.ExecuteNonQuery()
+                    End If
+                End With
+            Next
+
+            'limpa cartas
+            cmd_Grava6.CommandText = "update cartas set tipocarta=0 where codcarta=@pcodcarta"
+            cmd_Grava6.Parameters.Add("pcodcarta", OleDbType.Integer)
+            For i As Integer = 0 To ds.Tables("cartas").Rows.Count - 1
+                With ds.Tables("cartas").Rows(i)
+                    ' A letter whose tipocarta is NULL is set to 0 rather than deleted, so every
+                    ' remaining letter holds a non-null type.
+                    If IsDBNull(.Item("tipocarta")) Then
+                        cmd_Grava6.Parameters("pcodcarta").Value = .Item("codcarta")
+                        cmd_Grava6.ExecuteNonQuery()
+                    End If
+                End With
+            Next
+
+            trans.Commit()
+
+            cn.Close()
+
+            Return True
+        Catch spe As Exception
+            trans.Rollback()
+            If cn.State = ConnectionState.Open Then
+                cn.Close()
+            End If
+            Return False
+        End Try
+
+    End Function
+
+    ''' <summary>
+    ''' Upgrades from 324 to 325. It adds dtlicenca to parametros, plus a permission option and two
+    ''' help entries, then reloads the cached parameters.
+    ''' </summary>
+    Public Function atualiza_versao_324_325(ByVal wc_versaotroca As String) As Boolean
+
+        Dim cmd_Grava1 As New OleDbCommand
+        cmd_Grava1.Connection = cn
+        cmd_Grava1.CommandText = "update parametros set versao=@pversao"
+        cmd_Grava1.Parameters.Add("pversao", OleDbType.VarChar)
+        cmd_Grava1.Parameters("pversao").Value = wc_versaotroca
+
+        Dim cmd_Grava2 As New OleDbCommand
+        cmd_Grava2.Connection = cn
+        Dim cmd_Grava3 As New OleDbCommand
+        cmd_Grava3.Connection = cn
+
+        Dim cmd_Grava4 As New OleDbCommand
+        cmd_Grava4.Connection = cn
+
+
+        Dim trans As OleDbTransaction
+        Try
+            abrir_cn()
+        Catch spe As Exception
+            If cn.State = ConnectionState.Open Then
+                cn.Close()
+            End If
+            Return False
+        End Try
+        trans = cn.BeginTransaction()
+        cmd_Grava1.Transaction = trans
+        cmd_Grava2.Transaction = trans
+        cmd_Grava3.Transaction = trans
+        cmd_Grava4.Transaction = trans
+        Try
+
+            ' The dtlicenca column is added before the version is written. Both run in the same
+            ' transaction, so a failure in either leaves parametros unchanged. dtlicenca gets no
+            ' default and no fill, so it is NULL on existing rows.
+            cmd_Grava2.CommandText = "alter table parametros add dtlicenca smalldatetime"
+            cmd_Grava2.ExecuteNonQuery()
+
+            cmd_Grava1.ExecuteNonQuery()
+
+            cmd_Grava3.CommandText = "insert into acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (40,505,'CADASTROS DE APOIO','FORMAS DE PAGAMENTO SEGURO')"
+            cmd_Grava3.ExecuteNonQuery()
+
+            cmd_Grava4.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmPagtoSeguro','0228','Formas de Pagamento')"
+            cmd_Grava4.ExecuteNonQuery()
+
+            cmd_Grava4.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmPagtoSeguroManutencao','0229','Formas de Pagamento Manutenção')"
+            cmd_Grava4.ExecuteNonQuery()
+
+            trans.Commit()
+
+            ' This runs after Commit and before cn.Close, so dsParametros is reloaded over the
+            ' still-open connection and includes the new dtlicenca column.
+            carrega_tabela("parametros", "parametros", "nome", dsParametros)
+
+            cn.Close()
+
+            Return True
+        Catch spe As Exception
+            trans.Rollback()
+            If cn.State = ConnectionState.Open Then
+                cn.Close()
+            End If
+            Return False
+        End Try
+
+    End Function
+
+    ''' <summary>
+    ''' Upgrades from 325 to 326. It creates and fills licenciamento, adds orientacao and subir to
+    ''' apoioenvelope, and inserts three permission options and two help entries.
+    ''' </summary>
+    Public Function atualiza_versao_325_326(ByVal wc_versaotroca As String) As Boolean
+
+        Dim cmd_Grava1 As New OleDbCommand
+        cmd_Grava1.Connection = cn
+        cmd_Grava1.CommandText = "update parametros set versao=@pversao"
+        cmd_Grava1.Parameters.Add("pversao", OleDbType.VarChar)
+        cmd_Grava1.Parameters("pversao").Value = wc_versaotroca
+
+        Dim cmd_Grava2 As New OleDbCommand
+        cmd_Grava2.Connection = cn
+
+        Dim cmd_Grava3 As New OleDbCommand
+        cmd_Grava3.Connection = cn
+        Dim cmd_Grava4 As New OleDbCommand
+        cmd_Grava4.Connection = cn
+
+        Dim cmd_Grava5 As New OleDbCommand
+        cmd_Grava5.Connection = cn
+        Dim cmd_Grava6 As New OleDbCommand
+        cmd_Grava6.Connection = cn
+
+
+        Dim trans As OleDbTransaction
+        Try
+            abrir_cn()
+        Catch spe As Exception
+            If cn.State = ConnectionState.Open Then
+                cn.Close()
+            End If
+            Return False
+        End Try
+        trans = cn.BeginTransaction()
+        cmd_Grava1.Transaction = trans
+        cmd_Grava2.Transaction = trans
+
+        cmd_Grava3.Transaction = trans
+        cmd_Grava4.Transaction = trans
+        cmd_Grava5.Transaction = trans
+
+        cmd_Grava6.Transaction = trans
+        Try
+
+            cmd_Grava1.ExecuteNonQuery()
+
+            cmd_Grava2.CommandText = "create table licenciamento (final int,veiculo int,caminhao int,ordem int)"
+            cmd_Grava2.ExecuteNonQuery()
+
+            ' Ten rows are inserted, one for each final digit. Digit 0 gets ordem 10, so it sorts
+            ' after 9 instead of first.
+            cmd_Grava3.CommandText = "insert into licenciamento (final,veiculo,caminhao,ordem) values (1,4,9,1)"
+            cmd_Grava3.ExecuteNonQuery()
+            cmd_Grava3.CommandText = "insert into licenciamento (final,veiculo,caminhao,ordem) values (2,5,9,2)"
+            cmd_Grava3.ExecuteNonQuery()
+            cmd_Grava3.CommandText = "insert into licenciamento (final,veiculo,caminhao,ordem) values (3,6,10,3)"
+            cmd_Grava3.ExecuteNonQuery()
+            cmd_Grava3.CommandText = "insert into licenciamento (final,veiculo,caminhao,ordem) values (4,7,10,4)"
+            cmd_Grava3.ExecuteNonQuery()
+            cmd_Grava3.CommandText = "insert into licenciamento (final,veiculo,caminhao,ordem) values (5,8,10,5)"
+            cmd_Grava3.ExecuteNonQuery()
+            cmd_Grava3.CommandText = "insert into licenciamento (final,veiculo,caminhao,ordem) values (6,8,11,6)"
+            cmd_Grava3.ExecuteNonQuery()
+            cmd_Grava3.CommandText = "insert into licenciamento (final,veiculo,caminhao,ordem) values (7,9,11,7)"
+            cmd_Grava3.ExecuteNonQuery()
+            cmd_Grava3.CommandText = "insert into licenciamento (final,veiculo,caminhao,ordem) values (8,10,11,8)"
+            cmd_Grava3.ExecuteNonQuery()
+            cmd_Grava3.CommandText = "insert into licenciamento (final,veiculo,caminhao,ordem) values (9,11,12,9)"
+            cmd_Grava3.ExecuteNonQuery()
+            cmd_Grava3.CommandText = "insert into licenciamento (final,veiculo,caminhao,ordem) values (0,12,12,10)"
+            cmd_Grava3.ExecuteNonQuery()
+
+            cmd_Grava4.CommandText = "alter table apoioenvelope add orientacao int default 0,subir int default 0"
+            cmd_Grava4.ExecuteNonQuery()
+
+            ' cmd_Grava3 is reused for the fill. Any command works here because all of them carry
+            ' trans.
+            cmd_Grava3.CommandText = "update apoioenvelope set orientacao=0,subir=0"
+            cmd_Grava3.ExecuteNonQuery()
+
+            cmd_Grava5.CommandText = "insert into acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (1000,15,'PROPOSTAS DE SEGUROS','CONSULTAR PROPOSTA')"
+            cmd_Grava5.ExecuteNonQuery()
+            cmd_Grava5.CommandText = "insert into acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (30,150,'','DATAS DE LICENCIAMENTO')"
+            cmd_Grava5.ExecuteNonQuery()
+            cmd_Grava5.CommandText = "insert into acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (10,15,'','VISUALIZAR FICHA DO CLIENTE')"
+            cmd_Grava5.ExecuteNonQuery()
+
+            cmd_Grava6.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmDatasLicenciamento','0230','Placas Licenciamento')"
+            cmd_Grava6.ExecuteNonQuery()
+            cmd_Grava6.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmScanner','0231','Scanner')"
+            cmd_Grava6.ExecuteNonQuery()
+
+            trans.Commit()
+
+            cn.Close()
+
+            Return True
+        Catch spe As Exception
+            trans.Rollback()
+            If cn.State = ConnectionState.Open Then
+                cn.Close()
+            End If
+            Return False
+        End Try
+
+    End Function
+
+    ''' <summary>
+    ''' Upgrades from 326 to 327. Only the version changes.
+    ''' </summary>
+    Public Function atualiza_versao_326_327(ByVal wc_versaotroca As String) As Boolean
+
+        Dim cmd_Grava1 As New OleDbCommand
+        cmd_Grava1.Connection = cn
+        cmd_Grava1.CommandText = "update parametros set versao=@pversao"
+        cmd_Grava1.Parameters.Add("pversao", OleDbType.VarChar)
+        cmd_Grava1.Parameters("pversao").Value = wc_versaotroca
+
+
+        Dim trans As OleDbTransaction
+        Try
+            abrir_cn()
+        Catch spe As Exception
+            If cn.State = ConnectionState.Open Then
+                cn.Close()
+            End If
+            Return False
+        End Try
+        trans = cn.BeginTransaction()
+        cmd_Grava1.Transaction = trans
+        Try
+
+            cmd_Grava1.ExecuteNonQuery()
+
+
+            trans.Commit()
+
+            cn.Close()
+
+            Return True
+        Catch spe As Exception
+            trans.Rollback()
+            If cn.State = ConnectionState.Open Then
+                cn.Close()
+            End If
+            Return False
+        End Try
+
+    End Function
+
+    ''' <summary>
+    ''' Upgrades from 327 to 328. It adds driver-licence fields to relacaocliente and
+    ''' seg_itenscondutor, address and document fields to sinistro_processo and detail fields to
+    ''' sinistro_terceiros. It also inserts four help entries and one permission option.
+    ''' </summary>
+    Public Function atualiza_versao_327_328(ByVal wc_versaotroca As String) As Boolean
+
+        Dim cmd_Grava1 As New OleDbCommand
+        cmd_Grava1.Connection = cn
+        cmd_Grava1.CommandText = "update parametros set versao=@pversao"
+        cmd_Grava1.Parameters.Add("pversao", OleDbType.VarChar)
+        cmd_Grava1.Parameters("pversao").Value = wc_versaotroca
+
+        Dim cmd_Grava2 As New OleDbCommand
+        cmd_Grava2.Connection = cn
+
+        Dim cmd_Grava3 As New OleDbCommand
+        cmd_Grava3.Connection = cn
+        Dim cmd_Grava4 As New OleDbCommand
+        cmd_Grava4.Connection = cn
+
+        Dim cmd_Grava5 As New OleDbCommand
+        cmd_Grava5.Connection = cn
+        Dim cmd_Grava6 As New OleDbCommand
+        cmd_Grava6.Connection = cn
+
+
+        Dim trans As OleDbTransaction
+        Try
+            abrir_cn()
+        Catch spe As Exception
+            If cn.State = ConnectionState.Open Then
+                cn.Close()
+            End If
+            Return False
+        End Try
+        trans = cn.BeginTransaction()
+        cmd_Grava1.Transaction = trans
+        cmd_Grava2.Transaction = trans
+
+        cmd_Grava3.Transaction = trans
+        cmd_Grava4.Transaction = trans
+        cmd_Grava5.Transaction = trans
+
+        cmd_Grava6.Transaction = trans
+        Try
+
+            cmd_Grava1.ExecuteNonQuery()
+
+            cmd_Grava4.CommandText = "alter table relacaocliente add numerocnh varchar(20),validadecnh smalldatetime,categoriacnh varchar(05), primeiracnh smalldatetime,avisoaniv int default 0,avisocnh int default 0"
+            cmd_Grava4.ExecuteNonQuery()
+            ' The smalldatetime columns validadecnh and primeiracnh are left out here, so they
+            ' stay NULL on existing rows. The text columns get '' and the flags get 0.
+            cmd_Grava3.CommandText = "update relacaocliente set numerocnh='',categoriacnh='',avisoaniv=0,avisocnh=0"
+            cmd_Grava3.ExecuteNonQuery()
+
+
+            ' seg_itenscondutor gets the same licence columns as relacaocliente, plus email.
+            cmd_Grava4.CommandText = "alter table seg_itenscondutor add numerocnh varchar(20),validadecnh smalldatetime,categoriacnh varchar(05), primeiracnh smalldatetime,avisoaniv int default 0,avisocnh int default 0,email varchar(100)"
+            cmd_Grava4.ExecuteNonQuery()
+            cmd_Grava3.CommandText = "update seg_itenscondutor set numerocnh='',categoriacnh='',avisoaniv=0,avisocnh=0,email=''"
+            cmd_Grava3.ExecuteNonQuery()
+
+            cmd_Grava4.CommandText = "alter table sinistro_processo add codtipoendereco int,cep varchar(09), tipologradouro varchar(10), logradouro varchar(60), numero varchar(10), complemento varchar(20), bairro varchar(40), cidade varchar(40), estado varchar(02), numdoc varchar(15), emissaorg smalldatetime, orgaorg varchar(10), mskcpf varchar(14) "
+            cmd_Grava4.ExecuteNonQuery()
+            ' Existing claims get codtipoendereco 1, while the address and document texts start
+            ' empty. emissaorg is left out and stays NULL.
+            cmd_Grava3.CommandText = "update sinistro_processo set codtipoendereco=1,cep='', tipologradouro='', logradouro='', numero='', complemento='', bairro='', cidade='', estado='', numdoc='', orgaorg='', mskcpf=''"
+            cmd_Grava3.ExecuteNonQuery()
+
+            cmd_Grava4.CommandText = "alter table sinistro_terceiros add descricao text, danos text, codoficina int, contato varchar(40)"
+            cmd_Grava4.ExecuteNonQuery()
+            ' The text columns descricao and danos are filled with '' so existing third-party rows
+            ' match the other new fields, none of which is left NULL.
+            cmd_Grava3.CommandText = "update sinistro_terceiros set descricao='', danos='', codoficina=0, contato=''"
+            cmd_Grava3.ExecuteNonQuery()
+
+            cmd_Grava6.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmMalaCNH','0232','Aviso CNH')"
+            cmd_Grava6.ExecuteNonQuery()
+            cmd_Grava6.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmMalaAniversario','0233','Aviso Aniversario')"
+            cmd_Grava6.ExecuteNonQuery()
+            cmd_Grava6.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmScore','0234','Score do Cliente')"
+            cmd_Grava6.ExecuteNonQuery()
+            cmd_Grava6.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmPegaDataParcela','0235','Data Parcela Cliente')"
+            cmd_Grava6.ExecuteNonQuery()
+
+            cmd_Grava5.CommandText = "insert into acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (10,57,'','SCORE DO CLIENTE')"
+            cmd_Grava5.ExecuteNonQuery()
+
+            trans.Commit()
+
+            cn.Close()
+
+            Return True
+        Catch spe As Exception
+            trans.Rollback()
+            If cn.State = ConnectionState.Open Then
+                cn.Close()
+            End If
+            Return False
+        End Try
+
+    End Function
+
+End Class

@@ -1,0 +1,482 @@
+Partial Public Class frmBaixaComissoes
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Settles the extra item at row wn_indicegrid of baixa_comissao_extra_tb and posts one
+    ''' statement entry for its producer, all in one transaction. Returns False if the connection
+    ''' cannot be opened or any step fails; nothing is written in that case.
+    ''' </summary>
+    Public Function baixa_Extra(ByVal wd_datarecebimento As Date) As Boolean
+        Dim cn_baixaextra As OleDb.OleDbCommand
+        Dim cn_extrato As OleDb.OleDbCommand
+        Dim cn_saldo As OleDb.OleDbCommand
+        Dim dr As OleDb.OleDbDataReader
+        Dim trans As OleDb.OleDbTransaction
+        Dim wf_saldo As Single
+        Dim wf_recebimento As Double
+
+        ' Rounds to cents using .NET's default banker's rounding, so 0.125 becomes 0.12. This same
+        ' rounded value is stored as vlrecebido and posted to the statement.
+        wf_recebimento = Math.Round(DsDevFinanceiro.baixa_comissao_extra_tb.Rows(wn_indicegrid).Item("valor"), 2)
+
+        cn_baixaextra = New OleDb.OleDbCommand
+        cn_baixaextra.Connection = cn
+        ' OleDb binds parameters by position, not by name, so the Parameters.Add order must match
+        ' the order of the @ placeholders in the SQL.
+        cn_baixaextra.CommandText = "update com_extra set status=1,dtrecebimento=@pdtrecebimento,vlrecebido=@pvlrecebido where chaveextra=@pchaveextra"
+        cn_baixaextra.Parameters.Add("pdtrecebimento", OleDb.OleDbType.Date)
+        cn_baixaextra.Parameters.Add("pvlrecebido", OleDb.OleDbType.Single)
+        cn_baixaextra.Parameters.Add("pchaveextra", OleDb.OleDbType.Integer)
+        cn_baixaextra.Parameters("pdtrecebimento").Value = wd_datarecebimento
+        cn_baixaextra.Parameters("pvlrecebido").Value = wf_recebimento
+        cn_baixaextra.Parameters("pchaveextra").Value = DsDevFinanceiro.baixa_comissao_extra_tb.Rows(wn_indicegrid).Item("chaveextra")
+
+        cn_extrato = New OleDb.OleDbCommand
+        cn_extrato.Connection = cn
+        cn_extrato.CommandText = "insert into com_extrato (codprod,dtlanca,descrlanca,vllanca,tipodc,vlsaldo,tipolancamento,origem,status) values (@pcodprod,@pdtlanca,@pdescrlanca,@pvllanca,@ptipodc,@pvlsaldo,'E',@porigem,'A')"
+        cn_extrato.Parameters.Add("pcodprod", OleDb.OleDbType.Integer)
+        cn_extrato.Parameters.Add("pdtlanca", OleDb.OleDbType.Date)
+        cn_extrato.Parameters.Add("pdescrlanca", OleDb.OleDbType.VarChar)
+        cn_extrato.Parameters.Add("pvllanca", OleDb.OleDbType.Single)
+        cn_extrato.Parameters.Add("ptipodc", OleDb.OleDbType.VarChar)
+        cn_extrato.Parameters.Add("pvlsaldo", OleDb.OleDbType.Single)
+        cn_extrato.Parameters.Add("porigem", OleDb.OleDbType.Integer)
+        cn_extrato.Parameters("pcodprod").Value = DsDevFinanceiro.baixa_comissao_extra_tb.Rows(wn_indicegrid).Item("codigoprodutor")
+        cn_extrato.Parameters("porigem").Value = DsDevFinanceiro.baixa_comissao_extra_tb.Rows(wn_indicegrid).Item("chaveextra")
+
+        cn_saldo = New OleDb.OleDbCommand
+        cn_saldo.Connection = cn
+        ' The producer's current balance is the vlsaldo of their most recent statement row, the
+        ' one with the highest chaveextrato.
+        cn_saldo.CommandText = "select top 1 vlsaldo from com_extrato where codprod=@pcodprod order by chaveextrato desc"
+        cn_saldo.Parameters.Add("pcodprod", OleDb.OleDbType.Integer)
+        cn_saldo.Parameters("pcodprod").Value = DsDevFinanceiro.baixa_comissao_extra_tb.Rows(wn_indicegrid).Item("codigoprodutor")
+
+        Try
+            abrir_cn()
+        Catch ex As Exception
+            Return False
+        End Try
+
+        ' OleDb requires every command on a connection with an open transaction to have that
+        ' transaction assigned, or the command fails.
+        trans = cn.BeginTransaction
+        cn_baixaextra.Transaction = trans 'Garantindo que as duas operações se darão sobre o mesmo contexto.
+        cn_extrato.Transaction = trans
+        cn_saldo.Transaction = trans
+
+        Try
+            cn_baixaextra.ExecuteNonQuery()
+
+            ' The balance must be read before the new entry is inserted, because the inserted row
+            ' becomes the latest one. For example, a last balance of 150.00 and a receipt of 40.00
+            ' give 190.00.
+            dr = cn_saldo.ExecuteReader
+            If dr.Read Then
+                wf_saldo = dr.GetValue(0) + wf_recebimento
+            Else
+                wf_saldo = wf_recebimento
+            End If
+            ' The reader is closed before the insert runs on the same connection.
+            dr.Close()
+
+            ' The entry is dated on the day of posting, not on wd_datarecebimento.
+            cn_extrato.Parameters("pdtlanca").Value = Today
+            ' A value of exactly zero fails the "> 0" test, so it is posted as "DESCONTO EXTRA"
+            ' with type "D".
+            cn_extrato.Parameters("pdescrlanca").Value = IIf(wf_recebimento > 0, "RECEBIMENTO EXTRA", "DESCONTO EXTRA")
+            cn_extrato.Parameters("pvllanca").Value = wf_recebimento
+            cn_extrato.Parameters("ptipodc").Value = IIf(wf_recebimento > 0, "C", "D")
+            cn_extrato.Parameters("pvlsaldo").Value = Math.Round(wf_saldo, 2)
+            cn_extrato.ExecuteNonQuery()
+
+            trans.Commit()
+            cn.Close()
+            Return True
+        Catch ex As Exception
+            trans.Rollback()
+            If cn.State = ConnectionState.Open Then
+                cn.Close()
+            End If
+            Return False
+        End Try
+
+    End Function
+
+
+    ''' <summary>
+    ''' Settles the regular commission instalment at row wn_indicegrid of baixa_comissoes_tb. For an
+    ''' automatically renewed invoice whose last instalment is being paid, it also creates the next
+    ''' instalment and its split. It then posts one statement entry per producer in the split.
+    ''' Everything happens in a single transaction.
+    ''' </summary>
+    Public Function baixa_pessoas(ByVal wd_datarecebimento As Date) As Boolean
+        Dim cn_primeiro As OleDb.OleDbCommand
+        Dim cn_baixascomissoes As OleDb.OleDbCommand
+        Dim cn_nParcelas As OleDb.OleDbCommand
+        Dim cn_extrato As OleDb.OleDbCommand
+        Dim dr As OleDb.OleDbDataReader
+        Dim dp As OleDb.OleDbDataReader
+        Dim ds As DataSet
+        Dim cn_adapter As OleDb.OleDbDataAdapter
+        Dim trans As OleDb.OleDbTransaction
+        Dim ws_auto As String
+        Dim wi_ultima As Integer
+        Dim wf_saldo As Single
+        Dim wf_comissao As Double
+        Dim wb_optdata As Byte
+        Dim wi_indice_30dias As Integer
+
+        ' The rounded value is the amount split among producers and also the value of any renewed
+        ' commission instalment.
+        wf_comissao = Math.Round(DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("vlprevisto"), 2)
+
+        cn_baixascomissoes = New OleDb.OleDbCommand
+        cn_baixascomissoes.Connection = cn
+        cn_baixascomissoes.CommandText = "update com_parcelas set status=1,dtrecebimento=@pdtrecebimento,vlrecebido=@pvlrecebido where chavecomissao=@pchavecomissao"
+        cn_baixascomissoes.Parameters.Add("pdtrecebimento", OleDb.OleDbType.Date)
+        cn_baixascomissoes.Parameters.Add("pvlrecebido", OleDb.OleDbType.Single)
+        cn_baixascomissoes.Parameters.Add("pchavecomissao", OleDb.OleDbType.Integer)
+        cn_baixascomissoes.Parameters("pdtrecebimento").Value = wd_datarecebimento
+        cn_baixascomissoes.Parameters("pvlrecebido").Value = wf_comissao
+        cn_baixascomissoes.Parameters("pchavecomissao").Value = DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("chavecomissao")
+
+        cn_primeiro = New OleDb.OleDbCommand
+        cn_primeiro.Connection = cn
+        cn_primeiro.CommandText = "select automatica,optdatas from faturas where chavefatura=@pchavefatura"
+        cn_primeiro.Parameters.Add("pchavefatura", OleDb.OleDbType.Integer)
+        cn_primeiro.Parameters("pchavefatura").Value = DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("chavefatura")
+
+        cn_nParcelas = New OleDb.OleDbCommand
+        cn_nParcelas.Connection = cn
+        ' The highest nparcela for the invoice tells whether the instalment being paid is the last
+        ' one.
+        cn_nParcelas.CommandText = "select top 1 nparcela,vencimento,valor from seg_parcelas where chavefatura=@pchavefatura order by nparcela desc"
+        cn_nParcelas.Parameters.Add("pchavefatura", OleDb.OleDbType.Integer)
+        cn_nParcelas.Parameters("pchavefatura").Value = DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("chavefatura")
+
+        Dim cn_segparcelas As OleDb.OleDbCommand
+        cn_segparcelas = New OleDb.OleDbCommand
+        cn_segparcelas.Connection = cn
+        cn_segparcelas.CommandText = "insert into seg_parcelas (chaveproposta,chavefatura,nparcela,vencimento,valor,impostoretido,agencia,conta,pessoa,formapag,parcelacalculo) values (@pchaveproposta,@pchavefatura,@pnparcela,@pvencimento,@pvalor,@pimpostoretido,'','','F',@pformapag,@pparcelacalculo)"
+        cn_segparcelas.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
+        cn_segparcelas.Parameters.Add("pchavefatura", OleDb.OleDbType.Integer)
+        cn_segparcelas.Parameters.Add("pnparcela", OleDb.OleDbType.Integer)
+        cn_segparcelas.Parameters.Add("pvencimento", OleDb.OleDbType.Date)
+        cn_segparcelas.Parameters.Add("pvalor", OleDb.OleDbType.Single)
+        cn_segparcelas.Parameters.Add("pimpostoretido", OleDb.OleDbType.Single)
+        cn_segparcelas.Parameters.Add("pformapag", OleDb.OleDbType.Integer)
+        cn_segparcelas.Parameters.Add("pparcelacalculo", OleDb.OleDbType.Single)
+        cn_segparcelas.Parameters("pchaveproposta").Value = DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("codchaveproposta")
+        cn_segparcelas.Parameters("pchavefatura").Value = DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("chavefatura")
+
+        Dim cn_segparcelas_getdadosporcentagem As OleDb.OleDbCommand
+        cn_segparcelas_getdadosporcentagem = New OleDb.OleDbCommand
+        cn_segparcelas_getdadosporcentagem.Connection = cn
+        cn_segparcelas_getdadosporcentagem.CommandText = "select impostoretido,formapag,parcelacalculo from seg_parcelas where chaveproposta=@pchaveproposta and chavefatura=@pchavefatura and nparcela=@pnparcela"
+        cn_segparcelas_getdadosporcentagem.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
+        cn_segparcelas_getdadosporcentagem.Parameters.Add("pchavefatura", OleDb.OleDbType.Integer)
+        ' This parameter has no "p" prefix, but because OleDb binds by position it still fills the
+        ' third placeholder.
+        cn_segparcelas_getdadosporcentagem.Parameters.Add("nparcela", OleDb.OleDbType.Integer)
+        cn_segparcelas_getdadosporcentagem.Parameters("pchaveproposta").Value = DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("codchaveproposta")
+        cn_segparcelas_getdadosporcentagem.Parameters("pchavefatura").Value = DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("chavefatura")
+        cn_segparcelas_getdadosporcentagem.Parameters("nparcela").Value = DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("nparcela")
+
+        Dim cn_segparcelas_getultimachaveparcela As OleDb.OleDbCommand
+        cn_segparcelas_getultimachaveparcela = New OleDb.OleDbCommand
+        cn_segparcelas_getultimachaveparcela.Connection = cn
+        cn_segparcelas_getultimachaveparcela.CommandText = "select top 1 chaveparcela from seg_parcelas order by chaveparcela desc"
+
+        Dim cn_calendario As OleDb.OleDbCommand
+        cn_calendario = New OleDb.OleDbCommand
+        cn_calendario.Connection = cn
+        ' The renewed commission row goes under seq + 1, which links it to the split rows
+        ' cn_rateio writes under that same seq.
+        cn_calendario.CommandText = "insert into com_parcelas (chaveproposta,chavefatura,seq,nparcela,valor,data) values (@pchaveproposta,@pchavefatura,@pseq,@pnparcela,@pvalor,@pdata)"
+        cn_calendario.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
+        cn_calendario.Parameters.Add("pchavefatura", OleDb.OleDbType.Integer)
+        cn_calendario.Parameters.Add("pseq", OleDb.OleDbType.Integer)
+        cn_calendario.Parameters.Add("pnparcela", OleDb.OleDbType.Integer)
+        cn_calendario.Parameters.Add("pvalor", OleDb.OleDbType.Single)
+        cn_calendario.Parameters.Add("pdata", OleDb.OleDbType.Date)
+        cn_calendario.Parameters("pchaveproposta").Value = DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("codchaveproposta")
+        cn_calendario.Parameters("pchavefatura").Value = DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("chavefatura")
+        cn_calendario.Parameters("pseq").Value = 1 + DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("seq")
+        cn_calendario.Parameters("pvalor").Value = wf_comissao
+
+        Dim cn_rateio As OleDb.OleDbCommand
+        cn_rateio = New OleDb.OleDbCommand
+        cn_rateio.Connection = cn
+        cn_rateio.CommandText = "insert into com_rateio (chaveproposta,chavefatura,seq,codprod,porcentagem,porcentagemgrade) values (@pchaveproposta,@pchavefatura,@pseq,@pcodprod,@pporcentagem,@pporcentagemgrade)"
+        cn_rateio.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
+        cn_rateio.Parameters.Add("pchavefatura", OleDb.OleDbType.Integer)
+        cn_rateio.Parameters.Add("pseq", OleDb.OleDbType.Integer)
+        cn_rateio.Parameters.Add("pcodprod", OleDb.OleDbType.Integer)
+        cn_rateio.Parameters.Add("pporcentagem", OleDb.OleDbType.Single)
+        cn_rateio.Parameters.Add("pporcentagemgrade", OleDb.OleDbType.Single)
+        cn_rateio.Parameters("pchaveproposta").Value = DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("codchaveproposta")
+        cn_rateio.Parameters("pchavefatura").Value = DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("chavefatura")
+        cn_rateio.Parameters("pseq").Value = 1 + DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("seq")
+
+        cn_extrato = New OleDb.OleDbCommand
+        cn_extrato.Connection = cn
+        cn_extrato.CommandText = "insert into com_extrato (codprod,dtlanca,descrlanca,vllanca,tipodc,vlsaldo,tipolancamento,origem,status) values (@pcodprod,@pdtlanca,@pdescrlanca,@pvllanca,@ptipodc,@pvlsaldo,'C',@porigem,'A')"
+        cn_extrato.Parameters.Add("pcodprod", OleDb.OleDbType.Integer)
+        cn_extrato.Parameters.Add("pdtlanca", OleDb.OleDbType.Date)
+        cn_extrato.Parameters.Add("pdescrlanca", OleDb.OleDbType.VarChar)
+        cn_extrato.Parameters.Add("pvllanca", OleDb.OleDbType.Single)
+        cn_extrato.Parameters.Add("ptipodc", OleDb.OleDbType.VarChar)
+        cn_extrato.Parameters.Add("pvlsaldo", OleDb.OleDbType.Single)
+        cn_extrato.Parameters.Add("porigem", OleDb.OleDbType.Integer)
+        cn_extrato.Parameters("porigem").Value = DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("codchaveproposta")
+
+        Dim cn_seleciona_produtores_comissao As OleDb.OleDbCommand
+        cn_seleciona_produtores_comissao = New OleDb.OleDbCommand
+        cn_seleciona_produtores_comissao.Connection = cn
+        ' These are the split rows for the current seq. They are loaded once and used twice:
+        ' copied to seq + 1 on renewal, and used to divide the commission.
+        cn_seleciona_produtores_comissao.CommandText = "select codprod,porcentagem,porcentagemgrade from com_rateio where chaveproposta=@pchaveproposta and chavefatura=@pchavefatura and seq=@pseq order by codprod"
+        cn_seleciona_produtores_comissao.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
+        cn_seleciona_produtores_comissao.Parameters.Add("pchavefatura", OleDb.OleDbType.Integer)
+        cn_seleciona_produtores_comissao.Parameters.Add("pseq", OleDb.OleDbType.Integer)
+        cn_seleciona_produtores_comissao.Parameters("pchaveproposta").Value = DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("codchaveproposta")
+        cn_seleciona_produtores_comissao.Parameters("pchavefatura").Value = DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("chavefatura")
+        cn_seleciona_produtores_comissao.Parameters("pseq").Value = DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("seq")
+
+        Dim cn_saldo As OleDb.OleDbCommand
+        cn_saldo = New OleDb.OleDbCommand
+        cn_saldo.Connection = cn
+        cn_saldo.CommandText = "select top 1 vlsaldo from com_extrato where codprod=@pcodprod order by chaveextrato desc"
+        cn_saldo.Parameters.Add("pcodprod", OleDb.OleDbType.Integer)
+
+        ds = New DataSet
+        wb_optdata = 0
+        ws_auto = ""
+
+        ' criar_tabela supplies the "rateio" table that the adapter fills below.
+        criar_tabela("rateio", ds)
+
+        Try
+            Call abrir_cn()
+        Catch ex As Exception
+            erro_comum()
+            Return False
+        End Try
+
+        trans = cn.BeginTransaction
+        cn_baixascomissoes.Transaction = trans 'Garantindo que as duas operações se darão sobre o mesmo contexto.
+        cn_segparcelas_getdadosporcentagem.Transaction = trans
+        cn_primeiro.Transaction = trans
+        cn_nParcelas.Transaction = trans
+        cn_segparcelas.Transaction = trans
+        cn_calendario.Transaction = trans
+        cn_rateio.Transaction = trans
+        cn_extrato.Transaction = trans
+        cn_seleciona_produtores_comissao.Transaction = trans
+        cn_saldo.Transaction = trans
+        cn_segparcelas_getultimachaveparcela.Transaction = trans
+
+        Try
+            cn_baixascomissoes.ExecuteNonQuery()
+
+            ' Filling a table here, instead of holding a reader open, leaves the connection free
+            ' for the readers and inserts inside the loops.
+            cn_adapter = New OleDb.OleDbDataAdapter(cn_seleciona_produtores_comissao)
+            cn_adapter.Fill(ds.Tables("rateio"))
+
+            'Pegar na fatura
+            dr = cn_primeiro.ExecuteReader
+            ' If the invoice row is missing, ws_auto stays "" and wb_optdata stays 0, so no
+            ' renewal happens.
+            If dr.Read Then
+                ws_auto = dr.GetValue(0)        'Testa se é a primeira porque só vai ter autoparcelas faturas = S
+                wb_optdata = dr.GetValue(1)     'vai dizer se o carnê é feito de mês em mês ou de 30 em 30 dias
+            End If
+            dr.Close()
+
+            If ws_auto = "S" Then
+                'Pegar o valor da última parcela
+                dr = cn_nParcelas.ExecuteReader
+                If dr.Read Then
+                    wi_ultima = DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("nparcela")
+                    ' Renewal only happens when the paid instalment is the last one. Paying an
+                    ' earlier instalment never creates another.
+                    If dr.GetValue(0) = wi_ultima Then
+                        'Garantir que o que está sendo pago seja a última parcela
+                        cn_segparcelas.Parameters("pnparcela").Value = wi_ultima + 1
+
+                        ' optdatas 1 selects maisummes. Any other value selects mais30dias.
+                        If wb_optdata = 1 Then
+                            ' The next premium instalment's due date is counted from the previous
+                            ' last due date, and its value is copied from that instalment.
+                            cn_segparcelas.Parameters("pvencimento").Value = maisummes(dr.GetDateTime(1))
+                        Else
+                            cn_segparcelas.Parameters("pvencimento").Value = mais30dias(dr.GetDateTime(1))
+                        End If
+                        cn_segparcelas.Parameters("pvalor").Value = dr.GetValue(2)
+                        ' The reader must be closed before dp and the insert run on the same
+                        ' connection.
+                        dr.Close()
+
+                        ' Retained tax, payment form and calculation base are copied from the
+                        ' instalment being paid.
+                        dp = cn_segparcelas_getdadosporcentagem.ExecuteReader()
+                        If dp.Read() Then
+                            cn_segparcelas.Parameters("pimpostoretido").Value = Math.Round(dp.GetValue(0), 2)
+                            cn_segparcelas.Parameters("pformapag").Value = dp.GetValue(1)
+                            cn_segparcelas.Parameters("pparcelacalculo").Value = dp.GetValue(2)
+                        Else
+                            ' If that instalment is not found, all three are written as 0.
+                            cn_segparcelas.Parameters("pimpostoretido").Value = 0
+                            cn_segparcelas.Parameters("pformapag").Value = 0
+                            cn_segparcelas.Parameters("pparcelacalculo").Value = 0
+                        End If
+                        dp.Close()
+
+                        cn_segparcelas.ExecuteNonQuery()
+
+                        cn_calendario.Parameters("pnparcela").Value = wi_ultima + 1
+
+
+                        ' Unlike the premium instalment, the next commission date is counted from
+                        ' the receipt date.
+                        If wb_optdata = 1 Then
+                            cn_calendario.Parameters("pdata").Value = maisummes(wd_datarecebimento)
+                        Else
+                            cn_calendario.Parameters("pdata").Value = mais30dias(wd_datarecebimento)
+                        End If
+
+                        cn_calendario.ExecuteNonQuery()
+
+                        ' The split is copied unchanged so the new instalment keeps the same
+                        ' producers and percentages.
+                        For wi_indice_30dias = 0 To ds.Tables("rateio").Rows.Count - 1
+                            With ds.Tables("rateio").Rows(wi_indice_30dias)
+                                cn_rateio.Parameters("pcodprod").Value = .Item("codprod")
+                                cn_rateio.Parameters("pporcentagem").Value = .Item("porcentagem")
+                                cn_rateio.Parameters("pporcentagemgrade").Value = .Item("porcentagemgrade")
+                                cn_rateio.ExecuteNonQuery()
+                            End With
+                        Next wi_indice_30dias
+                    Else
+                        dr.Close()
+                    End If
+                End If
+            End If
+
+            ' With no split rows for this seq, no statement entry is written, but the instalment
+            ' is still settled.
+            For wi_indice_30dias = 0 To ds.Tables("rateio").Rows.Count - 1              'Contar qts rotinas tenho que gerar com_extrato
+                With ds.Tables("rateio").Rows(wi_indice_30dias)
+
+                    cn_saldo.Parameters("pcodprod").Value = .Item("codprod")
+                    dr = cn_saldo.ExecuteReader
+                    If dr.Read Then
+                        ' The balance adds the unrounded share, and the result is rounded only
+                        ' when stored. For example, a commission of 200.00 at 30 percent gives
+                        ' 60.00 on top of the producer's last balance.
+                        wf_saldo = dr.GetValue(0) + wf_comissao * .Item("porcentagem") / 100
+                    Else
+                        wf_saldo = wf_comissao * .Item("porcentagem") / 100
+                    End If
+                    dr.Close()
+
+                    cn_extrato.Parameters("pcodprod").Value = .Item("codprod")
+                    cn_extrato.Parameters("pdtlanca").Value = Today
+                    ' Zero counts as a receipt here ("C"), while the extras method treats zero as
+                    ' a debit.
+                    cn_extrato.Parameters("pdescrlanca").Value = IIf(wf_comissao < 0, "RESTITUIÇÃO DE COMISSÃO", "RECEBIMENTO DE COMISSÃO")
+                    ' The entry value is each share rounded on its own, so the rounded shares need
+                    ' not add up exactly to wf_comissao.
+                    cn_extrato.Parameters("pvllanca").Value = Math.Round(wf_comissao * .Item("porcentagem") / 100, 2)
+                    cn_extrato.Parameters("ptipodc").Value = IIf(wf_comissao < 0, "D", "C")
+                    cn_extrato.Parameters("pvlsaldo").Value = Math.Round(wf_saldo, 2)
+                    cn_extrato.ExecuteNonQuery()
+                End With
+            Next wi_indice_30dias
+
+            trans.Commit()
+            cn.Close()
+
+            Return True
+        Catch ex As Exception
+            trans.Rollback()
+            If cn.State = ConnectionState.Open Then
+                cn.Close()
+            End If
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Writes wd_dataparcela as the new due date of the focused row, then mirrors it into the
+    ''' in-memory grid table. wd_dataparcela must be set before this is called.
+    ''' </summary>
+    Function altera_vencimento() As Boolean
+        Dim cn_altera_vencimento As OleDb.OleDbCommand
+
+        cn_altera_vencimento = New OleDb.OleDbCommand
+        cn_altera_vencimento.Connection = cn
+
+        ' A "ds" value of 1 marks a regular instalment from com_parcelas. Any other value is
+        ' treated as an extra from com_extra.
+        If DsDevFinanceiro.baixa_comissoes(wn_linhadev(GridView1)).Item("ds") = 1 Then
+            cn_altera_vencimento.CommandText = "update com_parcelas set data=@pdata where chavecomissao=@pchavecomissao"
+            cn_altera_vencimento.Parameters.Add("pdata", OleDb.OleDbType.Date)
+            cn_altera_vencimento.Parameters.Add("pchavecomissao", OleDb.OleDbType.Integer)
+            cn_altera_vencimento.Parameters("pdata").Value = wd_dataparcela
+            ' The "indice" column maps the grid row to its position in the source table.
+            cn_altera_vencimento.Parameters("pchavecomissao").Value = DsDevFinanceiro.baixa_comissoes_tb.Rows(DsDevFinanceiro.baixa_comissoes(wn_linhadev(GridView1)).Item("indice")).Item("chavecomissao")
+        Else
+            cn_altera_vencimento.CommandText = "update com_extra set data=@pdata where chaveextra=@pchaveextra"
+            cn_altera_vencimento.Parameters.Add("pdata", OleDb.OleDbType.Date)
+            cn_altera_vencimento.Parameters.Add("pchaveextra", OleDb.OleDbType.Integer)
+            cn_altera_vencimento.Parameters("pdata").Value = wd_dataparcela
+            cn_altera_vencimento.Parameters("pchaveextra").Value = DsDevFinanceiro.baixa_comissao_extra_tb.Rows(DsDevFinanceiro.baixa_comissoes(wn_linhadev(GridView1)).Item("indice")).Item("chaveextra")
+        End If
+
+        Try
+            abrir_cn()
+            cn_altera_vencimento.ExecuteNonQuery()
+            cn.Close()
+
+            'Por causa da opção de Ordenar por Status, temos que acertar na data de vencimento também no AccessDev.
+            DsDevFinanceiro.baixa_comissoes.Rows(wn_linhadev(GridView1)).Item("data") = wd_dataparcela
+            ' AcceptChanges keeps the edited row from being left as a pending modification.
+            DsDevFinanceiro.baixa_comissoes.AcceptChanges()
+
+        Catch ex As Exception
+            erro_comum()
+        End Try
+    End Function
+
+
+    ''' <summary>
+    ''' Settles the focused row. It is removed from the grid only when botao_baixa sets wl_confirma.
+    ''' </summary>
+    Private Sub baixar_LinkClicked(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles baixar.LinkClicked
+        If GridView1.RowCount = 0 Then Exit Sub
+        If GridView1.FocusedRowHandle < 0 Then Exit Sub
+
+        wl_confirma = False
+        ' wn_indicegrid must be set before botao_baixa, because the settle methods read their
+        ' source row through it.
+        wn_indicegrid = DsDevFinanceiro.baixa_comissoes.Rows(wn_linhadev(GridView1)).Item("indice")
+        botao_baixa(GridView1.FocusedRowHandle)
+
+        If wl_confirma Then
+            ' Deleting and then calling AcceptChanges removes the row from the table entirely, not
+            ' just marking it as deleted.
+            DsDevFinanceiro.baixa_comissoes.Rows(wn_linhadev(GridView1)).Delete()   'Remove da memória
+            DsDevFinanceiro.baixa_comissoes.AcceptChanges()
+            If GridView1.RowCount > 0 Then
+                GridView1.FocusedRowHandle = 0
+                GridView1.SelectRow(0)
+                GridView1.Focus()
+            End If
+        End If
+    End Sub
+
+
+End Class

@@ -1,0 +1,230 @@
+Partial Public Class frmFichaTodas
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Loads the proposal with its client, items, coverages, clauses, custom fields, instalments
+    ''' and invoices into ds. It then fills the print-selection tables in DsetOutros and sums the
+    ''' commission. It returns True whenever it finishes without an exception.
+    ''' </summary>
+    Public Function carrega_dataset_R()
+        Dim cm1 As OleDb.OleDbCommand
+        Dim cm2 As OleDb.OleDbCommand
+        Dim cm3 As OleDb.OleDbCommand
+        Dim cm4 As OleDb.OleDbCommand
+        Dim cmsoma As OleDb.OleDbCommand
+        Dim cmsomaRecebido As OleDb.OleDbCommand
+
+        'criando select para os endereços
+        cm1 = New OleDb.OleDbCommand
+        cm1.Connection = cn
+        cm1.CommandText = "select * from enderecoscliente inner join apoioendereco on enderecoscliente.codtipoendereco=apoioendereco.codigo where enderecoscliente.codcli=@pcodcli order by enderecoscliente.padrao desc,enderecoscliente.chave"
+        cm1.Parameters.Add("pcodcli", OleDb.OleDbType.Integer)
+        'criando select para os fones
+        cm2 = New OleDb.OleDbCommand
+        cm2.Connection = cn
+        cm2.CommandText = "select * from fonescliente inner join apoiofone on fonescliente.codtipotelefone=apoiofone.codigo where fonescliente.codcli=@pcodcli order by fonescliente.chave"
+        cm2.Parameters.Add("pcodcli", OleDb.OleDbType.Integer)
+        'criando select para os endereços de email
+        Dim cm3a As OleDb.OleDbCommand
+        cm3a = New OleDb.OleDbCommand
+        cm3a.Connection = cn
+        cm3a.CommandText = "select * from internetcliente inner join apoiointernet on internetcliente.codtipointernet=apoiointernet.codigo where internetcliente.codcli=@pcodcli order by internetcliente.padrao desc,internetcliente.chave"
+        cm3a.Parameters.Add("pcodcli", OleDb.OleDbType.Integer)
+        'define variaveis para calculo dos percentuais
+        cmsoma = New OleDb.OleDbCommand
+        cmsoma.Connection = cn
+        ' Only unpaid instalments (vlrecebido=0) count here, and extra instalments are left out.
+        cmsoma.CommandText = "select sum(valor) from com_parcelas where chaveproposta=@pchaveproposta and vlrecebido=0 and parcelaextra='N'"
+        cmsoma.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
+        cmsoma.Parameters("pchaveproposta").Value = wn_auxchaveproposta
+        'define variaveis para calculo de valores que falta receber
+        cmsomaRecebido = New OleDb.OleDbCommand
+        cmsomaRecebido.Connection = cn
+        ' This sums what was received over all non-extra instalments. Unpaid rows add 0, so no
+        ' instalment is counted twice with cmsoma.
+        cmsomaRecebido.CommandText = "select sum(vlrecebido) from com_parcelas where chaveproposta=@pchaveproposta and parcelaextra='N'"
+        cmsomaRecebido.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
+        cmsomaRecebido.Parameters("pchaveproposta").Value = wn_auxchaveproposta
+        'criando select para os campos de personalizacao che capa
+        cm3 = New OleDb.OleDbCommand
+        cm3.Connection = cn
+        cm3.CommandText = "select apoiocampossegurocapa.descricao as literal,apoiocampossegurocapa.tipodado,campossegurocapa.* from campossegurocapa inner join apoiocampossegurocapa on campossegurocapa.codcampo=apoiocampossegurocapa.chavecampo where campossegurocapa.codorigem=@pchaveproposta order by apoiocampossegurocapa.ordem"
+        cm3.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
+        cm3.Parameters("pchaveproposta").Value = wn_auxchaveproposta
+        'criando select para os itens segurados da proposta selecionada
+        cm4 = New OleDb.OleDbCommand
+        cm4.Connection = cn
+        cm4.CommandText = "select * from seg_itensre where seg_itensre.chaveproposta=@pchaveproposta order by nitem"
+        cm4.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
+        cm4.Parameters("pchaveproposta").Value = wn_auxchaveproposta
+        'criando select para as coberturas quando resid
+        Dim cm5 As OleDb.OleDbCommand
+        cm5 = New OleDb.OleDbCommand
+        cm5.Connection = cn
+        ' The table name in wc_tabelaitens is joined into the SQL text because OleDb parameters
+        ' bind only values, so it must name a table that has chaveitem and chaveproposta columns
+        ' before this method runs.
+        cm5.CommandText = "select seg_itenscobertura.chaveitem,coberturas.descr,seg_itenscobertura.valorsegurado,seg_itenscobertura.franquiapadrao from (seg_itenscobertura inner join " & wc_tabelaitens & " on seg_itenscobertura.chaveitem=" & wc_tabelaitens & ".chaveitem) inner join coberturas on seg_itenscobertura.chavecobertura=coberturas.chavecobertura where " & wc_tabelaitens & ".chaveproposta=@pchaveproposta and seg_itenscobertura.codramo=@pcodramo order by coberturas.ordem"
+        ' OleDb binds parameters by position, not by name, so they are added in the order the
+        ' placeholders appear in the text: chaveproposta first, codramo second.
+        cm5.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
+        cm5.Parameters.Add("pcodramo", OleDb.OleDbType.Integer)
+        cm5.Parameters("pchaveproposta").Value = wn_auxchaveproposta
+        ' Coverages, clauses and item fields are filtered by stRamo.codramo, not by the codramo of
+        ' the folder loaded into ds.
+        cm5.Parameters("pcodramo").Value = stRamo.codramo
+        'criando select para as clausulas quando resid
+        Dim cm6 As OleDb.OleDbCommand
+        cm6 = New OleDb.OleDbCommand
+        cm6.Connection = cn
+        cm6.CommandText = "select seg_itensclausula.chaveitem,clausulas.descr from (seg_itensclausula inner join " & wc_tabelaitens & " on seg_itensclausula.chaveitem=" & wc_tabelaitens & ".chaveitem) inner join clausulas on seg_itensclausula.chaveclausula=clausulas.chaveclausula where " & wc_tabelaitens & ".chaveproposta=@pchaveproposta and seg_itensclausula.codramo=@pcodramo order by seg_itensclausula.chaveitem,clausulas.ordem"
+        cm6.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
+        cm6.Parameters.Add("pcodramo", OleDb.OleDbType.Integer)
+        cm6.Parameters("pchaveproposta").Value = wn_auxchaveproposta
+        cm6.Parameters("pcodramo").Value = stRamo.codramo
+        'obtendo os dados de personalização do item
+        Dim cm7 As OleDb.OleDbCommand
+        cm7 = New OleDb.OleDbCommand
+        cm7.Connection = cn
+        ' Unlike cm5 and cm6, this query always joins seg_itensre, whatever wc_tabelaitens holds.
+        cm7.CommandText = "select apoiocamposseguroitem.descricao as literal,apoiocamposseguroitem.tipodado,camposseguroitem.*,seg_itensre.chaveitem from (camposseguroitem inner join apoiocamposseguroitem on camposseguroitem.codcampo=apoiocamposseguroitem.chavecampo) inner join seg_itensre on camposseguroitem.codorigem=seg_itensre.chaveitem where seg_itensre.chaveproposta=@pchaveproposta and camposseguroitem.codramo=@pcodramo order by apoiocamposseguroitem.ordem"
+        cm7.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
+        cm7.Parameters.Add("pcodramo", OleDb.OleDbType.Integer)
+        cm7.Parameters("pchaveproposta").Value = wn_auxchaveproposta
+        cm7.Parameters("pcodramo").Value = stRamo.codramo
+        'criando select para as faturas desta proposta
+        Dim cm4a As OleDb.OleDbCommand
+        cm4a = New OleDb.OleDbCommand
+        cm4a.Connection = cn
+        cm4a.CommandText = "select * from faturas where chaveproposta=@pchaveproposta order by dtlancamento desc"
+        cm4a.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
+        cm4a.Parameters("pchaveproposta").Value = wn_auxchaveproposta
+        'criando select para os itens segurados baixados por sinistro
+        Dim cm8 As OleDb.OleDbCommand
+        cm8 = New OleDb.OleDbCommand
+        cm8.Connection = cn
+        ' An item with more than one claim process comes back once per process.
+        cm8.CommandText = "select chaveitem from sinistro_processo where chaveproposta=@pchaveproposta"
+        cm8.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
+        cm8.Parameters("pchaveproposta").Value = wn_auxchaveproposta
+        ' One open connection serves every load below and is closed only after the last Fill.
+        cn.Open()
+        'carrega dados para impressao de proposta
+        carrega_tabela_pint("seg_proposta", "seg_proposta", "chaveproposta", ds, "chaveproposta", wn_auxchaveproposta)
+        'obtem chave da pasta
+        carrega_tabela_pint("seg_pasta", "seg_pasta", "chavepasta", ds, "chavepasta", ds.Tables("seg_proposta").Rows(0).Item("chavepasta"))
+        ' The client is found through the folder, so seg_pasta must be loaded before this line and
+        ' before the address, phone and e-mail queries.
+        carrega_tabela_pint("clientes", "clientes", "codcli", ds, "codcli", ds.Tables("seg_pasta").Rows(0).Item("codcli"))
+        carrega_tabela_pint("seguradoras", "seguradoras", "codseg", ds, "codseg", ds.Tables("seg_proposta").Rows(0).Item("codseg"))
+        carrega_tabela_pint("produtores", "produtores", "codprod", ds, "codprod", ds.Tables("seg_proposta").Rows(0).Item("codprod"))
+        carrega_tabela_pint("apoiotipoproposta", "apoiotipoproposta", "codtipoproposta", ds, "codtipoproposta", ds.Tables("seg_proposta").Rows(0).Item("tipoproposta"))
+        carrega_tabela_pint("apoiotipoendosso", "apoiotipoendosso", "codtipoendosso", ds, "codtipoendosso", ds.Tables("seg_proposta").Rows(0).Item("tipoendosso"))
+        carrega_tabela_pint("ramos", "ramos", "codramo", ds, "codramo", ds.Tables("seg_pasta").Rows(0).Item("codramo"))
+        carrega_tabela_pint("apoiotipodocumento", "apoiotipodocumento", "codigo", ds, "codigo", ds.Tables("clientes").Rows(0).Item("tipodoc"))
+        carrega_tabela_pint("apoioecivil", "apoioecivil", "codigo", ds, "codigo", ds.Tables("clientes").Rows(0).Item("ecivil"))
+        'obtem as parcelas da proposta
+        carrega_tabela_pint("parcelas", "seg_parcelas", "nparcela", ds, "chaveproposta", wn_auxchaveproposta)
+        'obtem as comissões da proposta
+        carrega_tabela_pint("comissoes", "com_parcelas", "nparcela", ds, "chaveproposta", wn_auxchaveproposta)
+        carrega_tabela_pint("apoioprofissao", "apoioprofissao", "codigo", ds, "codigo", ds.Tables("clientes").Rows(0).Item("profissao"))
+        carrega_tabela_pint("apoiorenda", "apoiorenda", "codigo", ds, "codigo", ds.Tables("clientes").Rows(0).Item("renda"))
+        carrega_tabela("apoioformapag", "apoioformapag", "codigo", ds)
+        carrega_tabela("apoiobanco", "apoiobanco", "codigo", ds)
+        carrega_tabela("parametros", "parametros", "nome", ds)
+        carrega_tabela("apoiorelacao", "apoiorelacao", "codigo", ds)
+        carrega_tabela("padroesimpressao", "padroesimpressao", "", ds)
+        carrega_tabela_pint("gruposproposta", "gruposproposta", "codigogrupo", ds, "codigogrupo", ds.Tables("seg_proposta").Rows(0).Item("codigogrupo"))
+        carrega_tabela("apoiobandeiracartao", "apoiobandeiracartao", "codigo", ds)
+        Dim rxtot As OleDb.OleDbDataReader
+        'define a comissão como sendo a soma dos percentuais que o corretor teria recebido
+        '20.01- busca o valor total da comissão não resgatado
+        wn_comissaototal = 0
+        rxtot = cmsoma.ExecuteReader
+        If rxtot.Read Then
+            If IsDBNull(rxtot.GetValue(0)) = False Then
+                wn_comissaototal = rxtot.GetValue(0)
+            End If
+        End If
+        '20. read soma do valor recebido
+        rxtot = cmsomaRecebido.ExecuteReader
+        If rxtot.Read Then
+            If IsDBNull(rxtot.GetValue(0)) = False Then
+                wn_comissaototal = wn_comissaototal + rxtot.GetValue(0)
+            End If
+        End If
+        ' define a comissão = valor não resgatado + valor resgatado - inicializado com zero 
+
+        'carrega enderecos do segurado
+        cm1.Parameters("pcodcli").Value = ds.Tables("seg_pasta").Rows(0).Item("codcli")
+        Dim adat As OleDb.OleDbDataAdapter
+        adat = New OleDb.OleDbDataAdapter(cm1)
+        ' Fill writes into tables that must already exist in ds under these names, such as
+        ' enderecos, fones and itens.
+        adat.Fill(ds.Tables("enderecos"))
+        'carrega fones do segurado
+        cm2.Parameters("pcodcli").Value = ds.Tables("seg_pasta").Rows(0).Item("codcli")
+        adat = New OleDb.OleDbDataAdapter(cm2)
+        adat.Fill(ds.Tables("fones"))
+        'carrega emails do segurado
+        cm3a.Parameters("pcodcli").Value = ds.Tables("seg_pasta").Rows(0).Item("codcli")
+        adat = New OleDb.OleDbDataAdapter(cm3a)
+        adat.Fill(ds.Tables("internet"))
+        'carrega dataset de personalizacao da capa da proposta
+        adat = New OleDb.OleDbDataAdapter(cm3)
+        adat.Fill(ds.Tables("camposcapa"))
+        'carrega itens segurados desta proposta
+        adat = New OleDb.OleDbDataAdapter(cm4)
+        adat.Fill(ds.Tables("itens"))
+        'carrega coberturas dos itens segurados
+        adat = New OleDb.OleDbDataAdapter(cm5)
+        adat.Fill(ds.Tables("coberturas"))
+        'carrega clausulas quando resid
+        adat = New OleDb.OleDbDataAdapter(cm6)
+        adat.Fill(ds.Tables("clausulas"))
+        'carrega campos de personalizacao dos itens da proposta
+        adat = New OleDb.OleDbDataAdapter(cm7)
+        adat.Fill(ds.Tables("campositem"))
+        'carrefa faturas relativas a proposta
+        adat = New OleDb.OleDbDataAdapter(cm4a)
+        adat.Fill(ds.Tables("faturas"))
+        'carrega itens baixados por sinistro
+        adat = New OleDb.OleDbDataAdapter(cm8)
+        adat.Fill(ds.Tables("itens_sinistro"))
+        cn.Close()
+
+        'carrega configuração de impressao da proposta para que os reports tenham informação de qual página deve imprimir habilitada
+        Dim irp As Integer
+        Dim rw1 As DataRow
+
+        'carrega impressao_proposta com os itens relativos a proposta
+        For irp = 0 To ds.Tables("itens").Rows.Count - 1
+            rw1 = ds.Tables("itens").Rows(irp)
+            'carrega configuracao de impressao de proposta de seguros
+            DsetOutros.impressao_proposta.Rows.Add()
+            'deixa todas as configurações de impressao default como true
+            DsetOutros.impressao_proposta.Rows(irp).Item("imprimir") = True
+            ' The outer Trim removes the trailing space left when complemento is blank, e.g.
+            ' "Rua", "A", "10", "" gives "Rua A 10".
+            DsetOutros.impressao_proposta.Rows(irp).Item("descricao") = Trim(Trim(ds.Tables("itens").Rows(irp).Item("tipologradouro")) & " " & Trim(ds.Tables("itens").Rows(irp).Item("logradouro")) & " " & Trim(ds.Tables("itens").Rows(irp).Item("numero")) & " " & Trim(ds.Tables("itens").Rows(irp).Item("complemento")))
+            rw1 = Nothing
+        Next
+
+        'carrega impressao_proposta_fatura com as faturas relativas a proposta
+        For irp = 0 To ds.Tables("faturas").Rows.Count - 1
+            rw1 = ds.Tables("faturas").Rows(irp)
+            'carrega configuracao de impressao de proposta de seguros
+            DsetOutros.impressao_proposta_fatura.Rows.Add()
+            'deixa a primeira fatura sempre como marcada para impressão
+            If irp = 0 Then
+                DsetOutros.impressao_proposta_fatura.Rows(irp).Item("IMPRIMIR") = True
+            Else
+                DsetOutros.impressao_proposta_fatura.Rows(irp).Item("IMPRIMIR") = False
+            End If
+            DsetOutros.impressao_proposta_fatura.Rows(irp).Item("DATA") = (ds.Tables("faturas").Rows(irp).Item("DTLANCAMENTO"))
+            rw1 = Nothing
+        Next
+        Return True
+    End Function
+
+End Class

@@ -1,0 +1,64 @@
+Partial Class frmFinanceiroProposta
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents XtraTabControl2 As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents XtraTabPage4 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents GroupControl12 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents lblStatus As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents pnlParcelasCliente As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents fraE12 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LabelControl54 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl55 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl57 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl58 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbForma12 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents TextEdit11 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents calValor12 As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents dteVencimento12 As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents fraE11 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LabelControl50 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl51 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl52 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl53 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbForma11 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents TextEdit10 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents calValor11 As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents dteVencimento11 As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents fraE10 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LabelControl46 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl47 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl48 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl49 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbForma10 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents TextEdit9 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents calValor10 As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents dteVencimento10 As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents fraE09 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LabelControl42 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl43 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl44 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl45 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbForma09 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents TextEdit8 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents calValor09 As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents dteVencimento09 As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents fraE08 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LabelControl38 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl39 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl40 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl41 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbForma08 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents TextEdit7 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents calValor08 As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents dteVencimento08 As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents fraE07 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LabelControl34 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl35 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl36 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl37 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbForma07 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents TextEdit6 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents calValor07 As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents dteVencimento07 As DevExpress.XtraEditors.DateEdit
+
+End Class

@@ -1,0 +1,62 @@
+Partial Class frmFinanceiroProposta
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txtAgencia11 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents cmbBanco11 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents fraB12 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LabelControl151 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl152 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl153 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl154 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl155 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtCPFCNPJ12 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents cmbPessoa12 As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents txtConta12 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtAgencia12 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents cmbBanco12 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents fraC01 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LabelControl12 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtObs01 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents cmdBuscarCartao01 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LabelControl56 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl59 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl60 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtValidade01 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtCartao01 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents cmbBandeira01 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents fraB01 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents cmdBuscarCPFCNPJ01 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LabelControl7 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl6 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl5 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl4 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtCPFCNPJ01 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents cmbPessoa01 As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents txtConta01 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtAgencia01 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents cmbBanco01 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents fraMovimento As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents cmbTipoMovimento As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents fraCalculo As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents cmbCalculoVencimento As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents fraParcelas As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents cmbParcelasCliente As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents XtraTabPage5 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents XtraTabPage6 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents DsetPropostas As CydeVel.dsetPropostas
+    Friend WithEvents lblSeguro As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblCliente As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PropostaBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents PropostaTableAdapter As CydeVel.dsetPropostasTableAdapters.propostaTableAdapter
+    Friend WithEvents Seg_pastaBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Seg_pastaTableAdapter As CydeVel.dsetPropostasTableAdapters.seg_pastaTableAdapter
+    Friend WithEvents Seg_parcelasBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DsetFinanceiroProposta As CydeVel.dsetFinanceiroProposta
+    Friend WithEvents Seg_parcelasTableAdapter As CydeVel.dsetFinanceiroPropostaTableAdapters.seg_parcelasTableAdapter
+    Friend WithEvents fraPremios As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents PanelControl2 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+
+End Class

@@ -1,0 +1,60 @@
+Partial Class frmFinanceiroProposta
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents calPremioLiquido As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents calIOF As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents calAdicional As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents calCA As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents dteDataPrevista As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents calDescontoCorretor As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents calComissaoTrabalhada As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents calImposto As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents PanelControl7 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LabelControl69 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PanelControl6 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LabelControl68 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PanelControl5 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LabelControl67 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PanelControl12 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LabelControl84 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PanelControl11 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LabelControl78 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PanelControl10 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LabelControl77 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PanelControl9 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LabelControl76 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PanelControl8 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LabelControl75 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PanelControl13 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents cmdCalcularComissao As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmbQtdParcelasComissao As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents SplitComissao As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents fraRateio As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents ComrateioBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents colnome As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colporcentagem As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents Com_rateioTableAdapter As CydeVel.dsetFinanceiroPropostaTableAdapters.com_rateioTableAdapter
+    Friend WithEvents RepositoryItemCalcEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemCalcEdit
+    Friend WithEvents GridColumn1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents ComparcelasoficialBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Com_parcelas_oficialTableAdapter As CydeVel.dsetFinanceiroPropostaTableAdapters.com_parcelas_oficialTableAdapter
+    Friend WithEvents SplitContainerControl3 As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents GroupControl4 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GridControl2 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView2 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents coldata As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemDateEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemDateEdit
+    Friend WithEvents colvalor As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemCalcEdit2 As DevExpress.XtraEditors.Repository.RepositoryItemCalcEdit
+    Friend WithEvents coldtrecebimento As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colvlrecebido As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colstatus_parcela As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colchavecomissao As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colchaveproposta As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colchavefatura As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colseq As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colnparcela As DevExpress.XtraGrid.Columns.GridColumn
+
+End Class

@@ -1,0 +1,56 @@
+Partial Class frmInicial
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents lstView As System.Windows.Forms.ListView
+    Friend WithEvents imgList As System.Windows.Forms.ImageList
+    Friend WithEvents Outlook As System.Windows.Forms.WebBrowser
+    Friend WithEvents strControleAcesso As System.Windows.Forms.ToolStripButton
+    Friend WithEvents strCadastroUsuarios As System.Windows.Forms.ToolStripButton
+    Friend WithEvents strTrocaUsuario As System.Windows.Forms.ToolStripButton
+    Friend WithEvents strUsuario As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents lstVAuxGerais As System.Windows.Forms.ListView
+    Friend WithEvents lstVAuxApoio As System.Windows.Forms.ListView
+    Friend WithEvents lstVAuxPerfil As System.Windows.Forms.ListView
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents strMaquina As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents lblBusca As System.Windows.Forms.Label
+    Friend WithEvents cmdCalculadora As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStrip2 As System.Windows.Forms.ToolStrip
+    Friend WithEvents tcmdSair As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripLabel2 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tcmdResolver As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tcmdAguardando As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tcmdNovo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tcmdAtualizar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator10 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents lstFinanceiroComissoes As System.Windows.Forms.ListView
+    Friend WithEvents lstManutencao As System.Windows.Forms.ListView
+    Friend WithEvents lstFinanceiroProducao As System.Windows.Forms.ListView
+    Friend WithEvents lstMalaDireta As System.Windows.Forms.ListView
+    Friend WithEvents tcmdVersao As System.Windows.Forms.ToolStripButton
+    Friend WithEvents lblNomeCorretora As System.Windows.Forms.Label
+    Friend WithEvents lstPagarApoio As System.Windows.Forms.ListView
+    Friend WithEvents lstContasPagar As System.Windows.Forms.ListView
+    Friend WithEvents fraClientes As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents cmdBuscaCliente As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdTodos As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdBasico As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdEndereco As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdEnviarEmail As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdFones As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdInternet As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdEsquerda As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdDireita As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents tabPrincipal As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents XtraTabPage1 As DevExpress.XtraTab.XtraTabPage
+End Class

@@ -1,0 +1,63 @@
+Partial Class frmPropostaAuto
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents respostasBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents RespostaTableAdapter As CydeVel.dsetAutoTableAdapters.respostaTableAdapter
+    Friend WithEvents RepositoryItemMemoEdit2 As DevExpress.XtraEditors.Repository.RepositoryItemMemoEdit
+    Friend WithEvents GridColumn5 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemButtonEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit
+    Friend WithEvents GridColumn6 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents cmdPerfil As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdLimparPerfil As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SplitContainerControl4 As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents GridControl9 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents AcessoriosBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents GridView9 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents coldescricao_grupo As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents coldescricao_acessorio As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colvalorsegurado1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemCalcEdit3 As DevExpress.XtraEditors.Repository.RepositoryItemCalcEdit
+    Friend WithEvents PanelControl14 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents cmdExcluirAcessorio As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LabelControl26 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GridControl10 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView10 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents PanelControl15 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents cmdIncluirAcessorio As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LabelControl27 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents AcessoriosTableAdapter As CydeVel.dsetAutoTableAdapters.acessoriosTableAdapter
+    Friend WithEvents SegitensautoacessoriosBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents coldescr4 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents coldescricao_agrupo As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn8 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents AcessoriosBindingSource1 As System.Windows.Forms.BindingSource
+    Friend WithEvents TodosacessoriosTableAdapter As CydeVel.dsetCadastroTableAdapters.todosacessoriosTableAdapter
+    Friend WithEvents GridControl11 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView11 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GridColumn9 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn10 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemComboBox2 As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
+    Friend WithEvents GridColumn11 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemDateEdit2 As DevExpress.XtraEditors.Repository.RepositoryItemDateEdit
+    Friend WithEvents RepositoryItemTextEdit2 As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents RepositoryItemLookUpEdit2 As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+    Friend WithEvents PanelControl16 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents cmdLimparCampoItem As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ApoiocamposseguroitemBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ApoiocamposseguroitemTableAdapter As CydeVel.dsetPropostasTableAdapters.apoiocamposseguroitemTableAdapter
+    Friend WithEvents campositemBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents CamposseguroitemTableAdapter As CydeVel.dsetPropostasTableAdapters.camposseguroitemTableAdapter
+    Friend WithEvents campos_respostaitemBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Campos_resposta_itemTableAdapter As CydeVel.dsetPropostasTableAdapters.campos_resposta_itemTableAdapter
+    Friend WithEvents optFrota As System.Windows.Forms.RadioButton
+    Friend WithEvents optIndividual As System.Windows.Forms.RadioButton
+    Friend WithEvents pnlBotoesItem As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents cmdExcluirItem As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdIncluirItem As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PanelControl17 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents cmdSalvar As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdSair As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ItensexcluirBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents PanelControl18 As DevExpress.XtraEditors.PanelControl
+
+End Class

@@ -1,0 +1,62 @@
+Partial Class frmPropostaPessoas
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MemoEdit1 As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents GroupControl3 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GridColumn3 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents SplitContainerControl3 As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents GridControl5 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView5 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents RepositoryItemCalcEdit2 As DevExpress.XtraEditors.Repository.RepositoryItemCalcEdit
+    Friend WithEvents PanelControl10 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents cmdExcluirClausula As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LabelControl24 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GridControl6 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView6 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GridColumn7 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents PanelControl11 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents cmdIncluiClausula As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LabelControl25 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents coldescr3 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colchaveclausula As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents ClausulasBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ClausulasTableAdapter As CydeVel.dsetCadastroTableAdapters.clausulasTableAdapter
+    Friend WithEvents respostasBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents RespostaTableAdapter As CydeVel.dsetAutoTableAdapters.respostaTableAdapter
+    Friend WithEvents GridControl11 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView11 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GridColumn9 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn10 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemComboBox2 As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
+    Friend WithEvents GridColumn11 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemDateEdit2 As DevExpress.XtraEditors.Repository.RepositoryItemDateEdit
+    Friend WithEvents RepositoryItemTextEdit2 As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents RepositoryItemLookUpEdit2 As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+    Friend WithEvents PanelControl16 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents cmdLimparCampoItem As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ApoiocamposseguroitemBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ApoiocamposseguroitemTableAdapter As CydeVel.dsetPropostasTableAdapters.apoiocamposseguroitemTableAdapter
+    Friend WithEvents campositemBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents campos_respostaitemBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Campos_resposta_itemTableAdapter As CydeVel.dsetPropostasTableAdapters.campos_resposta_itemTableAdapter
+    Friend WithEvents optFrota As System.Windows.Forms.RadioButton
+    Friend WithEvents optIndividual As System.Windows.Forms.RadioButton
+    Friend WithEvents pnlBotoesItem As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents cmdExcluirItem As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdIncluirItem As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PanelControl17 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents cmdSalvar As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdSair As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ItensexcluirBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents PanelControl18 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents cmdNovaCobertura As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PanelControl19 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents cmdNovaClausula As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdNovoCampoCapa As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdNovoCampoItem As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SegitenscoberturaBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents PanelControl6 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents GroupControl10 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents chkAutomatica As System.Windows.Forms.CheckBox
+
+End Class

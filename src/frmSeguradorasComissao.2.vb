@@ -1,0 +1,4 @@
+Partial Public Class frmSeguradorasComissao
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,389 @@
+Imports DevExpress.XtraNavBar
+Imports DevExpress.XtraEditors
+Imports DevExpress.XtraEditors.Controls
+Imports DevExpress.XtraPrinting
+Imports DevExpress.XtraGrid
+Imports DevExpress.XtraGrid.Columns
+Imports DevExpress.XtraGrid.Views
+Imports DevExpress.XtraBars
+Imports System.Runtime.InteropServices
+Imports System.Drawing.Printing
+
+Partial Public Class frmSeguradorasComissao
+    Inherits System.Windows.Forms.Form
+
+
+    Private Sub cmdConfirma_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdConfirma.Click
+
+        ' Pushes any pending edit into the dataset so the checks and the save see the last typed
+        ' value.
+        ConfiguracaBindingSource.EndEdit()
+
+        If consiste_campos() = False Then
+            Exit Sub
+        End If
+
+        If MsgBox("Confirma operação ?", MsgBoxStyle.YesNo, "Salvar") = MsgBoxResult.No Then
+            Exit Sub
+        End If
+
+        Dim cmd1 As New OleDb.OleDbCommand
+        cmd1.Connection = cn
+        cmd1.CommandText = "update seguradoras set tipocalculo=@ptipocalculo where codseg=@pcodseg"
+        cmd1.Parameters.Add("ptipocalculo", OleDb.OleDbType.VarChar)
+        cmd1.Parameters.Add("pcodseg", OleDb.OleDbType.Integer)
+
+        ' "P" is saved when the simple discount option is checked and "D" otherwise. Boolean
+        ' fields in these tables are stored as "S"/"N" text.
+        cmd1.Parameters("ptipocalculo").Value = IIf(optDescontoSimples.Checked, "P", "D")
+        cmd1.Parameters("pcodseg").Value = (wn_codseg)
+
+        Dim cmdI1 As New OleDb.OleDbCommand
+        cmdI1.Connection = cn
+        ' OleDb binds parameters by position, not by name. The order of the Add calls below must
+        ' match the order of the placeholders in this statement.
+        cmdI1.CommandText = "insert into seguradorascomissao (codramo,codseg,pcomissao,ca,pagaca,pca,imposto,tiporateio,codprod,parcelada,percentualiss) " & _
+            "values (@pcodramo,@pcodseg,@ppcomissao,@pca,@ppagaca,@ppca,@pimposto,@ptiporateio,@pcodprod,@pparcelada,@ppercentualiss)"
+
+        cmdI1.Parameters.Add("pcodramo", OleDb.OleDbType.Integer)
+        cmdI1.Parameters.Add("pcodseg", OleDb.OleDbType.Integer)
+        cmdI1.Parameters.Add("ppcomissao", OleDb.OleDbType.Single)
+        cmdI1.Parameters.Add("pca", OleDb.OleDbType.Single)
+        cmdI1.Parameters.Add("ppagaca", OleDb.OleDbType.VarChar)
+        cmdI1.Parameters.Add("ppca", OleDb.OleDbType.Single)
+        cmdI1.Parameters.Add("pimposto", OleDb.OleDbType.VarChar)
+        cmdI1.Parameters.Add("ptiporateio", OleDb.OleDbType.Integer)
+        cmdI1.Parameters.Add("pcodprod", OleDb.OleDbType.Integer)
+        cmdI1.Parameters.Add("pparcelada", OleDb.OleDbType.Integer)
+        cmdI1.Parameters.Add("ppercentualiss", OleDb.OleDbType.Single)
+
+        cmdI1.Parameters("pcodseg").Value = (wn_codseg)
+
+        Dim cmd2 As New OleDb.OleDbCommand
+        cmd2.Connection = cn
+        cmd2.CommandText = "delete from seguradorascomissao where codseg=@pcodseg"
+        cmd2.Parameters.Add("pcodseg", OleDb.OleDbType.Integer)
+        cmd2.Parameters("pcodseg").Value = wn_codseg
+
+        Dim cmdI2 As New OleDb.OleDbCommand
+        cmdI2.Connection = cn
+        cmdI2.CommandText = "insert into seguradorasfluxo (codseg,qtdp,qtdc,tipofluxo,pliquida,pagaadicional,simples,por01,por02,por03,por04,por05,por06,por07,por08,por09,por10,por11,por12,ca_primeira,esgotamentodiferente) " & _
+            "values (@pcodseg,@pqtdp,@pqtdc,@ptipofluxo,@ppliquida,@ppagaadicional,@psimples,@ppor01,@ppor02,@ppor03,@ppor04,@ppor05,@ppor06,@ppor07,@ppor08,@ppor09,@ppor10,@ppor11,@ppor12,@pca_primeira,@pesgotamentodiferente)"
+        cmdI2.Parameters.Add("pcodseg", OleDb.OleDbType.Integer)
+        cmdI2.Parameters.Add("pqtdp", OleDb.OleDbType.Integer)
+        cmdI2.Parameters.Add("pqtdc", OleDb.OleDbType.Integer)
+        cmdI2.Parameters.Add("ptipofluxo", OleDb.OleDbType.VarChar)
+        cmdI2.Parameters.Add("ppliquida", OleDb.OleDbType.Single)
+        cmdI2.Parameters.Add("ppagaadicional", OleDb.OleDbType.VarChar)
+        cmdI2.Parameters.Add("psimples", OleDb.OleDbType.VarChar)
+        cmdI2.Parameters.Add("ppor01", OleDb.OleDbType.Single)
+        cmdI2.Parameters.Add("ppor02", OleDb.OleDbType.Single)
+        cmdI2.Parameters.Add("ppor03", OleDb.OleDbType.Single)
+        cmdI2.Parameters.Add("ppor04", OleDb.OleDbType.Single)
+        cmdI2.Parameters.Add("ppor05", OleDb.OleDbType.Single)
+        cmdI2.Parameters.Add("ppor06", OleDb.OleDbType.Single)
+        cmdI2.Parameters.Add("ppor07", OleDb.OleDbType.Single)
+        cmdI2.Parameters.Add("ppor08", OleDb.OleDbType.Single)
+        cmdI2.Parameters.Add("ppor09", OleDb.OleDbType.Single)
+        cmdI2.Parameters.Add("ppor10", OleDb.OleDbType.Single)
+        cmdI2.Parameters.Add("ppor11", OleDb.OleDbType.Single)
+        cmdI2.Parameters.Add("ppor12", OleDb.OleDbType.Single)
+        cmdI2.Parameters.Add("pca_primeira", OleDb.OleDbType.VarChar)
+        cmdI2.Parameters.Add("pesgotamentodiferente", OleDb.OleDbType.VarChar)
+        cmdI2.Parameters("pcodseg").Value = (wn_codseg)
+
+
+        Dim cmd3 As New OleDb.OleDbCommand
+        cmd3.Connection = cn
+        cmd3.CommandText = "delete from seguradorasfluxo where codseg=@pcodseg"
+        cmd3.Parameters.Add("pcodseg", OleDb.OleDbType.Integer)
+        cmd3.Parameters("pcodseg").Value = wn_codseg
+
+        Try
+            abrir_cn()
+        Catch ex As Exception
+            erro_comum()
+            Exit Sub
+        End Try
+
+        Dim oTransacao As OleDb.OleDbTransaction
+
+        ' The connection is opened first because a transaction can only start on an open
+        ' connection. Every command is then enlisted, since OleDb rejects a command run without
+        ' the pending transaction.
+        oTransacao = cn.BeginTransaction
+
+        cmd1.Transaction = oTransacao
+        cmdI1.Transaction = oTransacao
+        cmd2.Transaction = oTransacao
+        cmdI2.Transaction = oTransacao
+        cmd3.Transaction = oTransacao
+
+
+        Try
+
+            cmd1.ExecuteNonQuery()
+            ' The delete runs before the inserts and inside the same transaction, so a failure in
+            ' any insert rolls back to the previous rows instead of leaving them half-replaced.
+            cmd2.ExecuteNonQuery()
+
+            For I As Integer = 0 To DsCadAux.configura_ca.Rows.Count - 1
+                Dim row As DataRow
+                row = DsCadAux.configura_ca.Rows(I)
+                ' Rows with a zero commission are not inserted. Since every row for this insurer
+                ' was deleted just before, a rate set to 0 removes that line of business from the
+                ' table.
+                If row("pcomissao") <> 0 Then
+                    cmdI1.Parameters("pcodramo").Value = (row("codramo"))
+                    cmdI1.Parameters("ppcomissao").Value = (row("pcomissao"))
+                    cmdI1.Parameters("pca").Value = (row("ca"))
+                    cmdI1.Parameters("ppagaca").Value = IIf(row("pagaca") = True, "S", "N")
+                    cmdI1.Parameters("ppca").Value = (row("pca"))
+                    cmdI1.Parameters("pimposto").Value = IIf(row("imposto") = True, "S", "N")
+                    cmdI1.Parameters("ptiporateio").Value = (row("tiporateio"))
+                    ' Split type 1 always stores codprod 0, discarding any value left in the row.
+                    If row("tiporateio") = 1 Then
+                        cmdI1.Parameters("pcodprod").Value = 0
+                    Else
+                        cmdI1.Parameters("pcodprod").Value = (row("codprod"))
+                    End If
+                    cmdI1.Parameters("pparcelada").Value = (row("parcelada"))
+                    cmdI1.Parameters("ppercentualiss").Value = (row("percentualiss"))
+
+                    cmdI1.ExecuteNonQuery()
+                End If
+            Next
+
+            ' Flow rows are replaced the same way: delete all rows for the insurer, then insert
+            ' every grid row. If the grid is empty, the insurer is left with no flow rows.
+            cmd3.ExecuteNonQuery()
+
+            For K As Integer = 0 To DsetCadastro.seguradorasfluxo.Rows.Count - 1
+                Dim row As DataRow
+                row = DsetCadastro.seguradorasfluxo.Rows(K)
+                cmdI2.Parameters("pqtdp").Value = (row("qtdp"))
+                cmdI2.Parameters("pqtdc").Value = (row("qtdc"))
+                cmdI2.Parameters("ptipofluxo").Value = (row("tipofluxo"))
+                ' Flow type "F" always stores pliquida as 0, because that column is locked for "F"
+                ' rows on screen.
+                cmdI2.Parameters("ppliquida").Value = IIf(row("tipofluxo") = "F", 0, row("pliquida"))
+                cmdI2.Parameters("ppagaadicional").Value = (row("pagaadicional"))
+                cmdI2.Parameters("psimples").Value = (row("simples"))
+                ' When simples is "S", all twelve monthly percentages are stored as 0, whatever
+                ' the row holds. This matches the columns being locked for such rows in
+                ' acerto_edicao.
+                cmdI2.Parameters("ppor01").Value = IIf(row("simples") = "S", 0, row("por01"))
+                cmdI2.Parameters("ppor02").Value = IIf(row("simples") = "S", 0, row("POR02"))
+                cmdI2.Parameters("ppor03").Value = IIf(row("simples") = "S", 0, row("POR03"))
+                cmdI2.Parameters("ppor04").Value = IIf(row("simples") = "S", 0, row("POR04"))
+                cmdI2.Parameters("ppor05").Value = IIf(row("simples") = "S", 0, row("POR05"))
+                cmdI2.Parameters("ppor06").Value = IIf(row("simples") = "S", 0, row("POR06"))
+                cmdI2.Parameters("ppor07").Value = IIf(row("simples") = "S", 0, row("POR07"))
+                cmdI2.Parameters("ppor08").Value = IIf(row("simples") = "S", 0, row("POR08"))
+                cmdI2.Parameters("ppor09").Value = IIf(row("simples") = "S", 0, row("POR09"))
+                cmdI2.Parameters("ppor10").Value = IIf(row("simples") = "S", 0, row("POR10"))
+                cmdI2.Parameters("ppor11").Value = IIf(row("simples") = "S", 0, row("POR11"))
+                cmdI2.Parameters("ppor12").Value = IIf(row("simples") = "S", 0, row("POR12"))
+                ' These two options come from form checkboxes, so every flow row saved for the
+                ' insurer gets the same value.
+                cmdI2.Parameters("pca_primeira").Value = IIf(chkCustoPrimeira.Checked, "S", "N")
+                cmdI2.Parameters("pesgotamentodiferente").Value = IIf(chkEsgotamentoDiferente.Checked, "S", "N")
+
+                cmdI2.ExecuteNonQuery()
+            Next
+
+            oTransacao.Commit()
+
+            cn.Close()
+
+            ' Set only after the commit, so the caller sees True only when everything was saved.
+            wl_confirma = True
+
+            Me.Dispose()
+
+
+        Catch ex As Exception
+            ' On any error, nothing from this save is kept, and the form stays open for another
+            ' try.
+            oTransacao.Rollback()
+            erro_comum()
+            Exit Sub
+        End Try
+
+
+    End Sub
+
+
+
+    ''' <summary>
+    ''' Adjusts the flow grid to the focused row and returns False when the grid is empty or no row
+    ''' is focused. Column options apply to the whole column, so this runs again on every focus or
+    ''' value change to match the current row.
+    ''' </summary>
+    Public Function acerto_edicao() As Boolean
+
+        If GridView2.RowCount = 0 Then
+            Return False
+        End If
+
+        If GridView2.FocusedRowHandle < 0 Then
+            Return False
+        End If
+
+        ' The result of wn_linhadev is used as the index into the seguradorasfluxo rows, not the
+        ' grid handle itself.
+        Dim ln_focusedrowhandle As Integer = wn_linhadev(GridView2)
+        Dim row1 As DataRow
+        row1 = DsetCadastro.seguradorasfluxo.Rows(ln_focusedrowhandle)
+
+        If row1("tipofluxo") = "F" Then
+            GridView2.Columns("pliquida").OptionsColumn.AllowEdit = False
+            GridView2.Columns("pliquida").OptionsColumn.AllowFocus = False
+            GridView2.Columns("qtdc").OptionsColumn.AllowEdit = True
+            GridView2.Columns("qtdc").OptionsColumn.AllowFocus = True
+            GridView2.Columns("simples").OptionsColumn.AllowEdit = True
+            GridView2.Columns("simples").OptionsColumn.AllowFocus = True
+        Else
+            GridView2.Columns("pliquida").OptionsColumn.AllowEdit = True
+            GridView2.Columns("pliquida").OptionsColumn.AllowFocus = True
+            GridView2.Columns("qtdc").OptionsColumn.AllowEdit = False
+            GridView2.Columns("qtdc").OptionsColumn.AllowFocus = False
+            row1("qtdc") = 1
+            GridView2.Columns("simples").OptionsColumn.AllowEdit = False
+            GridView2.Columns("simples").OptionsColumn.AllowFocus = False
+            row1("simples") = "S"
+        End If
+
+        ' This read happens after the block above, so a row just forced to "S" is treated as
+        ' simple here.
+        If (GridView2.GetRowCellValue(GridView2.FocusedRowHandle, "simples") = "N") Then
+            GridView2.Columns("por01").OptionsColumn.AllowEdit = True
+            GridView2.Columns("por01").OptionsColumn.AllowFocus = True
+            GridView2.Columns("por02").OptionsColumn.AllowEdit = True
+            GridView2.Columns("por02").OptionsColumn.AllowFocus = True
+            GridView2.Columns("por03").OptionsColumn.AllowEdit = True
+            GridView2.Columns("por03").OptionsColumn.AllowFocus = True
+            GridView2.Columns("por04").OptionsColumn.AllowEdit = True
+            GridView2.Columns("por04").OptionsColumn.AllowFocus = True
+            GridView2.Columns("por05").OptionsColumn.AllowEdit = True
+            GridView2.Columns("por05").OptionsColumn.AllowFocus = True
+            GridView2.Columns("por06").OptionsColumn.AllowEdit = True
+            GridView2.Columns("por06").OptionsColumn.AllowFocus = True
+            GridView2.Columns("por07").OptionsColumn.AllowEdit = True
+            GridView2.Columns("por07").OptionsColumn.AllowFocus = True
+            GridView2.Columns("por08").OptionsColumn.AllowEdit = True
+            GridView2.Columns("por08").OptionsColumn.AllowFocus = True
+            GridView2.Columns("por09").OptionsColumn.AllowEdit = True
+            GridView2.Columns("por09").OptionsColumn.AllowFocus = True
+            GridView2.Columns("por10").OptionsColumn.AllowEdit = True
+            GridView2.Columns("por10").OptionsColumn.AllowFocus = True
+            GridView2.Columns("por11").OptionsColumn.AllowEdit = True
+            GridView2.Columns("por11").OptionsColumn.AllowFocus = True
+            GridView2.Columns("por12").OptionsColumn.AllowEdit = True
+            GridView2.Columns("por12").OptionsColumn.AllowFocus = True
+        Else
+            GridView2.Columns("por01").OptionsColumn.AllowEdit = False
+            GridView2.Columns("por01").OptionsColumn.AllowFocus = False
+            GridView2.Columns("por02").OptionsColumn.AllowEdit = False
+            GridView2.Columns("por02").OptionsColumn.AllowFocus = False
+            GridView2.Columns("por03").OptionsColumn.AllowEdit = False
+            GridView2.Columns("por03").OptionsColumn.AllowFocus = False
+            GridView2.Columns("por04").OptionsColumn.AllowEdit = False
+            GridView2.Columns("por04").OptionsColumn.AllowFocus = False
+            GridView2.Columns("por05").OptionsColumn.AllowEdit = False
+            GridView2.Columns("por05").OptionsColumn.AllowFocus = False
+            GridView2.Columns("por06").OptionsColumn.AllowEdit = False
+            GridView2.Columns("por06").OptionsColumn.AllowFocus = False
+            GridView2.Columns("por07").OptionsColumn.AllowEdit = False
+            GridView2.Columns("por07").OptionsColumn.AllowFocus = False
+            GridView2.Columns("por08").OptionsColumn.AllowEdit = False
+            GridView2.Columns("por08").OptionsColumn.AllowFocus = False
+            GridView2.Columns("por09").OptionsColumn.AllowEdit = False
+            GridView2.Columns("por09").OptionsColumn.AllowFocus = False
+            GridView2.Columns("por10").OptionsColumn.AllowEdit = False
+            GridView2.Columns("por10").OptionsColumn.AllowFocus = False
+            GridView2.Columns("por11").OptionsColumn.AllowEdit = False
+            GridView2.Columns("por11").OptionsColumn.AllowFocus = False
+            GridView2.Columns("por12").OptionsColumn.AllowEdit = False
+            GridView2.Columns("por12").OptionsColumn.AllowFocus = False
+
+        End If
+
+
+        ' The monthly columns are shown if any row uses "N", and hidden only when every row is
+        ' simple. Editing is still limited to the focused row's own setting.
+        Dim wl_simples As Boolean = False
+
+        Dim row As DataRow
+        For I As Integer = 0 To DsetCadastro.seguradorasfluxo.Rows.Count - 1
+            row = DsetCadastro.seguradorasfluxo.Rows(I)
+            If row("simples") = "N" Then
+                wl_simples = True
+            End If
+        Next
+
+
+        GridView2.Columns("por01").Visible = wl_simples
+        GridView2.Columns("por02").Visible = wl_simples
+        GridView2.Columns("por03").Visible = wl_simples
+        GridView2.Columns("por04").Visible = wl_simples
+        GridView2.Columns("por05").Visible = wl_simples
+        GridView2.Columns("por06").Visible = wl_simples
+        GridView2.Columns("por07").Visible = wl_simples
+        GridView2.Columns("por08").Visible = wl_simples
+        GridView2.Columns("por09").Visible = wl_simples
+        GridView2.Columns("por10").Visible = wl_simples
+        GridView2.Columns("por11").Visible = wl_simples
+        GridView2.Columns("por12").Visible = wl_simples
+
+        ' Visible index is reassigned once the columns are visible, so the twelve months appear in
+        ' order at positions 6 to 17.
+        If wl_simples Then
+            GridView2.Columns("por01").VisibleIndex = 6
+            GridView2.Columns("por02").VisibleIndex = 7
+            GridView2.Columns("por03").VisibleIndex = 8
+            GridView2.Columns("por04").VisibleIndex = 9
+            GridView2.Columns("por05").VisibleIndex = 10
+            GridView2.Columns("por06").VisibleIndex = 11
+            GridView2.Columns("por07").VisibleIndex = 12
+            GridView2.Columns("por08").VisibleIndex = 13
+            GridView2.Columns("por09").VisibleIndex = 14
+            GridView2.Columns("por10").VisibleIndex = 15
+            GridView2.Columns("por11").VisibleIndex = 16
+            GridView2.Columns("por12").VisibleIndex = 17
+        End If
+
+        Return True
+
+
+    End Function
+
+
+    ''' <summary>
+    ''' Re-applies the locks after an edit so that changing tipofluxo or simples takes effect at
+    ''' once.
+    ''' </summary>
+    Private Sub GridView2_CellValueChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs) Handles GridView2.CellValueChanged
+
+        acerto_edicao()
+
+
+    End Sub
+
+
+    Private Sub GridView2_FocusedRowChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles GridView2.FocusedRowChanged
+
+        acerto_edicao()
+
+    End Sub
+
+
+    Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
+
+        ' The help form uses wc_formhelp to know which screen called it.
+        wc_formhelp = Trim(Me.Name.ToString)
+
+        frmHelp.Show()
+
+    End Sub
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmMalaPadraoI
+    Inherits System.Windows.Forms.Form
+
+End Class
