@@ -365,7 +365,7 @@ Partial Module Rotinas
                 bynAux = 0
                 If Month(Today) = Month(wd_data) Then
                     ' bynAux becomes 1 when this year's birthday has not yet come.
-                    If Day(Today) < Day(wd_data) Then
+                    If DateAndTime.Day(Today) < DateAndTime.Day(wd_data) Then
                         bynAux = 1
                     End If
                 Else

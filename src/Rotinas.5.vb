@@ -247,7 +247,7 @@ Module Rotinas
 
     End Function
 
-    Function posiciona_combos(ByVal auxc1 As System.Windows.Forms.ComboBox, ByVal auxvalor) As Object
+    Function posiciona_combos(ByVal auxc1 As System.Windows.Forms.ComboBox, ByVal auxvalor As Object) As Object
 
         Dim wi As Integer
         Dim al_temvalor As Boolean
@@ -297,7 +297,7 @@ Module Rotinas
 
     End Function
 
-    Function posiciona_list_combos(ByVal auxlist As System.Windows.Forms.ListBox, ByVal auxvalor) As Integer
+    Function posiciona_list_combos(ByVal auxlist As System.Windows.Forms.ListBox, ByVal auxvalor As Object) As Integer
 
         Dim wi As Integer
 

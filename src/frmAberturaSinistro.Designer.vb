@@ -794,7 +794,7 @@ Partial Class frmAberturaSinistro
         Me.GroupControl5.Name = "GroupControl5"
         Me.GroupControl5.Size = New System.Drawing.Size(48, 35)
         Me.GroupControl5.TabIndex = 4
-        Me.GroupControl5.Text = "Mod."
+        Me.GroupControl5.Text = "Item"
         '
         'lblItem
         '
@@ -804,7 +804,7 @@ Partial Class frmAberturaSinistro
         Me.lblItem.Location = New System.Drawing.Point(2, 20)
         Me.lblItem.Name = "lblItem"
         Me.lblItem.Size = New System.Drawing.Size(44, 13)
-        Me.lblItem.TabIndex = 1
+        Me.lblItem.TabIndex = 2
         Me.lblItem.Text = "lblItem"
         Me.lblItem.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
@@ -812,9 +812,9 @@ Partial Class frmAberturaSinistro
         '
         Me.GroupControl4.Controls.Add(Me.lblEndosso)
         Me.GroupControl4.Dock = System.Windows.Forms.DockStyle.Left
-        Me.GroupControl4.Location = New System.Drawing.Point(412, 2)
+        Me.GroupControl4.Location = New System.Drawing.Point(366, 2)
         Me.GroupControl4.Name = "GroupControl4"
-        Me.GroupControl4.Size = New System.Drawing.Size(72, 35)
+        Me.GroupControl4.Size = New System.Drawing.Size(118, 35)
         Me.GroupControl4.TabIndex = 3
         Me.GroupControl4.Text = "Endosso"
         '
@@ -825,8 +825,8 @@ Partial Class frmAberturaSinistro
         Me.lblEndosso.ForeColor = System.Drawing.Color.Navy
         Me.lblEndosso.Location = New System.Drawing.Point(2, 20)
         Me.lblEndosso.Name = "lblEndosso"
-        Me.lblEndosso.Size = New System.Drawing.Size(68, 13)
-        Me.lblEndosso.TabIndex = 2
+        Me.lblEndosso.Size = New System.Drawing.Size(114, 13)
+        Me.lblEndosso.TabIndex = 203
         Me.lblEndosso.Text = "lblEndosso"
         Me.lblEndosso.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
@@ -834,9 +834,9 @@ Partial Class frmAberturaSinistro
         '
         Me.GroupControl3.Controls.Add(Me.lblApolice)
         Me.GroupControl3.Dock = System.Windows.Forms.DockStyle.Left
-        Me.GroupControl3.Location = New System.Drawing.Point(228, 2)
+        Me.GroupControl3.Location = New System.Drawing.Point(244, 2)
         Me.GroupControl3.Name = "GroupControl3"
-        Me.GroupControl3.Size = New System.Drawing.Size(184, 35)
+        Me.GroupControl3.Size = New System.Drawing.Size(122, 35)
         Me.GroupControl3.TabIndex = 2
         Me.GroupControl3.Text = "Apólice"
         '
@@ -847,8 +847,8 @@ Partial Class frmAberturaSinistro
         Me.lblApolice.ForeColor = System.Drawing.Color.Navy
         Me.lblApolice.Location = New System.Drawing.Point(2, 20)
         Me.lblApolice.Name = "lblApolice"
-        Me.lblApolice.Size = New System.Drawing.Size(180, 13)
-        Me.lblApolice.TabIndex = 1
+        Me.lblApolice.Size = New System.Drawing.Size(118, 13)
+        Me.lblApolice.TabIndex = 2
         Me.lblApolice.Text = "lblApolice"
         Me.lblApolice.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
@@ -856,9 +856,9 @@ Partial Class frmAberturaSinistro
         '
         Me.GroupControl2.Controls.Add(Me.lblProposta)
         Me.GroupControl2.Dock = System.Windows.Forms.DockStyle.Left
-        Me.GroupControl2.Location = New System.Drawing.Point(116, 2)
+        Me.GroupControl2.Location = New System.Drawing.Point(124, 2)
         Me.GroupControl2.Name = "GroupControl2"
-        Me.GroupControl2.Size = New System.Drawing.Size(112, 35)
+        Me.GroupControl2.Size = New System.Drawing.Size(120, 35)
         Me.GroupControl2.TabIndex = 1
         Me.GroupControl2.Text = "Proposta"
         '
@@ -869,7 +869,7 @@ Partial Class frmAberturaSinistro
         Me.lblProposta.ForeColor = System.Drawing.Color.Navy
         Me.lblProposta.Location = New System.Drawing.Point(2, 20)
         Me.lblProposta.Name = "lblProposta"
-        Me.lblProposta.Size = New System.Drawing.Size(108, 13)
+        Me.lblProposta.Size = New System.Drawing.Size(116, 13)
         Me.lblProposta.TabIndex = 1
         Me.lblProposta.Text = "lblProposta"
         Me.lblProposta.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -880,7 +880,7 @@ Partial Class frmAberturaSinistro
         Me.GroupControl1.Dock = System.Windows.Forms.DockStyle.Left
         Me.GroupControl1.Location = New System.Drawing.Point(2, 2)
         Me.GroupControl1.Name = "GroupControl1"
-        Me.GroupControl1.Size = New System.Drawing.Size(114, 35)
+        Me.GroupControl1.Size = New System.Drawing.Size(122, 35)
         Me.GroupControl1.TabIndex = 0
         Me.GroupControl1.Text = "Vigência"
         '
@@ -891,18 +891,20 @@ Partial Class frmAberturaSinistro
         Me.lblVigencia.ForeColor = System.Drawing.Color.Navy
         Me.lblVigencia.Location = New System.Drawing.Point(2, 20)
         Me.lblVigencia.Name = "lblVigencia"
-        Me.lblVigencia.Size = New System.Drawing.Size(110, 13)
+        Me.lblVigencia.Size = New System.Drawing.Size(118, 13)
         Me.lblVigencia.TabIndex = 0
         Me.lblVigencia.Text = "lblVigencia"
         Me.lblVigencia.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'pctHelp
         '
-        Me.pctHelp.Location = New System.Drawing.Point(16, 55)
+        Me.pctHelp.Location = New System.Drawing.Point(66, 33)
         Me.pctHelp.Name = "pctHelp"
-        Me.pctHelp.Size = New System.Drawing.Size(49, 40)
-        Me.pctHelp.TabIndex = 44
+        Me.pctHelp.Size = New System.Drawing.Size(32, 32)
+        Me.pctHelp.TabIndex = 200
         Me.pctHelp.TabStop = False
+        Me.pctHelp.Image = My.Resources.Resources.Interrogacao
+        Me.pctHelp.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
         '
         'XtraTabControl1
         '
@@ -910,19 +912,25 @@ Partial Class frmAberturaSinistro
         Me.XtraTabControl1.Location = New System.Drawing.Point(0, 105)
         Me.XtraTabControl1.Name = "XtraTabControl1"
         Me.XtraTabControl1.SelectedTabPage = Me.XtraTabPage1
-        Me.XtraTabControl1.Size = New System.Drawing.Size(794, 411)
-        Me.XtraTabControl1.TabIndex = 74
+        Me.XtraTabControl1.Size = New System.Drawing.Size(794, 397)
+        Me.XtraTabControl1.TabIndex = 203
         Me.XtraTabControl1.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me.XtraTabPage1, Me.XtraTabPage2, Me.XtraTabPage3, Me.XtraTabPage5, Me.XtraTabPage4, Me.XtraTabPage6})
+        Me.XtraTabControl1.AppearancePage.Header.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.XtraTabControl1.AppearancePage.Header.ForeColor = System.Drawing.Color.Navy
+        Me.XtraTabControl1.AppearancePage.Header.Options.UseFont = True
+        Me.XtraTabControl1.AppearancePage.Header.Options.UseForeColor = True
         '
         'XtraTabPage1
         '
         Me.XtraTabPage1.Appearance.PageClient.Options.UseBackColor = True
         Me.XtraTabPage1.Controls.Add(Me.GroupControl25)
         Me.XtraTabPage1.Controls.Add(Me.PanelControl7)
-        Me.XtraTabPage1.Controls.Add(Me.PanelControl3)
         Me.XtraTabPage1.Name = "XtraTabPage1"
-        Me.XtraTabPage1.Size = New System.Drawing.Size(788, 386)
-        Me.XtraTabPage1.Text = "Sinistro"
+        Me.XtraTabPage1.Size = New System.Drawing.Size(785, 363)
+        Me.XtraTabPage1.Text = "Dados Gerais"
+        Me.XtraTabPage1.Controls.Add(Me.GroupControl26)
+        Me.XtraTabPage1.Controls.Add(Me.GroupControl24)
+        Me.XtraTabPage1.Controls.Add(Me.PanelControl5)
         '
         'GroupControl25
         '
@@ -933,24 +941,23 @@ Partial Class frmAberturaSinistro
         Me.GroupControl25.AppearanceCaption.Options.UseFont = True
         Me.GroupControl25.AppearanceCaption.Options.UseForeColor = True
         Me.GroupControl25.Controls.Add(Me.txtDescricaoSinistro)
-        Me.GroupControl25.Controls.Add(Me.GroupControl26)
-        Me.GroupControl25.Controls.Add(Me.GroupControl24)
         Me.GroupControl25.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.GroupControl25.Location = New System.Drawing.Point(0, 92)
+        Me.GroupControl25.Location = New System.Drawing.Point(0, 213)
         Me.GroupControl25.Name = "GroupControl25"
-        Me.GroupControl25.Size = New System.Drawing.Size(788, 294)
-        Me.GroupControl25.TabIndex = 2
-        Me.GroupControl25.Text = "Croqui das avarias"
+        Me.GroupControl25.Size = New System.Drawing.Size(785, 87)
+        Me.GroupControl25.TabIndex = 61
+        Me.GroupControl25.Text = "Descrição do Sinistro"
         '
         'txtDescricaoSinistro
         '
         Me.txtDescricaoSinistro.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.txtDescricaoSinistro.Location = New System.Drawing.Point(2, 99)
+        Me.txtDescricaoSinistro.Location = New System.Drawing.Point(2, 20)
         Me.txtDescricaoSinistro.Name = "txtDescricaoSinistro"
         Me.txtDescricaoSinistro.Properties.AppearanceFocused.BackColor = System.Drawing.Color.LightGoldenrodYellow
         Me.txtDescricaoSinistro.Properties.AppearanceFocused.Options.UseBackColor = True
-        Me.txtDescricaoSinistro.Size = New System.Drawing.Size(784, 193)
-        Me.txtDescricaoSinistro.TabIndex = 3
+        Me.txtDescricaoSinistro.Size = New System.Drawing.Size(781, 65)
+        Me.txtDescricaoSinistro.TabIndex = 62
+        Me.txtDescricaoSinistro.EnterMoveNextControl = True
         '
         'GroupControl26
         '
@@ -961,12 +968,12 @@ Partial Class frmAberturaSinistro
         Me.GroupControl26.AppearanceCaption.Options.UseFont = True
         Me.GroupControl26.AppearanceCaption.Options.UseForeColor = True
         Me.GroupControl26.Controls.Add(Me.txtDanosSinistro)
-        Me.GroupControl26.Dock = System.Windows.Forms.DockStyle.Top
-        Me.GroupControl26.Location = New System.Drawing.Point(2, 60)
+        Me.GroupControl26.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.GroupControl26.Location = New System.Drawing.Point(0, 300)
         Me.GroupControl26.Name = "GroupControl26"
-        Me.GroupControl26.Size = New System.Drawing.Size(784, 39)
-        Me.GroupControl26.TabIndex = 2
-        Me.GroupControl26.Text = "Descrição dos danos"
+        Me.GroupControl26.Size = New System.Drawing.Size(785, 63)
+        Me.GroupControl26.TabIndex = 63
+        Me.GroupControl26.Text = "Danos Causados"
         '
         'txtDanosSinistro
         '
@@ -975,8 +982,9 @@ Partial Class frmAberturaSinistro
         Me.txtDanosSinistro.Name = "txtDanosSinistro"
         Me.txtDanosSinistro.Properties.AppearanceFocused.BackColor = System.Drawing.Color.LightGoldenrodYellow
         Me.txtDanosSinistro.Properties.AppearanceFocused.Options.UseBackColor = True
-        Me.txtDanosSinistro.Size = New System.Drawing.Size(780, 17)
-        Me.txtDanosSinistro.TabIndex = 2
+        Me.txtDanosSinistro.Size = New System.Drawing.Size(781, 41)
+        Me.txtDanosSinistro.TabIndex = 64
+        Me.txtDanosSinistro.EnterMoveNextControl = True
         '
         'GroupControl24
         '
@@ -988,11 +996,11 @@ Partial Class frmAberturaSinistro
         Me.GroupControl24.AppearanceCaption.Options.UseForeColor = True
         Me.GroupControl24.Controls.Add(Me.txtLocalSinistro)
         Me.GroupControl24.Dock = System.Windows.Forms.DockStyle.Top
-        Me.GroupControl24.Location = New System.Drawing.Point(2, 20)
+        Me.GroupControl24.Location = New System.Drawing.Point(0, 161)
         Me.GroupControl24.Name = "GroupControl24"
-        Me.GroupControl24.Size = New System.Drawing.Size(784, 40)
-        Me.GroupControl24.TabIndex = 1
-        Me.GroupControl24.Text = "Local do sinistro"
+        Me.GroupControl24.Size = New System.Drawing.Size(785, 52)
+        Me.GroupControl24.TabIndex = 59
+        Me.GroupControl24.Text = "Local do Sinistro"
         '
         'txtLocalSinistro
         '
@@ -1001,29 +1009,30 @@ Partial Class frmAberturaSinistro
         Me.txtLocalSinistro.Name = "txtLocalSinistro"
         Me.txtLocalSinistro.Properties.AppearanceFocused.BackColor = System.Drawing.Color.LightGoldenrodYellow
         Me.txtLocalSinistro.Properties.AppearanceFocused.Options.UseBackColor = True
-        Me.txtLocalSinistro.Size = New System.Drawing.Size(780, 18)
-        Me.txtLocalSinistro.TabIndex = 3
+        Me.txtLocalSinistro.Size = New System.Drawing.Size(781, 30)
+        Me.txtLocalSinistro.TabIndex = 60
+        Me.txtLocalSinistro.EditValue = ""
+        Me.txtLocalSinistro.EnterMoveNextControl = True
+        Me.txtLocalSinistro.Properties.MaxLength = 200
         '
         'PanelControl7
         '
         Me.PanelControl7.Controls.Add(Me.PanelControl9)
-        Me.PanelControl7.Controls.Add(Me.PanelControl6)
-        Me.PanelControl7.Controls.Add(Me.PanelControl5)
         Me.PanelControl7.Dock = System.Windows.Forms.DockStyle.Top
-        Me.PanelControl7.Location = New System.Drawing.Point(0, 45)
+        Me.PanelControl7.Location = New System.Drawing.Point(0, 51)
         Me.PanelControl7.Name = "PanelControl7"
-        Me.PanelControl7.Size = New System.Drawing.Size(788, 47)
-        Me.PanelControl7.TabIndex = 1
+        Me.PanelControl7.Size = New System.Drawing.Size(785, 110)
+        Me.PanelControl7.TabIndex = 48
+        Me.PanelControl7.Controls.Add(Me.PanelControl8)
         '
         'PanelControl9
         '
         Me.PanelControl9.Controls.Add(Me.GroupControl21)
-        Me.PanelControl9.Controls.Add(Me.PanelControl8)
-        Me.PanelControl9.Dock = System.Windows.Forms.DockStyle.Left
-        Me.PanelControl9.Location = New System.Drawing.Point(426, 2)
+        Me.PanelControl9.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.PanelControl9.Location = New System.Drawing.Point(566, 2)
         Me.PanelControl9.Name = "PanelControl9"
-        Me.PanelControl9.Size = New System.Drawing.Size(206, 43)
-        Me.PanelControl9.TabIndex = 19
+        Me.PanelControl9.Size = New System.Drawing.Size(217, 106)
+        Me.PanelControl9.TabIndex = 1
         '
         'GroupControl21
         '
@@ -1031,50 +1040,52 @@ Partial Class frmAberturaSinistro
         Me.GroupControl21.AppearanceCaption.Options.UseFont = True
         Me.GroupControl21.AppearanceCaption.Options.UseTextOptions = True
         Me.GroupControl21.AppearanceCaption.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Near
-        Me.GroupControl21.Controls.Add(Me.PanelControl8)
-        Me.GroupControl21.Dock = System.Windows.Forms.DockStyle.Left
-        Me.GroupControl21.Location = New System.Drawing.Point(0, 0)
+        Me.GroupControl21.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GroupControl21.Location = New System.Drawing.Point(2, 2)
         Me.GroupControl21.Name = "GroupControl21"
-        Me.GroupControl21.Size = New System.Drawing.Size(202, 39)
-        Me.GroupControl21.TabIndex = 20
-        Me.GroupControl21.Text = "Hora do sinistro"
+        Me.GroupControl21.Size = New System.Drawing.Size(213, 102)
+        Me.GroupControl21.TabIndex = 3
+        Me.GroupControl21.Text = "Impacto no Bônus"
+        Me.GroupControl21.Controls.Add(Me.optAPTerceiro)
+        Me.GroupControl21.Controls.Add(Me.optSemIndenizacao)
+        Me.GroupControl21.Controls.Add(Me.optAPSegurado)
         '
         'PanelControl8
         '
         Me.PanelControl8.Controls.Add(Me.GroupControl23)
         Me.PanelControl8.Controls.Add(Me.GroupControl22)
         Me.PanelControl8.Dock = System.Windows.Forms.DockStyle.Left
-        Me.PanelControl8.Location = New System.Drawing.Point(2, 20)
+        Me.PanelControl8.Location = New System.Drawing.Point(2, 2)
         Me.PanelControl8.Name = "PanelControl8"
-        Me.PanelControl8.Size = New System.Drawing.Size(198, 17)
-        Me.PanelControl8.TabIndex = 19
+        Me.PanelControl8.Size = New System.Drawing.Size(564, 106)
+        Me.PanelControl8.TabIndex = 49
+        Me.PanelControl8.Controls.Add(Me.PanelControl6)
         '
         'GroupControl23
         '
         Me.GroupControl23.Controls.Add(Me.optGuinchoParticular)
         Me.GroupControl23.Controls.Add(Me.optGuinchoNao)
         Me.GroupControl23.Controls.Add(Me.optGuinchoCia)
-        Me.GroupControl23.Controls.Add(Me.timeSinistro)
-        Me.GroupControl23.Dock = System.Windows.Forms.DockStyle.Left
-        Me.GroupControl23.Location = New System.Drawing.Point(0, 0)
+        Me.GroupControl23.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GroupControl23.Location = New System.Drawing.Point(241, 53)
         Me.GroupControl23.Name = "GroupControl23"
         Me.GroupControl23.ShowCaption = False
-        Me.GroupControl23.Size = New System.Drawing.Size(130, 17)
-        Me.GroupControl23.TabIndex = 23
-        Me.GroupControl23.Text = "GroupControl23"
+        Me.GroupControl23.Size = New System.Drawing.Size(321, 51)
+        Me.GroupControl23.TabIndex = 40
+        Me.GroupControl23.Text = "Veículo Guinchado"
         '
         'GroupControl22
         '
         Me.GroupControl22.Controls.Add(Me.optCulpadoTerceiro)
         Me.GroupControl22.Controls.Add(Me.optCulpadoIndefinido)
         Me.GroupControl22.Controls.Add(Me.optCulpadoSegurado)
-        Me.GroupControl22.Dock = System.Windows.Forms.DockStyle.Right
-        Me.GroupControl22.Location = New System.Drawing.Point(130, 0)
+        Me.GroupControl22.Dock = System.Windows.Forms.DockStyle.Left
+        Me.GroupControl22.Location = New System.Drawing.Point(2, 53)
         Me.GroupControl22.Name = "GroupControl22"
         Me.GroupControl22.ShowCaption = False
-        Me.GroupControl22.Size = New System.Drawing.Size(68, 17)
-        Me.GroupControl22.TabIndex = 24
-        Me.GroupControl22.Text = "GroupControl22"
+        Me.GroupControl22.Size = New System.Drawing.Size(239, 51)
+        Me.GroupControl22.TabIndex = 39
+        Me.GroupControl22.Text = "Culpado"
         '
         'PanelControl6
         '
@@ -1082,11 +1093,11 @@ Partial Class frmAberturaSinistro
         Me.PanelControl6.Controls.Add(Me.GroupControl19)
         Me.PanelControl6.Controls.Add(Me.GroupControl18)
         Me.PanelControl6.Controls.Add(Me.GroupControl17)
-        Me.PanelControl6.Dock = System.Windows.Forms.DockStyle.Left
+        Me.PanelControl6.Dock = System.Windows.Forms.DockStyle.Top
         Me.PanelControl6.Location = New System.Drawing.Point(2, 2)
         Me.PanelControl6.Name = "PanelControl6"
-        Me.PanelControl6.Size = New System.Drawing.Size(424, 43)
-        Me.PanelControl6.TabIndex = 17
+        Me.PanelControl6.Size = New System.Drawing.Size(560, 51)
+        Me.PanelControl6.TabIndex = 50
         '
         'GroupControl20
         '
@@ -1099,20 +1110,23 @@ Partial Class frmAberturaSinistro
         Me.GroupControl20.AppearanceCaption.Options.UseTextOptions = True
         Me.GroupControl20.AppearanceCaption.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
         Me.GroupControl20.Controls.Add(Me.txtLocalBO)
-        Me.GroupControl20.Dock = System.Windows.Forms.DockStyle.Left
-        Me.GroupControl20.Location = New System.Drawing.Point(107, 2)
+        Me.GroupControl20.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GroupControl20.Location = New System.Drawing.Point(373, 2)
         Me.GroupControl20.Name = "GroupControl20"
-        Me.GroupControl20.Size = New System.Drawing.Size(97, 39)
-        Me.GroupControl20.TabIndex = 19
-        Me.GroupControl20.Text = "Local"
+        Me.GroupControl20.Size = New System.Drawing.Size(185, 47)
+        Me.GroupControl20.TabIndex = 57
+        Me.GroupControl20.Text = "Local do BO"
         '
         'txtLocalBO
         '
         Me.txtLocalBO.EnterMoveNextControl = True
-        Me.txtLocalBO.Location = New System.Drawing.Point(2, 18)
+        Me.txtLocalBO.Location = New System.Drawing.Point(6, 22)
         Me.txtLocalBO.Name = "txtLocalBO"
-        Me.txtLocalBO.Size = New System.Drawing.Size(93, 20)
-        Me.txtLocalBO.TabIndex = 7
+        Me.txtLocalBO.Size = New System.Drawing.Size(174, 20)
+        Me.txtLocalBO.TabIndex = 58
+        Me.txtLocalBO.Properties.AppearanceFocused.BackColor = System.Drawing.Color.LightGoldenrodYellow
+        Me.txtLocalBO.Properties.AppearanceFocused.Options.UseBackColor = True
+        Me.txtLocalBO.Properties.MaxLength = 30
         '
         'GroupControl19
         '
@@ -1126,19 +1140,22 @@ Partial Class frmAberturaSinistro
         Me.GroupControl19.AppearanceCaption.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
         Me.GroupControl19.Controls.Add(Me.txtNumeroBO)
         Me.GroupControl19.Dock = System.Windows.Forms.DockStyle.Left
-        Me.GroupControl19.Location = New System.Drawing.Point(2, 2)
+        Me.GroupControl19.Location = New System.Drawing.Point(239, 2)
         Me.GroupControl19.Name = "GroupControl19"
-        Me.GroupControl19.Size = New System.Drawing.Size(105, 39)
-        Me.GroupControl19.TabIndex = 18
-        Me.GroupControl19.Text = "BO"
+        Me.GroupControl19.Size = New System.Drawing.Size(134, 47)
+        Me.GroupControl19.TabIndex = 55
+        Me.GroupControl19.Text = "Número BO"
         '
         'txtNumeroBO
         '
         Me.txtNumeroBO.EnterMoveNextControl = True
-        Me.txtNumeroBO.Location = New System.Drawing.Point(2, 18)
+        Me.txtNumeroBO.Location = New System.Drawing.Point(6, 22)
         Me.txtNumeroBO.Name = "txtNumeroBO"
-        Me.txtNumeroBO.Size = New System.Drawing.Size(101, 20)
-        Me.txtNumeroBO.TabIndex = 2
+        Me.txtNumeroBO.Size = New System.Drawing.Size(122, 20)
+        Me.txtNumeroBO.TabIndex = 56
+        Me.txtNumeroBO.Properties.AppearanceFocused.BackColor = System.Drawing.Color.LightGoldenrodYellow
+        Me.txtNumeroBO.Properties.AppearanceFocused.Options.UseBackColor = True
+        Me.txtNumeroBO.Properties.MaxLength = 20
         '
         'GroupControl18
         '
@@ -1146,25 +1163,24 @@ Partial Class frmAberturaSinistro
         Me.GroupControl18.AppearanceCaption.Options.UseFont = True
         Me.GroupControl18.AppearanceCaption.Options.UseTextOptions = True
         Me.GroupControl18.AppearanceCaption.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Near
-        Me.GroupControl18.Controls.Add(Me.GroupControl17)
         Me.GroupControl18.Dock = System.Windows.Forms.DockStyle.Left
-        Me.GroupControl18.Location = New System.Drawing.Point(0, 0)
+        Me.GroupControl18.Location = New System.Drawing.Point(105, 2)
         Me.GroupControl18.Name = "GroupControl18"
-        Me.GroupControl18.Size = New System.Drawing.Size(103, 58)
-        Me.GroupControl18.TabIndex = 20
-        Me.GroupControl18.Text = "Sinistro"
+        Me.GroupControl18.Size = New System.Drawing.Size(134, 47)
+        Me.GroupControl18.TabIndex = 53
+        Me.GroupControl18.Text = "Hora do Sinistro"
+        Me.GroupControl18.Controls.Add(Me.timeSinistro)
         '
         'GroupControl17
         '
-        Me.GroupControl17.Controls.Add(Me.optGuinchoCia)
-        Me.GroupControl17.Controls.Add(Me.optGuinchoNao)
         Me.GroupControl17.Dock = System.Windows.Forms.DockStyle.Left
-        Me.GroupControl17.Location = New System.Drawing.Point(0, 0)
+        Me.GroupControl17.Location = New System.Drawing.Point(2, 2)
         Me.GroupControl17.Name = "GroupControl17"
         Me.GroupControl17.ShowCaption = False
-        Me.GroupControl17.Size = New System.Drawing.Size(98, 17)
-        Me.GroupControl17.TabIndex = 24
-        Me.GroupControl17.Text = "GroupControl17"
+        Me.GroupControl17.Size = New System.Drawing.Size(103, 47)
+        Me.GroupControl17.TabIndex = 51
+        Me.GroupControl17.Text = "Data do Sinistro"
+        Me.GroupControl17.Controls.Add(Me.dteData)
         '
         'PanelControl5
         '
@@ -1173,11 +1189,11 @@ Partial Class frmAberturaSinistro
         Me.PanelControl5.Controls.Add(Me.GroupControl14)
         Me.PanelControl5.Controls.Add(Me.GroupControl13)
         Me.PanelControl5.Controls.Add(Me.GroupControl12)
-        Me.PanelControl5.Dock = System.Windows.Forms.DockStyle.Right
-        Me.PanelControl5.Location = New System.Drawing.Point(632, 2)
+        Me.PanelControl5.Dock = System.Windows.Forms.DockStyle.Top
+        Me.PanelControl5.Location = New System.Drawing.Point(0, 0)
         Me.PanelControl5.Name = "PanelControl5"
-        Me.PanelControl5.Size = New System.Drawing.Size(154, 43)
-        Me.PanelControl5.TabIndex = 18
+        Me.PanelControl5.Size = New System.Drawing.Size(785, 51)
+        Me.PanelControl5.TabIndex = 37
         '
         'GroupControl16
         '
@@ -1186,26 +1202,27 @@ Partial Class frmAberturaSinistro
         Me.GroupControl16.AppearanceCaption.Options.UseTextOptions = True
         Me.GroupControl16.AppearanceCaption.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Near
         Me.GroupControl16.Controls.Add(Me.cmbStatus)
-        Me.GroupControl16.Dock = System.Windows.Forms.DockStyle.Left
-        Me.GroupControl16.Location = New System.Drawing.Point(51, 0)
+        Me.GroupControl16.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GroupControl16.Location = New System.Drawing.Point(566, 2)
         Me.GroupControl16.Name = "GroupControl16"
-        Me.GroupControl16.Size = New System.Drawing.Size(94, 40)
-        Me.GroupControl16.TabIndex = 22
-        Me.GroupControl16.Text = "Status"
+        Me.GroupControl16.Size = New System.Drawing.Size(217, 47)
+        Me.GroupControl16.TabIndex = 46
+        Me.GroupControl16.Text = "Status do Processo Segurado"
         '
         'cmbStatus
         '
-        Me.cmbStatus.Location = New System.Drawing.Point(2, 16)
+        Me.cmbStatus.Location = New System.Drawing.Point(6, 22)
         Me.cmbStatus.Name = "cmbStatus"
         Me.cmbStatus.Properties.AppearanceFocused.BackColor = System.Drawing.Color.LightGoldenrodYellow
         Me.cmbStatus.Properties.AppearanceFocused.Options.UseBackColor = True
         Me.cmbStatus.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
-        Me.cmbStatus.Properties.Columns.AddRange(New DevExpress.XtraEditors.Controls.LookUpColumnInfo() {New DevExpress.XtraEditors.Controls.LookUpColumnInfo("idstatus", "idstatus"), New DevExpress.XtraEditors.Controls.LookUpColumnInfo("status", "Status")})
+        Me.cmbStatus.Properties.Columns.AddRange(New DevExpress.XtraEditors.Controls.LookUpColumnInfo() {New DevExpress.XtraEditors.Controls.LookUpColumnInfo("descricao", "Status do Sinistro", 51, DevExpress.Utils.FormatType.None, "", True, DevExpress.Utils.HorzAlignment.Near)})
         Me.cmbStatus.Properties.DataSource = Me.ApoiostatussinistroBindingSource
-        Me.cmbStatus.Properties.DisplayMember = "status"
-        Me.cmbStatus.Properties.ValueMember = "idstatus"
-        Me.cmbStatus.Size = New System.Drawing.Size(90, 20)
-        Me.cmbStatus.TabIndex = 18
+        Me.cmbStatus.Properties.DisplayMember = "descricao"
+        Me.cmbStatus.Properties.ValueMember = "codigo"
+        Me.cmbStatus.Size = New System.Drawing.Size(206, 20)
+        Me.cmbStatus.TabIndex = 47
+        Me.cmbStatus.EnterMoveNextControl = True
         '
         'ApoiostatussinistroBindingSource
         '
@@ -1220,25 +1237,26 @@ Partial Class frmAberturaSinistro
         Me.GroupControl15.AppearanceCaption.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Near
         Me.GroupControl15.Controls.Add(Me.cmbNatureza)
         Me.GroupControl15.Dock = System.Windows.Forms.DockStyle.Left
-        Me.GroupControl15.Location = New System.Drawing.Point(0, 0)
+        Me.GroupControl15.Location = New System.Drawing.Point(377, 2)
         Me.GroupControl15.Name = "GroupControl15"
-        Me.GroupControl15.Size = New System.Drawing.Size(51, 40)
-        Me.GroupControl15.TabIndex = 21
-        Me.GroupControl15.Text = "Sinistro"
+        Me.GroupControl15.Size = New System.Drawing.Size(189, 47)
+        Me.GroupControl15.TabIndex = 44
+        Me.GroupControl15.Text = "Natureza do Sinistro"
         '
         'cmbNatureza
         '
-        Me.cmbNatureza.Location = New System.Drawing.Point(2, 16)
+        Me.cmbNatureza.Location = New System.Drawing.Point(6, 22)
         Me.cmbNatureza.Name = "cmbNatureza"
         Me.cmbNatureza.Properties.AppearanceFocused.BackColor = System.Drawing.Color.LightGoldenrodYellow
         Me.cmbNatureza.Properties.AppearanceFocused.Options.UseBackColor = True
         Me.cmbNatureza.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
-        Me.cmbNatureza.Properties.Columns.AddRange(New DevExpress.XtraEditors.Controls.LookUpColumnInfo() {New DevExpress.XtraEditors.Controls.LookUpColumnInfo("idnatureza", "idnatureza"), New DevExpress.XtraEditors.Controls.LookUpColumnInfo("natureza", "Natureza")})
+        Me.cmbNatureza.Properties.Columns.AddRange(New DevExpress.XtraEditors.Controls.LookUpColumnInfo() {New DevExpress.XtraEditors.Controls.LookUpColumnInfo("descricao", "Natureza do Sinistro", 51, DevExpress.Utils.FormatType.None, "", True, DevExpress.Utils.HorzAlignment.Near)})
         Me.cmbNatureza.Properties.DataSource = Me.SinistronaturezaBindingSource
-        Me.cmbNatureza.Properties.DisplayMember = "natureza"
-        Me.cmbNatureza.Properties.ValueMember = "idnatureza"
-        Me.cmbNatureza.Size = New System.Drawing.Size(47, 20)
-        Me.cmbNatureza.TabIndex = 17
+        Me.cmbNatureza.Properties.DisplayMember = "descricao"
+        Me.cmbNatureza.Properties.ValueMember = "codigo"
+        Me.cmbNatureza.Size = New System.Drawing.Size(179, 20)
+        Me.cmbNatureza.TabIndex = 45
+        Me.cmbNatureza.EnterMoveNextControl = True
         '
         'SinistronaturezaBindingSource
         '
@@ -1257,19 +1275,22 @@ Partial Class frmAberturaSinistro
         Me.GroupControl14.AppearanceCaption.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
         Me.GroupControl14.Controls.Add(Me.txtVistoria)
         Me.GroupControl14.Dock = System.Windows.Forms.DockStyle.Left
-        Me.GroupControl14.Location = New System.Drawing.Point(145, 0)
+        Me.GroupControl14.Location = New System.Drawing.Point(243, 2)
         Me.GroupControl14.Name = "GroupControl14"
-        Me.GroupControl14.Size = New System.Drawing.Size(81, 40)
-        Me.GroupControl14.TabIndex = 20
-        Me.GroupControl14.Text = "Vistoria"
+        Me.GroupControl14.Size = New System.Drawing.Size(134, 47)
+        Me.GroupControl14.TabIndex = 42
+        Me.GroupControl14.Text = "Número da Vistoria"
         '
         'txtVistoria
         '
         Me.txtVistoria.EnterMoveNextControl = True
-        Me.txtVistoria.Location = New System.Drawing.Point(2, 16)
+        Me.txtVistoria.Location = New System.Drawing.Point(6, 22)
         Me.txtVistoria.Name = "txtVistoria"
-        Me.txtVistoria.Size = New System.Drawing.Size(77, 20)
-        Me.txtVistoria.TabIndex = 2
+        Me.txtVistoria.Size = New System.Drawing.Size(122, 20)
+        Me.txtVistoria.TabIndex = 43
+        Me.txtVistoria.Properties.AppearanceFocused.BackColor = System.Drawing.Color.LightGoldenrodYellow
+        Me.txtVistoria.Properties.AppearanceFocused.Options.UseBackColor = True
+        Me.txtVistoria.Properties.MaxLength = 20
         '
         'GroupControl13
         '
@@ -1283,19 +1304,22 @@ Partial Class frmAberturaSinistro
         Me.GroupControl13.AppearanceCaption.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
         Me.GroupControl13.Controls.Add(Me.txtAviso)
         Me.GroupControl13.Dock = System.Windows.Forms.DockStyle.Left
-        Me.GroupControl13.Location = New System.Drawing.Point(226, 0)
+        Me.GroupControl13.Location = New System.Drawing.Point(109, 2)
         Me.GroupControl13.Name = "GroupControl13"
-        Me.GroupControl13.Size = New System.Drawing.Size(78, 40)
-        Me.GroupControl13.TabIndex = 19
-        Me.GroupControl13.Text = "Aviso"
+        Me.GroupControl13.Size = New System.Drawing.Size(134, 47)
+        Me.GroupControl13.TabIndex = 40
+        Me.GroupControl13.Text = "Número do Aviso"
         '
         'txtAviso
         '
         Me.txtAviso.EnterMoveNextControl = True
-        Me.txtAviso.Location = New System.Drawing.Point(2, 16)
+        Me.txtAviso.Location = New System.Drawing.Point(6, 22)
         Me.txtAviso.Name = "txtAviso"
-        Me.txtAviso.Size = New System.Drawing.Size(74, 20)
-        Me.txtAviso.TabIndex = 1
+        Me.txtAviso.Size = New System.Drawing.Size(122, 20)
+        Me.txtAviso.TabIndex = 41
+        Me.txtAviso.Properties.AppearanceFocused.BackColor = System.Drawing.Color.LightGoldenrodYellow
+        Me.txtAviso.Properties.AppearanceFocused.Options.UseBackColor = True
+        Me.txtAviso.Properties.MaxLength = 20
         '
         'GroupControl12
         '
@@ -1306,20 +1330,20 @@ Partial Class frmAberturaSinistro
         Me.GroupControl12.AppearanceCaption.Options.UseFont = True
         Me.GroupControl12.AppearanceCaption.Options.UseForeColor = True
         Me.GroupControl12.Controls.Add(Me.dteAviso)
-        Me.GroupControl12.Dock = System.Windows.Forms.DockStyle.Right
-        Me.GroupControl12.Location = New System.Drawing.Point(304, 0)
+        Me.GroupControl12.Dock = System.Windows.Forms.DockStyle.Left
+        Me.GroupControl12.Location = New System.Drawing.Point(2, 2)
         Me.GroupControl12.Name = "GroupControl12"
-        Me.GroupControl12.Size = New System.Drawing.Size(101, 40)
-        Me.GroupControl12.TabIndex = 18
-        Me.GroupControl12.Text = "Data do aviso"
+        Me.GroupControl12.Size = New System.Drawing.Size(107, 47)
+        Me.GroupControl12.TabIndex = 38
+        Me.GroupControl12.Text = "Data do Aviso"
         '
         'XtraTabPage2
         '
         Me.XtraTabPage2.Appearance.PageClient.Options.UseBackColor = True
         Me.XtraTabPage2.Controls.Add(Me.GridControl1)
         Me.XtraTabPage2.Name = "XtraTabPage2"
-        Me.XtraTabPage2.Size = New System.Drawing.Size(788, 386)
-        Me.XtraTabPage2.Text = "Coberturas"
+        Me.XtraTabPage2.Size = New System.Drawing.Size(785, 363)
+        Me.XtraTabPage2.Text = "Coberturas Afetadas"
         '
         'GridControl1
         '
@@ -1332,9 +1356,11 @@ Partial Class frmAberturaSinistro
         Me.GridControl1.MainView = Me.GridView1
         Me.GridControl1.Name = "GridControl1"
         Me.GridControl1.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.RepositoryItemCalcEdit1})
-        Me.GridControl1.Size = New System.Drawing.Size(788, 386)
-        Me.GridControl1.TabIndex = 2
+        Me.GridControl1.Size = New System.Drawing.Size(785, 363)
+        Me.GridControl1.TabIndex = 3
         Me.GridControl1.Views.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView1, Me.GridView2})
+        Me.GridControl1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView1, Me.GridView2})
         '
         'CoberturasBindingSource
         '
@@ -1354,6 +1380,124 @@ Partial Class frmAberturaSinistro
         Me.GridView1.OptionsMenu.EnableGroupPanelMenu = False
         Me.GridView1.OptionsMenu.EnableFooterMenu = False
         Me.GridView1.OptionsView.ShowFooter = True
+        Me.GridView1.Appearance.ColumnFilterButton.BackColor = System.Drawing.Color.Silver
+        Me.GridView1.Appearance.ColumnFilterButton.BackColor2 = System.Drawing.Color.FromArgb(CType(CType(212, Byte), Integer), CType(CType(212, Byte), Integer), CType(CType(212, Byte), Integer))
+        Me.GridView1.Appearance.ColumnFilterButton.BorderColor = System.Drawing.Color.Silver
+        Me.GridView1.Appearance.ColumnFilterButton.ForeColor = System.Drawing.Color.Gray
+        Me.GridView1.Appearance.ColumnFilterButton.Options.UseBackColor = True
+        Me.GridView1.Appearance.ColumnFilterButton.Options.UseBorderColor = True
+        Me.GridView1.Appearance.ColumnFilterButton.Options.UseForeColor = True
+        Me.GridView1.Appearance.ColumnFilterButtonActive.BackColor = System.Drawing.Color.FromArgb(CType(CType(212, Byte), Integer), CType(CType(212, Byte), Integer), CType(CType(212, Byte), Integer))
+        Me.GridView1.Appearance.ColumnFilterButtonActive.BackColor2 = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(223, Byte), Integer), CType(CType(223, Byte), Integer))
+        Me.GridView1.Appearance.ColumnFilterButtonActive.BorderColor = System.Drawing.Color.FromArgb(CType(CType(212, Byte), Integer), CType(CType(212, Byte), Integer), CType(CType(212, Byte), Integer))
+        Me.GridView1.Appearance.ColumnFilterButtonActive.ForeColor = System.Drawing.Color.Blue
+        Me.GridView1.Appearance.ColumnFilterButtonActive.Options.UseBackColor = True
+        Me.GridView1.Appearance.ColumnFilterButtonActive.Options.UseBorderColor = True
+        Me.GridView1.Appearance.ColumnFilterButtonActive.Options.UseForeColor = True
+        Me.GridView1.Appearance.Empty.BackColor = System.Drawing.Color.FromArgb(CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer))
+        Me.GridView1.Appearance.Empty.Options.UseBackColor = True
+        Me.GridView1.Appearance.EvenRow.BackColor = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(223, Byte), Integer), CType(CType(223, Byte), Integer))
+        Me.GridView1.Appearance.EvenRow.BackColor2 = System.Drawing.Color.GhostWhite
+        Me.GridView1.Appearance.EvenRow.ForeColor = System.Drawing.Color.Black
+        Me.GridView1.Appearance.EvenRow.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.ForwardDiagonal
+        Me.GridView1.Appearance.EvenRow.Options.UseBackColor = True
+        Me.GridView1.Appearance.EvenRow.Options.UseForeColor = True
+        Me.GridView1.Appearance.FilterCloseButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(212, Byte), Integer), CType(CType(208, Byte), Integer), CType(CType(200, Byte), Integer))
+        Me.GridView1.Appearance.FilterCloseButton.BackColor2 = System.Drawing.Color.FromArgb(CType(CType(118, Byte), Integer), CType(CType(170, Byte), Integer), CType(CType(225, Byte), Integer))
+        Me.GridView1.Appearance.FilterCloseButton.BorderColor = System.Drawing.Color.FromArgb(CType(CType(212, Byte), Integer), CType(CType(208, Byte), Integer), CType(CType(200, Byte), Integer))
+        Me.GridView1.Appearance.FilterCloseButton.ForeColor = System.Drawing.Color.Black
+        Me.GridView1.Appearance.FilterCloseButton.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.ForwardDiagonal
+        Me.GridView1.Appearance.FilterCloseButton.Options.UseBackColor = True
+        Me.GridView1.Appearance.FilterCloseButton.Options.UseBorderColor = True
+        Me.GridView1.Appearance.FilterCloseButton.Options.UseForeColor = True
+        Me.GridView1.Appearance.FilterPanel.BackColor = System.Drawing.Color.FromArgb(CType(CType(28, Byte), Integer), CType(CType(80, Byte), Integer), CType(CType(135, Byte), Integer))
+        Me.GridView1.Appearance.FilterPanel.BackColor2 = System.Drawing.Color.FromArgb(CType(CType(212, Byte), Integer), CType(CType(208, Byte), Integer), CType(CType(200, Byte), Integer))
+        Me.GridView1.Appearance.FilterPanel.ForeColor = System.Drawing.Color.White
+        Me.GridView1.Appearance.FilterPanel.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.ForwardDiagonal
+        Me.GridView1.Appearance.FilterPanel.Options.UseBackColor = True
+        Me.GridView1.Appearance.FilterPanel.Options.UseForeColor = True
+        Me.GridView1.Appearance.FixedLine.BackColor = System.Drawing.Color.FromArgb(CType(CType(58, Byte), Integer), CType(CType(58, Byte), Integer), CType(CType(58, Byte), Integer))
+        Me.GridView1.Appearance.FixedLine.Options.UseBackColor = True
+        Me.GridView1.Appearance.FocusedCell.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(225, Byte), Integer))
+        Me.GridView1.Appearance.FocusedCell.ForeColor = System.Drawing.Color.Black
+        Me.GridView1.Appearance.FocusedCell.Options.UseBackColor = True
+        Me.GridView1.Appearance.FocusedCell.Options.UseForeColor = True
+        Me.GridView1.Appearance.FocusedRow.BackColor = System.Drawing.Color.Navy
+        Me.GridView1.Appearance.FocusedRow.BackColor2 = System.Drawing.Color.FromArgb(CType(CType(50, Byte), Integer), CType(CType(50, Byte), Integer), CType(CType(178, Byte), Integer))
+        Me.GridView1.Appearance.FocusedRow.ForeColor = System.Drawing.Color.White
+        Me.GridView1.Appearance.FocusedRow.Options.UseBackColor = True
+        Me.GridView1.Appearance.FocusedRow.Options.UseForeColor = True
+        Me.GridView1.Appearance.FooterPanel.BackColor = System.Drawing.Color.Silver
+        Me.GridView1.Appearance.FooterPanel.BorderColor = System.Drawing.Color.Silver
+        Me.GridView1.Appearance.FooterPanel.ForeColor = System.Drawing.Color.Black
+        Me.GridView1.Appearance.FooterPanel.Options.UseBackColor = True
+        Me.GridView1.Appearance.FooterPanel.Options.UseBorderColor = True
+        Me.GridView1.Appearance.FooterPanel.Options.UseForeColor = True
+        Me.GridView1.Appearance.GroupButton.BackColor = System.Drawing.Color.Silver
+        Me.GridView1.Appearance.GroupButton.BorderColor = System.Drawing.Color.Silver
+        Me.GridView1.Appearance.GroupButton.ForeColor = System.Drawing.Color.Black
+        Me.GridView1.Appearance.GroupButton.Options.UseBackColor = True
+        Me.GridView1.Appearance.GroupButton.Options.UseBorderColor = True
+        Me.GridView1.Appearance.GroupButton.Options.UseForeColor = True
+        Me.GridView1.Appearance.GroupFooter.BackColor = System.Drawing.Color.FromArgb(CType(CType(202, Byte), Integer), CType(CType(202, Byte), Integer), CType(CType(202, Byte), Integer))
+        Me.GridView1.Appearance.GroupFooter.BorderColor = System.Drawing.Color.FromArgb(CType(CType(202, Byte), Integer), CType(CType(202, Byte), Integer), CType(CType(202, Byte), Integer))
+        Me.GridView1.Appearance.GroupFooter.ForeColor = System.Drawing.Color.Black
+        Me.GridView1.Appearance.GroupFooter.Options.UseBackColor = True
+        Me.GridView1.Appearance.GroupFooter.Options.UseBorderColor = True
+        Me.GridView1.Appearance.GroupFooter.Options.UseForeColor = True
+        Me.GridView1.Appearance.GroupPanel.BackColor = System.Drawing.Color.FromArgb(CType(CType(58, Byte), Integer), CType(CType(110, Byte), Integer), CType(CType(165, Byte), Integer))
+        Me.GridView1.Appearance.GroupPanel.BackColor2 = System.Drawing.Color.White
+        Me.GridView1.Appearance.GroupPanel.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
+        Me.GridView1.Appearance.GroupPanel.ForeColor = System.Drawing.Color.White
+        Me.GridView1.Appearance.GroupPanel.Options.UseBackColor = True
+        Me.GridView1.Appearance.GroupPanel.Options.UseFont = True
+        Me.GridView1.Appearance.GroupPanel.Options.UseForeColor = True
+        Me.GridView1.Appearance.GroupRow.BackColor = System.Drawing.Color.Gray
+        Me.GridView1.Appearance.GroupRow.ForeColor = System.Drawing.Color.Silver
+        Me.GridView1.Appearance.GroupRow.Options.UseBackColor = True
+        Me.GridView1.Appearance.GroupRow.Options.UseForeColor = True
+        Me.GridView1.Appearance.HeaderPanel.BackColor = System.Drawing.Color.Silver
+        Me.GridView1.Appearance.HeaderPanel.BorderColor = System.Drawing.Color.Silver
+        Me.GridView1.Appearance.HeaderPanel.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
+        Me.GridView1.Appearance.HeaderPanel.ForeColor = System.Drawing.Color.Black
+        Me.GridView1.Appearance.HeaderPanel.Options.UseBackColor = True
+        Me.GridView1.Appearance.HeaderPanel.Options.UseBorderColor = True
+        Me.GridView1.Appearance.HeaderPanel.Options.UseFont = True
+        Me.GridView1.Appearance.HeaderPanel.Options.UseForeColor = True
+        Me.GridView1.Appearance.HideSelectionRow.BackColor = System.Drawing.Color.Navy
+        Me.GridView1.Appearance.HideSelectionRow.BackColor2 = System.Drawing.Color.FromArgb(CType(CType(50, Byte), Integer), CType(CType(50, Byte), Integer), CType(CType(178, Byte), Integer))
+        Me.GridView1.Appearance.HideSelectionRow.ForeColor = System.Drawing.Color.White
+        Me.GridView1.Appearance.HideSelectionRow.Options.UseBackColor = True
+        Me.GridView1.Appearance.HideSelectionRow.Options.UseForeColor = True
+        Me.GridView1.Appearance.HorzLine.BackColor = System.Drawing.Color.Silver
+        Me.GridView1.Appearance.HorzLine.Options.UseBackColor = True
+        Me.GridView1.Appearance.OddRow.BackColor = System.Drawing.Color.White
+        Me.GridView1.Appearance.OddRow.BackColor2 = System.Drawing.Color.White
+        Me.GridView1.Appearance.OddRow.ForeColor = System.Drawing.Color.Black
+        Me.GridView1.Appearance.OddRow.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.BackwardDiagonal
+        Me.GridView1.Appearance.OddRow.Options.UseBackColor = True
+        Me.GridView1.Appearance.OddRow.Options.UseForeColor = True
+        Me.GridView1.Appearance.Preview.BackColor = System.Drawing.Color.White
+        Me.GridView1.Appearance.Preview.ForeColor = System.Drawing.Color.Navy
+        Me.GridView1.Appearance.Preview.Options.UseBackColor = True
+        Me.GridView1.Appearance.Preview.Options.UseForeColor = True
+        Me.GridView1.Appearance.Row.BackColor = System.Drawing.Color.White
+        Me.GridView1.Appearance.Row.ForeColor = System.Drawing.Color.Black
+        Me.GridView1.Appearance.Row.Options.UseBackColor = True
+        Me.GridView1.Appearance.Row.Options.UseForeColor = True
+        Me.GridView1.Appearance.RowSeparator.BackColor = System.Drawing.Color.White
+        Me.GridView1.Appearance.RowSeparator.BackColor2 = System.Drawing.Color.FromArgb(CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer))
+        Me.GridView1.Appearance.RowSeparator.Options.UseBackColor = True
+        Me.GridView1.Appearance.SelectedRow.BackColor = System.Drawing.Color.FromArgb(CType(CType(10, Byte), Integer), CType(CType(10, Byte), Integer), CType(CType(138, Byte), Integer))
+        Me.GridView1.Appearance.SelectedRow.ForeColor = System.Drawing.Color.White
+        Me.GridView1.Appearance.SelectedRow.Options.UseBackColor = True
+        Me.GridView1.Appearance.SelectedRow.Options.UseForeColor = True
+        Me.GridView1.Appearance.VertLine.BackColor = System.Drawing.Color.Silver
+        Me.GridView1.Appearance.VertLine.Options.UseBackColor = True
+        Me.GridView1.ColumnPanelRowHeight = 40
+        Me.GridView1.OptionsView.EnableAppearanceEvenRow = True
+        Me.GridView1.OptionsView.EnableAppearanceOddRow = True
+        Me.GridView1.OptionsView.ShowGroupPanel = False
         '
         'colafetada
         '
@@ -1367,10 +1511,19 @@ Partial Class frmAberturaSinistro
         Me.colafetada.OptionsFilter.AllowAutoFilter = False
         Me.colafetada.OptionsFilter.AllowFilter = False
         Me.colafetada.Visible = True
+        Me.colafetada.AppearanceCell.Options.UseTextOptions = True
+        Me.colafetada.AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.colafetada.AppearanceCell.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.colafetada.AppearanceHeader.Options.UseTextOptions = True
+        Me.colafetada.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
+        Me.colafetada.Caption = "Afetada"
+        Me.colafetada.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
+        Me.colafetada.VisibleIndex = 0
+        Me.colafetada.Width = 66
         '
         'coldescr
         '
-        Me.coldescr.Caption = "Descrição"
+        Me.coldescr.Caption = "Cobertura"
         Me.coldescr.FieldName = "descr"
         Me.coldescr.Name = "coldescr"
         Me.coldescr.OptionsColumn.AllowEdit = False
@@ -1380,11 +1533,17 @@ Partial Class frmAberturaSinistro
         Me.coldescr.OptionsFilter.AllowAutoFilter = False
         Me.coldescr.OptionsFilter.AllowFilter = False
         Me.coldescr.Visible = True
-        Me.coldescr.Width = 465
+        Me.coldescr.Width = 301
+        Me.coldescr.AppearanceCell.Options.UseTextOptions = True
+        Me.coldescr.AppearanceCell.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.coldescr.AppearanceHeader.Options.UseTextOptions = True
+        Me.coldescr.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
+        Me.coldescr.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
+        Me.coldescr.VisibleIndex = 1
         '
         'colvalorsegurado
         '
-        Me.colvalorsegurado.Caption = "Val. Segurado"
+        Me.colvalorsegurado.Caption = "Importância Segurada"
         Me.colvalorsegurado.ColumnEdit = Me.RepositoryItemCalcEdit1
         Me.colvalorsegurado.FieldName = "valorsegurado"
         Me.colvalorsegurado.Name = "colvalorsegurado"
@@ -1395,11 +1554,24 @@ Partial Class frmAberturaSinistro
         Me.colvalorsegurado.OptionsFilter.AllowFilter = False
         Me.colvalorsegurado.SortOrder = DevExpress.Data.ColumnSortOrder.Ascending
         Me.colvalorsegurado.Visible = True
+        Me.colvalorsegurado.AppearanceCell.Options.UseTextOptions = True
+        Me.colvalorsegurado.AppearanceCell.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.colvalorsegurado.AppearanceHeader.Options.UseTextOptions = True
+        Me.colvalorsegurado.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
+        Me.colvalorsegurado.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
+        Me.colvalorsegurado.VisibleIndex = 2
+        Me.colvalorsegurado.Width = 136
         '
         'RepositoryItemCalcEdit1
         '
         Me.RepositoryItemCalcEdit1.AutoHeight = False
         Me.RepositoryItemCalcEdit1.Name = "RepositoryItemCalcEdit1"
+        Me.RepositoryItemCalcEdit1.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.RepositoryItemCalcEdit1.DisplayFormat.FormatString = "{0:n2}"
+        Me.RepositoryItemCalcEdit1.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.RepositoryItemCalcEdit1.EditFormat.FormatString = "###,###,##0.00"
+        Me.RepositoryItemCalcEdit1.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.RepositoryItemCalcEdit1.Mask.EditMask = "###,###,##0.00"
         '
         'colfranquia
         '
@@ -1414,6 +1586,13 @@ Partial Class frmAberturaSinistro
         Me.colfranquia.OptionsFilter.AllowAutoFilter = False
         Me.colfranquia.OptionsFilter.AllowFilter = False
         Me.colfranquia.Visible = True
+        Me.colfranquia.AppearanceCell.Options.UseTextOptions = True
+        Me.colfranquia.AppearanceCell.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.colfranquia.AppearanceHeader.Options.UseTextOptions = True
+        Me.colfranquia.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
+        Me.colfranquia.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
+        Me.colfranquia.VisibleIndex = 3
+        Me.colfranquia.Width = 111
         '
         'colprejuizo
         '
@@ -1428,6 +1607,15 @@ Partial Class frmAberturaSinistro
         Me.colprejuizo.OptionsFilter.AllowAutoFilter = False
         Me.colprejuizo.OptionsFilter.AllowFilter = False
         Me.colprejuizo.Visible = True
+        Me.colprejuizo.AppearanceCell.Options.UseTextOptions = True
+        Me.colprejuizo.AppearanceCell.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
+        Me.colprejuizo.AppearanceHeader.Options.UseTextOptions = True
+        Me.colprejuizo.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.NoWrap
+        Me.colprejuizo.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[False]
+        Me.colprejuizo.SummaryItem.DisplayFormat = "{0:n2}"
+        Me.colprejuizo.SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
+        Me.colprejuizo.VisibleIndex = 4
+        Me.colprejuizo.Width = 140
         '
         'GridView2
         '
@@ -1440,19 +1628,21 @@ Partial Class frmAberturaSinistro
         Me.XtraTabPage3.Controls.Add(Me.GroupControl40)
         Me.XtraTabPage3.Controls.Add(Me.PanelControl13)
         Me.XtraTabPage3.Name = "XtraTabPage3"
-        Me.XtraTabPage3.Size = New System.Drawing.Size(788, 386)
+        Me.XtraTabPage3.Size = New System.Drawing.Size(785, 363)
         Me.XtraTabPage3.Text = "Condutor"
+        Me.XtraTabPage3.Controls.Add(Me.PanelControl11)
+        Me.XtraTabPage3.Controls.Add(Me.PanelControl10)
         '
         'GroupControl40
         '
         Me.GroupControl40.Controls.Add(Me.GridControl3)
         Me.GroupControl40.Controls.Add(Me.PanelControl15)
         Me.GroupControl40.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.GroupControl40.Location = New System.Drawing.Point(0, 49)
+        Me.GroupControl40.Location = New System.Drawing.Point(0, 214)
         Me.GroupControl40.Name = "GroupControl40"
-        Me.GroupControl40.Size = New System.Drawing.Size(788, 337)
-        Me.GroupControl40.TabIndex = 1
-        Me.GroupControl40.Text = "Endereços"
+        Me.GroupControl40.Size = New System.Drawing.Size(785, 149)
+        Me.GroupControl40.TabIndex = 220
+        Me.GroupControl40.Text = "Endereço"
         '
         'GridControl3
         '
@@ -1464,10 +1654,12 @@ Partial Class frmAberturaSinistro
         Me.GridControl3.Location = New System.Drawing.Point(2, 20)
         Me.GridControl3.MainView = Me.GridView4
         Me.GridControl3.Name = "GridControl3"
-        Me.GridControl3.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.RepositoryItemMemoEdit1, Me.RepositoryItemCheckEdit1})
-        Me.GridControl3.Size = New System.Drawing.Size(784, 275)
-        Me.GridControl3.TabIndex = 0
+        Me.GridControl3.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.RepositoryItemCheckEdit1, Me.RepositoryItemMemoEdit1})
+        Me.GridControl3.Size = New System.Drawing.Size(781, 86)
+        Me.GridControl3.TabIndex = 1
         Me.GridControl3.Views.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView4})
+        Me.GridControl3.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GridControl3.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView4})
         '
         'EnderecosclienteBindingSource
         '
@@ -1496,6 +1688,122 @@ Partial Class frmAberturaSinistro
         Me.GridView4.OptionsSelection.EnableAppearanceFocusedRow = False
         Me.GridView4.OptionsView.ColumnAutoWidth = False
         Me.GridView4.OptionsView.ShowGroupPanel = False
+        Me.GridView4.Appearance.ColumnFilterButton.BackColor = System.Drawing.Color.Silver
+        Me.GridView4.Appearance.ColumnFilterButton.BackColor2 = System.Drawing.Color.FromArgb(CType(CType(212, Byte), Integer), CType(CType(212, Byte), Integer), CType(CType(212, Byte), Integer))
+        Me.GridView4.Appearance.ColumnFilterButton.BorderColor = System.Drawing.Color.Silver
+        Me.GridView4.Appearance.ColumnFilterButton.ForeColor = System.Drawing.Color.Gray
+        Me.GridView4.Appearance.ColumnFilterButton.Options.UseBackColor = True
+        Me.GridView4.Appearance.ColumnFilterButton.Options.UseBorderColor = True
+        Me.GridView4.Appearance.ColumnFilterButton.Options.UseForeColor = True
+        Me.GridView4.Appearance.ColumnFilterButtonActive.BackColor = System.Drawing.Color.FromArgb(CType(CType(212, Byte), Integer), CType(CType(212, Byte), Integer), CType(CType(212, Byte), Integer))
+        Me.GridView4.Appearance.ColumnFilterButtonActive.BackColor2 = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(223, Byte), Integer), CType(CType(223, Byte), Integer))
+        Me.GridView4.Appearance.ColumnFilterButtonActive.BorderColor = System.Drawing.Color.FromArgb(CType(CType(212, Byte), Integer), CType(CType(212, Byte), Integer), CType(CType(212, Byte), Integer))
+        Me.GridView4.Appearance.ColumnFilterButtonActive.ForeColor = System.Drawing.Color.Blue
+        Me.GridView4.Appearance.ColumnFilterButtonActive.Options.UseBackColor = True
+        Me.GridView4.Appearance.ColumnFilterButtonActive.Options.UseBorderColor = True
+        Me.GridView4.Appearance.ColumnFilterButtonActive.Options.UseForeColor = True
+        Me.GridView4.Appearance.Empty.BackColor = System.Drawing.Color.FromArgb(CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer))
+        Me.GridView4.Appearance.Empty.Options.UseBackColor = True
+        Me.GridView4.Appearance.EvenRow.BackColor = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(223, Byte), Integer), CType(CType(223, Byte), Integer))
+        Me.GridView4.Appearance.EvenRow.BackColor2 = System.Drawing.Color.GhostWhite
+        Me.GridView4.Appearance.EvenRow.ForeColor = System.Drawing.Color.Black
+        Me.GridView4.Appearance.EvenRow.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.ForwardDiagonal
+        Me.GridView4.Appearance.EvenRow.Options.UseBackColor = True
+        Me.GridView4.Appearance.EvenRow.Options.UseForeColor = True
+        Me.GridView4.Appearance.FilterCloseButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(212, Byte), Integer), CType(CType(208, Byte), Integer), CType(CType(200, Byte), Integer))
+        Me.GridView4.Appearance.FilterCloseButton.BackColor2 = System.Drawing.Color.FromArgb(CType(CType(118, Byte), Integer), CType(CType(170, Byte), Integer), CType(CType(225, Byte), Integer))
+        Me.GridView4.Appearance.FilterCloseButton.BorderColor = System.Drawing.Color.FromArgb(CType(CType(212, Byte), Integer), CType(CType(208, Byte), Integer), CType(CType(200, Byte), Integer))
+        Me.GridView4.Appearance.FilterCloseButton.ForeColor = System.Drawing.Color.Black
+        Me.GridView4.Appearance.FilterCloseButton.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.ForwardDiagonal
+        Me.GridView4.Appearance.FilterCloseButton.Options.UseBackColor = True
+        Me.GridView4.Appearance.FilterCloseButton.Options.UseBorderColor = True
+        Me.GridView4.Appearance.FilterCloseButton.Options.UseForeColor = True
+        Me.GridView4.Appearance.FilterPanel.BackColor = System.Drawing.Color.FromArgb(CType(CType(28, Byte), Integer), CType(CType(80, Byte), Integer), CType(CType(135, Byte), Integer))
+        Me.GridView4.Appearance.FilterPanel.BackColor2 = System.Drawing.Color.FromArgb(CType(CType(212, Byte), Integer), CType(CType(208, Byte), Integer), CType(CType(200, Byte), Integer))
+        Me.GridView4.Appearance.FilterPanel.ForeColor = System.Drawing.Color.White
+        Me.GridView4.Appearance.FilterPanel.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.ForwardDiagonal
+        Me.GridView4.Appearance.FilterPanel.Options.UseBackColor = True
+        Me.GridView4.Appearance.FilterPanel.Options.UseForeColor = True
+        Me.GridView4.Appearance.FixedLine.BackColor = System.Drawing.Color.FromArgb(CType(CType(58, Byte), Integer), CType(CType(58, Byte), Integer), CType(CType(58, Byte), Integer))
+        Me.GridView4.Appearance.FixedLine.Options.UseBackColor = True
+        Me.GridView4.Appearance.FocusedCell.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(225, Byte), Integer))
+        Me.GridView4.Appearance.FocusedCell.ForeColor = System.Drawing.Color.Black
+        Me.GridView4.Appearance.FocusedCell.Options.UseBackColor = True
+        Me.GridView4.Appearance.FocusedCell.Options.UseForeColor = True
+        Me.GridView4.Appearance.FocusedRow.BackColor = System.Drawing.Color.Navy
+        Me.GridView4.Appearance.FocusedRow.BackColor2 = System.Drawing.Color.FromArgb(CType(CType(50, Byte), Integer), CType(CType(50, Byte), Integer), CType(CType(178, Byte), Integer))
+        Me.GridView4.Appearance.FocusedRow.ForeColor = System.Drawing.Color.White
+        Me.GridView4.Appearance.FocusedRow.Options.UseBackColor = True
+        Me.GridView4.Appearance.FocusedRow.Options.UseForeColor = True
+        Me.GridView4.Appearance.FooterPanel.BackColor = System.Drawing.Color.Silver
+        Me.GridView4.Appearance.FooterPanel.BorderColor = System.Drawing.Color.Silver
+        Me.GridView4.Appearance.FooterPanel.ForeColor = System.Drawing.Color.Black
+        Me.GridView4.Appearance.FooterPanel.Options.UseBackColor = True
+        Me.GridView4.Appearance.FooterPanel.Options.UseBorderColor = True
+        Me.GridView4.Appearance.FooterPanel.Options.UseForeColor = True
+        Me.GridView4.Appearance.GroupButton.BackColor = System.Drawing.Color.Silver
+        Me.GridView4.Appearance.GroupButton.BorderColor = System.Drawing.Color.Silver
+        Me.GridView4.Appearance.GroupButton.ForeColor = System.Drawing.Color.Black
+        Me.GridView4.Appearance.GroupButton.Options.UseBackColor = True
+        Me.GridView4.Appearance.GroupButton.Options.UseBorderColor = True
+        Me.GridView4.Appearance.GroupButton.Options.UseForeColor = True
+        Me.GridView4.Appearance.GroupFooter.BackColor = System.Drawing.Color.FromArgb(CType(CType(202, Byte), Integer), CType(CType(202, Byte), Integer), CType(CType(202, Byte), Integer))
+        Me.GridView4.Appearance.GroupFooter.BorderColor = System.Drawing.Color.FromArgb(CType(CType(202, Byte), Integer), CType(CType(202, Byte), Integer), CType(CType(202, Byte), Integer))
+        Me.GridView4.Appearance.GroupFooter.ForeColor = System.Drawing.Color.Black
+        Me.GridView4.Appearance.GroupFooter.Options.UseBackColor = True
+        Me.GridView4.Appearance.GroupFooter.Options.UseBorderColor = True
+        Me.GridView4.Appearance.GroupFooter.Options.UseForeColor = True
+        Me.GridView4.Appearance.GroupPanel.BackColor = System.Drawing.Color.FromArgb(CType(CType(58, Byte), Integer), CType(CType(110, Byte), Integer), CType(CType(165, Byte), Integer))
+        Me.GridView4.Appearance.GroupPanel.BackColor2 = System.Drawing.Color.White
+        Me.GridView4.Appearance.GroupPanel.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
+        Me.GridView4.Appearance.GroupPanel.ForeColor = System.Drawing.Color.White
+        Me.GridView4.Appearance.GroupPanel.Options.UseBackColor = True
+        Me.GridView4.Appearance.GroupPanel.Options.UseFont = True
+        Me.GridView4.Appearance.GroupPanel.Options.UseForeColor = True
+        Me.GridView4.Appearance.GroupRow.BackColor = System.Drawing.Color.Gray
+        Me.GridView4.Appearance.GroupRow.ForeColor = System.Drawing.Color.Silver
+        Me.GridView4.Appearance.GroupRow.Options.UseBackColor = True
+        Me.GridView4.Appearance.GroupRow.Options.UseForeColor = True
+        Me.GridView4.Appearance.HeaderPanel.BackColor = System.Drawing.Color.Silver
+        Me.GridView4.Appearance.HeaderPanel.BorderColor = System.Drawing.Color.Silver
+        Me.GridView4.Appearance.HeaderPanel.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
+        Me.GridView4.Appearance.HeaderPanel.ForeColor = System.Drawing.Color.Black
+        Me.GridView4.Appearance.HeaderPanel.Options.UseBackColor = True
+        Me.GridView4.Appearance.HeaderPanel.Options.UseBorderColor = True
+        Me.GridView4.Appearance.HeaderPanel.Options.UseFont = True
+        Me.GridView4.Appearance.HeaderPanel.Options.UseForeColor = True
+        Me.GridView4.Appearance.HideSelectionRow.BackColor = System.Drawing.Color.Navy
+        Me.GridView4.Appearance.HideSelectionRow.BackColor2 = System.Drawing.Color.FromArgb(CType(CType(50, Byte), Integer), CType(CType(50, Byte), Integer), CType(CType(178, Byte), Integer))
+        Me.GridView4.Appearance.HideSelectionRow.ForeColor = System.Drawing.Color.White
+        Me.GridView4.Appearance.HideSelectionRow.Options.UseBackColor = True
+        Me.GridView4.Appearance.HideSelectionRow.Options.UseForeColor = True
+        Me.GridView4.Appearance.HorzLine.BackColor = System.Drawing.Color.Silver
+        Me.GridView4.Appearance.HorzLine.Options.UseBackColor = True
+        Me.GridView4.Appearance.OddRow.BackColor = System.Drawing.Color.White
+        Me.GridView4.Appearance.OddRow.BackColor2 = System.Drawing.Color.White
+        Me.GridView4.Appearance.OddRow.ForeColor = System.Drawing.Color.Black
+        Me.GridView4.Appearance.OddRow.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.BackwardDiagonal
+        Me.GridView4.Appearance.OddRow.Options.UseBackColor = True
+        Me.GridView4.Appearance.OddRow.Options.UseForeColor = True
+        Me.GridView4.Appearance.Preview.BackColor = System.Drawing.Color.White
+        Me.GridView4.Appearance.Preview.ForeColor = System.Drawing.Color.Navy
+        Me.GridView4.Appearance.Preview.Options.UseBackColor = True
+        Me.GridView4.Appearance.Preview.Options.UseForeColor = True
+        Me.GridView4.Appearance.Row.BackColor = System.Drawing.Color.White
+        Me.GridView4.Appearance.Row.ForeColor = System.Drawing.Color.Black
+        Me.GridView4.Appearance.Row.Options.UseBackColor = True
+        Me.GridView4.Appearance.Row.Options.UseForeColor = True
+        Me.GridView4.Appearance.RowSeparator.BackColor = System.Drawing.Color.White
+        Me.GridView4.Appearance.RowSeparator.BackColor2 = System.Drawing.Color.FromArgb(CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer))
+        Me.GridView4.Appearance.RowSeparator.Options.UseBackColor = True
+        Me.GridView4.Appearance.SelectedRow.BackColor = System.Drawing.Color.FromArgb(CType(CType(10, Byte), Integer), CType(CType(10, Byte), Integer), CType(CType(138, Byte), Integer))
+        Me.GridView4.Appearance.SelectedRow.ForeColor = System.Drawing.Color.White
+        Me.GridView4.Appearance.SelectedRow.Options.UseBackColor = True
+        Me.GridView4.Appearance.SelectedRow.Options.UseForeColor = True
+        Me.GridView4.Appearance.VertLine.BackColor = System.Drawing.Color.Silver
+        Me.GridView4.Appearance.VertLine.Options.UseBackColor = True
+        Me.GridView4.OptionsView.EnableAppearanceEvenRow = True
+        Me.GridView4.OptionsView.EnableAppearanceOddRow = True
         '
         'colTIPOENDERECO
         '
@@ -1508,12 +1816,13 @@ Partial Class frmAberturaSinistro
         Me.colTIPOENDERECO.OptionsFilter.AllowFilter = False
         Me.colTIPOENDERECO.Visible = True
         Me.colTIPOENDERECO.VisibleIndex = 0
-        Me.colTIPOENDERECO.Width = 236
+        Me.colTIPOENDERECO.Width = 120
+        Me.colTIPOENDERECO.Caption = "Tipo Endereço"
         '
         'GridColumn1
         '
-        Me.GridColumn1.Caption = "Cliente"
-        Me.GridColumn1.FieldName = "ENDERECOCOMPLETO"
+        Me.GridColumn1.Caption = "Endereço"
+        Me.GridColumn1.FieldName = "endereco_completo"
         Me.GridColumn1.Name = "GridColumn1"
         Me.GridColumn1.OptionsColumn.AllowEdit = False
         Me.GridColumn1.OptionsColumn.AllowFocus = False
@@ -1522,7 +1831,10 @@ Partial Class frmAberturaSinistro
         Me.GridColumn1.OptionsFilter.AllowFilter = False
         Me.GridColumn1.Visible = True
         Me.GridColumn1.VisibleIndex = 1
-        Me.GridColumn1.Width = 537
+        Me.GridColumn1.Width = 574
+        Me.GridColumn1.AppearanceCell.Options.UseTextOptions = True
+        Me.GridColumn1.AppearanceCell.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.GridColumn1.ColumnEdit = Me.RepositoryItemMemoEdit1
         '
         'RepositoryItemMemoEdit1
         '
@@ -1535,6 +1847,7 @@ Partial Class frmAberturaSinistro
         Me.RepositoryItemCheckEdit1.AutoWidth = True
         Me.RepositoryItemCheckEdit1.Caption = "Principal"
         Me.RepositoryItemCheckEdit1.Name = "RepositoryItemCheckEdit1"
+        Me.RepositoryItemCheckEdit1.AutoHeight = False
         '
         'PanelControl15
         '
@@ -1543,86 +1856,99 @@ Partial Class frmAberturaSinistro
         Me.PanelControl15.Controls.Add(Me.cmdExcluirEndereco)
         Me.PanelControl15.Controls.Add(Me.cmdIncluirEndereco)
         Me.PanelControl15.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.PanelControl15.Location = New System.Drawing.Point(2, 295)
+        Me.PanelControl15.Location = New System.Drawing.Point(2, 106)
         Me.PanelControl15.Name = "PanelControl15"
-        Me.PanelControl15.Size = New System.Drawing.Size(784, 40)
-        Me.PanelControl15.TabIndex = 2
+        Me.PanelControl15.Size = New System.Drawing.Size(781, 41)
+        Me.PanelControl15.TabIndex = 35
         '
         'cmdEndCliente
         '
         Me.cmdEndCliente.ImageIndex = 16
-        Me.cmdEndCliente.Location = New System.Drawing.Point(4, 8)
+        Me.cmdEndCliente.Location = New System.Drawing.Point(675, 5)
         Me.cmdEndCliente.Name = "cmdEndCliente"
-        Me.cmdEndCliente.Size = New System.Drawing.Size(120, 23)
-        Me.cmdEndCliente.TabIndex = 2
-        Me.cmdEndCliente.Text = "Copiar Endereços"
+        Me.cmdEndCliente.Size = New System.Drawing.Size(101, 33)
+        Me.cmdEndCliente.TabIndex = 45
+        Me.cmdEndCliente.Text = "Usar Endereço do Cliente"
+        Me.cmdEndCliente.Appearance.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdEndCliente.Appearance.Options.UseFont = True
+        Me.cmdEndCliente.Appearance.Options.UseTextOptions = True
+        Me.cmdEndCliente.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.cmdEndCliente.Image = My.Resources.Resources.i028
+        Me.cmdEndCliente.ImageLocation = DevExpress.XtraEditors.ImageLocation.MiddleLeft
         '
         'cmdAlterarEndereco
         '
         Me.cmdAlterarEndereco.ImageIndex = 8
-        Me.cmdAlterarEndereco.Location = New System.Drawing.Point(262, 8)
+        Me.cmdAlterarEndereco.Location = New System.Drawing.Point(91, 5)
         Me.cmdAlterarEndereco.Name = "cmdAlterarEndereco"
-        Me.cmdAlterarEndereco.Size = New System.Drawing.Size(120, 23)
-        Me.cmdAlterarEndereco.TabIndex = 1
+        Me.cmdAlterarEndereco.Size = New System.Drawing.Size(82, 33)
+        Me.cmdAlterarEndereco.TabIndex = 43
         Me.cmdAlterarEndereco.Text = "Alterar"
+        Me.cmdAlterarEndereco.Image = My.Resources.Resources.Alterar25
+        Me.cmdAlterarEndereco.ImageLocation = DevExpress.XtraEditors.ImageLocation.MiddleLeft
         '
         'cmdExcluirEndereco
         '
         Me.cmdExcluirEndereco.ImageIndex = 3
-        Me.cmdExcluirEndereco.Location = New System.Drawing.Point(133, 8)
+        Me.cmdExcluirEndereco.Location = New System.Drawing.Point(179, 5)
         Me.cmdExcluirEndereco.Name = "cmdExcluirEndereco"
-        Me.cmdExcluirEndereco.Size = New System.Drawing.Size(120, 23)
-        Me.cmdExcluirEndereco.TabIndex = 0
+        Me.cmdExcluirEndereco.Size = New System.Drawing.Size(82, 33)
+        Me.cmdExcluirEndereco.TabIndex = 44
         Me.cmdExcluirEndereco.Text = "Excluir"
+        Me.cmdExcluirEndereco.Image = My.Resources.Resources.Lixeira25
+        Me.cmdExcluirEndereco.ImageLocation = DevExpress.XtraEditors.ImageLocation.MiddleLeft
         '
         'cmdIncluirEndereco
         '
         Me.cmdIncluirEndereco.ImageIndex = 14
-        Me.cmdIncluirEndereco.Location = New System.Drawing.Point(391, 8)
+        Me.cmdIncluirEndereco.Location = New System.Drawing.Point(3, 5)
         Me.cmdIncluirEndereco.Name = "cmdIncluirEndereco"
-        Me.cmdIncluirEndereco.Size = New System.Drawing.Size(120, 23)
-        Me.cmdIncluirEndereco.TabIndex = 1
+        Me.cmdIncluirEndereco.Size = New System.Drawing.Size(82, 33)
+        Me.cmdIncluirEndereco.TabIndex = 42
         Me.cmdIncluirEndereco.Text = "Incluir"
+        Me.cmdIncluirEndereco.Image = My.Resources.Resources.Incluir25
+        Me.cmdIncluirEndereco.ImageLocation = DevExpress.XtraEditors.ImageLocation.MiddleLeft
         '
         'PanelControl13
         '
         Me.PanelControl13.Controls.Add(Me.PanelControl14)
-        Me.PanelControl13.Controls.Add(Me.PanelControl12)
-        Me.PanelControl13.Controls.Add(Me.PanelControl11)
-        Me.PanelControl13.Controls.Add(Me.PanelControl10)
         Me.PanelControl13.Dock = System.Windows.Forms.DockStyle.Top
-        Me.PanelControl13.Location = New System.Drawing.Point(0, 0)
+        Me.PanelControl13.Location = New System.Drawing.Point(0, 104)
         Me.PanelControl13.Name = "PanelControl13"
-        Me.PanelControl13.Size = New System.Drawing.Size(788, 49)
-        Me.PanelControl13.TabIndex = 0
+        Me.PanelControl13.Size = New System.Drawing.Size(785, 110)
+        Me.PanelControl13.TabIndex = 218
+        Me.PanelControl13.Controls.Add(Me.cmdProprio)
+        Me.PanelControl13.Controls.Add(Me.cmdCondutores)
         '
         'PanelControl14
         '
         Me.PanelControl14.Controls.Add(Me.GroupControl27)
         Me.PanelControl14.Dock = System.Windows.Forms.DockStyle.Left
-        Me.PanelControl14.Location = New System.Drawing.Point(505, 2)
+        Me.PanelControl14.Location = New System.Drawing.Point(2, 2)
         Me.PanelControl14.Name = "PanelControl14"
-        Me.PanelControl14.Size = New System.Drawing.Size(100, 45)
-        Me.PanelControl14.TabIndex = 19
+        Me.PanelControl14.Size = New System.Drawing.Size(593, 106)
+        Me.PanelControl14.TabIndex = 219
+        Me.PanelControl14.Controls.Add(Me.PanelControl12)
         '
         'GroupControl27
         '
         Me.GroupControl27.Controls.Add(Me.txtFonesCondutor)
         Me.GroupControl27.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.GroupControl27.Location = New System.Drawing.Point(2, 2)
+        Me.GroupControl27.Location = New System.Drawing.Point(2, 54)
         Me.GroupControl27.Name = "GroupControl27"
-        Me.GroupControl27.Size = New System.Drawing.Size(96, 41)
-        Me.GroupControl27.TabIndex = 18
-        Me.GroupControl27.Text = "Fones"
+        Me.GroupControl27.Size = New System.Drawing.Size(589, 50)
+        Me.GroupControl27.TabIndex = 226
+        Me.GroupControl27.Text = "Telefones do Condutor"
         '
         'txtFonesCondutor
         '
         Me.txtFonesCondutor.Dock = System.Windows.Forms.DockStyle.Fill
         Me.txtFonesCondutor.EnterMoveNextControl = True
-        Me.txtFonesCondutor.Location = New System.Drawing.Point(2, 18)
+        Me.txtFonesCondutor.Location = New System.Drawing.Point(5, 25)
         Me.txtFonesCondutor.Name = "txtFonesCondutor"
-        Me.txtFonesCondutor.Size = New System.Drawing.Size(92, 20)
-        Me.txtFonesCondutor.TabIndex = 1
+        Me.txtFonesCondutor.Size = New System.Drawing.Size(580, 20)
+        Me.txtFonesCondutor.TabIndex = 227
+        Me.txtFonesCondutor.Properties.MaxLength = 100
         '
         'PanelControl12
         '
@@ -1630,59 +1956,64 @@ Partial Class frmAberturaSinistro
         Me.PanelControl12.Controls.Add(Me.GroupControl39)
         Me.PanelControl12.Controls.Add(Me.GroupControl38)
         Me.PanelControl12.Controls.Add(Me.GroupControl37)
-        Me.PanelControl12.Dock = System.Windows.Forms.DockStyle.Left
-        Me.PanelControl12.Location = New System.Drawing.Point(285, 2)
+        Me.PanelControl12.Dock = System.Windows.Forms.DockStyle.Top
+        Me.PanelControl12.Location = New System.Drawing.Point(2, 2)
         Me.PanelControl12.Name = "PanelControl12"
-        Me.PanelControl12.Size = New System.Drawing.Size(220, 45)
-        Me.PanelControl12.TabIndex = 18
+        Me.PanelControl12.Size = New System.Drawing.Size(589, 52)
+        Me.PanelControl12.TabIndex = 220
         '
         'GroupControl28
         '
-        Me.GroupControl28.Controls.Add(Me.cmdProprio)
-        Me.GroupControl28.Controls.Add(Me.cmdCondutores)
-        Me.GroupControl28.Dock = System.Windows.Forms.DockStyle.Right
-        Me.GroupControl28.Location = New System.Drawing.Point(90, 2)
+        Me.GroupControl28.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GroupControl28.Location = New System.Drawing.Point(371, 2)
         Me.GroupControl28.Name = "GroupControl28"
-        Me.GroupControl28.Size = New System.Drawing.Size(128, 41)
-        Me.GroupControl28.TabIndex = 23
-        Me.GroupControl28.Text = "Pesquisa"
+        Me.GroupControl28.Size = New System.Drawing.Size(216, 48)
+        Me.GroupControl28.TabIndex = 300
+        Me.GroupControl28.Text = "Sexo"
+        Me.GroupControl28.Controls.Add(Me.optMasculino)
+        Me.GroupControl28.Controls.Add(Me.optFeminino)
         '
         'GroupControl39
         '
         Me.GroupControl39.Controls.Add(Me.txtCategoria)
         Me.GroupControl39.Dock = System.Windows.Forms.DockStyle.Left
-        Me.GroupControl39.Location = New System.Drawing.Point(67, 2)
+        Me.GroupControl39.Location = New System.Drawing.Point(275, 2)
         Me.GroupControl39.Name = "GroupControl39"
-        Me.GroupControl39.Size = New System.Drawing.Size(61, 41)
-        Me.GroupControl39.TabIndex = 17
-        Me.GroupControl39.Text = "Cat."
+        Me.GroupControl39.Size = New System.Drawing.Size(96, 48)
+        Me.GroupControl39.TabIndex = 224
+        Me.GroupControl39.Text = "Categoria CNH"
         '
         'txtCategoria
         '
         Me.txtCategoria.Dock = System.Windows.Forms.DockStyle.Fill
         Me.txtCategoria.EnterMoveNextControl = True
-        Me.txtCategoria.Location = New System.Drawing.Point(2, 18)
+        Me.txtCategoria.Location = New System.Drawing.Point(6, 23)
         Me.txtCategoria.Name = "txtCategoria"
         Me.txtCategoria.Properties.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
-        Me.txtCategoria.Size = New System.Drawing.Size(57, 20)
-        Me.txtCategoria.TabIndex = 3
+        Me.txtCategoria.Size = New System.Drawing.Size(84, 20)
+        Me.txtCategoria.TabIndex = 225
+        Me.txtCategoria.EditValue = ""
+        Me.txtCategoria.Properties.AppearanceFocused.BackColor = System.Drawing.Color.LightGoldenrodYellow
+        Me.txtCategoria.Properties.AppearanceFocused.Options.UseBackColor = True
+        Me.txtCategoria.Properties.Mask.EditMask = "999.999.999-99"
+        Me.txtCategoria.Properties.MaxLength = 5
         '
         'GroupControl38
         '
         Me.GroupControl38.Controls.Add(Me.dteCNH)
         Me.GroupControl38.Dock = System.Windows.Forms.DockStyle.Left
-        Me.GroupControl38.Location = New System.Drawing.Point(0, 2)
+        Me.GroupControl38.Location = New System.Drawing.Point(157, 2)
         Me.GroupControl38.Name = "GroupControl38"
-        Me.GroupControl38.Size = New System.Drawing.Size(67, 41)
-        Me.GroupControl38.TabIndex = 14
-        Me.GroupControl38.Text = "Vencimento"
+        Me.GroupControl38.Size = New System.Drawing.Size(118, 48)
+        Me.GroupControl38.TabIndex = 222
+        Me.GroupControl38.Text = "Validade CNH"
         '
         'dteCNH
         '
         Me.dteCNH.Dock = System.Windows.Forms.DockStyle.Fill
         Me.dteCNH.EditValue = Nothing
         Me.dteCNH.EnterMoveNextControl = True
-        Me.dteCNH.Location = New System.Drawing.Point(2, 18)
+        Me.dteCNH.Location = New System.Drawing.Point(5, 23)
         Me.dteCNH.Name = "dteCNH"
         Me.dteCNH.Properties.Appearance.BackColor = System.Drawing.SystemColors.Window
         Me.dteCNH.Properties.Appearance.Options.UseBackColor = True
@@ -1691,82 +2022,107 @@ Partial Class frmAberturaSinistro
         Me.dteCNH.Properties.AppearanceFocused.BackColor = System.Drawing.Color.LightGoldenrodYellow
         Me.dteCNH.Properties.AppearanceFocused.Options.UseBackColor = True
         Me.dteCNH.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
-        Me.dteCNH.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.DateTime
+        Me.dteCNH.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.DateTimeAdvancingCaret
         Me.dteCNH.Properties.VistaTimeProperties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
-        Me.dteCNH.Size = New System.Drawing.Size(63, 20)
-        Me.dteCNH.TabIndex = 2
+        Me.dteCNH.Size = New System.Drawing.Size(107, 20)
+        Me.dteCNH.TabIndex = 223
+        Me.dteCNH.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.dteCNH.Properties.Appearance.Options.UseFont = True
         '
         'GroupControl37
         '
         Me.GroupControl37.Controls.Add(Me.txtCNH)
         Me.GroupControl37.Dock = System.Windows.Forms.DockStyle.Left
-        Me.GroupControl37.Location = New System.Drawing.Point(128, 2)
+        Me.GroupControl37.Location = New System.Drawing.Point(2, 2)
         Me.GroupControl37.Name = "GroupControl37"
-        Me.GroupControl37.Size = New System.Drawing.Size(92, 41)
-        Me.GroupControl37.TabIndex = 13
-        Me.GroupControl37.Text = "CNH"
+        Me.GroupControl37.Size = New System.Drawing.Size(155, 48)
+        Me.GroupControl37.TabIndex = 220
+        Me.GroupControl37.Text = "Registro CNH"
         '
         'txtCNH
         '
         Me.txtCNH.EnterMoveNextControl = True
-        Me.txtCNH.Location = New System.Drawing.Point(2, 14)
+        Me.txtCNH.Location = New System.Drawing.Point(3, 22)
         Me.txtCNH.Name = "txtCNH"
         Me.txtCNH.Properties.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
-        Me.txtCNH.Size = New System.Drawing.Size(88, 20)
-        Me.txtCNH.TabIndex = 1
+        Me.txtCNH.Size = New System.Drawing.Size(148, 20)
+        Me.txtCNH.TabIndex = 221
+        Me.txtCNH.EditValue = ""
+        Me.txtCNH.Properties.AppearanceFocused.BackColor = System.Drawing.Color.LightGoldenrodYellow
+        Me.txtCNH.Properties.AppearanceFocused.Options.UseBackColor = True
+        Me.txtCNH.Properties.Mask.EditMask = "999.999.999-99"
+        Me.txtCNH.Properties.MaxLength = 20
         '
         'cmdProprio
         '
         Me.cmdProprio.ImageIndex = 16
-        Me.cmdProprio.Location = New System.Drawing.Point(7, 14)
+        Me.cmdProprio.Location = New System.Drawing.Point(643, 9)
         Me.cmdProprio.Name = "cmdProprio"
-        Me.cmdProprio.Size = New System.Drawing.Size(113, 23)
-        Me.cmdProprio.TabIndex = 2
-        Me.cmdProprio.Text = "Proprietário"
+        Me.cmdProprio.Size = New System.Drawing.Size(105, 45)
+        Me.cmdProprio.TabIndex = 500
+        Me.cmdProprio.Text = "Próprio Segurado"
+        Me.cmdProprio.Appearance.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdProprio.Appearance.Options.UseFont = True
+        Me.cmdProprio.Appearance.Options.UseTextOptions = True
+        Me.cmdProprio.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.cmdProprio.Image = My.Resources.Resources.Pessoa32
+        Me.cmdProprio.ImageLocation = DevExpress.XtraEditors.ImageLocation.MiddleLeft
         '
         'cmdCondutores
         '
         Me.cmdCondutores.ImageIndex = 16
-        Me.cmdCondutores.Location = New System.Drawing.Point(7, 14)
+        Me.cmdCondutores.Location = New System.Drawing.Point(643, 56)
         Me.cmdCondutores.Name = "cmdCondutores"
-        Me.cmdCondutores.Size = New System.Drawing.Size(113, 23)
-        Me.cmdCondutores.TabIndex = 2
-        Me.cmdCondutores.Text = "Condutor"
+        Me.cmdCondutores.Size = New System.Drawing.Size(105, 45)
+        Me.cmdCondutores.TabIndex = 501
+        Me.cmdCondutores.Text = "Possíveis Condutores"
+        Me.cmdCondutores.Appearance.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdCondutores.Appearance.Options.UseFont = True
+        Me.cmdCondutores.Appearance.Options.UseTextOptions = True
+        Me.cmdCondutores.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.cmdCondutores.Image = My.Resources.Resources.Cliente32
+        Me.cmdCondutores.ImageLocation = DevExpress.XtraEditors.ImageLocation.MiddleLeft
         '
         'PanelControl11
         '
         Me.PanelControl11.Controls.Add(Me.GroupControl36)
         Me.PanelControl11.Controls.Add(Me.GroupControl35)
-        Me.PanelControl11.Dock = System.Windows.Forms.DockStyle.Left
-        Me.PanelControl11.Location = New System.Drawing.Point(97, 2)
+        Me.PanelControl11.Dock = System.Windows.Forms.DockStyle.Top
+        Me.PanelControl11.Location = New System.Drawing.Point(0, 52)
         Me.PanelControl11.Name = "PanelControl11"
-        Me.PanelControl11.Size = New System.Drawing.Size(188, 45)
-        Me.PanelControl11.TabIndex = 17
+        Me.PanelControl11.Size = New System.Drawing.Size(785, 52)
+        Me.PanelControl11.TabIndex = 205
+        Me.PanelControl11.Controls.Add(Me.GroupControl32)
+        Me.PanelControl11.Controls.Add(Me.GroupControl31)
+        Me.PanelControl11.Controls.Add(Me.GroupControl30)
+        Me.PanelControl11.Controls.Add(Me.GroupControl29)
         '
         'GroupControl36
         '
         Me.GroupControl36.Controls.Add(Me.cmbEcivil)
-        Me.GroupControl36.Dock = System.Windows.Forms.DockStyle.Left
-        Me.GroupControl36.Location = New System.Drawing.Point(122, 2)
+        Me.GroupControl36.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GroupControl36.Location = New System.Drawing.Point(595, 2)
         Me.GroupControl36.Name = "GroupControl36"
-        Me.GroupControl36.Size = New System.Drawing.Size(64, 41)
-        Me.GroupControl36.TabIndex = 16
-        Me.GroupControl36.Text = "Est. Civil"
+        Me.GroupControl36.Size = New System.Drawing.Size(188, 48)
+        Me.GroupControl36.TabIndex = 216
+        Me.GroupControl36.Text = "Estado Civil"
         '
         'cmbEcivil
         '
         Me.cmbEcivil.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.cmbEcivil.Location = New System.Drawing.Point(2, 18)
+        Me.cmbEcivil.Location = New System.Drawing.Point(6, 24)
         Me.cmbEcivil.Name = "cmbEcivil"
         Me.cmbEcivil.Properties.AppearanceFocused.BackColor = System.Drawing.Color.LightGoldenrodYellow
         Me.cmbEcivil.Properties.AppearanceFocused.Options.UseBackColor = True
         Me.cmbEcivil.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
-        Me.cmbEcivil.Properties.Columns.AddRange(New DevExpress.XtraEditors.Controls.LookUpColumnInfo() {New DevExpress.XtraEditors.Controls.LookUpColumnInfo("idestadocivil", "idestadocivil"), New DevExpress.XtraEditors.Controls.LookUpColumnInfo("estadocivil", "Estado Civil")})
+        Me.cmbEcivil.Properties.Columns.AddRange(New DevExpress.XtraEditors.Controls.LookUpColumnInfo() {New DevExpress.XtraEditors.Controls.LookUpColumnInfo("descricao", "Estado Civil", 51, DevExpress.Utils.FormatType.None, "", True, DevExpress.Utils.HorzAlignment.[Default])})
         Me.cmbEcivil.Properties.DataSource = Me.ApoioecivilBindingSource
-        Me.cmbEcivil.Properties.DisplayMember = "estadocivil"
-        Me.cmbEcivil.Properties.ValueMember = "idestadocivil"
-        Me.cmbEcivil.Size = New System.Drawing.Size(60, 20)
-        Me.cmbEcivil.TabIndex = 16
+        Me.cmbEcivil.Properties.DisplayMember = "descricao"
+        Me.cmbEcivil.Properties.ValueMember = "codigo"
+        Me.cmbEcivil.Size = New System.Drawing.Size(177, 20)
+        Me.cmbEcivil.TabIndex = 217
+        Me.cmbEcivil.EnterMoveNextControl = True
+        Me.cmbEcivil.Properties.NullText = ""
         '
         'ApoioecivilBindingSource
         '
@@ -1780,33 +2136,30 @@ Partial Class frmAberturaSinistro
         '
         'GroupControl35
         '
-        Me.GroupControl35.Controls.Add(Me.GroupControl32)
-        Me.GroupControl35.Controls.Add(Me.GroupControl31)
-        Me.GroupControl35.Controls.Add(Me.GroupControl30)
-        Me.GroupControl35.Controls.Add(Me.GroupControl29)
         Me.GroupControl35.Dock = System.Windows.Forms.DockStyle.Left
-        Me.GroupControl35.Location = New System.Drawing.Point(0, 2)
+        Me.GroupControl35.Location = New System.Drawing.Point(488, 2)
         Me.GroupControl35.Name = "GroupControl35"
-        Me.GroupControl35.Size = New System.Drawing.Size(122, 41)
-        Me.GroupControl35.TabIndex = 15
-        Me.GroupControl35.Text = "Pessoa Física"
+        Me.GroupControl35.Size = New System.Drawing.Size(107, 48)
+        Me.GroupControl35.TabIndex = 214
+        Me.GroupControl35.Text = "Nascimento"
+        Me.GroupControl35.Controls.Add(Me.dteNascimento)
         '
         'GroupControl32
         '
         Me.GroupControl32.Controls.Add(Me.dteEmissaoRG)
         Me.GroupControl32.Dock = System.Windows.Forms.DockStyle.Left
-        Me.GroupControl32.Location = New System.Drawing.Point(207, 2)
+        Me.GroupControl32.Location = New System.Drawing.Point(375, 2)
         Me.GroupControl32.Name = "GroupControl32"
-        Me.GroupControl32.Size = New System.Drawing.Size(67, 39)
-        Me.GroupControl32.TabIndex = 22
-        Me.GroupControl32.Text = "Emissão"
+        Me.GroupControl32.Size = New System.Drawing.Size(113, 48)
+        Me.GroupControl32.TabIndex = 212
+        Me.GroupControl32.Text = "Data de Emissão"
         '
         'dteEmissaoRG
         '
         Me.dteEmissaoRG.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.dteEmissaoRG.EditValue = Nothing
+        Me.dteEmissaoRG.EditValue = ""
         Me.dteEmissaoRG.EnterMoveNextControl = True
-        Me.dteEmissaoRG.Location = New System.Drawing.Point(2, 18)
+        Me.dteEmissaoRG.Location = New System.Drawing.Point(5, 24)
         Me.dteEmissaoRG.Name = "dteEmissaoRG"
         Me.dteEmissaoRG.Properties.Appearance.BackColor = System.Drawing.SystemColors.Window
         Me.dteEmissaoRG.Properties.Appearance.Options.UseBackColor = True
@@ -1815,48 +2168,59 @@ Partial Class frmAberturaSinistro
         Me.dteEmissaoRG.Properties.AppearanceFocused.BackColor = System.Drawing.Color.LightGoldenrodYellow
         Me.dteEmissaoRG.Properties.AppearanceFocused.Options.UseBackColor = True
         Me.dteEmissaoRG.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
-        Me.dteEmissaoRG.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.DateTime
+        Me.dteEmissaoRG.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.DateTimeAdvancingCaret
         Me.dteEmissaoRG.Properties.VistaTimeProperties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
-        Me.dteEmissaoRG.Size = New System.Drawing.Size(63, 20)
-        Me.dteEmissaoRG.TabIndex = 3
+        Me.dteEmissaoRG.Size = New System.Drawing.Size(103, 20)
+        Me.dteEmissaoRG.TabIndex = 213
+        Me.dteEmissaoRG.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.dteEmissaoRG.Properties.Appearance.Options.UseFont = True
         '
         'GroupControl31
         '
         Me.GroupControl31.Controls.Add(Me.txtOrgaodoc)
         Me.GroupControl31.Dock = System.Windows.Forms.DockStyle.Left
-        Me.GroupControl31.Location = New System.Drawing.Point(124, 2)
+        Me.GroupControl31.Location = New System.Drawing.Point(279, 2)
         Me.GroupControl31.Name = "GroupControl31"
-        Me.GroupControl31.Size = New System.Drawing.Size(83, 39)
-        Me.GroupControl31.TabIndex = 19
-        Me.GroupControl31.Text = "Org. Doc."
+        Me.GroupControl31.Size = New System.Drawing.Size(96, 48)
+        Me.GroupControl31.TabIndex = 210
+        Me.GroupControl31.Text = "Orgão Emissor"
         '
         'txtOrgaodoc
         '
         Me.txtOrgaodoc.Dock = System.Windows.Forms.DockStyle.Fill
         Me.txtOrgaodoc.EnterMoveNextControl = True
-        Me.txtOrgaodoc.Location = New System.Drawing.Point(2, 18)
+        Me.txtOrgaodoc.Location = New System.Drawing.Point(6, 24)
         Me.txtOrgaodoc.Name = "txtOrgaodoc"
-        Me.txtOrgaodoc.Size = New System.Drawing.Size(79, 20)
-        Me.txtOrgaodoc.TabIndex = 2
+        Me.txtOrgaodoc.Size = New System.Drawing.Size(84, 20)
+        Me.txtOrgaodoc.TabIndex = 211
+        Me.txtOrgaodoc.EditValue = ""
+        Me.txtOrgaodoc.Properties.AppearanceFocused.BackColor = System.Drawing.Color.LightGoldenrodYellow
+        Me.txtOrgaodoc.Properties.AppearanceFocused.Options.UseBackColor = True
+        Me.txtOrgaodoc.Properties.MaxLength = 10
         '
         'GroupControl30
         '
         Me.GroupControl30.Controls.Add(Me.txtNumdoc)
         Me.GroupControl30.Dock = System.Windows.Forms.DockStyle.Left
-        Me.GroupControl30.Location = New System.Drawing.Point(65, 2)
+        Me.GroupControl30.Location = New System.Drawing.Point(161, 2)
         Me.GroupControl30.Name = "GroupControl30"
-        Me.GroupControl30.Size = New System.Drawing.Size(59, 39)
-        Me.GroupControl30.TabIndex = 20
+        Me.GroupControl30.Size = New System.Drawing.Size(118, 48)
+        Me.GroupControl30.TabIndex = 208
         Me.GroupControl30.Text = "RG"
         '
         'txtNumdoc
         '
         Me.txtNumdoc.Dock = System.Windows.Forms.DockStyle.Fill
         Me.txtNumdoc.EnterMoveNextControl = True
-        Me.txtNumdoc.Location = New System.Drawing.Point(2, 18)
+        Me.txtNumdoc.Location = New System.Drawing.Point(5, 24)
         Me.txtNumdoc.Name = "txtNumdoc"
-        Me.txtNumdoc.Size = New System.Drawing.Size(55, 20)
-        Me.txtNumdoc.TabIndex = 1
+        Me.txtNumdoc.Size = New System.Drawing.Size(107, 20)
+        Me.txtNumdoc.TabIndex = 209
+        Me.txtNumdoc.EditValue = ""
+        Me.txtNumdoc.Properties.AppearanceFocused.BackColor = System.Drawing.Color.LightGoldenrodYellow
+        Me.txtNumdoc.Properties.AppearanceFocused.Options.UseBackColor = True
+        Me.txtNumdoc.Properties.Mask.EditMask = "999.999.999-99"
+        Me.txtNumdoc.Properties.MaxLength = 15
         '
         'GroupControl29
         '
@@ -1864,70 +2228,81 @@ Partial Class frmAberturaSinistro
         Me.GroupControl29.Dock = System.Windows.Forms.DockStyle.Left
         Me.GroupControl29.Location = New System.Drawing.Point(2, 2)
         Me.GroupControl29.Name = "GroupControl29"
-        Me.GroupControl29.Size = New System.Drawing.Size(63, 39)
-        Me.GroupControl29.TabIndex = 18
+        Me.GroupControl29.Size = New System.Drawing.Size(159, 48)
+        Me.GroupControl29.TabIndex = 206
         Me.GroupControl29.Text = "CPF"
         '
         'mskCPF
         '
         Me.mskCPF.EnterMoveNextControl = True
-        Me.mskCPF.Location = New System.Drawing.Point(2, 18)
+        Me.mskCPF.Location = New System.Drawing.Point(7, 24)
         Me.mskCPF.Name = "mskCPF"
-        Me.mskCPF.Size = New System.Drawing.Size(59, 20)
-        Me.mskCPF.TabIndex = 1
+        Me.mskCPF.Size = New System.Drawing.Size(148, 20)
+        Me.mskCPF.TabIndex = 207
+        Me.mskCPF.EditValue = ""
+        Me.mskCPF.Properties.AppearanceFocused.BackColor = System.Drawing.Color.LightGoldenrodYellow
+        Me.mskCPF.Properties.AppearanceFocused.Options.UseBackColor = True
+        Me.mskCPF.Properties.Mask.EditMask = "\d\d\d\.\d\d\d\.\d\d\d-\d\d"
+        Me.mskCPF.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
         '
         'PanelControl10
         '
         Me.PanelControl10.Controls.Add(Me.GroupControl34)
         Me.PanelControl10.Controls.Add(Me.GroupControl33)
-        Me.PanelControl10.Dock = System.Windows.Forms.DockStyle.Left
-        Me.PanelControl10.Location = New System.Drawing.Point(2, 2)
+        Me.PanelControl10.Dock = System.Windows.Forms.DockStyle.Top
+        Me.PanelControl10.Location = New System.Drawing.Point(0, 0)
         Me.PanelControl10.Name = "PanelControl10"
-        Me.PanelControl10.Size = New System.Drawing.Size(95, 45)
-        Me.PanelControl10.TabIndex = 16
+        Me.PanelControl10.Size = New System.Drawing.Size(785, 52)
+        Me.PanelControl10.TabIndex = 200
         '
         'GroupControl34
         '
         Me.GroupControl34.Controls.Add(Me.txtCondutor)
-        Me.GroupControl34.Dock = System.Windows.Forms.DockStyle.Left
-        Me.GroupControl34.Location = New System.Drawing.Point(51, 2)
+        Me.GroupControl34.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GroupControl34.Location = New System.Drawing.Point(161, 2)
         Me.GroupControl34.Name = "GroupControl34"
-        Me.GroupControl34.Size = New System.Drawing.Size(40, 41)
-        Me.GroupControl34.TabIndex = 15
-        Me.GroupControl34.Text = "Sigla"
+        Me.GroupControl34.Size = New System.Drawing.Size(622, 48)
+        Me.GroupControl34.TabIndex = 203
+        Me.GroupControl34.Text = "Nome do Condutor"
         '
         'txtCondutor
         '
         Me.txtCondutor.EnterMoveNextControl = True
-        Me.txtCondutor.Location = New System.Drawing.Point(2, 14)
+        Me.txtCondutor.Location = New System.Drawing.Point(5, 23)
         Me.txtCondutor.Name = "txtCondutor"
-        Me.txtCondutor.Size = New System.Drawing.Size(36, 20)
-        Me.txtCondutor.TabIndex = 4
+        Me.txtCondutor.Size = New System.Drawing.Size(612, 20)
+        Me.txtCondutor.TabIndex = 204
+        Me.txtCondutor.EditValue = ""
+        Me.txtCondutor.Properties.AppearanceFocused.BackColor = System.Drawing.Color.LightGoldenrodYellow
+        Me.txtCondutor.Properties.AppearanceFocused.Options.UseBackColor = True
+        Me.txtCondutor.Properties.MaxLength = 60
         '
         'GroupControl33
         '
         Me.GroupControl33.Controls.Add(Me.cmbRelacao)
         Me.GroupControl33.Dock = System.Windows.Forms.DockStyle.Left
-        Me.GroupControl33.Location = New System.Drawing.Point(0, 2)
+        Me.GroupControl33.Location = New System.Drawing.Point(2, 2)
         Me.GroupControl33.Name = "GroupControl33"
-        Me.GroupControl33.Size = New System.Drawing.Size(51, 41)
-        Me.GroupControl33.TabIndex = 14
-        Me.GroupControl33.Text = "Relação"
+        Me.GroupControl33.Size = New System.Drawing.Size(159, 48)
+        Me.GroupControl33.TabIndex = 201
+        Me.GroupControl33.Text = "Relação com Segurado"
         '
         'cmbRelacao
         '
         Me.cmbRelacao.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.cmbRelacao.Location = New System.Drawing.Point(2, 18)
+        Me.cmbRelacao.Location = New System.Drawing.Point(7, 23)
         Me.cmbRelacao.Name = "cmbRelacao"
         Me.cmbRelacao.Properties.AppearanceFocused.BackColor = System.Drawing.Color.LightGoldenrodYellow
         Me.cmbRelacao.Properties.AppearanceFocused.Options.UseBackColor = True
         Me.cmbRelacao.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
-        Me.cmbRelacao.Properties.Columns.AddRange(New DevExpress.XtraEditors.Controls.LookUpColumnInfo() {New DevExpress.XtraEditors.Controls.LookUpColumnInfo("chaverelacao", "chaverelacao"), New DevExpress.XtraEditors.Controls.LookUpColumnInfo("sigla", "Sigla", 33, DevExpress.Utils.FormatType.None, "", True, DevExpress.Utils.HorzAlignment.Far), New DevExpress.XtraEditors.Controls.LookUpColumnInfo("relacao", "Relação", 90, DevExpress.Utils.FormatType.None, "", True, DevExpress.Utils.HorzAlignment.Far)})
+        Me.cmbRelacao.Properties.Columns.AddRange(New DevExpress.XtraEditors.Controls.LookUpColumnInfo() {New DevExpress.XtraEditors.Controls.LookUpColumnInfo("descricao", "Relação", 51, DevExpress.Utils.FormatType.None, "", True, DevExpress.Utils.HorzAlignment.[Default])})
         Me.cmbRelacao.Properties.DataSource = Me.ApoiorelacaoBindingSource
-        Me.cmbRelacao.Properties.DisplayMember = "relacao"
-        Me.cmbRelacao.Properties.ValueMember = "chaverelacao"
-        Me.cmbRelacao.Size = New System.Drawing.Size(47, 20)
-        Me.cmbRelacao.TabIndex = 16
+        Me.cmbRelacao.Properties.DisplayMember = "descricao"
+        Me.cmbRelacao.Properties.ValueMember = "codigo"
+        Me.cmbRelacao.Size = New System.Drawing.Size(148, 20)
+        Me.cmbRelacao.TabIndex = 202
+        Me.cmbRelacao.EnterMoveNextControl = True
+        Me.cmbRelacao.Properties.NullText = ""
         '
         'ApoiorelacaoBindingSource
         '
@@ -1940,17 +2315,24 @@ Partial Class frmAberturaSinistro
         Me.XtraTabPage5.Controls.Add(Me.VGridControl1)
         Me.XtraTabPage5.Controls.Add(Me.PanelControl16)
         Me.XtraTabPage5.Name = "XtraTabPage5"
-        Me.XtraTabPage5.Size = New System.Drawing.Size(788, 386)
-        Me.XtraTabPage5.Text = "Oficinas"
+        Me.XtraTabPage5.Size = New System.Drawing.Size(785, 363)
+        Me.XtraTabPage5.Text = "Oficina Segurado"
         '
         'VGridControl1
         '
         Me.VGridControl1.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.VGridControl1.Location = New System.Drawing.Point(0, 42)
+        Me.VGridControl1.Location = New System.Drawing.Point(0, 64)
         Me.VGridControl1.Name = "VGridControl1"
         Me.VGridControl1.Rows.AddRange(New DevExpress.XtraVerticalGrid.Rows.BaseRow() {Me.Nome, Me.rowtipologradouro, Me.rowlogradouro, Me.rownumero, Me.rowcomplemento, Me.rowbairro, Me.rowcidade, Me.rowestado, Me.rowcep, Me.rowcontato, Me.rowfones, Me.rowemail, Me.rowobs})
-        Me.VGridControl1.Size = New System.Drawing.Size(788, 344)
-        Me.VGridControl1.TabIndex = 0
+        Me.VGridControl1.Size = New System.Drawing.Size(785, 299)
+        Me.VGridControl1.TabIndex = 207
+        Me.VGridControl1.Appearance.ReadOnlyRecordValue.ForeColor = System.Drawing.Color.Black
+        Me.VGridControl1.Appearance.ReadOnlyRecordValue.Options.UseForeColor = True
+        Me.VGridControl1.Appearance.ReadOnlyRow.ForeColor = System.Drawing.Color.Black
+        Me.VGridControl1.Appearance.ReadOnlyRow.Options.UseForeColor = True
+        Me.VGridControl1.DataSource = Me.Oficinas1BindingSource
+        Me.VGridControl1.RecordWidth = 578
+        Me.VGridControl1.RowHeaderWidth = 200
         '
         'Oficinas1BindingSource
         '
@@ -1959,81 +2341,120 @@ Partial Class frmAberturaSinistro
         '
         'Nome
         '
-        Me.Nome.Height = 18
+        Me.Nome.Height = 20
         Me.Nome.Name = "Nome"
         Me.Nome.OptionsRow.RowEdit.VGridControl = Me.VGridControl1
+        Me.Nome.Properties.Caption = "Nome da Oficina"
+        Me.Nome.Properties.FieldName = "nomeoficina"
+        Me.Nome.Properties.ReadOnly = True
         '
         'rowtipologradouro
         '
-        Me.rowtipologradouro.Height = 18
+        Me.rowtipologradouro.Height = 20
         Me.rowtipologradouro.Name = "rowtipologradouro"
         Me.rowtipologradouro.OptionsRow.RowEdit.VGridControl = Me.VGridControl1
+        Me.rowtipologradouro.Properties.Caption = "Tipo de Logradouro"
+        Me.rowtipologradouro.Properties.FieldName = "tipologradouro"
+        Me.rowtipologradouro.Properties.ReadOnly = True
         '
         'rowlogradouro
         '
-        Me.rowlogradouro.Height = 18
+        Me.rowlogradouro.Height = 20
         Me.rowlogradouro.Name = "rowlogradouro"
         Me.rowlogradouro.OptionsRow.RowEdit.VGridControl = Me.VGridControl1
+        Me.rowlogradouro.Properties.Caption = "Logradouro"
+        Me.rowlogradouro.Properties.FieldName = "logradouro"
+        Me.rowlogradouro.Properties.ReadOnly = True
         '
         'rownumero
         '
-        Me.rownumero.Height = 18
+        Me.rownumero.Height = 20
         Me.rownumero.Name = "rownumero"
         Me.rownumero.OptionsRow.RowEdit.VGridControl = Me.VGridControl1
+        Me.rownumero.Properties.Caption = "Número"
+        Me.rownumero.Properties.FieldName = "numero"
+        Me.rownumero.Properties.ReadOnly = True
         '
         'rowcomplemento
         '
-        Me.rowcomplemento.Height = 18
+        Me.rowcomplemento.Height = 20
         Me.rowcomplemento.Name = "rowcomplemento"
         Me.rowcomplemento.OptionsRow.RowEdit.VGridControl = Me.VGridControl1
+        Me.rowcomplemento.Properties.Caption = "Complemento"
+        Me.rowcomplemento.Properties.FieldName = "complemento"
+        Me.rowcomplemento.Properties.ReadOnly = True
         '
         'rowbairro
         '
-        Me.rowbairro.Height = 18
+        Me.rowbairro.Height = 20
         Me.rowbairro.Name = "rowbairro"
         Me.rowbairro.OptionsRow.RowEdit.VGridControl = Me.VGridControl1
+        Me.rowbairro.Properties.Caption = "Bairro"
+        Me.rowbairro.Properties.FieldName = "bairro"
+        Me.rowbairro.Properties.ReadOnly = True
         '
         'rowcidade
         '
-        Me.rowcidade.Height = 18
+        Me.rowcidade.Height = 20
         Me.rowcidade.Name = "rowcidade"
         Me.rowcidade.OptionsRow.RowEdit.VGridControl = Me.VGridControl1
+        Me.rowcidade.Properties.Caption = "Cidade"
+        Me.rowcidade.Properties.FieldName = "cidade"
+        Me.rowcidade.Properties.ReadOnly = True
         '
         'rowestado
         '
-        Me.rowestado.Height = 18
+        Me.rowestado.Height = 20
         Me.rowestado.Name = "rowestado"
         Me.rowestado.OptionsRow.RowEdit.VGridControl = Me.VGridControl1
+        Me.rowestado.Properties.Caption = "Estado"
+        Me.rowestado.Properties.FieldName = "estado"
+        Me.rowestado.Properties.ReadOnly = True
         '
         'rowcep
         '
-        Me.rowcep.Height = 18
+        Me.rowcep.Height = 20
         Me.rowcep.Name = "rowcep"
         Me.rowcep.OptionsRow.RowEdit.VGridControl = Me.VGridControl1
+        Me.rowcep.Properties.Caption = "CEP"
+        Me.rowcep.Properties.FieldName = "cep"
+        Me.rowcep.Properties.ReadOnly = True
         '
         'rowcontato
         '
-        Me.rowcontato.Height = 18
+        Me.rowcontato.Height = 20
         Me.rowcontato.Name = "rowcontato"
         Me.rowcontato.OptionsRow.RowEdit.VGridControl = Me.VGridControl1
+        Me.rowcontato.Properties.Caption = "Contato"
+        Me.rowcontato.Properties.FieldName = "contato"
+        Me.rowcontato.Properties.ReadOnly = True
         '
         'rowfones
         '
-        Me.rowfones.Height = 18
+        Me.rowfones.Height = 20
         Me.rowfones.Name = "rowfones"
         Me.rowfones.OptionsRow.RowEdit.VGridControl = Me.VGridControl1
+        Me.rowfones.Properties.Caption = "Telefones"
+        Me.rowfones.Properties.FieldName = "fones"
+        Me.rowfones.Properties.ReadOnly = True
         '
         'rowemail
         '
-        Me.rowemail.Height = 18
+        Me.rowemail.Height = 20
         Me.rowemail.Name = "rowemail"
         Me.rowemail.OptionsRow.RowEdit.VGridControl = Me.VGridControl1
+        Me.rowemail.Properties.Caption = "Email"
+        Me.rowemail.Properties.FieldName = "email"
+        Me.rowemail.Properties.ReadOnly = True
         '
         'rowobs
         '
-        Me.rowobs.Height = 18
+        Me.rowobs.Height = 20
         Me.rowobs.Name = "rowobs"
         Me.rowobs.OptionsRow.RowEdit.VGridControl = Me.VGridControl1
+        Me.rowobs.Properties.Caption = "Observações"
+        Me.rowobs.Properties.FieldName = "obs"
+        Me.rowobs.Properties.ReadOnly = True
         '
         'PanelControl16
         '
@@ -2042,50 +2463,55 @@ Partial Class frmAberturaSinistro
         Me.PanelControl16.Dock = System.Windows.Forms.DockStyle.Top
         Me.PanelControl16.Location = New System.Drawing.Point(0, 0)
         Me.PanelControl16.Name = "PanelControl16"
-        Me.PanelControl16.Size = New System.Drawing.Size(788, 42)
-        Me.PanelControl16.TabIndex = 1
+        Me.PanelControl16.Size = New System.Drawing.Size(785, 64)
+        Me.PanelControl16.TabIndex = 400
         '
         'GroupControl42
         '
         Me.GroupControl42.Controls.Add(Me.txtContatoOficina)
-        Me.GroupControl42.Dock = System.Windows.Forms.DockStyle.Left
-        Me.GroupControl42.Location = New System.Drawing.Point(2, 2)
+        Me.GroupControl42.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GroupControl42.Location = New System.Drawing.Point(444, 2)
         Me.GroupControl42.Name = "GroupControl42"
-        Me.GroupControl42.Size = New System.Drawing.Size(628, 38)
-        Me.GroupControl42.TabIndex = 1
-        Me.GroupControl42.Text = "Contato "
+        Me.GroupControl42.Size = New System.Drawing.Size(339, 60)
+        Me.GroupControl42.TabIndex = 403
+        Me.GroupControl42.Text = "Contato"
         '
         'txtContatoOficina
         '
         Me.txtContatoOficina.EnterMoveNextControl = True
-        Me.txtContatoOficina.Location = New System.Drawing.Point(5, 14)
+        Me.txtContatoOficina.Location = New System.Drawing.Point(6, 30)
         Me.txtContatoOficina.Name = "txtContatoOficina"
         Me.txtContatoOficina.Properties.AppearanceFocused.BackColor = System.Drawing.Color.LightGoldenrodYellow
         Me.txtContatoOficina.Properties.AppearanceFocused.Options.UseBackColor = True
         Me.txtContatoOficina.Properties.ReadOnly = True
-        Me.txtContatoOficina.Size = New System.Drawing.Size(618, 20)
-        Me.txtContatoOficina.TabIndex = 400
+        Me.txtContatoOficina.Size = New System.Drawing.Size(328, 20)
+        Me.txtContatoOficina.TabIndex = 404
+        Me.txtContatoOficina.Properties.MaxLength = 40
         '
         'GroupControl41
         '
         Me.GroupControl41.Controls.Add(Me.cmbOficinas)
         Me.GroupControl41.Controls.Add(Me.cmdOficina)
-        Me.GroupControl41.Dock = System.Windows.Forms.DockStyle.Right
-        Me.GroupControl41.Location = New System.Drawing.Point(445, 2)
+        Me.GroupControl41.Dock = System.Windows.Forms.DockStyle.Left
+        Me.GroupControl41.Location = New System.Drawing.Point(2, 2)
         Me.GroupControl41.Name = "GroupControl41"
-        Me.GroupControl41.Size = New System.Drawing.Size(341, 38)
-        Me.GroupControl41.TabIndex = 0
-        Me.GroupControl41.Text = "Nome da Oficina"
+        Me.GroupControl41.Size = New System.Drawing.Size(442, 60)
+        Me.GroupControl41.TabIndex = 401
+        Me.GroupControl41.Text = "Oficina"
         '
         'cmdOficina
         '
-        Me.cmdOficina.ImageIndex = 4
-        Me.cmdOficina.ImageList = Me.ImageList_Menores
-        Me.cmdOficina.Location = New System.Drawing.Point(363, 24)
+        Me.cmdOficina.Location = New System.Drawing.Point(363, 22)
         Me.cmdOficina.Name = "cmdOficina"
-        Me.cmdOficina.Size = New System.Drawing.Size(112, 23)
-        Me.cmdOficina.TabIndex = 0
+        Me.cmdOficina.Size = New System.Drawing.Size(74, 34)
+        Me.cmdOficina.TabIndex = 206
         Me.cmdOficina.Text = "Nova Oficina"
+        Me.cmdOficina.Appearance.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdOficina.Appearance.Options.UseFont = True
+        Me.cmdOficina.Appearance.Options.UseTextOptions = True
+        Me.cmdOficina.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
+        Me.cmdOficina.Image = My.Resources.Resources.Incluir25
+        Me.cmdOficina.ImageLocation = DevExpress.XtraEditors.ImageLocation.MiddleLeft
         '
         'XtraTabPage4
         '
@@ -2093,7 +2519,7 @@ Partial Class frmAberturaSinistro
         Me.XtraTabPage4.Controls.Add(Me.GridControl2)
         Me.XtraTabPage4.Controls.Add(Me.PanelControl4)
         Me.XtraTabPage4.Name = "XtraTabPage4"
-        Me.XtraTabPage4.Size = New System.Drawing.Size(788, 386)
+        Me.XtraTabPage4.Size = New System.Drawing.Size(785, 363)
         Me.XtraTabPage4.Text = "Terceiros"
         '
         'GridControl2
@@ -2103,13 +2529,15 @@ Partial Class frmAberturaSinistro
         '
         '
         Me.GridControl2.EmbeddedNavigator.Name = ""
-        Me.GridControl2.Location = New System.Drawing.Point(0, 41)
+        Me.GridControl2.Location = New System.Drawing.Point(0, 42)
         Me.GridControl2.MainView = Me.GridView3
         Me.GridControl2.Name = "GridControl2"
         Me.GridControl2.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.RepositoryItemLookUpEdit1})
-        Me.GridControl2.Size = New System.Drawing.Size(788, 345)
-        Me.GridControl2.TabIndex = 1
+        Me.GridControl2.Size = New System.Drawing.Size(785, 321)
+        Me.GridControl2.TabIndex = 60
         Me.GridControl2.Views.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView3})
+        Me.GridControl2.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GridControl2.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView3})
         '
         'Sinistroterceiros1BindingSource
         '
@@ -2130,10 +2558,126 @@ Partial Class frmAberturaSinistro
         Me.GridView3.OptionsSelection.EnableAppearanceFocusedRow = False
         Me.GridView3.OptionsView.ColumnAutoWidth = False
         Me.GridView3.OptionsView.ShowGroupPanel = False
+        Me.GridView3.Appearance.ColumnFilterButton.BackColor = System.Drawing.Color.Silver
+        Me.GridView3.Appearance.ColumnFilterButton.BackColor2 = System.Drawing.Color.FromArgb(CType(CType(212, Byte), Integer), CType(CType(212, Byte), Integer), CType(CType(212, Byte), Integer))
+        Me.GridView3.Appearance.ColumnFilterButton.BorderColor = System.Drawing.Color.Silver
+        Me.GridView3.Appearance.ColumnFilterButton.ForeColor = System.Drawing.Color.Gray
+        Me.GridView3.Appearance.ColumnFilterButton.Options.UseBackColor = True
+        Me.GridView3.Appearance.ColumnFilterButton.Options.UseBorderColor = True
+        Me.GridView3.Appearance.ColumnFilterButton.Options.UseForeColor = True
+        Me.GridView3.Appearance.ColumnFilterButtonActive.BackColor = System.Drawing.Color.FromArgb(CType(CType(212, Byte), Integer), CType(CType(212, Byte), Integer), CType(CType(212, Byte), Integer))
+        Me.GridView3.Appearance.ColumnFilterButtonActive.BackColor2 = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(223, Byte), Integer), CType(CType(223, Byte), Integer))
+        Me.GridView3.Appearance.ColumnFilterButtonActive.BorderColor = System.Drawing.Color.FromArgb(CType(CType(212, Byte), Integer), CType(CType(212, Byte), Integer), CType(CType(212, Byte), Integer))
+        Me.GridView3.Appearance.ColumnFilterButtonActive.ForeColor = System.Drawing.Color.Blue
+        Me.GridView3.Appearance.ColumnFilterButtonActive.Options.UseBackColor = True
+        Me.GridView3.Appearance.ColumnFilterButtonActive.Options.UseBorderColor = True
+        Me.GridView3.Appearance.ColumnFilterButtonActive.Options.UseForeColor = True
+        Me.GridView3.Appearance.Empty.BackColor = System.Drawing.Color.FromArgb(CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer))
+        Me.GridView3.Appearance.Empty.Options.UseBackColor = True
+        Me.GridView3.Appearance.EvenRow.BackColor = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(223, Byte), Integer), CType(CType(223, Byte), Integer))
+        Me.GridView3.Appearance.EvenRow.BackColor2 = System.Drawing.Color.GhostWhite
+        Me.GridView3.Appearance.EvenRow.ForeColor = System.Drawing.Color.Black
+        Me.GridView3.Appearance.EvenRow.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.ForwardDiagonal
+        Me.GridView3.Appearance.EvenRow.Options.UseBackColor = True
+        Me.GridView3.Appearance.EvenRow.Options.UseForeColor = True
+        Me.GridView3.Appearance.FilterCloseButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(212, Byte), Integer), CType(CType(208, Byte), Integer), CType(CType(200, Byte), Integer))
+        Me.GridView3.Appearance.FilterCloseButton.BackColor2 = System.Drawing.Color.FromArgb(CType(CType(118, Byte), Integer), CType(CType(170, Byte), Integer), CType(CType(225, Byte), Integer))
+        Me.GridView3.Appearance.FilterCloseButton.BorderColor = System.Drawing.Color.FromArgb(CType(CType(212, Byte), Integer), CType(CType(208, Byte), Integer), CType(CType(200, Byte), Integer))
+        Me.GridView3.Appearance.FilterCloseButton.ForeColor = System.Drawing.Color.Black
+        Me.GridView3.Appearance.FilterCloseButton.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.ForwardDiagonal
+        Me.GridView3.Appearance.FilterCloseButton.Options.UseBackColor = True
+        Me.GridView3.Appearance.FilterCloseButton.Options.UseBorderColor = True
+        Me.GridView3.Appearance.FilterCloseButton.Options.UseForeColor = True
+        Me.GridView3.Appearance.FilterPanel.BackColor = System.Drawing.Color.FromArgb(CType(CType(28, Byte), Integer), CType(CType(80, Byte), Integer), CType(CType(135, Byte), Integer))
+        Me.GridView3.Appearance.FilterPanel.BackColor2 = System.Drawing.Color.FromArgb(CType(CType(212, Byte), Integer), CType(CType(208, Byte), Integer), CType(CType(200, Byte), Integer))
+        Me.GridView3.Appearance.FilterPanel.ForeColor = System.Drawing.Color.White
+        Me.GridView3.Appearance.FilterPanel.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.ForwardDiagonal
+        Me.GridView3.Appearance.FilterPanel.Options.UseBackColor = True
+        Me.GridView3.Appearance.FilterPanel.Options.UseForeColor = True
+        Me.GridView3.Appearance.FixedLine.BackColor = System.Drawing.Color.FromArgb(CType(CType(58, Byte), Integer), CType(CType(58, Byte), Integer), CType(CType(58, Byte), Integer))
+        Me.GridView3.Appearance.FixedLine.Options.UseBackColor = True
+        Me.GridView3.Appearance.FocusedCell.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(225, Byte), Integer))
+        Me.GridView3.Appearance.FocusedCell.ForeColor = System.Drawing.Color.Black
+        Me.GridView3.Appearance.FocusedCell.Options.UseBackColor = True
+        Me.GridView3.Appearance.FocusedCell.Options.UseForeColor = True
+        Me.GridView3.Appearance.FocusedRow.BackColor = System.Drawing.Color.Navy
+        Me.GridView3.Appearance.FocusedRow.BackColor2 = System.Drawing.Color.FromArgb(CType(CType(50, Byte), Integer), CType(CType(50, Byte), Integer), CType(CType(178, Byte), Integer))
+        Me.GridView3.Appearance.FocusedRow.ForeColor = System.Drawing.Color.White
+        Me.GridView3.Appearance.FocusedRow.Options.UseBackColor = True
+        Me.GridView3.Appearance.FocusedRow.Options.UseForeColor = True
+        Me.GridView3.Appearance.FooterPanel.BackColor = System.Drawing.Color.Silver
+        Me.GridView3.Appearance.FooterPanel.BorderColor = System.Drawing.Color.Silver
+        Me.GridView3.Appearance.FooterPanel.ForeColor = System.Drawing.Color.Black
+        Me.GridView3.Appearance.FooterPanel.Options.UseBackColor = True
+        Me.GridView3.Appearance.FooterPanel.Options.UseBorderColor = True
+        Me.GridView3.Appearance.FooterPanel.Options.UseForeColor = True
+        Me.GridView3.Appearance.GroupButton.BackColor = System.Drawing.Color.Silver
+        Me.GridView3.Appearance.GroupButton.BorderColor = System.Drawing.Color.Silver
+        Me.GridView3.Appearance.GroupButton.ForeColor = System.Drawing.Color.Black
+        Me.GridView3.Appearance.GroupButton.Options.UseBackColor = True
+        Me.GridView3.Appearance.GroupButton.Options.UseBorderColor = True
+        Me.GridView3.Appearance.GroupButton.Options.UseForeColor = True
+        Me.GridView3.Appearance.GroupFooter.BackColor = System.Drawing.Color.FromArgb(CType(CType(202, Byte), Integer), CType(CType(202, Byte), Integer), CType(CType(202, Byte), Integer))
+        Me.GridView3.Appearance.GroupFooter.BorderColor = System.Drawing.Color.FromArgb(CType(CType(202, Byte), Integer), CType(CType(202, Byte), Integer), CType(CType(202, Byte), Integer))
+        Me.GridView3.Appearance.GroupFooter.ForeColor = System.Drawing.Color.Black
+        Me.GridView3.Appearance.GroupFooter.Options.UseBackColor = True
+        Me.GridView3.Appearance.GroupFooter.Options.UseBorderColor = True
+        Me.GridView3.Appearance.GroupFooter.Options.UseForeColor = True
+        Me.GridView3.Appearance.GroupPanel.BackColor = System.Drawing.Color.FromArgb(CType(CType(58, Byte), Integer), CType(CType(110, Byte), Integer), CType(CType(165, Byte), Integer))
+        Me.GridView3.Appearance.GroupPanel.BackColor2 = System.Drawing.Color.White
+        Me.GridView3.Appearance.GroupPanel.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
+        Me.GridView3.Appearance.GroupPanel.ForeColor = System.Drawing.Color.White
+        Me.GridView3.Appearance.GroupPanel.Options.UseBackColor = True
+        Me.GridView3.Appearance.GroupPanel.Options.UseFont = True
+        Me.GridView3.Appearance.GroupPanel.Options.UseForeColor = True
+        Me.GridView3.Appearance.GroupRow.BackColor = System.Drawing.Color.Gray
+        Me.GridView3.Appearance.GroupRow.ForeColor = System.Drawing.Color.Silver
+        Me.GridView3.Appearance.GroupRow.Options.UseBackColor = True
+        Me.GridView3.Appearance.GroupRow.Options.UseForeColor = True
+        Me.GridView3.Appearance.HeaderPanel.BackColor = System.Drawing.Color.Silver
+        Me.GridView3.Appearance.HeaderPanel.BorderColor = System.Drawing.Color.Silver
+        Me.GridView3.Appearance.HeaderPanel.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
+        Me.GridView3.Appearance.HeaderPanel.ForeColor = System.Drawing.Color.Black
+        Me.GridView3.Appearance.HeaderPanel.Options.UseBackColor = True
+        Me.GridView3.Appearance.HeaderPanel.Options.UseBorderColor = True
+        Me.GridView3.Appearance.HeaderPanel.Options.UseFont = True
+        Me.GridView3.Appearance.HeaderPanel.Options.UseForeColor = True
+        Me.GridView3.Appearance.HideSelectionRow.BackColor = System.Drawing.Color.Navy
+        Me.GridView3.Appearance.HideSelectionRow.BackColor2 = System.Drawing.Color.FromArgb(CType(CType(50, Byte), Integer), CType(CType(50, Byte), Integer), CType(CType(178, Byte), Integer))
+        Me.GridView3.Appearance.HideSelectionRow.ForeColor = System.Drawing.Color.White
+        Me.GridView3.Appearance.HideSelectionRow.Options.UseBackColor = True
+        Me.GridView3.Appearance.HideSelectionRow.Options.UseForeColor = True
+        Me.GridView3.Appearance.HorzLine.BackColor = System.Drawing.Color.Silver
+        Me.GridView3.Appearance.HorzLine.Options.UseBackColor = True
+        Me.GridView3.Appearance.OddRow.BackColor = System.Drawing.Color.White
+        Me.GridView3.Appearance.OddRow.BackColor2 = System.Drawing.Color.White
+        Me.GridView3.Appearance.OddRow.ForeColor = System.Drawing.Color.Black
+        Me.GridView3.Appearance.OddRow.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.BackwardDiagonal
+        Me.GridView3.Appearance.OddRow.Options.UseBackColor = True
+        Me.GridView3.Appearance.OddRow.Options.UseForeColor = True
+        Me.GridView3.Appearance.Preview.BackColor = System.Drawing.Color.White
+        Me.GridView3.Appearance.Preview.ForeColor = System.Drawing.Color.Navy
+        Me.GridView3.Appearance.Preview.Options.UseBackColor = True
+        Me.GridView3.Appearance.Preview.Options.UseForeColor = True
+        Me.GridView3.Appearance.Row.BackColor = System.Drawing.Color.White
+        Me.GridView3.Appearance.Row.ForeColor = System.Drawing.Color.Black
+        Me.GridView3.Appearance.Row.Options.UseBackColor = True
+        Me.GridView3.Appearance.Row.Options.UseForeColor = True
+        Me.GridView3.Appearance.RowSeparator.BackColor = System.Drawing.Color.White
+        Me.GridView3.Appearance.RowSeparator.BackColor2 = System.Drawing.Color.FromArgb(CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer))
+        Me.GridView3.Appearance.RowSeparator.Options.UseBackColor = True
+        Me.GridView3.Appearance.SelectedRow.BackColor = System.Drawing.Color.FromArgb(CType(CType(10, Byte), Integer), CType(CType(10, Byte), Integer), CType(CType(138, Byte), Integer))
+        Me.GridView3.Appearance.SelectedRow.ForeColor = System.Drawing.Color.White
+        Me.GridView3.Appearance.SelectedRow.Options.UseBackColor = True
+        Me.GridView3.Appearance.SelectedRow.Options.UseForeColor = True
+        Me.GridView3.Appearance.VertLine.BackColor = System.Drawing.Color.Silver
+        Me.GridView3.Appearance.VertLine.Options.UseBackColor = True
+        Me.GridView3.OptionsView.EnableAppearanceEvenRow = True
+        Me.GridView3.OptionsView.EnableAppearanceOddRow = True
         '
         'colnome
         '
-        Me.colnome.Caption = "Sinistros Dispararam Segurados"
+        Me.colnome.Caption = "Nome do Terceiro"
         Me.colnome.FieldName = "nome"
         Me.colnome.Name = "colnome"
         Me.colnome.OptionsColumn.AllowFocus = False
@@ -2142,11 +2686,12 @@ Partial Class frmAberturaSinistro
         Me.colnome.OptionsFilter.AllowFilter = False
         Me.colnome.Visible = True
         Me.colnome.VisibleIndex = 0
-        Me.colnome.Width = 367
+        Me.colnome.Width = 264
+        Me.colnome.OptionsColumn.AllowEdit = False
         '
         'colveiculo
         '
-        Me.colveiculo.Caption = "Veículo de Terceiros"
+        Me.colveiculo.Caption = "Veículo"
         Me.colveiculo.FieldName = "veiculo"
         Me.colveiculo.Name = "colveiculo"
         Me.colveiculo.OptionsColumn.AllowFocus = False
@@ -2155,7 +2700,8 @@ Partial Class frmAberturaSinistro
         Me.colveiculo.OptionsFilter.AllowFilter = False
         Me.colveiculo.Visible = True
         Me.colveiculo.VisibleIndex = 1
-        Me.colveiculo.Width = 300
+        Me.colveiculo.Width = 276
+        Me.colveiculo.OptionsColumn.AllowEdit = False
         '
         'colplaca
         '
@@ -2165,20 +2711,33 @@ Partial Class frmAberturaSinistro
         Me.colplaca.OptionsColumn.AllowMove = False
         Me.colplaca.OptionsFilter.AllowAutoFilter = False
         Me.colplaca.OptionsFilter.AllowFilter = False
+        Me.colplaca.Caption = "Placa"
+        Me.colplaca.OptionsColumn.AllowEdit = False
+        Me.colplaca.Visible = True
+        Me.colplaca.VisibleIndex = 2
+        Me.colplaca.Width = 68
         '
         'GridColumn2
         '
-        Me.GridColumn2.FieldName = "chaveseguradoras"
+        Me.GridColumn2.FieldName = "status"
         Me.GridColumn2.Name = "GridColumn2"
         Me.GridColumn2.Visible = True
-        Me.GridColumn2.VisibleIndex = 2
-        Me.GridColumn2.Width = 342
+        Me.GridColumn2.VisibleIndex = 3
+        Me.GridColumn2.Width = 156
+        Me.GridColumn2.Caption = "Status"
+        Me.GridColumn2.ColumnEdit = Me.RepositoryItemLookUpEdit1
+        Me.GridColumn2.OptionsColumn.AllowEdit = False
+        Me.GridColumn2.OptionsColumn.AllowFocus = False
         '
         'RepositoryItemLookUpEdit1
         '
         Me.RepositoryItemLookUpEdit1.AutoHeight = False
         Me.RepositoryItemLookUpEdit1.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
         Me.RepositoryItemLookUpEdit1.Name = "RepositoryItemLookUpEdit1"
+        Me.RepositoryItemLookUpEdit1.Columns.AddRange(New DevExpress.XtraEditors.Controls.LookUpColumnInfo() {New DevExpress.XtraEditors.Controls.LookUpColumnInfo("descricao", "Status", 51, DevExpress.Utils.FormatType.None, "", True, DevExpress.Utils.HorzAlignment.Near)})
+        Me.RepositoryItemLookUpEdit1.DataSource = Me.ApoiostatussinistroBindingSource
+        Me.RepositoryItemLookUpEdit1.DisplayMember = "descricao"
+        Me.RepositoryItemLookUpEdit1.ValueMember = "codigo"
         '
         'PanelControl4
         '
@@ -2188,62 +2747,72 @@ Partial Class frmAberturaSinistro
         Me.PanelControl4.Dock = System.Windows.Forms.DockStyle.Top
         Me.PanelControl4.Location = New System.Drawing.Point(0, 0)
         Me.PanelControl4.Name = "PanelControl4"
-        Me.PanelControl4.Size = New System.Drawing.Size(788, 40)
-        Me.PanelControl4.TabIndex = 0
+        Me.PanelControl4.Size = New System.Drawing.Size(785, 42)
+        Me.PanelControl4.TabIndex = 61
         '
         'cmdIncluirTerceiro
         '
         Me.cmdIncluirTerceiro.ImageIndex = 14
-        Me.cmdIncluirTerceiro.Location = New System.Drawing.Point(260, 8)
+        Me.cmdIncluirTerceiro.Location = New System.Drawing.Point(523, 5)
         Me.cmdIncluirTerceiro.Name = "cmdIncluirTerceiro"
-        Me.cmdIncluirTerceiro.Size = New System.Drawing.Size(120, 23)
-        Me.cmdIncluirTerceiro.TabIndex = 0
+        Me.cmdIncluirTerceiro.Size = New System.Drawing.Size(82, 32)
+        Me.cmdIncluirTerceiro.TabIndex = 50
         Me.cmdIncluirTerceiro.Text = "Incluir"
+        Me.cmdIncluirTerceiro.Image = My.Resources.Resources.Incluir25
+        Me.cmdIncluirTerceiro.ImageLocation = DevExpress.XtraEditors.ImageLocation.MiddleCenter
         '
         'cmdExcluirTerceiro
         '
         Me.cmdExcluirTerceiro.ImageIndex = 3
-        Me.cmdExcluirTerceiro.Location = New System.Drawing.Point(131, 8)
+        Me.cmdExcluirTerceiro.Location = New System.Drawing.Point(699, 5)
         Me.cmdExcluirTerceiro.Name = "cmdExcluirTerceiro"
-        Me.cmdExcluirTerceiro.Size = New System.Drawing.Size(120, 23)
-        Me.cmdExcluirTerceiro.TabIndex = 0
+        Me.cmdExcluirTerceiro.Size = New System.Drawing.Size(82, 32)
+        Me.cmdExcluirTerceiro.TabIndex = 52
         Me.cmdExcluirTerceiro.Text = "Excluir"
+        Me.cmdExcluirTerceiro.Image = My.Resources.Resources.Lixeira25
+        Me.cmdExcluirTerceiro.ImageLocation = DevExpress.XtraEditors.ImageLocation.MiddleCenter
         '
         'cmdAlterarTerceiro
         '
         Me.cmdAlterarTerceiro.ImageIndex = 8
-        Me.cmdAlterarTerceiro.Location = New System.Drawing.Point(2, 7)
+        Me.cmdAlterarTerceiro.Location = New System.Drawing.Point(611, 5)
         Me.cmdAlterarTerceiro.Name = "cmdAlterarTerceiro"
-        Me.cmdAlterarTerceiro.Size = New System.Drawing.Size(120, 23)
-        Me.cmdAlterarTerceiro.TabIndex = 0
+        Me.cmdAlterarTerceiro.Size = New System.Drawing.Size(82, 32)
+        Me.cmdAlterarTerceiro.TabIndex = 51
         Me.cmdAlterarTerceiro.Text = "Alterar"
+        Me.cmdAlterarTerceiro.Image = My.Resources.Resources.Alterar25
+        Me.cmdAlterarTerceiro.ImageLocation = DevExpress.XtraEditors.ImageLocation.MiddleCenter
         '
         'XtraTabPage6
         '
         Me.XtraTabPage6.Appearance.PageClient.Options.UseBackColor = True
-        Me.XtraTabPage6.Controls.Add(Me.cmdCancela)
-        Me.XtraTabPage6.Controls.Add(Me.cmdConfirma)
         Me.XtraTabPage6.Name = "XtraTabPage6"
-        Me.XtraTabPage6.Size = New System.Drawing.Size(779, 372)
+        Me.XtraTabPage6.Size = New System.Drawing.Size(785, 363)
         Me.XtraTabPage6.Text = "Observações"
+        Me.XtraTabPage6.Controls.Add(Me.txtObs)
         '
         'cmdCancela
         '
         Me.cmdCancela.ImageIndex = 12
-        Me.cmdCancela.Location = New System.Drawing.Point(195, 16)
+        Me.cmdCancela.Location = New System.Drawing.Point(734, 5)
         Me.cmdCancela.Name = "cmdCancela"
-        Me.cmdCancela.Size = New System.Drawing.Size(100, 23)
-        Me.cmdCancela.TabIndex = 11
-        Me.cmdCancela.Text = "&Cancelar"
+        Me.cmdCancela.Size = New System.Drawing.Size(55, 60)
+        Me.cmdCancela.TabIndex = 67
+        Me.cmdCancela.Text = "Cancela"
+        Me.cmdCancela.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.cmdCancela.Image = My.Resources.Resources.Cancela32
+        Me.cmdCancela.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
         '
         'cmdConfirma
         '
         Me.cmdConfirma.ImageIndex = 0
-        Me.cmdConfirma.Location = New System.Drawing.Point(65, 16)
+        Me.cmdConfirma.Location = New System.Drawing.Point(5, 5)
         Me.cmdConfirma.Name = "cmdConfirma"
-        Me.cmdConfirma.Size = New System.Drawing.Size(100, 23)
-        Me.cmdConfirma.TabIndex = 10
-        Me.cmdConfirma.Text = "&Confirmar"
+        Me.cmdConfirma.Size = New System.Drawing.Size(55, 60)
+        Me.cmdConfirma.TabIndex = 66
+        Me.cmdConfirma.Text = "Confirma"
+        Me.cmdConfirma.Image = My.Resources.Resources.OK32
+        Me.cmdConfirma.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
         '
         'CoberturasTableAdapter
         '
@@ -2255,12 +2824,14 @@ Partial Class frmAberturaSinistro
         '
         'PanelControl3
         '
-        Me.PanelControl3.Controls.Add(Me.optGuinchoNao)
         Me.PanelControl3.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.PanelControl3.Location = New System.Drawing.Point(0, 354)
+        Me.PanelControl3.Location = New System.Drawing.Point(0, 502)
         Me.PanelControl3.Name = "PanelControl3"
-        Me.PanelControl3.Size = New System.Drawing.Size(419, 32)
-        Me.PanelControl3.TabIndex = 13
+        Me.PanelControl3.Size = New System.Drawing.Size(794, 70)
+        Me.PanelControl3.TabIndex = 65
+        Me.PanelControl3.Controls.Add(Me.cmdConfirma)
+        Me.PanelControl3.Controls.Add(Me.cmdCancela)
+        Me.PanelControl3.Controls.Add(Me.pctHelp)
         '
         'Sinistro_naturezaTableAdapter
         '
@@ -2284,8 +2855,8 @@ Partial Class frmAberturaSinistro
         '
         'BindingSource1
         '
-        Me.BindingSource1.DataMember = "enderecoscliente"
-        Me.BindingSource1.DataSource = Me.DsetCliente
+        Me.BindingSource1.DataMember = "apoioendereco"
+        Me.BindingSource1.DataSource = Me.DsetApoio
         '
         'ApoioenderecoTableAdapter
         '
@@ -2301,12 +2872,21 @@ Partial Class frmAberturaSinistro
         '
         'frmAberturaSinistro
         '
-        Me.ClientSize = New System.Drawing.Size(794, 516)
         Me.ControlBox = False
         Me.Controls.Add(Me.XtraTabControl1)
-        Me.Controls.Add(Me.pctHelp)
         Me.Controls.Add(Me.fraItem)
         Me.Name = "frmAberturaSinistro"
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 14.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.White
+        Me.ClientSize = New System.Drawing.Size(794, 572)
+        Me.Controls.Add(Me.PanelControl3)
+        Me.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.MinimumSize = New System.Drawing.Size(800, 550)
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.Text = "Sinistro"
         CType(Me.dteData.Properties.VistaTimeProperties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.dteData.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.timeSinistro.Properties, System.ComponentModel.ISupportInitialize).EndInit()
@@ -2364,12 +2944,15 @@ Partial Class frmAberturaSinistro
         Me.PanelControl9.ResumeLayout(False)
         CType(Me.GroupControl21, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupControl21.ResumeLayout(False)
+        Me.GroupControl21.PerformLayout()
         CType(Me.PanelControl8, System.ComponentModel.ISupportInitialize).EndInit()
         Me.PanelControl8.ResumeLayout(False)
         CType(Me.GroupControl23, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupControl23.ResumeLayout(False)
+        Me.GroupControl23.PerformLayout()
         CType(Me.GroupControl22, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupControl22.ResumeLayout(False)
+        Me.GroupControl22.PerformLayout()
         CType(Me.PanelControl6, System.ComponentModel.ISupportInitialize).EndInit()
         Me.PanelControl6.ResumeLayout(False)
         CType(Me.GroupControl20, System.ComponentModel.ISupportInitialize).EndInit()
@@ -2428,6 +3011,7 @@ Partial Class frmAberturaSinistro
         Me.PanelControl12.ResumeLayout(False)
         CType(Me.GroupControl28, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupControl28.ResumeLayout(False)
+        Me.GroupControl28.PerformLayout()
         CType(Me.GroupControl39, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupControl39.ResumeLayout(False)
         CType(Me.txtCategoria.Properties, System.ComponentModel.ISupportInitialize).EndInit()
@@ -2487,8 +3071,10 @@ Partial Class frmAberturaSinistro
         CType(Me.PanelControl4, System.ComponentModel.ISupportInitialize).EndInit()
         Me.PanelControl4.ResumeLayout(False)
         Me.XtraTabPage6.ResumeLayout(False)
+        Me.XtraTabPage6.PerformLayout()
         CType(Me.PanelControl3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.PanelControl3.ResumeLayout(False)
+        Me.PanelControl3.PerformLayout()
         CType(Me.BindingSource1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 

@@ -15,13 +15,13 @@ Partial Public Class frmComissaoEmissao
     Friend WithEvents DsetCadastro1 As CydeVel.dsetCadastro
     Friend WithEvents chkFiltroExtra As System.Windows.Forms.CheckBox
 
-    Public ds As DataSet
+    Public ds As New DataSet
 
     ''' <summary>
     ''' Sets the default filter state: the date filters are on and the other filters are off, and
     ''' results from any earlier search are cleared.
     ''' </summary>
-    Private Sub frmComissaoEmissao_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmComissaoEmissao_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Size = New System.Drawing.Point(wn_widthform, wn_heightform)
         Me.CenterToParent()
         ' The tables must exist in ds before carrega_combos loads "parametros" into it.

@@ -3,7 +3,7 @@ Imports DevExpress.XtraEditors.Controls
 Partial Public Class frmFichaCliente
     Inherits System.Windows.Forms.Form
 
-    Private Sub frmFichaCliente_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmFichaCliente_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Suppresses the option-button and code-box handlers while carrega_combos sets the options
         ' and text. Otherwise they would refill lookups or run the duplicate check halfway through
         ' loading.

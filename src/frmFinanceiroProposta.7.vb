@@ -90,7 +90,7 @@ Partial Public Class frmFinanceiroProposta
     ''' <summary>
     ''' y indexes seg_parcelas; the controls passed in are the ones filled for that installment.
     ''' </summary>
-    Function carrega_campos_parcelamento(ByVal y As Integer, ByVal dteVencimentoDev As DevExpress.XtraEditors.DateEdit, ByVal calValorDev As DevExpress.XtraEditors.CalcEdit, ByVal cmbFormaDev As DevExpress.XtraEditors.LookUpEdit, ByVal cmbBancoDev As DevExpress.XtraEditors.LookUpEdit, ByVal txtAgenciaDev, ByVal txtContaDev, ByVal cmbPessoaDev As DevExpress.XtraEditors.ComboBoxEdit, ByVal txtCPFCNPJDev, ByVal cmbBandeiraDev As DevExpress.XtraEditors.LookUpEdit, ByVal txtCartaoDev, ByVal txtValidadeDev, ByVal txtObsDev) As Boolean
+    Function carrega_campos_parcelamento(ByVal y As Integer, ByVal dteVencimentoDev As DevExpress.XtraEditors.DateEdit, ByVal calValorDev As DevExpress.XtraEditors.CalcEdit, ByVal cmbFormaDev As DevExpress.XtraEditors.LookUpEdit, ByVal cmbBancoDev As DevExpress.XtraEditors.LookUpEdit, ByVal txtAgenciaDev As Object, ByVal txtContaDev As Object, ByVal cmbPessoaDev As DevExpress.XtraEditors.ComboBoxEdit, ByVal txtCPFCNPJDev As Object, ByVal cmbBandeiraDev As DevExpress.XtraEditors.LookUpEdit, ByVal txtCartaoDev As Object, ByVal txtValidadeDev As Object, ByVal txtObsDev As Object) As Boolean
 
         With DsetFinanceiroProposta.seg_parcelas.Rows(y)
 

@@ -137,7 +137,7 @@ Partial Public Class frmInicial
     End Sub
 
 
-    Private Sub pnlLicenca_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub pnlLicenca_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pnlLicenca.Click
 
         ' The licence screen opens only outside the evaluation version.
         If Not wl_demo Then

@@ -64,7 +64,7 @@ Partial Public Class frmInicial
     ''' Activated fires every time this window regains focus, not only when it is first shown, so
     ''' both steps below repeat whenever the user comes back from another window.
     ''' </summary>
-    Private Sub frmInicial_Activated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmInicial_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         ' The label is rebuilt from the stored user on each activation, so a new value in
         ' stUsuario.NOMEUSUARIO appears the next time the window is activated.
         strUsuario.Text = "Usuário: " & stUsuario.NOMEUSUARIO
@@ -77,7 +77,7 @@ Partial Public Class frmInicial
     ''' FormClosed runs after this window has already closed, so it cannot cancel the close; it only
     ''' adds closing the login window.
     ''' </summary>
-    Private Sub frmInicial_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub frmInicial_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' My.Forms.frmLogin is the project's default instance of the login form; if none exists
         ' yet, reading it creates one, which is then closed.
         My.Forms.frmLogin.Close()

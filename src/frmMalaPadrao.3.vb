@@ -89,7 +89,7 @@ Partial Public Class frmMalaPadrao
                 dbgEnvio.Item("VALOR", dbgEnvio.Rows.Count - 1).Value = .Item("VALORF", x).Value
                 dbgEnvio.Item("FORMA", dbgEnvio.Rows.Count - 1).Value = .Item("FORMAF", x).Value
                 Try
-                    Dim ws_dia_client As String = strzeron(Day(.Item("NASCIMENTO", x).Value), 2)
+                    Dim ws_dia_client As String = strzeron(DateAndTime.Day(.Item("NASCIMENTO", x).Value), 2)
                     Dim ws_mes_client As String = strzeron(Month(.Item("NASCIMENTO", x).Value), 2)
                     Dim ws_ano_client As String
                     ' A January birthday seen in December is dated next year. For example, a

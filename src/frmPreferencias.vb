@@ -256,7 +256,7 @@ Public Class frmPreferencias
         Dim serial As String
         ' Serial is month, day, hour, minute and second, each passed through strzeron with width
         ' 2. soma_serial derives the value saved in parametros.relatorio from it.
-        serial = strzeron(Month(Today), 2) & strzeron(Day(Today), 2) & strzeron(Hour(Now), 2) & strzeron(Minute(Now), 2) & strzeron(Second(Now), 2)
+        serial = strzeron(Month(Today), 2) & strzeron(DateAndTime.Day(Today), 2) & strzeron(Hour(Now), 2) & strzeron(Minute(Now), 2) & strzeron(Second(Now), 2)
 
         Dim wn_relatorio As Integer = soma_serial(serial)
 

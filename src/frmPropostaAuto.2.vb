@@ -3,11 +3,11 @@ Imports System.Data.OleDb
 Partial Public Class frmPropostaAuto
     Inherits System.Windows.Forms.Form
 
-  Private Sub frmPropostaAuto_Activated(ByVal sender As Object, ByVal e As System.EventArgs)
+  Private Sub frmPropostaAuto_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
 
   End Sub
 
-  Private Sub frmPropostaAuto_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+  Private Sub frmPropostaAuto_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
     wl_tabela_nova = True
 
     carrega_combos()

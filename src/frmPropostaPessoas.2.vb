@@ -1,14 +1,14 @@
 Partial Public Class frmPropostaPessoas
     Inherits System.Windows.Forms.Form
 
-    Private Sub frmPropostaPessoas_Activated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmPropostaPessoas_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
 
     End Sub
 
     ''' <summary>
     ''' Sets the flag before the combos are loaded and the per-operation defaults are applied.
     ''' </summary>
-    Private Sub frmPropostaPessoas_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmPropostaPessoas_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         wl_tabela_nova = True
         carrega_combos()
         inicializacao_padrao()

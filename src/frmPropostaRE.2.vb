@@ -11,12 +11,12 @@ Imports DevExpress.XtraGrid.Views.Grid
 Partial Public Class frmPropostaRE
     Inherits System.Windows.Forms.Form
 
-    Private Sub frmPropostaRE_Activated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmPropostaRE_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
 
 
     End Sub
 
-    Private Sub frmPropostaRE_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmPropostaRE_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         wl_tabela_nova = True
 
         carrega_combos()

@@ -13,9 +13,9 @@ Partial Public Class frmRelatorioComissoesRecebidasProdutor
     Friend WithEvents chkFiltroExtra As System.Windows.Forms.CheckBox
     Friend WithEvents GridColumn9 As DevExpress.XtraGrid.Columns.GridColumn
 
-    Public ds As DataSet
+    Public ds As New DataSet
 
-    Private Sub frmRelatorioComissoesRecebidasProdutor_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmRelatorioComissoesRecebidasProdutor_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Size = New System.Drawing.Point(VariaveisPublicas.wn_widthform, VariaveisPublicas.wn_heightform)
         Me.CenterToParent()
 

@@ -11,6 +11,7 @@ Partial Public Class AptForm
 
     Public Sub New(ByVal control As SchedulerControl, ByVal apt As Appointment, ByVal openRecurrenceForm As Boolean)
         MyBase.New(control, apt, openRecurrenceForm)
+        InitializeComponent()
     End Sub
 
     ' Show our custom recurrence form when the 'Recurrence' button is pressed.

@@ -1,0 +1,96 @@
+Namespace dsetCadastroTableAdapters
+
+    <System.ComponentModel.DesignerCategory("code")> _
+    Public Class seguradorasramosfluxoTableAdapter
+        Inherits System.ComponentModel.Component
+
+        Private WithEvents _adapter As OleDb.OleDbDataAdapter
+        Private _connection As OleDb.OleDbConnection
+        Private _commandCollection() As OleDb.OleDbCommand
+        Private _clearBeforeFill As Boolean
+
+        Public Sub New()
+            Me.ClearBeforeFill = True
+        End Sub
+
+        Private ReadOnly Property Adapter() As OleDb.OleDbDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then Me.InitAdapter()
+                Return Me._adapter
+            End Get
+        End Property
+
+        Friend Property Connection() As OleDb.OleDbConnection
+            Get
+                If (Me._connection Is Nothing) Then Me.InitConnection()
+                Return Me._connection
+            End Get
+            Set(ByVal value As OleDb.OleDbConnection)
+                Me._connection = value
+                For Each cmd As OleDb.OleDbCommand In Me.CommandCollection
+                    cmd.Connection = value
+                Next
+            End Set
+        End Property
+
+        Protected ReadOnly Property CommandCollection() As OleDb.OleDbCommand()
+            Get
+                If (Me._commandCollection Is Nothing) Then Me.InitCommandCollection()
+                Return Me._commandCollection
+            End Get
+        End Property
+
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set(ByVal value As Boolean)
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+
+        Private Sub InitAdapter()
+            Me._adapter = New OleDb.OleDbDataAdapter()
+            Me._adapter.TableMappings.Add(New Common.DataTableMapping("Table", "seguradorasramosfluxo"))
+        End Sub
+
+        Private Sub InitConnection()
+            Me._connection = New OleDb.OleDbConnection()
+            Me._connection.ConnectionString = My.MySettings.Default.sfdbConnectionString
+        End Sub
+
+        Private Sub InitCommandCollection()
+            Me._commandCollection = New OleDb.OleDbCommand(1) {}
+            Me._commandCollection(0) = New OleDb.OleDbCommand()
+            Me._commandCollection(0).Connection = Me.Connection
+            Me._commandCollection(0).CommandText = "SELECT codramo, codseg, qtdp, qtdc, tipofluxo, pliquida, pagaadicional, simples, por01, por02, por03, por04, por05, por06, por07, por08, por09, por10, por11, por12, ca_primeira, esgotamentodiferente FROM seguradorasramosfluxo WHERE codramo = ? AND codseg = ? ORDER BY qtdp"
+            Me._commandCollection(0).Parameters.Add("pcodramo", OleDb.OleDbType.[Integer])
+            Me._commandCollection(0).Parameters.Add("pcodseg", OleDb.OleDbType.[Integer])
+            Me._commandCollection(1) = New OleDb.OleDbCommand()
+            Me._commandCollection(1).Connection = Me.Connection
+            Me._commandCollection(1).CommandText = "SELECT codramo, codseg, qtdp, qtdc, tipofluxo, pliquida, pagaadicional, simples, por01, por02, por03, por04, por05, por06, por07, por08, por09, por10, por11, por12, ca_primeira, esgotamentodiferente FROM seguradorasramosfluxo WHERE codramo = ? AND codseg = ? AND qtdp = ? ORDER BY qtdp"
+            Me._commandCollection(1).Parameters.Add("pcodramo", OleDb.OleDbType.[Integer])
+            Me._commandCollection(1).Parameters.Add("pcodseg", OleDb.OleDbType.[Integer])
+            Me._commandCollection(1).Parameters.Add("pqtdp", OleDb.OleDbType.[Integer])
+        End Sub
+
+        Public Overloads Overridable Function Fill_codramo_codseg(ByVal dataTable As dsetCadastro.seguradorasramosfluxoDataTable, ByVal pcodramo As Integer, ByVal pcodseg As Integer) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            Me.Adapter.SelectCommand.Parameters(0).Value = pcodramo
+            Me.Adapter.SelectCommand.Parameters(1).Value = pcodseg
+            If (Me.ClearBeforeFill = True) Then dataTable.Clear()
+            Return Me.Adapter.Fill(dataTable)
+        End Function
+
+        Public Overloads Overridable Function Fill_parcela(ByVal dataTable As dsetCadastro.seguradorasramosfluxoDataTable, ByVal pcodramo As Integer, ByVal pcodseg As Integer, ByVal pqtdp As Integer) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(1)
+            Me.Adapter.SelectCommand.Parameters(0).Value = pcodramo
+            Me.Adapter.SelectCommand.Parameters(1).Value = pcodseg
+            Me.Adapter.SelectCommand.Parameters(2).Value = pqtdp
+            If (Me.ClearBeforeFill = True) Then dataTable.Clear()
+            Return Me.Adapter.Fill(dataTable)
+        End Function
+
+    End Class
+
+End Namespace

@@ -1,0 +1,79 @@
+Namespace dsetPropostasTableAdapters
+
+    <System.ComponentModel.DesignerCategory("code")> _
+    Public Class propostaTableAdapter
+        Inherits System.ComponentModel.Component
+
+        Private WithEvents _adapter As OleDb.OleDbDataAdapter
+        Private _connection As OleDb.OleDbConnection
+        Private _commandCollection() As OleDb.OleDbCommand
+        Private _clearBeforeFill As Boolean
+
+        Public Sub New()
+            Me.ClearBeforeFill = True
+        End Sub
+
+        Private ReadOnly Property Adapter() As OleDb.OleDbDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then Me.InitAdapter()
+                Return Me._adapter
+            End Get
+        End Property
+
+        Friend Property Connection() As OleDb.OleDbConnection
+            Get
+                If (Me._connection Is Nothing) Then Me.InitConnection()
+                Return Me._connection
+            End Get
+            Set(ByVal value As OleDb.OleDbConnection)
+                Me._connection = value
+                For Each cmd As OleDb.OleDbCommand In Me.CommandCollection
+                    cmd.Connection = value
+                Next
+            End Set
+        End Property
+
+        Protected ReadOnly Property CommandCollection() As OleDb.OleDbCommand()
+            Get
+                If (Me._commandCollection Is Nothing) Then Me.InitCommandCollection()
+                Return Me._commandCollection
+            End Get
+        End Property
+
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set(ByVal value As Boolean)
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+
+        Private Sub InitAdapter()
+            Me._adapter = New OleDb.OleDbDataAdapter()
+            Me._adapter.TableMappings.Add(New Common.DataTableMapping("Table", "proposta"))
+        End Sub
+
+        Private Sub InitConnection()
+            Me._connection = New OleDb.OleDbConnection()
+            Me._connection.ConnectionString = My.MySettings.Default.sfdbConnectionString
+        End Sub
+
+        Private Sub InitCommandCollection()
+            Me._commandCollection = New OleDb.OleDbCommand(0) {}
+            Me._commandCollection(0) = New OleDb.OleDbCommand()
+            Me._commandCollection(0).Connection = Me.Connection
+            Me._commandCollection(0).CommandText = "SELECT chaveproposta, origem, chavepasta, codseg, codprod, tipoproposta, tipoendosso, cmpendosso, dtemissao, automatica, dtiniciovig, dtfinalvig, nproposta, napolice, nendosso, desccorretor, emitido, frota, obs, tipomovimento, premioliquido, comissaotrab, impostoretido, qtdparccomissao, dtparccomissao, qtdparcseguro, tipovencimento, status, motivonaorenova, prospect, dataprospect, obsprospect, statusprospect, ca, adicional, iof, visivel, numeropasta, bloqueio, codigogrupo, datacadastroproposta FROM seg_proposta WHERE chaveproposta = ?"
+            Me._commandCollection(0).Parameters.Add("pchaveproposta", OleDb.OleDbType.[Integer])
+        End Sub
+
+        Public Overloads Overridable Function Fill(ByVal dataTable As dsetPropostas.propostaDataTable, ByVal pchaveproposta As Integer) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            Me.Adapter.SelectCommand.Parameters(0).Value = pchaveproposta
+            If (Me.ClearBeforeFill = True) Then dataTable.Clear()
+            Return Me.Adapter.Fill(dataTable)
+        End Function
+
+    End Class
+
+End Namespace
