@@ -37,4 +37,28 @@ Module Funcoes
         Return True
     End Function
 
+    Private wl_reabilita As Boolean
+
+    'Sob o Mono, um diálogo modal fechado por Dispose deixa os outros formulários desabilitados:
+    'quando o sistema fica ocioso, reabilita o diálogo modal do topo ou, sem diálogo, todos.
+    Public Sub reabilita_formularios()
+        If wl_reabilita Then Exit Sub
+        wl_reabilita = True
+        AddHandler Application.Idle, AddressOf formularios_ociosos
+    End Sub
+
+    Private Sub formularios_ociosos(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim frmTopo As Form = Nothing
+        For Each frm As Form In Application.OpenForms
+            If frm.Modal AndAlso frm.Visible Then frmTopo = frm
+        Next
+        If frmTopo IsNot Nothing Then
+            If Not frmTopo.Enabled Then frmTopo.Enabled = True
+        Else
+            For Each frm As Form In Application.OpenForms
+                If Not frm.Enabled Then frm.Enabled = True
+            Next
+        End If
+    End Sub
+
 End Module

@@ -1069,7 +1069,6 @@ Partial Class frmAberturaSinistro
         Me.GroupControl23.Dock = System.Windows.Forms.DockStyle.Fill
         Me.GroupControl23.Location = New System.Drawing.Point(241, 53)
         Me.GroupControl23.Name = "GroupControl23"
-        Me.GroupControl23.ShowCaption = False
         Me.GroupControl23.Size = New System.Drawing.Size(321, 51)
         Me.GroupControl23.TabIndex = 40
         Me.GroupControl23.Text = "Veículo Guinchado"
@@ -1082,7 +1081,6 @@ Partial Class frmAberturaSinistro
         Me.GroupControl22.Dock = System.Windows.Forms.DockStyle.Left
         Me.GroupControl22.Location = New System.Drawing.Point(2, 53)
         Me.GroupControl22.Name = "GroupControl22"
-        Me.GroupControl22.ShowCaption = False
         Me.GroupControl22.Size = New System.Drawing.Size(239, 51)
         Me.GroupControl22.TabIndex = 39
         Me.GroupControl22.Text = "Culpado"
@@ -1176,7 +1174,6 @@ Partial Class frmAberturaSinistro
         Me.GroupControl17.Dock = System.Windows.Forms.DockStyle.Left
         Me.GroupControl17.Location = New System.Drawing.Point(2, 2)
         Me.GroupControl17.Name = "GroupControl17"
-        Me.GroupControl17.ShowCaption = False
         Me.GroupControl17.Size = New System.Drawing.Size(103, 47)
         Me.GroupControl17.TabIndex = 51
         Me.GroupControl17.Text = "Data do Sinistro"

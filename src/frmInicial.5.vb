@@ -2,6 +2,7 @@ Partial Public Class frmInicial
     Inherits System.Windows.Forms.Form
 
     Private Sub frmInicial_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        reabilita_formularios()
         ' parametros is read again: the upgrade chain may have added columns after the login read it.
         criar_tabela("parametros", dsParametros)
         carrega_tabela("parametros", "parametros", "nome", dsParametros)

@@ -2,6 +2,7 @@ Public Class frmLogin
     Dim dtUsuarios As New DataTable
 
     Private Sub frmLogin_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        reabilita_formularios()
         wc_versao = "4.70"
         wl_demo = False
         lblVersao.Text = "Versão " & wc_versao
@@ -107,20 +108,21 @@ Public Class frmLogin
         cm.CommandText = IIf(wc_tipodemaquina = "S", "update parametros set usuariologin=@pusuariologin", "update tabela set usuariologin=@pusuariologin")
         cm.Parameters.Add("pusuariologin", OleDb.OleDbType.Integer)
         cm.Parameters("pusuariologin").Value = wn_codusuario
+        Dim wl_entrada As Boolean = False
         Try
             cm.Connection.Open()
             cm.ExecuteNonQuery()
             cm.Connection.Close()
-            If Not procedimentos_entrada() Then
-                Me.Close()
-                Exit Sub
-            End If
+            wl_entrada = procedimentos_entrada()
         Catch ex As Exception
             If cn.State = ConnectionState.Open Then cn.Close()
             mensagem_erro(ex.Message, 0)
+        End Try
+        Me.Enabled = True 'Close is ignored on a disabled form (Mono, see reabilita_formularios)
+        If Not wl_entrada Then
             Me.Close()
             Exit Sub
-        End Try
+        End If
         Me.Hide()
         AddHandler frmInicial.Disposed, AddressOf frmInicial_Disposed
         frmInicial.Show()

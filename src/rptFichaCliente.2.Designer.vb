@@ -178,12 +178,12 @@ Partial Public Class rptFichaCliente
         Me.XrLabel53.Dpi = 254.0!
         Me.XrLabel53.Location = New System.Drawing.Point(0, 20)
         Me.XrLabel53.Name = "XrLabel53"
-        Me.XrLabel53.Size = New System.Drawing.Size(400, 45)
-        Me.XrLabel53.Text = "TOTAL DE CARTÕES:"
+        Me.XrLabel53.Size = New System.Drawing.Size(250, 45)
+        Me.XrLabel53.Text = "CLIENTE:"
         Me.XrTable25.Dpi = 254.0!
-        Me.XrTable25.Location = New System.Drawing.Point(400, 20)
+        Me.XrTable25.Location = New System.Drawing.Point(1100, 20)
         Me.XrTable25.Name = "XrTable25"
-        Me.XrTable25.Size = New System.Drawing.Size(300, 45)
+        Me.XrTable25.Size = New System.Drawing.Size(400, 45)
         Me.XrTable25.Rows.AddRange(New DevExpress.XtraReports.UI.XRTableRow() {Me.XrTableRow25})
         Me.XrTableRow25.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell25})
         Me.XrTableRow25.Dpi = 254.0!
@@ -191,18 +191,22 @@ Partial Public Class rptFichaCliente
         Me.XrTableCell25.Dpi = 254.0!
         Me.XrTableCell25.Location = New System.Drawing.Point(0, 0)
         Me.XrTableCell25.Name = "XrTableCell25"
-        Me.XrTableCell25.Size = New System.Drawing.Size(300, 45)
+        Me.XrTableCell25.Size = New System.Drawing.Size(400, 45)
         Me.XrTableCell25.Text = ""
+        Me.XrTableCell25.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "clientes.cpf", "")})
         Me.XrLabel12.Dpi = 254.0!
-        Me.XrLabel12.Location = New System.Drawing.Point(800, 20)
+        Me.XrLabel12.Location = New System.Drawing.Point(250, 20)
         Me.XrLabel12.Name = "XrLabel12"
-        Me.XrLabel12.Size = New System.Drawing.Size(500, 45)
+        Me.XrLabel12.Size = New System.Drawing.Size(850, 45)
         Me.XrLabel12.Text = ""
         Me.XrLabel15.Dpi = 254.0!
-        Me.XrLabel15.Location = New System.Drawing.Point(1300, 20)
+        Me.XrLabel15.Location = New System.Drawing.Point(1500, 20)
         Me.XrLabel15.Name = "XrLabel15"
-        Me.XrLabel15.Size = New System.Drawing.Size(600, 45)
+        Me.XrLabel15.Size = New System.Drawing.Size(400, 45)
         Me.XrLabel15.Text = ""
+        Me.XrLabel12.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "clientes.nome", "")})
+        Me.XrLabel15.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "clientes.cnpj", "")})
+        Me.DataMember = "clientes"
         Me.XrLine15.Dpi = 254.0!
         Me.XrLine15.Location = New System.Drawing.Point(0, 100)
         Me.XrLine15.Name = "XrLine15"

@@ -13,12 +13,10 @@ Namespace DevExpress.XtraPrinting
         Public Shared Function Publish(title As String, text As String, preview As Boolean, modal As Boolean) As String
             Dim folder = Path.Combine(Directory.GetCurrentDirectory(), "temp")
             Directory.CreateDirectory(folder)
-            Dim name = If(String.IsNullOrEmpty(title), "documento", title)
-            For Each c In Path.GetInvalidFileNameChars()
-                name = name.Replace(c, "_"c)
-            Next
+            Dim name = New String(If(title, "").Trim().Take(60).Select(Function(c) If(Char.IsLetterOrDigit(c) OrElse c = "-"c, c, "_"c)).ToArray())
+            If name = "" Then name = "documento"
             counter += 1
-            Dim file = Path.Combine(folder, name.Trim() & "_" & Date.Now.ToString("yyyyMMdd_HHmmss") & "_" & counter.ToString("000") & ".txt")
+            Dim file = Path.Combine(folder, name & "_" & Date.Now.ToString("yyyyMMdd_HHmmss") & "_" & counter.ToString("000") & ".txt")
             System.IO.File.WriteAllText(file, text, New UTF8Encoding(False))
             If preview Then
                 Dim f As New Form With {.Text = title, .Width = 900, .Height = 650, .StartPosition = FormStartPosition.CenterScreen}

@@ -28,7 +28,7 @@ Namespace DevExpress.XtraGrid
 
     ' Compares cell values the way the grid does: as numbers, dates or text.
     Friend Module GridValues
-        Public Function Compare(a As Object, b As Object) As Integer
+        Public Function CompareValues(a As Object, b As Object) As Integer
             Dim an = a Is Nothing OrElse IsDBNull(a), bn = b Is Nothing OrElse IsDBNull(b)
             If an OrElse bn Then Return If(an, 0, 1) - If(bn, 0, 1)
             If IsNumeric(a) AndAlso IsNumeric(b) AndAlso Not (TypeOf a Is String AndAlso TypeOf b Is String) Then Return Convert.ToDecimal(a).CompareTo(Convert.ToDecimal(b))
@@ -48,14 +48,14 @@ Namespace DevExpress.XtraGrid
         Public Property Value2 As Object
         Friend Function Matches(v As Object) As Boolean
             Select Case Condition
-                Case FormatConditionEnum.Equal : Return Compare(v, Value1) = 0
-                Case FormatConditionEnum.NotEqual : Return Compare(v, Value1) <> 0
-                Case FormatConditionEnum.Less : Return Compare(v, Value1) < 0
-                Case FormatConditionEnum.Greater : Return Compare(v, Value1) > 0
-                Case FormatConditionEnum.LessOrEqual : Return Compare(v, Value1) <= 0
-                Case FormatConditionEnum.GreaterOrEqual : Return Compare(v, Value1) >= 0
-                Case FormatConditionEnum.Between : Return Compare(v, Value1) >= 0 AndAlso Compare(v, Value2) <= 0
-                Case FormatConditionEnum.NotBetween : Return Compare(v, Value1) < 0 OrElse Compare(v, Value2) > 0
+                Case FormatConditionEnum.Equal : Return CompareValues(v, Value1) = 0
+                Case FormatConditionEnum.NotEqual : Return CompareValues(v, Value1) <> 0
+                Case FormatConditionEnum.Less : Return CompareValues(v, Value1) < 0
+                Case FormatConditionEnum.Greater : Return CompareValues(v, Value1) > 0
+                Case FormatConditionEnum.LessOrEqual : Return CompareValues(v, Value1) <= 0
+                Case FormatConditionEnum.GreaterOrEqual : Return CompareValues(v, Value1) >= 0
+                Case FormatConditionEnum.Between : Return CompareValues(v, Value1) >= 0 AndAlso CompareValues(v, Value2) <= 0
+                Case FormatConditionEnum.NotBetween : Return CompareValues(v, Value1) < 0 OrElse CompareValues(v, Value2) > 0
             End Select
             Return False
         End Function
@@ -89,8 +89,8 @@ Namespace DevExpress.XtraGrid
                 Select Case SummaryType
                     Case SummaryItemType.Sum : Return values.Sum(Function(v) Convert.ToDecimal(v))
                     Case SummaryItemType.Average : Return If(values.Count = 0, 0D, values.Average(Function(v) Convert.ToDecimal(v)))
-                    Case SummaryItemType.Min : Return values.OrderBy(Function(v) v, Comparer(Of Object).Create(AddressOf Compare)).FirstOrDefault()
-                    Case SummaryItemType.Max : Return values.OrderBy(Function(v) v, Comparer(Of Object).Create(AddressOf Compare)).LastOrDefault()
+                    Case SummaryItemType.Min : Return values.OrderBy(Function(v) v, Comparer(Of Object).Create(AddressOf CompareValues)).FirstOrDefault()
+                    Case SummaryItemType.Max : Return values.OrderBy(Function(v) v, Comparer(Of Object).Create(AddressOf CompareValues)).LastOrDefault()
                 End Select
                 Return Nothing
             End Get
@@ -152,6 +152,7 @@ Namespace DevExpress.XtraGrid
         Private _editor As Control
         Private ReadOnly _filterBoxes As New Dictionary(Of GridColumn, TextBox)
         Private _syncingBoxes As Boolean
+        Private _footer As Panel
         Public Event EditorKeyPress As KeyPressEventHandler
 
         Public Sub New()
@@ -216,8 +217,9 @@ Namespace DevExpress.XtraGrid
                     Controls.Add(box)
                 End If
                 Dim r = GetColumnDisplayRectangle(c.DgvColumn.Index, False)
-                box.Visible = c.Visible AndAlso r.Width > 4
-                If box.Visible Then box.SetBounds(r.X + 1, ColumnHeadersHeight - 21, r.Width - 2, 20)
+                Dim shown = c.Visible AndAlso r.Width > 4
+                If shown Then box.SetBounds(r.X + 1, ColumnHeadersHeight - 21, r.Width - 2, 20)
+                box.Visible = shown
             Next
         End Sub
         Friend Sub ClearFilterBoxes()
@@ -227,17 +229,51 @@ Namespace DevExpress.XtraGrid
             Next
             _syncingBoxes = False
         End Sub
-        Protected Overrides Sub OnColumnWidthChanged(e As DataGridViewColumnEventArgs)
-            MyBase.OnColumnWidthChanged(e)
-            LayoutFilterRow()
+        ' Painting follows every scroll, resize and column width change, so the filter boxes and the footer follow it here.
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            If _filterBoxes.Count > 0 Then LayoutFilterRow()
+            _footer?.Invalidate()
         End Sub
-        Protected Overrides Sub OnScroll(e As ScrollEventArgs)
-            MyBase.OnScroll(e)
-            LayoutFilterRow()
+
+        ' The footer with the column summaries: a strip docked below a grid that fills its parent.
+        Friend Sub UpdateFooter()
+            Dim show = View IsNot Nothing AndAlso View.OptionsView.ShowFooter AndAlso View.Columns.Any(Function(c) c.SummaryItem.SummaryType <> SummaryItemType.None) AndAlso Dock = DockStyle.Fill AndAlso Parent IsNot Nothing
+            If Not show Then
+                _footer?.Parent?.Controls.Remove(_footer)
+                Return
+            End If
+            If _footer Is Nothing Then
+                _footer = New Panel With {.Height = 20, .Dock = DockStyle.Bottom, .BackColor = SystemColors.Control}
+                AddHandler _footer.Paint, AddressOf PaintFooter
+            End If
+            If _footer.Parent IsNot Parent Then
+                _footer.Parent?.Controls.Remove(_footer)
+                Parent.Controls.Add(_footer)
+                Parent.Controls.SetChildIndex(_footer, Parent.Controls.GetChildIndex(Me) + 1)
+            End If
+            _footer.Visible = Visible
         End Sub
-        Protected Overrides Sub OnSizeChanged(e As EventArgs)
-            MyBase.OnSizeChanged(e)
-            LayoutFilterRow()
+        Private Sub PaintFooter(sender As Object, e As PaintEventArgs)
+            For Each c In View.VisibleColumns
+                Dim text = c.SummaryItem.GetDisplayText()
+                If text = "" OrElse c.DgvColumn Is Nothing OrElse c.DgvColumn.DataGridView IsNot Me Then Continue For
+                Dim r = GetColumnDisplayRectangle(c.DgvColumn.Index, False)
+                If r.Width <= 4 Then Continue For
+                TextRenderer.DrawText(e.Graphics, text, Font, New Rectangle(r.X + 2, 2, r.Width - 4, 16), ForeColor, TextFormatFlags.Right Or TextFormatFlags.EndEllipsis)
+            Next
+        End Sub
+        Protected Overrides Sub OnParentChanged(e As EventArgs)
+            MyBase.OnParentChanged(e)
+            UpdateFooter()
+        End Sub
+        Protected Overrides Sub OnDockChanged(e As EventArgs)
+            MyBase.OnDockChanged(e)
+            UpdateFooter()
+        End Sub
+        Protected Overrides Sub OnVisibleChanged(e As EventArgs)
+            MyBase.OnVisibleChanged(e)
+            If _footer IsNot Nothing Then _footer.Visible = Visible
         End Sub
         Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
             If keyData = Keys.Enter AndAlso View IsNot Nothing AndAlso View.OptionsNavigation.EnterMoveNextColumn Then Return MyBase.ProcessDialogKey(Keys.Tab)
@@ -250,10 +286,12 @@ Namespace DevExpress.XtraGrid
 
         Protected Overrides Sub OnCurrentCellChanged(e As EventArgs)
             MyBase.OnCurrentCellChanged(e)
+            View?.ApplyPendingFocus()
             View?.CheckFocus()
         End Sub
         Protected Overrides Sub OnDataBindingComplete(e As DataGridViewBindingCompleteEventArgs)
             MyBase.OnDataBindingComplete(e)
+            View?.ApplyPendingFocus()
             View?.CheckCount()
             View?.CheckFocus()
         End Sub

@@ -178,6 +178,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private _lastFocus As Integer = InvalidRowHandle, _lastCount, _quiet As Integer, _inFocusEvent, _building, _rowDirty As Boolean
         Private ReadOnly _sorted As New List(Of GridColumn)
         Private _pending As Tuple(Of Integer, Integer, Object)
+        Private _pendingFocus As Integer = -1
         Private ReadOnly _hooked As New HashSet(Of RepositoryItem)
 
         Public Event FocusedRowChanged As FocusedRowChangedEventHandler
@@ -192,10 +193,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Columns = New GridColumnCollection(Me)
             ActiveFilter = New ViewFilter(Me)
             OptionsView.Owner = Me
-        End Sub
-        Public Sub New(container As IContainer)
-            Me.New()
-            container?.Add(Me)
         End Sub
         Public ReadOnly Property Columns As GridColumnCollection
         Public ReadOnly Property ActiveFilter As ViewFilter
@@ -244,12 +241,18 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Property FocusedRowHandle As Integer
             Get
                 If RowCount = 0 Then Return InvalidRowHandle
-                Return Math.Min(Math.Max(Grid.CurrentCellAddress.Y, 0), RowCount - 1)
+                Return Math.Min(Math.Max(If(_pendingFocus >= 0, _pendingFocus, Grid.CurrentCellAddress.Y), 0), RowCount - 1)
             End Get
             Set(value As Integer)
                 Dim g = Grid
-                If g Is Nothing OrElse RowCount = 0 OrElse g.Rows.Count = 0 Then Return
-                value = Math.Min(Math.Max(value, 0), g.Rows.Count - 1)
+                If g Is Nothing OrElse RowCount = 0 Then Return
+                value = Math.Min(Math.Max(value, 0), RowCount - 1)
+                ' A grid not shown yet (Mono binds its rows when it becomes visible) takes the focus when its rows come.
+                _pendingFocus = If(g.Rows.Count = 0, value, -1)
+                If _pendingFocus >= 0 OrElse value >= g.Rows.Count Then
+                    CheckFocus()
+                    Return
+                End If
                 Dim col = g.CurrentCellAddress.X
                 If col < 0 OrElse Not g.Columns(col).Visible Then col = If(g.Columns.GetFirstColumn(DataGridViewElementStates.Visible)?.Index, -1)
                 If col < 0 Then Return
@@ -332,7 +335,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private Shared Function DisplayText(c As GridColumn, v As Object) As String
             If v Is Nothing OrElse IsDBNull(v) Then Return ""
             Dim ed = c.ColumnEdit
-            If TypeOf ed Is RepositoryItemCheckEdit Then Return If(Convert.ToBoolean(v), "[X]", "[ ]")
+            If TypeOf ed Is RepositoryItemCheckEdit Then Return If((TypeOf v Is Boolean AndAlso CBool(v)) OrElse (IsNumeric(v) AndAlso Val(v) <> 0), "[X]", "[ ]")
             If TypeOf ed Is RepositoryItemLookUpEdit OrElse TypeOf ed Is RepositoryItemImageComboBox Then Return ed.GetDisplayText(v)
             If c.DisplayFormat.FormatType <> FormatType.None AndAlso c.DisplayFormat.FormatString <> "" Then Return c.DisplayFormat.GetDisplayText(v)
             If ed IsNot Nothing Then Return ed.GetDisplayText(v)
@@ -435,7 +438,11 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Dim dc = c.DgvColumn
             If Grid Is Nothing OrElse dc Is Nothing OrElse dc.DataGridView IsNot Grid Then Return
             dc.HeaderText = If(c.Caption <> "", c.Caption, c.FieldName)
-            If c.Width > 0 Then dc.Width = c.Width
+            If c.Width > 0 Then
+                dc.Width = c.Width
+                dc.FillWeight = c.Width
+            End If
+            If c.OptionsColumn.FixedWidth Then dc.AutoSizeMode = DataGridViewAutoSizeColumnMode.None
             dc.ReadOnly = Not OptionsBehavior.Editable OrElse Not c.OptionsColumn.AllowEdit OrElse c.OptionsColumn.ReadOnly OrElse (c.ColumnEdit IsNot Nothing AndAlso c.ColumnEdit.ReadOnly)
             dc.SortMode = If(c.OptionsColumn.AllowSort = DefaultBoolean.False OrElse Not OptionsCustomization.AllowSort, DataGridViewColumnSortMode.NotSortable, DataGridViewColumnSortMode.Programmatic)
             dc.DefaultCellStyle = StyleOf(c.AppearanceCell)
@@ -478,6 +485,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If Not Appearance.Empty.BackColor.IsEmpty Then g.BackgroundColor = Appearance.Empty.BackColor
             If OptionsView.ShowAutoFilterRow Then g.ColumnHeadersDefaultCellStyle.Padding = New Padding(0, 0, 0, 22)
             g.LayoutFilterRow()
+            g.UpdateFooter()
         End Sub
         ' Puts column c at visible position index (-1 hides it) and renumbers the visible columns.
         Friend Sub MoveColumn(c As GridColumn, index As Integer)
@@ -652,6 +660,10 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Finally
                 _inFocusEvent = False
             End Try
+        End Sub
+        Friend Sub ApplyPendingFocus()
+            If _pendingFocus < 0 OrElse Grid Is Nothing OrElse Grid.Rows.Count = 0 OrElse Not Grid.IsHandleCreated Then Return
+            Grid.BeginInvoke(New MethodInvoker(Sub() If _pendingFocus >= 0 Then FocusedRowHandle = _pendingFocus))
         End Sub
         Friend Sub CheckCount()
             Dim n = RowCount

@@ -34,6 +34,9 @@ Namespace DevExpress.XtraVerticalGrid
             _table.Columns.Add("caption", "")
             _table.Columns.Add("value", "")
             _table.Columns(0).ReadOnly = True
+            ' Mono's DataGridView hides the first row when the headers are hidden, so they are kept, 4 pixels high.
+            _table.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
+            _table.ColumnHeadersHeight = 4
             _table.Columns(0).DefaultCellStyle.BackColor = SystemColors.Control
             _table.DefaultCellStyle.SelectionBackColor = SystemColors.Window
             _table.DefaultCellStyle.SelectionForeColor = SystemColors.ControlText

@@ -1,0 +1,194 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmAcessorios
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Me.DsetCadastro = New CydeVel.dsetCadastro
+        Me.AcessoriosBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.TodosacessoriosTableAdapter = New CydeVel.dsetCadastroTableAdapters.todosacessoriosTableAdapter
+        Me.GridControl1 = New DevExpress.XtraGrid.GridControl
+        Me.GridView1 = New DevExpress.XtraGrid.Views.Grid.GridView
+        Me.coldescr = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.colgrupo = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.PanelControl2 = New DevExpress.XtraEditors.PanelControl
+        Me.cmdIncluir = New DevExpress.XtraEditors.SimpleButton
+        Me.cmdAlterar = New DevExpress.XtraEditors.SimpleButton
+        Me.cmdExcluir = New DevExpress.XtraEditors.SimpleButton
+        Me.pctHelp = New System.Windows.Forms.PictureBox
+        Me.cmdVoltar = New DevExpress.XtraEditors.SimpleButton
+        CType(Me.DsetCadastro, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.AcessoriosBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GridView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PanelControl2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.pctHelp, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.PanelControl2.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'DsetCadastro
+        '
+        Me.DsetCadastro.DataSetName = "dsetCadastro"
+        Me.DsetCadastro.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'AcessoriosBindingSource
+        '
+        Me.AcessoriosBindingSource.DataMember = "acessorios"
+        Me.AcessoriosBindingSource.DataSource = Me.DsetCadastro
+        '
+        'TodosacessoriosTableAdapter
+        '
+        Me.TodosacessoriosTableAdapter.ClearBeforeFill = True
+        '
+        'GridControl1
+        '
+        Me.GridControl1.DataSource = Me.AcessoriosBindingSource
+        Me.GridControl1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GridControl1.Location = New System.Drawing.Point(0, 50)
+        Me.GridControl1.MainView = Me.GridView1
+        Me.GridControl1.Name = "GridControl1"
+        Me.GridControl1.Size = New System.Drawing.Size(484, 300)
+        Me.GridControl1.TabIndex = 1
+        Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView1})
+        '
+        'GridView1
+        '
+        Me.GridView1.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.coldescr, Me.colgrupo})
+        Me.GridView1.GridControl = Me.GridControl1
+        Me.GridView1.Name = "GridView1"
+        Me.GridView1.OptionsBehavior.Editable = False
+        Me.GridView1.OptionsView.ShowGroupPanel = False
+        '
+        'coldescr
+        '
+        Me.coldescr.Caption = "Acessório"
+        Me.coldescr.FieldName = "descr"
+        Me.coldescr.Name = "coldescr"
+        Me.coldescr.OptionsColumn.AllowEdit = False
+        Me.coldescr.Visible = True
+        Me.coldescr.VisibleIndex = 0
+        Me.coldescr.Width = 250
+        '
+        'colgrupo
+        '
+        Me.colgrupo.Caption = "Grupo"
+        Me.colgrupo.FieldName = "descricao_grupo"
+        Me.colgrupo.Name = "colgrupo"
+        Me.colgrupo.OptionsColumn.AllowEdit = False
+        Me.colgrupo.Visible = True
+        Me.colgrupo.VisibleIndex = 1
+        Me.colgrupo.Width = 190
+        '
+        'PanelControl2
+        '
+        Me.PanelControl2.Controls.Add(Me.cmdIncluir)
+        Me.PanelControl2.Controls.Add(Me.cmdAlterar)
+        Me.PanelControl2.Controls.Add(Me.cmdExcluir)
+        Me.PanelControl2.Controls.Add(Me.pctHelp)
+        Me.PanelControl2.Controls.Add(Me.cmdVoltar)
+        Me.PanelControl2.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.PanelControl2.Name = "PanelControl2"
+        Me.PanelControl2.Size = New System.Drawing.Size(484, 70)
+        Me.PanelControl2.TabIndex = 3
+        '
+        'cmdIncluir
+        '
+        Me.cmdIncluir.Image = My.Resources.Resources.Incluir
+        Me.cmdIncluir.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
+        Me.cmdIncluir.Location = New System.Drawing.Point(5, 5)
+        Me.cmdIncluir.Name = "cmdIncluir"
+        Me.cmdIncluir.Size = New System.Drawing.Size(55, 60)
+        Me.cmdIncluir.Text = "Incluir"
+        '
+        'cmdAlterar
+        '
+        Me.cmdAlterar.Image = My.Resources.Resources.Alterar
+        Me.cmdAlterar.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
+        Me.cmdAlterar.Location = New System.Drawing.Point(66, 5)
+        Me.cmdAlterar.Name = "cmdAlterar"
+        Me.cmdAlterar.Size = New System.Drawing.Size(55, 60)
+        Me.cmdAlterar.Text = "Alterar"
+        '
+        'cmdExcluir
+        '
+        Me.cmdExcluir.Image = My.Resources.Resources.Lixeira
+        Me.cmdExcluir.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
+        Me.cmdExcluir.Location = New System.Drawing.Point(127, 5)
+        Me.cmdExcluir.Name = "cmdExcluir"
+        Me.cmdExcluir.Size = New System.Drawing.Size(55, 60)
+        Me.cmdExcluir.Text = "Excluir"
+        '
+        'pctHelp
+        '
+        Me.pctHelp.Image = My.Resources.Resources.Interrogacao
+        Me.pctHelp.Location = New System.Drawing.Point(188, 28)
+        Me.pctHelp.Name = "pctHelp"
+        Me.pctHelp.Size = New System.Drawing.Size(32, 32)
+        Me.pctHelp.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
+        Me.pctHelp.TabStop = False
+        '
+        'cmdVoltar
+        '
+        Me.cmdVoltar.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.cmdVoltar.Image = My.Resources.Resources.Voltar
+        Me.cmdVoltar.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
+        Me.cmdVoltar.Location = New System.Drawing.Point(423, 5)
+        Me.cmdVoltar.Name = "cmdVoltar"
+        Me.cmdVoltar.Size = New System.Drawing.Size(55, 60)
+        Me.cmdVoltar.Text = "Voltar"
+        '
+        'frmAcessorios
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 14.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.White
+        Me.ClientSize = New System.Drawing.Size(484, 450)
+        Me.Controls.Add(Me.GridControl1)
+        Me.Controls.Add(Me.PanelControl2)
+        Me.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "frmAcessorios"
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.Text = "Cadastro de Acessórios"
+        CType(Me.DsetCadastro, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.AcessoriosBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridView1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PanelControl2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.pctHelp, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.PanelControl2.ResumeLayout(False)
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents DsetCadastro As CydeVel.dsetCadastro
+    Friend WithEvents AcessoriosBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TodosacessoriosTableAdapter As CydeVel.dsetCadastroTableAdapters.todosacessoriosTableAdapter
+    Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents coldescr As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colgrupo As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents PanelControl2 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents cmdIncluir As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdAlterar As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdExcluir As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents pctHelp As System.Windows.Forms.PictureBox
+    Friend WithEvents cmdVoltar As DevExpress.XtraEditors.SimpleButton
+End Class

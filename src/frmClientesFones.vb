@@ -1,0 +1,32 @@
+Imports System.Data.OleDb
+
+Public Class frmClientesFones
+
+    Private Sub frmClientesFones_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim cmd As New OleDbCommand
+        cmd.Connection = cn
+        cmd.CommandText = "select clientes.codcli, clientes.nome as clientes_nome, clientes.pessoa, clientes.sexo, clientes.nascimento, clientes.status, clientes.ecivil, produtores.nome as produtores_nome, apoiostatuscliente.descricao as descricao_status, apoiofone.descricao, x.telefone, x.obs from (((clientes inner join fonescliente x on clientes.codcli=x.codcli) left join produtores on clientes.produtor=produtores.codprod) left join apoiofone on x.codtipotelefone=apoiofone.codigo) left join apoiostatuscliente on clientes.status=apoiostatuscliente.codigo order by clientes.nome"
+        Try
+            Dim da As New OleDbDataAdapter(cmd)
+            Dim tb As New DataTable("clientes_fones")
+            da.Fill(tb)
+            GridControl1.DataSource = tb
+        Catch ex As Exception
+            erro_comum()
+        End Try
+    End Sub
+
+    Private Sub cmdImprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdImprimir.Click
+        If GridView1.RowCount = 0 Then Exit Sub
+        botao_imprimir(GridControl1, "Clientes - Telefones", True)
+    End Sub
+
+    Private Sub cmdVoltar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdVoltar.Click
+        Me.Dispose()
+    End Sub
+
+    Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
+        wc_formhelp = Trim(Me.Name.ToString)
+        frmHelp.Show()
+    End Sub
+End Class

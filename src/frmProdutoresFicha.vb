@@ -1,0 +1,85 @@
+Imports System.Data.OleDb
+
+Public Class frmProdutoresFicha
+
+    ' wn_codaux holds the producer's codprod, or 0 for a new one (set by frmProdutores).
+    Private Sub frmProdutoresFicha_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        cmbPessoa.SelectedIndex = 0
+        calPorcentagem.Value = 0D
+        If wn_codaux = 0 Then
+            Me.Text = "Produtores - Ficha (Novo)"
+            Exit Sub
+        End If
+        Me.ProdutoresTableAdapter.Connection = cn
+        Me.ProdutoresTableAdapter.Fill_codprod(Me.DsetCadastro.produtores, wn_codaux)
+        If DsetCadastro.produtores.Rows.Count = 0 Then Exit Sub
+        With DsetCadastro.produtores.Rows(0)
+            txtNome.Text = .Item("nome").ToString
+            txtNomeCompleto.Text = .Item("nomecompleto").ToString
+            If .Item("pessoa").ToString = "J" Then cmbPessoa.SelectedIndex = 1
+            txtCPF.Text = .Item("cpf").ToString
+            txtCNPJ.Text = .Item("cnpj").ToString
+            If Not IsDBNull(.Item("porcentagem")) Then calPorcentagem.Value = .Item("porcentagem")
+            memObs.Text = .Item("obs").ToString
+        End With
+    End Sub
+
+    Private Sub cmdConfirma_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdConfirma.Click
+        If Trim(txtNome.Text) = "" Then
+            mensagem("Informe o nome do produtor.")
+            txtNome.Focus()
+            Exit Sub
+        End If
+        If Trim(txtCPF.Text) <> "" AndAlso Not Valida_CPF(txtCPF.Text) Then
+            mensagem("CPF inválido.")
+            txtCPF.Focus()
+            Exit Sub
+        End If
+        If Trim(txtCNPJ.Text) <> "" AndAlso Not Valida_CNPJ(txtCNPJ.Text) Then
+            mensagem("CNPJ inválido.")
+            txtCNPJ.Focus()
+            Exit Sub
+        End If
+        Dim cm As New OleDbCommand
+        cm.Connection = cn
+        Try
+            abrir_cn()
+            If wn_codaux = 0 Then
+                cm.CommandText = "insert into produtores (nome,nomecompleto,pessoa,cpf,cnpj,porcentagem,obs,corretora,ordem) values (@pnome,@pnomecompleto,@ppessoa,@pcpf,@pcnpj,@pporcentagem,@pobs,'0',@pordem)"
+            Else
+                cm.CommandText = "update produtores set nome=@pnome,nomecompleto=@pnomecompleto,pessoa=@ppessoa,cpf=@pcpf,cnpj=@pcnpj,porcentagem=@pporcentagem,obs=@pobs where codprod=@pcodprod"
+            End If
+            cm.Parameters.Add("pnome", OleDbType.VarChar).Value = Trim(txtNome.Text)
+            cm.Parameters.Add("pnomecompleto", OleDbType.VarChar).Value = Trim(txtNomeCompleto.Text)
+            cm.Parameters.Add("ppessoa", OleDbType.VarChar).Value = IIf(cmbPessoa.SelectedIndex = 1, "J", "F")
+            cm.Parameters.Add("pcpf", OleDbType.VarChar).Value = Trim(txtCPF.Text)
+            cm.Parameters.Add("pcnpj", OleDbType.VarChar).Value = Trim(txtCNPJ.Text)
+            cm.Parameters.Add("pporcentagem", OleDbType.Single).Value = calPorcentagem.Value
+            cm.Parameters.Add("pobs", OleDbType.VarChar).Value = memObs.Text
+            If wn_codaux = 0 Then
+                Dim cx As New OleDbCommand
+                cx.Connection = cn
+                cx.CommandText = "select max(ordem) from produtores"
+                Dim wo_max As Object = cx.ExecuteScalar
+                cm.Parameters.Add("pordem", OleDbType.Integer).Value = IIf(IsDBNull(wo_max), 0, wo_max) + 1
+            Else
+                cm.Parameters.Add("pcodprod", OleDbType.Integer).Value = wn_codaux
+            End If
+            cm.ExecuteNonQuery()
+            cn.Close()
+            wl_confirma = True
+            Me.Dispose()
+        Catch ex As Exception
+            erro_comum()
+        End Try
+    End Sub
+
+    Private Sub cmdCancela_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancela.Click
+        Me.Dispose()
+    End Sub
+
+    Private Sub pctHelp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pctHelp.Click
+        wc_formhelp = Trim(Me.Name.ToString)
+        frmHelp.Show()
+    End Sub
+End Class

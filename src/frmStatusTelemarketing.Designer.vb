@@ -1,0 +1,222 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmStatusTelemarketing
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Me.DsetApoio = New CydeVel.dsetApoio
+        Me.ApoiostatusprospectBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.ApoiostatusprospectTableAdapter = New CydeVel.dsetApoioTableAdapters.apoiostatusprospectTableAdapter
+        Me.GridControl1 = New DevExpress.XtraGrid.GridControl
+        Me.GridView1 = New DevExpress.XtraGrid.Views.Grid.GridView
+        Me.colcodigo = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.coldescricao = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.fraDescricao = New DevExpress.XtraEditors.GroupControl
+        Me.txtDescricao = New DevExpress.XtraEditors.TextEdit
+        Me.PanelControl2 = New DevExpress.XtraEditors.PanelControl
+        Me.cmdIncluir = New DevExpress.XtraEditors.SimpleButton
+        Me.cmdAlterar = New DevExpress.XtraEditors.SimpleButton
+        Me.cmdExcluir = New DevExpress.XtraEditors.SimpleButton
+        Me.pctHelp = New System.Windows.Forms.PictureBox
+        Me.cmdVoltar = New DevExpress.XtraEditors.SimpleButton
+        CType(Me.DsetApoio, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ApoiostatusprospectBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GridView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.fraDescricao, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtDescricao.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PanelControl2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.pctHelp, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.fraDescricao.SuspendLayout()
+        Me.PanelControl2.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'DsetApoio
+        '
+        Me.DsetApoio.DataSetName = "dsetApoio"
+        Me.DsetApoio.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'ApoiostatusprospectBindingSource
+        '
+        Me.ApoiostatusprospectBindingSource.DataMember = "apoiostatusprospect"
+        Me.ApoiostatusprospectBindingSource.DataSource = Me.DsetApoio
+        '
+        'ApoiostatusprospectTableAdapter
+        '
+        Me.ApoiostatusprospectTableAdapter.ClearBeforeFill = True
+        '
+        'GridControl1
+        '
+        Me.GridControl1.DataSource = Me.ApoiostatusprospectBindingSource
+        Me.GridControl1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GridControl1.Location = New System.Drawing.Point(0, 50)
+        Me.GridControl1.MainView = Me.GridView1
+        Me.GridControl1.Name = "GridControl1"
+        Me.GridControl1.Size = New System.Drawing.Size(400, 300)
+        Me.GridControl1.TabIndex = 1
+        Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView1})
+        '
+        'GridView1
+        '
+        Me.GridView1.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colcodigo, Me.coldescricao})
+        Me.GridView1.GridControl = Me.GridControl1
+        Me.GridView1.Name = "GridView1"
+        Me.GridView1.OptionsBehavior.Editable = False
+        Me.GridView1.OptionsView.ShowGroupPanel = False
+        '
+        'colcodigo
+        '
+        Me.colcodigo.Caption = "Código"
+        Me.colcodigo.FieldName = "codigo"
+        Me.colcodigo.Name = "colcodigo"
+        Me.colcodigo.OptionsColumn.AllowEdit = False
+        Me.colcodigo.Visible = True
+        Me.colcodigo.VisibleIndex = 0
+        Me.colcodigo.Width = 60
+        '
+        'coldescricao
+        '
+        Me.coldescricao.Caption = "Status de Telemarketing"
+        Me.coldescricao.FieldName = "descricao"
+        Me.coldescricao.Name = "coldescricao"
+        Me.coldescricao.OptionsColumn.AllowEdit = False
+        Me.coldescricao.Visible = True
+        Me.coldescricao.VisibleIndex = 1
+        Me.coldescricao.Width = 280
+        '
+        'fraDescricao
+        '
+        Me.fraDescricao.Controls.Add(Me.txtDescricao)
+        Me.fraDescricao.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.fraDescricao.Name = "fraDescricao"
+        Me.fraDescricao.Size = New System.Drawing.Size(400, 50)
+        Me.fraDescricao.TabIndex = 2
+        Me.fraDescricao.Text = "Status de Telemarketing"
+        '
+        'txtDescricao
+        '
+        Me.txtDescricao.Location = New System.Drawing.Point(5, 24)
+        Me.txtDescricao.Name = "txtDescricao"
+        Me.txtDescricao.Properties.MaxLength = 20
+        Me.txtDescricao.Size = New System.Drawing.Size(390, 20)
+        Me.txtDescricao.TabIndex = 0
+        '
+        'PanelControl2
+        '
+        Me.PanelControl2.Controls.Add(Me.cmdIncluir)
+        Me.PanelControl2.Controls.Add(Me.cmdAlterar)
+        Me.PanelControl2.Controls.Add(Me.cmdExcluir)
+        Me.PanelControl2.Controls.Add(Me.pctHelp)
+        Me.PanelControl2.Controls.Add(Me.cmdVoltar)
+        Me.PanelControl2.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.PanelControl2.Name = "PanelControl2"
+        Me.PanelControl2.Size = New System.Drawing.Size(400, 70)
+        Me.PanelControl2.TabIndex = 3
+        '
+        'cmdIncluir
+        '
+        Me.cmdIncluir.Image = My.Resources.Resources.Incluir
+        Me.cmdIncluir.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
+        Me.cmdIncluir.Location = New System.Drawing.Point(5, 5)
+        Me.cmdIncluir.Name = "cmdIncluir"
+        Me.cmdIncluir.Size = New System.Drawing.Size(55, 60)
+        Me.cmdIncluir.Text = "Incluir"
+        '
+        'cmdAlterar
+        '
+        Me.cmdAlterar.Image = My.Resources.Resources.Alterar
+        Me.cmdAlterar.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
+        Me.cmdAlterar.Location = New System.Drawing.Point(66, 5)
+        Me.cmdAlterar.Name = "cmdAlterar"
+        Me.cmdAlterar.Size = New System.Drawing.Size(55, 60)
+        Me.cmdAlterar.Text = "Alterar"
+        '
+        'cmdExcluir
+        '
+        Me.cmdExcluir.Image = My.Resources.Resources.Lixeira
+        Me.cmdExcluir.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
+        Me.cmdExcluir.Location = New System.Drawing.Point(127, 5)
+        Me.cmdExcluir.Name = "cmdExcluir"
+        Me.cmdExcluir.Size = New System.Drawing.Size(55, 60)
+        Me.cmdExcluir.Text = "Excluir"
+        '
+        'pctHelp
+        '
+        Me.pctHelp.Image = My.Resources.Resources.Interrogacao
+        Me.pctHelp.Location = New System.Drawing.Point(188, 28)
+        Me.pctHelp.Name = "pctHelp"
+        Me.pctHelp.Size = New System.Drawing.Size(32, 32)
+        Me.pctHelp.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
+        Me.pctHelp.TabStop = False
+        '
+        'cmdVoltar
+        '
+        Me.cmdVoltar.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.cmdVoltar.Image = My.Resources.Resources.Voltar
+        Me.cmdVoltar.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
+        Me.cmdVoltar.Location = New System.Drawing.Point(339, 5)
+        Me.cmdVoltar.Name = "cmdVoltar"
+        Me.cmdVoltar.Size = New System.Drawing.Size(55, 60)
+        Me.cmdVoltar.Text = "Voltar"
+        '
+        'frmStatusTelemarketing
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 14.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.White
+        Me.ClientSize = New System.Drawing.Size(400, 450)
+        Me.Controls.Add(Me.GridControl1)
+        Me.Controls.Add(Me.fraDescricao)
+        Me.Controls.Add(Me.PanelControl2)
+        Me.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "frmStatusTelemarketing"
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.Text = "Status de Telemarketing"
+        CType(Me.DsetApoio, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ApoiostatusprospectBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridView1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.fraDescricao, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtDescricao.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PanelControl2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.pctHelp, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.fraDescricao.ResumeLayout(False)
+        Me.PanelControl2.ResumeLayout(False)
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents DsetApoio As CydeVel.dsetApoio
+    Friend WithEvents ApoiostatusprospectBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ApoiostatusprospectTableAdapter As CydeVel.dsetApoioTableAdapters.apoiostatusprospectTableAdapter
+    Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colcodigo As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents coldescricao As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents fraDescricao As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents txtDescricao As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents PanelControl2 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents cmdIncluir As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdAlterar As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdExcluir As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents pctHelp As System.Windows.Forms.PictureBox
+    Friend WithEvents cmdVoltar As DevExpress.XtraEditors.SimpleButton
+End Class

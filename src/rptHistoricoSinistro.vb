@@ -1,0 +1,3 @@
+Public Class rptHistoricoSinistro
+
+End Class

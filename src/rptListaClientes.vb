@@ -1,0 +1,2 @@
+Public Class rptlistaclientes
+End Class

@@ -1,0 +1,107 @@
+' Test helper: builds a data folder from the schema scripts, upgrades it through the program's own
+' chain, and sets up what a user who got past the login and the licence check has (the connections,
+' the user, the globals that frmLogin sets). It also answers the program's message boxes and the
+' dialogs a test expects, so that modal windows do not stop a test. Nothing in the program calls it.
+Imports System.Reflection
+Imports System.Threading
+
+<Assembly: Apartment(ApartmentState.STA)>
+
+Public Module Ambiente
+
+    Public ReadOnly Mensagens As New List(Of String)
+    Public ReadOnly Respostas As New Queue(Of DialogResult)
+    Private ReadOnly Dialogos As New List(Of KeyValuePair(Of String, Action(Of Form)))
+    Private WithEvents Relogio As New System.Windows.Forms.Timer With {.Interval = 50}
+    Private _modelo As String
+
+    Public ReadOnly Property Raiz As String
+        Get
+            Return Path.GetFullPath(Path.Combine(TestContext.CurrentContext.TestDirectory, "..", "..", "..", "..", ".."))
+        End Get
+    End Property
+
+    Private Sub Script(ByVal arquivo As String, ByVal nome As String)
+        Dim p As New ProcessStartInfo("sqlite3", """" & arquivo & """") With {.UseShellExecute = False, .RedirectStandardInput = True}
+        Using pr As Process = Process.Start(p)
+            pr.StandardInput.Write(File.ReadAllText(Path.Combine(Raiz, "src", "schema", nome & ".sql")))
+            pr.StandardInput.Close()
+            pr.WaitForExit()
+            If pr.ExitCode <> 0 Then Throw New Exception("sqlite3 " & nome & " falhou")
+        End Using
+    End Sub
+
+    ''' A new data folder with the four databases as a fresh installation has them (version 3.00).
+    Public Function PastaNova() As String
+        Dim pasta As String = Path.Combine(Path.GetTempPath(), "cydevel-" & Guid.NewGuid().ToString("N").Substring(0, 8))
+        Directory.CreateDirectory(Path.Combine(pasta, "db"))
+        Directory.CreateDirectory(Path.Combine(pasta, "suporte"))
+        Script(Path.Combine(pasta, "db", "sfdb.mdb"), "sfdb")
+        Script(Path.Combine(pasta, "suporte", "ceps.mdb"), "ceps")
+        Script(Path.Combine(pasta, "suporte", "suporte.mdb"), "suporte")
+        Script(Path.Combine(pasta, "conection.mdb"), "conection")
+        Return pasta
+    End Function
+
+    ''' Points the program at a folder as frmLogin does for a server machine.
+    Public Sub Conectar(ByVal pasta As String)
+        Directory.SetCurrentDirectory(pasta)
+        wc_versao = "4.70"
+        frmLogin.define_conexoes(pasta, "S")
+    End Sub
+
+    ''' A data folder upgraded to 4.70 by the program's chain (made once, then copied).
+    Public Function PastaAtualizada() As String
+        If _modelo Is Nothing Then
+            Dim m As String = PastaNova()
+            Conectar(m)
+            If Not frmAtualizacao.altualiza_versao() Then Throw New Exception("a atualização da base falhou")
+            _modelo = m
+        End If
+        Dim pasta As String = Path.Combine(Path.GetTempPath(), "cydevel-" & Guid.NewGuid().ToString("N").Substring(0, 8))
+        For Each d As String In Directory.GetDirectories(_modelo, "*", SearchOption.AllDirectories)
+            Directory.CreateDirectory(d.Replace(_modelo, pasta))
+        Next
+        For Each f As String In Directory.GetFiles(_modelo, "*.mdb", SearchOption.AllDirectories)
+            File.Copy(f, f.Replace(_modelo, pasta))
+        Next
+        Return pasta
+    End Function
+
+    ''' What a user who passed the login and the licence check has, on an upgraded folder.
+    Public Function Entrar() As String
+        Dim pasta As String = PastaAtualizada()
+        Conectar(pasta)
+        Mensagens.Clear()
+        Respostas.Clear()
+        Dialogos.Clear()
+        Relogio.Start()
+        Return pasta
+    End Function
+
+    ''' Runs acao on the next form of that name that opens (a modal dialog the test expects).
+    Public Sub AoAbrir(ByVal nome As String, ByVal acao As Action(Of Form))
+        Dialogos.Add(New KeyValuePair(Of String, Action(Of Form))(nome, acao))
+        Relogio.Start()
+    End Sub
+
+    Private Sub Relogio_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Relogio.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If Not f.Visible Then Continue For
+            If f.GetType().Name = "MessageBoxForm" Then
+                Dim campo As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                Mensagens.Add(CStr(campo.GetValue(f)))
+                f.DialogResult = If(Respostas.Count > 0, Respostas.Dequeue(), DialogResult.OK)
+                Exit For
+            End If
+            Dim i As Integer = Dialogos.FindIndex(Function(d) d.Key = f.Name)
+            If i >= 0 Then
+                Dim acao As Action(Of Form) = Dialogos(i).Value
+                Dialogos.RemoveAt(i)
+                acao(f)
+                Exit For
+            End If
+        Next
+    End Sub
+
+End Module
