@@ -82,7 +82,6 @@ Partial Class frmBuscarVeiculo
         Me.colcodigofipe.VisibleIndex = 3
         Me.colcodigofipe.Width = 80
         Me.GridControl1.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.GridControl1.DataSource = Me.VeiculosBindingSource
         Me.GridControl1.Location = New System.Drawing.Point(5, 40)
         Me.GridControl1.MainView = Me.GridView1
         Me.GridControl1.Name = "GridControl1"
@@ -91,6 +90,7 @@ Partial Class frmBuscarVeiculo
         Me.GridView1.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colmarca, Me.coldescr, Me.coltipo, Me.colcodigofipe})
         Me.GridView1.GridControl = Me.GridControl1
         Me.GridView1.Name = "GridView1"
+        Me.GridControl1.DataSource = Me.VeiculosBindingSource
         Me.GridView1.OptionsBehavior.Editable = False
         Me.GridView1.OptionsView.ShowGroupPanel = False
         Me.cmdOk.Image = My.Resources.Resources.OK32

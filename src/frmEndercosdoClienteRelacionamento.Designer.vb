@@ -18,7 +18,7 @@ Partial Class frmEndercosdoClienteRelacionamento
 
         Me.GridControl1 = New DevExpress.XtraGrid.GridControl
         Me.GridView1 = New DevExpress.XtraGrid.Views.Grid.GridView
-        Me.coltipoendereco = New DevExpress.XtraGrid.Columns.GridColumn
+        Me.colTIPOENDERECO = New DevExpress.XtraGrid.Columns.GridColumn
         Me.colendereco_completo = New DevExpress.XtraGrid.Columns.GridColumn
         Me.cmdConfirma = New DevExpress.XtraEditors.SimpleButton
         Me.cmdCancela = New DevExpress.XtraEditors.SimpleButton
@@ -34,19 +34,19 @@ Partial Class frmEndercosdoClienteRelacionamento
         Me.GridControl1.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
         Me.GridControl1.MainView = Me.GridView1
         Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView1})
-        Me.coltipoendereco.Caption = "Tipo"
-        Me.coltipoendereco.FieldName = "tipoendereco"
-        Me.coltipoendereco.Name = "coltipoendereco"
-        Me.coltipoendereco.Visible = True
-        Me.coltipoendereco.VisibleIndex = 0
-        Me.coltipoendereco.Width = 80
+        Me.colTIPOENDERECO.Caption = "Tipo"
+        Me.colTIPOENDERECO.FieldName = "TIPOENDERECO"
+        Me.colTIPOENDERECO.Name = "colTIPOENDERECO"
+        Me.colTIPOENDERECO.Visible = True
+        Me.colTIPOENDERECO.VisibleIndex = 0
+        Me.colTIPOENDERECO.Width = 80
         Me.colendereco_completo.Caption = "Endereço"
         Me.colendereco_completo.FieldName = "endereco_completo"
         Me.colendereco_completo.Name = "colendereco_completo"
         Me.colendereco_completo.Visible = True
         Me.colendereco_completo.VisibleIndex = 1
         Me.colendereco_completo.Width = 500
-        Me.GridView1.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.coltipoendereco, Me.colendereco_completo})
+        Me.GridView1.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colTIPOENDERECO, Me.colendereco_completo})
         Me.GridView1.GridControl = Me.GridControl1
         Me.GridView1.Name = "GridView1"
         Me.GridView1.OptionsBehavior.Editable = False
@@ -97,7 +97,7 @@ Partial Class frmEndercosdoClienteRelacionamento
     End Sub
     Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
     Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
-    Friend WithEvents coltipoendereco As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTIPOENDERECO As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents colendereco_completo As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents cmdConfirma As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents cmdCancela As DevExpress.XtraEditors.SimpleButton

@@ -2,7 +2,6 @@
 Partial Class frmGrades
     Inherits System.Windows.Forms.Form
 
-    'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         If disposing AndAlso components IsNot Nothing Then
@@ -11,12 +10,8 @@ Partial Class frmGrades
         MyBase.Dispose(disposing)
     End Sub
 
-    'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    'NOTE: The following procedure is required by the Windows Form Designer
-    'It can be modified using the Windows Form Designer.  
-    'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
@@ -50,37 +45,10 @@ Partial Class frmGrades
         Me.fraTopo.SuspendLayout()
         Me.PanelControl2.SuspendLayout()
         Me.SuspendLayout()
-        '
-        'DsetOutros
-        '
-        Me.DsetOutros.DataSetName = "dsetOutros"
-        Me.DsetOutros.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
-        '
-        'DsetCadastro
-        '
-        Me.DsetCadastro.DataSetName = "dsetCadastro"
-        Me.DsetCadastro.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
-        '
-        'GradesBindingSource
-        '
         Me.GradesBindingSource.DataMember = "grades"
         Me.GradesBindingSource.DataSource = Me.DsetOutros
-        '
-        'SeguradorasBindingSource
-        '
         Me.SeguradorasBindingSource.DataMember = "seguradoras"
         Me.SeguradorasBindingSource.DataSource = Me.DsetCadastro
-        '
-        'GradesTableAdapter
-        '
-        Me.GradesTableAdapter.ClearBeforeFill = True
-        '
-        'SeguradorasTableAdapter
-        '
-        Me.SeguradorasTableAdapter.ClearBeforeFill = True
-        '
-        'fraTopo
-        '
         Me.fraTopo.Controls.Add(Me.cmbSeguradoras)
         Me.fraTopo.Dock = System.Windows.Forms.DockStyle.Top
         Me.fraTopo.Location = New System.Drawing.Point(0, 0)
@@ -88,9 +56,6 @@ Partial Class frmGrades
         Me.fraTopo.Size = New System.Drawing.Size(400, 50)
         Me.fraTopo.TabIndex = 0
         Me.fraTopo.Text = "Seguradora"
-        '
-        'cmbSeguradoras
-        '
         Me.cmbSeguradoras.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
         Me.cmbSeguradoras.Properties.Columns.AddRange(New DevExpress.XtraEditors.Controls.LookUpColumnInfo() {New DevExpress.XtraEditors.Controls.LookUpColumnInfo("descricao", "Seguradora", 56, DevExpress.Utils.FormatType.None, "", True, DevExpress.Utils.HorzAlignment.Near)})
         Me.cmbSeguradoras.Properties.DataSource = Me.SeguradorasBindingSource
@@ -101,38 +66,24 @@ Partial Class frmGrades
         Me.cmbSeguradoras.Name = "cmbSeguradoras"
         Me.cmbSeguradoras.Size = New System.Drawing.Size(390, 20)
         Me.cmbSeguradoras.TabIndex = 0
-        '
-        'GridControl1
-        '
         Me.GridControl1.DataSource = Me.GradesBindingSource
         Me.GridControl1.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.GridControl1.Location = New System.Drawing.Point(0, 50)
         Me.GridControl1.MainView = Me.GridView1
         Me.GridControl1.Name = "GridControl1"
         Me.GridControl1.Size = New System.Drawing.Size(400, 300)
         Me.GridControl1.TabIndex = 1
         Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView1})
-        '
-        'GridView1
-        '
         Me.GridView1.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colnomegrade})
         Me.GridView1.GridControl = Me.GridControl1
         Me.GridView1.Name = "GridView1"
         Me.GridView1.OptionsBehavior.Editable = False
         Me.GridView1.OptionsView.ShowGroupPanel = False
-        '
-        'colnomegrade
-        '
         Me.colnomegrade.Caption = "Grade"
         Me.colnomegrade.FieldName = "nomegrade"
         Me.colnomegrade.Name = "colnomegrade"
-        Me.colnomegrade.OptionsColumn.AllowEdit = False
         Me.colnomegrade.Visible = True
         Me.colnomegrade.VisibleIndex = 0
         Me.colnomegrade.Width = 340
-        '
-        'PanelControl2
-        '
         Me.PanelControl2.Controls.Add(Me.cmdIncluir)
         Me.PanelControl2.Controls.Add(Me.cmdAlterar)
         Me.PanelControl2.Controls.Add(Me.cmdExcluir)
@@ -142,45 +93,30 @@ Partial Class frmGrades
         Me.PanelControl2.Name = "PanelControl2"
         Me.PanelControl2.Size = New System.Drawing.Size(400, 70)
         Me.PanelControl2.TabIndex = 3
-        '
-        'cmdIncluir
-        '
         Me.cmdIncluir.Image = My.Resources.Resources.Incluir
         Me.cmdIncluir.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
         Me.cmdIncluir.Location = New System.Drawing.Point(5, 5)
         Me.cmdIncluir.Name = "cmdIncluir"
         Me.cmdIncluir.Size = New System.Drawing.Size(55, 60)
         Me.cmdIncluir.Text = "Incluir"
-        '
-        'cmdAlterar
-        '
         Me.cmdAlterar.Image = My.Resources.Resources.Alterar
         Me.cmdAlterar.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
         Me.cmdAlterar.Location = New System.Drawing.Point(66, 5)
         Me.cmdAlterar.Name = "cmdAlterar"
         Me.cmdAlterar.Size = New System.Drawing.Size(55, 60)
         Me.cmdAlterar.Text = "Alterar"
-        '
-        'cmdExcluir
-        '
         Me.cmdExcluir.Image = My.Resources.Resources.Lixeira
         Me.cmdExcluir.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
         Me.cmdExcluir.Location = New System.Drawing.Point(127, 5)
         Me.cmdExcluir.Name = "cmdExcluir"
         Me.cmdExcluir.Size = New System.Drawing.Size(55, 60)
         Me.cmdExcluir.Text = "Excluir"
-        '
-        'pctHelp
-        '
         Me.pctHelp.Image = My.Resources.Resources.Interrogacao
         Me.pctHelp.Location = New System.Drawing.Point(188, 28)
         Me.pctHelp.Name = "pctHelp"
         Me.pctHelp.Size = New System.Drawing.Size(32, 32)
         Me.pctHelp.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
         Me.pctHelp.TabStop = False
-        '
-        'cmdVoltar
-        '
         Me.cmdVoltar.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmdVoltar.Image = My.Resources.Resources.Voltar
         Me.cmdVoltar.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
@@ -188,9 +124,6 @@ Partial Class frmGrades
         Me.cmdVoltar.Name = "cmdVoltar"
         Me.cmdVoltar.Size = New System.Drawing.Size(55, 60)
         Me.cmdVoltar.Text = "Voltar"
-        '
-        'frmGrades
-        '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 14.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.White

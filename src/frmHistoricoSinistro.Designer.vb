@@ -68,7 +68,6 @@ Partial Class frmHistoricoSinistro
         Me.coldescrhistorico.VisibleIndex = 2
         Me.coldescrhistorico.Width = 400
         Me.GridControl1.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.GridControl1.DataSource = Me.HistoricoBindingSource
         Me.GridControl1.Location = New System.Drawing.Point(5, 50)
         Me.GridControl1.MainView = Me.GridView1
         Me.GridControl1.Name = "GridControl1"
@@ -77,6 +76,7 @@ Partial Class frmHistoricoSinistro
         Me.GridView1.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.coldthistorico, Me.colhorahistorico, Me.coldescrhistorico})
         Me.GridView1.GridControl = Me.GridControl1
         Me.GridView1.Name = "GridView1"
+        Me.GridControl1.DataSource = Me.HistoricoBindingSource
         Me.GridView1.OptionsBehavior.Editable = False
         Me.GridView1.OptionsView.ShowGroupPanel = False
         Me.cmdIncluir.Image = My.Resources.Resources.Incluir

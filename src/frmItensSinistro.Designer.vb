@@ -75,7 +75,6 @@ Partial Class frmItensSinistro
         Me.coldescricao.VisibleIndex = 1
         Me.coldescricao.Width = 560
         Me.GridControl1.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.GridControl1.DataSource = Me.ItensBindingSource
         Me.GridControl1.Location = New System.Drawing.Point(5, 22)
         Me.GridControl1.MainView = Me.GridView1
         Me.GridControl1.Name = "GridControl1"
@@ -84,6 +83,7 @@ Partial Class frmItensSinistro
         Me.GridView1.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colitem, Me.coldescricao})
         Me.GridView1.GridControl = Me.GridControl1
         Me.GridView1.Name = "GridView1"
+        Me.GridControl1.DataSource = Me.ItensBindingSource
         Me.GridView1.OptionsBehavior.Editable = False
         Me.GridView1.OptionsView.ShowGroupPanel = False
         Me.coldtsinistro.Caption = "Data"
@@ -122,7 +122,6 @@ Partial Class frmItensSinistro
         Me.colvistoriasinistro.VisibleIndex = 4
         Me.colvistoriasinistro.Width = 120
         Me.GridControl2.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.GridControl2.DataSource = Me.ProcessosBindingSource
         Me.GridControl2.Location = New System.Drawing.Point(5, 247)
         Me.GridControl2.MainView = Me.GridView2
         Me.GridControl2.Name = "GridControl2"
@@ -131,6 +130,7 @@ Partial Class frmItensSinistro
         Me.GridView2.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.coldtsinistro, Me.coldescricao_natureza, Me.coldescricao_status, Me.colavisosinistro, Me.colvistoriasinistro})
         Me.GridView2.GridControl = Me.GridControl2
         Me.GridView2.Name = "GridView2"
+        Me.GridControl2.DataSource = Me.ProcessosBindingSource
         Me.GridView2.OptionsBehavior.Editable = False
         Me.GridView2.OptionsView.ShowGroupPanel = False
         Me.cmdIncluir.Image = My.Resources.Resources.Incluir

@@ -4,7 +4,6 @@ Public Class frmNaturezadoSinistro
 
     Private Sub frmNaturezadoSinistro_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.cmbRamo.SelectedIndex = 0
-        carrega_grid()
     End Sub
 
     Function carrega_grid()

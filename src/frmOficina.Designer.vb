@@ -2,7 +2,6 @@
 Partial Class frmOficina
     Inherits System.Windows.Forms.Form
 
-    'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         If disposing AndAlso components IsNot Nothing Then
@@ -11,12 +10,8 @@ Partial Class frmOficina
         MyBase.Dispose(disposing)
     End Sub
 
-    'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    'NOTE: The following procedure is required by the Windows Form Designer
-    'It can be modified using the Windows Form Designer.  
-    'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
@@ -42,78 +37,44 @@ Partial Class frmOficina
         CType(Me.pctHelp, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.PanelControl2.SuspendLayout()
         Me.SuspendLayout()
-        '
-        'DsSinistro
-        '
-        Me.DsSinistro.DataSetName = "dsSinistro"
-        Me.DsSinistro.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
-        '
-        'OficinasBindingSource
-        '
         Me.OficinasBindingSource.DataMember = "oficinas"
         Me.OficinasBindingSource.DataSource = Me.DsSinistro
-        '
-        'GridControl1
-        '
         Me.GridControl1.DataSource = Me.OficinasBindingSource
         Me.GridControl1.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.GridControl1.Location = New System.Drawing.Point(0, 50)
         Me.GridControl1.MainView = Me.GridView1
         Me.GridControl1.Name = "GridControl1"
         Me.GridControl1.Size = New System.Drawing.Size(600, 300)
         Me.GridControl1.TabIndex = 1
         Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView1})
-        '
-        'GridView1
-        '
         Me.GridView1.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colnome, Me.colendereco, Me.colfones, Me.colcontato})
         Me.GridView1.GridControl = Me.GridControl1
         Me.GridView1.Name = "GridView1"
         Me.GridView1.OptionsBehavior.Editable = False
         Me.GridView1.OptionsView.ShowGroupPanel = False
-        '
-        'colnome
-        '
         Me.colnome.Caption = "Oficina"
         Me.colnome.FieldName = "nome"
         Me.colnome.Name = "colnome"
-        Me.colnome.OptionsColumn.AllowEdit = False
         Me.colnome.Visible = True
         Me.colnome.VisibleIndex = 0
         Me.colnome.Width = 180
-        '
-        'colendereco
-        '
         Me.colendereco.Caption = "Endereço"
         Me.colendereco.FieldName = "endereco"
         Me.colendereco.Name = "colendereco"
-        Me.colendereco.OptionsColumn.AllowEdit = False
         Me.colendereco.Visible = True
         Me.colendereco.VisibleIndex = 1
         Me.colendereco.Width = 220
-        '
-        'colfones
-        '
         Me.colfones.Caption = "Telefones"
         Me.colfones.FieldName = "fones"
         Me.colfones.Name = "colfones"
-        Me.colfones.OptionsColumn.AllowEdit = False
         Me.colfones.Visible = True
         Me.colfones.VisibleIndex = 2
         Me.colfones.Width = 100
-        '
-        'colcontato
-        '
         Me.colcontato.Caption = "Contato"
         Me.colcontato.FieldName = "contato"
         Me.colcontato.Name = "colcontato"
-        Me.colcontato.OptionsColumn.AllowEdit = False
         Me.colcontato.Visible = True
         Me.colcontato.VisibleIndex = 3
         Me.colcontato.Width = 90
-        '
-        'PanelControl2
-        '
         Me.PanelControl2.Controls.Add(Me.cmdIncluir)
         Me.PanelControl2.Controls.Add(Me.cmdAlterar)
         Me.PanelControl2.Controls.Add(Me.cmdExcluir)
@@ -123,45 +84,30 @@ Partial Class frmOficina
         Me.PanelControl2.Name = "PanelControl2"
         Me.PanelControl2.Size = New System.Drawing.Size(600, 70)
         Me.PanelControl2.TabIndex = 3
-        '
-        'cmdIncluir
-        '
         Me.cmdIncluir.Image = My.Resources.Resources.Incluir
         Me.cmdIncluir.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
         Me.cmdIncluir.Location = New System.Drawing.Point(5, 5)
         Me.cmdIncluir.Name = "cmdIncluir"
         Me.cmdIncluir.Size = New System.Drawing.Size(55, 60)
         Me.cmdIncluir.Text = "Incluir"
-        '
-        'cmdAlterar
-        '
         Me.cmdAlterar.Image = My.Resources.Resources.Alterar
         Me.cmdAlterar.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
         Me.cmdAlterar.Location = New System.Drawing.Point(66, 5)
         Me.cmdAlterar.Name = "cmdAlterar"
         Me.cmdAlterar.Size = New System.Drawing.Size(55, 60)
         Me.cmdAlterar.Text = "Alterar"
-        '
-        'cmdExcluir
-        '
         Me.cmdExcluir.Image = My.Resources.Resources.Lixeira
         Me.cmdExcluir.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
         Me.cmdExcluir.Location = New System.Drawing.Point(127, 5)
         Me.cmdExcluir.Name = "cmdExcluir"
         Me.cmdExcluir.Size = New System.Drawing.Size(55, 60)
         Me.cmdExcluir.Text = "Excluir"
-        '
-        'pctHelp
-        '
         Me.pctHelp.Image = My.Resources.Resources.Interrogacao
         Me.pctHelp.Location = New System.Drawing.Point(188, 28)
         Me.pctHelp.Name = "pctHelp"
         Me.pctHelp.Size = New System.Drawing.Size(32, 32)
         Me.pctHelp.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
         Me.pctHelp.TabStop = False
-        '
-        'cmdVoltar
-        '
         Me.cmdVoltar.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmdVoltar.Image = My.Resources.Resources.Voltar
         Me.cmdVoltar.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
@@ -169,9 +115,6 @@ Partial Class frmOficina
         Me.cmdVoltar.Name = "cmdVoltar"
         Me.cmdVoltar.Size = New System.Drawing.Size(55, 60)
         Me.cmdVoltar.Text = "Voltar"
-        '
-        'frmOficina
-        '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 14.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.White

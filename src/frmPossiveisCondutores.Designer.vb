@@ -70,7 +70,6 @@ Partial Class frmPossiveisCondutores
         Me.colnumerocnh.VisibleIndex = 3
         Me.colnumerocnh.Width = 100
         Me.GridControl1.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.GridControl1.DataSource = Me.CondutorBindingSource
         Me.GridControl1.Location = New System.Drawing.Point(5, 5)
         Me.GridControl1.MainView = Me.GridView1
         Me.GridControl1.Name = "GridControl1"
@@ -79,6 +78,7 @@ Partial Class frmPossiveisCondutores
         Me.GridView1.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colnome, Me.colnascimento, Me.coldescricao_apoiorelacao, Me.colnumerocnh})
         Me.GridView1.GridControl = Me.GridControl1
         Me.GridView1.Name = "GridView1"
+        Me.GridControl1.DataSource = Me.CondutorBindingSource
         Me.GridView1.OptionsBehavior.Editable = False
         Me.GridView1.OptionsView.ShowGroupPanel = False
         Me.cmdOk.Image = My.Resources.Resources.OK32

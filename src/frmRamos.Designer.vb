@@ -2,7 +2,6 @@
 Partial Class frmRamos
     Inherits System.Windows.Forms.Form
 
-    'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         If disposing AndAlso components IsNot Nothing Then
@@ -11,12 +10,8 @@ Partial Class frmRamos
         MyBase.Dispose(disposing)
     End Sub
 
-    'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    'NOTE: The following procedure is required by the Windows Form Designer
-    'It can be modified using the Windows Form Designer.  
-    'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
@@ -47,74 +42,40 @@ Partial Class frmRamos
         Me.PanelControl2.SuspendLayout()
         Me.fraOrdem.SuspendLayout()
         Me.SuspendLayout()
-        '
-        'DsetCadastro
-        '
-        Me.DsetCadastro.DataSetName = "dsetCadastro"
-        Me.DsetCadastro.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
-        '
-        'RamosBindingSource
-        '
         Me.RamosBindingSource.DataMember = "ramos"
         Me.RamosBindingSource.DataSource = Me.DsetCadastro
-        '
-        'RamosTableAdapter
-        '
-        Me.RamosTableAdapter.ClearBeforeFill = True
-        '
-        'GridControl1
-        '
         Me.GridControl1.DataSource = Me.RamosBindingSource
         Me.GridControl1.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.GridControl1.Location = New System.Drawing.Point(0, 50)
         Me.GridControl1.MainView = Me.GridView1
         Me.GridControl1.Name = "GridControl1"
         Me.GridControl1.Size = New System.Drawing.Size(484, 300)
         Me.GridControl1.TabIndex = 1
         Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView1})
-        '
-        'GridView1
-        '
         Me.GridView1.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colnomeramo, Me.coltipo, Me.coliof})
         Me.GridView1.GridControl = Me.GridControl1
         Me.GridView1.Name = "GridView1"
         Me.GridView1.OptionsBehavior.Editable = False
         Me.GridView1.OptionsView.ShowGroupPanel = False
-        '
-        'colnomeramo
-        '
         Me.colnomeramo.Caption = "Ramo"
         Me.colnomeramo.FieldName = "nomeramo"
         Me.colnomeramo.Name = "colnomeramo"
-        Me.colnomeramo.OptionsColumn.AllowEdit = False
         Me.colnomeramo.Visible = True
         Me.colnomeramo.VisibleIndex = 0
         Me.colnomeramo.Width = 200
-        '
-        'coltipo
-        '
         Me.coltipo.Caption = "Tipo"
         Me.coltipo.FieldName = "unb_tipo"
         Me.coltipo.Name = "coltipo"
-        Me.coltipo.OptionsColumn.AllowEdit = False
         Me.coltipo.Visible = True
         Me.coltipo.VisibleIndex = 1
         Me.coltipo.Width = 150
-        '
-        'coliof
-        '
         Me.coliof.Caption = "% IOF"
         Me.coliof.DisplayFormat.FormatString = "n2"
         Me.coliof.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.coliof.FieldName = "iof"
         Me.coliof.Name = "coliof"
-        Me.coliof.OptionsColumn.AllowEdit = False
         Me.coliof.Visible = True
         Me.coliof.VisibleIndex = 2
         Me.coliof.Width = 80
-        '
-        'PanelControl2
-        '
         Me.PanelControl2.Controls.Add(Me.cmdIncluir)
         Me.PanelControl2.Controls.Add(Me.cmdAlterar)
         Me.PanelControl2.Controls.Add(Me.cmdExcluir)
@@ -125,70 +86,46 @@ Partial Class frmRamos
         Me.PanelControl2.Name = "PanelControl2"
         Me.PanelControl2.Size = New System.Drawing.Size(484, 70)
         Me.PanelControl2.TabIndex = 3
-        '
-        'cmdIncluir
-        '
         Me.cmdIncluir.Image = My.Resources.Resources.Incluir
         Me.cmdIncluir.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
         Me.cmdIncluir.Location = New System.Drawing.Point(5, 5)
         Me.cmdIncluir.Name = "cmdIncluir"
         Me.cmdIncluir.Size = New System.Drawing.Size(55, 60)
         Me.cmdIncluir.Text = "Incluir"
-        '
-        'cmdAlterar
-        '
         Me.cmdAlterar.Image = My.Resources.Resources.Alterar
         Me.cmdAlterar.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
         Me.cmdAlterar.Location = New System.Drawing.Point(66, 5)
         Me.cmdAlterar.Name = "cmdAlterar"
         Me.cmdAlterar.Size = New System.Drawing.Size(55, 60)
         Me.cmdAlterar.Text = "Alterar"
-        '
-        'cmdExcluir
-        '
         Me.cmdExcluir.Image = My.Resources.Resources.Lixeira
         Me.cmdExcluir.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
         Me.cmdExcluir.Location = New System.Drawing.Point(127, 5)
         Me.cmdExcluir.Name = "cmdExcluir"
         Me.cmdExcluir.Size = New System.Drawing.Size(55, 60)
         Me.cmdExcluir.Text = "Excluir"
-        '
-        'fraOrdem
-        '
         Me.fraOrdem.Controls.Add(Me.cmdCima)
         Me.fraOrdem.Controls.Add(Me.cmdBaixo)
         Me.fraOrdem.Location = New System.Drawing.Point(188, 5)
         Me.fraOrdem.Name = "fraOrdem"
         Me.fraOrdem.Size = New System.Drawing.Size(73, 60)
         Me.fraOrdem.Text = "ORDENAR"
-        '
-        'cmdCima
-        '
         Me.cmdCima.Image = My.Resources.Resources.CimaPAzul
         Me.cmdCima.ImageLocation = DevExpress.XtraEditors.ImageLocation.MiddleCenter
         Me.cmdCima.Location = New System.Drawing.Point(5, 23)
         Me.cmdCima.Name = "cmdCima"
         Me.cmdCima.Size = New System.Drawing.Size(30, 30)
-        '
-        'cmdBaixo
-        '
         Me.cmdBaixo.Image = My.Resources.Resources.BaixoPAzul
         Me.cmdBaixo.ImageLocation = DevExpress.XtraEditors.ImageLocation.MiddleCenter
         Me.cmdBaixo.Location = New System.Drawing.Point(37, 23)
         Me.cmdBaixo.Name = "cmdBaixo"
         Me.cmdBaixo.Size = New System.Drawing.Size(30, 30)
-        '
-        'pctHelp
-        '
         Me.pctHelp.Image = My.Resources.Resources.Interrogacao
         Me.pctHelp.Location = New System.Drawing.Point(267, 28)
         Me.pctHelp.Name = "pctHelp"
         Me.pctHelp.Size = New System.Drawing.Size(32, 32)
         Me.pctHelp.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
         Me.pctHelp.TabStop = False
-        '
-        'cmdVoltar
-        '
         Me.cmdVoltar.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmdVoltar.Image = My.Resources.Resources.Voltar
         Me.cmdVoltar.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
@@ -196,9 +133,6 @@ Partial Class frmRamos
         Me.cmdVoltar.Name = "cmdVoltar"
         Me.cmdVoltar.Size = New System.Drawing.Size(55, 60)
         Me.cmdVoltar.Text = "Voltar"
-        '
-        'frmRamos
-        '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 14.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.White

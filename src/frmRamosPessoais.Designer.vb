@@ -2,7 +2,6 @@
 Partial Class frmRamosPessoais
     Inherits System.Windows.Forms.Form
 
-    'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         If disposing AndAlso components IsNot Nothing Then
@@ -11,12 +10,8 @@ Partial Class frmRamosPessoais
         MyBase.Dispose(disposing)
     End Sub
 
-    'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    'NOTE: The following procedure is required by the Windows Form Designer
-    'It can be modified using the Windows Form Designer.  
-    'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
@@ -38,23 +33,8 @@ Partial Class frmRamosPessoais
         Me.fraTopo.SuspendLayout()
         Me.PanelControl2.SuspendLayout()
         Me.SuspendLayout()
-        '
-        'DsetCadastro
-        '
-        Me.DsetCadastro.DataSetName = "dsetCadastro"
-        Me.DsetCadastro.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
-        '
-        'RamosBindingSource
-        '
         Me.RamosBindingSource.DataMember = "ramos"
         Me.RamosBindingSource.DataSource = Me.DsetCadastro
-        '
-        'RamosTableAdapter
-        '
-        Me.RamosTableAdapter.ClearBeforeFill = True
-        '
-        'fraTopo
-        '
         Me.fraTopo.Controls.Add(Me.cmbRamo)
         Me.fraTopo.Dock = System.Windows.Forms.DockStyle.Top
         Me.fraTopo.Location = New System.Drawing.Point(0, 0)
@@ -62,9 +42,6 @@ Partial Class frmRamosPessoais
         Me.fraTopo.Size = New System.Drawing.Size(400, 50)
         Me.fraTopo.TabIndex = 0
         Me.fraTopo.Text = "Ramo"
-        '
-        'cmbRamo
-        '
         Me.cmbRamo.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
         Me.cmbRamo.Properties.Columns.AddRange(New DevExpress.XtraEditors.Controls.LookUpColumnInfo() {New DevExpress.XtraEditors.Controls.LookUpColumnInfo("nomeramo", "Ramo", 56, DevExpress.Utils.FormatType.None, "", True, DevExpress.Utils.HorzAlignment.Near)})
         Me.cmbRamo.Properties.DataSource = Me.RamosBindingSource
@@ -75,9 +52,6 @@ Partial Class frmRamosPessoais
         Me.cmbRamo.Name = "cmbRamo"
         Me.cmbRamo.Size = New System.Drawing.Size(390, 20)
         Me.cmbRamo.TabIndex = 0
-        '
-        'PanelControl2
-        '
         Me.PanelControl2.Controls.Add(Me.cmdConfirma)
         Me.PanelControl2.Controls.Add(Me.pctHelp)
         Me.PanelControl2.Controls.Add(Me.cmdCancela)
@@ -85,27 +59,18 @@ Partial Class frmRamosPessoais
         Me.PanelControl2.Name = "PanelControl2"
         Me.PanelControl2.Size = New System.Drawing.Size(400, 70)
         Me.PanelControl2.TabIndex = 3
-        '
-        'cmdConfirma
-        '
         Me.cmdConfirma.Image = My.Resources.Resources.OK32
         Me.cmdConfirma.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
         Me.cmdConfirma.Location = New System.Drawing.Point(5, 5)
         Me.cmdConfirma.Name = "cmdConfirma"
         Me.cmdConfirma.Size = New System.Drawing.Size(55, 60)
         Me.cmdConfirma.Text = "Confirma"
-        '
-        'pctHelp
-        '
         Me.pctHelp.Image = My.Resources.Resources.Interrogacao
         Me.pctHelp.Location = New System.Drawing.Point(66, 28)
         Me.pctHelp.Name = "pctHelp"
         Me.pctHelp.Size = New System.Drawing.Size(32, 32)
         Me.pctHelp.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
         Me.pctHelp.TabStop = False
-        '
-        'cmdCancela
-        '
         Me.cmdCancela.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmdCancela.Image = My.Resources.Resources.Cancela32
         Me.cmdCancela.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
@@ -113,9 +78,6 @@ Partial Class frmRamosPessoais
         Me.cmdCancela.Name = "cmdCancela"
         Me.cmdCancela.Size = New System.Drawing.Size(55, 60)
         Me.cmdCancela.Text = "Cancela"
-        '
-        'frmRamosPessoais
-        '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 14.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.White

@@ -145,7 +145,6 @@ Partial Class frmRenovacoes
         Me.colfones.VisibleIndex = 9
         Me.colfones.Width = 150
         Me.GridControl1.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.GridControl1.DataSource = Me.RenovacoesBindingSource
         Me.GridControl1.Location = New System.Drawing.Point(5, 40)
         Me.GridControl1.MainView = Me.GridView1
         Me.GridControl1.Name = "GridControl1"
@@ -154,6 +153,7 @@ Partial Class frmRenovacoes
         Me.GridView1.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colvencimento, Me.colcliente, Me.colramo, Me.colseguradora, Me.coldescricao, Me.colplaca, Me.colapolice, Me.colprodutor, Me.colsinistro, Me.colfones})
         Me.GridView1.GridControl = Me.GridControl1
         Me.GridView1.Name = "GridView1"
+        Me.GridControl1.DataSource = Me.RenovacoesBindingSource
         Me.GridView1.OptionsBehavior.Editable = False
         Me.GridView1.OptionsView.ShowGroupPanel = False
         Me.cmdStatus.Image = My.Resources.Resources.Alterar

@@ -61,7 +61,6 @@ Partial Class frmResponderPerfil
         Me.colresposta.VisibleIndex = 1
         Me.colresposta.Width = 380
         Me.GridControl1.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.GridControl1.DataSource = Me.RespostaBindingSource
         Me.GridControl1.Location = New System.Drawing.Point(5, 70)
         Me.GridControl1.MainView = Me.GridView1
         Me.GridControl1.Name = "GridControl1"
@@ -70,6 +69,7 @@ Partial Class frmResponderPerfil
         Me.GridView1.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colselecionar, Me.colresposta})
         Me.GridView1.GridControl = Me.GridControl1
         Me.GridView1.Name = "GridView1"
+        Me.GridControl1.DataSource = Me.RespostaBindingSource
         Me.GridView1.OptionsView.ShowGroupPanel = False
         Me.cmdOK.Image = My.Resources.Resources.OK32
         Me.cmdOK.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter

@@ -2,7 +2,6 @@
 Partial Class frmTiposAtendimento
     Inherits System.Windows.Forms.Form
 
-    'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         If disposing AndAlso components IsNot Nothing Then
@@ -11,12 +10,8 @@ Partial Class frmTiposAtendimento
         MyBase.Dispose(disposing)
     End Sub
 
-    'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    'NOTE: The following procedure is required by the Windows Form Designer
-    'It can be modified using the Windows Form Designer.  
-    'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
@@ -46,79 +41,43 @@ Partial Class frmTiposAtendimento
         Me.fraDescricao.SuspendLayout()
         Me.PanelControl2.SuspendLayout()
         Me.SuspendLayout()
-        '
-        'DsCadAux
-        '
-        Me.DsCadAux.DataSetName = "dsCadAux"
-        Me.DsCadAux.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
-        '
-        'ApoioatendimentoBindingSource
-        '
         Me.ApoioatendimentoBindingSource.DataMember = "apoioatendimento"
         Me.ApoioatendimentoBindingSource.DataSource = Me.DsCadAux
-        '
-        'ApoioatendimentoTableAdapter
-        '
-        Me.ApoioatendimentoTableAdapter.ClearBeforeFill = True
-        '
-        'GridControl1
-        '
         Me.GridControl1.DataSource = Me.ApoioatendimentoBindingSource
         Me.GridControl1.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.GridControl1.Location = New System.Drawing.Point(0, 50)
         Me.GridControl1.MainView = Me.GridView1
         Me.GridControl1.Name = "GridControl1"
         Me.GridControl1.Size = New System.Drawing.Size(400, 300)
         Me.GridControl1.TabIndex = 1
         Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView1})
-        '
-        'GridView1
-        '
         Me.GridView1.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colcodigo, Me.coldescricao})
         Me.GridView1.GridControl = Me.GridControl1
         Me.GridView1.Name = "GridView1"
         Me.GridView1.OptionsBehavior.Editable = False
         Me.GridView1.OptionsView.ShowGroupPanel = False
-        '
-        'colcodigo
-        '
         Me.colcodigo.Caption = "Código"
         Me.colcodigo.FieldName = "codigo"
         Me.colcodigo.Name = "colcodigo"
-        Me.colcodigo.OptionsColumn.AllowEdit = False
         Me.colcodigo.Visible = True
         Me.colcodigo.VisibleIndex = 0
         Me.colcodigo.Width = 60
-        '
-        'coldescricao
-        '
         Me.coldescricao.Caption = "Tipo de Atendimento"
         Me.coldescricao.FieldName = "descricao"
         Me.coldescricao.Name = "coldescricao"
-        Me.coldescricao.OptionsColumn.AllowEdit = False
         Me.coldescricao.Visible = True
         Me.coldescricao.VisibleIndex = 1
         Me.coldescricao.Width = 280
-        '
-        'fraDescricao
-        '
         Me.fraDescricao.Controls.Add(Me.txtDescricao)
         Me.fraDescricao.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.fraDescricao.Name = "fraDescricao"
         Me.fraDescricao.Size = New System.Drawing.Size(400, 50)
         Me.fraDescricao.TabIndex = 2
         Me.fraDescricao.Text = "Tipo de Atendimento"
-        '
-        'txtDescricao
-        '
         Me.txtDescricao.Location = New System.Drawing.Point(5, 24)
         Me.txtDescricao.Name = "txtDescricao"
         Me.txtDescricao.Properties.MaxLength = 50
         Me.txtDescricao.Size = New System.Drawing.Size(390, 20)
         Me.txtDescricao.TabIndex = 0
-        '
-        'PanelControl2
-        '
         Me.PanelControl2.Controls.Add(Me.cmdIncluir)
         Me.PanelControl2.Controls.Add(Me.cmdAlterar)
         Me.PanelControl2.Controls.Add(Me.cmdExcluir)
@@ -128,45 +87,30 @@ Partial Class frmTiposAtendimento
         Me.PanelControl2.Name = "PanelControl2"
         Me.PanelControl2.Size = New System.Drawing.Size(400, 70)
         Me.PanelControl2.TabIndex = 3
-        '
-        'cmdIncluir
-        '
         Me.cmdIncluir.Image = My.Resources.Resources.Incluir
         Me.cmdIncluir.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
         Me.cmdIncluir.Location = New System.Drawing.Point(5, 5)
         Me.cmdIncluir.Name = "cmdIncluir"
         Me.cmdIncluir.Size = New System.Drawing.Size(55, 60)
         Me.cmdIncluir.Text = "Incluir"
-        '
-        'cmdAlterar
-        '
         Me.cmdAlterar.Image = My.Resources.Resources.Alterar
         Me.cmdAlterar.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
         Me.cmdAlterar.Location = New System.Drawing.Point(66, 5)
         Me.cmdAlterar.Name = "cmdAlterar"
         Me.cmdAlterar.Size = New System.Drawing.Size(55, 60)
         Me.cmdAlterar.Text = "Alterar"
-        '
-        'cmdExcluir
-        '
         Me.cmdExcluir.Image = My.Resources.Resources.Lixeira
         Me.cmdExcluir.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
         Me.cmdExcluir.Location = New System.Drawing.Point(127, 5)
         Me.cmdExcluir.Name = "cmdExcluir"
         Me.cmdExcluir.Size = New System.Drawing.Size(55, 60)
         Me.cmdExcluir.Text = "Excluir"
-        '
-        'pctHelp
-        '
         Me.pctHelp.Image = My.Resources.Resources.Interrogacao
         Me.pctHelp.Location = New System.Drawing.Point(188, 28)
         Me.pctHelp.Name = "pctHelp"
         Me.pctHelp.Size = New System.Drawing.Size(32, 32)
         Me.pctHelp.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
         Me.pctHelp.TabStop = False
-        '
-        'cmdVoltar
-        '
         Me.cmdVoltar.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmdVoltar.Image = My.Resources.Resources.Voltar
         Me.cmdVoltar.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
@@ -174,9 +118,6 @@ Partial Class frmTiposAtendimento
         Me.cmdVoltar.Name = "cmdVoltar"
         Me.cmdVoltar.Size = New System.Drawing.Size(55, 60)
         Me.cmdVoltar.Text = "Voltar"
-        '
-        'frmTiposAtendimento
-        '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 14.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.White

@@ -89,13 +89,13 @@ Namespace dsCadAuxTableAdapters
             Me._commandCollection = New OleDb.OleDbCommand(0) {}
             Me._commandCollection(0) = New OleDb.OleDbCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT chagenda, codseg, nome, depto, fones, email, obs FROM seguradoras_agenda WHERE codseg = ? ORDER BY nome"
-            Me._commandCollection(0).Parameters.Add("pcodseg", OleDb.OleDbType.[Integer])
+            Me._commandCollection(0).CommandText = "SELECT chagenda, codseg, nome, depto, fones, email, obs FROM seguradoras_agenda WHERE chagenda = ? ORDER BY nome"
+            Me._commandCollection(0).Parameters.Add("pchagenda", OleDb.OleDbType.[Integer])
         End Sub
 
-        Public Overloads Overridable Function FillBy(ByVal dataTable As dsCadAux.seguradoras_agendaDataTable, ByVal pcodseg As Integer) As Integer
+        Public Overloads Overridable Function FillBy(ByVal dataTable As dsCadAux.seguradoras_agendaDataTable, ByVal pchagenda As Integer) As Integer
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
-            Me.Adapter.SelectCommand.Parameters(0).Value = pcodseg
+            Me.Adapter.SelectCommand.Parameters(0).Value = pchagenda
             If (Me.ClearBeforeFill = True) Then dataTable.Clear()
             Return Me.Adapter.Fill(dataTable)
         End Function

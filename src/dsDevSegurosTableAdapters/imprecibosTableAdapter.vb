@@ -27,6 +27,9 @@ Namespace dsDevSegurosTableAdapters
             End Get
             Set(ByVal value As OleDb.OleDbConnection)
                 Me._connection = value
+                Me.Adapter.InsertCommand.Connection = value
+                Me.Adapter.UpdateCommand.Connection = value
+                Me.Adapter.DeleteCommand.Connection = value
                 For Each cmd As OleDb.OleDbCommand In Me.CommandCollection
                     cmd.Connection = value
                 Next
@@ -52,6 +55,23 @@ Namespace dsDevSegurosTableAdapters
         Private Sub InitAdapter()
             Me._adapter = New OleDb.OleDbDataAdapter()
             Me._adapter.TableMappings.Add(New Common.DataTableMapping("Table", "imprecibos"))
+            Me._adapter.InsertCommand = New OleDb.OleDbCommand()
+            Me._adapter.InsertCommand.Connection = Me.Connection
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO recibos (nomerecibo, titulorecibo, obsrecibo) VALUES (?, ?, ?)"
+            Me._adapter.InsertCommand.Parameters.Add(New OleDb.OleDbParameter("nomerecibo", OleDb.OleDbType.VarChar, 0, ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "nomerecibo", DataRowVersion.Current, False, Nothing))
+            Me._adapter.InsertCommand.Parameters.Add(New OleDb.OleDbParameter("titulorecibo", OleDb.OleDbType.VarChar, 0, ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "titulorecibo", DataRowVersion.Current, False, Nothing))
+            Me._adapter.InsertCommand.Parameters.Add(New OleDb.OleDbParameter("obsrecibo", OleDb.OleDbType.VarChar, 0, ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "obsrecibo", DataRowVersion.Current, False, Nothing))
+            Me._adapter.UpdateCommand = New OleDb.OleDbCommand()
+            Me._adapter.UpdateCommand.Connection = Me.Connection
+            Me._adapter.UpdateCommand.CommandText = "UPDATE recibos SET nomerecibo = ?, titulorecibo = ?, obsrecibo = ? WHERE chaverecibo = ?"
+            Me._adapter.UpdateCommand.Parameters.Add(New OleDb.OleDbParameter("nomerecibo", OleDb.OleDbType.VarChar, 0, ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "nomerecibo", DataRowVersion.Current, False, Nothing))
+            Me._adapter.UpdateCommand.Parameters.Add(New OleDb.OleDbParameter("titulorecibo", OleDb.OleDbType.VarChar, 0, ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "titulorecibo", DataRowVersion.Current, False, Nothing))
+            Me._adapter.UpdateCommand.Parameters.Add(New OleDb.OleDbParameter("obsrecibo", OleDb.OleDbType.VarChar, 0, ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "obsrecibo", DataRowVersion.Current, False, Nothing))
+            Me._adapter.UpdateCommand.Parameters.Add(New OleDb.OleDbParameter("Original_chaverecibo", OleDb.OleDbType.[Integer], 0, ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "chaverecibo", DataRowVersion.Original, False, Nothing))
+            Me._adapter.DeleteCommand = New OleDb.OleDbCommand()
+            Me._adapter.DeleteCommand.Connection = Me.Connection
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM recibos WHERE chaverecibo = ?"
+            Me._adapter.DeleteCommand.Parameters.Add(New OleDb.OleDbParameter("Original_chaverecibo", OleDb.OleDbType.[Integer], 0, ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "chaverecibo", DataRowVersion.Original, False, Nothing))
         End Sub
 
         Private Sub InitConnection()
@@ -70,6 +90,10 @@ Namespace dsDevSegurosTableAdapters
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
             If (Me.ClearBeforeFill = True) Then dataTable.Clear()
             Return Me.Adapter.Fill(dataTable)
+        End Function
+
+        Public Overloads Overridable Function Update(ByVal dataTable As dsDevSeguros.imprecibosDataTable) As Integer
+            Return Me.Adapter.Update(dataTable)
         End Function
 
     End Class

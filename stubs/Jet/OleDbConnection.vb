@@ -50,7 +50,6 @@ Namespace Global.System.Data.OleDb
             Dim c As New SqliteConnection("Data Source=" & path & ";FailIfMissing=True")
             c.Open()
             JetSql.Exec(c, "PRAGMA busy_timeout=10000")
-            JetSql.Exec(c, "PRAGMA journal_mode=WAL")
             Inner = c
             _path = path
             _key = Nothing
@@ -136,12 +135,17 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         Public Overrides Sub Commit()
-            _tr.Commit()
+            Usable().Commit()
         End Sub
 
         Public Overrides Sub Rollback()
-            _tr.Rollback()
+            Usable().Rollback()
         End Sub
+
+        Private Function Usable() As SqliteTransaction
+            If _tr.Connection Is Nothing Then Throw New InvalidOperationException("This OleDbTransaction has completed; it is no longer usable.")
+            Return _tr
+        End Function
 
         Protected Overrides ReadOnly Property DbConnection As DbConnection
             Get

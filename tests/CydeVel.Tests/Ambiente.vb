@@ -43,11 +43,28 @@ Public Module Ambiente
         Return pasta
     End Function
 
-    ''' Points the program at a folder as frmLogin does for a server machine.
+    ''' The program's own default form instances (My.Forms).
+    Friend ReadOnly Property Telas As CydeVel.My.MyProject.MyForms
+        Get
+            Return CydeVel.My.MyProject.Forms
+        End Get
+    End Property
+
+    ''' Points the program at a folder as frmLogin does for a server machine, and loads the tables
+    ''' that procedimentos_entrada loads before the upgrade and the screens.
     Public Sub Conectar(ByVal pasta As String)
         Directory.SetCurrentDirectory(pasta)
         wc_versao = "4.70"
-        frmLogin.define_conexoes(pasta, "S")
+        Telas.frmLogin.define_conexoes(pasta, "S")
+        For Each t As String In {"parametros", "controle", "usuarios", "parametros_opcoes"}
+            criar_tabela(t, dsParametros)
+        Next
+        abrir_cn()
+        carrega_tabela("parametros", "parametros", "nome", dsParametros)
+        carrega_tabela("controle", "controle", "primeira", dsParametros)
+        carrega_tabela("usuarios", "usuarios", "ordem", dsParametros)
+        carrega_tabela("parametros_opcoes", "parametros_opcoes", "codigo", dsParametros)
+        cn.Close()
     End Sub
 
     ''' A data folder upgraded to 4.70 by the program's chain (made once, then copied).
@@ -55,7 +72,7 @@ Public Module Ambiente
         If _modelo Is Nothing Then
             Dim m As String = PastaNova()
             Conectar(m)
-            If Not frmAtualizacao.altualiza_versao() Then Throw New Exception("a atualização da base falhou")
+            If Not Telas.frmAtualizacao.altualiza_versao() Then Throw New Exception("a atualização da base falhou")
             _modelo = m
         End If
         Dim pasta As String = Path.Combine(Path.GetTempPath(), "cydevel-" & Guid.NewGuid().ToString("N").Substring(0, 8))

@@ -1,0 +1,3 @@
+Public Class rptAcumulado
+
+End Class

@@ -1,0 +1,3 @@
+Public Class rptCheques
+
+End Class

@@ -1,0 +1,3 @@
+Public Class rptGrupoAtivo
+
+End Class

@@ -1,0 +1,3 @@
+Public Class rptGrupoMovimento
+
+End Class

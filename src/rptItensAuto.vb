@@ -1,0 +1,3 @@
+Public Class rptItensAuto
+
+End Class

@@ -1,0 +1,3 @@
+Public Class rptLancamentos
+
+End Class

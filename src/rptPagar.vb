@@ -1,0 +1,3 @@
+Public Class rptPagar
+
+End Class

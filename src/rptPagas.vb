@@ -1,0 +1,3 @@
+Public Class rptPagas
+
+End Class

@@ -1,0 +1,2 @@
+Public Class rptProspect
+End Class

@@ -1,0 +1,3 @@
+Public Class rptReciboApolice
+
+End Class

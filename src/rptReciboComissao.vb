@@ -1,0 +1,3 @@
+Public Class rptReciboComissao
+
+End Class

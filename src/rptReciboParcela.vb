@@ -1,0 +1,3 @@
+Public Class rptReciboParcela
+
+End Class
