@@ -8,6 +8,7 @@ Public Class frmGrades
         Me.SeguradorasTableAdapter.Connection = cn
         Me.SeguradorasTableAdapter.Fill(Me.DsetCadastro.seguradoras)
         If Me.DsetCadastro.seguradoras.Rows.Count <> 0 Then Me.cmbSeguradoras.EditValue = Me.DsetCadastro.seguradoras.Rows(0).Item("codseg")
+        carrega_grid()
     End Sub
 
     Function carrega_grid()

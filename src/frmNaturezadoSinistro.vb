@@ -4,6 +4,7 @@ Public Class frmNaturezadoSinistro
 
     Private Sub frmNaturezadoSinistro_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.cmbRamo.SelectedIndex = 0
+        carrega_grid()
     End Sub
 
     Function carrega_grid()

@@ -10,7 +10,7 @@ Public Class frmNaturezadoSinistroManutencao
             Case 1
                 wc_tiporamo = "R"
             Case 2
-                wc_tiporamo = "P "
+                wc_tiporamo = "P"
         End Select
         ' "I" means a new nature with an empty box; any other value edits the grid row picked by
         ' wn_linhadev.

@@ -53,12 +53,16 @@ Partial Class frmParcelasSeguro
         Me.colvencimento.Visible = True
         Me.colvencimento.VisibleIndex = 1
         Me.colvencimento.Width = 90
+        Me.colvencimento.DisplayFormat.FormatString = "d"
+        Me.colvencimento.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
         Me.colvalor.Caption = "Valor"
         Me.colvalor.FieldName = "valor"
         Me.colvalor.Name = "colvalor"
         Me.colvalor.Visible = True
         Me.colvalor.VisibleIndex = 2
         Me.colvalor.Width = 90
+        Me.colvalor.DisplayFormat.FormatString = "n2"
+        Me.colvalor.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.colntitulo.Caption = "Título"
         Me.colntitulo.FieldName = "ntitulo"
         Me.colntitulo.Name = "colntitulo"
@@ -71,6 +75,8 @@ Partial Class frmParcelasSeguro
         Me.coldtpagamento.Visible = True
         Me.coldtpagamento.VisibleIndex = 4
         Me.coldtpagamento.Width = 90
+        Me.coldtpagamento.DisplayFormat.FormatString = "d"
+        Me.coldtpagamento.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
         Me.PanelControl2.Controls.Add(Me.cmdVoltar)
         Me.PanelControl2.Controls.Add(Me.pctHelp)
         Me.PanelControl2.Dock = System.Windows.Forms.DockStyle.Bottom
@@ -94,7 +100,6 @@ Partial Class frmParcelasSeguro
         Me.BackColor = System.Drawing.Color.White
         Me.ClientSize = New System.Drawing.Size(420, 300)
         Me.Controls.Add(Me.GridControl1)
-        Me.Controls.Add(Me.GridView1)
         Me.Controls.Add(Me.PanelControl2)
         Me.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MaximizeBox = False

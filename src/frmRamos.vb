@@ -3,7 +3,7 @@ Imports System.Data.OleDb
 Public Class frmRamos
 
     Private Sub frmRamos_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Me.DsetCadastro.ramos.Columns.Add("unb_tipo", GetType(String), "IIF(tiporamo='A','AUTOMÓVEL',IIF(tiporamo='P','PESSOAS','RAMOS ELEMENTARES'))")
+        If Not Me.DsetCadastro.ramos.Columns.Contains("unb_tipo") Then Me.DsetCadastro.ramos.Columns.Add("unb_tipo", GetType(String), "IIF(tiporamo='A','AUTOMÓVEL',IIF(tiporamo='P','PESSOAS','RAMOS ELEMENTARES'))")
         carrega_grid()
     End Sub
 

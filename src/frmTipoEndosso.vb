@@ -14,6 +14,7 @@ Public Class frmTipoEndosso
         Me.RamosTableAdapter.Connection = cn
         Me.RamosTableAdapter.Fill_todos(Me.DsetCadastro.ramos)
         If Me.DsetCadastro.ramos.Rows.Count <> 0 Then Me.LookUpEdit1.EditValue = Me.DsetCadastro.ramos.Rows(0).Item("codramo")
+        carrega_grid()
     End Sub
 
     Function carrega_grid()

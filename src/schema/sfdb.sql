@@ -909,7 +909,7 @@ INSERT INTO apoiorelacao (codigo, descricao, tipo, pessoa, ordem, excluir) VALUE
 INSERT INTO apoiotipoproposta (codtipoproposta, descricaotipoproposta) VALUES (1,'SEGURO NOVO'),(2,'RENOVAÇÃO'),(3,'ENDOSSO'),(4,'CANCELAMENTO');
 INSERT INTO apoioformapag (codigo, descricao) VALUES (1,'CARNÊ'),(2,'DÉBITO'),(3,'CARTÃO'),(4,'BOLETO'),(5,'CHEQUE'),(6,'À VISTA');
 INSERT INTO apoiobanco (codigo, descricao) VALUES (1,'BANCO DO BRASIL'),(33,'SANTANDER'),(104,'CAIXA ECONÔMICA'),(237,'BRADESCO'),(341,'ITAÚ');
-INSERT INTO ramos (codramo, nomeramo, tiporamo, excluir, ordem, iof) VALUES (1,'AUTOMÓVEL','A','N',1,7.38),(2,'RESIDENCIAL','R','N',2,7.38),(3,'VIDA','P','N',3,0.38);
+INSERT INTO ramos (codramo, nomeramo, tiporamo, tiporamoitem, excluir, ordem, iof) VALUES (1,'AUTOMÓVEL','A','D','N',1,7.38),(2,'RESIDENCIAL','R','D','N',2,7.38),(3,'VIDA','P','D','N',3,0.38);
 INSERT INTO usoveiculo (coduso, descruso, ordem) VALUES (1,'PARTICULAR',10),(2,'PROFISSIONAL',20);
 INSERT INTO cores (codcor, nomecor, ordem) VALUES (1,'BRANCO',1),(2,'PRETO',2),(3,'PRATA',3),(4,'CINZA',4),(5,'VERMELHO',5),(6,'AZUL',6),(7,'OUTRA',7);
 COMMIT;

@@ -84,7 +84,10 @@ Namespace Global.System.Data.OleDb
         End Function
 
         Public Shadows Function ExecuteReader() As OleDbDataReader
-            Return New OleDbDataReader(Build("ExecuteReader"))
+            Dim r As New OleDbDataReader(Build("ExecuteReader"))
+            Connection.Readers.RemoveAll(Function(x) x.IsClosed)
+            Connection.Readers.Add(r)
+            Return r
         End Function
 
         Protected Overrides Function ExecuteDbDataReader(behavior As CommandBehavior) As DbDataReader

@@ -81,8 +81,15 @@ Namespace Global.System.Data.OleDb
             _key = Nothing
         End Sub
 
+        ' Readers opened on this connection: Jet closes them with it, so a reader left open does not keep a lock.
+        Friend ReadOnly Readers As New List(Of OleDbDataReader)
+
         Public Overrides Sub Close()
             If Inner Is Nothing Then Return
+            For Each r In Readers.ToArray()
+                r.Close()
+            Next
+            Readers.Clear()
             Inner.Dispose()
             Inner = Nothing
         End Sub

@@ -100,6 +100,7 @@ Namespace Global.System.Data.OleDb
         End Function
 
         Public Overrides Sub Close()
+            If _r.IsClosed Then Return
             _r.Close()
             _cmd.Dispose()
         End Sub
