@@ -29,48 +29,26 @@ Partial Class frmBandeiras
         Me.pctHelp = New System.Windows.Forms.PictureBox
         Me.PanelControl1.SuspendLayout()
         Me.SuspendLayout()
-        '
-        'DsetApoio
-        '
         Me.DsetApoio.DataSetName = "dsetApoio"
-        '
-        'ApoiobandeiracartaoBindingSource
-        '
         Me.ApoiobandeiracartaoBindingSource.DataMember = "apoiobandeiracartao"
         Me.ApoiobandeiracartaoBindingSource.DataSource = Me.DsetApoio
-        '
-        'ApoiobandeiracartaoTableAdapter
-        '
-        Me.ApoiobandeiracartaoTableAdapter.ClearBeforeFill = True
-        '
-        'GridControl1
-        '
         Me.GridControl1.DataSource = Me.ApoiobandeiracartaoBindingSource
         Me.GridControl1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.GridControl1.MainView = Me.GridView1
         Me.GridControl1.Name = "GridControl1"
         Me.GridControl1.TabIndex = 0
         Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView1})
-        '
-        'GridView1
-        '
         Me.GridView1.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.coldescricao})
         Me.GridView1.GridControl = Me.GridControl1
         Me.GridView1.Name = "GridView1"
         Me.GridView1.OptionsBehavior.Editable = False
         Me.GridView1.OptionsView.ShowGroupPanel = False
-        '
-        'coldescricao
-        '
         Me.coldescricao.Caption = "Descrição"
         Me.coldescricao.FieldName = "descricao"
         Me.coldescricao.Name = "coldescricao"
         Me.coldescricao.Visible = True
         Me.coldescricao.VisibleIndex = 0
         Me.coldescricao.Width = 300
-        '
-        'PanelControl1
-        '
         Me.PanelControl1.Controls.Add(Me.cmdIncluir)
         Me.PanelControl1.Controls.Add(Me.cmdAlterar)
         Me.PanelControl1.Controls.Add(Me.cmdExcluir)
@@ -80,36 +58,24 @@ Partial Class frmBandeiras
         Me.PanelControl1.Name = "PanelControl1"
         Me.PanelControl1.Size = New System.Drawing.Size(400, 70)
         Me.PanelControl1.TabIndex = 1
-        '
-        'cmdIncluir
-        '
         Me.cmdIncluir.Image = My.Resources.Resources.Incluir
         Me.cmdIncluir.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
         Me.cmdIncluir.Location = New System.Drawing.Point(5, 5)
         Me.cmdIncluir.Name = "cmdIncluir"
         Me.cmdIncluir.Size = New System.Drawing.Size(55, 60)
         Me.cmdIncluir.Text = "Incluir"
-        '
-        'cmdAlterar
-        '
         Me.cmdAlterar.Image = My.Resources.Resources.Alterar
         Me.cmdAlterar.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
         Me.cmdAlterar.Location = New System.Drawing.Point(66, 5)
         Me.cmdAlterar.Name = "cmdAlterar"
         Me.cmdAlterar.Size = New System.Drawing.Size(55, 60)
         Me.cmdAlterar.Text = "Alterar"
-        '
-        'cmdExcluir
-        '
         Me.cmdExcluir.Image = My.Resources.Resources.Lixeira
         Me.cmdExcluir.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
         Me.cmdExcluir.Location = New System.Drawing.Point(127, 5)
         Me.cmdExcluir.Name = "cmdExcluir"
         Me.cmdExcluir.Size = New System.Drawing.Size(55, 60)
         Me.cmdExcluir.Text = "Excluir"
-        '
-        'cmdVoltar
-        '
         Me.cmdVoltar.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmdVoltar.Image = My.Resources.Resources.Voltar
         Me.cmdVoltar.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
@@ -117,18 +83,12 @@ Partial Class frmBandeiras
         Me.cmdVoltar.Name = "cmdVoltar"
         Me.cmdVoltar.Size = New System.Drawing.Size(55, 60)
         Me.cmdVoltar.Text = "Voltar"
-        '
-        'pctHelp
-        '
         Me.pctHelp.Image = My.Resources.Resources.Interrogacao
         Me.pctHelp.Location = New System.Drawing.Point(188, 33)
         Me.pctHelp.Name = "pctHelp"
         Me.pctHelp.Size = New System.Drawing.Size(32, 32)
         Me.pctHelp.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
         Me.pctHelp.TabStop = False
-        '
-        'frmBandeiras
-        '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 14.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.White

@@ -9,21 +9,15 @@ Public Class frmBuscaCEP
     End Sub
 
     Private Sub cmdBuscar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBuscar.Click
+        ' The rows are made in a table apart and then added to the grid's table.
+        Dim tb As New dsetCEP.cepBuscaDataTable
         DsetCEP.cepBusca.Rows.Clear()
         If InStr(txtCEP.Text, "_") = 0 And Len(Trim(txtCEP.Text)) = 9 Then
             ' A complete CEP goes through the program's lookup (web service or ceps.mdb).
-            Dim tb As New dsetCEP.cepRUADataTable
-            popular_tabela_cep(txtCEP.Text, 1, tb)
-            For Each r As DataRow In tb.Rows
-                DsetCEP.cepBusca.Rows.Add()
-                With DsetCEP.cepBusca.Rows(DsetCEP.cepBusca.Rows.Count - 1)
-                    .Item("Expr1000") = txtCEP.Text
-                    .Item("TIPORUA") = r("tiporua")
-                    .Item("NOMERUA") = r("nomerua")
-                    .Item("NOMEBAIRRO") = r("nomebairro")
-                    .Item("NOMECIDADE") = r("nomecidade")
-                    .Item("CODIGOUF") = r("codigouf")
-                End With
+            Dim tbRua As New dsetCEP.cepRUADataTable
+            popular_tabela_cep(txtCEP.Text, 1, tbRua)
+            For Each r As DataRow In tbRua.Rows
+                tb.Rows.Add(New Object() {txtCEP.Text, Nothing, Nothing, r("nomebairro"), r("nomecidade"), r("codigouf"), Nothing, Nothing, r("tiporua"), r("nomerua")})
             Next
         Else
             If Trim(txtCidade.Text) = "" And Trim(txtLogradouro.Text) = "" Then
@@ -42,14 +36,15 @@ Public Class frmBuscaCEP
             cmdcep.Parameters("pRUA").Value = "%" & Trim(txtLogradouro.Text) & "%"
             Try
                 Dim dacep As New OleDbDataAdapter(cmdcep)
-                dacep.Fill(DsetCEP.cepBusca)
+                dacep.Fill(tb)
             Catch ex As Exception
                 erro_comum()
             End Try
-            For Each row As DataRow In DsetCEP.cepBusca.Rows
+            For Each row As DataRow In tb.Rows
                 row("Expr1000") = row("CEPRUA") & "-" & Format(Val(row("CEPRUAC").ToString), "000")
             Next
         End If
+        DsetCEP.cepBusca.Merge(tb)
         DsetCEP.cepBusca.AcceptChanges()
         If DsetCEP.cepBusca.Rows.Count = 0 Then mensagem("CEP não encontrado.")
     End Sub

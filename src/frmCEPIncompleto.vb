@@ -11,16 +11,19 @@ Public Class frmCEPIncompleto
         cmdcep.CommandText = "select TIPORUA,NOMERUA,NOMERUAC,NOMEBAIRRO,NOMECIDADE,CODIGOUF,CEPRUA,CEPRUAC from (ceprua inner join cepcidade on ceprua.CODIGOCIDADE=cepcidade.CODIGOCIDADE) inner join cepbairro on ceprua.CODIGOBAIRRO=cepbairro.CODIGOBAIRRO where CEPRUA=@pCEPRUA order by NOMERUA"
         cmdcep.Parameters.Add("pCEPRUA", OleDbType.VarChar)
         cmdcep.Parameters("pCEPRUA").Value = wc_auxvarchar
+        ' The rows are made in a table apart and then added to the grid's table.
+        Dim tb As New dsetCEP.cepIncompletoDataTable
         Try
-            DsetCEP.cepIncompleto.Rows.Clear()
             Dim dacep As New OleDbDataAdapter(cmdcep)
-            dacep.Fill(DsetCEP.cepIncompleto)
+            dacep.Fill(tb)
         Catch ex As Exception
             erro_comum()
         End Try
-        For Each row As DataRow In DsetCEP.cepIncompleto.Rows
+        For Each row As DataRow In tb.Rows
             row("Expr1000") = row("CEPRUA") & "-" & Format(Val(row("CEPRUAC").ToString), "000")
         Next
+        DsetCEP.cepIncompleto.Rows.Clear()
+        DsetCEP.cepIncompleto.Merge(tb)
         DsetCEP.cepIncompleto.AcceptChanges()
         If DsetCEP.cepIncompleto.Rows.Count = 0 Then mensagem("CEP não encontrado.")
     End Sub

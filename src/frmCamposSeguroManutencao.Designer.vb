@@ -28,41 +28,26 @@ Partial Class frmCamposSeguroManutencao
         Me.fraTipo.SuspendLayout()
         Me.PanelControl2.SuspendLayout()
         Me.SuspendLayout()
-        '
-        'PanelControl1
-        '
         Me.PanelControl1.Controls.Add(Me.LabelControl1)
         Me.PanelControl1.Controls.Add(Me.txtDescricao)
         Me.PanelControl1.Dock = System.Windows.Forms.DockStyle.Top
         Me.PanelControl1.Name = "PanelControl1"
         Me.PanelControl1.Size = New System.Drawing.Size(300, 64)
         Me.PanelControl1.TabIndex = 0
-        '
-        'LabelControl1
-        '
         Me.LabelControl1.Location = New System.Drawing.Point(5, 9)
         Me.LabelControl1.Name = "LabelControl1"
         Me.LabelControl1.Text = "Nome do Campo"
-        '
-        'txtDescricao
-        '
         Me.txtDescricao.Location = New System.Drawing.Point(5, 29)
         Me.txtDescricao.Name = "txtDescricao"
         Me.txtDescricao.Properties.MaxLength = 25
         Me.txtDescricao.Size = New System.Drawing.Size(288, 20)
         Me.txtDescricao.TabIndex = 0
-        '
-        'fraTipo
-        '
         Me.fraTipo.Controls.Add(Me.optTexto)
         Me.fraTipo.Controls.Add(Me.optData)
         Me.fraTipo.Dock = System.Windows.Forms.DockStyle.Fill
         Me.fraTipo.Name = "fraTipo"
         Me.fraTipo.TabIndex = 1
         Me.fraTipo.Text = "Tipo de Dado"
-        '
-        'optTexto
-        '
         Me.optTexto.AutoSize = True
         Me.optTexto.Checked = True
         Me.optTexto.Location = New System.Drawing.Point(12, 28)
@@ -70,17 +55,11 @@ Partial Class frmCamposSeguroManutencao
         Me.optTexto.TabIndex = 0
         Me.optTexto.TabStop = True
         Me.optTexto.Text = "CAMPO TEXTO"
-        '
-        'optData
-        '
         Me.optData.AutoSize = True
         Me.optData.Location = New System.Drawing.Point(150, 28)
         Me.optData.Name = "optData"
         Me.optData.TabIndex = 1
         Me.optData.Text = "CAMPO DATA"
-        '
-        'PanelControl2
-        '
         Me.PanelControl2.Controls.Add(Me.cmdConfirma)
         Me.PanelControl2.Controls.Add(Me.pctHelp)
         Me.PanelControl2.Controls.Add(Me.cmdCancela)
@@ -88,9 +67,6 @@ Partial Class frmCamposSeguroManutencao
         Me.PanelControl2.Name = "PanelControl2"
         Me.PanelControl2.Size = New System.Drawing.Size(300, 70)
         Me.PanelControl2.TabIndex = 2
-        '
-        'cmdConfirma
-        '
         Me.cmdConfirma.Image = My.Resources.Resources.OK32
         Me.cmdConfirma.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
         Me.cmdConfirma.Location = New System.Drawing.Point(5, 5)
@@ -98,18 +74,12 @@ Partial Class frmCamposSeguroManutencao
         Me.cmdConfirma.Size = New System.Drawing.Size(55, 60)
         Me.cmdConfirma.TabIndex = 0
         Me.cmdConfirma.Text = "Confirma"
-        '
-        'pctHelp
-        '
         Me.pctHelp.Image = My.Resources.Resources.Interrogacao
         Me.pctHelp.Location = New System.Drawing.Point(66, 33)
         Me.pctHelp.Name = "pctHelp"
         Me.pctHelp.Size = New System.Drawing.Size(32, 32)
         Me.pctHelp.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
         Me.pctHelp.TabStop = False
-        '
-        'cmdCancela
-        '
         Me.cmdCancela.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmdCancela.Image = My.Resources.Resources.Cancela32
         Me.cmdCancela.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
@@ -118,9 +88,6 @@ Partial Class frmCamposSeguroManutencao
         Me.cmdCancela.Size = New System.Drawing.Size(55, 60)
         Me.cmdCancela.TabIndex = 1
         Me.cmdCancela.Text = "Cancela"
-        '
-        'frmCamposSeguroManutencao
-        '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 14.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.White

@@ -43,10 +43,8 @@ Partial Public Class frmInicial
         Return True
     End Function
 
-    ''' <summary>
-    ''' "FILTRO" lists the clients whose name contains the text typed in txtCliente (all when it
-    ''' is empty); any other value lists all. A producer user sees only his own clients.
-    ''' </summary>
+    ' "FILTRO": clients whose name contains txtCliente's text (all when empty); other values: all.
+    ' A producer user (TIPOUSUARIO 3) sees only his own clients.
     Public Function carrega_clientes(ByVal wc_tipo As String) As Boolean
         ClientesTableAdapter.Connection = cn
         If wc_tipo = "FILTRO" And Trim(txtCliente.Text) <> "" Then
@@ -215,9 +213,7 @@ Partial Public Class frmInicial
         Return ""
     End Function
 
-    ''' <summary>
-    ''' Client and general tasks. Access codes use first argument 10.
-    ''' </summary>
+    ' Client and general tasks. Access codes use first argument 10.
     Private Sub lstView_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lstView.MouseClick
         Dim vd_auxiliar As String = item_clicado(lstView)
 
@@ -417,9 +413,7 @@ Partial Public Class frmInicial
         Return True
     End Function
 
-    ''' <summary>
-    ''' Agenda. The user's own agenda needs no access code, as cmdAgenda.
-    ''' </summary>
+    ' Agenda. The user's own agenda needs no access code, as cmdAgenda.
     Private Sub lstAgenda_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lstAgenda.MouseClick
         Select Case item_clicado(lstAgenda)
             Case "lstAgenda"
@@ -439,11 +433,8 @@ Partial Public Class frmInicial
         End Select
     End Sub
 
-    ''' <summary>
-    ''' Mailings. Access codes use first argument 30. wn_tipocarta is the letter type of
-    ''' apoiotipocarta (1 renewal, 2 birthday, 3 licensing, 4 CNH, 5 tracker, 6 instalment,
-    ''' 7 policy issued, 0 personalised).
-    ''' </summary>
+    ' Mailings. Access codes use first argument 30. wn_tipocarta is apoiotipocarta's letter type
+    ' (1 renewal, 2 birthday, 3 licensing, 4 CNH, 5 tracker, 6 instalment, 7 policy issued, 0 personalised).
     Private Sub lstMalaDireta_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lstMalaDireta.MouseClick
         Select Case item_clicado(lstMalaDireta)
             Case "lstERenovacao"
@@ -533,10 +524,8 @@ Partial Public Class frmInicial
         End Select
     End Sub
 
-    ''' <summary>
-    ''' Maintenance. Access codes use first argument 50 (40 and 60 pass before the preferences
-    ''' exist, see Libera_Acesso).
-    ''' </summary>
+    ' Maintenance. Access codes use first argument 50 (40 and 60 pass before the preferences exist,
+    ' see Libera_Acesso).
     Private Sub lstManutencao_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lstManutencao.MouseClick
         Select Case item_clicado(lstManutencao)
             Case "lstBackup"
@@ -604,9 +593,7 @@ Partial Public Class frmInicial
         Return True
     End Function
 
-    ''' <summary>
-    ''' Payables support registers. Access codes use first argument 20, from 395 to 425.
-    ''' </summary>
+    ' Payables support registers. Access codes use first argument 20, from 395 to 425.
     Private Sub lstPagarApoio_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lstPagarApoio.MouseClick
         Select Case item_clicado(lstPagarApoio)
             Case "lstCentrosdeCusto"

@@ -50,6 +50,7 @@ Public Class frmLogin
         'pasta do servidor não encontrada: escolher a forma de acesso
         wl_confirma = False
         frmLocal.ShowDialog()
+        Me.Enabled = True 'Close is ignored on a disabled form (Mono, see reabilita_formularios)
         Return wl_confirma
     End Function
 
@@ -118,11 +119,16 @@ Public Class frmLogin
             If cn.State = ConnectionState.Open Then cn.Close()
             mensagem_erro(ex.Message, 0)
         End Try
-        Me.Enabled = True 'Close is ignored on a disabled form (Mono, see reabilita_formularios)
+        Me.Enabled = True
         If Not wl_entrada Then
             Me.Close()
             Exit Sub
         End If
+        abre_inicial()
+    End Sub
+
+    'closing frmInicial (FormClosed, or Dispose as tcmdSair does) closes this main form and ends the program
+    Sub abre_inicial()
         Me.Hide()
         AddHandler frmInicial.Disposed, AddressOf frmInicial_Disposed
         frmInicial.Show()

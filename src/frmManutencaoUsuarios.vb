@@ -99,13 +99,17 @@ Public Class frmManutencaoUsuarios
             cm.ExecuteNonQuery()
 
             If wc_auxoperacao = "I" Then
-                cm = New OleDbCommand("select max(codusuario) from usuarios", cn)
+                cm = New OleDbCommand
+                cm.Connection = cn
+                cm.CommandText = "select max(codusuario) from usuarios"
                 wn_codusuario = cm.ExecuteScalar()
             End If
 
             ' A senha é gravada cifrada pelo código do usuário, como valida_usuario a confere.
             If txtSenha.Text <> "" Then
-                cm = New OleDbCommand("update usuarios set senhausuario=@psenhausuario where codusuario=@pcodusuario", cn)
+                cm = New OleDbCommand
+                cm.Connection = cn
+                cm.CommandText = "update usuarios set senhausuario=@psenhausuario where codusuario=@pcodusuario"
                 cm.Parameters.Add("psenhausuario", OleDbType.VarChar)
                 cm.Parameters.Add("pcodusuario", OleDbType.Integer)
                 cm.Parameters("psenhausuario").Value = Criptografa_Senha(txtSenha.Text, wn_codusuario)

@@ -27,48 +27,26 @@ Partial Class frmRamosSelecionar
         Me.pctHelp = New System.Windows.Forms.PictureBox
         Me.PanelControl1.SuspendLayout()
         Me.SuspendLayout()
-        '
-        'DsetCadastro
-        '
         Me.DsetCadastro.DataSetName = "dsetCadastro"
-        '
-        'RamosBindingSource
-        '
         Me.RamosBindingSource.DataMember = "ramos"
         Me.RamosBindingSource.DataSource = Me.DsetCadastro
-        '
-        'RamosTableAdapter
-        '
-        Me.RamosTableAdapter.ClearBeforeFill = True
-        '
-        'GridControl1
-        '
         Me.GridControl1.DataSource = Me.RamosBindingSource
         Me.GridControl1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.GridControl1.MainView = Me.GridView1
         Me.GridControl1.Name = "GridControl1"
         Me.GridControl1.TabIndex = 0
         Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView1})
-        '
-        'GridView1
-        '
         Me.GridView1.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colnomeramo})
         Me.GridView1.GridControl = Me.GridControl1
         Me.GridView1.Name = "GridView1"
         Me.GridView1.OptionsBehavior.Editable = False
         Me.GridView1.OptionsView.ShowGroupPanel = False
-        '
-        'colnomeramo
-        '
         Me.colnomeramo.Caption = "Ramo"
         Me.colnomeramo.FieldName = "nomeramo"
         Me.colnomeramo.Name = "colnomeramo"
         Me.colnomeramo.Visible = True
         Me.colnomeramo.VisibleIndex = 0
         Me.colnomeramo.Width = 300
-        '
-        'PanelControl1
-        '
         Me.PanelControl1.Controls.Add(Me.cmdConfirma)
         Me.PanelControl1.Controls.Add(Me.cmdCancela)
         Me.PanelControl1.Controls.Add(Me.pctHelp)
@@ -76,18 +54,12 @@ Partial Class frmRamosSelecionar
         Me.PanelControl1.Name = "PanelControl1"
         Me.PanelControl1.Size = New System.Drawing.Size(400, 70)
         Me.PanelControl1.TabIndex = 1
-        '
-        'cmdConfirma
-        '
         Me.cmdConfirma.Image = My.Resources.Resources.OK32
         Me.cmdConfirma.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
         Me.cmdConfirma.Location = New System.Drawing.Point(5, 5)
         Me.cmdConfirma.Name = "cmdConfirma"
         Me.cmdConfirma.Size = New System.Drawing.Size(55, 60)
         Me.cmdConfirma.Text = "Confirma"
-        '
-        'cmdCancela
-        '
         Me.cmdCancela.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmdCancela.Image = My.Resources.Resources.Cancela32
         Me.cmdCancela.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
@@ -95,18 +67,12 @@ Partial Class frmRamosSelecionar
         Me.cmdCancela.Name = "cmdCancela"
         Me.cmdCancela.Size = New System.Drawing.Size(55, 60)
         Me.cmdCancela.Text = "Cancela"
-        '
-        'pctHelp
-        '
         Me.pctHelp.Image = My.Resources.Resources.Interrogacao
         Me.pctHelp.Location = New System.Drawing.Point(66, 33)
         Me.pctHelp.Name = "pctHelp"
         Me.pctHelp.Size = New System.Drawing.Size(32, 32)
         Me.pctHelp.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
         Me.pctHelp.TabStop = False
-        '
-        'frmRamosSelecionar
-        '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 14.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.White

@@ -40,8 +40,9 @@ Public Class frmRenovacoes
             adp.Fill(wtab)
             For Each wr As DataRow In wtab.Rows
                 Dim wn As DataRow = DsDevSeguros.renovacoes.NewRow
-                wn("vencimento") = formatdate(wr("dtfinalvig"))
-                wn("dtiniciovig") = formatdate(wr("dtiniciovig"))
+                wn("vencimento") = wr("dtfinalvig")
+                wn("dtiniciovig") = wr("dtiniciovig")
+                wn("grupo") = Format(wr("dtfinalvig"), "MM/yyyy")
                 wn("ramo") = wr("nomeramo")
                 wn("seguradora") = wr("descricao")
                 wn("cliente") = wr("nome")

@@ -31,48 +31,26 @@ Partial Class frmTipoPendencia
         Me.txtDescricao = New DevExpress.XtraEditors.TextEdit
         Me.PanelControl1.SuspendLayout()
         Me.SuspendLayout()
-        '
-        'DsetPendencia
-        '
         Me.DsetPendencia.DataSetName = "dsetPendencia"
-        '
-        'PentipoBindingSource
-        '
         Me.PentipoBindingSource.DataMember = "pen_tipo"
         Me.PentipoBindingSource.DataSource = Me.DsetPendencia
-        '
-        'Pen_tipoTableAdapter
-        '
-        Me.Pen_tipoTableAdapter.ClearBeforeFill = True
-        '
-        'GridControl1
-        '
         Me.GridControl1.DataSource = Me.PentipoBindingSource
         Me.GridControl1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.GridControl1.MainView = Me.GridView1
         Me.GridControl1.Name = "GridControl1"
         Me.GridControl1.TabIndex = 0
         Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView1})
-        '
-        'GridView1
-        '
         Me.GridView1.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.coldescrtipopendencia})
         Me.GridView1.GridControl = Me.GridControl1
         Me.GridView1.Name = "GridView1"
         Me.GridView1.OptionsBehavior.Editable = False
         Me.GridView1.OptionsView.ShowGroupPanel = False
-        '
-        'coldescrtipopendencia
-        '
         Me.coldescrtipopendencia.Caption = "Descrição"
         Me.coldescrtipopendencia.FieldName = "descrtipopendencia"
         Me.coldescrtipopendencia.Name = "coldescrtipopendencia"
         Me.coldescrtipopendencia.Visible = True
         Me.coldescrtipopendencia.VisibleIndex = 0
         Me.coldescrtipopendencia.Width = 300
-        '
-        'PanelControl1
-        '
         Me.PanelControl1.Controls.Add(Me.cmdIncluir)
         Me.PanelControl1.Controls.Add(Me.cmdAlterar)
         Me.PanelControl1.Controls.Add(Me.cmdExcluir)
@@ -82,36 +60,24 @@ Partial Class frmTipoPendencia
         Me.PanelControl1.Name = "PanelControl1"
         Me.PanelControl1.Size = New System.Drawing.Size(400, 70)
         Me.PanelControl1.TabIndex = 1
-        '
-        'cmdIncluir
-        '
         Me.cmdIncluir.Image = My.Resources.Resources.Incluir
         Me.cmdIncluir.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
         Me.cmdIncluir.Location = New System.Drawing.Point(5, 5)
         Me.cmdIncluir.Name = "cmdIncluir"
         Me.cmdIncluir.Size = New System.Drawing.Size(55, 60)
         Me.cmdIncluir.Text = "Incluir"
-        '
-        'cmdAlterar
-        '
         Me.cmdAlterar.Image = My.Resources.Resources.Alterar
         Me.cmdAlterar.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
         Me.cmdAlterar.Location = New System.Drawing.Point(66, 5)
         Me.cmdAlterar.Name = "cmdAlterar"
         Me.cmdAlterar.Size = New System.Drawing.Size(55, 60)
         Me.cmdAlterar.Text = "Alterar"
-        '
-        'cmdExcluir
-        '
         Me.cmdExcluir.Image = My.Resources.Resources.Lixeira
         Me.cmdExcluir.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
         Me.cmdExcluir.Location = New System.Drawing.Point(127, 5)
         Me.cmdExcluir.Name = "cmdExcluir"
         Me.cmdExcluir.Size = New System.Drawing.Size(55, 60)
         Me.cmdExcluir.Text = "Excluir"
-        '
-        'cmdVoltar
-        '
         Me.cmdVoltar.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmdVoltar.Image = My.Resources.Resources.Voltar
         Me.cmdVoltar.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
@@ -119,35 +85,23 @@ Partial Class frmTipoPendencia
         Me.cmdVoltar.Name = "cmdVoltar"
         Me.cmdVoltar.Size = New System.Drawing.Size(55, 60)
         Me.cmdVoltar.Text = "Voltar"
-        '
-        'pctHelp
-        '
         Me.pctHelp.Image = My.Resources.Resources.Interrogacao
         Me.pctHelp.Location = New System.Drawing.Point(188, 33)
         Me.pctHelp.Name = "pctHelp"
         Me.pctHelp.Size = New System.Drawing.Size(32, 32)
         Me.pctHelp.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
         Me.pctHelp.TabStop = False
-        '
-        'fraDescricao
-        '
         Me.fraDescricao.Controls.Add(Me.txtDescricao)
         Me.fraDescricao.Dock = System.Windows.Forms.DockStyle.Top
         Me.fraDescricao.Name = "fraDescricao"
         Me.fraDescricao.Size = New System.Drawing.Size(400, 50)
         Me.fraDescricao.TabIndex = 2
         Me.fraDescricao.Text = "Descrição"
-        '
-        'txtDescricao
-        '
         Me.txtDescricao.Location = New System.Drawing.Point(5, 24)
         Me.txtDescricao.Name = "txtDescricao"
         Me.txtDescricao.Properties.MaxLength = 40
         Me.txtDescricao.Size = New System.Drawing.Size(380, 20)
         Me.txtDescricao.TabIndex = 0
-        '
-        'frmTipoPendencia
-        '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 14.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.White

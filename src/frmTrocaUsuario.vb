@@ -6,7 +6,10 @@ Public Class frmTrocaUsuario
     Private Sub frmTrocaUsuario_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         wl_confirma = False
         txtSenha.Clear()
-        Dim da As New OleDbDataAdapter(New OleDbCommand("select codusuario,nomeusuario from usuarios order by nomeusuario", cn))
+        Dim cm As New OleDbCommand
+        cm.Connection = cn
+        cm.CommandText = "select codusuario,nomeusuario from usuarios order by nomeusuario"
+        Dim da As New OleDbDataAdapter(cm)
         Try
             dtUsuarios.Rows.Clear()
             da.Fill(dtUsuarios)

@@ -26,7 +26,9 @@ Public Class frmTrocarSenhaUsuario
             txtConfirma.Focus()
             Exit Sub
         End If
-        Dim cm As New OleDbCommand("update usuarios set senhausuario=@psenhausuario where codusuario=@pcodusuario", cn)
+        Dim cm As New OleDbCommand
+        cm.Connection = cn
+        cm.CommandText = "update usuarios set senhausuario=@psenhausuario where codusuario=@pcodusuario"
         cm.Parameters.Add("psenhausuario", OleDbType.VarChar)
         cm.Parameters.Add("pcodusuario", OleDbType.Integer)
         cm.Parameters("psenhausuario").Value = Criptografa_Senha(txtNovaSenha.Text, stUsuario.CODUSUARIO)

@@ -14,6 +14,7 @@ Public Module Ambiente
     Private ReadOnly Dialogos As New List(Of KeyValuePair(Of String, Action(Of Form)))
     Private WithEvents Relogio As New System.Windows.Forms.Timer With {.Interval = 50}
     Private _modelo As String
+    Private ReadOnly Esperando As New Dictionary(Of Form, Date)
 
     Public ReadOnly Property Raiz As String
         Get
@@ -96,6 +97,12 @@ Public Module Ambiente
         Return pasta
     End Function
 
+    ''' Lets the program's message loop run, as between a user's actions (its Idle work included).
+    Public Sub Ocioso()
+        Application.DoEvents()
+        Application.RaiseIdle(EventArgs.Empty)
+    End Sub
+
     ''' Runs acao on the next form of that name that opens (a modal dialog the test expects).
     Public Sub AoAbrir(ByVal nome As String, ByVal acao As Action(Of Form))
         Dialogos.Add(New KeyValuePair(Of String, Action(Of Form))(nome, acao))
@@ -115,8 +122,21 @@ Public Module Ambiente
             If i >= 0 Then
                 Dim acao As Action(Of Form) = Dialogos(i).Value
                 Dialogos.RemoveAt(i)
-                acao(f)
+                ' Run from the dialog's own message loop, not inside Tick, so that the timer goes on
+                ' answering the message boxes that the action raises.
+                f.BeginInvoke(acao, f)
                 Exit For
+            End If
+            ' A modal window that no test expects is closed after a while, so that the test fails
+            ' instead of waiting for ever; its name goes into Mensagens.
+            If f.Modal Then
+                If Not Esperando.ContainsKey(f) Then Esperando(f) = Now
+                If Now.Subtract(Esperando(f)).TotalSeconds > 3 Then
+                    Esperando.Remove(f)
+                    Mensagens.Add("(janela não esperada: " & f.Name & ")")
+                    f.Close()
+                    Exit For
+                End If
             End If
         Next
     End Sub

@@ -29,13 +29,14 @@ Public Class InicioTests
                                End Sub)
         Dim login As frmLogin = Telas.frmLogin
         login.Show()
-        Application.DoEvents()
+        Ocioso()
         Assert.AreEqual(pasta, wc_curdir)
         login.txtSenha.Text = "errada"
         login.cmdConfirma.PerformClick()
         Assert.Contains("Senha incorreta.", Mensagens)
         login.txtSenha.Text = "1234"
         login.cmdConfirma.PerformClick()
+        Ocioso()
         Assert.IsTrue(registro, "a primeira entrada abre o registro")
         Assert.Contains("Numero de Registro Inválido.", Mensagens)
         Assert.IsFalse(Application.OpenForms.OfType(Of frmInicial)().Any(), "sem registro o sistema não abre")

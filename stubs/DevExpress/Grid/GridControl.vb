@@ -327,12 +327,12 @@ Namespace DevExpress.XtraGrid
         End Sub
         Protected Overrides Sub OnRowValidated(e As DataGridViewCellEventArgs)
             MyBase.OnRowValidated(e)
-            View?.PostRow(e.RowIndex)
+            View?.PostRow()
         End Sub
         Protected Overrides Sub OnLeave(e As EventArgs)
             If IsCurrentCellInEditMode Then EndEdit()
             MyBase.OnLeave(e)
-            View?.PostRow(CurrentCellAddress.Y)
+            View?.PostRow()
         End Sub
         Protected Overrides Sub OnCellEndEdit(e As DataGridViewCellEventArgs)
             MyBase.OnCellEndEdit(e)
@@ -374,9 +374,28 @@ Namespace DevExpress.XtraGrid
             MyBase.OnCellClick(e)
             If e.RowIndex >= 0 Then ColumnOf(e.ColumnIndex)?.ColumnEdit?.RaiseClick(Me, e)
         End Sub
+        ' A Click or DoubleClick handler often closes the form (a choice made); Mono's DataGridView goes on with the disposed grid.
         Protected Overrides Sub OnClick(e As EventArgs)
-            MyBase.OnClick(e)
-            View?.RaiseClick(e)
+            Try
+                MyBase.OnClick(e)
+            Catch ex As ObjectDisposedException When IsDisposed
+            End Try
+            If Not IsDisposed Then View?.RaiseClick(e)
+        End Sub
+        Protected Overrides Sub OnDoubleClick(e As EventArgs)
+            Try
+                MyBase.OnDoubleClick(e)
+            Catch ex As ObjectDisposedException When IsDisposed
+            End Try
+        End Sub
+        Protected Overrides Sub OnMouseDoubleClick(e As MouseEventArgs)
+            If Not IsDisposed Then MyBase.OnMouseDoubleClick(e)
+        End Sub
+        Protected Overrides Sub OnMouseUp(e As MouseEventArgs)
+            If Not IsDisposed Then MyBase.OnMouseUp(e)
+        End Sub
+        Protected Overrides Sub OnMouseClick(e As MouseEventArgs)
+            If Not IsDisposed Then MyBase.OnMouseClick(e)
         End Sub
         Protected Overrides Sub OnColumnHeaderMouseClick(e As DataGridViewCellMouseEventArgs)
             MyBase.OnColumnHeaderMouseClick(e)

@@ -175,7 +175,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
     Public Class GridView
         Inherits BaseView
         Private Const InvalidRowHandle As Integer = Integer.MinValue
-        Private _lastFocus As Integer = InvalidRowHandle, _lastCount, _quiet As Integer, _inFocusEvent, _building, _rowDirty As Boolean
+        Private _lastFocus As Integer = InvalidRowHandle, _lastCount, _quiet As Integer, _inFocusEvent, _building As Boolean
+        Private _dirtyRow As Object
         Private ReadOnly _sorted As New List(Of GridColumn)
         Private _pending As Tuple(Of Integer, Integer, Object)
         Private _pendingFocus As Integer = -1
@@ -219,9 +220,13 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 Return If(_grid IsNot Nothing AndAlso _grid.MainView Is Me AndAlso Not Initializing, _grid, Nothing)
             End Get
         End Property
+        ' The rows in view order: the list of the grid's CurrencyManager (a DataSet with DataMember gets a new DataView at each lookup).
         Private Function List() As IList
-            If Grid Is Nothing OrElse Grid.DataSource Is Nothing Then Return Nothing
-            Return TryCast(ListBindingHelper.GetList(Grid.DataSource, Grid.DataMember), IList)
+            Dim g = Grid
+            If g Is Nothing OrElse g.DataSource Is Nothing Then Return Nothing
+            Dim cm = If(g.BindingContext Is Nothing, Nothing, TryCast(g.BindingContext(g.DataSource, g.DataMember), CurrencyManager))
+            If cm IsNot Nothing Then Return cm.List
+            Return TryCast(ListBindingHelper.GetList(g.DataSource, g.DataMember), IList)
         End Function
         Private Function GetRow(rowHandle As Integer) As Object
             Dim l = List()
@@ -653,7 +658,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If cur = _lastFocus Then Return
             Dim prev = _lastFocus
             _lastFocus = cur
-            PostRow(prev)
+            PostRow()
             _inFocusEvent = True
             Try
                 RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(prev, cur))
@@ -673,16 +678,16 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Sub
         Friend Sub OnCellValueChanged(rowHandle As Integer, c As GridColumn)
             If c Is Nothing OrElse _building Then Return
-            _rowDirty = True
+            _dirtyRow = GetRow(rowHandle)
             RaiseEvent CellValueChanged(Me, New CellValueChangedEventArgs(rowHandle, c, GetRowCellValue(rowHandle, c)))
         End Sub
         ' Ends the edit of a changed row and raises RowUpdated (on leaving the row or the grid).
-        Friend Sub PostRow(rowHandle As Integer)
-            If Not _rowDirty Then Return
-            _rowDirty = False
-            Dim row = GetRow(rowHandle)
+        Friend Sub PostRow()
+            Dim row = _dirtyRow
+            If row Is Nothing Then Return
+            _dirtyRow = Nothing
             TryCast(row, IEditableObject)?.EndEdit()
-            RaiseEvent RowUpdated(Me, New RowObjectEventArgs(rowHandle, row))
+            RaiseEvent RowUpdated(Me, New RowObjectEventArgs(If(List()?.IndexOf(row), -1), row))
         End Sub
         Friend Function OnShowingEditor() As Boolean
             Dim e As New CancelEventArgs
