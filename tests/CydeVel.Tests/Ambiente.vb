@@ -86,15 +86,28 @@ Public Module Ambiente
         Return pasta
     End Function
 
-    ''' What a user who passed the login and the licence check has, on an upgraded folder.
+    ''' What a user who passed the login and the licence check has, on an upgraded folder: the
+    ''' connections, the administrator as the user, and the globals that frmLogin sets.
     Public Function Entrar() As String
         Dim pasta As String = PastaAtualizada()
         Conectar(pasta)
+        If Not valida_usuario(1, "1234") Then Throw New Exception("o administrador não entrou")
+        wn_widthform = Screen.PrimaryScreen.WorkingArea.Width - 40
+        wn_heightform = Screen.PrimaryScreen.WorkingArea.Height - 40
         Mensagens.Clear()
         Respostas.Clear()
         Dialogos.Clear()
         Relogio.Start()
         Return pasta
+    End Function
+
+    ''' Enters (see Entrar) and opens frmInicial, the program's main screen, as the login does.
+    Public Function AbrirInicial() As frmInicial
+        Entrar()
+        Dim f As frmInicial = Telas.frmInicial
+        f.Show()
+        Ocioso()
+        Return f
     End Function
 
     ''' Lets the program's message loop run, as between a user's actions (its Idle work included).
