@@ -17,33 +17,39 @@ Public Class frmApoioManutencao
         ' these literals and is later joined into the SQL text.
         Select Case wn_auxvarint
             Case 1
-                Dim ldrw As DataRow = frmApoioEndereco.DsetApoio.apoioendereco.Rows(wn_linhadev(frmApoioEndereco.GridView1))
                 wc_tabela = "apoioendereco"
+                If wc_auxoperacao = "I" Then Exit Select
+                Dim ldrw As DataRow = frmApoioEndereco.DsetApoio.apoioendereco.Rows(wn_linhadev(frmApoioEndereco.GridView1))
                 wn_codigo = ldrw("codigo")
                 wc_descricao = Trim(ldrw("descricao"))
             Case 2
-                Dim ldrw As DataRow = frmApoioFone.DsetApoio.apoiofone.Rows(wn_linhadev(frmApoioFone.GridView1))
                 wc_tabela = "apoiofone"
+                If wc_auxoperacao = "I" Then Exit Select
+                Dim ldrw As DataRow = frmApoioFone.DsetApoio.apoiofone.Rows(wn_linhadev(frmApoioFone.GridView1))
                 wn_codigo = ldrw("codigo")
                 wc_descricao = Trim(ldrw("descricao"))
             Case 3
-                Dim ldrw As DataRow = frmApoioInternet.DsetApoio.apoiointernet.Rows(wn_linhadev(frmApoioInternet.GridView1))
                 wc_tabela = "apoiointernet"
+                If wc_auxoperacao = "I" Then Exit Select
+                Dim ldrw As DataRow = frmApoioInternet.DsetApoio.apoiointernet.Rows(wn_linhadev(frmApoioInternet.GridView1))
                 wn_codigo = ldrw("codigo")
                 wc_descricao = Trim(ldrw("descricao"))
             Case 4
-                Dim ldrw As DataRow = frmApoioTipoDocumento.DsetApoio.apoiotipodocumento.Rows(wn_linhadev(frmApoioTipoDocumento.GridView1))
                 wc_tabela = "apoiotipodocumento"
+                If wc_auxoperacao = "I" Then Exit Select
+                Dim ldrw As DataRow = frmApoioTipoDocumento.DsetApoio.apoiotipodocumento.Rows(wn_linhadev(frmApoioTipoDocumento.GridView1))
                 wn_codigo = ldrw("codigo")
                 wc_descricao = Trim(ldrw("descricao"))
             Case 5
-                Dim ldrw As DataRow = frmApoioStatusCliente.DsetApoio.apoiostatuscliente.Rows(wn_linhadev(frmApoioStatusCliente.GridView1))
                 wc_tabela = "apoiostatuscliente"
+                If wc_auxoperacao = "I" Then Exit Select
+                Dim ldrw As DataRow = frmApoioStatusCliente.DsetApoio.apoiostatuscliente.Rows(wn_linhadev(frmApoioStatusCliente.GridView1))
                 wn_codigo = ldrw("codigo")
                 wc_descricao = Trim(ldrw("descricao"))
             Case 6
-                Dim ldrw As DataRow = frmApoioNaoRenova.DsetApoio.apoionaorenova.Rows(wn_linhadev(frmApoioNaoRenova.GridView1))
                 wc_tabela = "apoionaorenova"
+                If wc_auxoperacao = "I" Then Exit Select
+                Dim ldrw As DataRow = frmApoioNaoRenova.DsetApoio.apoionaorenova.Rows(wn_linhadev(frmApoioNaoRenova.GridView1))
                 wn_codigo = ldrw("codigo")
                 wc_descricao = Trim(ldrw("descricao"))
         End Select

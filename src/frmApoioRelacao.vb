@@ -15,8 +15,6 @@ Public Class frmApoioRelacao
     End Function
 
     Private Sub manutencao(ByVal wc_operacao As String)
-        ' frmApoioRelacaoManutencao reads the focused row on insert too, so a row must be focused.
-        If Me.GridView1.FocusedRowHandle < 0 Then Exit Sub
         wc_auxoperacao = wc_operacao
         wl_confirma = False
         frmApoioRelacaoManutencao.ShowDialog()

@@ -22,18 +22,19 @@ Public Class frmApoioRelacaoManutencao
         ByVal e As System.EventArgs _
     ) Handles MyBase.Load
 
-        ' The row is always read from the grid's current line, even on insert, so the parent grid
-        ' must have a selected row when this form opens.
+        ' The row is read from the grid's current line when altering.
         Dim lrow_apoio As DataRow
 
+        wc_tabela = "apoiorelacao"
+        If wc_auxoperacao <> "I" Then
         'Parent é frmApoio
         lrow_apoio = frmApoioRelacao.DsetApoio.apoiorelacao.Rows( _
                             Rotinas.wn_linhadev(frmApoioRelacao.GridView1) _
                         )
 
-        wc_tabela = "apoiorelacao"
         wn_codigo = lrow_apoio("codigo")
         wc_descricao = Trim(lrow_apoio("descricao"))
+        End If
 
         ' Both options are re-enabled first so a lock from a previous check never carries over.
         optPF.Enabled = True

@@ -9,8 +9,9 @@ Public Class frmBuscaCEP
     End Sub
 
     Private Sub cmdBuscar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBuscar.Click
-        ' The rows are made in a table apart and then added to the grid's table.
+        ' The rows are made in a table apart, where the CEP column (read-only in the typed table) is written.
         Dim tb As New dsetCEP.cepBuscaDataTable
+        tb.Expr1000Column.ReadOnly = False
         DsetCEP.cepBusca.Rows.Clear()
         If InStr(txtCEP.Text, "_") = 0 And Len(Trim(txtCEP.Text)) = 9 Then
             ' A complete CEP goes through the program's lookup (web service or ceps.mdb).

@@ -434,9 +434,10 @@ Partial Public Class frmMalaPadraoI
         Next
         dbgFiltro.Item("STATUSF", x).Value = True
         Dim n As Integer = dbgEnvio.Rows.Add()
-        For Each wc_col As String In {"CLIENTE", "ENDERECO", "BAIRRO", "CIDADE", "ESTADO", "CEP", "SEGURADORA", "BEM", "DATA", "DIVERSO", "PRODUTOR", "PRODUTORASSINA", "EMAILPRODUTOR", "FONEPRODUTOR", "ASSINATURAPRODUTOR", "CODCLIENTE", "DUPLICIDADE", "DUPLICIDADE2", "PARCELA", "VALOR", "FORMA"}
+        For Each wc_col As String In {"CLIENTE", "ENDERECO", "BAIRRO", "CIDADE", "ESTADO", "CEP", "SEGURADORA", "BEM", "DATA", "DIVERSO", "PRODUTOR", "PRODUTORASSINA", "EMAILPRODUTOR", "FONEPRODUTOR", "ASSINATURAPRODUTOR", "CODCLIENTE", "DUPLICIDADE", "PARCELA", "VALOR", "FORMA"}
             dbgEnvio.Item(wc_col, n).Value = dbgFiltro.Item(wc_col & "F", x).Value
         Next
+        dbgEnvio.Item("DUPLICIDADE2", n).Value = dbgFiltro.Item("DUPLICIDADEF2", x).Value
         ' Birthday letters are dated on the birthday of this year (next year for January seen in December).
         Try
             Dim wd_nasc As Date = dbgFiltro.Item("NASCIMENTO", x).Value
