@@ -80,7 +80,7 @@ Partial Public Class frmMalaPadrao
             Case 3, 5
                 wc_campos &= ",seg_itensauto.chaveitem,seg_itensauto.descr,seg_itensauto.placa,seg_itensauto.finalplaca,seg_itensauto.licenciamento"
                 wc_from = "(" & wc_from & ") inner join seg_itensauto on seg_itensauto.chaveproposta=seg_proposta.chaveproposta"
-                If wn_tipocarta = 5 Then
+                If wn_tipocarta = 5 And cmbMes.SelectedIndex >= 0 Then
                     wc_where &= " and seg_itensauto.rastreador=@prastreador"
                     cmd.Parameters.Add("prastreador", OleDb.OleDbType.Integer).Value = ds.Tables("apoiorastreador").Rows(cmbMes.SelectedIndex).Item("codigo")
                 End If

@@ -80,7 +80,7 @@ Partial Public Class frmMalaPadraoI
             Case 3, 5
                 wc_campos &= ",seg_itensauto.chaveitem,seg_itensauto.descr,seg_itensauto.placa,seg_itensauto.finalplaca,seg_itensauto.licenciamento"
                 wc_from = "(" & wc_from & ") inner join seg_itensauto on seg_itensauto.chaveproposta=seg_proposta.chaveproposta"
-                If wn_tipocarta = 5 Then
+                If wn_tipocarta = 5 And cmbMes.SelectedIndex >= 0 Then
                     wc_where &= " and seg_itensauto.rastreador=@prastreador"
                     cmd.Parameters.Add("prastreador", OleDb.OleDbType.Integer).Value = ds.Tables("apoiorastreador").Rows(cmbMes.SelectedIndex).Item("codigo")
                 End If
@@ -378,8 +378,9 @@ Partial Public Class frmMalaPadraoI
         chkBase.Checked = False
         chkDia.Checked = False
         cmbDia.SelectedIndex = Today.Day - 1
-        chkInicio.Checked = False
-        chkFinal.Checked = False
+        Dim wl_periodo As Boolean = (wn_tipocarta = 1 Or wn_tipocarta = 4 Or wn_tipocarta = 6)
+        chkInicio.Checked = wl_periodo
+        chkFinal.Checked = wl_periodo
         dteInicio.EditValue = Today
         dteFinal.EditValue = Today.AddDays(30)
         cmbRamo.Enabled = False
@@ -387,8 +388,8 @@ Partial Public Class frmMalaPadraoI
         cmbProdutor.Enabled = chkProdutor.Checked
         cmbBase.Enabled = False
         cmbDia.Enabled = False
-        dteInicio.Enabled = False
-        dteFinal.Enabled = False
+        dteInicio.Enabled = wl_periodo
+        dteFinal.Enabled = wl_periodo
         Return True
     End Function
 

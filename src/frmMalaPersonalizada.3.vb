@@ -449,7 +449,7 @@ Partial Public Class frmMalaPersonalizada
                     smtp.EnableSsl = wl_ssl1
                 Else
                     smtp.Host = IIf(IsDBNull(.Item("esmtp")), "x", Trim(.Item("esmtp") & ""))
-                    smtp.Credentials = New System.Net.NetworkCredential(IIf(IsDBNull(.Item("eusername")), "x", Trim(.Item("eusername") & "")), IIf(IsDBNull(.Item("epassword")), "x", Trim(.Item("epassword") & "")))
+                    smtp.Credentials = New System.Net.NetworkCredential(CStr(IIf(IsDBNull(.Item("eusername")), "x", Trim(.Item("eusername") & ""))), CStr(IIf(IsDBNull(.Item("epassword")), "x", Trim(.Item("epassword") & ""))))
                     smtp.Port = IIf(IsDBNull(.Item("porta")), 0, .Item("porta"))
                     smtp.EnableSsl = (Val(.Item("ssl") & "") <> 0)
                 End If
