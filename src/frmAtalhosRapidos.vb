@@ -59,7 +59,7 @@ Public Class frmAtalhosRapidos
                         inclui_linha("CNPJ", r("cnpj"), "")
                     Else
                         inclui_linha("CPF", r("cpf"), "")
-                        inclui_linha("Nascimento", IIf(IsDBNull(r("nascimento")), "", formatdate(r("nascimento"))), "")
+                        If Not IsDBNull(r("nascimento")) Then inclui_linha("Nascimento", formatdate(r("nascimento")), "")
                         inclui_linha("Documento", Trim(r("descrdoc").ToString & " " & r("numdoc").ToString), "")
                     End If
                     inclui_linha("Contato", r("contato"), "")

@@ -6,6 +6,14 @@ Partial Public Class frmInicial
         ' parametros is read again: the upgrade chain may have added columns after the login read it.
         criar_tabela("parametros", dsParametros)
         carrega_tabela("parametros", "parametros", "nome", dsParametros)
+        ' The account that qualsmtp "A" (demo) sends through: the one kept in parametros by frmPreferencias.
+        With dsParametros.Tables("parametros").Rows(0)
+            wc_smtp1 = Trim(.Item("esmtp").ToString)
+            wc_uconta1 = Trim(.Item("eusername").ToString)
+            wc_pconta1 = Trim(.Item("epassword").ToString)
+            wn_porta1 = Val(.Item("porta").ToString)
+            wl_ssl1 = Val(.Item("ssl").ToString) <> 0
+        End With
         tcmdVersao.Text = "Versão " & wc_versao
         strUsuario.Text = "Usuário: " & stUsuario.NOMEUSUARIO
         strMaquina.Text = IIf(wc_tipodemaquina = "S", "Servidor", "Estação")

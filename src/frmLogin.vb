@@ -62,6 +62,7 @@ Public Class frmLogin
         cnConection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & CurDir() & "\conection.mdb"
         wc_tipodemaquina = wc_tipo
         wc_curdir = wc_pasta
+        wc_pathfile_ldb = wc_pasta & "\db\sfdb.ldb" ' Jet's lock file, present while sfdb.mdb is open somewhere
         Return True
     End Function
 

@@ -886,8 +886,8 @@ CREATE TABLE usuarios (
 );
 -- Rows of a fresh installation at version 3.00 (the upgrade chain adds the rest).
 INSERT INTO parametros (nome, versao, usuariologin, relatorio, suporte, qualsmtp, chkconfirmaemail, corpadraoimp, corpadraoemail) VALUES ('', '3.00', 0, 0, 'suporte@suporte.example', 'C', 0, 0, 0);
--- Unregistered: first access, no registration number, no serial, no licence dates.
-INSERT INTO controle (primeira, registro, serial, serialregistrada, datapregistro, datawebservice, validade, conferencia, bloqueio, migrouwinseg) VALUES ('1', NULL, NULL, 'N', NULL, NULL, NULL, NULL, 'N', 0);
+-- Unregistered: first access, no registration number, no serial, and a validity long past that no conference value matches.
+INSERT INTO controle (primeira, registro, serial, serialregistrada, datapregistro, datawebservice, validade, conferencia, bloqueio, migrouwinseg) VALUES ('1', NULL, NULL, 'N', NULL, NULL, '2000-01-01 00:00:00', '', 'N', 0);
 -- Administrator (tipousuario 1 = ADM), password 1234 stored as Criptografa_Senha("1234", codusuario 1).
 INSERT INTO usuarios (codusuario, nomeusuario, tipousuario, codprodutor, senhausuario, ordem, adm) VALUES (1, 'ADMINISTRADOR', 1, 0, '90048', 1, 'S');
 INSERT INTO parametros_opcoes (codigo, descricao, valor, ok) VALUES

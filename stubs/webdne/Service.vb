@@ -50,7 +50,7 @@ Module Service
         sw = New StringWriter()
         ds.WriteXml(sw, XmlWriteMode.DiffGram)
         Return "<?xml version=""1.0"" encoding=""utf-8""?><soap:Envelope xmlns:soap=""http://schemas.xmlsoap.org/soap/envelope/""><soap:Body>" &
-            "<consulta_cepResponse xmlns=""http://tempuri.org/""><consulta_cepResult>" & esquema & sw.ToString() &
+            "<consulta_cepResponse xmlns=""http://tempuri.org/""><consulta_cepResult>" & esquema & sw.ToString().Replace("<NewDataSet>", "<NewDataSet xmlns="""">") &
             "</consulta_cepResult></consulta_cepResponse></soap:Body></soap:Envelope>"
     End Function
 

@@ -42,4 +42,37 @@ Public Class InicioTests
         Assert.IsFalse(Application.OpenForms.OfType(Of frmInicial)().Any(), "sem registro o sistema não abre")
     End Sub
 
+    <Test>
+    Public Sub RegistroValidoNaoPassaALicenca()
+        Assert.IsTrue(validaRegistro("1300000170"))
+        Assert.IsFalse(validaRegistro("1300000171"), "dígito errado")
+        Assert.IsFalse(validaRegistro("1400000170"), "não começa com 13")
+        Assert.IsFalse(validaRegistro("1300000000"))
+        Dim pasta As String = PastaNova()
+        Directory.SetCurrentDirectory(pasta)
+        Mensagens.Clear()
+        Dim atualizacao As Boolean = False
+        AoAbrir("frmLocal", Sub(f) CType(f, frmLocal).cmdServidor.PerformClick())
+        AoAbrir("frmRegistro", Sub(f)
+                                   CType(f, frmRegistro).txtRegistro.Text = "1300000170"
+                                   CType(f, frmRegistro).cmdConfirma.PerformClick()
+                               End Sub)
+        AoAbrir("frmAtualizacao", Sub(f)
+                                      atualizacao = True
+                                      CType(f, frmAtualizacao).cmdConfirma.PerformClick()
+                                  End Sub)
+        Dim login As frmLogin = Telas.frmLogin
+        login.Show()
+        Ocioso()
+        login.txtSenha.Text = "1234"
+        login.cmdConfirma.PerformClick()
+        Ocioso()
+        Assert.IsTrue(atualizacao, "a base 3.00 pede a atualização")
+        Assert.IsTrue(Mensagens.Any(Function(m) m.StartsWith("Falha na validade do sistema")), String.Join(" | ", Mensagens))
+        Assert.IsFalse(Application.OpenForms.OfType(Of frmInicial)().Any())
+        Conectar(pasta)
+        Assert.AreEqual("3.00", Trim(dsParametros.Tables("parametros").Rows(0)("versao")), "sem licença a base não é atualizada")
+        Assert.AreEqual("1300000170", dsParametros.Tables("controle").Rows(0)("registro"))
+    End Sub
+
 End Class
