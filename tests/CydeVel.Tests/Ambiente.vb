@@ -74,6 +74,11 @@ Public Module Ambiente
             Dim m As String = PastaNova()
             Conectar(m)
             If Not Telas.frmAtualizacao.altualiza_versao() Then Throw New Exception("a atualização da base falhou")
+            ' The registration number, as frmRegistro stores it on the first access.
+            Dim r As frmRegistro = Telas.frmRegistro
+            r.Show()
+            r.txtRegistro.Text = "1300000170"
+            r.cmdConfirma.PerformClick()
             _modelo = m
         End If
         Dim pasta As String = Path.Combine(Path.GetTempPath(), "cydevel-" & Guid.NewGuid().ToString("N").Substring(0, 8))

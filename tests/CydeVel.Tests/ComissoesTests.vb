@@ -1,0 +1,283 @@
+' Commissions and production (jobs G and H), and the scene the mailing tests share: the office's
+' preferences entered through frmPreferencias, one client with a proposal, and the menus of frmInicial.
+Imports System.Reflection
+
+Public Module Cenario
+
+    Public Sub Sql(ByVal texto As String)
+        Dim c = cn.CreateCommand()
+        c.CommandText = texto
+        abrir_cn()
+        c.ExecuteNonQuery()
+        cn.Close()
+    End Sub
+
+    Public Function Valor(ByVal texto As String) As Object
+        Dim c = cn.CreateCommand()
+        c.CommandText = texto
+        abrir_cn()
+        Valor = c.ExecuteScalar()
+        cn.Close()
+    End Function
+
+    ''' Picks the menu entry (its Tag) in a list of frmInicial, and runs acao on the form it opens.
+    Public Sub Menu(Of T As Form)(ByVal lista As ListView, ByVal tag As String, ByVal acao As Action(Of T))
+        Dim erro As Exception = Nothing, tela As Form = Nothing
+        AoAbrir(GetType(T).Name, Sub(f)
+                                     tela = f
+                                     Try
+                                         acao(CType(f, T))
+                                     Catch ex As Exception
+                                         erro = ex
+                                     End Try
+                                     If f.Visible Then f.Close()
+                                 End Sub)
+        For Each it As ListViewItem In lista.Items
+            it.Selected = (CStr(it.Tag) = tag)
+        Next
+        GetType(Control).GetMethod("OnMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(lista, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
+        If tela IsNot Nothing Then tela.Dispose()
+        If erro IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(erro).Throw()
+        Assert.IsNotNull(tela, tag & " não abriu " & GetType(T).Name & " " & String.Join("|", Mensagens))
+    End Sub
+
+    ''' frmInicial, with the office entered in the preferences (SMTP on this machine, port 2525) and
+    ''' a client (born in March, CNH due in April) with an issued auto policy and a commission instalment.
+    Public Function Cena() As frmInicial
+        Dim ini As frmInicial = AbrirInicial()
+        dsParametros.Tables("controle").Rows(0)("registro") = "0000000000"
+        Menu(Of frmPreferencias)(ini.lstView, "lstPaineldeControle", Sub(p)
+                                                                         p.txtNome.Text = "CORRETORA TESTE" : p.txtEndereco.Text = "RUA A 1"
+                                                                         p.txtEmail.Text = "corretora@example.com"
+                                                                         p.optSmtpCorretora.Checked = True
+                                                                         p.txtSMTP.Text = "127.0.0.1" : p.txtPorta.Text = "2525"
+                                                                         p.txtUsuario.Text = "u" : p.txtSenha.Text = "p" : p.chkSSL.Checked = False
+                                                                         p.cmdSalvar.PerformClick()
+                                                                     End Sub)
+        Assert.AreEqual("127.0.0.1", Valor("select esmtp from parametros"))
+        wn_widthform = 1000 : wn_heightform = 700
+        Sql("insert into produtores (codprod,nome,ordem,nomeassi) values (1,'PRODUTOR UM',1,'Fulano')")
+        Sql("insert into produtores (codprod,nome,ordem,nomeassi) values (2,'PRODUTOR DOIS',2,'Beltrano')")
+        Sql("insert into seguradoras (codseg,descricao,ordem) values (1,'SEGURADORA X',1)")
+        Sql("insert into clientes (codcli,nome,pessoa,status,produtor,nascimento,validadecnh) values (1001,'JOAO TESTE','F',1,1,'1980-03-15 00:00:00','2026-04-20 00:00:00')")
+        Sql("insert into internetcliente (codcli,codtipointernet,internet,padrao) values (1001,1,'joao@example.com','S')")
+        Sql("insert into enderecoscliente (codcli,codtipoendereco,tipologradouro,logradouro,numero,bairro,cidade,estado,cep,padrao) values (1001,1,'RUA','DAS FLORES','12','CENTRO','SAO PAULO','SP','01001-000','S')")
+        Sql("insert into relacaocliente (codcli,nome,nascimento,email) values (1001,'MARIA TESTE','1982-03-20 00:00:00','maria@example.com')")
+        Sql("insert into seg_pasta (chavepasta,codramo,codcli) values (5001,1,1001)")
+        Sql("insert into seg_proposta (chaveproposta,chavepasta,codseg,codprod,dtemissao,dtiniciovig,dtfinalvig,premioliquido,comissaotrab,status,emitido,napolice,nproposta,tipoproposta,codigogrupo,tipomovimento,frota,datacadastroproposta,qtdparccomissao,impostoretido) values (7001,5001,1,1,'2026-03-10 00:00:00','2026-03-10 00:00:00','2026-04-15 00:00:00',1000,20,1,1,'AP123','PR1',1,1,1,'N','2026-03-09 00:00:00',1,0)")
+        Sql("insert into com_parcelas (chavecomissao,chaveproposta,chavefatura,seq,nparcela,valor,data,status,rateioigual,codprodextra,vlrecebido,dtrecebimento,parcelaextra,gerouparcela) values (1,7001,0,0,1,200,'2026-04-10 00:00:00',1,'N',1,190,'2026-04-12 00:00:00','N',0)")
+        Sql("insert into seg_parcelas (chaveproposta,chavefatura,nparcela,vencimento,valor,formapag,status) values (7001,0,1,'2026-04-10 00:00:00',250,1,0)")
+        Sql("insert into seg_itensauto (chaveitem,chaveproposta,nitem,anofab,anomod,descr,placa,finalplaca,licenciamento,rastreador) values (9001,7001,1,2020,2021,'GOL 1.0','ABC1234','4',1,2)")
+        Return ini
+    End Function
+
+    ''' Texts of the printouts written so far in the temp folder.
+    Public Function Impressos() As String
+        Dim pasta As String = Path.Combine(CurDir(), "temp")
+        If Not Directory.Exists(pasta) Then Return ""
+        Return String.Join(vbLf, Directory.GetFiles(pasta).Select(Function(a) Path.GetFileName(a) & vbLf & File.ReadAllText(a)))
+    End Function
+
+End Module
+
+<TestFixture>
+Public Class ComissoesTests
+
+    <Test>
+    Public Sub ComissoesPorEmissaoFiltraPorProdutorEPeriodoEImprime()
+        Dim ini As frmInicial = Cena()
+        Menu(Of frmComissaoEmissao)(ini.lstFinanceiroComissoes, "lstComissaoEmissao", Sub(f)
+            Assert.IsFalse(f.cmbRamo.Enabled)
+            f.chkRamo.Checked = True
+            Assert.IsTrue(f.cmbRamo.Enabled)
+            f.chkRamo.Checked = False
+            f.chkInicio.Checked = True : f.chkFinal.Checked = True
+            f.dteInicio.EditValue = CDate("2026-03-01") : f.dteFinal.EditValue = CDate("2026-03-31")
+            f.cmbProdutor.EditValue = 1
+            f.cmdFiltrar.PerformClick()
+            Assert.AreEqual(1, f.DsDevFinanceiro.cGeral.Rows.Count)
+            Assert.AreEqual(200D, CDec(f.DsDevFinanceiro.cGeral.Rows(0)("liqprodutor")))
+            f.dteInicio.EditValue = CDate("2026-04-01") : f.dteFinal.EditValue = CDate("2026-04-30")
+            f.cmdFiltrar.PerformClick()
+            Assert.AreEqual(0, f.DsDevFinanceiro.cGeral.Rows.Count, "emitida fora do período")
+            f.chkInicio.Checked = False : f.chkFinal.Checked = False
+            f.cmdFiltrar.PerformClick()
+            f.cmdImprimir.PerformClick() : f.cmdImpressaoProdutor.PerformClick()
+        End Sub)
+        StringAssert.Contains("JOAO TESTE", Impressos())
+    End Sub
+
+    <Test>
+    Public Sub ComissaoRateadaCabeAoProdutorPelaPorcentagem()
+        Dim ini As frmInicial = Cena()
+        Sql("update com_parcelas set rateioigual='S'")
+        Sql("insert into com_rateio (chaveproposta,chavefatura,seq,codprod,porcentagem) values (7001,0,0,1,60)")
+        Sql("insert into com_rateio (chaveproposta,chavefatura,seq,codprod,porcentagem) values (7001,0,0,2,40)")
+        Menu(Of frmComissaoEmissao)(ini.lstFinanceiroComissoes, "lstComissaoEmissao", Sub(f)
+            f.chkInicio.Checked = False : f.chkFinal.Checked = False
+            f.cmbProdutor.EditValue = 2
+            f.cmdFiltrar.PerformClick()
+            Assert.AreEqual(80D, CDec(f.DsDevFinanceiro.cGeral.Rows(0)("liqprodutor")))
+            f.cmbProdutor.EditValue = 1
+            f.cmdFiltrar.PerformClick()
+            Assert.AreEqual(120D, CDec(f.DsDevFinanceiro.cGeral.Rows(0)("liqprodutor")))
+        End Sub)
+    End Sub
+
+    <Test>
+    Public Sub ComissoesRecebidasPorProdutorFiltraPeloRecebimento()
+        Dim ini As frmInicial = Cena()
+        Menu(Of frmRelatorioComissoesRecebidasProdutor)(ini.lstFinanceiroComissoes, "lstRecebidasProdutor", Sub(g)
+            g.chkInicio.Checked = True : g.chkFinal.Checked = True
+            g.dteInicio.EditValue = CDate("2026-04-01") : g.dteFinal.EditValue = CDate("2026-04-30")
+            g.cmbProdutor.EditValue = 2
+            g.cmdFiltrar.PerformClick()
+            Assert.AreEqual(0, g.DsDevFinanceiro.cGeral.Rows.Count)
+            g.cmbProdutor.EditValue = 1
+            g.cmdFiltrar.PerformClick()
+            Assert.AreEqual(1, g.DsDevFinanceiro.cGeral.Rows.Count)
+            g.cmdImprimir.PerformClick()
+        End Sub)
+        StringAssert.Contains("JOAO TESTE", Impressos())
+    End Sub
+
+    <Test>
+    Public Sub ProducaoDetalhadaFiltraEAjustaOPremio()
+        Dim ini As frmInicial = Cena()
+        Menu(Of frmProducaoDetalhada)(ini.lstFinanceiroProducao, "lstProducaoDetalhada", Sub(p)
+            p.chkInicio.Checked = True : p.chkFinal.Checked = True
+            p.dteInicio.EditValue = CDate("2026-03-01") : p.dteFinal.EditValue = CDate("2026-03-31")
+            p.chkProdutor.Checked = True
+            Assert.IsTrue(p.cmbProdutor.Enabled)
+            p.cmbProdutor.EditValue = 2
+            p.cmdFiltar.PerformClick()
+            Assert.AreEqual(0, p.DsDevFinanceiro.pDetalhada.Rows.Count)
+            p.cmbProdutor.EditValue = 1
+            p.cmdFiltar.PerformClick()
+            Assert.AreEqual(1, p.DsDevFinanceiro.pDetalhada.Rows.Count)
+            p.GridView1.FocusedRowHandle = 0
+            AoAbrir("frmAjustedePremio", Sub(a)
+                                             CType(a, frmAjustedePremio).calPremioLiquido.Value = 1200
+                                             Respostas.Enqueue(DialogResult.Yes)
+                                             CType(a, frmAjustedePremio).cmdConfirma.PerformClick()
+                                         End Sub)
+            p.cmdAjuste.PerformClick() : Ocioso()
+            Assert.AreEqual(1200D, CDec(p.DsDevFinanceiro.pDetalhada.Rows(0)("premio")))
+            p.cmdImprimir.PerformClick()
+        End Sub)
+        Assert.AreEqual(1200D, CDec(Valor("select premioliquido from seg_proposta where chaveproposta=7001")))
+        StringAssert.Contains("JOAO TESTE", Impressos())
+    End Sub
+
+    <Test>
+    Public Sub LancamentoExtraEPagamentoEntramNoExtratoDoProdutor()
+        Dim ini As frmInicial = Cena()
+        Menu(Of frmLancamentoExtra)(ini.lstFinanceiroComissoes, "lstExtra", Sub(f)
+            f.cmbProdutor.EditValue = 1 : f.dteData.EditValue = Today : f.calValor.Value = 300
+            f.txtDescricao.Text = "BONUS" : f.chkBaixado.Checked = True
+            Respostas.Enqueue(DialogResult.Yes)
+            f.cmdConfirma.PerformClick()
+        End Sub)
+        Menu(Of frmPagarProdutor)(ini.lstFinanceiroComissoes, "lstPagarProdutor", Sub(f)
+            f.cmbProdutor.EditValue = 1 : f.calValor.Value = 120 : f.txtDescricao.Text = "PAGAMENTO"
+            Respostas.Enqueue(DialogResult.Yes)
+            f.cmdConfirma.PerformClick()
+        End Sub)
+        Assert.AreEqual(180D, CDec(Valor("select vlsaldo from com_extrato where descrlanca='PAGAMENTO'")))
+        Menu(Of frmExtratoDetalhado)(ini.lstFinanceiroComissoes, "lstExtratoDetalhado", Sub(f)
+            f.cmbProdutor.EditValue = 1
+            f.cmdFiltrar.PerformClick()
+            Assert.AreEqual(2, f.DsGrafico.extrato.Rows.Count)
+            Assert.AreEqual(180D, CDec(f.DsGrafico.extrato.Rows(1)("saldo")))
+            f.cmbProdutor.EditValue = 2
+            f.cmdFiltrar.PerformClick()
+            Assert.AreEqual(0, f.DsGrafico.extrato.Rows.Count)
+        End Sub)
+    End Sub
+
+    <Test>
+    Public Sub EstornoVoltaARecebidaParaAbertaEExigeAsDatasMarcadas()
+        Dim ini As frmInicial = Cena()
+        Menu(Of frmEstornoComissoes)(ini.lstFinanceiroComissoes, "lstEstornaComissao", Sub(f)
+            f.cmdFiltrar.PerformClick()
+            Assert.Contains("Data de início do período inválida.", Mensagens)
+            f.dteInicio.EditValue = CDate("2026-04-01") : f.dteFinal.EditValue = CDate("2026-04-30")
+            f.cmdFiltrar.PerformClick()
+            Assert.AreEqual(1, f.DsDevFinanceiro.baixa_comissoes.Rows.Count)
+            f.GridView1.FocusedRowHandle = 0
+            Respostas.Enqueue(DialogResult.Yes)
+            f.cmdBaixar.PerformClick()
+            Assert.AreEqual(0, f.DsDevFinanceiro.baixa_comissoes.Rows.Count)
+        End Sub)
+        Assert.AreEqual(0, CInt(Valor("select status from com_parcelas where chavecomissao=1")))
+    End Sub
+
+    <Test>
+    Public Sub GraficoDeComissoesSomaAsAReceberDoPeriodo()
+        Dim ini As frmInicial = Cena()
+        Menu(Of frmGraficoComissao)(ini.lstFinanceiroComissoes, "lstGraficoComissao", Sub(f)
+            f.dteInicio.EditValue = CDate("2026-04-01") : f.dteFinal.EditValue = CDate("2026-04-30")
+            f.optRecebidas.Checked = True
+            f.cmdFiltrar.PerformClick()
+            Assert.AreEqual(190D, CDec(f.DsGrafico.comissoes.Rows(0)("valor")))
+            f.cmdImprimir.PerformClick()
+        End Sub)
+        StringAssert.Contains("190", Impressos())
+    End Sub
+
+    <Test>
+    Public Sub ProducaoAcumuladaEEvolucaoSomamOPremioDoPeriodo()
+        Dim ini As frmInicial = Cena()
+        Menu(Of frmGraficoProducao)(ini.lstFinanceiroProducao, "lstProducaoAcumulada", Sub(f)
+            f.dteInicio.EditValue = CDate("2026-03-01") : f.dteFinal.EditValue = CDate("2026-03-31")
+            f.cmdFiltar.PerformClick()
+            Assert.AreEqual(1000D, CDec(f.DsGrafico.comissoes.Rows(0)("valor")))
+            f.cmdImprimir.PerformClick()
+        End Sub)
+        For Each tag As String In {"lstEvolucaoPeriodo:2026", "lstEvolucaoRamo:AUTOM", "lstEvolucaoSeguradora:SEGURADORA X", "lstEvolucaoProdutor:PRODUTOR UM"}
+            Menu(Of frmEvolucaoProducao)(ini.lstFinanceiroProducao, tag.Split(":"c)(0), Sub(f)
+                f.dteInicio.EditValue = CDate("2026-01-01") : f.dteFinal.EditValue = CDate("2026-06-30")
+                f.cmdFiltar.PerformClick()
+                Assert.AreEqual(1000D, CDec(f.DsGrafico.grafico_linhas.Rows(0)("valor")))
+                StringAssert.StartsWith(tag.Split(":"c)(1), f.DsGrafico.grafico_linhas.Rows(0)("serie"))
+                f.cmdImprimir.PerformClick()
+            End Sub)
+        Next
+        StringAssert.Contains("1.000,00", Impressos())
+    End Sub
+
+    <Test>
+    Public Sub ImpostosLancadosSaoFiltradosPeloPeriodo()
+        Dim ini As frmInicial = Cena()
+        Menu(Of frmImpostos)(ini.lstFinanceiroProducao, "lstImpostos", Sub(f)
+            AoAbrir("frmImpostosManutencao", Sub(m)
+                                                 Dim t As frmImpostosManutencao = CType(m, frmImpostosManutencao)
+                                                 t.dteData.EditValue = CDate("2026-04-05") : t.cmbSeguradora.EditValue = 1
+                                                 t.calBruto.Value = 500 : t.calIR.Value = 7.5
+                                                 t.cmdConfirma.PerformClick()
+                                             End Sub)
+            f.cmdIncluir.PerformClick() : Ocioso()
+            f.dteInicio.EditValue = CDate("2026-04-01") : f.dteFinal.EditValue = CDate("2026-04-30")
+            f.cmdFiltar.PerformClick()
+            Assert.AreEqual(1, f.DsDevFinanceiro.impostos.Rows.Count)
+            f.dteInicio.EditValue = CDate("2026-03-01") : f.dteFinal.EditValue = CDate("2026-03-31")
+            f.cmdFiltar.PerformClick()
+            Assert.AreEqual(0, f.DsDevFinanceiro.impostos.Rows.Count)
+        End Sub)
+        Assert.AreEqual(500D, CDec(Valor("select bruto from impostos")))
+    End Sub
+
+    <Test>
+    Public Sub EmissaoDeApolicesListaAsDoPeriodo()
+        Dim ini As frmInicial = Cena()
+        Menu(Of frmEmissaoApolice)(ini.lstFinanceiroProducao, "lstEmissaoApolice", Sub(f)
+            f.dteInicio.EditValue = CDate("2026-03-01") : f.dteFinal.EditValue = CDate("2026-03-31")
+            f.cmdFiltar.PerformClick()
+            Assert.AreEqual(1, f.DsDevFinanceiro.emissao_apolices.Rows.Count)
+            f.dteInicio.EditValue = CDate("2026-04-01") : f.dteFinal.EditValue = CDate("2026-04-30")
+            f.cmdFiltar.PerformClick()
+            Assert.AreEqual(0, f.DsDevFinanceiro.emissao_apolices.Rows.Count)
+        End Sub)
+    End Sub
+
+End Class

@@ -1,0 +1,192 @@
+' Mailings (jobs K): e-mailed notices sent to an SMTP server on this machine (aiosmtpd, which prints
+' each message it gets), printed notices, envelopes and labels, written as printouts.
+<TestFixture>
+Public Class MalaDiretaTests
+
+    Private smtp As Process
+    Private ReadOnly recebido As New Text.StringBuilder
+
+    <OneTimeSetUp>
+    Public Sub LigaSmtp()
+        ' Waits while another run holds the port (the server then exits at once).
+        For i As Integer = 1 To 60
+            smtp = Process.Start(New ProcessStartInfo("/usr/bin/python3", "-u -m aiosmtpd -n -l 127.0.0.1:2525") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
+            If Not smtp.WaitForExit(1500) Then Exit For
+        Next
+        AddHandler smtp.OutputDataReceived, Sub(s, e)
+                                                 SyncLock recebido
+                                                     recebido.AppendLine(e.Data)
+                                                 End SyncLock
+                                             End Sub
+        smtp.BeginOutputReadLine()
+    End Sub
+
+    <OneTimeTearDown>
+    Public Sub DesligaSmtp()
+        smtp.Kill()
+        smtp.WaitForExit()
+    End Sub
+
+    Private Function Chegou(ByVal texto As String) As Boolean
+        For i As Integer = 1 To 30
+            SyncLock recebido
+                If recebido.ToString().Contains(texto) Then Return True
+            End SyncLock
+            Threading.Thread.Sleep(100)
+        Next
+        Return False
+    End Function
+
+    Private Function Carta(ByVal tipo As Integer, ByVal titulo As String) As frmInicial
+        Dim ini As frmInicial = Cena()
+        Sql("insert into cartas_cores (codcor,descricao,letracliente,letracarta,fundocliente,fundocarta,borda,padrao) values (1,'AZUL','black','black','white','white','blue','S')")
+        Sql("update parametros set corpadraoemail=1,corpadraoimp=1")
+        Sql("insert into cartas (tipocarta,titulo,descricao,alinhamento,letra) values (" & tipo & ",'" & titulo & "','Prezado cliente, " & titulo & ".','J',10)")
+        Return ini
+    End Function
+
+    <Test>
+    Public Sub AvisoDeRenovacaoPorEmailFiltraPeloVencimentoEEnvia()
+        Dim ini As frmInicial = Carta(1, "AVISO DE RENOVACAO")
+        Menu(Of frmMalaPadrao)(ini.lstMalaDireta, "lstERenovacao", Sub(f)
+            f.chkInicio.Checked = True : f.chkFinal.Checked = True
+            Assert.IsTrue(f.dteInicio.Enabled)
+            f.dteInicio.EditValue = CDate("2026-05-01") : f.dteFinal.EditValue = CDate("2026-05-31")
+            f.cmdFiltrar.PerformClick()
+            Assert.AreEqual(0, f.dbgFiltro.Rows.Count, "vence em abril")
+            f.dteInicio.EditValue = CDate("2026-04-01") : f.dteFinal.EditValue = CDate("2026-04-30")
+            f.chkBase.Checked = True : f.cmbBase.SelectedIndex = 2
+            f.cmdFiltrar.PerformClick()
+            Assert.AreEqual(2, f.dbgFiltro.Rows.Count, "o cliente e o relacionado")
+            f.cmdIncluirTodos.PerformClick()
+            f.XtraTabControl1.SelectedTabPage = f.XtraTabPage2 : Ocioso()
+            f.dbgEnvio.CurrentCell = f.dbgEnvio.Item("CLIENTE", 1)
+            f.cmdExcluir.PerformClick()
+            Assert.AreEqual(1, f.dbgEnvio.Rows.Count)
+            Respostas.Enqueue(DialogResult.Yes)
+            f.cmdEnviar.PerformClick()
+            Assert.AreEqual("ENVIADO", f.dbgEnvio.Item("STATUS", 0).Value)
+        End Sub)
+        Assert.IsTrue(Chegou("AVISO DE RENOVACAO"), "a mensagem chegou ao servidor")
+        Assert.IsTrue(Chegou("joao@example.com"))
+    End Sub
+
+    <Test>
+    Public Sub AvisosDeLicenciamentoRastreadorEParcelaAchamOVeiculoEAParcela()
+        Dim ini As frmInicial = Carta(3, "LICENCIAMENTO")
+        Sql("insert into cartas (tipocarta,titulo,descricao,alinhamento,letra) values (5,'RASTREADOR','Texto.','J',10)")
+        Sql("insert into cartas (tipocarta,titulo,descricao,alinhamento,letra) values (6,'PARCELA','Texto.','J',10)")
+        Sql("insert into apoiorastreador (codigo,descricao) values (2,'COM RASTREADOR')")
+        Dim mes As Integer = CInt(Valor("select veiculo from licenciamento where final=4"))
+        For Each tag As String In {"lstELicenciamento", "lstERastreador", "lstVencimentoParcela"}
+            Menu(Of frmMalaPadrao)(ini.lstMalaDireta, tag, Sub(f)
+                If tag = "lstELicenciamento" Then f.cmbMes.SelectedIndex = mes - 1
+                If tag = "lstVencimentoParcela" Then
+                    f.chkInicio.Checked = True : f.chkFinal.Checked = True
+                    f.dteInicio.EditValue = CDate("2026-04-01") : f.dteFinal.EditValue = CDate("2026-04-30")
+                    f.chkBase.Checked = True : f.cmbBase.SelectedIndex = 0
+                End If
+                f.cmdFiltrar.PerformClick()
+                Assert.AreEqual(1, f.dbgFiltro.Rows.Count, tag)
+                StringAssert.Contains("GOL 1.0", f.dbgFiltro.Item("BEMF", 0).Value)
+                If tag = "lstVencimentoParcela" Then Assert.AreEqual("250,00", f.dbgFiltro.Item("VALORF", 0).Value)
+                If tag = "lstELicenciamento" Then
+                    f.cmbMes.SelectedIndex = mes Mod 12
+                    f.cmdFiltrar.PerformClick()
+                    Assert.AreEqual(0, f.dbgFiltro.Rows.Count, "outro mês")
+                End If
+            End Sub)
+        Next
+    End Sub
+
+    <Test>
+    Public Sub AniversariantesDoMesEDoDiaRecebemOEmail()
+        Dim ini As frmInicial = Carta(2, "FELIZ ANIVERSARIO")
+        Sql("insert into seg_itenscondutor (chaveitem,nome,nascimento,relacao) values (9001,'PEDRO CONDUTOR','1990-03-05 00:00:00','FILHO')")
+        Menu(Of frmMalaAniversario)(ini.lstMalaDireta, "lstEAniversario", Sub(f)
+            f.cmbMes.SelectedIndex = 2
+            f.cmdFiltrar.PerformClick()
+            Assert.AreEqual(3, f.DsCarta.cnh.Rows.Count, "cliente, relacionado e condutor de março")
+            f.chkDia.Checked = True
+            Assert.IsTrue(f.cmbDia.Enabled)
+            f.cmbDia.SelectedIndex = 14
+            f.cmdFiltrar.PerformClick()
+            Assert.AreEqual(1, f.DsCarta.cnh.Rows.Count, "só o dia 15")
+            f.cmdNenhum.PerformClick()
+            f.DsCarta.cnh.Rows(0)("check") = True
+            Respostas.Enqueue(DialogResult.Yes)
+            f.cmdEnviar.PerformClick()
+            Assert.AreEqual("ENVIADO", f.DsCarta.cnh.Rows(0)("status"))
+            f.cmdImprimirRelatorio.PerformClick()
+        End Sub)
+        Assert.IsTrue(Chegou("FELIZ ANIVERSARIO"))
+        StringAssert.Contains("JOAO TESTE", Impressos())
+    End Sub
+
+    <Test>
+    Public Sub EmailPersonalizadoFiltraPorRamoEEnvia()
+        Dim ini As frmInicial = Carta(0, "COMUNICADO")
+        Menu(Of frmMalaPersonalizada)(ini.lstMalaDireta, "lstEPersonalizado", Sub(f)
+            f.chkRamo.Checked = True
+            Assert.IsTrue(f.cmbRamo.Enabled)
+            f.cmbRamo.SelectedIndex = 0
+            f.cmdFiltrar.PerformClick()
+            Assert.AreEqual(1, f.dbgFiltro.Rows.Count)
+            f.chkRamoNao.Checked = True
+            f.cmdFiltrar.PerformClick()
+            Assert.AreEqual(0, f.dbgFiltro.Rows.Count, "sem seguro do ramo")
+            f.chkRamo.Checked = False : f.cmbBase.SelectedIndex = 2
+            f.cmdFiltrar.PerformClick()
+            f.cmdIncluirTodos.PerformClick()
+            f.XtraTabControl1.SelectedTabPage = f.XtraTabPage2 : Ocioso()
+            Respostas.Enqueue(DialogResult.Yes)
+            f.cmdEnviar.PerformClick()
+            Assert.AreEqual("ENVIADO", f.dbgEnvio.Item("STATUS", 1).Value)
+        End Sub)
+        Assert.IsTrue(Chegou("maria@example.com"))
+    End Sub
+
+    <Test>
+    Public Sub CartasImpressasDeLicenciamentoComEtiquetasEEnvelopes()
+        Dim ini As frmInicial = Carta(3, "AVISO DE LICENCIAMENTO")
+        Dim mes As Integer = CInt(Valor("select veiculo from licenciamento where final=4"))
+        Menu(Of frmMalaPadraoI)(ini.lstMalaDireta, "lstILicenciamento", Sub(f)
+            f.cmbMes.SelectedIndex = mes - 1
+            f.cmdFiltrar.PerformClick()
+            Assert.AreEqual(1, f.dbgFiltro.Rows.Count)
+            f.cmdIncluirTodos.PerformClick()
+            Assert.AreEqual(1, f.dbgEnvio.Rows.Count)
+            f.XtraTabControl1.SelectedTabPage = f.XtraTabPage2 : Ocioso()
+            f.cmdImprimir.PerformClick()
+            f.cmdRelatorioLicenciamento.PerformClick()
+            AoAbrir("frmSelecionaEtiqueta", Sub(a) CType(a, frmSelecionaEtiqueta).cmdConfirma.PerformClick())
+            f.cmdEtiqueta.PerformClick() : Ocioso()
+            AoAbrir("frmSelecionaEnvelope", Sub(a) CType(a, frmSelecionaEnvelope).cmdConfirma.PerformClick())
+            f.cmdEnvelope.PerformClick() : Ocioso()
+        End Sub)
+        Dim impresso As String = Impressos()
+        StringAssert.Contains("Prezado cliente, AVISO DE LICENCIAMENTO", impresso)
+        StringAssert.Contains("RUA DAS FLORES 12", impresso)
+    End Sub
+
+    <Test>
+    Public Sub CartaPersonalizadaImpressaFiltraPorPessoa()
+        Dim ini As frmInicial = Carta(0, "COMUNICADO")
+        Menu(Of frmMalaPersonalizadaI)(ini.lstMalaDireta, "lstIPersonalizado", Sub(g)
+            g.chkPessoa.Checked = True
+            Assert.IsTrue(g.optFisica.Enabled)
+            g.cmdFiltrar.PerformClick()
+            Assert.AreEqual(1, g.dbgFiltro.Rows.Count)
+            g.optJuridica.Checked = True
+            g.cmdFiltrar.PerformClick()
+            Assert.AreEqual(0, g.dbgFiltro.Rows.Count, "o cliente é pessoa física")
+            g.optFisica.Checked = True
+            g.cmdFiltrar.PerformClick()
+            g.cmdIncluirTodos.PerformClick()
+            g.XtraTabControl1.SelectedTabPage = g.XtraTabPage2 : Ocioso()
+            g.cmdImprimir.PerformClick()
+        End Sub)
+        StringAssert.Contains("Prezado cliente, COMUNICADO", Impressos())
+    End Sub
+
+End Class
