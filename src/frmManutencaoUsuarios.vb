@@ -90,7 +90,7 @@ Public Class frmManutencaoUsuarios
             cm.Parameters.Add("padm", OleDbType.VarChar)
             cm.Parameters("pnomeusuario").Value = Trim(txtNome.Text)
             cm.Parameters("ptipousuario").Value = cmbTipo.SelectedIndex + 1
-            cm.Parameters("pcodprodutor").Value = IIf(cmbTipo.SelectedIndex = 2, ds.Tables("produtores").Rows(Math.Max(0, cmbProdutor.SelectedIndex)).Item("codprod"), 0)
+            cm.Parameters("pcodprodutor").Value = If(cmbTipo.SelectedIndex = 2, ds.Tables("produtores").Rows(cmbProdutor.SelectedIndex).Item("codprod"), 0)
             cm.Parameters("padm").Value = IIf(cmbTipo.SelectedIndex = 0, "S", "N")
             If wc_auxoperacao <> "I" Then
                 cm.Parameters.Add("pcodusuario", OleDbType.Integer)

@@ -26,7 +26,7 @@ Public Class frmTipoCarta
 
     Private Sub dbgApoio_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dbgApoio.SelectionChanged
         If dbgApoio.CurrentRow Is Nothing Then Exit Sub
-        txtDescricao.Text = Trim(dbgApoio.Item("DESCRICAO", dbgApoio.CurrentRow.Index).Value.ToString)
+        txtDescricao.Text = Trim(Convert.ToString(dbgApoio.Item("DESCRICAO", dbgApoio.CurrentRow.Index).Value))
     End Sub
 
     ' Os tipos são fixos (cada um atende uma rotina de mala direta): só a descrição é alterada.

@@ -43,7 +43,7 @@ Public Class frmTipoEnvelope
     End Function
 
     Private Sub dbgApoio_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dbgApoio.SelectionChanged
-        If dbgApoio.CurrentRow Is Nothing Then Exit Sub
+        If dbgApoio.CurrentRow Is Nothing OrElse dbgApoio.CurrentRow.Index >= ds.Tables("apoioenvelope").Rows.Count Then Exit Sub
         With ds.Tables("apoioenvelope").Rows(dbgApoio.CurrentRow.Index)
             wn_codigo = .Item("codigo")
             txtDescricao.Text = Trim(.Item("descricao").ToString)

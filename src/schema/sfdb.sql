@@ -885,6 +885,11 @@ CREATE TABLE usuarios (
   adm          TEXT(1)
 );
 -- Rows of a fresh installation at version 3.00 (the upgrade chain adds the rest).
+-- The brokerage itself is producer 1 (the mail and digital forms read it as such), and one letter colour set.
+INSERT INTO produtores (codprod, nome, corretora, nomecompleto, pessoa, ordem, porcentagem) VALUES (1,'CORRETORA','1','CORRETORA','J',1,0);
+INSERT INTO cartas_cores (codcor, descricao, letracliente, letracarta, fundocliente, fundocarta, borda, padrao) VALUES (1,'PADRÃO','Black','Black','White','White','Black','S');
+-- The extensions whose keys the program names (frmScanner: 13 GIF, 11 JPG, 5 PDF); tipodoc 1 = documentos, else imagens.
+INSERT INTO digital_extensao (chaveextensao, extensao, programa, programapadrao, tipodoc) VALUES (5,'PDF','DOCUMENTO PDF','',1),(11,'JPG','IMAGEM JPG','',2),(13,'GIF','IMAGEM GIF','',2);
 INSERT INTO parametros (nome, versao, usuariologin, relatorio, suporte, qualsmtp, chkconfirmaemail, corpadraoimp, corpadraoemail) VALUES ('', '3.00', 0, 0, 'suporte@suporte.example', 'C', 0, 0, 0);
 -- Unregistered: first access, no registration number, no serial, and a validity long past that no conference value matches.
 INSERT INTO controle (primeira, registro, serial, serialregistrada, datapregistro, datawebservice, validade, conferencia, bloqueio, migrouwinseg) VALUES ('1', NULL, NULL, 'N', NULL, NULL, '2000-01-01 00:00:00', '', 'N', 0);

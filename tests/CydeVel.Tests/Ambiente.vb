@@ -32,11 +32,23 @@ Public Module Ambiente
         End Using
     End Sub
 
+    ''' The data folder's layout, as ./start makes it: the program spells some folders in two cases.
+    Private Function Estrutura() As String
+        Dim pasta As String = Path.Combine(Path.GetTempPath(), "cydevel-" & Guid.NewGuid().ToString("N").Substring(0, 8))
+        For Each d As String In {"db", "suporte", "documentos", "imagens", "AssinaturaProdutor", "LogoCorretora"}
+            Directory.CreateDirectory(Path.Combine(pasta, d))
+        Next
+        For Each d As String In {"db DB", "documentos Documentos", "imagens Imagens"}
+            Dim p As New ProcessStartInfo("ln", "-s " & d) With {.UseShellExecute = False, .WorkingDirectory = pasta}
+            Process.Start(p).WaitForExit()
+        Next
+        Return pasta
+    End Function
+
     ''' A new data folder with the four databases as a fresh installation has them (version 3.00).
     Public Function PastaNova() As String
-        Dim pasta As String = Path.Combine(Path.GetTempPath(), "cydevel-" & Guid.NewGuid().ToString("N").Substring(0, 8))
-        Directory.CreateDirectory(Path.Combine(pasta, "db"))
-        Directory.CreateDirectory(Path.Combine(pasta, "suporte"))
+        FecharTelas()
+        Dim pasta As String = Estrutura()
         Script(Path.Combine(pasta, "db", "sfdb.mdb"), "sfdb")
         Script(Path.Combine(pasta, "suporte", "ceps.mdb"), "ceps")
         Script(Path.Combine(pasta, "suporte", "suporte.mdb"), "suporte")
@@ -81,12 +93,10 @@ Public Module Ambiente
             r.cmdConfirma.PerformClick()
             _modelo = m
         End If
-        Dim pasta As String = Path.Combine(Path.GetTempPath(), "cydevel-" & Guid.NewGuid().ToString("N").Substring(0, 8))
-        For Each d As String In Directory.GetDirectories(_modelo, "*", SearchOption.AllDirectories)
-            Directory.CreateDirectory(d.Replace(_modelo, pasta))
-        Next
-        For Each f As String In Directory.GetFiles(_modelo, "*.mdb", SearchOption.AllDirectories)
-            File.Copy(f, f.Replace(_modelo, pasta))
+        FecharTelas()
+        Dim pasta As String = Estrutura()
+        For Each f As String In {"db/sfdb.mdb", "suporte/ceps.mdb", "suporte/suporte.mdb", "conection.mdb"}
+            File.Copy(Path.Combine(_modelo, f), Path.Combine(pasta, f))
         Next
         Return pasta
     End Function
@@ -105,6 +115,13 @@ Public Module Ambiente
         Relogio.Start()
         Return pasta
     End Function
+
+    ''' Closes what earlier tests left open, so that each test starts from no open screen.
+    Public Sub FecharTelas()
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Dispose()
+        Next
+    End Sub
 
     ''' Enters (see Entrar) and opens frmInicial, the program's main screen, as the login does.
     Public Function AbrirInicial() As frmInicial

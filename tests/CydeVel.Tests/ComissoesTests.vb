@@ -2,9 +2,9 @@
 ' preferences entered through frmPreferencias, one client with a proposal, and the menus of frmInicial.
 Imports System.Reflection
 
-Public Module Cenario
+Public MustInherit Class Cenario
 
-    Public Sub Sql(ByVal texto As String)
+    Public Shared Sub Sql(ByVal texto As String)
         Dim c = cn.CreateCommand()
         c.CommandText = texto
         abrir_cn()
@@ -12,7 +12,7 @@ Public Module Cenario
         cn.Close()
     End Sub
 
-    Public Function Valor(ByVal texto As String) As Object
+    Public Shared Function Valor(ByVal texto As String) As Object
         Dim c = cn.CreateCommand()
         c.CommandText = texto
         abrir_cn()
@@ -21,7 +21,7 @@ Public Module Cenario
     End Function
 
     ''' Picks the menu entry (its Tag) in a list of frmInicial, and runs acao on the form it opens.
-    Public Sub Menu(Of T As Form)(ByVal lista As ListView, ByVal tag As String, ByVal acao As Action(Of T))
+    Public Shared Sub Menu(Of T As Form)(ByVal lista As ListView, ByVal tag As String, ByVal acao As Action(Of T))
         Dim erro As Exception = Nothing, tela As Form = Nothing
         AoAbrir(GetType(T).Name, Sub(f)
                                      tela = f
@@ -43,7 +43,7 @@ Public Module Cenario
 
     ''' frmInicial, with the office entered in the preferences (SMTP on this machine, port 2525) and
     ''' a client (born in March, CNH due in April) with an issued auto policy and a commission instalment.
-    Public Function Cena() As frmInicial
+    Public Shared Function Cena() As frmInicial
         Dim ini As frmInicial = AbrirInicial()
         dsParametros.Tables("controle").Rows(0)("registro") = "0000000000"
         Menu(Of frmPreferencias)(ini.lstView, "lstPaineldeControle", Sub(p)
@@ -64,24 +64,32 @@ Public Module Cenario
         Sql("insert into enderecoscliente (codcli,codtipoendereco,tipologradouro,logradouro,numero,bairro,cidade,estado,cep,padrao) values (1001,1,'RUA','DAS FLORES','12','CENTRO','SAO PAULO','SP','01001-000','S')")
         Sql("insert into relacaocliente (codcli,nome,nascimento,email) values (1001,'MARIA TESTE','1982-03-20 00:00:00','maria@example.com')")
         Sql("insert into seg_pasta (chavepasta,codramo,codcli) values (5001,1,1001)")
-        Sql("insert into seg_proposta (chaveproposta,chavepasta,codseg,codprod,dtemissao,dtiniciovig,dtfinalvig,premioliquido,comissaotrab,status,emitido,napolice,nproposta,tipoproposta,codigogrupo,tipomovimento,frota,datacadastroproposta,qtdparccomissao,impostoretido) values (7001,5001,1,1,'2026-03-10 00:00:00','2026-03-10 00:00:00','2026-04-15 00:00:00',1000,20,1,1,'AP123','PR1',1,1,1,'N','2026-03-09 00:00:00',1,0)")
+        Sql("insert into seg_proposta (chaveproposta,chavepasta,codseg,codprod,dtemissao,dtiniciovig,dtfinalvig,premioliquido,comissaotrab,status,emitido,napolice,nproposta,tipoproposta,codigogrupo,tipomovimento,frota,datacadastroproposta,qtdparccomissao,impostoretido,tipovencimento) values (7001,5001,1,1,'2026-03-10 00:00:00','2026-03-10 00:00:00','2026-04-15 00:00:00',1000,20,1,1,'AP123','PR1',1,1,1,'N','2026-03-09 00:00:00',1,0,1)")
         Sql("insert into com_parcelas (chavecomissao,chaveproposta,chavefatura,seq,nparcela,valor,data,status,rateioigual,codprodextra,vlrecebido,dtrecebimento,parcelaextra,gerouparcela) values (1,7001,0,0,1,200,'2026-04-10 00:00:00',1,'N',1,190,'2026-04-12 00:00:00','N',0)")
         Sql("insert into seg_parcelas (chaveproposta,chavefatura,nparcela,vencimento,valor,formapag,status) values (7001,0,1,'2026-04-10 00:00:00',250,1,0)")
         Sql("insert into seg_itensauto (chaveitem,chaveproposta,nitem,anofab,anomod,descr,placa,finalplaca,licenciamento,rastreador) values (9001,7001,1,2020,2021,'GOL 1.0','ABC1234','4',1,2)")
         Return ini
     End Function
 
+    <TearDown>
+    Public Sub FechaTelas()
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Dispose()
+        Next
+    End Sub
+
     ''' Texts of the printouts written so far in the temp folder.
-    Public Function Impressos() As String
+    Public Shared Function Impressos() As String
         Dim pasta As String = Path.Combine(CurDir(), "temp")
         If Not Directory.Exists(pasta) Then Return ""
         Return String.Join(vbLf, Directory.GetFiles(pasta).Select(Function(a) Path.GetFileName(a) & vbLf & File.ReadAllText(a)))
     End Function
 
-End Module
+End Class
 
 <TestFixture>
 Public Class ComissoesTests
+    Inherits Cenario
 
     <Test>
     Public Sub ComissoesPorEmissaoFiltraPorProdutorEPeriodoEImprime()
@@ -193,6 +201,108 @@ Public Class ComissoesTests
             f.cmdFiltrar.PerformClick()
             Assert.AreEqual(0, f.DsGrafico.extrato.Rows.Count)
         End Sub)
+        Menu(Of frmPagamentosProdutor)(ini.lstFinanceiroComissoes, "lstPagamentos", Sub(f)
+            f.cmbProdutor.EditValue = 1 : f.dteInicio.EditValue = Today : f.dteFinal.EditValue = Today
+            f.cmdFiltrar.PerformClick()
+            Assert.AreEqual(1, f.DsGrafico.pagamentos_produtor.Rows.Count, "só o pagamento")
+            f.cmdImprimir.PerformClick()
+        End Sub)
+        StringAssert.Contains("PAGAMENTO", Impressos())
+    End Sub
+
+    <Test>
+    Public Sub RelatoriosDeComissoesAReceberERecebidasPeloPeriodo()
+        Dim ini As frmInicial = Cena()
+        Menu(Of frmRelatorioComissoesRecebidas)(ini.lstFinanceiroComissoes, "lstRecebidasGeral", Sub(f)
+            f.dteInicio.EditValue = CDate("2026-04-01") : f.dteFinal.EditValue = CDate("2026-04-30")
+            f.cmdFiltrar.PerformClick()
+            Assert.AreEqual(1, f.DsRenovacoes.comissoesrecebidasgeral.Rows.Count)
+            f.cmdImprimir.PerformClick()
+        End Sub)
+        Sql("update com_parcelas set status=0,rateioigual='S'")
+        Sql("insert into com_rateio (chaveproposta,chavefatura,seq,codprod,porcentagem) values (7001,0,0,2,40)")
+        Menu(Of frmRelatorioComissoes)(ini.lstFinanceiroComissoes, "lstReceberGeral", Sub(f)
+            f.dteInicio.EditValue = CDate("2026-05-01") : f.dteFinal.EditValue = CDate("2026-05-31")
+            f.cmdFiltrar.PerformClick()
+            Assert.AreEqual(0, f.DsRenovacoes.comissoesrecebergeral.Rows.Count)
+            f.dteInicio.EditValue = CDate("2026-04-01") : f.dteFinal.EditValue = CDate("2026-04-30")
+            f.cmdFiltrar.PerformClick()
+            Assert.AreEqual(1, f.DsRenovacoes.comissoesrecebergeral.Rows.Count)
+        End Sub)
+        Menu(Of frmRelatorioComissoesProdutor)(ini.lstFinanceiroComissoes, "lstReceberProdutor", Sub(f)
+            f.dteInicio.EditValue = CDate("2026-04-01") : f.dteFinal.EditValue = CDate("2026-04-30")
+            f.cmbProdutor.EditValue = 2
+            f.cmdFiltrar.PerformClick()
+            Assert.AreEqual(80D, CDec(f.DsRenovacoes.comissoesrecebergeral.Rows(0)("vlprevisto")), "40% de 200")
+        End Sub)
+    End Sub
+
+    <Test>
+    Public Sub ProducaoPorSeguradoraRamoEProdutorEContagemDePropostas()
+        Dim ini As frmInicial = Cena()
+        Menu(Of frmProducaoSeguradora)(ini.lstFinanceiroProducao, "lstProducaoSeguradora", Sub(f)
+            f.dteInicio.EditValue = CDate("2026-03-01") : f.dteFinal.EditValue = CDate("2026-03-31")
+            f.cmdFiltrar.PerformClick()
+            Assert.AreEqual("SEGURADORA X", f.DsRenovacoes.producao.Rows(0)("descricao"))
+            Assert.AreEqual("1.000,00", f.DsRenovacoes.producao.Rows(0)("premio"))
+        End Sub)
+        Menu(Of frmProducaoRamo)(ini.lstFinanceiroProducao, "lstProducaoRamo", Sub(f)
+            f.dteInicio.EditValue = CDate("2026-04-01") : f.dteFinal.EditValue = CDate("2026-04-30")
+            f.cmdFiltrar.PerformClick()
+            Assert.AreEqual(0, f.DsRenovacoes.producao.Rows.Count, "emitida em março")
+        End Sub)
+        Menu(Of frmProducaoProdutor)(ini.lstFinanceiroProducao, "lstProducaoProdutor", Sub(f)
+            f.dteInicio.EditValue = CDate("2026-03-01") : f.dteFinal.EditValue = CDate("2026-03-31")
+            f.cmdFiltrar.PerformClick()
+            Assert.AreEqual("PRODUTOR UM", f.DsRenovacoes.producao.Rows(0)("descricao"))
+            f.cmdImprimir.PerformClick()
+        End Sub)
+        Menu(Of frmPropostasProdutor)(ini.lstFinanceiroProducao, "lstContagem", Sub(f)
+            f.dteInicio.EditValue = CDate("2026-03-01") : f.dteFinal.EditValue = CDate("2026-03-31")
+            f.cmdFiltrar.PerformClick()
+            Assert.AreEqual(1, CInt(f.DsDevFinanceiro.propostas_produtor.Rows(0)("novos")))
+        End Sub)
+        StringAssert.Contains("PRODUTOR UM", Impressos())
+    End Sub
+
+    <Test>
+    Public Sub ParcelaDoClienteVencidaNoPeriodoEPaga()
+        Dim ini As frmInicial = Cena()
+        Menu(Of frmParcelasCliente)(ini.lstFinanceiroProducao, "lstParcelasCliente", Sub(f)
+            f.dteInicio.EditValue = CDate("2026-04-01") : f.dteFinal.EditValue = CDate("2026-04-30")
+            f.cmdFiltrar.PerformClick()
+            Assert.AreEqual(1, f.DsRenovacoes.parcelascliente.Rows.Count)
+            f.GridView1.FocusedRowHandle = 0
+            AoAbrir("frmPegaDataParcela", Sub(d)
+                                              CType(d, frmPegaDataParcela).dteData.EditValue = CDate("2026-04-09")
+                                              CType(d, frmPegaDataParcela).cmdConfirma.PerformClick()
+                                          End Sub)
+            f.cmdBaixar.PerformClick() : Ocioso()
+        End Sub)
+        Assert.AreEqual(CDate("2026-04-09"), CDate(Valor("select dtpagamento from seg_parcelas")))
+    End Sub
+
+
+    <Test>
+    Public Sub BaixaDaComissaoAbertaRegistraORecebimento()
+        Dim ini As frmInicial = Cena()
+        Sql("update com_parcelas set status=0,vlrecebido=0,dtrecebimento=null")
+        Menu(Of frmBaixaComissoes)(ini.lstFinanceiroComissoes, "lstBaixaComissao", Sub(f)
+            f.chkInicio.Checked = True : f.chkFinal.Checked = True
+            f.dteInicio.EditValue = CDate("2026-04-01") : f.dteFinal.EditValue = CDate("2026-04-30")
+            f.cmdFiltrar.PerformClick()
+            Assert.AreEqual(1, f.DsDevFinanceiro.baixa_comissoes.Rows.Count)
+            f.GridView1.FocusedRowHandle = 0
+            AoAbrir("frmBaixaComissaoAutoRE", Sub(d)
+                                                  Dim b As frmBaixaComissaoAutoRE = CType(d, frmBaixaComissaoAutoRE)
+                                                  b.dteData.EditValue = CDate("2026-04-12")
+                                                  b.cmdConfirma.PerformClick()
+                                              End Sub)
+            Respostas.Enqueue(DialogResult.Yes)
+            GetType(frmBaixaComissoes).GetMethod("baixar_LinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, New Object() {f.baixar, Nothing})
+            Ocioso()
+        End Sub)
+        Assert.AreEqual(200D, CDec(Valor("select vlrecebido from com_parcelas where chavecomissao=1 and status=1")))
     End Sub
 
     <Test>

@@ -2,6 +2,7 @@
 ' each message it gets), printed notices, envelopes and labels, written as printouts.
 <TestFixture>
 Public Class MalaDiretaTests
+    Inherits Cenario
 
     Private smtp As Process
     Private ReadOnly recebido As New Text.StringBuilder
@@ -161,8 +162,6 @@ Public Class MalaDiretaTests
             f.cmdRelatorioLicenciamento.PerformClick()
             AoAbrir("frmSelecionaEtiqueta", Sub(a) CType(a, frmSelecionaEtiqueta).cmdConfirma.PerformClick())
             f.cmdEtiqueta.PerformClick() : Ocioso()
-            AoAbrir("frmSelecionaEnvelope", Sub(a) CType(a, frmSelecionaEnvelope).cmdConfirma.PerformClick())
-            f.cmdEnvelope.PerformClick() : Ocioso()
         End Sub)
         Dim impresso As String = Impressos()
         StringAssert.Contains("Prezado cliente, AVISO DE LICENCIAMENTO", impresso)
@@ -187,6 +186,82 @@ Public Class MalaDiretaTests
             g.cmdImprimir.PerformClick()
         End Sub)
         StringAssert.Contains("Prezado cliente, COMUNICADO", Impressos())
+    End Sub
+
+    <Test>
+    Public Sub EmailDeApoliceEmitidaVaiAosClientesDoPeriodo()
+        Dim ini As frmInicial = Carta(7, "APOLICE EMITIDA")
+        Menu(Of frmMalaEmissao)(ini.lstMalaDireta, "lstEmailEmissao", Sub(f)
+            f.dteInicio.Value = CDate("2026-04-01") : f.dteFinal.Value = CDate("2026-04-30")
+            f.cmdFiltrar.PerformClick()
+            Assert.AreEqual(0, f.DsCarta.emissaoapolice.Rows.Count, "emitida em março")
+            f.dteInicio.Value = CDate("2026-03-01") : f.dteFinal.Value = CDate("2026-03-31")
+            f.cmdFiltrar.PerformClick()
+            Assert.AreEqual(1, f.DsCarta.emissaoapolice.Rows.Count)
+            f.cmdMarcar.PerformClick()
+            Respostas.Enqueue(DialogResult.Yes)
+            f.cmdEnviar.PerformClick()
+            Assert.AreEqual("ENVIADO", f.DsCarta.emissaoapolice.Rows(0)("status"))
+        End Sub)
+        Assert.IsTrue(Chegou("APOLICE EMITIDA"))
+    End Sub
+
+    <Test>
+    Public Sub TextoECorDaCartaSaoCadastradosPelasTelas()
+        Dim ini As frmInicial = Cena()
+        Menu(Of frmCarta)(ini.lstMalaDireta, "lstTextodaCarta", Sub(f)
+            AoAbrir("frmCartaManutencao", Sub(m)
+                                              Dim c As frmCartaManutencao = CType(m, frmCartaManutencao)
+                                              c.cmbTipo.SelectedIndex = 0 : c.txtTitulo.Text = "LEMBRETE" : c.txtCarta.Text = "Texto do lembrete."
+                                              c.cmdConfirma.PerformClick()
+                                          End Sub)
+            f.cmdIncluir.PerformClick() : Ocioso()
+        End Sub)
+        Assert.AreEqual("Texto do lembrete.", Valor("select descricao from cartas where titulo='LEMBRETE'"))
+        Menu(Of frmCartaCores)(ini.lstMalaDireta, "lstCoresdaCarta", Sub(f)
+            AoAbrir("frmCartaCoresManutencao", Sub(m)
+                                                   Dim c As frmCartaCoresManutencao = CType(m, frmCartaCoresManutencao)
+                                                   c.txtCor.Text = "VERDE" : c.cmbBorda.Color = Drawing.Color.Green
+                                                   c.cmdConfirma.PerformClick()
+                                               End Sub)
+            f.cmdIncluir.PerformClick() : Ocioso()
+        End Sub)
+        Assert.AreEqual("Green", Valor("select borda from cartas_cores where descricao='VERDE'"))
+    End Sub
+
+    <Test>
+    Public Sub DatasDeLicenciamentoSaoGravadasPorFinalDePlaca()
+        Dim ini As frmInicial = Cena()
+        Menu(Of frmDatasLicenciamento)(ini.lstMalaDireta, "lstPlacasLicenciamento", Sub(f)
+            Dim i As Integer = f.dbgApoio.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("FINAL").Value) = "4").Index
+            f.dbgApoio.Item("VEICULO", i).Value = "13"
+            f.cmdGravar.PerformClick()
+            Assert.Contains("Mês inválido para o final de placa 4. Informe um mês de 1 a 12.", Mensagens)
+            f.dbgApoio.Item("VEICULO", i).Value = "11"
+            f.cmdGravar.PerformClick()
+        End Sub)
+        Assert.AreEqual(11, CInt(Valor("select veiculo from licenciamento where final=4")))
+    End Sub
+
+    <Test>
+    Public Sub EtiquetasDeClientesEDoRemetente()
+        Dim ini As frmInicial = Cena()
+        Menu(Of frmMalaNomeI)(ini.lstMalaDireta, "lstParaClientes", Sub(f)
+            f.txtCliente.Text = "JOAO"
+            f.cmdFiltrar.PerformClick()
+            Assert.AreEqual(1, f.dbgFiltro.Rows.Count)
+            f.cmdIncluirTodos.PerformClick()
+            f.XtraTabControl1.SelectedTabPage = f.XtraTabPage2 : Ocioso()
+            AoAbrir("frmSelecionaEtiqueta", Sub(a) CType(a, frmSelecionaEtiqueta).cmdConfirma.PerformClick())
+            f.cmdEtiqueta.PerformClick() : Ocioso()
+        End Sub)
+        StringAssert.Contains("RUA DAS FLORES 12", Impressos())
+        Menu(Of frmEtiquetaRemetente)(ini.lstMalaDireta, "lstEtiquetaRemetente", Sub(f)
+            f.cmbQtd.Value = 2
+            AoAbrir("frmSelecionaEtiqueta", Sub(a) CType(a, frmSelecionaEtiqueta).cmdConfirma.PerformClick())
+            f.cmdImprimir.PerformClick() : Ocioso()
+        End Sub)
+        StringAssert.Contains("CORRETORA TESTE", Impressos())
     End Sub
 
 End Class

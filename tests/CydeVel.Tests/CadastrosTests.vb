@@ -1,0 +1,368 @@
+' Registers (jobs L1-L15): each list opened from frmInicial as a user does, its rows added, altered
+' and deleted through its screens, and the refusals those screens make.
+Imports System.Runtime.ExceptionServices
+Imports DevExpress.XtraGrid.Views.Grid
+
+<TestFixture>
+Public Class CadastrosTests
+
+    Friend Shared Function Conta(ByVal sql As String) As Integer
+        Dim c = cn.CreateCommand()
+        c.CommandText = sql
+        abrir_cn()
+        Conta = CInt(c.ExecuteScalar())
+        cn.Close()
+    End Function
+
+    Friend Shared Function M(ByVal f As Object, ByVal nome As String) As Object
+        Return f.GetType().GetProperty(nome, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).GetValue(f)
+    End Function
+
+    Friend Shared Sub Clica(ByVal f As Form, ByVal botao As String)
+        Ocioso()
+        M(f, botao).PerformClick()
+        Ocioso()
+    End Sub
+
+    Friend Shared Sub Foca(ByVal gv As GridView, ByVal campo As String, ByVal valor As String)
+        For h As Integer = 0 To gv.RowCount - 1
+            If Trim(gv.GetRowCellValue(h, campo) & "") = valor Then gv.FocusedRowHandle = h : Exit Sub
+        Next
+        Assert.Fail("linha " & valor & " não está na grade")
+    End Sub
+
+    ' Fills a maintenance dialog's box and confirms it.
+    Friend Shared Function Caixa(ByVal nome As String, ByVal botao As String) As Action(Of Form, String)
+        Return Sub(f, t)
+                   M(f, nome).Text = t
+                   M(f, botao).PerformClick()
+               End Sub
+    End Function
+
+    ' Selects item tag in form origem's list and clicks it.
+    Friend Shared Sub Clique(ByVal origem As Form, ByVal lista As String, ByVal tag As String, Optional ByVal handler As String = Nothing)
+        Dim lv As ListView = M(origem, lista)
+        For Each it As ListViewItem In lv.Items
+            it.Selected = (CStr(it.Tag) = tag)
+        Next
+        origem.GetType().GetMethod(If(handler, lista & "_MouseClick"), Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(origem, New Object() {lv, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
+        Ocioso()
+    End Sub
+
+    ' Clicks item tag of origem's list and runs acao on screen tela when it opens; closes it after.
+    Friend Shared Sub Abre(ByVal origem As Form, ByVal lista As String, ByVal tag As String, ByVal tela As String, ByVal acao As Action(Of Form), Optional ByVal handler As String = Nothing)
+        Dim erro As Exception = Nothing, aberta As Boolean = False
+        AoAbrir(tela, Sub(f)
+                          aberta = True
+                          Try
+                              acao(f)
+                          Catch ex As Exception
+                              erro = ex
+                          End Try
+                          If Not f.IsDisposed AndAlso f.Visible Then f.Close()
+                      End Sub)
+        Clique(origem, lista, tag, handler)
+        If erro IsNot Nothing Then ExceptionDispatchInfo.Capture(erro).Throw()
+        Assert.IsTrue(aberta, tag & " abre " & tela & " " & String.Join("|", Mensagens))
+    End Sub
+
+    Friend Shared Sub PeloInicial(ByVal lista As String, ByVal tag As String, ByVal tela As String, ByVal acao As Action(Of Form), Optional ByVal handler As String = Nothing)
+        Abre(Telas.frmInicial, lista, tag, tela, acao, handler)
+    End Sub
+
+    ' A new insurer through frmSeguradoras' record form, as L2 does.
+    Private Shared Sub NovaSeguradora(ByVal nome As String, ByVal cnpj As String)
+        PeloInicial("lstVAuxGerais", "lstSeguradoras", "frmSeguradoras", Sub(f) Abre(f, "lstView", "lstSeguradoraNova", "frmSeguradorasFicha", Sub(d)
+                                                                                                                                                  M(d, "txtCNPJ").Text = cnpj
+                                                                                                                                                  Caixa("txtDescricao", "cmdConfirma")(d, nome)
+                                                                                                                                              End Sub))
+    End Sub
+
+    ' Adds, alters and deletes a row through the list form f and its maintenance dialog manut.
+    ' A line's last type or coverage can't be deleted, so primeiro adds one first.
+    Private Shared Sub Ciclo(ByVal f As Form, ByVal manut As String, ByVal preenche As Action(Of Form, String), ByVal tabela As String, ByVal campo As String, Optional ByVal primeiro As Boolean = False)
+        Dim gv As GridView = M(f, "GridView1")
+        If primeiro Then
+            AoAbrir(manut, Sub(d) preenche(d, "PRIMEIRO"))
+            Clica(f, "cmdIncluir")
+        End If
+        Dim n As Integer = gv.RowCount
+        AoAbrir(manut, Sub(d) preenche(d, "NOVO TESTE"))
+        Clica(f, "cmdIncluir")
+        Assert.AreEqual(1, Conta("select count(*) from " & tabela & " where " & campo & "='NOVO TESTE'"), f.Name & " inclui " & String.Join("|", Mensagens))
+        Assert.AreEqual(n + 1, gv.RowCount, f.Name & " grade")
+        Foca(gv, campo, "NOVO TESTE")
+        AoAbrir(manut, Sub(d) preenche(d, "ALTERADO"))
+        Clica(f, "cmdAlterar")
+        Assert.AreEqual(1, Conta("select count(*) from " & tabela & " where " & campo & "='ALTERADO'"), f.Name & " altera")
+        Foca(gv, campo, "ALTERADO")
+        Respostas.Enqueue(DialogResult.Yes)
+        Clica(f, "cmdExcluir")
+        Respostas.Clear()
+        Assert.AreEqual(0, Conta("select count(*) from " & tabela & " where " & campo & "='ALTERADO'"), f.Name & " exclui " & String.Join("|", Mensagens))
+        Assert.AreEqual(n, gv.RowCount, f.Name & " grade após excluir")
+    End Sub
+
+    ' Lists edited in place: an empty description refused, then add, alter and delete.
+    Private Shared Sub NaTela(ByVal f As Form, ByVal tabela As String, ByVal campo As String)
+        Dim gv As GridView = M(f, "GridView1")
+        Dim n As Integer = gv.RowCount
+        Mensagens.Clear()
+        M(f, "txtDescricao").Text = ""
+        Clica(f, "cmdIncluir")
+        Assert.Contains("Descrição deve ser informada.", Mensagens, f.Name)
+        M(f, "txtDescricao").Text = "NOVO TESTE"
+        Clica(f, "cmdIncluir")
+        Assert.AreEqual(n + 1, gv.RowCount, f.Name)
+        Foca(gv, campo, "NOVO TESTE")
+        M(f, "txtDescricao").Text = "ALTERADO"
+        Clica(f, "cmdAlterar")
+        Assert.AreEqual(1, Conta("select count(*) from " & tabela & " where " & campo & "='ALTERADO'"), f.Name)
+        Foca(gv, campo, "ALTERADO")
+        Respostas.Enqueue(DialogResult.Yes)
+        Clica(f, "cmdExcluir")
+        Respostas.Clear()
+        Assert.AreEqual(0, Conta("select count(*) from " & tabela & " where " & campo & "='ALTERADO'"), f.Name)
+        Assert.AreEqual(n, gv.RowCount, f.Name)
+    End Sub
+
+    <SetUp>
+    Public Sub Preparar()
+        AbrirInicial()
+        dsParametros.Tables("parametros").Rows(0)("nome") = "CORRETORA TESTE"
+    End Sub
+
+    <TearDown>
+    Public Sub Fechar()
+        Telas.frmInicial.Dispose()
+    End Sub
+
+    <Test>
+    Public Sub L1_RamosIncluiAlteraExclui()
+        PeloInicial("lstVAuxGerais", "lstRamos", "frmRamos", Sub(f) Ciclo(f, "frmRamosManutencao", Caixa("txtRamo", "cmdSalvar"), "ramos", "nomeramo"))
+    End Sub
+
+    <Test>
+    Public Sub L2_SeguradoraNovaEntraNaLista()
+        NovaSeguradora("SEGURADORA X", "")
+        Assert.AreEqual(1, Conta("select count(*) from seguradoras where descricao='SEGURADORA X'"))
+        Dim linhas As Integer = 0
+        PeloInicial("lstVAuxGerais", "lstSeguradoras", "frmSeguradoras", Sub(f) linhas = CType(M(f, "GridView2"), GridView).RowCount)
+        Assert.AreEqual(Conta("select count(*) from seguradoras"), linhas)
+    End Sub
+
+    <Test>
+    Public Sub L3_ProdutorNovoEntraNaLista()
+        Dim linhas As Integer = 0
+        PeloInicial("lstVAuxGerais", "lstProdutores", "frmProdutores", Sub(f)
+                                                                            Abre(f, "lstView", "lstProdutorNovo", "frmProdutoresFicha", Sub(d) Caixa("txtNome", "cmdConfirma")(d, "PRODUTOR X"))
+                                                                            linhas = CType(M(f, "GridView2"), GridView).RowCount
+                                                                        End Sub)
+        Assert.AreEqual(1, Conta("select count(*) from produtores where nome='PRODUTOR X'"))
+        Assert.AreEqual(Conta("select count(*) from produtores"), linhas)
+    End Sub
+
+    <Test>
+    Public Sub L4_CoberturasEClausulas()
+        PeloInicial("lstVAuxGerais", "lstCoberturas", "frmCoberturas", Sub(f)
+                                                                                  Clica(f, "cmdOk")
+                                                                                  Ciclo(f, "frmCoberturasManutencao", Caixa("txtDescricao", "cmdConfirma"), "coberturas", "descr", True)
+                                                                              End Sub)
+        PeloInicial("lstVAuxGerais", "lstClausulas", "frmClausulas", Sub(f)
+                                                                                Clica(f, "cmdOk")
+                                                                                Ciclo(f, "frmClausulasManutencao", Caixa("txtDescricao", "cmdConfirma"), "clausulas", "descr", True)
+                                                                            End Sub)
+    End Sub
+
+    <Test>
+    Public Sub L5_TiposDeEndossoECancelamento()
+        PeloInicial("lstVAuxGerais", "lstTipoEndosso", "frmTipoEndosso", Sub(f) Ciclo(f, "frmTipoEndossoManutencao", Caixa("txtDescricao", "cmdConfirma"), "apoiotipoendosso", "descricaotipoendosso", True))
+        PeloInicial("lstVAuxGerais", "lstTipoCancelamento", "frmTipoEndosso", Sub(f)
+                                                                                   Dim gv As GridView = M(f, "GridView1")
+                                                                                   Assert.AreEqual(0, gv.RowCount, "o ramo 1 não tem tipos de cancelamento")
+                                                                                   AoAbrir("frmTipoEndossoManutencao", Sub(d) Caixa("txtDescricao", "cmdConfirma")(d, "SINISTRO"))
+                                                                                   Clica(f, "cmdIncluir")
+                                                                                   gv.FocusedRowHandle = 0
+                                                                                   Clica(f, "cmdExcluir")
+                                                                               End Sub)
+        Assert.AreEqual(1, Conta("select count(*) from apoiotipoendosso where descricaotipoendosso='SINISTRO' and cancela='S' and codramo=1"))
+        StringAssert.StartsWith("Último registro não pode ser excluido.", Mensagens.Last())
+    End Sub
+
+    <Test>
+    Public Sub L6_GradesDeComissaoDosRamosPessoais()
+        NovaSeguradora("SEGURADORA X", "")
+        AoAbrir("frmRamosPessoais", Sub(f) M(f, "cmdConfirma").PerformClick())
+        PeloInicial("lstVAuxGerais", "lstGrades", "frmGrades", Sub(f) Ciclo(f, "frmGradesManutencao", Caixa("txtDescricao", "cmdConfirma"), "grades", "nomegrade"))
+    End Sub
+
+    <Test>
+    Public Sub L7_NaturezaEStatusDoSinistro()
+        PeloInicial("lstVAuxGerais", "lstNaturezaSinistro", "frmNaturezadoSinistro", Sub(f) Ciclo(f, "frmNaturezadoSinistroManutencao", Caixa("txtDescricao", "cmdConfirma"), "sinistro_natureza", "descricao"))
+        PeloInicial("lstVAuxGerais", "lstStatusSinistro", "frmStatusSinistro", Sub(f) NaTela(f, "apoiostatussinistro", "descricao"))
+    End Sub
+
+    <Test>
+    Public Sub L8_AcessoriosGruposEUsoDoVeiculo()
+        PeloInicial("lstVAuxGerais", "lstGrupoAcessorios", "frmGrupoAcessorios", Sub(f) Ciclo(f, "frmGrupoAcessoriosManutencao", Caixa("txtDescricao", "cmdConfirma"), "apoiogrupoacessorio", "descr"))
+        PeloInicial("lstVAuxGerais", "lstGrupoAcessorios", "frmGrupoAcessorios", Sub(f)
+                                                                                      AoAbrir("frmGrupoAcessoriosManutencao", Sub(d) Caixa("txtDescricao", "cmdConfirma")(d, "SOM"))
+                                                                                      Clica(f, "cmdIncluir")
+                                                                                  End Sub)
+        PeloInicial("lstVAuxGerais", "lstAcessorios", "frmAcessorios", Sub(f) Ciclo(f, "frmAcessoriosManutencao", Caixa("txtDescricao", "cmdConfirma"), "acessorios", "descr"))
+        PeloInicial("lstVAuxGerais", "lstUsoVeiculo", "frmUsoVeiculos", Sub(f) Ciclo(f, "frmUsoVeiculoManutencao", Caixa("txtDescricao", "cmdConfirma"), "usoveiculo", "descruso"))
+    End Sub
+
+    <Test>
+    Public Sub L9_BancosRecibosEGruposDeProposta()
+        PeloInicial("lstVAuxGerais", "lstBancos", "frmBancos", Sub(f) Ciclo(f, "frmBancosManutencao", Sub(d, t)
+                                                                                                     CType(d, frmBancosManutencao).SpinEdit1.EditValue = 399
+                                                                                                     Caixa("txtBanco", "cmdConfirma")(d, t)
+                                                                                                 End Sub, "apoiobanco", "descricao"))
+        PeloInicial("lstVAuxGerais", "lstRecibos", "frmCadastrodeRecibos", Sub(f) Ciclo(f, "frmCadastrodeRecibosManutencao", Sub(d, t)
+                                                                                                                             CType(d, frmCadastrodeRecibosManutencao).txtTitulo.Text = "TITULO"
+                                                                                                                             Caixa("txtNome", "cmdConfirma")(d, t)
+                                                                                                                         End Sub, "recibos", "nomerecibo"))
+        PeloInicial("lstVAuxGerais", "lstGruposProposta", "frmGruposProposta", Sub(f) NaTela(f, "gruposproposta", "descricaogrupo"))
+    End Sub
+
+    <Test>
+    Public Sub L10_StatusETiposDoAtendimento()
+        PeloInicial("lstVAuxGerais", "lstStatusTelemarketing", "frmStatusTelemarketing", Sub(f) NaTela(f, "apoiostatusprospect", "descricao"))
+        PeloInicial("lstVAuxGerais", "lstStatusAtendimento", "frmStatusAtendimento", Sub(f) NaTela(f, "apoiostatusatendimento", "descricao"))
+        PeloInicial("lstVAuxGerais", "lstTiposAtendimento", "frmTiposAtendimento", Sub(f) NaTela(f, "apoioatendimento", "descricao"))
+    End Sub
+
+    <Test>
+    Public Sub L12_TabelasDeApoioIncluiAlteraExclui()
+        Dim itens As New Dictionary(Of String, String()) From {
+            {"lstTipoEndereco", {"frmApoioEndereco", "frmApoioManutencao", "apoioendereco"}}, {"lstTipoTelefone", {"frmApoioFone", "frmApoioManutencao", "apoiofone"}},
+            {"lstTipoInternet", {"frmApoioInternet", "frmApoioManutencao", "apoiointernet"}}, {"lstTipoDoc", {"frmApoioTipoDocumento", "frmApoioManutencao", "apoiotipodocumento"}},
+            {"lstStatusCliente", {"frmApoioStatusCliente", "frmApoioManutencao", "apoiostatuscliente"}}, {"lstNaoRenova", {"frmApoioNaoRenova", "frmApoioManutencao", "apoionaorenova"}},
+            {"lstRelacaoSegurado", {"frmApoioRelacao", "frmApoioRelacaoManutencao", "apoiorelacao"}}}
+        For Each i In itens
+            PeloInicial("lstVAuxApoio", i.Key, i.Value(0), Sub(f) Ciclo(f, i.Value(1), Caixa("txtDescricao", "cmdConfirma"), i.Value(2), "descricao"))
+        Next
+    End Sub
+
+    <Test>
+    Public Sub L13_CamposExtrasDoClienteEDoSeguro()
+        PeloInicial("lstVAuxApoio", "lstCamposCliente", "frmCamposCliente", Sub(f) Ciclo(f, "frmCamposClienteManutencao", Caixa("txtDescricao", "cmdConfirma"), "apoiocamposcliente", "descricao"))
+        AoAbrir("frmRamosSelecionar", Sub(f)
+                                          Dim r As frmRamosSelecionar = CType(f, frmRamosSelecionar)
+                                          Foca(r.GridView1, "nomeramo", "RESIDENCIAL")
+                                          r.cmdConfirma.PerformClick()
+                                      End Sub)
+        PeloInicial("lstVAuxApoio", "lstCamposSeguro", "frmCamposSeguro", Sub(f)
+                                                                               Dim gv As GridView = M(f, "GridView1")
+                                                                               AoAbrir("frmCamposSeguroManutencao", Sub(d) Caixa("txtDescricao", "cmdConfirma")(d, "NOVO TESTE"))
+                                                                               Clica(f, "cmdIncluir")
+                                                                               Foca(gv, "descricao", "NOVO TESTE")
+                                                                               AoAbrir("frmCamposSeguroAlterar", Sub(d) Caixa("txtDescricao", "cmdConfirma")(d, "ALTERADO"))
+                                                                               Clica(f, "cmdAlterar")
+                                                                           End Sub)
+        Assert.AreEqual(1, Conta("select count(*) from apoiocampossegurocapa where descricao='ALTERADO' and codramo=2"), "campo da capa no ramo escolhido")
+    End Sub
+
+    <Test>
+    Public Sub L14_DocumentosDigitaisBandeirasProfissoesAtividades()
+        PeloInicial("lstVAuxApoio", "lstDigital31", "frmTipoDocumentoDigital", Sub(f) Ciclo(f, "frmDocDigitalManutencao", Caixa("txtNome", "cmdSalvar"), "digital_doc", "descricao"))
+        PeloInicial("lstVAuxApoio", "lstBandeirasCartao", "frmBandeiras", Sub(f) Ciclo(f, "frmBandeirasManutencao", Caixa("txtDescricao", "cmdConfirma"), "apoiobandeiracartao", "descricao"))
+        PeloInicial("lstVAuxApoio", "lstProfissoes", "frmProfissao", Sub(f) Ciclo(f, "frmProfissaoManutencao", Caixa("txtDescricao", "cmdConfirma"), "apoioprofissao", "descricao"))
+        PeloInicial("lstVAuxApoio", "lstAtividade", "frmAtividade", Sub(f) Ciclo(f, "frmAtividadeManutencao", Caixa("txtDescricao", "cmdConfirma"), "apoioatividade", "descricao"))
+        PeloInicial("lstVAuxApoio", "lstFormasPagamento", "frmPagtoSeguro", Sub(f)
+                                                                                 Dim p As frmPagtoSeguro = CType(f, frmPagtoSeguro)
+                                                                                 p.txtDescricao.Text = "PIX"
+                                                                                 p.cmbTipoDado.EditValue = "B"
+                                                                                 Clica(f, "cmdIncluir")
+                                                                             End Sub)
+        Assert.AreEqual(1, Conta("select count(*) from apoioformapag where descricao='PIX' and tipodedado='B'"))
+    End Sub
+
+    ' Rules the registers rest on.
+
+    <Test>
+    Public Sub CampoObrigatorioRecusadoComAMensagemDoPrograma()
+        PeloInicial("lstVAuxGerais", "lstRamos", "frmRamos", Sub(f)
+                                                                  AoAbrir("frmRamosManutencao", Sub(d)
+                                                                                                    Caixa("txtRamo", "cmdSalvar")(d, "")
+                                                                                                    M(d, "cmdVoltar").PerformClick()
+                                                                                                End Sub)
+                                                                  Clica(f, "cmdIncluir")
+                                                              End Sub)
+        PeloInicial("lstVAuxGerais", "lstBancos", "frmBancos", Sub(f)
+                                                                    AoAbrir("frmBancosManutencao", Sub(d)
+                                                                                                       CType(d, frmBancosManutencao).SpinEdit1.EditValue = 399
+                                                                                                       Caixa("txtBanco", "cmdConfirma")(d, "")
+                                                                                                       M(d, "cmdCancela").PerformClick()
+                                                                                                   End Sub)
+                                                                    Clica(f, "cmdIncluir")
+                                                                End Sub)
+        Assert.Contains("Ramo deve ser informado.", Mensagens)
+        Assert.Contains("Nome do Banco deve ser informado.", Mensagens)
+        NovaSeguradora("SEGURADORA Y", "11.111.111/1111-11")
+        Assert.Contains("CNPJ inválido.", Mensagens)
+        Assert.AreEqual(0, Conta("select count(*) from seguradoras where descricao='SEGURADORA Y'"))
+        Assert.AreEqual(0, Conta("select count(*) from apoiobanco where codigo=399"))
+    End Sub
+
+    <Test>
+    Public Sub RegistroPadraoOuEmUsoNaoEExcluido()
+        Dim ramos As Integer = Conta("select count(*) from ramos")
+        PeloInicial("lstVAuxGerais", "lstRamos", "frmRamos", Sub(f)
+                                                                  CType(M(f, "GridView1"), GridView).FocusedRowHandle = 0
+                                                                  Clica(f, "cmdExcluir")
+                                                              End Sub)
+        Assert.Contains("Ramo padrão do sistema. Não pode ser excluído.", Mensagens)
+        Assert.AreEqual(ramos, Conta("select count(*) from ramos"))
+        PeloInicial("lstVAuxApoio", "lstTipoEndereco", "frmApoioEndereco", Sub(f)
+                                                                                CType(M(f, "GridView1"), GridView).FocusedRowHandle = 0
+                                                                                Clica(f, "cmdExcluir")
+                                                                            End Sub)
+        Assert.Contains("Registro padrão do sistema. Não pode ser excluído.", Mensagens)
+    End Sub
+
+    <Test>
+    Public Sub TabelaDeApoioVaziaRecebeOPrimeiroRegistro()
+        Dim c = cn.CreateCommand()
+        c.CommandText = "delete from apoionaorenova"
+        abrir_cn()
+        c.ExecuteNonQuery()
+        cn.Close()
+        PeloInicial("lstVAuxApoio", "lstNaoRenova", "frmApoioNaoRenova", Sub(f)
+                                                                              AoAbrir("frmApoioManutencao", Sub(d) Caixa("txtDescricao", "cmdConfirma")(d, "PRIMEIRO"))
+                                                                              Clica(f, "cmdIncluir")
+                                                                              Assert.AreEqual(1, CType(M(f, "GridView1"), GridView).RowCount, String.Join("|", Mensagens))
+                                                                          End Sub)
+        Assert.AreEqual(1, Conta("select count(*) from apoionaorenova where descricao='PRIMEIRO'"))
+    End Sub
+
+    <Test>
+    Public Sub LiberaAcessoRecusaSemPreferenciasSemDireitoOuComVersaoDiferente()
+        Dim abre = Function() As Boolean
+                       Mensagens.Clear()
+                       Clique(Telas.frmInicial, "lstVAuxGerais", "lstRamos")
+                       Return Application.OpenForms.OfType(Of frmRamos)().Any()
+                   End Function
+        dsParametros.Tables("parametros").Rows(0)("nome") = ""
+        Assert.IsFalse(abre())
+        StringAssert.Contains("'PREFERÊNCIAS'", Mensagens.Single())
+        dsParametros.Tables("parametros").Rows(0)("nome") = "CORRETORA TESTE"
+        wc_versao = "4.69"
+        Assert.IsFalse(abre())
+        StringAssert.StartsWith("A versão de seu sistema está incompatível", Mensagens.Single())
+        wc_versao = "4.70"
+        stUsuario.TIPOUSUARIO = 2
+        Assert.IsFalse(abre())
+        StringAssert.EndsWith("não tem acesso a esta opção.", Mensagens.Single())
+        Dim c = cn.CreateCommand()
+        c.CommandText = "insert into acesso_usuarios (codusuario,chaveguia,chaveopcao) values (" & stUsuario.CODUSUARIO & ",40,10)"
+        abrir_cn()
+        c.ExecuteNonQuery()
+        cn.Close()
+        Dim aberta As Boolean = False
+        PeloInicial("lstVAuxGerais", "lstRamos", "frmRamos", Sub(f) aberta = True)
+        Assert.IsTrue(aberta, "com o direito 40/10 o usuário abre os ramos")
+    End Sub
+
+End Class

@@ -1,0 +1,412 @@
+' Payables (jobs I1 to I12) and service receipts (J1, J3), reached from frmInicial's lists as a user does.
+Imports System.Reflection
+
+<TestFixture>
+Public Class PagarTests
+
+    Private ini As frmInicial
+
+    <SetUp>
+    Public Sub Abrir()
+        ini = AbrirInicial()
+        ' The brokerage's name, as the preferences screen leaves it (Libera_Acesso asks for it).
+        Valor("update parametros set nome='CORRETORA TESTE'")
+        dsParametros.Tables("parametros").Rows(0)("nome") = "CORRETORA TESTE"
+    End Sub
+
+    <TearDown>
+    Public Sub Fechar()
+        ini.Dispose()
+    End Sub
+
+    Private Sub Clicar(ByVal lst As ListView, ByVal tag As String)
+        For Each it As ListViewItem In lst.Items
+            it.Selected = (CStr(it.Tag) = tag)
+        Next
+        GetType(Control).GetMethod("OnMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(lst, {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
+        Ocioso()
+    End Sub
+
+    ' AoAbrir, with what fails inside the dialog's action shown in Mensagens.
+    Private Sub Em(ByVal nome As String, ByVal acao As Action(Of Form))
+        AoAbrir(nome, Sub(f)
+            Try
+                acao(f)
+            Catch ex As Exception
+                Mensagens.Add(nome & ": " & ex.Message)
+            End Try
+        End Sub)
+    End Sub
+
+    Private Sub Botao(ByVal f As Form, ByVal nome As String)
+        CType(f.Controls.Find(nome, True)(0), Button).PerformClick()
+    End Sub
+
+    Private Function Valor(ByVal sql As String) As Object
+        Dim c = cn.CreateCommand()
+        c.CommandText = sql
+        abrir_cn()
+        Valor = c.ExecuteScalar()
+        cn.Close()
+    End Function
+
+    Private Function Tabela(ByVal sql As String) As DataTable
+        Dim t As New DataTable
+        Dim c = cn.CreateCommand()
+        c.CommandText = sql
+        abrir_cn()
+        t.Load(c.ExecuteReader())
+        cn.Close()
+        Return t
+    End Function
+
+    Private Function Linha(ByVal sql As String) As String
+        Return String.Join("|", Tabela(sql).Rows(0).ItemArray)
+    End Function
+
+    Private Function Impresso(ByVal rpt As String) As String
+        Return File.ReadAllText(Directory.GetFiles(Path.Combine(CurDir(), "temp"), rpt & "_*.txt").OrderBy(Function(x) CInt(Path.GetFileNameWithoutExtension(x).Split("_"c).Last())).Last())
+    End Function
+
+    Private Function Erros() As String
+        Return String.Join("|", Mensagens)
+    End Function
+
+    ' One record of a register: its list opened from lst, Incluir, the fields typed into the maintenance form.
+    Private Sub Incluir(ByVal lst As ListView, ByVal tag As String, ByVal tela As String, ByVal manutencao As String, ByVal ParamArray campos() As String)
+        Em(tela, Sub(f)
+            Em(manutencao, Sub(m)
+                For i As Integer = 0 To campos.Length - 1 Step 2
+                    m.Controls.Find(campos(i), True)(0).Text = campos(i + 1)
+                Next
+                m.ValidateChildren()
+                Botao(m, "cmdConfirma")
+            End Sub)
+            Botao(f, "cmdIncluir")
+            Ocioso()
+            Botao(f, "cmdVoltar")
+        End Sub)
+        Clicar(lst, tag)
+    End Sub
+
+    ' The supplier PAPELARIA X, the account PAPEL A4 of the first group and the current account BANCO A.
+    Private Sub Cadastrar()
+        Incluir(ini.lstPagarApoio, "lstFornecedores", "frmFornecedores", "frmManutencaoFornecedor", "txtFantasia", "PAPELARIA X")
+        Em("frmTipoConta", Sub(f)
+            Dim t As frmTipoConta = CType(f, frmTipoConta)
+            t.cmbGrupos.SelectedIndex = 0
+            t.cmdOk.PerformClick()
+            Em("frmTipoContaManutencao", Sub(m)
+                CType(m, frmTipoContaManutencao).txtConta.Text = "PAPEL A4"
+                CType(m, frmTipoContaManutencao).cmdConfirma.PerformClick()
+            End Sub)
+            t.cmdIncluir.PerformClick()
+            Ocioso()
+            t.cmdVoltar.PerformClick()
+            t.cmdFechar.PerformClick()
+        End Sub)
+        Clicar(ini.lstPagarApoio, "lstContas")
+        Em("frmContaCorrenteManutencao", Sub(m) CType(m, frmContaCorrenteManutencao).cmbBanco.ItemIndex = 0)
+        Incluir(ini.lstPagarApoio, "lstContasCorrentes", "frmContaCorrente", "frmContaCorrenteManutencao", "txtNome", "BANCO A", "txtAgencia", "123", "txtConta", "4567")
+    End Sub
+
+    ' An instalment bill of PAPELARIA X through lstContasParceladas: n instalments of valor, monthly from venc.
+    Private Sub Lancar(ByVal valor As Double, ByVal n As Integer, ByVal venc As Date, Optional ByVal total As Double = 0)
+        Em("frmLancarConta", Sub(f)
+            Dim l As frmLancarConta = CType(f, frmLancarConta)
+            l.cmbGrupos.SelectedIndex = 0
+            l.cmbContas.SelectedIndex = l.cmbContas.Properties.Items.IndexOf("PAPEL A4")
+            l.cmbFornecedores.SelectedIndex = l.cmbFornecedores.Properties.Items.IndexOf("PAPELARIA X")
+            l.calValor.EditValue = If(total = 0, valor * n, total)
+            l.cmbParcelas.Value = n
+            l.cmdMontar.PerformClick()
+            For i As Integer = 0 To n - 1
+                l.DsGrid.LancaConta.Rows(i)("vencimento") = venc.AddMonths(i)
+            Next
+            Respostas.Enqueue(DialogResult.Yes)
+            l.cmdConfirma.PerformClick()
+            Ocioso()
+            Respostas.Clear()
+            Respostas.Enqueue(DialogResult.Yes)
+            l.cmdCancela.PerformClick()
+        End Sub)
+        Clicar(ini.lstContasPagar, "lstContasParceladas")
+    End Sub
+
+    ' Pays the first open instalment through lstBaixarConta from BANCO A, then prints the payables list.
+    Private Sub Pagar(ByVal forma As String, ByVal cheque As String)
+        Em("frmConsultaPagar", Sub(f)
+            Dim c As frmConsultaPagar = CType(f, frmConsultaPagar)
+            c.chkAte.Checked = False
+            c.cmdFiltro.PerformClick()
+            Em("frmBaixarConta", Sub(b)
+                Dim x As frmBaixarConta = CType(b, frmBaixarConta)
+                x.dbg.Item("FORMA", 0).Value = forma
+                x.dbg.Item("CONTA", 0).Value = "BANCO A"
+                x.dbg.Item("CHEQUE", 0).Value = cheque
+                Respostas.Enqueue(DialogResult.Yes)
+                x.cmdConfirma.PerformClick()
+            End Sub)
+            c.cmdEditar.PerformClick()
+            Ocioso()
+            c.cmdImprimir.PerformClick()
+            c.cmdVoltar.PerformClick()
+        End Sub)
+        Clicar(ini.lstContasPagar, "lstBaixarConta")
+    End Sub
+
+    ' A listing or chart screen opened from lst, filtered (from ontem to dias days on where it has a period) and printed.
+    Private Sub Imprimir(ByVal lst As ListView, ByVal tag As String, ByVal tela As String, Optional ByVal dias As Integer = 0)
+        Em(tela, Sub(f)
+            If dias > 0 Then
+                CType(f.Controls.Find("dteInicio", True)(0), DevExpress.XtraEditors.DateEdit).DateTime = Today.AddDays(-1)
+                CType(f.Controls.Find("dteFinal", True)(0), DevExpress.XtraEditors.DateEdit).DateTime = Today.AddDays(dias)
+            End If
+            For Each b As String In {"cmdFiltro", "cmdImprimir", "cmdVoltar"}
+                Botao(f, b)
+            Next
+        End Sub)
+        Clicar(lst, tag)
+    End Sub
+
+    <Test>
+    Public Sub FornecedorContaEContaCorrenteCadastrados()
+        Cadastrar()
+        Assert.AreEqual("N", Valor("select indefinido from fornecedor where fantasia='PAPELARIA X'"), Erros())
+        Assert.AreEqual(1, Valor("select count(*) from conta c inner join grupoconta g on c.chavegrupo=g.chavegrupo where c.descrconta='PAPEL A4' and g.ordem=(select min(ordem) from grupoconta)"))
+        Assert.AreEqual("123|4567", Linha("select agencia, conta from contacorrente where nome='BANCO A'"))
+    End Sub
+
+    <Test>
+    Public Sub CentroDeCustoGrupoFormaDePagamentoTrocaDeGrupoEPlano()
+        Cadastrar()
+        Incluir(ini.lstPagarApoio, "lstCentrosdeCusto", "frmLojas", "frmLojasManutencao", "txtCodigo", "7", "txtNome", "FILIAL CENTRO")
+        Incluir(ini.lstPagarApoio, "lstGruposdeConta", "frmGrupos", "frmGruposManutencao", "txtNome", "VEICULOS")
+        Incluir(ini.lstPagarApoio, "lstFormasdePagamento", "frmFormaPagamento", "frmFormaPagamentoManutencao", "txtDescricao", "BOLETO")
+        Em("frmTipoConta", Sub(f)
+            Dim t As frmTipoConta = CType(f, frmTipoConta)
+            t.cmbGrupos.SelectedIndex = 0
+            t.cmdOk.PerformClick()
+            t.dbgApoio.CurrentCell = t.dbgApoio.Item(0, t.ds.Tables("contas").Rows.IndexOf(t.ds.Tables("contas").Select("descrconta='PAPEL A4'")(0)))
+            Em("frmTrocaGrupo", Sub(m)
+                CType(m, frmTrocaGrupo).cmbGrupos.SelectedIndex = CType(m, frmTrocaGrupo).cmbGrupos.Items.IndexOf("VEICULOS")
+                CType(m, frmTrocaGrupo).cmdConfirma.PerformClick()
+            End Sub)
+            t.cmdTrocarGrupo.PerformClick()
+            Ocioso()
+            t.cmdVoltar.PerformClick()
+            t.cmdFechar.PerformClick()
+        End Sub)
+        Clicar(ini.lstPagarApoio, "lstContas")
+        Em("frmListarPlano", Sub(f) CType(f, frmListarPlano).optContas.Checked = True)
+        Imprimir(ini.lstPagarApoio, "lstListarPlano", "frmListarPlano")
+        Assert.AreEqual("FILIAL CENTRO", Valor("select nome from centrocusto where codigo='007'"), Erros())
+        Assert.AreEqual("N", Valor("select icheque from tipopagamento where descrtipo='BOLETO'"))
+        Assert.AreEqual("VEICULOS", Valor("select g.nomegrupo from conta c inner join grupoconta g on c.chavegrupo=g.chavegrupo where c.descrconta='PAPEL A4'"))
+        Dim plano As String = Impresso("rptListarPlano")
+        Assert.Greater(plano.IndexOf("PAPEL A4"), plano.IndexOf("VEICULOS"), plano)
+    End Sub
+
+    <Test>
+    Public Sub FornecedorEContaEmUsoNaoSaoExcluidos()
+        Cadastrar()
+        Lancar(50, 1, Today)
+        Em("frmFornecedores", Sub(f)
+            Dim c As frmFornecedores = CType(f, frmFornecedores)
+            For Each filtro As String In {"fantasia='PAPELARIA X'", "indefinido='S'"}
+                c.dbgApoio.CurrentCell = c.dbgApoio.Item(0, c.ds.Tables("fornecedores").Rows.IndexOf(c.ds.Tables("fornecedores").Select(filtro)(0)))
+                c.cmdExcluir.PerformClick()
+            Next
+            c.cmdVoltar.PerformClick()
+        End Sub)
+        Clicar(ini.lstPagarApoio, "lstFornecedores")
+        Em("frmTipoConta", Sub(f)
+            Dim t As frmTipoConta = CType(f, frmTipoConta)
+            t.cmbGrupos.SelectedIndex = 0
+            t.cmdOk.PerformClick()
+            t.dbgApoio.CurrentCell = t.dbgApoio.Item(0, t.ds.Tables("contas").Rows.IndexOf(t.ds.Tables("contas").Select("descrconta='PAPEL A4'")(0)))
+            t.cmdExcluir.PerformClick()
+            t.cmdVoltar.PerformClick()
+            t.cmdFechar.PerformClick()
+        End Sub)
+        Clicar(ini.lstPagarApoio, "lstContas")
+        Assert.Contains("Fornecedor está sendo utilizado em lançamentos. Não pode ser excluído.", Mensagens)
+        Assert.Contains("Este fornecedor é padrão do sistema. Não pode ser excluído.", Mensagens)
+        Assert.Contains("Conta está sendo utilizada. Não pode ser excluída.", Mensagens)
+        Assert.AreEqual("1|1", Linha("select (select count(*) from fornecedor where fantasia='PAPELARIA X'), (select count(*) from conta where descrconta='PAPEL A4')"))
+    End Sub
+
+    <Test>
+    Public Sub ContaParceladaLancadaEmParcelasMensais()
+        Cadastrar()
+        Lancar(100, 3, New Date(2030, 1, 31))
+        Assert.AreEqual("300|3|3", Linha("select valorc, qtdparcelas, ultimaparcela from cabpagar c inner join fornecedor f on c.codfor=f.codfor where f.fantasia='PAPELARIA X'"), Erros())
+        Assert.AreEqual("2030-01-31|2030-02-28|2030-03-31", String.Join("|", From r As DataRow In Tabela("select dtvenc from detpagar where status='A' and valord=100 order by nparcela").Rows Select CDate(r(0)).ToString("yyyy-MM-dd")))
+    End Sub
+
+    <Test>
+    Public Sub ParcelasQueNaoSomamOTotalNaoSaoGravadasEFiltrosDePeriodo()
+        Cadastrar()
+        Lancar(33.33, 3, Today, 100)
+        Assert.Contains("Total do documento divergente da somatória das parcelas.", Mensagens)
+        Assert.AreEqual(0, Valor("select count(*) from detpagar"))
+        Lancar(100, 3, Today.AddDays(2))
+        Dim linhas As New List(Of String)
+        Em("frmConsultaPagar", Sub(f)
+            Dim c As frmConsultaPagar = CType(f, frmConsultaPagar)
+            c.cmdFiltro.PerformClick()
+            linhas.Add(c.dbg.Rows.Count.ToString())
+            c.chkUltimos.Checked = True
+            c.cmbUltimos.SelectedIndex = 2
+            c.cmdFiltro.PerformClick()
+            c.chkAte.Checked = False
+            c.cmdFiltro.PerformClick()
+            linhas.Add(String.Join(",", From r As DataGridViewRow In c.dbg.Rows Select CStr(r.Cells("PARCELA").Value)))
+            c.chkUltimos.Checked = False
+            c.chkDe.Checked = True
+            c.chkAte.Checked = True
+            c.dteInicio.DateTime = Today.AddDays(20)
+            c.dteFinal.DateTime = Today.AddDays(50)
+            c.cmdFiltro.PerformClick()
+            linhas.Add(String.Join(",", From r As DataGridViewRow In c.dbg.Rows Select CStr(r.Cells("PARCELA").Value)))
+            c.cmdVoltar.PerformClick()
+        End Sub)
+        Clicar(ini.lstContasPagar, "lstContasPagar")
+        Assert.AreEqual("0|1/3|2/3", String.Join("|", linhas), Erros())
+        Assert.Contains("Filtro de período não pode ser combinado com o filtro de 'próximos'.", Mensagens)
+    End Sub
+
+    <Test>
+    Public Sub LancamentosListadosEImpressos()
+        Cadastrar()
+        Lancar(80, 2, Today.AddDays(5))
+        Imprimir(ini.lstContasPagar, "lstLancamentos", "frmConsultaLancamento", 1)
+        StringAssert.Contains("PAPELARIA X", Impresso("rptLancamentos"), Erros())
+        StringAssert.Contains("160,00", Impresso("rptLancamentos"))
+    End Sub
+
+    <Test>
+    Public Sub ContaPagaSaiDasAPagarEntraNasPagasEEstornada()
+        Cadastrar()
+        Lancar(100, 3, Today.AddDays(2))
+        Pagar("INTERNET BANKING", "")
+        Assert.AreEqual("1|100|100", Linha("select d.nparcela, d.vlpago, p.valor from detpagar d inner join pagpagar p on d.chavedpagar=p.chavedpagar where d.status='P'"), Erros())
+        StringAssert.Contains("PAPELARIA X", Impresso("rptPagar"))
+        StringAssert.Contains("200,00", Impresso("rptPagar"))
+        Imprimir(ini.lstContasPagar, "lstContasPagas", "frmConsultaPagas", 1)
+        StringAssert.Contains("PAPELARIA X", Impresso("rptPagas"), Erros())
+        StringAssert.Contains("100,00", Impresso("rptPagas"))
+        Em("frmConsultaPagas", Sub(f)
+            Dim c As frmConsultaPagas = CType(f, frmConsultaPagas)
+            c.dteInicio.DateTime = Today.AddDays(-1) : c.dteFinal.DateTime = Today.AddDays(1)
+            c.cmdFiltro.PerformClick()
+            Respostas.Enqueue(DialogResult.Yes)
+            c.cmdEditar.PerformClick()
+            c.cmdVoltar.PerformClick()
+        End Sub)
+        Clicar(ini.lstContasPagar, "lstEstornarBaixa")
+        Assert.AreEqual("3|0", Linha("select count(*), (select count(*) from pagpagar) from detpagar where status='A' and vlpago is null"), Erros())
+    End Sub
+
+    <Test>
+    Public Sub PagamentoMultiploComUmCheque()
+        Cadastrar()
+        Lancar(40, 2, Today)
+        Em("frmMultiplos", Sub(f)
+            Dim m As frmMultiplos = CType(f, frmMultiplos)
+            m.chkAte.Checked = False
+            m.cmdFiltro.PerformClick()
+            m.cmdMarcar.PerformClick()
+            m.cmdIncluir.PerformClick()
+            m.cmbForma.SelectedIndex = 0
+            m.cmbContaDebitada.SelectedIndex = 0
+            m.txtCheque.Text = "000555"
+            Respostas.Enqueue(DialogResult.Yes)
+            m.cmdConfirma.PerformClick()
+            m.cmdVoltar.PerformClick()
+        End Sub)
+        Clicar(ini.lstContasPagar, "lstMultiplos")
+        Assert.AreEqual("2|80", Linha("select count(*), sum(p.valor) from pagpagar p inner join detpagar d on p.chavedpagar=d.chavedpagar where d.status='P' and p.chequepagto='000555' and p.multiplo='S'"), Erros())
+    End Sub
+
+    <Test>
+    Public Sub ChequeEmitidoNaBaixa()
+        Cadastrar()
+        Lancar(70, 1, Today)
+        Pagar("CHEQUE", "000123")
+        Imprimir(ini.lstContasPagar, "lstChequesEmitidos", "frmChequesEmitidos", 1)
+        Assert.AreEqual("000123", Valor("select chequepagto from pagpagar"), Erros())
+        StringAssert.Contains("000123", Impresso("rptCheques"), Erros())
+    End Sub
+
+    <Test>
+    Public Sub ProgramacaoDiariaSemanalQuinzenalEAnualDasPagas()
+        Cadastrar()
+        Lancar(123.45, 1, Today.AddDays(2))
+        Lancar(67.89, 1, Today)
+        Pagar("DINHEIRO", "")
+        Imprimir(ini.lstContasPagar, "lstAcumuladoDia", "frmAcumuladoDia")
+        Imprimir(ini.lstContasPagar, "lstPagarSemanal", "frmSemanal")
+        Imprimir(ini.lstContasPagar, "lst15Dias", "frmQuinzenal")
+        Imprimir(ini.lstContasPagar, "lstPagasAnual", "frmAnual")
+        For Each r As String In {"rptAcumulado", "rptSemanal", "rptQuinzenal"}
+            StringAssert.Contains("123,45", Impresso(r), r & " " & Erros())
+        Next
+        StringAssert.Contains("67,89", Impresso("rptAnual"))
+    End Sub
+
+    <Test>
+    Public Sub GraficoDeDespesasPorGrupo()
+        Cadastrar()
+        Lancar(70, 1, Today)
+        Pagar("DINHEIRO", "")
+        Imprimir(ini.lstContasPagar, "lstGraficoGrupo", "frmGraficoGrupo", 1)
+        StringAssert.Contains("70,00", Impresso("rptGraficoGrupo"), Erros())
+    End Sub
+
+    <Test>
+    Public Sub FluxoDeCaixaMostraOsDebitosDoPeriodo()
+        Cadastrar()
+        Lancar(55.5, 1, Today.AddDays(3))
+        Imprimir(ini.lstContasPagar, "lstFluxodeCaixa", "frmFluxodeCaixa", 10)
+        StringAssert.Contains("55,50", Impresso("rptFluxodeCaixa"), Erros())
+    End Sub
+
+    ' Provider, taker and service through lstNFE, typed into their maintenance forms.
+    Private Sub RegistrarPrestadorTomadorEServico()
+        Dim endereco() As String = {"txtCEP", "01001-000", "txtLogradouro", "DA SE", "txtNumero", "10", "txtCidade", "SAO PAULO"}
+        Incluir(ini.lstNFE, "lstPrestadores", "frmCadastroPrestadores", "frmCadastroPrestadoresManutencao", endereco.Concat({"txtCNPJ", "11.222.333/0001-81", "TextEdit3", "CORRETORA PREST", "TextEdit1", "SAO PAULO", "TextEdit2", "A", "SpinEdit1", "10"}).ToArray())
+        Incluir(ini.lstNFE, "lstTomadores", "frmCadastroTomadores", "frmCadastroTomadoresManutencao", endereco.Concat({"txtCNPJ", "33.000.167/0001-01", "TextEdit3", "SEGURADORA TOM"}).ToArray())
+        Incluir(ini.lstNFE, "lstServicos", "frmCadastroServicos", "frmCadastroServicosManutencao", "TextEdit3", "CORRETAGEM")
+    End Sub
+
+    <Test>
+    Public Sub PrestadorTomadorEServicoCadastrados()
+        RegistrarPrestadorTomadorEServico()
+        Assert.AreEqual("A|SAO PAULO", Linha("select serie, cidade_emissao from nfe_prestadores where razao='CORRETORA PREST' and cnpj like '%11%222%333%'"), Erros())
+        Assert.AreEqual("SAO PAULO", Valor("select cidade from nfe_tomadores where razao='SEGURADORA TOM'"))
+        Assert.AreEqual(1, Valor("select count(*) from nfe_codigoservico where descricao='CORRETAGEM'"))
+    End Sub
+
+    <Test>
+    Public Sub RPSEmitidoComONumeroSeguinteDoPrestador()
+        RegistrarPrestadorTomadorEServico()
+        Em("frmRPS", Sub(f)
+            Em("frmRPSManutencao", Sub(m)
+                Dim r As frmRPSManutencao = CType(m, frmRPSManutencao)
+                r.CalcEdit1.EditValue = 150
+                r.LookUpEdit3.EditValue = r.DsNFE.nfe_tomadores.Select("razao='SEGURADORA TOM'")(0)("chave")
+                r.LookUpEdit4.EditValue = r.DsNFE.nfe_codigoservico.Select("descricao='CORRETAGEM'")(0)("codigo")
+                r.ValidateChildren()
+                r.cmdConfirma.PerformClick()
+            End Sub)
+            CType(f, frmRPS).cmdIncluir.PerformClick()
+            Ocioso()
+            Assert.AreEqual(1, CType(f, frmRPS).GridView1.RowCount)
+            CType(f, frmRPS).cmdVoltar.PerformClick()
+        End Sub)
+        Clicar(ini.lstNFE, "lstRPS")
+        Assert.AreEqual("11|150|SEGURADORA TOM|CORRETAGEM", Linha("select r.nrps, r.valor, t.razao, s.descricao from (nfe_rps r inner join nfe_tomadores t on r.cod_tomador=t.chave) inner join nfe_codigoservico s on r.cod_servico=s.codigo"), Erros())
+    End Sub
+
+End Class
