@@ -54,7 +54,6 @@ Partial Class frmAgendaTelefone
         Me.GridControl1.Location = New System.Drawing.Point(12, 12)
         Me.GridControl1.Name = "GridControl1"
         Me.GridControl1.Size = New System.Drawing.Size(430, 420)
-        Me.GridControl1.TabIndex = 0
         Me.GridControl1.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
         Me.GridControl1.DataSource = Me.TelCabBindingSource
         Me.GridControl1.MainView = Me.GridView1
@@ -86,7 +85,6 @@ Partial Class frmAgendaTelefone
         Me.GridControl2.Location = New System.Drawing.Point(450, 12)
         Me.GridControl2.Name = "GridControl2"
         Me.GridControl2.Size = New System.Drawing.Size(298, 420)
-        Me.GridControl2.TabIndex = 1
         Me.GridControl2.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
         Me.GridControl2.DataSource = Me.TelDetBindingSource
         Me.GridControl2.MainView = Me.GridView2
@@ -117,7 +115,6 @@ Partial Class frmAgendaTelefone
         Me.cmdIncluir.Location = New System.Drawing.Point(12, 445)
         Me.cmdIncluir.Name = "cmdIncluir"
         Me.cmdIncluir.Size = New System.Drawing.Size(55, 60)
-        Me.cmdIncluir.TabIndex = 2
         Me.cmdIncluir.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
         Me.cmdIncluir.Text = "Incluir"
         Me.cmdIncluir.Image = My.Resources.Resources.Incluir
@@ -125,7 +122,6 @@ Partial Class frmAgendaTelefone
         Me.cmdAlterar.Location = New System.Drawing.Point(73, 445)
         Me.cmdAlterar.Name = "cmdAlterar"
         Me.cmdAlterar.Size = New System.Drawing.Size(55, 60)
-        Me.cmdAlterar.TabIndex = 3
         Me.cmdAlterar.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
         Me.cmdAlterar.Text = "Alterar"
         Me.cmdAlterar.Image = My.Resources.Resources.Alterar
@@ -133,7 +129,6 @@ Partial Class frmAgendaTelefone
         Me.cmdExcluir.Location = New System.Drawing.Point(134, 445)
         Me.cmdExcluir.Name = "cmdExcluir"
         Me.cmdExcluir.Size = New System.Drawing.Size(55, 60)
-        Me.cmdExcluir.TabIndex = 4
         Me.cmdExcluir.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
         Me.cmdExcluir.Text = "Excluir"
         Me.cmdExcluir.Image = My.Resources.Resources.Lixeira
@@ -141,7 +136,6 @@ Partial Class frmAgendaTelefone
         Me.pctHelp.Location = New System.Drawing.Point(200, 473)
         Me.pctHelp.Name = "pctHelp"
         Me.pctHelp.Size = New System.Drawing.Size(32, 32)
-        Me.pctHelp.TabIndex = 5
         Me.pctHelp.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
         Me.pctHelp.Image = My.Resources.Resources.Interrogacao
         Me.pctHelp.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
@@ -149,7 +143,6 @@ Partial Class frmAgendaTelefone
         Me.cmdIncluirFone.Location = New System.Drawing.Point(450, 445)
         Me.cmdIncluirFone.Name = "cmdIncluirFone"
         Me.cmdIncluirFone.Size = New System.Drawing.Size(80, 60)
-        Me.cmdIncluirFone.TabIndex = 6
         Me.cmdIncluirFone.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
         Me.cmdIncluirFone.Text = "Incluir Fone"
         Me.cmdIncluirFone.Image = My.Resources.Resources.Mais24
@@ -157,7 +150,6 @@ Partial Class frmAgendaTelefone
         Me.cmdExcluirFone.Location = New System.Drawing.Point(536, 445)
         Me.cmdExcluirFone.Name = "cmdExcluirFone"
         Me.cmdExcluirFone.Size = New System.Drawing.Size(80, 60)
-        Me.cmdExcluirFone.TabIndex = 7
         Me.cmdExcluirFone.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
         Me.cmdExcluirFone.Text = "Excluir Fone"
         Me.cmdExcluirFone.Image = My.Resources.Resources.Menos24
@@ -165,7 +157,6 @@ Partial Class frmAgendaTelefone
         Me.cmdVoltar.Location = New System.Drawing.Point(693, 445)
         Me.cmdVoltar.Name = "cmdVoltar"
         Me.cmdVoltar.Size = New System.Drawing.Size(55, 60)
-        Me.cmdVoltar.TabIndex = 8
         Me.cmdVoltar.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
         Me.cmdVoltar.Text = "Voltar"
         Me.cmdVoltar.Image = My.Resources.Resources.Voltar

@@ -45,12 +45,10 @@ Partial Class frmAtendimentosCliente
         Me.AtendimentoclienteBindingSource.DataSource = Me.DsDevClientes
         Me.lblCliente.Location = New System.Drawing.Point(12, 12)
         Me.lblCliente.Name = "lblCliente"
-        Me.lblCliente.TabIndex = 0
         Me.lblCliente.Text = "Cliente"
         Me.GridControl1.Location = New System.Drawing.Point(12, 34)
         Me.GridControl1.Name = "GridControl1"
         Me.GridControl1.Size = New System.Drawing.Size(776, 400)
-        Me.GridControl1.TabIndex = 1
         Me.GridControl1.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
         Me.GridControl1.DataSource = Me.AtendimentoclienteBindingSource
         Me.GridControl1.MainView = Me.GridView1
@@ -106,7 +104,6 @@ Partial Class frmAtendimentosCliente
         Me.cmdAlterar.Location = New System.Drawing.Point(12, 446)
         Me.cmdAlterar.Name = "cmdAlterar"
         Me.cmdAlterar.Size = New System.Drawing.Size(55, 60)
-        Me.cmdAlterar.TabIndex = 2
         Me.cmdAlterar.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
         Me.cmdAlterar.Text = "Alterar"
         Me.cmdAlterar.Image = My.Resources.Resources.Alterar
@@ -114,7 +111,6 @@ Partial Class frmAtendimentosCliente
         Me.cmdExcluir.Location = New System.Drawing.Point(73, 446)
         Me.cmdExcluir.Name = "cmdExcluir"
         Me.cmdExcluir.Size = New System.Drawing.Size(55, 60)
-        Me.cmdExcluir.TabIndex = 3
         Me.cmdExcluir.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
         Me.cmdExcluir.Text = "Excluir"
         Me.cmdExcluir.Image = My.Resources.Resources.Lixeira
@@ -122,7 +118,6 @@ Partial Class frmAtendimentosCliente
         Me.cmdImprimir.Location = New System.Drawing.Point(134, 446)
         Me.cmdImprimir.Name = "cmdImprimir"
         Me.cmdImprimir.Size = New System.Drawing.Size(55, 60)
-        Me.cmdImprimir.TabIndex = 4
         Me.cmdImprimir.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
         Me.cmdImprimir.Text = "Imprimir"
         Me.cmdImprimir.Image = My.Resources.Resources.Imprimir32
@@ -130,7 +125,6 @@ Partial Class frmAtendimentosCliente
         Me.pctHelp.Location = New System.Drawing.Point(200, 474)
         Me.pctHelp.Name = "pctHelp"
         Me.pctHelp.Size = New System.Drawing.Size(32, 32)
-        Me.pctHelp.TabIndex = 5
         Me.pctHelp.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
         Me.pctHelp.Image = My.Resources.Resources.Interrogacao
         Me.pctHelp.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
@@ -138,7 +132,6 @@ Partial Class frmAtendimentosCliente
         Me.cmdVoltar.Location = New System.Drawing.Point(733, 446)
         Me.cmdVoltar.Name = "cmdVoltar"
         Me.cmdVoltar.Size = New System.Drawing.Size(55, 60)
-        Me.cmdVoltar.TabIndex = 6
         Me.cmdVoltar.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
         Me.cmdVoltar.Text = "Voltar"
         Me.cmdVoltar.Image = My.Resources.Resources.Voltar

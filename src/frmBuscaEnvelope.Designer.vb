@@ -41,12 +41,10 @@ Partial Class frmBuscaEnvelope
         Me.EnderecosclienteBindingSource.DataSource = Me.DsetCliente
         Me.lblCliente.Location = New System.Drawing.Point(12, 12)
         Me.lblCliente.Name = "lblCliente"
-        Me.lblCliente.TabIndex = 0
         Me.lblCliente.Text = "Cliente"
         Me.GridControl1.Location = New System.Drawing.Point(12, 34)
         Me.GridControl1.Name = "GridControl1"
         Me.GridControl1.Size = New System.Drawing.Size(616, 260)
-        Me.GridControl1.TabIndex = 1
         Me.GridControl1.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
         Me.GridControl1.DataSource = Me.EnderecosclienteBindingSource
         Me.GridControl1.MainView = Me.GridView1
@@ -71,13 +69,11 @@ Partial Class frmBuscaEnvelope
         Me.chkCarne.Location = New System.Drawing.Point(12, 302)
         Me.chkCarne.Name = "chkCarne"
         Me.chkCarne.Size = New System.Drawing.Size(200, 20)
-        Me.chkCarne.TabIndex = 2
         Me.chkCarne.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
         Me.chkCarne.Properties.Caption = "Marcar envelope de carnê"
         Me.cmdImprimir.Location = New System.Drawing.Point(12, 328)
         Me.cmdImprimir.Name = "cmdImprimir"
         Me.cmdImprimir.Size = New System.Drawing.Size(55, 60)
-        Me.cmdImprimir.TabIndex = 3
         Me.cmdImprimir.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
         Me.cmdImprimir.Text = "Imprimir"
         Me.cmdImprimir.Image = My.Resources.Resources.Envelope32Azul
@@ -85,7 +81,6 @@ Partial Class frmBuscaEnvelope
         Me.pctHelp.Location = New System.Drawing.Point(80, 356)
         Me.pctHelp.Name = "pctHelp"
         Me.pctHelp.Size = New System.Drawing.Size(32, 32)
-        Me.pctHelp.TabIndex = 4
         Me.pctHelp.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
         Me.pctHelp.Image = My.Resources.Resources.Interrogacao
         Me.pctHelp.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
@@ -93,7 +88,6 @@ Partial Class frmBuscaEnvelope
         Me.cmdVoltar.Location = New System.Drawing.Point(573, 328)
         Me.cmdVoltar.Name = "cmdVoltar"
         Me.cmdVoltar.Size = New System.Drawing.Size(55, 60)
-        Me.cmdVoltar.TabIndex = 5
         Me.cmdVoltar.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
         Me.cmdVoltar.Text = "Voltar"
         Me.cmdVoltar.Image = My.Resources.Resources.Voltar

@@ -42,12 +42,10 @@ Partial Class frmCEPIncompleto
         Me.CepIncompletoBindingSource.DataSource = Me.DsetCEP
         Me.lblCEP.Location = New System.Drawing.Point(12, 12)
         Me.lblCEP.Name = "lblCEP"
-        Me.lblCEP.TabIndex = 0
         Me.lblCEP.Text = "CEP"
         Me.GridControl1.Location = New System.Drawing.Point(12, 34)
         Me.GridControl1.Name = "GridControl1"
         Me.GridControl1.Size = New System.Drawing.Size(616, 300)
-        Me.GridControl1.TabIndex = 1
         Me.GridControl1.DataSource = Me.CepIncompletoBindingSource
         Me.GridControl1.MainView = Me.GridView1
         Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView1})
@@ -96,21 +94,18 @@ Partial Class frmCEPIncompleto
         Me.cmdConfirma.Location = New System.Drawing.Point(12, 345)
         Me.cmdConfirma.Name = "cmdConfirma"
         Me.cmdConfirma.Size = New System.Drawing.Size(55, 60)
-        Me.cmdConfirma.TabIndex = 2
         Me.cmdConfirma.Text = "Confirma"
         Me.cmdConfirma.Image = My.Resources.Resources.OK24
         Me.cmdConfirma.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
         Me.cmdCancela.Location = New System.Drawing.Point(73, 345)
         Me.cmdCancela.Name = "cmdCancela"
         Me.cmdCancela.Size = New System.Drawing.Size(55, 60)
-        Me.cmdCancela.TabIndex = 3
         Me.cmdCancela.Text = "Cancela"
         Me.cmdCancela.Image = My.Resources.Resources.Cancela24
         Me.cmdCancela.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
         Me.pctHelp.Location = New System.Drawing.Point(140, 370)
         Me.pctHelp.Name = "pctHelp"
         Me.pctHelp.Size = New System.Drawing.Size(32, 32)
-        Me.pctHelp.TabIndex = 4
         Me.pctHelp.Image = My.Resources.Resources.Interrogacao
         Me.pctHelp.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
         Me.pctHelp.TabStop = False

@@ -42,7 +42,6 @@ Partial Class frmClientesInternet
         Me.GridControl1.Location = New System.Drawing.Point(12, 12)
         Me.GridControl1.Name = "GridControl1"
         Me.GridControl1.Size = New System.Drawing.Size(776, 400)
-        Me.GridControl1.TabIndex = 0
         Me.GridControl1.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
         Me.GridControl1.DataSource = Me.ClientesInternetBindingSource
         Me.GridControl1.MainView = Me.GridView1
@@ -92,7 +91,6 @@ Partial Class frmClientesInternet
         Me.cmdImprimir.Location = New System.Drawing.Point(12, 422)
         Me.cmdImprimir.Name = "cmdImprimir"
         Me.cmdImprimir.Size = New System.Drawing.Size(55, 60)
-        Me.cmdImprimir.TabIndex = 1
         Me.cmdImprimir.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
         Me.cmdImprimir.Text = "Imprimir"
         Me.cmdImprimir.Image = My.Resources.Resources.Imprimir32
@@ -100,7 +98,6 @@ Partial Class frmClientesInternet
         Me.pctHelp.Location = New System.Drawing.Point(80, 450)
         Me.pctHelp.Name = "pctHelp"
         Me.pctHelp.Size = New System.Drawing.Size(32, 32)
-        Me.pctHelp.TabIndex = 2
         Me.pctHelp.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
         Me.pctHelp.Image = My.Resources.Resources.Interrogacao
         Me.pctHelp.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
@@ -108,7 +105,6 @@ Partial Class frmClientesInternet
         Me.cmdVoltar.Location = New System.Drawing.Point(733, 422)
         Me.cmdVoltar.Name = "cmdVoltar"
         Me.cmdVoltar.Size = New System.Drawing.Size(55, 60)
-        Me.cmdVoltar.TabIndex = 3
         Me.cmdVoltar.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
         Me.cmdVoltar.Text = "Voltar"
         Me.cmdVoltar.Image = My.Resources.Resources.Voltar

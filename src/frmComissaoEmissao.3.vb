@@ -213,11 +213,11 @@ Partial Public Class frmComissaoEmissao
     End Sub
 
     Private Sub cmdImprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdImprimir.Click
-        imprime_grid("Comissões por Emissão" & titulo_periodo() & " - " & cmbData.Text & " - Total R$ " & Format(DsDevFinanceiro.cGeral.Compute("sum(valor)", ""), "###,###,##0.00"), False)
+        If GridView1.RowCount > 0 Then imprime_grid("Comissões por Emissão" & titulo_periodo() & " - " & cmbData.Text & " - Total R$ " & Format(DsDevFinanceiro.cGeral.Compute("sum(valor)", ""), "###,###,##0.00"), False)
     End Sub
 
     Private Sub cmdImpressaoProdutor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdImpressaoProdutor.Click
-        imprime_grid("Comissões por Emissão - Produtor: " & Trim(cmbProdutor.Text) & titulo_periodo() & " - Líquido do Produtor R$ " & Format(DsDevFinanceiro.cGeral.Compute("sum(liqprodutor)", ""), "###,###,##0.00"), False)
+        If GridView1.RowCount > 0 Then imprime_grid("Comissões por Emissão - Produtor: " & Trim(cmbProdutor.Text) & titulo_periodo() & " - Líquido do Produtor R$ " & Format(DsDevFinanceiro.cGeral.Compute("sum(liqprodutor)", ""), "###,###,##0.00"), False)
     End Sub
 
     Private Sub cmdTabela_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdTabela.Click

@@ -57,7 +57,6 @@ Partial Class frmConsultaPendencia
         Me.GridControl1.Location = New System.Drawing.Point(12, 12)
         Me.GridControl1.Name = "GridControl1"
         Me.GridControl1.Size = New System.Drawing.Size(776, 260)
-        Me.GridControl1.TabIndex = 0
         Me.GridControl1.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
         Me.GridControl1.DataSource = Me.PenPedidoBindingSource
         Me.GridControl1.MainView = Me.GridView1
@@ -111,12 +110,10 @@ Partial Class frmConsultaPendencia
         Me.GridView1.OptionsView.ShowGroupPanel = False
         Me.LabelControl1.Location = New System.Drawing.Point(12, 280)
         Me.LabelControl1.Name = "LabelControl1"
-        Me.LabelControl1.TabIndex = 1
         Me.LabelControl1.Text = "Histórico"
         Me.GridControl2.Location = New System.Drawing.Point(12, 298)
         Me.GridControl2.Name = "GridControl2"
         Me.GridControl2.Size = New System.Drawing.Size(776, 180)
-        Me.GridControl2.TabIndex = 2
         Me.GridControl2.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
         Me.GridControl2.DataSource = Me.PenHistoricoBindingSource
         Me.GridControl2.MainView = Me.GridView2
@@ -153,7 +150,6 @@ Partial Class frmConsultaPendencia
         Me.cmdHistorico.Location = New System.Drawing.Point(12, 488)
         Me.cmdHistorico.Name = "cmdHistorico"
         Me.cmdHistorico.Size = New System.Drawing.Size(90, 60)
-        Me.cmdHistorico.TabIndex = 3
         Me.cmdHistorico.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
         Me.cmdHistorico.Text = "Incluir Histórico"
         Me.cmdHistorico.Image = My.Resources.Resources.Incluir
@@ -161,7 +157,6 @@ Partial Class frmConsultaPendencia
         Me.cmdEditar.Location = New System.Drawing.Point(108, 488)
         Me.cmdEditar.Name = "cmdEditar"
         Me.cmdEditar.Size = New System.Drawing.Size(90, 60)
-        Me.cmdEditar.TabIndex = 4
         Me.cmdEditar.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
         Me.cmdEditar.Text = "Editar Tópico"
         Me.cmdEditar.Image = My.Resources.Resources.Alterar
@@ -169,7 +164,6 @@ Partial Class frmConsultaPendencia
         Me.pctHelp.Location = New System.Drawing.Point(210, 516)
         Me.pctHelp.Name = "pctHelp"
         Me.pctHelp.Size = New System.Drawing.Size(32, 32)
-        Me.pctHelp.TabIndex = 5
         Me.pctHelp.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
         Me.pctHelp.Image = My.Resources.Resources.Interrogacao
         Me.pctHelp.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
@@ -177,7 +171,6 @@ Partial Class frmConsultaPendencia
         Me.cmdVoltar.Location = New System.Drawing.Point(733, 488)
         Me.cmdVoltar.Name = "cmdVoltar"
         Me.cmdVoltar.Size = New System.Drawing.Size(55, 60)
-        Me.cmdVoltar.TabIndex = 6
         Me.cmdVoltar.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
         Me.cmdVoltar.Text = "Voltar"
         Me.cmdVoltar.Image = My.Resources.Resources.Voltar

@@ -27,12 +27,10 @@ Partial Class frmDatasLicenciamento
         Me.SuspendLayout()
         Me.lblInfo.AutoSize = True
         Me.lblInfo.Location = New System.Drawing.Point(12, 12)
-        Me.lblInfo.Name = "lblInfo"
         Me.lblInfo.Text = "Informe o mês de licenciamento (1 a 12) de cada final de placa."
         Me.dbgApoio.Location = New System.Drawing.Point(12, 32)
         Me.dbgApoio.Name = "dbgApoio"
         Me.dbgApoio.Size = New System.Drawing.Size(306, 290)
-        Me.dbgApoio.TabIndex = 0
         Me.dbgApoio.AllowUserToAddRows = False
         Me.dbgApoio.AllowUserToDeleteRows = False
         Me.dbgApoio.AllowUserToResizeRows = False
@@ -53,14 +51,12 @@ Partial Class frmDatasLicenciamento
         Me.cmdGravar.Location = New System.Drawing.Point(12, 330)
         Me.cmdGravar.Name = "cmdGravar"
         Me.cmdGravar.Size = New System.Drawing.Size(70, 60)
-        Me.cmdGravar.TabIndex = 1
         Me.cmdGravar.Text = "Gravar"
         Me.cmdGravar.Image = My.Resources.Resources.Floppy
         Me.cmdGravar.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
         Me.cmdVoltar.Location = New System.Drawing.Point(263, 330)
         Me.cmdVoltar.Name = "cmdVoltar"
         Me.cmdVoltar.Size = New System.Drawing.Size(55, 60)
-        Me.cmdVoltar.TabIndex = 2
         Me.cmdVoltar.Text = "Voltar"
         Me.cmdVoltar.Image = My.Resources.Resources.Voltar
         Me.cmdVoltar.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter

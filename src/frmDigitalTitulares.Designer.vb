@@ -32,12 +32,10 @@ Partial Class frmDigitalTitulares
         Me.SuspendLayout()
         Me.lblProposta.Location = New System.Drawing.Point(12, 12)
         Me.lblProposta.Name = "lblProposta"
-        Me.lblProposta.TabIndex = 0
         Me.lblProposta.Text = "Titulares da proposta"
         Me.GridControl1.Location = New System.Drawing.Point(12, 34)
         Me.GridControl1.Name = "GridControl1"
         Me.GridControl1.Size = New System.Drawing.Size(576, 300)
-        Me.GridControl1.TabIndex = 1
         Me.GridControl1.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
         Me.GridControl1.MainView = Me.GridView1
         Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView1})
@@ -74,7 +72,6 @@ Partial Class frmDigitalTitulares
         Me.cmdDigital.Location = New System.Drawing.Point(12, 346)
         Me.cmdDigital.Name = "cmdDigital"
         Me.cmdDigital.Size = New System.Drawing.Size(80, 60)
-        Me.cmdDigital.TabIndex = 2
         Me.cmdDigital.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
         Me.cmdDigital.Text = "Arquivo Digital"
         Me.cmdDigital.Image = My.Resources.Resources.Titulares
@@ -82,7 +79,6 @@ Partial Class frmDigitalTitulares
         Me.pctHelp.Location = New System.Drawing.Point(104, 374)
         Me.pctHelp.Name = "pctHelp"
         Me.pctHelp.Size = New System.Drawing.Size(32, 32)
-        Me.pctHelp.TabIndex = 3
         Me.pctHelp.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
         Me.pctHelp.Image = My.Resources.Resources.Interrogacao
         Me.pctHelp.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
@@ -90,7 +86,6 @@ Partial Class frmDigitalTitulares
         Me.cmdVoltar.Location = New System.Drawing.Point(533, 346)
         Me.cmdVoltar.Name = "cmdVoltar"
         Me.cmdVoltar.Size = New System.Drawing.Size(55, 60)
-        Me.cmdVoltar.TabIndex = 4
         Me.cmdVoltar.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
         Me.cmdVoltar.Text = "Voltar"
         Me.cmdVoltar.Image = My.Resources.Resources.Voltar

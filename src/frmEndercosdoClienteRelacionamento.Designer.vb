@@ -30,7 +30,6 @@ Partial Class frmEndercosdoClienteRelacionamento
         Me.GridControl1.Location = New System.Drawing.Point(12, 12)
         Me.GridControl1.Name = "GridControl1"
         Me.GridControl1.Size = New System.Drawing.Size(616, 300)
-        Me.GridControl1.TabIndex = 0
         Me.GridControl1.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
         Me.GridControl1.MainView = Me.GridView1
         Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView1})
@@ -55,7 +54,6 @@ Partial Class frmEndercosdoClienteRelacionamento
         Me.cmdConfirma.Location = New System.Drawing.Point(12, 322)
         Me.cmdConfirma.Name = "cmdConfirma"
         Me.cmdConfirma.Size = New System.Drawing.Size(55, 60)
-        Me.cmdConfirma.TabIndex = 1
         Me.cmdConfirma.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
         Me.cmdConfirma.Text = "Confirma"
         Me.cmdConfirma.Image = My.Resources.Resources.OK24
@@ -63,7 +61,6 @@ Partial Class frmEndercosdoClienteRelacionamento
         Me.cmdCancela.Location = New System.Drawing.Point(73, 322)
         Me.cmdCancela.Name = "cmdCancela"
         Me.cmdCancela.Size = New System.Drawing.Size(55, 60)
-        Me.cmdCancela.TabIndex = 2
         Me.cmdCancela.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
         Me.cmdCancela.Text = "Cancela"
         Me.cmdCancela.Image = My.Resources.Resources.Cancela24
@@ -71,7 +68,6 @@ Partial Class frmEndercosdoClienteRelacionamento
         Me.pctHelp.Location = New System.Drawing.Point(140, 347)
         Me.pctHelp.Name = "pctHelp"
         Me.pctHelp.Size = New System.Drawing.Size(32, 32)
-        Me.pctHelp.TabIndex = 3
         Me.pctHelp.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
         Me.pctHelp.Image = My.Resources.Resources.Interrogacao
         Me.pctHelp.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize

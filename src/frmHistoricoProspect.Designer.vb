@@ -41,12 +41,10 @@ Partial Class frmHistoricoProspect
         Me.ProspectHistoricoBindingSource.DataSource = Me.DsetOutros
         Me.lblItem.Location = New System.Drawing.Point(12, 12)
         Me.lblItem.Name = "lblItem"
-        Me.lblItem.TabIndex = 0
         Me.lblItem.Text = "Item"
         Me.GridControl1.Location = New System.Drawing.Point(12, 34)
         Me.GridControl1.Name = "GridControl1"
         Me.GridControl1.Size = New System.Drawing.Size(616, 320)
-        Me.GridControl1.TabIndex = 1
         Me.GridControl1.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
         Me.GridControl1.DataSource = Me.ProspectHistoricoBindingSource
         Me.GridControl1.MainView = Me.GridView1
@@ -77,7 +75,6 @@ Partial Class frmHistoricoProspect
         Me.cmdIncluir.Location = New System.Drawing.Point(12, 366)
         Me.cmdIncluir.Name = "cmdIncluir"
         Me.cmdIncluir.Size = New System.Drawing.Size(55, 60)
-        Me.cmdIncluir.TabIndex = 2
         Me.cmdIncluir.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
         Me.cmdIncluir.Text = "Incluir"
         Me.cmdIncluir.Image = My.Resources.Resources.Incluir
@@ -85,7 +82,6 @@ Partial Class frmHistoricoProspect
         Me.cmdAlterar.Location = New System.Drawing.Point(73, 366)
         Me.cmdAlterar.Name = "cmdAlterar"
         Me.cmdAlterar.Size = New System.Drawing.Size(55, 60)
-        Me.cmdAlterar.TabIndex = 3
         Me.cmdAlterar.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
         Me.cmdAlterar.Text = "Alterar"
         Me.cmdAlterar.Image = My.Resources.Resources.Alterar
@@ -93,7 +89,6 @@ Partial Class frmHistoricoProspect
         Me.cmdExcluir.Location = New System.Drawing.Point(134, 366)
         Me.cmdExcluir.Name = "cmdExcluir"
         Me.cmdExcluir.Size = New System.Drawing.Size(55, 60)
-        Me.cmdExcluir.TabIndex = 4
         Me.cmdExcluir.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
         Me.cmdExcluir.Text = "Excluir"
         Me.cmdExcluir.Image = My.Resources.Resources.Lixeira
@@ -101,7 +96,6 @@ Partial Class frmHistoricoProspect
         Me.pctHelp.Location = New System.Drawing.Point(200, 394)
         Me.pctHelp.Name = "pctHelp"
         Me.pctHelp.Size = New System.Drawing.Size(32, 32)
-        Me.pctHelp.TabIndex = 5
         Me.pctHelp.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
         Me.pctHelp.Image = My.Resources.Resources.Interrogacao
         Me.pctHelp.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
@@ -109,7 +103,6 @@ Partial Class frmHistoricoProspect
         Me.cmdVoltar.Location = New System.Drawing.Point(573, 366)
         Me.cmdVoltar.Name = "cmdVoltar"
         Me.cmdVoltar.Size = New System.Drawing.Size(55, 60)
-        Me.cmdVoltar.TabIndex = 6
         Me.cmdVoltar.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
         Me.cmdVoltar.Text = "Voltar"
         Me.cmdVoltar.Image = My.Resources.Resources.Voltar

@@ -68,7 +68,7 @@ Public Class frmMalaEmissao
         cm.CommandText &= " order by clientes.nome"
         Dim cme As New OleDbCommand
         cme.Connection = cn
-        cme.CommandText = "select internet from internetcliente where codcli=@pcodcli and padrao='S'"
+        cme.CommandText = "select internet from internetcliente where codcli=@pcodcli and codtipointernet=1 order by padrao desc"
         cme.Parameters.Add("pcodcli", OleDbType.Integer)
         Dim dt As New DataTable
         DsCarta.emissaoapolice.Clear()

@@ -39,14 +39,14 @@ Partial Public Class frmMalaPadrao
         FORMAF.Visible = wl_parcela
         SEGURADORAF.Visible = wl_seguro
         BEMF.Visible = wl_seguro
-        DATAF.Visible = wl_seguro
+        DATAF.Visible = wl_seguro Or wn_tipocarta = 4
         NASCIMENTO.Visible = (wn_tipocarta = 2)
         PARCELA.Visible = wl_parcela
         VALOR.Visible = wl_parcela
         FORMA.Visible = wl_parcela
         SEGURADORA.Visible = wl_seguro
         BEM.Visible = wl_seguro
-        DATA.Visible = wl_seguro
+        DATA.Visible = wl_seguro Or wn_tipocarta = 4
         Return True
     End Function
 
@@ -131,7 +131,18 @@ Partial Public Class frmMalaPadrao
     ' Dados do seguro, da parcela ou do item que a rotina traz para o cliente.
     Function detalhes_htm(ByVal x As Integer) As String
         Dim wc_det As String = ""
-        Dim wc_campos() As String = {"SEGURADORA", "Seguradora", "BEM", "Bem Segurado", "DATA", "Data", "PARCELA", "Parcela", "VALOR", "Valor", "FORMA", "Forma de Pagamento", "DIVERSO", ""}
+        Dim wc_rotulo As String = "Data"
+        Select Case wn_tipocarta
+            Case 1
+                wc_rotulo = "Vencimento do seguro"
+            Case 3
+                wc_rotulo = "Mês de licenciamento"
+            Case 4
+                wc_rotulo = "Validade da CNH"
+            Case 6
+                wc_rotulo = "Vencimento"
+        End Select
+        Dim wc_campos() As String = {"SEGURADORA", "Seguradora", "BEM", "Bem Segurado", "DATA", wc_rotulo, "PARCELA", "Parcela", "VALOR", "Valor", "FORMA", "Forma de Pagamento", "DIVERSO", ""}
         For i As Integer = 0 To wc_campos.Length - 1 Step 2
             Dim wc_valor As String = Trim(Convert.ToString(dbgEnvio.Item(wc_campos(i), x).Value))
             If wc_valor <> "" Then wc_det &= "<br>" & IIf(wc_campos(i + 1) = "", "", wc_campos(i + 1) & ": ") & wc_valor

@@ -48,6 +48,17 @@ Public Class frmManutencaoUsuarios
             cmbProdutor.Focus()
             Exit Sub
         End If
+        If wc_auxoperacao = "A" And cmbTipo.SelectedIndex <> 0 Then
+            Dim wn_adm As Integer = 0
+            For Each dr As DataRow In frmUsuarios.ds.Tables("usuarios").Rows
+                If Val(dr("tipousuario").ToString) = 1 And dr("codusuario") <> wn_codusuario Then wn_adm += 1
+            Next
+            If wn_adm = 0 Then
+                mensagem("Deve haver ao menos um usuário administrador.")
+                cmbTipo.Focus()
+                Exit Sub
+            End If
+        End If
         If wc_auxoperacao = "I" Or txtSenha.Text <> "" Then
             If txtSenha.Text = "" Or txtSenha.Text Like "*[!0-9]*" Then
                 mensagem("A senha deve ser formada somente por números.")

@@ -36,16 +36,13 @@ Partial Class frmPermissaoAgenda
         Me.SuspendLayout()
         Me.LabelControl1.Location = New System.Drawing.Point(12, 12)
         Me.LabelControl1.Name = "LabelControl1"
-        Me.LabelControl1.TabIndex = 0
         Me.LabelControl1.Text = "Usuários"
         Me.LabelControl2.Location = New System.Drawing.Point(292, 12)
         Me.LabelControl2.Name = "LabelControl2"
-        Me.LabelControl2.TabIndex = 1
         Me.LabelControl2.Text = "Podem ver minha agenda"
         Me.GridControl1.Location = New System.Drawing.Point(12, 34)
         Me.GridControl1.Name = "GridControl1"
         Me.GridControl1.Size = New System.Drawing.Size(256, 300)
-        Me.GridControl1.TabIndex = 2
         Me.GridControl1.MainView = Me.GridView1
         Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView1})
         Me.colnomeusuario.Caption = "Usuário"
@@ -62,7 +59,6 @@ Partial Class frmPermissaoAgenda
         Me.GridControl2.Location = New System.Drawing.Point(292, 34)
         Me.GridControl2.Name = "GridControl2"
         Me.GridControl2.Size = New System.Drawing.Size(256, 300)
-        Me.GridControl2.TabIndex = 3
         Me.GridControl2.MainView = Me.GridView2
         Me.GridControl2.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView2})
         Me.colpnomeusuario.Caption = "Usuário"
@@ -79,28 +75,24 @@ Partial Class frmPermissaoAgenda
         Me.cmdIncluir.Location = New System.Drawing.Point(12, 346)
         Me.cmdIncluir.Name = "cmdIncluir"
         Me.cmdIncluir.Size = New System.Drawing.Size(55, 60)
-        Me.cmdIncluir.TabIndex = 4
         Me.cmdIncluir.Text = "Incluir"
         Me.cmdIncluir.Image = My.Resources.Resources.Incluir
         Me.cmdIncluir.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
         Me.cmdExcluir.Location = New System.Drawing.Point(292, 346)
         Me.cmdExcluir.Name = "cmdExcluir"
         Me.cmdExcluir.Size = New System.Drawing.Size(55, 60)
-        Me.cmdExcluir.TabIndex = 5
         Me.cmdExcluir.Text = "Excluir"
         Me.cmdExcluir.Image = My.Resources.Resources.Lixeira
         Me.cmdExcluir.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
         Me.pctHelp.Location = New System.Drawing.Point(80, 374)
         Me.pctHelp.Name = "pctHelp"
         Me.pctHelp.Size = New System.Drawing.Size(32, 32)
-        Me.pctHelp.TabIndex = 6
         Me.pctHelp.Image = My.Resources.Resources.Interrogacao
         Me.pctHelp.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
         Me.pctHelp.TabStop = False
         Me.cmdVoltar.Location = New System.Drawing.Point(493, 346)
         Me.cmdVoltar.Name = "cmdVoltar"
         Me.cmdVoltar.Size = New System.Drawing.Size(55, 60)
-        Me.cmdVoltar.TabIndex = 7
         Me.cmdVoltar.Text = "Voltar"
         Me.cmdVoltar.Image = My.Resources.Resources.Voltar
         Me.cmdVoltar.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter

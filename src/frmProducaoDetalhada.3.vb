@@ -181,7 +181,7 @@ Partial Public Class frmProducaoDetalhada
     End Sub
 
     Private Sub cmdImprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdImprimir.Click
-        imprime_grid("Produção Detalhada" & titulo_periodo() & " - " & cmbData.Text & " - Total R$ " & Format(DsDevFinanceiro.pDetalhada.Compute("sum(premio)", ""), "###,###,##0.00"), False)
+        If GridView1.RowCount > 0 Then imprime_grid("Produção Detalhada" & titulo_periodo() & " - " & cmbData.Text & " - Total R$ " & Format(DsDevFinanceiro.pDetalhada.Compute("sum(premio)", ""), "###,###,##0.00"), False)
     End Sub
 
     Private Sub cmdTabela_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdTabela.Click

@@ -205,11 +205,11 @@ Partial Public Class frmRelatorioComissoesRecebidasProdutor
     End Sub
 
     Private Sub cmdImprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdImprimir.Click
-        imprime_grid("Comissões Recebidas por Produtor: " & Trim(cmbProdutor.Text) & titulo_periodo() & " - Total R$ " & Format(DsDevFinanceiro.cGeral.Compute("sum(vlrecebido)", ""), "###,###,##0.00"), False)
+        If GridView1.RowCount > 0 Then imprime_grid("Comissões Recebidas por Produtor: " & Trim(cmbProdutor.Text) & titulo_periodo() & " - Total R$ " & Format(DsDevFinanceiro.cGeral.Compute("sum(vlrecebido)", ""), "###,###,##0.00"), False)
     End Sub
 
     Private Sub cmdImpressaoProdutor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdImpressaoProdutor.Click
-        imprime_grid("Comissões Recebidas - Produtor: " & Trim(cmbProdutor.Text) & titulo_periodo() & " - Líquido do Produtor R$ " & Format(DsDevFinanceiro.cGeral.Compute("sum(liqprodutor)", ""), "###,###,##0.00"), False)
+        If GridView1.RowCount > 0 Then imprime_grid("Comissões Recebidas - Produtor: " & Trim(cmbProdutor.Text) & titulo_periodo() & " - Líquido do Produtor R$ " & Format(DsDevFinanceiro.cGeral.Compute("sum(liqprodutor)", ""), "###,###,##0.00"), False)
     End Sub
 
     Private Sub cmdTabela_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdTabela.Click

@@ -29,12 +29,10 @@ Partial Class frmSelecionarOutroUsuario
         Me.SuspendLayout()
         Me.LabelControl1.Location = New System.Drawing.Point(12, 12)
         Me.LabelControl1.Name = "LabelControl1"
-        Me.LabelControl1.TabIndex = 0
         Me.LabelControl1.Text = "Agendas liberadas para você"
         Me.GridControl1.Location = New System.Drawing.Point(12, 34)
         Me.GridControl1.Name = "GridControl1"
         Me.GridControl1.Size = New System.Drawing.Size(296, 280)
-        Me.GridControl1.TabIndex = 1
         Me.GridControl1.MainView = Me.GridView1
         Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView1})
         Me.colnomeusuario.Caption = "Usuário"
@@ -51,21 +49,18 @@ Partial Class frmSelecionarOutroUsuario
         Me.cmdConfirma.Location = New System.Drawing.Point(12, 326)
         Me.cmdConfirma.Name = "cmdConfirma"
         Me.cmdConfirma.Size = New System.Drawing.Size(55, 60)
-        Me.cmdConfirma.TabIndex = 2
         Me.cmdConfirma.Text = "Confirma"
         Me.cmdConfirma.Image = My.Resources.Resources.OK24
         Me.cmdConfirma.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
         Me.cmdCancela.Location = New System.Drawing.Point(73, 326)
         Me.cmdCancela.Name = "cmdCancela"
         Me.cmdCancela.Size = New System.Drawing.Size(55, 60)
-        Me.cmdCancela.TabIndex = 3
         Me.cmdCancela.Text = "Cancela"
         Me.cmdCancela.Image = My.Resources.Resources.Cancela24
         Me.cmdCancela.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
         Me.pctHelp.Location = New System.Drawing.Point(140, 354)
         Me.pctHelp.Name = "pctHelp"
         Me.pctHelp.Size = New System.Drawing.Size(32, 32)
-        Me.pctHelp.TabIndex = 4
         Me.pctHelp.Image = My.Resources.Resources.Interrogacao
         Me.pctHelp.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
         Me.pctHelp.TabStop = False

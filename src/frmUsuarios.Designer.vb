@@ -26,80 +26,64 @@ Partial Class frmUsuarios
         CType(Me.dbgApoio, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.pctHelp, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
-        '
-        'dbgApoio
-        '
+        Me.dbgApoio.Location = New System.Drawing.Point(12, 12)
+        Me.dbgApoio.Name = "dbgApoio"
+        Me.dbgApoio.Size = New System.Drawing.Size(370, 291)
         Me.dbgApoio.AllowUserToAddRows = False
         Me.dbgApoio.AllowUserToDeleteRows = False
         Me.dbgApoio.AllowUserToResizeRows = False
         Me.dbgApoio.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
-        Me.dbgApoio.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.CODIGO, Me.NOME, Me.TIPO})
-        Me.dbgApoio.Location = New System.Drawing.Point(12, 12)
-        Me.dbgApoio.Name = "dbgApoio"
-        Me.dbgApoio.ReadOnly = True
         Me.dbgApoio.RowHeadersVisible = False
         Me.dbgApoio.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
-        Me.dbgApoio.Size = New System.Drawing.Size(370, 291)
-        Me.dbgApoio.TabIndex = 0
         Me.CODIGO.HeaderText = "Código"
         Me.CODIGO.Name = "CODIGO"
         Me.CODIGO.Width = 60
+        Me.CODIGO.ReadOnly = True
         Me.NOME.HeaderText = "Nome"
         Me.NOME.Name = "NOME"
         Me.NOME.Width = 180
+        Me.NOME.ReadOnly = True
         Me.TIPO.HeaderText = "Tipo"
         Me.TIPO.Name = "TIPO"
         Me.TIPO.Width = 110
-        '
-        'botões
-        '
-        Me.cmdIncluir.Image = My.Resources.Resources.Incluir
-        Me.cmdIncluir.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
+        Me.TIPO.ReadOnly = True
+        Me.dbgApoio.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.CODIGO, Me.NOME, Me.TIPO})
+        Me.dbgApoio.ReadOnly = True
         Me.cmdIncluir.Location = New System.Drawing.Point(12, 311)
         Me.cmdIncluir.Name = "cmdIncluir"
         Me.cmdIncluir.Size = New System.Drawing.Size(55, 60)
-        Me.cmdIncluir.TabIndex = 1
         Me.cmdIncluir.Text = "Incluir"
-        Me.cmdAlterar.Image = My.Resources.Resources.Alterar
-        Me.cmdAlterar.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
+        Me.cmdIncluir.Image = My.Resources.Resources.Incluir
+        Me.cmdIncluir.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
         Me.cmdAlterar.Location = New System.Drawing.Point(73, 311)
         Me.cmdAlterar.Name = "cmdAlterar"
         Me.cmdAlterar.Size = New System.Drawing.Size(55, 60)
-        Me.cmdAlterar.TabIndex = 2
         Me.cmdAlterar.Text = "Alterar"
-        Me.cmdExcluir.Image = My.Resources.Resources.Lixeira
-        Me.cmdExcluir.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
+        Me.cmdAlterar.Image = My.Resources.Resources.Alterar
+        Me.cmdAlterar.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
         Me.cmdExcluir.Location = New System.Drawing.Point(134, 311)
         Me.cmdExcluir.Name = "cmdExcluir"
         Me.cmdExcluir.Size = New System.Drawing.Size(55, 60)
-        Me.cmdExcluir.TabIndex = 3
         Me.cmdExcluir.Text = "Excluir"
-        Me.cmdVoltar.Image = My.Resources.Resources.Voltar
-        Me.cmdVoltar.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
+        Me.cmdExcluir.Image = My.Resources.Resources.Lixeira
+        Me.cmdExcluir.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
         Me.cmdVoltar.Location = New System.Drawing.Point(327, 311)
         Me.cmdVoltar.Name = "cmdVoltar"
         Me.cmdVoltar.Size = New System.Drawing.Size(55, 60)
-        Me.cmdVoltar.TabIndex = 4
         Me.cmdVoltar.Text = "Voltar"
-        Me.pctHelp.Image = My.Resources.Resources.Interrogacao
+        Me.cmdVoltar.Image = My.Resources.Resources.Voltar
+        Me.cmdVoltar.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
         Me.pctHelp.Location = New System.Drawing.Point(200, 339)
         Me.pctHelp.Name = "pctHelp"
         Me.pctHelp.Size = New System.Drawing.Size(32, 32)
+        Me.pctHelp.Image = My.Resources.Resources.Interrogacao
         Me.pctHelp.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
         Me.pctHelp.TabStop = False
-        '
-        'frmUsuarios
-        '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 14.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.White
         Me.ClientSize = New System.Drawing.Size(394, 383)
-        Me.Controls.Add(Me.dbgApoio)
-        Me.Controls.Add(Me.cmdIncluir)
-        Me.Controls.Add(Me.cmdAlterar)
-        Me.Controls.Add(Me.cmdExcluir)
-        Me.Controls.Add(Me.cmdVoltar)
-        Me.Controls.Add(Me.pctHelp)
+        Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.dbgApoio, Me.cmdIncluir, Me.cmdAlterar, Me.cmdExcluir, Me.cmdVoltar, Me.pctHelp})
         Me.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.MaximizeBox = False

@@ -64,7 +64,9 @@ CREATE TABLE apoioendereco (
 );
 CREATE TABLE apoioenvelope (
   codigo    INTEGER PRIMARY KEY AUTOINCREMENT,
-  descricao TEXT(30)
+  descricao TEXT(30),
+  largura   LONG,
+  altura    LONG
 );
 CREATE TABLE apoioestado (
   sigla     TEXT(2),

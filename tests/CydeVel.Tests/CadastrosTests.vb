@@ -6,12 +6,16 @@ Imports DevExpress.XtraGrid.Views.Grid
 <TestFixture>
 Public Class CadastrosTests
 
-    Friend Shared Function Conta(ByVal sql As String) As Integer
+    Friend Shared Function Escalar(ByVal sql As String) As Object
         Dim c = cn.CreateCommand()
         c.CommandText = sql
         abrir_cn()
-        Conta = CInt(c.ExecuteScalar())
+        Escalar = c.ExecuteScalar()
         cn.Close()
+    End Function
+
+    Friend Shared Function Conta(ByVal sql As String) As Integer
+        Return CInt(Escalar(sql))
     End Function
 
     Friend Shared Function M(ByVal f As Object, ByVal nome As String) As Object
@@ -21,7 +25,7 @@ Public Class CadastrosTests
     Friend Shared Sub Clica(ByVal f As Form, ByVal botao As String)
         Ocioso()
         M(f, botao).PerformClick()
-        Ocioso()
+        If Not f.IsDisposed Then Ocioso()
     End Sub
 
     Friend Shared Sub Foca(ByVal gv As GridView, ByVal campo As String, ByVal valor As String)

@@ -42,10 +42,10 @@ Public MustInherit Class Cenario
     End Sub
 
     ''' frmInicial, with the office entered in the preferences (SMTP on this machine, port 2525) and
-    ''' a client (born in March, CNH due in April) with an issued auto policy and a commission instalment.
+    ''' a second producer and a client (born in March, CNH due in April) with an issued auto policy and a commission instalment.
     Public Shared Function Cena() As frmInicial
         Dim ini As frmInicial = AbrirInicial()
-        dsParametros.Tables("controle").Rows(0)("registro") = "0000000000"
+        dsParametros.Tables("controle").Rows(0)("registro") = "0000000000" ' a registered installation (frmPreferencias shows it)
         Menu(Of frmPreferencias)(ini.lstView, "lstPaineldeControle", Sub(p)
                                                                          p.txtNome.Text = "CORRETORA TESTE" : p.txtEndereco.Text = "RUA A 1"
                                                                          p.txtEmail.Text = "corretora@example.com"
@@ -55,8 +55,6 @@ Public MustInherit Class Cenario
                                                                          p.cmdSalvar.PerformClick()
                                                                      End Sub)
         Assert.AreEqual("127.0.0.1", Valor("select esmtp from parametros"))
-        wn_widthform = 1000 : wn_heightform = 700
-        Sql("insert into produtores (codprod,nome,ordem,nomeassi) values (1,'PRODUTOR UM',1,'Fulano')")
         Sql("insert into produtores (codprod,nome,ordem,nomeassi) values (2,'PRODUTOR DOIS',2,'Beltrano')")
         Sql("insert into seguradoras (codseg,descricao,ordem) values (1,'SEGURADORA X',1)")
         Sql("insert into clientes (codcli,nome,pessoa,status,produtor,nascimento,validadecnh) values (1001,'JOAO TESTE','F',1,1,'1980-03-15 00:00:00','2026-04-20 00:00:00')")
@@ -141,6 +139,8 @@ Public Class ComissoesTests
             g.cmbProdutor.EditValue = 2
             g.cmdFiltrar.PerformClick()
             Assert.AreEqual(0, g.DsDevFinanceiro.cGeral.Rows.Count)
+            g.cmdImpressaoProdutor.PerformClick()
+            Assert.AreEqual("", Impressos(), "grade vazia não imprime")
             g.cmbProdutor.EditValue = 1
             g.cmdFiltrar.PerformClick()
             Assert.AreEqual(1, g.DsDevFinanceiro.cGeral.Rows.Count)
@@ -254,7 +254,7 @@ Public Class ComissoesTests
         Menu(Of frmProducaoProdutor)(ini.lstFinanceiroProducao, "lstProducaoProdutor", Sub(f)
             f.dteInicio.EditValue = CDate("2026-03-01") : f.dteFinal.EditValue = CDate("2026-03-31")
             f.cmdFiltrar.PerformClick()
-            Assert.AreEqual("PRODUTOR UM", f.DsRenovacoes.producao.Rows(0)("descricao"))
+            Assert.AreEqual("CORRETORA", f.DsRenovacoes.producao.Rows(0)("descricao"))
             f.cmdImprimir.PerformClick()
         End Sub)
         Menu(Of frmPropostasProdutor)(ini.lstFinanceiroProducao, "lstContagem", Sub(f)
@@ -262,7 +262,7 @@ Public Class ComissoesTests
             f.cmdFiltrar.PerformClick()
             Assert.AreEqual(1, CInt(f.DsDevFinanceiro.propostas_produtor.Rows(0)("novos")))
         End Sub)
-        StringAssert.Contains("PRODUTOR UM", Impressos())
+        StringAssert.Contains("CORRETORA", Impressos())
     End Sub
 
     <Test>
@@ -344,7 +344,7 @@ Public Class ComissoesTests
             Assert.AreEqual(1000D, CDec(f.DsGrafico.comissoes.Rows(0)("valor")))
             f.cmdImprimir.PerformClick()
         End Sub)
-        For Each tag As String In {"lstEvolucaoPeriodo:2026", "lstEvolucaoRamo:AUTOM", "lstEvolucaoSeguradora:SEGURADORA X", "lstEvolucaoProdutor:PRODUTOR UM"}
+        For Each tag As String In {"lstEvolucaoPeriodo:2026", "lstEvolucaoRamo:AUTOM", "lstEvolucaoSeguradora:SEGURADORA X", "lstEvolucaoProdutor:CORRETORA"}
             Menu(Of frmEvolucaoProducao)(ini.lstFinanceiroProducao, tag.Split(":"c)(0), Sub(f)
                 f.dteInicio.EditValue = CDate("2026-01-01") : f.dteFinal.EditValue = CDate("2026-06-30")
                 f.cmdFiltar.PerformClick()

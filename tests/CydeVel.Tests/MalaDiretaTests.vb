@@ -40,7 +40,6 @@ Public Class MalaDiretaTests
 
     Private Function Carta(ByVal tipo As Integer, ByVal titulo As String) As frmInicial
         Dim ini As frmInicial = Cena()
-        Sql("insert into cartas_cores (codcor,descricao,letracliente,letracarta,fundocliente,fundocarta,borda,padrao) values (1,'AZUL','black','black','white','white','blue','S')")
         Sql("update parametros set corpadraoemail=1,corpadraoimp=1")
         Sql("insert into cartas (tipocarta,titulo,descricao,alinhamento,letra) values (" & tipo & ",'" & titulo & "','Prezado cliente, " & titulo & ".','J',10)")
         Return ini
@@ -148,7 +147,7 @@ Public Class MalaDiretaTests
     End Sub
 
     <Test>
-    Public Sub CartasImpressasDeLicenciamentoComEtiquetasEEnvelopes()
+    Public Sub CartasImpressasDeLicenciamentoComEtiquetas()
         Dim ini As frmInicial = Carta(3, "AVISO DE LICENCIAMENTO")
         Dim mes As Integer = CInt(Valor("select veiculo from licenciamento where final=4"))
         Menu(Of frmMalaPadraoI)(ini.lstMalaDireta, "lstILicenciamento", Sub(f)
@@ -207,7 +206,7 @@ Public Class MalaDiretaTests
     End Sub
 
     <Test>
-    Public Sub TextoECorDaCartaSaoCadastradosPelasTelas()
+    Public Sub TextoCorETipoDeCartaSaoCadastradosPelasTelas()
         Dim ini As frmInicial = Cena()
         Menu(Of frmCarta)(ini.lstMalaDireta, "lstTextodaCarta", Sub(f)
             AoAbrir("frmCartaManutencao", Sub(m)
@@ -227,6 +226,12 @@ Public Class MalaDiretaTests
             f.cmdIncluir.PerformClick() : Ocioso()
         End Sub)
         Assert.AreEqual("Green", Valor("select borda from cartas_cores where descricao='VERDE'"))
+        Menu(Of frmTipoCarta)(ini.lstMalaDireta, "lstTiposdeCarta", Sub(f)
+            f.dbgApoio.CurrentCell = f.dbgApoio.Item(0, 0)
+            f.txtDescricao.Text = "RENOVACAO ANUAL"
+            f.cmdGravar.PerformClick()
+        End Sub)
+        Assert.AreEqual(1, CInt(Valor("select count(*) from apoiotipocarta where descrtipocarta='RENOVACAO ANUAL'")))
     End Sub
 
     <Test>
@@ -262,6 +267,25 @@ Public Class MalaDiretaTests
             f.cmdImprimir.PerformClick() : Ocioso()
         End Sub)
         StringAssert.Contains("CORRETORA TESTE", Impressos())
+    End Sub
+
+    <Test>
+    Public Sub EmailSemServidorNaPortaFicaComoFalha()
+        Dim ini As frmInicial = Carta(2, "SEM SERVIDOR")
+        Menu(Of frmPreferencias)(ini.lstView, "lstPaineldeControle", Sub(p)
+                                                                         p.txtPorta.Text = "2599"
+                                                                         p.cmdSalvar.PerformClick()
+                                                                     End Sub)
+        Menu(Of frmMalaAniversario)(ini.lstMalaDireta, "lstEAniversario", Sub(f)
+            f.cmbMes.SelectedIndex = 2
+            f.cmdFiltrar.PerformClick()
+            f.cmdNenhum.PerformClick()
+            f.DsCarta.cnh.Rows(0)("check") = True
+            Respostas.Enqueue(DialogResult.Yes)
+            f.cmdEnviar.PerformClick()
+            Assert.AreEqual("FALHA", f.DsCarta.cnh.Rows(0)("status"))
+        End Sub)
+        Assert.IsFalse(Chegou("SEM SERVIDOR"))
     End Sub
 
 End Class

@@ -245,6 +245,31 @@ Public Class PagarTests
     End Sub
 
     <Test>
+    Public Sub LancamentoSimplesJaPago()
+        Cadastrar()
+        Em("frmLancarSimples", Sub(f)
+            Dim l As frmLancarSimples = CType(f, frmLancarSimples)
+            l.cmbGrupos.SelectedIndex = 0
+            l.cmbContas.SelectedIndex = l.cmbContas.Properties.Items.IndexOf("PAPEL A4")
+            l.cmbFornecedores.SelectedIndex = l.cmbFornecedores.Properties.Items.IndexOf("PAPELARIA X")
+            l.calValor.EditValue = 45
+            l.dteVencimento.DateTime = Today
+            l.chkBaixar.Checked = True
+            l.calValorBaixa.EditValue = 45
+            l.cmbForma.SelectedIndex = l.cmbForma.Properties.Items.IndexOf("DINHEIRO")
+            l.cmbContaDebitada.SelectedIndex = 0
+            Respostas.Enqueue(DialogResult.Yes)
+            l.cmdConfirma.PerformClick()
+            Ocioso()
+            Respostas.Clear()
+            Respostas.Enqueue(DialogResult.Yes)
+            l.cmdCancela.PerformClick()
+        End Sub)
+        Clicar(ini.lstContasPagar, "lstLancamentoSimples")
+        Assert.AreEqual("3|P|45|1", Linha("select c.tipolanca, d.status, d.vlpago, (select count(*) from pagpagar p where p.chavedpagar=d.chavedpagar) from cabpagar c inner join detpagar d on c.chavecpagar=d.chavecpagar"), Erros())
+    End Sub
+
+    <Test>
     Public Sub ParcelasQueNaoSomamOTotalNaoSaoGravadasEFiltrosDePeriodo()
         Cadastrar()
         Lancar(33.33, 3, Today, 100)
@@ -277,9 +302,24 @@ Public Class PagarTests
     End Sub
 
     <Test>
-    Public Sub LancamentosListadosEImpressos()
+    Public Sub LancamentoAlteradoListadoEImpresso()
         Cadastrar()
         Lancar(80, 2, Today.AddDays(5))
+        Em("frmConsultaLancamento", Sub(f)
+            Dim c As frmConsultaLancamento = CType(f, frmConsultaLancamento)
+            c.dteInicio.DateTime = Today.AddDays(-1) : c.dteFinal.DateTime = Today.AddDays(1)
+            c.cmdFiltro.PerformClick()
+            Em("frmLancarConta", Sub(l)
+                CType(l, frmLancarConta).txtDoc.Text = "NF 99"
+                Respostas.Enqueue(DialogResult.Yes)
+                CType(l, frmLancarConta).cmdConfirma.PerformClick()
+            End Sub)
+            c.cmdEditar.PerformClick()
+            Ocioso()
+            c.cmdVoltar.PerformClick()
+        End Sub)
+        Clicar(ini.lstContasPagar, "lstEditarLancamento")
+        Assert.AreEqual("NF 99|2", Linha("select ndocc, (select count(*) from detpagar where status='A') from cabpagar"), Erros())
         Imprimir(ini.lstContasPagar, "lstLancamentos", "frmConsultaLancamento", 1)
         StringAssert.Contains("PAPELARIA X", Impresso("rptLancamentos"), Erros())
         StringAssert.Contains("160,00", Impresso("rptLancamentos"))
