@@ -15,7 +15,6 @@ Partial Class frmAgendaTelefone
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
-
         Me.SfdbDataSet = New CydeVel.sfdbDataSet
         Me.TelCabBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.TelDetBindingSource = New System.Windows.Forms.BindingSource(Me.components)

@@ -15,7 +15,6 @@ Partial Class frmAtalhosRapidos
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
-
         Me.DsetOutros = New CydeVel.dsetOutros
         Me.AtalhosRapidosBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.lblNome = New DevExpress.XtraEditors.LabelControl

@@ -15,7 +15,6 @@ Partial Class frmBuscaCEP
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
-
         Me.DsetCEP = New CydeVel.dsetCEP
         Me.CepBuscaBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.LabelControl1 = New DevExpress.XtraEditors.LabelControl

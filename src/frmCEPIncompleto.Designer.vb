@@ -15,7 +15,6 @@ Partial Class frmCEPIncompleto
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
-
         Me.DsetCEP = New CydeVel.dsetCEP
         Me.CepIncompletoBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.lblCEP = New DevExpress.XtraEditors.LabelControl

@@ -15,7 +15,6 @@ Partial Class frmClientesEndereco
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
-
         Me.DsDevClientes = New CydeVel.dsDevClientes
         Me.ClientesEnderecoBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.GridControl1 = New DevExpress.XtraGrid.GridControl

@@ -15,7 +15,6 @@ Partial Class frmClientesFones
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
-
         Me.GridControl1 = New DevExpress.XtraGrid.GridControl
         Me.GridView1 = New DevExpress.XtraGrid.Views.Grid.GridView
         Me.colclientes_nome = New DevExpress.XtraGrid.Columns.GridColumn

@@ -15,7 +15,6 @@ Partial Class frmClientesInternet
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
-
         Me.DsDevClientes = New CydeVel.dsDevClientes
         Me.ClientesInternetBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.GridControl1 = New DevExpress.XtraGrid.GridControl

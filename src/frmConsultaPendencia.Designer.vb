@@ -15,7 +15,6 @@ Partial Class frmConsultaPendencia
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
-
         Me.DsetPendencia = New CydeVel.dsetPendencia
         Me.PenPedidoBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.PenHistoricoBindingSource = New System.Windows.Forms.BindingSource(Me.components)

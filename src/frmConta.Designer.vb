@@ -15,7 +15,6 @@ Partial Class frmConta
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
-
         Me.DsetApoio = New CydeVel.dsetApoio
         Me.ApoiobancoTableAdapter = New CydeVel.dsetApoioTableAdapters.apoiobancoTableAdapter
         Me.ApoiobancoBindingSource = New System.Windows.Forms.BindingSource(Me.components)

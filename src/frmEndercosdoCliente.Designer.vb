@@ -15,7 +15,6 @@ Partial Class frmEndercosdoCliente
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
-
         Me.DsetCliente = New CydeVel.dsetCliente
         Me.EnderecosclienteTableAdapter = New CydeVel.dsetClienteTableAdapters.enderecosclienteTableAdapter
         Me.EnderecosclienteBindingSource = New System.Windows.Forms.BindingSource(Me.components)

@@ -15,7 +15,6 @@ Partial Class frmHistoricoProspect
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
-
         Me.DsetOutros = New CydeVel.dsetOutros
         Me.ProspectHistoricoBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.lblItem = New DevExpress.XtraEditors.LabelControl

@@ -1,4 +1,4 @@
-Partial Class frmInicial
+Partial Public Class frmInicial
 
     ' Item "lstCompactar" of the maintenance list (the other items are handled in lstManutencao_MouseClick).
     Private Sub lstCompactar_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lstManutencao.MouseClick

@@ -1,9 +1,6 @@
 Partial Public Class frmMalaPadrao
 
-    ''' <summary>
-    ''' Puts the filter panel in its initial state for wn_tipocarta and shows the grid columns the
-    ''' letter type uses.
-    ''' </summary>
+    ' Filter panel in its initial state; the grid shows the columns the letter type uses.
     Function monta_filtro()
         chkRamo.Checked = False
         cmbRamo.Enabled = False
@@ -50,10 +47,7 @@ Partial Public Class frmMalaPadrao
         Return True
     End Function
 
-    ''' <summary>
-    ''' Shows the colours of the letter chosen in cmbCor on the preview panels. Errors (no colour
-    ''' selected, a null colour) leave the preview as it was.
-    ''' </summary>
+    ' Colours of cmbCor on the preview panels (an error leaves the preview as it was).
     Function posiciona_preview()
         Try
             With ds.Tables("cartas_cores").Rows(cmbCor.SelectedIndex)
@@ -73,10 +67,7 @@ Partial Public Class frmMalaPadrao
         Return True
     End Function
 
-    ''' <summary>
-    ''' Builds in htm the HTML letter for row x of dbgEnvio, from the settings cmdEnviar_Click
-    ''' sets (colours, font, title, text, alignment, logo and signature images by content id).
-    ''' </summary>
+    ' The HTML letter (htm) for row x of dbgEnvio, from what cmdEnviar_Click sets; images by content id.
     Function monta_htm(ByVal x As Integer)
         Dim wk_row As DataRow = ds.Tables("parametros").Rows(0)
         Dim wc_datacarta As String = wc_data

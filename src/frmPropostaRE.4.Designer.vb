@@ -1166,6 +1166,7 @@ Partial Class frmPropostaRE
         Me.txtDescricao.Name = "txtDescricao"
         Me.txtDescricao.Size = New System.Drawing.Size(702, 58)
         Me.txtDescricao.TabIndex = 308
+        Me.txtDescricao.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SegitensreBindingSource, "logradouro", True))
         Me.fraEndereco.Dock = System.Windows.Forms.DockStyle.Top
         Me.fraEndereco.Location = New System.Drawing.Point(0, 134)
         Me.fraEndereco.Name = "fraEndereco"

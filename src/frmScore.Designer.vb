@@ -15,7 +15,6 @@ Partial Class frmScore
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
-
         Me.DsDevClientes = New CydeVel.dsDevClientes
         Me.ScoreBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.lblCliente = New DevExpress.XtraEditors.LabelControl

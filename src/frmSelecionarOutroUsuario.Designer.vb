@@ -15,7 +15,6 @@ Partial Class frmSelecionarOutroUsuario
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
-
         Me.LabelControl1 = New DevExpress.XtraEditors.LabelControl
         Me.GridControl1 = New DevExpress.XtraGrid.GridControl
         Me.GridView1 = New DevExpress.XtraGrid.Views.Grid.GridView

@@ -756,7 +756,7 @@ CREATE TABLE seg_proposta (
   tipoendosso     LONG,
   cmpendosso      TEXT(20),
   dtemissao       DATETIME,
-  automatica      TEXT(1),
+  automatica      TEXT(1) DEFAULT 'N',
   dtiniciovig     DATETIME,
   dtfinalvig      DATETIME,
   nproposta       TEXT(25),

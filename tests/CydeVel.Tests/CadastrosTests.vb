@@ -238,6 +238,47 @@ Public Class CadastrosTests
     End Sub
 
     <Test>
+    Public Sub L11_PerguntaComRespostasEntraNoQuestionario()
+        PeloInicial("lstVAuxPerfil", "lstPerfil_Perguntas", "frmPerguntasRespostas", Sub(f)
+                                                                                          Dim p As frmPerguntasRespostas = CType(f, frmPerguntasRespostas)
+                                                                                          p.txtPergunta.Text = "POSSUI GARAGEM?"
+                                                                                          p.cmbTipo.SelectedIndex = 2
+                                                                                          p.chkAtivo.Checked = True
+                                                                                          Clica(f, "cmdIncluir")
+                                                                                          Foca(p.GridView1, "pergunta", "POSSUI GARAGEM?")
+                                                                                          For Each r As String In {"SIM", "NAO"}
+                                                                                              AoAbrir("frmIncluirResposta", Sub(d) Caixa("txtResposta", "cmdConfirma")(d, r))
+                                                                                              Clica(f, "cmdIncluirResposta")
+                                                                                          Next
+                                                                                      End Sub)
+        Assert.AreEqual(2, Conta("select count(*) from perfil_resposta r, perfil_pergunta p where r.chavepergunta=p.chavepergunta and p.pergunta='POSSUI GARAGEM?'"))
+        PeloInicial("lstVAuxPerfil", "lstPerfil_Quest", "frmQuestionarios", Sub(f)
+                                                                                 Dim q As frmQuestionarios = CType(f, frmQuestionarios)
+                                                                                 q.txtNome.Text = "AUTO"
+                                                                                 Clica(f, "cmdIncluir")
+                                                                                 Foca(q.GridView2, "pergunta", "POSSUI GARAGEM?")
+                                                                                 Clica(f, "cmdMarcar")
+                                                                             End Sub)
+        Assert.AreEqual(1, Conta("select count(*) from perfil_questpergunta"))
+    End Sub
+
+    <Test>
+    Public Sub L15_FormaDePagamentoRelacionadaParaImportacao()
+        Dim codigo As Integer = 0
+        PeloInicial("lstImportacao", "lstRelacionarPagto", "frmRelacionarPagto", Sub(f)
+                                                                                      Dim r As frmRelacionarPagto = CType(f, frmRelacionarPagto)
+                                                                                      r.GridView1.FocusedRowHandle = 0
+                                                                                      codigo = r.DsetApoio.apoioformapag.Rows(wn_linhadev(r.GridView1))("codigo")
+                                                                                      r.LookUpEdit2.EditValue = Nothing
+                                                                                      Clica(f, "cmdRelacionar")
+                                                                                      r.LookUpEdit2.EditValue = 3
+                                                                                      Clica(f, "cmdRelacionar")
+                                                                                  End Sub)
+        Assert.AreEqual("Selecione a forma de pagamento da importação.", Mensagens.Single())
+        Assert.AreEqual(3, Conta("select id_importacao from apoioformapag where codigo=" & codigo))
+    End Sub
+
+    <Test>
     Public Sub L12_TabelasDeApoioIncluiAlteraExclui()
         Dim itens As New Dictionary(Of String, String()) From {
             {"lstTipoEndereco", {"frmApoioEndereco", "frmApoioManutencao", "apoioendereco"}}, {"lstTipoTelefone", {"frmApoioFone", "frmApoioManutencao", "apoiofone"}},

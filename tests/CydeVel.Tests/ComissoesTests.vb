@@ -45,7 +45,6 @@ Public MustInherit Class Cenario
     ''' a second producer and a client (born in March, CNH due in April) with an issued auto policy and a commission instalment.
     Public Shared Function Cena() As frmInicial
         Dim ini As frmInicial = AbrirInicial()
-        dsParametros.Tables("controle").Rows(0)("registro") = "0000000000" ' a registered installation (frmPreferencias shows it)
         Menu(Of frmPreferencias)(ini.lstView, "lstPaineldeControle", Sub(p)
                                                                          p.txtNome.Text = "CORRETORA TESTE" : p.txtEndereco.Text = "RUA A 1"
                                                                          p.txtEmail.Text = "corretora@example.com"

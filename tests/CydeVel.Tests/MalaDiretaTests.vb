@@ -20,6 +20,7 @@ Public Class MalaDiretaTests
                                                  End SyncLock
                                              End Sub
         smtp.BeginOutputReadLine()
+        smtp.BeginErrorReadLine()
     End Sub
 
     <OneTimeTearDown>
@@ -206,7 +207,7 @@ Public Class MalaDiretaTests
     End Sub
 
     <Test>
-    Public Sub TextoCorETipoDeCartaSaoCadastradosPelasTelas()
+    Public Sub CartasCoresTiposEEnvelopesCadastradosEEnvelopeAvulsoImpresso()
         Dim ini As frmInicial = Cena()
         Menu(Of frmCarta)(ini.lstMalaDireta, "lstTextodaCarta", Sub(f)
             AoAbrir("frmCartaManutencao", Sub(m)
@@ -232,6 +233,22 @@ Public Class MalaDiretaTests
             f.cmdGravar.PerformClick()
         End Sub)
         Assert.AreEqual(1, CInt(Valor("select count(*) from apoiotipocarta where descrtipocarta='RENOVACAO ANUAL'")))
+        Menu(Of frmTipoEnvelope)(ini.lstMalaDireta, "lstTipoEnvelope", Sub(f)
+            f.cmdIncluir.PerformClick()
+            f.txtDescricao.Text = "OFICIO" : f.numLargura.Value = 40 : f.numAltura.Value = 114
+            f.cmdGravar.PerformClick()
+            Assert.Contains("Informe a largura e a altura do envelope em milímetros.", Mensagens)
+            f.numLargura.Value = 229
+            f.cmdGravar.PerformClick()
+        End Sub)
+        Assert.AreEqual(229, CInt(Valor("select largura from apoioenvelope where descricao='OFICIO'")))
+        Menu(Of frmEnderecoAvulso)(ini.lstMalaDireta, "lstEnvelopeAvulso", Sub(f)
+            f.txtDestinatario.Text = "ANA AVULSA" : f.txtEndereco.Text = "AV B 2" : f.txtCidade.Text = "SANTOS"
+            f.cmdIncluir.PerformClick()
+            AoAbrir("frmSelecionaEnvelope", Sub(a) CType(a, frmSelecionaEnvelope).cmdConfirma.PerformClick())
+            f.cmdEnvelope.PerformClick() : Ocioso()
+        End Sub)
+        StringAssert.Contains("ANA AVULSA", Impressos())
     End Sub
 
     <Test>

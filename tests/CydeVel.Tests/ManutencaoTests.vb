@@ -21,13 +21,6 @@ Public Class ManutencaoTests
     Public Sub Preparar()
         AbrirInicial()
         dsParametros.Tables("parametros").Rows(0)("nome") = "CORRETORA TESTE"
-        dsParametros.Tables("controle").Rows(0)("registro") = "1234567890"
-        For Each d As String In {"AssinaturaProdutor", "Documentos", "Imagens", "LogoCorretora"}
-            Directory.CreateDirectory(Path.Combine(CurDir(), d))
-        Next
-        ' The program names the data folder both db and DB, as on a case-insensitive disk.
-        Directory.Move(Path.Combine(CurDir(), "db"), Path.Combine(CurDir(), "DB"))
-        Process.Start("ln", "-s DB """ & Path.Combine(CurDir(), "db") & """").WaitForExit()
     End Sub
 
     <TearDown>
@@ -53,6 +46,61 @@ Public Class ManutencaoTests
         Assert.AreEqual("Informe o Servidor de SMTP da corretora.", Mensagens(1))
         Assert.AreEqual(1, Conta("select count(*) from parametros where nome='CORRETORA NOVA' and esmtp='127.0.0.1' and porta=2525"), String.Join("|", Mensagens))
         Assert.AreEqual("CORRETORA NOVA", Telas.frmInicial.lblNomeCorretora.Text)
+    End Sub
+
+    ' Runs acao on screen tela when it opens, after the click; fails on a fault inside acao.
+    Private Shared Sub Abrir(ByVal tela As String, ByVal clique As Action, ByVal acao As Action(Of Form))
+        Dim erro As Exception = Nothing
+        AoAbrir(tela, Sub(f)
+                          Try
+                              acao(f)
+                          Catch ex As Exception
+                              erro = ex
+                          End Try
+                          If Not f.IsDisposed AndAlso f.Visible Then f.Close()
+                      End Sub)
+        clique()
+        Ocioso()
+        If erro IsNot Nothing Then Throw New Exception(tela, erro)
+    End Sub
+
+    <Test>
+    Public Sub A7_A8_UsuarioNovoEntraPelaTrocaDeUsuario()
+        Dim ini As frmInicial = Telas.frmInicial
+        Abrir("frmUsuarios", Sub() ini.strCadastroUsuarios.PerformClick(), Sub(f)
+                                                                             AoAbrir("frmManutencaoUsuarios", Sub(d)
+                                                                                                                  Dim m As frmManutencaoUsuarios = CType(d, frmManutencaoUsuarios)
+                                                                                                                  m.txtNome.Text = "ANA"
+                                                                                                                  m.txtSenha.Text = "12a"
+                                                                                                                  m.cmdConfirma.PerformClick()
+                                                                                                                  m.txtSenha.Text = "4321"
+                                                                                                                  m.txtConfirma.Text = "4321"
+                                                                                                                  m.cmdConfirma.PerformClick()
+                                                                                                              End Sub)
+                                                                             Clica(f, "cmdIncluir")
+                                                                         End Sub)
+        Assert.AreEqual("A senha deve ser formada somente por números.", Mensagens(0))
+        Assert.AreEqual(1, Conta("select count(*) from usuarios where nomeusuario='ANA' and tipousuario=2"))
+        Abrir("frmTrocaUsuario", Sub() ini.strTrocaUsuario.PerformClick(), Sub(f)
+                                                                               Dim t As frmTrocaUsuario = CType(f, frmTrocaUsuario)
+                                                                               t.cmbUsuario.SelectedItem = "ANA"
+                                                                               t.txtSenha.Text = "9999"
+                                                                               Clica(f, "cmdConfirma")
+                                                                               t.txtSenha.Text = "4321"
+                                                                               t.cmdConfirma.PerformClick()
+                                                                           End Sub)
+        Assert.AreEqual("Senha incorreta.", Mensagens.Last())
+        Assert.AreEqual("Usuário: ANA", ini.strUsuario.Text)
+        Assert.AreEqual(2, stUsuario.TIPOUSUARIO)
+    End Sub
+
+    <Test>
+    Public Sub A9_CalculadoraAusenteAvisaESairFechaATelaInicial()
+        Dim ini As frmInicial = Telas.frmInicial
+        ini.cmdCalculadora.PerformClick()
+        Assert.AreEqual("Não foi possível abrir a Calculadora do Windows.", Mensagens.Single())
+        ini.tcmdSair.PerformClick()
+        Assert.IsTrue(ini.IsDisposed)
     End Sub
 
     <Test>
@@ -162,11 +210,11 @@ Public Class ManutencaoTests
         wl_confirma = False
         Manutencao("lstRemoto", "frmSenhaRemoto", Sub(f)
                                                       Dim s As frmSenhaRemoto = CType(f, frmSenhaRemoto)
-                                                      s.txtRegistro.Text = "802"
+                                                      s.txtRegistro.Text = "235"
                                                       Clica(f, "cmdConfirma")
-                                                      s.txtRegistro.Text = "80247"
+                                                      s.txtRegistro.Text = "23527"
                                                       Clica(f, "cmdConfirma")
-                                                      s.txtRegistro.Text = "80246"
+                                                      s.txtRegistro.Text = "23526"
                                                       s.cmdConfirma.PerformClick()
                                                   End Sub)
         Assert.AreEqual({"Senha incompleta.", "Senha incorreta."}, Mensagens.ToArray())
