@@ -125,6 +125,34 @@ Public Class MalaDiretaTests
     End Sub
 
     <Test>
+    Public Sub AvisoDeVencimentoDaCnhFiltraPeloPeriodoEEnvia()
+        Dim ini As frmInicial = Carta(4, "VENCIMENTO DA CNH")
+        Sql("update relacaocliente set validadecnh='2026-05-10 00:00:00'")
+        Sql("insert into seg_itenscondutor (chaveitem,nome,nascimento,relacao,validadecnh,email) values (9001,'PEDRO CONDUTOR','1990-03-05 00:00:00','FILHO','2026-04-25 00:00:00','pedro@example.com')")
+        Menu(Of frmMalaCNH)(ini.lstMalaDireta, "lstVencimentoCNH", Sub(f)
+            f.chkProdutor.Checked = True
+            Assert.IsTrue(f.cmbProdutor.Enabled)
+            f.chkProdutor.Checked = False
+            f.dteInicio.EditValue = CDate("2026-05-01") : f.dteFinal.EditValue = CDate("2026-05-31")
+            f.cmdFiltrar.PerformClick()
+            Assert.AreEqual(1, f.DsCarta.cnh.Rows.Count, "só o relacionado vence em maio")
+            f.dteInicio.EditValue = CDate("2026-04-01") : f.dteFinal.EditValue = CDate("2026-04-30")
+            f.cmdFiltrar.PerformClick()
+            Assert.AreEqual(2, f.DsCarta.cnh.Rows.Count, "cliente e condutor de abril")
+            f.cmdNenhum.PerformClick()
+            Dim condutor As DataRow = f.DsCarta.cnh.Select("tipo='CONDUTOR'")(0)
+            condutor("check") = True
+            Respostas.Enqueue(DialogResult.Yes)
+            f.cmdEnviar.PerformClick()
+            Assert.AreEqual("ENVIADO", condutor("status"))
+            f.cmdImprimirRelatorio.PerformClick()
+        End Sub)
+        Assert.IsTrue(Chegou("pedro@example.com"))
+        Assert.IsTrue(Chegou("Validade da CNH: 25/04/2026"))
+        StringAssert.Contains("JOAO TESTE", Impressos())
+    End Sub
+
+    <Test>
     Public Sub EmailPersonalizadoFiltraPorRamoEEnvia()
         Dim ini As frmInicial = Carta(0, "COMUNICADO")
         Menu(Of frmMalaPersonalizada)(ini.lstMalaDireta, "lstEPersonalizado", Sub(f)

@@ -1,0 +1,337 @@
+Partial Public Class frmMalaCNH
+
+    Dim ds As New DataSet
+    Dim wc_borda, wc_letracliente, wc_letracarta, wc_fundocliente, wc_fundocarta As String
+    Dim wc_fonte, wc_titulo, wc_data, wc_carta, wc_alinha As String
+    Dim wc_fontetitulo As Integer
+    Dim wc_logoCorretora, wc_Assinatura, wc_AssinaturaCorretora, wc_NomeAssinatura, wc_NomeAssinaturaCorretora, wc_remetente As String
+    Dim mail As New System.Net.Mail.MailMessage()
+    Dim smtp As New System.Net.Mail.SmtpClient()
+
+    Private Sub frmMalaCNH_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.Size = New System.Drawing.Point(800, wn_heightform)
+        Me.CenterToParent()
+        For Each wc_tabela As String In {"parametros", "cartas_cores", "cartas", "apoiotipocarta", "produtores", "filtro"}
+            criar_tabela(wc_tabela, ds)
+        Next
+        Dim cmdc As New OleDb.OleDbCommand
+        cmdc.Connection = cn
+        cmdc.CommandText = "select logoe,nomeassi from produtores where codprod=1"
+        wc_AssinaturaCorretora = ""
+        wc_NomeAssinaturaCorretora = ""
+        abrir_cn()
+        Dim dtrc As OleDb.OleDbDataReader = cmdc.ExecuteReader()
+        If dtrc.Read Then
+            If Not IsDBNull(dtrc.GetValue(0)) Then wc_AssinaturaCorretora = dtrc.GetString(0)
+            If Not IsDBNull(dtrc.GetValue(1)) Then wc_NomeAssinaturaCorretora = dtrc.GetString(1)
+        End If
+        dtrc.Close()
+        carrega_tabela("parametros", "parametros", "nome", ds)
+        carrega_tabela("cartas_cores", "cartas_cores", "descricao", ds)
+        carrega_tabela_pint("cartas", "cartas", "titulo", ds, "tipocarta", wn_tipocarta)
+        carrega_tabela_pint("apoiotipocarta", "apoiotipocarta", "descrtipocarta", ds, "tipocarta", wn_tipocarta)
+        If stUsuario.TIPOUSUARIO = 3 Then
+            carrega_tabela_pint("produtores", "produtores", "ordem", ds, "codprod", stUsuario.CODPRODUTOR)
+        Else
+            carrega_tabela("produtores", "produtores", "ordem", ds)
+        End If
+        cn.Close()
+        If ds.Tables("cartas").Rows.Count = 0 Then
+            mensagem("Não existem cartas cadastradas para esta rotina. Cadastre uma carta e tente novamente.")
+            Me.Dispose()
+            Exit Sub
+        End If
+        preenche_combo(cmbCor, "cartas_cores", "descricao", ds)
+        preenche_combo(cmbCarta, "cartas", "titulo", ds)
+        preenche_combo(cmbProdutor, "produtores", "nome", ds)
+        cmbCor.SelectedIndex = Math.Max(0, posiciona_combo_dataset(ds, "cartas_cores", "codcor", Val(ds.Tables("parametros").Rows(0).Item("corpadraoemail") & "")))
+        posiciona_preview()
+        If ds.Tables("apoiotipocarta").Rows.Count > 0 Then lblTipo.Text = ds.Tables("apoiotipocarta").Rows(0).Item("descrtipocarta")
+        dteInicio.EditValue = Today
+        dteFinal.EditValue = Today.AddMonths(1)
+        chkProdutor.Checked = (stUsuario.TIPOUSUARIO = 3)
+        chkProdutor.Enabled = (stUsuario.TIPOUSUARIO <> 3)
+        cmbProdutor.Enabled = chkProdutor.Checked
+        chkAtivos.Checked = True
+        DsCarta.cnh.Rows.Clear()
+        If Trim(ds.Tables("parametros").Rows(0).Item("email") & "") = "" Then
+            mensagem("Não há email cadastrado para a corretora, e esta informação será usada para o remetente da mensagem. Entre na opção PREFERÊNCIAS e cadastre o email da corretora antes de usar esta opção.")
+            Me.Dispose()
+        End If
+    End Sub
+
+    Function posiciona_preview()
+        Try
+            With ds.Tables("cartas_cores").Rows(cmbCor.SelectedIndex)
+                Dim wc_cor As String = IIf(chkMoldura.Checked, .Item("borda"), "white")
+                For Each pnl As Panel In {pnlLinha1, pnlLinha2, pnlLinha3, pnlColuna1, pnlColuna2}
+                    pnl.BackColor = Color.FromName(wc_cor)
+                Next
+                lblTit.ForeColor = Color.FromName(.Item("letracliente"))
+                lblDes.ForeColor = Color.FromName(.Item("letracarta"))
+                pnlTit.BackColor = Color.FromName(.Item("fundocliente"))
+                pnlDes.BackColor = Color.FromName(.Item("fundocarta"))
+            End With
+        Catch ex As Exception
+        End Try
+        Return True
+    End Function
+
+    Private Sub chkProdutor_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkProdutor.CheckedChanged
+        cmbProdutor.Enabled = chkProdutor.Checked
+    End Sub
+
+    Private Sub cmbCarta_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbCarta.SelectedIndexChanged
+        If cmbCarta.SelectedIndex < 0 Or cmbCarta.SelectedIndex >= ds.Tables("cartas").Rows.Count Then Exit Sub
+        txtCarta.Text = ds.Tables("cartas").Rows(cmbCarta.SelectedIndex).Item("descricao") & ""
+    End Sub
+
+    Private Sub cmbCor_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbCor.SelectedIndexChanged
+        posiciona_preview()
+    End Sub
+
+    ' Licences (CNH) expiring in the period among the clients, their relationships and the drivers of
+    ' their vehicles; a relationship or driver without e-mail is written to at the client's.
+    Private Sub cmdFiltrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFiltrar.Click
+        If dteInicio.EditValue Is Nothing Or dteFinal.EditValue Is Nothing Then
+            mensagem("Informe as datas do período.")
+            Exit Sub
+        End If
+        Dim wc_cond As String = ""
+        If chkAtivos.Checked Then wc_cond &= " and clientes.status=1"
+        If chkProdutor.Checked And cmbProdutor.SelectedIndex >= 0 Then wc_cond &= " and clientes.produtor=@pprodutor"
+        Dim wc_campos As String = "clientes.codcli,clientes.nome as nomecliente,clientes.produtor"
+        DsCarta.cnh.Rows.Clear()
+        abrir_cn()
+        If chkClientes.Checked Then
+            filtra_cnh("CLIENTE", "select " & wc_campos & ",clientes.nome,clientes.validadecnh,'' as relacao,'' as email from clientes where clientes.codcli<>0", "clientes.validadecnh", wc_cond)
+        End If
+        If chkRelacionamentos.Checked Then
+            filtra_cnh("RELACIONAMENTO", "select " & wc_campos & ",relacaocliente.nome,relacaocliente.validadecnh,apoiorelacao.descricao as relacao,relacaocliente.email from (relacaocliente inner join clientes on relacaocliente.codcli=clientes.codcli) left join apoiorelacao on relacaocliente.codtiporelacionamento=apoiorelacao.codigo where relacaocliente.codcli<>0", "relacaocliente.validadecnh", wc_cond)
+        End If
+        If chkCondutores.Checked Then
+            filtra_cnh("CONDUTOR", "select distinct " & wc_campos & ",seg_itenscondutor.nome,seg_itenscondutor.validadecnh,apoiorelacao.descricao as relacao,seg_itenscondutor.email from ((((seg_itenscondutor inner join seg_itensauto on seg_itenscondutor.chaveitem=seg_itensauto.chaveitem) inner join seg_proposta on seg_itensauto.chaveproposta=seg_proposta.chaveproposta) inner join seg_pasta on seg_proposta.chavepasta=seg_pasta.chavepasta) inner join clientes on seg_pasta.codcli=clientes.codcli) left join apoiorelacao on seg_itenscondutor.relacao=apoiorelacao.codigo where seg_proposta.status=1", "seg_itenscondutor.validadecnh", wc_cond)
+        End If
+        cn.Close()
+        DsCarta.AcceptChanges()
+    End Sub
+
+    Private Sub filtra_cnh(ByVal wc_tipo As String, ByVal wc_sql As String, ByVal wc_validade As String, ByVal wc_cond As String)
+        Dim cmd As New OleDb.OleDbCommand
+        cmd.Connection = cn
+        cmd.CommandText = wc_sql & wc_cond & " and " & wc_validade & " >= @pinicio and " & wc_validade & " <= @pfinal order by " & Replace(wc_validade, "validadecnh", "nome")
+        If wc_cond.Contains("@pprodutor") Then cmd.Parameters.Add("pprodutor", OleDb.OleDbType.Integer).Value = ds.Tables("produtores").Rows(cmbProdutor.SelectedIndex).Item("codprod")
+        cmd.Parameters.Add("pinicio", OleDb.OleDbType.Date).Value = dteInicio.DateTime.Date
+        cmd.Parameters.Add("pfinal", OleDb.OleDbType.Date).Value = dteFinal.DateTime.Date
+        Dim cmdemail As New OleDb.OleDbCommand
+        cmdemail.Connection = cn
+        cmdemail.CommandText = "select internet from internetcliente where codcli=@pcodcli and codtipointernet=1 order by padrao desc"
+        cmdemail.Parameters.Add("pcodcli", OleDb.OleDbType.Integer)
+        Dim cmdfone As New OleDb.OleDbCommand
+        cmdfone.Connection = cn
+        cmdfone.CommandText = "select telefone from fonescliente where codcli=@pcodcli"
+        cmdfone.Parameters.Add("pcodcli", OleDb.OleDbType.Integer)
+        ds.Tables("filtro").Clear()
+        ds.Tables("filtro").Columns.Clear()
+        Dim da As New OleDb.OleDbDataAdapter(cmd)
+        da.Fill(ds.Tables("filtro"))
+        For Each dr As DataRow In ds.Tables("filtro").Rows
+            cmdemail.Parameters("pcodcli").Value = dr("codcli")
+            cmdfone.Parameters("pcodcli").Value = dr("codcli")
+            Dim row As dsCarta.cnhRow = DsCarta.cnh.NewcnhRow
+            row.check = True
+            row.status = ""
+            row.destinatario = Trim(dr("nome") & "")
+            row.tipo = wc_tipo
+            row.relacao = Trim(dr("relacao") & "")
+            row.cliente = Trim(dr("nomecliente") & "")
+            row.vencimento = dr("validadecnh")
+            row.emailcliente = Trim(cmdemail.ExecuteScalar & "")
+            If wc_tipo = "RELACIONAMENTO" Then row.emailrelacao = Trim(dr("email") & "")
+            If wc_tipo = "CONDUTOR" Then row.emailcondutor = Trim(dr("email") & "")
+            row.email = IIf(Trim(dr("email") & "") <> "", Trim(dr("email") & ""), row.emailcliente)
+            row.codigocliente = dr("codcli")
+            row.codigoprodutor = Val(dr("produtor") & "")
+            row.fones = Trim(cmdfone.ExecuteScalar & "")
+            row.produtor = ""
+            For Each pr As DataRow In ds.Tables("produtores").Rows
+                If pr("codprod") & "" = dr("produtor") & "" Then row.produtor = Trim(pr("nome") & "")
+            Next
+            DsCarta.cnh.Rows.Add(row)
+        Next
+    End Sub
+
+    Private Sub cmdTodos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdTodos.Click
+        For Each row As DataRow In DsCarta.cnh.Rows
+            row("check") = True
+        Next
+    End Sub
+
+    Private Sub cmdNenhum_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNenhum.Click
+        For Each row As DataRow In DsCarta.cnh.Rows
+            row("check") = False
+        Next
+    End Sub
+
+    Private Sub cmdImprimiGrid_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdImprimiGrid.Click
+        If GridView1.RowCount = 0 Then Exit Sub
+        botao_imprimir(GridControl1, "Vencimento de CNH - " & dteInicio.Text & " a " & dteFinal.Text, True)
+    End Sub
+
+    Private Sub cmdImprimirRelatorio_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdImprimirRelatorio.Click
+        If GridView1.RowCount = 0 Then Exit Sub
+        botao_imprimir(GridControl1, "Relatório de Vencimento de CNH - " & dteInicio.Text & " a " & dteFinal.Text & " - " & DsCarta.cnh.Rows.Count & " pessoa(s)", False)
+    End Sub
+
+    Private Sub cmdCopiarEmail_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCopiarEmail.Click
+        If DsCarta.cnh.Rows.Count = 0 Then Exit Sub
+        wc_nomeform = Me.Name
+        frmCopiarEmail.ShowDialog()
+    End Sub
+
+    ' Sends the CNH notice to each checked row not yet sent, as frmMalaPadrao sends its letters.
+    Private Sub cmdEnviar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEnviar.Click
+        If DsCarta.cnh.Select("check=true and email<>'' and (status is null or status<>'ENVIADO')").Length = 0 Or cmbCarta.SelectedIndex < 0 Then Exit Sub
+        If wl_demo Then
+            wl_confirma = False
+            frmEmailDemo.ShowDialog()
+            If wl_confirma = False Then Exit Sub
+        ElseIf MsgBox("Confirma envio dos emails ?", MsgBoxStyle.YesNo, "Enviar") = MsgBoxResult.No Then
+            Exit Sub
+        End If
+        wc_logoCorretora = ""
+        Try
+            If chkLogo.Checked And Trim(ds.Tables("parametros").Rows(0).Item("nomelogoe") & "") <> "" Then
+                Dim fim As New IO.FileInfo(wc_curdir & "\LogoCorretora\" & Trim(ds.Tables("parametros").Rows(0).Item("nomelogoe")))
+                If fim.Exists Then wc_logoCorretora = fim.ToString
+            End If
+        Catch ex As Exception
+            wc_logoCorretora = ""
+        End Try
+        With ds.Tables("cartas_cores").Rows(Math.Max(0, cmbCor.SelectedIndex))
+            wc_borda = IIf(chkMoldura.Checked, .Item("borda"), "white")
+            wc_letracliente = .Item("letracliente")
+            wc_letracarta = .Item("letracarta")
+            wc_fundocliente = .Item("fundocliente")
+            wc_fundocarta = .Item("fundocarta")
+        End With
+        With ds.Tables("cartas").Rows(cmbCarta.SelectedIndex)
+            wc_fonte = Str(.Item("letra"))
+            wc_fontetitulo = Val(wc_fonte) + 3
+            wc_titulo = .Item("titulo")
+            wc_carta = Replace(Trim(.Item("descricao") & ""), vbCrLf, "<br>")
+            wc_alinha = .Item("alinhamento") & ""
+            Select Case wc_alinha
+                Case "D" : wc_alinha = "right"
+                Case "E" : wc_alinha = "left"
+                Case "C" : wc_alinha = "center"
+                Case "J" : wc_alinha = "justify"
+            End Select
+        End With
+        Dim rows() As DataRow = DsCarta.cnh.Select("check=true and email<>'' and (status is null or status<>'ENVIADO')")
+        ProgressBar1.Maximum = rows.Length
+        For Each row As DataRow In rows
+            wc_data = ds.Tables("parametros").Rows(0).Item("cidade") & ", " & formatdate(Today)
+            wc_Assinatura = ""
+            wc_NomeAssinatura = ""
+            Dim wc_emailprodutor As String = ""
+            Dim cmdp As New OleDb.OleDbCommand
+            cmdp.Connection = cn
+            cmdp.CommandText = "select internet from internetprodutor where codprod=@pcodprod and codtipointernet=1 order by padrao desc"
+            cmdp.Parameters.Add("pcodprod", OleDb.OleDbType.Integer).Value = row("codigoprodutor")
+            abrir_cn()
+            wc_emailprodutor = Trim(cmdp.ExecuteScalar & "")
+            cn.Close()
+            If chkAssinatura.Checked Then
+                wc_Assinatura = wc_AssinaturaCorretora
+                wc_NomeAssinatura = wc_NomeAssinaturaCorretora
+                If optProdutor.Checked Then
+                    For Each pr As DataRow In ds.Tables("produtores").Rows
+                        If pr("codprod") & "" = row("codigoprodutor") & "" Then
+                            wc_Assinatura = Trim(pr("logoe") & "")
+                            wc_NomeAssinatura = Trim(pr("nomeassi") & "")
+                        End If
+                    Next
+                End If
+                If Trim(wc_Assinatura) <> "" AndAlso IO.File.Exists(wc_curdir & "\AssinaturaProdutor\" & wc_Assinatura) Then
+                    wc_Assinatura = New IO.FileInfo(wc_curdir & "\AssinaturaProdutor\" & wc_Assinatura).ToString
+                Else
+                    wc_Assinatura = ""
+                End If
+            End If
+            wc_remetente = IIf(optCorretora.Checked Or wc_emailprodutor = "", ds.Tables("parametros").Rows(0).Item("email"), wc_emailprodutor)
+            row("status") = IIf(envia_email(row), "ENVIADO", "FALHA")
+            ProgressBar1.Value += 1
+        Next
+        ProgressBar1.Value = 0
+    End Sub
+
+    Private Function linha_htm(ByVal texto As String, ByVal corletra As String, ByVal corfundo As String, ByVal alinha As String, ByVal wn_fonte As Integer) As String
+        Return "<table border='1' width='620' cellpadding='10' bordercolorlight='" & wc_borda & "' bordercolordark='" & wc_borda & "' cellspacing='0' style='border-collapse: collapse'>" & _
+            "<tr><td width='620' bgcolor='" & corfundo & "' bordercolor='" & wc_borda & "'><p align='" & alinha & "'><font face='Arial' color='" & corletra & "' style='font-size: " & IIf(wn_fonte > 0, wn_fonte, 9) & "pt'>" & texto & "</font></td></tr></table>" & vbCrLf
+    End Function
+
+    Public Function envia_email(ByVal row As DataRow) As Boolean
+        Try
+            With ds.Tables("parametros").Rows(0)
+                htm = "<html><head><meta http-equiv='Content-Type' content='text/html; charset=utf-8'><title>" & wc_titulo & "</title></head><body bgcolor='#FFFFFF'><div align='center'>" & vbCrLf
+                htm &= "<table border='0' width='620'><tr><td><font face='Arial' size='1'><b>" & .Item("nome") & "</b><br>" & .Item("endereco") & "<br>" & .Item("cidade") & " - " & .Item("estado") & " - " & .Item("cep") & "<br>Email: " & wc_remetente & "</font></td>"
+                If wc_logoCorretora <> "" Then htm &= "<td align='right'><img border='0' src='cid:logocorretora'></td>"
+                htm &= "</tr></table><hr color='#000000' width='620' size='2'><p align='right'><font face='Arial' style='font-size: 9pt'>" & wc_data & "</font>" & vbCrLf
+            End With
+            htm &= linha_htm("<b>" & row("destinatario") & "</b>", wc_letracliente, wc_fundocliente, "left", 9) & "&nbsp;"
+            htm &= linha_htm("<b>" & wc_titulo & "</b>", wc_letracarta, wc_fundocarta, "center", wc_fontetitulo) & "&nbsp;"
+            htm &= linha_htm(wc_carta & "<br><br>Validade da CNH: " & formatdate(row("vencimento")), wc_letracarta, wc_fundocarta, wc_alinha, Val(wc_fonte))
+            If wc_Assinatura <> "" Or Trim(wc_NomeAssinatura) <> "" Then
+                htm &= "<p align='center'>" & IIf(wc_Assinatura <> "", "<img border='0' src='cid:assinatura'><br>", "") & "<font face='Arial' style='font-size: 9pt'>" & wc_NomeAssinatura & "</font>"
+            End If
+            htm &= "</div></body></html>"
+
+            mail.To.Clear()
+            mail.CC.Clear()
+            mail.Bcc.Clear()
+            mail.Headers.Clear()
+            mail.AlternateViews.Clear()
+            mail.From = New System.Net.Mail.MailAddress(wc_remetente)
+            If wl_demo Then
+                mail.To.Add(wc_emaildemo)
+            Else
+                mail.To.Add(row("email"))
+                If Trim(ds.Tables("parametros").Rows(0).Item("ecopia") & "") <> "" Then mail.Bcc.Add(Trim(ds.Tables("parametros").Rows(0).Item("ecopia")))
+            End If
+            If chkLeitura.Checked Then mail.Headers.Add("Disposition-Notification-To", wc_remetente)
+            mail.Subject = wc_titulo
+            Dim htmlView As System.Net.Mail.AlternateView = System.Net.Mail.AlternateView.CreateAlternateViewFromString(htm, Nothing, "text/html")
+            If wc_logoCorretora <> "" Then htmlView.LinkedResources.Add(New System.Net.Mail.LinkedResource(wc_logoCorretora) With {.ContentId = "logocorretora"})
+            If wc_Assinatura <> "" Then htmlView.LinkedResources.Add(New System.Net.Mail.LinkedResource(wc_Assinatura) With {.ContentId = "assinatura"})
+            mail.AlternateViews.Add(htmlView)
+            With ds.Tables("parametros").Rows(0)
+                If .Item("qualsmtp") & "" = "A" Then
+                    smtp.Host = wc_smtp1
+                    smtp.Credentials = New System.Net.NetworkCredential(wc_uconta1, wc_pconta1)
+                    smtp.Port = wn_porta1
+                    smtp.EnableSsl = wl_ssl1
+                Else
+                    smtp.Host = IIf(IsDBNull(.Item("esmtp")), "x", Trim(.Item("esmtp") & ""))
+                    smtp.Credentials = New System.Net.NetworkCredential(CStr(IIf(IsDBNull(.Item("eusername")), "x", Trim(.Item("eusername") & ""))), CStr(IIf(IsDBNull(.Item("epassword")), "x", Trim(.Item("epassword") & ""))))
+                    smtp.Port = IIf(IsDBNull(.Item("porta")), 0, .Item("porta"))
+                    smtp.EnableSsl = (Val(.Item("ssl") & "") <> 0)
+                End If
+            End With
+            smtp.Send(mail)
+            Return True
+        Catch ex As Exception
+            Return False
+        End Try
+    End Function
+
+    Private Sub cmdVoltar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdVoltar.Click
+        Me.Close()
+    End Sub
+
+    Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
+        wc_formhelp = Trim(Me.Name.ToString)
+        frmHelp.Show()
+    End Sub
+
+End Class
