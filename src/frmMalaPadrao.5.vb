@@ -51,65 +51,9 @@ Partial Public Class frmMalaPadrao
             mensagem("Informe as datas do período.")
             Return False
         End If
-        Dim wl_seguro As Boolean = (wn_tipocarta = 1 Or wn_tipocarta = 3 Or wn_tipocarta = 5 Or wn_tipocarta = 6)
         Dim cmd As New OleDb.OleDbCommand
         cmd.Connection = cn
-        Dim wc_campos As String = "clientes.codcli,clientes.nome,clientes.nascimento,clientes.produtor"
-        Dim wc_from As String = "clientes"
-        Dim wc_where As String = "clientes.codcli<>0"
-        If wl_seguro Then
-            wc_campos &= ",seg_proposta.chaveproposta,seg_proposta.dtfinalvig,seg_proposta.napolice,ramos.tiporamo,seguradoras.descricao as nomeseguradora"
-            wc_from = "(((seg_proposta inner join seg_pasta on seg_pasta.chavepasta=seg_proposta.chavepasta) inner join clientes on seg_pasta.codcli=clientes.codcli) inner join ramos on seg_pasta.codramo=ramos.codramo) inner join seguradoras on seg_proposta.codseg=seguradoras.codseg"
-            wc_where = "seg_proposta.status=1"
-        End If
-        Select Case wn_tipocarta
-            Case 1
-                wc_where &= " and seg_proposta.dtfinalvig >= @pinicio and seg_proposta.dtfinalvig <= @pfinal"
-                adiciona_periodo(cmd)
-            Case 2
-                wc_where &= " and Month(clientes.nascimento)=@pmes"
-                cmd.Parameters.Add("pmes", OleDb.OleDbType.Integer).Value = cmbMes.SelectedIndex + 1
-                If chkDia.Checked Then
-                    wc_where &= " and Day(clientes.nascimento)=@pdia"
-                    cmd.Parameters.Add("pdia", OleDb.OleDbType.Integer).Value = cmbDia.SelectedIndex + 1
-                End If
-            Case 4
-                wc_campos &= ",clientes.validadecnh"
-                wc_where &= " and clientes.validadecnh >= @pinicio and clientes.validadecnh <= @pfinal"
-                adiciona_periodo(cmd)
-            Case 3, 5
-                wc_campos &= ",seg_itensauto.chaveitem,seg_itensauto.descr,seg_itensauto.placa,seg_itensauto.finalplaca,seg_itensauto.licenciamento"
-                wc_from = "(" & wc_from & ") inner join seg_itensauto on seg_itensauto.chaveproposta=seg_proposta.chaveproposta"
-                If wn_tipocarta = 5 And cmbMes.SelectedIndex >= 0 Then
-                    wc_where &= " and seg_itensauto.rastreador=@prastreador"
-                    cmd.Parameters.Add("prastreador", OleDb.OleDbType.Integer).Value = ds.Tables("apoiorastreador").Rows(cmbMes.SelectedIndex).Item("codigo")
-                End If
-            Case 6
-                wc_campos &= ",seg_parcelas.chaveparcela,seg_parcelas.nparcela,seg_parcelas.valor,seg_parcelas.vencimento,seg_parcelas.formapag"
-                wc_from = "(" & wc_from & ") inner join seg_parcelas on seg_parcelas.chaveproposta=seg_proposta.chaveproposta"
-                wc_where &= " and seg_parcelas.status=0 and seg_parcelas.vencimento >= @pinicio and seg_parcelas.vencimento <= @pfinal"
-                adiciona_periodo(cmd)
-                If chkBase.Checked And cmbBase.SelectedIndex >= 0 Then
-                    wc_where &= " and seg_parcelas.formapag=@pformapag"
-                    cmd.Parameters.Add("pformapag", OleDb.OleDbType.Integer).Value = ds.Tables("formas").Rows(cmbBase.SelectedIndex).Item("codigo")
-                End If
-        End Select
-        If wl_seguro And chkRamo.Checked And cmbRamo.SelectedIndex >= 0 Then
-            wc_where &= " and seg_pasta.codramo=@pcodramo"
-            cmd.Parameters.Add("pcodramo", OleDb.OleDbType.Integer).Value = ds.Tables("ramos").Rows(cmbRamo.SelectedIndex).Item("codramo")
-        End If
-        If wl_seguro And chkSeguradora.Checked And cmbSeguradora.SelectedIndex >= 0 Then
-            wc_where &= " and seg_proposta.codseg=@pcodseg"
-            cmd.Parameters.Add("pcodseg", OleDb.OleDbType.Integer).Value = ds.Tables("seguradoras").Rows(cmbSeguradora.SelectedIndex).Item("codseg")
-        End If
-        If chkProdutor.Checked And cmbProdutor.SelectedIndex >= 0 Then
-            wc_where &= " and clientes.produtor=@pprodutor"
-            cmd.Parameters.Add("pprodutor", OleDb.OleDbType.Integer).Value = ds.Tables("produtores").Rows(cmbProdutor.SelectedIndex).Item("codprod")
-        End If
-        If chkAtivos.Checked Then wc_where &= " and clientes.status=1"
-        If optFisica.Checked Then wc_where &= " and clientes.pessoa='F'"
-        If optJuridica.Checked Then wc_where &= " and clientes.pessoa='J'"
-        cmd.CommandText = "select " & wc_campos & " from " & wc_from & " where " & wc_where & " order by clientes.nome"
+        sql_padrao(cmd, ds, chkInicio, dteInicio, chkFinal, dteFinal, cmbMes, chkDia, cmbDia, chkBase, cmbBase, chkRamo, cmbRamo, chkSeguradora, cmbSeguradora, chkProdutor, cmbProdutor, chkAtivos, optFisica, optJuridica)
 
         ' Base: 0 clients, 1 relationships, 2 both; letter type 6 uses cmbBase for the payment form.
         Dim wn_base As Integer = 0
@@ -135,35 +79,7 @@ Partial Public Class frmMalaPadrao
             Dim wc_data As String = ""
             Dim wc_diverso As String = ""
             Dim wn_chave As Integer = 0
-            Select Case wn_tipocarta
-                Case 1
-                    wc_bem = Trim(gerar_nome_pastaproposta(dr("tiporamo"), dr("chaveproposta"), False, False))
-                    wc_data = formatdatenull(dr("dtfinalvig"))
-                    wc_diverso = "Apólice: " & dr("napolice")
-                    wn_chave = dr("chaveproposta")
-                Case 3, 5
-                    If wn_tipocarta = 3 Then
-                        Dim wc_final As String = Trim(dr("finalplaca") & "")
-                        If wc_final = "" Then wc_final = Strings.Right(Trim(dr("placa") & ""), 1)
-                        Dim wl_mes As Boolean = False
-                        For Each lic As DataRow In ds.Tables("licenciamento").Rows
-                            If Val(lic("final") & "") = Val(wc_final) And wc_final <> "" Then
-                                wl_mes = (Val(IIf(Val(dr("licenciamento") & "") = 2, lic("caminhao"), lic("veiculo")) & "") = cmbMes.SelectedIndex + 1)
-                            End If
-                        Next
-                        If Not wl_mes Then Continue For
-                        wc_data = cmbMes.Text
-                    End If
-                    wc_bem = Trim(dr("descr") & "")
-                    wc_diverso = "Placa: " & Trim(dr("placa") & "")
-                    wn_chave = dr("chaveitem")
-                Case 4
-                    wc_data = formatdatenull(dr("validadecnh"))
-                Case 6
-                    wc_bem = Trim(gerar_nome_pastaproposta(dr("tiporamo"), dr("chaveproposta"), False, False))
-                    wc_data = formatdatenull(dr("vencimento"))
-                    wn_chave = dr("chaveparcela")
-            End Select
+            If Not dados_carta(dr, ds, cmbMes, wc_bem, wc_data, wc_diverso, wn_chave) Then Continue For
             If wn_base <> 1 Then
                 cmdemail.Parameters("pcodcli").Value = dr("codcli")
                 inclui_filtro(dr, dr("nome"), cmdemail.ExecuteScalar & "", dr("codcli"), wn_chave, dr("nascimento"), wc_bem, wc_data, wc_diverso)
@@ -203,21 +119,9 @@ Partial Public Class frmMalaPadrao
         End If
         cn.Close()
 
-        For i As Integer = 0 To dbgFiltro.Rows.Count - 1
-            For j As Integer = 0 To dbgEnvio.Rows.Count - 1
-                If dbgFiltro.Item("DUPLICIDADEF", i).Value = dbgEnvio.Item("DUPLICIDADE", j).Value And dbgFiltro.Item("DUPLICIDADEF2", i).Value = dbgEnvio.Item("DUPLICIDADE2", j).Value Then
-                    dbgFiltro.Item("STATUSF", i).Value = True
-                    Exit For
-                End If
-            Next
-        Next
+        marca_incluidos(dbgFiltro, dbgEnvio)
         Return True
     End Function
-
-    Private Sub adiciona_periodo(ByVal cmd As OleDb.OleDbCommand)
-        cmd.Parameters.Add("pinicio", OleDb.OleDbType.Date).Value = IIf(chkInicio.Checked, dteInicio.DateTime, CDate("01/01/1850"))
-        cmd.Parameters.Add("pfinal", OleDb.OleDbType.Date).Value = IIf(chkFinal.Checked, dteFinal.DateTime, CDate("31/12/2150"))
-    End Sub
 
     ' One row of dbgFiltro; the producer is the client's (its signature, e-mail and phone).
     Private Sub inclui_filtro(ByVal dr As DataRow, ByVal wc_nome As Object, ByVal wc_email As String, ByVal wn_dup As Integer, ByVal wn_dup2 As Integer, ByVal wd_nascimento As Object, ByVal wc_bem As String, ByVal wc_data As String, ByVal wc_diverso As String)
@@ -241,31 +145,11 @@ Partial Public Class frmMalaPadrao
                 If fp("codigo") & "" = dr("formapag") & "" Then dbgFiltro.Item("FORMAF", x).Value = fp("descricao")
             Next
         End If
-        For Each pr As DataRow In ds.Tables("produtores").Rows
-            If pr("codprod") & "" = dr("produtor") & "" Then
-                dbgFiltro.Item("PRODUTORF", x).Value = Trim(pr("nome") & "")
-                dbgFiltro.Item("PRODUTORASSINAF", x).Value = Trim(pr("nomeassi") & "")
-                dbgFiltro.Item("ASSINATURAPRODUTORF", x).Value = Trim(pr("logoe") & "")
-                Dim cmdp As New OleDb.OleDbCommand
-                cmdp.Connection = cn
-                cmdp.CommandText = "select internet from internetprodutor where codprod=@pcodprod and codtipointernet=1 order by padrao desc"
-                cmdp.Parameters.Add("pcodprod", OleDb.OleDbType.Integer).Value = pr("codprod")
-                dbgFiltro.Item("EMAILPRODUTORF", x).Value = Trim(cmdp.ExecuteScalar & "")
-                cmdp.CommandText = "select telefone from fonesprodutor where codprod=@pcodprod"
-                dbgFiltro.Item("FONEPRODUTORF", x).Value = Trim(cmdp.ExecuteScalar & "")
-            End If
-        Next
+        dados_produtor(dbgFiltro, x, ds, dr("produtor"), False)
     End Sub
 
     Private Sub cmdExcluir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExcluir.Click
-        If dbgEnvio.Rows.Count = 0 Or dbgEnvio.CurrentRow Is Nothing Then Exit Sub
-        For i As Integer = 0 To dbgFiltro.Rows.Count - 1
-            If dbgFiltro.Item("DUPLICIDADEF", i).Value = dbgEnvio.Item("DUPLICIDADE", dbgEnvio.CurrentRow.Index).Value And dbgFiltro.Item("DUPLICIDADEF2", i).Value = dbgEnvio.Item("DUPLICIDADE2", dbgEnvio.CurrentRow.Index).Value Then
-                dbgFiltro.Item("STATUSF", i).Value = False
-                Exit For
-            End If
-        Next
-        dbgEnvio.Rows.Remove(dbgEnvio.CurrentRow)
+        exclui_envio(dbgFiltro, dbgEnvio)
     End Sub
 
     Private Sub cmdCopiarEmail_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCopiarEmail.Click

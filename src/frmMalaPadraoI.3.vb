@@ -51,65 +51,9 @@ Partial Public Class frmMalaPadraoI
             mensagem("Informe as datas do período.")
             Return False
         End If
-        Dim wl_seguro As Boolean = (wn_tipocarta = 1 Or wn_tipocarta = 3 Or wn_tipocarta = 5 Or wn_tipocarta = 6)
         Dim cmd As New OleDb.OleDbCommand
         cmd.Connection = cn
-        Dim wc_campos As String = "clientes.codcli,clientes.nome,clientes.nascimento,clientes.produtor"
-        Dim wc_from As String = "clientes"
-        Dim wc_where As String = "clientes.codcli<>0"
-        If wl_seguro Then
-            wc_campos &= ",seg_proposta.chaveproposta,seg_proposta.dtfinalvig,seg_proposta.napolice,ramos.tiporamo,seguradoras.descricao as nomeseguradora"
-            wc_from = "(((seg_proposta inner join seg_pasta on seg_pasta.chavepasta=seg_proposta.chavepasta) inner join clientes on seg_pasta.codcli=clientes.codcli) inner join ramos on seg_pasta.codramo=ramos.codramo) inner join seguradoras on seg_proposta.codseg=seguradoras.codseg"
-            wc_where = "seg_proposta.status=1"
-        End If
-        Select Case wn_tipocarta
-            Case 1
-                wc_where &= " and seg_proposta.dtfinalvig >= @pinicio and seg_proposta.dtfinalvig <= @pfinal"
-                adiciona_periodo(cmd)
-            Case 2
-                wc_where &= " and Month(clientes.nascimento)=@pmes"
-                cmd.Parameters.Add("pmes", OleDb.OleDbType.Integer).Value = cmbMes.SelectedIndex + 1
-                If chkDia.Checked Then
-                    wc_where &= " and Day(clientes.nascimento)=@pdia"
-                    cmd.Parameters.Add("pdia", OleDb.OleDbType.Integer).Value = cmbDia.SelectedIndex + 1
-                End If
-            Case 4
-                wc_campos &= ",clientes.validadecnh"
-                wc_where &= " and clientes.validadecnh >= @pinicio and clientes.validadecnh <= @pfinal"
-                adiciona_periodo(cmd)
-            Case 3, 5
-                wc_campos &= ",seg_itensauto.chaveitem,seg_itensauto.descr,seg_itensauto.placa,seg_itensauto.finalplaca,seg_itensauto.licenciamento"
-                wc_from = "(" & wc_from & ") inner join seg_itensauto on seg_itensauto.chaveproposta=seg_proposta.chaveproposta"
-                If wn_tipocarta = 5 And cmbMes.SelectedIndex >= 0 Then
-                    wc_where &= " and seg_itensauto.rastreador=@prastreador"
-                    cmd.Parameters.Add("prastreador", OleDb.OleDbType.Integer).Value = ds.Tables("apoiorastreador").Rows(cmbMes.SelectedIndex).Item("codigo")
-                End If
-            Case 6
-                wc_campos &= ",seg_parcelas.chaveparcela,seg_parcelas.nparcela,seg_parcelas.valor,seg_parcelas.vencimento,seg_parcelas.formapag"
-                wc_from = "(" & wc_from & ") inner join seg_parcelas on seg_parcelas.chaveproposta=seg_proposta.chaveproposta"
-                wc_where &= " and seg_parcelas.status=0 and seg_parcelas.vencimento >= @pinicio and seg_parcelas.vencimento <= @pfinal"
-                adiciona_periodo(cmd)
-                If chkBase.Checked And cmbBase.SelectedIndex >= 0 Then
-                    wc_where &= " and seg_parcelas.formapag=@pformapag"
-                    cmd.Parameters.Add("pformapag", OleDb.OleDbType.Integer).Value = ds.Tables("formas").Rows(cmbBase.SelectedIndex).Item("codigo")
-                End If
-        End Select
-        If wl_seguro And chkRamo.Checked And cmbRamo.SelectedIndex >= 0 Then
-            wc_where &= " and seg_pasta.codramo=@pcodramo"
-            cmd.Parameters.Add("pcodramo", OleDb.OleDbType.Integer).Value = ds.Tables("ramos").Rows(cmbRamo.SelectedIndex).Item("codramo")
-        End If
-        If wl_seguro And chkSeguradora.Checked And cmbSeguradora.SelectedIndex >= 0 Then
-            wc_where &= " and seg_proposta.codseg=@pcodseg"
-            cmd.Parameters.Add("pcodseg", OleDb.OleDbType.Integer).Value = ds.Tables("seguradoras").Rows(cmbSeguradora.SelectedIndex).Item("codseg")
-        End If
-        If chkProdutor.Checked And cmbProdutor.SelectedIndex >= 0 Then
-            wc_where &= " and clientes.produtor=@pprodutor"
-            cmd.Parameters.Add("pprodutor", OleDb.OleDbType.Integer).Value = ds.Tables("produtores").Rows(cmbProdutor.SelectedIndex).Item("codprod")
-        End If
-        If chkAtivos.Checked Then wc_where &= " and clientes.status=1"
-        If optFisica.Checked Then wc_where &= " and clientes.pessoa='F'"
-        If optJuridica.Checked Then wc_where &= " and clientes.pessoa='J'"
-        cmd.CommandText = "select " & wc_campos & " from " & wc_from & " where " & wc_where & " order by clientes.nome"
+        sql_padrao(cmd, ds, chkInicio, dteInicio, chkFinal, dteFinal, cmbMes, chkDia, cmbDia, chkBase, cmbBase, chkRamo, cmbRamo, chkSeguradora, cmbSeguradora, chkProdutor, cmbProdutor, chkAtivos, optFisica, optJuridica)
 
         ' Base: 0 clients, 1 relationships, 2 both; letter type 6 uses cmbBase for the payment form.
         Dim wn_base As Integer = 0
@@ -135,35 +79,7 @@ Partial Public Class frmMalaPadraoI
             Dim wc_data As String = ""
             Dim wc_diverso As String = ""
             Dim wn_chave As Integer = 0
-            Select Case wn_tipocarta
-                Case 1
-                    wc_bem = Trim(gerar_nome_pastaproposta(dr("tiporamo"), dr("chaveproposta"), False, False))
-                    wc_data = formatdatenull(dr("dtfinalvig"))
-                    wc_diverso = "Apólice: " & dr("napolice")
-                    wn_chave = dr("chaveproposta")
-                Case 3, 5
-                    If wn_tipocarta = 3 Then
-                        Dim wc_final As String = Trim(dr("finalplaca") & "")
-                        If wc_final = "" Then wc_final = Strings.Right(Trim(dr("placa") & ""), 1)
-                        Dim wl_mes As Boolean = False
-                        For Each lic As DataRow In ds.Tables("licenciamento").Rows
-                            If Val(lic("final") & "") = Val(wc_final) And wc_final <> "" Then
-                                wl_mes = (Val(IIf(Val(dr("licenciamento") & "") = 2, lic("caminhao"), lic("veiculo")) & "") = cmbMes.SelectedIndex + 1)
-                            End If
-                        Next
-                        If Not wl_mes Then Continue For
-                        wc_data = cmbMes.Text
-                    End If
-                    wc_bem = Trim(dr("descr") & "")
-                    wc_diverso = "Placa: " & Trim(dr("placa") & "")
-                    wn_chave = dr("chaveitem")
-                Case 4
-                    wc_data = formatdatenull(dr("validadecnh"))
-                Case 6
-                    wc_bem = Trim(gerar_nome_pastaproposta(dr("tiporamo"), dr("chaveproposta"), False, False))
-                    wc_data = formatdatenull(dr("vencimento"))
-                    wn_chave = dr("chaveparcela")
-            End Select
+            If Not dados_carta(dr, ds, cmbMes, wc_bem, wc_data, wc_diverso, wn_chave) Then Continue For
             If wn_base <> 1 Then
                 cmdendereco.Parameters("pcodcli").Value = dr("codcli")
                 Dim dtend As New DataTable
@@ -206,21 +122,9 @@ Partial Public Class frmMalaPadraoI
         End If
         cn.Close()
 
-        For i As Integer = 0 To dbgFiltro.Rows.Count - 1
-            For j As Integer = 0 To dbgEnvio.Rows.Count - 1
-                If dbgFiltro.Item("DUPLICIDADEF", i).Value = dbgEnvio.Item("DUPLICIDADE", j).Value And dbgFiltro.Item("DUPLICIDADEF2", i).Value = dbgEnvio.Item("DUPLICIDADE2", j).Value Then
-                    dbgFiltro.Item("STATUSF", i).Value = True
-                    Exit For
-                End If
-            Next
-        Next
+        marca_incluidos(dbgFiltro, dbgEnvio)
         Return True
     End Function
-
-    Private Sub adiciona_periodo(ByVal cmd As OleDb.OleDbCommand)
-        cmd.Parameters.Add("pinicio", OleDb.OleDbType.Date).Value = IIf(chkInicio.Checked, dteInicio.DateTime, CDate("01/01/1850"))
-        cmd.Parameters.Add("pfinal", OleDb.OleDbType.Date).Value = IIf(chkFinal.Checked, dteFinal.DateTime, CDate("31/12/2150"))
-    End Sub
 
     ' One row of dbgFiltro; the producer is the client's (its signature, e-mail and phone).
     Private Sub inclui_filtro(ByVal dr As DataRow, ByVal wc_nome As Object, ByVal dre As DataRow, ByVal wn_dup As Integer, ByVal wn_dup2 As Integer, ByVal wd_nascimento As Object, ByVal wc_bem As String, ByVal wc_data As String, ByVal wc_diverso As String)
@@ -254,31 +158,11 @@ Partial Public Class frmMalaPadraoI
                 If fp("codigo") & "" = dr("formapag") & "" Then dbgFiltro.Item("FORMAF", x).Value = fp("descricao")
             Next
         End If
-        For Each pr As DataRow In ds.Tables("produtores").Rows
-            If pr("codprod") & "" = dr("produtor") & "" Then
-                dbgFiltro.Item("PRODUTORF", x).Value = Trim(pr("nome") & "")
-                dbgFiltro.Item("PRODUTORASSINAF", x).Value = Trim(pr("nomeassi") & "")
-                dbgFiltro.Item("ASSINATURAPRODUTORF", x).Value = Trim(pr("logoi") & "")
-                Dim cmdp As New OleDb.OleDbCommand
-                cmdp.Connection = cn
-                cmdp.CommandText = "select internet from internetprodutor where codprod=@pcodprod and codtipointernet=1 order by padrao desc"
-                cmdp.Parameters.Add("pcodprod", OleDb.OleDbType.Integer).Value = pr("codprod")
-                dbgFiltro.Item("EMAILPRODUTORF", x).Value = Trim(cmdp.ExecuteScalar & "")
-                cmdp.CommandText = "select telefone from fonesprodutor where codprod=@pcodprod"
-                dbgFiltro.Item("FONEPRODUTORF", x).Value = Trim(cmdp.ExecuteScalar & "")
-            End If
-        Next
+        dados_produtor(dbgFiltro, x, ds, dr("produtor"), True)
     End Sub
 
     Private Sub cmdExcluir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExcluir.Click
-        If dbgEnvio.Rows.Count = 0 Or dbgEnvio.CurrentRow Is Nothing Then Exit Sub
-        For i As Integer = 0 To dbgFiltro.Rows.Count - 1
-            If dbgFiltro.Item("DUPLICIDADEF", i).Value = dbgEnvio.Item("DUPLICIDADE", dbgEnvio.CurrentRow.Index).Value And dbgFiltro.Item("DUPLICIDADEF2", i).Value = dbgEnvio.Item("DUPLICIDADE2", dbgEnvio.CurrentRow.Index).Value Then
-                dbgFiltro.Item("STATUSF", i).Value = False
-                Exit For
-            End If
-        Next
-        dbgEnvio.Rows.Remove(dbgEnvio.CurrentRow)
+        exclui_envio(dbgFiltro, dbgEnvio)
     End Sub
 
     Private Sub cmdVoltar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdVoltar.Click, cmdVoltar1.Click
@@ -318,31 +202,11 @@ Partial Public Class frmMalaPadraoI
 
     ' As frmMalaPadrao.carrega_combos, with the signature for print (logoi).
     Public Function carrega_combos() As Boolean
-        Dim cmdc As New OleDb.OleDbCommand
-        cmdc.Connection = cn
-        cmdc.CommandText = "select logoi,nomeassi from produtores where codprod=1"
-        wc_AssinaturaCorretora = ""
-        wc_AssinaturaCorretoraEscrito = ""
-        abrir_cn()
-        Dim dtrc As OleDb.OleDbDataReader = cmdc.ExecuteReader()
-        If dtrc.Read Then
-            If Not IsDBNull(dtrc.GetValue(0)) Then wc_AssinaturaCorretora = dtrc.GetString(0)
-            If Not IsDBNull(dtrc.GetValue(1)) Then wc_AssinaturaCorretoraEscrito = dtrc.GetString(1)
-        End If
-        dtrc.Close()
-        carrega_tabela("parametros", "parametros", "nome", ds)
-        carrega_tabela("cartas_cores", "cartas_cores", "descricao", ds)
-        carrega_tabela_pint("cartas", "cartas", "titulo", ds, "tipocarta", wn_tipocarta)
-        carrega_tabela_pint("apoiotipocarta", "apoiotipocarta", "descrtipocarta", ds, "tipocarta", wn_tipocarta)
+        carrega_cartas(ds, True, wc_AssinaturaCorretora, wc_AssinaturaCorretoraEscrito)
         carrega_tabela("ramos", "ramos", "ordem", ds)
         carrega_tabela("seguradoras", "seguradoras", "ordem", ds)
         carrega_tabela("formas", "apoioformapag", "codigo", ds)
         carrega_tabela("licenciamento", "licenciamento", "final", ds)
-        If stUsuario.TIPOUSUARIO = 3 Then
-            carrega_tabela_pint("produtores", "produtores", "ordem", ds, "codprod", stUsuario.CODPRODUTOR)
-        Else
-            carrega_tabela("produtores", "produtores", "ordem", ds)
-        End If
         carrega_tabela_pint("apoiorastreador", "apoiorastreador", "descricao", ds, "codigo", 2)
         cn.Close()
         If ds.Tables("cartas").Rows.Count = 0 Then Return False
@@ -394,20 +258,7 @@ Partial Public Class frmMalaPadraoI
     End Function
 
     Function posiciona_preview()
-        Try
-            With ds.Tables("cartas_cores").Rows(cmbCor.SelectedIndex)
-                Dim wc_cor As String = IIf(chkMoldura.Checked, .Item("borda"), "white")
-                For Each pnl As Panel In {pnlLinha1, pnlLinha2, pnlLinha3, pnlColuna1, pnlColuna2}
-                    pnl.BackColor = Color.FromName(wc_cor)
-                Next
-                lblTit.ForeColor = Color.FromName(.Item("letracliente"))
-                lblDes.ForeColor = Color.FromName(.Item("letracarta"))
-                pnlTit.BackColor = Color.FromName(.Item("fundocliente"))
-                pnlDes.BackColor = Color.FromName(.Item("fundocarta"))
-            End With
-        Catch ex As Exception
-        End Try
-        Return True
+        Return preview_cores(ds, cmbCor.SelectedIndex, chkMoldura.Checked, {pnlLinha1, pnlLinha2, pnlLinha3, pnlColuna1, pnlColuna2}, lblTit, lblDes, pnlTit, pnlDes)
     End Function
 
     Private Sub cmdIncluir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdIncluir.Click
@@ -430,15 +281,8 @@ Partial Public Class frmMalaPadraoI
     End Sub
 
     Function inclui_end(ByVal x As Integer) As Boolean
-        For i As Integer = 0 To dbgEnvio.Rows.Count - 1
-            If dbgFiltro.Item("DUPLICIDADEF", x).Value = dbgEnvio.Item("DUPLICIDADE", i).Value And dbgFiltro.Item("DUPLICIDADEF2", x).Value = dbgEnvio.Item("DUPLICIDADE2", i).Value Then Return True
-        Next
-        dbgFiltro.Item("STATUSF", x).Value = True
-        Dim n As Integer = dbgEnvio.Rows.Add()
-        For Each wc_col As String In {"CLIENTE", "ENDERECO", "BAIRRO", "CIDADE", "ESTADO", "CEP", "SEGURADORA", "BEM", "DATA", "DIVERSO", "PRODUTOR", "PRODUTORASSINA", "EMAILPRODUTOR", "FONEPRODUTOR", "ASSINATURAPRODUTOR", "CODCLIENTE", "DUPLICIDADE", "PARCELA", "VALOR", "FORMA"}
-            dbgEnvio.Item(wc_col, n).Value = dbgFiltro.Item(wc_col & "F", x).Value
-        Next
-        dbgEnvio.Item("DUPLICIDADE2", n).Value = dbgFiltro.Item("DUPLICIDADEF2", x).Value
+        Dim n As Integer = inclui_envio(dbgFiltro, dbgEnvio, x, New String() {"CLIENTE", "ENDERECO", "BAIRRO", "CIDADE", "ESTADO", "CEP", "SEGURADORA", "BEM", "DATA", "DIVERSO", "PRODUTOR", "PRODUTORASSINA", "EMAILPRODUTOR", "FONEPRODUTOR", "ASSINATURAPRODUTOR", "CODCLIENTE", "DUPLICIDADE", "PARCELA", "VALOR", "FORMA"})
+        If n < 0 Then Return True
         ' Birthday letters are dated on the birthday of this year (next year for January seen in December).
         Try
             Dim wd_nasc As Date = dbgFiltro.Item("NASCIMENTO", x).Value
@@ -453,178 +297,16 @@ Partial Public Class frmMalaPadraoI
     ' One letter per row of dbgEnvio: date, addressee, title, text, the row's details and the signature.
     Private Sub cmdImprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdImprimir.Click
         If dbgEnvio.Rows.Count = 0 Or cmbCarta.SelectedIndex < 0 Then Exit Sub
-        Dim dsc As New CydeVel.dsCarta
-        Dim wc_campos() As String = {"SEGURADORA", "Seguradora", "BEM", "Bem Segurado", "DATA", "Data", "PARCELA", "Parcela", "VALOR", "Valor", "FORMA", "Forma de Pagamento", "DIVERSO", ""}
-        For i As Integer = 0 To dbgEnvio.Rows.Count - 1
-            Dim row As DataRow = dsc.Cartas.NewRow
-            row("datacarta") = ds.Tables("parametros").Rows(0).Item("cidade") & ", " & IIf(wn_tipocarta = 2, dbgEnvio.Item("DATACARTA", i).Value, formatdate(Today))
-            row("Cliente") = dbgEnvio.Item("CLIENTE", i).Value
-            row("Endereco") = dbgEnvio.Item("ENDERECO", i).Value
-            row("Bairro") = dbgEnvio.Item("BAIRRO", i).Value
-            row("Cidade") = dbgEnvio.Item("CIDADE", i).Value & " - " & dbgEnvio.Item("ESTADO", i).Value
-            row("CEP") = dbgEnvio.Item("CEP", i).Value
-            row("Tit1") = ds.Tables("cartas").Rows(cmbCarta.SelectedIndex).Item("titulo")
-            row("Des1") = Trim(ds.Tables("cartas").Rows(cmbCarta.SelectedIndex).Item("descricao") & "")
-            Dim n As Integer = 2
-            For k As Integer = 0 To wc_campos.Length - 1 Step 2
-                Dim wc_valor As String = Trim(dbgEnvio.Item(wc_campos(k), i).Value & "")
-                If wc_valor <> "" Then
-                    row("Tit" & n) = wc_campos(k + 1)
-                    row("Des" & n) = wc_valor
-                    n += 1
-                End If
-            Next
-            If chkAssinatura.Checked Then
-                row("NomeAssina") = IIf(optCorretora.Checked, wc_AssinaturaCorretoraEscrito, dbgEnvio.Item("PRODUTORASSINA", i).Value)
-                row("LogoAssina") = IIf(optCorretora.Checked, wc_AssinaturaCorretora, dbgEnvio.Item("ASSINATURAPRODUTOR", i).Value)
-                row("LinhaAssina") = "____________________________________"
-            End If
-            If optProdutor.Checked Then
-                row("Produtor") = dbgEnvio.Item("PRODUTOR", i).Value
-                row("FoneProdutor") = dbgEnvio.Item("FONEPRODUTOR", i).Value
-                row("EmailProdutor") = dbgEnvio.Item("EMAILPRODUTOR", i).Value
-            End If
-            dsc.Cartas.Rows.Add(row)
-        Next
-        Dim rpt As New DevExpress.XtraReports.UI.XtraReport
-        Dim dtl As New DevExpress.XtraReports.UI.DetailBand
-        rpt.Bands.AddRange(New DevExpress.XtraReports.UI.Band() {dtl})
-        Dim y As Integer = 0
-        Dim wc_linhas As New List(Of String)
-        If chkCabecalho.Checked Then
-            With ds.Tables("parametros").Rows(0)
-                wc_linhas.AddRange(New String() {"=" & Trim(.Item("nome") & ""), "=" & Trim(.Item("endereco") & "") & " - " & Trim(.Item("cidade") & "") & " - " & Trim(.Item("estado") & "") & " - " & Trim(.Item("cep") & "")})
-            End With
-        End If
-        wc_linhas.AddRange(New String() {"datacarta", "Cliente", "Endereco", "Bairro", "Cidade", "CEP", "Tit1", "Des1", "Tit2", "Des2", "Tit3", "Des3", "Tit4", "Des4", "Tit5", "Des5", "Tit6", "Des6", "Tit7", "Des7", "Tit8", "Des8", "LinhaAssina", "NomeAssina", "Produtor", "FoneProdutor", "EmailProdutor"})
-        For Each wc_campo As String In wc_linhas
-            Dim lbl As New DevExpress.XtraReports.UI.XRLabel
-            lbl.Location = New Point(0, y)
-            lbl.Size = New Size(650, 25)
-            lbl.Multiline = True
-            If wc_campo.StartsWith("=") Then
-                lbl.Text = wc_campo.Substring(1)
-            Else
-                lbl.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "Cartas." & wc_campo))
-            End If
-            dtl.Controls.Add(lbl)
-            y += 25
-        Next
-        rpt.DataSource = dsc
-        rpt.DataMember = "Cartas"
-        rpt.ShowPreview()
+        imprime_cartas(dbgEnvio, ds, cmbCarta.SelectedIndex, New String() {"SEGURADORA", "Seguradora", "BEM", "Bem Segurado", "DATA", "Data", "PARCELA", "Parcela", "VALOR", "Valor", "FORMA", "Forma de Pagamento", "DIVERSO", ""}, wn_tipocarta = 2, chkCabecalho.Checked, chkAssinatura.Checked, optCorretora.Checked, optProdutor.Checked, wc_AssinaturaCorretora, wc_AssinaturaCorretoraEscrito)
     End Sub
-
-    Private Function dados_impressao() As CydeVel.dsCarta
-        Dim dsc As New CydeVel.dsCarta
-        For i As Integer = 0 To dbgEnvio.Rows.Count - 1
-            dsc.Cartas.Rows.Add()
-            With dsc.Cartas.Rows(dsc.Cartas.Rows.Count - 1)
-                .Item("Cliente") = dbgEnvio.Item("CLIENTE", i).Value
-                .Item("Endereco") = dbgEnvio.Item("ENDERECO", i).Value
-                .Item("Bairro") = dbgEnvio.Item("BAIRRO", i).Value
-                .Item("Cidade") = dbgEnvio.Item("CIDADE", i).Value & " - " & dbgEnvio.Item("ESTADO", i).Value
-                .Item("CEP") = dbgEnvio.Item("CEP", i).Value
-            End With
-        Next
-        Return dsc
-    End Function
 
     ' Labels and envelopes as frmMalaNomeI prints them.
     Private Sub cmdEtiqueta_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEtiqueta.Click
-        If dbgEnvio.Rows.Count = 0 Then Exit Sub
-        wl_confirma = False
-        wn_primeiraetiqueta = 1
-        frmSelecionaEtiqueta.ShowDialog()
-        If Not wl_confirma Then Exit Sub
-        Dim dsc As CydeVel.dsCarta = dados_impressao()
-        For i As Integer = 1 To wn_primeiraetiqueta - 1
-            dsc.Cartas.Rows.InsertAt(dsc.Cartas.NewRow, 0)
-        Next
-        Dim rptEtiqueta As New rptEtiq01
-        rptEtiqueta.DataSource = dsc
-        Dim etiqwidth As Integer = 0
-        With rptEtiqueta
-            Select Case wn_tipoetiqueta
-                Case 1
-                    .Margins.Left = 42
-                    .dtlEtiqueta.MultiColumn.ColumnCount = 2
-                    .dtlEtiqueta.MultiColumn.ColumnSpacing = 50
-                    .dtlEtiqueta.MultiColumn.ColumnWidth = 1016
-                    .pnlEtiqueta.Size = New Size(1016, 254)
-                    etiqwidth = 926
-                Case 2
-                    .Margins.Left = 55
-                    .dtlEtiqueta.MultiColumn.ColumnCount = 3
-                    .dtlEtiqueta.MultiColumn.ColumnSpacing = 30
-                    .dtlEtiqueta.MultiColumn.ColumnWidth = 667
-                    .pnlEtiqueta.Size = New Size(667, 254)
-                    etiqwidth = 577
-            End Select
-            If etiqwidth <> 0 Then
-                .Margins.Bottom = 1
-                .Margins.Right = 1
-                .Margins.Top = 135
-                .dtlEtiqueta.Height = 254
-            End If
-            .tabEtiqueta.Size = New Size(etiqwidth, 20)
-            .linNome.Size = New Size(etiqwidth, 20)
-            .linEndereco.Size = New Size(etiqwidth, 20)
-            .linBairro.Size = New Size(etiqwidth, 20)
-            .linCidade.Size = New Size(etiqwidth, 20)
-            .linCEP.Size = New Size(etiqwidth, 20)
-            .PrintingSystem.ShowMarginsWarning = False
-        End With
-        rptEtiqueta.ShowPreview()
+        imprime_etiquetas(dbgEnvio)
     End Sub
 
     Private Sub cmdEnvelope_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEnvelope.Click
-        If dbgEnvio.Rows.Count = 0 Then Exit Sub
-        wl_confirma = False
-        frmSelecionaEnvelope.ShowDialog()
-        If Not wl_confirma Then Exit Sub
-        Dim rptEnvelope As New rptEnvelope
-        rptEnvelope.DataSource = dados_impressao()
-        With rptEnvelope
-            .Landscape = wl_orientacao
-            .PageWidth = wn_envlargura
-            .PageHeight = wn_envaltura
-            .PaperKind = Drawing.Printing.PaperKind.Custom
-            .PageSize = New Size(wn_envlargura, wn_envaltura)
-            .Margins.Top = 100
-            .Margins.Left = 30
-            .Margins.Right = 30
-            .Margins.Bottom = 100
-            Dim posend As Integer = (wn_envaltura - .PagTopo.Height - .pagRodape.Height - .tabEndereco.Height - 200) / 2 - 50
-            Dim poslin As Integer = (wn_envlargura - .tabEndereco.Width - 200) / 2
-            .tabEndereco.Location = New System.Drawing.Point(poslin, posend - wn_subir)
-            .pctCarne.Location = New System.Drawing.Point(poslin + .tabEndereco.Width - 100, posend + .tabEndereco.Height)
-            .pctLogo.Image = Nothing
-            If wc_envimprimelogo = "S" And Trim(ds.Tables("parametros").Rows(0).Item("nomelogo") & "") <> "" Then
-                Try
-                    .pctLogo.Image = New Bitmap(wc_curdir & "\LogoCorretora\" & Trim(ds.Tables("parametros").Rows(0).Item("nomelogo") & ""))
-                Catch ex As Exception
-                    mensagem("Arquivo com o logotipo da corretora ausente. Verifique as preferências.")
-                End Try
-            End If
-            .celCorretora.Text = ""
-            .celEndCorretora.Text = ""
-            If wc_envimprimerodape = "S" Then
-                If wc_envusacorretora = "S" Then
-                    With ds.Tables("parametros").Rows(0)
-                        rptEnvelope.celCorretora.Text = .Item("nome")
-                        rptEnvelope.celEndCorretora.Text = Trim(.Item("endereco")) & " - " & .Item("cidade") & " - " & .Item("estado") & " - " & .Item("cep")
-                    End With
-                Else
-                    .celCorretora.Text = wc_envcorretora
-                    .celEndCorretora.Text = wc_envendereco
-                End If
-                If wc_envimprimenome = "N" Then .celCorretora.Text = ""
-            End If
-            .tabRodape.Width = wn_envlargura - 200
-            .tabRodape.Location = New System.Drawing.Point(0, 0)
-        End With
-        rptEnvelope.ShowPreview()
+        imprime_envelopes(dbgEnvio, ds)
     End Sub
 
     ' Licensing letters: the list of clients, vehicles and plates due, with their addresses.

@@ -28,31 +28,11 @@ Partial Public Class frmMalaPersonalizadaI
     End Sub
 
     Public Function carrega_combos() As Boolean
-        Dim cmdc As New OleDb.OleDbCommand
-        cmdc.Connection = cn
-        cmdc.CommandText = "select logoi,nomeassi from produtores where codprod=1"
-        wc_AssinaturaCorretora = ""
-        wc_AssinaturaCorretoraEscrito = ""
-        abrir_cn()
-        Dim dtrc As OleDb.OleDbDataReader = cmdc.ExecuteReader()
-        If dtrc.Read Then
-            If Not IsDBNull(dtrc.GetValue(0)) Then wc_AssinaturaCorretora = dtrc.GetString(0)
-            If Not IsDBNull(dtrc.GetValue(1)) Then wc_AssinaturaCorretoraEscrito = dtrc.GetString(1)
-        End If
-        dtrc.Close()
-        carrega_tabela("parametros", "parametros", "nome", ds)
-        carrega_tabela("cartas_cores", "cartas_cores", "descricao", ds)
-        carrega_tabela_pint("cartas", "cartas", "titulo", ds, "tipocarta", wn_tipocarta)
-        carrega_tabela_pint("apoiotipocarta", "apoiotipocarta", "descrtipocarta", ds, "tipocarta", wn_tipocarta)
+        carrega_cartas(ds, True, wc_AssinaturaCorretora, wc_AssinaturaCorretoraEscrito)
         carrega_tabela("ramos", "ramos", "ordem", ds)
         carrega_tabela("seguradoras", "seguradoras", "ordem", ds)
         carrega_tabela("status", "apoiostatuscliente", "ordem", ds)
         carrega_tabela("extras", "apoiocamposcliente", "ordem", ds)
-        If stUsuario.TIPOUSUARIO = 3 Then
-            carrega_tabela_pint("produtores", "produtores", "ordem", ds, "codprod", stUsuario.CODPRODUTOR)
-        Else
-            carrega_tabela("produtores", "produtores", "ordem", ds)
-        End If
         cn.Close()
         If ds.Tables("cartas").Rows.Count = 0 Then Return False
         preenche_combo(cmbCor, "cartas_cores", "descricao", ds)
@@ -100,20 +80,7 @@ Partial Public Class frmMalaPersonalizadaI
     End Function
 
     Function posiciona_preview()
-        Try
-            With ds.Tables("cartas_cores").Rows(cmbCor.SelectedIndex)
-                Dim wc_cor As String = IIf(chkMoldura.Checked, .Item("borda"), "white")
-                For Each pnl As Panel In {pnlLinha1, pnlLinha2, pnlLinha3, pnlColuna1, pnlColuna2}
-                    pnl.BackColor = Color.FromName(wc_cor)
-                Next
-                lblTit.ForeColor = Color.FromName(.Item("letracliente"))
-                lblDes.ForeColor = Color.FromName(.Item("letracarta"))
-                pnlTit.BackColor = Color.FromName(.Item("fundocliente"))
-                pnlDes.BackColor = Color.FromName(.Item("fundocarta"))
-            End With
-        Catch ex As Exception
-        End Try
-        Return True
+        Return preview_cores(ds, cmbCor.SelectedIndex, chkMoldura.Checked, {pnlLinha1, pnlLinha2, pnlLinha3, pnlColuna1, pnlColuna2}, lblTit, lblDes, pnlTit, pnlDes)
     End Function
 
     Private Sub chkProdutor_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkProdutor.CheckedChanged
@@ -152,23 +119,7 @@ Partial Public Class frmMalaPersonalizadaI
 
     ' A text field ("T") is compared with one of the answers given; any other is a date range.
     Private Sub cmbExtra_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbExtra.SelectedIndexChanged
-        If cmbExtra.SelectedIndex < 0 Then Exit Sub
-        Dim wl_texto As Boolean = (ds.Tables("extras").Rows(cmbExtra.SelectedIndex).Item("tipo") & "" = "T")
-        lblIgual.Visible = wl_texto
-        cmbExtraResposta.Visible = wl_texto
-        For Each c As Control In {chkInicioExtra, chkFinalExtra, dteInicioExtra, dteFinalExtra, lblDeExtra, lblAteExtra}
-            c.Visible = Not wl_texto
-        Next
-        If wl_texto Then
-            Dim cmd As New OleDb.OleDbCommand
-            cmd.Connection = cn
-            cmd.CommandText = "select distinct descricao from camposcliente where codcampo=@pcodcampo order by descricao"
-            cmd.Parameters.Add("pcodcampo", OleDb.OleDbType.Integer).Value = ds.Tables("extras").Rows(cmbExtra.SelectedIndex).Item("codigo")
-            ds.Tables("respostas").Clear()
-            Dim da As New OleDb.OleDbDataAdapter(cmd)
-            da.Fill(ds.Tables("respostas"))
-            preenche_combo(cmbExtraResposta, "respostas", "descricao", ds)
-        End If
+        mostra_extra(ds, cmbExtra, cmbExtraResposta, lblIgual, New Control() {chkInicioExtra, chkFinalExtra, dteInicioExtra, dteFinalExtra, lblDeExtra, lblAteExtra})
     End Sub
 
     Private Sub cmbCarta_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbCarta.SelectedIndexChanged
@@ -185,47 +136,7 @@ Partial Public Class frmMalaPersonalizadaI
     Private Sub cmdFiltrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFiltrar.Click
         Dim cm As New OleDb.OleDbCommand
         cm.Connection = cn
-        Dim scl As String = "clientes.codcli<>0"
-        Dim wc_sub As String = "select codcli from seg_pasta inner join seg_proposta on seg_pasta.chavepasta=seg_proposta.chavepasta where seg_proposta.status=1"
-        If chkRamo.Checked And cmbRamo.SelectedIndex >= 0 Then
-            Dim wc_ramo As String = wc_sub & " and seg_pasta.codramo=@pcodramo"
-            cm.Parameters.Add("pcodramo", OleDb.OleDbType.Integer).Value = ds.Tables("ramos").Rows(cmbRamo.SelectedIndex).Item("codramo")
-            If chkSeguradora.Checked And cmbSeguradora.SelectedIndex >= 0 Then
-                wc_ramo &= " and seg_proposta.codseg=@pcodseg"
-                cm.Parameters.Add("pcodseg", OleDb.OleDbType.Integer).Value = ds.Tables("seguradoras").Rows(cmbSeguradora.SelectedIndex).Item("codseg")
-            End If
-            scl &= " and clientes.codcli " & IIf(chkRamoNao.Checked, "not in", "in") & " (" & wc_ramo & ")"
-        ElseIf chkSeguradora.Checked And cmbSeguradora.SelectedIndex >= 0 Then
-            scl &= " and clientes.codcli in (" & wc_sub & " and seg_proposta.codseg=@pcodseg)"
-            cm.Parameters.Add("pcodseg", OleDb.OleDbType.Integer).Value = ds.Tables("seguradoras").Rows(cmbSeguradora.SelectedIndex).Item("codseg")
-        End If
-        If chkProdutor.Checked And cmbProdutor.SelectedIndex >= 0 Then
-            scl &= " and clientes.produtor=@pprodutor"
-            cm.Parameters.Add("pprodutor", OleDb.OleDbType.Integer).Value = ds.Tables("produtores").Rows(cmbProdutor.SelectedIndex).Item("codprod")
-        End If
-        If chkStatus.Checked And cmbStatus.SelectedIndex >= 0 Then
-            scl &= " and clientes.status=@pstatus"
-            cm.Parameters.Add("pstatus", OleDb.OleDbType.Integer).Value = ds.Tables("status").Rows(cmbStatus.SelectedIndex).Item("codigo")
-        End If
-        If chkSexo.Checked Then scl &= IIf(optMasculino.Checked, " and clientes.sexo='M'", " and clientes.sexo='F'")
-        If chkPessoa.Checked Then scl &= IIf(optFisica.Checked, " and clientes.pessoa='F'", " and clientes.pessoa='J'")
-        If chkExtra.Checked And cmbExtra.SelectedIndex >= 0 Then
-            If cmbExtraResposta.Visible Then
-                If Trim(cmbExtraResposta.Text) = "" Then
-                    mensagem("O campo extra " & Trim(cmbExtra.Text) & " ainda não foi utilizado em nenhum cliente. Não pode ser usado para filtro.")
-                    Exit Sub
-                End If
-                scl &= " and clientes.codcli in (select codcli from camposcliente where codcampo=@pcodcampo and descricao=@pdescricao)"
-                cm.Parameters.Add("pcodcampo", OleDb.OleDbType.Integer).Value = ds.Tables("extras").Rows(cmbExtra.SelectedIndex).Item("codigo")
-                cm.Parameters.Add("pdescricao", OleDb.OleDbType.VarChar).Value = cmbExtraResposta.Text
-            Else
-                scl &= " and clientes.codcli in (select codcli from camposcliente where codcampo=@pcodcampo and data >= @pinicio and data <= @pfinal)"
-                cm.Parameters.Add("pcodcampo", OleDb.OleDbType.Integer).Value = ds.Tables("extras").Rows(cmbExtra.SelectedIndex).Item("codigo")
-                cm.Parameters.Add("pinicio", OleDb.OleDbType.Date).Value = IIf(chkInicioExtra.Checked, dteInicioExtra.DateTime, CDate("01/01/1850"))
-                cm.Parameters.Add("pfinal", OleDb.OleDbType.Date).Value = IIf(chkFinalExtra.Checked, dteFinalExtra.DateTime, CDate("31/12/2150"))
-            End If
-        End If
-        cm.CommandText = "select clientes.codcli,clientes.nome,clientes.produtor from clientes where " & scl & " order by clientes.nome"
+        If Not sql_personalizada(cm, ds, chkRamo, cmbRamo, chkRamoNao, chkSeguradora, cmbSeguradora, chkProdutor, cmbProdutor, chkStatus, cmbStatus, chkSexo, optMasculino, chkPessoa, optFisica, chkExtra, cmbExtra, cmbExtraResposta, chkInicioExtra, dteInicioExtra, chkFinalExtra, dteFinalExtra) Then Exit Sub
 
         Dim cmdendereco As New OleDb.OleDbCommand
         cmdendereco.Connection = cn
@@ -289,20 +200,7 @@ Partial Public Class frmMalaPersonalizadaI
         dbgFiltro.Item("CODCLIENTEF", x).Value = dr("codcli")
         dbgFiltro.Item("DUPLICIDADEF", x).Value = wn_dup
         dbgFiltro.Item("DUPLICIDADEF2", x).Value = 0
-        For Each pr As DataRow In ds.Tables("produtores").Rows
-            If pr("codprod") & "" = dr("produtor") & "" Then
-                dbgFiltro.Item("PRODUTORF", x).Value = Trim(pr("nome") & "")
-                dbgFiltro.Item("PRODUTORASSINAF", x).Value = Trim(pr("nomeassi") & "")
-                dbgFiltro.Item("ASSINATURAPRODUTORF", x).Value = Trim(pr("logoi") & "")
-                Dim cmdp As New OleDb.OleDbCommand
-                cmdp.Connection = cn
-                cmdp.CommandText = "select internet from internetprodutor where codprod=@pcodprod and codtipointernet=1 order by padrao desc"
-                cmdp.Parameters.Add("pcodprod", OleDb.OleDbType.Integer).Value = pr("codprod")
-                dbgFiltro.Item("EMAILPRODUTORF", x).Value = Trim(cmdp.ExecuteScalar & "")
-                cmdp.CommandText = "select telefone from fonesprodutor where codprod=@pcodprod"
-                dbgFiltro.Item("FONEPRODUTORF", x).Value = Trim(cmdp.ExecuteScalar & "")
-            End If
-        Next
+        dados_produtor(dbgFiltro, x, ds, dr("produtor"), True)
     End Sub
 
     Private Sub cmdIncluir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdIncluir.Click
@@ -325,183 +223,23 @@ Partial Public Class frmMalaPersonalizadaI
     End Sub
 
     Function inclui_end(ByVal x As Integer) As Boolean
-        For i As Integer = 0 To dbgEnvio.Rows.Count - 1
-            If dbgFiltro.Item("DUPLICIDADEF", x).Value = dbgEnvio.Item("DUPLICIDADE", i).Value And dbgFiltro.Item("DUPLICIDADEF2", x).Value = dbgEnvio.Item("DUPLICIDADE2", i).Value Then Return True
-        Next
-        dbgFiltro.Item("STATUSF", x).Value = True
-        Dim n As Integer = dbgEnvio.Rows.Add()
-        For Each wc_col As String In {"CLIENTE", "ENDERECO", "BAIRRO", "CIDADE", "ESTADO", "CEP", "SEGURADORA", "BEM", "DATA", "DIVERSO", "PRODUTOR", "PRODUTORASSINA", "EMAILPRODUTOR", "FONEPRODUTOR", "ASSINATURAPRODUTOR", "CODCLIENTE", "DUPLICIDADE"}
-            dbgEnvio.Item(wc_col, n).Value = dbgFiltro.Item(wc_col & "F", x).Value
-        Next
-        dbgEnvio.Item("DUPLICIDADE2", n).Value = dbgFiltro.Item("DUPLICIDADEF2", x).Value
+        inclui_envio(dbgFiltro, dbgEnvio, x, New String() {"CLIENTE", "ENDERECO", "BAIRRO", "CIDADE", "ESTADO", "CEP", "SEGURADORA", "BEM", "DATA", "DIVERSO", "PRODUTOR", "PRODUTORASSINA", "EMAILPRODUTOR", "FONEPRODUTOR", "ASSINATURAPRODUTOR", "CODCLIENTE", "DUPLICIDADE"})
         Return True
     End Function
 
     ' One letter per row of dbgEnvio: date, addressee, title, text, the row's details and the signature.
     Private Sub cmdImprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdImprimir.Click
         If dbgEnvio.Rows.Count = 0 Or cmbCarta.SelectedIndex < 0 Then Exit Sub
-        Dim dsc As New CydeVel.dsCarta
-        For i As Integer = 0 To dbgEnvio.Rows.Count - 1
-            Dim row As DataRow = dsc.Cartas.NewRow
-            row("datacarta") = ds.Tables("parametros").Rows(0).Item("cidade") & ", " & formatdate(Today)
-            row("Cliente") = dbgEnvio.Item("CLIENTE", i).Value
-            row("Endereco") = dbgEnvio.Item("ENDERECO", i).Value
-            row("Bairro") = dbgEnvio.Item("BAIRRO", i).Value
-            row("Cidade") = dbgEnvio.Item("CIDADE", i).Value & " - " & dbgEnvio.Item("ESTADO", i).Value
-            row("CEP") = dbgEnvio.Item("CEP", i).Value
-            row("Tit1") = ds.Tables("cartas").Rows(cmbCarta.SelectedIndex).Item("titulo")
-            row("Des1") = Trim(ds.Tables("cartas").Rows(cmbCarta.SelectedIndex).Item("descricao") & "")
-            If chkAssinatura.Checked Then
-                row("NomeAssina") = IIf(optCorretora.Checked, wc_AssinaturaCorretoraEscrito, dbgEnvio.Item("PRODUTORASSINA", i).Value)
-                row("LogoAssina") = IIf(optCorretora.Checked, wc_AssinaturaCorretora, dbgEnvio.Item("ASSINATURAPRODUTOR", i).Value)
-                row("LinhaAssina") = "____________________________________"
-            End If
-            If optProdutor.Checked Then
-                row("Produtor") = dbgEnvio.Item("PRODUTOR", i).Value
-                row("FoneProdutor") = dbgEnvio.Item("FONEPRODUTOR", i).Value
-                row("EmailProdutor") = dbgEnvio.Item("EMAILPRODUTOR", i).Value
-            End If
-            dsc.Cartas.Rows.Add(row)
-        Next
-        Dim rpt As New DevExpress.XtraReports.UI.XtraReport
-        Dim dtl As New DevExpress.XtraReports.UI.DetailBand
-        rpt.Bands.AddRange(New DevExpress.XtraReports.UI.Band() {dtl})
-        Dim y As Integer = 0
-        Dim wc_linhas As New List(Of String)
-        If chkCabecalho.Checked Then
-            With ds.Tables("parametros").Rows(0)
-                wc_linhas.AddRange(New String() {"=" & Trim(.Item("nome") & ""), "=" & Trim(.Item("endereco") & "") & " - " & Trim(.Item("cidade") & "") & " - " & Trim(.Item("estado") & "") & " - " & Trim(.Item("cep") & "")})
-            End With
-        End If
-        wc_linhas.AddRange(New String() {"datacarta", "Cliente", "Endereco", "Bairro", "Cidade", "CEP", "Tit1", "Des1", "Tit2", "Des2", "Tit3", "Des3", "Tit4", "Des4", "Tit5", "Des5", "Tit6", "Des6", "Tit7", "Des7", "Tit8", "Des8", "LinhaAssina", "NomeAssina", "Produtor", "FoneProdutor", "EmailProdutor"})
-        For Each wc_campo As String In wc_linhas
-            Dim lbl As New DevExpress.XtraReports.UI.XRLabel
-            lbl.Location = New Point(0, y)
-            lbl.Size = New Size(650, 25)
-            lbl.Multiline = True
-            If wc_campo.StartsWith("=") Then
-                lbl.Text = wc_campo.Substring(1)
-            Else
-                lbl.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "Cartas." & wc_campo))
-            End If
-            dtl.Controls.Add(lbl)
-            y += 25
-        Next
-        rpt.DataSource = dsc
-        rpt.DataMember = "Cartas"
-        rpt.ShowPreview()
+        imprime_cartas(dbgEnvio, ds, cmbCarta.SelectedIndex, New String() {}, False, chkCabecalho.Checked, chkAssinatura.Checked, optCorretora.Checked, optProdutor.Checked, wc_AssinaturaCorretora, wc_AssinaturaCorretoraEscrito)
     End Sub
-
-    Private Function dados_impressao() As CydeVel.dsCarta
-        Dim dsc As New CydeVel.dsCarta
-        For i As Integer = 0 To dbgEnvio.Rows.Count - 1
-            dsc.Cartas.Rows.Add()
-            With dsc.Cartas.Rows(dsc.Cartas.Rows.Count - 1)
-                .Item("Cliente") = dbgEnvio.Item("CLIENTE", i).Value
-                .Item("Endereco") = dbgEnvio.Item("ENDERECO", i).Value
-                .Item("Bairro") = dbgEnvio.Item("BAIRRO", i).Value
-                .Item("Cidade") = dbgEnvio.Item("CIDADE", i).Value & " - " & dbgEnvio.Item("ESTADO", i).Value
-                .Item("CEP") = dbgEnvio.Item("CEP", i).Value
-            End With
-        Next
-        Return dsc
-    End Function
 
     ' Labels and envelopes as frmMalaNomeI prints them.
     Private Sub cmdEtiqueta_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEtiqueta.Click
-        If dbgEnvio.Rows.Count = 0 Then Exit Sub
-        wl_confirma = False
-        wn_primeiraetiqueta = 1
-        frmSelecionaEtiqueta.ShowDialog()
-        If Not wl_confirma Then Exit Sub
-        Dim dsc As CydeVel.dsCarta = dados_impressao()
-        For i As Integer = 1 To wn_primeiraetiqueta - 1
-            dsc.Cartas.Rows.InsertAt(dsc.Cartas.NewRow, 0)
-        Next
-        Dim rptEtiqueta As New rptEtiq01
-        rptEtiqueta.DataSource = dsc
-        Dim etiqwidth As Integer = 0
-        With rptEtiqueta
-            Select Case wn_tipoetiqueta
-                Case 1
-                    .Margins.Left = 42
-                    .dtlEtiqueta.MultiColumn.ColumnCount = 2
-                    .dtlEtiqueta.MultiColumn.ColumnSpacing = 50
-                    .dtlEtiqueta.MultiColumn.ColumnWidth = 1016
-                    .pnlEtiqueta.Size = New Size(1016, 254)
-                    etiqwidth = 926
-                Case 2
-                    .Margins.Left = 55
-                    .dtlEtiqueta.MultiColumn.ColumnCount = 3
-                    .dtlEtiqueta.MultiColumn.ColumnSpacing = 30
-                    .dtlEtiqueta.MultiColumn.ColumnWidth = 667
-                    .pnlEtiqueta.Size = New Size(667, 254)
-                    etiqwidth = 577
-            End Select
-            If etiqwidth <> 0 Then
-                .Margins.Bottom = 1
-                .Margins.Right = 1
-                .Margins.Top = 135
-                .dtlEtiqueta.Height = 254
-            End If
-            .tabEtiqueta.Size = New Size(etiqwidth, 20)
-            .linNome.Size = New Size(etiqwidth, 20)
-            .linEndereco.Size = New Size(etiqwidth, 20)
-            .linBairro.Size = New Size(etiqwidth, 20)
-            .linCidade.Size = New Size(etiqwidth, 20)
-            .linCEP.Size = New Size(etiqwidth, 20)
-            .PrintingSystem.ShowMarginsWarning = False
-        End With
-        rptEtiqueta.ShowPreview()
+        imprime_etiquetas(dbgEnvio)
     End Sub
 
     Private Sub cmdEnvelope_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEnvelope.Click
-        If dbgEnvio.Rows.Count = 0 Then Exit Sub
-        wl_confirma = False
-        frmSelecionaEnvelope.ShowDialog()
-        If Not wl_confirma Then Exit Sub
-        Dim rptEnvelope As New rptEnvelope
-        rptEnvelope.DataSource = dados_impressao()
-        With rptEnvelope
-            .Landscape = wl_orientacao
-            .PageWidth = wn_envlargura
-            .PageHeight = wn_envaltura
-            .PaperKind = Drawing.Printing.PaperKind.Custom
-            .PageSize = New Size(wn_envlargura, wn_envaltura)
-            .Margins.Top = 100
-            .Margins.Left = 30
-            .Margins.Right = 30
-            .Margins.Bottom = 100
-            Dim posend As Integer = (wn_envaltura - .PagTopo.Height - .pagRodape.Height - .tabEndereco.Height - 200) / 2 - 50
-            Dim poslin As Integer = (wn_envlargura - .tabEndereco.Width - 200) / 2
-            .tabEndereco.Location = New System.Drawing.Point(poslin, posend - wn_subir)
-            .pctCarne.Location = New System.Drawing.Point(poslin + .tabEndereco.Width - 100, posend + .tabEndereco.Height)
-            .pctLogo.Image = Nothing
-            If wc_envimprimelogo = "S" And Trim(ds.Tables("parametros").Rows(0).Item("nomelogo") & "") <> "" Then
-                Try
-                    .pctLogo.Image = New Bitmap(wc_curdir & "\LogoCorretora\" & Trim(ds.Tables("parametros").Rows(0).Item("nomelogo") & ""))
-                Catch ex As Exception
-                    mensagem("Arquivo com o logotipo da corretora ausente. Verifique as preferências.")
-                End Try
-            End If
-            .celCorretora.Text = ""
-            .celEndCorretora.Text = ""
-            If wc_envimprimerodape = "S" Then
-                If wc_envusacorretora = "S" Then
-                    With ds.Tables("parametros").Rows(0)
-                        rptEnvelope.celCorretora.Text = .Item("nome")
-                        rptEnvelope.celEndCorretora.Text = Trim(.Item("endereco")) & " - " & .Item("cidade") & " - " & .Item("estado") & " - " & .Item("cep")
-                    End With
-                Else
-                    .celCorretora.Text = wc_envcorretora
-                    .celEndCorretora.Text = wc_envendereco
-                End If
-                If wc_envimprimenome = "N" Then .celCorretora.Text = ""
-            End If
-            .tabRodape.Width = wn_envlargura - 200
-            .tabRodape.Location = New System.Drawing.Point(0, 0)
-        End With
-        rptEnvelope.ShowPreview()
+        imprime_envelopes(dbgEnvio, ds)
     End Sub
 
     ' Licensing letters: the list of clients, vehicles and plates due, with their addresses.
@@ -516,11 +254,7 @@ Partial Public Class frmMalaPersonalizadaI
     End Sub
 
     Private Sub cmdExcluir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExcluir.Click
-        If dbgEnvio.Rows.Count = 0 Or dbgEnvio.CurrentRow Is Nothing Then Exit Sub
-        For i As Integer = 0 To dbgFiltro.Rows.Count - 1
-            If dbgFiltro.Item("DUPLICIDADEF", i).Value = dbgEnvio.Item("DUPLICIDADE", dbgEnvio.CurrentRow.Index).Value Then dbgFiltro.Item("STATUSF", i).Value = False
-        Next
-        dbgEnvio.Rows.Remove(dbgEnvio.CurrentRow)
+        exclui_envio(dbgFiltro, dbgEnvio)
     End Sub
 
     Private Sub cmdVoltar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdVoltar.Click, cmdVoltar1.Click

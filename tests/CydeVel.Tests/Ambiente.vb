@@ -38,7 +38,7 @@ Public Module Ambiente
         For Each d As String In {"db", "suporte", "documentos", "imagens", "AssinaturaProdutor", "LogoCorretora"}
             Directory.CreateDirectory(Path.Combine(pasta, d))
         Next
-        For Each d As String In {"db DB", "documentos Documentos", "imagens Imagens"}
+        For Each d As String In {"db DB", "documentos Documentos", "imagens Imagens", "suporte Suporte"}
             Dim p As New ProcessStartInfo("ln", "-s " & d) With {.UseShellExecute = False, .WorkingDirectory = pasta}
             Process.Start(p).WaitForExit()
         Next

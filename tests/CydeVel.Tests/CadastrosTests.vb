@@ -365,6 +365,20 @@ Public Class CadastrosTests
                                                                                 Clica(f, "cmdExcluir")
                                                                             End Sub)
         Assert.Contains("Registro padrão do sistema. Não pode ser excluído.", Mensagens)
+        Dim inclui = Sub(tag As String, tela As String, texto As String)
+                         PeloInicial("lstVAuxGerais", tag, tela, Sub(f)
+                                                                     AoAbrir(tela & "Manutencao", Sub(d) Caixa("txtDescricao", "cmdConfirma")(d, texto))
+                                                                     Clica(f, "cmdIncluir")
+                                                                 End Sub)
+                     End Sub
+        inclui("lstGrupoAcessorios", "frmGrupoAcessorios", "SOM")
+        inclui("lstAcessorios", "frmAcessorios", "RADIO")
+        PeloInicial("lstVAuxGerais", "lstGrupoAcessorios", "frmGrupoAcessorios", Sub(f)
+                                                                                      Foca(M(f, "GridView1"), "descr", "SOM")
+                                                                                      Clica(f, "cmdExcluir")
+                                                                                  End Sub)
+        Assert.AreEqual("Grupo está sendo utilizado. Não pode ser excluído.", Mensagens.Last())
+        Assert.AreEqual(1, Conta("select count(*) from apoiogrupoacessorio where descr='SOM'"))
     End Sub
 
     <Test>

@@ -183,4 +183,159 @@ Public Class ClientesTests
         ag.Dispose()
     End Sub
 
+    <Test>
+    Public Sub ListaFiltraPeloNomeEAtalhosMostramFoneEEndereco()
+        Dim ini As frmInicial = Abrir()
+        NovoCliente(ini, "FULANO DE TAL")
+        NovoCliente(ini, "BELTRANO SILVA", "102")
+        ini.txtCliente.Text = "BELTR"
+        GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ini.txtCliente, New Object() {New KeyPressEventArgs(Chr(13))})
+        Assert.AreEqual(1, ini.GridView1.RowCount)
+        Dim linhas As New List(Of String)
+        AoAbrir("frmAtalhosRapidos", Sub(f)
+                                         Dim a As frmAtalhosRapidos = CType(f, frmAtalhosRapidos)
+                                         linhas.AddRange(a.DsetOutros.atalhos_rapidos.Rows.Cast(Of DataRow).Select(Function(r) r(1).ToString))
+                                         a.cmdEndereco.PerformClick()
+                                         linhas.AddRange(a.DsetOutros.atalhos_rapidos.Rows.Cast(Of DataRow).Select(Function(r) r(1).ToString))
+                                         a.cmdVoltar.PerformClick()
+                                     End Sub)
+        ini.cmdFones.PerformClick()
+        Assert.AreEqual(2, linhas.Count, String.Join("|", Mensagens) & "#" & String.Join("|", linhas))
+        Assert.AreEqual("(11) 5555-1234", linhas(0))
+        StringAssert.Contains("PAULISTA 900", linhas(1))
+        Clicar(ini.cmdTodos)
+        Assert.AreEqual(2, ini.GridView1.RowCount)
+    End Sub
+
+    <Test>
+    Public Sub ClienteSemSeguroEExcluidoComSeusContatos()
+        Dim ini As frmInicial = Abrir()
+        NovoCliente(ini, "FULANO DE TAL")
+        ini.GridView1.FocusedRowHandle = 0
+        Respostas.Enqueue(DialogResult.No)
+        Menu(ini, "lstExcluiCliente")
+        Assert.AreEqual(1, CInt(Valor("select count(*) from clientes")))
+        Respostas.Enqueue(DialogResult.Yes)
+        Menu(ini, "lstExcluiCliente")
+        Assert.AreEqual(0, CInt(Valor("select count(*) from clientes")), String.Join("|", Mensagens))
+        Assert.AreEqual(0, CInt(Valor("select count(*) from fonescliente")))
+        Assert.AreEqual(0, ini.GridView1.RowCount)
+    End Sub
+
+    <Test>
+    Public Sub FichaRecusaClienteSemNomeESemCodigo()
+        Dim ini As frmInicial = Abrir()
+        AoAbrir("frmFichaCliente", Sub(f)
+                                       Dim fc As frmFichaCliente = CType(f, frmFichaCliente)
+                                       fc.cmdSalvar.PerformClick()
+                                       Digitar(fc.TextEdit1, "FULANO")
+                                       fc.cmdSalvar.PerformClick()
+                                       fc.Dispose()
+                                   End Sub)
+        Menu(ini, "lstClienteNovo")
+        Assert.AreEqual({"Nome do cliente deve ser informado.", "Código do cliente deve ser informado."}, Mensagens.ToArray())
+        Assert.AreEqual(0, CInt(Valor("select count(*) from clientes")))
+    End Sub
+
+    ' Mono's file dialog: the path typed in its name box, then its Open button.
+    Friend Shared Sub EscolherArquivo(ByVal d As Form, ByVal arquivo As String)
+        Dim todos As New List(Of Control)
+        Dim pilha As New Stack(Of Control)(New Control() {d})
+        Do While pilha.Count > 0
+            Dim c As Control = pilha.Pop()
+            todos.Add(c)
+            For Each x As Control In c.Controls
+                pilha.Push(x)
+            Next
+        Loop
+        todos.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox)).Text = arquivo
+        todos.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
+    End Sub
+
+    <Test>
+    Public Sub ArquivoDigitalDoClienteGuardaOArquivoEscolhido()
+        Dim ini As frmInicial = Abrir()
+        NovoCliente(ini, "FULANO DE TAL")
+        ini.GridView1.FocusedRowHandle = 0
+        Dim arquivo As String = Path.Combine(CurDir(), "apolice.pdf")
+        File.WriteAllText(arquivo, "APOLICE")
+        AoAbrir("frmTipoDocumentoDigital", Sub(f)
+                                               AoAbrir("frmDocDigitalManutencao", Sub(d)
+                                                                                      CType(d, frmDocDigitalManutencao).txtNome.Text = "APÓLICE"
+                                                                                      CType(d, frmDocDigitalManutencao).cmdSalvar.PerformClick()
+                                                                                  End Sub)
+                                               CType(f, frmTipoDocumentoDigital).cmdIncluir.PerformClick()
+                                               f.Close()
+                                           End Sub)
+        Menu(ini, "lstDigital30")
+        Dim linhas As Integer = -1
+        AoAbrir("frmArqDigital", Sub(f)
+                                     Dim a As frmArqDigital = CType(f, frmArqDigital)
+                                     AoAbrir("frmDescricaoArquivoDigital", Sub(d)
+                                                                               CType(d, frmDescricaoArquivoDigital).txtDescricao.Text = "APÓLICE 2026"
+                                                                               CType(d, frmDescricaoArquivoDigital).cmdIncluir.PerformClick()
+                                                                           End Sub)
+                                     AoAbrir("", Sub(d) EscolherArquivo(d, arquivo))
+                                     a.cmdIncluir.PerformClick()
+                                     linhas = a.GridView1.RowCount
+                                     a.Close()
+                                 End Sub)
+        Menu(ini, "lstDigitalCliente")
+        Assert.AreEqual(1, linhas, String.Join("|", Mensagens))
+        Assert.AreEqual("APÓLICE 2026", Valor("select descricao from digital where origem=30"))
+    End Sub
+
+    <Test>
+    Public Sub AtendimentoRegistradoApareceNoHistoricoDoCliente()
+        Dim ini As frmInicial = Abrir()
+        NovoCliente(ini, "FULANO DE TAL")
+        ini.GridView1.FocusedRowHandle = 0
+        AoAbrir("frmAtenderCliente", Sub(f)
+                                         CType(f, frmAtenderCliente).cmdConfirma.PerformClick()
+                                         CType(f, frmAtenderCliente).txtHistorico.Text = "Pediu cotação de seguro residencial"
+                                         CType(f, frmAtenderCliente).cmdConfirma.PerformClick()
+                                     End Sub)
+        Menu(ini, "lstAtenderCliente")
+        Dim linhas As New List(Of Integer)
+        For Each item As String In {"lstHistoricoAtendimento", "lstHistoricoGeral"}
+            AoAbrir("frmAtendimentosCliente", Sub(f)
+                                                  linhas.Add(CType(f, frmAtendimentosCliente).GridView1.RowCount)
+                                                  f.Close()
+                                              End Sub)
+            Menu(ini, item)
+        Next
+        Assert.Contains("Informe o histórico do atendimento.", Mensagens)
+        Assert.AreEqual({1, 1}, linhas.ToArray(), String.Join("|", Mensagens))
+        Assert.AreEqual("Pediu cotação de seguro residencial", Valor("select historico from atendimentocliente"))
+    End Sub
+
+    <Test>
+    Public Sub RelatoriosDeClientesImprimemListaEFones()
+        Dim ini As frmInicial = Abrir()
+        NovoCliente(ini, "FULANO DE TAL")
+        Dim linhas As Integer = -1
+        AoAbrir("frmEscolhaRelatorio", Sub(f)
+                                           Dim er As frmEscolhaRelatorio = CType(f, frmEscolhaRelatorio)
+                                           AoAbrir("frmRelatorioClientes", Sub(d)
+                                                                               Dim r As frmRelatorioClientes = CType(d, frmRelatorioClientes)
+                                                                               Clicar(r.cmdFiltrar)
+                                                                               linhas = r.GridView1.RowCount
+                                                                               Clicar(r.cmdImprimir)
+                                                                               d.Close()
+                                                                           End Sub)
+                                           Clicar(er.cmdPadrao)
+                                           AoAbrir("frmClientesFones", Sub(d)
+                                                                           Clicar(CType(d, frmClientesFones).cmdImprimir)
+                                                                           d.Close()
+                                                                       End Sub)
+                                           Clicar(er.cmdFOnes)
+                                           f.Close()
+                                       End Sub)
+        Menu(ini, "lstRelatorioClientes")
+        Assert.AreEqual(1, linhas, String.Join("|", Mensagens))
+        Dim txt As String = String.Join("", Directory.GetFiles("temp").Select(Function(a) File.ReadAllText(a)))
+        StringAssert.Contains("FULANO DE TAL", txt)
+        StringAssert.Contains("(11) 5555-1234", txt)
+    End Sub
+
 End Class

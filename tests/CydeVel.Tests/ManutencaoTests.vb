@@ -227,4 +227,41 @@ Public Class ManutencaoTests
         StringAssert.StartsWith("Selecione a pasta", Mensagens.Last())
     End Sub
 
+    <Test>
+    Public Sub M7_CopiaLocalAtualizadaELimpa()
+        CadastrosTests.Clique(Telas.frmInicial, "lstManutencao", "lstLimpar")
+        Assert.AreEqual("Não existe base local neste computador.", Mensagens.Last())
+        Manutencao("lstAtualizar", "frmAtualizaLocal", Sub(f)
+                                                           Dim a As frmAtualizaLocal = CType(f, frmAtualizaLocal)
+                                                           Clica(f, "cmdAtualizar")
+                                                           a.optParcial.Checked = True
+                                                           Respostas.Enqueue(DialogResult.Yes)
+                                                           Clica(f, "cmdAtualizar")
+                                                       End Sub)
+        StringAssert.StartsWith("Está estação nunca fez atualização local.", Mensagens(1))
+        Assert.AreEqual("Operação concluída sem erros.", Mensagens.Last())
+        Assert.IsTrue(File.Exists(Path.Combine(CurDir(), "off", "DB", "sfdb.mdb")))
+        Respostas.Enqueue(DialogResult.Yes)
+        CadastrosTests.Clique(Telas.frmInicial, "lstManutencao", "lstLimpar")
+        Assert.AreEqual("Base local excluída.", Mensagens.Last())
+        Assert.IsFalse(Directory.Exists(Path.Combine(CurDir(), "off")))
+    End Sub
+
+    <Test>
+    Public Sub M8_ErroDoBancoAbreAOrientacaoDoSuporte()
+        Dim c = cn.CreateCommand()
+        c.CommandText = "drop table apoiofone"
+        abrir_cn()
+        c.ExecuteNonQuery()
+        cn.Close()
+        Dim aviso As String = ""
+        AoAbrir("frmInstalaRed", Sub(f)
+                                     aviso = CType(f, frmInstalaRed).lblAviso.Text
+                                     CType(f, frmInstalaRed).cmdFechar.PerformClick()
+                                 End Sub)
+        CadastrosTests.PeloInicial("lstVAuxApoio", "lstTipoTelefone", "frmApoioFone", Sub(f) Assert.AreEqual(0, CType(CadastrosTests.M(f, "GridView1"), GridView).RowCount))
+        StringAssert.StartsWith("Não foi possível executar a operação. O erro gerado foi:", aviso)
+        StringAssert.Contains("apoiofone", aviso)
+    End Sub
+
 End Class

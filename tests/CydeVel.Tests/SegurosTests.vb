@@ -128,4 +128,125 @@ Public Class SegurosTests
         Assert.AreEqual(0, CInt(ClientesTests.Valor("select count(*) from seg_proposta")))
     End Sub
 
+    <Test>
+    Public Sub RenovacoesListamAsPropostasQueVencemNoPeriodo()
+        Dim ini As frmInicial = Abrir()
+        NovaPropostaRE(ini)
+        Dim linhas As New List(Of Integer)
+        AoAbrir("frmRenovacoes", Sub(f)
+                                     Dim r As frmRenovacoes = CType(f, frmRenovacoes)
+                                     r.cmdOk.PerformClick()
+                                     linhas.Add(r.GridView1.RowCount)
+                                     r.dteInicio.DateTime = Today.AddYears(1).AddDays(-5)
+                                     r.dteFinal.DateTime = Today.AddYears(1)
+                                     r.cmdOk.PerformClick()
+                                     linhas.Add(r.GridView1.RowCount)
+                                     r.dteFinal.DateTime = Today
+                                     r.cmdOk.PerformClick()
+                                     r.cmdVoltar.PerformClick()
+                                 End Sub)
+        ClientesTests.Menu(ini, "lstRenovacoes")
+        Assert.AreEqual({0, 1}, linhas.ToArray(), String.Join("|", Mensagens))
+        Assert.Contains("Data final deve ser maior ou igual à data inicial.", Mensagens)
+    End Sub
+
+    ' A claim on the RE proposal's item (claim status and nature entered first in their registers),
+    ' opened from the client's claims folders; then acao on the claims of the item.
+    Private Shared Function NovoSinistro(ByVal ini As frmInicial, ByVal acao As Action(Of frmItensSinistro)) As Integer
+        NovaPropostaRE(ini)
+        AoAbrir("frmStatusSinistro", Sub(f)
+                                         CType(f, frmStatusSinistro).txtDescricao.Text = "ABERTO"
+                                         CType(f, frmStatusSinistro).cmdIncluir.PerformClick()
+                                         f.Close()
+                                     End Sub)
+        ClientesTests.Menu(ini, "lstStatusSinistro")
+        AoAbrir("frmNaturezadoSinistro", Sub(f)
+                                             CType(f, frmNaturezadoSinistro).cmbRamo.SelectedIndex = 1
+                                             AoAbrir("frmNaturezadoSinistroManutencao", Sub(d)
+                                                                                            CType(d, frmNaturezadoSinistroManutencao).txtDescricao.Text = "INCÊNDIO"
+                                                                                            CType(d, frmNaturezadoSinistroManutencao).cmdConfirma.PerformClick()
+                                                                                        End Sub)
+                                             CType(f, frmNaturezadoSinistro).cmdIncluir.PerformClick()
+                                             f.Close()
+                                         End Sub)
+        ClientesTests.Menu(ini, "lstNaturezaSinistro")
+        Dim pasta As String = ClientesTests.Valor("select chavepasta from seg_pasta").ToString
+        Dim processos As Integer = -1
+        AoAbrir("frmSegurosSinistro", Sub(f)
+                                          AoAbrir("frmSinistro", Sub(s1)
+                                                                     AoAbrir("frmItensSinistro", Sub(i)
+                                                                                                     Dim it As frmItensSinistro = CType(i, frmItensSinistro)
+                                                                                                     AoAbrir("frmAberturaSinistroRE", Sub(a)
+                                                                                                                                          Dim ab As frmAberturaSinistroRE = CType(a, frmAberturaSinistroRE)
+                                                                                                                                          ClientesTests.Digitar(ab.cmbStatus, 0)
+                                                                                                                                          ClientesTests.Digitar(ab.cmbNatureza, 0)
+                                                                                                                                          ClientesTests.Digitar(ab.dteData, Today)
+                                                                                                                                          ClientesTests.Digitar(ab.dteAviso, Today)
+                                                                                                                                          ab.txtAviso.Text = "AV-1"
+                                                                                                                                          Respostas.Enqueue(DialogResult.Yes)
+                                                                                                                                          ab.cmdConfirma.PerformClick()
+                                                                                                                                      End Sub)
+                                                                                                     it.GridView1.FocusedRowHandle = 0
+                                                                                                     ClientesTests.Clicar(it.cmdIncluir)
+                                                                                                     processos = it.GridView2.RowCount
+                                                                                                     acao(it)
+                                                                                                     i.Close()
+                                                                                                 End Sub)
+                                                                     CType(s1, frmSinistro).GridView1.FocusedRowHandle = 0
+                                                                     Link(CType(s1, frmSinistro).NavBarItem1)
+                                                                     s1.Close()
+                                                                 End Sub)
+                                          ClientesTests.Menu(f, pasta)
+                                          f.Close()
+                                      End Sub)
+        ClientesTests.Menu(ini, "lstSinistros")
+        Return processos
+    End Function
+
+    <Test>
+    Public Sub SinistroAbertoNoItemDaPropostaRecebeHistorico()
+        Dim ini As frmInicial = Abrir()
+        Dim processos As Integer = NovoSinistro(ini, Sub(it)
+                                                         AoAbrir("frmHistoricoSinistro", Sub(h)
+                                                                                             AoAbrir("frmHistoricoManutencao", Sub(m)
+                                                                                                                                   CType(m, frmHistoricoManutencao).txtObs.Text = "Vistoria marcada"
+                                                                                                                                   CType(m, frmHistoricoManutencao).cmdConfirma.PerformClick()
+                                                                                                                               End Sub)
+                                                                                             CType(h, frmHistoricoSinistro).cmdIncluir.PerformClick()
+                                                                                             h.Close()
+                                                                                         End Sub)
+                                                         it.GridView2.FocusedRowHandle = 0
+                                                         ClientesTests.Clicar(it.cmdHistorico)
+                                                     End Sub)
+        Assert.AreEqual(1, processos, String.Join("|", Mensagens))
+        Assert.AreEqual("AV-1", ClientesTests.Valor("select avisosinistro from sinistro_processo"))
+        Assert.AreEqual("Vistoria marcada", ClientesTests.Valor("select descrhistorico from sinistro_historico"))
+    End Sub
+
+    <Test>
+    Public Sub AcompanhamentoFiltraOSinistroEImprimeOAviso()
+        Dim ini As frmInicial = Abrir()
+        NovoSinistro(ini, Sub(it)
+                          End Sub)
+        Dim linhas As New List(Of Integer)
+        AoAbrir("frmAcompanhaSinistro", Sub(f)
+                                            Dim a As frmAcompanhaSinistro = CType(f, frmAcompanhaSinistro)
+                                            linhas.Add(a.GridView1.RowCount)
+                                            a.dteInicio.EditValue = Today.AddDays(1)
+                                            a.dteFinal.EditValue = Today.AddDays(9)
+                                            a.cmdFiltrar.PerformClick()
+                                            linhas.Add(a.GridView1.RowCount)
+                                            a.dteInicio.EditValue = Today
+                                            a.cmdFiltrar.PerformClick()
+                                            a.GridView1.FocusedRowHandle = 0
+                                            a.cmdImprimir.PerformClick()
+                                            a.Close()
+                                        End Sub)
+        ClientesTests.Menu(ini, "lstAcompanhaSinistro")
+        Assert.AreEqual({1, 0}, linhas.ToArray(), String.Join("|", Mensagens))
+        Dim txt As String = String.Join("", Directory.GetFiles("temp").Select(Function(a) File.ReadAllText(a)))
+        StringAssert.Contains("AV-1", txt)
+        StringAssert.Contains("FULANO DE TAL", txt)
+    End Sub
+
 End Class
