@@ -29,6 +29,7 @@ Partial Class rptEnvelope
         Me.celEndereco = New DevExpress.XtraReports.UI.XRTableCell
         Me.celBairro = New DevExpress.XtraReports.UI.XRTableCell
         Me.celCidade = New DevExpress.XtraReports.UI.XRTableCell
+        Me.celCEP = New DevExpress.XtraReports.UI.XRTableCell
         Me.tabRodape = New DevExpress.XtraReports.UI.XRTable
         Me.XrTableRow5 = New DevExpress.XtraReports.UI.XRTableRow
         Me.XrTableRow6 = New DevExpress.XtraReports.UI.XRTableRow
@@ -86,7 +87,7 @@ Partial Class rptEnvelope
         Me.XrTableRow3.Dpi = 254.0!
         Me.XrTableRow3.Name = "XrTableRow3"
         Me.XrTableRow3.Size = New System.Drawing.Size(1100, 60)
-        Me.XrTableRow4.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.celCidade})
+        Me.XrTableRow4.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.celCidade, Me.celCEP})
         Me.XrTableRow4.Dpi = 254.0!
         Me.XrTableRow4.Name = "XrTableRow4"
         Me.XrTableRow4.Size = New System.Drawing.Size(1100, 60)
@@ -105,7 +106,11 @@ Partial Class rptEnvelope
         Me.celCidade.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "Cartas.Cidade", "")})
         Me.celCidade.Dpi = 254.0!
         Me.celCidade.Name = "celCidade"
-        Me.celCidade.Size = New System.Drawing.Size(1100, 60)
+        Me.celCidade.Size = New System.Drawing.Size(800, 60)
+        Me.celCEP.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "Cartas.CEP", "")})
+        Me.celCEP.Dpi = 254.0!
+        Me.celCEP.Name = "celCEP"
+        Me.celCEP.Size = New System.Drawing.Size(300, 60)
         Me.tabRodape.Dpi = 254.0!
         Me.tabRodape.Font = New System.Drawing.Font("Tahoma", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.tabRodape.Location = New System.Drawing.Point(0, 0)
@@ -153,6 +158,7 @@ Partial Class rptEnvelope
     Friend WithEvents celEndereco As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents celBairro As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents celCidade As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents celCEP As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents tabRodape As DevExpress.XtraReports.UI.XRTable
     Friend WithEvents XrTableRow5 As DevExpress.XtraReports.UI.XRTableRow
     Friend WithEvents XrTableRow6 As DevExpress.XtraReports.UI.XRTableRow

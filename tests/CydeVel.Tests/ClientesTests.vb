@@ -338,4 +338,22 @@ Public Class ClientesTests
         StringAssert.Contains("(11) 5555-1234", txt)
     End Sub
 
+    <Test>
+    Public Sub BuscaDetalhadaPeloNomeFiltraAListaERecusaNomeVazio()
+        Dim ini As frmInicial = Abrir()
+        NovoCliente(ini, "FULANO DE TAL")
+        NovoCliente(ini, "BELTRANO SILVA", "102")
+        AoAbrir("frmBuscaCliente", Sub(f)
+                                       Dim b As frmBuscaCliente = CType(f, frmBuscaCliente)
+                                       b.optNome.Checked = True
+                                       b.cmdConfirma.PerformClick()
+                                       b.txtNome.Text = "BELTR"
+                                       b.cmdConfirma.PerformClick()
+                                   End Sub)
+        Clicar(ini.cmdBuscaCliente)
+        Assert.Contains("Informe parte do nome do cliente.", Mensagens)
+        Assert.AreEqual(1, ini.GridView1.RowCount)
+        Assert.AreEqual("BELTRANO SILVA", ini.DsDevClientes.clientes.Rows(0)("nome"))
+    End Sub
+
 End Class
