@@ -83,13 +83,18 @@ Public Class ClientesTests
 
     ' A client entered through frmFichaCliente from "Cliente Novo", with the phone, e-mail and the
     ' address that the CEP fills in.
-    Friend Shared Sub NovoCliente(ByVal ini As frmInicial, ByVal nome As String, Optional ByVal codigo As String = "101")
+    Friend Shared Sub NovoCliente(ByVal ini As frmInicial, ByVal nome As String, Optional ByVal codigo As String = "101", Optional ByVal contatos As Boolean = True)
         AoAbrir("frmFichaCliente", Sub(f)
                                        Dim fc As frmFichaCliente = CType(f, frmFichaCliente)
                                        Digitar(fc.TextEdit1, nome)
                                        Digitar(fc.txtCodigo, codigo)
                                        fc.optMasculino.Checked = True
                                        Digitar(fc.LookUpEdit4, 1)
+                                       If Not contatos Then
+                                           Respostas.Enqueue(DialogResult.Yes)
+                                           fc.cmdSalvar.PerformClick()
+                                           Exit Sub
+                                       End If
                                        AoAbrir("frmEnderecoDev", Sub(d)
                                                                      Dim en As frmEnderecoDev = CType(d, frmEnderecoDev)
                                                                      en.txtCEP.Text = "01310-100"
@@ -354,6 +359,35 @@ Public Class ClientesTests
         Assert.Contains("Informe parte do nome do cliente.", Mensagens)
         Assert.AreEqual(1, ini.GridView1.RowCount)
         Assert.AreEqual("BELTRANO SILVA", ini.DsDevClientes.clientes.Rows(0)("nome"))
+    End Sub
+
+    ' The evaluation version: no CEP completion, and no client beyond the 21st (a count equal to
+    ' the limit of 20 still passes).
+    <Test>
+    Public Sub VersaoDemoRecusaCEPEClienteAlemDoLimite()
+        Dim ini As frmInicial = Abrir()
+        wl_demo = True
+        Try
+            For i As Integer = 1 To 21
+                NovoCliente(ini, "CLIENTE " & i, CStr(100 + i), False)
+            Next
+            Assert.AreEqual(21, CInt(Valor("select count(*) from clientes")), String.Join("|", Mensagens))
+            Menu(ini, "lstClienteNovo")
+            AoAbrir("frmEnderecoDev", Sub(d)
+                                          CType(d, frmEnderecoDev).txtCEP.Text = "01310-100"
+                                          Clicar(CType(d, frmEnderecoDev).cmdCompletarCEP)
+                                          d.Close()
+                                      End Sub)
+            Dim ficha As frmFichaCliente = Telas.frmFichaCliente
+            ficha.Show()
+            ficha.XtraTabControl1.SelectedTabPage = ficha.XtraTabPage2
+            ficha.cmdIncluirEndereco.PerformClick()
+            ficha.Dispose()
+        Finally
+            wl_demo = False
+        End Try
+        Assert.AreEqual(2, Mensagens.Where(Function(m) m.Contains("apenas para avaliação") OrElse m = "Opção disponível apenas na versão completa do sistema.").Count(), String.Join("|", Mensagens))
+        Assert.AreEqual(21, CInt(Valor("select count(*) from clientes")))
     End Sub
 
 End Class
