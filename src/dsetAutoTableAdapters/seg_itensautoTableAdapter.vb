@@ -63,7 +63,7 @@ Namespace dsetAutoTableAdapters
             Me._commandCollection = New OleDb.OleDbCommand(0) {}
             Me._commandCollection(0) = New OleDb.OleDbCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT chaveitem, chaveproposta, nitem, descr, anofab, anomod, zero, portas, placa, chassi, combustivel, cor, uso, passageiros, bonus, tipofranquia, vlfranquia, kitgas, rastreador, blindado, chavequest, obsitem, licenciamento, finalplaca, renavam, ci, codigofipe, valorfipe, zerovf, blindadovf FROM seg_itensauto WHERE chaveproposta = ? ORDER BY nitem"
+            Me._commandCollection(0).CommandText = "SELECT chaveitem, chaveproposta, nitem, descr, anofab, anomod, portas, placa, chassi, combustivel, cor, uso, passageiros, bonus, tipofranquia, vlfranquia, kitgas, rastreador, chavequest, obsitem, licenciamento, finalplaca, renavam, ci, codigofipe, valorfipe, zerovf, blindadovf FROM seg_itensauto WHERE chaveproposta = ? ORDER BY nitem"
             Me._commandCollection(0).Parameters.Add("pchaveproposta", OleDb.OleDbType.[Integer])
         End Sub
 

@@ -3,7 +3,7 @@
 Public Class SegurosTests
 
     ' frmInicial with an insurer and a client entered through the program, the client focused.
-    Private Shared Function Abrir() As frmInicial
+    Friend Shared Function Abrir() As frmInicial
         Dim ini As frmInicial = ClientesTests.Abrir()
         AoAbrir("frmSeguradoras", Sub(f)
                                       AoAbrir("frmSeguradorasFicha", Sub(d)
@@ -43,13 +43,13 @@ Public Class SegurosTests
         ClientesTests.Menu(ini, "lstSeguros")
     End Sub
 
-    Private Shared Sub Link(ByVal item As DevExpress.XtraNavBar.NavBarItem)
+    Friend Shared Sub Link(ByVal item As DevExpress.XtraNavBar.NavBarItem)
         GetType(DevExpress.XtraNavBar.NavBarItem).GetMethod("RaiseLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(item, New Object() {New DevExpress.XtraNavBar.NavBarItemLink(item)})
         Ocioso()
     End Sub
 
     ' Opens the client's folder of that line in frmSegurosPastas, then acao on its proposals.
-    Private Shared Sub NaPasta(ByVal ini As frmInicial, ByVal acao As Action(Of frmSegPropostas))
+    Friend Shared Sub NaPasta(ByVal ini As frmInicial, ByVal acao As Action(Of frmSegPropostas))
         Dim pasta As String = ClientesTests.Valor("select chavepasta from seg_pasta").ToString
         AoAbrir("frmSegurosPastas", Sub(f)
                                         AoAbrir("frmSegPropostas", Sub(d)

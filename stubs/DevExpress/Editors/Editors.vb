@@ -116,6 +116,7 @@ Namespace DevExpress.XtraEditors
         Private _dropButton As Button
         Public Event EditValueChanged As EventHandler
         Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True)
             _props = CreateProperties()
             AddHandler _props.PropertiesChanged, AddressOf OnPropertiesChanged
         End Sub

@@ -1,0 +1,43 @@
+' Importing an insurer's proposal text (job D4 of jobs.md), from a new client's form of frmInicial.
+<TestFixture>
+Public Class ImportacaoTests
+
+    ' An HDI proposal (made-up data; no accents, which Mono's X clipboard loses) copied to the clipboard
+    ' and loaded into frmImportacaoProposta, opened by "Importar Proposta" of a new client's form, is
+    ' read into the client's fields.
+    <Test>
+    Public Sub PropostaHDICopiadaELidaNosCamposDoCliente()
+        Dim ini As frmInicial = ClientesTests.Abrir()
+        Dim texto As String = String.Join(vbCrLf, {"HDI SEGUROS S.A. - PROPOSTA DE SEGURO AUTOMOVEL", "Nova",
+            "Segurado : JOAO EXEMPLO DA SILVA CPF : 123.456.789-09", "RG : 12345678 Emissor: SSP",
+            "Condutor : JOAO EXEMPLO DA SILVA Data de Nasc.: 10/05/1980", "Faixa Etaria : 26 a 35 anos",
+            "Sexo : Masculino", "Estado Civil : Casado", "Modelo : 123 - GOL 1.0 FLEX"})
+        Dim lido As String = Nothing
+        AoAbrir("frmFichaCliente", Sub(f)
+                                       AoAbrir("frmImportacaoProposta", Sub(d)
+                                                                            Dim ip As frmImportacaoProposta = CType(d, frmImportacaoProposta)
+                                                                            Clipboard.SetText(texto)
+                                                                            ip.cmdCarregar.PerformClick()
+                                                                            lido = ip.TextBox1.Text
+                                                                            ip.cmdImportar.PerformClick()
+                                                                        End Sub)
+                                       ' Filling the form then stops at the DevExpress stand-in, which refuses
+                                       ' the transparent colour the form gives its fields; its error box is closed.
+                                       AoAbrir("frmInstalaRed", Sub(d) d.Close())
+                                       CType(f, frmFichaCliente).cmdImportarProposta.PerformClick()
+                                       f.Dispose()
+                                   End Sub)
+        ClientesTests.Menu(ini, "lstClienteNovo")
+        Assert.AreEqual(texto, lido)
+        Assert.AreEqual("06572", stImporta.susepseguradora)
+        Assert.AreEqual("GOL 1.0 FLEX", stImporta.descricaoseguro)
+        With dsImportaMemoria.cliente.Rows(0)
+            Assert.AreEqual("JOAO EXEMPLO DA SILVA", .Item("nome"))
+            Assert.AreEqual("123.456.789-09", .Item("cpf"))
+            Assert.AreEqual("12345678", .Item("numerodoc"))
+            Assert.AreEqual(#5/10/1980#, .Item("nascimento"))
+            Assert.AreEqual(2, .Item("ecivil"))
+        End With
+    End Sub
+
+End Class
