@@ -23,9 +23,6 @@ Public Class PropostasTests
     ' frmInicial with an Auto proposal of one item, a driver and a coverage entered through the program.
     Private Shared Function AbrirComPropostaAuto() As frmInicial
         Dim ini As frmInicial = SegurosTests.Abrir()
-        ' The shipped database has no gas-kit or tracker rows and no screen enters them.
-        ClientesTests.Valor("insert into apoiokitgas (descrkit) values ('NÃO POSSUI')")
-        ClientesTests.Valor("insert into apoiorastreador (descricao) values ('NÃO POSSUI')")
         CadastrosTests.PeloInicial("lstVAuxGerais", "lstCoberturas", "frmCoberturas", Sub(f)
                                                                                    CadastrosTests.Clica(f, "cmdOk")
                                                                                    AoAbrir("frmCoberturasManutencao", Sub(d) CadastrosTests.Caixa("txtDescricao", "cmdConfirma")(d, "COLISAO"))
