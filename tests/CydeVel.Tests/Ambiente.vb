@@ -132,6 +132,28 @@ Public Module Ambiente
         Return f
     End Function
 
+    ''' Picks the item of that tag in one of the program's menu lists and clicks it, as the user does.
+    Public Sub Escolher(ByVal lista As ListView, ByVal tag As String)
+        For Each it As ListViewItem In lista.Items
+            it.Selected = (CStr(it.Tag) = tag)
+        Next
+        GetType(Control).GetMethod("OnMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(lista, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
+        Ocioso()
+    End Sub
+
+    ''' One value read from the main database (the connection is left as it was found).
+    Public Function Valor(ByVal sql As String) As Object
+        Dim c As Common.DbCommand = CType(cn, Common.DbConnection).CreateCommand()
+        c.CommandText = sql
+        Dim aberta As Boolean = cn.State = ConnectionState.Open
+        If Not aberta Then cn.Open()
+        Try
+            Return c.ExecuteScalar()
+        Finally
+            If Not aberta Then cn.Close()
+        End Try
+    End Function
+
     ''' Lets the program's message loop run, as between a user's actions (its Idle work included).
     Public Sub Ocioso()
         Application.DoEvents()

@@ -44,18 +44,6 @@ Public Class ClientesTests
         Next
     End Sub
 
-    Friend Shared Function Valor(ByVal sql As String) As Object
-        Dim c As Common.DbCommand = CType(cn, Common.DbConnection).CreateCommand()
-        c.CommandText = sql
-        Dim aberta As Boolean = cn.State = ConnectionState.Open
-        If Not aberta Then cn.Open()
-        Try
-            Return c.ExecuteScalar()
-        Finally
-            If Not aberta Then cn.Close()
-        End Try
-    End Function
-
     ' frmInicial with the brokerage's name in the preferences, as the options ask for it
     ' (frmPreferencias itself stops under Mono at its WebBrowser logo previews).
     Friend Shared Function Abrir() As frmInicial

@@ -12,14 +12,6 @@ Public MustInherit Class Cenario
         cn.Close()
     End Sub
 
-    Public Shared Function Valor(ByVal texto As String) As Object
-        Dim c = cn.CreateCommand()
-        c.CommandText = texto
-        abrir_cn()
-        Valor = c.ExecuteScalar()
-        cn.Close()
-    End Function
-
     ''' Picks the menu entry (its Tag) in a list of frmInicial, and runs acao on the form it opens.
     Public Shared Sub Menu(Of T As Form)(ByVal lista As ListView, ByVal tag As String, ByVal acao As Action(Of T))
         Dim erro As Exception = Nothing, tela As Form = Nothing
@@ -32,10 +24,7 @@ Public MustInherit Class Cenario
                                      End Try
                                      If f.Visible Then f.Close()
                                  End Sub)
-        For Each it As ListViewItem In lista.Items
-            it.Selected = (CStr(it.Tag) = tag)
-        Next
-        GetType(Control).GetMethod("OnMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(lista, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
+        Escolher(lista, tag)
         If tela IsNot Nothing Then tela.Dispose()
         If erro IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(erro).Throw()
         Assert.IsNotNull(tela, tag & " não abriu " & GetType(T).Name & " " & String.Join("|", Mensagens))

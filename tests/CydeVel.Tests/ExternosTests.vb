@@ -40,15 +40,6 @@ Public Class ExternosTests
 
     ' The folders an installation has beside db; the program spells db, documentos and imagens also
     ' as DB, Documentos and Imagens (one folder on Windows), so those names are links here.
-    ' Clicks an item of one of frmInicial's menus (a ListView), as the user does.
-    Private Sub Menu(ByVal lista As ListView, ByVal tag As String)
-        For Each it As ListViewItem In lista.Items
-            it.Selected = (CStr(it.Tag) = tag)
-        Next
-        GetType(Control).GetMethod("OnMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(lista, {New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0)})
-        Ocioso()
-    End Sub
-
     Private Sub Clicar(ByVal c As Control)
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
@@ -63,7 +54,7 @@ Public Class ExternosTests
                           Ocioso()
                           CType(t.Controls.Find("cmdVoltar", True)(0), Button).PerformClick()
                       End Sub)
-        Menu(lista, tag)
+        Escolher(lista, tag)
     End Sub
 
     ' Opens the preferences from the menu, runs acao on them, and saves.
@@ -75,7 +66,7 @@ Public Class ExternosTests
                                        If acao IsNot Nothing Then acao(pr)
                                        pr.cmdSalvar.PerformClick()
                                    End Sub)
-        Menu(f.lstView, "lstPaineldeControle")
+        Escolher(f.lstView, "lstPaineldeControle")
     End Sub
 
     Private Function Parametro(ByVal coluna As String) As Object
@@ -108,11 +99,11 @@ Public Class ExternosTests
                                                                            CType(pf, frmProdutoresFicha).txtNome.Text = "PRODUTOR"
                                                                            CType(pf, frmProdutoresFicha).cmdConfirma.PerformClick()
                                                                        End Sub)
-                                         Menu(CType(p, frmProdutores).lstView, "lstProdutorNovo")
+                                         Escolher(CType(p, frmProdutores).lstView, "lstProdutorNovo")
                                          Ocioso()
                                          CType(p, frmProdutores).cmdVoltar.PerformClick()
                                      End Sub)
-            Menu(f.lstVAuxGerais, "lstProdutores")
+            Escolher(f.lstVAuxGerais, "lstProdutores")
             Dim enderecos As New List(Of String)
             For i As Integer = 1 To 2
                 AoAbrir("frmFichaCliente", Sub(c)
@@ -129,7 +120,7 @@ Public Class ExternosTests
                                                Respostas.Enqueue(DialogResult.Yes)
                                                ficha.cmdVoltar.PerformClick()
                                            End Sub)
-                Menu(f.lstView, "lstClienteNovo")
+                Escolher(f.lstView, "lstClienteNovo")
                 Parar(servico)
             Next
             Assert.AreEqual("VOLUNTARIOS DA PATRIA/SANTANA/SAO PAULO", enderecos(0))
@@ -187,7 +178,7 @@ Public Class ExternosTests
                                          Ocioso()
                                          CType(a, frmArqDigital).cmdCancelar.PerformClick()
                                      End Sub)
-            Menu(f.lstView, "lstDigitalCorretora")
+            Escolher(f.lstView, "lstDigitalCorretora")
             AoAbrir("frmArqDigital", Sub(a)
                                          Ocioso()
                                          AoAbrir("frmArqDigitalEmail", Sub(m)
@@ -199,7 +190,7 @@ Public Class ExternosTests
                                          Ocioso()
                                          CType(a, frmArqDigital).cmdCancelar.PerformClick()
                                      End Sub)
-            Menu(f.lstView, "lstDigitalCorretora")
+            Escolher(f.lstView, "lstDigitalCorretora")
             Dim arquivos() As String = Directory.GetFiles(Path.Combine(CurDir(), "imagens"), "G*.GIF")
             Assert.AreEqual(1, arquivos.Length, String.Join(" | ", Mensagens))
             Assert.Contains("Arquivo(s) enviado(s) com sucesso!", Mensagens)
@@ -233,12 +224,12 @@ Public Class ExternosTests
                                         End Sub
         File.WriteAllText(Path.Combine(pasta, "db", "sfdb.ldb"), "")
         AoAbrir("frmBackup", backup)
-        Menu(f.lstManutencao, "lstBackup")
+        Escolher(f.lstManutencao, "lstBackup")
         Assert.Contains("O banco de dados do RensaRa está aberto. Feche o sistema em todas as estações antes de utilizar esta rotina.", Mensagens)
         Assert.IsFalse(Directory.Exists(Path.Combine(destino, "RENSARA_BAK")))
         File.Delete(Path.Combine(pasta, "db", "sfdb.ldb"))
         AoAbrir("frmBackup", backup)
-        Menu(f.lstManutencao, "lstBackup")
+        Escolher(f.lstManutencao, "lstBackup")
         Assert.Contains("Operação concluída sem erros.", Mensagens)
         Assert.AreEqual("original", File.ReadAllText(Path.Combine(destino, "RENSARA_BAK", "Documentos", "C00000001.TXT")))
         Assert.IsTrue(File.Exists(Path.Combine(destino, "RENSARA_BAK", "DB", "sfdb.mdb")))
@@ -249,7 +240,7 @@ Public Class ExternosTests
                                   Respostas.Enqueue(DialogResult.Yes)
                                   CType(r, frmRestore).cmdRestore.PerformClick()
                               End Sub)
-        Menu(f.lstManutencao, "lstRestore")
+        Escolher(f.lstManutencao, "lstRestore")
         Assert.Contains("Operação concluída sem erros. O sistema será fechado para carregar as informações restauradas.", Mensagens)
         Assert.AreEqual("original", File.ReadAllText(doc))
         Assert.IsFalse(Directory.Exists(Path.Combine(pasta, "TEMP")))
@@ -265,7 +256,7 @@ Public Class ExternosTests
                              CType(i, frmIP).cmdIP.PerformClick()
                              CType(i, frmIP).cmdCancelar.PerformClick()
                          End Sub)
-        Menu(f.lstManutencao, "lstIP")
+        Escolher(f.lstManutencao, "lstIP")
         Assert.AreEqual(1, Mensagens.Count)
         StringAssert.StartsWith("Não foi possível fazer a conexão com o Servidor", Mensagens(0))
         Assert.IsFalse(wl_confirma)
@@ -274,7 +265,7 @@ Public Class ExternosTests
     <Test>
     Public Sub TelaDeAjudaAbre()
         Dim f As frmInicial = AbrirInicial()
-        Menu(f.lstView, "lstHelp")
+        Escolher(f.lstView, "lstHelp")
         Assert.IsTrue(Telas.frmHelp.Visible)
         Assert.IsEmpty(Mensagens)
         Telas.frmHelp.Close()

@@ -19,14 +19,6 @@ Public Class PagarTests
         ini.Dispose()
     End Sub
 
-    Private Sub Clicar(ByVal lst As ListView, ByVal tag As String)
-        For Each it As ListViewItem In lst.Items
-            it.Selected = (CStr(it.Tag) = tag)
-        Next
-        GetType(Control).GetMethod("OnMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(lst, {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
-        Ocioso()
-    End Sub
-
     ' AoAbrir, with what fails inside the dialog's action shown in Mensagens.
     Private Sub Em(ByVal nome As String, ByVal acao As Action(Of Form))
         AoAbrir(nome, Sub(f)
@@ -41,14 +33,6 @@ Public Class PagarTests
     Private Sub Botao(ByVal f As Form, ByVal nome As String)
         CType(f.Controls.Find(nome, True)(0), Button).PerformClick()
     End Sub
-
-    Private Function Valor(ByVal sql As String) As Object
-        Dim c = cn.CreateCommand()
-        c.CommandText = sql
-        abrir_cn()
-        Valor = c.ExecuteScalar()
-        cn.Close()
-    End Function
 
     Private Function Tabela(ByVal sql As String) As DataTable
         Dim t As New DataTable
@@ -86,7 +70,7 @@ Public Class PagarTests
             Ocioso()
             Botao(f, "cmdVoltar")
         End Sub)
-        Clicar(lst, tag)
+        Escolher(lst, tag)
     End Sub
 
     ' The supplier PAPELARIA X, the account PAPEL A4 of the first group and the current account BANCO A.
@@ -105,7 +89,7 @@ Public Class PagarTests
             t.cmdVoltar.PerformClick()
             t.cmdFechar.PerformClick()
         End Sub)
-        Clicar(ini.lstPagarApoio, "lstContas")
+        Escolher(ini.lstPagarApoio, "lstContas")
         Em("frmContaCorrenteManutencao", Sub(m) CType(m, frmContaCorrenteManutencao).cmbBanco.ItemIndex = 0)
         Incluir(ini.lstPagarApoio, "lstContasCorrentes", "frmContaCorrente", "frmContaCorrenteManutencao", "txtNome", "BANCO A", "txtAgencia", "123", "txtConta", "4567")
     End Sub
@@ -130,7 +114,7 @@ Public Class PagarTests
             Respostas.Enqueue(DialogResult.Yes)
             l.cmdCancela.PerformClick()
         End Sub)
-        Clicar(ini.lstContasPagar, "lstContasParceladas")
+        Escolher(ini.lstContasPagar, "lstContasParceladas")
     End Sub
 
     ' Pays the first open instalment through lstBaixarConta from BANCO A, then prints the payables list.
@@ -152,7 +136,7 @@ Public Class PagarTests
             c.cmdImprimir.PerformClick()
             c.cmdVoltar.PerformClick()
         End Sub)
-        Clicar(ini.lstContasPagar, "lstBaixarConta")
+        Escolher(ini.lstContasPagar, "lstBaixarConta")
     End Sub
 
     ' A listing or chart screen opened from lst, filtered (from ontem to dias days on where it has a period) and printed.
@@ -166,7 +150,7 @@ Public Class PagarTests
                 Botao(f, b)
             Next
         End Sub)
-        Clicar(lst, tag)
+        Escolher(lst, tag)
     End Sub
 
     <Test>
@@ -197,7 +181,7 @@ Public Class PagarTests
             t.cmdVoltar.PerformClick()
             t.cmdFechar.PerformClick()
         End Sub)
-        Clicar(ini.lstPagarApoio, "lstContas")
+        Escolher(ini.lstPagarApoio, "lstContas")
         Em("frmListarPlano", Sub(f) CType(f, frmListarPlano).optContas.Checked = True)
         Imprimir(ini.lstPagarApoio, "lstListarPlano", "frmListarPlano")
         Assert.AreEqual("FILIAL CENTRO", Valor("select nome from centrocusto where codigo='007'"), Erros())
@@ -219,7 +203,7 @@ Public Class PagarTests
             Next
             c.cmdVoltar.PerformClick()
         End Sub)
-        Clicar(ini.lstPagarApoio, "lstFornecedores")
+        Escolher(ini.lstPagarApoio, "lstFornecedores")
         Em("frmTipoConta", Sub(f)
             Dim t As frmTipoConta = CType(f, frmTipoConta)
             t.cmbGrupos.SelectedIndex = 0
@@ -229,7 +213,7 @@ Public Class PagarTests
             t.cmdVoltar.PerformClick()
             t.cmdFechar.PerformClick()
         End Sub)
-        Clicar(ini.lstPagarApoio, "lstContas")
+        Escolher(ini.lstPagarApoio, "lstContas")
         Assert.Contains("Fornecedor está sendo utilizado em lançamentos. Não pode ser excluído.", Mensagens)
         Assert.Contains("Este fornecedor é padrão do sistema. Não pode ser excluído.", Mensagens)
         Assert.Contains("Conta está sendo utilizada. Não pode ser excluída.", Mensagens)
@@ -265,7 +249,7 @@ Public Class PagarTests
             Respostas.Enqueue(DialogResult.Yes)
             l.cmdCancela.PerformClick()
         End Sub)
-        Clicar(ini.lstContasPagar, "lstLancamentoSimples")
+        Escolher(ini.lstContasPagar, "lstLancamentoSimples")
         Assert.AreEqual("3|P|45|1", Linha("select c.tipolanca, d.status, d.vlpago, (select count(*) from pagpagar p where p.chavedpagar=d.chavedpagar) from cabpagar c inner join detpagar d on c.chavecpagar=d.chavecpagar"), Erros())
     End Sub
 
@@ -296,7 +280,7 @@ Public Class PagarTests
             linhas.Add(String.Join(",", From r As DataGridViewRow In c.dbg.Rows Select CStr(r.Cells("PARCELA").Value)))
             c.cmdVoltar.PerformClick()
         End Sub)
-        Clicar(ini.lstContasPagar, "lstContasPagar")
+        Escolher(ini.lstContasPagar, "lstContasPagar")
         Assert.AreEqual("0|1/3|2/3", String.Join("|", linhas), Erros())
         Assert.Contains("Filtro de período não pode ser combinado com o filtro de 'próximos'.", Mensagens)
     End Sub
@@ -318,7 +302,7 @@ Public Class PagarTests
             Ocioso()
             c.cmdVoltar.PerformClick()
         End Sub)
-        Clicar(ini.lstContasPagar, "lstEditarLancamento")
+        Escolher(ini.lstContasPagar, "lstEditarLancamento")
         Assert.AreEqual("NF 99|2", Linha("select ndocc, (select count(*) from detpagar where status='A') from cabpagar"), Erros())
         Imprimir(ini.lstContasPagar, "lstLancamentos", "frmConsultaLancamento", 1)
         StringAssert.Contains("PAPELARIA X", Impresso("rptLancamentos"), Erros())
@@ -344,7 +328,7 @@ Public Class PagarTests
             c.cmdEditar.PerformClick()
             c.cmdVoltar.PerformClick()
         End Sub)
-        Clicar(ini.lstContasPagar, "lstEstornarBaixa")
+        Escolher(ini.lstContasPagar, "lstEstornarBaixa")
         Assert.AreEqual("3|0", Linha("select count(*), (select count(*) from pagpagar) from detpagar where status='A' and vlpago is null"), Erros())
     End Sub
 
@@ -365,7 +349,7 @@ Public Class PagarTests
             m.cmdConfirma.PerformClick()
             m.cmdVoltar.PerformClick()
         End Sub)
-        Clicar(ini.lstContasPagar, "lstMultiplos")
+        Escolher(ini.lstContasPagar, "lstMultiplos")
         Assert.AreEqual("2|80", Linha("select count(*), sum(p.valor) from pagpagar p inner join detpagar d on p.chavedpagar=d.chavedpagar where d.status='P' and p.chequepagto='000555' and p.multiplo='S'"), Erros())
     End Sub
 
@@ -445,7 +429,7 @@ Public Class PagarTests
             Assert.AreEqual(1, CType(f, frmRPS).GridView1.RowCount)
             CType(f, frmRPS).cmdVoltar.PerformClick()
         End Sub)
-        Clicar(ini.lstNFE, "lstRPS")
+        Escolher(ini.lstNFE, "lstRPS")
         Assert.AreEqual("11|150|SEGURADORA TOM|CORRETAGEM", Linha("select r.nrps, r.valor, t.razao, s.descricao from (nfe_rps r inner join nfe_tomadores t on r.cod_tomador=t.chave) inner join nfe_codigoservico s on r.cod_servico=s.codigo"), Erros())
     End Sub
 

@@ -59,9 +59,9 @@ Public Class PropostasTests
     Public Sub PropostaAutoComItemCondutorECoberturaGravadaEImpressa()
         Dim ini As frmInicial = AbrirComPropostaAuto()
         Dim m As String = String.Join("|", Mensagens)
-        Assert.AreEqual("FUSCA AZUL", ClientesTests.Valor("select descr from seg_itensauto"), m)
-        Assert.AreEqual("CICLANO MOTORISTA", ClientesTests.Valor("select nome from seg_itenscondutor"), m)
-        Assert.AreEqual(1, CInt(ClientesTests.Valor("select count(*) from seg_itenscobertura")), m)
+        Assert.AreEqual("FUSCA AZUL", Valor("select descr from seg_itensauto"), m)
+        Assert.AreEqual("CICLANO MOTORISTA", Valor("select nome from seg_itenscondutor"), m)
+        Assert.AreEqual(1, CInt(Valor("select count(*) from seg_itenscobertura")), m)
         Dim linhas As Integer = -1
         SegurosTests.NaPasta(ini, Sub(sp)
                                       linhas = sp.GridView1.RowCount
@@ -97,8 +97,8 @@ Public Class PropostasTests
                                                        Respostas.Enqueue(DialogResult.Yes)
                                                        p.cmdSalvar.PerformClick()
                                                    End Sub)
-        Assert.AreEqual("BELTRANA HERDEIRA", ClientesTests.Valor("select beneficiario from seg_beneficiarios"), String.Join("|", Mensagens))
-        Assert.AreEqual("FULANO DE TAL", ClientesTests.Valor("select titular from seg_itenspessoas"))
+        Assert.AreEqual("BELTRANA HERDEIRA", Valor("select beneficiario from seg_beneficiarios"), String.Join("|", Mensagens))
+        Assert.AreEqual("FULANO DE TAL", Valor("select titular from seg_itenspessoas"))
         SegurosTests.NaPasta(ini, Sub(sp)
                                       AoAbrir("frmFichaPessoas", Sub(x)
                                                                      CType(x, frmFichaPessoas).cmdImprimir.PerformClick()
@@ -124,8 +124,8 @@ Public Class PropostasTests
                                   End Sub)
         Dim m As String = String.Join("|", Mensagens)
         Assert.AreEqual(2, linhas, m)
-        Assert.AreEqual(2, CInt(ClientesTests.Valor("select count(*) from seg_itenscondutor where nome='CICLANO MOTORISTA'")), m)
-        Assert.AreEqual(1, CInt(ClientesTests.Valor("select count(*) from seg_proposta r inner join seg_proposta o on r.dtiniciovig=o.dtfinalvig where r.tipoproposta=2 and o.tipoproposta=1")), m)
+        Assert.AreEqual(2, CInt(Valor("select count(*) from seg_itenscondutor where nome='CICLANO MOTORISTA'")), m)
+        Assert.AreEqual(1, CInt(Valor("select count(*) from seg_proposta r inner join seg_proposta o on r.dtiniciovig=o.dtfinalvig where r.tipoproposta=2 and o.tipoproposta=1")), m)
     End Sub
 
 End Class

@@ -50,7 +50,7 @@ Public Class SegurosTests
 
     ' Opens the client's folder of that line in frmSegurosPastas, then acao on its proposals.
     Friend Shared Sub NaPasta(ByVal ini As frmInicial, ByVal acao As Action(Of frmSegPropostas))
-        Dim pasta As String = ClientesTests.Valor("select chavepasta from seg_pasta").ToString
+        Dim pasta As String = Valor("select chavepasta from seg_pasta").ToString
         AoAbrir("frmSegurosPastas", Sub(f)
                                         AoAbrir("frmSegPropostas", Sub(d)
                                                                        acao(CType(d, frmSegPropostas))
@@ -66,9 +66,9 @@ Public Class SegurosTests
     Public Sub PropostaRENovaGravaPastaPropostaEItem()
         Dim ini As frmInicial = Abrir()
         NovaPropostaRE(ini)
-        Assert.AreEqual(1, CInt(ClientesTests.Valor("select count(*) from seg_proposta")), String.Join("|", Mensagens))
-        Assert.AreEqual("CASA DE PRAIA", ClientesTests.Valor("select logradouro from seg_itensre"))
-        Assert.AreEqual(2, CInt(ClientesTests.Valor("select codramo from seg_pasta")))
+        Assert.AreEqual(1, CInt(Valor("select count(*) from seg_proposta")), String.Join("|", Mensagens))
+        Assert.AreEqual("CASA DE PRAIA", Valor("select logradouro from seg_itensre"))
+        Assert.AreEqual(2, CInt(Valor("select codramo from seg_pasta")))
     End Sub
 
     <Test>
@@ -101,8 +101,8 @@ Public Class SegurosTests
                          Respostas.Enqueue(DialogResult.Yes)
                          Link(sp.NavBarItem9)
                      End Sub)
-        Assert.AreEqual(0, CInt(ClientesTests.Valor("select count(*) from seg_proposta")), String.Join("|", Mensagens))
-        Assert.AreEqual(0, CInt(ClientesTests.Valor("select count(*) from seg_itensre")))
+        Assert.AreEqual(0, CInt(Valor("select count(*) from seg_proposta")), String.Join("|", Mensagens))
+        Assert.AreEqual(0, CInt(Valor("select count(*) from seg_itensre")))
     End Sub
 
     <Test>
@@ -125,7 +125,7 @@ Public Class SegurosTests
                                     End Sub)
         ClientesTests.Menu(ini, "lstSeguros")
         Assert.Contains("Data de início de vigência não pode ser maior ou igual a data de final de vigência.", Mensagens)
-        Assert.AreEqual(0, CInt(ClientesTests.Valor("select count(*) from seg_proposta")))
+        Assert.AreEqual(0, CInt(Valor("select count(*) from seg_proposta")))
     End Sub
 
     <Test>
@@ -170,7 +170,7 @@ Public Class SegurosTests
                                              f.Close()
                                          End Sub)
         ClientesTests.Menu(ini, "lstNaturezaSinistro")
-        Dim pasta As String = ClientesTests.Valor("select chavepasta from seg_pasta").ToString
+        Dim pasta As String = Valor("select chavepasta from seg_pasta").ToString
         Dim processos As Integer = -1
         AoAbrir("frmSegurosSinistro", Sub(f)
                                           AoAbrir("frmSinistro", Sub(s1)
@@ -219,8 +219,8 @@ Public Class SegurosTests
                                                          ClientesTests.Clicar(it.cmdHistorico)
                                                      End Sub)
         Assert.AreEqual(1, processos, String.Join("|", Mensagens))
-        Assert.AreEqual("AV-1", ClientesTests.Valor("select avisosinistro from sinistro_processo"))
-        Assert.AreEqual("Vistoria marcada", ClientesTests.Valor("select descrhistorico from sinistro_historico"))
+        Assert.AreEqual("AV-1", Valor("select avisosinistro from sinistro_processo"))
+        Assert.AreEqual("Vistoria marcada", Valor("select descrhistorico from sinistro_historico"))
     End Sub
 
     <Test>

@@ -53,11 +53,7 @@ Public Class UsuariosTests
 
         Menu(Of frmDatasLicenciamento)(ini.lstMalaDireta, "lstPlacasLicenciamento", Sub(f) Assert.AreEqual(10, f.dbgApoio.Rows.Count))
         Mensagens.Clear()
-        For Each it As ListViewItem In ini.lstMalaDireta.Items
-            it.Selected = (CStr(it.Tag) = "lstTiposdeCarta")
-        Next
-        GetType(Control).GetMethod("OnMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ini.lstMalaDireta, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
-        Ocioso()
+        Escolher(ini.lstMalaDireta, "lstTiposdeCarta")
         Assert.Contains("Usuário JOAO não tem acesso a esta opção.", Mensagens)
         Assert.IsFalse(Application.OpenForms.OfType(Of frmTipoCarta)().Any())
     End Sub
@@ -86,11 +82,7 @@ Public Class UsuariosTests
         Sql("drop table lixo")
         Dim antes As Long = New FileInfo(Path.Combine(wc_curdir, "db", "sfdb.mdb")).Length
         Respostas.Enqueue(DialogResult.Yes)
-        For Each it As ListViewItem In ini.lstManutencao.Items
-            it.Selected = (CStr(it.Tag) = "lstCompactar")
-        Next
-        GetType(Control).GetMethod("OnMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ini.lstManutencao, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
-        Ocioso()
+        Escolher(ini.lstManutencao, "lstCompactar")
         Assert.IsTrue(Mensagens.Any(Function(m) m.StartsWith("Banco de dados compactado.")), String.Join("|", Mensagens))
         Assert.Less(New FileInfo(Path.Combine(wc_curdir, "db", "sfdb.mdb")).Length, antes)
     End Sub
