@@ -449,7 +449,7 @@ Module MalaDireta
     Private mail As New System.Net.Mail.MailMessage()
     Private smtp As New System.Net.Mail.SmtpClient()
 
-    ' The logo, colours and letter of the e-mails sent next by envia_carta (frmMalaPersonalizada, frmMalaAniversario).
+    ' The logo, colours and letter of the e-mails sent next by envia_carta (frmMalaPersonalizada, frmMalaAniversario, frmMalaCNH).
     Public Sub prepara_carta(ByVal ds As DataSet, ByVal wl_logo As Boolean, ByVal wn_cor As Integer, ByVal wl_moldura As Boolean, ByVal wn_carta As Integer)
         wc_logoCorretora = ""
         Try
@@ -488,7 +488,7 @@ Module MalaDireta
     End Function
 
     ' The letter prepared by prepara_carta, in HTML, to one addressee.
-    Public Function envia_carta(ByVal ds As DataSet, ByVal wc_cliente As Object, ByVal wc_email As Object, ByVal wl_leitura As Boolean, ByVal wc_remetente As String, ByVal wc_data As String, ByVal wc_Assinatura As String, ByVal wc_NomeAssinatura As String) As Boolean
+    Public Function envia_carta(ByVal ds As DataSet, ByVal wc_cliente As Object, ByVal wc_email As Object, ByVal wl_leitura As Boolean, ByVal wc_remetente As String, ByVal wc_data As String, ByVal wc_Assinatura As String, ByVal wc_NomeAssinatura As String, Optional ByVal wc_extra As String = "") As Boolean
         Try
             With ds.Tables("parametros").Rows(0)
                 htm = "<html><head><meta http-equiv='Content-Type' content='text/html; charset=utf-8'><title>" & wc_titulo & "</title></head><body bgcolor='#FFFFFF'><div align='center'>" & vbCrLf
@@ -498,7 +498,7 @@ Module MalaDireta
             End With
             htm &= linha_htm("<b>" & wc_cliente & "</b>", wc_letracliente, wc_fundocliente, "left", 9) & "&nbsp;"
             htm &= linha_htm("<b>" & wc_titulo & "</b>", wc_letracarta, wc_fundocarta, "center", wc_fontetitulo) & "&nbsp;"
-            htm &= linha_htm(wc_carta, wc_letracarta, wc_fundocarta, wc_alinha, Val(wc_fonte))
+            htm &= linha_htm(wc_carta & wc_extra, wc_letracarta, wc_fundocarta, wc_alinha, Val(wc_fonte))
             If wc_Assinatura <> "" Or Trim(wc_NomeAssinatura) <> "" Then
                 htm &= "<p align='center'>" & IIf(wc_Assinatura <> "", "<img border='0' src='cid:assinatura'><br>", "") & "<font face='Arial' style='font-size: 9pt'>" & wc_NomeAssinatura & "</font>"
             End If

@@ -1,12 +1,7 @@
 Partial Public Class frmMalaCNH
 
     Dim ds As New DataSet
-    Dim wc_borda, wc_letracliente, wc_letracarta, wc_fundocliente, wc_fundocarta As String
-    Dim wc_fonte, wc_titulo, wc_data, wc_carta, wc_alinha As String
-    Dim wc_fontetitulo As Integer
-    Dim wc_logoCorretora, wc_Assinatura, wc_AssinaturaCorretora, wc_NomeAssinatura, wc_NomeAssinaturaCorretora, wc_remetente As String
-    Dim mail As New System.Net.Mail.MailMessage()
-    Dim smtp As New System.Net.Mail.SmtpClient()
+    Dim wc_data, wc_Assinatura, wc_AssinaturaCorretora, wc_NomeAssinatura, wc_NomeAssinaturaCorretora, wc_remetente As String
 
     Private Sub frmMalaCNH_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Size = New System.Drawing.Point(800, wn_heightform)
@@ -199,35 +194,7 @@ Partial Public Class frmMalaCNH
         ElseIf MsgBox("Confirma envio dos emails ?", MsgBoxStyle.YesNo, "Enviar") = MsgBoxResult.No Then
             Exit Sub
         End If
-        wc_logoCorretora = ""
-        Try
-            If chkLogo.Checked And Trim(ds.Tables("parametros").Rows(0).Item("nomelogoe") & "") <> "" Then
-                Dim fim As New IO.FileInfo(wc_curdir & "\LogoCorretora\" & Trim(ds.Tables("parametros").Rows(0).Item("nomelogoe")))
-                If fim.Exists Then wc_logoCorretora = fim.ToString
-            End If
-        Catch ex As Exception
-            wc_logoCorretora = ""
-        End Try
-        With ds.Tables("cartas_cores").Rows(Math.Max(0, cmbCor.SelectedIndex))
-            wc_borda = IIf(chkMoldura.Checked, .Item("borda"), "white")
-            wc_letracliente = .Item("letracliente")
-            wc_letracarta = .Item("letracarta")
-            wc_fundocliente = .Item("fundocliente")
-            wc_fundocarta = .Item("fundocarta")
-        End With
-        With ds.Tables("cartas").Rows(cmbCarta.SelectedIndex)
-            wc_fonte = Str(.Item("letra"))
-            wc_fontetitulo = Val(wc_fonte) + 3
-            wc_titulo = .Item("titulo")
-            wc_carta = Replace(Trim(.Item("descricao") & ""), vbCrLf, "<br>")
-            wc_alinha = .Item("alinhamento") & ""
-            Select Case wc_alinha
-                Case "D" : wc_alinha = "right"
-                Case "E" : wc_alinha = "left"
-                Case "C" : wc_alinha = "center"
-                Case "J" : wc_alinha = "justify"
-            End Select
-        End With
+        prepara_carta(ds, chkLogo.Checked, cmbCor.SelectedIndex, chkMoldura.Checked, cmbCarta.SelectedIndex)
         Dim rows() As DataRow = DsCarta.cnh.Select("check=true and email<>'' and (status is null or status<>'ENVIADO')")
         ProgressBar1.Maximum = rows.Length
         For Each row As DataRow In rows
@@ -260,70 +227,11 @@ Partial Public Class frmMalaCNH
                 End If
             End If
             wc_remetente = IIf(optCorretora.Checked Or wc_emailprodutor = "", ds.Tables("parametros").Rows(0).Item("email"), wc_emailprodutor)
-            row("status") = IIf(envia_email(row), "ENVIADO", "FALHA")
+            row("status") = IIf(envia_carta(ds, row("destinatario"), row("email"), chkLeitura.Checked, wc_remetente, wc_data, wc_Assinatura, wc_NomeAssinatura, "<br><br>Validade da CNH: " & formatdate(row("vencimento"))), "ENVIADO", "FALHA")
             ProgressBar1.Value += 1
         Next
         ProgressBar1.Value = 0
     End Sub
-
-    Private Function linha_htm(ByVal texto As String, ByVal corletra As String, ByVal corfundo As String, ByVal alinha As String, ByVal wn_fonte As Integer) As String
-        Return "<table border='1' width='620' cellpadding='10' bordercolorlight='" & wc_borda & "' bordercolordark='" & wc_borda & "' cellspacing='0' style='border-collapse: collapse'>" & _
-            "<tr><td width='620' bgcolor='" & corfundo & "' bordercolor='" & wc_borda & "'><p align='" & alinha & "'><font face='Arial' color='" & corletra & "' style='font-size: " & IIf(wn_fonte > 0, wn_fonte, 9) & "pt'>" & texto & "</font></td></tr></table>" & vbCrLf
-    End Function
-
-    Public Function envia_email(ByVal row As DataRow) As Boolean
-        Try
-            With ds.Tables("parametros").Rows(0)
-                htm = "<html><head><meta http-equiv='Content-Type' content='text/html; charset=utf-8'><title>" & wc_titulo & "</title></head><body bgcolor='#FFFFFF'><div align='center'>" & vbCrLf
-                htm &= "<table border='0' width='620'><tr><td><font face='Arial' size='1'><b>" & .Item("nome") & "</b><br>" & .Item("endereco") & "<br>" & .Item("cidade") & " - " & .Item("estado") & " - " & .Item("cep") & "<br>Email: " & wc_remetente & "</font></td>"
-                If wc_logoCorretora <> "" Then htm &= "<td align='right'><img border='0' src='cid:logocorretora'></td>"
-                htm &= "</tr></table><hr color='#000000' width='620' size='2'><p align='right'><font face='Arial' style='font-size: 9pt'>" & wc_data & "</font>" & vbCrLf
-            End With
-            htm &= linha_htm("<b>" & row("destinatario") & "</b>", wc_letracliente, wc_fundocliente, "left", 9) & "&nbsp;"
-            htm &= linha_htm("<b>" & wc_titulo & "</b>", wc_letracarta, wc_fundocarta, "center", wc_fontetitulo) & "&nbsp;"
-            htm &= linha_htm(wc_carta & "<br><br>Validade da CNH: " & formatdate(row("vencimento")), wc_letracarta, wc_fundocarta, wc_alinha, Val(wc_fonte))
-            If wc_Assinatura <> "" Or Trim(wc_NomeAssinatura) <> "" Then
-                htm &= "<p align='center'>" & IIf(wc_Assinatura <> "", "<img border='0' src='cid:assinatura'><br>", "") & "<font face='Arial' style='font-size: 9pt'>" & wc_NomeAssinatura & "</font>"
-            End If
-            htm &= "</div></body></html>"
-
-            mail.To.Clear()
-            mail.CC.Clear()
-            mail.Bcc.Clear()
-            mail.Headers.Clear()
-            mail.AlternateViews.Clear()
-            mail.From = New System.Net.Mail.MailAddress(wc_remetente)
-            If wl_demo Then
-                mail.To.Add(wc_emaildemo)
-            Else
-                mail.To.Add(row("email"))
-                If Trim(ds.Tables("parametros").Rows(0).Item("ecopia") & "") <> "" Then mail.Bcc.Add(Trim(ds.Tables("parametros").Rows(0).Item("ecopia")))
-            End If
-            If chkLeitura.Checked Then mail.Headers.Add("Disposition-Notification-To", wc_remetente)
-            mail.Subject = wc_titulo
-            Dim htmlView As System.Net.Mail.AlternateView = System.Net.Mail.AlternateView.CreateAlternateViewFromString(htm, Nothing, "text/html")
-            If wc_logoCorretora <> "" Then htmlView.LinkedResources.Add(New System.Net.Mail.LinkedResource(wc_logoCorretora) With {.ContentId = "logocorretora"})
-            If wc_Assinatura <> "" Then htmlView.LinkedResources.Add(New System.Net.Mail.LinkedResource(wc_Assinatura) With {.ContentId = "assinatura"})
-            mail.AlternateViews.Add(htmlView)
-            With ds.Tables("parametros").Rows(0)
-                If .Item("qualsmtp") & "" = "A" Then
-                    smtp.Host = wc_smtp1
-                    smtp.Credentials = New System.Net.NetworkCredential(wc_uconta1, wc_pconta1)
-                    smtp.Port = wn_porta1
-                    smtp.EnableSsl = wl_ssl1
-                Else
-                    smtp.Host = IIf(IsDBNull(.Item("esmtp")), "x", Trim(.Item("esmtp") & ""))
-                    smtp.Credentials = New System.Net.NetworkCredential(CStr(IIf(IsDBNull(.Item("eusername")), "x", Trim(.Item("eusername") & ""))), CStr(IIf(IsDBNull(.Item("epassword")), "x", Trim(.Item("epassword") & ""))))
-                    smtp.Port = IIf(IsDBNull(.Item("porta")), 0, .Item("porta"))
-                    smtp.EnableSsl = (Val(.Item("ssl") & "") <> 0)
-                End If
-            End With
-            smtp.Send(mail)
-            Return True
-        Catch ex As Exception
-            Return False
-        End Try
-    End Function
 
     Private Sub cmdVoltar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdVoltar.Click
         Me.Close()
