@@ -9,27 +9,7 @@ Partial Public Class frmMalaCNH
         For Each wc_tabela As String In {"parametros", "cartas_cores", "cartas", "apoiotipocarta", "produtores", "filtro"}
             criar_tabela(wc_tabela, ds)
         Next
-        Dim cmdc As New OleDb.OleDbCommand
-        cmdc.Connection = cn
-        cmdc.CommandText = "select logoe,nomeassi from produtores where codprod=1"
-        wc_AssinaturaCorretora = ""
-        wc_NomeAssinaturaCorretora = ""
-        abrir_cn()
-        Dim dtrc As OleDb.OleDbDataReader = cmdc.ExecuteReader()
-        If dtrc.Read Then
-            If Not IsDBNull(dtrc.GetValue(0)) Then wc_AssinaturaCorretora = dtrc.GetString(0)
-            If Not IsDBNull(dtrc.GetValue(1)) Then wc_NomeAssinaturaCorretora = dtrc.GetString(1)
-        End If
-        dtrc.Close()
-        carrega_tabela("parametros", "parametros", "nome", ds)
-        carrega_tabela("cartas_cores", "cartas_cores", "descricao", ds)
-        carrega_tabela_pint("cartas", "cartas", "titulo", ds, "tipocarta", wn_tipocarta)
-        carrega_tabela_pint("apoiotipocarta", "apoiotipocarta", "descrtipocarta", ds, "tipocarta", wn_tipocarta)
-        If stUsuario.TIPOUSUARIO = 3 Then
-            carrega_tabela_pint("produtores", "produtores", "ordem", ds, "codprod", stUsuario.CODPRODUTOR)
-        Else
-            carrega_tabela("produtores", "produtores", "ordem", ds)
-        End If
+        carrega_cartas(ds, False, wc_AssinaturaCorretora, wc_NomeAssinaturaCorretora)
         cn.Close()
         If ds.Tables("cartas").Rows.Count = 0 Then
             mensagem("Não existem cartas cadastradas para esta rotina. Cadastre uma carta e tente novamente.")
@@ -56,20 +36,7 @@ Partial Public Class frmMalaCNH
     End Sub
 
     Function posiciona_preview()
-        Try
-            With ds.Tables("cartas_cores").Rows(cmbCor.SelectedIndex)
-                Dim wc_cor As String = IIf(chkMoldura.Checked, .Item("borda"), "white")
-                For Each pnl As Panel In {pnlLinha1, pnlLinha2, pnlLinha3, pnlColuna1, pnlColuna2}
-                    pnl.BackColor = Color.FromName(wc_cor)
-                Next
-                lblTit.ForeColor = Color.FromName(.Item("letracliente"))
-                lblDes.ForeColor = Color.FromName(.Item("letracarta"))
-                pnlTit.BackColor = Color.FromName(.Item("fundocliente"))
-                pnlDes.BackColor = Color.FromName(.Item("fundocarta"))
-            End With
-        Catch ex As Exception
-        End Try
-        Return True
+        Return preview_cores(ds, cmbCor.SelectedIndex, chkMoldura.Checked, {pnlLinha1, pnlLinha2, pnlLinha3, pnlColuna1, pnlColuna2}, lblTit, lblDes, pnlTit, pnlDes)
     End Function
 
     Private Sub chkProdutor_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkProdutor.CheckedChanged
