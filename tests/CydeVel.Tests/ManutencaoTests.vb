@@ -221,10 +221,86 @@ Public Class ManutencaoTests
         Assert.IsTrue(wl_confirma, "a senha tirada dos dígitos 6 a 10 do registro é aceita")
     End Sub
 
+    ' A folder of the other program with its dados.mdb: the tables and columns the migration reads,
+    ' one client and one home insurance with an insurer unknown here.
+    Private Shared Function PastaDoOutroPrograma() As String
+        Dim pasta As String = Path.Combine(Path.GetTempPath(), "winseg-" & Guid.NewGuid().ToString("N").Substring(0, 8))
+        Directory.CreateDirectory(pasta)
+        Using pr As Process = Process.Start(New ProcessStartInfo("sqlite3", """" & Path.Combine(pasta, "dados.mdb") & """") With {.UseShellExecute = False, .RedirectStandardInput = True})
+            pr.StandardInput.Write("CREATE TABLE parametros (nome TEXT(50), endereco TEXT(50), bairro TEXT(30), cidade TEXT(30), estado TEXT(2), cep TEXT(9), fone TEXT(20), fax TEXT(20), website TEXT(50), email TEXT(50), versao TEXT(10));
+CREATE TABLE produtores (codigo LONG, nome TEXT(30), nomecompleto TEXT(50), pessoa TEXT(1), cpf TEXT(14), cnpj TEXT(18));
+CREATE TABLE seguradoras (codigo LONG, nome TEXT(30));
+CREATE TABLE clientes (codigo LONG, nome TEXT(60), cpf TEXT(14), cnpj TEXT(18), pessoa TEXT(1), tipodoc LONG, numdoc TEXT(15), datadoc DATETIME, orgaodoc TEXT(10), nascimento DATETIME, fones TEXT(50), cnh TEXT(20), exame DATETIME, primeira DATETIME, profissao TEXT(30), obs LONGTEXT, email TEXT(50), sexo TEXT(1), ecivil LONG, endereco TEXT(60), bairro TEXT(30), cidade TEXT(30), estado TEXT(2), cep TEXT(9), oendereco TEXT(60), obairro TEXT(30), ocidade TEXT(30), oestado TEXT(2), ocep TEXT(9));
+CREATE TABLE seguros (codigo LONG, cliente LONG, ramo LONG, seguradora LONG, produtor LONG, naorenova LONG, inicio DATETIME, final DATETIME, proposta TEXT(20), apolice TEXT(20), ativo LONG, sucursal TEXT(10), ci TEXT(20), cr TEXT(20), obs LONGTEXT, item TEXT(5), modelo TEXT(50));
+INSERT INTO parametros (nome, cidade, versao) VALUES ('CORRETORA ANTIGA', 'SANTOS', '2.16');
+INSERT INTO seguradoras VALUES (7, 'ZETA SEGUROS');
+INSERT INTO clientes (codigo, nome, cpf, pessoa, email, endereco, cidade, estado) VALUES (1, 'MARIA MIGRADA', '123.456.789-09', 'F', 'Maria@Exemplo.com', 'AV. BRASIL 100', 'SANTOS', 'SP');
+INSERT INTO seguros VALUES (1, 1, 2, 7, 1, 0, '2026-01-10 00:00:00', '2027-01-10 00:00:00', 'P-100', 'AP-200', 1, NULL, NULL, NULL, NULL, '1', 'CASA DA PRAIA');")
+            pr.StandardInput.Close()
+            pr.WaitForExit()
+        End Using
+        Return pasta
+    End Function
+
+    ' Picks the folder in the folder dialog (Mono's has no name) and presses its OK.
+    Private Shared Sub EscolherPasta(ByVal f As Form, ByVal pasta As String)
+        AoAbrir("", Sub(d)
+                        CType(f, frmMigrarWinseg).FolderBrowserDialog1.SelectedPath = pasta
+                        d.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
+                    End Sub)
+        Clica(f, "cmdWinSeg")
+    End Sub
+
+    ' Clicks the insurer's row and, in frmCompatibilidadeSeguradora, marks it as a new insurer.
+    Private Shared Sub SeguradoraNova(ByVal m As frmMigrarWinseg)
+        AoAbrir("frmCompatibilidadeSeguradora", Sub(d)
+                                                    CType(d, frmCompatibilidadeSeguradora).chkNova.Checked = True
+                                                    CType(d, frmCompatibilidadeSeguradora).cmdConfirma.PerformClick()
+                                                End Sub)
+        m.dbg.CurrentCell = m.dbg.Rows(0).Cells("WINSEG")
+        ClientesTests.Clicar(m.dbg)
+    End Sub
+
     <Test>
-    Public Sub M5_MigracaoPedePastaEConfirmacao()
-        Manutencao("lstImportarWinSeg", "frmMigrarWinseg", Sub(f) Clica(f, "cmdMigrar"))
-        StringAssert.StartsWith("Selecione a pasta", Mensagens.Last())
+    Public Sub M5_MigracaoTrazClienteESeguroDoOutroPrograma()
+        Dim pasta As String = PastaDoOutroPrograma()
+        Manutencao("lstImportarWinSeg", "frmMigrarWinseg", Sub(f)
+                                                               Dim m As frmMigrarWinseg = CType(f, frmMigrarWinseg)
+                                                               EscolherPasta(f, pasta)
+                                                               Assert.AreEqual("Serão migrados 1 cliente(s) e 1 seguro(s).", m.lblClientes.Text)
+                                                               SeguradoraNova(m)
+                                                               m.chkVerificado.Checked = True
+                                                               Respostas.Enqueue(DialogResult.Yes)
+                                                               Clica(f, "cmdMigrar")
+                                                           End Sub)
+        Assert.AreEqual("Processo de migração realizado com sucesso!", Mensagens.Last(), String.Join("|", Mensagens))
+        Dim codcli As Integer = Conta("select codcli from clientes where nome='MARIA MIGRADA' and cpf='123.456.789-09'")
+        Assert.AreEqual(1, Conta("select count(*) from enderecoscliente where codcli=" & codcli & " and tipologradouro='AV' and logradouro='BRASIL 100' and cidade='SANTOS'"))
+        Assert.AreEqual("maria@exemplo.com", Valor("select internet from internetcliente where codcli=" & codcli))
+        Assert.AreEqual(1, Conta("select count(*) from seg_proposta p inner join seg_pasta s on p.chavepasta=s.chavepasta inner join seguradoras g on p.codseg=g.codseg where s.codcli=" & codcli & " and s.codramo=2 and p.napolice='AP-200' and g.descricao='ZETA SEGUROS'"))
+        Assert.AreEqual(1, Conta("select count(*) from seg_itensre where logradouro='BRASIL 100'"))
+        Assert.AreEqual(1, Conta("select migrouwinseg from controle"))
+        Dim aviso As String = ""
+        Manutencao("lstImportarWinSeg", "frmMigrarWinseg", Sub(f) aviso = If(CType(f, frmMigrarWinseg).cmdMigrar.Enabled, "", CType(f, frmMigrarWinseg).lblAviso.Text))
+        Assert.AreEqual("ATENÇÃO! VOCÊ JÁ FEZ A MIGRAÇÃO 1 VEZ. NÃO É POSSÍVEL FAZER NOVAMENTE.", aviso)
+    End Sub
+
+    <Test>
+    Public Sub M5_MigracaoRecusadaSemPastaSemSeguradoraDefinidaESemVerificacao()
+        Dim pasta As String = PastaDoOutroPrograma()
+        Manutencao("lstImportarWinSeg", "frmMigrarWinseg", Sub(f)
+                                                               Clica(f, "cmdMigrar")
+                                                               EscolherPasta(f, pasta)
+                                                               Clica(f, "cmdMigrar")
+                                                               SeguradoraNova(CType(f, frmMigrarWinseg))
+                                                               Clica(f, "cmdMigrar")
+                                                           End Sub)
+        Assert.AreEqual(3, Mensagens.Count, String.Join("|", Mensagens))
+        StringAssert.StartsWith("Selecione a pasta", Mensagens(0))
+        StringAssert.StartsWith("Não foi determinada a seguradora", Mensagens(1))
+        StringAssert.EndsWith("for ZETA SEGUROS.", Mensagens(1))
+        StringAssert.StartsWith("Se você já verificou a compatibilidade", Mensagens(2))
+        Assert.AreEqual(0, Conta("select count(*) from clientes"))
     End Sub
 
     <Test>
