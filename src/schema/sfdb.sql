@@ -890,6 +890,8 @@ CREATE TABLE usuarios (
 -- The "none" rows an Auto item starts from (Rastreador.NaoFez = 1).
 INSERT INTO apoiokitgas (codkit, descrkit) VALUES (1,'NÃO POSSUI');
 INSERT INTO apoiorastreador (codigo, descricao) VALUES (1,'NÃO POSSUI');
+-- The status a prospect starts from (frmAlterarStatusProposta sets statusprospect=1; the prospect lists join on it).
+INSERT INTO apoiostatusprospect (codigo, descricao) VALUES (1,'EM ABERTO');
 -- The brokerage itself is producer 1 (the mail and digital forms read it as such), and one letter colour set.
 INSERT INTO produtores (codprod, nome, corretora, nomecompleto, pessoa, ordem, porcentagem) VALUES (1,'CORRETORA','1','CORRETORA','J',1,0);
 INSERT INTO cartas_cores (codcor, descricao, letracliente, letracarta, fundocliente, fundocarta, borda, padrao) VALUES (1,'PADRÃO','Black','Black','White','White','Black','S');
