@@ -133,6 +133,8 @@ Public Class frmLogin
         Me.Hide()
         AddHandler frmInicial.Disposed, AddressOf frmInicial_Disposed
         frmInicial.Show()
+        ' frmConfiguraAgenda's "open the agenda when the program starts"
+        If stUsuario.AUTOAGENDA = "S" Then frmInicial.cmdAgenda.PerformClick()
     End Sub
 
     Private Sub frmInicial_Disposed(ByVal sender As Object, ByVal e As System.EventArgs)
