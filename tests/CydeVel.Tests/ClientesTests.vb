@@ -378,4 +378,108 @@ Public Class ClientesTests
         Assert.AreEqual(21, CInt(Valor("select count(*) from clientes")))
     End Sub
 
+    ' Focuses the client of that name in the list of frmInicial.
+    Private Shared Sub Focar(ByVal ini As frmInicial, ByVal nome As String)
+        ini.GridView1.FocusedRowHandle = ini.DsDevClientes.clientes.Rows.IndexOf(ini.DsDevClientes.clientes.Select("nome='" & nome & "'")(0))
+    End Sub
+
+    ' The desktop's mail program stands as an xdg-open on the PATH that writes what it was given.
+    <Test>
+    Public Sub EmailAbreOProgramaDeEmailComOEnderecoPadraoERecusaClienteSemEmail()
+        Dim ini As frmInicial = Abrir()
+        NovoCliente(ini, "SEM EMAIL", "102", False)
+        ini.GridView1.FocusedRowHandle = 0
+        Mensagens.Clear()
+        Clicar(ini.cmdEnviarEmail)
+        Assert.AreEqual({"Cliente não tem email padrão cadastrado."}, Mensagens.ToArray())
+        NovoCliente(ini, "FULANO DE TAL")
+        Focar(ini, "FULANO DE TAL")
+        Dim bin As String = Path.Combine(CurDir(), "bin")
+        Directory.CreateDirectory(bin)
+        File.WriteAllText(Path.Combine(bin, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$@"" > email.txt" & vbLf)
+        Process.Start(New ProcessStartInfo("chmod", "+x bin/xdg-open") With {.UseShellExecute = False}).WaitForExit()
+        Dim caminho As String = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", bin & ":" & caminho)
+        Try
+            Clicar(ini.cmdEnviarEmail)
+        Finally
+            Environment.SetEnvironmentVariable("PATH", caminho)
+        End Try
+        For i As Integer = 1 To 50
+            If File.Exists("email.txt") AndAlso File.ReadAllText("email.txt") <> "" Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Assert.AreEqual("mailto:cliente@exemplo.com", File.ReadAllText("email.txt").Trim(), String.Join("|", Mensagens))
+    End Sub
+
+    <Test>
+    Public Sub FichaAbreSoParaConsultaEImprimeOCliente()
+        Dim ini As frmInicial = Abrir()
+        NovoCliente(ini, "FULANO DE TAL")
+        ini.GridView1.FocusedRowHandle = 0
+        Mensagens.Clear()
+        Dim nome As String = Nothing, salvar As Boolean = True
+        Cenario.Menu(Of frmFichaCliente)(ini.lstView, "lstVerCliente", Sub(f)
+                                                                         nome = f.TextEdit1.Text
+                                                                         salvar = f.cmdSalvar.Enabled
+                                                                         f.cmdVoltar.PerformClick()
+                                                                     End Sub)
+        Assert.AreEqual("FULANO DE TAL", nome)
+        Assert.IsFalse(salvar)
+        Assert.IsEmpty(Mensagens)
+        Menu(ini, "lstImprimirFicha")
+        Dim txt As String = Cenario.Impressos()
+        StringAssert.Contains("FICHA DO CLIENTE", txt, String.Join("|", Mensagens))
+        StringAssert.Contains("FULANO DE TAL", txt)
+    End Sub
+
+    ' The score lists the client's insurances with their count of claims; the map needs an address.
+    <Test>
+    Public Sub ScoreListaOsSegurosDoClienteEMapaRecusaClienteSemEndereco()
+        Dim ini As frmInicial = SegurosTests.Abrir()
+        SegurosTests.NovoSinistro(ini, Sub(it)
+                                       End Sub)
+        Dim linhas As Integer = -1, totais As String = Nothing
+        Cenario.Menu(Of frmScore)(ini.lstView, "lstScore", Sub(f)
+                                                              linhas = f.GridView1.RowCount
+                                                              totais = f.lblApolices.Text & "|" & f.lblSinistros.Text
+                                                              f.cmdImprimir.PerformClick()
+                                                          End Sub)
+        Assert.AreEqual(1, linhas, String.Join("|", Mensagens))
+        Assert.AreEqual("Seguros: 1|Sinistros: 1", totais)
+        StringAssert.Contains("SEGURADORA UM", Cenario.Impressos())
+        NovoCliente(ini, "SEM ENDERECO", "102", False)
+        Focar(ini, "SEM ENDERECO")
+        Mensagens.Clear()
+        Menu(ini, "lstMapa")
+        Assert.AreEqual({"Cliente não tem endereço cadastrado."}, Mensagens.ToArray())
+    End Sub
+
+    ' A correspondence envelope with the client's default address, on an envelope type entered in
+    ' the mailing options; a client without an address gets none.
+    <Test>
+    Public Sub EnvelopeImprimeOEnderecoDoClienteERecusaClienteSemEndereco()
+        Dim ini As frmInicial = Abrir()
+        Cenario.Menu(Of frmTipoEnvelope)(ini.lstMalaDireta, "lstTipoEnvelope", Sub(f)
+                                                                                  f.cmdIncluir.PerformClick()
+                                                                                  f.txtDescricao.Text = "OFICIO" : f.numLargura.Value = 229 : f.numAltura.Value = 114
+                                                                                  f.cmdGravar.PerformClick()
+                                                                              End Sub)
+        NovoCliente(ini, "SEM ENDERECO", "102", False)
+        ini.GridView1.FocusedRowHandle = 0
+        Mensagens.Clear()
+        Cenario.Menu(Of frmBuscaEnvelope)(ini.lstView, "lstEnvelope", Sub(f) f.cmdImprimir.PerformClick())
+        Assert.AreEqual({"Cliente sem endereço cadastrado."}, Mensagens.ToArray())
+        NovoCliente(ini, "FULANO DE TAL")
+        Focar(ini, "FULANO DE TAL")
+        Cenario.Menu(Of frmBuscaEnvelope)(ini.lstView, "lstEnvelope", Sub(f)
+                                                                         AoAbrir("frmSelecionaEnvelope", Sub(a) CType(a, frmSelecionaEnvelope).cmdConfirma.PerformClick())
+                                                                         f.cmdImprimir.PerformClick()
+                                                                     End Sub)
+        Dim txt As String = Cenario.Impressos()
+        StringAssert.Contains("FULANO DE TAL", txt, String.Join("|", Mensagens))
+        StringAssert.Contains("PAULISTA 900", txt)
+        StringAssert.Contains("01310-100", txt)
+    End Sub
+
 End Class

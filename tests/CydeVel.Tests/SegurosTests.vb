@@ -152,7 +152,7 @@ Public Class SegurosTests
 
     ' A claim on the RE proposal's item (claim status and nature entered first in their registers),
     ' opened from the client's claims folders; then acao on the claims of the item.
-    Private Shared Function NovoSinistro(ByVal ini As frmInicial, ByVal acao As Action(Of frmItensSinistro)) As Integer
+    Friend Shared Function NovoSinistro(ByVal ini As frmInicial, ByVal acao As Action(Of frmItensSinistro)) As Integer
         NovaPropostaRE(ini)
         AoAbrir("frmStatusSinistro", Sub(f)
                                          CType(f, frmStatusSinistro).txtDescricao.Text = "ABERTO"
