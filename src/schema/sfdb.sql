@@ -775,7 +775,7 @@ CREATE TABLE seg_proposta (
   qtdparcseguro   BYTE,
   tipovencimento  BYTE,
   status          BYTE,
-  motivonaorenova LONG,
+  motivonaorenova LONG DEFAULT 0,
   prospect        TEXT(1),
   dataprospect    DATETIME,
   obsprospect     TEXT(100),
@@ -892,6 +892,8 @@ INSERT INTO apoiokitgas (codkit, descrkit) VALUES (1,'NÃO POSSUI');
 INSERT INTO apoiorastreador (codigo, descricao) VALUES (1,'NÃO POSSUI');
 -- The status a prospect starts from (frmAlterarStatusProposta sets statusprospect=1; the prospect lists join on it).
 INSERT INTO apoiostatusprospect (codigo, descricao) VALUES (1,'EM ABERTO');
+-- The reasons a proposal is not renewed for (frmAlterarStatusProposta preselects the first one).
+INSERT INTO apoionaorenova (codigo, descricao, tipo, pessoa, ordem, excluir) VALUES (1,'PREÇO',NULL,'A',1,'N'),(2,'OUTRA SEGURADORA',NULL,'A',2,'N'),(3,'VENDEU O BEM',NULL,'A',3,'N');
 -- The brokerage itself is producer 1 (the mail and digital forms read it as such), and one letter colour set.
 INSERT INTO produtores (codprod, nome, corretora, nomecompleto, pessoa, ordem, porcentagem) VALUES (1,'CORRETORA','1','CORRETORA','J',1,0);
 INSERT INTO cartas_cores (codcor, descricao, letracliente, letracarta, fundocliente, fundocarta, borda, padrao) VALUES (1,'PADRÃO','Black','Black','White','White','Black','S');

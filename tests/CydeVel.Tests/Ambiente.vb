@@ -113,8 +113,17 @@ Public Module Ambiente
         Respostas.Clear()
         Dialogos.Clear()
         Relogio.Start()
+        RemoveHandler Application.ThreadException, AddressOf Falha
+        AddHandler Application.ThreadException, AddressOf Falha
         Return pasta
     End Function
+
+    ''' An exception that a form lets escape (from its Load, say) goes into Mensagens. Mono's own
+    ''' handling of it disposes the dialog before its loop runs and loses the open windows from
+    ''' Application.OpenForms, so that no dialog is answered and the test waits for ever.
+    Private Sub Falha(ByVal sender As Object, ByVal e As ThreadExceptionEventArgs)
+        Mensagens.Add("(erro: " & e.Exception.Message & ")")
+    End Sub
 
     ''' Closes what earlier tests left open, so that each test starts from no open screen.
     Public Sub FecharTelas()

@@ -249,4 +249,211 @@ Public Class SegurosTests
         StringAssert.Contains("FULANO DE TAL", txt)
     End Sub
 
+    Private Shared Function Impresso(ByVal relatorio As String) As String
+        Return String.Join("", Directory.GetFiles("temp", relatorio & "*").Select(Function(a) File.ReadAllText(a)))
+    End Function
+
+    ' A new personal-lines proposal whose holder is the client.
+    Private Shared Sub NovaPropostaPessoas(ByVal ini As frmInicial)
+        PropostasTests.NovaProposta(ini, 2, "frmPropostaPessoas", Sub(d)
+                                                                      Dim p As frmPropostaPessoas = CType(d, frmPropostaPessoas)
+                                                                      ClientesTests.Digitar(p.cmbSeguradora, 0)
+                                                                      ClientesTests.Digitar(p.dteInicio, Today)
+                                                                      ClientesTests.Digitar(p.dteFinal, Today.AddYears(1))
+                                                                      ClientesTests.Digitar(p.dteEmissao, Today)
+                                                                      ClientesTests.Digitar(p.txtTitular, "FULANO DE TAL")
+                                                                      Respostas.Enqueue(DialogResult.Yes)
+                                                                      p.cmdSalvar.PerformClick()
+                                                                  End Sub)
+    End Sub
+
+    <Test>
+    Public Sub PropostaNaoRenovadaEmitidaBloqueadaComPendenciaApareceNosInativados()
+        Dim ini As frmInicial = Abrir()
+        NovaPropostaRE(ini)
+        NaPasta(ini, Sub(sp)
+                         sp.GridView1.FocusedRowHandle = 0
+                         Link(sp.NavBarItem16)
+                         AoAbrir("frmAlterarStatusProposta", Sub(d)
+                                                                 CType(d, frmAlterarStatusProposta).txtObs.Text = "CLIENTE DESISTIU"
+                                                                 Respostas.Enqueue(DialogResult.Yes)
+                                                                 CType(d, frmAlterarStatusProposta).cmdConfirma.PerformClick()
+                                                             End Sub)
+                         Link(sp.NavBarItem7)
+                         AoAbrir("frmIncluirPendencia", Sub(d)
+                                                            CType(d, frmIncluirPendencia).cmbCheck.Properties.Items(0).CheckState = CheckState.Checked
+                                                            CType(d, frmIncluirPendencia).cmdConfirma.PerformClick()
+                                                        End Sub)
+                         Link(sp.NavBarItem8)
+                         Link(sp.NavBarItem17)
+                     End Sub)
+        Dim m As String = String.Join("|", Mensagens)
+        Assert.AreEqual("4 CLIENTE DESISTIU 1 1", Valor("select status || ' ' || obsprospect || ' ' || emitido || ' ' || bloqueio from seg_proposta"), m)
+        StringAssert.Contains("CASA DE PRAIA", Valor("select descricao from pen_pedido").ToString, m)
+        Dim linhas As Integer = -1
+        AoAbrir("frmSegurosInativos", Sub(f)
+                                          Dim r As frmSegurosInativos = CType(f, frmSegurosInativos)
+                                          r.dteFinal.DateTime = Today.AddYears(2)
+                                          r.cmdOk.PerformClick()
+                                          linhas = r.GridView1.RowCount
+                                          r.cmdImprimir.PerformClick()
+                                          r.cmdVoltar.PerformClick()
+                                      End Sub)
+        ClientesTests.Menu(ini, "lstInativados")
+        Assert.AreEqual(1, linhas, String.Join("|", Mensagens))
+        StringAssert.Contains("CLIENTE DESISTIU", Impresso(""))
+    End Sub
+
+    <Test>
+    Public Sub PropostaBloqueadaRecusaStatusEEmissaoEVoltaAAtivaSaiDosInativados()
+        Dim ini As frmInicial = Abrir()
+        NovaPropostaRE(ini)
+        Mensagens.Clear()
+        Dim status = Sub(sp As frmSegPropostas, ativa As Boolean)
+                         AoAbrir("frmAlterarStatusProposta", Sub(d)
+                                                                 CType(d, frmAlterarStatusProposta).optAtivo.Checked = ativa
+                                                                 Respostas.Enqueue(DialogResult.Yes)
+                                                                 CType(d, frmAlterarStatusProposta).cmdConfirma.PerformClick()
+                                                             End Sub)
+                         Link(sp.NavBarItem7)
+                     End Sub
+        NaPasta(ini, Sub(sp)
+                         Link(sp.NavBarItem17)
+                         Link(sp.NavBarItem7)
+                         Link(sp.NavBarItem16)
+                         Link(sp.NavBarItem17)
+                         status(sp, False)
+                         status(sp, True)
+                         stUsuario.TIPOUSUARIO = 2
+                         Link(sp.NavBarItem17)
+                         stUsuario.TIPOUSUARIO = 1
+                     End Sub)
+        Dim linhas As Integer = -1
+        AoAbrir("frmSegurosInativos", Sub(f)
+                                          Dim r As frmSegurosInativos = CType(f, frmSegurosInativos)
+                                          r.dteFinal.DateTime = Today.AddYears(2)
+                                          r.cmdOk.PerformClick()
+                                          linhas = r.GridView1.RowCount
+                                          r.dteFinal.DateTime = r.dteInicio.DateTime.AddDays(-1)
+                                          r.cmdOk.PerformClick()
+                                          r.cmdVoltar.PerformClick()
+                                      End Sub)
+        ClientesTests.Menu(ini, "lstInativados")
+        Dim bloqueio As String = "Proposta com bloqueio. Operação não permitida."
+        Assert.AreEqual({bloqueio, bloqueio, "Confirma status da proposta ?", "Confirma status da proposta ?", "Opção disponível apenas para usuários Administradores.",
+                         "Data final deve ser maior ou igual à data inicial."}, Mensagens.ToArray())
+        Assert.AreEqual("1 0 0 0", Valor("select status || ' ' || motivonaorenova || ' ' || emitido || ' ' || bloqueio from seg_proposta"))
+        Assert.AreEqual(0, linhas)
+    End Sub
+
+    <Test>
+    Public Sub ListaDePropostasItensEGrupoSeguradoImpressos()
+        Dim ini As frmInicial = Abrir()
+        NovaPropostaPessoas(ini)
+        Dim linhas As New List(Of Integer)
+        NaPasta(ini, Sub(sp)
+                         Link(sp.NavBarItem11)
+                         AoAbrir("frmImpressaoPessoas", Sub(d)
+                                                            Dim ip As frmImpressaoPessoas = CType(d, frmImpressaoPessoas)
+                                                            AoAbrir("frmGrupoAtivo", Sub(g)
+                                                                                         linhas.Add(CType(g, frmGrupoAtivo).GridView1.RowCount)
+                                                                                         CType(g, frmGrupoAtivo).cmdImprimir.PerformClick()
+                                                                                         CType(g, frmGrupoAtivo).cmdCancela.PerformClick()
+                                                                                     End Sub)
+                                                            ip.cmdConfirma.PerformClick()
+                                                            Ocioso()
+                                                            AoAbrir("frmGrupoMovimento", Sub(g)
+                                                                                             Dim gm As frmGrupoMovimento = CType(g, frmGrupoMovimento)
+                                                                                             gm.chkInicio.Checked = False
+                                                                                             gm.chkFinal.Checked = False
+                                                                                             gm.cmdFiltrar.PerformClick()
+                                                                                             linhas.Add(gm.GridView1.RowCount)
+                                                                                             gm.cmdImprimir.PerformClick()
+                                                                                             gm.cmdCancela.PerformClick()
+                                                                                         End Sub)
+                                                            ip.optMovimento.Checked = True
+                                                            ip.cmdConfirma.PerformClick()
+                                                            Ocioso()
+                                                            ip.cmdCancela.PerformClick()
+                                                        End Sub)
+                         Link(sp.NavBarItem13)
+                     End Sub)
+        Assert.AreEqual({1, 1}, linhas.ToArray(), String.Join("|", Mensagens))
+        StringAssert.Contains("SEGURADORA UM", Impresso(""))
+        StringAssert.Contains("FULANO DE TAL", Impresso("rptGrupoAtivo"))
+        StringAssert.Contains("FULANO DE TAL", Impresso("rptGrupoMovimento"))
+    End Sub
+
+    <Test>
+    Public Sub RecibosDaApoliceEDaParcelaImpressos()
+        Dim ini As frmInicial = Abrir()
+        CadastrosTests.PeloInicial("lstVAuxGerais", "lstRecibos", "frmCadastrodeRecibos", Sub(f)
+                                                                                             AoAbrir("frmCadastrodeRecibosManutencao", Sub(d)
+                                                                                                                                           CType(d, frmCadastrodeRecibosManutencao).txtTitulo.Text = "RECIBO DE ENTREGA"
+                                                                                                                                           CadastrosTests.Caixa("txtNome", "cmdConfirma")(d, "ENTREGA")
+                                                                                                                                       End Sub)
+                                                                                             CadastrosTests.Clica(f, "cmdIncluir")
+                                                                                         End Sub)
+        NovaPropostaRE(ini)
+        NaPasta(ini, Sub(sp)
+                         sp.GridView1.FocusedRowHandle = 0
+                         AoAbrir("frmReciboApolice", Sub(d)
+                                                         CType(d, frmReciboApolice).cmdConfirma.PerformClick()
+                                                         CType(d, frmReciboApolice).cmdCancela.PerformClick()
+                                                     End Sub)
+                         Link(sp.NavBarItem14)
+                         AoAbrir("frmReciboParcela", Sub(d)
+                                                         CType(d, frmReciboParcela).calValor.Value = 150.5
+                                                         CType(d, frmReciboParcela).cmdConfirma.PerformClick()
+                                                         CType(d, frmReciboParcela).cmdCancela.PerformClick()
+                                                     End Sub)
+                         Link(sp.NavBarItem19)
+                     End Sub)
+        Dim m As String = String.Join("|", Mensagens)
+        StringAssert.Contains("RECIBO DE ENTREGA", Impresso("rptReciboApolice"), m)
+        StringAssert.Contains("CASA DE PRAIA", Impresso("rptReciboApolice"), m)
+        StringAssert.Contains("150,50", Impresso("rptReciboParcela"), m)
+        StringAssert.Contains("CENTO E CINQUENTA", Impresso("rptReciboParcela").ToUpper(), m)
+    End Sub
+
+    <Test>
+    Public Sub DocumentoDigitalDoTitularGuardadoNoTitular()
+        Dim ini As frmInicial = Abrir()
+        AoAbrir("frmTipoDocumentoDigital", Sub(f)
+                                               AoAbrir("frmDocDigitalManutencao", Sub(d)
+                                                                                      CType(d, frmDocDigitalManutencao).txtNome.Text = "RG"
+                                                                                      CType(d, frmDocDigitalManutencao).cmdSalvar.PerformClick()
+                                                                                  End Sub)
+                                               CType(f, frmTipoDocumentoDigital).cmdIncluir.PerformClick()
+                                               f.Close()
+                                           End Sub)
+        ClientesTests.Menu(ini, "lstDigitalTitulares")
+        NovaPropostaPessoas(ini)
+        Dim arquivo As String = Path.Combine(CurDir(), "rg.pdf")
+        File.WriteAllText(arquivo, "RG")
+        Dim linhas As New List(Of Integer)
+        NaPasta(ini, Sub(sp)
+                         AoAbrir("frmDigitalTitulares", Sub(d)
+                                                            Dim t As frmDigitalTitulares = CType(d, frmDigitalTitulares)
+                                                            AoAbrir("frmArqDigital", Sub(a)
+                                                                                         AoAbrir("frmDescricaoArquivoDigital", Sub(x)
+                                                                                                                                   CType(x, frmDescricaoArquivoDigital).txtDescricao.Text = "RG DO TITULAR"
+                                                                                                                                   CType(x, frmDescricaoArquivoDigital).cmdIncluir.PerformClick()
+                                                                                                                               End Sub)
+                                                                                         AoAbrir("", Sub(x) ClientesTests.EscolherArquivo(x, arquivo))
+                                                                                         CType(a, frmArqDigital).cmdIncluir.PerformClick()
+                                                                                         linhas.Add(CType(a, frmArqDigital).GridView1.RowCount)
+                                                                                         a.Close()
+                                                                                     End Sub)
+                                                            linhas.Add(t.GridView1.RowCount)
+                                                            t.GridView1.FocusedRowHandle = 0
+                                                            t.cmdDigital.PerformClick()
+                                                            t.cmdVoltar.PerformClick()
+                                                        End Sub)
+                         Link(sp.NavBarItem25)
+                     End Sub)
+        Assert.AreEqual({1, 1}, linhas.ToArray(), String.Join("|", Mensagens))
+        Assert.AreEqual("RG DO TITULAR", Valor("select descricao from digital where origem=8 and codorigem=(select chaveitem from seg_itenspessoas)"))
+    End Sub
+
 End Class
