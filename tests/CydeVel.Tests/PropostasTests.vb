@@ -3,7 +3,7 @@
 Public Class PropostasTests
 
     ' A new proposal of the line in row linha of frmRamosSelecionar, filled by acao in form tela.
-    Private Shared Sub NovaProposta(ByVal ini As frmInicial, ByVal linha As Integer, ByVal tela As String, ByVal acao As Action(Of Form))
+    Friend Shared Sub NovaProposta(ByVal ini As frmInicial, ByVal linha As Integer, ByVal tela As String, ByVal acao As Action(Of Form))
         AoAbrir("frmSegurosPastas", Sub(f)
                                         AoAbrir("frmRamosSelecionar", Sub(d)
                                                                           CType(d, frmRamosSelecionar).GridView1.FocusedRowHandle = linha
