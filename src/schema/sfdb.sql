@@ -277,27 +277,27 @@ CREATE TABLE com_extrato (
 CREATE TABLE com_parcelas (
   chavecomissao   INTEGER PRIMARY KEY AUTOINCREMENT,
   chaveproposta   LONG,
-  chavefatura     LONG,
-  seq             LONG,
+  chavefatura     LONG DEFAULT 0,
+  seq             LONG DEFAULT 0,
   nparcela        LONG,
   valor           DOUBLE,
   data            DATETIME,
-  status          BYTE,
+  status          BYTE DEFAULT 0,
   propostacancela LONG,
   dtrecebimento   DATETIME,
-  vlrecebido      SINGLE,
-  gerouparcela    LONG,
-  parcelaextra    TEXT(1),
-  rateioigual     TEXT(1),
-  codprodextra    LONG,
+  vlrecebido      SINGLE DEFAULT 0,
+  gerouparcela    LONG DEFAULT 0,
+  parcelaextra    TEXT(1) DEFAULT 'N',
+  rateioigual     TEXT(1) DEFAULT 'S',
+  codprodextra    LONG DEFAULT 0,
   refextra        TEXT(20)
 );
 CREATE TABLE com_rateio (
   codprod          LONG,
   porcentagem      SINGLE,
   chaveproposta    LONG,
-  chavefatura      LONG,
-  seq              LONG,
+  chavefatura      LONG DEFAULT 0,
+  seq              LONG DEFAULT 0,
   porcentagemgrade SINGLE
 );
 CREATE TABLE contascliente (
@@ -762,17 +762,17 @@ CREATE TABLE seg_proposta (
   nproposta       TEXT(25),
   napolice        TEXT(20),
   nendosso        TEXT(20),
-  desccorretor    SINGLE,
+  desccorretor    SINGLE DEFAULT 0,
   emitido         BYTE,
   frota           TEXT(1),
   obs             LONGTEXT,
   tipomovimento   LONG,
-  premioliquido   DOUBLE,
-  comissaotrab    SINGLE,
-  impostoretido   SINGLE,
-  qtdparccomissao BYTE,
+  premioliquido   DOUBLE DEFAULT 0,
+  comissaotrab    SINGLE DEFAULT 0,
+  impostoretido   SINGLE DEFAULT 0,
+  qtdparccomissao BYTE DEFAULT 0,
   dtparccomissao  DATETIME,
-  qtdparcseguro   BYTE,
+  qtdparcseguro   BYTE DEFAULT 0,
   tipovencimento  BYTE,
   status          BYTE,
   motivonaorenova LONG DEFAULT 0,
@@ -780,9 +780,9 @@ CREATE TABLE seg_proposta (
   dataprospect    DATETIME,
   obsprospect     TEXT(100),
   statusprospect  LONG,
-  ca              SINGLE,
-  adicional       SINGLE,
-  iof             SINGLE
+  ca              SINGLE DEFAULT 0,
+  adicional       SINGLE DEFAULT 0,
+  iof             SINGLE DEFAULT 0
 );
 CREATE TABLE seguradoras (
   codseg      INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -892,6 +892,8 @@ INSERT INTO apoiokitgas (codkit, descrkit) VALUES (1,'NÃO POSSUI');
 INSERT INTO apoiorastreador (codigo, descricao) VALUES (1,'NÃO POSSUI');
 -- The status a prospect starts from (frmAlterarStatusProposta sets statusprospect=1; the prospect lists join on it).
 INSERT INTO apoiostatusprospect (codigo, descricao) VALUES (1,'EM ABERTO');
+-- The movement types of a proposal's premium (frmFinanceiroProposta: 1 FATURAMENTO, 2 and 5 ESTORNO E DEVOLUCAO, 3 and 4 ADESAO E REATIVACAO).
+INSERT INTO apoiotipomovimento (codtipomovimento, descrtipomovimento) VALUES (1,'FATURAMENTO'),(2,'ESTORNO'),(3,'ADESÃO'),(4,'REATIVAÇÃO'),(5,'DEVOLUÇÃO');
 -- The reasons a proposal is not renewed for (frmAlterarStatusProposta preselects the first one).
 INSERT INTO apoionaorenova (codigo, descricao, tipo, pessoa, ordem, excluir) VALUES (1,'PREÇO',NULL,'A',1,'N'),(2,'OUTRA SEGURADORA',NULL,'A',2,'N'),(3,'VENDEU O BEM',NULL,'A',3,'N');
 -- The brokerage itself is producer 1 (the mail and digital forms read it as such), and one letter colour set.

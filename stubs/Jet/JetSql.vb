@@ -205,7 +205,9 @@ Namespace Global.System.Data.OleDb
                     Rebuild(cn, table, Sub(defs)
                                            Dim k = defs.FindIndex(Function(x) Not IsConstraint(x) AndAlso String.Equals(FirstWord(x), col, StringComparison.OrdinalIgnoreCase))
                                            If k < 0 Then Throw New InvalidOperationException("Field '" & col & "' not found in table '" & table & "'.")
-                                           defs(k) = ColumnDef(rest)
+                                           ' Jet keeps the field's default value when only its type changes.
+                                           Dim padrao = Regex.Match(defs(k), "\sdefault\s+\S+", RegexOptions.IgnoreCase)
+                                           defs(k) = ColumnDef(rest) & If(padrao.Success AndAlso Not Regex.IsMatch(rest, "\bdefault\b", RegexOptions.IgnoreCase), padrao.Value, "")
                                        End Sub)
                 Case Else
                     For Each c In SplitTop(rest)

@@ -51,7 +51,7 @@ Public MustInherit Class Cenario
         Sql("insert into relacaocliente (codcli,nome,nascimento,email) values (1001,'MARIA TESTE','1982-03-20 00:00:00','maria@example.com')")
         Sql("insert into seg_pasta (chavepasta,codramo,codcli) values (5001,1,1001)")
         Sql("insert into seg_proposta (chaveproposta,chavepasta,codseg,codprod,dtemissao,dtiniciovig,dtfinalvig,premioliquido,comissaotrab,status,emitido,napolice,nproposta,tipoproposta,codigogrupo,tipomovimento,frota,datacadastroproposta,qtdparccomissao,impostoretido,tipovencimento) values (7001,5001,1,1,'2026-03-10 00:00:00','2026-03-10 00:00:00','2026-04-15 00:00:00',1000,20,1,1,'AP123','PR1',1,1,1,'N','2026-03-09 00:00:00',1,0,1)")
-        Sql("insert into com_parcelas (chavecomissao,chaveproposta,chavefatura,seq,nparcela,valor,data,status,rateioigual,codprodextra,vlrecebido,dtrecebimento,parcelaextra,gerouparcela) values (1,7001,0,0,1,200,'2026-04-10 00:00:00',1,'N',1,190,'2026-04-12 00:00:00','N',0)")
+        Sql("insert into com_parcelas (chavecomissao,chaveproposta,chavefatura,seq,nparcela,valor,data,status,rateioigual,codprodextra,vlrecebido,dtrecebimento) values (1,7001,0,0,1,200,'2026-04-10 00:00:00',1,'N',1,190,'2026-04-12 00:00:00')")
         Sql("insert into seg_parcelas (chaveproposta,chavefatura,nparcela,vencimento,valor,formapag,status) values (7001,0,1,'2026-04-10 00:00:00',250,1,0)")
         Sql("insert into seg_itensauto (chaveitem,chaveproposta,nitem,anofab,anomod,descr,placa,finalplaca,licenciamento,rastreador) values (9001,7001,1,2020,2021,'GOL 1.0','ABC1234','4',1,2)")
         Return ini
@@ -194,8 +194,19 @@ Public Class ComissoesTests
             f.cmdFiltrar.PerformClick()
             Assert.AreEqual(1, f.DsGrafico.pagamentos_produtor.Rows.Count, "só o pagamento")
             f.cmdImprimir.PerformClick()
+            f.GridView1.FocusedRowHandle = 0
+            AoAbrir("frmPeriodoRecibo", Sub(r)
+                                            Dim p As frmPeriodoRecibo = CType(r, frmPeriodoRecibo)
+                                            p.cmdRecibo.PerformClick()
+                                            p.chkPeriodo.Checked = True
+                                            p.cmdRecibo.PerformClick()
+                                            p.Close()
+                                        End Sub)
+            f.cmdRecibo.PerformClick() : Ocioso()
         End Sub)
+        Assert.Contains("Informe a data inicial para o período.", Mensagens)
         StringAssert.Contains("PAGAMENTO", Impressos())
+        StringAssert.Contains("R$ 120,00", Impressos(), "o recibo do pagamento")
     End Sub
 
     <Test>
@@ -271,43 +282,73 @@ Public Class ComissoesTests
     End Sub
 
 
-    <Test>
-    Public Sub BaixaDaComissaoAbertaRegistraORecebimento()
-        Dim ini As frmInicial = Cena()
-        Sql("update com_parcelas set status=0,vlrecebido=0,dtrecebimento=null")
+    ''' frmInicial with an RE proposal whose premium (1000, 20% commission in one instalment due in ten
+    ''' days) was entered in its Prêmios (frmFinanceiroProposta), and that instalment received in
+    ''' frmBaixaComissaoAutoRE: 190 net, the balance of 10 going to a new instalment.
+    Private Shared Function ComissaoRecebidaComSaldo() As frmInicial
+        Dim ini As frmInicial = SegurosTests.Abrir()
+        SegurosTests.NovaPropostaRE(ini)
+        SegurosTests.NaPasta(ini, Sub(sp)
+                                      AoAbrir("frmFinanceiroProposta", Sub(d)
+                                                                           Dim f As frmFinanceiroProposta = CType(d, frmFinanceiroProposta)
+                                                                           ClientesTests.Digitar(f.cmbTipoMovimento, 0)
+                                                                           ClientesTests.Digitar(f.calPremioLiquido, "1000")
+                                                                           ClientesTests.Digitar(f.calComissaoTrabalhada, "20")
+                                                                           f.calValor01.Value = 1000
+                                                                           f.cmdCalcularComissao.PerformClick()
+                                                                           Respostas.Enqueue(DialogResult.Yes)
+                                                                           f.cmdSalvar.PerformClick()
+                                                                       End Sub)
+                                      sp.GridView1.FocusedRowHandle = 0
+                                      SegurosTests.Link(sp.NavBarItem20)
+                                  End Sub)
         Menu(Of frmBaixaComissoes)(ini.lstFinanceiroComissoes, "lstBaixaComissao", Sub(f)
             f.chkInicio.Checked = True : f.chkFinal.Checked = True
-            f.dteInicio.EditValue = CDate("2026-04-01") : f.dteFinal.EditValue = CDate("2026-04-30")
+            f.dteInicio.EditValue = Today : f.dteFinal.EditValue = Today.AddDays(30)
             f.cmdFiltrar.PerformClick()
-            Assert.AreEqual(1, f.DsDevFinanceiro.baixa_comissoes.Rows.Count)
-            f.GridView1.FocusedRowHandle = 0
+            Assert.AreEqual(1, f.DsDevFinanceiro.baixa_comissoes.Rows.Count, String.Join("|", Mensagens))
+            Assert.AreEqual(200D, CDec(f.DsDevFinanceiro.baixa_comissoes.Rows(0)("valor")))
             AoAbrir("frmBaixaComissaoAutoRE", Sub(d)
                                                   Dim b As frmBaixaComissaoAutoRE = CType(d, frmBaixaComissaoAutoRE)
-                                                  b.dteData.EditValue = CDate("2026-04-12")
+                                                  b.calLiquido.Value = 190
+                                                  b.optGerar.Checked = True
+                                                  Respostas.Enqueue(DialogResult.Yes)
                                                   b.cmdConfirma.PerformClick()
                                               End Sub)
-            Respostas.Enqueue(DialogResult.Yes)
-            GetType(frmBaixaComissoes).GetMethod("baixar_LinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, New Object() {f.baixar, Nothing})
-            Ocioso()
+            f.GridView1.FocusedRowHandle = 0
+            SegurosTests.Link(f.baixar)
         End Sub)
-        Assert.AreEqual(200D, CDec(Valor("select vlrecebido from com_parcelas where chavecomissao=1 and status=1")))
+        Return ini
+    End Function
+
+    <Test>
+    Public Sub BaixaDaComissaoRegistraORecebimentoEGeraParcelaDoSaldo()
+        ComissaoRecebidaComSaldo()
+        Dim m As String = String.Join("|", Mensagens)
+        Assert.AreEqual(190D, CDec(Valor("select vlrecebido from com_parcelas where nparcela=1 and status=1")), m)
+        Assert.AreEqual(10D, CDec(Valor("select valor from com_parcelas where nparcela=2 and status=0 and parcelaextra='N'")), m)
+        Assert.AreEqual(Valor("select chavecomissao from com_parcelas where nparcela=2"), Valor("select gerouparcela from com_parcelas where nparcela=1"))
+        Assert.AreEqual(2, CInt(Valor("select qtdparccomissao from seg_proposta")))
+        Assert.AreEqual(190D, CDec(Valor("select vlsaldo from com_extrato")))
     End Sub
 
     <Test>
-    Public Sub EstornoVoltaARecebidaParaAbertaEExigeAsDatasMarcadas()
-        Dim ini As frmInicial = Cena()
+    Public Sub EstornoVoltaARecebidaParaAbertaApagaAParcelaDoSaldoEExigeAsDatas()
+        Dim ini As frmInicial = ComissaoRecebidaComSaldo()
         Menu(Of frmEstornoComissoes)(ini.lstFinanceiroComissoes, "lstEstornaComissao", Sub(f)
             f.cmdFiltrar.PerformClick()
             Assert.Contains("Data de início do período inválida.", Mensagens)
-            f.dteInicio.EditValue = CDate("2026-04-01") : f.dteFinal.EditValue = CDate("2026-04-30")
+            f.dteInicio.EditValue = Today : f.dteFinal.EditValue = Today
             f.cmdFiltrar.PerformClick()
             Assert.AreEqual(1, f.DsDevFinanceiro.baixa_comissoes.Rows.Count)
             f.GridView1.FocusedRowHandle = 0
             Respostas.Enqueue(DialogResult.Yes)
             f.cmdBaixar.PerformClick()
-            Assert.AreEqual(0, f.DsDevFinanceiro.baixa_comissoes.Rows.Count)
+            Assert.AreEqual(0, f.DsDevFinanceiro.baixa_comissoes.Rows.Count, String.Join("|", Mensagens))
         End Sub)
-        Assert.AreEqual(0, CInt(Valor("select status from com_parcelas where chavecomissao=1")))
+        Assert.AreEqual(0, CInt(Valor("select status from com_parcelas where nparcela=1")))
+        Assert.AreEqual(1, CInt(Valor("select count(*) from com_parcelas")), "a parcela do saldo é apagada")
+        Assert.AreEqual(1, CInt(Valor("select qtdparccomissao from seg_proposta")))
     End Sub
 
     <Test>

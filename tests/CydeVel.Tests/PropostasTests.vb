@@ -20,7 +20,8 @@ Public Class PropostasTests
         Return String.Join("", Directory.GetFiles("temp").Select(Function(a) File.ReadAllText(a)))
     End Function
 
-    ' frmInicial with an Auto proposal of one item, a driver and a coverage entered through the program.
+    ' frmInicial with an Auto proposal of one item (its vehicle found in the catalogue), a driver and a
+    ' coverage entered through the program.
     Private Shared Function AbrirComPropostaAuto() As frmInicial
         Dim ini As frmInicial = SegurosTests.Abrir()
         CadastrosTests.PeloInicial("lstVAuxGerais", "lstCoberturas", "frmCoberturas", Sub(f)
@@ -34,7 +35,13 @@ Public Class PropostasTests
                                                     ClientesTests.Digitar(p.dteInicio, Today)
                                                     ClientesTests.Digitar(p.dteFinal, Today.AddYears(1))
                                                     ClientesTests.Digitar(p.dteEmissao, Today)
-                                                    ClientesTests.Digitar(p.txtVeiculo, "FUSCA AZUL")
+                                                    ClientesTests.Digitar(p.txtVeiculo, "GOL")
+                                                    AoAbrir("frmBuscarVeiculo", Sub(v)
+                                                                                    CType(v, frmBuscarVeiculo).GridView1.FocusedRowHandle = 0
+                                                                                    CType(v, frmBuscarVeiculo).cmdOk.PerformClick()
+                                                                                End Sub)
+                                                    GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(p.txtVeiculo, New Object() {New KeyPressEventArgs(ChrW(13))})
+                                                    ClientesTests.Digitar(p.txtVeiculo, p.txtVeiculo.Text)
                                                     ClientesTests.Digitar(p.cmbFab, 1975)
                                                     ClientesTests.Digitar(p.cmbMod, 1975)
                                                     p.GridView3.FocusedRowHandle = 0
@@ -59,7 +66,7 @@ Public Class PropostasTests
     Public Sub PropostaAutoComItemCondutorECoberturaGravadaEImpressa()
         Dim ini As frmInicial = AbrirComPropostaAuto()
         Dim m As String = String.Join("|", Mensagens)
-        Assert.AreEqual("FUSCA AZUL", Valor("select descr from seg_itensauto"), m)
+        Assert.AreEqual("VOLKSWAGEN GOL 1.0", Valor("select descr from seg_itensauto"), m)
         Assert.AreEqual("CICLANO MOTORISTA", Valor("select nome from seg_itenscondutor"), m)
         Assert.AreEqual(1, CInt(Valor("select count(*) from seg_itenscobertura")), m)
         Dim linhas As Integer = -1
@@ -72,12 +79,12 @@ Public Class PropostasTests
                                       SegurosTests.Link(sp.NavBarItem15)
                                   End Sub)
         Assert.AreEqual(1, linhas, String.Join("|", Mensagens))
-        StringAssert.Contains("FUSCA AZUL", Impresso())
+        StringAssert.Contains("VOLKSWAGEN GOL 1.0", Impresso())
         StringAssert.Contains("CICLANO MOTORISTA", Impresso())
     End Sub
 
     <Test>
-    Public Sub PropostaPessoasComBeneficiarioGravadaEImpressa()
+    Public Sub PropostaPessoasComBeneficiarioDependenteEAlteracaoGravadaEImpressa()
         Dim ini As frmInicial = SegurosTests.Abrir()
         NovaProposta(ini, 2, "frmPropostaPessoas", Sub(d)
                                                        Dim p As frmPropostaPessoas = CType(d, frmPropostaPessoas)
@@ -94,11 +101,28 @@ Public Class PropostasTests
                                                                                        k.cmdConfirma.PerformClick()
                                                                                    End Sub)
                                                        ClientesTests.Clicar(p.cmdIncluirBenef)
+                                                       AoAbrir("frmDependentes", Sub(b)
+                                                                                     Dim k As frmDependentes = CType(b, frmDependentes)
+                                                                                     k.txtNOme.Text = "ZEZINHO DEPENDENTE"
+                                                                                     k.optMasculino.Checked = True
+                                                                                     ClientesTests.Digitar(k.LookUpEdit1, 0)
+                                                                                     ClientesTests.Digitar(k.cmbEcivil, 0)
+                                                                                     ClientesTests.Digitar(k.dteNascimento, New Date(2010, 5, 1))
+                                                                                     ClientesTests.Digitar(k.dtInclusao, Today)
+                                                                                     ClientesTests.Digitar(k.dtInicio, Today)
+                                                                                     k.cmdConfirma.PerformClick()
+                                                                                 End Sub)
+                                                       p.GridView1.FocusedRowHandle = 0
+                                                       ClientesTests.Clicar(p.cmdIncluirDep)
+                                                       AoAbrir("frmAlteracoesPessoas", Sub(b) CadastrosTests.Caixa("txtDescricao", "cmdConfirma")(b, "INCLUSÃO DO FILHO"))
+                                                       ClientesTests.Clicar(p.cmdIncluirAlteracao)
                                                        Respostas.Enqueue(DialogResult.Yes)
                                                        p.cmdSalvar.PerformClick()
                                                    End Sub)
         Assert.AreEqual("BELTRANA HERDEIRA", Valor("select beneficiario from seg_beneficiarios"), String.Join("|", Mensagens))
         Assert.AreEqual("FULANO DE TAL", Valor("select titular from seg_itenspessoas"))
+        Assert.AreEqual("ZEZINHO DEPENDENTE", Valor("select dependente from seg_dependentes where chaveitem=(select chaveitem from seg_itenspessoas)"), String.Join("|", Mensagens))
+        Assert.AreEqual("INCLUSÃO DO FILHO", Valor("select descricaomovimento from seg_movimento where chaveitem=(select chaveitem from seg_itenspessoas)"))
         SegurosTests.NaPasta(ini, Sub(sp)
                                       AoAbrir("frmFichaPessoas", Sub(x)
                                                                      CType(x, frmFichaPessoas).cmdImprimir.PerformClick()
@@ -126,6 +150,145 @@ Public Class PropostasTests
         Assert.AreEqual(2, linhas, m)
         Assert.AreEqual(2, CInt(Valor("select count(*) from seg_itenscondutor where nome='CICLANO MOTORISTA'")), m)
         Assert.AreEqual(1, CInt(Valor("select count(*) from seg_proposta r inner join seg_proposta o on r.dtiniciovig=o.dtfinalvig where r.tipoproposta=2 and o.tipoproposta=1")), m)
+    End Sub
+
+    ' Opens "Prêmios" (frmFinanceiroProposta) on the folder's first proposal and runs acao on it.
+    ' Movement type 1 is "commission receivable". A button whose handler disposes its form is
+    ' pressed with PerformClick: pumping messages after that (Clicar) leaves Mono's modal loop waiting.
+    Private Shared Sub NosPremios(ByVal ini As frmInicial, ByVal acao As Action(Of frmFinanceiroProposta))
+        Dim erro As Exception = Nothing
+        SegurosTests.NaPasta(ini, Sub(sp)
+                                      AoAbrir("frmFinanceiroProposta", Sub(d)
+                                                                           Try
+                                                                               acao(CType(d, frmFinanceiroProposta))
+                                                                           Catch ex As Exception
+                                                                               erro = ex
+                                                                           End Try
+                                                                           If Not d.IsDisposed Then d.Close()
+                                                                       End Sub)
+                                      sp.GridView1.FocusedRowHandle = 0
+                                      SegurosTests.Link(sp.NavBarItem20)
+                                  End Sub)
+        If erro IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(erro).Throw()
+    End Sub
+
+    <Test>
+    Public Sub PremioGravaParcelasDoClienteNoDebitoEComissaoRateadaComOutroProdutor()
+        Dim ini As frmInicial = AbrirComPropostaAuto()
+        AoAbrir("frmProdutores", Sub(f)
+                                     AoAbrir("frmProdutoresFicha", Sub(d)
+                                                                       CType(d, frmProdutoresFicha).txtNome.Text = "PRODUTOR DOIS"
+                                                                       CType(d, frmProdutoresFicha).calPorcentagem.Value = 40
+                                                                       CType(d, frmProdutoresFicha).cmdConfirma.PerformClick()
+                                                                   End Sub)
+                                     ClientesTests.Menu(f, "lstProdutorNovo")
+                                     CType(f, frmProdutores).cmdVoltar.PerformClick()
+                                 End Sub)
+        ClientesTests.Menu(ini, "lstProdutores")
+        NosPremios(ini, Sub(f)
+                            ClientesTests.Digitar(f.cmbTipoMovimento, 0)
+                            ClientesTests.Digitar(f.calPremioLiquido, 1000)
+                            ClientesTests.Digitar(f.calComissaoTrabalhada, 20)
+                            f.cmbParcelasCliente.Value = 2
+                            f.calValor01.Value = 500
+                            f.cmbForma01.EditValue = 2
+                            f.cmbBanco01.EditValue = 237
+                            f.txtAgencia01.Text = "1234"
+                            f.txtConta01.Text = "56789"
+                            ClientesTests.Digitar(f.cmbQtdParcelasComissao, 2)
+                            AoAbrir("frmProdutoresSelecionar", Sub(d)
+                                                                   Dim k As frmProdutoresSelecionar = CType(d, frmProdutoresSelecionar)
+                                                                   k.GridView1.FocusedRowHandle = k.DsetCadastro.produtores.Rows.IndexOf(k.DsetCadastro.produtores.Select("nome='PRODUTOR DOIS'")(0))
+                                                                   k.cmdSelecionar.PerformClick()
+                                                               End Sub)
+                            ClientesTests.Clicar(f.cmdIncluiProdutorRateio)
+                            ClientesTests.Clicar(f.cmdCalcularComissao)
+                            Respostas.Enqueue(DialogResult.Yes)
+                            f.cmdSalvar.PerformClick()
+                        End Sub)
+        Dim m As String = String.Join("|", Mensagens)
+        Assert.AreEqual(2, CInt(Valor("select count(*) from seg_parcelas where formapag=2 and valor=500 and conta='56789'")), m)
+        Assert.AreEqual("1234", Valor("select agencia from contascliente where codbanco=237"), m)
+        Assert.AreEqual(2, CInt(Valor("select count(*) from com_parcelas where parcelaextra='N' and valor=100")), m)
+        Assert.AreEqual(60D, CDec(Valor("select r.porcentagem from com_rateio r inner join seg_proposta p on r.codprod=p.codprod")), m)
+        Assert.AreEqual(40D, CDec(Valor("select r.porcentagem from com_rateio r inner join produtores p on r.codprod=p.codprod where p.nome='PRODUTOR DOIS'")), m)
+    End Sub
+
+    <Test>
+    Public Sub ComissaoCalculadaSobrePremioDaCalculadoraMaisAdicionalMenosImpostoEExigidaAntesDeGravar()
+        Dim ini As frmInicial = AbrirComPropostaAuto()
+        Dim valores As New List(Of Decimal)
+        Mensagens.Clear()
+        NosPremios(ini, Sub(f)
+                            ClientesTests.Digitar(f.cmbTipoMovimento, 0)
+                            ClientesTests.Clicar(f.cmdCalcularComissao)
+                            ClientesTests.Digitar(f.calPremioLiquido, 1000)
+                            AoAbrir("frmCalculadoraPremio", Sub(c)
+                                                                Dim k As frmCalculadoraPremio = CType(c, frmCalculadoraPremio)
+                                                                k.calPremioClausulas.Value = 200
+                                                                k.calDescontoPremio.Value = 10
+                                                                k.cmdConfirma.PerformClick()
+                                                            End Sub)
+                            ClientesTests.Clicar(f.cmdPremioLiquido)
+                            ClientesTests.Digitar(f.calComissaoTrabalhada, 20)
+                            ClientesTests.Digitar(f.calAdicional, 100)
+                            ClientesTests.Digitar(f.calImposto, 10)
+                            f.calValor01.Value = 1180
+                            Respostas.Enqueue(DialogResult.Yes)
+                            ClientesTests.Clicar(f.cmdSalvar)
+                            ClientesTests.Digitar(f.cmbQtdParcelasComissao, 3)
+                            ClientesTests.Clicar(f.cmdCalcularComissao)
+                            valores.AddRange(f.DsetFinanceiroProposta.com_parcelas_oficial.Rows.Cast(Of DataRow)().Select(Function(r) Math.Round(CDec(r("valor")), 2)))
+                        End Sub)
+        Assert.AreEqual({"Informe o valor do Prêmio Líquido.", "Não existe nenhuma parcela de comissão lançada."}, Mensagens.ToArray())
+        Assert.AreEqual({70.8D, 70.8D, 70.8D}, valores.ToArray())
+        Assert.AreEqual(0, CInt(Valor("select count(*) from com_parcelas")))
+    End Sub
+
+    <Test>
+    Public Sub FaturaDaPropostaREGravaParcelasEComissaoRateadaEntreOsProdutores()
+        Dim ini As frmInicial = SegurosTests.Abrir()
+        SegurosTests.NovaPropostaRE(ini)
+        Dim linhas As Integer = -1
+        SegurosTests.NaPasta(ini, Sub(sp)
+                                      AoAbrir("frmFaturas", Sub(f)
+                                                                Dim ft As frmFaturas = CType(f, frmFaturas)
+                                                                AoAbrir("frmFaturaDetalhe", Sub(d)
+                                                                                                Dim fd As frmFaturaDetalhe = CType(d, frmFaturaDetalhe)
+                                                                                                fd.cmbCheck.Properties.Items(1).CheckState = CheckState.Checked
+                                                                                                fd.txtQtd.Text = "2"
+                                                                                                fd.cmdOk.PerformClick()
+                                                                                                For Each r As DataRow In fd.DsDevSeguros.fatura_detalhe.Rows
+                                                                                                    r("dtvenc") = Today.AddMonths(CInt(r("parcela")))
+                                                                                                    r("dtcomissao") = Today.AddMonths(CInt(r("parcela")))
+                                                                                                    r("vlparcela") = 550 : r("parcelacalculo") = 500 : r("prod01") = 10 : r("comissao") = 10
+                                                                                                Next
+                                                                                                AoAbrir("frmRateioComissao100", Sub(x)
+                                                                                                                                    Dim t As DataTable = CType(CType(x, frmRateioComissao100).GridControl1.DataSource, DataTable)
+                                                                                                                                    t.Rows(0)("percentual") = 70 : t.Rows(1)("percentual") = 20
+                                                                                                                                    CType(x, frmRateioComissao100).cmdConfirma.PerformClick()
+                                                                                                                                    t.Rows(1)("percentual") = 30
+                                                                                                                                    CType(x, frmRateioComissao100).cmdConfirma.PerformClick()
+                                                                                                                                End Sub)
+                                                                                                fd.GridView1.FocusedRowHandle = 0
+                                                                                                ClientesTests.Clicar(fd.cmdRateio)
+                                                                                                Respostas.Enqueue(DialogResult.Yes)
+                                                                                                fd.cmdSalvar.PerformClick()
+                                                                                            End Sub)
+                                                                ClientesTests.Clicar(ft.cmdIncluir)
+                                                                linhas = ft.GridView1.RowCount
+                                                                f.Close()
+                                                            End Sub)
+                                      sp.GridView1.FocusedRowHandle = 0
+                                      SegurosTests.Link(sp.NavBarItem18)
+                                  End Sub)
+        Dim m As String = String.Join("|", Mensagens)
+        Assert.AreEqual(1, linhas, m)
+        Assert.Contains("A soma dos percentuais deve ser 100%.", Mensagens)
+        Assert.AreEqual(1100D, CDec(Valor("select sum(valor) from seg_parcelas where chavefatura>0")), m)
+        Assert.AreEqual(100D, CDec(Valor("select sum(valor) from com_parcelas where chavefatura>0")), m)
+        Assert.AreEqual(2, CInt(Valor("select count(*) from com_rateio r inner join produtores p on r.codprod=p.codprod where p.nome='CORRETORA' and r.porcentagem=70")), m)
+        Assert.AreEqual(2, CInt(Valor("select count(*) from com_rateio r inner join produtores p on r.codprod=p.codprod where p.nome='PRODUTOR UM' and r.porcentagem=30")), m)
     End Sub
 
 End Class

@@ -21,7 +21,7 @@ Public Class SegurosTests
     End Function
 
     ' A new RE proposal from the client's insurance folders: line, insurer, term and the risk address.
-    Private Shared Sub NovaPropostaRE(ByVal ini As frmInicial)
+    Friend Shared Sub NovaPropostaRE(ByVal ini As frmInicial)
         AoAbrir("frmSegurosPastas", Sub(f)
                                         AoAbrir("frmRamosSelecionar", Sub(d)
                                                                           CType(d, frmRamosSelecionar).GridView1.FocusedRowHandle = 1
