@@ -113,6 +113,70 @@ Public Class CrmTests
         Assert.AreEqual("SEGURO VIDA EM GRUPO", Valor("select descrseguro from prospect_extra"))
     End Sub
 
+    ' A proposal not renewed comes into the list as a contact on the date suggested (a year after its
+    ' term); its date, status and notes are changed through frmAlteraProspectProposta.
+    <Test>
+    Public Sub PropostaNaoRenovadaViraContatoAlteradoNaProspeccao()
+        Dim ini As frmInicial = SegurosTests.Abrir()
+        CadastrosTests.PeloInicial("lstVAuxGerais", "lstStatusTelemarketing", "frmStatusTelemarketing", Sub(f) CadastrosTests.Caixa("txtDescricao", "cmdIncluir")(f, "RETORNAR LIGAÇÃO"))
+        SegurosTests.NovaPropostaRE(ini)
+        SegurosTests.NaPasta(ini, Sub(sp) SegurosTests.NaoRenovar(sp, "CLIENTE DESISTIU"))
+        Dim linhas As New List(Of String)
+        AoAbrir("frmProspect", Sub(f)
+                                   Dim p As frmProspect = CType(f, frmProspect)
+                                   p.chkFinal.Checked = False
+                                   ClientesTests.Clicar(p.cmdFiltar)
+                                   linhas.Add(p.GridView1.RowCount & " " & p.GridView1.GetRowCellValue(0, "CLIENTE") & " " & CDate(p.GridView1.GetRowCellValue(0, "DATA")).ToString("d") & " " & p.GridView1.GetRowCellValue(0, "obs"))
+                                   p.GridView1.FocusedRowHandle = 0
+                                   AoAbrir("frmAlteraProspectProposta", Sub(d)
+                                                                            Dim a As frmAlteraProspectProposta = CType(d, frmAlteraProspectProposta)
+                                                                            a.dteData.DateTime = Today.AddDays(7)
+                                                                            a.cmbStatus.EditValue = 2
+                                                                            a.txtObs.Text = "LIGAR NA SEXTA"
+                                                                            Respostas.Enqueue(DialogResult.Yes)
+                                                                            a.cmdConfirma.PerformClick()
+                                                                        End Sub)
+                                   ClientesTests.Clicar(p.cmdAlterar)
+                                   linhas.Add(p.GridView1.RowCount & " " & p.GridView1.GetRowCellValue(0, "STATUS"))
+                                   p.cmdCancela.PerformClick()
+                               End Sub)
+        ClientesTests.Menu(ini, "lstProspect")
+        Assert.AreEqual({"1 FULANO DE TAL " & Today.AddYears(2).ToString("d") & " CLIENTE DESISTIU", "1 RETORNAR LIGAÇÃO"}, linhas.ToArray(), String.Join("|", Mensagens))
+        Assert.AreEqual("S 2 LIGAR NA SEXTA", Valor("select prospect || ' ' || statusprospect || ' ' || obsprospect from seg_proposta"))
+        Assert.AreEqual(Today.AddDays(7), CDate(Valor("select dataprospect from seg_proposta")))
+    End Sub
+
+    ' The list takes the proposal by its contact date and status; deleting its contact only takes
+    ' the proposal off the list.
+    <Test>
+    Public Sub PropostaNaProspeccaoFiltradaPelaDataEStatusEExcluidaSoDaLista()
+        Dim ini As frmInicial = SegurosTests.Abrir()
+        CadastrosTests.PeloInicial("lstVAuxGerais", "lstStatusTelemarketing", "frmStatusTelemarketing", Sub(f) CadastrosTests.Caixa("txtDescricao", "cmdIncluir")(f, "RETORNAR LIGAÇÃO"))
+        SegurosTests.NovaPropostaRE(ini)
+        SegurosTests.NaPasta(ini, Sub(sp) SegurosTests.NaoRenovar(sp, "CLIENTE DESISTIU"))
+        Dim linhas As New List(Of Integer)
+        AoAbrir("frmProspect", Sub(f)
+                                   Dim p As frmProspect = CType(f, frmProspect)
+                                   For Each status As Integer In {1, 2, 1}
+                                       ClientesTests.Clicar(p.cmdFiltar)
+                                       linhas.Add(p.GridView1.RowCount)
+                                       p.chkFinal.Checked = False
+                                       p.chkStatus.Checked = True
+                                       p.cmbStatus.EditValue = status
+                                   Next
+                                   ClientesTests.Clicar(p.cmdFiltar)
+                                   linhas.Add(p.GridView1.RowCount)
+                                   p.GridView1.FocusedRowHandle = 0
+                                   Respostas.Enqueue(DialogResult.Yes)
+                                   ClientesTests.Clicar(p.cmdExcluir)
+                                   linhas.Add(p.GridView1.RowCount)
+                                   p.cmdCancela.PerformClick()
+                               End Sub)
+        ClientesTests.Menu(ini, "lstProspect")
+        Assert.AreEqual({0, 1, 0, 1, 0}, linhas.ToArray(), String.Join("|", Mensagens))
+        Assert.AreEqual("N 4 CASA DE PRAIA", Valor("select p.prospect || ' ' || p.status || ' ' || i.logradouro from seg_proposta p inner join seg_itensre i on i.chaveproposta=p.chaveproposta"))
+    End Sub
+
     ' The address that frmEnderecoDev completes from the CEP, confirmed, when the dialog opens.
     Private Shared Sub EnderecoPeloCEP()
         AoAbrir("frmEnderecoDev", Sub(d)

@@ -267,6 +267,16 @@ Public Class SegurosTests
                                                                   End Sub)
     End Sub
 
+    ' Marks the focused proposal not renewed (NavBarItem7, frmAlterarStatusProposta) with that note.
+    Friend Shared Sub NaoRenovar(ByVal sp As frmSegPropostas, ByVal obs As String)
+        AoAbrir("frmAlterarStatusProposta", Sub(d)
+                                                CType(d, frmAlterarStatusProposta).txtObs.Text = obs
+                                                Respostas.Enqueue(DialogResult.Yes)
+                                                CType(d, frmAlterarStatusProposta).cmdConfirma.PerformClick()
+                                            End Sub)
+        Link(sp.NavBarItem7)
+    End Sub
+
     <Test>
     Public Sub PropostaNaoRenovadaEmitidaBloqueadaComPendenciaApareceNosInativados()
         Dim ini As frmInicial = Abrir()
@@ -274,12 +284,7 @@ Public Class SegurosTests
         NaPasta(ini, Sub(sp)
                          sp.GridView1.FocusedRowHandle = 0
                          Link(sp.NavBarItem16)
-                         AoAbrir("frmAlterarStatusProposta", Sub(d)
-                                                                 CType(d, frmAlterarStatusProposta).txtObs.Text = "CLIENTE DESISTIU"
-                                                                 Respostas.Enqueue(DialogResult.Yes)
-                                                                 CType(d, frmAlterarStatusProposta).cmdConfirma.PerformClick()
-                                                             End Sub)
-                         Link(sp.NavBarItem7)
+                         NaoRenovar(sp, "CLIENTE DESISTIU")
                          AoAbrir("frmIncluirPendencia", Sub(d)
                                                             CType(d, frmIncluirPendencia).cmbCheck.Properties.Items(0).CheckState = CheckState.Checked
                                                             CType(d, frmIncluirPendencia).cmdConfirma.PerformClick()
