@@ -21,14 +21,16 @@ Public Class PropostasTests
     End Function
 
     ' frmInicial with an Auto proposal of one item (its vehicle found in the catalogue), a driver and a
-    ' coverage entered through the program.
-    Private Shared Function AbrirComPropostaAuto() As frmInicial
+    ' coverage entered through the program; cadastro runs in frmInicial before the proposal, item on
+    ' the proposal before it is saved.
+    Private Shared Function AbrirComPropostaAuto(Optional ByVal cadastro As Action = Nothing, Optional ByVal item As Action(Of frmPropostaAuto) = Nothing) As frmInicial
         Dim ini As frmInicial = SegurosTests.Abrir()
         CadastrosTests.PeloInicial("lstVAuxGerais", "lstCoberturas", "frmCoberturas", Sub(f)
                                                                                    CadastrosTests.Clica(f, "cmdOk")
                                                                                    AoAbrir("frmCoberturasManutencao", Sub(d) CadastrosTests.Caixa("txtDescricao", "cmdConfirma")(d, "COLISAO"))
                                                                                    CadastrosTests.Clica(f, "cmdIncluir")
                                                                                End Sub)
+        If cadastro IsNot Nothing Then cadastro()
         NovaProposta(ini, 0, "frmPropostaAuto", Sub(d)
                                                     Dim p As frmPropostaAuto = CType(d, frmPropostaAuto)
                                                     ClientesTests.Digitar(p.cmbSeguradora, 0)
@@ -56,6 +58,7 @@ Public Class PropostasTests
                                                                                  k.cmdConfirma.PerformClick()
                                                                              End Sub)
                                                     ClientesTests.Clicar(p.cmdIncluirCondutor)
+                                                    If item IsNot Nothing Then item(p)
                                                     Respostas.Enqueue(DialogResult.Yes)
                                                     p.cmdSalvar.PerformClick()
                                                 End Sub)
@@ -81,6 +84,93 @@ Public Class PropostasTests
         Assert.AreEqual(1, linhas, String.Join("|", Mensagens))
         StringAssert.Contains("VOLKSWAGEN GOL 1.0", Impresso())
         StringAssert.Contains("CICLANO MOTORISTA", Impresso())
+    End Sub
+
+    ' The questionnaire reaches an Auto item through the insurer: questions entered (L11's choice one
+    ' and a free-text one), the questionnaire chosen for the insurer (frmPerfisSeguradora).
+    Private Shared Sub QuestionarioDaSeguradora()
+        Call New CadastrosTests().L11_PerguntaComRespostasEntraNoQuestionario()
+        CadastrosTests.PeloInicial("lstVAuxPerfil", "lstPerfil_Perguntas", "frmPerguntasRespostas", Sub(f)
+                                                                                                 CType(f, frmPerguntasRespostas).txtPergunta.Text = "ONDE PERNOITA?"
+                                                                                                 CType(f, frmPerguntasRespostas).cmbTipo.SelectedIndex = 0
+                                                                                                 CType(f, frmPerguntasRespostas).chkAtivo.Checked = True
+                                                                                                 CadastrosTests.Clica(f, "cmdIncluir")
+                                                                                             End Sub)
+        CadastrosTests.PeloInicial("lstVAuxPerfil", "lstPerfil_Quest", "frmQuestionarios", Sub(f)
+                                                                                        CadastrosTests.Foca(CType(f, frmQuestionarios).GridView2, "pergunta", "ONDE PERNOITA?")
+                                                                                        CadastrosTests.Clica(f, "cmdMarcar")
+                                                                                    End Sub)
+        CadastrosTests.PeloInicial("lstVAuxPerfil", "lstPerfisSeguradora", "frmPerfisSeguradora", Sub(f) CadastrosTests.Clica(f, "cmdMarcar"))
+    End Sub
+
+    ' Clicks the answer button of that question in the item's profile grid; acao answers in dialog tela.
+    Private Shared Sub Responder(ByVal p As frmPropostaAuto, ByVal pergunta As String, ByVal tela As String, ByVal acao As Action(Of Form))
+        AoAbrir(tela, acao)
+        CadastrosTests.Foca(p.GridView8, "pergunta", pergunta)
+        GetType(DevExpress.XtraEditors.Repository.RepositoryItem).GetMethod("RaiseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(p.RepositoryItemButtonEdit1, New Object() {p.GridView8, EventArgs.Empty})
+        Ocioso()
+    End Sub
+
+    ' Ticks these answers, in order, in frmResponderPerfil and confirms.
+    Private Shared Function Marcar(ByVal ParamArray respostas() As String) As Action(Of Form)
+        Return Sub(d)
+                   Dim k As frmResponderPerfil = CType(d, frmResponderPerfil)
+                   For Each r As String In respostas
+                       CadastrosTests.Foca(k.GridView1, "resposta", r)
+                       k.GridView1.SetRowCellValue(k.GridView1.FocusedRowHandle, "selecionar", True)
+                   Next
+                   k.cmdOK.PerformClick()
+               End Sub
+    End Function
+
+    ' The questionnaire picked on the item (frmTrocaQuestionario), one question of each kind answered,
+    ' and an extra field of the proposal created from it (frmCamposSeguroManutencao) and filled in.
+    <Test>
+    Public Sub PerfilDoItemAutoRespondidoComTextoLivreEEscolhaECampoExtraGravados()
+        AbrirComPropostaAuto(AddressOf QuestionarioDaSeguradora,
+                             Sub(p)
+                                 AoAbrir("frmTrocaQuestionario", Sub(d) CType(d, frmTrocaQuestionario).cmdTrocar.PerformClick())
+                                 ClientesTests.Clicar(p.cmdPerfil)
+                                 Responder(p, "ONDE PERNOITA?", "frmResponderPerfilLivre", Sub(d) CadastrosTests.Caixa("txtResposta", "cmdOK")(d, "GARAGEM FECHADA"))
+                                 Responder(p, "POSSUI GARAGEM?", "frmResponderPerfil", Marcar("SIM"))
+                                 AoAbrir("frmCamposSeguroManutencao", Sub(d) CadastrosTests.Caixa("txtDescricao", "cmdConfirma")(d, "VISTORIA"))
+                                 ClientesTests.Clicar(p.cmdNovoCampoCapa)
+                                 CadastrosTests.Foca(p.GridView4, "descricao", "VISTORIA")
+                                 p.GridControl4.Rows(p.GridView4.FocusedRowHandle).Cells(p.GridControl4.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.DataPropertyName = "unb_descricao").Index).Value = "FEITA"
+                                 GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(p.GridControl4, New Object() {EventArgs.Empty})
+                             End Sub)
+        Dim m As String = String.Join("|", Mensagens)
+        Assert.AreEqual("AUTO", Valor("select q.nomequest from seg_itensauto i inner join perfil_quest q on i.chavequest=q.chavequest"), m)
+        Assert.AreEqual("GARAGEM FECHADA", Valor("select respostatexto from seg_itensperfil where chaveresposta=0"), m)
+        Assert.AreEqual("SIM", Valor("select r.resposta from seg_itensperfil i inner join perfil_resposta r on i.chaveresposta=r.chaveresposta"), m)
+        Assert.AreEqual("FEITA", Valor("select c.descricao from campossegurocapa c inner join apoiocampossegurocapa a on c.codcampo=a.chavecampo where a.descricao='VISTORIA'"), m)
+    End Sub
+
+    ' The questionnaire in use is not offered again, a one-answer question keeps the last answer
+    ' ticked, and a profile cleared (after confirmation) leaves the item without questionnaire or answers.
+    <Test>
+    Public Sub PerfilSemOutroQuestionarioUmaSoEscolhaELimpoNaoGravado()
+        Dim trocar As Boolean = True, resposta As String = ""
+        AbrirComPropostaAuto(AddressOf QuestionarioDaSeguradora,
+                             Sub(p)
+                                 AoAbrir("frmTrocaQuestionario", Sub(d) CType(d, frmTrocaQuestionario).cmdTrocar.PerformClick())
+                                 ClientesTests.Clicar(p.cmdPerfil)
+                                 AoAbrir("frmTrocaQuestionario", Sub(d)
+                                                                     trocar = CType(d, frmTrocaQuestionario).cmdTrocar.Enabled
+                                                                     CType(d, frmTrocaQuestionario).cmdCancelar.PerformClick()
+                                                                 End Sub)
+                                 ClientesTests.Clicar(p.cmdPerfil)
+                                 Responder(p, "POSSUI GARAGEM?", "frmResponderPerfil", Marcar("SIM", "NAO"))
+                                 resposta = p.GridView8.GetRowCellValue(p.GridView8.FocusedRowHandle, "resposta").ToString()
+                                 Respostas.Enqueue(DialogResult.Yes)
+                                 ClientesTests.Clicar(p.cmdLimparPerfil)
+                             End Sub)
+        Dim m As String = String.Join("|", Mensagens)
+        Assert.IsFalse(trocar, m)
+        Assert.AreEqual("NAO", resposta, m)
+        Assert.Contains("Confirma a exclusão do perfil deste item ?", Mensagens)
+        Assert.AreEqual(0, CInt(Valor("select chavequest from seg_itensauto")), m)
+        Assert.AreEqual(0, CInt(Valor("select count(*) from seg_itensperfil")), m)
     End Sub
 
     <Test>
