@@ -129,25 +129,29 @@ Public Class SegurosTests
     End Sub
 
     <Test>
-    Public Sub RenovacoesListamAsPropostasQueVencemNoPeriodo()
+    Public Sub RenovacoesListamAsPropostasQueVencemNoPeriodoEImprimemTodasAsFichas()
         Dim ini As frmInicial = Abrir()
         NovaPropostaRE(ini)
+        NovaPropostaPessoas(ini)
         Dim linhas As New List(Of Integer)
         AoAbrir("frmRenovacoes", Sub(f)
                                      Dim r As frmRenovacoes = CType(f, frmRenovacoes)
                                      r.cmdOk.PerformClick()
                                      linhas.Add(r.GridView1.RowCount)
                                      r.dteInicio.DateTime = Today.AddYears(1).AddDays(-5)
+                                     r.cmdOk.PerformClick()
                                      r.dteFinal.DateTime = Today.AddYears(1)
                                      r.cmdOk.PerformClick()
                                      linhas.Add(r.GridView1.RowCount)
-                                     r.dteFinal.DateTime = Today
-                                     r.cmdOk.PerformClick()
+                                     AoAbrir("frmFichaTodas", Sub(x) CType(x, frmFichaTodas).cmdImprimir.PerformClick())
+                                     r.cmdFichas.PerformClick()
                                      r.cmdVoltar.PerformClick()
                                  End Sub)
         ClientesTests.Menu(ini, "lstRenovacoes")
-        Assert.AreEqual({0, 1}, linhas.ToArray(), String.Join("|", Mensagens))
+        Assert.AreEqual({0, 2}, linhas.ToArray(), String.Join("|", Mensagens))
         Assert.Contains("Data final deve ser maior ou igual à data inicial.", Mensagens)
+        StringAssert.Contains("CASA DE PRAIA", Impresso("rptPropostaRE"), String.Join("|", Mensagens))
+        StringAssert.Contains("SEGURADORA UM", Impresso("rptPropostaPessoas"))
     End Sub
 
     ' A claim on the RE proposal's item (claim status and nature entered first in their registers),
@@ -265,6 +269,32 @@ Public Class SegurosTests
                                                                       Respostas.Enqueue(DialogResult.Yes)
                                                                       p.cmdSalvar.PerformClick()
                                                                   End Sub)
+    End Sub
+
+    <Test>
+    Public Sub PropostaSalvaEmCopiaNumaPastaDeOutroRamoComSeuTitular()
+        Dim ini As frmInicial = Abrir()
+        CadastrosTests.PeloInicial("lstVAuxGerais", "lstRamos", "frmRamos", Sub(f)
+                                                                                 AoAbrir("frmRamosManutencao", Sub(d)
+                                                                                                                   CType(d, frmRamosManutencao).optRamoPessoas.Checked = True
+                                                                                                                   CadastrosTests.Caixa("txtRamo", "cmdSalvar")(d, "PREVIDENCIA")
+                                                                                                               End Sub)
+                                                                                 CadastrosTests.Clica(f, "cmdIncluir")
+                                                                             End Sub)
+        NovaPropostaPessoas(ini)
+        Dim ramo As Object = Valor("select codramo from ramos where nomeramo='PREVIDENCIA'")
+        NaPasta(ini, Sub(sp)
+                         AoAbrir("frmExportarProposta", Sub(d)
+                                                            CType(d, frmExportarProposta).LookUpEdit1.EditValue = ramo
+                                                            Respostas.Enqueue(DialogResult.Yes)
+                                                            CType(d, frmExportarProposta).cmdConfirma.PerformClick()
+                                                        End Sub)
+                         Link(sp.NavBarItem10)
+                     End Sub)
+        Assert.Contains("Exportação realizada com sucesso.", Mensagens, String.Join("|", Mensagens))
+        Assert.AreEqual(2, CInt(Valor("select count(*) from seg_proposta")))
+        Assert.AreEqual("FULANO DE TAL 1", Valor("select i.titular || ' ' || p.tipoproposta from seg_itenspessoas i inner join seg_proposta p on i.chaveproposta=p.chaveproposta " &
+                                                 "inner join seg_pasta s on p.chavepasta=s.chavepasta where s.codramo=" & ramo.ToString & " and s.codcli=(select codcli from clientes)"))
     End Sub
 
     ' Marks the focused proposal not renewed (NavBarItem7, frmAlterarStatusProposta) with that note.
