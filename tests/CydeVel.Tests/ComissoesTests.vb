@@ -167,7 +167,7 @@ Public Class ComissoesTests
 
     <Test>
     Public Sub LancamentoExtraEPagamentoEntramNoExtratoDoProdutor()
-        Dim ini As frmInicial = Cena()
+        Dim ini As frmInicial = ComissaoRecebidaComSaldo()
         Menu(Of frmLancamentoExtra)(ini.lstFinanceiroComissoes, "lstExtra", Sub(f)
             f.cmbProdutor.EditValue = 1 : f.dteData.EditValue = Today : f.calValor.Value = 300
             f.txtDescricao.Text = "BONUS" : f.chkBaixado.Checked = True
@@ -179,12 +179,12 @@ Public Class ComissoesTests
             Respostas.Enqueue(DialogResult.Yes)
             f.cmdConfirma.PerformClick()
         End Sub)
-        Assert.AreEqual(180D, CDec(Valor("select vlsaldo from com_extrato where descrlanca='PAGAMENTO'")))
+        Assert.AreEqual(370D, CDec(Valor("select vlsaldo from com_extrato where descrlanca='PAGAMENTO'")), "190 recebidos + 300 - 120")
         Menu(Of frmExtratoDetalhado)(ini.lstFinanceiroComissoes, "lstExtratoDetalhado", Sub(f)
             f.cmbProdutor.EditValue = 1
             f.cmdFiltrar.PerformClick()
-            Assert.AreEqual(2, f.DsGrafico.extrato.Rows.Count)
-            Assert.AreEqual(180D, CDec(f.DsGrafico.extrato.Rows(1)("saldo")))
+            Assert.AreEqual(3, f.DsGrafico.extrato.Rows.Count)
+            Assert.AreEqual(370D, CDec(f.DsGrafico.extrato.Rows(2)("saldo")))
             f.cmbProdutor.EditValue = 2
             f.cmdFiltrar.PerformClick()
             Assert.AreEqual(0, f.DsGrafico.extrato.Rows.Count)
@@ -353,9 +353,9 @@ Public Class ComissoesTests
 
     <Test>
     Public Sub GraficoDeComissoesSomaAsAReceberDoPeriodo()
-        Dim ini As frmInicial = Cena()
+        Dim ini As frmInicial = ComissaoRecebidaComSaldo()
         Menu(Of frmGraficoComissao)(ini.lstFinanceiroComissoes, "lstGraficoComissao", Sub(f)
-            f.dteInicio.EditValue = CDate("2026-04-01") : f.dteFinal.EditValue = CDate("2026-04-30")
+            f.dteInicio.EditValue = Today : f.dteFinal.EditValue = Today
             f.optRecebidas.Checked = True
             f.cmdFiltrar.PerformClick()
             Assert.AreEqual(190D, CDec(f.DsGrafico.comissoes.Rows(0)("valor")))
@@ -366,16 +366,16 @@ Public Class ComissoesTests
 
     <Test>
     Public Sub ProducaoAcumuladaEEvolucaoSomamOPremioDoPeriodo()
-        Dim ini As frmInicial = Cena()
+        Dim ini As frmInicial = ComissaoRecebidaComSaldo()
         Menu(Of frmGraficoProducao)(ini.lstFinanceiroProducao, "lstProducaoAcumulada", Sub(f)
-            f.dteInicio.EditValue = CDate("2026-03-01") : f.dteFinal.EditValue = CDate("2026-03-31")
+            f.dteInicio.EditValue = Today : f.dteFinal.EditValue = Today
             f.cmdFiltar.PerformClick()
             Assert.AreEqual(1000D, CDec(f.DsGrafico.comissoes.Rows(0)("valor")))
             f.cmdImprimir.PerformClick()
         End Sub)
-        For Each tag As String In {"lstEvolucaoPeriodo:2026", "lstEvolucaoRamo:AUTOM", "lstEvolucaoSeguradora:SEGURADORA X", "lstEvolucaoProdutor:CORRETORA"}
+        For Each tag As String In {"lstEvolucaoPeriodo:" & Today.Year, "lstEvolucaoRamo:RESIDENCIAL", "lstEvolucaoSeguradora:SEGURADORA UM", "lstEvolucaoProdutor:CORRETORA"}
             Menu(Of frmEvolucaoProducao)(ini.lstFinanceiroProducao, tag.Split(":"c)(0), Sub(f)
-                f.dteInicio.EditValue = CDate("2026-01-01") : f.dteFinal.EditValue = CDate("2026-06-30")
+                f.dteInicio.EditValue = Today : f.dteFinal.EditValue = Today
                 f.cmdFiltar.PerformClick()
                 Assert.AreEqual(1000D, CDec(f.DsGrafico.grafico_linhas.Rows(0)("valor")))
                 StringAssert.StartsWith(tag.Split(":"c)(1), f.DsGrafico.grafico_linhas.Rows(0)("serie"))
@@ -387,7 +387,7 @@ Public Class ComissoesTests
 
     <Test>
     Public Sub ImpostosLancadosSaoFiltradosPeloPeriodo()
-        Dim ini As frmInicial = Cena()
+        Dim ini As frmInicial = SegurosTests.Abrir()
         Menu(Of frmImpostos)(ini.lstFinanceiroProducao, "lstImpostos", Sub(f)
             AoAbrir("frmImpostosManutencao", Sub(m)
                                                  Dim t As frmImpostosManutencao = CType(m, frmImpostosManutencao)
@@ -408,12 +408,12 @@ Public Class ComissoesTests
 
     <Test>
     Public Sub EmissaoDeApolicesListaAsDoPeriodo()
-        Dim ini As frmInicial = Cena()
+        Dim ini As frmInicial = ComissaoRecebidaComSaldo()
         Menu(Of frmEmissaoApolice)(ini.lstFinanceiroProducao, "lstEmissaoApolice", Sub(f)
-            f.dteInicio.EditValue = CDate("2026-03-01") : f.dteFinal.EditValue = CDate("2026-03-31")
+            f.dteInicio.EditValue = Today : f.dteFinal.EditValue = Today
             f.cmdFiltar.PerformClick()
             Assert.AreEqual(1, f.DsDevFinanceiro.emissao_apolices.Rows.Count)
-            f.dteInicio.EditValue = CDate("2026-04-01") : f.dteFinal.EditValue = CDate("2026-04-30")
+            f.dteInicio.EditValue = Today.AddDays(1) : f.dteFinal.EditValue = Today.AddDays(30)
             f.cmdFiltar.PerformClick()
             Assert.AreEqual(0, f.DsDevFinanceiro.emissao_apolices.Rows.Count)
         End Sub)
