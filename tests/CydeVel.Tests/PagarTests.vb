@@ -1,4 +1,4 @@
-' Payables (jobs I1 to I12) and service receipts (J1, J3), reached from frmInicial's lists as a user does.
+' Payables (jobs I1 to I12) and service receipts (J1 to J3), reached from frmInicial's lists as a user does.
 Imports System.Reflection
 
 <TestFixture>
@@ -410,6 +410,20 @@ Public Class PagarTests
         Assert.AreEqual("A|SAO PAULO", Linha("select serie, cidade_emissao from nfe_prestadores where razao='CORRETORA PREST' and cnpj like '%11%222%333%'"), Erros())
         Assert.AreEqual("SAO PAULO", Valor("select cidade from nfe_tomadores where razao='SEGURADORA TOM'"))
         Assert.AreEqual(1, Valor("select count(*) from nfe_codigoservico where descricao='CORRETAGEM'"))
+    End Sub
+
+    <Test>
+    Public Sub PreferenciasDoRPSGravamOTituloERecusamVazioOuMaisDeTresLinhas()
+        Em("frmPreferenciasNFE", Sub(f)
+            Dim p As frmPreferenciasNFE = CType(f, frmPreferenciasNFE)
+            For Each titulo As String In {"", "A" & vbCrLf & "B" & vbCrLf & "C" & vbCrLf & "D", "CORRETORA PREST" & vbCrLf & "RPS"}
+                ClientesTests.Digitar(p.MemoEdit1, titulo)
+                p.cmdConfirma.PerformClick()
+            Next
+        End Sub)
+        Escolher(ini.lstNFE, "lstPreferencias")
+        Assert.AreEqual({"Título do RPS deve ser informado.", "Título do RPS pode conter no máximo 3 linhas."}, Mensagens.ToArray())
+        Assert.AreEqual("CORRETORA PREST" & vbCrLf & "RPS", Valor("select topo from nfe_parametros"))
     End Sub
 
     <Test>
