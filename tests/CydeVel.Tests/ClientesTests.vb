@@ -69,6 +69,17 @@ Public Class ClientesTests
         Return ini
     End Function
 
+    ' The address that frmEnderecoDev completes from the CEP, confirmed, when the dialog opens.
+    Friend Shared Sub EnderecoPeloCEP()
+        AoAbrir("frmEnderecoDev", Sub(d)
+                                      Dim en As frmEnderecoDev = CType(d, frmEnderecoDev)
+                                      en.txtCEP.Text = "01310-100"
+                                      Clicar(en.cmdCompletarCEP)
+                                      en.txtNumero.Text = "900"
+                                      en.SimpleButton1.PerformClick()
+                                  End Sub)
+    End Sub
+
     ' A client entered through frmFichaCliente from "Cliente Novo", with the phone, e-mail and the
     ' address that the CEP fills in.
     Friend Shared Sub NovoCliente(ByVal ini As frmInicial, ByVal nome As String, Optional ByVal codigo As String = "101", Optional ByVal contatos As Boolean = True)
@@ -83,13 +94,7 @@ Public Class ClientesTests
                                            fc.cmdSalvar.PerformClick()
                                            Exit Sub
                                        End If
-                                       AoAbrir("frmEnderecoDev", Sub(d)
-                                                                     Dim en As frmEnderecoDev = CType(d, frmEnderecoDev)
-                                                                     en.txtCEP.Text = "01310-100"
-                                                                     Clicar(en.cmdCompletarCEP)
-                                                                     en.txtNumero.Text = "900"
-                                                                     en.SimpleButton1.PerformClick()
-                                                                 End Sub)
+                                       EnderecoPeloCEP()
                                        fc.XtraTabControl1.SelectedTabPage = fc.XtraTabPage2
                                        fc.cmdIncluirEndereco.PerformClick()
                                        AoAbrir("frmTelefone", Sub(d)
@@ -326,7 +331,7 @@ Public Class ClientesTests
                                        End Sub)
         Menu(ini, "lstRelatorioClientes")
         Assert.AreEqual(1, linhas, String.Join("|", Mensagens))
-        Dim txt As String = String.Join("", Directory.GetFiles("temp").Select(Function(a) File.ReadAllText(a)))
+        Dim txt As String = Cenario.Impressos()
         StringAssert.Contains("FULANO DE TAL", txt)
         StringAssert.Contains("(11) 5555-1234", txt)
     End Sub
@@ -378,11 +383,6 @@ Public Class ClientesTests
         Assert.AreEqual(21, CInt(Valor("select count(*) from clientes")))
     End Sub
 
-    ' Focuses the client of that name in the list of frmInicial.
-    Private Shared Sub Focar(ByVal ini As frmInicial, ByVal nome As String)
-        ini.GridView1.FocusedRowHandle = ini.DsDevClientes.clientes.Rows.IndexOf(ini.DsDevClientes.clientes.Select("nome='" & nome & "'")(0))
-    End Sub
-
     ' The desktop's mail program stands as an xdg-open on the PATH that writes what it was given.
     <Test>
     Public Sub EmailAbreOProgramaDeEmailComOEnderecoPadraoERecusaClienteSemEmail()
@@ -393,7 +393,7 @@ Public Class ClientesTests
         Clicar(ini.cmdEnviarEmail)
         Assert.AreEqual({"Cliente não tem email padrão cadastrado."}, Mensagens.ToArray())
         NovoCliente(ini, "FULANO DE TAL")
-        Focar(ini, "FULANO DE TAL")
+        CadastrosTests.Foca(ini.GridView1, "nome", "FULANO DE TAL")
         Dim bin As String = Path.Combine(CurDir(), "bin")
         Directory.CreateDirectory(bin)
         File.WriteAllText(Path.Combine(bin, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$@"" > email.txt" & vbLf)
@@ -449,7 +449,7 @@ Public Class ClientesTests
         Assert.AreEqual("Seguros: 1|Sinistros: 1", totais)
         StringAssert.Contains("SEGURADORA UM", Cenario.Impressos())
         NovoCliente(ini, "SEM ENDERECO", "102", False)
-        Focar(ini, "SEM ENDERECO")
+        CadastrosTests.Foca(ini.GridView1, "nome", "SEM ENDERECO")
         Mensagens.Clear()
         Menu(ini, "lstMapa")
         Assert.AreEqual({"Cliente não tem endereço cadastrado."}, Mensagens.ToArray())
@@ -471,7 +471,7 @@ Public Class ClientesTests
         Cenario.Menu(Of frmBuscaEnvelope)(ini.lstView, "lstEnvelope", Sub(f) f.cmdImprimir.PerformClick())
         Assert.AreEqual({"Cliente sem endereço cadastrado."}, Mensagens.ToArray())
         NovoCliente(ini, "FULANO DE TAL")
-        Focar(ini, "FULANO DE TAL")
+        CadastrosTests.Foca(ini.GridView1, "nome", "FULANO DE TAL")
         Cenario.Menu(Of frmBuscaEnvelope)(ini.lstView, "lstEnvelope", Sub(f)
                                                                          AoAbrir("frmSelecionaEnvelope", Sub(a) CType(a, frmSelecionaEnvelope).cmdConfirma.PerformClick())
                                                                          f.cmdImprimir.PerformClick()

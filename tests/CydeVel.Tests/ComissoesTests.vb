@@ -65,10 +65,10 @@ Public MustInherit Class Cenario
     End Sub
 
     ''' Texts of the printouts written so far in the temp folder.
-    Public Shared Function Impressos() As String
+    Public Shared Function Impressos(Optional ByVal relatorio As String = "") As String
         Dim pasta As String = Path.Combine(CurDir(), "temp")
         If Not Directory.Exists(pasta) Then Return ""
-        Return String.Join(vbLf, Directory.GetFiles(pasta).Select(Function(a) Path.GetFileName(a) & vbLf & File.ReadAllText(a)))
+        Return String.Join(vbLf, Directory.GetFiles(pasta, relatorio & "*").Select(Function(a) Path.GetFileName(a) & vbLf & File.ReadAllText(a)))
     End Function
 
 End Class

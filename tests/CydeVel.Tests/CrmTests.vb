@@ -177,17 +177,6 @@ Public Class CrmTests
         Assert.AreEqual("N 4 CASA DE PRAIA", Valor("select p.prospect || ' ' || p.status || ' ' || i.logradouro from seg_proposta p inner join seg_itensre i on i.chaveproposta=p.chaveproposta"))
     End Sub
 
-    ' The address that frmEnderecoDev completes from the CEP, confirmed, when the dialog opens.
-    Private Shared Sub EnderecoPeloCEP()
-        AoAbrir("frmEnderecoDev", Sub(d)
-                                      Dim en As frmEnderecoDev = CType(d, frmEnderecoDev)
-                                      en.txtCEP.Text = "01310-100"
-                                      ClientesTests.Clicar(en.cmdCompletarCEP)
-                                      en.txtNumero.Text = "900"
-                                      en.SimpleButton1.PerformClick()
-                                  End Sub)
-    End Sub
-
     <Test>
     Public Sub OficinaGuardaEnderecoPeloCEPEAlteraOsFones()
         Dim ini As frmInicial = ClientesTests.Abrir()
@@ -198,7 +187,7 @@ Public Class CrmTests
                                                                       Dim m As frmOficinaManutencao = CType(d, frmOficinaManutencao)
                                                                       m.txtNome.Text = "OFICINA BOA"
                                                                       m.txtFones.Text = "(11) 4444-0000"
-                                                                      EnderecoPeloCEP()
+                                                                      ClientesTests.EnderecoPeloCEP()
                                                                       ClientesTests.Clicar(m.cmdIncluirEndereco)
                                                                       Respostas.Enqueue(DialogResult.Yes)
                                                                       m.cmdSalvar.PerformClick()
@@ -382,7 +371,7 @@ Public Class CrmTests
                                                                       Dim m As frmOficinaManutencao = CType(d, frmOficinaManutencao)
                                                                       m.txtNome.Text = " "
                                                                       m.cmdSalvar.PerformClick()
-                                                                      EnderecoPeloCEP()
+                                                                      ClientesTests.EnderecoPeloCEP()
                                                                       ClientesTests.Clicar(m.cmdIncluirEndereco)
                                                                       ClientesTests.Clicar(m.cmdIncluirEndereco)
                                                                       linhas.Add(m.GridView4.RowCount)

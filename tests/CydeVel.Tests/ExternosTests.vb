@@ -38,12 +38,6 @@ Public Class ExternosTests
         p.WaitForExit()
     End Sub
 
-    ' The folders an installation has beside db; the program spells db, documentos and imagens also
-    ' as DB, Documentos and Imagens (one folder on Windows), so those names are links here.
-    Private Sub Clicar(ByVal c As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
-    End Sub
-
     ' Adds a row through a register screen of the menu: its cmdIncluir opens the maintenance form,
     ' which preencher fills and confirms.
     Private Sub Cadastrar(ByVal lista As ListView, ByVal tag As String, ByVal tela As String, ByVal manutencao As String, ByVal preencher As Action(Of Form))
@@ -110,7 +104,7 @@ Public Class ExternosTests
                                                AoAbrir("frmEnderecoDev", Sub(d)
                                                                              Dim e As frmEnderecoDev = CType(d, frmEnderecoDev)
                                                                              e.txtCEP.Text = "02402-400"
-                                                                             Clicar(e.cmdCompletarCEP)
+                                                                             ClientesTests.Clicar(e.cmdCompletarCEP)
                                                                              enderecos.Add(e.txtLogradouro.Text & "/" & e.txtBairro.Text & "/" & e.txtCidade.Text)
                                                                              e.SimpleButton2.PerformClick()
                                                                          End Sub)

@@ -16,10 +16,6 @@ Public Class PropostasTests
         ClientesTests.Menu(ini, "lstSeguros")
     End Sub
 
-    Private Shared Function Impresso() As String
-        Return String.Join("", Directory.GetFiles("temp").Select(Function(a) File.ReadAllText(a)))
-    End Function
-
     ' frmInicial with an Auto proposal of one item (its vehicle found in the catalogue), a driver and a
     ' coverage entered through the program; cadastro runs in frmInicial before the proposal, item on
     ' the proposal before it is saved.
@@ -82,8 +78,8 @@ Public Class PropostasTests
                                       SegurosTests.Link(sp.NavBarItem15)
                                   End Sub)
         Assert.AreEqual(1, linhas, String.Join("|", Mensagens))
-        StringAssert.Contains("VOLKSWAGEN GOL 1.0", Impresso())
-        StringAssert.Contains("CICLANO MOTORISTA", Impresso())
+        StringAssert.Contains("VOLKSWAGEN GOL 1.0", Cenario.Impressos())
+        StringAssert.Contains("CICLANO MOTORISTA", Cenario.Impressos())
     End Sub
 
     ' The questionnaire reaches an Auto item through the insurer: questions entered (L11's choice one
@@ -220,7 +216,7 @@ Public Class PropostasTests
                                                                  End Sub)
                                       SegurosTests.Link(sp.NavBarItem15)
                                   End Sub)
-        StringAssert.Contains("BELTRANA HERDEIRA", Impresso(), String.Join("|", Mensagens))
+        StringAssert.Contains("BELTRANA HERDEIRA", Cenario.Impressos(), String.Join("|", Mensagens))
     End Sub
 
     <Test>

@@ -85,7 +85,7 @@ Public Class SegurosTests
                          Link(sp.NavBarItem15)
                      End Sub)
         Assert.AreEqual(1, linhas, String.Join("|", Mensagens))
-        Dim txt As String = String.Join("", Directory.GetFiles("temp").Select(Function(a) File.ReadAllText(a)))
+        Dim txt As String = Cenario.Impressos()
         StringAssert.Contains("CASA DE PRAIA", txt)
         StringAssert.Contains("SEGURADORA UM", txt)
     End Sub
@@ -150,8 +150,8 @@ Public Class SegurosTests
         ClientesTests.Menu(ini, "lstRenovacoes")
         Assert.AreEqual({0, 2}, linhas.ToArray(), String.Join("|", Mensagens))
         Assert.Contains("Data final deve ser maior ou igual à data inicial.", Mensagens)
-        StringAssert.Contains("CASA DE PRAIA", Impresso("rptPropostaRE"), String.Join("|", Mensagens))
-        StringAssert.Contains("SEGURADORA UM", Impresso("rptPropostaPessoas"))
+        StringAssert.Contains("CASA DE PRAIA", Cenario.Impressos("rptPropostaRE"), String.Join("|", Mensagens))
+        StringAssert.Contains("SEGURADORA UM", Cenario.Impressos("rptPropostaPessoas"))
     End Sub
 
     ' A claim on the RE proposal's item (claim status and nature entered first in their registers),
@@ -248,14 +248,10 @@ Public Class SegurosTests
                                         End Sub)
         ClientesTests.Menu(ini, "lstAcompanhaSinistro")
         Assert.AreEqual({1, 0}, linhas.ToArray(), String.Join("|", Mensagens))
-        Dim txt As String = String.Join("", Directory.GetFiles("temp").Select(Function(a) File.ReadAllText(a)))
+        Dim txt As String = Cenario.Impressos()
         StringAssert.Contains("AV-1", txt)
         StringAssert.Contains("FULANO DE TAL", txt)
     End Sub
-
-    Private Shared Function Impresso(ByVal relatorio As String) As String
-        Return String.Join("", Directory.GetFiles("temp", relatorio & "*").Select(Function(a) File.ReadAllText(a)))
-    End Function
 
     ' A new personal-lines proposal whose holder is the client.
     Private Shared Sub NovaPropostaPessoas(ByVal ini As frmInicial)
@@ -336,7 +332,7 @@ Public Class SegurosTests
                                       End Sub)
         ClientesTests.Menu(ini, "lstInativados")
         Assert.AreEqual(1, linhas, String.Join("|", Mensagens))
-        StringAssert.Contains("CLIENTE DESISTIU", Impresso(""))
+        StringAssert.Contains("CLIENTE DESISTIU", Cenario.Impressos())
     End Sub
 
     <Test>
@@ -414,9 +410,9 @@ Public Class SegurosTests
                          Link(sp.NavBarItem13)
                      End Sub)
         Assert.AreEqual({1, 1}, linhas.ToArray(), String.Join("|", Mensagens))
-        StringAssert.Contains("SEGURADORA UM", Impresso(""))
-        StringAssert.Contains("FULANO DE TAL", Impresso("rptGrupoAtivo"))
-        StringAssert.Contains("FULANO DE TAL", Impresso("rptGrupoMovimento"))
+        StringAssert.Contains("SEGURADORA UM", Cenario.Impressos())
+        StringAssert.Contains("FULANO DE TAL", Cenario.Impressos("rptGrupoAtivo"))
+        StringAssert.Contains("FULANO DE TAL", Cenario.Impressos("rptGrupoMovimento"))
     End Sub
 
     <Test>
@@ -445,10 +441,10 @@ Public Class SegurosTests
                          Link(sp.NavBarItem19)
                      End Sub)
         Dim m As String = String.Join("|", Mensagens)
-        StringAssert.Contains("RECIBO DE ENTREGA", Impresso("rptReciboApolice"), m)
-        StringAssert.Contains("CASA DE PRAIA", Impresso("rptReciboApolice"), m)
-        StringAssert.Contains("150,50", Impresso("rptReciboParcela"), m)
-        StringAssert.Contains("CENTO E CINQUENTA", Impresso("rptReciboParcela").ToUpper(), m)
+        StringAssert.Contains("RECIBO DE ENTREGA", Cenario.Impressos("rptReciboApolice"), m)
+        StringAssert.Contains("CASA DE PRAIA", Cenario.Impressos("rptReciboApolice"), m)
+        StringAssert.Contains("150,50", Cenario.Impressos("rptReciboParcela"), m)
+        StringAssert.Contains("CENTO E CINQUENTA", Cenario.Impressos("rptReciboParcela").ToUpper(), m)
     End Sub
 
     <Test>
