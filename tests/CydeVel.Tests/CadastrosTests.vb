@@ -6,16 +6,8 @@ Imports DevExpress.XtraGrid.Views.Grid
 <TestFixture>
 Public Class CadastrosTests
 
-    Friend Shared Function Escalar(ByVal sql As String) As Object
-        Dim c = cn.CreateCommand()
-        c.CommandText = sql
-        abrir_cn()
-        Escalar = c.ExecuteScalar()
-        cn.Close()
-    End Function
-
     Friend Shared Function Conta(ByVal sql As String) As Integer
-        Return CInt(Escalar(sql))
+        Return CInt(Valor(sql))
     End Function
 
     Friend Shared Function M(ByVal f As Object, ByVal nome As String) As Object

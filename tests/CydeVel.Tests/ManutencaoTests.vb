@@ -125,7 +125,7 @@ Public Class ManutencaoTests
         Dim h As frmHelp = Application.OpenForms.OfType(Of frmHelp)().Single()
         Assert.IsEmpty(Mensagens)
         Assert.AreEqual("frmInicial", wc_formhelp)
-        Assert.AreEqual("0000", CadastrosTests.Escalar("select nomehtm from help where nomeformulario='frmInicial'"))
+        Assert.AreEqual("0000", Valor("select nomehtm from help where nomeformulario='frmInicial'"))
         h.Dispose()
     End Sub
 
@@ -160,7 +160,7 @@ Public Class ManutencaoTests
         Assert.AreEqual("Você deve selecionar uma pasta onde será feito o Backup !", Mensagens(0))
         Assert.AreEqual("Operação concluída sem erros.", Mensagens.Last())
         Assert.IsTrue(File.Exists(Path.Combine(destino, nome, "DB", "sfdb.mdb")))
-        Assert.AreEqual(Today, CDate(CadastrosTests.Escalar("select databackup from parametros")))
+        Assert.AreEqual(Today, CDate(Valor("select databackup from parametros")))
     End Sub
 
     <Test>
