@@ -5,11 +5,7 @@ Imports System.Reflection
 Public MustInherit Class Cenario
 
     Public Shared Sub Sql(ByVal texto As String)
-        Dim c = cn.CreateCommand()
-        c.CommandText = texto
-        abrir_cn()
-        c.ExecuteNonQuery()
-        cn.Close()
+        Valor(texto)
     End Sub
 
     ''' Picks the menu entry (its Tag) in a list of frmInicial, and runs acao on the form it opens.
