@@ -1,6 +1,14 @@
 Public Class frmProducaoRamo
     Public ds As New DataSet
 
+    ' The column that names a group and the tables it comes from: the line here; frmProducaoSeguradora
+    ' and frmProducaoProdutor, this screen totalled per insurer and per producer, override it.
+    Protected Overridable ReadOnly Property Agrupamento() As String()
+        Get
+            Return New String() {"ramos.nomeramo", "(seg_proposta inner join seg_pasta on seg_proposta.chavepasta=seg_pasta.chavepasta) inner join ramos on seg_pasta.codramo=ramos.codramo"}
+        End Get
+    End Property
+
     Private Sub frmProducaoRamo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         criar_tabela("parametros", ds)
         criar_tabela("producao", ds)
@@ -29,13 +37,13 @@ Public Class frmProducaoRamo
             dteFinal.Focus()
             Exit Sub
         End If
-        ' Documents of the period by issue or cover start date, totalled per line.
+        ' Documents of the period by issue or cover start date, totalled per group (Agrupamento).
         Dim wc_data As String = IIf(cmbData.SelectedIndex = 1, "seg_proposta.dtiniciovig", "seg_proposta.dtemissao")
         Dim cm As New OleDb.OleDbCommand
         cm.Connection = cn
-        cm.CommandText = "select ramos.nomeramo as descricao, count(*) as ndocumentos, sum(seg_proposta.premioliquido) as premio, sum(seg_proposta.premioliquido*seg_proposta.comissaotrab/100) as comissao " & _
-            "from (seg_proposta inner join seg_pasta on seg_proposta.chavepasta=seg_pasta.chavepasta) inner join ramos on seg_pasta.codramo=ramos.codramo " & _
-            "where " & wc_data & ">=@pinicio and " & wc_data & "<=@pfinal group by ramos.nomeramo order by ramos.nomeramo"
+        cm.CommandText = "select " & Agrupamento(0) & " as descricao, count(*) as ndocumentos, sum(seg_proposta.premioliquido) as premio, sum(seg_proposta.premioliquido*seg_proposta.comissaotrab/100) as comissao " & _
+            "from " & Agrupamento(1) & " " & _
+            "where " & wc_data & ">=@pinicio and " & wc_data & "<=@pfinal group by " & Agrupamento(0) & " order by " & Agrupamento(0)
         cm.Parameters.Add("pinicio", OleDb.OleDbType.Date).Value = dteInicio.DateTime.Date
         cm.Parameters.Add("pfinal", OleDb.OleDbType.Date).Value = dteFinal.DateTime.Date.AddDays(1).AddSeconds(-1)
         Try
