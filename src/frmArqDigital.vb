@@ -543,7 +543,7 @@ Public Class frmArqDigital
             wn_integrador = 78
             If resultado.Read Then
                 wn_integrador = 79
-                wc_erro = wc_prefixo & strzeron(resultado.GetInt32(0), 8) & "." & wc_extensao
+                wc_erro = wc_prefixo & strzeron(resultado.GetInt32(0), 8) & "." & Trim(UCase(wc_extensao))
                 wn_integrador = 80
             End If
             wn_integrador = 81

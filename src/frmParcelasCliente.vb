@@ -58,7 +58,7 @@ Public Class frmParcelasCliente
                     .Item("vencimento") = formatdate(wDrow("vencimento"))
                     .Item("valor") = Format(wDrow("valor"), "###,###,##0.00")
                     .Item("parcela") = wDrow("nparcela").ToString
-                    .Item("pagamento") = IIf(IsDBNull(wDrow("dtpagamento")), "ABERTO", formatdate(wDrow("dtpagamento")))
+                    .Item("pagamento") = If(IsDBNull(wDrow("dtpagamento")), "ABERTO", formatdate(wDrow("dtpagamento")))
                     .Item("forma") = wDrow("forma").ToString
                     .Item("segurado") = wDrow("nome")
                     .Item("ramo") = wDrow("nomeramo")

@@ -901,6 +901,8 @@ INSERT INTO produtores (codprod, nome, corretora, nomecompleto, pessoa, ordem, p
 INSERT INTO cartas_cores (codcor, descricao, letracliente, letracarta, fundocliente, fundocarta, borda, padrao) VALUES (1,'PADRÃO','Black','Black','White','White','Black','S');
 -- The extensions whose keys the program names (frmScanner: 13 GIF, 11 JPG, 5 PDF); tipodoc 1 = documentos, else imagens.
 INSERT INTO digital_extensao (chaveextensao, extensao, programa, programapadrao, tipodoc) VALUES (5,'PDF','DOCUMENTO PDF','',1),(11,'JPG','IMAGEM JPG','',2),(13,'GIF','IMAGEM GIF','',2);
+-- Key 0 answers the files whose extension the table lacks (frmArqDigital stores them with chaveextensao 0 and extensaodesconhecida, copied to documentos).
+INSERT INTO digital_extensao (chaveextensao, extensao, programa, programapadrao, tipodoc) VALUES (0,'','EXTENSÃO DESCONHECIDA','',1);
 INSERT INTO parametros (nome, cidade, versao, usuariologin, relatorio, suporte, qualsmtp, chkconfirmaemail, corpadraoimp, corpadraoemail) VALUES ('', '', '3.00', 0, 0, 'suporte@suporte.example', 'C', 0, 0, 0);
 -- Unregistered: first access, no registration number, no serial, and a validity long past that no conference value matches.
 INSERT INTO controle (primeira, registro, serial, serialregistrada, datapregistro, datawebservice, validade, conferencia, bloqueio, migrouwinseg) VALUES ('1', NULL, NULL, 'N', NULL, NULL, '2000-01-01 00:00:00', '', 'N', 0);

@@ -263,10 +263,13 @@ Public Class ComissoesTests
     <Test>
     Public Sub ParcelaDoClienteVencidaNoPeriodoEPaga()
         Dim ini As frmInicial = Cena()
+        Sql("insert into seg_parcelas (chaveproposta,chavefatura,nparcela,vencimento,valor,formapag,status) values (7001,0,2,'2026-04-20 00:00:00',250,1,0)")
         Menu(Of frmParcelasCliente)(ini.lstFinanceiroProducao, "lstParcelasCliente", Sub(f)
             f.dteInicio.EditValue = CDate("2026-04-01") : f.dteFinal.EditValue = CDate("2026-04-30")
             f.cmdFiltrar.PerformClick()
-            Assert.AreEqual(1, f.DsRenovacoes.parcelascliente.Rows.Count)
+            Assert.AreEqual(2, f.DsRenovacoes.parcelascliente.Rows.Count)
+            Assert.AreEqual("ABERTO", f.DsRenovacoes.parcelascliente.Rows(1)("pagamento"))
+            Assert.AreEqual("JOAO TESTE", f.DsRenovacoes.parcelascliente.Rows(1)("segurado"))
             f.GridView1.FocusedRowHandle = 0
             AoAbrir("frmPegaDataParcela", Sub(d)
                                               CType(d, frmPegaDataParcela).dteData.EditValue = CDate("2026-04-09")
@@ -274,7 +277,7 @@ Public Class ComissoesTests
                                           End Sub)
             f.cmdBaixar.PerformClick() : Ocioso()
         End Sub)
-        Assert.AreEqual(CDate("2026-04-09"), CDate(Valor("select dtpagamento from seg_parcelas")))
+        Assert.AreEqual(CDate("2026-04-09"), CDate(Valor("select dtpagamento from seg_parcelas where nparcela=1")))
     End Sub
 
 

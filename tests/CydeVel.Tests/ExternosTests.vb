@@ -202,6 +202,43 @@ Public Class ExternosTests
     End Sub
 
     <Test>
+    Public Sub ArquivoDigitalListaEExcluiPdfEmMinusculasEExtensaoDesconhecida()
+        Dim f As frmInicial = AbrirInicial()
+        Preferencias(f, Nothing)
+        Cadastrar(f.lstVAuxApoio, "lstDigital1", "frmTipoDocumentoDigital", "frmDocDigitalManutencao", Sub(m)
+                                                                                                   CType(m, frmDocDigitalManutencao).txtNome.Text = "APOLICE"
+                                                                                                   CType(m, frmDocDigitalManutencao).cmdSalvar.PerformClick()
+                                                                                               End Sub)
+        For Each nome As String In {"scan.pdf", "notas.xyz"}
+            stImporta.caminhoproposta = Path.Combine(CurDir(), nome) ' the file the description dialog offers
+            File.WriteAllText(stImporta.caminhoproposta, nome)
+            AoAbrir("frmArqDigital", Sub(a)
+                                         AoAbrir("frmDescricaoArquivoDigital", Sub(d)
+                                                                                   CType(d, frmDescricaoArquivoDigital).CheckEdit1.Checked = True
+                                                                                   CType(d, frmDescricaoArquivoDigital).cmdIncluir.PerformClick()
+                                                                               End Sub)
+                                         CType(a, frmArqDigital).cmdIncluir.PerformClick()
+                                         CType(a, frmArqDigital).cmdCancelar.PerformClick()
+                                     End Sub)
+            Escolher(f.lstView, "lstDigitalCorretora")
+        Next
+        Assert.AreEqual(2, Directory.GetFiles(Path.Combine(CurDir(), "documentos")).Length, String.Join(" | ", Mensagens))
+        AoAbrir("frmArqDigital", Sub(a)
+                                     Dim ad As frmArqDigital = CType(a, frmArqDigital)
+                                     Assert.AreEqual(2, ad.GridView1.RowCount)
+                                     For i As Integer = 1 To 2
+                                         ad.GridView1.FocusedRowHandle = 0
+                                         Respostas.Enqueue(DialogResult.Yes)
+                                         ad.cmdExcluir.PerformClick()
+                                     Next
+                                     ad.cmdCancelar.PerformClick()
+                                 End Sub)
+        Escolher(f.lstView, "lstDigitalCorretora")
+        Assert.IsEmpty(Directory.GetFiles(Path.Combine(CurDir(), "documentos")), String.Join(" | ", Mensagens))
+        Assert.AreEqual(0, CInt(Valor("select count(*) from digital")))
+    End Sub
+
+    <Test>
     Public Sub BackupDaPastaDeDadosERestauracao()
         Dim f As frmInicial = AbrirInicial()
         Preferencias(f, Nothing)
