@@ -133,6 +133,8 @@ Public Class frmLogin
         Me.Hide()
         AddHandler frmInicial.Disposed, AddressOf frmInicial_Disposed
         frmInicial.Show()
+        ' the backup reminder (option 70), when the last backup is older than today
+        If confere_parametros_opcoes(70, True) = "S" AndAlso IsDate(dsParametros.Tables("parametros").Rows(0).Item("databackup")) AndAlso dsParametros.Tables("parametros").Rows(0).Item("databackup") < Today Then frmAvisoBackup.ShowDialog()
         ' frmConfiguraAgenda's "open the agenda when the program starts"
         If stUsuario.AUTOAGENDA = "S" Then frmInicial.cmdAgenda.PerformClick()
     End Sub

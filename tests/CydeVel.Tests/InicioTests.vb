@@ -75,4 +75,28 @@ Public Class InicioTests
         Assert.AreEqual("1300000170", dsParametros.Tables("controle").Rows(0)("registro"))
     End Sub
 
+    ' The login's last step (frmLogin.abre_inicial) shows the backup reminder when the last backup is
+    ' older than today; its box turns option 70 off, and the next start shows nothing.
+    <Test>
+    Public Sub AvisoDeBackupNaEntradaAteSerDesligado()
+        Entrar()
+        ComissoesTests.Sql("update parametros set databackup='2026-01-10 00:00:00'")
+        Dim aviso As String = Nothing
+        AoAbrir("frmAvisoBackup", Sub(f)
+                                      aviso = CType(f, frmAvisoBackup).lblAviso.Text
+                                      CType(f, frmAvisoBackup).chkDesabilitar.Checked = True
+                                      CType(f, frmAvisoBackup).cmdFechar.PerformClick()
+                                  End Sub)
+        Telas.frmLogin.abre_inicial()
+        Assert.AreEqual("Não foi feita nenhuma cópia de segurança do sistema desde 10/01/2026.", aviso)
+        Assert.AreEqual("N", Valor("select valor from parametros_opcoes where codigo=70"))
+        Telas.frmInicial.Dispose()
+        Conectar(CurDir())
+        aviso = Nothing
+        AoAbrir("frmAvisoBackup", Sub(f) aviso = "aberto")
+        Telas.frmLogin.abre_inicial()
+        Assert.IsNull(aviso, "com a opção 70 em N o aviso não aparece")
+        Telas.frmInicial.Dispose()
+    End Sub
+
 End Class
