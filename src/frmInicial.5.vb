@@ -547,7 +547,9 @@ Partial Public Class frmInicial
                 frmMigrarWinseg.ShowDialog()
             Case "lstRestore"
                 If Not Libera_Acesso(50, 50) Then Exit Sub
+                wl_confirma = False
                 frmRestore.ShowDialog()
+                If wl_confirma Then Me.Dispose() 'as tcmdSair; frmRestore: "O sistema será fechado para carregar as informações restauradas."
             Case "lstRemoto"
                 If Not Libera_Acesso(50, 60) Then Exit Sub
                 frmSenhaRemoto.ShowDialog()

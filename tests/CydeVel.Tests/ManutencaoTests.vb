@@ -190,6 +190,7 @@ Public Class ManutencaoTests
         Assert.AreEqual("A pasta escolhida não contem a estrutura correta de Backup. Faça a seleção novamente.", Mensagens(0))
         StringAssert.StartsWith("Operação concluída sem erros.", Mensagens.Last())
         Assert.AreEqual(0, Conta("select count(*) from apoiobanco where codigo=998"), "a base volta ao estado do backup")
+        Assert.IsFalse(Application.OpenForms.OfType(Of frmInicial)().Any(), "o sistema é fechado")
     End Sub
 
     <Test>
