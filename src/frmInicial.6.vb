@@ -11,18 +11,19 @@ Partial Public Class frmInicial
         If MsgBox("O banco de dados será compactado. Todas as estações devem estar fora do sistema durante a operação. Confirma operação ?", MsgBoxStyle.YesNo, "Compactar") = MsgBoxResult.No Then
             Return False
         End If
-        Dim cmd As New OleDb.OleDbCommand
-        cmd.Connection = cn
-        cmd.CommandText = "vacuum"
+        ' Jet compacts into a new file, which then replaces the database.
+        Dim wc_compactado As String = wc_curdir & "\db\compactado.mdb"
         Dim wn_antes As Long = 0
         Dim arq As New System.IO.FileInfo(wc_curdir & "\db\sfdb.mdb")
         If arq.Exists Then wn_antes = arq.Length
         Try
             Me.Cursor = Cursors.WaitCursor
             If cn.State = ConnectionState.Open Then cn.Close()
-            cn.Open()
-            cmd.ExecuteNonQuery()
-            cn.Close()
+            If System.IO.File.Exists(wc_compactado) Then System.IO.File.Delete(wc_compactado)
+            Dim jro As Object = CreateObject("JRO.JetEngine")
+            jro.CompactDatabase(cn.ConnectionString, Replace(cn.ConnectionString, "\db\sfdb.mdb", "\db\compactado.mdb"))
+            System.IO.File.Delete(wc_curdir & "\db\sfdb.mdb")
+            System.IO.File.Move(wc_compactado, wc_curdir & "\db\sfdb.mdb")
             Me.Cursor = Cursors.Default
             arq.Refresh()
             mensagem("Banco de dados compactado." & IIf(wn_antes > 0 And arq.Exists, " Tamanho: de " & Format(wn_antes / 1024, "#,##0") & " KB para " & Format(arq.Length / 1024, "#,##0") & " KB.", ""))

@@ -195,9 +195,15 @@ Public Class ManutencaoTests
 
     <Test>
     Public Sub M3_CompactaABase()
+        Dim base As String = Path.Combine(CurDir(), "db", "sfdb.mdb")
+        ComissoesTests.Sql("delete from help")
+        Dim antes As Long = New FileInfo(base).Length
         Respostas.Enqueue(DialogResult.Yes)
         CadastrosTests.Clique(Telas.frmInicial, "lstManutencao", "lstCompactar", "lstCompactar_MouseClick")
-        StringAssert.StartsWith("Banco de dados compactado.", Mensagens.Last())
+        StringAssert.StartsWith("Banco de dados compactado. Tamanho: de ", Mensagens.Last())
+        Assert.Less(New FileInfo(base).Length, antes, "o espaço dos registros excluídos é devolvido")
+        Assert.IsFalse(File.Exists(Path.Combine(CurDir(), "db", "compactado.mdb")), "o arquivo compactado substitui a base")
+        Assert.AreEqual(1, Conta("select count(*) from usuarios where nomeusuario='ADMINISTRADOR'"))
     End Sub
 
     <Test>
