@@ -6,6 +6,7 @@ Public Class frmProdutoresFicha
     Private Sub frmProdutoresFicha_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         cmbPessoa.SelectedIndex = 0
         calPorcentagem.Value = 0D
+        carrega_contatos(DsetCadastro, "produtor", "codprod", wn_codaux)
         If wn_codaux = 0 Then
             Me.Text = "Produtores - Ficha (Novo)"
             Exit Sub
@@ -41,6 +42,8 @@ Public Class frmProdutoresFicha
             Exit Sub
         End If
         Dim cm As New OleDbCommand
+        Dim tr As OleDbTransaction = Nothing
+        Dim wn_codigo As Integer = wn_codaux
         cm.Connection = cn
         Try
             abrir_cn()
@@ -65,17 +68,71 @@ Public Class frmProdutoresFicha
             Else
                 cm.Parameters.Add("pcodprod", OleDbType.Integer).Value = wn_codaux
             End If
+            tr = cn.BeginTransaction
+            cm.Transaction = tr
             cm.ExecuteNonQuery()
+            If wn_codigo = 0 Then
+                cm.Parameters.Clear()
+                cm.CommandText = "select max(codprod) from produtores"
+                wn_codigo = cm.ExecuteScalar
+            End If
+            grava_contatos(cm, DsetCadastro, "produtor", "codprod", wn_codigo)
+            tr.Commit()
             cn.Close()
             wl_confirma = True
             Me.Dispose()
         Catch ex As Exception
+            If tr IsNot Nothing Then tr.Rollback()
             erro_comum()
         End Try
     End Sub
 
     Private Sub cmdCancela_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancela.Click
         Me.Dispose()
+    End Sub
+
+    Private Sub cmdIncluirEndereco_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdIncluirEndereco.Click
+        endereco_contato(DsetCadastro.enderecosprodutor, GridView1, "I")
+    End Sub
+
+    Private Sub cmdAlterarEndereco_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAlterarEndereco.Click
+        endereco_contato(DsetCadastro.enderecosprodutor, GridView1, "A")
+    End Sub
+
+    Private Sub cmdExcluirEndereco_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExcluirEndereco.Click
+        exclui_contato(DsetCadastro.enderecosprodutor, GridView1, "endereco_completo", "o endereço")
+    End Sub
+
+    Private Sub cmdIncluirTelefone_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdIncluirTelefone.Click
+        telefone_contato(DsetCadastro.fonesprodutor, GridView2, "I")
+    End Sub
+
+    Private Sub cmdAlterarTelefone_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAlterarTelefone.Click
+        telefone_contato(DsetCadastro.fonesprodutor, GridView2, "A")
+    End Sub
+
+    Private Sub cmdExcluirTelefone_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExcluirTelefone.Click
+        exclui_contato(DsetCadastro.fonesprodutor, GridView2, "telefone", "o telefone")
+    End Sub
+
+    Private Sub cmdIncluirInternet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdIncluirInternet.Click
+        internet_contato(DsetCadastro.internetprodutor, GridView3, "I")
+    End Sub
+
+    Private Sub cmdAlterarInternet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAlterarInternet.Click
+        internet_contato(DsetCadastro.internetprodutor, GridView3, "A")
+    End Sub
+
+    Private Sub cmdExcluirInternet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExcluirInternet.Click
+        exclui_contato(DsetCadastro.internetprodutor, GridView3, "internet", "o contato via internet")
+    End Sub
+
+    Private Sub RepositoryItemCheckEdit1_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RepositoryItemCheckEdit1.EditValueChanged
+        marca_padrao(DsetCadastro.enderecosprodutor, GridView1)
+    End Sub
+
+    Private Sub RepositoryItemCheckEdit2_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RepositoryItemCheckEdit2.EditValueChanged
+        marca_padrao(DsetCadastro.internetprodutor, GridView3)
     End Sub
 
     Private Sub pctHelp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pctHelp.Click

@@ -559,8 +559,8 @@ CREATE TABLE produtores (
   logoi        TEXT(25),
   logoe        TEXT(25),
   nomeassi     TEXT(30),
-  chkassi      BYTE,
-  chkasse      BYTE
+  chkassi      BYTE DEFAULT 0,
+  chkasse      BYTE DEFAULT 0
 );
 CREATE TABLE prospect_extra (
   chaveprospect     INTEGER PRIMARY KEY AUTOINCREMENT,

@@ -66,12 +66,88 @@ Public Class CadastrosTests
         Abre(Telas.frmInicial, lista, tag, tela, acao, handler)
     End Sub
 
-    ' A new insurer through frmSeguradoras' record form, as L2 does.
+    ' A new insurer through frmSeguradoras' record form, as L2 does; a refused one is left by Cancela,
+    ' and the list by Voltar.
     Private Shared Sub NovaSeguradora(ByVal nome As String, ByVal cnpj As String)
-        PeloInicial("lstVAuxGerais", "lstSeguradoras", "frmSeguradoras", Sub(f) Abre(f, "lstView", "lstSeguradoraNova", "frmSeguradorasFicha", Sub(d)
-                                                                                                                                                  M(d, "txtCNPJ").Text = cnpj
-                                                                                                                                                  Caixa("txtDescricao", "cmdConfirma")(d, nome)
-                                                                                                                                              End Sub))
+        PeloInicial("lstVAuxGerais", "lstSeguradoras", "frmSeguradoras", Sub(f)
+                                                                             Abre(f, "lstView", "lstSeguradoraNova", "frmSeguradorasFicha", Sub(d)
+                                                                                                                                                 M(d, "txtCNPJ").Text = cnpj
+                                                                                                                                                 Caixa("txtDescricao", "cmdConfirma")(d, nome)
+                                                                                                                                                 If Not d.IsDisposed Then M(d, "cmdCancela").PerformClick()
+                                                                                                                                             End Sub)
+                                                                             Clica(f, "cmdVoltar")
+                                                                         End Sub)
+    End Sub
+
+    ' Two addresses (the first completed from its CEP), two phones and two e-mails through a record
+    ' screen's buttons and the program's dialogs for them.
+    Private Shared Sub Contatos(ByVal d As Form)
+        ClientesTests.EnderecoPeloCEP()
+        Clica(d, "cmdIncluirEndereco")
+        AoAbrir("frmEnderecoDev", Sub(x)
+                                      Dim en As frmEnderecoDev = CType(x, frmEnderecoDev)
+                                      en.cmbTipoEndereco.EditValue = 2
+                                      en.txtCEP.Text = "04538-133"
+                                      en.txtLogradouro.Text = "FARIA LIMA"
+                                      en.txtCidade.Text = "SAO PAULO"
+                                      Caixa("txtNumero", "SimpleButton1")(x, "3477")
+                                  End Sub)
+        Clica(d, "cmdIncluirEndereco")
+        For Each t As String In {"(11) 1111-1111", "(11) 2222-2222"}
+            AoAbrir("frmTelefone", Sub(x) Caixa("txtFones", "SimpleButton1")(x, t))
+            Clica(d, "cmdIncluirTelefone")
+        Next
+        For Each t As String In {"primeiro@teste.example", "segundo@teste.example"}
+            AoAbrir("frmInternet", Sub(x) Caixa("txtInternet", "SimpleButton1")(x, t))
+            Clica(d, "cmdIncluirInternet")
+        Next
+        Clica(d, "cmdConfirma")
+    End Sub
+
+    ' On the record screen again: the second address and phone altered, the second e-mail checked as
+    ' the default, the first of each deleted.
+    Private Shared Sub AlteraContatos(ByVal d As Form)
+        Dim gv = Function(n As Integer) CType(M(d, "GridView" & n), GridView)
+        Assert.AreEqual({2, 2, 2}, {gv(1).RowCount, gv(2).RowCount, gv(3).RowCount})
+        gv(1).FocusedRowHandle = 1
+        AoAbrir("frmEnderecoDev", Sub(x) Caixa("txtNumero", "SimpleButton1")(x, "100"))
+        Clica(d, "cmdAlterarEndereco")
+        gv(2).FocusedRowHandle = 1
+        AoAbrir("frmTelefone", Sub(x) Caixa("txtFones", "SimpleButton1")(x, "(11) 3333-3333"))
+        Clica(d, "cmdAlterarTelefone")
+        gv(3).FocusedRowHandle = 1
+        d.GetType().GetMethod("RepositoryItemCheckEdit2_EditValueChanged", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(d, New Object() {Nothing, EventArgs.Empty})
+        Dim listas() As String = {"Endereco", "Telefone", "Internet"}
+        For n As Integer = 1 To 3
+            gv(n).FocusedRowHandle = 0
+            Respostas.Enqueue(DialogResult.Yes)
+            Clica(d, "cmdExcluir" & listas(n - 1))
+        Next
+        Clica(d, "cmdConfirma")
+    End Sub
+
+    ' What frmAtalhosRapidos shows for the row focused in list f: its addresses, phones and internet.
+    Private Shared Function Atalhos(ByVal f As Form) As String()
+        Dim vistas As New List(Of String)
+        For Each botao As String In {"cmdEndereco", "cmdFones", "cmdInternet"}
+            AoAbrir("frmAtalhosRapidos", Sub(a)
+                                             vistas.Add(String.Join("|", CType(a, frmAtalhosRapidos).DsetOutros.atalhos_rapidos.Rows.Cast(Of DataRow)().Select(Function(r) r("coluna2").ToString())))
+                                             M(a, "cmdVoltar").PerformClick()
+                                         End Sub)
+            Clica(f, botao)
+        Next
+        Return vistas.ToArray()
+    End Function
+
+    ' The contacts kept by Contatos and then AlteraContatos, as the table's rows read.
+    Private Shared Sub ConfereContatos(ByVal sufixo As String, ByVal chave As String, ByVal codigo As Object, ByVal vistas As String())
+        StringAssert.Contains("PAULISTA 900", vistas(0), String.Join("|", Mensagens))
+        StringAssert.Contains("FARIA LIMA 3477", vistas(0))
+        Assert.AreEqual({"(11) 1111-1111|(11) 2222-2222", "primeiro@teste.example|segundo@teste.example"}, vistas.Skip(1).ToArray())
+        Assert.AreEqual("COMERCIAL FARIA LIMA 100 S", Valor("select a.descricao || ' ' || e.logradouro || ' ' || e.numero || ' ' || e.padrao from enderecos" & sufixo & " e, apoioendereco a where e.codtipoendereco=a.codigo and e." & chave & "=" & codigo), "só o segundo endereço, alterado, e agora o padrão")
+        Assert.AreEqual("(11) 3333-3333", Valor("select group_concat(telefone) from fones" & sufixo & " where " & chave & "=" & codigo))
+        Assert.AreEqual("segundo@teste.example S", Valor("select group_concat(internet || ' ' || padrao) from internet" & sufixo & " where " & chave & "=" & codigo))
+        Assert.IsFalse(Mensagens.Any(Function(m) m.Contains("não tem email padrão")), String.Join("|", Mensagens))
     End Sub
 
     ' Adds, alters and deletes a row through the list form f and its maintenance dialog manut.
@@ -156,6 +232,85 @@ Public Class CadastrosTests
                                                                         End Sub)
         Assert.AreEqual(1, Conta("select count(*) from produtores where nome='PRODUTOR X'"))
         Assert.AreEqual(Conta("select count(*) from produtores"), linhas)
+    End Sub
+
+    ' Job L2's contacts: the insurer's addresses, phones and e-mails through its record screen, then
+    ' the list's quick views and e-mail button.
+    <Test>
+    Public Sub L2_SeguradoraGuardaEnderecosFonesEEmailsNaFicha()
+        Dim vistas() As String = Nothing
+        PeloInicial("lstVAuxGerais", "lstSeguradoras", "frmSeguradoras", Sub(f)
+                                                                             Abre(f, "lstView", "lstSeguradoraNova", "frmSeguradorasFicha", Sub(d)
+                                                                                                                                                 M(d, "txtDescricao").Text = "SEGURADORA X"
+                                                                                                                                                 Contatos(d)
+                                                                                                                                             End Sub)
+                                                                             Foca(M(f, "GridView2"), "descricao", "SEGURADORA X")
+                                                                             vistas = Atalhos(f)
+                                                                             Abre(f, "lstView", "lstFichaSeguradora", "frmSeguradorasFicha", AddressOf AlteraContatos)
+                                                                             Foca(M(f, "GridView2"), "descricao", "SEGURADORA X")
+                                                                             Mensagens.Clear()
+                                                                             Clica(f, "cmdEnviarEmail")
+                                                                             Clica(f, "cmdVoltar")
+                                                                         End Sub)
+        ConfereContatos("seguradora", "codseg", Valor("select codseg from seguradoras where descricao='SEGURADORA X'"), vistas)
+    End Sub
+
+    ' Job L3's contacts: the same through the producer's record screen; the default e-mail and the
+    ' phone are the sender's when the user's producer sends a digital document.
+    <Test>
+    Public Sub L3_ProdutorGuardaEnderecosFonesEEmailsNaFicha()
+        Dim vistas() As String = Nothing, remetente As String = "", fone As String = ""
+        PeloInicial("lstVAuxGerais", "lstProdutores", "frmProdutores", Sub(f)
+                                                                            Abre(f, "lstView", "lstProdutorNovo", "frmProdutoresFicha", Sub(d)
+                                                                                                                                              M(d, "txtNome").Text = "PRODUTOR X"
+                                                                                                                                              Contatos(d)
+                                                                                                                                          End Sub)
+                                                                            Foca(M(f, "GridView2"), "nome", "PRODUTOR X")
+                                                                            vistas = Atalhos(f)
+                                                                            Abre(f, "lstView", "lstFichaProdutor", "frmProdutoresFicha", AddressOf AlteraContatos)
+                                                                            Foca(M(f, "GridView2"), "nome", "PRODUTOR X")
+                                                                            Mensagens.Clear()
+                                                                            Clica(f, "cmdEnviarEmail")
+                                                                            Clica(f, "cmdVoltar")
+                                                                        End Sub)
+        Dim codprod As Object = Valor("select codprod from produtores where nome='PRODUTOR X'")
+        ConfereContatos("produtor", "codprod", codprod, vistas)
+        ' The brokerage's e-mail and phones (its preferences), the user's producer (read at login) and a
+        ' document in the producer's digital archive.
+        Valor("update parametros set email='corretora@teste.example', fone='', fax=''")
+        Valor("update usuarios set codprodutor=" & codprod)
+        valida_usuario(1, "1234")
+        Valor("insert into digital (chaveextensao,origem,codorigem,descricao,data,coddoc) values (5,4," & codprod & ",'CONTRATO','2024-01-02',0)")
+        PeloInicial("lstVAuxGerais", "lstProdutores", "frmProdutores", Sub(f)
+                                                                            Foca(M(f, "GridView2"), "nome", "PRODUTOR X")
+                                                                            Abre(f, "lstView", "lstDigitalProdutor", "frmArqDigital", Sub(a)
+                                                                                                                                          AoAbrir("frmArqDigitalEmail", Sub(m)
+                                                                                                                                                                            Dim em As frmArqDigitalEmail = CType(m, frmArqDigitalEmail)
+                                                                                                                                                                            em.optProdutor.Checked = True
+                                                                                                                                                                            remetente = em.txtDE.Text
+                                                                                                                                                                            fone = CStr(GetType(frmArqDigitalEmail).GetField("wc_Fone", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(m))
+                                                                                                                                                                            em.cmdCancelar.PerformClick()
+                                                                                                                                                                        End Sub)
+                                                                                                                                          CType(M(a, "GridView1"), GridView).FocusedRowHandle = 0
+                                                                                                                                          Clica(a, "cmdEnviar")
+                                                                                                                                      End Sub)
+                                                                            Clica(f, "cmdVoltar")
+                                                                        End Sub)
+        Assert.AreEqual({"segundo@teste.example", "Fone: (11) 3333-3333"}, {remetente, fone}, String.Join("|", Mensagens))
+    End Sub
+
+    ' The signature screen reads its two check boxes as 0 or 1 (frmProdutoresLogotipo's Load).
+    <Test>
+    Public Sub AssinaturaAbreParaProdutorNovo()
+        Dim marcadas As Boolean() = Nothing
+        PeloInicial("lstVAuxGerais", "lstProdutores", "frmProdutores", Sub(f)
+                                                                            Abre(f, "lstView", "lstProdutorNovo", "frmProdutoresFicha", Sub(d) Caixa("txtNome", "cmdConfirma")(d, "PRODUTOR X"))
+                                                                            Foca(M(f, "GridView2"), "nome", "PRODUTOR X")
+                                                                            Abre(f, "lstView", "lstAssinatura", "frmProdutoresLogotipo", Sub(d) marcadas = {CType(d, frmProdutoresLogotipo).chkAssI.Checked, CType(d, frmProdutoresLogotipo).chkAssE.Checked})
+                                                                            Clica(f, "cmdVoltar")
+                                                                        End Sub)
+        Assert.IsEmpty(Mensagens, "o Load lê chkassi e chkasse")
+        Assert.AreEqual({False, False}, marcadas)
     End Sub
 
     <Test>
