@@ -195,6 +195,7 @@ Partial Public Class frmMalaCNH
             End If
             wc_remetente = IIf(optCorretora.Checked Or wc_emailprodutor = "", ds.Tables("parametros").Rows(0).Item("email"), wc_emailprodutor)
             row("status") = IIf(envia_carta(ds, row("destinatario"), row("email"), chkLeitura.Checked, wc_remetente, wc_data, wc_Assinatura, wc_NomeAssinatura, "<br><br>Validade da CNH: " & formatdate(row("vencimento"))), "ENVIADO", "FALHA")
+            If row("status") = "ENVIADO" Then frmMalaPadrao.grava_envio(ds.Tables("cartas").Rows(cmbCarta.SelectedIndex).Item("codcarta"), row("codigocliente"))
             ProgressBar1.Value += 1
         Next
         ProgressBar1.Value = 0

@@ -173,6 +173,7 @@ Public Class frmMalaEmissao
                         smtp.Send(mail)
                     End Using
                     dr("status") = "ENVIADO"
+                    frmMalaPadrao.grava_envio(ds.Tables("cartas").Rows(cmbCarta.SelectedIndex).Item("codcarta"), dr("codigocliente"))
                 Catch ex As Exception
                     dr("status") = "FALHA"
                 End Try

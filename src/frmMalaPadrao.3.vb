@@ -249,6 +249,7 @@ Partial Public Class frmMalaPadrao
                 ' marked FALHA so the next send retries it.
                 If envia_email(w_1) Then
                     dbgEnvio.Item("STATUS", w_1).Value = "ENVIADO"
+                    grava_envio(ds.Tables("cartas").Rows(cmbCarta.SelectedIndex).Item("codcarta"), dbgEnvio.Item("CODCLIENTE", w_1).Value)
                 Else
                     dbgEnvio.Item("STATUS", w_1).Value = "FALHA"
                 End If
@@ -289,7 +290,7 @@ Partial Public Class frmMalaPadrao
     ''' Records that letter carta went to client cliente today. Errors are swallowed and it always
     ''' returns True.
     ''' </summary>
-    Function grava_envio(ByVal carta As Integer, ByVal cliente As Integer)
+    Shared Function grava_envio(ByVal carta As Integer, ByVal cliente As Integer)
         Dim wc_sql As New OleDbCommand
 
         wc_sql.Connection = cn

@@ -166,7 +166,7 @@ Partial Public Class frmMalaPadraoI
     End Sub
 
     Private Sub cmdVoltar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdVoltar.Click, cmdVoltar1.Click
-        Me.Close()
+        Me.Dispose()
     End Sub
 
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click, pctHelp2.Click

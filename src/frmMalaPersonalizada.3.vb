@@ -254,6 +254,7 @@ Partial Public Class frmMalaPersonalizada
             End If
             wc_remetente = IIf(optCorretora.Checked Or Trim(dbgEnvio.Item("EMAILPRODUTOR", i).Value & "") = "", wc_RemetenteCorretora, dbgEnvio.Item("EMAILPRODUTOR", i).Value & "")
             dbgEnvio.Item("STATUS", i).Value = IIf(envia_carta(ds, dbgEnvio.Item("CLIENTE", i).Value, dbgEnvio.Item("EMAIL", i).Value, chkLeitura.Checked, wc_remetente, wc_data, wc_Assinatura, wc_NomeAssinatura), "ENVIADO", "FALHA")
+            If dbgEnvio.Item("STATUS", i).Value = "ENVIADO" Then frmMalaPadrao.grava_envio(ds.Tables("cartas").Rows(cmbCarta.SelectedIndex).Item("codcarta"), dbgEnvio.Item("CODCLIENTE", i).Value)
             ProgressBar1.Value += 1
             dbgEnvio.Refresh()
         Next

@@ -100,6 +100,64 @@ Public Class MalaDiretaTests
         Next
     End Sub
 
+    ' A control of frmMalaPadrao or frmMalaPadraoI, which name theirs alike.
+    Private Shared Function Controle(ByVal f As Form, ByVal nome As String) As Object
+        Return f.Controls.Find(nome, True)(0)
+    End Function
+
+    ' The instalment notice lists its client and the user leaves with Voltar; the tracker notice,
+    ' opened next from the menu, then lists the vehicle's client on a fresh screen.
+    Private Sub ParcelaDepoisRastreador(Of T As Form)(ByVal ini As frmInicial, ByVal parcela As String, ByVal rastreador As String)
+        Dim n As Integer = -1
+        AoAbrir(GetType(T).Name, Sub(f)
+            Controle(f, "chkInicio").Checked = True : Controle(f, "chkFinal").Checked = True
+            Controle(f, "dteInicio").EditValue = CDate("2026-04-01") : Controle(f, "dteFinal").EditValue = CDate("2026-04-30")
+            Controle(f, "chkBase").Checked = True : Controle(f, "cmbBase").SelectedIndex = 0
+            Controle(f, "cmdFiltrar").PerformClick()
+            n = Controle(f, "dbgFiltro").Rows.Count
+            Controle(f, "cmdVoltar1").PerformClick()
+        End Sub)
+        Escolher(ini.lstMalaDireta, parcela)
+        Assert.AreEqual(1, n, parcela)
+        Menu(Of T)(ini.lstMalaDireta, rastreador, Sub(f)
+            Controle(f, "cmdFiltrar").PerformClick()
+            Dim g As Object = Controle(f, "dbgFiltro")
+            Assert.AreEqual(1, g.Rows.Count, rastreador)
+            StringAssert.Contains("GOL 1.0", g.Item("BEMF", 0).Value)
+        End Sub)
+    End Sub
+
+    <Test>
+    Public Sub ParcelaERastreadorAbertosUmAposOOutroListamCadaUmSeusClientes()
+        Dim ini As frmInicial = Carta(6, "PARCELA")
+        Sql("insert into cartas (tipocarta,titulo,descricao,alinhamento,letra) values (5,'RASTREADOR','Texto.','J',10)")
+        Sql("insert into apoiorastreador (codigo,descricao) values (2,'COM RASTREADOR')")
+        ParcelaDepoisRastreador(Of frmMalaPadrao)(ini, "lstVencimentoParcela", "lstERastreador")
+        ParcelaDepoisRastreador(Of frmMalaPadraoI)(ini, "lstVencimentoParcelaI", "lstIRastreador")
+    End Sub
+
+    <Test>
+    Public Sub CartaEnviadaPorEmailFicaRegistradaENaoPodeSerExcluida()
+        Dim ini As frmInicial = Carta(1, "AVISO DE RENOVACAO")
+        Menu(Of frmMalaPadrao)(ini.lstMalaDireta, "lstERenovacao", Sub(f)
+            f.chkBase.Checked = True : f.cmbBase.SelectedIndex = 2
+            f.cmdFiltrar.PerformClick()
+            f.cmdIncluirTodos.PerformClick()
+            f.XtraTabControl1.SelectedTabPage = f.XtraTabPage2 : Ocioso()
+            Respostas.Enqueue(DialogResult.Yes)
+            f.cmdEnviar.PerformClick()
+            Assert.AreEqual("ENVIADO", f.dbgEnvio.Item("STATUS", 1).Value)
+        End Sub)
+        Dim codigo As Object = Valor("select codcarta from cartas where titulo='AVISO DE RENOVACAO'")
+        Assert.AreEqual(2, CInt(Valor("select count(*) from cartas_envio where codcliente=1001 and codcarta=" & codigo)), "ao cliente e ao relacionado")
+        Menu(Of frmCarta)(ini.lstMalaDireta, "lstTextodaCarta", Sub(f)
+            f.dbgCarta.CurrentCell = f.dbgCarta.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("TITULO").Value) = "AVISO DE RENOVACAO").Cells(0)
+            f.cmdExcluir.PerformClick()
+        End Sub)
+        Assert.Contains("Está carta já foi enviada para clientes. Não pode ser excluída.", Mensagens)
+        Assert.AreEqual(1, CInt(Valor("select count(*) from cartas where codcarta=" & codigo)))
+    End Sub
+
     <Test>
     Public Sub AniversariantesDoMesEDoDiaRecebemOEmail()
         Dim ini As frmInicial = Carta(2, "FELIZ ANIVERSARIO")
@@ -121,6 +179,7 @@ Public Class MalaDiretaTests
             f.cmdImprimirRelatorio.PerformClick()
         End Sub)
         Assert.IsTrue(Chegou("FELIZ ANIVERSARIO"))
+        Assert.AreEqual(1, CInt(Valor("select count(*) from cartas_envio where codcliente=1001")), "envio registrado")
         StringAssert.Contains("JOAO TESTE", Impressos())
     End Sub
 
@@ -149,6 +208,7 @@ Public Class MalaDiretaTests
         End Sub)
         Assert.IsTrue(Chegou("pedro@example.com"))
         Assert.IsTrue(Chegou("Validade da CNH: 25/04/2026"))
+        Assert.AreEqual(1, CInt(Valor("select count(*) from cartas_envio where codcliente=1001")), "envio registrado")
         StringAssert.Contains("JOAO TESTE", Impressos())
     End Sub
 
@@ -173,6 +233,7 @@ Public Class MalaDiretaTests
             Assert.AreEqual("ENVIADO", f.dbgEnvio.Item("STATUS", 1).Value)
         End Sub)
         Assert.IsTrue(Chegou("maria@example.com"))
+        Assert.AreEqual(2, CInt(Valor("select count(*) from cartas_envio where codcliente=1001")), "envio registrado")
     End Sub
 
     <Test>
@@ -232,6 +293,7 @@ Public Class MalaDiretaTests
             Assert.AreEqual("ENVIADO", f.DsCarta.emissaoapolice.Rows(0)("status"))
         End Sub)
         Assert.IsTrue(Chegou("APOLICE EMITIDA"))
+        Assert.AreEqual(1, CInt(Valor("select count(*) from cartas_envio where codcliente=1001")), "envio registrado")
     End Sub
 
     <Test>
@@ -331,6 +393,7 @@ Public Class MalaDiretaTests
             Assert.AreEqual("FALHA", f.DsCarta.cnh.Rows(0)("status"))
         End Sub)
         Assert.IsFalse(Chegou("SEM SERVIDOR"))
+        Assert.AreEqual(0, CInt(Valor("select count(*) from cartas_envio where codcliente=1001")), "falha não é registrada")
     End Sub
 
 End Class
