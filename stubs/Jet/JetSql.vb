@@ -111,6 +111,34 @@ Namespace Global.System.Data.OleDb
             Return sb.ToString()
         End Function
 
+        ' The field that each @pN marker of an INSERT's VALUES list or an UPDATE's SET list writes into: N -> {table, column}.
+        Friend Shared Function Targets(sql As String) As Dictionary(Of Integer, String())
+            Dim r As New Dictionary(Of Integer, String())
+            Dim tk = Tokens(sql).Where(Function(t) t.Trim() <> "").ToList()
+            If Kw(tk, 0, "insert") AndAlso Kw(tk, 1, "into") AndAlso Tok(tk, 3) = "(" Then
+                Dim cols As New List(Of String), i = 4
+                While i < tk.Count AndAlso tk(i) <> ")"
+                    If tk(i) <> "," Then cols.Add(tk(i))
+                    i += 1
+                End While
+                If Not Kw(tk, i + 1, "values") OrElse Tok(tk, i + 2) <> "(" Then Return r
+                Dim k = 0, d = 1
+                For j = i + 3 To tk.Count - 1
+                    If tk(j) = "(" Then d += 1
+                    If tk(j) = ")" Then d -= 1
+                    If d = 0 Then Exit For
+                    If d = 1 AndAlso tk(j) = "," Then k += 1
+                    If d = 1 AndAlso tk(j).StartsWith("@p") AndAlso {"(", ","}.Contains(tk(j - 1)) AndAlso {")", ","}.Contains(Tok(tk, j + 1)) AndAlso k < cols.Count Then r(CInt(tk(j).Substring(2))) = {tk(2), cols(k)}
+                Next
+            ElseIf Kw(tk, 0, "update") AndAlso Kw(tk, 2, "set") Then
+                For j = 4 To tk.Count - 1
+                    If Kw(tk, j, "where") Then Exit For
+                    If tk(j).StartsWith("@p") AndAlso tk(j - 1) = "=" Then r(CInt(tk(j).Substring(2))) = {tk(1), tk(j - 2)}
+                Next
+            End If
+            Return r
+        End Function
+
         ' Adds the Jet text collation to each item of an ORDER BY / GROUP BY list starting at token i.
         Private Shared Sub CollateList(tk As List(Of String), i As Integer, depth As Integer, after() As String, before() As String)
             Dim d = depth, last = -1, dirTok = -1

@@ -1,5 +1,6 @@
 ' Stand-in for System.Data.OleDb's OleDbCommand and OleDbDataAdapter (Jet provider) over SQLite, written from the program's use.
 Imports System.Data.Common
+Imports System.Globalization
 Imports System.Text.RegularExpressions
 Imports Mono.Data.Sqlite
 
@@ -60,8 +61,14 @@ Namespace Global.System.Data.OleDb
         Private Function Build(method As String) As SqliteCommand
             Dim cn = Open(method)
             Dim c As New SqliteCommand(JetSql.Translate(CommandText, _params.Names, Function(k) _params(k).OleDbType = OleDbType.VarChar OrElse _params(k).OleDbType = OleDbType.Char OrElse _params(k).OleDbType = OleDbType.LongVarChar, AddressOf Connection.IsKnownName), cn)
+            Dim alvos = JetSql.Targets(c.CommandText)
             For i = 0 To _params.Count - 1
-                If Regex.IsMatch(c.CommandText, "@p" & i & "\b") Then c.Parameters.Add(New SqliteParameter("@p" & i) With {.Value = _params(i).Stored()})
+                If Not Regex.IsMatch(c.CommandText, "@p" & i & "\b") Then Continue For
+                Dim v = _params(i).Stored(), n As Double
+                ' Jet converts a text written into a numeric field by the regional settings ("168,75" in pt-BR is 168.75).
+                If TypeOf v Is String AndAlso alvos.ContainsKey(i) AndAlso OleDbDataReader.IsNumber(Connection.ColumnType(alvos(i)(0), alvos(i)(1))) AndAlso
+                   Double.TryParse(CStr(v), NumberStyles.Any, CultureInfo.CurrentCulture, n) Then v = n
+                c.Parameters.Add(New SqliteParameter("@p" & i) With {.Value = v})
             Next
             Return c
         End Function

@@ -77,6 +77,15 @@ Namespace Global.System.Data.OleDb
             Return KnownNames(_key).Contains(name)
         End Function
 
+        ' The declared type of a table's column ("" when there is none).
+        Friend Function ColumnType(table As String, column As String) As String
+            Using c As New SqliteCommand("SELECT type FROM pragma_table_info(@t) WHERE name = @c COLLATE NOCASE", Inner)
+                c.Parameters.AddWithValue("@t", table.Trim("["c, "]"c))
+                c.Parameters.AddWithValue("@c", column.Trim("["c, "]"c))
+                Return Convert.ToString(c.ExecuteScalar())
+            End Using
+        End Function
+
         Friend Sub SchemaChanged()
             _key = Nothing
         End Sub

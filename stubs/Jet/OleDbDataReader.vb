@@ -63,6 +63,10 @@ Namespace Global.System.Data.OleDb
             Return Nothing
         End Function
 
+        Friend Shared Function IsNumber(decl As String) As Boolean
+            Return {GetType(Integer), GetType(Short), GetType(Byte), GetType(Single), GetType(Double), GetType(Decimal)}.Contains(JetType(decl))
+        End Function
+
         Private Function Raw(i As Integer) As Object
             Return If(_rows Is Nothing, Current(i), _rows(_pos)(i))
         End Function

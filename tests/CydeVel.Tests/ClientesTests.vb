@@ -227,12 +227,53 @@ Public Class ClientesTests
                                        Dim fc As frmFichaCliente = CType(f, frmFichaCliente)
                                        fc.cmdSalvar.PerformClick()
                                        Digitar(fc.TextEdit1, "FULANO")
+                                       Digitar(fc.txtCodigo, "")
                                        fc.cmdSalvar.PerformClick()
                                        fc.Dispose()
                                    End Sub)
         Menu(ini, "lstClienteNovo")
         Assert.AreEqual({"Nome do cliente deve ser informado.", "Código do cliente deve ser informado."}, Mensagens.ToArray())
         Assert.AreEqual(0, CInt(Valor("select count(*) from clientes")))
+    End Sub
+
+    ' The code that the screen proposes is saved as it stands; a code typed short is padded on
+    ' leaving its box, saved so, and found by the search by code as typed.
+    <Test>
+    Public Sub CodigoPropostoGravadoECodigoDigitadoAchadoPelaBusca()
+        Dim ini As frmInicial = Abrir()
+        Dim proposto As String = ""
+        AoAbrir("frmFichaCliente", Sub(f)
+                                       Dim fc As frmFichaCliente = CType(f, frmFichaCliente)
+                                       proposto = fc.txtCodigo.Text
+                                       Digitar(fc.TextEdit1, "FULANO DE TAL")
+                                       fc.optMasculino.Checked = True
+                                       Digitar(fc.LookUpEdit4, 1)
+                                       Respostas.Enqueue(DialogResult.Yes)
+                                       fc.cmdSalvar.PerformClick()
+                                   End Sub)
+        Menu(ini, "lstClienteNovo")
+        Assert.AreEqual("00001", proposto)
+        Assert.AreEqual("00001", Valor("select codigocliente from clientes where nome='FULANO DE TAL'"), String.Join("|", Mensagens))
+        AoAbrir("frmFichaCliente", Sub(f)
+                                       Dim fc As frmFichaCliente = CType(f, frmFichaCliente)
+                                       Digitar(fc.TextEdit1, "BELTRANO SILVA")
+                                       Digitar(fc.txtCodigo, "501")
+                                       GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(fc.txtCodigo, New Object() {EventArgs.Empty})
+                                       fc.optMasculino.Checked = True
+                                       Digitar(fc.LookUpEdit4, 1)
+                                       Respostas.Enqueue(DialogResult.Yes)
+                                       fc.cmdSalvar.PerformClick()
+                                   End Sub)
+        Menu(ini, "lstClienteNovo")
+        AoAbrir("frmBuscaCliente", Sub(f)
+                                       Dim b As frmBuscaCliente = CType(f, frmBuscaCliente)
+                                       b.optCodigo.Checked = True
+                                       b.txtCodigo.Text = "501"
+                                       b.cmdConfirma.PerformClick()
+                                   End Sub)
+        Clicar(ini.cmdBuscaCliente)
+        Assert.AreEqual(1, ini.GridView1.RowCount, String.Join("|", Mensagens))
+        Assert.AreEqual("BELTRANO SILVA", ini.DsDevClientes.clientes.Rows(0)("nome"))
     End Sub
 
     ' Mono's file dialog: the path typed in its name box, then its Open button.

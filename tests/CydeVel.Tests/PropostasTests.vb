@@ -332,6 +332,32 @@ Public Class PropostasTests
     End Sub
 
     <Test>
+    Public Sub PremioComCentavosDaCalculadoraEComissaoGravadosComoNaTela()
+        Dim ini As frmInicial = AbrirComPropostaAuto()
+        NosPremios(ini, Sub(f)
+                            ClientesTests.Digitar(f.cmbTipoMovimento, 0)
+                            ClientesTests.Digitar(f.calPremioLiquido, 2000)
+                            AoAbrir("frmCalculadoraPremio", Sub(c)
+                                                                Dim k As frmCalculadoraPremio = CType(c, frmCalculadoraPremio)
+                                                                k.calPremioClausulas.Value = 300
+                                                                k.calOutrosPremios.Value = 200
+                                                                k.calDescontoPremio.Value = 10
+                                                                k.cmdConfirma.PerformClick()
+                                                            End Sub)
+                            ClientesTests.Clicar(f.cmdPremioLiquido)
+                            ClientesTests.Digitar(f.calComissaoTrabalhada, 15)
+                            f.calValor01.Value = 2250
+                            ClientesTests.Digitar(f.cmbQtdParcelasComissao, 2)
+                            ClientesTests.Clicar(f.cmdCalcularComissao)
+                            Respostas.Enqueue(DialogResult.Yes)
+                            f.cmdSalvar.PerformClick()
+                        End Sub)
+        Dim m As String = String.Join("|", Mensagens)
+        Assert.AreEqual(2250D, CDec(Valor("select premioliquido from seg_proposta")), m)
+        Assert.AreEqual({168.75D, 168.75D}, Enumerable.Range(1, 2).Select(Function(n) CDec(Valor("select valor from com_parcelas where parcelaextra='N' and nparcela=" & n))).ToArray(), m)
+    End Sub
+
+    <Test>
     Public Sub FaturaDaPropostaREGravaParcelasEComissaoRateadaEntreOsProdutores()
         Dim ini As frmInicial = SegurosTests.Abrir()
         SegurosTests.NovaPropostaRE(ini)
