@@ -194,7 +194,8 @@ Namespace DevExpress.XtraGrid
             Return If(index < 0 OrElse index >= Columns.Count, Nothing, TryCast(Columns(index).Tag, GridColumn))
         End Function
 
-        ' The auto filter row: one text box per visible column, in the lower part of the column headers.
+        ' The auto filter row: one text box per visible column, in the lower part of the column headers. A box keeps the
+        ' height its font gives it: asked for another, it would lay the grid out again at every paint, and paint it for ever.
         Friend Sub LayoutFilterRow()
             Dim v = View
             Dim show = v IsNot Nothing AndAlso v.OptionsView.ShowAutoFilterRow
@@ -218,7 +219,7 @@ Namespace DevExpress.XtraGrid
                 End If
                 Dim r = GetColumnDisplayRectangle(c.DgvColumn.Index, False)
                 Dim shown = c.Visible AndAlso r.Width > 4
-                If shown Then box.SetBounds(r.X + 1, ColumnHeadersHeight - 21, r.Width - 2, 20)
+                If shown Then box.SetBounds(r.X + 1, ColumnHeadersHeight - box.Height - 1, r.Width - 2, 0, BoundsSpecified.Location Or BoundsSpecified.Width)
                 box.Visible = shown
             Next
         End Sub
