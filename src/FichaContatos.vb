@@ -30,7 +30,7 @@ Module FichaContatos
         ' The grids show the default row checked, and the address as one text, as frmFichaCliente does.
         For Each row As DataRow In tbEnderecos.Rows
             row("unb_check") = (row("padrao").ToString = "S")
-            row("endereco_completo") = row("tipologradouro") & " " & row("logradouro") & " " & row("numero") & " " & row("complemento") & " " & row("bairro") & " " & row("cidade") & " " & row("estado") & " " & row("cep")
+            row("endereco_completo") = endereco_completo(row)
         Next
         For Each row As DataRow In tbInternet.Rows
             row("unb_check") = (row("padrao").ToString = "S")
@@ -78,8 +78,13 @@ Module FichaContatos
         row("bairro") = stEndereco.bairro
         row("cidade") = stEndereco.cidade
         row("estado") = stEndereco.estado
-        row("endereco_completo") = stEndereco.tipologradouro & " " & stEndereco.logradouro & " " & stEndereco.numero & " " & stEndereco.complemento & " " & stEndereco.bairro & " " & stEndereco.cidade & " " & stEndereco.estado & " " & stEndereco.cep
+        row("endereco_completo") = endereco_completo(row)
         Return True
+    End Function
+
+    ''' <summary>The address as one text, as the grids show it.</summary>
+    Private Function endereco_completo(ByVal row As DataRow) As String
+        Return row("tipologradouro") & " " & row("logradouro") & " " & row("numero") & " " & row("complemento") & " " & row("bairro") & " " & row("cidade") & " " & row("estado") & " " & row("cep")
     End Function
 
     ''' <summary>Adds a phone to tb ("I") or alters the one focused in gv ("A") through frmTelefone.</summary>
