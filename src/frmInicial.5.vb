@@ -448,6 +448,7 @@ Partial Public Class frmInicial
             Case "lstERenovacao"
                 If Not Libera_Acesso(30, 10) Then Exit Sub
                 wn_tipocarta = 1
+                frmMalaPadrao.Dispose()
                 frmMalaPadrao.ShowDialog()
             Case "lstEAniversario"
                 If Not Libera_Acesso(30, 20) Then Exit Sub
@@ -456,6 +457,7 @@ Partial Public Class frmInicial
             Case "lstELicenciamento"
                 If Not Libera_Acesso(30, 30) Then Exit Sub
                 wn_tipocarta = 3
+                frmMalaPadrao.Dispose()
                 frmMalaPadrao.ShowDialog()
             Case "lstVencimentoCNH"
                 If Not Libera_Acesso(30, 40) Then Exit Sub
@@ -464,10 +466,12 @@ Partial Public Class frmInicial
             Case "lstVencimentoParcela"
                 If Not Libera_Acesso(30, 41) Then Exit Sub
                 wn_tipocarta = 6
+                frmMalaPadrao.Dispose()
                 frmMalaPadrao.ShowDialog()
             Case "lstERastreador"
                 If Not Libera_Acesso(30, 42) Then Exit Sub
                 wn_tipocarta = 5
+                frmMalaPadrao.Dispose()
                 frmMalaPadrao.ShowDialog()
             Case "lstEmailEmissao"
                 If Not Libera_Acesso(30, 44) Then Exit Sub
@@ -480,26 +484,32 @@ Partial Public Class frmInicial
             Case "lstIRenovacao"
                 If Not Libera_Acesso(30, 60) Then Exit Sub
                 wn_tipocarta = 1
+                frmMalaPadraoI.Dispose()
                 frmMalaPadraoI.ShowDialog()
             Case "lstIAniversario"
                 If Not Libera_Acesso(30, 70) Then Exit Sub
                 wn_tipocarta = 2
+                frmMalaPadraoI.Dispose()
                 frmMalaPadraoI.ShowDialog()
             Case "lstILicenciamento"
                 If Not Libera_Acesso(30, 80) Then Exit Sub
                 wn_tipocarta = 3
+                frmMalaPadraoI.Dispose()
                 frmMalaPadraoI.ShowDialog()
             Case "lstVencimentoCNHI"
                 If Not Libera_Acesso(30, 90) Then Exit Sub
                 wn_tipocarta = 4
+                frmMalaPadraoI.Dispose()
                 frmMalaPadraoI.ShowDialog()
             Case "lstVencimentoParcelaI"
                 If Not Libera_Acesso(30, 91) Then Exit Sub
                 wn_tipocarta = 6
+                frmMalaPadraoI.Dispose()
                 frmMalaPadraoI.ShowDialog()
             Case "lstIRastreador"
                 If Not Libera_Acesso(30, 92) Then Exit Sub
                 wn_tipocarta = 5
+                frmMalaPadraoI.Dispose()
                 frmMalaPadraoI.ShowDialog()
             Case "lstIPersonalizado"
                 If Not Libera_Acesso(30, 100) Then Exit Sub

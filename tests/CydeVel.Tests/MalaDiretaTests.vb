@@ -105,9 +105,10 @@ Public Class MalaDiretaTests
         Return f.Controls.Find(nome, True)(0)
     End Function
 
-    ' The instalment notice lists its client and the user leaves with Voltar; the tracker notice,
-    ' opened next from the menu, then lists the vehicle's client on a fresh screen.
-    Private Sub ParcelaDepoisRastreador(Of T As Form)(ByVal ini As frmInicial, ByVal parcela As String, ByVal rastreador As String)
+    ' The instalment notice lists its client and the user leaves with Voltar or with the window's
+    ' close box (which only hides a modal dialog); the tracker notice, opened next from the menu,
+    ' then lists the vehicle's client on a fresh screen.
+    Private Sub ParcelaDepoisRastreador(Of T As Form)(ByVal ini As frmInicial, ByVal parcela As String, ByVal rastreador As String, ByVal voltar As Boolean)
         Dim n As Integer = -1
         AoAbrir(GetType(T).Name, Sub(f)
             Controle(f, "chkInicio").Checked = True : Controle(f, "chkFinal").Checked = True
@@ -115,7 +116,7 @@ Public Class MalaDiretaTests
             Controle(f, "chkBase").Checked = True : Controle(f, "cmbBase").SelectedIndex = 0
             Controle(f, "cmdFiltrar").PerformClick()
             n = Controle(f, "dbgFiltro").Rows.Count
-            Controle(f, "cmdVoltar1").PerformClick()
+            If voltar Then Controle(f, "cmdVoltar1").PerformClick() Else f.Close()
         End Sub)
         Escolher(ini.lstMalaDireta, parcela)
         Assert.AreEqual(1, n, parcela)
@@ -125,6 +126,7 @@ Public Class MalaDiretaTests
             Assert.AreEqual(1, g.Rows.Count, rastreador)
             StringAssert.Contains("GOL 1.0", g.Item("BEMF", 0).Value)
         End Sub)
+        Assert.IsEmpty(Mensagens, rastreador)
     End Sub
 
     <Test>
@@ -132,8 +134,10 @@ Public Class MalaDiretaTests
         Dim ini As frmInicial = Carta(6, "PARCELA")
         Sql("insert into cartas (tipocarta,titulo,descricao,alinhamento,letra) values (5,'RASTREADOR','Texto.','J',10)")
         Sql("insert into apoiorastreador (codigo,descricao) values (2,'COM RASTREADOR')")
-        ParcelaDepoisRastreador(Of frmMalaPadrao)(ini, "lstVencimentoParcela", "lstERastreador")
-        ParcelaDepoisRastreador(Of frmMalaPadraoI)(ini, "lstVencimentoParcelaI", "lstIRastreador")
+        For Each voltar As Boolean In {True, False}
+            ParcelaDepoisRastreador(Of frmMalaPadrao)(ini, "lstVencimentoParcela", "lstERastreador", voltar)
+            ParcelaDepoisRastreador(Of frmMalaPadraoI)(ini, "lstVencimentoParcelaI", "lstIRastreador", voltar)
+        Next
     End Sub
 
     <Test>
