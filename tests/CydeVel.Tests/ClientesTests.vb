@@ -307,7 +307,7 @@ Public Class ClientesTests
                                                f.Close()
                                            End Sub)
         Menu(ini, "lstDigital30")
-        Dim linhas As Integer = -1
+        Dim linhas As Integer = -1, entregue As String = Nothing
         AoAbrir("frmArqDigital", Sub(f)
                                      Dim a As frmArqDigital = CType(f, frmArqDigital)
                                      AoAbrir("frmDescricaoArquivoDigital", Sub(d)
@@ -317,11 +317,14 @@ Public Class ClientesTests
                                      AoAbrir("", Sub(d) EscolherArquivo(d, arquivo))
                                      a.cmdIncluir.PerformClick()
                                      linhas = a.GridView1.RowCount
+                                     entregue = Aberto(Sub() a.cmdAbrir.PerformClick())
                                      a.Close()
                                  End Sub)
         Menu(ini, "lstDigitalCliente")
         Assert.AreEqual(1, linhas, String.Join("|", Mensagens))
         Assert.AreEqual("APÓLICE 2026", Valor("select descricao from digital where origem=30"))
+        Assert.AreEqual(Path.Combine(CurDir(), "documentos", "C00000001.PDF"), entregue, String.Join("|", Mensagens))
+        Assert.AreEqual("APOLICE", File.ReadAllText(entregue))
     End Sub
 
     <Test>
@@ -424,7 +427,6 @@ Public Class ClientesTests
         Assert.AreEqual(21, CInt(Valor("select count(*) from clientes")))
     End Sub
 
-    ' The desktop's mail program stands as an xdg-open on the PATH that writes what it was given.
     <Test>
     Public Sub EmailAbreOProgramaDeEmailComOEnderecoPadraoERecusaClienteSemEmail()
         Dim ini As frmInicial = Abrir()
@@ -435,22 +437,7 @@ Public Class ClientesTests
         Assert.AreEqual({"Cliente não tem email padrão cadastrado."}, Mensagens.ToArray())
         NovoCliente(ini, "FULANO DE TAL")
         CadastrosTests.Foca(ini.GridView1, "nome", "FULANO DE TAL")
-        Dim bin As String = Path.Combine(CurDir(), "bin")
-        Directory.CreateDirectory(bin)
-        File.WriteAllText(Path.Combine(bin, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$@"" > email.txt" & vbLf)
-        Process.Start(New ProcessStartInfo("chmod", "+x bin/xdg-open") With {.UseShellExecute = False}).WaitForExit()
-        Dim caminho As String = Environment.GetEnvironmentVariable("PATH")
-        Environment.SetEnvironmentVariable("PATH", bin & ":" & caminho)
-        Try
-            Clicar(ini.cmdEnviarEmail)
-        Finally
-            Environment.SetEnvironmentVariable("PATH", caminho)
-        End Try
-        For i As Integer = 1 To 50
-            If File.Exists("email.txt") AndAlso File.ReadAllText("email.txt") <> "" Then Exit For
-            Threading.Thread.Sleep(100)
-        Next
-        Assert.AreEqual("mailto:cliente@exemplo.com", File.ReadAllText("email.txt").Trim(), String.Join("|", Mensagens))
+        Assert.AreEqual("mailto:cliente@exemplo.com", Aberto(Sub() Clicar(ini.cmdEnviarEmail)), String.Join("|", Mensagens))
     End Sub
 
     <Test>
@@ -474,7 +461,8 @@ Public Class ClientesTests
         StringAssert.Contains("FULANO DE TAL", txt)
     End Sub
 
-    ' The score lists the client's insurances with their count of claims; the map needs an address.
+    ' The score lists the client's insurances with their count of claims; the map shows the client's
+    ' address in the desktop's browser (xdg-open), says so where there is none, and needs an address.
     <Test>
     Public Sub ScoreListaOsSegurosDoClienteEMapaRecusaClienteSemEndereco()
         Dim ini As frmInicial = SegurosTests.Abrir()
@@ -489,6 +477,10 @@ Public Class ClientesTests
         Assert.AreEqual(1, linhas, String.Join("|", Mensagens))
         Assert.AreEqual("Seguros: 1|Sinistros: 1", totais)
         StringAssert.Contains("SEGURADORA UM", Cenario.Impressos())
+        Mensagens.Clear()
+        Menu(ini, "lstMapa")
+        Assert.AreEqual({"Não foi possível abrir seu navegador."}, Mensagens.ToArray())
+        Assert.AreEqual("https://www.google.com/maps/search/?api=1&query=" & Uri.EscapeDataString("AVENIDA PAULISTA 900 BELA VISTA SÃO PAULO SP"), Aberto(Sub() Menu(ini, "lstMapa")), String.Join("|", Mensagens))
         NovoCliente(ini, "SEM ENDERECO", "102", False)
         CadastrosTests.Foca(ini.GridView1, "nome", "SEM ENDERECO")
         Mensagens.Clear()
