@@ -20,8 +20,8 @@ Namespace Global.System.Windows.Forms
 
         Public Sub Navigate(ByVal endereco As String)
             If endereco.StartsWith("mailto:", StringComparison.OrdinalIgnoreCase) Then
-                ' Mono's Process.Start of an address never runs the desktop's opener (xdg-open): run it.
-                Process.Start(New ProcessStartInfo("xdg-open", """" & endereco & """") With {.UseShellExecute = False})
+                ' The program's Process (stubs/WinForms) hands the address to the desktop's opener.
+                Process.Start(endereco)
                 Return
             End If
             _historico.RemoveRange(_pos + 1, _historico.Count - _pos - 1)
