@@ -562,7 +562,15 @@ Partial Public Class frmInicial
                 If wl_confirma Then Me.Dispose() 'as tcmdSair; frmRestore: "O sistema será fechado para carregar as informações restauradas."
             Case "lstRemoto"
                 If Not Libera_Acesso(50, 60) Then Exit Sub
+                wl_confirma = False
                 frmSenhaRemoto.ShowDialog()
+                If wl_confirma Then
+                    Try
+                        System.Diagnostics.Process.Start("TeamViewer.exe")
+                    Catch ex As Exception
+                        mensagem("Não foi possível abrir o TeamViewer.")
+                    End Try
+                End If
             Case "lstAtualizar"
                 If Not Libera_Acesso(50, 70) Then Exit Sub
                 frmAtualizaLocal.ShowDialog()

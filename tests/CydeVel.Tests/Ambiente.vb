@@ -163,14 +163,14 @@ Public Module Ambiente
         End Try
     End Function
 
-    ''' What the desktop's opener was handed while acao ran: it stands as an xdg-open on the PATH that
-    ''' writes its arguments into aberto.txt ("" when it was handed nothing).
-    Public Function Aberto(ByVal acao As Action) As String
+    ''' What the desktop's opener (or the program of that name) was handed while acao ran: it stands on
+    ''' the PATH and writes its arguments into aberto.txt (Nothing when it was not started).
+    Public Function Aberto(ByVal acao As Action, Optional ByVal programa As String = "xdg-open") As String
         Dim bin As String = Path.Combine(CurDir(), "bin")
         Directory.CreateDirectory(bin)
         File.Delete("aberto.txt")
-        File.WriteAllText(Path.Combine(bin, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$@"" > aberto.txt" & vbLf)
-        Process.Start(New ProcessStartInfo("chmod", "+x bin/xdg-open") With {.UseShellExecute = False}).WaitForExit()
+        File.WriteAllText(Path.Combine(bin, programa), "#!/bin/sh" & vbLf & "echo ""$@"" > aberto.txt" & vbLf)
+        Process.Start(New ProcessStartInfo("chmod", "+x bin/" & programa) With {.UseShellExecute = False}).WaitForExit()
         Dim caminho As String = Environment.GetEnvironmentVariable("PATH")
         Environment.SetEnvironmentVariable("PATH", bin & ":" & caminho)
         Try
@@ -182,7 +182,7 @@ Public Module Ambiente
             If File.Exists("aberto.txt") AndAlso File.ReadAllText("aberto.txt") <> "" Then Exit For
             Threading.Thread.Sleep(100)
         Next
-        Return If(File.Exists("aberto.txt"), File.ReadAllText("aberto.txt").Trim(), "")
+        Return If(File.Exists("aberto.txt"), File.ReadAllText("aberto.txt").Trim(), Nothing)
     End Function
 
     ''' Lets the program's message loop run, as between a user's actions (its Idle work included).

@@ -214,18 +214,21 @@ Public Class ManutencaoTests
 
     <Test>
     Public Sub M6_SenhaDoSuporteRemotoVemDoRegistro()
-        wl_confirma = False
-        Manutencao("lstRemoto", "frmSenhaRemoto", Sub(f)
-                                                      Dim s As frmSenhaRemoto = CType(f, frmSenhaRemoto)
-                                                      s.txtRegistro.Text = "235"
-                                                      Clica(f, "cmdConfirma")
-                                                      s.txtRegistro.Text = "23527"
-                                                      Clica(f, "cmdConfirma")
-                                                      s.txtRegistro.Text = "23526"
-                                                      s.cmdConfirma.PerformClick()
-                                                  End Sub)
-        Assert.AreEqual({"Senha incompleta.", "Senha incorreta."}, Mensagens.ToArray())
-        Assert.IsTrue(wl_confirma, "a senha tirada dos dígitos 6 a 10 do registro é aceita")
+        Dim iniciado As String = Aberto(Sub() Manutencao("lstRemoto", "frmSenhaRemoto", Sub(f)
+                                                                                            CType(f, frmSenhaRemoto).txtRegistro.Text = "23527"
+                                                                                            Clica(f, "cmdConfirma")
+                                                                                            Clica(f, "cmdCancela")
+                                                                                        End Sub), "TeamViewer.exe")
+        Assert.IsNull(iniciado, "a senha errada não inicia o suporte remoto")
+        iniciado = Aberto(Sub() Manutencao("lstRemoto", "frmSenhaRemoto", Sub(f)
+                                                                              Dim s As frmSenhaRemoto = CType(f, frmSenhaRemoto)
+                                                                              s.txtRegistro.Text = "235"
+                                                                              Clica(f, "cmdConfirma")
+                                                                              s.txtRegistro.Text = "23526"
+                                                                              s.cmdConfirma.PerformClick()
+                                                                          End Sub), "TeamViewer.exe")
+        Assert.AreEqual({"Senha incorreta.", "Senha incompleta."}, Mensagens.ToArray())
+        Assert.AreEqual("", iniciado, "a senha tirada dos dígitos 6 a 10 do registro inicia o TeamViewer")
     End Sub
 
     ' A folder of the other program with its dados.mdb: the tables and columns the migration reads,
