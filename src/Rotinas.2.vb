@@ -283,7 +283,7 @@ Partial Module Rotinas
         'PROGRAMA PARA RETIRAR OS ACENTOS
         Dim wc_letra As String
         Dim wn_pos As Byte
-        For wn_pos = 1 To Len(Trim(wc_stringinicial))
+        For wn_pos = 1 To Len(RTrim(wc_stringinicial))
             wc_letra = Mid(wc_stringinicial, wn_pos, 1)
             Select Case wc_letra
                 Case "Á"
@@ -390,6 +390,7 @@ Partial Module Rotinas
         ' stay.
         dr = cm.ExecuteReader
 
+        Try
         While dr.Read
 
             Dim wc_sequencial As String = strzeron(dr.GetInt32(0), 8)
@@ -408,8 +409,9 @@ Partial Module Rotinas
             End If
 
         End While
-
-        dr.Close()
+        Finally
+            dr.Close()
+        End Try
 
         Return True
 
