@@ -416,17 +416,27 @@ Partial Module Rotinas
             clsAux.Parameters.Add("PCodigo", OleDb.OleDbType.Integer)
 
             abrir_cn()
+            Dim trAux As OleDb.OleDbTransaction = Nothing
 
             ' Example: the current row has code 12 and order 5, and the row above has code 7 and
             ' order 4. This sets code 7 to order 5, then code 12 to order 4. The two updates run
-            ' separately, one after the other.
-            clsAux.Parameters("pOrdem").Value = wn_ordem1
-            clsAux.Parameters("pCodigo").Value = wn_codigo2
-            clsAux.ExecuteNonQuery()
-            clsAux.Parameters("pOrdem").Value = wn_ordem2
-            clsAux.Parameters("pCodigo").Value = wn_codigo1
-            clsAux.ExecuteNonQuery()
-            cn.Close()
+            ' in one transaction, one after the other.
+            Try
+                trAux = cn.BeginTransaction()
+                clsAux.Transaction = trAux
+                clsAux.Parameters("pOrdem").Value = wn_ordem1
+                clsAux.Parameters("pCodigo").Value = wn_codigo2
+                clsAux.ExecuteNonQuery()
+                clsAux.Parameters("pOrdem").Value = wn_ordem2
+                clsAux.Parameters("pCodigo").Value = wn_codigo1
+                clsAux.ExecuteNonQuery()
+                trAux.Commit()
+            Catch
+                If trAux IsNot Nothing Then trAux.Rollback()
+                Throw
+            Finally
+                cn.Close()
+            End Try
 
             ' wn_reg_move gets the row's index from before the move, not its new position.
             wn_reg_move = wn_reg_aux
@@ -460,14 +470,24 @@ Partial Module Rotinas
             clsAux.Parameters.Add("PCodigo", OleDb.OleDbType.Integer)
 
             abrir_cn()
+            Dim trAux As OleDb.OleDbTransaction = Nothing
 
-            clsAux.Parameters("pOrdem").Value = wn_ordem1
-            clsAux.Parameters("pCodigo").Value = wn_codigo2
-            clsAux.ExecuteNonQuery()
-            clsAux.Parameters("pOrdem").Value = wn_ordem2
-            clsAux.Parameters("pCodigo").Value = wn_codigo1
-            clsAux.ExecuteNonQuery()
-            cn.Close()
+            Try
+                trAux = cn.BeginTransaction()
+                clsAux.Transaction = trAux
+                clsAux.Parameters("pOrdem").Value = wn_ordem1
+                clsAux.Parameters("pCodigo").Value = wn_codigo2
+                clsAux.ExecuteNonQuery()
+                clsAux.Parameters("pOrdem").Value = wn_ordem2
+                clsAux.Parameters("pCodigo").Value = wn_codigo1
+                clsAux.ExecuteNonQuery()
+                trAux.Commit()
+            Catch
+                If trAux IsNot Nothing Then trAux.Rollback()
+                Throw
+            Finally
+                cn.Close()
+            End Try
 
             wn_reg_move = wn_reg_aux
             Return True
@@ -501,14 +521,24 @@ Partial Module Rotinas
             clsAux.Parameters.Add("PCodigo", OleDb.OleDbType.Integer)
 
             abrir_cn()
+            Dim trAux As OleDb.OleDbTransaction = Nothing
 
-            clsAux.Parameters("pOrdem").Value = wn_ordem1
-            clsAux.Parameters("pCodigo").Value = wn_codigo2
-            clsAux.ExecuteNonQuery()
-            clsAux.Parameters("pOrdem").Value = wn_ordem2
-            clsAux.Parameters("pCodigo").Value = wn_codigo1
-            clsAux.ExecuteNonQuery()
-            cn.Close()
+            Try
+                trAux = cn.BeginTransaction()
+                clsAux.Transaction = trAux
+                clsAux.Parameters("pOrdem").Value = wn_ordem1
+                clsAux.Parameters("pCodigo").Value = wn_codigo2
+                clsAux.ExecuteNonQuery()
+                clsAux.Parameters("pOrdem").Value = wn_ordem2
+                clsAux.Parameters("pCodigo").Value = wn_codigo1
+                clsAux.ExecuteNonQuery()
+                trAux.Commit()
+            Catch
+                If trAux IsNot Nothing Then trAux.Rollback()
+                Throw
+            Finally
+                cn.Close()
+            End Try
 
             wn_reg_move = wn_reg_aux
             Return True
@@ -541,14 +571,24 @@ Partial Module Rotinas
             clsAux.Parameters.Add("PCodigo", OleDb.OleDbType.Integer)
 
             abrir_cn()
+            Dim trAux As OleDb.OleDbTransaction = Nothing
 
-            clsAux.Parameters("pOrdem").Value = wn_ordem1
-            clsAux.Parameters("pCodigo").Value = wn_codigo2
-            clsAux.ExecuteNonQuery()
-            clsAux.Parameters("pOrdem").Value = wn_ordem2
-            clsAux.Parameters("pCodigo").Value = wn_codigo1
-            clsAux.ExecuteNonQuery()
-            cn.Close()
+            Try
+                trAux = cn.BeginTransaction()
+                clsAux.Transaction = trAux
+                clsAux.Parameters("pOrdem").Value = wn_ordem1
+                clsAux.Parameters("pCodigo").Value = wn_codigo2
+                clsAux.ExecuteNonQuery()
+                clsAux.Parameters("pOrdem").Value = wn_ordem2
+                clsAux.Parameters("pCodigo").Value = wn_codigo1
+                clsAux.ExecuteNonQuery()
+                trAux.Commit()
+            Catch
+                If trAux IsNot Nothing Then trAux.Rollback()
+                Throw
+            Finally
+                cn.Close()
+            End Try
 
             wn_reg_move = wn_reg_aux
             Return True
@@ -617,6 +657,9 @@ Partial Module Rotinas
             End If
 
         Catch ex As Exception
+            If wl_abre Then
+                cn.Close()
+            End If
         End Try
 
         Return True
