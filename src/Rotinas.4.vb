@@ -419,8 +419,8 @@ Partial Module Rotinas
         Dim wi As Integer
         If cmbAUX.Items.Count > 0 Then
             For wi = 0 To cmbAUX.Items.Count - 1
-                cmbAUX.SelectedIndex = wi
-                If cmbAUX.Text = wc_texto Then
+                If cmbAUX.GetItemText(cmbAUX.Items(wi)) = wc_texto Then
+                    cmbAUX.SelectedIndex = wi
                     wn_indice = cmbAUX.SelectedIndex
                     Exit For
                 End If
