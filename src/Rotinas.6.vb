@@ -64,10 +64,16 @@ Partial Module Rotinas
             'separa a parte inteira da parte de centavos
             intCents = Math.Round((number - Int(number)) * 100, MidpointRounding.ToEven)
             number = Int(number)
+            If intCents = 100 Then
+                number = number + 1
+                intCents = 0
+            End If
             If intCents > 0 Then
                 ' A whole part of exactly one takes the singular "Real".
                 If number = 1 Then
                     str = "Um Real e " & getDecimal(intCents) & "Centavos"
+                ElseIf number = 0 Then
+                    str = getDecimal(intCents) & "Centavos"
                 Else
                     ' getInteger and getDecimal leave a trailing space, which separates their
                     ' words from "Reais" and "Centavos".
@@ -76,6 +82,8 @@ Partial Module Rotinas
             Else
                 If number = 1 Then
                     str = "Um Real"
+                ElseIf number = 0 Then
+                    str = "Zero Reais"
                 Else
                     str = getInteger(number) & "Reais"
                 End If
@@ -111,7 +119,7 @@ Partial Module Rotinas
                     If (number Mod 10 = 0) Then
                         str = array2(number \ 10 - 2) & " "
                     Else
-                        str = array2((number \ 10) - 2) & " e " & getDecimal(number Mod 10) & " "
+                        str = array2((number \ 10) - 2) & " e " & getDecimal(number Mod 10)
                     End If
                 Case Else
                     str = ""
@@ -215,7 +223,7 @@ Partial Module Rotinas
                 Case 2000000 To 999999999
                     resto = (number Mod 1000000)
                     If (resto = 0) Then
-                        str = getInteger(CType(number \ 1000000, Int64)) & " Milhões "
+                        str = getInteger(CType(number \ 1000000, Int64)) & "Milhões "
                     Else
                         If (resto <= 100) Then
                             str = getInteger(CType(number \ 1000000, Int64)) & "Milhões e " & getInteger(number Mod 1000000)
@@ -237,7 +245,7 @@ Partial Module Rotinas
                 Case Else
                     resto = (number Mod 1000000000)
                     If (resto = 0) Then
-                        str = getInteger(CType(number \ 1000000000, Int64)) & " Biliões "
+                        str = getInteger(CType(number \ 1000000000, Int64)) & "Biliões "
                     Else
                         If (resto <= 100) Then
                             str = getInteger(CType(number \ 1000000000, Int64)) & "Biliões e " & getInteger(number Mod 1000000000)
