@@ -151,8 +151,8 @@ Partial Module Rotinas
                 Dim ws As New webdne.Service
                 dsCEP = ws.consulta_cep(9821, wn_origem, wn_cep)
 
-                ' When the service returns no rows, tbCEP keeps whatever rows it already had and
-                ' the local database is not queried.
+                ' When the service returns no rows, tbCEP is emptied and the local database is not
+                ' queried.
                 If dsCEP.Tables(0).Rows.Count <> 0 Then
                     Dim drCEP As DataRow = dsCEP.Tables(0).Rows(0)
                     tbCEP.Rows.Clear()
@@ -168,6 +168,8 @@ Partial Module Rotinas
                     tbCEP.Rows(0).Item("CODIGOUF") = drCEP.Item("estado")
                     drCEP = Nothing
 
+                Else
+                    tbCEP.Rows.Clear()
                 End If
             Catch ex As Exception
                 ' Any exception from the online lookup, including a failed conversion or a missing
@@ -630,9 +632,10 @@ TRIM2:
         Dim wc_preco2 As String
         ' Str always writes a period as the decimal sign and a leading space for positive numbers,
         ' which Trim removes. The output does not depend on the regional settings.
-        wc_preco1 = Trim(Str(Fix(CDbl(wn_valor))))
-        wn_centavos = ((wn_valor - Fix(CDbl(wn_valor))) * 100)
-        wn_centavos = Math.Round(wn_centavos, 0)
+        Dim wn_total As Long = CLng(Math.Abs(Math.Round(CDbl(wn_valor) * 100, 0)))
+        wc_preco1 = Trim(Str(wn_total \ 100))
+        If wn_valor < 0 And wn_total <> 0 Then wc_preco1 = "-" & wc_preco1
+        wn_centavos = wn_total Mod 100
         wc_preco2 = Trim(Str(Fix(CDbl(wn_centavos))))
         ' Pads cents to two digits: 12.05 with "." gives "12" and "05", so "12.05".
         If Len(wc_preco2) < 2 Then wc_preco2 = "0" & wc_preco2
