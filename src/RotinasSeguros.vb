@@ -60,9 +60,9 @@ Module RotinasSeguros
         cmd_itensacessorio.Parameters("pchaveproposta").Value = wn_varproposta
 
         cmd_camposseguroitem.CommandText = "delete from camposseguroitem where camposseguroitem.codramo=@pcodramo and codorigem in (select chaveitem from seg_itensauto where chaveproposta=@pchaveproposta)"
+        cmd_camposseguroitem.Parameters.Add("pcodramo", OleDbType.Integer)
         cmd_camposseguroitem.Parameters.Add("pchaveproposta", OleDbType.Integer)
         cmd_camposseguroitem.Parameters("pchaveproposta").Value = wn_varproposta
-        cmd_camposseguroitem.Parameters.Add("pcodramo", OleDbType.Integer)
 
         cmd_comrateio.CommandText = "delete from com_rateio where chaveproposta=@pchaveproposta"
         cmd_comrateio.Parameters.Add("pchaveproposta", OleDbType.Integer)
@@ -236,9 +236,9 @@ Module RotinasSeguros
         cmd_itensclausula.Parameters("pchaveproposta").Value = wn_varproposta
 
         cmd_camposseguroitem.CommandText = "delete from camposseguroitem where camposseguroitem.codramo=@pcodramo and codorigem in (select chaveitem from seg_itensre where chaveproposta=@pchaveproposta)"
+        cmd_camposseguroitem.Parameters.Add("pcodramo", OleDbType.Integer)
         cmd_camposseguroitem.Parameters.Add("pchaveproposta", OleDbType.Integer)
         cmd_camposseguroitem.Parameters("pchaveproposta").Value = wn_varproposta
-        cmd_camposseguroitem.Parameters.Add("pcodramo", OleDbType.Integer)
 
         cmd_comrateio.CommandText = "delete from com_rateio where chaveproposta=@pchaveproposta"
         cmd_comrateio.Parameters.Add("pchaveproposta", OleDbType.Integer)
@@ -401,9 +401,9 @@ Module RotinasSeguros
         cmd_itensmovimento.Parameters("pchaveproposta").Value = wn_varproposta
 
         cmd_camposseguroitem.CommandText = "delete from camposseguroitem where camposseguroitem.codramo=@pcodramo and codorigem in (select chaveitem from seg_itenspessoas where chaveproposta=@pchaveproposta)"
+        cmd_camposseguroitem.Parameters.Add("pcodramo", OleDbType.Integer)
         cmd_camposseguroitem.Parameters.Add("pchaveproposta", OleDbType.Integer)
         cmd_camposseguroitem.Parameters("pchaveproposta").Value = wn_varproposta
-        cmd_camposseguroitem.Parameters.Add("pcodramo", OleDbType.Integer)
 
         cmd_comrateio.CommandText = "delete from com_rateio where chaveproposta=@pchaveproposta"
         cmd_comrateio.Parameters.Add("pchaveproposta", OleDbType.Integer)
@@ -536,7 +536,9 @@ Module RotinasSeguros
         Try
             ' Read returns True only if the query found a row. The command does not open cn, so
             ' the connection must already be open.
-            wl_status = cmd_status.ExecuteReader.Read()
+            Using dr_status As OleDbDataReader = cmd_status.ExecuteReader
+                wl_status = dr_status.Read()
+            End Using
         Catch ex As Exception
 
         End Try
@@ -621,8 +623,10 @@ Module RotinasSeguros
                     wc_numeropasta = Trim(wc_numeropasta)
 
                 End If
+                wc_iscalculo = leitor_dadosproposta.GetString(1)
+            Else
+                wn_chaveproposta = 0
             End If
-            wc_iscalculo = leitor_dadosproposta.GetString(1)
             leitor_dadosproposta.Close()
 
         End If
@@ -633,8 +637,8 @@ Module RotinasSeguros
         wc_textoperfil = ""
         wc_textoitens = ""
 
-        ' A key of 0 means the folder has no proposal, or a 0 key was passed when wl_pasta is
-        ' False. The name is then "Pasta Vazia", plus the folder number prefix when one was found.
+        ' A key of 0 means the folder has no proposal, or no proposal matched the key when wl_pasta
+        ' is False. The name is then "Pasta Vazia", plus the folder number prefix when one was found.
         If wn_chaveproposta = 0 Then
             wc_nomepasta = "Pasta Vazia"
         Else
