@@ -333,12 +333,12 @@ Module VariaveisPublicas
 
         ' The page counter sits below the two-line title box, which ends at 60, and the print date
         ' follows it at x 100.
-        Dim Cabecalho As PageInfoBrick = e.Graph.DrawPageInfo(PageInfo.NumberOfTotal, string1, Color.Black, New RectangleF(0, 57, 100, 15), BorderSide.None)
+        Dim Cabecalho As PageInfoBrick = e.Graph.DrawPageInfo(PageInfo.NumberOfTotal, string1, Color.Black, New RectangleF(0, 60, 100, 15), BorderSide.None)
         Cabecalho.Alignment = BrickAlignment.Near
         Cabecalho.AutoWidth = True
         Cabecalho.Font = New Font("Tahoma", 8)
 
-        Dim PrintDate As TextBrick = e.Graph.DrawString(Trim(data_completa()), Color.Black, New RectangleF(100, 57, 110, 15), BorderSide.None)
+        Dim PrintDate As TextBrick = e.Graph.DrawString(Trim(data_completa()), Color.Black, New RectangleF(100, 60, 110, 15), BorderSide.None)
         PrintDate.Font = New Font("Tahoma", 8)
         PrintDate.StringFormat = New BrickStringFormat(StringAlignment.Near)
 
@@ -348,7 +348,10 @@ Module VariaveisPublicas
                 ' The file name comes from the first parameters row and is looked up under the
                 ' LogoCorretora folder below wc_curdir. Any failure to load or draw the logo lands
                 ' in the empty Catch. The header then prints without a logo and no error is shown.
-                Dim logo As Image = Image.FromFile(wc_curdir & "\LogoCorretora\" & dsParametros.Tables("parametros").Rows(0)("nomelogo"))
+                Dim logo As Image
+                Using arquivoLogo As Image = Image.FromFile(wc_curdir & "\LogoCorretora\" & dsParametros.Tables("parametros").Rows(0)("nomelogo"))
+                    logo = New Bitmap(arquivoLogo)
+                End Using
                 If wl_landscape = True Then
                     ' The landscape logo sits 240 units further right than the portrait one, so it
                     ' stays near the right edge of the wider page. In both cases it is 110 by 55.
