@@ -31,9 +31,11 @@ Partial Public Class frmAberturaSinistro
         cmdFones.CommandText = "select apoiofone.descricao,fonescliente.telefone from fonescliente inner join apoiofone on fonescliente.codtipotelefone=apoiofone.codigo where codcli=@pcodcli"
         cmdFones.Parameters.Add("pcodcli", OleDbType.Integer)
 
-        ' All adapters below run on this one connection, which is closed only after the phone list
-        ' is loaded.
+        ' All adapters below run on this one connection, which is closed after the phone list
+        ' is loaded or when any step fails.
+        Dim i As Integer
         abrir_cn()
+        Try
         daux = New OleDbDataAdapter(cmdCabec)
         daux.Fill(ds.Tables("cabec"))
 
@@ -91,7 +93,6 @@ Partial Public Class frmAberturaSinistro
 
         'carrega fones do cliente
         wc_fones = ""
-        Dim i As Integer
         ' Phones are loaded only when pessoa is "F". For any other value, wc_fones stays empty.
         If ds.Tables("cabec").Rows(0).Item("pessoa") = "F" Then
             cmdFones.Parameters.Item("pcodcli").Value = ds.Tables("cabec").Rows(0).Item("codcli")
@@ -110,7 +111,9 @@ Partial Public Class frmAberturaSinistro
             wc_fones = Mid(wc_fones, 1, 100)
         End If
 
-        cn.Close()
+        Finally
+            cn.Close()
+        End Try
 
         Dim y As Integer
 
