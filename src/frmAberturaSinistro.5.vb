@@ -37,13 +37,13 @@ Partial Public Class frmAberturaSinistro
     End Sub
 
     Private Sub cmdAlterarEndereco_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAlterarEndereco.Click
-        If GridView1.RowCount = 0 Then
+        If GridView4.RowCount = 0 Then
             Exit Sub
         End If
-        If GridView1.FocusedRowHandle < 0 Then
+        If GridView4.FocusedRowHandle < 0 Then
             Exit Sub
         End If
-        Dim rowItem As DataRow = DsetCliente.enderecoscliente.Rows(Rotinas.wn_linhadev(GridView1))
+        Dim rowItem As DataRow = DsetCliente.enderecoscliente.Rows(Rotinas.wn_linhadev(GridView4))
         stEndereco.operacao = "A"
         stEndereco.confirma = False
         stEndereco.tipoendereco = rowItem("codtipoendereco")
@@ -56,11 +56,11 @@ Partial Public Class frmAberturaSinistro
         stEndereco.cidade = rowItem("cidade")
         stEndereco.estado = rowItem("estado")
         ' The row is looked up again after the dialog closes, so the values are written to
-        ' whatever row GridView1 maps to at that moment.
+        ' whatever row GridView4 maps to at that moment.
         rowItem = Nothing
         frmEnderecoDev.ShowDialog()
         If stEndereco.confirma Then
-            rowItem = DsetCliente.enderecoscliente.Rows(Rotinas.wn_linhadev(GridView1))
+            rowItem = DsetCliente.enderecoscliente.Rows(Rotinas.wn_linhadev(GridView4))
             rowItem("tipoendereco") = stEndereco.tipoenderecodescr
             rowItem("codtipoendereco") = stEndereco.tipoendereco
             rowItem("cep") = stEndereco.cep
@@ -77,20 +77,20 @@ Partial Public Class frmAberturaSinistro
     End Sub
 
     Private Sub cmdExcluirEndereco_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExcluirEndereco.Click
-        If GridView1.RowCount = 0 Then
+        If GridView4.RowCount = 0 Then
             Exit Sub
         End If
-        If GridView1.FocusedRowHandle < 0 Then
+        If GridView4.FocusedRowHandle < 0 Then
             Exit Sub
         End If
         Dim ret1 As Integer
-        ret1 = MsgBox("Pode excluir o endereço " & DsetCliente.enderecoscliente.Rows(Rotinas.wn_linhadev(GridView1))("endereco_completo") & " ?", MsgBoxStyle.YesNo, "Excluir Endereço")
+        ret1 = MsgBox("Pode excluir o endereço " & DsetCliente.enderecoscliente.Rows(Rotinas.wn_linhadev(GridView4))("endereco_completo") & " ?", MsgBoxStyle.YesNo, "Excluir Endereço")
         If ret1 <> vbYes Then
             Exit Sub
         End If
         ' Remove detaches the row instead of marking it deleted, and AcceptChanges then commits
         ' every pending change in the table, so no deletion is left for a later save.
-        DsetCliente.enderecoscliente.Rows.Remove(DsetCliente.enderecoscliente.Rows(Rotinas.wn_linhadev(GridView1)))
+        DsetCliente.enderecoscliente.Rows.Remove(DsetCliente.enderecoscliente.Rows(Rotinas.wn_linhadev(GridView4)))
         DsetCliente.enderecoscliente.AcceptChanges()
     End Sub
 
