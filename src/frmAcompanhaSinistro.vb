@@ -282,8 +282,12 @@ Public Class frmAcompanhaSinistro
 
             ' Closed before the refresh because filtrar_processos opens the connection again and
             ' closes it at its end.
-            cn.Close()
-            filtrar_processos()
+            Try
+                cn.Close()
+                filtrar_processos()
+            Catch ex As Exception
+                erro_comum()
+            End Try
         Catch ex As Exception
             tr_exctrans.Rollback()
             erro_comum()
