@@ -1,7 +1,7 @@
 Public Class frmAcumuladoDia
     Public ds As New DataSet
     Dim wl_primeira As Boolean = True
-    Dim wn_tot As Single
+    Dim wn_tot As Decimal
  
     Private Sub frmAcumuladoDia_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         iniciar_form()
