@@ -19,7 +19,7 @@ Public Class frmAlteraProspectProposta
 
         With frmProspect
             dteData.DateTime = .ds.Tables("proposta").Rows(wn_indice)("dataprospect")
-            txtObs.Text = .ds.Tables("proposta").Rows(wn_indice)("obsprospect")
+            txtObs.Text = .ds.Tables("proposta").Rows(wn_indice)("obsprospect").ToString()
             cmbStatus.EditValue = .ds.Tables("proposta").Rows(wn_indice)("statusprospect")
         End With
 
