@@ -147,13 +147,14 @@ Public Class frmAlterarStatusProposta
 
             End If
 
+            ocm_3.Parameters.Clear()
             ocm_3.Parameters.Add("pmotivonaorenova", OleDbType.Integer)
             ocm_3.Parameters.Add("pprospect", OleDbType.VarChar)
             ocm_3.Parameters.Add("pdataprospect", OleDbType.Date)
+            ocm_3.Parameters.Add("pobsprospect", OleDbType.VarChar)
             If chkCancela.Checked Then
                 ocm_3.Parameters.Add("pdtparccomissao", OleDbType.Date)
             End If
-            ocm_3.Parameters.Add("pobsprospect", OleDbType.VarChar)
             ocm_3.Parameters.Add("pchaveproposta", OleDbType.Integer)
 
             ocm_3.Parameters("pmotivonaorenova").Value = LookUpEdit1.EditValue
