@@ -234,10 +234,9 @@ Public Class frmAnual
     Public Function acerta_totais()
         Dim w_estilo As DataGridViewCellStyle
         Dim i As Integer
-        ' Single keeps about 7 significant digits. From 16,777,216 upward it cannot hold every
-        ' whole unit, so cents are lost well before that.
-        Dim w_tot As Single
-        Dim w_jan, w_fev, w_mar, w_abr, w_mai, w_jun, w_jul, w_ago, w_set, w_out, w_nov, w_dez, w_tudo As Single
+        ' Decimal holds the cents exactly at any amount this report can reach.
+        Dim w_tot As Decimal
+        Dim w_jan, w_fev, w_mar, w_abr, w_mai, w_jun, w_jul, w_ago, w_set, w_out, w_nov, w_dez, w_tudo As Decimal
         w_jan = 0
         w_fev = 0
         w_mar = 0
@@ -269,20 +268,20 @@ Public Class frmAnual
             ' Only group rows feed the column totals. Account rows already sit inside their
             ' group's figures, so adding them would count each payment twice.
             If Trim(dbg.Item("codconta", i).Value) = "" Then
-                ' CSng of an empty (Nothing) cell gives 0, so months with no payment add nothing.
-                w_jan = w_jan + CSng(dbg.Item("JAN", i).Value)
-                w_fev = w_fev + CSng(dbg.Item("FEV", i).Value)
-                w_mar = w_mar + CSng(dbg.Item("MAR", i).Value)
-                w_abr = w_abr + CSng(dbg.Item("ABR", i).Value)
-                w_mai = w_mai + CSng(dbg.Item("MAI", i).Value)
-                w_jun = w_jun + CSng(dbg.Item("JUN", i).Value)
-                w_jul = w_jul + CSng(dbg.Item("JUL", i).Value)
-                w_ago = w_ago + CSng(dbg.Item("AGO", i).Value)
-                w_set = w_set + CSng(dbg.Item("SETE", i).Value)
-                w_out = w_out + CSng(dbg.Item("OUT", i).Value)
-                w_nov = w_nov + CSng(dbg.Item("NOV", i).Value)
-                w_dez = w_dez + CSng(dbg.Item("DEZ", i).Value)
-                w_tudo = w_tudo + CSng(dbg.Item("TOTAL", i).Value)
+                ' CDec of an empty (Nothing) cell gives 0, so months with no payment add nothing.
+                w_jan = w_jan + CDec(dbg.Item("JAN", i).Value)
+                w_fev = w_fev + CDec(dbg.Item("FEV", i).Value)
+                w_mar = w_mar + CDec(dbg.Item("MAR", i).Value)
+                w_abr = w_abr + CDec(dbg.Item("ABR", i).Value)
+                w_mai = w_mai + CDec(dbg.Item("MAI", i).Value)
+                w_jun = w_jun + CDec(dbg.Item("JUN", i).Value)
+                w_jul = w_jul + CDec(dbg.Item("JUL", i).Value)
+                w_ago = w_ago + CDec(dbg.Item("AGO", i).Value)
+                w_set = w_set + CDec(dbg.Item("SETE", i).Value)
+                w_out = w_out + CDec(dbg.Item("OUT", i).Value)
+                w_nov = w_nov + CDec(dbg.Item("NOV", i).Value)
+                w_dez = w_dez + CDec(dbg.Item("DEZ", i).Value)
+                w_tudo = w_tudo + CDec(dbg.Item("TOTAL", i).Value)
             End If
         Next
         w_estilo = New DataGridViewCellStyle
