@@ -64,7 +64,7 @@ Public Class frmApoioManutencao
 
     Private Sub cmdConfirma_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdConfirma.Click
         ' Empty text stops here, before the connection is opened.
-        If txtDescricao.Text = "" Then
+        If Trim(txtDescricao.Text) = "" Then
             mensagem("Descrição deve ser informada.")
             txtDescricao.Focus()
             Exit Sub
