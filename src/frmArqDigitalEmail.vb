@@ -205,6 +205,7 @@ Public Class frmArqDigitalEmail
                         txtPara.Text = wr_dr.GetString(0)
                     End If
                 End If
+                wr_dr.Close()
 
                 ' The client name comes from the row focused in frmInicial.GridView1, so that grid
                 ' must still point at this client.
@@ -226,6 +227,7 @@ Public Class frmArqDigitalEmail
                         txtPara.Text = wr_dr.GetString(0)
                     End If
                 End If
+                wr_dr.Close()
 
                 wc_NomeCliente = frmInicial.DsDevClientes.clientes.Rows(Rotinas.wn_linhadev(frmInicial.GridView1)).Item("nome")
 
@@ -411,6 +413,10 @@ Public Class frmArqDigitalEmail
         ' is emitted.
         If chkAssinatura.Checked = False Then
             wc_LogoAssinatura = ""
+        ElseIf optCorretora.Checked Then
+            wc_LogoAssinatura = wc_LogoAssinaturaCorretora
+        Else
+            wc_LogoAssinatura = wc_LogoAssinaturaProdutor
         End If
 
         Try
@@ -619,6 +625,15 @@ Public Class frmArqDigitalEmail
 
             erro_comum()
             Return False
+        Finally
+            For Each wv_item As System.Net.Mail.AlternateView In mail.AlternateViews
+                wv_item.Dispose()
+            Next
+            mail.AlternateViews.Clear()
+            For Each wa_item As System.Net.Mail.Attachment In mail.Attachments
+                wa_item.Dispose()
+            Next
+            mail.Attachments.Clear()
         End Try
     End Function
 
@@ -682,8 +697,10 @@ Public Class frmArqDigitalEmail
 
             VariaveisPublicas.htm = VariaveisPublicas.htm & "<td bgcolor='#FFFFFF' width='310' height='110' align='right'>" & vbCrLf
 
-            wn_largura = System.Drawing.Image.FromFile(wc_logoCorretora).Width
-            wn_altura = System.Drawing.Image.FromFile(wc_logoCorretora).Height
+            Using wi_logo As System.Drawing.Image = System.Drawing.Image.FromFile(wc_logoCorretora)
+                wn_largura = wi_logo.Width
+                wn_altura = wi_logo.Height
+            End Using
 
             ' Wide images (width more than twice the height) are capped at 200 px wide, others at
             ' 100 px high. For example, 800x200 gives factor 0.25 and 200x50. 300x300 gives factor
@@ -773,8 +790,10 @@ Public Class frmArqDigitalEmail
                                     "<br>" & vbCrLf
 
 
-            wn_largura = System.Drawing.Image.FromFile(wc_LogoAssinatura).Width
-            wn_altura = System.Drawing.Image.FromFile(wc_LogoAssinatura).Height
+            Using wi_assinatura As System.Drawing.Image = System.Drawing.Image.FromFile(wc_LogoAssinatura)
+                wn_largura = wi_assinatura.Width
+                wn_altura = wi_assinatura.Height
+            End Using
 
 
             ' Same sizing rule as the logo: wide images are capped at 200 px wide, others at 100
@@ -823,7 +842,7 @@ Public Class frmArqDigitalEmail
                                  wc_borda & "' cellspacing='0' style='border-collapse: collapse'>" & vbCrLf
         VariaveisPublicas.htm = VariaveisPublicas.htm & "<tr><td width='620'height='30' bgcolor='" & corfundo & "' bordercolor='" & wc_borda & "' " & _
                                 "bordercolorlight='" & wc_borda & "' bordercolordark='" & wc_borda & "'>" & vbCrLf
-        VariaveisPublicas.htm = VariaveisPublicas.htm & "<p align='left'>" & vbCrLf
+        VariaveisPublicas.htm = VariaveisPublicas.htm & "<p align='" & alinha & "'>" & vbCrLf
         VariaveisPublicas.htm = VariaveisPublicas.htm & "<font face='Arial' color='" & corletra & "' style='font-size: 9pt'>" & vbCrLf
         If negrito = "S" Then
             ' Only "S" makes the text bold.
