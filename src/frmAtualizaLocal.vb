@@ -73,7 +73,7 @@ Public Class frmAtualizaLocal
     End Function
     Function carrega_arquivos(ByVal wc_origem As String, ByVal wc_destino As String, ByVal wc_digital As String) As Boolean
         dir = New DirectoryInfo(wc_origem)
-        infos = dir.GetFileSystemInfos("*")
+        infos = dir.GetFiles("*")
         Dim wl_carrega As Boolean
         Dim wc_arquivo As IO.FileInfo
 
@@ -186,8 +186,9 @@ Public Class frmAtualizaLocal
         Try
             Call abrir_cn()
             wc_cmd.ExecuteNonQuery()
-            cn.Close()
         Catch ex As Exception
+        Finally
+            cn.Close()
         End Try
 
         For wn_0 = 0 To (ds.Tables("arquivos").Rows.Count - 1)
@@ -216,6 +217,7 @@ Public Class frmAtualizaLocal
                         ' is CurDir()\off plus the row's destino, e.g. "\DB" & "\sfdb.mdb".
                         wc_origem.CopyTo(CurDir() & "\off" & .Item("destino"), True)
                     Catch ex As Exception
+                        wn_erros += 1
                     End Try
                 End If
             End With
