@@ -173,6 +173,7 @@ Partial Public Class frmAtualizacao
             ' The reload runs after Commit so that dsParametros picks up the new ceponline column
             ' and its value.
             transgrav.Commit()
+            transgrav = Nothing
             'recarga parâmetros            
             carrega_tabela("parametros", _
                             "parametros", _
@@ -182,7 +183,7 @@ Partial Public Class frmAtualizacao
             cn.Close()
             atualiza_versao_440_441 = True
         Catch exc As Exception
-            transgrav.Rollback()
+            If transgrav IsNot Nothing Then transgrav.Rollback()
             If cn.State = ConnectionState.Open Then cn.Close()
             atualiza_versao_440_441 = False
         End Try
