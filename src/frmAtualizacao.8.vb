@@ -127,6 +127,7 @@ Partial Public Class frmAtualizacao
             ' Nothing above becomes permanent until this Commit. Any statement that fails before
             ' it lands in the Catch below.
             trans.Commit()
+            trans = Nothing
 
             ' cn is closed and then reopened, so the reload below runs on a connection with no
             ' transaction.
@@ -145,7 +146,9 @@ Partial Public Class frmAtualizacao
         Catch ex As Exception
             ' Rollback discards everything the transaction holds, including the version update,
             ' and the function reports the failure only as False.
-            trans.Rollback()
+            If trans IsNot Nothing Then
+                trans.Rollback()
+            End If
             If cn.State = ConnectionState.Open Then
                 cn.Close()
             End If
