@@ -194,7 +194,11 @@ Public Class frmBackup
                 Dim fi As New FileInfo(.Item("origem"))
                 ' Overwriting lets a backup reuse the same folder. With weekday names, each day's
                 ' folder is replaced a week later.
-                fi.CopyTo(wc_pasta & "\" & lblArquivo.Text & .Item("destino"), True)
+                Try
+                    fi.CopyTo(wc_pasta & "\" & lblArquivo.Text & .Item("destino"), True)
+                Catch ex As Exception
+                    qtde_erros += 1
+                End Try
             End With
         Next
 
@@ -220,10 +224,12 @@ Public Class frmBackup
             cm_updpadroesimpressao.ExecuteNonQuery()
             cn.Close()
             ' The cached row changes only after both updates succeed. Otherwise the error is
-            ' swallowed and success is still reported.
+            ' counted and reported.
             dsParametros.Tables("parametros").Rows(0).Item("databackup") = Today
             dsParametros.Tables("parametros").AcceptChanges()
         Catch Exx As Exception
+            If cn.State = ConnectionState.Open Then cn.Close()
+            qtde_erros += 1
         End Try
 
         If qtde_erros = 0 Then
@@ -264,7 +270,7 @@ Public Class frmBackup
 
     Public Function carrega_arquivos(ByVal wc_origem As String, ByVal wc_destino As String) As Boolean
         dir = New DirectoryInfo(wc_origem)
-        infos = dir.GetFileSystemInfos("*")
+        infos = dir.GetFiles("*")
         For Each i In infos
             ds.Tables("arquivos").Rows.Add()
             ds.Tables("arquivos").Rows(ds.Tables("arquivos").Rows.Count - 1).Item("origem") = i.FullName
