@@ -53,7 +53,7 @@ Public Class frmBaixaComissaoAutoRE
     ''' </summary>
     Public Function verifica_proxima_parcela(ByVal wn_chave As Integer, ByVal wn_parcela As Integer) As Boolean
         'funçao para verificar a existência da proxima parcela
-        Dim rst As OleDb.OleDbDataReader
+        Dim rst As OleDb.OleDbDataReader = Nothing
 
         Dim cmd As New OleDb.OleDbCommand
         cmd.Connection = cn
@@ -78,6 +78,7 @@ Public Class frmBaixaComissaoAutoRE
             rst.Close()
 
         Catch ex As Exception
+            If rst IsNot Nothing AndAlso Not rst.IsClosed Then rst.Close()
             GoTo Sair
         End Try
 Sair:
@@ -301,7 +302,7 @@ Sair:
         'divisão
 
         Dim wn_vlsaldoprod As Single
-        Dim rst As OleDb.OleDbDataReader
+        Dim rst As OleDb.OleDbDataReader = Nothing
 
         Dim wn_proximavalor As Double
         ' The balance is folded into the next installment. For example, a next installment of 200
@@ -450,7 +451,11 @@ Sair:
         Catch ex As Exception
             ' Undoes every write of this confirmation, including the new installment and the
             ' statement entries.
-            trn.Rollback()
+            If rst IsNot Nothing AndAlso Not rst.IsClosed Then rst.Close()
+            Try
+                trn.Rollback()
+            Catch
+            End Try
             erro_comum()
         End Try
 
