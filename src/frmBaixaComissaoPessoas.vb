@@ -28,8 +28,10 @@ Public Class frmBaixaComissaoPessoas
             ws_imposto = cm_consulta.ExecuteScalar
             cn.Close()
         Catch ex As Exception
-            ' If the tax lookup fails, tax is taken as 0 and the gross equals the net.
+            ' If the tax lookup fails, the error is reported and confirming is disabled.
             ws_imposto = 0
+            erro_comum()
+            cmdConfirma.Enabled = False
         End Try
         calImposto.Value = ws_imposto
         calLiquido.Value = wn_auxliquido
