@@ -445,9 +445,11 @@ Partial Public Class frmBaixaComissoes
             DsDevFinanceiro.baixa_comissoes.Rows(wn_linhadev(GridView1)).Item("data") = wd_dataparcela
             ' AcceptChanges keeps the edited row from being left as a pending modification.
             DsDevFinanceiro.baixa_comissoes.AcceptChanges()
+            Return True
 
         Catch ex As Exception
             erro_comum()
+            Return False
         End Try
     End Function
 
