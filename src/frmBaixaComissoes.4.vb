@@ -276,6 +276,7 @@ Partial Public Class frmBaixaComissoes
         ' remaining rows from being processed.
         Dim Resp As Boolean
         Dim crt As DataRow()
+        Dim wl_baixados As New System.Collections.Generic.List(Of DataRow)
         Resp = True
         For i = 0 To GridView1.RowCount - 1
             With DsDevFinanceiro.baixa_comissoes.Rows(GridView1.GetDataSourceRowIndex(i))
@@ -283,9 +284,11 @@ Partial Public Class frmBaixaComissoes
                     ' The settlement calls receive only the date. The row being settled is the one
                     ' stored in this field just before the call.
                     wn_indicegrid = .Item("indice")
+                    Dim wl_ok As Boolean = True
                     If .Item("ds") = 2 Then
                         If baixa_Extra(wd_dataparcela) = False Then
                             Resp = False
+                            wl_ok = False
                         End If
                     Else
                         ' Insurance rows with a commission invoice take the invoice path. Rows
@@ -293,22 +296,27 @@ Partial Public Class frmBaixaComissoes
                         If DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid)("chavefatura") <> 0 Then
                             If baixa_pessoas(wd_dataparcela) = False Then
                                 Resp = False
+                                wl_ok = False
                             End If
                         Else
                             If baixa_AutoRE(wd_dataparcela) = False Then
                                 Resp = False
+                                wl_ok = False
                             End If
                         End If
+                    End If
+                    If wl_ok = True Then
+                        wl_baixados.Add(DsDevFinanceiro.baixa_comissoes.Rows(GridView1.GetDataSourceRowIndex(i)))
                     End If
                 End If
             End With
         Next
         Try
             ' Select with no filter returns every row in the table, not only the rows shown in the
-            ' grid. Marked rows are removed locally whether or not their settlement returned True.
+            ' grid. Only marked rows whose settlement returned True are removed locally.
             crt = DsDevFinanceiro.baixa_comissoes.Select
             For i = 0 To crt.GetUpperBound(0)
-                If crt(i)("baixa") = True Then
+                If crt(i)("baixa") = True AndAlso wl_baixados.Contains(crt(i)) Then
                     crt(i).Delete()
                 End If
             Next
