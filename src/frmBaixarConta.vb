@@ -189,7 +189,7 @@ Public Class frmBaixarConta
             Exit Sub
         End If
         ' Index 9 is CALCULAR once FORMA and CONTA have been inserted.
-        If e.ColumnIndex = 9 Then
+        If e.ColumnIndex = 9 AndAlso e.RowIndex >= 0 Then
             stCalcular.pagamento = dtePagto.DateTime
             stCalcular.vencimento = ds.Tables("detpagar").Rows(0)("dtvenc")
             stCalcular.valororiginal = ds.Tables("detpagar").Rows(0)("valord")
