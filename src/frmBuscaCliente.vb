@@ -235,7 +235,7 @@ Public Class frmBuscaCliente
                 If verifica_campo_vazio(txtCPFCNPJ, "Informe CPF/CNPJ do cliente.") = False Then Exit Sub
                 wc_cpfcnpj = ""
                 wc_digito = ""
-                For n = 1 To Len(Trim(txtCPFCNPJ.Text))
+                For n = 1 To Len(txtCPFCNPJ.Text)
                     wc_digito = Mid(txtCPFCNPJ.Text, n, 1)
                     If wc_digito = "1" Or wc_digito = "2" Or wc_digito = "3" Or wc_digito = "4" Or wc_digito = "5" Or wc_digito = "6" Or wc_digito = "7" Or wc_digito = "8" Or wc_digito = "9" Or wc_digito = "0" Then
                         wc_cpfcnpj = wc_cpfcnpj & wc_digito
@@ -597,8 +597,9 @@ Public Class frmBuscaCliente
             abrir_cn()
             dr = New OleDb.OleDbDataAdapter(cmAux)
             dr.Fill(ds.Tables(wc_tabelaconteudods))
-            cn.Close()
         Catch ex As Exception
+        Finally
+            cn.Close()
         End Try
         If ds.Tables(wc_tabelaconteudods).Rows.Count <> 0 Then
             For n = 0 To ds.Tables(wc_tabelaconteudods).Rows.Count - 1
