@@ -59,8 +59,11 @@ Public Class frmBuscaServidor
         cmd.Parameters("pnomepasta").Value = wc_caminho
 
         cnSql.Open()
-        cmd.ExecuteNonQuery()
-        cnSql.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            cnSql.Close()
+        End Try
 
         wc_tipodemaquina = "E" '<---- Estacao
         wc_curdir = wc_caminho
