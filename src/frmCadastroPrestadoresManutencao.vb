@@ -124,13 +124,13 @@ Public Class frmCadastroPrestadoresManutencao
                 Return False
             End If
             '.  Razão Social
-            If Trim(.Item("razao")) = "" Then
+            If Trim(.Item("razao").ToString) = "" Then
                 mensagem("Razão Social ser preenchida.")
                 TextEdit3.Focus()
                 Return False
             End If
             '.  Cidade Emissao
-            If Trim(.Item("cidade_emissao")) = "" Then
+            If Trim(.Item("cidade_emissao").ToString) = "" Then
                 mensagem("Cidade de emissão ser preenchida.")
                 TextEdit1.Focus()
                 Return False
@@ -144,7 +144,7 @@ Public Class frmCadastroPrestadoresManutencao
             Return False
         Else
             ' Nine is the masked length: five digits, hyphen, three digits.
-            If Len(Trim(txtCEP.Text)) <> 9 Then
+            If Len(Trim(txtCEP.Text)) <> 9 Or InStr(txtCEP.Text, "_") > 0 Then
                 mensagem("CEP incompleto.")
                 txtCEP.Focus()
                 Return False
