@@ -39,7 +39,7 @@ Public Class frmCadastroServicosManutencao
     Function consiste_campos()
         ' Assumes at least one row is loaded; if Fill_pcodigo returns none, Rows(0) throws.
         With DsNFE.nfe_codigoservico.Rows(0)
-            If Trim(.Item("descricao")) = "" Then
+            If Trim(.Item("descricao").ToString) = "" Then
                 mensagem("Código e Descrição do serviço deve ser informado.")
                 TextEdit3.Focus()
                 Return (False)
