@@ -117,7 +117,7 @@ Public Class frmCadastroTomadoresManutencao
             Me.txtCEP.Focus()
             Return False
         End If
-        If Len(Trim(Me.txtCEP.Text)) <> 9 Then
+        If Len(Trim(Me.txtCEP.Text)) <> 9 Or InStr(Me.txtCEP.Text, "_") > 0 Then
             Rotinas.mensagem("CEP incompleto.")
             Me.txtCEP.Focus()
             Return False
