@@ -12,15 +12,15 @@ Public Class frmCalculadoraPremio
         Me.Dispose()
     End Sub
     Private Sub cmdConfirma_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdConfirma.Click
-        Dim premio As Single = 0
-        premio = calPremioLiquido.Value + calPremioClausulas.Value + calOutrosPremios.Value
+        Dim premio As Decimal = 0
+        premio = CDec(calPremioLiquido.Value) + CDec(calPremioClausulas.Value) + CDec(calOutrosPremios.Value)
         If premio < 0 Then
             mensagem("Valor dos prêmios não pode ser negativo.")
             Exit Sub
         End If
 
         ''Aplica desconto
-        premio = premio * (100 - calDescontoPremio.Value) / 100
+        premio = premio * (100 - CDec(calDescontoPremio.Value)) / 100
 
         ' The discounted total replaces the net premium on frmFinanceiroProposta, so clauses and
         ' other premiums end up folded into that one field.
