@@ -29,11 +29,11 @@ Public Class frmCalculadoraPremioRestituicao
 
         End If
 
-        Dim vl_PremioLiquido As Single = 0
+        Dim vl_PremioLiquido As Decimal = 0
 
         ' Net premium is the refunded amount divided by the percentage as a fraction, for example
         ' 150 refunded at 5 gives 150 / 0.05 = 3000.
-        vl_PremioLiquido = CSng(calComissao.Value / (calPercentualComissao.Value / 100))
+        vl_PremioLiquido = CDec(calComissao.Value / (calPercentualComissao.Value / 100))
 
         frmFinanceiroProposta.calPremioLiquido.Value = CDec(vl_PremioLiquido)
 
