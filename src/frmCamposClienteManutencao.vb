@@ -112,7 +112,8 @@ Public Class frmCamposClienteManutencao
             End If
 
         Catch ex
-
+            erro_comum()
+            Exit Sub
         End Try
         'fim tratamentos
         cmd = New OleDbCommand
