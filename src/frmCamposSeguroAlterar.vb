@@ -75,6 +75,8 @@ Public Class frmCamposSeguroAlterar
             End If
 
         Catch ex As Exception
+            Call erro_comum()
+            Exit Sub
         End Try
 
         wcom_alterar = New OleDbCommand
