@@ -62,7 +62,7 @@ Public Class frmCarta
             ' Select the first row and show its text, since Click and KeyUp only refresh the text
             ' after user action.
             dbgCarta.CurrentCell = dbgCarta.Item(0, 0)
-            Me.txtCarta.Text = dsCarta.Tables.Item("carta").Rows(dbgCarta.CurrentRow.Index).Item("descricao")
+            Me.txtCarta.Text = dsCarta.Tables.Item("carta").Rows(dbgCarta.CurrentRow.Index).Item("descricao").ToString()
         End If
 
         Return True
