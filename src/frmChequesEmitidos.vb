@@ -3,7 +3,7 @@ Public Class frmChequesEmitidos
 
     Public ds As New Data.DataSet
     Private wl_primeira As Boolean = True
-    Private wn_tot As Single
+    Private wn_tot As Decimal
 
     Private Sub frmChequesEmitidos_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
@@ -263,6 +263,8 @@ Public Class frmChequesEmitidos
             ds.Tables("cheques").AcceptChanges()
         Catch ex As Exception
             erro_comum()
+        Finally
+            cn.Close()
         End Try
 
     End Sub
