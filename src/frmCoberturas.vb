@@ -220,7 +220,7 @@ Public Class frmCoberturas
             carrega_grid()
 
         Catch ex As Exception
-            tran.Rollback()
+            If tran.Connection IsNot Nothing Then tran.Rollback()
             erro_comum()
         End Try
     End Sub
