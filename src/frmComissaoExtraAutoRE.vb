@@ -23,7 +23,7 @@ Public Class frmComissaoExtraAutoRE
 
         optLivre.Checked = True
         ' Without a valid commission date on the proposal, today is used.
-        If Not myisdate(CStr(frmFinanceiroProposta.DsetPropostas.proposta.Rows(0).Item("dtparccomissao"))) Then
+        If IsDBNull(frmFinanceiroProposta.DsetPropostas.proposta.Rows(0).Item("dtparccomissao")) OrElse Not myisdate(CStr(frmFinanceiroProposta.DsetPropostas.proposta.Rows(0).Item("dtparccomissao"))) Then
             dteDataPrevista.EditValue = Today
         Else
             dteDataPrevista.EditValue = frmFinanceiroProposta.DsetPropostas.proposta.Rows(0).Item("dtparccomissao")
