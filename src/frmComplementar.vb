@@ -305,7 +305,7 @@ Public Class frmComplementar
 
         If ds.Tables("tipopagamento").Rows(cmbForma.SelectedIndex).Item("icheque") = "S" Then
             ' A CAIXA account cannot issue cheques.
-            If ds.Tables("contacorrente").Rows(cmbConta.SelectedIndex).Item("caixa") = "S" Then
+            If cmbConta.SelectedIndex <> -1 AndAlso ds.Tables("contacorrente").Rows(cmbConta.SelectedIndex).Item("caixa") = "S" Then
                 mensagem("Conta 'CAIXA' não pode ser usada para pagamentos com emissão de cheque.")
                 cmbConta.Focus()
                 Return False
@@ -329,7 +329,11 @@ Public Class frmComplementar
         cmm.CommandText = "select chaveppagar from pagpagar where contadebitada=@pcontadebitada and chequepagto=@pchequepagto"
         cmm.Parameters.Add("pcontadebitada", OleDb.OleDbType.Integer)
         cmm.Parameters.Add("pchequepagto", OleDb.OleDbType.VarChar)
-        cmm.Parameters("pcontadebitada").Value = ds.Tables("contacorrente").Rows(cmbConta.SelectedIndex).Item("chave")
+        If ds.Tables("tipopagamento").Rows(cmbForma.SelectedIndex).Item("iterceiros") = "S" Then
+            cmm.Parameters("pcontadebitada").Value = 0
+        Else
+            cmm.Parameters("pcontadebitada").Value = ds.Tables("contacorrente").Rows(cmbConta.SelectedIndex).Item("chave")
+        End If
         cmm.Parameters("pchequepagto").Value = txtCheque.Text
 
         Dim rst As OleDb.OleDbDataReader
