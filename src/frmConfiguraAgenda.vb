@@ -37,6 +37,9 @@ Public Class frmConfiguraAgenda
 
     Private Sub cmdConfirma_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdConfirma.Click
 
+        Dim prevAutoAgenda As String = stUsuario.AUTOAGENDA
+        Dim prevVisualAgenda As String = stUsuario.VISUALAGENDA
+
         If CheckEdit1.Checked = True Then
             stUsuario.AUTOAGENDA = "S"
         Else
@@ -79,6 +82,8 @@ Public Class frmConfiguraAgenda
             ' The form closes only after a successful update; on an error it stays open.
             Me.Dispose()
         Catch ex As Exception
+            stUsuario.AUTOAGENDA = prevAutoAgenda
+            stUsuario.VISUALAGENDA = prevVisualAgenda
             erro_comum()
         End Try
 
