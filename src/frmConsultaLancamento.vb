@@ -13,7 +13,7 @@ Public Class frmConsultaLancamento
     ''' Sum of valorc for the rows now in the grid. It is rebuilt by carrega_grid_filtro and read by
     ''' Total and Print.
     ''' </summary>
-    Dim wn_tot As Single
+    Dim wn_tot As Decimal
 
     Private Sub frmConsultaLancamento_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'tamanho do form
@@ -327,7 +327,7 @@ Public Class frmConsultaLancamento
                 dbg.Item("valor", wi).Value = Format(.Item("valorc"), "###,##0.00")
                 dbg.Item("parcelas", wi).Value = .Item("qtdparcelas")
 
-                wn_tot += .Item("valorc")
+                wn_tot += CDec(.Item("valorc"))
             End With
         Next
         Return (True)
@@ -579,6 +579,7 @@ Public Class frmConsultaLancamento
             abrir_cn()
         Catch ex As Exception
             erro_comum()
+            Exit Sub
         End Try
 
         ' All three deletes share one transaction. Any failure rolls back the header, the details
