@@ -2,7 +2,7 @@ Public Class frmConsultaPagar
 
     Public ds As New DataSet
     Private wl_primeira As Boolean = True
-    Private wn_tot As Single
+    Private wn_tot As Decimal
 
     Private Sub frmConsultaLancamento_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
@@ -341,7 +341,7 @@ Public Class frmConsultaPagar
                 End If
 
 
-                wn_tot = wn_tot + (.Item("valord"))
+                wn_tot = wn_tot + CDec(.Item("valord"))
 
             End With
         Next
