@@ -1,8 +1,8 @@
 Public Class frmConsultaPagas
     Public ds As DataSet = New DataSet
     Private wl_primeira As Boolean = True
-    Private wn_tot As Single
-    Private wn_tot2 As Single
+    Private wn_tot As Decimal
+    Private wn_tot2 As Decimal
 
     Private Sub frmConsultaLancamento_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Size = New Point(wn_widthform, wn_heightform)
@@ -295,8 +295,8 @@ Public Class frmConsultaPagas
             dbg.Item("pagamento", dtrow.Table.Rows.IndexOf(dtrow)).Value = formatdate(dtrow.Item("dtpagto"))
             ' wn_tot sums the amount due and wn_tot2 the amount paid. Both are reset on each load
             ' and are read by Total and Print.
-            wn_tot = wn_tot + dtrow.Item("valord")
-            wn_tot2 = wn_tot2 + dtrow.Item("vlpago")
+            wn_tot = wn_tot + CDec(dtrow.Item("valord"))
+            wn_tot2 = wn_tot2 + CDec(dtrow.Item("vlpago"))
         Next
         Return True
     End Function
