@@ -217,12 +217,12 @@ Public Class frmDependentes
             Return False
         End If
         ' Here too 01/01/1850 counts as an unset date, so it fails like an invalid one.
-        If Not IsDate(dtInclusao.DateTime) Or dtInclusao.DateTime = "01/01/1850" Then
+        If Not IsDate(dtInclusao.DateTime) Or dtInclusao.DateTime = Date.MinValue Or dtInclusao.DateTime = "01/01/1850" Then
             mensagem("Data de inclusão do dependente inválida.")
             dtInclusao.Focus()
             Return False
         End If
-        If Not IsDate(dtInicio.DateTime) Or dtInicio.DateTime = "01/01/1850" Then
+        If Not IsDate(dtInicio.DateTime) Or dtInicio.DateTime = Date.MinValue Or dtInicio.DateTime = "01/01/1850" Then
             mensagem("Data de início de vigência do dependente inválida.")
             dtInicio.Focus()
             Return False
@@ -230,12 +230,12 @@ Public Class frmDependentes
         ' Exclusion and end-of-validity dates are required only when the dependent is marked
         ' Excluído.
         If optInativo.Checked = True Then
-            If Not IsDate(dtExclusao.DateTime) Or dtExclusao.DateTime = "01/01/1850" Then
+            If Not IsDate(dtExclusao.DateTime) Or dtExclusao.DateTime = Date.MinValue Or dtExclusao.DateTime = "01/01/1850" Then
                 mensagem("Data de exclusão do dependente inválida.")
                 dtExclusao.Focus()
                 Return False
             End If
-            If Not IsDate(dtFinal.DateTime) Or dtFinal.DateTime = "01/01/1850" Then
+            If Not IsDate(dtFinal.DateTime) Or dtFinal.DateTime = Date.MinValue Or dtFinal.DateTime = "01/01/1850" Then
                 mensagem("Data de final de vigência do dependente inválida.")
                 dtFinal.Focus()
                 Return False
