@@ -72,7 +72,9 @@ Public Class frmDescricaoArquivoDigital
         Digital_docTableAdapter.Connection = cn
         Digital_docTableAdapter.Fill(DsDigital1.digital_doc, wn_digitalorigem)
         ' Preselects the first document type listed for the current origin.
-        LookUpEdit1.EditValue = DsDigital1.digital_doc.Rows(0).Item("codigo")
+        If DsDigital1.digital_doc.Rows.Count > 0 Then
+            LookUpEdit1.EditValue = DsDigital1.digital_doc.Rows(0).Item("codigo")
+        End If
         Return True
     End Function
 
