@@ -18,9 +18,9 @@ Public Class frmEditarTopico
 
         drw = frmConsultaPendencia.DsetPendencia.pen_pedido.Rows(wn_linhadev(frmConsultaPendencia.GridView1))
 
-        ' A null dataresolucao or descricao makes CDate or CStr throw here.
-        dteResolucao.DateTime = CDate(drw("dataresolucao"))
-        txtDescricao.Text = Trim(CStr(drw("descricao")))
+        ' A null dataresolucao or descricao leaves the field empty.
+        If Not IsDBNull(drw("dataresolucao")) Then dteResolucao.DateTime = CDate(drw("dataresolucao"))
+        txtDescricao.Text = Trim(Convert.ToString(drw("descricao")))
         cmbTipo.EditValue = drw("codtipopendencia")
 
         drw = Nothing
