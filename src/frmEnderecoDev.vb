@@ -94,8 +94,8 @@ Public Class frmEnderecoDev
 
     Function consiste_campos()
         If Trim(txtCEP.Text) = "" Then mensagem("CEP deve ser preenchido.") : txtCEP.Focus() : Return False
-        ' Nine characters means all eight digits plus the mask's hyphen.
-        If Len(Trim(txtCEP.Text)) <> 9 Then mensagem("CEP incompleto.") : txtCEP.Focus() : Return False
+        ' Nine characters with no "_" placeholder means all eight digits plus the mask's hyphen.
+        If Len(Trim(txtCEP.Text)) <> 9 Or InStr(txtCEP.Text, "_") > 0 Then mensagem("CEP incompleto.") : txtCEP.Focus() : Return False
 
         If Trim(txtLogradouro.Text) = "" Then mensagem("Logradouro deve ser preenchido.") : txtLogradouro.Focus() : Return False
         If Trim(txtNumero.Text) = "" Then mensagem("Número deve ser preenchido.") : txtNumero.Focus() : Return False
