@@ -25,6 +25,7 @@ Public Class frmEstornoMultiplo
         cmd.Parameters.Add("pcontadebitada", OleDb.OleDbType.Integer)
         cmd.Parameters.Add("pchavepagto", OleDb.OleDbType.VarChar)
         abrir_cn()
+        Try
         With frmConsultaPagas
             ' The grid row index is used as the row index into frmConsultaPagas' cabpagar table,
             ' so that grid must list the table rows in order and have a current row.
@@ -42,8 +43,10 @@ Public Class frmEstornoMultiplo
         carrega_tabela_pint("contacorrente", "contacorrente", "chave", ds, "chave", ds.Tables("detpagar").Rows(0).Item("contadebitada"))
         carrega_tabela_pint("tipopagamento", "tipopagamento", "chavetipopagto", ds, "chavetipopagto", ds.Tables("detpagar").Rows(0).Item("codtipopagamento"))
 
-        cn.Close()
-        Dim f As Single = 0
+        Finally
+            cn.Close()
+        End Try
+        Dim f As Decimal = 0
         For i = 0 To ds.Tables("pagpagar").Rows.Count - 1
             With ds.Tables("pagpagar").Rows(i)
                 dbg.Rows.Add()
@@ -53,7 +56,7 @@ Public Class frmEstornoMultiplo
                 dbg("vencimento2", i).Value = formatdate(.Item("dtvenc"))
                 dbg("parcela2", i).Value = .Item("nparcela") & "/" & .Item("ultimaparcela")
                 dbg("valorpago", i).Value = .Item("vlpago")
-                ' Sums the paid amounts into a Single for the total, e.g. 100.00 + 50.50 shows as
+                ' Sums the paid amounts into a Decimal for the total, e.g. 100.00 + 50.50 shows as
                 ' 150.50 in the current culture's separators.
                 f = f + valorc(.Item("vlpago"))
             End With
