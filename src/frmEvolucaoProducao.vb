@@ -253,15 +253,17 @@ Public Class frmEvolucaoProducao
         ds.Tables("refatura").Clear()
 
         abrir_cn()
-        Dim da = New OleDbDataAdapter(cmdparcelas)
-        da.Fill(ds.Tables("autore"))
-        da = New OleDbDataAdapter(cmdparcelas_seguro)
-        da.Fill(ds.Tables("pessoas"))
+        Try
+            Dim da = New OleDbDataAdapter(cmdparcelas)
+            da.Fill(ds.Tables("autore"))
+            da = New OleDbDataAdapter(cmdparcelas_seguro)
+            da.Fill(ds.Tables("pessoas"))
 
-        da = New OleDbDataAdapter(cmdparcelas_refatura)
-        da.Fill(ds.Tables("refatura"))
-
-        cn.Close()
+            da = New OleDbDataAdapter(cmdparcelas_refatura)
+            da.Fill(ds.Tables("refatura"))
+        Finally
+            cn.Close()
+        End Try
         Dim n_mes As Integer
         Dim n_ano As Integer
 
@@ -277,8 +279,8 @@ Public Class frmEvolucaoProducao
         For i As Integer = 0 To ds.Tables("autore").Rows.Count - 1
             With ds.Tables("autore").Rows(i)
                 'Identifica o mês de referência
-                n_mes = IIf(cmbData.SelectedIndex = 0, Month(.Item("dtemissao")), Month(.Item("dtiniciovig")))
-                n_ano = IIf(cmbData.SelectedIndex = 0, Year(.Item("dtemissao")), Year(.Item("dtiniciovig")))
+                n_mes = If(cmbData.SelectedIndex = 0, Month(.Item("dtemissao")), Month(.Item("dtiniciovig")))
+                n_ano = If(cmbData.SelectedIndex = 0, Year(.Item("dtemissao")), Year(.Item("dtiniciovig")))
 
                 Select Case wc_auxvarchar
                     Case "Periodo"
@@ -304,8 +306,8 @@ Public Class frmEvolucaoProducao
                     n_mes = Month(.Item("vencimento"))
                     n_ano = Year(.Item("vencimento"))
                 Else
-                    n_mes = IIf(cmbData.SelectedIndex = 0, Month(.Item("dtemissao")), Month(.Item("dtiniciovig")))
-                    n_ano = IIf(cmbData.SelectedIndex = 0, Year(.Item("dtemissao")), Year(.Item("dtiniciovig")))
+                    n_mes = If(cmbData.SelectedIndex = 0, Month(.Item("dtemissao")), Month(.Item("dtiniciovig")))
+                    n_ano = If(cmbData.SelectedIndex = 0, Year(.Item("dtemissao")), Year(.Item("dtiniciovig")))
                 End If
 
                 Select Case wc_auxvarchar
@@ -329,8 +331,8 @@ Public Class frmEvolucaoProducao
                     n_mes = Month(.Item("vencimento"))
                     n_ano = Year(.Item("vencimento"))
                 Else
-                    n_mes = IIf(cmbData.SelectedIndex = 0, Month(.Item("dtemissao")), Month(.Item("dtiniciovig")))
-                    n_ano = IIf(cmbData.SelectedIndex = 0, Year(.Item("dtemissao")), Year(.Item("dtiniciovig")))
+                    n_mes = If(cmbData.SelectedIndex = 0, Month(.Item("dtemissao")), Month(.Item("dtiniciovig")))
+                    n_ano = If(cmbData.SelectedIndex = 0, Year(.Item("dtemissao")), Year(.Item("dtiniciovig")))
                 End If
                 Select Case wc_auxvarchar
                     Case "Periodo"
