@@ -364,6 +364,7 @@ Public Class frmExportarProposta
                     cmdDpt.Parameters("pchaveitem").Value = t1.Rows(I).Item("chaveitem")
 
                     dtr = cmdDpt.ExecuteReader
+                    Try
 
                     cmdDependentes.Parameters("pchaveitem").Value = wn_auxchaveitem
                     ' Only the date columns are checked for DBNull. A null in a text or integer
@@ -405,8 +406,10 @@ Public Class frmExportarProposta
                         cmdDependentes.Parameters("pvalor").Value = dtr.GetValue(11)
                         cmdDependentes.ExecuteNonQuery()
                     Loop
-                    ' Closed before the next item opens a reader on the same connection.
-                    dtr.Close()
+                    Finally
+                        ' Closed before the next item opens a reader on the same connection.
+                        dtr.Close()
+                    End Try
                 End If
 
                 If chkMovimento.Checked Then
@@ -420,6 +423,7 @@ Public Class frmExportarProposta
                     cmdMvt.Parameters("pchaveitem").Value = t1.Rows(I).Item("chaveitem")
 
                     dtr = cmdMvt.ExecuteReader
+                    Try
 
                     cmdMovimento.Parameters("pchaveitem").Value = wn_auxchaveitem
                     Do While dtr.Read
@@ -429,7 +433,9 @@ Public Class frmExportarProposta
                         cmdMovimento.Parameters("pdescricaomovimento").Value = dtr.GetString(1)
                         cmdMovimento.ExecuteNonQuery()
                     Loop
-                    dtr.Close()
+                    Finally
+                        dtr.Close()
+                    End Try
 
                 End If
 
@@ -444,6 +450,7 @@ Public Class frmExportarProposta
                     cmdBnf.Parameters("pchaveitem").Value = t1.Rows(I).Item("chaveitem")
 
                     dtr = cmdBnf.ExecuteReader
+                    Try
 
                     cmdBeneficiarios.Parameters("pchaveitem").Value = wn_auxchaveitem
                     Do While dtr.Read
@@ -459,7 +466,9 @@ Public Class frmExportarProposta
 
                         cmdBeneficiarios.ExecuteNonQuery()
                     Loop
-                    dtr.Close()
+                    Finally
+                        dtr.Close()
+                    End Try
                 End If
 
             Next I
