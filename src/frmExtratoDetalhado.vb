@@ -107,7 +107,7 @@ Public Class frmExtratoDetalhado
                         dr.Close()
                     Else
                         cmdcomplemento.Parameters("pchaveextra").Value = .Item("origem")
-                        DsGrafico.extrato.Rows(i)("detalhe") = cmdcomplemento.ExecuteScalar
+                        DsGrafico.extrato.Rows(i)("detalhe") = If(cmdcomplemento.ExecuteScalar, "")
                         DsGrafico.extrato.Rows(i)("chavepasta") = 0
                     End If
                 Else
@@ -179,7 +179,7 @@ Public Class frmExtratoDetalhado
                 frmArqDigital.ShowDialog()
             ' Only commission entries with a proposal that was found (chavepasta not 0) can open
             ' documents.
-            ElseIf .Item("origem") <> 0 And .Item("tipolancamento") = "C" And .Item("chavepasta") <> 0 Then
+            ElseIf .Item("origem") <> 0 AndAlso .Item("tipolancamento") = "C" AndAlso .Item("chavepasta") <> 0 Then
                 wn_digitalorigem = 31
                 wn_digitalcodorigem = .Item("origem")
                 wn_auxchavepasta = .Item("chavepasta")
@@ -281,6 +281,7 @@ Public Class frmExtratoDetalhado
             cmdupdate.Transaction = trans
             Try
                 daextrato = New OleDb.OleDbDataAdapter(cmdextrato)
+                ds.Tables("exclusao").Clear()
                 daextrato.Fill(ds.Tables("exclusao"))
                 For wn_seq = 0 To ds.Tables("exclusao").Rows.Count - 1
                     ' Row 0 is the entry being deleted, because the select uses >=. It is skipped,
