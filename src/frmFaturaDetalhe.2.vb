@@ -343,7 +343,7 @@ Partial Public Class frmFaturaDetalhe
         Next
 
         'preenche lista com grade se chkgrade =true
-        If chkGrade.Checked = True Then
+        If chkGrade.Checked = True AndAlso cmbGrade.ItemIndex >= 0 Then
             Dim rw As DataRow
             abrir_cn()
             ' cmbGrade.ItemIndex is used directly as the row index into DsetOutros.grades.
