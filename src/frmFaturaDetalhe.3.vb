@@ -38,7 +38,7 @@ Partial Public Class frmFaturaDetalhe
         'Comando para colher chave da fatura
         comd_fat = New OleDbCommand
         comd_fat.Connection = cn
-        comd_fat.CommandText = "select top 1 chavefatura from faturas order by chavefatura desc"
+        comd_fat.CommandText = "select @@IDENTITY"
 
         'Comando para salvar as parcelas do segurado
         comd_segp = New OleDbCommand
@@ -105,8 +105,8 @@ Partial Public Class frmFaturaDetalhe
             'SEGP - Inserindo na SEG_PARCELAS sem o RETIDO VALOR
             cmd.ExecuteNonQuery()
 
-            ' Must run after the header insert and inside the same transaction: the highest
-            ' chavefatura is taken as the key of the invoice just inserted.
+            ' Must run after the header insert and inside the same transaction: the identity
+            ' generated on this connection is taken as the key of the invoice just inserted.
             w_chavefatura = comd_fat.ExecuteScalar
 
             comd_segp.Parameters("pchavefatura").Value = w_chavefatura
