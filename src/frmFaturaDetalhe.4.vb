@@ -546,7 +546,7 @@ Partial Public Class frmFaturaDetalhe
                 wlvalor = 0
                 For wn_i = 1 To 6
                     If GridView1.Columns(wn_i + 8).Visible Then
-                        wlvalor = preenche_comissao_celula(wn_j, wn_i + 8)
+                        wlvalor += preenche_comissao_celula(wn_j, wn_i + 8)
                     End If
                 Next
 
