@@ -173,7 +173,7 @@ Partial Public Class frmFaturaDetalhe
                         ' With a single producer, prod01 is set to the new commission so the split
                         ' still equals the total.
                         If wn_qtdprodutores = 1 Then
-                            With Me.DsDevSeguros.fatura_detalhe.Rows.Item(wn_linhadev(GridView1))
+                            With Me.DsDevSeguros.fatura_detalhe.Rows.Item(i)
                                 .Item("prod01") = wn_comissao
                             End With
                         End If
