@@ -169,6 +169,7 @@ Partial Public Class frmFichaAuto
         cmdsinistro.Parameters("pchaveproposta").Value = wn_auxchaveproposta
         '-------------------------------------------------            
         cn.Open()
+        Try
         ' Each load below reads Rows(0) of a table filled earlier, so the order matters.
         ' seg_proposta comes first, then seg_pasta, which gives codcli and codramo, then clientes.
         ' With no proposal row for wn_auxchaveproposta, Rows(0) raises an error.
@@ -207,6 +208,7 @@ Partial Public Class frmFichaAuto
                 wn_comissaototal = drcomissao.GetValue(0)
             End If
         End If
+        drcomissao.Close()
 
         Dim drrecebido As OleDb.OleDbDataReader
         drrecebido = cmdcomissaototalrecebido.ExecuteReader
@@ -215,6 +217,7 @@ Partial Public Class frmFichaAuto
                 wn_comissaototal = wn_comissaototal + drrecebido.GetValue(0)
             End If
         End If
+        drrecebido.Close()
         '-------------------------------------------------
         cmdenderecos.Parameters("pcodcli").Value = ds.Tables("seg_pasta").Rows(0).Item("codcli")
         Dim taenderecos As New OleDb.OleDbDataAdapter(cmdenderecos)
@@ -254,7 +257,9 @@ Partial Public Class frmFichaAuto
         '-------------------------------------------------
         Dim tasinistro As New OleDb.OleDbDataAdapter(cmdsinistro)
         tasinistro.Fill(ds.Tables("itens_sinistro"))
+        Finally
         cn.Close()
+        End Try
         '-------------------------------------------------
         Dim drperfil As DataRow
         Dim wla As Boolean
@@ -329,8 +334,11 @@ Partial Public Class frmFichaAuto
         dbg.Sort(dbg.Columns("ORDENAR"), System.ComponentModel.ListSortDirection.Ascending)
         '----------------------------------------------------------
         cnSuporte.Open()
+        Try
         carrega_tabela_cn("combustivel", "combustivel", "codcomb", ds, cnSuporte)
+        Finally
         cnSuporte.Close()
+        End Try
         '----------------------------------------------------------
         'preenche dataset que determina quais itens imprimir
         '----------------------------------------------------------
