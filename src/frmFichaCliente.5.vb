@@ -180,10 +180,9 @@ Partial Public Class frmFichaCliente
         sqlClientePegaCodCU.CommandText = "select top 1 codcli from clientes order by codcli desc"
 
         cmdClientePegaCod.Connection = cn
-        ' The code is read back as text, so this ordering is by characters, not by number. Codes
-        ' of different lengths can sort out of numeric order, so the "highest" code read below may
-        ' not be the numeric maximum.
-        cmdClientePegaCod.CommandText = "select top 1 codigocliente from clientes order by codigocliente desc"
+        ' The code is stored as text, so ordering by it would be by characters, not by number.
+        ' Every stored code is read instead, and the numeric maximum is taken below.
+        cmdClientePegaCod.CommandText = "select codigocliente from clientes where codigocliente is not null"
         '------------------------------------------------------------------------------------------------------------
 
         'DELETE E  INSERT: ENDEREÇO--------------------------------------------
@@ -414,11 +413,13 @@ Partial Public Class frmFichaCliente
 
                 leitorCliente = cmdClientePegaCod.ExecuteReader
 
-                If leitorCliente.Read Then
+                While leitorCliente.Read
                     ' Val reads only the leading digits and gives 0 when the text starts with
                     ' none.
-                    ultimocodcli = Val(leitorCliente.GetString(0))
-                End If
+                    If Val(leitorCliente.GetString(0)) > ultimocodcli Then
+                        ultimocodcli = Val(leitorCliente.GetString(0))
+                    End If
+                End While
                 leitorCliente.Close()
 
                 ' The duplicate code is replaced with the highest stored code plus one. For
