@@ -71,7 +71,7 @@ Partial Public Class frmFichaCliente
                     Return (False)
                 End If
             Else
-                If dr("nome") = "" Then
+                If Trim(dr("nome")) = "" Then
                     mensagem("Razão Social deve ser informada.")
                     Return False
                 End If
@@ -144,10 +144,11 @@ Partial Public Class frmFichaCliente
                     abrir_cn()
                     lerClientes = wcom.ExecuteReader()
                     wl_retorno = lerClientes.Read
-                    cn.Close()
 
                 Catch ex
 
+                Finally
+                    cn.Close()
                 End Try
 
                 If wl_retorno Then
@@ -264,15 +265,18 @@ Partial Public Class frmFichaCliente
         End If
 
         abrir_cn()
-        ldr = wcom.ExecuteReader()
+        Try
+            ldr = wcom.ExecuteReader()
 
-        If ldr.Read Then
-            wc_cpf_retorna = ldr.GetString(0).ToString
-        Else
-            wc_cpf_retorna = ""
-        End If
+            If ldr.Read Then
+                wc_cpf_retorna = ldr.GetString(0).ToString
+            Else
+                wc_cpf_retorna = ""
+            End If
 
-        cn.Close()
+        Finally
+            cn.Close()
+        End Try
         Return wc_cpf_retorna
     End Function
 
@@ -302,15 +306,18 @@ Partial Public Class frmFichaCliente
         End If
 
         abrir_cn()
-        ldr = wcom.ExecuteReader()
+        Try
+            ldr = wcom.ExecuteReader()
 
-        If ldr.Read Then
-            wc_cnpj_retorna = ldr.GetString(0).ToString
-        Else
-            wc_cnpj_retorna = ""
-        End If
+            If ldr.Read Then
+                wc_cnpj_retorna = ldr.GetString(0).ToString
+            Else
+                wc_cnpj_retorna = ""
+            End If
 
-        cn.Close()
+        Finally
+            cn.Close()
+        End Try
         Return wc_cnpj_retorna
     End Function
 
@@ -350,6 +357,7 @@ Partial Public Class frmFichaCliente
                 cn.Close()
 
             Catch ex
+                cn.Close()
                 mensagem("Falha ao tentar importar os dados do relacionamento.")
                 Exit Sub
 
