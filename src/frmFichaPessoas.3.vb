@@ -254,6 +254,7 @@ Partial Public Class frmFichaPessoas
 
         ' One connection stays open across all the loads below and is closed after the last Fill.
         cn.Open()
+        Try
         ' The order of these calls matters. Later keys are read from Rows(0) of seg_proposta,
         ' seg_pasta and clientes, so those tables must already be loaded. If the proposal is not
         ' found, Rows(0) throws and nothing further is loaded.
@@ -311,7 +312,9 @@ Partial Public Class frmFichaPessoas
         da.Fill(ds.Tables("faturas"))
         da = New OleDb.OleDbDataAdapter(cmd12)
         da.Fill(ds.Tables("itens_sinistro"))
+        Finally
         cn.Close()
+        End Try
 
         ' Rows are addressed by nref immediately after Rows.Add. This assumes impressao_proposta
         ' was empty before the loop. Calling this method twice would overwrite the first rows and
