@@ -365,6 +365,7 @@ Partial Public Class frmFichaRE
         '***Abrimos a conexão
         '*****************************
         cn.Open()
+        Try
 
         '****************************************
         '***Preenchemos as tabelas mas principais
@@ -472,12 +473,14 @@ Partial Public Class frmFichaRE
                 wn_comissaototal = dm1.GetValue(0)
             End If
         End If
+        dm1.Close()
         dm2 = cmvlrrecebido.ExecuteReader
         If dm2.Read() Then
             If Not IsDBNull(dm2.GetValue(0)) Then
                 wn_comissaototal = wn_comissaototal + dm2.GetValue(0)
             End If
         End If
+        dm2.Close()
 
         '*************************************************
         '***Preenchemos as tabelas que exigem tratamento
@@ -531,8 +534,10 @@ Partial Public Class frmFichaRE
         Dim da18 As New OleDbDataAdapter(cmsel12)
         da18.Fill(ds.Tables("itens_sinistro"))
 
-        ' After this point only the in-memory dataset is used.
-        cn.Close()
+        Finally
+            ' After this point only the in-memory dataset is used.
+            cn.Close()
+        End Try
 
         '********************************************
         '*** complementamos a estrutura da impressao
@@ -549,10 +554,10 @@ Partial Public Class frmFichaRE
                 DsetOutros.impressao_proposta.Rows.Add()
                 DsetOutros.impressao_proposta.Rows(li_cont01)("imprimir") = True
                 DsetOutros.impressao_proposta.Rows(li_cont01)("descricao") = _
-                Trim(Trim(ds.Tables("itens").Rows(li_cont01)("tipologradouro")) & _
-                " " & Trim(ds.Tables("itens").Rows(li_cont01)("logradouro")) & _
-                " " & Trim(ds.Tables("itens").Rows(li_cont01)("numero")) & _
-                " " & Trim(ds.Tables("itens").Rows(li_cont01)("complemento")))
+                Trim(Trim(Convert.ToString(ds.Tables("itens").Rows(li_cont01)("tipologradouro"))) & _
+                " " & Trim(Convert.ToString(ds.Tables("itens").Rows(li_cont01)("logradouro"))) & _
+                " " & Trim(Convert.ToString(ds.Tables("itens").Rows(li_cont01)("numero"))) & _
+                " " & Trim(Convert.ToString(ds.Tables("itens").Rows(li_cont01)("complemento"))))
             End With
         Next
 
