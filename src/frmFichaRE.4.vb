@@ -20,7 +20,7 @@ Partial Public Class frmFichaRE
         Dim ds_fatura As New dsSeguro() 'DATASET DA FATURA com as adições de clientes/endereços/telefones...
         Dim wf_cidade, wf_banco As String
         Dim wf_clidesc As String, wnv_tabela As String, wc_numeropasta As String
-        Dim wn_vlrtotal As Double, wc_numero As Double, wn_comissaofatura As Single
+        Dim wn_vlrtotal As Double, wc_numero As Double, wn_comissaofatura As Decimal
         wc_numeropasta = ""
 
         ' The header table always holds exactly one row.
@@ -336,10 +336,10 @@ Partial Public Class frmFichaRE
                         End With
                     End If
                 Next
-                ' The TOTAL row appears only when the sum is above 1, so a total of 1 or less has
-                ' no total line. The sum is a Single, and it only counts rows of the current
+                ' The TOTAL row appears only when the sum is above zero, so a total of zero or less
+                ' has no total line. The sum is a Decimal, and it only counts rows of the current
                 ' invoice.
-                If wn_comissaofatura > 1 Then
+                If wn_comissaofatura > 0 Then
                     ds_fatura.comissoespessoas.Rows.Add()
                     With ds_fatura.comissoespessoas.Rows(ds_fatura.comissoespessoas.Rows.Count - 1)
                         .Item("vencimento") = "TOTAL"
@@ -369,7 +369,7 @@ Partial Public Class frmFichaRE
         If chkObsProposta.Checked = True Then
             'Gravação das observações da proposta
 
-            If Trim(ds.Tables("seg_proposta").Rows(0).Item("obs")) <> "" Then
+            If Not IsDBNull(ds.Tables("seg_proposta").Rows(0).Item("obs")) AndAlso Trim(ds.Tables("seg_proposta").Rows(0).Item("obs")) <> "" Then
                 ds_fatura.obsproposta.Rows.Add()
                 With ds_fatura.obsproposta.Rows(0)
                     .Item("descricao") = ds.Tables("seg_proposta").Rows(0).Item("obs")
@@ -387,7 +387,7 @@ Partial Public Class frmFichaRE
                 With ds_fatura.itensre.Rows(ds_fatura.itensre.Rows.Count - 1)
                     .Item("chaveitem") = ds.Tables("itens").Rows(i).Item("chaveitem")
                     .Item("nitem") = "ITEM Nº " & ds.Tables("itens").Rows(i).Item("nitem")
-                    .Item("descricao") = Trim(Trim(ds.Tables("itens").Rows(i).Item("tipologradouro")) + " " + Trim(ds.Tables("itens").Rows(i).Item("logradouro")) + " " + Trim(ds.Tables("itens").Rows(i).Item("numero")) + " " + Trim(ds.Tables("itens").Rows(i).Item("complemento")))
+                    .Item("descricao") = Trim(Trim(ds.Tables("itens").Rows(i).Item("tipologradouro")) + " " + Trim(ds.Tables("itens").Rows(i).Item("logradouro")) + " " + Trim(ds.Tables("itens").Rows(i).Item("numero").ToString()) + " " + Trim(ds.Tables("itens").Rows(i).Item("complemento").ToString()))
                     If chkSinistro.Checked = True Then
                         nlin = 0
                         ' Counts claims linked to this item. The count is appended only when it is
@@ -483,7 +483,7 @@ Partial Public Class frmFichaRE
         If chkObsItem.Checked = True Then
             For i = 0 To ds.Tables("itens").Rows.Count - 1
                 ' Items with a blank note get no note row.
-                If Trim(ds.Tables("itens").Rows(i).Item("obsitem")) <> "" Then
+                If Not IsDBNull(ds.Tables("itens").Rows(i).Item("obsitem")) AndAlso Trim(ds.Tables("itens").Rows(i).Item("obsitem")) <> "" Then
                     ds_fatura.obsitemr.Rows.Add()
                     With ds_fatura.obsitemr.Rows(ds_fatura.obsitemr.Rows.Count - 1)
                         .Item("chaveitem") = ds.Tables("itens").Rows(i).Item("chaveitem")
