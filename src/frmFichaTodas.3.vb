@@ -143,6 +143,7 @@ Partial Public Class frmFichaTodas
         End With
 
         cn.Open()
+        Try
 
         Call carrega_tabela_pint("seg_proposta", "seg_proposta", "chaveproposta", ds, "chaveproposta", wn_auxchaveproposta)
         ' Order matters here. Each lookup reads its key from Rows(0) of a table loaded just before
@@ -233,7 +234,9 @@ Partial Public Class frmFichaTodas
         Dim daSinistros As New OleDb.OleDbDataAdapter(commandSINISTROS)
         daSinistros.Fill(ds.Tables("itens_sinistro"))
 
-        cn.Close()
+        Finally
+            cn.Close()
+        End Try
 
         'joga as perguntas na grade
         Dim wl_diferente As Boolean
