@@ -109,6 +109,7 @@ Partial Public Class frmFichaTodas
         cm8.Parameters("pchaveproposta").Value = wn_auxchaveproposta
         ' One open connection serves every load below and is closed only after the last Fill.
         cn.Open()
+        Try
         'carrega dados para impressao de proposta
         carrega_tabela_pint("seg_proposta", "seg_proposta", "chaveproposta", ds, "chaveproposta", wn_auxchaveproposta)
         'obtem chave da pasta
@@ -146,6 +147,7 @@ Partial Public Class frmFichaTodas
                 wn_comissaototal = rxtot.GetValue(0)
             End If
         End If
+        rxtot.Close()
         '20. read soma do valor recebido
         rxtot = cmsomaRecebido.ExecuteReader
         If rxtot.Read Then
@@ -153,6 +155,7 @@ Partial Public Class frmFichaTodas
                 wn_comissaototal = wn_comissaototal + rxtot.GetValue(0)
             End If
         End If
+        rxtot.Close()
         ' define a comissão = valor não resgatado + valor resgatado - inicializado com zero 
 
         'carrega enderecos do segurado
@@ -191,7 +194,9 @@ Partial Public Class frmFichaTodas
         'carrega itens baixados por sinistro
         adat = New OleDb.OleDbDataAdapter(cm8)
         adat.Fill(ds.Tables("itens_sinistro"))
+        Finally
         cn.Close()
+        End Try
 
         'carrega configuração de impressao da proposta para que os reports tenham informação de qual página deve imprimir habilitada
         Dim irp As Integer
@@ -206,7 +211,7 @@ Partial Public Class frmFichaTodas
             DsetOutros.impressao_proposta.Rows(irp).Item("imprimir") = True
             ' The outer Trim removes the trailing space left when complemento is blank, e.g.
             ' "Rua", "A", "10", "" gives "Rua A 10".
-            DsetOutros.impressao_proposta.Rows(irp).Item("descricao") = Trim(Trim(ds.Tables("itens").Rows(irp).Item("tipologradouro")) & " " & Trim(ds.Tables("itens").Rows(irp).Item("logradouro")) & " " & Trim(ds.Tables("itens").Rows(irp).Item("numero")) & " " & Trim(ds.Tables("itens").Rows(irp).Item("complemento")))
+            DsetOutros.impressao_proposta.Rows(irp).Item("descricao") = Trim(Trim(ds.Tables("itens").Rows(irp).Item("tipologradouro")) & " " & Trim(ds.Tables("itens").Rows(irp).Item("logradouro")) & " " & Trim(ds.Tables("itens").Rows(irp).Item("numero").ToString()) & " " & Trim(ds.Tables("itens").Rows(irp).Item("complemento").ToString()))
             rw1 = Nothing
         Next
 
