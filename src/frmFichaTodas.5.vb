@@ -236,7 +236,7 @@ Partial Public Class frmFichaTodas
                 Case "N"
                     optInternetNao.Checked = True
             End Select
-            chkParcelas.Checked = marcarcheck(.Item("a_telefones"))
+            chkParcelas.Checked = marcarcheck(.Item("a_parcelas"))
             chkPremios.Checked = marcarcheck(.Item("a_premios"))
             chkComissoes.Checked = marcarcheck(.Item("a_comissoes"))
             chkObsProposta.Checked = marcarcheck(.Item("a_obsproposta"))
@@ -282,7 +282,7 @@ Partial Public Class frmFichaTodas
                 Case "N"
                     optInternetNao.Checked = True
             End Select
-            chkParcelas.Checked = marcarcheck(.Item("r_telefones"))
+            chkParcelas.Checked = marcarcheck(.Item("r_parcelas"))
             chkPremios.Checked = marcarcheck(.Item("r_premios"))
             chkComissoes.Checked = marcarcheck(.Item("r_comissoes"))
             chkObsProposta.Checked = marcarcheck(.Item("r_obsproposta"))
@@ -336,7 +336,7 @@ Partial Public Class frmFichaTodas
                 Case "N"
                     optInternetNao.Checked = True
             End Select
-            chkParcelas.Checked = marcarcheck(.Item("p_telefones"))
+            chkParcelas.Checked = marcarcheck(.Item("p_parcelas"))
             chkComissoes.Checked = marcarcheck(.Item("p_comissoes"))
             chkObsProposta.Checked = marcarcheck(.Item("p_obsproposta"))
             chkExtraProposta.Checked = marcarcheck(.Item("p_extraproposta"))
