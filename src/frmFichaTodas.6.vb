@@ -344,7 +344,7 @@ Partial Public Class frmFichaTodas
         'OBSERVAÇÕES PROPOSTA
         If chkObsProposta.Checked = True Then
             ' A proposal note is added only when it is non-blank after trimming.
-            If Trim(ds.Tables("seg_proposta").Rows(0).Item("obs")) <> "" Then
+            If Not IsDBNull(ds.Tables("seg_proposta").Rows(0).Item("obs")) AndAlso Trim(ds.Tables("seg_proposta").Rows(0).Item("obs")) <> "" Then
                 dst.obsproposta.Rows.Add()
                 With dst.obsproposta.Rows(0)
                     .Item("descricao") = ds.Tables("seg_proposta").Rows(0).Item("obs")
@@ -609,7 +609,7 @@ Partial Public Class frmFichaTodas
         'OBSERVAÇÕES DO ITEM
         If chkObsItem.Checked = True Then
             For x = 0 To ds.Tables("itens").Rows.Count - 1
-                If Trim(ds.Tables("itens").Rows(x).Item("obsitem")) <> "" Then
+                If Not IsDBNull(ds.Tables("itens").Rows(x).Item("obsitem")) AndAlso Trim(ds.Tables("itens").Rows(x).Item("obsitem")) <> "" Then
                     dst.obsitem.Rows.Add()
                     With dst.obsitem.Rows(dst.obsitem.Rows.Count - 1)
                         .Item("chaveitem") = ds.Tables("itens").Rows(x).Item("chaveitem")
@@ -719,7 +719,12 @@ Partial Public Class frmFichaTodas
         ' The data source is set only after every table is filled. Print sends the report straight
         ' to the printer with no preview.
         rpt.DataSource = dst
-        rpt.Print()
+        Try
+            rpt.Print()
+        Finally
+            If rpt.pctLogo.Image IsNot Nothing Then rpt.pctLogo.Image.Dispose()
+            rpt.Dispose()
+        End Try
 
         ' This always returns True when it completes. Any failure other than the logo load
         ' surfaces as an exception instead.
