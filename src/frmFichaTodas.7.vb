@@ -347,7 +347,7 @@ Partial Public Class frmFichaTodas
                 Next
 
             End If
-            Dim wn_total As Single = 0
+            Dim wn_total As Decimal = 0
             If chkComissoes.Checked Then
 
 
@@ -366,10 +366,10 @@ Partial Public Class frmFichaTodas
                         End With
                     End If
                 Next
-                ' The total row is added only when the sum is above 1. No matching commissions, a
-                ' zero sum or a sum of 1 or less prints no TOTAL line. "TOTAL" goes in the
+                ' The total row is added only when the sum is above zero. No matching commissions
+                ' or a sum of zero or less prints no TOTAL line. "TOTAL" goes in the
                 ' vencimento column and parcela stays empty.
-                If wn_total > 1 Then
+                If wn_total > 0 Then
                     dsRel.comissoespessoas.Rows.Add()
                     Dim drComissao As DataRow
                     drComissao = dsRel.comissoespessoas.Rows(dsRel.comissoespessoas.Rows.Count - 1)
@@ -412,7 +412,7 @@ Partial Public Class frmFichaTodas
 
         If chkObsProposta.Checked Then
             ' A proposal whose obs is blank gets no obsproposta row.
-            If Trim(ds.Tables("seg_proposta").Rows(0).Item("obs")) <> "" Then
+            If Not IsDBNull(ds.Tables("seg_proposta").Rows(0).Item("obs")) AndAlso Trim(ds.Tables("seg_proposta").Rows(0).Item("obs")) <> "" Then
                 Dim drObs As DataRow
                 dsRel.obsproposta.Rows.Add()
                 drObs = dsRel.obsproposta.Rows(0)
@@ -436,7 +436,7 @@ Partial Public Class frmFichaTodas
                     .Item("chaveitem") = ds.Tables("itens").Rows(i).Item("chaveitem")
                     .Item("nitem") = "ITEM Nº " & ds.Tables("itens").Rows(i).Item("nitem")
                     .Item("descricao") = Trim(Trim(ds.Tables("itens").Rows(i).Item("tipologradouro")) & " " & Trim(ds.Tables("itens").Rows(i).Item("logradouro")) & " " & _
-                                        Trim(ds.Tables("itens").Rows(i).Item("numero")) & " " & Trim(ds.Tables("itens").Rows(i).Item("complemento")))
+                                        Trim(ds.Tables("itens").Rows(i).Item("numero").ToString()) & " " & Trim(ds.Tables("itens").Rows(i).Item("complemento").ToString()))
                     If chkSinistro.Checked Then
                         ' Counts the claims whose chaveitem matches this item. The count is added
                         ' only when it is not zero, e.g. "Qtd.Sinistros: 2".
@@ -558,7 +558,7 @@ SAI_CLAUSULAS:
 
             For i = 0 To ds.Tables("itens").Rows.Count - 1
                 ' Items with blank observations get no obsitemr row.
-                If Trim(ds.Tables("itens").Rows(i).Item("obsitem")) <> "" Then
+                If Not IsDBNull(ds.Tables("itens").Rows(i).Item("obsitem")) AndAlso Trim(ds.Tables("itens").Rows(i).Item("obsitem")) <> "" Then
 
                     Dim drOItem As DataRow
                     dsRel.obsitemr.Rows.Add()
@@ -655,6 +655,8 @@ SAI_CLAUSULAS:
 
             ' XtraReport.Print sends the report straight to the default printer without a preview.
             rpt.Print()
+            If rpt.pctLogo.Image IsNot Nothing Then rpt.pctLogo.Image.Dispose()
+            rpt.Dispose()
         Else
             ' Invoice version of the report. The setup steps repeat those of the proposal report,
             ' with two more rows in the colour list.
@@ -713,6 +715,8 @@ SAI_CLAUSULAS:
             rpt.DataSource = dsRel
 
             rpt.Print()
+            If rpt.pctLogo.Image IsNot Nothing Then rpt.pctLogo.Image.Dispose()
+            rpt.Dispose()
         End If
         Return True
     End Function
