@@ -170,7 +170,7 @@ Partial Public Class frmFichaTodas
         End If
 
         If chkObsProposta.Checked Then
-            If Trim(ds.Tables("seg_proposta").Rows(0)("obs")) <> "" Then
+            If Not IsDBNull(ds.Tables("seg_proposta").Rows(0)("obs")) AndAlso Trim(ds.Tables("seg_proposta").Rows(0)("obs")) <> "" Then
                 dsp.obsproposta.Rows.Add()
                 With dsp.obsproposta.Rows(0)
                     .Item("descricao") = ds.Tables("seg_proposta").Rows(0)("obs")
@@ -209,7 +209,7 @@ Partial Public Class frmFichaTodas
         End If
 
         'Aqui mostra as comissões do corretor
-        Dim wTotalComissao As Single = 0
+        Dim wTotalComissao As Decimal = 0
         If chkComissoes.Checked Then
             For t1 = 0 To ds.Tables("comissoes").Rows.Count - 1
                 If ds.Tables("comissoes").Rows(t1)("chavefatura") = wn_chavefatura Then
@@ -222,9 +222,9 @@ Partial Public Class frmFichaTodas
                     End With
                 End If
             Next
-            ' The TOTAL row is added only when the sum exceeds 1, so totals of 1.00 or less,
-            ' including zero and negative, print no total line.
-            If wTotalComissao > 1 Then
+            ' The TOTAL row is added only when the sum exceeds zero, so totals of zero or
+            ' negative print no total line.
+            If wTotalComissao > 0 Then
                 dsp.comissoespessoas.Rows.Add()
                 With dsp.comissoespessoas.Rows(dsp.comissoespessoas.Rows.Count - 1)
                     .Item("vencimento") = "TOTAL"
@@ -389,7 +389,7 @@ Partial Public Class frmFichaTodas
         If chkObsItem.Checked Then
             For t1 = 0 To ds.Tables("itens").Rows.Count - 1
                 ' Items with a blank note add no row.
-                If Trim(ds.Tables("itens").Rows(t1)("obsitem")) <> "" Then
+                If Not IsDBNull(ds.Tables("itens").Rows(t1)("obsitem")) AndAlso Trim(ds.Tables("itens").Rows(t1)("obsitem")) <> "" Then
                     dsp.obsitemp.Rows.Add()
                     With dsp.obsitemp.Rows(dsp.obsitemp.Rows.Count - 1)
                         .Item("chaveitem") = ds.Tables("itens").Rows(t1)("chaveitem")
@@ -474,6 +474,8 @@ Partial Public Class frmFichaTodas
         relp.DataSource = dsp
         ' Print sends the report to the default printer with no preview.
         relp.Print()
+        If relp.pctLogo.Image IsNot Nothing Then relp.pctLogo.Image.Dispose()
+        relp.Dispose()
         Return True
 
     End Function
