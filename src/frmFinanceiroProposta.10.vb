@@ -462,7 +462,7 @@ Partial Public Class frmFinanceiroProposta
                         End If
                     End If
                 Catch ex As Exception
-
+                    Throw
                 End Try
             End If 'If wl_bloqueiofinanceiro = False Then
 
