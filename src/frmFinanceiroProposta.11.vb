@@ -134,7 +134,7 @@ Partial Public Class frmFinanceiroProposta
     End Function
     'E esse cara faz consistencia 1
     Public Function consiste_campos() As Boolean
-        Dim wn_cont_parcela As Byte
+        Dim wn_cont_parcela As Integer
         ' Commission checks apply to movement types 1, 2 and 5 only. Other types go straight to
         ' the client instalment checks.
         Select Case cmbTipoMovimento.EditValue
@@ -315,6 +315,11 @@ Partial Public Class frmFinanceiroProposta
         ' The document number is validated only for bank-type payment methods, and only when
         ' filled, so an empty CPF/CNPJ is accepted. Person index 0 validates as CPF and any other
         ' index as CNPJ.
+        If cmbFormaAux.ItemIndex < 0 Then
+            mensagem("Forma de pagamento da parcela número " & wc_parcela & " do seguro inválida.")
+            Return False
+        End If
+
         If DsetApoio.apoioformapag.Rows(cmbFormaAux.ItemIndex)("tipodedado") = "B" Then
             If Not IsDBNull(txtCPFCNPJAux.Text) Then
                 If Trim(txtCPFCNPJAux.Text) <> "" Then
