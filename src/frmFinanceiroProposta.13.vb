@@ -18,58 +18,57 @@ Partial Public Class frmFinanceiroProposta
     End Sub
 
     Private Sub cmbPessoa03_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbPessoa03.SelectedIndexChanged
-        ' From here on, each handler copies cmbPessoa01's index to the next combo rather than its
-        ' own.
-        Me.cmbPessoa04.SelectedIndex = Me.cmbPessoa01.SelectedIndex
+        ' From here on, each handler copies its own index to the next combo.
+        Me.cmbPessoa04.SelectedIndex = Me.cmbPessoa03.SelectedIndex
         Me.txtCPFCNPJ03.Text = ""
         Me.txtCPFCNPJ03.Properties.Mask.EditMask = IIf(Me.cmbPessoa03.SelectedIndex = 0, "000.000.000-00", "00.000.000/0000-00")
 
     End Sub
 
     Private Sub cmbPessoa04_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbPessoa04.SelectedIndexChanged
-        Me.cmbPessoa05.SelectedIndex = Me.cmbPessoa01.SelectedIndex
+        Me.cmbPessoa05.SelectedIndex = Me.cmbPessoa04.SelectedIndex
         Me.txtCPFCNPJ04.Text = ""
         Me.txtCPFCNPJ04.Properties.Mask.EditMask = IIf(Me.cmbPessoa04.SelectedIndex = 0, "000.000.000-00", "00.000.000/0000-00")
     End Sub
 
     Private Sub cmbPessoa05_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbPessoa05.SelectedIndexChanged
-        Me.cmbPessoa06.SelectedIndex = Me.cmbPessoa01.SelectedIndex
+        Me.cmbPessoa06.SelectedIndex = Me.cmbPessoa05.SelectedIndex
         Me.txtCPFCNPJ05.Text = ""
         Me.txtCPFCNPJ05.Properties.Mask.EditMask = IIf(Me.cmbPessoa05.SelectedIndex = 0, "000.000.000-00", "00.000.000/0000-00")
     End Sub
 
     Private Sub cmbPessoa06_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbPessoa06.SelectedIndexChanged
-        Me.cmbPessoa07.SelectedIndex = Me.cmbPessoa01.SelectedIndex
+        Me.cmbPessoa07.SelectedIndex = Me.cmbPessoa06.SelectedIndex
         Me.txtCPFCNPJ06.Text = ""
         Me.txtCPFCNPJ06.Properties.Mask.EditMask = IIf(Me.cmbPessoa06.SelectedIndex = 0, "000.000.000-00", "00.000.000/0000-00")
     End Sub
 
     Private Sub cmbPessoa07_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbPessoa07.SelectedIndexChanged
-        Me.cmbPessoa08.SelectedIndex = Me.cmbPessoa01.SelectedIndex
+        Me.cmbPessoa08.SelectedIndex = Me.cmbPessoa07.SelectedIndex
         Me.txtCPFCNPJ07.Text = ""
         Me.txtCPFCNPJ07.Properties.Mask.EditMask = IIf(Me.cmbPessoa07.SelectedIndex = 0, "000.000.000-00", "00.000.000/0000-00")
     End Sub
 
     Private Sub cmbPessoa08_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbPessoa08.SelectedIndexChanged
-        Me.cmbPessoa09.SelectedIndex = Me.cmbPessoa01.SelectedIndex
+        Me.cmbPessoa09.SelectedIndex = Me.cmbPessoa08.SelectedIndex
         Me.txtCPFCNPJ08.Text = ""
         Me.txtCPFCNPJ08.Properties.Mask.EditMask = IIf(Me.cmbPessoa08.SelectedIndex = 0, "000.000.000-00", "00.000.000/0000-00")
     End Sub
 
     Private Sub cmbPessoa09_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbPessoa09.SelectedIndexChanged
-        Me.cmbPessoa10.SelectedIndex = Me.cmbPessoa01.SelectedIndex
+        Me.cmbPessoa10.SelectedIndex = Me.cmbPessoa09.SelectedIndex
         Me.txtCPFCNPJ09.Text = ""
         Me.txtCPFCNPJ09.Properties.Mask.EditMask = IIf(Me.cmbPessoa09.SelectedIndex = 0, "000.000.000-00", "00.000.000/0000-00")
     End Sub
 
     Private Sub cmbPessoa10_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbPessoa10.SelectedIndexChanged
-        Me.cmbPessoa11.SelectedIndex = Me.cmbPessoa01.SelectedIndex
+        Me.cmbPessoa11.SelectedIndex = Me.cmbPessoa10.SelectedIndex
         Me.txtCPFCNPJ10.Text = ""
         Me.txtCPFCNPJ10.Properties.Mask.EditMask = IIf(Me.cmbPessoa10.SelectedIndex = 0, "000.000.000-00", "00.000.000/0000-00")
     End Sub
 
     Private Sub cmbPessoa11_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbPessoa11.SelectedIndexChanged
-        Me.cmbPessoa12.SelectedIndex = Me.cmbPessoa01.SelectedIndex
+        Me.cmbPessoa12.SelectedIndex = Me.cmbPessoa11.SelectedIndex
         Me.txtCPFCNPJ11.Text = ""
         Me.txtCPFCNPJ11.Properties.Mask.EditMask = IIf(Me.cmbPessoa11.SelectedIndex = 0, "000.000.000-00", "00.000.000/0000-00")
     End Sub
@@ -479,11 +478,11 @@ Partial Public Class frmFinanceiroProposta
                             dteVencimento02.DateTime = dsImportaMemoria.parcelas.Rows(i - 1).Item("vencimento")
                             calValor02.Value = dsImportaMemoria.parcelas.Rows(i - 1).Item("valor")
                             If dsImportaMemoria.parcelas.Rows(i - 1).Item("codbanco") <> 0 Then
-                                cmbBanco01.EditValue = dsImportaMemoria.parcelas.Rows(i - 1).Item("codbanco")
-                                txtAgencia01.Text = dsImportaMemoria.parcelas.Rows(i - 1).Item("agencia")
-                                txtConta01.Text = dsImportaMemoria.parcelas.Rows(i - 1).Item("conta")
-                                cmbPessoa01.SelectedIndex = IIf(dsImportaMemoria.parcelas.Rows(i - 1).Item("pessoa") = "F", 0, 1)
-                                txtCPFCNPJ01.Text = dsImportaMemoria.parcelas.Rows(i - 1).Item("cpfcnpj")
+                                cmbBanco02.EditValue = dsImportaMemoria.parcelas.Rows(i - 1).Item("codbanco")
+                                txtAgencia02.Text = dsImportaMemoria.parcelas.Rows(i - 1).Item("agencia")
+                                txtConta02.Text = dsImportaMemoria.parcelas.Rows(i - 1).Item("conta")
+                                cmbPessoa02.SelectedIndex = IIf(dsImportaMemoria.parcelas.Rows(i - 1).Item("pessoa") = "F", 0, 1)
+                                txtCPFCNPJ02.Text = dsImportaMemoria.parcelas.Rows(i - 1).Item("cpfcnpj")
                             End If
                         Case 3
                             If wl_codigo <> -1 Then
