@@ -5,9 +5,10 @@ Partial Public Class frmFinanceiroProposta
 
 
     Function puxa_desconto_proposta_bradesco() As Single
+        Dim rstTemp1 As OleDbDataReader = Nothing
+        Dim wb_conexao_aberta As Boolean = False
         Try
             Dim wc_cmLocta As New OleDbCommand
-            Dim rstTemp1 As OleDbDataReader
             Dim wn_desccorretor_aux As Single = 0
 
             wn_desccorretor = 0
@@ -24,6 +25,7 @@ Partial Public Class frmFinanceiroProposta
             wc_cmLocta.Parameters("pchaveproposta").Value = DsetPropostas.proposta.Rows(0).Item("chaveproposta")
 
             cn.Open()
+            wb_conexao_aberta = True
             rstTemp1 = wc_cmLocta.ExecuteReader()
             If rstTemp1.Read = True Then
                 ' Stays 0 when the origin has no other proposal.
@@ -36,6 +38,8 @@ Partial Public Class frmFinanceiroProposta
 
         Catch ex As Exception
             ' Any failure also returns 0, the same as having no previous discount.
+            If rstTemp1 IsNot Nothing AndAlso Not rstTemp1.IsClosed Then rstTemp1.Close()
+            If wb_conexao_aberta AndAlso cn.State <> ConnectionState.Closed Then cn.Close()
             Return 0
         End Try
     End Function
