@@ -160,10 +160,12 @@ Partial Public Class frmFinanceiroProposta
         If wrsparc.Read Then
             wl_bloqueiofinanceiro = True
         End If
+        wrsparc.Close()
         wrsparc = wcmd2.ExecuteReader()
         If wrsparc.Read Then
             wl_bloqueiofinanceiro = True
         End If
+        wrsparc.Close()
         '
         ' Extra
         '
@@ -174,6 +176,7 @@ Partial Public Class frmFinanceiroProposta
             ' key.
             Me.chkComissaoSobreAdicional.Checked = True
         End If
+        wrsparc.Close()
 
         '
         ' verifica se é cancelamento
