@@ -108,7 +108,7 @@ Partial Public Class frmFinanceiroProposta
             Else
                 cmbPessoaDev.SelectedIndex = 1
             End If
-            txtCPFCNPJDev.Text = .Item("cpfcnpj")
+            txtCPFCNPJDev.Text = .Item("cpfcnpj").ToString
             If nulo_zero(.Item("codbandeira")) Then
                 cmbBandeiraDev.EditValue = .Item("codbandeira")
             End If
