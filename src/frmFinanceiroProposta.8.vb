@@ -443,13 +443,14 @@ Partial Public Class frmFinanceiroProposta
         Select Case wn_coluna
             Case 1
                 'atualiza o valor
-                If GridView1.FocusedRowHandle = 0 Then
+                If wn_linhadev(GridView1) = 0 Then
                     mensagem("Percentual a corretora não pode ser alterado diretamente.")
                     DsetFinanceiroProposta.com_rateio.Rows(0)("porcentagem") = 0
                 End If
+                wn_index = wn_linhadev(GridView1)
                 With DsetFinanceiroProposta.com_rateio
-                    If .Rows(GridView1.FocusedRowHandle)("porcentagem") < 0 Then .Rows(GridView1.FocusedRowHandle)("porcentagem") = 0
-                    If .Rows(GridView1.FocusedRowHandle)("porcentagem") > 100 Then .Rows(GridView1.FocusedRowHandle)("porcentagem") = 100
+                    If .Rows(wn_index)("porcentagem") < 0 Then .Rows(wn_index)("porcentagem") = 0
+                    If .Rows(wn_index)("porcentagem") > 100 Then .Rows(wn_index)("porcentagem") = 100
                     ' EndEdit pushes the clamped value into the table before the shares are
                     ' recomputed.
                     ComrateioBindingSource.EndEdit()
@@ -462,11 +463,12 @@ Partial Public Class frmFinanceiroProposta
                 Dim wn_linha As Single
                 Dim wn_porcentagem As Single
                 'atualiza o percentual
-                If GridView1.FocusedRowHandle = 0 Then
+                If wn_linhadev(GridView1) = 0 Then
                     mensagem("Valor da corretora não pode ser alterado diretamente.")
                     DsetFinanceiroProposta.com_rateio.Rows(0)("valor") = 0
                 End If
-                wn_linha = DsetFinanceiroProposta.com_rateio.Rows(GridView1.FocusedRowHandle)("valor")
+                wn_index = wn_linhadev(GridView1)
+                wn_linha = DsetFinanceiroProposta.com_rateio.Rows(wn_index)("valor")
                 ' The cap and the percentage use the column total, which already includes the
                 ' edited value. Example: 30 out of a total of 200 gives 15%.
                 wn_total = CType(GridView1.Columns("valor").SummaryItem.SummaryValue, Single)
@@ -479,9 +481,9 @@ Partial Public Class frmFinanceiroProposta
                 Else
                     wn_porcentagem = wn_linha * 100 / wn_total
                 End If
-                DsetFinanceiroProposta.com_rateio.Rows(GridView1.FocusedRowHandle)("porcentagem") = wn_porcentagem
+                DsetFinanceiroProposta.com_rateio.Rows(wn_index)("porcentagem") = wn_porcentagem
 
-                DsetFinanceiroProposta.com_rateio.Rows(GridView1.FocusedRowHandle)("valor") = wn_linha
+                DsetFinanceiroProposta.com_rateio.Rows(wn_index)("valor") = wn_linha
                 atualiza_percentual_rateio()
 
         End Select
@@ -507,7 +509,7 @@ Partial Public Class frmFinanceiroProposta
 
     Private Sub GridView1_FocusedRowChanged(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles GridView1.FocusedRowChanged
         ' Row 0 is never editable; other rows follow wc_permitirtrocapercentual.
-        If GridView1.FocusedRowHandle = 0 Then
+        If wn_linhadev(GridView1) = 0 Then
             GridView1.Columns("porcentagem").OptionsColumn.AllowEdit = False
             GridView1.Columns("porcentagem").OptionsColumn.AllowFocus = False
             GridView1.Columns("valor").OptionsColumn.AllowEdit = False
