@@ -11,7 +11,7 @@ Partial Public Class frmFinanceiroProposta
         ' At least one producer must stay, because the percentage recalculation always writes to
         ' row 0.
         If DsetFinanceiroProposta.com_rateio.Rows.Count > 1 Then
-            DsetFinanceiroProposta.com_rateio.Rows.Remove(DsetFinanceiroProposta.com_rateio.Rows(GridView1.FocusedRowHandle))
+            DsetFinanceiroProposta.com_rateio.Rows.Remove(DsetFinanceiroProposta.com_rateio.Rows(wn_linhadev(GridView1)))
             atualiza_percentual_rateio()
         End If
     End Sub
@@ -241,7 +241,7 @@ Partial Public Class frmFinanceiroProposta
             End With
         Next
 
-        wn_resto = wn_comissao - wn_ValorTotalComissao
+        wn_resto = Round(wn_comissao - wn_ValorTotalComissao, 2)
 
         ' Rounding each share can leave the total a few cents off. The difference always goes to
         ' the last producer. Example: commission 10 split 33.33/33.33/33.34 gives 3.33 each,
@@ -249,7 +249,7 @@ Partial Public Class frmFinanceiroProposta
         If wn_resto <> 0 Then
             With DsetFinanceiroProposta.com_rateio.Rows(DsetFinanceiroProposta.com_rateio.Rows.Count - 1)
 
-                .Item("valor") = .Item("valor") + wn_resto
+                .Item("valor") = Round(.Item("valor") + wn_resto, 2)
             End With
         End If
 
@@ -299,7 +299,7 @@ Partial Public Class frmFinanceiroProposta
             Exit Sub
         End If
 
-        DsetFinanceiroProposta.com_parcelas_extra.Rows.Remove(DsetFinanceiroProposta.com_parcelas_extra.Rows(GridView3.FocusedRowHandle))
+        DsetFinanceiroProposta.com_parcelas_extra.Rows.Remove(DsetFinanceiroProposta.com_parcelas_extra.Rows(wn_linhadev(GridView3)))
     End Sub
 
 #End Region
