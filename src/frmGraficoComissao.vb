@@ -388,7 +388,7 @@ Public Class frmGraficoComissao
             For vloop1 = 0 To ds.Tables("comissoes").Rows.Count - 1
                 If rw("CODPROD") = ds.Tables("comissoes").Rows(vloop1)("CODPROD") Then
                     lc_existeextra = True
-                    ds.Tables("comissoes").Rows(vloop1)("VALORTOTAL") = CSng(ds.Tables("comissoes").Rows(vloop1)("VALORTOTAL")) + CSng(rw("VALORTOTAL"))
+                    ds.Tables("comissoes").Rows(vloop1)("VALORTOTAL") = CDec(ds.Tables("comissoes").Rows(vloop1)("VALORTOTAL")) + CDec(rw("VALORTOTAL"))
                     Exit For
                 End If
             Next
@@ -575,7 +575,11 @@ Public Class frmGraficoComissao
 
         ' The period text depends on which bounds are checked, and dates use the culture's short
         ' format. With neither box checked, no period is shown.
-        wc_auxtitulogrid = "Gráfico de Comissão " & lc_titulo & vbCrLf & ds.Tables("parametros").Rows(0).Item("nome")
+        Dim lc_nome As String = ""
+        If ds.Tables("parametros").Rows.Count > 0 Then
+            lc_nome = ds.Tables("parametros").Rows(0).Item("nome").ToString
+        End If
+        wc_auxtitulogrid = "Gráfico de Comissão " & lc_titulo & vbCrLf & lc_nome
 
         AddHandler link.CreateMarginalHeaderArea, AddressOf Link_CreateMarginalHeaderArea
 
