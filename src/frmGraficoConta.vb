@@ -14,9 +14,9 @@ Public Class frmGraficoConta
         Call criar_tabela("cabpagar", ds)
         Call criar_tabela("parametros", ds)
         Call trava_grid(dbg)
-        ' If required lookup data is missing, the form disposes itself during Load.
+        ' If required lookup data is missing, the form closes itself during Load.
         If Not carrega_combos() Then
-            Call Me.Dispose()
+            Me.Close()
         End If
     End Sub
     Function iniciar_form()
@@ -82,7 +82,9 @@ Public Class frmGraficoConta
 
     Private Sub cmdFiltro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFiltro.Click
 
-        Call carrega_dataset_filtro()
+        If Not carrega_dataset_filtro() Then
+            Exit Sub
+        End If
         Call carrega_grid_filtro()
     End Sub
     Function carrega_dataset_filtro()
@@ -157,9 +159,10 @@ Public Class frmGraficoConta
             abrir_cn()
             da = New OleDbDataAdapter(cmdselect)
             da.Fill(ds.Tables("cabpagar"))
-            cn.Close()
         Catch ex As Exception
             Call erro_comum()
+        Finally
+            cn.Close()
         End Try
 
         Return True
