@@ -17,7 +17,7 @@ Public Class frmGraficoGrupo
 
         ' If the lookup data cannot be loaded, the form closes during Load.
         If carrega_combos() = False Then
-            Me.Dispose()
+            Me.Close()
         End If
     End Sub
 
@@ -80,7 +80,9 @@ Public Class frmGraficoGrupo
     End Sub
 
     Private Sub cmdFiltro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFiltro.Click
-        carrega_dataset_filtro()
+        If Not carrega_dataset_filtro() Then
+            Exit Sub
+        End If
         carrega_grid_filtro()
     End Sub
 
@@ -148,9 +150,10 @@ Public Class frmGraficoGrupo
             abrir_cn()
             da = New OleDb.OleDbDataAdapter(cm)
             da.Fill(ds.Tables("cabpagar"))
-            cn.Close()
         Catch ex
             erro_comum()
+        Finally
+            cn.Close()
         End Try
 
         Return True
