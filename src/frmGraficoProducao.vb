@@ -225,8 +225,8 @@ Public Class frmGraficoProducao
         dar.Fill(ds.Tables("pessoas"))
         dar = New OleDbDataAdapter(sqlr2)
         dar.Fill(ds.Tables("refatura"))
-        ' parametros is loaded only here and in the other filtra_ functions. The print header
-        ' reads its first row, so printing expects a filter to have run.
+        ' parametros is loaded here and in the other filtra_ functions. The print header reads
+        ' its first row and loads the table itself when no filter has run yet.
         carrega_tabela_cm("parametros", "parametros", "nome", ds, "select nome from parametros")
         cn.Close()
 
@@ -748,6 +748,9 @@ Public Class frmGraficoProducao
         sqlr1.Connection = cn
 
         where2 = "ramos.tiporamo='P' and seg_parcelas.status<>2"
+        If chkPrimeiraParcela.Checked = True Then
+            where2 = where2 & " and seg_parcelas.nparcela=1"
+        End If
 
         from1 = "from (((seg_parcelas inner join seg_proposta on seg_parcelas.chaveproposta=seg_proposta.chaveproposta) inner join seg_pasta on seg_pasta.chavepasta=seg_proposta.chavepasta) inner join ramos on seg_pasta.codramo=ramos.codramo) inner join gruposproposta on seg_proposta.codigogrupo=gruposproposta.codigogrupo"
 
@@ -779,6 +782,9 @@ Public Class frmGraficoProducao
         sqlr2.Connection = cn
 
         where2 = "ramos.tiporamo='R' and seg_parcelas.status<>2 and premioliquido=0"
+        If chkPrimeiraParcela.Checked = True Then
+            where2 = where2 & " and seg_parcelas.nparcela=1"
+        End If
 
         from2 = "from (((seg_parcelas inner join seg_proposta on seg_parcelas.chaveproposta=seg_proposta.chaveproposta) inner join seg_pasta on seg_pasta.chavepasta=seg_proposta.chavepasta) inner join ramos on seg_pasta.codramo=ramos.codramo) inner join gruposproposta on seg_proposta.codigogrupo=gruposproposta.codigogrupo"
 
@@ -940,6 +946,11 @@ Public Class frmGraficoProducao
             titulo = titulo & "- Até " & Format(dteFinal.DateTime, "d")
         End If
         ' The second title line is the nome from the first parametros row.
+        If ds.Tables("parametros").Rows.Count = 0 Then
+            abrir_cn()
+            carrega_tabela_cm("parametros", "parametros", "nome", ds, "select nome from parametros")
+            cn.Close()
+        End If
         wc_auxtitulogrid = "Gráfico de Produção " & titulo & vbNewLine & ds.Tables("parametros").Rows(0).Item("nome")
 
         ' The handler must be attached before CreateDocument, which raises
