@@ -55,7 +55,10 @@ Public Class frmGrupoAtivo
         ' Cleared so a second load does not append to the previous titulares.
         ds.Tables("titulares").Clear()
 
+        Dim lrs_coberturas As OleDb.OleDbDataReader = Nothing
+
         abrir_cn()
+        Try
         ' The report headers read row 0 of parametros, so that table needs at least one row.
         carrega_tabela("parametros", "parametros", "nome", ds)
 
@@ -66,7 +69,6 @@ Public Class frmGrupoAtivo
         Dim lde_tit As DataRow
         Dim lde_dep As DataRow
         Dim ln_linha As Integer
-        Dim lrs_coberturas As OleDb.OleDbDataReader
 
 
         DsDevSeguros.grupo_ativo.Rows.Clear()
@@ -94,7 +96,7 @@ Public Class frmGrupoAtivo
 
             DsDevSeguros.grupo_ativo.Rows(ln_linha).Item("ECIVIL") = lde_tit.Item("estadocivil")
             ' Any code other than "M" is shown as FEMININO.
-            DsDevSeguros.grupo_ativo.Rows(ln_linha).Item("SEXO") = IIf(lde_tit.Item("sexo") = "M", "MASCULINO", "FEMININO")
+            DsDevSeguros.grupo_ativo.Rows(ln_linha).Item("SEXO") = IIf(lde_tit.Item("sexo").ToString() = "M", "MASCULINO", "FEMININO")
             DsDevSeguros.grupo_ativo.Rows(ln_linha).Item("INCLUSAO") = lde_tit.Item("dtinclusao")
             DsDevSeguros.grupo_ativo.Rows(ln_linha).Item("INICIO") = lde_tit.Item("dtiniciovig")
             DsDevSeguros.grupo_ativo.Rows(ln_linha).Item("MAE") = lde_tit.Item("nomemae")
@@ -144,7 +146,7 @@ Public Class frmGrupoAtivo
                 End If
 
                 DsDevSeguros.grupo_ativo.Rows(ln_linha).Item("ECIVIL") = lde_dep.Item("estadocivil")
-                DsDevSeguros.grupo_ativo.Rows(ln_linha).Item("SEXO") = IIf(lde_dep.Item("sexo") = "M", "MASCULINO", "FEMININO")
+                DsDevSeguros.grupo_ativo.Rows(ln_linha).Item("SEXO") = IIf(lde_dep.Item("sexo").ToString() = "M", "MASCULINO", "FEMININO")
                 DsDevSeguros.grupo_ativo.Rows(ln_linha).Item("INCLUSAO") = lde_dep.Item("dtinclusao")
                 DsDevSeguros.grupo_ativo.Rows(ln_linha).Item("INICIO") = lde_dep.Item("dtiniciovig")
                 DsDevSeguros.grupo_ativo.Rows(ln_linha).Item("MAE") = lde_dep.Item("nomemae")
@@ -157,7 +159,10 @@ Public Class frmGrupoAtivo
 
         Next
 
-        cn.Close()
+        Finally
+            If lrs_coberturas IsNot Nothing AndAlso Not lrs_coberturas.IsClosed Then lrs_coberturas.Close()
+            cn.Close()
+        End Try
 
         Return True
 
