@@ -116,7 +116,7 @@ Public Class frmGrupoMovimento
                 End If
                 DsDevSeguros.grupo_movimento.Rows(I)("ECIVIL") = rst("estadocivil")
                 ' Any value other than "M", including null, is shown as FEMININO.
-                DsDevSeguros.grupo_movimento.Rows(I)("SEXO") = IIf(rst("sexo") = "M", "MASCULINO", "FEMININO")
+                DsDevSeguros.grupo_movimento.Rows(I)("SEXO") = IIf(rst("sexo").ToString() = "M", "MASCULINO", "FEMININO")
                 DsDevSeguros.grupo_movimento.Rows(I)("DTOPERACAO") = rst("dtinclusao")
                 ' Inclusion rows show the cover start date, and exclusion rows show dtfinalvig.
                 DsDevSeguros.grupo_movimento.Rows(I)("VIGENCIA") = rst("dtiniciovig")
@@ -138,7 +138,7 @@ Public Class frmGrupoMovimento
                     DsDevSeguros.grupo_movimento.Rows(I)("IDADE") = calcula_idade(CDate(rst("nascimento")))
                 End If
                 DsDevSeguros.grupo_movimento.Rows(I)("ECIVIL") = rst("estadocivil")
-                DsDevSeguros.grupo_movimento.Rows(I)("SEXO") = IIf(rst("sexo") = "M", "MASCULINO", "FEMININO")
+                DsDevSeguros.grupo_movimento.Rows(I)("SEXO") = IIf(rst("sexo").ToString() = "M", "MASCULINO", "FEMININO")
                 DsDevSeguros.grupo_movimento.Rows(I)("DTOPERACAO") = rst("dtexclusao")
                 DsDevSeguros.grupo_movimento.Rows(I)("VIGENCIA") = rst("dtfinalvig")
                 DsDevSeguros.grupo_movimento.Rows(I)("NOMEMAE") = rst("nomemae")
@@ -161,7 +161,7 @@ Public Class frmGrupoMovimento
                     DsDevSeguros.grupo_movimento.Rows(I)("IDADE") = calcula_idade(CDate(rst("nascimento")))
                 End If
                 DsDevSeguros.grupo_movimento.Rows(I)("ECIVIL") = rst("estadocivil")
-                DsDevSeguros.grupo_movimento.Rows(I)("SEXO") = IIf(rst("sexo") = "M", "MASCULINO", "FEMININO")
+                DsDevSeguros.grupo_movimento.Rows(I)("SEXO") = IIf(rst("sexo").ToString() = "M", "MASCULINO", "FEMININO")
                 DsDevSeguros.grupo_movimento.Rows(I)("DTOPERACAO") = rst("dtinclusao")
                 DsDevSeguros.grupo_movimento.Rows(I)("VIGENCIA") = rst("dtiniciovig")
                 DsDevSeguros.grupo_movimento.Rows(I)("NOMEMAE") = rst("nomemae")
@@ -179,7 +179,7 @@ Public Class frmGrupoMovimento
                     DsDevSeguros.grupo_movimento.Rows(I)("IDADE") = calcula_idade(CDate(rst("nascimento")))
                 End If
                 DsDevSeguros.grupo_movimento.Rows(I)("ECIVIL") = rst("estadocivil")
-                DsDevSeguros.grupo_movimento.Rows(I)("SEXO") = IIf(rst("sexo") = "M", "MASCULINO", "FEMININO")
+                DsDevSeguros.grupo_movimento.Rows(I)("SEXO") = IIf(rst("sexo").ToString() = "M", "MASCULINO", "FEMININO")
                 DsDevSeguros.grupo_movimento.Rows(I)("DTOPERACAO") = rst("dtexclusao")
                 DsDevSeguros.grupo_movimento.Rows(I)("VIGENCIA") = rst("dtfinalvig")
                 DsDevSeguros.grupo_movimento.Rows(I)("NOMEMAE") = rst("nomemae")
