@@ -25,12 +25,14 @@ Public Class frmHelp
         cmdf.Connection = cn
         abrir_cn()
 
-        ' Nothing when no help row matches wc_formhelp; the address built below then ends in just
-        ' ".htm".
-        wc_arquivohelp = cmdf.ExecuteScalar()
-
-        ' The file name is already read, so the connection is released before navigating.
-        cn.Close()
+        Try
+            ' Nothing when no help row matches wc_formhelp; the address built below then ends in just
+            ' ".htm".
+            wc_arquivohelp = cmdf.ExecuteScalar()
+        Finally
+            ' The file name is already read, so the connection is released before navigating.
+            cn.Close()
+        End Try
 
         Try
             webHelp.Navigate(wc_from & wc_arquivohelp & ".htm")
