@@ -77,9 +77,11 @@ Public Class frmIP
 
                             wc_conection.Open()
 
-                            CommandSQLConection.ExecuteNonQuery()
-
-                            wc_conection.Close()
+                            Try
+                                CommandSQLConection.ExecuteNonQuery()
+                            Finally
+                                wc_conection.Close()
+                            End Try
 
                             wc_tipodemaquina = "E"
                             wc_curdir = CaminhoCompleto
