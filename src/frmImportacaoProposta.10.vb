@@ -69,7 +69,7 @@ Partial Public Class frmImportacaoProposta
                     If linha <> 0 Then
                         linha_generica = my_trim(conteudo_linha(TextBox1, linha + 2))
                         campo = my_trim(conteudo_linha(TextBox1, linha + 2))
-                        If verificar_texto_existe_string("Fisica", campo) Then
+                        If verificar_texto_existe_string(campo, "Fisica") Then
                             campo = my_trim(conteudo_linha_apostexto(campo, "Fisica"))
                         Else
                             campo = my_trim(conteudo_linha(TextBox1, linha + 3))
@@ -181,7 +181,7 @@ Partial Public Class frmImportacaoProposta
             If linha = 0 Then
                 linha = verifica_linha_texto(TextBox1, "CEP: Complemento Bairro")
             End If
-            linha = linha + 2
+            If linha <> 0 Then linha = linha + 2
             linha_cep = my_trim(conteudo_linha(TextBox1, linha))
             ' 9 characters fit a formatted CEP with hyphen, e.g. "01310-100".
             nexwordCEP = Mid(linha_cep, 1, 9)
@@ -192,7 +192,7 @@ Partial Public Class frmImportacaoProposta
             ' with a partial address or none.
             Try
                 DsetCEP.cepRUA.Rows.Clear()
-                popular_tabela_cep(nexwordCEP, TIPO_PESQUISA_CEP.PESQUISA_DIRETA, DsetCEP.cepRUA)
+                If linha <> 0 Then popular_tabela_cep(nexwordCEP, TIPO_PESQUISA_CEP.PESQUISA_DIRETA, DsetCEP.cepRUA)
                 ' With no match, no address row is added, and number and complement are not
                 ' stored.
                 If DsetCEP.cepRUA.Rows.Count = 0 Then
