@@ -264,6 +264,7 @@ Partial Public Class frmImportacaoProposta
                 linha = verifica_linha_texto(TextBox1, "ANTIFURTO:")
                 If linha Then
                     txaux = my_trim(conteudo_linha(TextBox1, linha))
+                    txaux = my_trim(conteudo_linha_apostexto(txaux, "ANTIFURTO:"))
                     txaux1 = my_trim(conteudo_linha_enquanto_cadeia(txaux, "0123456789"))
                     If Not my_trim(txaux1) = "" Then
                         If IsNumeric(txaux1) Then
