@@ -458,6 +458,10 @@ Partial Public Class frmImportacaoProposta
                 wl_msg = UCase(wl_msg)
                 If verificar_texto_existe_string(wl_msg, "DEBITO") = True Or verificar_texto_existe_string(wl_msg, "DÉBITO") = True Then
                     wc_forma_pagamento_demais = 1
+                Else
+                    wc_forma_pagamento_demais = 3
+                End If
+                If wc_forma_pagamento = 1 Or wc_forma_pagamento_demais = 1 Then
                     ' Agency and account sit four and five lines below the header. Their check
                     ' digits sit two lines further down, after "Díg.:". E.g. agency "1234" with
                     ' digit "5" becomes "1234-5". With no digit, the bare number is kept.
@@ -484,8 +488,6 @@ Partial Public Class frmImportacaoProposta
                     ' Holder data comes from stImporta, not from the pasted text.
                     wc_cpfcnpj = stImporta.cpfcnpj
                     wc_pessoa = stImporta.pessoa
-                Else
-                    wc_forma_pagamento_demais = 3
                 End If
             End If
 
