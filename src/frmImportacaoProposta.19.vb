@@ -245,6 +245,8 @@ Partial Public Class frmImportacaoProposta
                             If f = 1 Then
                                 ' The first installment falls due on the start date itself.
                                 .Item("vencimento") = datavigencia
+                                ' Without a debit day in the text, later installments use the start day.
+                                If transcobrador = -1 Then transcobrador = DateAndTime.Day(datavigencia)
                             Else
                                 ' Each later installment moves datavigencia forward one month.
                                 ' This is the only place it changes, so dates depend on the loop
