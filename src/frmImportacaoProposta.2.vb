@@ -42,8 +42,8 @@ Partial Public Class frmImportacaoProposta
         Try
 
             ' Kept so a rejected document can be undone by putting the previous text back into
-            ' stImporta.texto and the text box. An exception from an importer goes to erro_comum
-            ' without that restore.
+            ' stImporta.texto and the text box. An exception from an importer also gets that
+            ' restore before erro_comum.
             wc_texto_de_antes = stImporta.texto
 
             ' GetData returns Nothing when the clipboard holds no text.
@@ -460,6 +460,9 @@ Partial Public Class frmImportacaoProposta
             End Select
 
         Catch ex As Exception
+            stImporta.texto = wc_texto_de_antes
+            TextBox1.Text = stImporta.texto
+
             erro_comum()
         End Try
 
