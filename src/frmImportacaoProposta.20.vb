@@ -30,7 +30,7 @@ Partial Public Class frmImportacaoProposta
                         ' When the line two below PROPONENTE lacks "Fisica"/"Física", the block
                         ' sits one line lower. traco records this so the document line below also
                         ' moves from +4 to +5.
-                        If verificar_texto_existe_string("Fisica", blinha) = False And verificar_texto_existe_string("Física", blinha) = False Then
+                        If verificar_texto_existe_string(blinha, "Fisica") = False And verificar_texto_existe_string(blinha, "Física") = False Then
                             blinha = my_trim(conteudo_linha(TextBox1, contausers + 3))
                             traco = True
                         End If
