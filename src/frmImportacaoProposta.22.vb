@@ -13,7 +13,7 @@ Partial Public Class frmImportacaoProposta
         Dim data_vencimento, data_avanco As Date
         Dim cartao_corrente As Boolean
         Dim linha, linha_parcela As Integer
-        Dim valor, iof, valor_demais, imposto_iof, valor_total, valor_primeira As Single
+        Dim valor, iof, valor_demais, imposto_iof, valor_total, valor_primeira As Decimal
         Dim inicio, tipo_layout, cont, posicao As Integer
 
         Try
