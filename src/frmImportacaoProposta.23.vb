@@ -402,7 +402,7 @@ Partial Public Class frmImportacaoProposta
                         conteudo_num = conteudo_linha_enquanto_cadeia(conteudo_num, "01234567890 ()-")
                         If my_trim(conteudo_num) <> "" Then
                             VariaveisPublicas.dsImportaMemoria.fones.Rows.Add()
-                            VariaveisPublicas.dsImportaMemoria.fones.Rows(VariaveisPublicas.dsImportaMemoria.fones.Rows.Count - 1).Item("tipo") = 1
+                            VariaveisPublicas.dsImportaMemoria.fones.Rows(VariaveisPublicas.dsImportaMemoria.fones.Rows.Count - 1).Item("tipo") = 6
                             VariaveisPublicas.dsImportaMemoria.fones.Rows(VariaveisPublicas.dsImportaMemoria.fones.Rows.Count - 1).Item("numero") = conteudo_num
 
                         End If
