@@ -13,8 +13,8 @@ Partial Public Class frmImportacaoProposta
         Try
             iof = frmFinanceiroProposta.DsetCadastro.ramos.Rows(0)!iof
 
-            Dim w_primpremioliquido As Single = 0
-            Dim w_pemais_premioliquido As Single = 0
+            Dim w_primpremioliquido As Decimal = 0
+            Dim w_pemais_premioliquido As Decimal = 0
             Dim id_fpparc_um As Integer = 3
             Dim id_fpparc_demais As Integer = 3
             Dim ws_premios_aux As String = ""
@@ -62,14 +62,13 @@ Partial Public Class frmImportacaoProposta
                     Else
                         If verificar_texto_existe_string(ws_aux, "parc") Then
                             ws_aux = my_trim(conteudo_linha_antestexto(ws_aux, "parc", True))
-                            ' Only the last character before the word is kept, so the count is
-                            ' read as a single digit.
-                            ws_aux = Mid(ws_aux, Len(ws_aux), 1)
+                            ' The digits just before the word are read as the count.
+                            ws_aux = StrReverse(conteudo_linha_enquanto_cadeia_inverso(ws_aux, "0123456789"))
                             !qtdparcelas = Val(ws_aux)
                         Else
                             If verificar_texto_existe_string(ws_aux, "Parcelas") Then
                                 ws_aux = my_trim(conteudo_linha_antestexto(ws_aux, "Parcelas", True))
-                                ws_aux = Mid(ws_aux, Len(ws_aux), 1)
+                                ws_aux = StrReverse(conteudo_linha_enquanto_cadeia_inverso(ws_aux, "0123456789"))
                                 !qtdparcelas = Val(ws_aux)
                             End If
                         End If
@@ -233,9 +232,8 @@ Partial Public Class frmImportacaoProposta
                     wc_banco = my_trim(conteudo_linha_apostexto(ws_aux, "Banco:"))
                     wc_banco = conteudo_linha_enquanto_cadeia(wc_banco, "0123456789")
                     wc_agencia = my_trim(conteudo_linha_entretexto(ws_aux, "agência Nº:", ", junto"))
-                    ' An empty value makes Mid receive start 0, which raises an exception, and the
-                    ' whole import then returns False.
-                    If Mid(wc_agencia, Len(wc_agencia), 1) = "-" Then
+                    ' An empty value is kept as it is.
+                    If Microsoft.VisualBasic.Right(wc_agencia, 1) = "-" Then
                         wc_agencia = Mid(wc_agencia, 1, Len(wc_agencia) - 1)
                     End If
 
@@ -259,10 +257,10 @@ Partial Public Class frmImportacaoProposta
                         End If
                         ' The strip is repeated so up to two trailing "-" or ";" are removed, e.g.
                         ' "12345-;" becomes "12345".
-                        If Mid(wc_conta, Len(wc_conta), 1) = "-" Or Mid(wc_conta, Len(wc_conta), 1) = ";" Then
+                        If Microsoft.VisualBasic.Right(wc_conta, 1) = "-" Or Microsoft.VisualBasic.Right(wc_conta, 1) = ";" Then
                             wc_conta = Mid(wc_conta, 1, Len(wc_conta) - 1)
                         End If
-                        If Mid(wc_conta, Len(wc_conta), 1) = "-" Or Mid(wc_conta, Len(wc_conta), 1) = ";" Then
+                        If Microsoft.VisualBasic.Right(wc_conta, 1) = "-" Or Microsoft.VisualBasic.Right(wc_conta, 1) = ";" Then
                             wc_conta = Mid(wc_conta, 1, Len(wc_conta) - 1)
                         End If
 
@@ -274,10 +272,10 @@ Partial Public Class frmImportacaoProposta
                         End If
 
                         wc_agencia = my_trim(conteudo_linha_entretexto(ws_aux2, "agência", "junto"))
-                        If Mid(wc_agencia, Len(wc_agencia), 1) = "-" Or Mid(wc_agencia, Len(wc_agencia), 1) = ";" Then
+                        If Microsoft.VisualBasic.Right(wc_agencia, 1) = "-" Or Microsoft.VisualBasic.Right(wc_agencia, 1) = ";" Then
                             wc_agencia = Mid(wc_agencia, 1, Len(wc_agencia) - 1)
                         End If
-                        If Mid(wc_agencia, Len(wc_agencia), 1) = "-" Or Mid(wc_agencia, Len(wc_agencia), 1) = ";" Then
+                        If Microsoft.VisualBasic.Right(wc_agencia, 1) = "-" Or Microsoft.VisualBasic.Right(wc_agencia, 1) = ";" Then
                             wc_agencia = Mid(wc_agencia, 1, Len(wc_agencia) - 1)
                         End If
 
