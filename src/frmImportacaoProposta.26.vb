@@ -78,7 +78,7 @@ Partial Public Class frmImportacaoProposta
                         aux2 = my_trim(conteudo_linha_apostexto(aux1, "RG :"))
                         aux2 = bloco_da_linha(aux2, 1)
                         ' A trailing dot after the RG number is dropped.
-                        If VB.Mid(aux2, VB.Len(aux2), 1) = "." Then aux2 = VB.Mid(aux2, 1, VB.Len(aux2) - 1)
+                        If VB.Right(aux2, 1) = "." Then aux2 = VB.Mid(aux2, 1, VB.Len(aux2) - 1)
                         ' The document type is set even when the number is too long to store.
                         .Item("tipodoc") = 1
                         If VB.Len(aux2) <= 15 Then .Item("numerodoc") = (aux2)
