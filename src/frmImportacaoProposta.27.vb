@@ -378,9 +378,8 @@ Partial Public Class frmImportacaoProposta
             'preenche a tabela de parcelas diferentes
             'preencher o vencimento correto baseado na quantidade de meses
             For wc_contador = 1 To dsImportaMemoria.cab_parcelas.Rows(0).Item("qtdparcelas")
-                ' Each instalment adds one month to the previous due date, not to the first one. A
-                ' day 31 becomes 28 or 29 in a short month, and every later instalment stays on
-                ' that earlier day.
+                ' Each instalment adds months to the first due date, so a day 31 becomes 28 or 29
+                ' only in a short month, and later instalments return to the original day.
                 dsImportaMemoria.parcelas.Rows.Add()
                 With dsImportaMemoria.parcelas.Rows(dsImportaMemoria.parcelas.Rows.Count - 1)
                     If wc_contador = 1 Then
@@ -400,8 +399,7 @@ Partial Public Class frmImportacaoProposta
                     Else
                         .Item("valor") = wc_valor_outrasparcelas
                         .Item("id_formapag") = wc_formapagamento_nasoutras
-                        wdt_vencimento = wdt_vencimento.AddMonths(1)
-                        .Item("vencimento") = wdt_vencimento
+                        .Item("vencimento") = wdt_vencimento.AddMonths(wc_contador - 1)
                         If wc_formapagamento_nasoutras = 1 Then
                             .Item("codbanco") = wc_banco
                             .Item("agencia") = wc_agencia
@@ -435,6 +433,7 @@ Partial Public Class frmImportacaoProposta
                     'somar todas as partes do premio liquido que forem encontradas
                     wc_ultimo_bloco = wc_linha 'esse sera a referencia para os outros blocos de premios
                     wc_linha = verifica_linha_texto_apartirdalinha(TextBox1, "Prêmio Líquido de Automóvel :", wc_ultimo_bloco)
+                    wc_linha_aux = wc_linha
                     If wc_linha <> 0 Then
                         wc_linha1 = my_trim(conteudo_linha(TextBox1, wc_linha))
                         wc_linha1 = my_trim(ultimo_bloco(wc_linha1))
@@ -448,6 +447,7 @@ Partial Public Class frmImportacaoProposta
 
                     wc_linha = verifica_linha_texto_apartirdalinha(TextBox1, "Prêmio Líquido de Residencial :", wc_ultimo_bloco)
                     If wc_linha <> 0 Then
+                        wc_linha_aux = wc_linha
                         wc_linha1 = my_trim(conteudo_linha(TextBox1, wc_linha))
                         wc_linha1 = my_trim(ultimo_bloco(wc_linha1))
                         If IsNumeric(wc_linha1) Then
@@ -467,6 +467,7 @@ Partial Public Class frmImportacaoProposta
                         End If
 
                     End If
+                    If wc_linha = 0 Then wc_linha = wc_linha_aux
 
                     If verificar_texto_existe_string(wc_linha1, "Adicional / Juros :") Then
                         wc_linha1 = my_trim(conteudo_linha_apostexto(wc_linha1, "Adicional / Juros :"))
