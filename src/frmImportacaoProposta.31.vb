@@ -140,6 +140,7 @@ Partial Public Class frmImportacaoProposta
                 If Len(txt) = 9 Then
                     Dim cep As String = txt
                     Dim tlog As String = "", logr As String = ""
+                    Dim qtd_endereco As Integer = dsImportaMemoria.endereco.Rows.Count
 
                     ' A failed postal code lookup is swallowed, so the client is still imported,
                     ' without an address row.
@@ -199,7 +200,7 @@ Partial Public Class frmImportacaoProposta
 
                                         id_linha = verifica_linha_texto(TextBox1, "Complemento:")
                                         If id_linha <> 0 Then
-                                            txt = my_trim(conteudo_linha(TextBox1, id_linha + 1))
+                                            txt = my_trim(conteudo_linha(TextBox1, id_linha))
                                             txt = conteudo_linha_apostexto(txt, "Complemento:")
 
                                             If Len(txt) <= 20 Then
@@ -214,7 +215,9 @@ Partial Public Class frmImportacaoProposta
                         End If
 
                     Catch erro As Exception
-
+                        If dsImportaMemoria.endereco.Rows.Count > qtd_endereco Then
+                            dsImportaMemoria.endereco.Rows.RemoveAt(dsImportaMemoria.endereco.Rows.Count - 1)
+                        End If
                     End Try
 
 
