@@ -138,11 +138,15 @@ Partial Public Class frmImportacaoProposta
                     str_placa = my_trim(conteudo_linha_apostexto(str_placa, "Placa:"))
                     str_placa = bloco_da_linha(str_placa, 1)
 
-                    ' An exactly 8-character plate is stored as is. A longer block is cut to 8 and
-                    ' kept only if characters 5 to 8 are numeric, e.g. "ABC-1234X" becomes
-                    ' "ABC-1234".
+                    ' An exactly 8-character plate is stored as is, except "AVI-0000", which is
+                    ' stored as empty. A longer block is cut to 8 and kept only if characters 5
+                    ' to 8 are numeric, e.g. "ABC-1234X" becomes "ABC-1234".
                     If Len(str_placa) = 8 Then
-                        .Item("placa") = str_placa
+                        If str_placa = "AVI-0000" Then
+                            .Item("placa") = ""
+                        Else
+                            .Item("placa") = str_placa
+                        End If
                     ElseIf Len(str_placa) > 8 Then
                         str_placa = Mid(str_placa, 1, 8)
 
