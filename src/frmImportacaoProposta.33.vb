@@ -152,7 +152,7 @@ Partial Public Class frmImportacaoProposta
                 wc_aux = UCase(wc_aux)
                 If verificar_texto_existe_string(wc_aux, "VISTA") Then
                     wc_numero_parcelas = 1
-                    wc_aux3 = my_trim(conteudo_linha_apostexto(wc_aux, "vista"))
+                    wc_aux3 = my_trim(conteudo_linha_apostexto(wc_aux, "VISTA"))
                     wc_aux3 = bloco_da_linha(wc_aux3, 1)
                     If IsNumeric(wc_aux3) Then
                         wc_premioliquido_primeira = CSng(wc_aux3)
@@ -172,7 +172,7 @@ Partial Public Class frmImportacaoProposta
                     ' value.
                     If bloco_da_linha(wc_aux, 6) = "" Then
                         'se só tiver 5 blocos . então identifica o total pq é vista. pega o primeiro bloco como qtdade da 1a.pq a demais está em branco
-                        wc_aux2 = tirar_ultimo_bloco(wc_aux2)
+                        wc_aux2 = tirar_ultimo_bloco(wc_aux)
                         wc_aux3 = ultimo_bloco(wc_aux2)
                         wc_premioliquido_primeira = CSng(wc_aux3)
                         wc_premioliquido_demais = CSng(wc_aux3)
