@@ -53,7 +53,7 @@ Partial Public Class frmImportacaoProposta
 
                         ' A trailing "a" is removed so that a start date glued to the next word
                         ' still passes IsDate.
-                        If Mid(txt1, Len(txt1), 1) = "a" Then
+                        If Len(txt1) > 0 AndAlso Mid(txt1, Len(txt1), 1) = "a" Then
                             txt1 = Mid(txt1, 1, Len(txt1) - 1)
                         End If
                         If IsDate(txt1) = True Then
@@ -153,7 +153,7 @@ Partial Public Class frmImportacaoProposta
                     ' The FIPE code is characters 1 to 6 plus character 8, skipping character 7.
                     ' For example "001234-5" gives "0012345", and Val turns that into 12345, so
                     ' leading zeros are lost.
-                    txt1 = Mid(txt, 1, 6) & Mid(txt, 8, 1)
+                    txt1 = Mid(txt1, 1, 6) & Mid(txt1, 8, 1)
                     If IsNumeric(txt1) = True Then
                         .Item("codigofipe") = Val(txt1)
                     End If
