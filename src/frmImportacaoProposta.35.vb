@@ -17,6 +17,7 @@ Partial Public Class frmImportacaoProposta
             Dim wc_inx, xy As Integer
             Dim wc_aux3, wc_ano_at, wc_mes_at, wc_venc_string As String
             Dim wc_data As Date
+            Dim wc_dia_inicio As Integer
 
             ' Reading row 0 throws when ramos has no rows, so the function returns False before
             ' any row is added.
@@ -45,13 +46,14 @@ Partial Public Class frmImportacaoProposta
                 wc_aux2 = bloco_da_linha(wc_aux, 2)
                 ' A trailing "a" is dropped from the second block so IsDate can parse it. Without
                 ' a valid date the start stays Today.
-                If Mid(wc_aux2, Len(wc_aux2), 1) = "a" Then
+                If Len(wc_aux2) > 0 AndAlso Mid(wc_aux2, Len(wc_aux2), 1) = "a" Then
                     wc_aux2 = Mid(wc_aux2, 1, Len(wc_aux2) - 1)
                 End If
                 If IsDate(wc_aux2) Then
                     wc_data = wc_aux2
                 End If
             End If
+            wc_dia_inicio = wc_data.Day
 
             wc_inx = verifica_linha_texto(Me.TextBox1, "Dia Preferencial para Pagamento")
             If wc_inx Then
@@ -212,10 +214,10 @@ Partial Public Class frmImportacaoProposta
                         ' wc_data advances once per installment. Only its month and year are used
                         ' below.
                         wc_data = wc_data.AddMonths(1)
-                        ' Without a preferred day this uses today's day, not the start date's. The
+                        ' Without a preferred day this uses the start date's day. The
                         ' day is not zero-padded, and the dd/mm/yyyy string relies on a culture
                         ' that reads the day first.
-                        wc_dia_OK = IIf(wc_diavenc = -1, CDate(Today).Day, wc_diavenc)
+                        wc_dia_OK = IIf(wc_diavenc = -1, wc_dia_inicio, wc_diavenc)
                         wc_mes_at = strzeron(Month(wc_data), 2)
                         wc_ano_at = strzeron(Year(wc_data), 4)
                         wc_venc_string = wc_dia_OK & "/" & wc_mes_at & "/" & wc_ano_at
@@ -319,10 +321,10 @@ Partial Public Class frmImportacaoProposta
                         wc_aux = my_trim(bloco_da_linha(wc_aux, 1))
                     End If
                     wc_aux = my_trim(bloco_da_linha(wc_aux, 1))
-                    ' "0,00" uses a comma decimal. Val reads only up to the comma, so "12,50"
-                    ' stores 12.
+                    ' "0,00" uses a comma decimal, so dots are dropped and the comma becomes a
+                    ' point before Val reads the amount.
                     If wc_aux <> "0,00" Then
-                        .Item("descontocorretor") = Val(wc_aux)
+                        .Item("descontocorretor") = Val(Replace(Replace(wc_aux, ".", ""), ",", "."))
                     End If
                 End If
             End With
