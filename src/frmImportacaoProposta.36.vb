@@ -396,7 +396,7 @@ Partial Public Class frmImportacaoProposta
 
                     WC_texto_bloco = my_trim(bloco_da_linha(WC_texto, 3))
                     If IsNumeric(WC_texto_bloco) Then
-                        .Item("custoapolice") = 0
+                        .Item("custoapolice") = WC_texto_bloco
                     End If
 
                     WC_texto_bloco = my_trim(bloco_da_linha(WC_texto, 4))
@@ -424,7 +424,7 @@ Partial Public Class frmImportacaoProposta
 
                     WC_texto = my_trim(bloco_da_linha(WC_texto, 1))
                     If WC_texto <> "0,00" Then
-                        .Item("descontocorretor") = Val(WC_texto)
+                        .Item("descontocorretor") = Val(Replace(Replace(WC_texto, ".", ""), ",", "."))
                     End If
                 End If
 
