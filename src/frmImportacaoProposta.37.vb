@@ -109,7 +109,7 @@ Partial Public Class frmImportacaoProposta
                             dr.Item("ecivil") = 1 'solteiro
                         Case "Casado"
                             dr.Item("ecivil") = 2 'casado
-                        Case "" & Chr(29) & "Divorciado"
+                        Case "Divorciado", "" & Chr(29) & "Divorciado"
                             dr.Item("ecivil") = 3 'divor
                         Case "Disquitado"
                             dr.Item("ecivil") = 4 'desq
