@@ -172,7 +172,7 @@ Partial Public Class frmImportacaoProposta
                         If IsNumeric(txt3) Then
                             valor_1aparc = txt3
                         End If
-                        txt3 = bloco_da_linha(txt2, 2)
+                        If bloco_da_linha(txt2, 1) = "R$" Then txt3 = bloco_da_linha(txt2, 3) Else txt3 = bloco_da_linha(txt2, 2)
 
                         ' The first five characters pick the method, and QUITA counts as debit.
                         Select Case Mid(txt3, 1, 5)
@@ -203,7 +203,7 @@ Partial Public Class frmImportacaoProposta
                     txt2 = my_trim(conteudo_linha_apostexto(txt2, IIf(comAcento, "gência :", "gencia :")))
                     wc_agencia = bloco_da_linha(txt2, 1)
                     ' A hyphen left at the end of the agency number is dropped.
-                    If Mid(wc_agencia, Len(wc_agencia), 1) = "-" Then wc_agencia = Mid(wc_agencia, 1, Len(wc_agencia) - 1)
+                    If Microsoft.VisualBasic.Right(wc_agencia, 1) = "-" Then wc_agencia = Mid(wc_agencia, 1, Len(wc_agencia) - 1)
 
                     ' The account is cut from the agency line, after the agency label was already
                     ' removed.
