@@ -548,7 +548,7 @@ Partial Public Class frmImportacaoProposta
             If v <> 0 Then v = verifica_linha_texto_apartirdalinha(TextBox1, "Nome :", v) Else v = verifica_linha_texto(TextBox1, "Nome :")
             ' When both company headers are present the person path is skipped, even if "Nome :"
             ' was found, and the name is read from Razão Social.
-            If verifica_linha_texto(TextBox1, "Dados da Empresa") <> 0 And verifica_linha_texto(TextBox1, "Razão Social :") <> 0 Then v = 0
+            If verifica_linha_texto(TextBox1, "Dados da Empresa") <> 0 And verifica_linha_texto(TextBox1, IIf(comacento, "Razão Social :", "Razao Social :")) <> 0 Then v = 0
 
             If v <> 0 Then
                 c1_segurado1 = my_trim(conteudo_linha(TextBox1, v))
