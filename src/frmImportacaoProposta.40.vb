@@ -330,7 +330,7 @@ Partial Public Class frmImportacaoProposta
                     If linha <> 0 Then
                         linha_texto = my_trim(conteudo_linha(TextBox1, linha + 2))
                         te1 = my_trim(conteudo_linha(TextBox1, linha + 2))
-                        If verificar_texto_existe_string("Fisica", te1) Then
+                        If verificar_texto_existe_string(te1, "Fisica") Then
                             te1 = my_trim(conteudo_linha_apostexto(te1, "Fisica"))
                         Else
                             ' On this path the data sits one line lower, and e_moral shifts the
