@@ -576,7 +576,7 @@ Partial Public Class frmImportacaoProposta
                     wc_agencia = bloco_da_linha(wc_string, 1)
 
                     ' Drops a trailing hyphen, so "1234-" becomes "1234".
-                    If Mid(wc_agencia, Len(wc_agencia), 1) = "-" Then
+                    If Len(wc_agencia) > 0 AndAlso Mid(wc_agencia, Len(wc_agencia), 1) = "-" Then
                         wc_agencia = Mid(wc_agencia, 1, Len(wc_agencia) - 1)
                     End If
 
