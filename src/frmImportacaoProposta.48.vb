@@ -61,9 +61,9 @@ Partial Public Class frmImportacaoProposta
                     wc_txt = conteudo_linha_apostexto(wc_aux, "R$")
                     wc_txt = conteudo_linha_enquanto_cadeia(wc_txt, "0123456789.,")
                     ' The allowed characters include ",", so a trailing punctuation comma is
-                    ' captured too, e.g. "1.234,56," becomes "1.234,56". An empty wc_txt makes Mid
-                    ' throw (start 0), which ends the import with False.
-                    If Mid(wc_txt, Len(wc_txt), 1) = "," Then
+                    ' captured too, e.g. "1.234,56," becomes "1.234,56". An empty wc_txt is left
+                    ' as it is and keeps a zero value.
+                    If Len(wc_txt) > 0 AndAlso Mid(wc_txt, Len(wc_txt), 1) = "," Then
                         wc_txt = Mid(wc_txt, 1, Len(wc_txt) - 1)
                     End If
                     If IsNumeric(wc_txt) Then
@@ -86,7 +86,7 @@ Partial Public Class frmImportacaoProposta
                     End If
                     wc_txt = conteudo_linha_apostexto(wc_aux, "R$")
                     wc_txt = conteudo_linha_enquanto_cadeia(wc_txt, "0123456789.,")
-                    If Mid(wc_txt, Len(wc_txt), 1) = "," Then
+                    If Len(wc_txt) > 0 AndAlso Mid(wc_txt, Len(wc_txt), 1) = "," Then
                         wc_txt = Mid(wc_txt, 1, Len(wc_txt) - 1)
                     End If
                     If IsNumeric(wc_txt) Then
@@ -151,21 +151,21 @@ Partial Public Class frmImportacaoProposta
                     End If
                     wc_txt = conteudo_linha_apostexto(wc_aux, "R$")
                     wc_txt = conteudo_linha_enquanto_cadeia(wc_txt, "0123456789.,")
-                    If Mid(wc_txt, Len(wc_txt), 1) = "," Then
+                    If Len(wc_txt) > 0 AndAlso Mid(wc_txt, Len(wc_txt), 1) = "," Then
                         wc_txt = Mid(wc_txt, 1, Len(wc_txt) - 1)
                     End If
                     If IsNumeric(wc_txt) Then
                         wc_valor_p = wc_txt
                         wc_valor = wc_txt
                     End If
-                    If verificar_texto_existe_string(wc_txt, "vencimento em") Then
-                        wc_txt = conteudo_linha_apostexto(wc_txt, "vencimento em")
+                    If verificar_texto_existe_string(wc_aux, "vencimento em") Then
+                        wc_txt = conteudo_linha_apostexto(wc_aux, "vencimento em")
                         wc_txt = conteudo_linha_enquanto_cadeia(wc_txt, "0123456789/")
                         If IsDate(wc_txt) Then
                             wc_data = wc_txt
                         End If
-                    ElseIf verificar_texto_existe_string(wc_txt, "vencendo dia") Then
-                        wc_txt = conteudo_linha_apostexto(wc_txt, "vencendo dia")
+                    ElseIf verificar_texto_existe_string(wc_aux, "vencendo dia") Then
+                        wc_txt = conteudo_linha_apostexto(wc_aux, "vencendo dia")
                         wc_txt = conteudo_linha_enquanto_cadeia(wc_txt, "0123456789/")
                         If IsDate(wc_txt) Then
                             wc_data = wc_txt
@@ -214,14 +214,14 @@ Partial Public Class frmImportacaoProposta
                     wc_aux = conteudo_linha(TextBox1, wc_l + 1)
                     wc_txt = my_trim(conteudo_linha_apostexto(wc_aux, "agência nº"))
                     wc_txt = bloco_da_linha(wc_txt, 1)
-                    If Mid(wc_txt, Len(wc_txt), 1) = "," Then
+                    If Len(wc_txt) > 0 AndAlso Mid(wc_txt, Len(wc_txt), 1) = "," Then
                         wc_txt = Mid(wc_txt, 1, Len(wc_txt) - 1)
                     End If
                     wc_agencia = wc_txt
                     wc_aux = conteudo_linha(TextBox1, wc_l + 1)
                     wc_txt = my_trim(conteudo_linha_apostexto(wc_aux, "conta corrente nº"))
                     wc_txt = bloco_da_linha(wc_txt, 1)
-                    If Mid(wc_txt, Len(wc_txt), 1) = "," Then
+                    If Len(wc_txt) > 0 AndAlso Mid(wc_txt, Len(wc_txt), 1) = "," Then
                         wc_txt = Mid(wc_txt, 1, Len(wc_txt) - 1)
                     End If
                     wc_conta = wc_txt
