@@ -86,7 +86,7 @@ Partial Public Class frmImportacaoProposta
                 textob1 = conteudo_linha_enquanto_cadeia(textob1, "0123456789.,")
                 ' The allowed characters include the comma, so a sentence comma after the amount
                 ' is kept, as in "150,00,". It is trimmed here so IsNumeric can accept the value.
-                If Mid(textob1, Len(textob1), 1) = "," Then
+                If textob1 <> "" AndAlso Mid(textob1, Len(textob1), 1) = "," Then
                     textob1 = Mid(textob1, 1, Len(textob1) - 1)
                 End If
 
