@@ -40,6 +40,7 @@ Partial Public Class frmImportacaoProposta
                 stImporta.nomecliente = UCase(LinhaAux)
             End If
 
+            LinhaAux = ""
             Retorno = verifica_linha_texto(TextBox1, "Marca:")
             If Retorno Then
                 'DESCRICAO DO SEGURO
@@ -51,9 +52,8 @@ Partial Public Class frmImportacaoProposta
                 LinhaAux2 = my_trim(conteudo_linha_apostexto(LinhaAux, "Modelo:"))
                 ' This keeps the text from the 12th character on and drops the first 11 characters
                 ' after "Modelo:". With 15 characters left, it keeps characters 12 to 15. With
-                ' fewer than 11, the length goes negative, Mid throws, and the catch leaves
-                ' descricaoseguro unset.
-                LinhaAux2 = Mid(LinhaAux2, 12, Len(LinhaAux2) - 11)
+                ' 11 or fewer, nothing is kept.
+                LinhaAux2 = Mid(LinhaAux2, 12)
                 LinhaAux = my_trim(conteudo_linha_antestexto(LinhaAux, "Modelo:", False))
             End If
 
@@ -189,6 +189,9 @@ Partial Public Class frmImportacaoProposta
                     LinhaAux = my_trim(LinhaAux)
                 Else
                     LinhaAux = my_trim(my_trim(LinhaAux2) & " " & my_trim(LinhaAux))
+                End If
+                If LinhaAux <> "" Then
+                    Retorno = 1
                 End If
 
             Else
