@@ -49,11 +49,11 @@ Partial Public Class frmImportacaoProposta
                                 ' These checks are separate Ifs, not ElseIf, so when several words
                                 ' match, the last match wins. The text is uppercased above so that
                                 ' case does not matter. The accented and unaccented spellings of
-                                ' VIUVO are tested separately.
-                                If verificar_texto_existe_string(tmp_relacao_prin, "CASADO") Then
+                                ' VIUV are tested separately.
+                                If verificar_texto_existe_string(tmp_relacao_prin, "CASAD") Then
                                     .Item("ecivil") = 2
                                 End If
-                                If verificar_texto_existe_string(tmp_relacao_prin, "SOLTEIRO") Then
+                                If verificar_texto_existe_string(tmp_relacao_prin, "SOLTEIR") Then
                                     .Item("ecivil") = 1
                                 End If
                                 If verificar_texto_existe_string(tmp_relacao_prin, "DIVORCIA") Then
@@ -62,10 +62,10 @@ Partial Public Class frmImportacaoProposta
                                 If verificar_texto_existe_string(tmp_relacao_prin, "DESQUITA") Then
                                     .Item("ecivil") = 4
                                 End If
-                                If verificar_texto_existe_string(tmp_relacao_prin, "VIUVO") Then
+                                If verificar_texto_existe_string(tmp_relacao_prin, "VIUV") Then
                                     .Item("ecivil") = 5
                                 End If
-                                If verificar_texto_existe_string(tmp_relacao_prin, "VIÚVO") Then
+                                If verificar_texto_existe_string(tmp_relacao_prin, "VIÚV") Then
                                     .Item("ecivil") = 5
                                 End If
                             End If
