@@ -69,7 +69,7 @@ Partial Public Class frmImportacaoProposta
                     ' The characters kept are digits, dot and comma, so a value followed by a
                     ' comma keeps it. "1.234,56," becomes "1.234,56" before IsNumeric and the
                     ' implicit conversion to Single, both of which follow the current culture.
-                    If Mid(bloco, Len(bloco), 1) = "," Then
+                    If bloco <> "" AndAlso Mid(bloco, Len(bloco), 1) = "," Then
                         bloco = Mid(bloco, 1, Len(bloco) - 1)
 
                     End If
@@ -101,7 +101,7 @@ Partial Public Class frmImportacaoProposta
                     bloco = conteudo_linha_apostexto(conteudo, "R$")
                     bloco = conteudo_linha_enquanto_cadeia(bloco, "0123456789.,")
 
-                    If Mid(bloco, Len(bloco), 1) = "," Then
+                    If bloco <> "" AndAlso Mid(bloco, Len(bloco), 1) = "," Then
                         bloco = Mid(bloco, 1, Len(bloco) - 1)
 
                     End If
@@ -191,7 +191,7 @@ Partial Public Class frmImportacaoProposta
                     bloco = conteudo_linha_apostexto(conteudo, "R$")
                     bloco = conteudo_linha_enquanto_cadeia(bloco, "0123456789.,")
 
-                    If Mid(bloco, Len(bloco), 1) = "," Then
+                    If bloco <> "" AndAlso Mid(bloco, Len(bloco), 1) = "," Then
                         bloco = Mid(bloco, 1, Len(bloco) - 1)
 
                     End If
@@ -200,20 +200,20 @@ Partial Public Class frmImportacaoProposta
                         valor_demais_parcelas = bloco
                     End If
 
-                    If verificar_texto_existe_string(bloco, "vencimento em") Then
+                    If verificar_texto_existe_string(bloco_primeira_parcela, "vencimento em") Then
 
                         'boleto bancário mesmo
-                        bloco = conteudo_linha_apostexto(bloco, "vencimento em")
+                        bloco = conteudo_linha_apostexto(bloco_primeira_parcela, "vencimento em")
                         bloco = conteudo_linha_enquanto_cadeia(bloco, "0123456789/")
 
                         If IsDate(bloco) Then
                             wc_vencimento_primeira_parcela = bloco
                         End If
 
-                    ElseIf verificar_texto_existe_string(bloco, "vencendo dia") Then
+                    ElseIf verificar_texto_existe_string(bloco_primeira_parcela, "vencendo dia") Then
 
                         'boleto bancário mesmo
-                        bloco = conteudo_linha_apostexto(bloco, "vencendo dia")
+                        bloco = conteudo_linha_apostexto(bloco_primeira_parcela, "vencendo dia")
                         bloco = conteudo_linha_enquanto_cadeia(bloco, "0123456789/")
 
                         If IsDate(bloco) Then
@@ -276,7 +276,7 @@ Partial Public Class frmImportacaoProposta
                     ' nº 5678-9" gives "1234"; the account below gives "5678-9".
                     wc_cod_agencia = my_trim(conteudo_linha_apostexto(wc_conteudo, "agência nº"))
                     wc_cod_agencia = bloco_da_linha(wc_cod_agencia, 1)
-                    If Mid(wc_cod_agencia, Len(wc_cod_agencia), 1) = "," Then
+                    If wc_cod_agencia <> "" AndAlso Mid(wc_cod_agencia, Len(wc_cod_agencia), 1) = "," Then
                         wc_cod_agencia = Mid(wc_cod_agencia, 1, Len(wc_cod_agencia) - 1)
 
                     End If
@@ -286,7 +286,7 @@ Partial Public Class frmImportacaoProposta
                     wc_conteudo = conteudo_linha(TextBox1, linha + 1)
                     wc_cod_conta = my_trim(conteudo_linha_apostexto(wc_conteudo, "conta corrente nº"))
                     wc_cod_conta = bloco_da_linha(wc_cod_conta, 1)
-                    If Mid(wc_cod_conta, Len(wc_cod_conta), 1) = "," Then
+                    If wc_cod_conta <> "" AndAlso Mid(wc_cod_conta, Len(wc_cod_conta), 1) = "," Then
                         wc_cod_conta = Mid(wc_cod_conta, 1, Len(wc_cod_conta) - 1)
 
                     End If
@@ -571,7 +571,7 @@ Partial Public Class frmImportacaoProposta
             verificar_tokionovocomformatoendosso = False
         End Try
 
-        Return True
+        Return verificar_tokionovocomformatoendosso
     End Function
 
 
