@@ -45,7 +45,7 @@ Partial Public Class frmImportacaoProposta
 
         Catch ex As Exception
             erro_comum()
-            Exit Try
+            Exit Sub
         End Try
 
 
