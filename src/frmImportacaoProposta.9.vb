@@ -357,7 +357,7 @@ Partial Public Class frmImportacaoProposta
                                 .Item("id_formapag") = 3 'cartao de credito
                             End If
 
-                            wc_linha = conteudo_linha(TextBox1, wc_linhades + 6)
+                            wc_linha = conteudo_linha(TextBox1, verifica_linha_texto(TextBox1, "VALOR DAS PARCELAS") + 6)
                             wc_linha = my_trim(wc_linha)
                             wc_linha = conteudo_linha_enquanto_cadeia_inverso(wc_linha, "0123456789/")
                             wc_linha = conteudo_linha_enquanto_cadeia_inverso(wc_linha, "0123456789/")
