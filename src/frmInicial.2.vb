@@ -341,6 +341,8 @@ Partial Public Class frmInicial
 
                 frmRelacionarPagto.ShowDialog()
             Case "lstRelacionarSeguradoras"
+                If Not Libera_Acesso(40, 730) Then Exit Sub
+
                 frmRelacionarSeguradoras.ShowDialog()
         End Select
 
