@@ -260,7 +260,7 @@ Partial Public Class frmInicial
             End Select
 
             ' The new size is saved before it is applied. If the read or the update throws, the
-            ' grid font and stUsuario.LETRAGRID keep their old values and the error is swallowed.
+            ' grid font and stUsuario.LETRAGRID keep their old values and the error is shown.
             cm_letrapasssou.Parameters("pletragrid").Value = wn_letraproxima
             cm_letrapasssou.ExecuteNonQuery()
             cn.Close()
@@ -273,6 +273,8 @@ Partial Public Class frmInicial
             If cn.State = ConnectionState.Open Then
                 cn.Close()
             End If
+
+            mensagem("Não foi possível alterar o tamanho da letra: " & ex.Message)
 
         End Try
 
