@@ -10,9 +10,11 @@ Public Class frmInternet
     Me.ApoiointernetTableAdapter.Fill(Me.DsetApoio.apoiointernet)
 
     If stInternet.operacao = "I" Then
-      ' On insert the type defaults to the first loaded row; an empty apoiointernet table makes
-      ' Rows(0) throw.
-      stInternet.codtipointernet = CInt(Me.DsetApoio.apoiointernet.Rows(0).Item("codigo"))
+      ' On insert the type defaults to the first loaded row, when the apoiointernet table has
+      ' any rows.
+      If Me.DsetApoio.apoiointernet.Rows.Count > 0 Then
+        stInternet.codtipointernet = CInt(Me.DsetApoio.apoiointernet.Rows(0).Item("codigo"))
+      End If
       stInternet.tipointernet = ""
       stInternet.internet = ""
       stInternet.obs = ""
