@@ -726,7 +726,12 @@ Public Class frmLancarCheque
                 cmd2.Parameters("pcontadebitada").Value = ds.Tables("contacorrente").Rows(DsGrid.LancaCheque.Rows(i)("indicecombo"))("chave")
                 cmd2.Parameters("pchavepagto").Value = DsGrid.LancaCheque.Rows(i)("documento")
                 If wc_auxoperacao = "A" Then
-                    cmd2.Parameters("pchaveppagar").Value = ds.Tables("detpagar").Rows(i)("chaveppagar")
+                    ' A cheque added by rebuilding has no saved row of its own to exclude.
+                    If i < ds.Tables("detpagar").Rows.Count Then
+                        cmd2.Parameters("pchaveppagar").Value = ds.Tables("detpagar").Rows(i)("chaveppagar")
+                    Else
+                        cmd2.Parameters("pchaveppagar").Value = 0
+                    End If
                 End If
                 dr = cmd2.ExecuteReader()
                 If dr.Read Then
@@ -756,7 +761,8 @@ Public Class frmLancarCheque
             If cn.State = ConnectionState.Open Then
                 cn.Close()
             End If
-            Return 0
+            erro_comum()
+            Return 1
         End Try
     End Function
     Private Sub RepositoryItemComboBox1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RepositoryItemComboBox1.SelectedIndexChanged
