@@ -616,9 +616,9 @@ Public Class frmLancarConta
         Dim cmd2 As New Data.OleDb.OleDbCommand
 
         cmd2.Connection = cn
-        ' Inside the same transaction, the highest key is read right after the insert to get the
-        ' new entry's key.
-        cmd2.CommandText = "select top 1 chavecpagar from cabpagar order by chavecpagar desc"
+        ' Inside the same transaction, the key generated on this connection is read right after
+        ' the insert to get the new entry's key.
+        cmd2.CommandText = "select @@identity"
 
         Dim cmd3 As New Data.OleDb.OleDbCommand
 
@@ -743,8 +743,12 @@ Public Class frmLancarConta
 
                 For x = 0 To Me.dbgExcluiLinha.Rows.Count - 1
 
-                    cmd5.Parameters("pchavedpagar").Value = CInt(Me.dbgExcluiLinha("CHAVEDPAGAR", x).Value)
-                    cmd5.ExecuteNonQuery()
+                    If Not IsDBNull(Me.dbgExcluiLinha("CHAVEDPAGAR", x).Value) Then
+
+                        cmd5.Parameters("pchavedpagar").Value = CInt(Me.dbgExcluiLinha("CHAVEDPAGAR", x).Value)
+                        cmd5.ExecuteNonQuery()
+
+                    End If
 
                 Next
 
@@ -1079,6 +1083,8 @@ Public Class frmLancarConta
     End Sub
 
     Private Sub cmdExcluirLinha_Click(sender As System.Object, e As System.EventArgs) Handles cmdExcluirLinha.Click
+
+        If GridView1.RowCount = 0 Then Exit Sub
 
         ' FocusedRowHandle is used as a DataTable index. This holds only while sorting and
         ' filtering stay disabled on the grid.
