@@ -120,6 +120,7 @@ Partial Public Class frmMultiplos
         cmdcpagar.Transaction = tran
         cmddpagar.Transaction = tran
         cmdselect.Transaction = tran
+        Try
         Dim la As Integer
         ' Each dbg2 row is one installment; CHAVECONTA2 holds its detpagar key.
         For la = 0 To dbg2.Rows.Count - 1
@@ -212,6 +213,12 @@ Partial Public Class frmMultiplos
             End If
         Next
         tran.Commit()
+        Catch ex As Exception
+            tran.Rollback()
+            cn.Close()
+            erro_comum()
+            Exit Sub
+        End Try
         cn.Close()
         ' wl_confirma tells the caller the payment was committed before the form is disposed.
         wl_confirma = True
@@ -293,8 +300,9 @@ Partial Public Class frmMultiplos
             End If
         Catch ex As Exception
             If cn.State = ConnectionState.Open Then cn.Close()
-            ' Any error here returns False without a message, so the payment silently does not
-            ' proceed.
+            ' Any error here shows the common error message and returns False, so the payment
+            ' does not proceed.
+            erro_comum()
             Return False
         End Try
     End Function
