@@ -133,6 +133,10 @@ Public Class frmMalaNomeI
         For i As Integer = 0 To ds.Tables("filtro").Rows.Count - 1
             Dim drFiltro As DataRow = ds.Tables("filtro").Rows(i)
             Dim enderecofiltro As String = ""
+            endereco = ""
+            cidade = ""
+            estado = ""
+            cep = ""
 
             cmdend.Parameters("pcodcli").Value = drFiltro.Item("codcli")
             ' This reader shares cn with the loop and must be closed before the next
