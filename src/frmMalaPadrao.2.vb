@@ -87,6 +87,7 @@ Partial Public Class frmMalaPadrao
         ' The connection stays open through all the table loads below and is closed only after the
         ' last one.
         abrir_cn()
+        Try
 
         Dim dtrc As OleDb.OleDbDataReader
         dtrc = cmdc.ExecuteReader()
@@ -103,6 +104,7 @@ Partial Public Class frmMalaPadrao
             End If
 
         End If
+        dtrc.Close()
 
         'carrega tabelas de várias fontes
         carrega_tabela("parametros", "parametros", "nome", ds)
@@ -131,7 +133,9 @@ Partial Public Class frmMalaPadrao
 
         carrega_tabela_pint("apoiorastreador", "apoiorastreador", "descricao", ds, "codigo", 2)
 
-        cn.Close()
+        Finally
+            cn.Close()
+        End Try
 
         'tratamento caso não existam cartas cadastradas para o tipo em questão
         If ds.Tables("cartas").Rows.Count = 0 Then
