@@ -429,6 +429,11 @@ Partial Public Class frmMalaPadrao
             Return ret
         Catch ex As Exception
             Return False
+        Finally
+            For Each av As AlternateView In mail.AlternateViews
+                av.Dispose()
+            Next
+            mail.AlternateViews.Clear()
         End Try
 
     End Function
