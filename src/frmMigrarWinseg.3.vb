@@ -8,8 +8,8 @@ Partial Public Class frmMigrarWinseg
     ''' inside the single transaction t_migra, so a failure anywhere in the client loop or in the
     ''' later steps rolls back all inserted clients, policies, insurers and producers, as well as
     ''' the parameters and control updates. The function returns True only after the commit. It
-    ''' returns False when the source tables cannot be loaded, or when any exception occurs inside
-    ''' the main Try.
+    ''' returns False when the source tables cannot be loaded, when a connection cannot be opened,
+    ''' or when any exception occurs inside the main Try.
     ''' </summary>
     Public Function iniciar_migracao()
         Dim wps_anterior As String
@@ -43,6 +43,7 @@ Partial Public Class frmMigrarWinseg
             carrega_tabela_suporte("parametros", "parametros", "nome", dsWinSeg, ccn)
             ccn.Close()
         Catch ex As Exception
+            ccn.Close()
             erro_comum()
             Return False
         End Try
@@ -366,6 +367,7 @@ Partial Public Class frmMigrarWinseg
             abrir_cn()
         Catch ex As Exception
             erro_comum()
+            Return False
         End Try
 
         Try
@@ -373,7 +375,9 @@ Partial Public Class frmMigrarWinseg
             ' are read through it inside the loop.
             ccn.Open()
         Catch ex As Exception
+            cn.Close()
             erro_comum()
+            Return False
         End Try
 
         Dim t_migra As OleDbTransaction
@@ -655,8 +659,8 @@ Partial Public Class frmMigrarWinseg
                         If Trim(.Item("ecivil")) = "" Then
                             cmd_cli_grava.Parameters("pecivil").Value = 6
                         Else
-                            ' Civil status 1, 2 and 3 keep their value, 4 becomes 5, and a null or
-                            ' blank value becomes 6.
+                            ' Civil status 1, 2 and 3 keep their value, 4 becomes 5, and a null,
+                            ' blank or any other value becomes 6.
                             Select Case .Item("ecivil")
                                 Case 1  'casado
                                     cmd_cli_grava.Parameters("pecivil").Value = 1
@@ -666,6 +670,8 @@ Partial Public Class frmMigrarWinseg
                                     cmd_cli_grava.Parameters("pecivil").Value = 3
                                 Case 4  'solteiro
                                     cmd_cli_grava.Parameters("pecivil").Value = 5
+                                Case Else
+                                    cmd_cli_grava.Parameters("pecivil").Value = 6
                             End Select
                         End If
                     End If
@@ -1064,7 +1070,11 @@ Partial Public Class frmMigrarWinseg
                                     End If
                                 End If
 
-                                cmd_itemauto_grava.Parameters("pdescr").Value = UCase(Trim(dsWinSeg.Tables("seguros").Rows(wn_cont_seg).Item("modelo")))
+                                If IsDBNull(dsWinSeg.Tables("seguros").Rows(wn_cont_seg).Item("modelo")) = False Then
+                                    cmd_itemauto_grava.Parameters("pdescr").Value = UCase(Trim(dsWinSeg.Tables("seguros").Rows(wn_cont_seg).Item("modelo")))
+                                Else
+                                    cmd_itemauto_grava.Parameters("pdescr").Value = "NÃO INFORMADO"
+                                End If
                                 cmd_itemauto_grava.Parameters("panofab").Value = 0
                                 If IsDBNull(dsWinSeg.Tables("seguros").Rows(wn_cont_seg).Item("anofab")) = False Then
                                     If Trim(dsWinSeg.Tables("seguros").Rows(wn_cont_seg).Item("anofab")) <> "" Then
@@ -1146,14 +1156,17 @@ Partial Public Class frmMigrarWinseg
 
                                 ' Maps the source kitgas to the target code: 0 becomes 1, 1
                                 ' becomes 3 and 2 becomes 2.
-                                Select Case dsWinSeg.Tables("seguros").Rows(wn_cont_seg).Item("kitgas")
-                                    Case 0
-                                        cmd_itemauto_grava.Parameters("pkitgas").Value = 1
-                                    Case 1
-                                        cmd_itemauto_grava.Parameters("pkitgas").Value = 3
-                                    Case 2
-                                        cmd_itemauto_grava.Parameters("pkitgas").Value = 2
-                                End Select
+                                cmd_itemauto_grava.Parameters("pkitgas").Value = 1
+                                If IsDBNull(dsWinSeg.Tables("seguros").Rows(wn_cont_seg).Item("kitgas")) = False Then
+                                    Select Case dsWinSeg.Tables("seguros").Rows(wn_cont_seg).Item("kitgas")
+                                        Case 0
+                                            cmd_itemauto_grava.Parameters("pkitgas").Value = 1
+                                        Case 1
+                                            cmd_itemauto_grava.Parameters("pkitgas").Value = 3
+                                        Case 2
+                                            cmd_itemauto_grava.Parameters("pkitgas").Value = 2
+                                    End Select
+                                End If
 
                                 cmd_itemauto_grava.Parameters("prastreador").Value = 1
 
@@ -1463,6 +1476,8 @@ Partial Public Class frmMigrarWinseg
                                                     cmd_itempessoa_grava.Parameters("pecivil").Value = 3
                                                 Case 4  'solteiro
                                                     cmd_itempessoa_grava.Parameters("pecivil").Value = 5
+                                                Case Else
+                                                    cmd_itempessoa_grava.Parameters("pecivil").Value = 6
                                             End Select
                                         End If
                                     End If
@@ -1593,6 +1608,7 @@ Partial Public Class frmMigrarWinseg
             If cn.State = ConnectionState.Open Then
                 cn.Close()
             End If
+            ccn.Close()
             wps_anterior = "Não foi possível fazer a migração dos dados. Entre em contato com nosso suporte via email (suporte@empresa.example) ou pelo nosso chat em www.empresa.example que estaremos a disposição para fazer a migração em nosso servidor."
             ' In this Catch, Err.Description carries the message of the exception that ended the
             ' migration.
