@@ -117,10 +117,13 @@ Partial Public Class frmMigrarWinseg
 
 
         Catch ex As Exception
+            If rs_seg IsNot Nothing Then rs_seg.Close()
+            cn_WinSeg.Close()
             Call Rotinas.erro_comum()
             Me.lblPasta.Text = ""
             Me.chkVerificado.Checked = False
             Me.dbg.Rows.Clear()
+            Exit Sub
         End Try
 
         Dim wn_contador As Integer
@@ -156,7 +159,7 @@ Partial Public Class frmMigrarWinseg
                 ElseIf UCase(Mid(rows("nome"), 1, 3)) = "YAS" Then
                     Call preencher_seguradora_rensara_v0("YAS", wn_linha, 3)
                 Else
-                    Call preencher_seguradora_rensara_v0(Mid(rows("nome"), 1, 4), wn_linha, 4)
+                    Call preencher_seguradora_rensara_v0(Mid(rows("nome"), 1, 4), wn_linha, Len(Mid(rows("nome"), 1, 4)))
                 End If
 
             Else
