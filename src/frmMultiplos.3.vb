@@ -366,7 +366,7 @@ Partial Public Class frmMultiplos
     Function valor_do_cheque()
         ' This local variable hides the form-level wn_tot, so the cheque total never alters the
         ' listed-bills total.
-        Dim wn_tot As Single
+        Dim wn_tot As Decimal
         Dim i As Integer
         wn_tot = 0
         For i = 0 To dbg2.Rows.Count - 1
