@@ -3,7 +3,7 @@ Public Class frmNumeroComplemento
     Private Sub frmNumeroComplemento_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' carrega_campos must run after carrega_dataset, so the imported values replace the
         ' first-row defaults set there.
-        If Not carrega_dataset() Then Dispose()
+        If Not carrega_dataset() Then Dispose() : Exit Sub
         carrega_campos()
     End Sub
     Function carrega_dataset()
