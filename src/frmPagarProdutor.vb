@@ -140,6 +140,7 @@ Public Class frmPagarProdutor
             wl_confirma = True
             Me.Dispose()
         Catch ex As Exception
+            If rstd IsNot Nothing AndAlso Not rstd.IsClosed Then rstd.Close()
             tr.Rollback()
             Call erro_comum()
         End Try
