@@ -31,8 +31,10 @@ Public Class frmPastaDigital
             cn.Close()
         Catch ex As Exception
             If cn.State = ConnectionState.Open Then cn.Close()
+            Call erro_comum()
+            Return False
         End Try
-        ' Always returns True; a failed read is swallowed and the label keeps the marker.
+        ' Returns True when the read succeeds; on error the user is told and False is returned.
         Return True
     End Function
 
