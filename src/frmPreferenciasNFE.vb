@@ -28,9 +28,14 @@ Public Class frmPreferenciasNFE
         End Try
     End Sub
     Function consiste_campos()
-        ' Assumes Fill loaded at least one row; only the first row is checked and edited.
+        ' Only the first row is checked and edited; with no row loaded the title counts as missing.
+        If Me.DsNFE.nfe_parametros.Rows.Count = 0 Then
+            mensagem("Título do RPS deve ser informado.")
+            Me.MemoEdit1.Focus()
+            Return False
+        End If
         With Me.DsNFE.nfe_parametros.Rows(0)
-            If Trim(.Item("topo")) = "" Then
+            If IsDBNull(.Item("topo")) OrElse Trim(.Item("topo")) = "" Then
                 mensagem("Título do RPS deve ser informado.")
                 Me.MemoEdit1.Focus()
                 Return False
