@@ -236,15 +236,6 @@ Public Class frmProdutores
                 cmExcInternet.Transaction = transacao
                 Try
                     excluir_arquivo_digital(cm, 4, wn_codaux)
-                    ' excluir arquivos de logotipo e assinatura digital
-                    Try
-                        Dim arq As System.IO.FileInfo
-                        Dim arq1 As New System.IO.FileInfo(wc_curdir + "\AssinaturaProdutor\" + Trim(Me.DsetCadastro.produtores.Rows(wn_linhadev(GridView2))("logoi").ToString))
-                        If arq1.Exists Then arq1.Delete()
-                        arq = New System.IO.FileInfo(wc_curdir + "\AssinaturaProdutor\" + Trim(Me.DsetCadastro.produtores.Rows(wn_linhadev(GridView2))("logoe").ToString))
-                        If arq.Exists Then arq.Delete()
-                    Catch ex As Exception
-                    End Try
                     cmExcEmail.ExecuteNonQuery()
                     cmExcProdutor.ExecuteNonQuery()
                     cmExcEnder.ExecuteNonQuery()
@@ -254,6 +245,15 @@ Public Class frmProdutores
                     ' still pending would lose the deletes.
                     transacao.Commit()
                     cn.Close()
+                    ' excluir arquivos de logotipo e assinatura digital
+                    Try
+                        Dim arq As System.IO.FileInfo
+                        Dim arq1 As New System.IO.FileInfo(wc_curdir + "\AssinaturaProdutor\" + Trim(Me.DsetCadastro.produtores.Rows(wn_linhadev(GridView2))("logoi").ToString))
+                        If arq1.Exists Then arq1.Delete()
+                        arq = New System.IO.FileInfo(wc_curdir + "\AssinaturaProdutor\" + Trim(Me.DsetCadastro.produtores.Rows(wn_linhadev(GridView2))("logoe").ToString))
+                        If arq.Exists Then arq.Delete()
+                    Catch ex As Exception
+                    End Try
                     carrega_produtores()
                     mensagem("Produtor excluído")
                 Catch ex As Exception
