@@ -31,8 +31,8 @@ Public Class frmProfissaoManutencao
         Dim comando As OleDbCommand
         Dim transacao As OleDbTransaction
 
-        ' Spaces alone pass this check and are saved trimmed.
-        If Me.txtDescricao.Text = "" Then
+        ' The description is checked trimmed, as it is saved trimmed.
+        If Trim(Me.txtDescricao.Text) = "" Then
             Call mensagem("Informe a descrição.")
             Me.txtDescricao.Focus()
             Exit Sub
