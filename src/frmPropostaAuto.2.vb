@@ -115,6 +115,7 @@ Partial Public Class frmPropostaAuto
     cnSuporte.Close()
 
     cn.Open()
+    Try
 
     Me.ApoiooperacaopropostaTableAdapter.Connection = cn
     Me.ApoiooperacaopropostaTableAdapter.Fill(DsetApoio.apoiooperacaoproposta, wn_auxtipoproposta)
@@ -255,7 +256,9 @@ Partial Public Class frmPropostaAuto
       Me.cmbProdutor.Enabled = True
     End If
 
-    cn.Close()
+    Finally
+      cn.Close()
+    End Try
 
     'emissao da apolice
     If wn_auxtipoproposta = 2 Then
@@ -322,6 +325,7 @@ Partial Public Class frmPropostaAuto
     ' A negative handle means no data row is focused, for example a group row. There is no item to
     ' show in that case.
     If GridView1.FocusedRowHandle < 0 Then
+      Me.GridControl11.Enabled = False
       Exit Sub
     End If
 
