@@ -133,7 +133,7 @@ Partial Public Class frmPropostaAuto
         Next
         DsetAuto.seg_itenscobertura.AcceptChanges()
 
-        For Each linha_clausula As DataRow In DsetAuto.seg_itensclausula
+        For Each linha_clausula As DataRow In DsetAuto.seg_itensclausula.Select()
             If linha_clausula.Item("chaveitem") = wn_var Then
                 linha_clausula.Delete()
             End If
@@ -142,7 +142,7 @@ Partial Public Class frmPropostaAuto
         Return True
     End Function
     Function deletar_item_dataset(ByVal dsTabela As DataTable, ByVal wc_campo As String, ByVal wn_var As Integer) As Boolean
-        For Each linha As DataRow In dsTabela.Rows
+        For Each linha As DataRow In dsTabela.Select()
             If linha.Item(wc_campo) = wn_var Then
                 linha.Delete()
             End If
