@@ -456,7 +456,7 @@ Partial Public Class frmPropostaRE
         Next
         DsetRE.seg_itenscobertura.AcceptChanges()
 
-        For Each wfDR As DataRow In DsetRE.seg_itensclausula
+        For Each wfDR As DataRow In DsetRE.seg_itensclausula.Select()
             If wfDR("chaveitem") = wn_var Then
                 wfDR.Delete()
             End If
