@@ -599,7 +599,7 @@ Partial Public Class frmPropostaPessoas
         ' an adapter to send, so the database side depends on itens_excluir.
         DsetPessoas.seg_itenscobertura.AcceptChanges()
 
-        For Each linha As DataRow In DsetPessoas.seg_itensclausula
+        For Each linha As DataRow In DsetPessoas.seg_itensclausula.Select()
             If linha.Item("chaveitem") = wn_var Then
                 linha.Delete()
             End If
