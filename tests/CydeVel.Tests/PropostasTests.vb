@@ -142,6 +142,42 @@ Public Class PropostasTests
         Assert.AreEqual("FEITA", Valor("select c.descricao from campossegurocapa c inner join apoiocampossegurocapa a on c.codcampo=a.chavecampo where a.descricao='VISTORIA'"), m)
     End Sub
 
+    ' A second item of a fleet, given a clause and a driver and then deleted before the proposal is
+    ' saved (its rows still new): the proposal keeps the first item alone, with its own driver.
+    <Test>
+    Public Sub ItemNovoComClausulaECondutorExcluidoAntesDeGravar()
+        AbrirComPropostaAuto(Sub()
+                                 CadastrosTests.PeloInicial("lstVAuxGerais", "lstClausulas", "frmClausulas", Sub(f)
+                                                                                                       CadastrosTests.Clica(f, "cmdOk")
+                                                                                                       AoAbrir("frmClausulasManutencao", Sub(d) CadastrosTests.Caixa("txtDescricao", "cmdConfirma")(d, "VIDROS"))
+                                                                                                       CadastrosTests.Clica(f, "cmdIncluir")
+                                                                                                   End Sub)
+                             End Sub,
+                             Sub(p)
+                                 p.optFrota.Checked = True
+                                 ClientesTests.Clicar(p.cmdIncluirItem)
+                                 p.GridView6.FocusedRowHandle = 0
+                                 ClientesTests.Clicar(p.cmdIncluiClausula)
+                                 AoAbrir("frmCondutores", Sub(c)
+                                                              Dim k As frmCondutores = CType(c, frmCondutores)
+                                                              k.txtNome.Text = "BELTRANO MOTORISTA"
+                                                              k.cmbSexo.SelectedIndex = 0
+                                                              ClientesTests.Digitar(k.cmbRelacao, 0)
+                                                              ClientesTests.Digitar(k.cmbEcivil, 0)
+                                                              ClientesTests.Digitar(k.dteNascimento, New Date(1985, 1, 1))
+                                                              k.cmdConfirma.PerformClick()
+                                                          End Sub)
+                                 ClientesTests.Clicar(p.cmdIncluirCondutor)
+                                 Respostas.Enqueue(DialogResult.Yes)
+                                 ClientesTests.Clicar(p.cmdExcluirItem)
+                             End Sub)
+        Dim m As String = String.Join("|", Mensagens)
+        Assert.AreEqual(1, CInt(Valor("select count(*) from seg_itensauto")), m)
+        Assert.AreEqual(0, CInt(Valor("select count(*) from seg_itensclausula")), m)
+        Assert.AreEqual("CICLANO MOTORISTA", Valor("select nome from seg_itenscondutor"), m)
+        Assert.AreEqual(1, CInt(Valor("select count(*) from seg_itenscondutor")), m)
+    End Sub
+
     ' The questionnaire in use is not offered again, a one-answer question keeps the last answer
     ' ticked, and a profile cleared (after confirmation) leaves the item without questionnaire or answers.
     <Test>

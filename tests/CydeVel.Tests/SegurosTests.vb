@@ -96,6 +96,35 @@ Public Class SegurosTests
         Assert.AreEqual(0, CInt(Valor("select count(*) from seg_itensre")))
     End Sub
 
+    ' An RE proposal whose item has an extra field filled in, deleted from the folder: the item's
+    ' field goes with it.
+    <Test>
+    Public Sub PropostaREExcluidaLevaOCampoExtraDoItem()
+        Dim ini As frmInicial = Abrir()
+        PropostasTests.NovaProposta(ini, 1, "frmPropostaRE", Sub(d)
+                                                                 Dim p As frmPropostaRE = CType(d, frmPropostaRE)
+                                                                 ClientesTests.Digitar(p.cmbSeguradora, 0)
+                                                                 ClientesTests.Digitar(p.dteInicio, Today)
+                                                                 ClientesTests.Digitar(p.dteFinal, Today.AddYears(1))
+                                                                 ClientesTests.Digitar(p.dteEmissao, Today)
+                                                                 ClientesTests.Digitar(p.txtDescricao, "CASA DE PRAIA")
+                                                                 AoAbrir("frmCamposSeguroManutencao", Sub(c) CadastrosTests.Caixa("txtDescricao", "cmdConfirma")(c, "MATRICULA"))
+                                                                 ClientesTests.Clicar(p.cmdNovoCampoItem)
+                                                                 CadastrosTests.Foca(p.GridView11, "descricao", "MATRICULA")
+                                                                 p.GridControl11.Rows(p.GridView11.FocusedRowHandle).Cells(p.GridControl11.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.DataPropertyName = "unb_descricao").Index).Value = "12345"
+                                                                 GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(p.GridControl11, New Object() {EventArgs.Empty})
+                                                                 Respostas.Enqueue(DialogResult.Yes)
+                                                                 p.cmdSalvar.PerformClick()
+                                                             End Sub)
+        Assert.AreEqual("12345", Valor("select descricao from camposseguroitem"), String.Join("|", Mensagens))
+        NaPasta(ini, Sub(sp)
+                         Respostas.Enqueue(DialogResult.Yes)
+                         Link(sp.NavBarItem9)
+                     End Sub)
+        Assert.AreEqual(0, CInt(Valor("select count(*) from seg_proposta")), String.Join("|", Mensagens))
+        Assert.AreEqual(0, CInt(Valor("select count(*) from camposseguroitem")))
+    End Sub
+
     <Test>
     Public Sub PropostaRecusaVigenciaInvertida()
         Dim ini As frmInicial = Abrir()
