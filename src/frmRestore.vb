@@ -239,14 +239,13 @@ Public Class frmRestore
 
     End Function
     ''' <summary>
-    ''' Lists only the top-level entries of wc_origem, both files and subfolders, because
-    ''' GetFileSystemInfos is not recursive. Each entry gets one row, with its destination under
-    ''' wc_destino.
+    ''' Lists only the files directly in wc_origem; a subfolder would fail its copy as a file.
+    ''' Each file gets one row, with its destination under wc_destino.
     ''' </summary>
     Public Function carrega_arquivos(ByVal wc_origem As String, ByVal wc_destino As String) As Boolean
 
         dir = New System.IO.DirectoryInfo(wc_origem)
-        infos = dir.GetFileSystemInfos("*")
+        infos = dir.GetFiles("*")
 
         For Each i In infos
 
