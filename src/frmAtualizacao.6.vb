@@ -489,6 +489,7 @@ Partial Public Class frmAtualizacao
             cmd_Grava4.ExecuteNonQuery()
 
             trans.Commit()
+            trans = Nothing
 
             ' This runs after Commit and before cn.Close, so dsParametros is reloaded over the
             ' still-open connection and includes the new dtlicenca column.
@@ -498,7 +499,7 @@ Partial Public Class frmAtualizacao
 
             Return True
         Catch spe As Exception
-            trans.Rollback()
+            If trans IsNot Nothing Then trans.Rollback()
             If cn.State = ConnectionState.Open Then
                 cn.Close()
             End If
