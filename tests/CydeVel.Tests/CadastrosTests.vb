@@ -544,6 +544,20 @@ Public Class CadastrosTests
     End Sub
 
     <Test>
+    Public Sub TabelaDeApoioRecusaDescricaoSoDeEspacos()
+        Dim n As Integer = Conta("select count(*) from apoioendereco")
+        PeloInicial("lstVAuxApoio", "lstTipoEndereco", "frmApoioEndereco", Sub(f)
+                                                                                AoAbrir("frmApoioManutencao", Sub(d)
+                                                                                                                  Caixa("txtDescricao", "cmdConfirma")(d, "   ")
+                                                                                                                  If Not d.IsDisposed Then M(d, "cmdCancela").PerformClick()
+                                                                                                              End Sub)
+                                                                                Clica(f, "cmdIncluir")
+                                                                            End Sub)
+        Assert.Contains("Descrição deve ser informada.", Mensagens)
+        Assert.AreEqual(n, Conta("select count(*) from apoioendereco"))
+    End Sub
+
+    <Test>
     Public Sub LiberaAcessoRecusaSemPreferenciasSemDireitoOuComVersaoDiferente()
         Dim abre = Function() As Boolean
                        Mensagens.Clear()

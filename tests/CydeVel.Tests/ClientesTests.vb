@@ -398,6 +398,22 @@ Public Class ClientesTests
         Assert.AreEqual("BELTRANO SILVA", ini.DsDevClientes.clientes.Rows(0)("nome"))
     End Sub
 
+    <Test>
+    Public Sub BuscaPeloCPFDigitadoComEspacosAntesAchaOCliente()
+        Dim ini As frmInicial = Abrir()
+        NovoCliente(ini, "FULANO DE TAL", "101", False)
+        Valor("update clientes set cpf='123.456.789-09'")
+        AoAbrir("frmBuscaCliente", Sub(f)
+                                       Dim b As frmBuscaCliente = CType(f, frmBuscaCliente)
+                                       b.optCPFCNPJ.Checked = True
+                                       b.txtCPFCNPJ.Text = "  12345678909"
+                                       b.cmdConfirma.PerformClick()
+                                   End Sub)
+        Clicar(ini.cmdBuscaCliente)
+        Assert.AreEqual(1, ini.GridView1.RowCount, String.Join("|", Mensagens))
+        Assert.AreEqual("FULANO DE TAL", ini.DsDevClientes.clientes.Rows(0)("nome"))
+    End Sub
+
     ' The evaluation version: no CEP completion, and no client beyond the 21st (a count equal to
     ' the limit of 20 still passes).
     <Test>

@@ -194,6 +194,31 @@ Public Class ManutencaoTests
     End Sub
 
     <Test>
+    Public Sub BackupERestauroPulamSubpastaDaPastaDeDocumentos()
+        Dim destino As String = Path.Combine(Path.GetTempPath(), "bak-" & Guid.NewGuid().ToString("N").Substring(0, 8))
+        Directory.CreateDirectory(destino)
+        Directory.CreateDirectory(Path.Combine(CurDir(), "Documentos", "ANTIGOS"))
+        File.WriteAllText(Path.Combine(CurDir(), "Documentos", "apolice.pdf"), "APOLICE")
+        Dim nome As String = ""
+        Manutencao("lstBackup", "frmBackup", Sub(f)
+                                                 CType(f, frmBackup).nome_da_pasta_backup(destino)
+                                                 nome = CType(f, frmBackup).lblArquivo.Text
+                                                 Respostas.Enqueue(DialogResult.Yes)
+                                                 Clica(f, "cmdBackup")
+                                             End Sub)
+        Assert.AreEqual("Operação concluída sem erros.", Mensagens.Last())
+        Assert.IsTrue(File.Exists(Path.Combine(destino, nome, "Documentos", "apolice.pdf")))
+        Directory.CreateDirectory(Path.Combine(destino, nome, "Documentos", "ANTIGOS"))
+        Mensagens.Clear()
+        Manutencao("lstRestore", "frmRestore", Sub(f)
+                                                   CType(f, frmRestore).nome_da_pasta_backup(Path.Combine(destino, nome))
+                                                   Respostas.Enqueue(DialogResult.Yes)
+                                                   Clica(f, "cmdRestore")
+                                               End Sub)
+        StringAssert.StartsWith("Operação concluída sem erros.", Mensagens.Last())
+    End Sub
+
+    <Test>
     Public Sub M3_CompactaABase()
         Dim base As String = Path.Combine(CurDir(), "db", "sfdb.mdb")
         ComissoesTests.Sql("delete from help")
