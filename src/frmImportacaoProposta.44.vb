@@ -173,9 +173,9 @@ Partial Public Class frmImportacaoProposta
 
                     debito = my_trim(conteudo_linha_apostexto(debito, "Agência"))
                     wc_agencia = bloco_da_linha(debito, 1)
-                    ' A trailing hyphen is dropped, so "1234-" gives "1234". If the agency block
-                    ' comes back empty, Mid gets start 0 and throws, and the Catch returns False.
-                    If Mid(wc_agencia, Len(wc_agencia), 1) = "-" Then
+                    ' A trailing hyphen is dropped, so "1234-" gives "1234". An empty agency block
+                    ' is left as it is.
+                    If Len(wc_agencia) > 0 AndAlso Mid(wc_agencia, Len(wc_agencia), 1) = "-" Then
                         wc_agencia = Mid(wc_agencia, 1, Len(wc_agencia) - 1)
                     End If
 
