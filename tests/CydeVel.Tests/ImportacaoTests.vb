@@ -40,4 +40,52 @@ Public Class ImportacaoTests
         End With
     End Sub
 
+    ' An HDI proposal whose client left the RG blank ("RG :" with nothing after it) is still read:
+    ' the client's CPF and the phone listed below the RG reach the client's fields.
+    <Test>
+    Public Sub PropostaHDISemNumeroDoRGLidaNosCamposDoCliente()
+        Dim ini As frmInicial = ClientesTests.Abrir()
+        Dim texto As String = String.Join(vbCrLf, {"HDI SEGUROS S.A. - PROPOSTA DE SEGURO AUTOMOVEL", "Nova",
+            "Segurado : MARIA EXEMPLO CPF : 987.654.321-00", "RG :",
+            "Condutor : MARIA EXEMPLO Data de Nasc.: 02/03/1975", "Faixa Etaria : 46 a 55 anos",
+            "Sexo : Feminino", "Estado Civil : Solteiro", "Telefone : (11) 5555-1234", "Modelo : 123 - GOL 1.0 FLEX"})
+        AoAbrir("frmFichaCliente", Sub(f)
+                                       AoAbrir("frmImportacaoProposta", Sub(d)
+                                                                            Clipboard.SetText(texto)
+                                                                            CType(d, frmImportacaoProposta).cmdCarregar.PerformClick()
+                                                                            CType(d, frmImportacaoProposta).cmdImportar.PerformClick()
+                                                                            d.Dispose()
+                                                                        End Sub)
+                                       AoAbrir("frmInstalaRed", Sub(d) d.Close())
+                                       CType(f, frmFichaCliente).cmdImportarProposta.PerformClick()
+                                       f.Dispose()
+                                   End Sub)
+        ClientesTests.Menu(ini, "lstClienteNovo")
+        CollectionAssert.DoesNotContain(Mensagens, "Não foi possível importar documento.")
+        Assert.AreEqual("987.654.321-00", dsImportaMemoria.cliente.Rows(0).Item("cpf"))
+        Assert.AreEqual("(11) 5555-1234", dsImportaMemoria.fones.Rows(0).Item("numero"))
+    End Sub
+
+    ' An Itau proposal without accents for a company: the client is the company under "Razao
+    ' Social :", not the driver named further down.
+    <Test>
+    Public Sub PropostaItauSemAcentoDeEmpresaLeARazaoSocial()
+        Dim ini As frmInicial = ClientesTests.Abrir()
+        Dim texto As String = String.Join(vbCrLf, {"ITAU SEGUROS DE AUTO E RESIDENCIA S.A.", "Comprovante do Cliente",
+            "Dados da Empresa", "Razao Social : EMPRESA EXEMPLO LTDA Tipo Pessoa : Juridica",
+            "Dados do Condutor", "Nome : JOSE CONDUTOR Tipo Pessoa : Fisica"})
+        AoAbrir("frmFichaCliente", Sub(f)
+                                       AoAbrir("frmImportacaoProposta", Sub(d)
+                                                                            Clipboard.SetText(texto)
+                                                                            CType(d, frmImportacaoProposta).cmdCarregar.PerformClick()
+                                                                            d.Dispose()
+                                                                        End Sub)
+                                       CType(f, frmFichaCliente).cmdImportarProposta.PerformClick()
+                                       f.Dispose()
+                                   End Sub)
+        ClientesTests.Menu(ini, "lstClienteNovo")
+        Assert.AreEqual("J", stImporta.pessoa)
+        Assert.AreEqual("EMPRESA EXEMPLO LTDA", stImporta.nomecliente)
+    End Sub
+
 End Class
