@@ -101,7 +101,7 @@ Public Class frmApoioRelacaoManutencao
         ByVal e As System.EventArgs _
     ) Handles cmdConfirma.Click
 
-        If txtDescricao.Text = "" Then
+        If Trim(txtDescricao.Text) = "" Then
             mensagem("Descrição deve ser informada.")
             txtDescricao.Focus()
             Exit Sub
