@@ -18,7 +18,7 @@ Public Class frmAtividadeManutencao
     End Sub
 
     Private Sub cmdConfirma_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdConfirma.Click
-        If txtDescricao.Text = "" Then
+        If Trim(txtDescricao.Text) = "" Then
             mensagem("Informe a descrição.")
             txtDescricao.Focus()
             Exit Sub
