@@ -19,7 +19,7 @@ Public Class frmBandeirasManutencao
 
     Private Sub cmdConfirma_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdConfirma.Click
         'Validando Campos
-        If txtDescricao.Text = "" Then
+        If Trim(txtDescricao.Text) = "" Then
             mensagem("Informe a descrição.")
             txtDescricao.Focus()
             Exit Sub
