@@ -17,7 +17,7 @@ Public Class frmGrupoAcessoriosManutencao
 
     Private Sub cmdConfirma_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdConfirma.Click
 
-        If txtDescricao.Text = "" Then
+        If Trim(txtDescricao.Text) = "" Then
             mensagem("Informe a descrição do grupo.")
             txtDescricao.Focus()
             Exit Sub
