@@ -25,8 +25,8 @@ Public Class frmNaturezadoSinistroManutencao
 
     Private Sub cmdConfirma_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdConfirma.Click
         Dim transacao As OleDb.OleDbTransaction
-        ' Only an exactly empty box is refused; the text is trimmed after this check.
-        If txtDescricao.Text = "" Then
+        ' The box is checked trimmed, as the text is saved trimmed.
+        If Trim(txtDescricao.Text) = "" Then
             Call mensagem("Descrição da natureza deve ser informada.")
             txtDescricao.Focus()
             Exit Sub
