@@ -20,7 +20,7 @@ Public Class frmUsoVeiculoManutencao
     Private Sub cmdConfirma_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdConfirma.Click
 
         ' Empty text stops here, before any database work.
-        If Me.txtDescricao.Text = "" Then
+        If Trim(Me.txtDescricao.Text) = "" Then
             mensagem("Informe a descrição.")
             Me.txtDescricao.Focus()
             Exit Sub
