@@ -539,6 +539,11 @@ Module MalaDireta
             Return True
         Catch ex As Exception
             Return False
+        Finally
+            For Each av As System.Net.Mail.AlternateView In mail.AlternateViews
+                av.Dispose()
+            Next
+            mail.AlternateViews.Clear()
         End Try
     End Function
 
