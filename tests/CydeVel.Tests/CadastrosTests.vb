@@ -456,6 +456,21 @@ Public Class CadastrosTests
         Assert.AreEqual(1, Conta("select count(*) from apoiocampossegurocapa where descricao='ALTERADO' and codramo=2"), "campo da capa no ramo escolhido")
     End Sub
 
+    ' A description of spaces alone is refused as an empty one is, not saved trimmed and empty.
+    <Test>
+    Public Sub L14_ProfissaoSoDeEspacosRecusada()
+        PeloInicial("lstVAuxApoio", "lstProfissoes", "frmProfissao", Sub(f)
+                                                                       Dim n As Integer = Conta("select count(*) from apoioprofissao")
+                                                                       AoAbrir("frmProfissaoManutencao", Sub(d)
+                                                                                                             Caixa("txtDescricao", "cmdConfirma")(d, "   ")
+                                                                                                             If Not d.IsDisposed Then M(d, "cmdCancela").PerformClick()
+                                                                                                         End Sub)
+                                                                       Clica(f, "cmdIncluir")
+                                                                       Assert.AreEqual(n, Conta("select count(*) from apoioprofissao"), String.Join("|", Mensagens))
+                                                                       Assert.Contains("Informe a descrição.", Mensagens)
+                                                                   End Sub)
+    End Sub
+
     <Test>
     Public Sub L14_DocumentosDigitaisBandeirasProfissoesAtividades()
         PeloInicial("lstVAuxApoio", "lstDigital31", "frmTipoDocumentoDigital", Sub(f) Ciclo(f, "frmDocDigitalManutencao", Caixa("txtNome", "cmdSalvar"), "digital_doc", "descricao"))

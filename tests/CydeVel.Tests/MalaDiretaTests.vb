@@ -380,6 +380,20 @@ Public Class MalaDiretaTests
         StringAssert.Contains("CORRETORA TESTE", Impressos())
     End Sub
 
+    ' With the registered-address filter off, a client without an address listed after one with
+    ' an address shows none of that address.
+    <Test>
+    Public Sub ClienteSemEnderecoNaoMostraOEnderecoDoAnterior()
+        Dim ini As frmInicial = Cena()
+        Sql("insert into clientes (codcli,nome,pessoa,status,produtor) values (1002,'JOAO ZETA','F',1,1)")
+        Menu(Of frmMalaNomeI)(ini.lstMalaDireta, "lstParaClientes", Sub(f)
+            f.txtCliente.Text = "JOAO"
+            f.chkEndCadastrado.Checked = False
+            f.cmdFiltrar.PerformClick()
+            Assert.AreEqual("JOAO TESTE SAO PAULO|JOAO ZETA ", String.Join("|", From r As DataGridViewRow In f.dbgFiltro.Rows Select r.Cells("CLIENTEF").Value & " " & r.Cells("CIDADEF").Value))
+        End Sub)
+    End Sub
+
     <Test>
     Public Sub EmailSemServidorNaPortaFicaComoFalha()
         Dim ini As frmInicial = Carta(2, "SEM SERVIDOR")

@@ -309,6 +309,40 @@ Public Class PagarTests
         StringAssert.Contains("160,00", Impresso("rptLancamentos"))
     End Sub
 
+    ' In an edit the schedule is rebuilt and a new instalment, which has no key yet, is removed
+    ' before saving.
+    <Test>
+    Public Sub ParcelaNovaExcluidaNaAlteracaoEGravada()
+        Cadastrar()
+        Lancar(80, 2, Today.AddDays(5))
+        Em("frmConsultaLancamento", Sub(f)
+            Dim c As frmConsultaLancamento = CType(f, frmConsultaLancamento)
+            c.dteInicio.DateTime = Today.AddDays(-1) : c.dteFinal.DateTime = Today.AddDays(1)
+            c.cmdFiltro.PerformClick()
+            Em("frmLancarConta", Sub(x)
+                Dim l As frmLancarConta = CType(x, frmLancarConta)
+                l.calValor.EditValue = 240
+                l.cmbParcelas.Value = 4
+                Respostas.Enqueue(DialogResult.Yes)
+                l.cmdMontar.PerformClick()
+                For i As Integer = 0 To 3
+                    l.DsGrid.LancaConta.Rows(i)("vencimento") = Today.AddDays(5).AddMonths(i)
+                Next
+                l.GridView1.FocusedRowHandle = 3
+                Respostas.Enqueue(DialogResult.Yes)
+                l.cmdExcluirLinha.PerformClick()
+                l.calValor.EditValue = 180
+                Respostas.Enqueue(DialogResult.Yes)
+                l.cmdConfirma.PerformClick()
+            End Sub)
+            c.cmdEditar.PerformClick()
+            Ocioso()
+            c.cmdVoltar.PerformClick()
+        End Sub)
+        Escolher(ini.lstContasPagar, "lstEditarLancamento")
+        Assert.AreEqual("180|3|180", Linha("select valorc, (select count(*) from detpagar), (select sum(valord) from detpagar) from cabpagar"), Erros())
+    End Sub
+
     <Test>
     Public Sub ContaPagaSaiDasAPagarEntraNasPagasEEstornada()
         Cadastrar()
