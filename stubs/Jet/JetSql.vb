@@ -45,7 +45,8 @@ Namespace Global.System.Data.OleDb
 
         ' Jet statement -> SQLite statement with @pN markers; N is the position in the command's Parameters (Jet binds by position).
         Friend Shared Function Translate(sql As String, names As IList(Of String), Optional isText As Func(Of Integer, Boolean) = Nothing, Optional known As Func(Of String, Boolean) = Nothing) As String
-            Dim tk = Tokens(sql)
+            ' Jet's @@IDENTITY: the last counter value that this connection inserted.
+            Dim tk = Tokens(Regex.Replace(sql, "@@identity\b", "last_insert_rowid()", RegexOptions.IgnoreCase))
             Dim n = tk.Count
             Dim after(n) As String, before(n) As String
             Dim markers As New List(Of Integer)
