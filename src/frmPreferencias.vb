@@ -468,6 +468,7 @@ Public Class frmPreferencias
                 Next
 
                 tn.Commit()
+                tn = Nothing
 
                 ' The connection is closed and reopened before the global dsParametros tables are
                 ' reloaded. This lets the rest of the program see the saved values.
@@ -482,7 +483,7 @@ Public Class frmPreferencias
             Catch ex As Exception
                 ' After the rollback execution falls through to Me.Dispose, so the form still
                 ' closes.
-                tn.Rollback()
+                If tn IsNot Nothing Then tn.Rollback()
                 erro_comum()
             End Try
 
