@@ -165,7 +165,8 @@ Namespace Global.System.Data.OleDb
 
         Protected Overrides ReadOnly Property DbConnection As DbConnection
             Get
-                Return _cn
+                ' Nothing once the transaction is committed or rolled back, as in the framework.
+                Return If(_tr.Connection Is Nothing, Nothing, _cn)
             End Get
         End Property
 
