@@ -38,7 +38,7 @@ Public Class frmCartaManutencao
                 ' The grid's current row index is used as the row index in dsCarta, so the grid
                 ' order must match the table order.
                 txtTitulo.Text = Trim(.dsCarta.Tables("carta").Rows(.dbgCarta.CurrentRow.Index).Item("titulo"))
-                txtCarta.Text = Trim(.dsCarta.Tables("carta").Rows(.dbgCarta.CurrentRow.Index).Item("descricao"))
+                txtCarta.Text = Trim(.dsCarta.Tables("carta").Rows(.dbgCarta.CurrentRow.Index).Item("descricao").ToString())
                 cmbTipo.SelectedIndex = posiciona_combo_dataset(dsTipo, "apoiotipocarta", "tipocarta", .dsCarta.Tables("carta").Rows(.dbgCarta.CurrentRow.Index).Item("tipocarta"))
                 posiciona_combos(cmbLetra, .dsCarta.Tables("carta").Rows(.dbgCarta.CurrentRow.Index).Item("letra"))
                 For wvz As Integer = 0 To 3
