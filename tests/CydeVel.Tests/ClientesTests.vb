@@ -328,6 +328,27 @@ Public Class ClientesTests
     End Sub
 
     <Test>
+    Public Sub ArquivoDigitalGuardadoSemTipoDeDocumentoCadastrado()
+        Dim ini As frmInicial = Abrir()
+        NovoCliente(ini, "FULANO DE TAL")
+        ini.GridView1.FocusedRowHandle = 0
+        Dim arquivo As String = Path.Combine(CurDir(), "apolice.pdf")
+        File.WriteAllText(arquivo, "APOLICE")
+        AoAbrir("frmArqDigital", Sub(f)
+                                     AoAbrir("frmDescricaoArquivoDigital", Sub(d)
+                                                                               CType(d, frmDescricaoArquivoDigital).txtDescricao.Text = "APÓLICE 2026"
+                                                                               CType(d, frmDescricaoArquivoDigital).cmdIncluir.PerformClick()
+                                                                           End Sub)
+                                     AoAbrir("", Sub(d) EscolherArquivo(d, arquivo))
+                                     CType(f, frmArqDigital).cmdIncluir.PerformClick()
+                                     f.Close()
+                                 End Sub)
+        Menu(ini, "lstDigitalCliente")
+        Assert.AreEqual("APÓLICE 2026", Valor("select descricao from digital where origem=30"), String.Join("|", Mensagens))
+        CollectionAssert.AreEqual({"Confirma Gravação do Dados?"}, Mensagens)
+    End Sub
+
+    <Test>
     Public Sub AtendimentoRegistradoApareceNoHistoricoDoCliente()
         Dim ini As frmInicial = Abrir()
         NovoCliente(ini, "FULANO DE TAL")

@@ -286,6 +286,21 @@ Public Class PagarTests
     End Sub
 
     <Test>
+    Public Sub TotalDasContasAPagarGuardaOsCentavos()
+        Cadastrar()
+        Lancar(33333.33, 3, Today.AddDays(2))
+        Em("frmConsultaPagar", Sub(f)
+            Dim c As frmConsultaPagar = CType(f, frmConsultaPagar)
+            c.chkAte.Checked = False
+            c.cmdFiltro.PerformClick()
+            c.cmdTotal.PerformClick()
+            c.cmdVoltar.PerformClick()
+        End Sub)
+        Escolher(ini.lstContasPagar, "lstContasPagar")
+        Assert.Contains("Total da consulta: 99.999,99", Mensagens, Erros())
+    End Sub
+
+    <Test>
     Public Sub LancamentoAlteradoListadoEImpresso()
         Cadastrar()
         Lancar(80, 2, Today.AddDays(5))
