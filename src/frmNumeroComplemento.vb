@@ -84,7 +84,7 @@ Public Class frmNumeroComplemento
             mensagem("CEP deve ser preenchido.")
             txtCEP.Focus()
             Return False
-        ElseIf Len(Trim(txtCEP.Text)) <> 9 Then
+        ElseIf Len(Trim(txtCEP.Text)) <> 9 Or InStr(txtCEP.Text, "_") > 0 Then
             mensagem("CEP incompleto.")
             txtCEP.Focus()
             Return False
