@@ -786,7 +786,11 @@ Public Class frmLancarSimples
         cmdseek.Parameters.Add("pcontadebitada", OleDbType.Integer)
         cmdseek.Parameters.Add("pchequepagto", OleDbType.VarChar)
 
-        cmdseek.Parameters("pcontadebitada").Value = ds.Tables("contacorrente").Rows(cmbContaDebitada.SelectedIndex).Item("chave")
+        If ds.Tables("formas").Rows(cmbForma.SelectedIndex).Item("iterceiros") = "S" Then
+            cmdseek.Parameters("pcontadebitada").Value = 0
+        Else
+            cmdseek.Parameters("pcontadebitada").Value = ds.Tables("contacorrente").Rows(cmbContaDebitada.SelectedIndex).Item("chave")
+        End If
         cmdseek.Parameters("pchequepagto").Value = txtCheque.Text
 
         wl_continua = True
