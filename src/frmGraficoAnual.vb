@@ -16,7 +16,7 @@ Public Class frmGraficoAnual
         trava_grid(dbg)
 
         If Not carrega_combos() Then
-            Me.Dispose()
+            Me.Close()
         End If
     End Sub
 
@@ -118,7 +118,9 @@ Public Class frmGraficoAnual
     End Sub
 
     Private Sub cmdFiltro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFiltro.Click
-        carrega_dataset_filtro()
+        If Not carrega_dataset_filtro() Then
+            Exit Sub
+        End If
         carrega_grid_filtro()
     End Sub
 
@@ -204,6 +206,7 @@ Public Class frmGraficoAnual
 
         Catch ex As Exception
 
+            cn.Close()
             erro_comum()
 
         End Try
