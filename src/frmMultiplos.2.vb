@@ -35,13 +35,13 @@ Partial Public Class frmMultiplos
         Call criar_tabela("parametros", ds)
         Call criar_tabela("formas", ds)
         Call criar_tabela("contacorrente", ds)
-        ' If carrega_combos returns False, the form is disposed and Load stops here. In that case
+        ' If carrega_combos returns False, the form is closed and Load stops here. In that case
         ' wl_primeira is never cleared and the grid is never locked.
         If carrega_combos() Then
             wl_primeira = False
             Call trava_grid(CType(dbg, Control))
         Else
-            Me.Dispose()
+            Me.Close()
             Exit Sub
         End If
     End Sub
