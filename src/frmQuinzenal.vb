@@ -177,6 +177,7 @@ Public Class frmQuinzenal
             dt.Fill(ds.Tables("cabpagar"))
             cn.Close()
         Catch ex As Exception
+            cn.Close()
             erro_comum()
         End Try
 
