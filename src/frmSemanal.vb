@@ -192,6 +192,7 @@ Public Class frmSemanal
             oDa.Fill(ds.Tables("cabpagar"))
             cn.Close()
         Catch ex As Exception
+            cn.Close()
             erro_comum()
         End Try
 
