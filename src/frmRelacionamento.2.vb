@@ -51,6 +51,7 @@ Partial Public Class frmRelacionamento
 
                 cn.Close()
             Catch ex As Exception
+                cn.Close()
                 mensagem("Falha ao tentar importar os dados do cliente.")
                 Exit Sub
             End Try
