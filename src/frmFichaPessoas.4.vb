@@ -256,7 +256,7 @@ Partial Public Class frmFichaPessoas
                         dr13("titular") = dr13("titular") & Chr(13) & Chr(10) & "Qtd.Sinistros: " & r
                     End If
                 End If
-                dr13("sexo") = IIf(ds.Tables("itens").Rows(i).Item("sexo") = "M", "MASCULINO", "FEMININO")
+                dr13("sexo") = IIf(ds.Tables("itens").Rows(i).Item("sexo").ToString() = "M", "MASCULINO", "FEMININO")
                 dr13("nascimento") = formatdatenull(ds.Tables("itens").Rows(i).Item("nascimento"))
                 dr13("ecivil") = ds.Tables("itens").Rows(i).Item("descrecivil")
                 dr13("dtinclusao") = formatdatenull(ds.Tables("itens").Rows(i).Item("dtinclusao"))
@@ -330,7 +330,7 @@ Partial Public Class frmFichaPessoas
                 dr2("relacao") = ds.Tables("dependentes").Rows(i).Item("descrrelacao")
                 dr2("dependente") = ds.Tables("dependentes").Rows(i).Item("dependente")
                 dr2("nascimento") = formatdatenull(ds.Tables("dependentes").Rows(i).Item("nascimento"))
-                dr2("sexo") = IIf(ds.Tables("dependentes").Rows(i).Item("sexo") = "M", "MASCULINO", "FEMININO")
+                dr2("sexo") = IIf(ds.Tables("dependentes").Rows(i).Item("sexo").ToString() = "M", "MASCULINO", "FEMININO")
                 dr2("ecivil") = ds.Tables("dependentes").Rows(i).Item("descrecivil")
                 dr2("dtinclusao") = formatdatenull(ds.Tables("dependentes").Rows(i).Item("dtinclusao"))
                 dr2("dtiniciovig") = formatdatenull(ds.Tables("dependentes").Rows(i).Item("dtiniciovig"))
