@@ -364,6 +364,14 @@ Public Class ComissoesTests
     End Sub
 
     <Test>
+    Public Sub GraficosDeComissaoEProducaoImprimemSemFiltrarAntes()
+        Dim ini As frmInicial = SegurosTests.Abrir()
+        Menu(Of frmGraficoComissao)(ini.lstFinanceiroComissoes, "lstGraficoComissao", Sub(f) f.cmdImprimir.PerformClick())
+        Menu(Of frmGraficoProducao)(ini.lstFinanceiroProducao, "lstProducaoAcumulada", Sub(f) f.cmdImprimir.PerformClick())
+        StringAssert.Contains("Gráfico de Produção", Impressos())
+    End Sub
+
+    <Test>
     Public Sub ProducaoAcumuladaEEvolucaoSomamOPremioDoPeriodo()
         Dim ini As frmInicial = ComissaoRecebidaComSaldo()
         Menu(Of frmGraficoProducao)(ini.lstFinanceiroProducao, "lstProducaoAcumulada", Sub(f)

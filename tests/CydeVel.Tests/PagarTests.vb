@@ -438,6 +438,21 @@ Public Class PagarTests
     End Sub
 
     <Test>
+    Public Sub GraficosDeDespesasSemFornecedorFecham()
+        Valor("delete from fornecedor")
+        For Each tag As String In {"lstGraficoGrupo", "lstGraficoConta", "lstGraficoAnual"}
+            Dim falta As Boolean = False
+            Em("frmFaltaCadastro", Sub(f)
+                falta = True
+                f.Close()
+            End Sub)
+            Escolher(ini.lstContasPagar, tag)
+            Assert.IsTrue(falta, tag)
+            Assert.AreEqual("", Erros(), tag)
+        Next
+    End Sub
+
+    <Test>
     Public Sub FluxoDeCaixaMostraOsDebitosDoPeriodo()
         Cadastrar()
         Lancar(55.5, 1, Today.AddDays(3))

@@ -337,6 +337,44 @@ Public Class PropostasTests
     End Sub
 
     <Test>
+    Public Sub RateioOrdenadoPorNomeExcluiOProdutorEscolhido()
+        Dim ini As frmInicial = AbrirComPropostaAuto()
+        AoAbrir("frmProdutores", Sub(f)
+                                     AoAbrir("frmProdutoresFicha", Sub(d)
+                                                                       CType(d, frmProdutoresFicha).txtNome.Text = "PRODUTOR DOIS"
+                                                                       CType(d, frmProdutoresFicha).calPorcentagem.Value = 40
+                                                                       CType(d, frmProdutoresFicha).cmdConfirma.PerformClick()
+                                                                   End Sub)
+                                     ClientesTests.Menu(f, "lstProdutorNovo")
+                                     CType(f, frmProdutores).cmdVoltar.PerformClick()
+                                 End Sub)
+        ClientesTests.Menu(ini, "lstProdutores")
+        NosPremios(ini, Sub(f)
+                            ClientesTests.Digitar(f.cmbTipoMovimento, 0)
+                            ClientesTests.Digitar(f.calPremioLiquido, 1000)
+                            ClientesTests.Digitar(f.calComissaoTrabalhada, 20)
+                            f.calValor01.Value = 1000
+                            AoAbrir("frmProdutoresSelecionar", Sub(d)
+                                                                   Dim k As frmProdutoresSelecionar = CType(d, frmProdutoresSelecionar)
+                                                                   k.GridView1.FocusedRowHandle = k.DsetCadastro.produtores.Rows.IndexOf(k.DsetCadastro.produtores.Select("nome='PRODUTOR DOIS'")(0))
+                                                                   k.cmdSelecionar.PerformClick()
+                                                               End Sub)
+                            ClientesTests.Clicar(f.cmdIncluiProdutorRateio)
+                            ' Sorted by name, descending: PRODUTOR DOIS, the second row of the split, comes first.
+                            f.GridView1.Columns("nome").SortOrder = DevExpress.Data.ColumnSortOrder.Descending
+                            f.GridView1.FocusedRowHandle = 0
+                            Assert.AreEqual(1, f.GridView1.GetDataSourceRowIndex(0))
+                            ClientesTests.Clicar(f.cmdExcluiProdutorRateio)
+                            ClientesTests.Clicar(f.cmdCalcularComissao)
+                            Respostas.Enqueue(DialogResult.Yes)
+                            f.cmdSalvar.PerformClick()
+                        End Sub)
+        Dim m As String = String.Join("|", Mensagens)
+        Assert.AreEqual(1, CInt(Valor("select count(*) from com_rateio")), m)
+        Assert.AreEqual(100D, CDec(Valor("select r.porcentagem from com_rateio r inner join seg_proposta p on r.codprod=p.codprod")), m)
+    End Sub
+
+    <Test>
     Public Sub ComissaoCalculadaSobrePremioDaCalculadoraMaisAdicionalMenosImpostoEExigidaAntesDeGravar()
         Dim ini As frmInicial = AbrirComPropostaAuto()
         Dim valores As New List(Of Decimal)
