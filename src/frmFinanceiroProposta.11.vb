@@ -145,7 +145,7 @@ Partial Public Class frmFinanceiroProposta
                     Return False
                 End If
 
-                If Not myisdate(DsetPropostas.proposta.Rows(0)("dtparccomissao")) Then
+                If IsDBNull(DsetPropostas.proposta.Rows(0)("dtparccomissao")) OrElse Not myisdate(DsetPropostas.proposta.Rows(0)("dtparccomissao")) Then
                     mensagem("Data prevista para pagamento da primeira parcela de comissão inválida.")
                     Return False
                 End If
