@@ -20,7 +20,7 @@ Public Class frmAcumuladoDia
             trava_grid(dbg)
         Else
             ' The form closes without showing data when falta_cadastro reports a problem.
-            Me.Dispose()
+            Me.Close()
         End If
     End Sub
     Function iniciar_form()

@@ -37,8 +37,8 @@ Public Class frmBaixarConta
 
         If Not carrega_combos() Then
             stRetorno = False
-            ' Without a current account the form is disposed and the rest of Load is skipped.
-            Me.Dispose()
+            ' Without a current account the form is closed and the rest of Load is skipped.
+            Me.Close()
         End If
 
         If stRetorno Then

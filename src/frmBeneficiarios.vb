@@ -21,7 +21,7 @@ Public Class frmBeneficiarios
                 End With
             Next
             If wn_linhaalteracao < 0 Then
-                Me.Dispose()
+                Me.Close()
                 Exit Sub
             End If
             With frmPropostaPessoas.DsetPessoas.seg_beneficiarios.Rows(wn_linhaalteracao)

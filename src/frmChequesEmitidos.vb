@@ -16,7 +16,7 @@ Public Class frmChequesEmitidos
         ' Closes the form during Load when the combos cannot be filled, so the screen is never
         ' used without them.
         If Not carrega_combos() Then
-            Me.Dispose()
+            Me.Close()
         End If
 
     End Sub
@@ -52,7 +52,7 @@ Public Class frmChequesEmitidos
         carrega_tabela_cm("parametros", "parametros", "nome", ds, _
                 "select nome from parametros")
         cn.Close()
-        ' The combos are filled only after this check passes; otherwise the caller disposes the
+        ' The combos are filled only after this check passes; otherwise the caller closes the
         ' form.
         If falta_cadastro(ds) = True Then Return False
 

@@ -50,7 +50,7 @@ Public Class frmComplementar
         ' Needs at least one existing payment; on an empty table Rows(0) throws.
         If ds.Tables("pagpagar").Rows(0).Item("multiplo") = "S" Then
             mensagem("Esta conta foi paga com PAGAMENTO MULTIPLO. Não pode haver complemento.")
-            Me.Dispose()
+            Me.Close()
         End If
 
         wl_primeira = False

@@ -19,7 +19,7 @@ Public Class frmCondutores
             End With
         Next
         If wn_linhaalteracao < 0 Then
-            Me.Dispose()
+            Me.Close()
             Exit Sub
         End If
         With frmPropostaAuto.DsetAuto.seg_itenscondutor.Rows(wn_linhaalteracao)

@@ -48,7 +48,7 @@ Public Class frmConsultaLancamento
         Else
             ' When carrega_combos returns False (falta_cadastro was True), the form closes without
             ' showing.
-            Dispose()
+            Close()
             Exit Sub
         End If
     End Sub

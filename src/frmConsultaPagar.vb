@@ -33,7 +33,7 @@ Public Class frmConsultaPagar
         Else
             ' If carrega_combos fails because a required registration is missing, the form is
             ' closed at once.
-            Me.Dispose()
+            Me.Close()
         End If
 
     End Sub

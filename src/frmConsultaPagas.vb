@@ -24,13 +24,13 @@ Public Class frmConsultaPagas
         criar_tabela("fornecedores", ds)
         criar_tabela("cabpagar", ds)
         criar_tabela("parametros", ds)
-        ' If carrega_combos reports missing records, the form is disposed during Load and never
+        ' If carrega_combos reports missing records, the form is closed during Load and never
         ' shown.
         If carrega_combos() = True Then
             wl_primeira = False
             trava_grid(dbg)
         Else
-            Me.Dispose()
+            Me.Close()
         End If
     End Sub
 

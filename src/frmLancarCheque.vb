@@ -43,7 +43,7 @@ Public Class frmLancarCheque
             End If
             wl_primeira = False
         Else
-            Me.Dispose()
+            Me.Close()
         End If
     End Sub
 
@@ -110,7 +110,7 @@ Public Class frmLancarCheque
 
         End If
         cn.Close()
-        ' When falta_cadastro reports a gap, Load disposes the form instead of showing it.
+        ' When falta_cadastro reports a gap, Load closes the form instead of showing it.
         If falta_cadastro(ds) Then
             Return False
         End If

@@ -74,7 +74,7 @@ Public Class frmLancarConta
 
             ' carrega_combos returned False because falta_cadastro found a required table empty,
             ' so the dialog closes without showing.
-            Me.Dispose()
+            Me.Close()
 
         End If
 

@@ -56,8 +56,8 @@ Public Class frmLancarSimples
             End If
             wl_primeira = False
         Else
-            ' If carrega_combos reports missing data, the form is disposed during Load.
-            Me.Dispose()
+            ' If carrega_combos reports missing data, the form is closed during Load.
+            Me.Close()
         End If
     End Sub
     ''' <summary>

@@ -13,7 +13,7 @@ Partial Public Class frmMalaCNH
         cn.Close()
         If ds.Tables("cartas").Rows.Count = 0 Then
             mensagem("Não existem cartas cadastradas para esta rotina. Cadastre uma carta e tente novamente.")
-            Me.Dispose()
+            Me.Close()
             Exit Sub
         End If
         preenche_combo(cmbCor, "cartas_cores", "descricao", ds)
@@ -31,7 +31,7 @@ Partial Public Class frmMalaCNH
         DsCarta.cnh.Rows.Clear()
         If Trim(ds.Tables("parametros").Rows(0).Item("email") & "") = "" Then
             mensagem("Não há email cadastrado para a corretora, e esta informação será usada para o remetente da mensagem. Entre na opção PREFERÊNCIAS e cadastre o email da corretora antes de usar esta opção.")
-            Me.Dispose()
+            Me.Close()
         End If
     End Sub
 

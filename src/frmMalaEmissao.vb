@@ -21,12 +21,12 @@ Public Class frmMalaEmissao
         End Try
         If ds.Tables("cartas").Rows.Count = 0 Then
             mensagem("Não existem cartas cadastradas para esta rotina. Cadastre uma carta e tente novamente.")
-            Me.Dispose()
+            Me.Close()
             Exit Sub
         End If
         If Trim(ds.Tables("parametros").Rows(0).Item("email").ToString) = "" Then
             mensagem("Não há email cadastrado para a corretora, e esta informação será usada para o remetente da mensagem. Entre na opção PREFERÊNCIAS e cadastre o email da corretora antes de usar esta opção.")
-            Me.Dispose()
+            Me.Close()
             Exit Sub
         End If
         preenche_combo(cmbCarta, "cartas", "titulo", ds)

@@ -42,12 +42,12 @@ Public Class frmMalaNomeI
         ' Rows(0) requires the parametros table to hold at least one row after carrega_combos.
         If IsDBNull(ds.Tables("parametros").Rows(0).Item("endereco")) Then
             mensagem("Não há endereço cadastrado para a corretora, e esta informação será usada para o remetente da carta. Entre na opção PREFERÊNCIAS e cadastre o endereço da corretora antes de usar esta opção.")
-            ' Dispose inside Load closes the form before it is shown, so the letter screens
+            ' Close inside Load ends the form before it is shown, so the letter screens
             ' never open without a sender address.
-            Me.Dispose()
+            Me.Close()
         ElseIf ds.Tables("parametros").Rows(0).Item("endereco") = "" Then
             mensagem("Não há endereço cadastrado para a corretora, e esta informação será usada para o remetente da carta. Entre na opção PREFERÊNCIAS e cadastre o endereço da corretora antes de usar esta opção.")
-            Me.Dispose()
+            Me.Close()
         End If
     End Sub
 

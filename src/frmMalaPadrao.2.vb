@@ -2,7 +2,7 @@ Partial Public Class frmMalaPadrao
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Builds the tables, fills the combos and shows the first letter. The form is disposed when no
+    ''' Builds the tables, fills the combos and shows the first letter. The form is closed when no
     ''' letters exist for this type or the brokerage has no sender e-mail.
     ''' </summary>
     Private Sub frmMalaPadrao_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -30,7 +30,7 @@ Partial Public Class frmMalaPadrao
         ' need at least one.
         If carrega_combos() = False Then
             mensagem("Não existem cartas cadastradas para esta rotina. Cadastre uma carta e tente novamente.")
-            Me.Dispose()
+            Me.Close()
         Else
 
             'monta o filtro
@@ -55,10 +55,10 @@ Partial Public Class frmMalaPadrao
             'verifica se tem e-mail cadastrado
             If IsDBNull(ds.Tables("parametros").Rows(0).Item("email")) Then
                 mensagem("Não há email cadastrado para a corretora, e esta informação será usada para o remetente da mensagem. Entre na opção PREFERÊNCIAS e cadastre o email da corretora antes de usar esta opção.")
-                Me.Dispose()
+                Me.Close()
             ElseIf ds.Tables("parametros").Rows(0).Item("email") = "" Then
                 mensagem("Não há email cadastrado para a corretora, e esta informação será usada para o remetente da mensagem. Entre na opção PREFERÊNCIAS e cadastre o email da corretora antes de usar esta opção.")
-                Me.Dispose()
+                Me.Close()
             End If
 
         End If

@@ -182,7 +182,7 @@ Partial Public Class frmMalaPadraoI
         Next
         If carrega_combos() = False Then
             mensagem("Não existem cartas cadastradas para esta rotina. Cadastre uma carta e tente novamente.")
-            Me.Dispose()
+            Me.Close()
             Exit Sub
         End If
         monta_filtro()
@@ -196,7 +196,7 @@ Partial Public Class frmMalaPadraoI
         cmdRelatorioLicenciamento.Visible = (wn_tipocarta = 3)
         If Trim(ds.Tables("parametros").Rows(0).Item("endereco") & "") = "" Then
             mensagem("Não há endereço cadastrado para a corretora, e esta informação será usada para o remetente da carta. Entre na opção PREFERÊNCIAS e cadastre o endereço da corretora antes de usar esta opção.")
-            Me.Dispose()
+            Me.Close()
         End If
     End Sub
 

@@ -10,7 +10,7 @@ Partial Public Class frmMalaPersonalizada
         Next
         If carrega_combos() = False Then
             mensagem("Não existem cartas cadastradas para esta rotina. Cadastre uma carta e tente novamente.")
-            Me.Dispose()
+            Me.Close()
             Exit Sub
         End If
         monta_filtro()
@@ -22,7 +22,7 @@ Partial Public Class frmMalaPersonalizada
         dbgFiltro.Rows.Clear()
         If Trim(ds.Tables("parametros").Rows(0).Item("email") & "") = "" Then
             mensagem("Não há email cadastrado para a corretora, e esta informação será usada para o remetente da mensagem. Entre na opção PREFERÊNCIAS e cadastre o email da corretora antes de usar esta opção.")
-            Me.Dispose()
+            Me.Close()
         End If
     End Sub
 

@@ -28,7 +28,7 @@ Public Class frmPagasCheque
         ' If the lookup tables cannot be loaded, the form closes before any query against the
         ' selected cheque runs.
         If Not carrega_combos() Then
-            Me.Dispose()
+            Me.Close()
             Exit Sub
         End If
 

@@ -57,8 +57,8 @@ Public Class frmSegPropostas
                 NavBarItem25.Visible = False
             End If
         Else
-            ' If loading fails the form disposes itself from inside Load.
-            Me.Dispose()
+            ' If loading fails the form closes itself from inside Load.
+            Me.Close()
         End If
 
     End Sub

@@ -26,9 +26,9 @@ Public Class frmSinistro
 
         Dim wl_retorno As Boolean = monta_tela()
 
-        ' A failed load disposes the form while it is still loading, so it never stays open.
+        ' A failed load closes the form while it is still loading, so it never stays open.
         If wl_retorno = False Then
-            Me.Dispose()
+            Me.Close()
         End If
     End Sub
 
