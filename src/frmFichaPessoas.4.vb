@@ -21,7 +21,7 @@ Partial Public Class frmFichaPessoas
         Dim dr7, dr6, dr39, dr8, dr13, dr2, dr4, dr14, dr15, dr29, dr5, dr16 As System.Data.DataRow
         Dim dr10, dr11, dr69, dr95 As System.Data.DataRow
         Dim rptapp As rptPropostaPessoas
-        Dim clp As Single
+        Dim clp As Decimal
         Dim e As Double
         Dim pasta As String = ""
 
@@ -172,7 +172,7 @@ Partial Public Class frmFichaPessoas
         End If
 
         If chkObsProposta.Checked = True Then
-            If Trim(ds.Tables("seg_proposta").Rows(0).Item("obs")) <> "" Then
+            If Not IsDBNull(ds.Tables("seg_proposta").Rows(0).Item("obs")) AndAlso Trim(ds.Tables("seg_proposta").Rows(0).Item("obs")) <> "" Then
                 dsrel.obsproposta.Rows.Add()
                 dr95 = dsrel.obsproposta.Rows(0)
                 dr95("descricao") = ds.Tables("seg_proposta").Rows(0).Item("obs")
@@ -223,9 +223,9 @@ Partial Public Class frmFichaPessoas
                     dr11 = Nothing
                 End If
             Next
-            ' The TOTAL row is added only when the sum is above 1. A total of 1.00 or less, or no
+            ' The TOTAL row is added only when the sum is above zero. A total of zero or less, or no
             ' matching commissions, prints no total. Example: 150.25 + 150.25 gives TOTAL 300.50.
-            If clp > 1 Then
+            If clp > 0 Then
                 dsrel.comissoespessoas.Rows.Add()
                 dr11 = dsrel.comissoespessoas.Rows(dsrel.comissoespessoas.Rows.Count - 1)
                 dr11("vencimento") = "TOTAL"
@@ -381,7 +381,7 @@ Partial Public Class frmFichaPessoas
         If chkObsItem.Checked = True Then
             For i = 0 To ds.Tables("itens").Rows.Count - 1
                 ' Items with a blank note add no row.
-                If Trim(ds.Tables("itens").Rows(i).Item("obsitem")) <> "" Then
+                If Not IsDBNull(ds.Tables("itens").Rows(i).Item("obsitem")) AndAlso Trim(ds.Tables("itens").Rows(i).Item("obsitem")) <> "" Then
                     dsrel.obsitemp.Rows.Add()
                     dr5 = dsrel.obsitemp.Rows(dsrel.obsitemp.Rows.Count - 1)
                     dr5("chaveitem") = ds.Tables("itens").Rows(i).Item("chaveitem")
