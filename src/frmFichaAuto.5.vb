@@ -320,7 +320,7 @@ Partial Public Class frmFichaAuto
 
         ' A row is added only when the note has more than blank spaces.
         If chkObsProposta.Checked Then
-            If Trim(ds.Tables("seg_proposta").Rows(0).Item("obs")) <> "" Then
+            If Not IsDBNull(ds.Tables("seg_proposta").Rows(0).Item("obs")) AndAlso Trim(ds.Tables("seg_proposta").Rows(0).Item("obs")) <> "" Then
                 ds1.obsproposta.Rows.Add()
                 With ds1.obsproposta.Rows(0)
                     .Item("descricao") = ds.Tables("seg_proposta").Rows(0).Item("obs")
@@ -570,7 +570,7 @@ Partial Public Class frmFichaAuto
         If chkObsItem.Checked Then
             For i = 0 To ds.Tables("itens").Rows.Count - 1
                 ' Items whose note is blank after Trim get no obsitem row.
-                If Trim(ds.Tables("itens").Rows(i).Item("obsitem")) <> "" Then
+                If Not IsDBNull(ds.Tables("itens").Rows(i).Item("obsitem")) AndAlso Trim(ds.Tables("itens").Rows(i).Item("obsitem")) <> "" Then
                     ds1.obsitem.Rows.Add()
                     With ds1.obsitem.Rows(ds1.obsitem.Rows.Count - 1)
                         .Item("chaveitem") = ds.Tables("itens").Rows(i).Item("chaveitem")
