@@ -346,20 +346,21 @@ Partial Public Class frmFichaCliente
         Dim wn_codcliente As Integer
 
         cmd.Connection = Cn
-        ' codigocliente is text, so the order is by characters. Codes written as five-character
-        ' strzero values sort the same way as numbers. A shorter or non-numeric code can sort
-        ' above the true maximum.
-        cmd.CommandText = "select top 1 codigocliente from clientes order by codigocliente desc"
+        ' codigocliente is text, so ordering by it would be by characters, not by number. Every
+        ' stored code is read instead, and the numeric maximum is taken below.
+        cmd.CommandText = "select codigocliente from clientes where codigocliente is not null"
         wn_codcliente = 0
 
         Try
             abrir_cn()
 
             Rs = cmd.ExecuteReader()
-            If Rs.Read Then
-                ' Val reads only the leading digits, so a non-numeric top code yields 0.
-                wn_codcliente = Val(Rs.GetString(0))
-            End If
+            While Rs.Read
+                ' Val reads only the leading digits, so a non-numeric code yields 0.
+                If Val(Rs.GetString(0)) > wn_codcliente Then
+                    wn_codcliente = Val(Rs.GetString(0))
+                End If
+            End While
             Rs.Close()
             Cn.Close()
 
