@@ -276,6 +276,29 @@ Public Class ClientesTests
         Assert.AreEqual("BELTRANO SILVA", ini.DsDevClientes.clientes.Rows(0)("nome"))
     End Sub
 
+    ' With codes of different lengths on file, the code proposed and the code that replaces one
+    ' already in use on saving both follow the highest number, not the highest text.
+    <Test>
+    Public Sub CodigoNovoSegueOMaiorNumeroEntreCodigosDeTamanhosDiferentes()
+        Dim ini As frmInicial = Abrir()
+        Valor("insert into clientes (codcli,nome,pessoa,status,codigocliente) values (801,'CLIENTE NOVE','F',1,'9')")
+        Valor("insert into clientes (codcli,nome,pessoa,status,codigocliente) values (802,'CLIENTE DEZ','F',1,'00010')")
+        Dim proposto As String = ""
+        AoAbrir("frmFichaCliente", Sub(f)
+                                       Dim fc As frmFichaCliente = CType(f, frmFichaCliente)
+                                       proposto = fc.txtCodigo.Text
+                                       Digitar(fc.TextEdit1, "FULANO DE TAL")
+                                       Digitar(fc.txtCodigo, "00010")
+                                       fc.optMasculino.Checked = True
+                                       Digitar(fc.LookUpEdit4, 1)
+                                       Respostas.Enqueue(DialogResult.Yes)
+                                       fc.cmdSalvar.PerformClick()
+                                   End Sub)
+        Menu(ini, "lstClienteNovo")
+        Assert.AreEqual("00011", proposto)
+        Assert.AreEqual("00011", Valor("select codigocliente from clientes where nome='FULANO DE TAL'"), String.Join("|", Mensagens))
+    End Sub
+
     ' Mono's file dialog: the path typed in its name box, then its Open button.
     Friend Shared Sub EscolherArquivo(ByVal d As Form, ByVal arquivo As String)
         Dim todos As New List(Of Control)

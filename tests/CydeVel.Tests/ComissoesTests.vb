@@ -350,6 +350,37 @@ Public Class ComissoesTests
         Assert.AreEqual(1, CInt(Valor("select qtdparccomissao from seg_proposta")))
     End Sub
 
+    ' A commission entry with no proposal, and an extra entry whose extra record is gone: the
+    ' statement lists both, and the digital archive of the first is refused with a message.
+    <Test>
+    Public Sub ExtratoListaLancamentosSemRegistroLigadoERecusaSeuArquivoDigital()
+        Dim ini As frmInicial = Cena()
+        Dim hoje As String = Format(Today, "yyyy-MM-dd") & " 00:00:00"
+        Sql("insert into com_extrato (codprod,dtlanca,descrlanca,vllanca,tipodc,vlsaldo,tipolancamento,origem,pagamento) values (1,'" & hoje & "','COMISSAO AVULSA',30,'C',30,'C',0,'N')")
+        Sql("insert into com_extrato (codprod,dtlanca,descrlanca,vllanca,tipodc,vlsaldo,tipolancamento,origem,pagamento) values (1,'" & hoje & "','EXTRA APAGADO',50,'C',80,'E',99,'N')")
+        Menu(Of frmExtratoDetalhado)(ini.lstFinanceiroComissoes, "lstExtratoDetalhado", Sub(f)
+            f.cmbProdutor.EditValue = 1
+            f.cmdFiltrar.PerformClick()
+            Assert.AreEqual(2, f.DsGrafico.extrato.Rows.Count)
+            Assert.AreEqual("", f.DsGrafico.extrato.Rows(1)("detalhe"))
+            f.GridView1.FocusedRowHandle = 0
+            f.cmdDigital.PerformClick()
+        End Sub)
+        Assert.AreEqual({"Arquivo digital inexistente para este lançamento."}, Mensagens.ToArray())
+    End Sub
+
+    ' A proposal with no start of cover is counted by its emission in the evolution by period.
+    <Test>
+    Public Sub EvolucaoPelaEmissaoContaPropostaSemInicioDeVigencia()
+        Dim ini As frmInicial = Cena()
+        Sql("update seg_proposta set dtiniciovig=null")
+        Menu(Of frmEvolucaoProducao)(ini.lstFinanceiroProducao, "lstEvolucaoPeriodo", Sub(f)
+            f.dteInicio.EditValue = CDate("2026-03-01") : f.dteFinal.EditValue = CDate("2026-03-31")
+            f.cmdFiltar.PerformClick()
+            Assert.AreEqual(1000D, CDec(f.DsGrafico.grafico_linhas.Rows(0)("valor")))
+        End Sub)
+    End Sub
+
     <Test>
     Public Sub GraficoDeComissoesSomaAsAReceberDoPeriodo()
         Dim ini As frmInicial = ComissaoRecebidaComSaldo()

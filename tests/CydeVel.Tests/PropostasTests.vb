@@ -477,4 +477,37 @@ Public Class PropostasTests
         Assert.AreEqual(2, CInt(Valor("select count(*) from com_rateio r inner join produtores p on r.codprod=p.codprod where p.nome='PRODUTOR UM' and r.porcentagem=30")), m)
     End Sub
 
+    ' Two producers with a percentage typed for the first only, and the grade box ticked with no
+    ' grade on file: the invoice is saved with the commission of the first producer.
+    <Test>
+    Public Sub FaturaComPercentualSoDoPrimeiroProdutorESemGradeGravaAComissao()
+        Dim ini As frmInicial = SegurosTests.Abrir()
+        SegurosTests.NovaPropostaRE(ini)
+        SegurosTests.NaPasta(ini, Sub(sp)
+                                      AoAbrir("frmFaturas", Sub(f)
+                                                                AoAbrir("frmFaturaDetalhe", Sub(d)
+                                                                                                Dim fd As frmFaturaDetalhe = CType(d, frmFaturaDetalhe)
+                                                                                                fd.cmbCheck.Properties.Items(1).CheckState = CheckState.Checked
+                                                                                                fd.txtQtd.Text = "2"
+                                                                                                fd.chkGrade.Checked = True
+                                                                                                fd.cmdOk.PerformClick()
+                                                                                                For Each r As DataRow In fd.DsDevSeguros.fatura_detalhe.Rows
+                                                                                                    r("dtvenc") = Today.AddMonths(CInt(r("parcela")))
+                                                                                                    r("dtcomissao") = Today.AddMonths(CInt(r("parcela")))
+                                                                                                    r("vlparcela") = 550 : r("parcelacalculo") = 500 : r("prod01") = 10
+                                                                                                Next
+                                                                                                Respostas.Enqueue(DialogResult.Yes)
+                                                                                                fd.cmdSalvar.PerformClick()
+                                                                                            End Sub)
+                                                                ClientesTests.Clicar(CType(f, frmFaturas).cmdIncluir)
+                                                                f.Close()
+                                                            End Sub)
+                                      sp.GridView1.FocusedRowHandle = 0
+                                      SegurosTests.Link(sp.NavBarItem18)
+                                  End Sub)
+        Dim m As String = String.Join("|", Mensagens)
+        Assert.AreEqual(2, CInt(Valor("select count(*) from com_rateio r inner join produtores p on r.codprod=p.codprod where p.nome='CORRETORA' and r.porcentagem=100")), m)
+        Assert.AreEqual(100D, CDec(Valor("select sum(valor) from com_parcelas where chavefatura>0")), m)
+    End Sub
+
 End Class

@@ -81,6 +81,26 @@ Public Class SegurosTests
         StringAssert.Contains("SEGURADORA UM", txt)
     End Sub
 
+    ' A proposal with no note and an item with no note, number or complement is still printed,
+    ' with the notes asked for.
+    <Test>
+    Public Sub PropostaSemObservacaoNemComplementoImpressaNaFicha()
+        Dim ini As frmInicial = Abrir()
+        NovaPropostaRE(ini)
+        Valor("update seg_proposta set obs=null")
+        Valor("update seg_itensre set obsitem=null, complemento=null")
+        NaPasta(ini, Sub(sp)
+                         AoAbrir("frmFichaRE", Sub(x)
+                                                   CType(x, frmFichaRE).chkObsProposta.Checked = True
+                                                   CType(x, frmFichaRE).chkObsItem.Checked = True
+                                                   CType(x, frmFichaRE).cmdImprimir.PerformClick()
+                                                   CType(x, frmFichaRE).cmdSair.PerformClick()
+                                               End Sub)
+                         Link(sp.NavBarItem15)
+                     End Sub)
+        StringAssert.Contains("CASA DE PRAIA", Cenario.Impressos(), String.Join("|", Mensagens))
+    End Sub
+
     <Test>
     Public Sub PropostaExcluidaDaPastaEClienteComSeguroNaoEExcluido()
         Dim ini As frmInicial = Abrir()
@@ -172,6 +192,31 @@ Public Class SegurosTests
         Assert.Contains("Data final deve ser maior ou igual à data inicial.", Mensagens)
         StringAssert.Contains("CASA DE PRAIA", Cenario.Impressos("rptPropostaRE"), String.Join("|", Mensagens))
         StringAssert.Contains("SEGURADORA UM", Cenario.Impressos("rptPropostaPessoas"))
+    End Sub
+
+    ' Renewal sheets of proposals with no note and items with no note or complement are printed,
+    ' with the notes asked for in the print defaults.
+    <Test>
+    Public Sub RenovacoesImprimemFichasSemObservacaoNemComplemento()
+        Dim ini As frmInicial = Abrir()
+        NovaPropostaRE(ini)
+        NovaPropostaPessoas(ini)
+        Valor("update seg_proposta set obs=null")
+        Valor("update seg_itensre set obsitem=null, complemento=null")
+        Valor("update seg_itenspessoas set obsitem=null")
+        Assert.AreEqual(1, CInt(Valor("select count(*) from padroesimpressao")))
+        Valor("update padroesimpressao set r_obsproposta='S', r_obsitem='S', p_obsproposta='S', p_obsitem='S'")
+        AoAbrir("frmRenovacoes", Sub(f)
+                                     Dim r As frmRenovacoes = CType(f, frmRenovacoes)
+                                     r.dteFinal.DateTime = Today.AddYears(1)
+                                     r.cmdOk.PerformClick()
+                                     AoAbrir("frmFichaTodas", Sub(x) CType(x, frmFichaTodas).cmdImprimir.PerformClick())
+                                     r.cmdFichas.PerformClick()
+                                     r.cmdVoltar.PerformClick()
+                                 End Sub)
+        ClientesTests.Menu(ini, "lstRenovacoes")
+        StringAssert.Contains("CASA DE PRAIA", Cenario.Impressos("rptPropostaRE"), String.Join("|", Mensagens))
+        StringAssert.Contains("SEGURADORA UM", Cenario.Impressos("rptPropostaPessoas"), String.Join("|", Mensagens))
     End Sub
 
     ' A claim on the RE proposal's item (claim status and nature entered first in their registers),
