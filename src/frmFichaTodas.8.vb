@@ -258,7 +258,7 @@ Partial Public Class frmFichaTodas
                             .Item("titular") = .Item("titular") & Chr(13) & Chr(10) & "Qtd.Sinistros: " & tx1
                         End If
                     End If
-                    .Item("sexo") = IIf(ds.Tables("itens").Rows(t1)("sexo") = "M", "MASCULINO", "FEMININO")
+                    .Item("sexo") = IIf(ds.Tables("itens").Rows(t1)("sexo").ToString() = "M", "MASCULINO", "FEMININO")
                     .Item("nascimento") = Rotinas.formatdatenull(ds.Tables("itens").Rows(t1)("nascimento"))
                     .Item("ecivil") = ds.Tables("itens").Rows(t1)("descrecivil")
                     .Item("dtinclusao") = Rotinas.formatdatenull(ds.Tables("itens").Rows(t1)("dtinclusao"))
@@ -333,7 +333,7 @@ Partial Public Class frmFichaTodas
                     .Item("relacao") = ds.Tables("dependentes").Rows(t1)("descrrelacao")
                     .Item("dependente") = ds.Tables("dependentes").Rows(t1)("dependente")
                     .Item("nascimento") = Rotinas.formatdatenull(ds.Tables("dependentes").Rows(t1)("nascimento"))
-                    .Item("sexo") = IIf(ds.Tables("dependentes").Rows(t1)("sexo") = "M", "MASCULINO", "FEMININO")
+                    .Item("sexo") = IIf(ds.Tables("dependentes").Rows(t1)("sexo").ToString() = "M", "MASCULINO", "FEMININO")
                     .Item("ecivil") = ds.Tables("dependentes").Rows(t1)("descrecivil")
                     .Item("dtinclusao") = Rotinas.formatdatenull(ds.Tables("dependentes").Rows(t1)("dtinclusao"))
                     .Item("dtiniciovig") = Rotinas.formatdatenull(ds.Tables("dependentes").Rows(t1)("dtiniciovig"))
