@@ -807,7 +807,7 @@ Public Class frmAcompanhaSinistro
             If wc_tiporamo = "R" Then ds_cabec.cabec.Rows(0).Item("item") = .Item("nitem")
             ds_cabec.cabec.Rows(0).Item("seguradora") = .Item("descricao")
             If wc_tiporamo = "R" Then
-                ds_cabec.cabec.Rows(0).Item("veiculo") = Trim(Trim(.Item("tipologradouro")) + " " + Trim(.Item("logradouro")) + " " + Trim(.Item("numero")) + " " + Trim(.Item("complemento")))
+                ds_cabec.cabec.Rows(0).Item("veiculo") = Trim(Trim(.Item("tipologradouro")) + " " + Trim(.Item("logradouro")) + " " + Trim(.Item("numero").ToString()) + " " + Trim(.Item("complemento").ToString()))
             Else
                 ds_cabec.cabec.Rows(0).Item("veiculo") = Trim(.Item("titular"))
             End If
