@@ -282,8 +282,12 @@ Public Class frmAcompanhaSinistro
 
             ' Closed before the refresh because filtrar_processos opens the connection again and
             ' closes it at its end.
-            cn.Close()
-            filtrar_processos()
+            Try
+                cn.Close()
+                filtrar_processos()
+            Catch ex As Exception
+                erro_comum()
+            End Try
         Catch ex As Exception
             tr_exctrans.Rollback()
             erro_comum()
@@ -803,7 +807,7 @@ Public Class frmAcompanhaSinistro
             If wc_tiporamo = "R" Then ds_cabec.cabec.Rows(0).Item("item") = .Item("nitem")
             ds_cabec.cabec.Rows(0).Item("seguradora") = .Item("descricao")
             If wc_tiporamo = "R" Then
-                ds_cabec.cabec.Rows(0).Item("veiculo") = Trim(Trim(.Item("tipologradouro")) + " " + Trim(.Item("logradouro")) + " " + Trim(.Item("numero")) + " " + Trim(.Item("complemento")))
+                ds_cabec.cabec.Rows(0).Item("veiculo") = Trim(Trim(.Item("tipologradouro")) + " " + Trim(.Item("logradouro")) + " " + Trim(.Item("numero").ToString()) + " " + Trim(.Item("complemento").ToString()))
             Else
                 ds_cabec.cabec.Rows(0).Item("veiculo") = Trim(.Item("titular"))
             End If

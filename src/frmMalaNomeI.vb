@@ -42,12 +42,12 @@ Public Class frmMalaNomeI
         ' Rows(0) requires the parametros table to hold at least one row after carrega_combos.
         If IsDBNull(ds.Tables("parametros").Rows(0).Item("endereco")) Then
             mensagem("Não há endereço cadastrado para a corretora, e esta informação será usada para o remetente da carta. Entre na opção PREFERÊNCIAS e cadastre o endereço da corretora antes de usar esta opção.")
-            ' Dispose inside Load closes the form before it is shown, so the letter screens
+            ' Close inside Load ends the form before it is shown, so the letter screens
             ' never open without a sender address.
-            Me.Dispose()
+            Me.Close()
         ElseIf ds.Tables("parametros").Rows(0).Item("endereco") = "" Then
             mensagem("Não há endereço cadastrado para a corretora, e esta informação será usada para o remetente da carta. Entre na opção PREFERÊNCIAS e cadastre o endereço da corretora antes de usar esta opção.")
-            Me.Dispose()
+            Me.Close()
         End If
     End Sub
 
@@ -133,6 +133,10 @@ Public Class frmMalaNomeI
         For i As Integer = 0 To ds.Tables("filtro").Rows.Count - 1
             Dim drFiltro As DataRow = ds.Tables("filtro").Rows(i)
             Dim enderecofiltro As String = ""
+            endereco = ""
+            cidade = ""
+            estado = ""
+            cep = ""
 
             cmdend.Parameters("pcodcli").Value = drFiltro.Item("codcli")
             ' This reader shares cn with the loop and must be closed before the next

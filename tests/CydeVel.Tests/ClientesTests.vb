@@ -276,6 +276,29 @@ Public Class ClientesTests
         Assert.AreEqual("BELTRANO SILVA", ini.DsDevClientes.clientes.Rows(0)("nome"))
     End Sub
 
+    ' With codes of different lengths on file, the code proposed and the code that replaces one
+    ' already in use on saving both follow the highest number, not the highest text.
+    <Test>
+    Public Sub CodigoNovoSegueOMaiorNumeroEntreCodigosDeTamanhosDiferentes()
+        Dim ini As frmInicial = Abrir()
+        Valor("insert into clientes (codcli,nome,pessoa,status,codigocliente) values (801,'CLIENTE NOVE','F',1,'9')")
+        Valor("insert into clientes (codcli,nome,pessoa,status,codigocliente) values (802,'CLIENTE DEZ','F',1,'00010')")
+        Dim proposto As String = ""
+        AoAbrir("frmFichaCliente", Sub(f)
+                                       Dim fc As frmFichaCliente = CType(f, frmFichaCliente)
+                                       proposto = fc.txtCodigo.Text
+                                       Digitar(fc.TextEdit1, "FULANO DE TAL")
+                                       Digitar(fc.txtCodigo, "00010")
+                                       fc.optMasculino.Checked = True
+                                       Digitar(fc.LookUpEdit4, 1)
+                                       Respostas.Enqueue(DialogResult.Yes)
+                                       fc.cmdSalvar.PerformClick()
+                                   End Sub)
+        Menu(ini, "lstClienteNovo")
+        Assert.AreEqual("00011", proposto)
+        Assert.AreEqual("00011", Valor("select codigocliente from clientes where nome='FULANO DE TAL'"), String.Join("|", Mensagens))
+    End Sub
+
     ' Mono's file dialog: the path typed in its name box, then its Open button.
     Friend Shared Sub EscolherArquivo(ByVal d As Form, ByVal arquivo As String)
         Dim todos As New List(Of Control)
@@ -325,6 +348,27 @@ Public Class ClientesTests
         Assert.AreEqual("APÓLICE 2026", Valor("select descricao from digital where origem=30"))
         Assert.AreEqual(Path.Combine(CurDir(), "documentos", "C00000001.PDF"), entregue, String.Join("|", Mensagens))
         Assert.AreEqual("APOLICE", File.ReadAllText(entregue))
+    End Sub
+
+    <Test>
+    Public Sub ArquivoDigitalGuardadoSemTipoDeDocumentoCadastrado()
+        Dim ini As frmInicial = Abrir()
+        NovoCliente(ini, "FULANO DE TAL")
+        ini.GridView1.FocusedRowHandle = 0
+        Dim arquivo As String = Path.Combine(CurDir(), "apolice.pdf")
+        File.WriteAllText(arquivo, "APOLICE")
+        AoAbrir("frmArqDigital", Sub(f)
+                                     AoAbrir("frmDescricaoArquivoDigital", Sub(d)
+                                                                               CType(d, frmDescricaoArquivoDigital).txtDescricao.Text = "APÓLICE 2026"
+                                                                               CType(d, frmDescricaoArquivoDigital).cmdIncluir.PerformClick()
+                                                                           End Sub)
+                                     AoAbrir("", Sub(d) EscolherArquivo(d, arquivo))
+                                     CType(f, frmArqDigital).cmdIncluir.PerformClick()
+                                     f.Close()
+                                 End Sub)
+        Menu(ini, "lstDigitalCliente")
+        Assert.AreEqual("APÓLICE 2026", Valor("select descricao from digital where origem=30"), String.Join("|", Mensagens))
+        CollectionAssert.AreEqual({"Confirma Gravação do Dados?"}, Mensagens)
     End Sub
 
     <Test>
@@ -396,6 +440,22 @@ Public Class ClientesTests
         Assert.Contains("Informe parte do nome do cliente.", Mensagens)
         Assert.AreEqual(1, ini.GridView1.RowCount)
         Assert.AreEqual("BELTRANO SILVA", ini.DsDevClientes.clientes.Rows(0)("nome"))
+    End Sub
+
+    <Test>
+    Public Sub BuscaPeloCPFDigitadoComEspacosAntesAchaOCliente()
+        Dim ini As frmInicial = Abrir()
+        NovoCliente(ini, "FULANO DE TAL", "101", False)
+        Valor("update clientes set cpf='123.456.789-09'")
+        AoAbrir("frmBuscaCliente", Sub(f)
+                                       Dim b As frmBuscaCliente = CType(f, frmBuscaCliente)
+                                       b.optCPFCNPJ.Checked = True
+                                       b.txtCPFCNPJ.Text = "  12345678909"
+                                       b.cmdConfirma.PerformClick()
+                                   End Sub)
+        Clicar(ini.cmdBuscaCliente)
+        Assert.AreEqual(1, ini.GridView1.RowCount, String.Join("|", Mensagens))
+        Assert.AreEqual("FULANO DE TAL", ini.DsDevClientes.clientes.Rows(0)("nome"))
     End Sub
 
     ' The evaluation version: no CEP completion, and no client beyond the 21st (a count equal to

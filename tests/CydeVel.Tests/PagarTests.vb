@@ -286,6 +286,21 @@ Public Class PagarTests
     End Sub
 
     <Test>
+    Public Sub TotalDasContasAPagarGuardaOsCentavos()
+        Cadastrar()
+        Lancar(33333.33, 3, Today.AddDays(2))
+        Em("frmConsultaPagar", Sub(f)
+            Dim c As frmConsultaPagar = CType(f, frmConsultaPagar)
+            c.chkAte.Checked = False
+            c.cmdFiltro.PerformClick()
+            c.cmdTotal.PerformClick()
+            c.cmdVoltar.PerformClick()
+        End Sub)
+        Escolher(ini.lstContasPagar, "lstContasPagar")
+        Assert.Contains("Total da consulta: 99.999,99", Mensagens, Erros())
+    End Sub
+
+    <Test>
     Public Sub LancamentoAlteradoListadoEImpresso()
         Cadastrar()
         Lancar(80, 2, Today.AddDays(5))
@@ -307,6 +322,40 @@ Public Class PagarTests
         Imprimir(ini.lstContasPagar, "lstLancamentos", "frmConsultaLancamento", 1)
         StringAssert.Contains("PAPELARIA X", Impresso("rptLancamentos"), Erros())
         StringAssert.Contains("160,00", Impresso("rptLancamentos"))
+    End Sub
+
+    ' In an edit the schedule is rebuilt and a new instalment, which has no key yet, is removed
+    ' before saving.
+    <Test>
+    Public Sub ParcelaNovaExcluidaNaAlteracaoEGravada()
+        Cadastrar()
+        Lancar(80, 2, Today.AddDays(5))
+        Em("frmConsultaLancamento", Sub(f)
+            Dim c As frmConsultaLancamento = CType(f, frmConsultaLancamento)
+            c.dteInicio.DateTime = Today.AddDays(-1) : c.dteFinal.DateTime = Today.AddDays(1)
+            c.cmdFiltro.PerformClick()
+            Em("frmLancarConta", Sub(x)
+                Dim l As frmLancarConta = CType(x, frmLancarConta)
+                l.calValor.EditValue = 240
+                l.cmbParcelas.Value = 4
+                Respostas.Enqueue(DialogResult.Yes)
+                l.cmdMontar.PerformClick()
+                For i As Integer = 0 To 3
+                    l.DsGrid.LancaConta.Rows(i)("vencimento") = Today.AddDays(5).AddMonths(i)
+                Next
+                l.GridView1.FocusedRowHandle = 3
+                Respostas.Enqueue(DialogResult.Yes)
+                l.cmdExcluirLinha.PerformClick()
+                l.calValor.EditValue = 180
+                Respostas.Enqueue(DialogResult.Yes)
+                l.cmdConfirma.PerformClick()
+            End Sub)
+            c.cmdEditar.PerformClick()
+            Ocioso()
+            c.cmdVoltar.PerformClick()
+        End Sub)
+        Escolher(ini.lstContasPagar, "lstEditarLancamento")
+        Assert.AreEqual("180|3|180", Linha("select valorc, (select count(*) from detpagar), (select sum(valord) from detpagar) from cabpagar"), Erros())
     End Sub
 
     <Test>
@@ -386,6 +435,21 @@ Public Class PagarTests
         Pagar("DINHEIRO", "")
         Imprimir(ini.lstContasPagar, "lstGraficoGrupo", "frmGraficoGrupo", 1)
         StringAssert.Contains("70,00", Impresso("rptGraficoGrupo"), Erros())
+    End Sub
+
+    <Test>
+    Public Sub GraficosDeDespesasSemFornecedorFecham()
+        Valor("delete from fornecedor")
+        For Each tag As String In {"lstGraficoGrupo", "lstGraficoConta", "lstGraficoAnual"}
+            Dim falta As Boolean = False
+            Em("frmFaltaCadastro", Sub(f)
+                falta = True
+                f.Close()
+            End Sub)
+            Escolher(ini.lstContasPagar, tag)
+            Assert.IsTrue(falta, tag)
+            Assert.AreEqual("", Erros(), tag)
+        Next
     End Sub
 
     <Test>

@@ -142,6 +142,42 @@ Public Class PropostasTests
         Assert.AreEqual("FEITA", Valor("select c.descricao from campossegurocapa c inner join apoiocampossegurocapa a on c.codcampo=a.chavecampo where a.descricao='VISTORIA'"), m)
     End Sub
 
+    ' A second item of a fleet, given a clause and a driver and then deleted before the proposal is
+    ' saved (its rows still new): the proposal keeps the first item alone, with its own driver.
+    <Test>
+    Public Sub ItemNovoComClausulaECondutorExcluidoAntesDeGravar()
+        AbrirComPropostaAuto(Sub()
+                                 CadastrosTests.PeloInicial("lstVAuxGerais", "lstClausulas", "frmClausulas", Sub(f)
+                                                                                                       CadastrosTests.Clica(f, "cmdOk")
+                                                                                                       AoAbrir("frmClausulasManutencao", Sub(d) CadastrosTests.Caixa("txtDescricao", "cmdConfirma")(d, "VIDROS"))
+                                                                                                       CadastrosTests.Clica(f, "cmdIncluir")
+                                                                                                   End Sub)
+                             End Sub,
+                             Sub(p)
+                                 p.optFrota.Checked = True
+                                 ClientesTests.Clicar(p.cmdIncluirItem)
+                                 p.GridView6.FocusedRowHandle = 0
+                                 ClientesTests.Clicar(p.cmdIncluiClausula)
+                                 AoAbrir("frmCondutores", Sub(c)
+                                                              Dim k As frmCondutores = CType(c, frmCondutores)
+                                                              k.txtNome.Text = "BELTRANO MOTORISTA"
+                                                              k.cmbSexo.SelectedIndex = 0
+                                                              ClientesTests.Digitar(k.cmbRelacao, 0)
+                                                              ClientesTests.Digitar(k.cmbEcivil, 0)
+                                                              ClientesTests.Digitar(k.dteNascimento, New Date(1985, 1, 1))
+                                                              k.cmdConfirma.PerformClick()
+                                                          End Sub)
+                                 ClientesTests.Clicar(p.cmdIncluirCondutor)
+                                 Respostas.Enqueue(DialogResult.Yes)
+                                 ClientesTests.Clicar(p.cmdExcluirItem)
+                             End Sub)
+        Dim m As String = String.Join("|", Mensagens)
+        Assert.AreEqual(1, CInt(Valor("select count(*) from seg_itensauto")), m)
+        Assert.AreEqual(0, CInt(Valor("select count(*) from seg_itensclausula")), m)
+        Assert.AreEqual("CICLANO MOTORISTA", Valor("select nome from seg_itenscondutor"), m)
+        Assert.AreEqual(1, CInt(Valor("select count(*) from seg_itenscondutor")), m)
+    End Sub
+
     ' The questionnaire in use is not offered again, a one-answer question keeps the last answer
     ' ticked, and a profile cleared (after confirmation) leaves the item without questionnaire or answers.
     <Test>
@@ -301,6 +337,44 @@ Public Class PropostasTests
     End Sub
 
     <Test>
+    Public Sub RateioOrdenadoPorNomeExcluiOProdutorEscolhido()
+        Dim ini As frmInicial = AbrirComPropostaAuto()
+        AoAbrir("frmProdutores", Sub(f)
+                                     AoAbrir("frmProdutoresFicha", Sub(d)
+                                                                       CType(d, frmProdutoresFicha).txtNome.Text = "PRODUTOR DOIS"
+                                                                       CType(d, frmProdutoresFicha).calPorcentagem.Value = 40
+                                                                       CType(d, frmProdutoresFicha).cmdConfirma.PerformClick()
+                                                                   End Sub)
+                                     ClientesTests.Menu(f, "lstProdutorNovo")
+                                     CType(f, frmProdutores).cmdVoltar.PerformClick()
+                                 End Sub)
+        ClientesTests.Menu(ini, "lstProdutores")
+        NosPremios(ini, Sub(f)
+                            ClientesTests.Digitar(f.cmbTipoMovimento, 0)
+                            ClientesTests.Digitar(f.calPremioLiquido, 1000)
+                            ClientesTests.Digitar(f.calComissaoTrabalhada, 20)
+                            f.calValor01.Value = 1000
+                            AoAbrir("frmProdutoresSelecionar", Sub(d)
+                                                                   Dim k As frmProdutoresSelecionar = CType(d, frmProdutoresSelecionar)
+                                                                   k.GridView1.FocusedRowHandle = k.DsetCadastro.produtores.Rows.IndexOf(k.DsetCadastro.produtores.Select("nome='PRODUTOR DOIS'")(0))
+                                                                   k.cmdSelecionar.PerformClick()
+                                                               End Sub)
+                            ClientesTests.Clicar(f.cmdIncluiProdutorRateio)
+                            ' Sorted by name, descending: PRODUTOR DOIS, the second row of the split, comes first.
+                            f.GridView1.Columns("nome").SortOrder = DevExpress.Data.ColumnSortOrder.Descending
+                            f.GridView1.FocusedRowHandle = 0
+                            Assert.AreEqual(1, f.GridView1.GetDataSourceRowIndex(0))
+                            ClientesTests.Clicar(f.cmdExcluiProdutorRateio)
+                            ClientesTests.Clicar(f.cmdCalcularComissao)
+                            Respostas.Enqueue(DialogResult.Yes)
+                            f.cmdSalvar.PerformClick()
+                        End Sub)
+        Dim m As String = String.Join("|", Mensagens)
+        Assert.AreEqual(1, CInt(Valor("select count(*) from com_rateio")), m)
+        Assert.AreEqual(100D, CDec(Valor("select r.porcentagem from com_rateio r inner join seg_proposta p on r.codprod=p.codprod")), m)
+    End Sub
+
+    <Test>
     Public Sub ComissaoCalculadaSobrePremioDaCalculadoraMaisAdicionalMenosImpostoEExigidaAntesDeGravar()
         Dim ini As frmInicial = AbrirComPropostaAuto()
         Dim valores As New List(Of Decimal)
@@ -401,6 +475,39 @@ Public Class PropostasTests
         Assert.AreEqual(100D, CDec(Valor("select sum(valor) from com_parcelas where chavefatura>0")), m)
         Assert.AreEqual(2, CInt(Valor("select count(*) from com_rateio r inner join produtores p on r.codprod=p.codprod where p.nome='CORRETORA' and r.porcentagem=70")), m)
         Assert.AreEqual(2, CInt(Valor("select count(*) from com_rateio r inner join produtores p on r.codprod=p.codprod where p.nome='PRODUTOR UM' and r.porcentagem=30")), m)
+    End Sub
+
+    ' Two producers with a percentage typed for the first only, and the grade box ticked with no
+    ' grade on file: the invoice is saved with the commission of the first producer.
+    <Test>
+    Public Sub FaturaComPercentualSoDoPrimeiroProdutorESemGradeGravaAComissao()
+        Dim ini As frmInicial = SegurosTests.Abrir()
+        SegurosTests.NovaPropostaRE(ini)
+        SegurosTests.NaPasta(ini, Sub(sp)
+                                      AoAbrir("frmFaturas", Sub(f)
+                                                                AoAbrir("frmFaturaDetalhe", Sub(d)
+                                                                                                Dim fd As frmFaturaDetalhe = CType(d, frmFaturaDetalhe)
+                                                                                                fd.cmbCheck.Properties.Items(1).CheckState = CheckState.Checked
+                                                                                                fd.txtQtd.Text = "2"
+                                                                                                fd.chkGrade.Checked = True
+                                                                                                fd.cmdOk.PerformClick()
+                                                                                                For Each r As DataRow In fd.DsDevSeguros.fatura_detalhe.Rows
+                                                                                                    r("dtvenc") = Today.AddMonths(CInt(r("parcela")))
+                                                                                                    r("dtcomissao") = Today.AddMonths(CInt(r("parcela")))
+                                                                                                    r("vlparcela") = 550 : r("parcelacalculo") = 500 : r("prod01") = 10
+                                                                                                Next
+                                                                                                Respostas.Enqueue(DialogResult.Yes)
+                                                                                                fd.cmdSalvar.PerformClick()
+                                                                                            End Sub)
+                                                                ClientesTests.Clicar(CType(f, frmFaturas).cmdIncluir)
+                                                                f.Close()
+                                                            End Sub)
+                                      sp.GridView1.FocusedRowHandle = 0
+                                      SegurosTests.Link(sp.NavBarItem18)
+                                  End Sub)
+        Dim m As String = String.Join("|", Mensagens)
+        Assert.AreEqual(2, CInt(Valor("select count(*) from com_rateio r inner join produtores p on r.codprod=p.codprod where p.nome='CORRETORA' and r.porcentagem=100")), m)
+        Assert.AreEqual(100D, CDec(Valor("select sum(valor) from com_parcelas where chavefatura>0")), m)
     End Sub
 
 End Class

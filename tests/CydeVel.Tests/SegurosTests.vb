@@ -81,6 +81,26 @@ Public Class SegurosTests
         StringAssert.Contains("SEGURADORA UM", txt)
     End Sub
 
+    ' A proposal with no note and an item with no note, number or complement is still printed,
+    ' with the notes asked for.
+    <Test>
+    Public Sub PropostaSemObservacaoNemComplementoImpressaNaFicha()
+        Dim ini As frmInicial = Abrir()
+        NovaPropostaRE(ini)
+        Valor("update seg_proposta set obs=null")
+        Valor("update seg_itensre set obsitem=null, complemento=null")
+        NaPasta(ini, Sub(sp)
+                         AoAbrir("frmFichaRE", Sub(x)
+                                                   CType(x, frmFichaRE).chkObsProposta.Checked = True
+                                                   CType(x, frmFichaRE).chkObsItem.Checked = True
+                                                   CType(x, frmFichaRE).cmdImprimir.PerformClick()
+                                                   CType(x, frmFichaRE).cmdSair.PerformClick()
+                                               End Sub)
+                         Link(sp.NavBarItem15)
+                     End Sub)
+        StringAssert.Contains("CASA DE PRAIA", Cenario.Impressos(), String.Join("|", Mensagens))
+    End Sub
+
     <Test>
     Public Sub PropostaExcluidaDaPastaEClienteComSeguroNaoEExcluido()
         Dim ini As frmInicial = Abrir()
@@ -94,6 +114,35 @@ Public Class SegurosTests
                      End Sub)
         Assert.AreEqual(0, CInt(Valor("select count(*) from seg_proposta")), String.Join("|", Mensagens))
         Assert.AreEqual(0, CInt(Valor("select count(*) from seg_itensre")))
+    End Sub
+
+    ' An RE proposal whose item has an extra field filled in, deleted from the folder: the item's
+    ' field goes with it.
+    <Test>
+    Public Sub PropostaREExcluidaLevaOCampoExtraDoItem()
+        Dim ini As frmInicial = Abrir()
+        PropostasTests.NovaProposta(ini, 1, "frmPropostaRE", Sub(d)
+                                                                 Dim p As frmPropostaRE = CType(d, frmPropostaRE)
+                                                                 ClientesTests.Digitar(p.cmbSeguradora, 0)
+                                                                 ClientesTests.Digitar(p.dteInicio, Today)
+                                                                 ClientesTests.Digitar(p.dteFinal, Today.AddYears(1))
+                                                                 ClientesTests.Digitar(p.dteEmissao, Today)
+                                                                 ClientesTests.Digitar(p.txtDescricao, "CASA DE PRAIA")
+                                                                 AoAbrir("frmCamposSeguroManutencao", Sub(c) CadastrosTests.Caixa("txtDescricao", "cmdConfirma")(c, "MATRICULA"))
+                                                                 ClientesTests.Clicar(p.cmdNovoCampoItem)
+                                                                 CadastrosTests.Foca(p.GridView11, "descricao", "MATRICULA")
+                                                                 p.GridControl11.Rows(p.GridView11.FocusedRowHandle).Cells(p.GridControl11.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.DataPropertyName = "unb_descricao").Index).Value = "12345"
+                                                                 GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(p.GridControl11, New Object() {EventArgs.Empty})
+                                                                 Respostas.Enqueue(DialogResult.Yes)
+                                                                 p.cmdSalvar.PerformClick()
+                                                             End Sub)
+        Assert.AreEqual("12345", Valor("select descricao from camposseguroitem"), String.Join("|", Mensagens))
+        NaPasta(ini, Sub(sp)
+                         Respostas.Enqueue(DialogResult.Yes)
+                         Link(sp.NavBarItem9)
+                     End Sub)
+        Assert.AreEqual(0, CInt(Valor("select count(*) from seg_proposta")), String.Join("|", Mensagens))
+        Assert.AreEqual(0, CInt(Valor("select count(*) from camposseguroitem")))
     End Sub
 
     <Test>
@@ -143,6 +192,31 @@ Public Class SegurosTests
         Assert.Contains("Data final deve ser maior ou igual à data inicial.", Mensagens)
         StringAssert.Contains("CASA DE PRAIA", Cenario.Impressos("rptPropostaRE"), String.Join("|", Mensagens))
         StringAssert.Contains("SEGURADORA UM", Cenario.Impressos("rptPropostaPessoas"))
+    End Sub
+
+    ' Renewal sheets of proposals with no note and items with no note or complement are printed,
+    ' with the notes asked for in the print defaults.
+    <Test>
+    Public Sub RenovacoesImprimemFichasSemObservacaoNemComplemento()
+        Dim ini As frmInicial = Abrir()
+        NovaPropostaRE(ini)
+        NovaPropostaPessoas(ini)
+        Valor("update seg_proposta set obs=null")
+        Valor("update seg_itensre set obsitem=null, complemento=null")
+        Valor("update seg_itenspessoas set obsitem=null")
+        Assert.AreEqual(1, CInt(Valor("select count(*) from padroesimpressao")))
+        Valor("update padroesimpressao set r_obsproposta='S', r_obsitem='S', p_obsproposta='S', p_obsitem='S'")
+        AoAbrir("frmRenovacoes", Sub(f)
+                                     Dim r As frmRenovacoes = CType(f, frmRenovacoes)
+                                     r.dteFinal.DateTime = Today.AddYears(1)
+                                     r.cmdOk.PerformClick()
+                                     AoAbrir("frmFichaTodas", Sub(x) CType(x, frmFichaTodas).cmdImprimir.PerformClick())
+                                     r.cmdFichas.PerformClick()
+                                     r.cmdVoltar.PerformClick()
+                                 End Sub)
+        ClientesTests.Menu(ini, "lstRenovacoes")
+        StringAssert.Contains("CASA DE PRAIA", Cenario.Impressos("rptPropostaRE"), String.Join("|", Mensagens))
+        StringAssert.Contains("SEGURADORA UM", Cenario.Impressos("rptPropostaPessoas"), String.Join("|", Mensagens))
     End Sub
 
     ' A claim on the RE proposal's item (claim status and nature entered first in their registers),
