@@ -386,6 +386,30 @@ Partial Module Rotinas
     End Function
 
     ''' <summary>
+    ''' Writes the two order values of a move: code wn_codigo2 gets wn_ordem1 and code wn_codigo1
+    ''' gets wn_ordem2, in one transaction on the open connection, which it closes.
+    ''' </summary>
+    Private Sub troca_ordem(ByVal clsAux As OleDb.OleDbCommand, ByVal wn_ordem1 As Integer, ByVal wn_codigo2 As Integer, ByVal wn_ordem2 As Integer, ByVal wn_codigo1 As Integer)
+        Dim trAux As OleDb.OleDbTransaction = Nothing
+        Try
+            trAux = cn.BeginTransaction()
+            clsAux.Transaction = trAux
+            clsAux.Parameters("pOrdem").Value = wn_ordem1
+            clsAux.Parameters("pCodigo").Value = wn_codigo2
+            clsAux.ExecuteNonQuery()
+            clsAux.Parameters("pOrdem").Value = wn_ordem2
+            clsAux.Parameters("pCodigo").Value = wn_codigo1
+            clsAux.ExecuteNonQuery()
+            trAux.Commit()
+        Catch
+            If trAux IsNot Nothing Then trAux.Rollback()
+            Throw
+        Finally
+            cn.Close()
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Swaps the order value of the grid's current row with the row above it and writes both rows
     ''' to wc_nometabela. The grid itself is not changed here, so it shows the old order until it is
     ''' reloaded. The order and code cells must hold integers. Returns False on an empty grid or on
@@ -416,27 +440,10 @@ Partial Module Rotinas
             clsAux.Parameters.Add("PCodigo", OleDb.OleDbType.Integer)
 
             abrir_cn()
-            Dim trAux As OleDb.OleDbTransaction = Nothing
-
             ' Example: the current row has code 12 and order 5, and the row above has code 7 and
             ' order 4. This sets code 7 to order 5, then code 12 to order 4. The two updates run
             ' in one transaction, one after the other.
-            Try
-                trAux = cn.BeginTransaction()
-                clsAux.Transaction = trAux
-                clsAux.Parameters("pOrdem").Value = wn_ordem1
-                clsAux.Parameters("pCodigo").Value = wn_codigo2
-                clsAux.ExecuteNonQuery()
-                clsAux.Parameters("pOrdem").Value = wn_ordem2
-                clsAux.Parameters("pCodigo").Value = wn_codigo1
-                clsAux.ExecuteNonQuery()
-                trAux.Commit()
-            Catch
-                If trAux IsNot Nothing Then trAux.Rollback()
-                Throw
-            Finally
-                cn.Close()
-            End Try
+            troca_ordem(clsAux, wn_ordem1, wn_codigo2, wn_ordem2, wn_codigo1)
 
             ' wn_reg_move gets the row's index from before the move, not its new position.
             wn_reg_move = wn_reg_aux
@@ -470,24 +477,7 @@ Partial Module Rotinas
             clsAux.Parameters.Add("PCodigo", OleDb.OleDbType.Integer)
 
             abrir_cn()
-            Dim trAux As OleDb.OleDbTransaction = Nothing
-
-            Try
-                trAux = cn.BeginTransaction()
-                clsAux.Transaction = trAux
-                clsAux.Parameters("pOrdem").Value = wn_ordem1
-                clsAux.Parameters("pCodigo").Value = wn_codigo2
-                clsAux.ExecuteNonQuery()
-                clsAux.Parameters("pOrdem").Value = wn_ordem2
-                clsAux.Parameters("pCodigo").Value = wn_codigo1
-                clsAux.ExecuteNonQuery()
-                trAux.Commit()
-            Catch
-                If trAux IsNot Nothing Then trAux.Rollback()
-                Throw
-            Finally
-                cn.Close()
-            End Try
+            troca_ordem(clsAux, wn_ordem1, wn_codigo2, wn_ordem2, wn_codigo1)
 
             wn_reg_move = wn_reg_aux
             Return True
@@ -521,24 +511,7 @@ Partial Module Rotinas
             clsAux.Parameters.Add("PCodigo", OleDb.OleDbType.Integer)
 
             abrir_cn()
-            Dim trAux As OleDb.OleDbTransaction = Nothing
-
-            Try
-                trAux = cn.BeginTransaction()
-                clsAux.Transaction = trAux
-                clsAux.Parameters("pOrdem").Value = wn_ordem1
-                clsAux.Parameters("pCodigo").Value = wn_codigo2
-                clsAux.ExecuteNonQuery()
-                clsAux.Parameters("pOrdem").Value = wn_ordem2
-                clsAux.Parameters("pCodigo").Value = wn_codigo1
-                clsAux.ExecuteNonQuery()
-                trAux.Commit()
-            Catch
-                If trAux IsNot Nothing Then trAux.Rollback()
-                Throw
-            Finally
-                cn.Close()
-            End Try
+            troca_ordem(clsAux, wn_ordem1, wn_codigo2, wn_ordem2, wn_codigo1)
 
             wn_reg_move = wn_reg_aux
             Return True
@@ -571,24 +544,7 @@ Partial Module Rotinas
             clsAux.Parameters.Add("PCodigo", OleDb.OleDbType.Integer)
 
             abrir_cn()
-            Dim trAux As OleDb.OleDbTransaction = Nothing
-
-            Try
-                trAux = cn.BeginTransaction()
-                clsAux.Transaction = trAux
-                clsAux.Parameters("pOrdem").Value = wn_ordem1
-                clsAux.Parameters("pCodigo").Value = wn_codigo2
-                clsAux.ExecuteNonQuery()
-                clsAux.Parameters("pOrdem").Value = wn_ordem2
-                clsAux.Parameters("pCodigo").Value = wn_codigo1
-                clsAux.ExecuteNonQuery()
-                trAux.Commit()
-            Catch
-                If trAux IsNot Nothing Then trAux.Rollback()
-                Throw
-            Finally
-                cn.Close()
-            End Try
+            troca_ordem(clsAux, wn_ordem1, wn_codigo2, wn_ordem2, wn_codigo1)
 
             wn_reg_move = wn_reg_aux
             Return True
