@@ -121,8 +121,8 @@ Partial Public Class frmPropostaAuto
 
         For wk = 0 To DsetAuto.seg_itenscondutor.Rows.Count - 1
             With DsetAuto.seg_itenscondutor.Rows(wk)
-                If .Item("ordem") = wn_ordem Then wn_linha = wk
-                If .Item("ordem") = wn_ordemant Then wn_linhaant = wk
+                If .Item("ordem") = wn_ordem And .Item("chaveitem") = DsetAuto.seg_itensauto.Rows(Rotinas.wn_linhadev(Me.GridView1))("chaveitem") Then wn_linha = wk
+                If .Item("ordem") = wn_ordemant And .Item("chaveitem") = DsetAuto.seg_itensauto.Rows(Rotinas.wn_linhadev(Me.GridView1))("chaveitem") Then wn_linhaant = wk
             End With
         Next
 
@@ -244,8 +244,8 @@ Partial Public Class frmPropostaAuto
 
         For wk = 0 To DsetAuto.seg_itenscondutor.Rows.Count - 1
             With DsetAuto.seg_itenscondutor.Rows(wk)
-                If .Item("ordem") = wn_ordem Then wn_linha = wk
-                If .Item("ordem") = wn_ordemant Then wn_linhaant = wk
+                If .Item("ordem") = wn_ordem And .Item("chaveitem") = DsetAuto.seg_itensauto.Rows(Rotinas.wn_linhadev(Me.GridView1))("chaveitem") Then wn_linha = wk
+                If .Item("ordem") = wn_ordemant And .Item("chaveitem") = DsetAuto.seg_itensauto.Rows(Rotinas.wn_linhadev(Me.GridView1))("chaveitem") Then wn_linhaant = wk
             End With
         Next
 
