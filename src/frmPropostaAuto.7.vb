@@ -209,7 +209,6 @@ Partial Public Class frmPropostaAuto
                     ' mantemos o codigo da seguradora já informado
                     DsetPropostas.proposta.Rows(0)("codseg") = stImporta.codseg
                 End If
-                registro("tipoendosso") = "SUBSTITUIÇÃO DE VEÍCULO"
                 ' The endorsement description is mapped to its code only for proposal type 3, by
                 ' exact match against the trimmed descriptions. With no match the current code
                 ' stays.
