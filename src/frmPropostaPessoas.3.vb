@@ -12,6 +12,7 @@ Partial Public Class frmPropostaPessoas
     Public Function carrega_combos()
 
         cn.Open()
+        Try
         'busca a operação da proposta
         Me.ApoiooperacaopropostaTableAdapter.Connection = cn
         Me.ApoiooperacaopropostaTableAdapter.Fill(Me.DsetApoio.apoiooperacaoproposta, _
@@ -180,7 +181,9 @@ Partial Public Class frmPropostaPessoas
             Me.cmbProdutor.Enabled = True
         End If
 
-        cn.Close()
+        Finally
+            cn.Close()
+        End Try
         If wn_auxtipoproposta = 2 Then
             ' emitido is read only when wn_auxtipoproposta is 2. In every other case the box
             ' starts unchecked.
@@ -284,6 +287,7 @@ Partial Public Class frmPropostaPessoas
         'varre o dataview, para verificar se o novo item pode ser incluído.
         'ou seja, se não há em branco o campo titular de itens já incluídos 
         Dim wl_resposta As Boolean = True
+        Dim wn_novachave As Integer = 100000000
 
         Dim item As System.Data.DataRow
 
@@ -292,6 +296,7 @@ Partial Public Class frmPropostaPessoas
             If Trim(item.Item("titular")) = "" Then
                 wl_resposta = False
             End If
+            If item.Item("chaveitem") >= wn_novachave Then wn_novachave = item.Item("chaveitem") + 1
             item = Nothing
         Next
 
@@ -324,7 +329,7 @@ Partial Public Class frmPropostaPessoas
 
         'cria a chave do item
         With DsetPessoas.seg_itenspessoas.Rows(DsetPessoas.seg_itenspessoas.Rows.Count - 1)
-            .Item("chaveitem") = 100000000 + DsetPessoas.seg_itenspessoas.Rows.Count - 1
+            .Item("chaveitem") = wn_novachave
             .Item("chaveproposta") = wn_auxchaveproposta
             .Item("dtinclusao") = wn_dtinclusao
             .Item("dtiniciovig") = wn_dtiniciovig
@@ -360,10 +365,10 @@ Partial Public Class frmPropostaPessoas
             If DsetCadastro.coberturas.Rows(linha).Item("usopadrao") = "S" Then
                 DsetPessoas.seg_itenscobertura.Rows.Add()
                 item = DsetPessoas.seg_itenscobertura.Rows(DsetPessoas.seg_itenscobertura.Rows.Count - 1)
-                ' The same formula as criar_novo_item links each default coverage to the last
-                ' holder row. It is only correct while that row is the newest holder. For the
+                ' Each default coverage is linked to the key of the last holder row. It is only
+                ' correct while that row is the newest holder. For the
                 ' first item of a new proposal the key is 100000000.
-                item.Item("chaveitem") = 100000000 + DsetPessoas.seg_itenspessoas.Rows.Count - 1
+                item.Item("chaveitem") = DsetPessoas.seg_itenspessoas.Rows(DsetPessoas.seg_itenspessoas.Rows.Count - 1).Item("chaveitem")
                 item.Item("chavecobertura") = DsetCadastro.coberturas.Rows(linha).Item("chavecobertura")
                 item.Item("valorsegurado") = DsetCadastro.coberturas.Rows(linha).Item("vlpadrao")
                 item.Item("descr") = DsetCadastro.coberturas.Rows(linha).Item("descr")
@@ -378,7 +383,7 @@ Partial Public Class frmPropostaPessoas
             If DsetCadastro.clausulas.Rows(linha).Item("usopadrao") = "S" Then
                 DsetPessoas.seg_itensclausula.Rows.Add()
                 With DsetPessoas.seg_itensclausula.Rows(DsetPessoas.seg_itensclausula.Rows.Count - 1)
-                    .Item("chaveitem") = 100000000 + DsetPessoas.seg_itenspessoas.Rows.Count - 1
+                    .Item("chaveitem") = DsetPessoas.seg_itenspessoas.Rows(DsetPessoas.seg_itenspessoas.Rows.Count - 1).Item("chaveitem")
                     .Item("chaveclausula") = DsetCadastro.clausulas.Rows(linha).Item("chaveclausula")
                     .Item("descr") = DsetCadastro.clausulas.Rows(linha).Item("descr")
                 End With
