@@ -439,7 +439,7 @@ Partial Public Class frmPropostaPessoas
             .Item("chaveclausula") = DsetCadastro.clausulas.Rows(wn_linhadev(GridView6))("chaveclausula")
             .Item("descr") = DsetCadastro.clausulas.Rows(wn_linhadev(GridView6))("descr")
         End With
-        DsetPessoas.seg_itenspessoas.AcceptChanges()
+        DsetPessoas.seg_itensclausula.AcceptChanges()
         Return True
 
     End Function
