@@ -21,15 +21,18 @@ Partial Public Class frmPropostaPessoas
         Dim w As Int32
         Dim dr As DataRow
 
-        ' The search covers the whole table, with no filter by chaveitem. If an ordem appears more
-        ' than once, the last match wins. If none matches, the index keeps its default of 0.
+        ' The search covers the rows whose chaveitem is that of the insured person focused in
+        ' GridView1. If an ordem appears more than once, the last match wins. If none matches,
+        ' the index keeps its default of 0.
         For w = 0 To DsetPessoas.seg_dependentes.Rows.Count - 1
             dr = DsetPessoas.seg_dependentes.Rows(w)
-            If dr("ordem") = wn_ordemAtu Then
+            If dr("ordem") = wn_ordemAtu And _
+                dr("chaveitem") = DsetPessoas.seg_itenspessoas.Rows(wn_linhadev(GridView1))("chaveitem") Then
                 wn_linhaAtu = w
             End If
 
-            If dr("ordem") = wn_ordemDest Then
+            If dr("ordem") = wn_ordemDest And _
+                dr("chaveitem") = DsetPessoas.seg_itenspessoas.Rows(wn_linhadev(GridView1))("chaveitem") Then
                 wn_linhaDest = w
             End If
 
@@ -135,11 +138,13 @@ Partial Public Class frmPropostaPessoas
 
         For w = 0 To DsetPessoas.seg_dependentes.Rows.Count - 1
             dr = DsetPessoas.seg_dependentes.Rows(w)
-            If dr("ordem") = wn_ordemAtu Then
+            If dr("ordem") = wn_ordemAtu And _
+                dr("chaveitem") = DsetPessoas.seg_itenspessoas.Rows(wn_linhadev(GridView1))("chaveitem") Then
                 wn_linhaAtu = w
             End If
 
-            If dr("ordem") = wn_ordemDest Then
+            If dr("ordem") = wn_ordemDest And _
+                dr("chaveitem") = DsetPessoas.seg_itenspessoas.Rows(wn_linhadev(GridView1))("chaveitem") Then
                 wn_linhaDest = w
             End If
 
@@ -374,15 +379,17 @@ Partial Public Class frmPropostaPessoas
         Dim w As Int32
         Dim dr As DataRow
 
-        ' Unlike the delete above, this lookup matches on ordem alone, across every beneficiary
-        ' row regardless of chaveitem.
+        ' Like the delete above, this lookup matches on ordem together with the focused insured
+        ' person's chaveitem.
         For w = 0 To DsetPessoas.seg_beneficiarios.Rows.Count - 1
             dr = DsetPessoas.seg_beneficiarios.Rows(w)
-            If dr("ordem") = wn_ordemAtu Then
+            If dr("ordem") = wn_ordemAtu And _
+                dr("chaveitem") = DsetPessoas.seg_itenspessoas.Rows(wn_linhadev(GridView1))("chaveitem") Then
                 wn_linhaAtu = w
             End If
 
-            If dr("ordem") = wn_ordemDest Then
+            If dr("ordem") = wn_ordemDest And _
+                dr("chaveitem") = DsetPessoas.seg_itenspessoas.Rows(wn_linhadev(GridView1))("chaveitem") Then
                 wn_linhaDest = w
             End If
 
