@@ -46,11 +46,11 @@ Partial Public Class frmPropostaPessoas
         End If
 
         If fraExclusao.Visible = True Then
-            If IsDBNull(dteExclusao.DateTime) = True Then
+            If dteExclusao.EditValue Is Nothing OrElse IsDBNull(dteExclusao.EditValue) = True Then
                 mensagem("Informe a data de exclusão.")
                 Return False
             End If
-            If IsDBNull(Me.DateEdit4.DateTime) = True Then
+            If Me.DateEdit4.EditValue Is Nothing OrElse IsDBNull(Me.DateEdit4.EditValue) = True Then
                 mensagem("Informe a data de final de vigência.")
                 Return False
             End If
