@@ -226,6 +226,7 @@ Partial Public Class frmPropostaRE
         'calcula próximo valor de nitem e verifica se todos os itens estão preenchidos
         Dim wn_maxnitem As Integer = 0
         Dim wl_itensok As Boolean = True
+        Dim wn_maxchave As Integer = 0
         For i = 0 To DsetRE.seg_itensre.Rows.Count - 1
             With DsetRE.seg_itensre.Rows(i)
                 ' A new item is refused while any existing item has a blank logradouro. The
@@ -238,6 +239,9 @@ Partial Public Class frmPropostaRE
                 ' gaps left by deletions are not reused. Items 1, 2 and 4 give 5 next.
                 If .Item("nitem") > wn_maxnitem Then
                     wn_maxnitem = .Item("nitem")
+                End If
+                If .Item("chaveitem") > wn_maxchave Then
+                    wn_maxchave = .Item("chaveitem")
                 End If
             End With
         Next
@@ -252,10 +256,11 @@ Partial Public Class frmPropostaRE
         '------------------------------------
         DsetRE.seg_itensre.Rows.Add()
         With DsetRE.seg_itensre.Rows(DsetRE.seg_itensre.Rows.Count - 1)
-            ' Temporary key for a new item, taken from the row count after the Add. With two rows
+            ' Temporary key for a new item, taken from the row count after the Add, or one above
+            ' the highest existing key when that is larger. With two rows
             ' already present, the new row makes three, so the key is 100000000 + 3 - 1 =
             ' 100000002. Rows loaded from the database keep their own chaveitem.
-            .Item("chaveitem") = 100000000 + DsetRE.seg_itensre.Rows.Count - 1
+            .Item("chaveitem") = Math.Max(100000000 + DsetRE.seg_itensre.Rows.Count - 1, wn_maxchave + 1)
             .Item("chaveproposta") = wn_auxchaveproposta
             .Item("nitem") = wn_maxnitem + 1
         End With
@@ -291,11 +296,10 @@ Partial Public Class frmPropostaRE
             If DsetCadastro.coberturas.Rows(i)("usopadrao") = "S" Then
                 DsetRE.seg_itenscobertura.Rows.Add()
                 With DsetRE.seg_itenscobertura.Rows(DsetRE.seg_itenscobertura.Rows.Count - 1)
-                    ' Uses the same formula as criar_novo_item, so default coverages attach to the
-                    ' item only while the item table's row count is unchanged since that item was
-                    ' added. Call this right after adding an item row, before any other item row
-                    ' is added or removed.
-                    .Item("chaveitem") = 100000000 + DsetRE.seg_itensre.Rows.Count - 1
+                    ' Takes the key of the last item row, so default coverages attach to the
+                    ' item just added. Call this right after adding an item row, before any other
+                    ' item row is added or removed.
+                    .Item("chaveitem") = DsetRE.seg_itensre.Rows(DsetRE.seg_itensre.Rows.Count - 1)("chaveitem")
                     .Item("chavecobertura") = DsetCadastro.coberturas.Rows(i)("chavecobertura")
                     .Item("valorsegurado") = DsetCadastro.coberturas.Rows(i)("vlpadrao")
                     .Item("descr") = DsetCadastro.coberturas.Rows(i)("descr")
@@ -309,7 +313,7 @@ Partial Public Class frmPropostaRE
             If DsetCadastro.clausulas.Rows(i)("usopadrao") = "S" Then
                 DsetRE.seg_itensclausula.Rows.Add()
                 With DsetRE.seg_itensclausula.Rows(DsetRE.seg_itensclausula.Rows.Count - 1)
-                    .Item("chaveitem") = 100000000 + DsetRE.seg_itensre.Rows.Count - 1
+                    .Item("chaveitem") = DsetRE.seg_itensre.Rows(DsetRE.seg_itensre.Rows.Count - 1)("chaveitem")
                     .Item("chaveclausula") = DsetCadastro.clausulas.Rows(i)("chaveclausula")
                     .Item("descr") = DsetCadastro.clausulas.Rows(i)("descr")
                 End With
