@@ -233,7 +233,7 @@ Partial Public Class frmPropostaRE
                 .Item("chaveclausula") = DsetCadastro.clausulas.Rows(wn_linhadev(GridView6)).Item("chaveclausula")
                 .Item("descr") = DsetCadastro.clausulas.Rows(wn_linhadev(GridView6)).Item("descr")
             End With
-            DsetRE.seg_itensre.AcceptChanges()
+            DsetRE.seg_itensclausula.AcceptChanges()
             Return True
         End If
     End Function
