@@ -694,7 +694,7 @@ Public Class frmProspect
             filtrar_contatos() 'refaz o grid
 
         Catch ex As Exception
-            tran.Rollback()
+            If tran.Connection IsNot Nothing Then tran.Rollback()
             erro_comum()
         End Try
     End Sub
