@@ -56,6 +56,9 @@ Public Class frmQuinzenal
     End Sub
 
     Private Sub cmdFiltro_Click(sender As System.Object, e As System.EventArgs) Handles cmdFiltro.Click
+        If Not consiste_filtros() Then
+            Exit Sub
+        End If
         nome_colunas()
 
         carrega_dataset_filtro()
