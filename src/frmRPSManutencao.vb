@@ -272,7 +272,7 @@ Public Class frmRPSManutencao
     ''' </summary>
     Function consiste_campos() As Boolean
         With Me.DsNFE.nfe_rps.Rows(0)
-            If (.Item("valor") <= 0) Then
+            If IsDBNull(.Item("valor")) OrElse (.Item("valor") <= 0) Then
                 mensagem("Informe o valor do RPS.")
                 Me.CalcEdit1.Focus()
                 Return False
