@@ -126,10 +126,12 @@ Public Class frmRamosManutencao
         wcmdupd.Parameters.Add("pcodramo", OleDb.OleDbType.Integer)
         wcmdupd.Parameters("pnomeramo").Value = txtRamo.Text
         wcmdupd.Parameters("piof").Value = calIOF.Value
-        ' The key is read on every save but used only by the update branch.
-        With frmRamos.DsetCadastro.ramos.Rows(wn_linhadev(frmRamos.GridView1))
-            wcmdupd.Parameters("pcodramo").Value = .Item("codramo")
-        End With
+        ' The key is read only when saving through the update branch.
+        If wc_auxoperacao <> "I" Then
+            With frmRamos.DsetCadastro.ramos.Rows(wn_linhadev(frmRamos.GridView1))
+                wcmdupd.Parameters("pcodramo").Value = .Item("codramo")
+            End With
+        End If
         wcmdupd.Connection = cn
         Try
             abrir_cn()
