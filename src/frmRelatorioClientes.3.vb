@@ -45,7 +45,7 @@ Partial Public Class frmRelatorioClientes
         dteFinalExtra.EditValue = Nothing
         dteInicioExtra.Enabled = False
         dteFinalExtra.Enabled = False
-        If chkExtra.Checked = True Then
+        If chkExtra.Checked = True AndAlso cmbExtra.ItemIndex >= 0 AndAlso cmbExtra.ItemIndex < DsetCliente.apoiocamposcliente.Rows.Count Then
             ' A field of type "T" is filtered by one of its stored answers. Any other type is
             ' filtered by a date period.
             If DsetCliente.apoiocamposcliente.Rows(cmbExtra.ItemIndex)("tipo") = "T" Then
@@ -109,6 +109,9 @@ Partial Public Class frmRelatorioClientes
         dteInicioExtra.Enabled = False
         dteFinalExtra.Enabled = False
         ' This repeats the chkExtra logic, but here it runs whether or not chkExtra is checked.
+        If cmbExtra.ItemIndex < 0 OrElse cmbExtra.ItemIndex >= DsetCliente.apoiocamposcliente.Rows.Count Then
+            Exit Sub
+        End If
         If DsetCliente.apoiocamposcliente.Rows(cmbExtra.ItemIndex)("tipo") = "T" Then
             If Not DsetCliente.apoiocamposcliente.Rows.Count = 0 Then
                 lblExtra.Text = "IGUAL A"
