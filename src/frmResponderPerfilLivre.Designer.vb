@@ -34,7 +34,7 @@ Partial Class frmResponderPerfilLivre
         Me.LabelControl1 = New DevExpress.XtraEditors.LabelControl()
         Me.txtResposta = New DevExpress.XtraEditors.TextEdit()
         Me.dteData = New DevExpress.XtraEditors.DateEdit()
-        Me.optSemResposta = New System.Windows.Forms.RadioButton()
+        Me.optSemResposta = New System.Windows.Forms.CheckBox()
         CType(Me.PanelControl1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.PanelControl1.SuspendLayout()
         CType(Me.pctHelp, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -237,6 +237,6 @@ Partial Class frmResponderPerfilLivre
     Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents txtResposta As DevExpress.XtraEditors.TextEdit
     Friend WithEvents dteData As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents optSemResposta As System.Windows.Forms.RadioButton
+    Friend WithEvents optSemResposta As System.Windows.Forms.CheckBox
     Friend WithEvents pctHelp As System.Windows.Forms.PictureBox
 End Class

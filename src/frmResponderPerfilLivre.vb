@@ -37,10 +37,11 @@ Public Class frmResponderPerfilLivre
                 If IsDBNull(frmPropostaAuto.GridView8.GetRowCellValue(frmPropostaAuto.GridView8.FocusedRowHandle, "resposta")) Then
                     dteData.DateTime = Today
                 Else
-                    ' An empty answer is what "no answer" saves, so it opens on today's date
-                    ' instead.
+                    ' An empty answer is what "no answer" saves, so it opens with that option
+                    ' checked; a check box, it can be cleared again to give a date.
                     If Trim(frmPropostaAuto.GridView8.GetRowCellValue(frmPropostaAuto.GridView8.FocusedRowHandle, "resposta")) = "" Then
                         dteData.DateTime = Today
+                        optSemResposta.Checked = True
                     Else
                         dteData.DateTime = frmPropostaAuto.GridView8.GetRowCellValue(frmPropostaAuto.GridView8.FocusedRowHandle, "resposta")
                     End If
