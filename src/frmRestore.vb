@@ -210,7 +210,7 @@ Public Class frmRestore
             wc_dirinfo = New DirectoryInfo(wc_pathcompleta)
             ' A folder that is already missing counts as deleted.
             If wc_dirinfo.Exists Then
-                wc_dirinfo.Delete()
+                wc_dirinfo.Delete(True)
             End If
             Return True
         Catch wc_erro
@@ -312,6 +312,8 @@ Public Class frmRestore
                     bloqueia_botoes(True)
                     Exit Sub
                 End If
+                bloqueia_botoes(True)
+                Exit Sub
             End If
         End If
 
@@ -379,6 +381,8 @@ Public Class frmRestore
             dsParametros.Tables("parametros").Rows(0).Item("databackup") = Today
             dsParametros.Tables("parametros").AcceptChanges()
         Catch wc_erro
+        Finally
+            cn.Close()
         End Try
 
         apagar_diretorio(wc_curdir & "\" & "TEMP")
@@ -505,11 +509,13 @@ Public Class frmRestore
 
         If Not criar_diretorio(wc_curdir & "\" & "LogoCorretora") Then Exit Function
 
+        Return True
+
     End Function
 
     ''' <summary>
-    ''' Stops at the first folder that cannot be deleted. Delete() without arguments removes only
-    ''' empty folders, so a folder still holding files raises and this returns False.
+    ''' Stops at the first folder that cannot be deleted. Each folder is deleted together with
+    ''' its contents; when a deletion raises, this returns False.
     ''' </summary>
     Public Function Apagar_todas_pastas()
 
