@@ -103,6 +103,14 @@ Namespace Global.Vintasoft.Twain
             _open = True
         End Sub
 
+        Public Sub CloseDataSource()
+            _open = False
+        End Sub
+
+        Public Sub StopDevice()
+            _open = False
+        End Sub
+
         Public Function AcquireModal() As Boolean
             If Not _open OrElse _pages.Count = 0 Then
                 _open = False
