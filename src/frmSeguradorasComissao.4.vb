@@ -161,6 +161,7 @@ Partial Public Class frmSeguradorasComissao
             For K As Integer = 0 To DsetCadastro.seguradorasfluxo.Rows.Count - 1
                 Dim row As DataRow
                 row = DsetCadastro.seguradorasfluxo.Rows(K)
+                If row.RowState = DataRowState.Deleted Then Continue For
                 cmdI2.Parameters("pqtdp").Value = (row("qtdp"))
                 cmdI2.Parameters("pqtdc").Value = (row("qtdc"))
                 cmdI2.Parameters("ptipofluxo").Value = (row("tipofluxo"))
@@ -317,6 +318,7 @@ Partial Public Class frmSeguradorasComissao
         Dim row As DataRow
         For I As Integer = 0 To DsetCadastro.seguradorasfluxo.Rows.Count - 1
             row = DsetCadastro.seguradorasfluxo.Rows(I)
+            If row.RowState = DataRowState.Deleted Then Continue For
             If row("simples") = "N" Then
                 wl_simples = True
             End If
