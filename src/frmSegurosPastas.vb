@@ -494,8 +494,15 @@ Public Class frmSegurosPastas
 
         If ll_achou Then
             wl_confirmanivel2 = False
+            If verifica_usuario_produtor_pasta(wn_auxchavepasta, stUsuario.CODPRODUTOR) = False Then
+                Exit Sub
+            End If
             ' wn_auxchavepasta still holds the found folder key when frmSegPropostas opens.
+            frmSegPropostas.Dispose()
             frmSegPropostas.ShowDialog()
+            If wl_confirmanivel2 Then
+                iniciar_listview()
+            End If
         Else
             mensagem("A busca efetuada não pertence a este segurado.")
         End If
