@@ -75,6 +75,7 @@ Public Class frmSegurosSinistro
         dt.Clear()
         da = New OleDb.OleDbDataAdapter(cm_pastas)
         abrir_cn()
+        Try
         ' Both commands share the connection opened by abrir_cn; it stays open until after the
         ' loop.
         wn_produtorcliente = cm_vsprodutor.ExecuteScalar()
@@ -113,7 +114,9 @@ Public Class frmSegurosSinistro
             Next
         End With
 
-        cn.Close()
+        Finally
+            cn.Close()
+        End Try
 
         Return True
 
