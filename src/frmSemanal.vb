@@ -62,6 +62,9 @@ Public Class frmSemanal
         ' The order matters. Headers are set first, the grid rows are rebuilt before amounts are
         ' added, and totals are summed while cells still hold "##0.00" text. Formatting with
         ' thousands separators comes last.
+        If consiste_filtros() = False Then
+            Exit Sub
+        End If
         nome_colunas()
         carrega_dataset_filtro()
         carrega_grid_grupos()
@@ -274,15 +277,15 @@ Public Class frmSemanal
     End Function
     Function acerta_totais()
         Dim w_style As DataGridViewCellStyle
-        Dim w_total_col1 As Single = 0
-        Dim w_total_col2 As Single = 0
-        Dim w_total_col3 As Single = 0
-        Dim w_total_col4 As Single = 0
-        Dim w_total_col5 As Single = 0
-        Dim w_total_col6 As Single = 0
-        Dim w_total_col7 As Single = 0
-        Dim w_total_total As Single = 0
-        Dim wn_tot As Single
+        Dim w_total_col1 As Double = 0
+        Dim w_total_col2 As Double = 0
+        Dim w_total_col3 As Double = 0
+        Dim w_total_col4 As Double = 0
+        Dim w_total_col5 As Double = 0
+        Dim w_total_col6 As Double = 0
+        Dim w_total_col7 As Double = 0
+        Dim w_total_total As Double = 0
+        Dim wn_tot As Double
 
         For w_r As Integer = 0 To dbg.Rows.Count - 1
             wn_tot = valorn(dbg.Item("COL1", w_r).Value) + _
@@ -296,16 +299,16 @@ Public Class frmSemanal
             ' Only group rows go into the daily totals. Their account rows repeat the same
             ' amounts, and counting both would double the total.
             If Trim(dbg.Item("codconta", w_r).Value) = "" Then
-                ' Cells that never received an amount are still Nothing here, and CSng turns
+                ' Cells that never received an amount are still Nothing here, and CDbl turns
                 ' Nothing into 0.
-                w_total_col1 = w_total_col1 + CSng(dbg.Item("COL1", w_r).Value)
-                w_total_col2 = w_total_col2 + CSng(dbg.Item("COL2", w_r).Value)
-                w_total_col3 = w_total_col3 + CSng(dbg.Item("COL3", w_r).Value)
-                w_total_col4 = w_total_col4 + CSng(dbg.Item("COL4", w_r).Value)
-                w_total_col5 = w_total_col5 + CSng(dbg.Item("COL5", w_r).Value)
-                w_total_col6 = w_total_col6 + CSng(dbg.Item("COL6", w_r).Value)
-                w_total_col7 = w_total_col7 + CSng(dbg.Item("COL7", w_r).Value)
-                w_total_total = w_total_total + CSng(dbg.Item("TOTAL", w_r).Value)
+                w_total_col1 = w_total_col1 + CDbl(dbg.Item("COL1", w_r).Value)
+                w_total_col2 = w_total_col2 + CDbl(dbg.Item("COL2", w_r).Value)
+                w_total_col3 = w_total_col3 + CDbl(dbg.Item("COL3", w_r).Value)
+                w_total_col4 = w_total_col4 + CDbl(dbg.Item("COL4", w_r).Value)
+                w_total_col5 = w_total_col5 + CDbl(dbg.Item("COL5", w_r).Value)
+                w_total_col6 = w_total_col6 + CDbl(dbg.Item("COL6", w_r).Value)
+                w_total_col7 = w_total_col7 + CDbl(dbg.Item("COL7", w_r).Value)
+                w_total_total = w_total_total + CDbl(dbg.Item("TOTAL", w_r).Value)
             End If
         Next
 
