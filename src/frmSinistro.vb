@@ -36,8 +36,11 @@ Public Class frmSinistro
         Call Rotinas.abrir_cn()
 
         If carrega_dataset() Then
-            carrega_grid_completo()
-            cn.Close()
+            Try
+                carrega_grid_completo()
+            Finally
+                cn.Close()
+            End Try
             Return True
         End If
 
@@ -80,6 +83,7 @@ Public Class frmSinistro
 
             Return True
         Catch ex As Exception
+            mensagem_erro(ex.Message, 0)
             Return False
         End Try
     End Function
