@@ -16,7 +16,7 @@ Public Class frmTipoConta
     End Sub
 
     Private Sub cmdOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOk.Click
-        Call carrega_grid()
+        If Not CBool(carrega_grid()) Then Exit Sub
         fraConta.Visible = True
         ' The group stays locked while accounts are shown, so the combo keeps matching the loaded
         ' rows.
