@@ -79,7 +79,7 @@ Public Class rptGraficoGrupo
         SeriesLabel1.TextColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Series1.Label = SeriesLabel1
         Series1.Name = "Series 1"
-        PiePointOptions1.PointView = DevExpress.XtraCharts.PointView.Values
+        PiePointOptions1.PointView = DevExpress.XtraCharts.PointView.ArgumentAndValues
         Series1.PointOptions = PiePointOptions1
         Series1.ValueDataMembersSerializable = "valor"
         PieSeriesView1.ExplodeMode = DevExpress.XtraCharts.PieExplodeMode.All
