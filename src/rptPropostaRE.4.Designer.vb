@@ -7,6 +7,7 @@ Partial Public Class rptPropostaRE
         '
         'XrTableCell116
         '
+        Me.XrTableCell116.Dpi = 254.0!
         Me.XrTableCell116.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XrTableCell116.Location = New System.Drawing.Point(0, 0)
         Me.XrTableCell116.Name = "XrTableCell116"
