@@ -198,6 +198,9 @@ Public Module Ambiente
     End Sub
 
     Private Sub Relogio_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Relogio.Tick
+        ' Only the last modal window shown waits for an answer; one under it waits for that one,
+        ' however long a slow machine takes.
+        Dim topo As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Visible AndAlso x.Modal)
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If Not f.Visible Then Continue For
             If f.GetType().Name = "MessageBoxForm" Then
@@ -217,7 +220,8 @@ Public Module Ambiente
             End If
             ' A modal window that no test expects is closed after a while, so that the test fails
             ' instead of waiting for ever; its name goes into Mensagens.
-            If f.Modal Then
+            If f.Modal AndAlso f IsNot topo Then Esperando.Remove(f)
+            If f Is topo Then
                 If Not Esperando.ContainsKey(f) Then Esperando(f) = Now
                 If Now.Subtract(Esperando(f)).TotalSeconds > 3 Then
                     Esperando.Remove(f)
