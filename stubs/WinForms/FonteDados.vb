@@ -19,6 +19,59 @@ Namespace WinFormsStandIn
             If e.Action = System.ComponentModel.CollectionChangeAction.Add AndAlso b IsNot Nothing Then AddHandler b.Format, Sub(s, f) _mostrado(b) = f.Value
         End Sub
 
+        ' Under Mono a BindingSource whose DataSource is another BindingSource lists that one's rows and leaves its DataMember (a
+        ' relation) out; the framework lists the rows related to the other one's current row, and follows it.
+        Private _fonte As Object, _membro As String = "", _linha As System.Data.DataRow
+
+        Public Shadows Property DataSource As Object
+            Get
+                Return _fonte
+            End Get
+            Set(ByVal value As Object)
+                Dim antes = TryCast(_fonte, System.Windows.Forms.BindingSource), pai = TryCast(value, System.Windows.Forms.BindingSource)
+                If antes IsNot Nothing Then RemoveHandler antes.ListChanged, AddressOf Relacionar
+                If antes IsNot Nothing Then RemoveHandler antes.CurrentChanged, AddressOf Relacionar
+                _fonte = value
+                If pai IsNot Nothing Then AddHandler pai.ListChanged, AddressOf Relacionar
+                If pai IsNot Nothing Then AddHandler pai.CurrentChanged, AddressOf Relacionar
+                _linha = Nothing
+                Relacionar(Nothing, Nothing)
+            End Set
+        End Property
+
+        Public Shadows Property DataMember As String
+            Get
+                Return _membro
+            End Get
+            Set(ByVal value As String)
+                _membro = If(value, "")
+                _linha = Nothing
+                Relacionar(Nothing, Nothing)
+            End Set
+        End Property
+
+        Private Sub Relacionar(ByVal sender As Object, ByVal e As EventArgs)
+            Dim pai = TryCast(_fonte, System.Windows.Forms.BindingSource)
+            If pai Is Nothing OrElse _membro = "" Then
+                If MyBase.DataSource IsNot _fonte Then MyBase.DataSource = _fonte
+                If MyBase.DataMember <> _membro Then MyBase.DataMember = _membro
+                Return
+            End If
+            Dim linha = TryCast(pai.Current, System.Data.DataRowView), vista = TryCast(pai.List, System.Data.DataView)
+            ' A change of the current row itself (its key too) lists its related rows again, as the framework does.
+            Dim mudou = TryCast(e, System.ComponentModel.ListChangedEventArgs)
+            If MyBase.DataSource IsNot Nothing AndAlso _linha Is If(linha Is Nothing, Nothing, linha.Row) AndAlso (mudou Is Nothing OrElse mudou.ListChangedType <> System.ComponentModel.ListChangedType.ItemChanged OrElse mudou.NewIndex <> pai.Position) Then Return
+            _linha = If(linha Is Nothing, Nothing, linha.Row)
+            If MyBase.DataMember <> "" Then MyBase.DataMember = ""
+            If linha IsNot Nothing Then
+                MyBase.DataSource = linha.CreateChildView(_membro)
+            ElseIf vista IsNot Nothing AndAlso vista.Table IsNot Nothing AndAlso vista.Table.ChildRelations.Contains(_membro) Then
+                MyBase.DataSource = New System.Data.DataView(vista.Table.ChildRelations(_membro).ChildTable, "1 = 0", "", System.Data.DataViewRowState.CurrentRows)
+            Else
+                MyBase.DataSource = Nothing
+            End If
+        End Sub
+
         Public Shadows Sub EndEdit()
             For Each b As Binding In CurrencyManager.Bindings
                 If b.IsBinding Then b.WriteValue()
