@@ -35,10 +35,10 @@ Public Module Ambiente
     ''' The data folder's layout, as ./start makes it: the program spells some folders in two cases.
     Private Function Estrutura() As String
         Dim pasta As String = Path.Combine(Path.GetTempPath(), "cydevel-" & Guid.NewGuid().ToString("N").Substring(0, 8))
-        For Each d As String In {"db", "suporte", "documentos", "imagens", "AssinaturaProdutor", "LogoCorretora"}
+        For Each d As String In {"DB", "Suporte", "Documentos", "Imagens", "AssinaturaProdutor", "LogoCorretora"}
             Directory.CreateDirectory(Path.Combine(pasta, d))
         Next
-        For Each d As String In {"db DB", "documentos Documentos", "imagens Imagens", "suporte Suporte"}
+        For Each d As String In {"DB db", "Documentos documentos", "Imagens imagens", "Suporte suporte"}
             Dim p As New ProcessStartInfo("ln", "-s " & d) With {.UseShellExecute = False, .WorkingDirectory = pasta}
             Process.Start(p).WaitForExit()
         Next
