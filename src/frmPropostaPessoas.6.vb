@@ -31,10 +31,12 @@ Partial Public Class frmPropostaPessoas
 
         ' ache a linha1 e a linha2 da tabela
         For i = 0 To DsetPessoas.seg_beneficiarios.Rows.Count - 1
-            If DsetPessoas.seg_beneficiarios.Rows(i).Item("ordem") = ordem1 Then
+            If DsetPessoas.seg_beneficiarios.Rows(i).Item("ordem") = ordem1 And _
+                DsetPessoas.seg_beneficiarios.Rows(i).Item("chaveitem") = DsetPessoas.seg_itenspessoas.Rows(wn_linhadev(GridView1))("chaveitem") Then
                 linha1 = i
             End If
-            If DsetPessoas.seg_beneficiarios.Rows(i).Item("ordem") = ordem2 Then
+            If DsetPessoas.seg_beneficiarios.Rows(i).Item("ordem") = ordem2 And _
+                DsetPessoas.seg_beneficiarios.Rows(i).Item("chaveitem") = DsetPessoas.seg_itenspessoas.Rows(wn_linhadev(GridView1))("chaveitem") Then
                 linha2 = i
             End If
         Next
