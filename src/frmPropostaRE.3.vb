@@ -12,6 +12,7 @@ Partial Public Class frmPropostaRE
         'Conecta nas tabelas de apoio
         '-------------------------------
         cn.Open()
+        Try
 
         ApoiooperacaopropostaTableAdapter.Connection = cn
         ' Each lookup read through Rows(0) in this form must return at least one row, or the index
@@ -159,7 +160,9 @@ Partial Public Class frmPropostaRE
             cmbProdutor.Enabled = True
         End If
 
-        cn.Close()
+        Finally
+            cn.Close()
+        End Try
 
         If wn_auxtipoproposta = 2 Then
             ' The stored issued flag is used only when editing an endorsement (type 2). Any other
