@@ -346,6 +346,7 @@ Partial Public Class frmPropostaAuto
 
   Public Function criar_novo_item(ByVal wl_focus As Boolean) As Boolean
     Dim nMaxItem As Integer = 0
+    Dim nMaxChave As Integer = 0
     Dim wl_itens_ok As Boolean = True
 
     'verifica se os campos obrigatorios foram preenchidos
@@ -361,6 +362,9 @@ Partial Public Class frmPropostaAuto
         If .Item("nitem") > nMaxItem Then
           nMaxItem = .Item("nitem")
         End If
+        If .Item("chaveitem") > nMaxChave Then
+          nMaxChave = .Item("chaveitem")
+        End If
       End With
     Next
 
@@ -373,9 +377,10 @@ Partial Public Class frmPropostaAuto
 
     With DsetAuto.seg_itensauto.Rows(DsetAuto.seg_itensauto.Rows.Count - 1)
       ' The key is 100000000 plus the row's own index, because Rows.Count already includes the row
-      ' just added. The first item gets 100000000 and, with one item present, the next gets
-      ' 100000001. Default coverages and clauses are linked to the item through this same formula.
-      .Item("chaveitem") = 100000000 + DsetAuto.seg_itensauto.Rows.Count - 1
+      ' just added, or one above the highest existing key when that is larger. The first item gets
+      ' 100000000 and, with one item present, the next gets 100000001. Default coverages and
+      ' clauses are linked to the item through its key.
+      .Item("chaveitem") = Math.Max(100000000 + DsetAuto.seg_itensauto.Rows.Count - 1, nMaxChave + 1)
       .Item("chaveproposta") = wn_auxchaveproposta
       .Item("nitem") = nMaxItem + 1
       ' Every default is the first row of its lookup table, so each table must be filled and
@@ -412,10 +417,9 @@ Partial Public Class frmPropostaAuto
       If DsetCadastro.coberturas.Rows(nc)("usopadrao") = "S" Then
         DsetAuto.seg_itenscobertura.Rows.Add()
         With DsetAuto.seg_itenscobertura.Rows(DsetAuto.seg_itenscobertura.Rows.Count - 1)
-          ' This repeats the key formula from criar_novo_item, so the defaults attach to the last
-          ' item in seg_itensauto. It must run only after that item row is added. With no items
-          ' the key would be 99999999.
-          .Item("chaveitem") = 100000000 + DsetAuto.seg_itensauto.Rows.Count - 1
+          ' This takes the key of the last item in seg_itensauto, so the defaults attach to that
+          ' item. It must run only after that item row is added.
+          .Item("chaveitem") = DsetAuto.seg_itensauto.Rows(DsetAuto.seg_itensauto.Rows.Count - 1)("chaveitem")
           .Item("chavecobertura") = DsetCadastro.coberturas.Rows(nc)("chavecobertura")
           .Item("valorsegurado") = DsetCadastro.coberturas.Rows(nc)("vlpadrao")
           .Item("descr") = DsetCadastro.coberturas.Rows(nc)("descr")
@@ -432,7 +436,7 @@ Partial Public Class frmPropostaAuto
         DsetAuto.seg_itensclausula.Rows.Add()
         With DsetAuto.seg_itensclausula.Rows(DsetAuto.seg_itensclausula.Rows.Count - 1)
           ' Same key rule as the coverages above: the clauses go to the last item row.
-          .Item("chaveitem") = 100000000 + DsetAuto.seg_itensauto.Rows.Count - 1
+          .Item("chaveitem") = DsetAuto.seg_itensauto.Rows(DsetAuto.seg_itensauto.Rows.Count - 1)("chaveitem")
           .Item("chaveclausula") = DsetCadastro.clausulas.Rows(nc)("chaveclausula")
           .Item("descr") = DsetCadastro.clausulas.Rows(nc)("descr")
         End With
