@@ -552,4 +552,96 @@ Public Class SegurosTests
         Assert.AreEqual("RG DO TITULAR", Valor("select descricao from digital where origem=8 and codorigem=(select chaveitem from seg_itenspessoas)"))
     End Sub
 
+    ' Three holders, the first deleted, then a fourth with a coverage: the coverage is saved on the
+    ' fourth holder alone, not on the third too.
+    <Test>
+    Public Sub PropostaPessoasTitularIncluidoAposExclusaoTemSoSuaCobertura()
+        Dim ini As frmInicial = Abrir()
+        PropostasTests.NovaProposta(ini, 2, "frmPropostaPessoas", Sub(d)
+                                                                      Dim p As frmPropostaPessoas = CType(d, frmPropostaPessoas)
+                                                                      ClientesTests.Digitar(p.cmbSeguradora, 0)
+                                                                      ClientesTests.Digitar(p.dteInicio, Today)
+                                                                      ClientesTests.Digitar(p.dteFinal, Today.AddYears(1))
+                                                                      ClientesTests.Digitar(p.dteEmissao, Today)
+                                                                      p.optFrota.Checked = True
+                                                                      ClientesTests.Digitar(p.txtTitular, "TITULAR UM")
+                                                                      For Each nome As String In {"TITULAR DOIS", "TITULAR TRES"}
+                                                                          ClientesTests.Clicar(p.cmdIncluirItem)
+                                                                          ClientesTests.Digitar(p.txtTitular, nome)
+                                                                      Next
+                                                                      p.GridView1.FocusedRowHandle = 0
+                                                                      Respostas.Enqueue(DialogResult.Yes)
+                                                                      ClientesTests.Clicar(p.cmdExcluirItem)
+                                                                      ClientesTests.Clicar(p.cmdIncluirItem)
+                                                                      ClientesTests.Digitar(p.txtTitular, "TITULAR QUATRO")
+                                                                      AoAbrir("frmCoberturasManutencao", Sub(c) CadastrosTests.Caixa("txtDescricao", "cmdConfirma")(c, "MORTE"))
+                                                                      ClientesTests.Clicar(p.cmdNovaCobertura)
+                                                                      p.GridView3.FocusedRowHandle = 0
+                                                                      ClientesTests.Clicar(p.cmdIncluiCobertura)
+                                                                      Respostas.Enqueue(DialogResult.Yes)
+                                                                      p.cmdSalvar.PerformClick()
+                                                                  End Sub)
+        Assert.AreEqual(3, CInt(Valor("select count(*) from seg_itenspessoas")), String.Join("|", Mensagens))
+        Dim sql As String = "select count(*) from seg_itenscobertura c inner join seg_itenspessoas i on c.chaveitem=i.chaveitem where i.titular="
+        Assert.AreEqual(1, CInt(Valor(sql & "'TITULAR QUATRO'")))
+        Assert.AreEqual(0, CInt(Valor(sql & "'TITULAR TRES'")))
+    End Sub
+
+    ' Three RE items, the first deleted, then a fourth with a coverage: the coverage is saved on the
+    ' fourth item alone, not on the third too.
+    <Test>
+    Public Sub PropostaREItemIncluidoAposExclusaoTemSoSuaCobertura()
+        Dim ini As frmInicial = Abrir()
+        PropostasTests.NovaProposta(ini, 1, "frmPropostaRE", Sub(d)
+                                                                 Dim p As frmPropostaRE = CType(d, frmPropostaRE)
+                                                                 ClientesTests.Digitar(p.cmbSeguradora, 0)
+                                                                 ClientesTests.Digitar(p.dteInicio, Today)
+                                                                 ClientesTests.Digitar(p.dteFinal, Today.AddYears(1))
+                                                                 ClientesTests.Digitar(p.dteEmissao, Today)
+                                                                 p.optFrota.Checked = True
+                                                                 ClientesTests.Digitar(p.txtDescricao, "CASA UM")
+                                                                 For Each nome As String In {"CASA DOIS", "CASA TRES"}
+                                                                     ClientesTests.Clicar(p.cmdIncluirItem)
+                                                                     ClientesTests.Digitar(p.txtDescricao, nome)
+                                                                 Next
+                                                                 p.GridView1.FocusedRowHandle = 0
+                                                                 Respostas.Enqueue(DialogResult.Yes)
+                                                                 ClientesTests.Clicar(p.cmdExcluirItem)
+                                                                 ClientesTests.Clicar(p.cmdIncluirItem)
+                                                                 ClientesTests.Digitar(p.txtDescricao, "CASA QUATRO")
+                                                                 AoAbrir("frmCoberturasManutencao", Sub(c) CadastrosTests.Caixa("txtDescricao", "cmdConfirma")(c, "INCENDIO"))
+                                                                 ClientesTests.Clicar(p.cmdNovaCobertura)
+                                                                 p.GridView3.FocusedRowHandle = 0
+                                                                 ClientesTests.Clicar(p.cmdIncluiCobertura)
+                                                                 Respostas.Enqueue(DialogResult.Yes)
+                                                                 p.cmdSalvar.PerformClick()
+                                                             End Sub)
+        Assert.AreEqual(3, CInt(Valor("select count(*) from seg_itensre")), String.Join("|", Mensagens))
+        Dim sql As String = "select count(*) from seg_itenscobertura c inner join seg_itensre i on c.chaveitem=i.chaveitem where i.logradouro="
+        Assert.AreEqual(1, CInt(Valor(sql & "'CASA QUATRO'")))
+        Assert.AreEqual(0, CInt(Valor(sql & "'CASA TRES'")))
+    End Sub
+
+    ' A holder marked excluded with an exclusion date but no final date: the proposal is refused.
+    <Test>
+    Public Sub PropostaPessoasTitularExcluidoSemFinalDeVigenciaRecusada()
+        Dim ini As frmInicial = Abrir()
+        PropostasTests.NovaProposta(ini, 2, "frmPropostaPessoas", Sub(d)
+                                                                      Dim p As frmPropostaPessoas = CType(d, frmPropostaPessoas)
+                                                                      ClientesTests.Digitar(p.cmbSeguradora, 0)
+                                                                      ClientesTests.Digitar(p.dteInicio, Today)
+                                                                      ClientesTests.Digitar(p.dteFinal, Today.AddYears(1))
+                                                                      ClientesTests.Digitar(p.dteEmissao, Today)
+                                                                      ClientesTests.Digitar(p.txtTitular, "FULANO DE TAL")
+                                                                      ClientesTests.Digitar(p.cmbStatus, 1)
+                                                                      ClientesTests.Digitar(p.dteExclusao, Today)
+                                                                      ClientesTests.Digitar(p.DateEdit4, "")
+                                                                      Respostas.Enqueue(DialogResult.Yes)
+                                                                      p.cmdSalvar.PerformClick()
+                                                                      p.Dispose()
+                                                                  End Sub)
+        Assert.Contains("Informe a data de final de vigência.", Mensagens)
+        Assert.AreEqual(0, CInt(Valor("select count(*) from seg_proposta")))
+    End Sub
+
 End Class
