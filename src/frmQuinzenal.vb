@@ -269,8 +269,8 @@ Public Class frmQuinzenal
         Dim wn_tot As Double
         Dim vi_li As Integer
         Dim wi_col As Byte
-        Dim wval(16) As Single
-        Dim vn_val As Single
+        Dim wval(16) As Double
+        Dim vn_val As Double
 
         For wi_col = 1 To 16
             wval(wi_col) = 0
@@ -288,7 +288,7 @@ Public Class frmQuinzenal
                 For wi_col = 1 To 16
                     ' wval(16) sums the TOTAL column, so the day-total row also carries the grand
                     ' total in column 16.
-                    wval(wi_col) = wval(wi_col) + CSng(dbg.Item(wi_col, vi_li).Value)
+                    wval(wi_col) = wval(wi_col) + CDbl(dbg.Item(wi_col, vi_li).Value)
                 Next
             End If
         Next
