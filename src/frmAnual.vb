@@ -65,6 +65,7 @@ Public Class frmAnual
     ''' format is applied.
     ''' </summary>
     Private Sub cmdFiltro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFiltro.Click
+        If consiste_filtros() = False Then Exit Sub
         Call carrega_dataset_filtro()
         Call carrega_grid_grupos()
         Call carrega_grid_filtro()
