@@ -320,7 +320,7 @@ Partial Class frmGraficoGrupo
         PieSeries3D1.OverlappingOptionsTypeName = "OverlappingOptions"
         Series1.Label = PieSeries3D1
         Series1.Name = "Series 1"
-        PiePointOptions1.PointView = DevExpress.XtraCharts.PointView.Values
+        PiePointOptions1.PointView = DevExpress.XtraCharts.PointView.ArgumentAndValues
         Series1.PointOptions = PiePointOptions1
         Series1.ValueDataMembersSerializable = "valor"
         Pie3DSeriesView1.Depth = 10
