@@ -407,7 +407,7 @@ Partial Class frmGraficoComissao
         Series2.Label = Pie3DSeriesLabel1
         Series2.Name = "Series 1"
         PiePointOptions1.PercentOptions.ValueAsPercent = False
-        PiePointOptions1.PointView = DevExpress.XtraCharts.PointView.Values
+        PiePointOptions1.PointView = DevExpress.XtraCharts.PointView.Argument
         Series2.PointOptions = PiePointOptions1
         Series2.ValueDataMembersSerializable = "valor"
         Pie3DSeriesView1.Depth = 10
