@@ -411,7 +411,7 @@ Partial Class frmGraficoProducao
         Series1.Label = Pie3DSeriesLabel3
         Series1.Name = "Series 1"
         PiePointOptions1.PercentOptions.ValueAsPercent = False
-        PiePointOptions1.PointView = DevExpress.XtraCharts.PointView.Values
+        PiePointOptions1.PointView = DevExpress.XtraCharts.PointView.Argument
         Series1.PointOptions = PiePointOptions1
         Series1.ValueDataMembersSerializable = "valor"
         Pie3DSeriesView3.Depth = 10
