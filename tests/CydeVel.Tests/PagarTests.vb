@@ -511,4 +511,98 @@ Public Class PagarTests
         Assert.AreEqual("11|150|SEGURADORA TOM|CORRETAGEM", Linha("select r.nrps, r.valor, t.razao, s.descricao from (nfe_rps r inner join nfe_tomadores t on r.cod_tomador=t.chave) inner join nfe_codigoservico s on r.cod_servico=s.codigo"), Erros())
     End Sub
 
+    ' The grid of the weekly or 15-day schedule: its headers, then each row's cells.
+    Private Function Grade(ByVal f As Form) As String
+        Dim dbg As Object = f.Controls.Find("dbg", True)(0)
+        Dim linhas As New List(Of String)
+        For r As Integer = -1 To dbg.Rows.Count - 1
+            Dim celulas As New List(Of String)
+            For c As Integer = 0 To dbg.Columns.Count - 1
+                celulas.Add(If(r < 0, dbg.Columns.Item(c).HeaderText, CStr(dbg.Item(c, r).Value)))
+            Next
+            linhas.Add(String.Join("|", celulas))
+        Next
+        Return String.Join(vbLf, linhas)
+    End Function
+
+    <Test>
+    Public Sub SemanalEQuinzenalSomamOsCentavosDeTotaisAltos()
+        Cadastrar()
+        Lancar(700000.1, 1, Today)
+        Lancar(700000.2, 1, Today.AddDays(1))
+        For Each tela As String() In {New String() {"lstPagarSemanal", "frmSemanal"}, New String() {"lst15Dias", "frmQuinzenal"}}
+            Dim dias As String = "", total As String = ""
+            Em(tela(1), Sub(f)
+                Dim dbg As Object = f.Controls.Find("dbg", True)(0)
+                Botao(f, "cmdFiltro")
+                ' Row 0 is the group of PAPEL A4, the only one with bills.
+                dias = Format(valorn(dbg.Item(1, 0).Value) + valorn(dbg.Item(2, 0).Value), "###,###,##0.00")
+                total = CStr(dbg.Item("TOTAL", 0).Value)
+                Botao(f, "cmdVoltar")
+            End Sub)
+            Escolher(ini.lstContasPagar, tela(0))
+            Assert.AreEqual("1.400.000,32", dias, tela(1) & " " & Erros())
+            Assert.AreEqual(dias, total, tela(1) & " " & Erros())
+        Next
+    End Sub
+
+    <Test>
+    Public Sub SemanalEQuinzenalSemFornecedorEscolhidoMantemAGrade()
+        Cadastrar()
+        Lancar(70, 1, Today)
+        For Each tela As String() In {New String() {"lstPagarSemanal", "frmSemanal"}, New String() {"lst15Dias", "frmQuinzenal"}}
+            Dim antes As String = "", depois As String = ""
+            Em(tela(1), Sub(f)
+                Botao(f, "cmdFiltro")
+                antes = Grade(f)
+                CType(f.Controls.Find("dteInicio", True)(0), DevExpress.XtraEditors.DateEdit).DateTime = Today.AddDays(1)
+                CType(f.Controls.Find("chkFornecedor", True)(0), DevExpress.XtraEditors.CheckEdit).Checked = True
+                Botao(f, "cmdFiltro")
+                depois = Grade(f)
+                Botao(f, "cmdVoltar")
+            End Sub)
+            Escolher(ini.lstContasPagar, tela(0))
+            StringAssert.Contains("70,00", antes, tela(1) & " " & Erros())
+            Assert.AreEqual(antes, depois, tela(1) & " " & Erros())
+        Next
+        Assert.Contains("Selecione o fornecedor para a consulta.", Mensagens)
+    End Sub
+
+    <Test>
+    Public Sub RPSSemValorPedeOValor()
+        RegistrarPrestadorTomadorEServico()
+        Em("frmRPS", Sub(f)
+            Em("frmRPSManutencao", Sub(m)
+                Dim r As frmRPSManutencao = CType(m, frmRPSManutencao)
+                r.CalcEdit1.EditValue = Nothing
+                r.LookUpEdit3.EditValue = r.DsNFE.nfe_tomadores.Select("razao='SEGURADORA TOM'")(0)("chave")
+                r.LookUpEdit4.EditValue = r.DsNFE.nfe_codigoservico.Select("descricao='CORRETAGEM'")(0)("codigo")
+                r.ValidateChildren()
+                r.cmdConfirma.PerformClick()
+                Respostas.Enqueue(DialogResult.Yes)
+                r.cmdCancela.PerformClick()
+            End Sub)
+            CType(f, frmRPS).cmdIncluir.PerformClick()
+            Ocioso()
+            CType(f, frmRPS).cmdVoltar.PerformClick()
+        End Sub)
+        Escolher(ini.lstNFE, "lstRPS")
+        Assert.AreEqual({"Informe o valor do RPS.", "Cancela a edição do RPS ? "}, Mensagens.ToArray())
+        Assert.AreEqual(0, Valor("select count(*) from nfe_rps"))
+    End Sub
+
+    <Test>
+    Public Sub ContasSemGrupoEscolhidoNaoAbremOPainel()
+        Dim painel As Boolean = True
+        Em("frmTipoConta", Sub(f)
+            Dim t As frmTipoConta = CType(f, frmTipoConta)
+            t.cmbGrupos.SelectedIndex = -1
+            t.cmdOk.PerformClick()
+            painel = t.fraConta.Visible OrElse Not t.fraGrupo.Enabled
+            t.cmdFechar.PerformClick()
+        End Sub)
+        Escolher(ini.lstPagarApoio, "lstContas")
+        Assert.IsFalse(painel, Erros())
+    End Sub
+
 End Class
