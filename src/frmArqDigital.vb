@@ -518,9 +518,9 @@ Public Class frmArqDigital
         wn_integrador = 68
 
         wn_integrador = 69
-        ' The highest chave is taken as the row just inserted. The file copy below is named after
-        ' it, so it must run right after the insert on the same connection.
-        comando1.CommandText = "select top 1 chave from digital order by chave desc"
+        ' The key that the insert just generated on this connection. The file copy below is named
+        ' after it, so it must run right after the insert on the same connection.
+        comando1.CommandText = "select @@IDENTITY"
         wn_integrador = 70
         comando1.Connection = cn
         wn_integrador = 71
