@@ -201,6 +201,37 @@ Public Class ExternosTests
         End Try
     End Sub
 
+    ' A page scanned with the type "Documentos" chosen is saved as a .JPG file that holds a JPEG.
+    <Test>
+    Public Sub PaginaEscaneadaComoDocumentoGravadaEmJpeg()
+        Dim f As frmInicial = AbrirInicial()
+        Preferencias(f, Nothing)
+        Directory.CreateDirectory(Path.Combine(CurDir(), "scanner"))
+        Using b As New Drawing.Bitmap(60, 40)
+            b.Save(Path.Combine(CurDir(), "scanner", "pagina1.png"), Drawing.Imaging.ImageFormat.Png)
+        End Using
+        Cadastrar(f.lstVAuxApoio, "lstDigital1", "frmTipoDocumentoDigital", "frmDocDigitalManutencao", Sub(m)
+                                                                                                   CType(m, frmDocDigitalManutencao).txtNome.Text = "RG"
+                                                                                                   CType(m, frmDocDigitalManutencao).cmdSalvar.PerformClick()
+                                                                                               End Sub)
+        AoAbrir("frmArqDigital", Sub(a)
+                                     Ocioso()
+                                     AoAbrir("frmScanner", Sub(sc)
+                                                               CType(sc, frmScanner).cmbTipoImagem.SelectedIndex = 1
+                                                               CType(sc, frmScanner).cmdScanner.PerformClick()
+                                                               CType(sc, frmScanner).txtDescricao.Text = "RG ESCANEADO"
+                                                               CType(sc, frmScanner).cmdSalvar.PerformClick()
+                                                           End Sub)
+                                     CType(a, frmArqDigital).cmdScanner.PerformClick()
+                                     Ocioso()
+                                     CType(a, frmArqDigital).cmdCancelar.PerformClick()
+                                 End Sub)
+        Escolher(f.lstView, "lstDigitalCorretora")
+        Dim arquivos() As String = Directory.GetFiles(Path.Combine(CurDir(), "imagens"), "G*.JPG")
+        Assert.AreEqual(1, arquivos.Length, String.Join(" | ", Mensagens))
+        Assert.AreEqual(New Byte() {&HFF, &HD8}, File.ReadAllBytes(arquivos(0)).Take(2).ToArray(), "JPEG")
+    End Sub
+
     <Test>
     Public Sub ArquivoDigitalListaEExcluiPdfEmMinusculasEExtensaoDesconhecida()
         Dim f As frmInicial = AbrirInicial()

@@ -142,6 +142,35 @@ Public Class PropostasTests
         Assert.AreEqual("FEITA", Valor("select c.descricao from campossegurocapa c inner join apoiocampossegurocapa a on c.codcampo=a.chavecampo where a.descricao='VISTORIA'"), m)
     End Sub
 
+    ' A date question of the item's profile answered "Sem resposta", then opened again and confirmed
+    ' as it opens: the answer stays empty and does not become today's date.
+    <Test>
+    Public Sub PerfilDataSemRespostaReabertaEConfirmadaContinuaSemResposta()
+        AbrirComPropostaAuto(Sub()
+                                 QuestionarioDaSeguradora()
+                                 CadastrosTests.PeloInicial("lstVAuxPerfil", "lstPerfil_Perguntas", "frmPerguntasRespostas", Sub(f)
+                                                                                                                          CType(f, frmPerguntasRespostas).txtPergunta.Text = "DATA DA VISTORIA?"
+                                                                                                                          CType(f, frmPerguntasRespostas).cmbTipo.SelectedIndex = 1
+                                                                                                                          CType(f, frmPerguntasRespostas).chkAtivo.Checked = True
+                                                                                                                          CadastrosTests.Clica(f, "cmdIncluir")
+                                                                                                                      End Sub)
+                                 CadastrosTests.PeloInicial("lstVAuxPerfil", "lstPerfil_Quest", "frmQuestionarios", Sub(f)
+                                                                                                                 CadastrosTests.Foca(CType(f, frmQuestionarios).GridView2, "pergunta", "DATA DA VISTORIA?")
+                                                                                                                 CadastrosTests.Clica(f, "cmdMarcar")
+                                                                                                             End Sub)
+                             End Sub,
+                             Sub(p)
+                                 AoAbrir("frmTrocaQuestionario", Sub(d) CType(d, frmTrocaQuestionario).cmdTrocar.PerformClick())
+                                 ClientesTests.Clicar(p.cmdPerfil)
+                                 Responder(p, "DATA DA VISTORIA?", "frmResponderPerfilLivre", Sub(d)
+                                                                                                  CType(d, frmResponderPerfilLivre).optSemResposta.Checked = True
+                                                                                                  CType(d, frmResponderPerfilLivre).cmdOK.PerformClick()
+                                                                                              End Sub)
+                                 Responder(p, "DATA DA VISTORIA?", "frmResponderPerfilLivre", Sub(d) CType(d, frmResponderPerfilLivre).cmdOK.PerformClick())
+                             End Sub)
+        Assert.AreEqual("", Valor("select respostatexto from seg_itensperfil where chaveresposta=0"), String.Join("|", Mensagens))
+    End Sub
+
     ' A second item of a fleet, given a clause and a driver and then deleted before the proposal is
     ' saved (its rows still new): the proposal keeps the first item alone, with its own driver.
     <Test>
