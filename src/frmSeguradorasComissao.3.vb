@@ -241,6 +241,7 @@ Partial Public Class frmSeguradorasComissao
 
         'verifica percentual para fluxo líquido
         For Each r As DataRow In DsetCadastro.seguradorasfluxo.Rows
+            If r.RowState = DataRowState.Deleted Then Continue For
             ' Flows of type "E" need a nonzero net installment percentage. Zero counts as not
             ' filled in.
             If r("tipofluxo") = "E" AndAlso r("pliquida") = 0 Then
@@ -251,6 +252,7 @@ Partial Public Class frmSeguradorasComissao
 
         ' testa o preenchimento dos percentuais
         For i As Integer = 0 To DsetCadastro.seguradorasfluxo.Rows.Count - 1
+            If DsetCadastro.seguradorasfluxo.Rows(i).RowState = DataRowState.Deleted Then Continue For
             ' Only fixed flows with differentiated percentages are checked. Simple flows and flows
             ' of type "E" skip the 100% total and installment count rules.
             If DsetCadastro.seguradorasfluxo.Rows(i)("simples") = "N" And DsetCadastro.seguradorasfluxo.Rows(i)("tipofluxo") = "F" Then
