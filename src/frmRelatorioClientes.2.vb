@@ -228,7 +228,7 @@ Partial Public Class frmRelatorioClientes
         If chkRamoAtividade.Checked Then
             scl = scl & " and clientes.ramoatividade=" & cmbRamoAtividade.EditValue
         End If
-        If chkExtra.Checked Then
+        If chkExtra.Checked AndAlso cmbExtra.ItemIndex >= 0 Then
             ' The row is picked by the combo's ItemIndex, so the combo must list
             ' apoiocamposcliente in table order. A tipo of "T" compares the text answer; any other
             ' tipo is treated as a date field and filtered by range.
