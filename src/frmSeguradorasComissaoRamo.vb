@@ -59,7 +59,7 @@ Public Class frmSeguradorasComissaoRamo
                 DsetCadastro.seguradorasramosfluxo.Rows.Add(wr_rowi)
             Next
             ' The defaults are marked unchanged. Confirm still inserts them, because the save loop
-            ' reads every row whatever its RowState.
+            ' reads every row that is not deleted, unchanged ones included.
             DsetCadastro.seguradorasramosfluxo.AcceptChanges()
         Else
             lblAviso.Visible = False
@@ -152,6 +152,7 @@ Public Class frmSeguradorasComissaoRamo
             wcm_delete.ExecuteNonQuery()
             For i As Integer = 0 To DsetCadastro.seguradorasramosfluxo.Rows.Count - 1
                 Dim wr_rowi As DataRow = DsetCadastro.seguradorasramosfluxo.Rows(i)
+                If wr_rowi.RowState = DataRowState.Deleted Then Continue For
                 wcm_insert.Parameters("pqtdp").Value = wr_rowi.Item("qtdp")
                 wcm_insert.Parameters("pqtdc").Value = wr_rowi.Item("qtdc")
                 wcm_insert.Parameters("ptipofluxo").Value = wr_rowi.Item("tipofluxo")
@@ -199,6 +200,7 @@ Public Class frmSeguradorasComissaoRamo
         Dim wr_rowi As DataRow
         For i As Int32 = 0 To DsetCadastro.seguradorasramosfluxo.Rows.Count - 1
             wr_rowi = DsetCadastro.seguradorasramosfluxo.Rows(i)
+            If wr_rowi.RowState = DataRowState.Deleted Then Continue For
 
             ' An "E" flow needs a non-zero net-instalment percentage.
             If wr_rowi.Item("tipofluxo") = "E" AndAlso wr_rowi.Item("pliquida") = 0 Then
@@ -210,6 +212,7 @@ Public Class frmSeguradorasComissaoRamo
         For i As Int32 = 0 To DsetCadastro.seguradorasramosfluxo.Rows.Count - 1
             Dim r_reg As DataRow
             r_reg = DsetCadastro.seguradorasramosfluxo.Rows(i)
+            If r_reg.RowState = DataRowState.Deleted Then Continue For
             ' Only fixed flows with a custom split are checked. acerto_edicao forces every other
             ' flow type to simples "S".
             If r_reg.Item("simples") = "N" And r_reg.Item("tipofluxo") = "F" Then
@@ -379,6 +382,7 @@ Public Class frmSeguradorasComissaoRamo
         For i As Int32 = 0 To DsetCadastro.seguradorasramosfluxo.Rows.Count - 1
             Dim r_linha As DataRow
             r_linha = DsetCadastro.seguradorasramosfluxo.Rows(i)
+            If r_linha.RowState = DataRowState.Deleted Then Continue For
             If r_linha.Item("simples") = "N" Then wl_simples = True
             r_linha = Nothing
         Next
