@@ -425,6 +425,26 @@ Public Class ClientesTests
     End Sub
 
     <Test>
+    Public Sub RelatorioDeClientesComCampoExtraSemCamposConfiguradosListaOsClientes()
+        Dim ini As frmInicial = Abrir()
+        NovoCliente(ini, "FULANO DE TAL")
+        Dim linhas As Integer = -1
+        AoAbrir("frmEscolhaRelatorio", Sub(f)
+                                           AoAbrir("frmRelatorioClientes", Sub(d)
+                                                                               Dim r As frmRelatorioClientes = CType(d, frmRelatorioClientes)
+                                                                               r.chkExtra.Checked = True
+                                                                               Clicar(r.cmdFiltrar)
+                                                                               linhas = r.GridView1.RowCount
+                                                                               d.Close()
+                                                                           End Sub)
+                                           Clicar(CType(f, frmEscolhaRelatorio).cmdPadrao)
+                                           f.Close()
+                                       End Sub)
+        Menu(ini, "lstRelatorioClientes")
+        Assert.AreEqual(1, linhas, String.Join("|", Mensagens))
+    End Sub
+
+    <Test>
     Public Sub BuscaDetalhadaPeloNomeFiltraAListaERecusaNomeVazio()
         Dim ini As frmInicial = Abrir()
         NovoCliente(ini, "FULANO DE TAL")

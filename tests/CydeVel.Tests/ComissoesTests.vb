@@ -445,6 +445,30 @@ Public Class ComissoesTests
     End Sub
 
     <Test>
+    Public Sub ConfiguracaoDeComissaoGravaOFluxoSemALinhaExcluida()
+        Dim ini As frmInicial = Cena()
+        ' The calculation type that frmSeguradorasFicha gives every new insurer.
+        Sql("update seguradoras set tipocalculo='P' where codseg=1")
+        Menu(Of frmSeguradoras)(ini.lstVAuxGerais, "lstSeguradoras", Sub(s)
+            CadastrosTests.Foca(s.GridView2, "descricao", "SEGURADORA X")
+            AoAbrir("frmSeguradorasComissao", Sub(f)
+                                                  Dim c As frmSeguradorasComissao = CType(f, frmSeguradorasComissao)
+                                                  ' Of the twelve default flow rows the last (12 instalments) is deleted, as Ctrl+Del in the grid
+                                                  ' does, and the first one focused again.
+                                                  c.GridView2.FocusedRowHandle = 11
+                                                  c.SeguradorasfluxoBindingSource.RemoveCurrent()
+                                                  c.GridView2.FocusedRowHandle = 0
+                                                  Respostas.Enqueue(DialogResult.Yes)
+                                                  c.cmdConfirma.PerformClick()
+                                              End Sub)
+            CadastrosTests.Clique(s, "lstView", "lstConfiguraComissao")
+        End Sub)
+        Assert.AreEqual({"Confirma operação ?"}, Mensagens.ToArray())
+        Assert.AreEqual(11, CInt(Valor("select count(*) from seguradorasfluxo where codseg=1")))
+        Assert.AreEqual(0, CInt(Valor("select count(*) from seguradorasfluxo where codseg=1 and qtdp=12")))
+    End Sub
+
+    <Test>
     Public Sub EmissaoDeApolicesListaAsDoPeriodo()
         Dim ini As frmInicial = ComissaoRecebidaComSaldo()
         Menu(Of frmEmissaoApolice)(ini.lstFinanceiroProducao, "lstEmissaoApolice", Sub(f)
