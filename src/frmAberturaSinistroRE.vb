@@ -68,6 +68,7 @@ Public Class frmAberturaSinistroRE
         cm.Parameters.Add("pchaveitem", OleDb.OleDbType.Integer)
         cm.Parameters("pchaveitem").Value = wn_chaveitemsinistro
         abrir_cn()
+        Try
         Da = New OleDb.OleDbDataAdapter(cm)
         Da.Fill(ds.Tables("cabec"))
         CoberturasTableAdapter.Connection = cn
@@ -86,7 +87,9 @@ Public Class frmAberturaSinistroRE
             carrega_tabela_pint("sinistro", "sinistro_processo", "chavesinistro", ds, "chavesinistro", wn_chavesinistro)
             carrega_tabela_pint("prejuizo", "sinistro_prejuizo", "chavesinistro", ds, "chavesinistro", wn_chavesinistro)
         End If
-        cn.Close()
+        Finally
+            cn.Close()
+        End Try
         Dim x, y As Integer
         For x = 0 To DsSinistro.coberturas.Rows.Count - 1
             With DsSinistro.coberturas.Rows(x)
