@@ -73,6 +73,7 @@ Public Class frmAcompanhaSinistro
         ' Must be open before the fill and the per-row queries in item_sinistro; it is closed
         ' again once all rows are computed.
         abrir_cn()
+        Try
         ' Loaded only while the table is empty, so later refreshes reuse the first load.
         ' cmdTabela_Click reads its first row for the report title.
         If ds.Tables("parametros").Rows.Count = 0 Then carrega_tabela("parametros", "parametros", "nome", ds)
@@ -110,7 +111,9 @@ Public Class frmAcompanhaSinistro
 
             End With
         Next ln_sg
-        cn.Close()
+        Finally
+            cn.Close()
+        End Try
 
         Return True
 
