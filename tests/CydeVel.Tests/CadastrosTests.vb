@@ -214,6 +214,20 @@ Public Class CadastrosTests
         PeloInicial("lstVAuxGerais", "lstRamos", "frmRamos", Sub(f) Ciclo(f, "frmRamosManutencao", Caixa("txtRamo", "cmdSalvar"), "ramos", "nomeramo"))
     End Sub
 
+    ' A new line saved while the list of lines, filtered by a column, shows no row.
+    <Test>
+    Public Sub L1_RamoIncluidoComAGradeFiltradaSemLinhas()
+        PeloInicial("lstVAuxGerais", "lstRamos", "frmRamos", Sub(f)
+                                                                  Dim gv As GridView = M(f, "GridView1")
+                                                                  gv.Columns("nomeramo").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[nomeramo] = 'NENHUM'")
+                                                                  Assert.AreEqual(0, gv.RowCount)
+                                                                  AoAbrir("frmRamosManutencao", Sub(d) Caixa("txtRamo", "cmdSalvar")(d, "NOVO RAMO"))
+                                                                  Clica(f, "cmdIncluir")
+                                                                  gv.Columns("nomeramo").ClearFilter()
+                                                              End Sub)
+        Assert.AreEqual(1, Conta("select count(*) from ramos where nomeramo='NOVO RAMO'"), String.Join("|", Mensagens))
+    End Sub
+
     <Test>
     Public Sub L2_SeguradoraNovaEntraNaLista()
         NovaSeguradora("SEGURADORA X", "")

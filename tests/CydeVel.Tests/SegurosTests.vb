@@ -292,6 +292,28 @@ Public Class SegurosTests
         Assert.AreEqual("Vistoria marcada", Valor("select descrhistorico from sinistro_historico"))
     End Sub
 
+    ' Claims folders whose proposal has a field left empty: the failed load leaves the
+    ' connection closed.
+    <Test>
+    Public Sub PastaDeSinistrosComCampoVazioNaPropostaFechaAConexao()
+        Dim ini As frmInicial = Abrir()
+        NovaPropostaRE(ini)
+        Dim c = cn.CreateCommand()
+        c.CommandText = "update seg_proposta set emitido=null"
+        abrir_cn()
+        c.ExecuteNonQuery()
+        cn.Close()
+        ' With its one folder, the claims screen opens that folder's proposals on its own, while
+        ' it loads; it is closed after them.
+        AoAbrir("frmSinistro", Sub(s)
+                                   s.Close()
+                                   AoAbrir("frmSegurosSinistro", Sub(f) f.Close())
+                               End Sub)
+        ClientesTests.Menu(ini, "lstSinistros")
+        Assert.IsTrue(Mensagens.Any(Function(m) m.StartsWith("(erro:")), String.Join("|", Mensagens))
+        Assert.AreEqual(ConnectionState.Closed, cn.State, String.Join("|", Mensagens))
+    End Sub
+
     <Test>
     Public Sub AcompanhamentoFiltraOSinistroEImprimeOAviso()
         Dim ini As frmInicial = Abrir()
