@@ -207,6 +207,53 @@ Public Class PropostasTests
         Assert.AreEqual(1, CInt(Valor("select count(*) from seg_itenscondutor")), m)
     End Sub
 
+    ' A driver of that name added to the focused item through frmCondutores.
+    Private Shared Sub IncluirCondutor(ByVal p As frmPropostaAuto, ByVal nome As String)
+        AoAbrir("frmCondutores", Sub(c)
+                                     Dim k As frmCondutores = CType(c, frmCondutores)
+                                     k.txtNome.Text = nome
+                                     k.cmbSexo.SelectedIndex = 0
+                                     ClientesTests.Digitar(k.cmbRelacao, 0)
+                                     ClientesTests.Digitar(k.cmbEcivil, 0)
+                                     ClientesTests.Digitar(k.dteNascimento, New Date(1985, 1, 1))
+                                     k.cmdConfirma.PerformClick()
+                                 End Sub)
+        ClientesTests.Clicar(p.cmdIncluirCondutor)
+    End Sub
+
+    ' A fleet of two items with two drivers each, the first item's second driver added after one of
+    ' its drivers was deleted (so its new ordem repeats that of the second item's second driver):
+    ' that driver of the second item moved up is saved first of its item, and the first item keeps
+    ' its own drivers in their order.
+    <Test>
+    Public Sub CondutorMovidoParaCimaNaFrotaMudaSoOsDoSeuItem()
+        AbrirComPropostaAuto(item:=Sub(p)
+                                       IncluirCondutor(p, "PROVISORIO")
+                                       p.optFrota.Checked = True
+                                       ClientesTests.Clicar(p.cmdIncluirItem)
+                                       ClientesTests.Digitar(p.txtVeiculo, "FIAT PALIO")
+                                       ClientesTests.Digitar(p.cmbFab, 1980)
+                                       ClientesTests.Digitar(p.cmbMod, 1980)
+                                       IncluirCondutor(p, "BELTRANO UM")
+                                       IncluirCondutor(p, "BELTRANO DOIS")
+                                       p.GridView1.FocusedRowHandle = 0
+                                       p.GridView7.FocusedRowHandle = 1
+                                       Respostas.Enqueue(DialogResult.Yes)
+                                       ClientesTests.Clicar(p.cmdExcluirCondutor)
+                                       IncluirCondutor(p, "FULANO MOTORISTA")
+                                       p.GridView1.FocusedRowHandle = 1
+                                       p.GridView7.FocusedRowHandle = 1
+                                       ClientesTests.Clicar(p.cmdCima)
+                                   End Sub)
+        Dim m As String = String.Join("|", Mensagens)
+        Dim sql As String = "select nome from seg_itenscondutor c inner join seg_itensauto i on c.chaveitem=i.chaveitem where i.descr="
+        Assert.AreEqual(4, CInt(Valor("select count(*) from seg_itenscondutor")), m)
+        Assert.AreEqual("CICLANO MOTORISTA", Valor(sql & "'VOLKSWAGEN GOL 1.0' order by c.ordem"), m)
+        Assert.AreEqual("FULANO MOTORISTA", Valor(sql & "'VOLKSWAGEN GOL 1.0' order by c.ordem desc"), m)
+        Assert.AreEqual("BELTRANO DOIS", Valor(sql & "'FIAT PALIO' order by c.ordem"), m)
+        Assert.AreEqual("BELTRANO UM", Valor(sql & "'FIAT PALIO' order by c.ordem desc"), m)
+    End Sub
+
     ' The questionnaire in use is not offered again, a one-answer question keeps the last answer
     ' ticked, and a profile cleared (after confirmation) leaves the item without questionnaire or answers.
     <Test>
