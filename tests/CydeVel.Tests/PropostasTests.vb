@@ -142,6 +142,35 @@ Public Class PropostasTests
         Assert.AreEqual("FEITA", Valor("select c.descricao from campossegurocapa c inner join apoiocampossegurocapa a on c.codcampo=a.chavecampo where a.descricao='VISTORIA'"), m)
     End Sub
 
+    ' A date question of the item's profile answered "Sem resposta", then opened again and confirmed
+    ' as it opens: the answer stays empty and does not become today's date.
+    <Test>
+    Public Sub PerfilDataSemRespostaReabertaEConfirmadaContinuaSemResposta()
+        AbrirComPropostaAuto(Sub()
+                                 QuestionarioDaSeguradora()
+                                 CadastrosTests.PeloInicial("lstVAuxPerfil", "lstPerfil_Perguntas", "frmPerguntasRespostas", Sub(f)
+                                                                                                                          CType(f, frmPerguntasRespostas).txtPergunta.Text = "DATA DA VISTORIA?"
+                                                                                                                          CType(f, frmPerguntasRespostas).cmbTipo.SelectedIndex = 1
+                                                                                                                          CType(f, frmPerguntasRespostas).chkAtivo.Checked = True
+                                                                                                                          CadastrosTests.Clica(f, "cmdIncluir")
+                                                                                                                      End Sub)
+                                 CadastrosTests.PeloInicial("lstVAuxPerfil", "lstPerfil_Quest", "frmQuestionarios", Sub(f)
+                                                                                                                 CadastrosTests.Foca(CType(f, frmQuestionarios).GridView2, "pergunta", "DATA DA VISTORIA?")
+                                                                                                                 CadastrosTests.Clica(f, "cmdMarcar")
+                                                                                                             End Sub)
+                             End Sub,
+                             Sub(p)
+                                 AoAbrir("frmTrocaQuestionario", Sub(d) CType(d, frmTrocaQuestionario).cmdTrocar.PerformClick())
+                                 ClientesTests.Clicar(p.cmdPerfil)
+                                 Responder(p, "DATA DA VISTORIA?", "frmResponderPerfilLivre", Sub(d)
+                                                                                                  CType(d, frmResponderPerfilLivre).optSemResposta.Checked = True
+                                                                                                  CType(d, frmResponderPerfilLivre).cmdOK.PerformClick()
+                                                                                              End Sub)
+                                 Responder(p, "DATA DA VISTORIA?", "frmResponderPerfilLivre", Sub(d) CType(d, frmResponderPerfilLivre).cmdOK.PerformClick())
+                             End Sub)
+        Assert.AreEqual("", Valor("select respostatexto from seg_itensperfil where chaveresposta=0"), String.Join("|", Mensagens))
+    End Sub
+
     ' A second item of a fleet, given a clause and a driver and then deleted before the proposal is
     ' saved (its rows still new): the proposal keeps the first item alone, with its own driver.
     <Test>
@@ -176,6 +205,53 @@ Public Class PropostasTests
         Assert.AreEqual(0, CInt(Valor("select count(*) from seg_itensclausula")), m)
         Assert.AreEqual("CICLANO MOTORISTA", Valor("select nome from seg_itenscondutor"), m)
         Assert.AreEqual(1, CInt(Valor("select count(*) from seg_itenscondutor")), m)
+    End Sub
+
+    ' A driver of that name added to the focused item through frmCondutores.
+    Private Shared Sub IncluirCondutor(ByVal p As frmPropostaAuto, ByVal nome As String)
+        AoAbrir("frmCondutores", Sub(c)
+                                     Dim k As frmCondutores = CType(c, frmCondutores)
+                                     k.txtNome.Text = nome
+                                     k.cmbSexo.SelectedIndex = 0
+                                     ClientesTests.Digitar(k.cmbRelacao, 0)
+                                     ClientesTests.Digitar(k.cmbEcivil, 0)
+                                     ClientesTests.Digitar(k.dteNascimento, New Date(1985, 1, 1))
+                                     k.cmdConfirma.PerformClick()
+                                 End Sub)
+        ClientesTests.Clicar(p.cmdIncluirCondutor)
+    End Sub
+
+    ' A fleet of two items with two drivers each, the first item's second driver added after one of
+    ' its drivers was deleted (so its new ordem repeats that of the second item's second driver):
+    ' that driver of the second item moved up is saved first of its item, and the first item keeps
+    ' its own drivers in their order.
+    <Test>
+    Public Sub CondutorMovidoParaCimaNaFrotaMudaSoOsDoSeuItem()
+        AbrirComPropostaAuto(item:=Sub(p)
+                                       IncluirCondutor(p, "PROVISORIO")
+                                       p.optFrota.Checked = True
+                                       ClientesTests.Clicar(p.cmdIncluirItem)
+                                       ClientesTests.Digitar(p.txtVeiculo, "FIAT PALIO")
+                                       ClientesTests.Digitar(p.cmbFab, 1980)
+                                       ClientesTests.Digitar(p.cmbMod, 1980)
+                                       IncluirCondutor(p, "BELTRANO UM")
+                                       IncluirCondutor(p, "BELTRANO DOIS")
+                                       p.GridView1.FocusedRowHandle = 0
+                                       p.GridView7.FocusedRowHandle = 1
+                                       Respostas.Enqueue(DialogResult.Yes)
+                                       ClientesTests.Clicar(p.cmdExcluirCondutor)
+                                       IncluirCondutor(p, "FULANO MOTORISTA")
+                                       p.GridView1.FocusedRowHandle = 1
+                                       p.GridView7.FocusedRowHandle = 1
+                                       ClientesTests.Clicar(p.cmdCima)
+                                   End Sub)
+        Dim m As String = String.Join("|", Mensagens)
+        Dim sql As String = "select nome from seg_itenscondutor c inner join seg_itensauto i on c.chaveitem=i.chaveitem where i.descr="
+        Assert.AreEqual(4, CInt(Valor("select count(*) from seg_itenscondutor")), m)
+        Assert.AreEqual("CICLANO MOTORISTA", Valor(sql & "'VOLKSWAGEN GOL 1.0' order by c.ordem"), m)
+        Assert.AreEqual("FULANO MOTORISTA", Valor(sql & "'VOLKSWAGEN GOL 1.0' order by c.ordem desc"), m)
+        Assert.AreEqual("BELTRANO DOIS", Valor(sql & "'FIAT PALIO' order by c.ordem"), m)
+        Assert.AreEqual("BELTRANO UM", Valor(sql & "'FIAT PALIO' order by c.ordem desc"), m)
     End Sub
 
     ' The questionnaire in use is not offered again, a one-answer question keeps the last answer
