@@ -1,4 +1,4 @@
-' Stand-in for System.Windows.Forms.BindingSource's EndEdit, written from the program's use: under Mono ending an edit leaves the
+' Stand-in for System.Windows.Forms.BindingSource's EndEdit and related lists, written from the program's use: under Mono ending an edit leaves the
 ' bound controls' values out of the row, and a field that code changes in the current row does not reach its control, where the
 ' framework the program was written for does both (a value that code sets in a bound control, or in the row, is the one saved).
 Namespace WinFormsStandIn
