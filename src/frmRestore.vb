@@ -308,10 +308,7 @@ Public Class frmRestore
                 bloqueia_botoes(True)
                 Exit Sub
             Else
-                If Not Voltar_todas_pastas() Then
-                    bloqueia_botoes(True)
-                    Exit Sub
-                End If
+                Voltar_todas_pastas()
                 bloqueia_botoes(True)
                 Exit Sub
             End If
