@@ -187,16 +187,7 @@ Public Class PropostasTests
                                  ClientesTests.Clicar(p.cmdIncluirItem)
                                  p.GridView6.FocusedRowHandle = 0
                                  ClientesTests.Clicar(p.cmdIncluiClausula)
-                                 AoAbrir("frmCondutores", Sub(c)
-                                                              Dim k As frmCondutores = CType(c, frmCondutores)
-                                                              k.txtNome.Text = "BELTRANO MOTORISTA"
-                                                              k.cmbSexo.SelectedIndex = 0
-                                                              ClientesTests.Digitar(k.cmbRelacao, 0)
-                                                              ClientesTests.Digitar(k.cmbEcivil, 0)
-                                                              ClientesTests.Digitar(k.dteNascimento, New Date(1985, 1, 1))
-                                                              k.cmdConfirma.PerformClick()
-                                                          End Sub)
-                                 ClientesTests.Clicar(p.cmdIncluirCondutor)
+                                 IncluirCondutor(p, "BELTRANO MOTORISTA")
                                  Respostas.Enqueue(DialogResult.Yes)
                                  ClientesTests.Clicar(p.cmdExcluirItem)
                              End Sub)
