@@ -1,4 +1,0 @@
-Partial Public Class frmSeguradorasComissao
-    Inherits System.Windows.Forms.Form
-
-End Class
