@@ -1,4 +1,0 @@
-Partial Class frmMalaPadraoI
-    Inherits System.Windows.Forms.Form
-
-End Class
