@@ -95,7 +95,7 @@ Public Class frmProspect
         ProdutoresTableAdapter.Connection = cn
         ' Users of type 3 get only their own producer in the list, and the producer filter is
         ' ticked and locked, so every search includes their producer code.
-        If stUsuario.TIPOUSUARIO = 3 Then
+        If stUsuario.TIPOUSUARIO = enumTipoPerfil.Produtor Then
             ProdutoresTableAdapter.Fill_codprod(DsetCadastro.produtores, stUsuario.CODPRODUTOR)
             chkProdutor.Checked = True
             chkProdutor.Enabled = False
