@@ -631,7 +631,7 @@ Public Class frmProspect
         End If
 
         ' 4 shows Yes/No buttons and 7 is the No answer.
-        If MsgBox("Confirma exclusão do contato ?", 4, "Excluir Contato") = 7 Then
+        If MsgBox("Confirma exclusão do contato ?", MsgBoxStyle.YesNo, "Excluir Contato") = MsgBoxResult.No Then
             Exit Sub
         End If
 
