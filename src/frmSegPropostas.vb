@@ -915,7 +915,7 @@ Public Class frmSegPropostas
     Private Sub NavBarItem12_LinkClicked(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles NavBarItem12.LinkClicked
         If dsPropostas.Tables(0).Rows.Count = 0 Then Exit Sub
         Dim wn_linhaaux As Integer = GridView1.FocusedRowHandle
-        wn_digitalorigem = 31
+        wn_digitalorigem = enumTipoDigital.EmissaoApolice
         wn_digitalcodorigem = dsPropostas.Tables(0).Rows(wn_linhaaux).Item("chaveproposta")
         wc_formdigital = Me.Name
         wc_tituloarqdigital = frmInicial.DsDevClientes.clientes.Rows(wn_linhadev(frmInicial.GridView1)).Item("nome")
