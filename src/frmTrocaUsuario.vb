@@ -67,7 +67,7 @@ Public Class frmTrocaUsuario
     End Sub
 
     Private Sub txtSenha_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtSenha.KeyPress
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = Convert.ToChar(Keys.Enter) Then
             e.Handled = True
             cmdConfirma.PerformClick()
         End If
