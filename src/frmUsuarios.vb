@@ -36,7 +36,7 @@ Public Class frmUsuarios
         Select Case wn_tipo
             Case 1
                 Return "ADMINISTRADOR"
-            Case 3
+            Case enumTipoPerfil.Produtor
                 Return "PRODUTOR"
             Case Else
                 Return "USUÁRIO"
