@@ -381,21 +381,21 @@ Public Class frmSegPropostas
             Case 2
                 verifica_status = dsPropostas.Tables(0).Rows(wn_linhaaux).Item("status")
             Case 3
-                verifica_status = 2
+                verifica_status = enumStatusProposta.Cancelada
             Case 4
                 If wn_linhaaux = 0 Then
-                    verifica_status = 1
+                    verifica_status = enumStatusProposta.Ativa
                 Else
-                    verifica_status = 2
+                    verifica_status = enumStatusProposta.Cancelada
                 End If
             Case 5
                 If wn_linhaaux = 0 Then
-                    verifica_status = 1
+                    verifica_status = enumStatusProposta.Ativa
                 Else
-                    verifica_status = 2
+                    verifica_status = enumStatusProposta.Cancelada
                 End If
             Case 6
-                verifica_status = 3
+                verifica_status = enumStatusProposta.Renovada_Endossada
         End Select
     End Function
     ''' <summary>
@@ -409,9 +409,9 @@ Public Class frmSegPropostas
         Select Case wn_tipoproposta
             Case 3
                 Select Case dsPropostas.Tables(0).Rows(wr_linhaaux).Item("status")
-                    Case 1
+                    Case enumStatusProposta.Ativa
                         ativar_proposta(dsPropostas.Tables(0).Rows(wr_linhaaux + 1).Item("chaveproposta"))
-                    Case 4
+                    Case enumStatusProposta.Inativada
                         If wr_linhaaux = 0 Then ativar_proposta(dsPropostas.Tables(0).Rows(wr_linhaaux + 1).Item("chaveproposta"))
                 End Select
             Case 4
@@ -614,12 +614,12 @@ Public Class frmSegPropostas
             Exit Sub
         End If
 
-        If dsPropostas.Tables(0).Rows(wn_linhaaux).Item("STATUS") = 4 Then
+        If dsPropostas.Tables(0).Rows(wn_linhaaux).Item("STATUS") = enumStatusProposta.Inativada Then
             mensagem("Propostas não renovadas não podem ser endossadas.")
             Exit Sub
         End If
 
-        If dsPropostas.Tables(0).Rows(wn_linhaaux).Item("STATUS") = 2 Then
+        If dsPropostas.Tables(0).Rows(wn_linhaaux).Item("STATUS") = enumStatusProposta.Cancelada Then
             mensagem("Propostas inativas não podem ser endossadas.")
             Exit Sub
         End If
@@ -672,12 +672,12 @@ Public Class frmSegPropostas
             Exit Sub
         End If
 
-        If dsPropostas.Tables(0).Rows(wn_linhaaux).Item("STATUS") = 4 Then
+        If dsPropostas.Tables(0).Rows(wn_linhaaux).Item("STATUS") = enumStatusProposta.Inativada Then
             mensagem("Propostas não renovadas não podem ser canceladas.")
             Exit Sub
         End If
 
-        If dsPropostas.Tables(0).Rows(wn_linhaaux).Item("STATUS") = 2 Then
+        If dsPropostas.Tables(0).Rows(wn_linhaaux).Item("STATUS") = enumStatusProposta.Cancelada Then
             mensagem("Propostas inativas não podem ser canceladas.")
             Exit Sub
         End If
@@ -755,9 +755,9 @@ Public Class frmSegPropostas
         Dim wn_linhaaux As Integer = GridView1.FocusedRowHandle
         If proposta_bloqueada(wn_linhaaux) Then Exit Sub
         ' These are raw database statuses. Only 1, 2 and 4 may be changed.
-        If dsPropostas.Tables(0).Rows(wn_linhaaux).Item("STATUS") <> 1 And _
-        dsPropostas.Tables(0).Rows(wn_linhaaux).Item("STATUS") <> 2 And _
-        dsPropostas.Tables(0).Rows(wn_linhaaux).Item("STATUS") <> 4 Then
+        If dsPropostas.Tables(0).Rows(wn_linhaaux).Item("STATUS") <> enumStatusProposta.Ativa And _
+        dsPropostas.Tables(0).Rows(wn_linhaaux).Item("STATUS") <> enumStatusProposta.Cancelada And _
+        dsPropostas.Tables(0).Rows(wn_linhaaux).Item("STATUS") <> enumStatusProposta.Inativada Then
             mensagem("Só pode ser mudado o Status de propostas ATIVAS, INATIVAS ou NÃO RENOVADAS")
             Exit Sub
         End If
