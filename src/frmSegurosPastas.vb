@@ -319,7 +319,7 @@ Public Class frmSegurosPastas
                     wn_auxtipoproposta = 1
                     wd_vigenciaminima = "01/01/1900"
                     wd_vigenciamaxima = "31/12/2070"
-                    wn_statusproposta = 1
+                    wn_statusproposta = enumStatusProposta.Ativa
                     wn_consultaproposta = "N"
                     wc_baixacomissaoproposta = "N"
                     stProposta.nomecliente = Me.lblCliente.Text()
