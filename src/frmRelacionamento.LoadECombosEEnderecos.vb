@@ -10,7 +10,7 @@ Partial Public Class frmRelacionamento
     ''' The four import tables are created before carrega_combos runs, so they exist before any
     ''' lookup or address row is loaded.
     ''' </summary>
-    Private Sub frmTelefone_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmRelacionamento_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         criar_tabela("importa", ds)
         criar_tabela("importaend", ds)
         criar_tabela("importatel", ds)
