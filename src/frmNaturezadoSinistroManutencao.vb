@@ -31,22 +31,22 @@ Public Class frmNaturezadoSinistroManutencao
             txtDescricao.Focus()
             Exit Sub
         End If
-        Dim Comando1 As New OleDb.OleDbCommand
-        Comando1.Connection = cn
+        Dim ComandoNatureza As New OleDb.OleDbCommand
+        ComandoNatureza.Connection = cn
         If wc_auxoperacao = "I" Then
-            Comando1.CommandText = "insert into sinistro_natureza (descricao,tiporamo) values (@pdescricao,@ptiporamo)"
+            ComandoNatureza.CommandText = "insert into sinistro_natureza (descricao,tiporamo) values (@pdescricao,@ptiporamo)"
             ' OleDb binds parameters by position, so they must be added in placeholder order.
-            Comando1.Parameters.Add("pdescricao", OleDb.OleDbType.VarChar)
-            Comando1.Parameters.Add("ptiporamo", OleDb.OleDbType.VarChar)
-            Comando1.Parameters("pdescricao").Value = Trim(txtDescricao.Text)
-            Comando1.Parameters("ptiporamo").Value = wc_tiporamo
+            ComandoNatureza.Parameters.Add("pdescricao", OleDb.OleDbType.VarChar)
+            ComandoNatureza.Parameters.Add("ptiporamo", OleDb.OleDbType.VarChar)
+            ComandoNatureza.Parameters("pdescricao").Value = Trim(txtDescricao.Text)
+            ComandoNatureza.Parameters("ptiporamo").Value = wc_tiporamo
         Else
             ' Editing changes only the description; the branch code stays as stored.
-            Comando1.CommandText = "update sinistro_natureza set descricao=@pdescricao where codigo=@pcodigo"
-            Comando1.Parameters.Add("pdescricao", OleDb.OleDbType.VarChar)
-            Comando1.Parameters.Add("pcodigo", OleDb.OleDbType.Integer)
-            Comando1.Parameters("pdescricao").Value = Trim(txtDescricao.Text)
-            Comando1.Parameters("pcodigo").Value = frmNaturezadoSinistro.DsSinistro.sinistro_natureza.Rows(wn_linhadev(frmNaturezadoSinistro.GridView1)).Item("codigo")
+            ComandoNatureza.CommandText = "update sinistro_natureza set descricao=@pdescricao where codigo=@pcodigo"
+            ComandoNatureza.Parameters.Add("pdescricao", OleDb.OleDbType.VarChar)
+            ComandoNatureza.Parameters.Add("pcodigo", OleDb.OleDbType.Integer)
+            ComandoNatureza.Parameters("pdescricao").Value = Trim(txtDescricao.Text)
+            ComandoNatureza.Parameters("pcodigo").Value = frmNaturezadoSinistro.DsSinistro.sinistro_natureza.Rows(wn_linhadev(frmNaturezadoSinistro.GridView1)).Item("codigo")
         End If
         Try
             Call abrir_cn()
@@ -55,9 +55,9 @@ Public Class frmNaturezadoSinistroManutencao
             Exit Sub
         End Try
         transacao = cn.BeginTransaction
-        Comando1.Transaction = transacao
+        ComandoNatureza.Transaction = transacao
         Try
-            Comando1.ExecuteNonQuery()
+            ComandoNatureza.ExecuteNonQuery()
             transacao.Commit()
             cn.Close()
             ' wl_confirma is set only after the commit succeeds.
