@@ -18,31 +18,31 @@ Public Class frmOficinaManutencao
         ' "A" edits the workshop selected in the list screen's grid. The address is held as flat
         ' columns and is shown as a grid row only when logradouro is not blank.
         If wc_auxoperacao3 = "A" Then
-            Dim wc_x As DataRow
-            wc_x = frmOficina.DsSinistro.oficinas.Rows(wn_linhadev(frmOficina.GridView1))
-            txtNome.Text = wc_x.Item("nome")
-            If Trim(wc_x.Item("logradouro")) <> "" Then
+            Dim wr_oficina As DataRow
+            wr_oficina = frmOficina.DsSinistro.oficinas.Rows(wn_linhadev(frmOficina.GridView1))
+            txtNome.Text = wr_oficina.Item("nome")
+            If Trim(wr_oficina.Item("logradouro")) <> "" Then
                 Dim row As DataRow = DsetCliente.enderecoscliente.NewRow
-                row("cep") = wc_x.Item("cep")
+                row("cep") = wr_oficina.Item("cep")
                 row("codtipoendereco") = 2
-                row("tipologradouro") = wc_x.Item("tipologradouro")
-                row("logradouro") = wc_x.Item("logradouro")
-                row("numero") = wc_x.Item("numero")
-                row("complemento") = wc_x.Item("complemento")
-                row("bairro") = wc_x.Item("bairro")
-                row("cidade") = wc_x.Item("cidade")
-                row("estado") = wc_x.Item("estado")
+                row("tipologradouro") = wr_oficina.Item("tipologradouro")
+                row("logradouro") = wr_oficina.Item("logradouro")
+                row("numero") = wr_oficina.Item("numero")
+                row("complemento") = wr_oficina.Item("complemento")
+                row("bairro") = wr_oficina.Item("bairro")
+                row("cidade") = wr_oficina.Item("cidade")
+                row("estado") = wr_oficina.Item("estado")
                 ' The parts are joined with single spaces, so empty parts leave doubled spaces.
                 ' For example, "Rua", "A", "10" and an empty complemento give "Rua A 10  Centro
                 ' ...".
-                row("endereco_completo") = wc_x.Item("tipologradouro") & " " & wc_x.Item("logradouro") & " " & wc_x.Item("numero") & " " & wc_x.Item("complemento") & " " & wc_x.Item("bairro") & " " & wc_x.Item("cidade") & " " & wc_x.Item("estado") & " " & wc_x.Item("cep")
+                row("endereco_completo") = wr_oficina.Item("tipologradouro") & " " & wr_oficina.Item("logradouro") & " " & wr_oficina.Item("numero") & " " & wr_oficina.Item("complemento") & " " & wr_oficina.Item("bairro") & " " & wr_oficina.Item("cidade") & " " & wr_oficina.Item("estado") & " " & wr_oficina.Item("cep")
                 DsetCliente.enderecoscliente.Rows.Add(row)
             End If
-            txtFones.Text = wc_x.Item("fones")
-            txtContato.Text = wc_x.Item("contato")
-            txtEmail.Text = wc_x.Item("email")
-            txtObs.Text = wc_x.Item("obs")
-            wc_x = Nothing
+            txtFones.Text = wr_oficina.Item("fones")
+            txtContato.Text = wr_oficina.Item("contato")
+            txtEmail.Text = wr_oficina.Item("email")
+            txtObs.Text = wr_oficina.Item("obs")
+            wr_oficina = Nothing
         End If
     End Sub
 
@@ -92,17 +92,17 @@ Public Class frmOficinaManutencao
         ' Only the first address row is saved, into the workshop's own address columns. With no
         ' address, empty strings are written rather than NULL.
         If DsetCliente.enderecoscliente.Rows.Count <> 0 Then
-            Dim wc_x As DataRow
-            wc_x = DsetCliente.enderecoscliente.Rows(0)
-            cmd.Parameters.Item("pcep").Value = wc_x.Item("cep")
-            cmd.Parameters.Item("ptipologradouro").Value = wc_x.Item("tipologradouro")
-            cmd.Parameters.Item("plogradouro").Value = wc_x.Item("logradouro")
-            cmd.Parameters.Item("pnumero").Value = wc_x.Item("numero")
-            cmd.Parameters.Item("pcomplemento").Value = wc_x.Item("complemento")
-            cmd.Parameters.Item("pbairro").Value = wc_x.Item("bairro")
-            cmd.Parameters.Item("pcidade").Value = wc_x.Item("cidade")
-            cmd.Parameters.Item("pestado").Value = wc_x.Item("estado")
-            wc_x = Nothing
+            Dim wr_endereco As DataRow
+            wr_endereco = DsetCliente.enderecoscliente.Rows(0)
+            cmd.Parameters.Item("pcep").Value = wr_endereco.Item("cep")
+            cmd.Parameters.Item("ptipologradouro").Value = wr_endereco.Item("tipologradouro")
+            cmd.Parameters.Item("plogradouro").Value = wr_endereco.Item("logradouro")
+            cmd.Parameters.Item("pnumero").Value = wr_endereco.Item("numero")
+            cmd.Parameters.Item("pcomplemento").Value = wr_endereco.Item("complemento")
+            cmd.Parameters.Item("pbairro").Value = wr_endereco.Item("bairro")
+            cmd.Parameters.Item("pcidade").Value = wr_endereco.Item("cidade")
+            cmd.Parameters.Item("pestado").Value = wr_endereco.Item("estado")
+            wr_endereco = Nothing
         Else
             cmd.Parameters.Item("pcep").Value = ""
             cmd.Parameters.Item("ptipologradouro").Value = ""
@@ -178,21 +178,21 @@ Public Class frmOficinaManutencao
         If GridView4.RowCount = 0 Then Exit Sub
         If GridView4.FocusedRowHandle < 0 Then Exit Sub
 
-        Dim wc_x As DataRow
-        wc_x = DsetCliente.enderecoscliente.Rows(wn_linhadev(GridView4))
+        Dim wr_endereco As DataRow
+        wr_endereco = DsetCliente.enderecoscliente.Rows(wn_linhadev(GridView4))
         With stEndereco
             .operacao = "A" : .confirma = False
-            .tipoendereco = wc_x.Item("codtipoendereco")
-            .cep = wc_x.Item("cep")
-            .tipologradouro = wc_x.Item("tipologradouro")
-            .logradouro = wc_x.Item("logradouro")
-            .numero = wc_x.Item("numero")
-            .complemento = wc_x.Item("complemento")
-            .bairro = wc_x.Item("bairro")
-            .cidade = wc_x.Item("cidade")
-            .estado = wc_x.Item("estado")
+            .tipoendereco = wr_endereco.Item("codtipoendereco")
+            .cep = wr_endereco.Item("cep")
+            .tipologradouro = wr_endereco.Item("tipologradouro")
+            .logradouro = wr_endereco.Item("logradouro")
+            .numero = wr_endereco.Item("numero")
+            .complemento = wr_endereco.Item("complemento")
+            .bairro = wr_endereco.Item("bairro")
+            .cidade = wr_endereco.Item("cidade")
+            .estado = wr_endereco.Item("estado")
         End With
-        wc_x = Nothing
+        wr_endereco = Nothing
         frmEnderecoDev.ShowDialog()
         ' The row is changed only if the dialog was confirmed. Cancelling leaves it as it was.
         If stEndereco.confirma Then
