@@ -80,7 +80,7 @@ Public Class frmNumeroComplemento
         Me.Dispose()
     End Sub
     Function consiste_campos()
-        If (Trim(txtCEP.Text)) = "" Then
+        If Trim(txtCEP.Text) = "" Then
             mensagem("CEP deve ser preenchido.")
             txtCEP.Focus()
             Return False
@@ -88,15 +88,15 @@ Public Class frmNumeroComplemento
             mensagem("CEP incompleto.")
             txtCEP.Focus()
             Return False
-        ElseIf (Trim(txtLogradouro.Text)) = "" Then
+        ElseIf Trim(txtLogradouro.Text) = "" Then
             mensagem("Logradouro deve ser preenchido.")
             txtLogradouro.Focus()
             Return False
-        ElseIf (Trim(txtNumero.Text)) = "" Then
+        ElseIf Trim(txtNumero.Text) = "" Then
             mensagem("Número deve ser preenchido.")
             txtNumero.Focus()
             Return False
-        ElseIf (Trim(txtCidade.Text)) = "" Then
+        ElseIf Trim(txtCidade.Text) = "" Then
             mensagem("Cidade deve ser preenchida.")
             txtCidade.Focus()
             Return False
