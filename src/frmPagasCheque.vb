@@ -12,7 +12,7 @@ Public Class frmPagasCheque
     Public ds As New DataSet
 
     Dim wl_primeira As Boolean = True
-    Dim wn_tot, wn_tot2 As Single
+    Dim wn_tot, wn_totpago As Single
 
     Private Sub frmPagasCheque_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
@@ -133,7 +133,7 @@ Public Class frmPagasCheque
         dbg.Rows.Clear()
 
         wn_tot = 0
-        wn_tot2 = 0
+        wn_totpago = 0
 
         For ln As Integer = 0 To ds.Tables("cabpagar").Rows.Count - 1
             With ds.Tables("cabpagar").Rows(ln)
@@ -151,14 +151,14 @@ Public Class frmPagasCheque
                 ' Shows the instalment as number over last, for example 2/5.
                 dbg.Item("parcela", ln).Value = .Item("nparcela") & "/" & .Item("ultimaparcela")
 
-                ' Only rows with status "P" have a paid value and date. They alone add to wn_tot2,
+                ' Only rows with status "P" have a paid value and date. They alone add to wn_totpago,
                 ' while every row adds its valord to wn_tot. For bills of 100 (paid 100) and 50
-                ' (open), wn_tot is 150 and wn_tot2 is 100.
+                ' (open), wn_tot is 150 and wn_totpago is 100.
                 If .Item("status") = "P" Then
                     dbg.Item("vlpago", ln).Value = Format(.Item("vlpago"), "###,##0.00")
 
                     dbg.Item("pagamento", ln).Value = formatdate(CDate(.Item("dtpagto")))
-                    wn_tot2 += .Item("vlpago")
+                    wn_totpago += .Item("vlpago")
                 Else
                     dbg.Item("vlpago", ln).Value = "-"
                     dbg.Item("pagamento", ln).Value = "ABERTO"
@@ -180,7 +180,7 @@ Public Class frmPagasCheque
 
         ls_msg = "Total da consulta:" & vbCrLf & vbCrLf
         ls_msg += "A pagar: " & Format(wn_tot, "###,###,##0.00") & vbCrLf
-        ls_msg += "Pago: " & Format(wn_tot2, "###,###,##0.00")
+        ls_msg += "Pago: " & Format(wn_totpago, "###,###,##0.00")
 
         mensagem(ls_msg)
     End Sub
@@ -222,7 +222,7 @@ Public Class frmPagasCheque
 
             ds_rel.lancamentos.Rows(ln).Item("emissao") = "TOTAL"
             ds_rel.lancamentos.Rows(ln).Item("valor") = Format(wn_tot, "###,###,##0.00")
-            ds_rel.lancamentos.Rows(ln).Item("vlpago") = Format(wn_tot2, "###,###,##0.00")
+            ds_rel.lancamentos.Rows(ln).Item("vlpago") = Format(wn_totpago, "###,###,##0.00")
         End If
 
         Dim xrpt As New rptPagas
