@@ -74,7 +74,7 @@ Public Class frmPastaDigital
             FolderBrowserDialog1.SelectedPath = LabelControl2.Text
         End If
         If FolderBrowserDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
-            LabelControl2.Text = Trim(FolderBrowserDialog1.SelectedPath.ToString)
+            LabelControl2.Text = Trim(FolderBrowserDialog1.SelectedPath)
         End If
 
 
