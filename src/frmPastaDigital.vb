@@ -46,16 +46,16 @@ Public Class frmPastaDigital
                 Exit Sub
             End If
 
-            Dim CMvis As New OleDb.OleDbCommand
-            CMvis.Connection = cn
-            CMvis.CommandText = "update usuarios set pasta_digital=@ppastadigital where codusuario=@pcodusuario"
-            CMvis.Parameters.Add("ppastadigital", OleDbType.VarChar)
-            CMvis.Parameters.Add("pcodusuario", OleDbType.Integer)
-            CMvis.Parameters("ppastadigital").Value = Trim(LabelControl2.Text)
-            CMvis.Parameters("pcodusuario").Value = stUsuario.codusuario
+            Dim cmPasta As New OleDb.OleDbCommand
+            cmPasta.Connection = cn
+            cmPasta.CommandText = "update usuarios set pasta_digital=@ppastadigital where codusuario=@pcodusuario"
+            cmPasta.Parameters.Add("ppastadigital", OleDbType.VarChar)
+            cmPasta.Parameters.Add("pcodusuario", OleDbType.Integer)
+            cmPasta.Parameters("ppastadigital").Value = Trim(LabelControl2.Text)
+            cmPasta.Parameters("pcodusuario").Value = stUsuario.codusuario
             Try
                 cn.Open()
-                CMvis.ExecuteNonQuery()
+                cmPasta.ExecuteNonQuery()
                 cn.Close()
                 ' The form closes only after the update succeeds; on error it stays open.
                 Dispose()
