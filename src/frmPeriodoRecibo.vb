@@ -42,7 +42,7 @@ Partial Public Class frmPeriodoRecibo
         Dim rel As rptReciboComissao
         Dim txt As String = ""
         Dim drsel As DataRow
-        Dim wr_valor As String
+        Dim wc_valor As String
 
         ' Reads the selected grid row of frmPagamentosProdutor, so that form must be open with a
         ' payment row selected.
@@ -51,8 +51,8 @@ Partial Public Class frmPeriodoRecibo
         DsRel.recibocomissao.Rows.Add()
         ' The report dataset holds one receipt, always in row 0.
         DsRel.recibocomissao.Rows(0).Item("recibo") = "RECIBO Nº " & drsel("recibo")
-        wr_valor = "R$ " & Format((-1 * drsel("valor")), "###,###,##0.00")
-        DsRel.recibocomissao.Rows(0).Item("valor") = wr_valor
+        wc_valor = "R$ " & Format((-1 * drsel("valor")), "###,###,##0.00")
+        DsRel.recibocomissao.Rows(0).Item("valor") = wc_valor
 
         If frmPagamentosProdutor.DsetCadastro.produtores.Rows(frmPagamentosProdutor.cmbProdutor.ItemIndex)("pessoa") = "F" Then
             txt = "Recebi "
@@ -60,7 +60,7 @@ Partial Public Class frmPeriodoRecibo
             txt = "Recebemos "
         End If
 
-        txt = txt & "de " & frmPagamentosProdutor.ds.Tables("parametros").Rows(0)("nome") & " o valor de " & wr_valor
+        txt = txt & "de " & frmPagamentosProdutor.ds.Tables("parametros").Rows(0)("nome") & " o valor de " & wc_valor
         txt = txt & " (" & Extenso((-1 * drsel("valor"))) & ")"
         txt = txt & " referente a " & Trim(txtDescricao.Text)
         If chkPeriodo.Checked = False Then
