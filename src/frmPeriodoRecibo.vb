@@ -51,7 +51,7 @@ Partial Public Class frmPeriodoRecibo
         DsRel.recibocomissao.Rows.Add()
         ' The report dataset holds one receipt, always in row 0.
         DsRel.recibocomissao.Rows(0).Item("recibo") = "RECIBO Nº " & drsel("recibo")
-        wc_valor = "R$ " & Format((-1 * drsel("valor")), "###,###,##0.00")
+        wc_valor = "R$ " & Format(-1 * drsel("valor"), "###,###,##0.00")
         DsRel.recibocomissao.Rows(0).Item("valor") = wc_valor
 
         If frmPagamentosProdutor.DsetCadastro.produtores.Rows(frmPagamentosProdutor.cmbProdutor.ItemIndex)("pessoa") = "F" Then
@@ -61,7 +61,7 @@ Partial Public Class frmPeriodoRecibo
         End If
 
         txt = txt & "de " & frmPagamentosProdutor.ds.Tables("parametros").Rows(0)("nome") & " o valor de " & wc_valor
-        txt = txt & " (" & Extenso((-1 * drsel("valor"))) & ")"
+        txt = txt & " (" & Extenso(-1 * drsel("valor")) & ")"
         txt = txt & " referente a " & Trim(txtDescricao.Text)
         If chkPeriodo.Checked = False Then
             txt = txt & " do período de " & formatdate(dteInicio.DateTime) & " a " & formatdate(dteFinal.DateTime) & "."
