@@ -17,13 +17,13 @@ Public Class frmPerfisSeguradora
         cq.Connection = cn
         cq.CommandText = "select chavequest from perfil_seguradora where codseg=@pcodseg"
         cq.Parameters.Add("pcodseg", OleDbType.Integer).Value = wn_codseg
-        Dim wl_marcados As New List(Of Integer)
+        Dim lst_marcados As New List(Of Integer)
         Try
             carrega_tabela("perfil_quest", "perfil_quest", "nomequest", DsPerfil)
             abrir_cn()
             Dim dr As OleDbDataReader = cq.ExecuteReader
             While dr.Read
-                wl_marcados.Add(dr("chavequest"))
+                lst_marcados.Add(dr("chavequest"))
             End While
             dr.Close()
             cn.Close()
@@ -32,7 +32,7 @@ Public Class frmPerfisSeguradora
             Return False
         End Try
         For Each r As DataRow In DsPerfil.perfil_quest.Rows
-            r("unb_check") = wl_marcados.Contains(r("chavequest"))
+            r("unb_check") = lst_marcados.Contains(r("chavequest"))
         Next
         DsPerfil.perfil_quest.AcceptChanges()
         Return True
