@@ -27,7 +27,7 @@ Public Class frmQuestionarios
         cq.Connection = cn
         cq.CommandText = "select chavepergunta from perfil_questpergunta where chavequest=@pchavequest"
         cq.Parameters.Add("pchavequest", OleDbType.Integer).Value = wn_chavequest
-        Dim wl_marcadas As New List(Of Integer)
+        Dim lst_marcadas As New List(Of Integer)
         DsPerfil.perfil_pergunta.Clear()
         Try
             Dim da As New OleDbDataAdapter(cm)
@@ -35,7 +35,7 @@ Public Class frmQuestionarios
             abrir_cn()
             Dim dr As OleDbDataReader = cq.ExecuteReader
             While dr.Read
-                wl_marcadas.Add(dr("chavepergunta"))
+                lst_marcadas.Add(dr("chavepergunta"))
             End While
             dr.Close()
             cn.Close()
@@ -44,7 +44,7 @@ Public Class frmQuestionarios
             Return False
         End Try
         For Each r As DataRow In DsPerfil.perfil_pergunta.Rows
-            r("unb_check") = wl_marcadas.Contains(r("chavepergunta"))
+            r("unb_check") = lst_marcadas.Contains(r("chavepergunta"))
         Next
         DsPerfil.perfil_pergunta.AcceptChanges()
         Return True
