@@ -18,18 +18,18 @@ Public Class frmPermissaoAgenda
         cmd.Parameters.Add("pproprietario", OleDbType.Integer)
         cmd.Parameters("pcodusuario").Value = stUsuario.CODUSUARIO
         cmd.Parameters("pproprietario").Value = stUsuario.CODUSUARIO
-        Dim cmd2 As New OleDbCommand
-        cmd2.Connection = cn
-        cmd2.CommandText = "select usuarios.codusuario, usuarios.nomeusuario from agenda_permissao inner join usuarios on agenda_permissao.libera_para=usuarios.codusuario where agenda_permissao.proprietario=@pproprietario order by usuarios.nomeusuario"
-        cmd2.Parameters.Add("pproprietario", OleDbType.Integer)
-        cmd2.Parameters("pproprietario").Value = stUsuario.CODUSUARIO
+        Dim cmdLiberados As New OleDbCommand
+        cmdLiberados.Connection = cn
+        cmdLiberados.CommandText = "select usuarios.codusuario, usuarios.nomeusuario from agenda_permissao inner join usuarios on agenda_permissao.libera_para=usuarios.codusuario where agenda_permissao.proprietario=@pproprietario order by usuarios.nomeusuario"
+        cmdLiberados.Parameters.Add("pproprietario", OleDbType.Integer)
+        cmdLiberados.Parameters("pproprietario").Value = stUsuario.CODUSUARIO
         tbUsuarios = New DataTable
         tbLiberados = New DataTable
         Try
             Dim da As New OleDbDataAdapter(cmd)
             da.Fill(tbUsuarios)
-            Dim da2 As New OleDbDataAdapter(cmd2)
-            da2.Fill(tbLiberados)
+            Dim daLiberados As New OleDbDataAdapter(cmdLiberados)
+            daLiberados.Fill(tbLiberados)
         Catch ex As Exception
             erro_comum()
         End Try
