@@ -73,7 +73,7 @@ Public Class frmPreferencias
 
                 ' The grid's "ok" checkbox is derived from valor: "S" is true, anything else is
                 ' false. The save writes it back as "S" or "N".
-                .Item("ok") = IIf(.Item("valor") = "S", True, False)
+                .Item("ok") = (.Item("valor") = "S")
 
             End With
         Next
@@ -164,7 +164,7 @@ Public Class frmPreferencias
             txtPorta.Text = .Item("porta")
 
             ' ssl is stored as an integer; any nonzero value means SSL on.
-            chkSSL.Checked = IIf(.Item("ssl") = 0, False, True)
+            chkSSL.Checked = (.Item("ssl") <> 0)
 
             If .Item("chkconfirmaemail") = 0 Then
                 chkConfirmacao.Checked = False
