@@ -512,7 +512,7 @@ Public Class frmPreferencias
         ofdLogoI.ShowDialog()
         ' FileName was cleared before the dialog opened, so an empty value here means the user
         ' cancelled.
-        If ofdLogoI.FileName.ToString() = "" Then
+        If ofdLogoI.FileName = "" Then
             Exit Sub
         End If
         txtArqI.Text = Trim(ofdLogoI.FileName)
@@ -528,7 +528,7 @@ Public Class frmPreferencias
         ofdLogoI.FilterIndex = 2
         ofdLogoI.FileName = ""
         ofdLogoI.ShowDialog()
-        If ofdLogoI.FileName.ToString() = "" Then
+        If ofdLogoI.FileName = "" Then
             Exit Sub
         End If
         txtLogoEmail.Text = Trim(ofdLogoI.FileName)
