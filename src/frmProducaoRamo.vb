@@ -67,14 +67,14 @@ Public Class frmProducaoRamo
         Next
         DsRenovacoes.producao.Rows.Clear()
         For Each wDrow As DataRow In dt.Rows
-            Dim wp As Double = CDbl(IIf(IsDBNull(wDrow("premio")), 0, wDrow("premio"))), wc As Double = CDbl(IIf(IsDBNull(wDrow("comissao")), 0, wDrow("comissao")))
+            Dim wn_premiogrupo As Double = CDbl(IIf(IsDBNull(wDrow("premio")), 0, wDrow("premio"))), wn_comissaogrupo As Double = CDbl(IIf(IsDBNull(wDrow("comissao")), 0, wDrow("comissao")))
             With DsRenovacoes.producao.Rows.Add()
                 .Item("descricao") = wDrow("descricao").ToString
                 .Item("ndocumentos") = wDrow("ndocumentos").ToString
-                .Item("premio") = Format(wp, "###,###,##0.00")
-                .Item("ppremio") = Format(IIf(wn_premio = 0, 0, wp / wn_premio * 100), "##0.00")
-                .Item("comissao") = Format(wc, "###,###,##0.00")
-                .Item("mediacomissao") = Format(IIf(wp = 0, 0, wc / wp * 100), "##0.00")
+                .Item("premio") = Format(wn_premiogrupo, "###,###,##0.00")
+                .Item("ppremio") = Format(IIf(wn_premio = 0, 0, wn_premiogrupo / wn_premio * 100), "##0.00")
+                .Item("comissao") = Format(wn_comissaogrupo, "###,###,##0.00")
+                .Item("mediacomissao") = Format(IIf(wn_premiogrupo = 0, 0, wn_comissaogrupo / wn_premiogrupo * 100), "##0.00")
             End With
         Next
         lblTotal.Text = "Documentos: " & wn_docs & "  Prêmio: R$ " & Format(wn_premio, "###,###,##0.00") & "  Comissão: R$ " & Format(wn_comissao, "###,###,##0.00")
