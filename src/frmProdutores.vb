@@ -182,12 +182,12 @@ Public Class frmProdutores
                 End If
                 If MsgBox("Pode excluir o produtor " & Trim(Me.DsetCadastro.produtores.Rows(wn_linhadev(GridView2))("nome").ToString) & " ?", MsgBoxStyle.YesNo, "Excluir Produtor") = MsgBoxResult.No Then Exit Sub
 
-                Dim cmExcEmail As New System.Data.OleDb.OleDbCommand
-                cmExcEmail.Connection = cn
+                Dim cmExcDigital As New System.Data.OleDb.OleDbCommand
+                cmExcDigital.Connection = cn
                 ' Origem 4 is the same value the digital archive option below uses for producers.
-                cmExcEmail.CommandText = "delete from digital where origem=4 and codorigem=@pcodorigem"
-                cmExcEmail.Parameters.Add("pcodorigem", OleDb.OleDbType.Integer)
-                cmExcEmail.Parameters("pcodorigem").Value = wn_codaux
+                cmExcDigital.CommandText = "delete from digital where origem=4 and codorigem=@pcodorigem"
+                cmExcDigital.Parameters.Add("pcodorigem", OleDb.OleDbType.Integer)
+                cmExcDigital.Parameters("pcodorigem").Value = wn_codaux
 
                 ' cm gets no text here; it only carries the connection and, below, the transaction
                 ' when it is passed to excluir_arquivo_digital.
@@ -228,7 +228,7 @@ Public Class frmProdutores
                 ' that command's Transaction is set, so every command, including cm, is enlisted
                 ' here.
                 Dim transacao As System.Data.OleDb.OleDbTransaction = cn.BeginTransaction
-                cmExcEmail.Transaction = transacao
+                cmExcDigital.Transaction = transacao
                 cm.Transaction = transacao
                 cmExcProdutor.Transaction = transacao
                 cmExcEnder.Transaction = transacao
@@ -236,7 +236,7 @@ Public Class frmProdutores
                 cmExcInternet.Transaction = transacao
                 Try
                     excluir_arquivo_digital(cm, 4, wn_codaux)
-                    cmExcEmail.ExecuteNonQuery()
+                    cmExcDigital.ExecuteNonQuery()
                     cmExcProdutor.ExecuteNonQuery()
                     cmExcEnder.ExecuteNonQuery()
                     cmExcFone.ExecuteNonQuery()
