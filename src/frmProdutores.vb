@@ -247,11 +247,11 @@ Public Class frmProdutores
                     cn.Close()
                     ' excluir arquivos de logotipo e assinatura digital
                     Try
-                        Dim arq As System.IO.FileInfo
-                        Dim arq1 As New System.IO.FileInfo(wc_curdir + "\AssinaturaProdutor\" + Trim(Me.DsetCadastro.produtores.Rows(wn_linhadev(GridView2))("logoi").ToString))
-                        If arq1.Exists Then arq1.Delete()
-                        arq = New System.IO.FileInfo(wc_curdir + "\AssinaturaProdutor\" + Trim(Me.DsetCadastro.produtores.Rows(wn_linhadev(GridView2))("logoe").ToString))
-                        If arq.Exists Then arq.Delete()
+                        Dim arqlogoe As System.IO.FileInfo
+                        Dim arqlogoi As New System.IO.FileInfo(wc_curdir + "\AssinaturaProdutor\" + Trim(Me.DsetCadastro.produtores.Rows(wn_linhadev(GridView2))("logoi").ToString))
+                        If arqlogoi.Exists Then arqlogoi.Delete()
+                        arqlogoe = New System.IO.FileInfo(wc_curdir + "\AssinaturaProdutor\" + Trim(Me.DsetCadastro.produtores.Rows(wn_linhadev(GridView2))("logoe").ToString))
+                        If arqlogoe.Exists Then arqlogoe.Delete()
                     Catch ex As Exception
                     End Try
                     carrega_produtores()
