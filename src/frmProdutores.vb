@@ -288,11 +288,11 @@ Public Class frmProdutores
         cm.Connection = cn
         cm.CommandText = "select * from produtores order by nome"
         Dim da As New System.Data.OleDb.OleDbDataAdapter(cm)
-        Dim cm1 As New System.Data.OleDb.OleDbCommand
-        cm1.Connection = cn
-        cm1.CommandText = "update produtores set ordem=@pordem where codprod=@pcodprod"
-        cm1.Parameters.Add("pordem", OleDb.OleDbType.Integer)
-        cm1.Parameters.Add("pcodprod", OleDb.OleDbType.Integer)
+        Dim cmOrdem As New System.Data.OleDb.OleDbCommand
+        cmOrdem.Connection = cn
+        cmOrdem.CommandText = "update produtores set ordem=@pordem where codprod=@pcodprod"
+        cmOrdem.Parameters.Add("pordem", OleDb.OleDbType.Integer)
+        cmOrdem.Parameters.Add("pcodprod", OleDb.OleDbType.Integer)
         Try
             abrir_cn()
         Catch ex As Exception
@@ -301,7 +301,7 @@ Public Class frmProdutores
         End Try
         Dim transacao As System.Data.OleDb.OleDbTransaction = cn.BeginTransaction
         cm.Transaction = transacao
-        cm1.Transaction = transacao
+        cmOrdem.Transaction = transacao
         Dim wn_i As Integer
         Try
             ' Fill runs inside the transaction because cm is enlisted and the connection is
@@ -312,9 +312,9 @@ Public Class frmProdutores
             ' producers they get 1, 2 and 3.
             For wn_i = 0 To dstw.Tables(0).Rows.Count - 1
                 dr = dstw.Tables(0).Rows(wn_i)
-                cm1.Parameters("pordem").Value = wn_i + 1
-                cm1.Parameters("pcodprod").Value = dr("codprod")
-                cm1.ExecuteNonQuery()
+                cmOrdem.Parameters("pordem").Value = wn_i + 1
+                cmOrdem.Parameters("pcodprod").Value = dr("codprod")
+                cmOrdem.ExecuteNonQuery()
                 dr = Nothing
             Next
             transacao.Commit()
