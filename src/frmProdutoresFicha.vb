@@ -60,10 +60,10 @@ Public Class frmProdutoresFicha
             cm.Parameters.Add("pporcentagem", OleDbType.Single).Value = calPorcentagem.Value
             cm.Parameters.Add("pobs", OleDbType.VarChar).Value = memObs.Text
             If wn_codaux = 0 Then
-                Dim cx As New OleDbCommand
-                cx.Connection = cn
-                cx.CommandText = "select max(ordem) from produtores"
-                Dim wo_max As Object = cx.ExecuteScalar
+                Dim cmMaxOrdem As New OleDbCommand
+                cmMaxOrdem.Connection = cn
+                cmMaxOrdem.CommandText = "select max(ordem) from produtores"
+                Dim wo_max As Object = cmMaxOrdem.ExecuteScalar
                 cm.Parameters.Add("pordem", OleDbType.Integer).Value = IIf(IsDBNull(wo_max), 0, wo_max) + 1
             Else
                 cm.Parameters.Add("pcodprod", OleDbType.Integer).Value = wn_codaux
