@@ -99,7 +99,7 @@ Public Class frmProdutoresLogotipo
         ofdLogoI.FileName = ""
         ofdLogoI.ShowDialog()
 
-        If ofdLogoI.FileName.ToString = "" Then
+        If ofdLogoI.FileName = "" Then
             Exit Sub
         Else
             txtArqI.Text = Trim(ofdLogoI.FileName)
@@ -113,7 +113,7 @@ Public Class frmProdutoresLogotipo
         ofdLogoI.FileName = ""
         ofdLogoI.ShowDialog()
 
-        If ofdLogoI.FileName.ToString = "" Then
+        If ofdLogoI.FileName = "" Then
             Exit Sub
         Else
             txtLogoEmail.Text = Trim(ofdLogoI.FileName)
