@@ -157,9 +157,9 @@ Public Class frmProspect
     Function filtrar_contatos()
 
         Dim cmd As OleDbCommand
-        Dim cmda As OleDbCommand
-        Dim cmdb As OleDbCommand
-        Dim cmdo As OleDbCommand
+        Dim cmdFones As OleDbCommand
+        Dim cmdExtraCliente As OleDbCommand
+        Dim cmdExtraNovo As OleDbCommand
         Dim rdog As OleDbDataReader
         Dim da As OleDbDataAdapter
 
@@ -277,10 +277,10 @@ Public Class frmProspect
 
         wsql_prospect_extracliente_tabelas = "from (((prospect_extra inner join clientes on prospect_extra.codcli=clientes.codcli) inner join ramos on prospect_extra.codramo=ramos.codramo) inner join produtores on clientes.produtor=produtores.codprod) inner join apoiostatusprospect on prospect_extra.statusprospect=apoiostatusprospect.codigo"
 
-        cmdb = New OleDbCommand()
-        cmdb.Connection = cn
+        cmdExtraCliente = New OleDbCommand()
+        cmdExtraCliente.Connection = cn
 
-        cmdb.CommandText = "select " & wsql_prospect_extracliente_campos & _
+        cmdExtraCliente.CommandText = "select " & wsql_prospect_extracliente_campos & _
             "  " & wsql_prospect_extracliente_tabelas & _
             " where " & "prospect_extra.dtcontato >= @pinicio and prospect_extra.dtcontato <= @pfinal and " & _
             "clientes.nome like '%' + pnome + '%' and  " & wsql_prospect_extracliente_filtro & _
@@ -288,35 +288,35 @@ Public Class frmProspect
 
         ' Same positional rule as the first query: date, date, name, then the optional ramo,
         ' producer and status values in the order their clauses were appended.
-        cmdb.Parameters.Add("pinicio", OleDbType.Date)
-        cmdb.Parameters.Add("pfinal", OleDbType.Date)
-        cmdb.Parameters.Add("pnome", OleDbType.VarChar)
+        cmdExtraCliente.Parameters.Add("pinicio", OleDbType.Date)
+        cmdExtraCliente.Parameters.Add("pfinal", OleDbType.Date)
+        cmdExtraCliente.Parameters.Add("pnome", OleDbType.VarChar)
 
         If chkInicio.Checked = True Then
-            cmdb.Parameters("pinicio").Value = dteInicio.DateTime
+            cmdExtraCliente.Parameters("pinicio").Value = dteInicio.DateTime
         Else
-            cmdb.Parameters("pinicio").Value = CDate("01/01/1850")
+            cmdExtraCliente.Parameters("pinicio").Value = CDate("01/01/1850")
         End If
 
         If chkFinal.Checked = True Then
-            cmdb.Parameters("pfinal").Value = dteFinal.DateTime
+            cmdExtraCliente.Parameters("pfinal").Value = dteFinal.DateTime
         Else
-            cmdb.Parameters("pfinal").Value = CDate("31/12/2150")
+            cmdExtraCliente.Parameters("pfinal").Value = CDate("31/12/2150")
         End If
         If chkNome.Checked Then
-            cmdb.Parameters("pnome").Value = Trim(txtNome.Text)
+            cmdExtraCliente.Parameters("pnome").Value = Trim(txtNome.Text)
         Else
-            cmdb.Parameters("pnome").Value = ""
+            cmdExtraCliente.Parameters("pnome").Value = ""
         End If
 
         If chkRamo.Checked = True Then
-            cmdb.Parameters.AddWithValue("pcodramo", cmbRamo.EditValue)
+            cmdExtraCliente.Parameters.AddWithValue("pcodramo", cmbRamo.EditValue)
         End If
         If chkProdutor.Checked = True Then
-            cmdb.Parameters.AddWithValue("pcodprod", cmbProdutor.EditValue)
+            cmdExtraCliente.Parameters.AddWithValue("pcodprod", cmbProdutor.EditValue)
         End If
         If chkStatus.Checked = True Then
-            cmdb.Parameters.AddWithValue("pstatus", cmbStatus.EditValue)
+            cmdExtraCliente.Parameters.AddWithValue("pstatus", cmbStatus.EditValue)
         End If
 
         '******************************
@@ -346,10 +346,10 @@ Public Class frmProspect
 
         wsql_prospect_extranovo_tabelas = "from ((prospect_extra inner join ramos on prospect_extra.codramo=ramos.codramo) inner join produtores on prospect_extra.codprod=produtores.codprod) inner join apoiostatusprospect on prospect_extra.statusprospect=apoiostatusprospect.codigo"
 
-        cmdo = New OleDbCommand()
-        cmdo.Connection = cn
+        cmdExtraNovo = New OleDbCommand()
+        cmdExtraNovo.Connection = cn
 
-        cmdo.CommandText = "select " & wsql_prospect_extranovo_campos & _
+        cmdExtraNovo.CommandText = "select " & wsql_prospect_extranovo_campos & _
             "  " & wsql_prospect_extranovo_tabelas & _
             " where " & "prospect_extra.dtcontato >= @pinicio and prospect_extra.dtcontato <= @pfinal and " & _
             "prospect_extra.nomecliente like '%' + pnome + '%' and  " & wsql_prospect_extranovo_filtro & _
@@ -357,47 +357,47 @@ Public Class frmProspect
 
         ' Positional as well. This query filters the producer on prospect_extra.codprod but keeps
         ' the same slot order.
-        cmdo.Parameters.Add("pinicio", OleDbType.Date)
-        cmdo.Parameters.Add("pfinal", OleDbType.Date)
-        cmdo.Parameters.Add("pnome", OleDbType.VarChar)
+        cmdExtraNovo.Parameters.Add("pinicio", OleDbType.Date)
+        cmdExtraNovo.Parameters.Add("pfinal", OleDbType.Date)
+        cmdExtraNovo.Parameters.Add("pnome", OleDbType.VarChar)
 
         If chkInicio.Checked = True Then
-            cmdo.Parameters("pinicio").Value = dteInicio.DateTime
+            cmdExtraNovo.Parameters("pinicio").Value = dteInicio.DateTime
         Else
-            cmdo.Parameters("pinicio").Value = CDate("01/01/1850")
+            cmdExtraNovo.Parameters("pinicio").Value = CDate("01/01/1850")
         End If
 
         If chkFinal.Checked = True Then
-            cmdo.Parameters("pfinal").Value = dteFinal.DateTime
+            cmdExtraNovo.Parameters("pfinal").Value = dteFinal.DateTime
         Else
-            cmdo.Parameters("pfinal").Value = CDate("31/12/2150")
+            cmdExtraNovo.Parameters("pfinal").Value = CDate("31/12/2150")
         End If
         If chkNome.Checked Then
-            cmdo.Parameters("pnome").Value = Trim(txtNome.Text)
+            cmdExtraNovo.Parameters("pnome").Value = Trim(txtNome.Text)
         Else
-            cmdo.Parameters("pnome").Value = ""
+            cmdExtraNovo.Parameters("pnome").Value = ""
         End If
 
         If chkRamo.Checked = True Then
-            cmdo.Parameters.AddWithValue("pcodramo", cmbRamo.EditValue)
+            cmdExtraNovo.Parameters.AddWithValue("pcodramo", cmbRamo.EditValue)
         End If
         If chkProdutor.Checked = True Then
-            cmdo.Parameters.AddWithValue("pcodprod", cmbProdutor.EditValue)
+            cmdExtraNovo.Parameters.AddWithValue("pcodprod", cmbProdutor.EditValue)
         End If
         If chkStatus.Checked = True Then
-            cmdo.Parameters.AddWithValue("pstatus", cmbStatus.EditValue)
+            cmdExtraNovo.Parameters.AddWithValue("pstatus", cmbStatus.EditValue)
         End If
 
         '-----------------------------------------------------------
         ' select para pegar os telefones
         '-----------------------------------------------------------
-        cmda = New OleDbCommand
-        cmda.Connection = cn
+        cmdFones = New OleDbCommand
+        cmdFones.Connection = cn
 
         ' Built once and reused for every grid row, with only pcodcli changed.
-        cmda.CommandText = "select apoiofone.descricao,fonescliente.telefone from fonescliente inner join apoiofone on fonescliente.codtipotelefone=apoiofone.codigo where fonescliente.codcli=@pcodcli order by apoiofone.ordem"
+        cmdFones.CommandText = "select apoiofone.descricao,fonescliente.telefone from fonescliente inner join apoiofone on fonescliente.codtipotelefone=apoiofone.codigo where fonescliente.codcli=@pcodcli order by apoiofone.ordem"
 
-        cmda.Parameters.Add("pcodcli", OleDbType.Integer)
+        cmdFones.Parameters.Add("pcodcli", OleDbType.Integer)
 
         '-----------------------------------------------------------
         '-- abre as tabelas
@@ -416,10 +416,10 @@ Public Class frmProspect
         da = New OleDbDataAdapter(cmd) 'cria um dataadapter execudado o comando que foi passado
         da.Fill(ds.Tables("proposta"))  'preenche a tabela com os resultados da consulta
         '.
-        da = New OleDbDataAdapter(cmdb) 'cria um dataadapter execudado o comando que foi passado
+        da = New OleDbDataAdapter(cmdExtraCliente) 'cria um dataadapter execudado o comando que foi passado
         da.Fill(ds.Tables("extracliente"))  'preenche a tabela com os resultados da consulta
         '.
-        da = New OleDbDataAdapter(cmdo) 'cria um dataadapter execudado o comando que foi passado
+        da = New OleDbDataAdapter(cmdExtraNovo) 'cria um dataadapter execudado o comando que foi passado
         da.Fill(ds.Tables("extranovo"))  'preenche a tabela com os resultados da consulta
 
         '-----------------------------------------------------------------------------------------------
@@ -514,13 +514,13 @@ Public Class frmProspect
                 linhanova("fones") = ds.Tables("extranovo").Rows(linhanova("indice"))("fonescliente")
             Else
                 If linhanova("tipo") = 1 Then
-                    cmda.Parameters("pcodcli").Value = ds.Tables("proposta").Rows(linhanova("indice"))("xcodcli")
+                    cmdFones.Parameters("pcodcli").Value = ds.Tables("proposta").Rows(linhanova("indice"))("xcodcli")
                 Else
-                    cmda.Parameters("pcodcli").Value = ds.Tables("extracliente").Rows(linhanova("indice"))("xcodcli")
+                    cmdFones.Parameters("pcodcli").Value = ds.Tables("extracliente").Rows(linhanova("indice"))("xcodcli")
                 End If
 
                 umdado = ""
-                rdog = cmda.ExecuteReader
+                rdog = cmdFones.ExecuteReader
 
                 Do While rdog.Read
                     If umdado <> "" Then
