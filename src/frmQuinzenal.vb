@@ -116,7 +116,7 @@ Public Class frmQuinzenal
     End Function
     Public Function carrega_dataset_filtro()
         Dim wc_consiste As String
-        Dim wc_fitros As String
+        Dim wc_filtros As String
         Dim cm As OleDb.OleDbCommand
         Dim dt As OleDb.OleDbDataAdapter
         Dim wc_sql As String
@@ -126,15 +126,15 @@ Public Class frmQuinzenal
         If Not consiste_filtros() Then
             Return False
         End If
-        wc_fitros = wc_consiste
+        wc_filtros = wc_consiste
 
         If chkLoja.Checked = True Then
-            wc_fitros = wc_fitros & " and cabpagar.chavecusto=@pcusto"
+            wc_filtros = wc_filtros & " and cabpagar.chavecusto=@pcusto"
         End If
 
 
         If chkFornecedor.Checked Then
-            wc_fitros = wc_fitros & " and cabpagar.codfor=@pcodfor"
+            wc_filtros = wc_filtros & " and cabpagar.codfor=@pcodfor"
         End If
 
         wc_sql = "detpagar.dtvenc,detpagar.valord,grupoconta.nomegrupo,conta.descrconta,grupoconta.chavegrupo,conta.chaveconta"
@@ -147,7 +147,7 @@ Public Class frmQuinzenal
         cm.Connection = cn
 
 
-        cm.CommandText = "select " & wc_sql & " from ((((detpagar inner join cabpagar on detpagar.chavecpagar=cabpagar.chavecpagar) inner join centrocusto on cabpagar.chavecusto=centrocusto.chave) inner join grupoconta on cabpagar.chavegrupo=grupoconta.chavegrupo) inner join conta on cabpagar.chaveconta=conta.chaveconta) inner join fornecedor on cabpagar.codfor=fornecedor.codfor where detpagar.dtvenc >= @pinicio and detpagar.dtvenc <= @pfinal and " & wc_fitros & " order by detpagar.dtvenc"
+        cm.CommandText = "select " & wc_sql & " from ((((detpagar inner join cabpagar on detpagar.chavecpagar=cabpagar.chavecpagar) inner join centrocusto on cabpagar.chavecusto=centrocusto.chave) inner join grupoconta on cabpagar.chavegrupo=grupoconta.chavegrupo) inner join conta on cabpagar.chaveconta=conta.chaveconta) inner join fornecedor on cabpagar.codfor=fornecedor.codfor where detpagar.dtvenc >= @pinicio and detpagar.dtvenc <= @pfinal and " & wc_filtros & " order by detpagar.dtvenc"
         ' OleDb binds parameters by position, not by name. They are added in the order the
         ' placeholders appear in the SQL, with the optional cost centre before the optional
         ' supplier, and that order must be kept.
