@@ -118,7 +118,7 @@ Public Class frmQuinzenal
         Dim wc_consiste As String
         Dim wc_filtros As String
         Dim cm As OleDb.OleDbCommand
-        Dim dt As OleDb.OleDbDataAdapter
+        Dim da As OleDb.OleDbDataAdapter
         Dim wc_sql As String
 
         ' Only installments with status 'A' are counted.
@@ -141,7 +141,7 @@ Public Class frmQuinzenal
 
 
         cm = New OleDb.OleDbCommand
-        dt = New OleDb.OleDbDataAdapter
+        da = New OleDb.OleDbDataAdapter
 
 
         cm.Connection = cn
@@ -176,8 +176,8 @@ Public Class frmQuinzenal
             If optContas.Checked Then
                 carrega_tabela("contas", "conta", "descrconta", ds)
             End If
-            dt = New OleDb.OleDbDataAdapter(cm)
-            dt.Fill(ds.Tables("cabpagar"))
+            da = New OleDb.OleDbDataAdapter(cm)
+            da.Fill(ds.Tables("cabpagar"))
             cn.Close()
         Catch ex As Exception
             cn.Close()
