@@ -188,7 +188,7 @@ Public Class frmQuinzenal
     End Function
     Public Function carrega_grid_grupos()
         Dim wi_lin As Integer
-        Dim wi_lin2 As Integer
+        Dim wi_linconta As Integer
         Dim wi_col As Integer
 
         dbg.Rows.Clear()
@@ -214,12 +214,12 @@ Public Class frmQuinzenal
                 dbg.CurrentCell.Style = wstst_grupo
             Next
             If optContas.Checked Then
-                For wi_lin2 = 0 To ds.Tables("contas").Rows.Count - 1
-                    If ds.Tables("grupos").Rows(wi_lin).Item("chavegrupo") = ds.Tables("contas").Rows(wi_lin2).Item("chavegrupo") Then
+                For wi_linconta = 0 To ds.Tables("contas").Rows.Count - 1
+                    If ds.Tables("grupos").Rows(wi_lin).Item("chavegrupo") = ds.Tables("contas").Rows(wi_linconta).Item("chavegrupo") Then
                         dbg.Rows.Add()
-                        dbg.Item("grupo", dbg.Rows.Count - 1).Value = ds.Tables("contas").Rows(wi_lin2).Item("descrconta")
+                        dbg.Item("grupo", dbg.Rows.Count - 1).Value = ds.Tables("contas").Rows(wi_linconta).Item("descrconta")
                         dbg.Item("codgrupo", dbg.Rows.Count - 1).Value = wd_grupo.Item("chavegrupo")
-                        dbg.Item("codconta", dbg.Rows.Count - 1).Value = ds.Tables("contas").Rows(wi_lin2).Item("chaveconta")
+                        dbg.Item("codconta", dbg.Rows.Count - 1).Value = ds.Tables("contas").Rows(wi_linconta).Item("chaveconta")
                     End If
                 Next
 
