@@ -200,12 +200,12 @@ Public Class frmQuinzenal
         wstst_conta.BackColor = Color.PaleGoldenrod
 
         For wi_lin = 0 To ds.Tables("grupos").Rows.Count - 1
-            Dim wd_grupo As DataRow = ds.Tables("grupos").Rows(wi_lin)
+            Dim wr_grupo As DataRow = ds.Tables("grupos").Rows(wi_lin)
             dbg.Rows.Add()
             ' Each group row is followed directly by the accounts that share its chavegrupo. The
             ' empty codconta written below is what later code uses to recognise a group row.
-            dbg.Item("grupo", dbg.Rows.Count - 1).Value = wd_grupo.Item("nomegrupo")
-            dbg.Item("codgrupo", dbg.Rows.Count - 1).Value = wd_grupo.Item("chavegrupo")
+            dbg.Item("grupo", dbg.Rows.Count - 1).Value = wr_grupo.Item("nomegrupo")
+            dbg.Item("codgrupo", dbg.Rows.Count - 1).Value = wr_grupo.Item("chavegrupo")
             dbg.Item("codconta", dbg.Rows.Count - 1).Value = ""
             For wi_col = 0 To 16
                 ' A cell style is applied through CurrentCell, so this loop moves the current cell
@@ -218,7 +218,7 @@ Public Class frmQuinzenal
                     If ds.Tables("grupos").Rows(wi_lin).Item("chavegrupo") = ds.Tables("contas").Rows(wi_linconta).Item("chavegrupo") Then
                         dbg.Rows.Add()
                         dbg.Item("grupo", dbg.Rows.Count - 1).Value = ds.Tables("contas").Rows(wi_linconta).Item("descrconta")
-                        dbg.Item("codgrupo", dbg.Rows.Count - 1).Value = wd_grupo.Item("chavegrupo")
+                        dbg.Item("codgrupo", dbg.Rows.Count - 1).Value = wr_grupo.Item("chavegrupo")
                         dbg.Item("codconta", dbg.Rows.Count - 1).Value = ds.Tables("contas").Rows(wi_linconta).Item("chaveconta")
                     End If
                 Next
@@ -237,25 +237,25 @@ Public Class frmQuinzenal
         Dim wi_lichave As Integer
 
         For wi_li = 0 To ds.Tables("cabpagar").Rows.Count - 1
-            Dim wd_canc As DataRow = ds.Tables("cabpagar").Rows(wi_li)
+            Dim wr_parcela As DataRow = ds.Tables("cabpagar").Rows(wi_li)
 
-            wb_coluna = qual_coluna(wd_canc.Item("dtvenc"))
+            wb_coluna = qual_coluna(wr_parcela.Item("dtvenc"))
 
             For wi_lichave = 0 To dbg.Rows.Count - 1
                 If Trim(dbg.Item("codconta", wi_lichave).Value) = "" Then
                     ' Group rows are marked by an empty codconta. A bill is added to its group row
                     ' here and, in the accounts view, also to its account row below, so each value
                     ' appears twice in the grid.
-                    If wd_canc.Item("chavegrupo") = CInt(dbg.Item("codgrupo", wi_lichave).Value) Then
+                    If wr_parcela.Item("chavegrupo") = CInt(dbg.Item("codgrupo", wi_lichave).Value) Then
                         ' Cells accumulate as "##0.00" strings and are parsed back on the next
                         ' addition, so two bills of 10.50 on the same day leave "21.00".
-                        dbg.Item(wb_coluna, wi_lichave).Value = Format(valorc(dbg.Item(wb_coluna, wi_lichave).Value) + wd_canc.Item("valord"), "##0.00")
+                        dbg.Item(wb_coluna, wi_lichave).Value = Format(valorc(dbg.Item(wb_coluna, wi_lichave).Value) + wr_parcela.Item("valord"), "##0.00")
                     End If
                 End If
                 If optContas.Checked Then
                     If Trim(dbg.Item("codconta", wi_lichave).Value) <> "" Then
-                        If wd_canc.Item("chaveconta") = CInt(dbg.Item("codconta", wi_lichave).Value) Then
-                            dbg.Item(wb_coluna, wi_lichave).Value = Format(valorc(dbg.Item(wb_coluna, wi_lichave).Value) + wd_canc.Item("valord"), "##0.00")
+                        If wr_parcela.Item("chaveconta") = CInt(dbg.Item("codconta", wi_lichave).Value) Then
+                            dbg.Item(wb_coluna, wi_lichave).Value = Format(valorc(dbg.Item(wb_coluna, wi_lichave).Value) + wr_parcela.Item("valord"), "##0.00")
                         End If
                     End If
                 End If
