@@ -153,42 +153,42 @@ Public Class frmRPSManutencao
             Exit Sub
         End If
 
-        Dim cm_insert As New OleDb.OleDbCommand
-        cm_insert.Connection = cn
+        Dim cm_grava As New OleDb.OleDbCommand
+        cm_grava.Connection = cn
         If wc_auxoperacao = "I" Then
-            cm_insert.CommandText = "insert into nfe_rps (nrps,serie,dtemissao,mesref,anoref,valor,cod_prestador,cod_tomador,cod_servico) values (@pnrps,@pserie,@pdtemissao,@pmesref,@panoref,@pvalor,@pcod_prestador,@pcod_tomador,@pcod_servico)"
+            cm_grava.CommandText = "insert into nfe_rps (nrps,serie,dtemissao,mesref,anoref,valor,cod_prestador,cod_tomador,cod_servico) values (@pnrps,@pserie,@pdtemissao,@pmesref,@panoref,@pvalor,@pcod_prestador,@pcod_tomador,@pcod_servico)"
         Else
-            cm_insert.CommandText = "update nfe_rps set nrps=@pnrps,serie=@pserie,dtemissao=@pdtemissao,mesref=@pmesref,anoref=@panoref,valor=@pvalor,cod_prestador=@pcod_prestador,cod_tomador=@pcod_tomador,cod_servico=@pcod_servico where chave=@pchave"
+            cm_grava.CommandText = "update nfe_rps set nrps=@pnrps,serie=@pserie,dtemissao=@pdtemissao,mesref=@pmesref,anoref=@panoref,valor=@pvalor,cod_prestador=@pcod_prestador,cod_tomador=@pcod_tomador,cod_servico=@pcod_servico where chave=@pchave"
         End If
 
         ' OleDb binds parameters by position, not by name, so they must be added in the same order
         ' as the placeholders in the insert or update text.
-        cm_insert.Parameters.Add("pnrps", OleDb.OleDbType.Integer)
-        cm_insert.Parameters.Add("pserie", OleDb.OleDbType.VarChar)
-        cm_insert.Parameters.Add("pdtemissao", OleDb.OleDbType.Date)
-        cm_insert.Parameters.Add("pmesref", OleDb.OleDbType.Integer)
-        cm_insert.Parameters.Add("panoref", OleDb.OleDbType.Integer)
-        cm_insert.Parameters.Add("pvalor", OleDb.OleDbType.Double)
-        cm_insert.Parameters.Add("pcod_prestador", OleDb.OleDbType.Integer)
-        cm_insert.Parameters.Add("pcod_tomador", OleDb.OleDbType.Integer)
-        cm_insert.Parameters.Add("pcod_servico", OleDb.OleDbType.Integer)
+        cm_grava.Parameters.Add("pnrps", OleDb.OleDbType.Integer)
+        cm_grava.Parameters.Add("pserie", OleDb.OleDbType.VarChar)
+        cm_grava.Parameters.Add("pdtemissao", OleDb.OleDbType.Date)
+        cm_grava.Parameters.Add("pmesref", OleDb.OleDbType.Integer)
+        cm_grava.Parameters.Add("panoref", OleDb.OleDbType.Integer)
+        cm_grava.Parameters.Add("pvalor", OleDb.OleDbType.Double)
+        cm_grava.Parameters.Add("pcod_prestador", OleDb.OleDbType.Integer)
+        cm_grava.Parameters.Add("pcod_tomador", OleDb.OleDbType.Integer)
+        cm_grava.Parameters.Add("pcod_servico", OleDb.OleDbType.Integer)
 
         ' Added last because chave is the last placeholder in the update text.
         If wc_auxoperacao = "A" Then
-            cm_insert.Parameters.Add("pchave", OleDb.OleDbType.Integer)
-            cm_insert.Parameters("pchave").Value = wn_auxvarint
+            cm_grava.Parameters.Add("pchave", OleDb.OleDbType.Integer)
+            cm_grava.Parameters("pchave").Value = wn_auxvarint
         End If
 
         With Me.DsNFE.nfe_rps.Rows(0)
-            cm_insert.Parameters("pnrps").Value = .Item("nrps")
-            cm_insert.Parameters("pserie").Value = .Item("serie")
-            cm_insert.Parameters("pdtemissao").Value = .Item("dtemissao")
-            cm_insert.Parameters("pmesref").Value = .Item("mesref")
-            cm_insert.Parameters("panoref").Value = .Item("anoref")
-            cm_insert.Parameters("pvalor").Value = .Item("valor")
-            cm_insert.Parameters("pcod_prestador").Value = .Item("cod_prestador")
-            cm_insert.Parameters("pcod_tomador").Value = .Item("cod_tomador")
-            cm_insert.Parameters("pcod_servico").Value = .Item("cod_servico")
+            cm_grava.Parameters("pnrps").Value = .Item("nrps")
+            cm_grava.Parameters("pserie").Value = .Item("serie")
+            cm_grava.Parameters("pdtemissao").Value = .Item("dtemissao")
+            cm_grava.Parameters("pmesref").Value = .Item("mesref")
+            cm_grava.Parameters("panoref").Value = .Item("anoref")
+            cm_grava.Parameters("pvalor").Value = .Item("valor")
+            cm_grava.Parameters("pcod_prestador").Value = .Item("cod_prestador")
+            cm_grava.Parameters("pcod_tomador").Value = .Item("cod_tomador")
+            cm_grava.Parameters("pcod_servico").Value = .Item("cod_servico")
         End With
 
         Dim cm_update As New OleDb.OleDbCommand
@@ -232,7 +232,7 @@ Public Class frmRPSManutencao
         ' duplicate or a failure leaves neither the receipt nor the counter changed.
         x_comando = cn.BeginTransaction()
 
-        cm_insert.Transaction = x_comando
+        cm_grava.Transaction = x_comando
         cm_update.Transaction = x_comando
         cm_select.Transaction = x_comando
 
@@ -253,7 +253,7 @@ Public Class frmRPSManutencao
                 Exit Sub
             End If
 
-            cm_insert.ExecuteNonQuery()
+            cm_grava.ExecuteNonQuery()
             cm_update.ExecuteNonQuery()
             x_comando.Commit()
             cn.Close()
