@@ -226,15 +226,15 @@ Public Class frmRPSManutencao
             Exit Sub
         End Try
 
-        Dim x_comando As OleDb.OleDbTransaction
+        Dim transacao As OleDb.OleDbTransaction
 
         ' The duplicate check, the save and the counter update share one transaction, so a
         ' duplicate or a failure leaves neither the receipt nor the counter changed.
-        x_comando = cn.BeginTransaction()
+        transacao = cn.BeginTransaction()
 
-        cm_grava.Transaction = x_comando
-        cm_update.Transaction = x_comando
-        cm_select.Transaction = x_comando
+        cm_grava.Transaction = transacao
+        cm_update.Transaction = transacao
+        cm_select.Transaction = transacao
 
         Try
 
@@ -247,7 +247,7 @@ Public Class frmRPSManutencao
 
             ' On a duplicate the form stays open so the number or series can be corrected.
             If wl_reg Then
-                x_comando.Rollback()
+                transacao.Rollback()
                 cn.Close()
                 mensagem("Número/Série de RPS já foi utilizado.")
                 Exit Sub
@@ -255,14 +255,14 @@ Public Class frmRPSManutencao
 
             cm_grava.ExecuteNonQuery()
             cm_update.ExecuteNonQuery()
-            x_comando.Commit()
+            transacao.Commit()
             cn.Close()
             ' Tells the caller the receipt was saved.
             wl_confirma = True
             Me.Dispose()
 
         Catch ex As Exception
-            x_comando.Rollback()
+            transacao.Rollback()
             erro_comum()
         End Try
 
