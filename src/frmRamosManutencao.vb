@@ -44,7 +44,7 @@ Public Class frmRamosManutencao
         Dim wcmd As New OleDb.OleDbCommand
         Dim wcmdupd As New OleDb.OleDbCommand
         Dim wcmdord As New OleDb.OleDbCommand
-        Dim wcmdtrans As New OleDb.OleDbCommand
+        Dim wcmdtipoendosso As New OleDb.OleDbCommand
         Dim wcmdultimoscodigos As New OleDb.OleDbCommand
         Dim wtrans As OleDb.OleDbTransaction
         Dim wn_np As Integer
@@ -110,11 +110,11 @@ Public Class frmRamosManutencao
         wcmdord.CommandText = "update ramos set ordem=@pordem where codramo=@pordem"
         wcmdord.Parameters.Add("pordem", OleDb.OleDbType.Integer)
 
-        wcmdtrans.Connection = cn
-        wcmdtrans.CommandText = "insert into apoiotipoendosso (descricaotipoendosso,codramo,cancela) values (@pdescricaotipoendosso,@pcodramo,@pcancela)"
-        wcmdtrans.Parameters.Add("pdescricaotipoendosso", OleDb.OleDbType.VarChar)
-        wcmdtrans.Parameters.Add("pcodramo", OleDb.OleDbType.Integer)
-        wcmdtrans.Parameters.Add("pcancela", OleDb.OleDbType.VarChar)
+        wcmdtipoendosso.Connection = cn
+        wcmdtipoendosso.CommandText = "insert into apoiotipoendosso (descricaotipoendosso,codramo,cancela) values (@pdescricaotipoendosso,@pcodramo,@pcancela)"
+        wcmdtipoendosso.Parameters.Add("pdescricaotipoendosso", OleDb.OleDbType.VarChar)
+        wcmdtipoendosso.Parameters.Add("pcodramo", OleDb.OleDbType.Integer)
+        wcmdtipoendosso.Parameters.Add("pcancela", OleDb.OleDbType.VarChar)
 
         wcmdultimoscodigos.CommandText = "select top 1 codramo from ramos order by codramo desc"
         wcmdultimoscodigos.Connection = cn
@@ -146,7 +146,7 @@ Public Class frmRamosManutencao
         wcmd.Transaction = wtrans
         wcmdupd.Transaction = wtrans
         wcmdord.Transaction = wtrans
-        wcmdtrans.Transaction = wtrans
+        wcmdtipoendosso.Transaction = wtrans
         wcmdultimoscodigos.Transaction = wtrans
 
         Try
@@ -160,15 +160,15 @@ Public Class frmRamosManutencao
 
                 ' Each new line gets two endorsement types: "OUTROS" with cancela "N" and "A
                 ' PEDIDO DO SEGURADO" with cancela "S".
-                wcmdtrans.Parameters("pdescricaotipoendosso").Value = "OUTROS"
-                wcmdtrans.Parameters("pcodramo").Value = wn_np
-                wcmdtrans.Parameters("pcancela").Value = "N"
-                wcmdtrans.ExecuteNonQuery()
+                wcmdtipoendosso.Parameters("pdescricaotipoendosso").Value = "OUTROS"
+                wcmdtipoendosso.Parameters("pcodramo").Value = wn_np
+                wcmdtipoendosso.Parameters("pcancela").Value = "N"
+                wcmdtipoendosso.ExecuteNonQuery()
 
-                wcmdtrans.Parameters("pdescricaotipoendosso").Value = "A PEDIDO DO SEGURADO"
-                wcmdtrans.Parameters("pcodramo").Value = wn_np
-                wcmdtrans.Parameters("pcancela").Value = "S"
-                wcmdtrans.ExecuteNonQuery()
+                wcmdtipoendosso.Parameters("pdescricaotipoendosso").Value = "A PEDIDO DO SEGURADO"
+                wcmdtipoendosso.Parameters("pcodramo").Value = wn_np
+                wcmdtipoendosso.Parameters("pcancela").Value = "S"
+                wcmdtipoendosso.ExecuteNonQuery()
 
             Else
                 wcmdupd.ExecuteNonQuery()
