@@ -47,7 +47,7 @@ Public Class frmRamosManutencao
         Dim wcmdtipoendosso As New OleDb.OleDbCommand
         Dim wcmdultimoscodigos As New OleDb.OleDbCommand
         Dim wtrans As OleDb.OleDbTransaction
-        Dim wn_np As Integer
+        Dim wn_codramo As Integer
 
 
         'verificando os parâmetros
@@ -154,19 +154,19 @@ Public Class frmRamosManutencao
                 wcmd.ExecuteNonQuery()
                 ' The new code is read back as the highest codramo, inside the same transaction,
                 ' so codes must grow with each insert.
-                wn_np = wcmdultimoscodigos.ExecuteScalar
-                wcmdord.Parameters("pordem").Value = wn_np
+                wn_codramo = wcmdultimoscodigos.ExecuteScalar
+                wcmdord.Parameters("pordem").Value = wn_codramo
                 wcmdord.ExecuteNonQuery()
 
                 ' Each new line gets two endorsement types: "OUTROS" with cancela "N" and "A
                 ' PEDIDO DO SEGURADO" with cancela "S".
                 wcmdtipoendosso.Parameters("pdescricaotipoendosso").Value = "OUTROS"
-                wcmdtipoendosso.Parameters("pcodramo").Value = wn_np
+                wcmdtipoendosso.Parameters("pcodramo").Value = wn_codramo
                 wcmdtipoendosso.Parameters("pcancela").Value = "N"
                 wcmdtipoendosso.ExecuteNonQuery()
 
                 wcmdtipoendosso.Parameters("pdescricaotipoendosso").Value = "A PEDIDO DO SEGURADO"
-                wcmdtipoendosso.Parameters("pcodramo").Value = wn_np
+                wcmdtipoendosso.Parameters("pcodramo").Value = wn_codramo
                 wcmdtipoendosso.Parameters("pcancela").Value = "S"
                 wcmdtipoendosso.ExecuteNonQuery()
 
