@@ -3,14 +3,14 @@ Public Class frmRateioComissao100
     Dim wn_comissao As Double
 
     Private Sub frmRateioComissao100_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim wl_produtores As DataTable = frmFaturaDetalhe.ds.Tables("produtores")
+        Dim wtab_produtores As DataTable = frmFaturaDetalhe.ds.Tables("produtores")
         wtab.Columns.Add("nome", GetType(String))
         wtab.Columns.Add("percentual", GetType(Double))
         With frmFaturaDetalhe.DsDevSeguros.fatura_detalhe.Rows(wn_linhadev(frmFaturaDetalhe.GridView1))
             wn_comissao = nulo_zero(.Item("comissao"))
             lblComissao.Text = "Comissão da parcela: " & Format(wn_comissao, "0.00") & " %"
-            For i = 0 To Math.Min(wl_produtores.Rows.Count, 6) - 1
-                wtab.Rows.Add(New Object() {wl_produtores.Rows(i)("nome"), Math.Round(nulo_zero(.Item("prod0" & (i + 1))) / wn_comissao * 100, 2)})
+            For i = 0 To Math.Min(wtab_produtores.Rows.Count, 6) - 1
+                wtab.Rows.Add(New Object() {wtab_produtores.Rows(i)("nome"), Math.Round(nulo_zero(.Item("prod0" & (i + 1))) / wn_comissao * 100, 2)})
             Next
         End With
         GridControl1.DataSource = wtab
