@@ -37,9 +37,9 @@ Public Class frmRateioComissaoTrabalhada
         Me.Dispose()
     End Sub
 
-    Private Function nulo_zero(ByVal wc_obj As Object) As Double
-        If IsDBNull(wc_obj) OrElse wc_obj Is Nothing Then Return 0
-        Return CDbl(wc_obj)
+    Private Function nulo_zero(ByVal wo_obj As Object) As Double
+        If IsDBNull(wo_obj) OrElse wo_obj Is Nothing Then Return 0
+        Return CDbl(wo_obj)
     End Function
 
     Private Sub pctHelp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pctHelp.Click
