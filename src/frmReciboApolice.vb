@@ -174,39 +174,39 @@ Public Class frmReciboApolice
     ''' nothing for it.
     ''' </summary>
     Private Sub cmdConfirma_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdConfirma.Click
-        Dim dsreajustes As New dsRenovacoes
-        dsreajustes.reciboapolice.Rows.Add()
-        dsreajustes.reciboapolice.Rows.Item(0).Item("nome") = ds.Tables("cliente").Rows.Item(0).Item("nome")
+        Dim dsrecibo As New dsRenovacoes
+        dsrecibo.reciboapolice.Rows.Add()
+        dsrecibo.reciboapolice.Rows.Item(0).Item("nome") = ds.Tables("cliente").Rows.Item(0).Item("nome")
         If chkCPF.Checked = True Then
-            dsreajustes.reciboapolice.Rows.Item(0).Item("cpf") = txtCPF.Text
+            dsrecibo.reciboapolice.Rows.Item(0).Item("cpf") = txtCPF.Text
         End If
         With frmSegPropostas
             ' When automatica is "S", only the start is shown, as "A PARTIR DE: <start>".
             ' Otherwise it reads "<start> a <end>".
             If .dsPropostas.Tables(0).Rows.Item(.GridView1.FocusedRowHandle)("automatica") = "S" Then
-                dsreajustes.reciboapolice.Rows.Item(0).Item("vigencia") = "A PARTIR DE: " + formatdate(.dsPropostas.Tables(0).Rows.Item(.GridView1.FocusedRowHandle)("DTINICIOVIG"))
+                dsrecibo.reciboapolice.Rows.Item(0).Item("vigencia") = "A PARTIR DE: " + formatdate(.dsPropostas.Tables(0).Rows.Item(.GridView1.FocusedRowHandle)("DTINICIOVIG"))
             Else
-                dsreajustes.reciboapolice.Rows.Item(0).Item("vigencia") = formatdate(.dsPropostas.Tables(0).Rows.Item(.GridView1.FocusedRowHandle)("DTINICIOVIG")) + " a " + formatdate(.dsPropostas.Tables(0).Rows.Item(.GridView1.FocusedRowHandle)("DTFINALVIG"))
+                dsrecibo.reciboapolice.Rows.Item(0).Item("vigencia") = formatdate(.dsPropostas.Tables(0).Rows.Item(.GridView1.FocusedRowHandle)("DTINICIOVIG")) + " a " + formatdate(.dsPropostas.Tables(0).Rows.Item(.GridView1.FocusedRowHandle)("DTFINALVIG"))
             End If
             ' Indexes DsDevSeguros.proposta with the same handle as dsPropostas, so both must hold
             ' rows in the same order.
-            dsreajustes.reciboapolice.Rows.Item(0).Item("descricao") = .DsDevSeguros.proposta.Rows.Item(.GridView1.FocusedRowHandle)("descricao")
-            dsreajustes.reciboapolice.Rows.Item(0).Item("seguradora") = .dsPropostas.Tables(0).Rows.Item(.GridView1.FocusedRowHandle)("nome_seguradora")
+            dsrecibo.reciboapolice.Rows.Item(0).Item("descricao") = .DsDevSeguros.proposta.Rows.Item(.GridView1.FocusedRowHandle)("descricao")
+            dsrecibo.reciboapolice.Rows.Item(0).Item("seguradora") = .dsPropostas.Tables(0).Rows.Item(.GridView1.FocusedRowHandle)("nome_seguradora")
         End With
-        dsreajustes.reciboapolice.Rows.Item(0).Item("apolice") = txtApolice.Text
-        dsreajustes.reciboapolice.Rows.Item(0).Item("proposta") = txtProposta.Text
-        dsreajustes.reciboapolice.Rows.Item(0).Item("ramo") = stRamo.nomeramo
+        dsrecibo.reciboapolice.Rows.Item(0).Item("apolice") = txtApolice.Text
+        dsrecibo.reciboapolice.Rows.Item(0).Item("proposta") = txtProposta.Text
+        dsrecibo.reciboapolice.Rows.Item(0).Item("ramo") = stRamo.nomeramo
         If chkCidade.Checked = True Then
-            dsreajustes.reciboapolice.Rows.Item(0).Item("cidade") = txtCidade.Text
+            dsrecibo.reciboapolice.Rows.Item(0).Item("cidade") = txtCidade.Text
         End If
         If chkData.Checked = True Then
-            dsreajustes.reciboapolice.Rows.Item(0).Item("data") = formatdate(dteInicio.DateTime)
+            dsrecibo.reciboapolice.Rows.Item(0).Item("data") = formatdate(dteInicio.DateTime)
         End If
         If chkNome.Checked = True Then
-            dsreajustes.reciboapolice.Rows.Item(0).Item("nomeassina") = txtNome.Text
+            dsrecibo.reciboapolice.Rows.Item(0).Item("nomeassina") = txtNome.Text
         End If
         If chkRG.Checked = True Then
-            dsreajustes.reciboapolice.Rows.Item(0).Item("rg") = txtRG.Text
+            dsrecibo.reciboapolice.Rows.Item(0).Item("rg") = txtRG.Text
         End If
         Dim rel As New rptReciboApolice
         Try
@@ -214,7 +214,7 @@ Public Class frmReciboApolice
             rel.pctLogo.Image = New Bitmap(logo_relatorio())
         Catch ex As Exception
         End Try
-        rel.DataSource = dsreajustes
+        rel.DataSource = dsrecibo
         rel.lblDataHora.Text = formatdate(Today) + " - " + hora_atual() + " - " + "Página:"
         ' The producer is appended to the brokerage name only when it is ticked and not blank.
         If chkProdutor.Checked = True And Trim(txtProdutor.Text) <> "" Then
