@@ -28,8 +28,8 @@ Public Class frmReciboParcela
         carrega_tabela_pint("cliente", "clientes", "nome", ds, "codcli", wn_codcli)
         carrega_tabela_cm("parametros", "parametros", "nome", ds, "select nome,cidade from parametros")
         carrega_tabela("apoiotipodocumento", "apoiotipodocumento", "codigo", ds)
-        Dim da9 As New OleDbDataAdapter(cmm)
-        da9.Fill(ds.Tables("cidade"))
+        Dim da As New OleDbDataAdapter(cmm)
+        da.Fill(ds.Tables("cidade"))
         Seg_parcelasTableAdapter.Connection = cn
         ' The instalment list comes from the proposal focused in frmSegPropostas, so that form
         ' must be open with a row selected.
