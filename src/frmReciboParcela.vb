@@ -97,7 +97,7 @@ Public Class frmReciboParcela
     Private Sub cmdConfirma_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdConfirma.Click
         Dim wds As New dsRenovacoes
         Dim wrpt As rptReciboParcela
-        Dim wc_impressoora As String
+        Dim wc_forma As String
         wds.reciboapolice.Rows.Add()
         wds.reciboapolice.Rows(0).Item("nome") = ds.Tables("cliente").Rows(0).Item("nome")
 
@@ -121,7 +121,7 @@ Public Class frmReciboParcela
         If chkData.Checked Then wds.reciboapolice.Rows(0).Item("data") = formatdate(dteInicio.DateTime)
         If chkNome.Checked Then wds.reciboapolice.Rows(0).Item("nomeassina") = txtNome.Text
         If chkRG.Checked Then wds.reciboapolice.Rows(0).Item("rg") = txtRG.Text
-        wc_impressoora = ""
+        wc_forma = ""
         ' The figure keeps its sign, but the words come from the absolute value. For example,
         ' 1234.5 prints as "R$ 1.234,50" under a pt-BR culture, followed by its amount in words on
         ' the next line.
@@ -130,13 +130,13 @@ Public Class frmReciboParcela
         wds.reciboapolice.Rows(0).Item("parcela") = txtParcela.Text
         wds.reciboapolice.Rows(0).Item("titulo") = txtNtitulo.Text
 
-        wc_impressoora = lookForma.Text
+        wc_forma = lookForma.Text
         ' Payment form code 2 is the only one that appends the bank lines, and it must match the
         ' code that shows pnlBanco.
         If lookForma.EditValue = 2 Then
-            wc_impressoora = wc_impressoora & vbCrLf & "Banco: " & lookBanco.Text & " - Agência: " & txtAgencia.Text & " - Conta: " & txtConta.Text & " - Nº do Cheque: " & txtCheque.Text
+            wc_forma = wc_forma & vbCrLf & "Banco: " & lookBanco.Text & " - Agência: " & txtAgencia.Text & " - Conta: " & txtConta.Text & " - Nº do Cheque: " & txtCheque.Text
         End If
-        wds.reciboapolice.Rows(0).Item("forma") = wc_impressoora
+        wds.reciboapolice.Rows(0).Item("forma") = wc_forma
         wrpt = New rptReciboParcela
         ' If loading the logo fails, the report prints without a logo.
         Try
