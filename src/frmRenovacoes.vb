@@ -39,24 +39,24 @@ Public Class frmRenovacoes
             Dim adp As New OleDbDataAdapter(cm)
             adp.Fill(wtab)
             For Each wr As DataRow In wtab.Rows
-                Dim wn As DataRow = DsDevSeguros.renovacoes.NewRow
-                wn("vencimento") = wr("dtfinalvig")
-                wn("dtiniciovig") = wr("dtiniciovig")
-                wn("grupo") = Format(wr("dtfinalvig"), "MM/yyyy")
-                wn("ramo") = wr("nomeramo")
-                wn("seguradora") = wr("descricao")
-                wn("cliente") = wr("nome")
-                wn("produtor") = IIf(IsDBNull(wr("nomeprodutor")), "", wr("nomeprodutor"))
-                wn("apolice") = IIf(IsDBNull(wr("napolice")), "", wr("napolice"))
-                wn("chaveproposta") = wr("chaveproposta")
-                wn("codramo") = wr("codramo")
-                wn("tiporamo") = wr("tiporamo")
-                wn("pessoa") = wr("pessoa")
-                wn("cpfcnpj") = IIf(wr("pessoa") = "F", wr("cpf"), wr("cnpj"))
-                wn("descricao") = gerar_nome_pastaproposta(wr("tiporamo"), wr("chaveproposta"), False, False)
-                wn("placa") = IIf(wr("tiporamo") = "A", gerar_placa(wr("chaveproposta")), "")
-                wn("sinistro") = qtd_sinistro(wr("chaveproposta"))
-                wn("indice") = DsDevSeguros.renovacoes.Rows.Count
+                Dim wr_renovacao As DataRow = DsDevSeguros.renovacoes.NewRow
+                wr_renovacao("vencimento") = wr("dtfinalvig")
+                wr_renovacao("dtiniciovig") = wr("dtiniciovig")
+                wr_renovacao("grupo") = Format(wr("dtfinalvig"), "MM/yyyy")
+                wr_renovacao("ramo") = wr("nomeramo")
+                wr_renovacao("seguradora") = wr("descricao")
+                wr_renovacao("cliente") = wr("nome")
+                wr_renovacao("produtor") = IIf(IsDBNull(wr("nomeprodutor")), "", wr("nomeprodutor"))
+                wr_renovacao("apolice") = IIf(IsDBNull(wr("napolice")), "", wr("napolice"))
+                wr_renovacao("chaveproposta") = wr("chaveproposta")
+                wr_renovacao("codramo") = wr("codramo")
+                wr_renovacao("tiporamo") = wr("tiporamo")
+                wr_renovacao("pessoa") = wr("pessoa")
+                wr_renovacao("cpfcnpj") = IIf(wr("pessoa") = "F", wr("cpf"), wr("cnpj"))
+                wr_renovacao("descricao") = gerar_nome_pastaproposta(wr("tiporamo"), wr("chaveproposta"), False, False)
+                wr_renovacao("placa") = IIf(wr("tiporamo") = "A", gerar_placa(wr("chaveproposta")), "")
+                wr_renovacao("sinistro") = qtd_sinistro(wr("chaveproposta"))
+                wr_renovacao("indice") = DsDevSeguros.renovacoes.Rows.Count
                 Dim wc_fones As String = ""
                 cmFone.Parameters("pcodcli").Value = wr("codcli")
                 Dim dr As OleDbDataReader = cmFone.ExecuteReader
@@ -64,8 +64,8 @@ Public Class frmRenovacoes
                     wc_fones = wc_fones & dr(0) & " " & dr(1) & "  "
                 End While
                 dr.Close()
-                wn("fones") = Mid(Trim(wc_fones), 1, 100)
-                DsDevSeguros.renovacoes.Rows.Add(wn)
+                wr_renovacao("fones") = Mid(Trim(wc_fones), 1, 100)
+                DsDevSeguros.renovacoes.Rows.Add(wr_renovacao)
             Next
             cn.Close()
         Catch ex As Exception
