@@ -104,7 +104,7 @@ Public Class frmRestore
         FolderBrowserDialog1.Description = wc_titulo
 
         If FolderBrowserDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            Return FolderBrowserDialog1.SelectedPath.ToString
+            Return FolderBrowserDialog1.SelectedPath
         Else
             ' Cancelling the dialog returns the current selection, so it is checked again rather
             ' than cleared.
