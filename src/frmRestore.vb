@@ -317,7 +317,7 @@ Public Class frmRestore
         Dim wc_origem As System.IO.FileInfo
         Dim wc_erro As System.Exception
         Dim wc_comm As System.Data.OleDb.OleDbCommand
-        Dim wc_erros As Integer = 0
+        Dim wn_erros As Integer = 0
         Dim wc_msg As String
 
         barra.Value = 0
@@ -333,7 +333,7 @@ Public Class frmRestore
                     wc_origem = New System.IO.FileInfo(.Item("origem"))
                     wc_origem.CopyTo(.Item("destino"), True)
                 Catch wc_erro
-                    wc_erros = wc_erros + 1
+                    wn_erros = wn_erros + 1
                     wc_msg = "Falha ao copiar arquivo " & .Item("destino") & ". Verifique se a você tem permissão para acessar o local escolhido, se existe espaço disponível e se a unidade aceita gravação de arquivos."
                     wc_msg &= vbCrLf & vbCrLf & "Deseja continuar a restauração sem este arquivo ?"
                     If MsgBox(wc_msg, MsgBoxStyle.YesNo, "Erro na Cópia") = MsgBoxResult.No Then
@@ -387,11 +387,11 @@ Public Class frmRestore
         wl_confirma = True
 
         ' The form is disposed on both paths; the count of copy failures appears in the message.
-        If wc_erros = 0 Then
+        If wn_erros = 0 Then
             mensagem("Operação concluída sem erros. O sistema será fechado para carregar as informações restauradas.")
             Me.Dispose()
         Else
-            mensagem("Operação concluída com " & wc_erros & " erro(s). O sistema será fechado para carregar as informações restauradas.")
+            mensagem("Operação concluída com " & wn_erros & " erro(s). O sistema será fechado para carregar as informações restauradas.")
             Me.Dispose()
         End If
 
