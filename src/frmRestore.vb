@@ -141,8 +141,8 @@ Public Class frmRestore
 
     Public Function criar_diretorio(ByVal wc_pathcompleta As String) As Boolean
 
-        Dim wc_dirinfo As DirectoryInfo
-        Dim wc_erro As Exception
+        Dim dirinfo As DirectoryInfo
+        Dim erro As Exception
         Dim wc_MsgErro As String
 
         wc_MsgErro = "Falha ao criar pasta " & wc_pathcompleta & "."
@@ -156,10 +156,10 @@ Public Class frmRestore
         wc_MsgErro &= vbCrLf & vbCrLf & "A Restauração não será efetuada."
 
         Try
-            wc_dirinfo = New DirectoryInfo(wc_pathcompleta)
-            wc_dirinfo.Create()
+            dirinfo = New DirectoryInfo(wc_pathcompleta)
+            dirinfo.Create()
             Return True
-        Catch wc_erro
+        Catch erro
             Call mensagem(wc_MsgErro)
             Return False
         End Try
@@ -167,8 +167,8 @@ Public Class frmRestore
     End Function
     Public Function mover_diretorio(ByVal wc_pathcompleta As String, ByVal wc_subdir As String) As Boolean
 
-        Dim wc_dirinfo As DirectoryInfo
-        Dim wc_erro As Exception
+        Dim dirinfo As DirectoryInfo
+        Dim erro As Exception
         Dim wc_MsgErro As String
 
         wc_MsgErro = "Falha ao fazer cópia de segurança da pasta " & wc_pathcompleta & "."
@@ -181,12 +181,12 @@ Public Class frmRestore
         wc_MsgErro &= vbCrLf & vbCrLf & "A Restauração não será efetuada."
 
         Try
-            wc_dirinfo = New DirectoryInfo(wc_pathcompleta)
+            dirinfo = New DirectoryInfo(wc_pathcompleta)
             ' Fails when the destination exists or cannot be reached. The error is shown and False
             ' is returned.
-            wc_dirinfo.MoveTo(wc_subdir)
+            dirinfo.MoveTo(wc_subdir)
             Return True
-        Catch wc_erro
+        Catch erro
             Call mensagem(wc_MsgErro)
             Return False
         End Try
@@ -195,8 +195,8 @@ Public Class frmRestore
 
     Public Function apagar_diretorio(ByVal wc_pathcompleta As String) As Boolean
 
-        Dim wc_dirinfo As DirectoryInfo
-        Dim wc_erro As Exception
+        Dim dirinfo As DirectoryInfo
+        Dim erro As Exception
         Dim wc_MsgErro As String
 
         wc_MsgErro = "Falha ao apagar pasta " & wc_pathcompleta & "."
@@ -207,13 +207,13 @@ Public Class frmRestore
         End If
 
         Try
-            wc_dirinfo = New DirectoryInfo(wc_pathcompleta)
+            dirinfo = New DirectoryInfo(wc_pathcompleta)
             ' A folder that is already missing counts as deleted.
-            If wc_dirinfo.Exists Then
-                wc_dirinfo.Delete(True)
+            If dirinfo.Exists Then
+                dirinfo.Delete(True)
             End If
             Return True
-        Catch wc_erro
+        Catch erro
             mensagem(wc_MsgErro)
             Return False
         End Try
@@ -222,18 +222,18 @@ Public Class frmRestore
 
     Public Function verifica_diretorio_existe(ByVal wc_pathcompleta As String) As Boolean
 
-        Dim wc_dirinfo As DirectoryInfo
-        Dim wc_erro As Exception
+        Dim dirinfo As DirectoryInfo
+        Dim erro As Exception
 
         ' An invalid path counts as a missing folder rather than raising.
         Try
-            wc_dirinfo = New DirectoryInfo(wc_pathcompleta)
-            If wc_dirinfo.Exists Then
+            dirinfo = New DirectoryInfo(wc_pathcompleta)
+            If dirinfo.Exists Then
                 Return True
             Else
                 Return False
             End If
-        Catch wc_erro
+        Catch erro
             Return False
         End Try
 
@@ -314,9 +314,9 @@ Public Class frmRestore
             End If
         End If
 
-        Dim wc_origem As System.IO.FileInfo
-        Dim wc_erro As System.Exception
-        Dim wc_comm As System.Data.OleDb.OleDbCommand
+        Dim arquivo As System.IO.FileInfo
+        Dim erro As System.Exception
+        Dim cm As System.Data.OleDb.OleDbCommand
         Dim wn_erros As Integer = 0
         Dim wc_msg As String
 
@@ -330,9 +330,9 @@ Public Class frmRestore
             barra.Value += 1
             With ds.Tables("arquivos").Rows(n)
                 Try
-                    wc_origem = New System.IO.FileInfo(.Item("origem"))
-                    wc_origem.CopyTo(.Item("destino"), True)
-                Catch wc_erro
+                    arquivo = New System.IO.FileInfo(.Item("origem"))
+                    arquivo.CopyTo(.Item("destino"), True)
+                Catch erro
                     wn_erros = wn_erros + 1
                     wc_msg = "Falha ao copiar arquivo " & .Item("destino") & ". Verifique se a você tem permissão para acessar o local escolhido, se existe espaço disponível e se a unidade aceita gravação de arquivos."
                     wc_msg &= vbCrLf & vbCrLf & "Deseja continuar a restauração sem este arquivo ?"
@@ -358,9 +358,9 @@ Public Class frmRestore
             End With
         Next
 
-        wc_comm = New OleDbCommand
+        cm = New OleDbCommand
 
-        With wc_comm
+        With cm
             .Connection = cn
             ' Sets the last backup date in every row of parametros, since there is no WHERE
             ' clause. OleDb binds parameters by position, not by name.
@@ -372,12 +372,12 @@ Public Class frmRestore
         ' A failure while saving the date is ignored; the restore is still reported as finished.
         Try
             Call abrir_cn()
-            wc_comm.ExecuteNonQuery()
+            cm.ExecuteNonQuery()
             cn.Close()
             ' Keeps the in-memory copy in step with the database without reloading it.
             dsParametros.Tables("parametros").Rows(0).Item("databackup") = Today
             dsParametros.Tables("parametros").AcceptChanges()
-        Catch wc_erro
+        Catch erro
         Finally
             cn.Close()
         End Try
