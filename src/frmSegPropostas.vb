@@ -95,18 +95,18 @@ Public Class frmSegPropostas
         cmd.Parameters("pchavepasta").Value = wn_auxchavepasta
         cmd.Connection = cn
 
-        Dim cmd1 As New OleDb.OleDbCommand
-        cmd1.Connection = cn
-        cmd1.CommandText = "select ramos.codramo,ramos.tiporamo,ramos.tiporamoitem,ramos.nomeramo from ramos inner join seg_pasta on ramos.codramo=seg_pasta.codramo where chavepasta=@pchavepasta"
-        cmd1.Parameters.Add("pchavepasta", OleDb.OleDbType.Integer)
-        cmd1.Parameters("pchavepasta").Value = wn_auxchavepasta
+        Dim cmdRamo As New OleDb.OleDbCommand
+        cmdRamo.Connection = cn
+        cmdRamo.CommandText = "select ramos.codramo,ramos.tiporamo,ramos.tiporamoitem,ramos.nomeramo from ramos inner join seg_pasta on ramos.codramo=seg_pasta.codramo where chavepasta=@pchavepasta"
+        cmdRamo.Parameters.Add("pchavepasta", OleDb.OleDbType.Integer)
+        cmdRamo.Parameters("pchavepasta").Value = wn_auxchavepasta
 
         Try
             ' Cleared first so that a reload does not append to the old rows.
             dsPropostas.Clear()
             Dim da As New OleDb.OleDbDataAdapter(cmd)
             da.Fill(dsPropostas)
-            dr = cmd1.ExecuteReader
+            dr = cmdRamo.ExecuteReader
             dr.Read()
             stRamo.codramo = dr.Item(0)
             stRamo.tiporamo = dr.Item(1)
