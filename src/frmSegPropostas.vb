@@ -268,13 +268,13 @@ Public Class frmSegPropostas
     ''' 31/12/2070. Bounds are taken from the DTINICIOVIG text in the display table, so they depend
     ''' on formatdate output converting back to Date.
     ''' </summary>
-    Public Function verifica_vigencia(ByVal wc_tipoproposta As Byte) As Boolean
+    Public Function verifica_vigencia(ByVal wn_tipoproposta As Byte) As Boolean
         Dim wd_data As Date
         Dim wn_linhaaux As Integer = GridView1.FocusedRowHandle
         ' Type 2 (view or edit) keeps the date between its neighbours. Example: with three rows
         ' starting 2023, 2022 and 2021, focused row 1 gets 2021 as the minimum and 2023 as the
         ' maximum.
-        Select Case wc_tipoproposta
+        Select Case wn_tipoproposta
             Case 2
                 Select Case GridView1.RowCount
                     Case 1
