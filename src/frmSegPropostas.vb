@@ -404,15 +404,15 @@ Public Class frmSegPropostas
     ''' It returns False only when the type 4 update fails.
     ''' </summary>
     Public Function acerto_status()
-        Dim wr_linhaaux As Integer = GridView1.FocusedRowHandle
-        Dim wn_tipoproposta As Object = dsPropostas.Tables(0).Rows(wr_linhaaux).Item("tipoproposta")
+        Dim wn_linhaaux As Integer = GridView1.FocusedRowHandle
+        Dim wn_tipoproposta As Object = dsPropostas.Tables(0).Rows(wn_linhaaux).Item("tipoproposta")
         Select Case wn_tipoproposta
             Case 3
-                Select Case dsPropostas.Tables(0).Rows(wr_linhaaux).Item("status")
+                Select Case dsPropostas.Tables(0).Rows(wn_linhaaux).Item("status")
                     Case enumStatusProposta.Ativa
-                        ativar_proposta(dsPropostas.Tables(0).Rows(wr_linhaaux + 1).Item("chaveproposta"))
+                        ativar_proposta(dsPropostas.Tables(0).Rows(wn_linhaaux + 1).Item("chaveproposta"))
                     Case enumStatusProposta.Inativada
-                        If wr_linhaaux = 0 Then ativar_proposta(dsPropostas.Tables(0).Rows(wr_linhaaux + 1).Item("chaveproposta"))
+                        If wn_linhaaux = 0 Then ativar_proposta(dsPropostas.Tables(0).Rows(wn_linhaaux + 1).Item("chaveproposta"))
                 End Select
             Case 4
                 Dim cmd As New OleDb.OleDbCommand
@@ -422,7 +422,7 @@ Public Class frmSegPropostas
                 ' it shares that origem, so keep this order.
                 cmd.CommandText = "update seg_proposta set status=2 where origem=@porigem"
                 cmd.Parameters.Add("porigem", OleDb.OleDbType.Integer)
-                cmd.Parameters("porigem").Value = dsPropostas.Tables(0).Rows(wr_linhaaux).Item("origem")
+                cmd.Parameters("porigem").Value = dsPropostas.Tables(0).Rows(wn_linhaaux).Item("origem")
                 Try
                     abrir_cn()
                     cmd.ExecuteNonQuery()
@@ -431,7 +431,7 @@ Public Class frmSegPropostas
                     erro_comum()
                     Return False
                 End Try
-                If wr_linhaaux = 0 Then ativar_proposta(dsPropostas.Tables(0).Rows(wr_linhaaux + 1).Item("chaveproposta"))
+                If wn_linhaaux = 0 Then ativar_proposta(dsPropostas.Tables(0).Rows(wn_linhaaux + 1).Item("chaveproposta"))
         End Select
         Return True
     End Function
@@ -440,12 +440,12 @@ Public Class frmSegPropostas
     ''' connection itself, so the caller must not hold it open.
     ''' </summary>
     Public Function ativar_proposta(ByVal wn_chave As Integer)
-        Dim wr_linhaaux As Integer = GridView1.FocusedRowHandle
+        Dim wn_linhaaux As Integer = GridView1.FocusedRowHandle
         Dim cmd As New OleDb.OleDbCommand
         cmd.Connection = cn
         cmd.CommandText = "update seg_proposta set status=1 where chaveproposta=@pchaveproposta"
         cmd.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
-        cmd.Parameters("pchaveproposta").Value = dsPropostas.Tables(0).Rows(wr_linhaaux + 1).Item("chaveproposta")
+        cmd.Parameters("pchaveproposta").Value = dsPropostas.Tables(0).Rows(wn_linhaaux + 1).Item("chaveproposta")
         Try
             abrir_cn()
             cmd.ExecuteNonQuery()
