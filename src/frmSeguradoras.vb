@@ -330,14 +330,14 @@ Public Class frmSeguradoras
                 cmdgrades.Parameters("pcodseg").Value = wn_codaux
                 Dim cmdgradescomissao As New OleDbCommand
                 cmdgradescomissao.Connection = cn
-                Dim cmdr2 As New OleDbCommand
-                cmdr2.Connection = cn
+                Dim cmdselgrades As New OleDbCommand
+                cmdselgrades.Connection = cn
                 ' The grades rows are read before their delete runs, so each chavegrade is still
                 ' available to delete the matching gradescomissao rows at the end of the
                 ' transaction.
-                cmdr2.CommandText = "select * from grades where codseg=@pcodseg"
-                cmdr2.Parameters.Add("pcodseg", OleDbType.Integer)
-                cmdr2.Parameters("pcodseg").Value = wn_codaux
+                cmdselgrades.CommandText = "select * from grades where codseg=@pcodseg"
+                cmdselgrades.Parameters.Add("pcodseg", OleDbType.Integer)
+                cmdselgrades.Parameters("pcodseg").Value = wn_codaux
                 cmdgradescomissao = New OleDbCommand
                 cmdgradescomissao.Connection = cn
                 cmdgradescomissao.CommandText = "delete from gradescomissao where chavegrade=@pchavegrade"
@@ -369,13 +369,13 @@ Public Class frmSeguradoras
                 ' Every command on cn, including this read, is given the transaction, because OLE
                 ' DB rejects a command that runs on a connection with a pending local transaction
                 ' but has no Transaction set.
-                cmdr2.Transaction = transacao
+                cmdselgrades.Transaction = transacao
                 cmdgradescomissao.Transaction = transacao
                 Try
                     ' Origin 2 marks insurer documents here, in the origem=2 delete and in the
                     ' digital archive opened from lstDigitalSeguradora.
                     excluir_arquivo_digital(cmddigit, 2, wn_codaux)
-                    wdr = New OleDbDataAdapter(cmdr2)
+                    wdr = New OleDbDataAdapter(cmdselgrades)
                     ' This fill must stay ahead of cmdgrades.ExecuteNonQuery; moved after it, the
                     ' set is empty and the gradescomissao rows are left behind.
                     wdr.Fill(wDs)
