@@ -342,7 +342,7 @@ Public Class frmSeguradoras
                 cmdgradescomissao.Connection = cn
                 cmdgradescomissao.CommandText = "delete from gradescomissao where chavegrade=@pchavegrade"
                 cmdgradescomissao.Parameters.Add("pchavegrade", OleDbType.Integer)
-                Dim wdr As New OleDbDataAdapter
+                Dim wDa As New OleDbDataAdapter
                 Dim wDs As New DataSet
                 Try
                     abrir_cn()
@@ -375,10 +375,10 @@ Public Class frmSeguradoras
                     ' Origin 2 marks insurer documents here, in the origem=2 delete and in the
                     ' digital archive opened from lstDigitalSeguradora.
                     excluir_arquivo_digital(cmddigit, 2, wn_codaux)
-                    wdr = New OleDbDataAdapter(cmdselgrades)
+                    wDa = New OleDbDataAdapter(cmdselgrades)
                     ' This fill must stay ahead of cmdgrades.ExecuteNonQuery; moved after it, the
                     ' set is empty and the gradescomissao rows are left behind.
-                    wdr.Fill(wDs)
+                    wDa.Fill(wDs)
                     cmddigseg.ExecuteNonQuery()
                     cmdseg.ExecuteNonQuery()
                     cmdper.ExecuteNonQuery()
