@@ -276,14 +276,14 @@ Public Class frmSegurosPastas
     End Function
 
     Private Sub lstView_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lstView.MouseClick
-        Dim ln_auxiliar As String = ""
+        Dim ls_auxiliar As String = ""
         Dim ln_ehpastavazia As Boolean = False
         Dim i As Integer
 
         ' Only the first selected item counts.
         For i = 0 To lstView.Items.Count - 1
             If lstView.Items(i).Selected Then
-                ln_auxiliar = CStr(lstView.Items(i).Tag)
+                ls_auxiliar = CStr(lstView.Items(i).Tag)
                 If lstView.Items(i).Text = "Pasta Vazia" Then
                     ln_ehpastavazia = True
                     Exit For
@@ -293,7 +293,7 @@ Public Class frmSegurosPastas
             End If
         Next
 
-        Select Case ln_auxiliar
+        Select Case ls_auxiliar
 
             Case "lstSeguroNovo"
 
@@ -353,7 +353,7 @@ Public Class frmSegurosPastas
                 If Not ln_ehpastavazia Then
                     ' Val of a non-numeric or empty tag gives 0. Clicking empty space therefore
                     ' does nothing.
-                    wn_auxchavepasta = Val(ln_auxiliar)
+                    wn_auxchavepasta = Val(ls_auxiliar)
                     If wn_auxchavepasta = 0 Then
                         Exit Sub
                     End If
@@ -387,28 +387,28 @@ Public Class frmSegurosPastas
     Private Sub cmdExcluirProposta_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExcluirProposta.Click
         Dim i As Integer
         Dim cm_delete_proposta As OleDb.OleDbCommand
-        Dim LN_AUXILIAR As String
+        Dim ls_auxiliar As String
         Dim cm_select_pasta As OleDb.OleDbCommand
         Dim dr_pasta As OleDb.OleDbDataReader
         Dim ex As Exception
 
-        LN_AUXILIAR = ""
+        ls_auxiliar = ""
 
         'Verifica se existe item selecionado
         For i = 0 To lstView.Items.Count - 1
             If lstView.Items(i).Selected Then
-                LN_AUXILIAR = CStr(lstView.Items(i).Tag)
+                ls_auxiliar = CStr(lstView.Items(i).Tag)
                 Exit For
             End If
         Next
 
         ' The new-policy item and an empty selection cannot be deleted.
-        If LN_AUXILIAR = "lstSeguroNovo" Or LN_AUXILIAR = "" Then
+        If ls_auxiliar = "lstSeguroNovo" Or ls_auxiliar = "" Then
             Exit Sub
         End If
 
         'Zera variável Iclui item para receber valor da variável auxiliar
-        wn_auxchavepasta = Val(LN_AUXILIAR)
+        wn_auxchavepasta = Val(ls_auxiliar)
 
         cm_delete_proposta = New OleDb.OleDbCommand
         cm_select_pasta = New OleDb.OleDbCommand
