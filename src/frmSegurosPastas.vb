@@ -277,7 +277,7 @@ Public Class frmSegurosPastas
 
     Private Sub lstView_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lstView.MouseClick
         Dim ls_auxiliar As String = ""
-        Dim ln_ehpastavazia As Boolean = False
+        Dim ll_ehpastavazia As Boolean = False
         Dim i As Integer
 
         ' Only the first selected item counts.
@@ -285,7 +285,7 @@ Public Class frmSegurosPastas
             If lstView.Items(i).Selected Then
                 ls_auxiliar = CStr(lstView.Items(i).Tag)
                 If lstView.Items(i).Text = "Pasta Vazia" Then
-                    ln_ehpastavazia = True
+                    ll_ehpastavazia = True
                     Exit For
                 Else
                     Exit For
@@ -350,7 +350,7 @@ Public Class frmSegurosPastas
 
             Case Else
 
-                If Not ln_ehpastavazia Then
+                If Not ll_ehpastavazia Then
                     ' Val of a non-numeric or empty tag gives 0. Clicking empty space therefore
                     ' does nothing.
                     wn_auxchavepasta = Val(ls_auxiliar)
