@@ -215,7 +215,7 @@ Public Class frmSegurosPastas
         Dim ln_codramo As Integer = 0
         Dim ln_contgrupos As Integer = 0
         Dim ln_contitens As Integer = -1 + wn_totitensfixo
-        Dim ls_cd_status_icone As Byte
+        Dim ln_cd_status_icone As Byte
 
         With ds_pasta.Tables(0)
             For i = 0 To .Rows.Count - 1
@@ -233,30 +233,30 @@ Public Class frmSegurosPastas
                 ' An inactive folder adds 6 to the icon index. This moves from images 3–8 to their
                 ' "g" versions at 9–14. Example: codramo 1 is 3 (iAuto.png) when active and 9
                 ' (iAutog.png) when inactive.
-                ls_cd_status_icone = 0
+                ln_cd_status_icone = 0
 
                 If Not status_pasta_ativa(ln_chavepasta) Then
-                    ls_cd_status_icone = 6
+                    ln_cd_status_icone = 6
                 End If
 
                 ' Codes 1–4 have fixed icons. Any other line takes its icon from tiporamo.
                 Select Case .Rows(i).Item("codramo")
                     Case 1
-                        lstView.Items.Add(gerar_nome_pastaproposta(CStr(.Rows(i).Item("tiporamo")), ln_chavepasta, True, True), 3 + ls_cd_status_icone)
+                        lstView.Items.Add(gerar_nome_pastaproposta(CStr(.Rows(i).Item("tiporamo")), ln_chavepasta, True, True), 3 + ln_cd_status_icone)
                     Case 2
-                        lstView.Items.Add(gerar_nome_pastaproposta(CStr(.Rows(i).Item("tiporamo")), ln_chavepasta, True, True), 8 + ls_cd_status_icone)
+                        lstView.Items.Add(gerar_nome_pastaproposta(CStr(.Rows(i).Item("tiporamo")), ln_chavepasta, True, True), 8 + ln_cd_status_icone)
                     Case 3
-                        lstView.Items.Add(gerar_nome_pastaproposta(CStr(.Rows(i).Item("tiporamo")), ln_chavepasta, True, True), 5 + ls_cd_status_icone)
+                        lstView.Items.Add(gerar_nome_pastaproposta(CStr(.Rows(i).Item("tiporamo")), ln_chavepasta, True, True), 5 + ln_cd_status_icone)
                     Case 4
-                        lstView.Items.Add(gerar_nome_pastaproposta(CStr(.Rows(i).Item("tiporamo")), ln_chavepasta, True, True), 4 + ls_cd_status_icone)
+                        lstView.Items.Add(gerar_nome_pastaproposta(CStr(.Rows(i).Item("tiporamo")), ln_chavepasta, True, True), 4 + ln_cd_status_icone)
                     Case Else
                         Select Case .Rows(i).Item("tiporamo")
                             Case "A"
-                                lstView.Items.Add(gerar_nome_pastaproposta(CStr(.Rows(i).Item("tiporamo")), ln_chavepasta, True, True), 3 + ls_cd_status_icone)
+                                lstView.Items.Add(gerar_nome_pastaproposta(CStr(.Rows(i).Item("tiporamo")), ln_chavepasta, True, True), 3 + ln_cd_status_icone)
                             Case "R"
-                                lstView.Items.Add(gerar_nome_pastaproposta(CStr(.Rows(i).Item("tiporamo")), ln_chavepasta, True, True), 7 + ls_cd_status_icone)
+                                lstView.Items.Add(gerar_nome_pastaproposta(CStr(.Rows(i).Item("tiporamo")), ln_chavepasta, True, True), 7 + ln_cd_status_icone)
                             Case "P"
-                                lstView.Items.Add(gerar_nome_pastaproposta(CStr(.Rows(i).Item("tiporamo")), ln_chavepasta, True, True), 6 + ls_cd_status_icone)
+                                lstView.Items.Add(gerar_nome_pastaproposta(CStr(.Rows(i).Item("tiporamo")), ln_chavepasta, True, True), 6 + ln_cd_status_icone)
                         End Select
                 End Select
 
