@@ -386,7 +386,7 @@ Public Class frmSegurosPastas
 
     Private Sub cmdExcluirProposta_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExcluirProposta.Click
         Dim i As Integer
-        Dim cm_delete_proposta As OleDb.OleDbCommand
+        Dim cm_delete_pasta As OleDb.OleDbCommand
         Dim ls_auxiliar As String
         Dim cm_select_pasta As OleDb.OleDbCommand
         Dim dr_pasta As OleDb.OleDbDataReader
@@ -410,7 +410,7 @@ Public Class frmSegurosPastas
         'Zera variável Iclui item para receber valor da variável auxiliar
         wn_auxchavepasta = Val(ls_auxiliar)
 
-        cm_delete_proposta = New OleDb.OleDbCommand
+        cm_delete_pasta = New OleDb.OleDbCommand
         cm_select_pasta = New OleDb.OleDbCommand
 
         cm_select_pasta.Connection = cn
@@ -447,15 +447,15 @@ Public Class frmSegurosPastas
         End If
 
 
-        cm_delete_proposta.Connection = cn
-        cm_delete_proposta.CommandText = "delete from seg_pasta where chavepasta=@pchavepasta"
-        cm_delete_proposta.Parameters.Add("pchavepasta", OleDb.OleDbType.Integer)
-        cm_delete_proposta.Parameters("pchavepasta").Value = wn_auxchavepasta
+        cm_delete_pasta.Connection = cn
+        cm_delete_pasta.CommandText = "delete from seg_pasta where chavepasta=@pchavepasta"
+        cm_delete_pasta.Parameters.Add("pchavepasta", OleDb.OleDbType.Integer)
+        cm_delete_pasta.Parameters("pchavepasta").Value = wn_auxchavepasta
 
         'Abre Conexão
         Try
             abrir_cn()
-            cm_delete_proposta.ExecuteNonQuery()
+            cm_delete_pasta.ExecuteNonQuery()
             cn.Close()
             ' Reloading rebuilds groups and item indexes without the deleted folder.
             iniciar_listview()
