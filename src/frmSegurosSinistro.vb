@@ -51,7 +51,7 @@ Public Class frmSegurosSinistro
     Function carregar_icones()
 
         Dim wn_chavepasta As Integer = 0
-        Dim dt As New DataSet
+        Dim ds_pastas As New DataSet
         Dim cm_pastas As OleDb.OleDbCommand
         Dim cm_vsprodutor As OleDb.OleDbCommand
         Dim da As OleDb.OleDbDataAdapter
@@ -72,19 +72,19 @@ Public Class frmSegurosSinistro
         cm_vsprodutor.Parameters.Add("pcodcli", OleDb.OleDbType.Integer)
         cm_vsprodutor.Parameters.Item("pcodcli").Value = wn_codcli
 
-        dt.Clear()
+        ds_pastas.Clear()
         da = New OleDb.OleDbDataAdapter(cm_pastas)
         abrir_cn()
         Try
         ' Both commands share the connection opened by abrir_cn; it stays open until after the
         ' loop.
         wn_produtorcliente = cm_vsprodutor.ExecuteScalar()
-        da.Fill(dt)
+        da.Fill(ds_pastas)
 
         wn_atualcodramo = 0
         wn_cont_novoramo = 0
         wn_sequencia = wn_totitensfixo - 1
-        With dt.Tables(0)
+        With ds_pastas.Tables(0)
             For wn_i = 0 To .Rows.Count - 1
                 wn_contapastas = wn_contapastas + 1
                 wn_chavepasta = .Rows(wn_i).Item("chavepasta")
