@@ -139,13 +139,13 @@ Public Class frmSemanal
         If consiste_filtros() = False Then
             Return False
         End If
-        Dim wl_where As String = "detpagar.status = 'A'"
+        Dim wc_where As String = "detpagar.status = 'A'"
         Dim wc_campos As String
         If chkLoja.Checked Then
-            wl_where = wl_where & " and cabpagar.chavecusto=@pcusto"
+            wc_where = wc_where & " and cabpagar.chavecusto=@pcusto"
         End If
         If chkFornecedor.Checked Then
-            wl_where = wl_where & " and cabpagar.codfor=@pcodfor"
+            wc_where = wc_where & " and cabpagar.codfor=@pcodfor"
         End If
 
         wc_campos = "detpagar.dtvenc,detpagar.valord,grupoconta.nomegrupo,conta.descrconta,grupoconta.chavegrupo,conta.chaveconta"
@@ -162,7 +162,7 @@ Public Class frmSemanal
                                                               "inner join fornecedor on cabpagar.codfor=fornecedor.codfor " & _
                                                                "where detpagar.dtvenc >= @pinicio" & _
                                                                " and detpagar.dtvenc <= @pfinal" & _
-                                                               " and " & wl_where & _
+                                                               " and " & wc_where & _
                                                                " order by detpagar.dtvenc"
         oCmd.Parameters.Add("pinicio", OleDb.OleDbType.Date)
         oCmd.Parameters.Add("pfinal", OleDb.OleDbType.Date)
