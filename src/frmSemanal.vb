@@ -215,8 +215,8 @@ Public Class frmSemanal
         With w_style_conta
             .BackColor = Color.PaleGoldenrod
         End With
-        For w_col As Integer = 0 To ds.Tables("grupos").Rows.Count - 1
-            With ds.Tables("grupos").Rows(w_col)
+        For w_grupo As Integer = 0 To ds.Tables("grupos").Rows.Count - 1
+            With ds.Tables("grupos").Rows(w_grupo)
                 dbg.Rows.Add()
                 dbg.Item("grupo", dbg.Rows.Count - 1).Value = .Item("nomegrupo")
                 dbg.Item("codgrupo", dbg.Rows.Count - 1).Value = .Item("chavegrupo")
@@ -230,12 +230,12 @@ Public Class frmSemanal
                     dbg.CurrentCell.Style = w_style_grupo
                 Next
                 If optContas.Checked Then
-                    For w_col1 As Integer = 0 To ds.Tables("contas").Rows.Count - 1
-                        If ds.Tables("grupos").Rows(w_col).Item("chavegrupo") = ds.Tables("contas").Rows(w_col1).Item("chavegrupo") Then
+                    For w_conta As Integer = 0 To ds.Tables("contas").Rows.Count - 1
+                        If ds.Tables("grupos").Rows(w_grupo).Item("chavegrupo") = ds.Tables("contas").Rows(w_conta).Item("chavegrupo") Then
                             dbg.Rows.Add()
-                            dbg.Item("grupo", dbg.Rows.Count - 1).Value = ds.Tables("contas").Rows(w_col1).Item("descrconta")
+                            dbg.Item("grupo", dbg.Rows.Count - 1).Value = ds.Tables("contas").Rows(w_conta).Item("descrconta")
                             dbg.Item("codgrupo", dbg.Rows.Count - 1).Value = .Item("chavegrupo")
-                            dbg.Item("codconta", dbg.Rows.Count - 1).Value = ds.Tables("contas").Rows(w_col1).Item("chaveconta")
+                            dbg.Item("codconta", dbg.Rows.Count - 1).Value = ds.Tables("contas").Rows(w_conta).Item("chaveconta")
                         End If
 
                     Next
