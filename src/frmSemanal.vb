@@ -112,25 +112,25 @@ Public Class frmSemanal
     End Function
 
     Function nome_semana(ByVal wd_data As Date, ByVal wn_soma As Byte) As String
-        Dim wd_data1 As Date
-        wd_data1 = wd_data.AddDays(wn_soma)
+        Dim wd_dia As Date
+        wd_dia = wd_data.AddDays(wn_soma)
         ' Weekday numbers Sunday as 1 by default, and the header puts the date on a second line
         ' under the name.
-        Select Case Weekday(wd_data1)
+        Select Case Weekday(wd_dia)
             Case 1
-                Return "DOMINGO" & vbNewLine & wd_data1
+                Return "DOMINGO" & vbNewLine & wd_dia
             Case 2
-                Return "SEGUNDA" & vbNewLine & wd_data1
+                Return "SEGUNDA" & vbNewLine & wd_dia
             Case 3
-                Return "TERÇA" & vbNewLine & wd_data1
+                Return "TERÇA" & vbNewLine & wd_dia
             Case 4
-                Return "QUARTA" & vbNewLine & wd_data1
+                Return "QUARTA" & vbNewLine & wd_dia
             Case 5
-                Return "QUINTA" & vbNewLine & wd_data1
+                Return "QUINTA" & vbNewLine & wd_dia
             Case 6
-                Return "SEXTA" & vbNewLine & wd_data1
+                Return "SEXTA" & vbNewLine & wd_dia
             Case 7
-                Return "SÁBADO" & vbNewLine & wd_data1
+                Return "SÁBADO" & vbNewLine & wd_dia
         End Select
         Return ""
 
