@@ -66,8 +66,8 @@ Public Class frmSinistro
 
         Try
             dsPropostas.Clear()
-            Dim adapterHistorico As New OleDb.OleDbDataAdapter(cmSearchGrid)
-            adapterHistorico.Fill(dsPropostas)
+            Dim adapterPropostas As New OleDb.OleDbDataAdapter(cmSearchGrid)
+            adapterPropostas.Fill(dsPropostas)
 
             'RAMOS_COBERTURAS
             dataReaderGeral = sqlCommand.ExecuteReader
