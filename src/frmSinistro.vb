@@ -58,11 +58,11 @@ Public Class frmSinistro
         cmSearchGrid.Parameters("pchavepasta").Value = wn_auxchavepasta
         cmSearchGrid.Connection = cn
 
-        Dim sqlCommand As New OleDb.OleDbCommand
-        sqlCommand.Connection = cn
-        sqlCommand.CommandText = "select ramos.codramo,ramos.tiporamo,ramos.tiporamoitem,ramos.nomeramo from ramos inner join seg_pasta on ramos.codramo=seg_pasta.codramo where chavepasta=@pchavepasta"
-        sqlCommand.Parameters.Add("pchavepasta", OleDb.OleDbType.Integer)
-        sqlCommand.Parameters("pchavepasta").Value = wn_auxchavepasta
+        Dim cmRamo As New OleDb.OleDbCommand
+        cmRamo.Connection = cn
+        cmRamo.CommandText = "select ramos.codramo,ramos.tiporamo,ramos.tiporamoitem,ramos.nomeramo from ramos inner join seg_pasta on ramos.codramo=seg_pasta.codramo where chavepasta=@pchavepasta"
+        cmRamo.Parameters.Add("pchavepasta", OleDb.OleDbType.Integer)
+        cmRamo.Parameters("pchavepasta").Value = wn_auxchavepasta
 
         Try
             dsPropostas.Clear()
@@ -70,7 +70,7 @@ Public Class frmSinistro
             adapterPropostas.Fill(dsPropostas)
 
             'RAMOS_COBERTURAS
-            dataReaderGeral = sqlCommand.ExecuteReader
+            dataReaderGeral = cmRamo.ExecuteReader
             dataReaderGeral.Read()
 
             ' Only the first row is read. With no row, or a null field, the getters throw and the
