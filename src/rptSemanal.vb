@@ -2,12 +2,12 @@ Public Class rptSemanal
 
     Private Sub tabDetalhe_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles tabDetalhe.BeforePrint
 
-        Dim fatura As String
+        Dim wc_tipo As String
 
         ' Hidden cell bound to semanal.tipo; "S" rows print bold on grey.
-        fatura = tabTipo.Text
+        wc_tipo = tabTipo.Text
 
-        If fatura = "S" Then
+        If wc_tipo = "S" Then
             tabDetalhe.BackColor = Color.Gainsboro
             tabDetalhe.Font = New Font("Tahoma", 7, FontStyle.Bold)
         Else
