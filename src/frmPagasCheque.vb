@@ -293,7 +293,7 @@ Public Class frmPagasCheque
 
     Private Sub pctHelp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pctHelp.Click
 
-        wc_formhelp = vb.Trim(Me.Name.ToString)
+        wc_formhelp = vb.Trim(Me.Name)
 
         frmHelp.Show()
     End Sub

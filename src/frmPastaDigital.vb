@@ -86,7 +86,7 @@ Public Class frmPastaDigital
 
     Private Sub pctHelp_Click(sender As System.Object, e As System.EventArgs) Handles pctHelp.Click
         ' Help is looked up by this form's Name.
-        wc_formhelp = Trim(Name.ToString)
+        wc_formhelp = Trim(Name)
         frmHelp.Show()
     End Sub
 End Class

@@ -103,7 +103,7 @@ Partial Public Class frmPeriodoRecibo
     End Sub
 
     Private Sub pctHelp_Click(sender As Object, e As EventArgs) Handles pctHelp.Click
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 

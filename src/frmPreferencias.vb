@@ -573,7 +573,7 @@ Public Class frmPreferencias
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
         ' wc_formhelp must be set before frmHelp is shown, so the help form knows which form
         ' called it.
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 

@@ -330,7 +330,7 @@ Public Class frmProdutores
     End Sub
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As EventArgs) Handles pctHelp.Click
         ' The help form receives this form's name through wc_formhelp.
-        wc_formhelp = Trim(Me.Name.ToString())
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 End Class

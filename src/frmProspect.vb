@@ -854,7 +854,7 @@ Public Class frmProspect
     '*****************************************
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
         '
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         ' wc_formhelp carries this form's name to frmHelp and must be set before Show.
         frmHelp.Show()
     End Sub

@@ -464,7 +464,7 @@ Public Class frmSegPropostas
     End Sub
     Private Sub cmdPAjuda_LinkClicked(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles cmdPAjuda.LinkClicked, NavBarItem23.LinkClicked, NavBarItem21.LinkClicked
         ' The help form picks its topic from this form's name.
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
     ''' <summary>

@@ -214,7 +214,7 @@ Public Class frmSinistro
 
     Private Sub cmdPAjuda_LinkClicked(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles cmdPAjuda.LinkClicked, NavBarItem21.LinkClicked, NavBarItem23.LinkClicked
         ' The help screen reads this name, so it must be set before Show.
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 

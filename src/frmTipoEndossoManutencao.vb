@@ -75,10 +75,10 @@ Public Class frmTipoEndossoManutencao
 
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
         If wc_auxtipoendosso = "N" Then
-            wc_formhelp = Trim(Me.Name.ToString)
+            wc_formhelp = Trim(Me.Name)
         Else
             ' Cancellation help uses its own key, e.g. frmTipoEndossoManutencao_cancela.
-            wc_formhelp = Trim(Me.Name.ToString) & "_cancela"
+            wc_formhelp = Trim(Me.Name) & "_cancela"
         End If
         frmHelp.Show()
     End Sub
