@@ -196,8 +196,6 @@ Public Class frmQuinzenal
         wstst_grupo.BackColor = Color.CadetBlue
         wstst_grupo.Font = New Font("Tahoma", 8)
         wstst_grupo.ForeColor = Color.White
-        Dim wstst_conta As New DataGridViewCellStyle 'Total por conta no grupo
-        wstst_conta.BackColor = Color.PaleGoldenrod
 
         For wi_lin = 0 To ds.Tables("grupos").Rows.Count - 1
             Dim wr_grupo As DataRow = ds.Tables("grupos").Rows(wi_lin)
