@@ -211,10 +211,6 @@ Public Class frmSemanal
             .ForeColor = Color.White
         End With
 
-        Dim w_style_conta As New DataGridViewCellStyle
-        With w_style_conta
-            .BackColor = Color.PaleGoldenrod
-        End With
         For w_grupo As Integer = 0 To ds.Tables("grupos").Rows.Count - 1
             With ds.Tables("grupos").Rows(w_grupo)
                 dbg.Rows.Add()
