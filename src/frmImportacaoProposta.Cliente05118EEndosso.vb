@@ -131,7 +131,7 @@ Partial Public Class frmImportacaoProposta
                 ' and phone are still read. A row added before the failure stays partly filled.
                 Try
                     DsetCEP.cepRUA.Rows.Clear()
-                    popular_tabela_cep(cep, 2, DsetCEP.cepRUA)
+                    popular_tabela_cep(cep, TIPO_PESQUISA_CEP.PESQUISA_DIRETA, DsetCEP.cepRUA)
                     ' No matching CEP means no endereco row at all; only the first match is used.
                     If DsetCEP.cepRUA.Rows.Count Then
                         Dim DRcep As DataRow
@@ -322,7 +322,7 @@ Partial Public Class frmImportacaoProposta
 
                 Try
                     DsetCEP.cepRUA.Rows.Clear()
-                    popular_tabela_cep(cep, 2, DsetCEP.cepRUA)
+                    popular_tabela_cep(cep, TIPO_PESQUISA_CEP.PESQUISA_DIRETA, DsetCEP.cepRUA)
                     If DsetCEP.cepRUA.Rows.Count Then
                         Dim DRcep As DataRow
                         DRcep = DsetCEP.cepRUA.Rows(0)

@@ -146,7 +146,7 @@ Partial Public Class frmImportacaoProposta
                     ' without an address row.
                     Try
                         DsetCEP.cepRUA.Rows.Clear()
-                        popular_tabela_cep(cep, 2, DsetCEP.cepRUA)
+                        popular_tabela_cep(cep, TIPO_PESQUISA_CEP.PESQUISA_DIRETA, DsetCEP.cepRUA)
                         If DsetCEP.cepRUA.Rows.Count() <> 0 Then
                             With DsetCEP.cepRUA.Rows(0)
                                 'guardo cep para a tabela endereco

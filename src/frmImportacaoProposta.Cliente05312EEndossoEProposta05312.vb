@@ -142,7 +142,7 @@ Partial Public Class frmImportacaoProposta
                 ' The table is cleared first so rows from an earlier postal code are never read.
                 ' Only the first row returned is used.
                 DsetCEP.cepRUA.Rows.Clear()
-                popular_tabela_cep(vcep, 2, DsetCEP.cepRUA)
+                popular_tabela_cep(vcep, TIPO_PESQUISA_CEP.PESQUISA_DIRETA, DsetCEP.cepRUA)
 
                 If (DsetCEP.cepRUA.Rows.Count <> 0) Then
 

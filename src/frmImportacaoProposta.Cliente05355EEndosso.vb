@@ -222,7 +222,7 @@ Partial Public Class frmImportacaoProposta
                     ' Cleared first, so row 0 belongs to this CEP only. The email step further
                     ' down reads CODIGOUF from this same table, so it must run after this lookup.
                     DsetCEP.cepRUA.Rows.Clear()
-                    popular_tabela_cep(cpl5, 2, DsetCEP.cepRUA)
+                    popular_tabela_cep(cpl5, TIPO_PESQUISA_CEP.PESQUISA_DIRETA, DsetCEP.cepRUA)
 
                     ' An address row is only added when the CEP lookup returns at least one row.
                     ' Only the first match is used.
@@ -560,7 +560,7 @@ Partial Public Class frmImportacaoProposta
                 Try
 
                     DsetCEP.cepRUA.Rows.Clear()
-                    popular_tabela_cep(cpl5, 2, DsetCEP.cepRUA)
+                    popular_tabela_cep(cpl5, TIPO_PESQUISA_CEP.PESQUISA_DIRETA, DsetCEP.cepRUA)
 
                     If DsetCEP.cepRUA.Rows.Count <> 0 Then
                         Dim rst As DataRow

@@ -146,7 +146,7 @@ Partial Public Class frmImportacaoProposta
             Try
                 ' Cleared so rows from an earlier lookup are never taken as this CEP's match.
                 DsetCEP.cepRUA.Rows.Clear()
-                popular_tabela_cep(stcep, 2, DsetCEP.cepRUA)
+                popular_tabela_cep(stcep, TIPO_PESQUISA_CEP.PESQUISA_DIRETA, DsetCEP.cepRUA)
                 If DsetCEP.cepRUA.Rows.Count <> 0 Then
                     With DsetCEP.cepRUA.Rows(0)
                         'inserir string

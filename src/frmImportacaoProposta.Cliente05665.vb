@@ -186,7 +186,7 @@ Partial Public Class frmImportacaoProposta
                         ' The table is cleared first so that Rows(0) is the result of this lookup
                         ' and not left over from an earlier one.
                         DsetCEP.cepRUA.Rows.Clear()
-                        Rotinas.popular_tabela_cep(cepfull, 2, DsetCEP.cepRUA)
+                        Rotinas.popular_tabela_cep(cepfull, TIPO_PESQUISA_CEP.PESQUISA_DIRETA, DsetCEP.cepRUA)
 
                         If DsetCEP.cepRUA.Rows.Count <> 0 Then
 

@@ -181,7 +181,7 @@ Partial Public Class frmImportacaoProposta
             Try
                 ' Cleared so that Rows(0) is this lookup's result and not a previous one.
                 DsetCEP.cepRUA.Rows.Clear()
-                Rotinas.popular_tabela_cep(stcep, 2, DsetCEP.cepRUA)
+                Rotinas.popular_tabela_cep(stcep, TIPO_PESQUISA_CEP.PESQUISA_DIRETA, DsetCEP.cepRUA)
 
                 If DsetCEP.cepRUA.Rows.Count <> 0 Then
 

@@ -202,7 +202,7 @@ Partial Public Class frmImportacaoProposta
                         ' Cleared first so that row 0 holds this CEP's result and not an earlier
                         ' one.
                         Me.DsetCEP.cepRUA.Rows.Clear()
-                        popular_tabela_cep(cep, 2, Me.DsetCEP.cepRUA)
+                        popular_tabela_cep(cep, TIPO_PESQUISA_CEP.PESQUISA_DIRETA, Me.DsetCEP.cepRUA)
                         If Me.DsetCEP.cepRUA.Rows.Count <> 0 Then
                             With Me.DsetCEP.cepRUA.Rows(0)
                                 dsImportaMemoria.endereco.Rows.Add()

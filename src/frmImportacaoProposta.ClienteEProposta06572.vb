@@ -123,7 +123,7 @@ Partial Public Class frmImportacaoProposta
                         ' Cleared first so that a row left by an earlier lookup is not taken as
                         ' this code's result.
                         DsetCEP.cepRUA.Rows.Clear()
-                        popular_tabela_cep(cep, 2, DsetCEP.cepRUA)
+                        popular_tabela_cep(cep, TIPO_PESQUISA_CEP.PESQUISA_DIRETA, DsetCEP.cepRUA)
                         ' No address row is created when the lookup returns nothing, even if
                         ' number and complement text exist.
                         If DsetCEP.cepRUA.Rows.Count <> 0 Then

@@ -547,7 +547,7 @@ Partial Public Class frmImportacaoProposta
                     Try
                         ' Cleared first, so Rows(0) below always belongs to this lookup.
                         DsetCEP.cepRUA.Rows.Clear()
-                        popular_tabela_cep(pCep, 2, DsetCEP.cepRUA)
+                        popular_tabela_cep(pCep, TIPO_PESQUISA_CEP.PESQUISA_DIRETA, DsetCEP.cepRUA)
 
                         If DsetCEP.cepRUA.Rows.Count <> 0 Then 'já procurando no cep completo, senao nao achou nada
                             With DsetCEP.cepRUA.Rows(0)

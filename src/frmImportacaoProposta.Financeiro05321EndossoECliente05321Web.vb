@@ -435,7 +435,7 @@ Partial Public Class frmImportacaoProposta
 
 
                 DsetCEP.cepRUA.Rows.Clear()
-                popular_tabela_cep(wc_cep, 2, DsetCEP.cepRUA)
+                popular_tabela_cep(wc_cep, TIPO_PESQUISA_CEP.PESQUISA_DIRETA, DsetCEP.cepRUA)
 
                 If DsetCEP.cepRUA.Rows.Count <> 0 Then
                     With DsetCEP.cepRUA.Rows(0)
