@@ -542,7 +542,7 @@ Partial Public Class frmImportacaoProposta
 
                 ' Tracker is 1 when neither clause appears. Clause 008 gives 2 and takes
                 ' precedence over clause 079, which gives 3.
-                .Item("rastreador") = 1
+                .Item("rastreador") = Rastreador.NaoFez
 
                 Linha = verifica_linha_texto(TextBox1, "Antifurto em Comodato (008)")
 

@@ -394,7 +394,7 @@ Partial Public Class frmImportacaoProposta
             End If
             dr("tipouso") = ""
             dr("blindadovf") = False
-            dr("rastreador") = 1
+            dr("rastreador") = Rastreador.NaoFez
 
             dr = Nothing
 

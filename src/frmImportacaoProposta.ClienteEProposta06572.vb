@@ -440,7 +440,7 @@ Partial Public Class frmImportacaoProposta
 
                 .Item("tipouso") = ""
                 .Item("blindadovf") = False
-                .Item("rastreador") = 1
+                .Item("rastreador") = Rastreador.NaoFez
             End With
             'carregar os valores a serem cobrados
 

@@ -365,7 +365,7 @@ Partial Public Class frmImportacaoProposta
                 ' These values are fixed and not read from the text.
                 .Item("tipouso") = ""
                 .Item("blindadovf") = False
-                .Item("rastreador") = 1
+                .Item("rastreador") = Rastreador.NaoFez
 
             End With
 

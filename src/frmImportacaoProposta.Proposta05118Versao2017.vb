@@ -322,7 +322,7 @@ Partial Public Class frmImportacaoProposta
                 .Item("blindadovf") = False
 
                 'RASTREADOR
-                .Item("rastreador") = 1
+                .Item("rastreador") = Rastreador.NaoFez
 
             End With
 

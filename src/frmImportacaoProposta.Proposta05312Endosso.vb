@@ -260,7 +260,7 @@ Partial Public Class frmImportacaoProposta
                 End If
 
                 'rastreador
-                .Item("rastreador") = 1
+                .Item("rastreador") = Rastreador.NaoFez
                 linha = verifica_linha_texto(TextBox1, "ANTIFURTO:")
                 If linha Then
                     txaux = my_trim(conteudo_linha(TextBox1, linha))

@@ -351,7 +351,7 @@ Partial Public Class frmImportacaoProposta
                 .Item("kitgas") = 1
                 .Item("tipouso") = ""
                 .Item("blindadovf") = False
-                .Item("rastreador") = 1
+                .Item("rastreador") = Rastreador.NaoFez
 
 
             End With

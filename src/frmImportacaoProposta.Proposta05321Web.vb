@@ -230,7 +230,7 @@ Partial Public Class frmImportacaoProposta
                 ' Use, armour and tracker are fixed values, not read from the text.
                 .Item("tipouso") = "PARTICULAR"
                 .Item("blindadovf") = False
-                .Item("rastreador") = 1
+                .Item("rastreador") = Rastreador.NaoFez
             End With
             'franquias
             '**************************************************

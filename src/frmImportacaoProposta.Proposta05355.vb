@@ -302,7 +302,7 @@ Partial Public Class frmImportacaoProposta
                 .Item("blindadovf") = False
 
                 ' Tipo do rastreador
-                .Item("rastreador") = 1
+                .Item("rastreador") = Rastreador.NaoFez
 
             End With
 

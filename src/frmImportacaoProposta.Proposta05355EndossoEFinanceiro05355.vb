@@ -248,7 +248,7 @@ Partial Public Class frmImportacaoProposta
 
             l_seg("tipouso") = ""
             l_seg("blindadovf") = False
-            l_seg("rastreador") = 1 'Não possui
+            l_seg("rastreador") = Rastreador.NaoFez 'Não possui
 
             l_seg = Nothing
 

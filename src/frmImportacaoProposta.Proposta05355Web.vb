@@ -288,7 +288,7 @@ Partial Public Class frmImportacaoProposta
                 ' These values are fixed and are not read from the text.
                 .Item("tipouso") = "PARTICULAR"
                 .Item("blindadovf") = False
-                .Item("rastreador") = 1
+                .Item("rastreador") = Rastreador.NaoFez
             End With
 
             ''#######################################################################

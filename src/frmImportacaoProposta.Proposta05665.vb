@@ -286,7 +286,7 @@ Partial Public Class frmImportacaoProposta
             ldrV("blindadovf") = False
 
             ' Classificação do Veículo de Rastreador.
-            ldrV("rastreador") = 1
+            ldrV("rastreador") = Rastreador.NaoFez
             ' No seguro fields are written after this point; the rest goes to coberturas.
             ldrV = Nothing
 

@@ -538,7 +538,7 @@ Partial Public Class frmImportacaoProposta
                 If Linha_base Then .Item("blindadovf") = True
 
                 ' rastreador is always 1 on this import.
-                .Item("rastreador") = 1
+                .Item("rastreador") = Rastreador.NaoFez
 
 
             End With

@@ -334,7 +334,7 @@ Partial Public Class frmImportacaoProposta
                 .Item("blindadovf") = False
 
                 'RASTREADOR
-                .Item("rastreador") = 1
+                .Item("rastreador") = Rastreador.NaoFez
 
             End With
 

@@ -443,7 +443,7 @@ Partial Public Class frmImportacaoProposta
 
             ' Usage type and tracker are fixed here and are never read from the text.
             r_seg("tipouso") = ""
-            r_seg("rastreador") = 1
+            r_seg("rastreador") = Rastreador.NaoFez
 
             ' This default is used whenever the market-value sentence is missing or yields no
             ' numeric value. It is written with a comma decimal, like the amounts in the text.

@@ -465,7 +465,7 @@ Partial Public Class frmImportacaoProposta
 
                 ' Usage type and tracker code are not read from the text.
                 .Item("tipouso") = ""
-                .Item("rastreador") = 1
+                .Item("rastreador") = Rastreador.NaoFez
 
             End With
 

@@ -235,7 +235,7 @@ Partial Public Class frmImportacaoProposta
                 .Item("blindadovf") = False
 
                 'rastreador 
-                .Item("rastreador") = 1
+                .Item("rastreador") = Rastreador.NaoFez
 
             End With
 

@@ -242,7 +242,7 @@ Partial Public Class frmImportacaoProposta
                 End If
             End If
 
-            wr_registro("rastreador") = 1
+            wr_registro("rastreador") = Rastreador.NaoFez
 
 
             linha = verifica_linha_texto(TextBox1, "Lotação Oficial:")
