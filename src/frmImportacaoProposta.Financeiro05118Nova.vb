@@ -14,14 +14,14 @@ Partial Public Class frmImportacaoProposta
         Try
             'CARREGA FINANCEIRO
             Dim z As Integer
-            Dim wc_iof, wc_ca As Single
+            Dim wn_iof, wn_ca As Single
             Dim campo, wc_entrada, wc_linha, wc_data_vigencia, wc_valor As String
             Dim wc_vencimento, wc_mes, wc_ano, wc_dia, wc_vencimento_parcela As String
-            Dim wc_qtd_parcelas As Integer
-            Dim wc_id_formadepagamento_entrada, wc_id_formadepagamento_demais_parcelas, wc_melhor_dia As Integer
-            Dim wc_data_vigencia_date As Date
-            Dim wc_iof_ajustado, wc_valor_entrada_unica, wc_valor_demais_parcelas_unica As Single
-            Dim wc_linha_dtvigencia As Integer
+            Dim wn_qtd_parcelas As Integer
+            Dim wn_id_formadepagamento_entrada, wn_id_formadepagamento_demais_parcelas, wn_melhor_dia As Integer
+            Dim wd_data_vigencia_date As Date
+            Dim wn_iof_ajustado, wn_valor_entrada_unica, wn_valor_demais_parcelas_unica As Single
+            Dim wn_linha_dtvigencia As Integer
             Dim wc_percela_aux As String
             Dim wc_ncartao As String
 
@@ -29,66 +29,66 @@ Partial Public Class frmImportacaoProposta
             ' These defaults apply only when the IOF column is null or no commission row exists.
             ' ramos must have a row, since an empty table throws on Rows(0) and the import returns
             ' False.
-            wc_iof = 7.38 '[iof]
-            wc_ca = 60 '[ca]
-            wc_valor_entrada_unica = 0.0
-            wc_valor_demais_parcelas_unica = 0.0
-            wc_id_formadepagamento_entrada = 3 'boleto
-            wc_id_formadepagamento_demais_parcelas = 3 'boleto
+            wn_iof = 7.38 '[iof]
+            wn_ca = 60 '[ca]
+            wn_valor_entrada_unica = 0.0
+            wn_valor_demais_parcelas_unica = 0.0
+            wn_id_formadepagamento_entrada = 3 'boleto
+            wn_id_formadepagamento_demais_parcelas = 3 'boleto
             wc_vencimento = ""
-            wc_data_vigencia_date = VB.Today
+            wd_data_vigencia_date = VB.Today
             wc_dia = ""
             wc_mes = ""
             wc_ano = ""
-            wc_melhor_dia = -1
+            wn_melhor_dia = -1
             wc_vencimento_parcela = ""
-            wc_qtd_parcelas = 1
+            wn_qtd_parcelas = 1
             wc_ncartao = ""
             'BUSCANDO A ALÍQUOTA DO IOF
             If IsDBNull(frmFinanceiroProposta.DsetCadastro.ramos.Rows(0).Item("iof")) = False Then
-                wc_iof = frmFinanceiroProposta.DsetCadastro.ramos.Rows(0).Item("iof")
+                wn_iof = frmFinanceiroProposta.DsetCadastro.ramos.Rows(0).Item("iof")
             End If
 
             'BUSCANDO A ALÍQUOTA DA COMISSÃO
             If frmFinanceiroProposta.DsetCadastro.seguradorascomissao.Rows.Count <> 0 Then
                 If IsDBNull(frmFinanceiroProposta.DsetCadastro.seguradorascomissao.Rows(0).Item("ca")) = False Then
-                    wc_ca = frmFinanceiroProposta.DsetCadastro.seguradorascomissao.Rows(0).Item("ca")
+                    wn_ca = frmFinanceiroProposta.DsetCadastro.seguradorascomissao.Rows(0).Item("ca")
                 End If
             End If
 
             'BUSCANDO A DATA DE VIGÊNCIA
-            wc_linha_dtvigencia = verifica_linha_texto(TextBox1, "Vigência:")
+            wn_linha_dtvigencia = verifica_linha_texto(TextBox1, "Vigência:")
             ' A result of 0 is treated as "label not found" throughout.
-            If wc_linha_dtvigencia <> 0 Then
-                wc_linha = my_trim(conteudo_linha(TextBox1, wc_linha_dtvigencia))
+            If wn_linha_dtvigencia <> 0 Then
+                wc_linha = my_trim(conteudo_linha(TextBox1, wn_linha_dtvigencia))
                 wc_data_vigencia = bloco_da_linha(wc_linha, 2)
                 If IsDate(wc_data_vigencia) = True Then
-                    wc_data_vigencia_date = CDate(wc_data_vigencia)
+                    wd_data_vigencia_date = CDate(wc_data_vigencia)
                 End If
             End If
 
             'BUSCANDO O VALOR DA ENTRADA E QTD DE PARCELAS
 
-            wc_linha_dtvigencia = verifica_linha_texto(TextBox1, "Pagamento Entrada:")
-            If wc_linha_dtvigencia <> 0 Then
+            wn_linha_dtvigencia = verifica_linha_texto(TextBox1, "Pagamento Entrada:")
+            If wn_linha_dtvigencia <> 0 Then
                 ' The values sit on the line above the label. The fallbacks are the line above
                 ' "Modo de Cálculo:", then the line four below "COBERTURAS E GARANTIAS".
-                wc_linha = my_trim(conteudo_linha(TextBox1, wc_linha_dtvigencia - 1))
+                wc_linha = my_trim(conteudo_linha(TextBox1, wn_linha_dtvigencia - 1))
                 wc_valor = ultimo_bloco(wc_linha)
                 If IsNumeric(wc_valor) = True Then
                     ' A numeric last block accepts this line, and the whole line is kept, not just
                     ' that block.
                     wc_valor = wc_linha
                 Else
-                    wc_linha_dtvigencia = verifica_linha_texto(TextBox1, "Modo de Cálculo:")
-                    wc_linha = my_trim(conteudo_linha(TextBox1, wc_linha_dtvigencia - 1))
+                    wn_linha_dtvigencia = verifica_linha_texto(TextBox1, "Modo de Cálculo:")
+                    wc_linha = my_trim(conteudo_linha(TextBox1, wn_linha_dtvigencia - 1))
                     wc_valor = ultimo_bloco(wc_linha)
                     If IsNumeric(wc_valor) = True Then
                         wc_valor = wc_linha
                     Else
-                        wc_linha_dtvigencia = verifica_linha_texto_apartirdalinha(TextBox1, "COBERTURAS E GARANTIAS", 90)
-                        If wc_linha_dtvigencia <> 0 Then
-                            wc_linha = my_trim(conteudo_linha(TextBox1, wc_linha_dtvigencia + 4))
+                        wn_linha_dtvigencia = verifica_linha_texto_apartirdalinha(TextBox1, "COBERTURAS E GARANTIAS", 90)
+                        If wn_linha_dtvigencia <> 0 Then
+                            wc_linha = my_trim(conteudo_linha(TextBox1, wn_linha_dtvigencia + 4))
                             wc_valor = wc_linha
                         End If
                     End If
@@ -99,10 +99,10 @@ Partial Public Class frmImportacaoProposta
                     wc_percela_aux = my_trim(conteudo_linha_apostexto(wc_valor, "vista"))
                     wc_percela_aux = bloco_da_linha(wc_percela_aux, 1)
                     If IsNumeric(wc_percela_aux) = True Then
-                        wc_valor_entrada_unica = wc_percela_aux
+                        wn_valor_entrada_unica = wc_percela_aux
                     End If
-                    wc_valor_demais_parcelas_unica = 0.0
-                    wc_qtd_parcelas = 1
+                    wn_valor_demais_parcelas_unica = 0.0
+                    wn_qtd_parcelas = 1
                 Else
                     ' With no sixth block, the line carries one value for all instalments, taken
                     ' from the next-to-last block once the last is dropped. Otherwise the
@@ -113,15 +113,15 @@ Partial Public Class frmImportacaoProposta
                         wc_percela_aux = ultimo_bloco(wc_valor)
                         ' Assigning text to a Single converts it implicitly; a non-numeric block
                         ' throws, and the import returns False.
-                        wc_valor_entrada_unica = wc_percela_aux
-                        wc_valor_demais_parcelas_unica = wc_percela_aux
+                        wn_valor_entrada_unica = wc_percela_aux
+                        wn_valor_demais_parcelas_unica = wc_percela_aux
                     Else
                         wc_valor = tirar_ultimo_bloco(wc_valor)
                         wc_percela_aux = ultimo_bloco(wc_valor)
                         wc_valor = tirar_ultimo_bloco(wc_valor)
                         wc_entrada = ultimo_bloco(wc_valor)
-                        wc_valor_entrada_unica = wc_entrada
-                        wc_valor_demais_parcelas_unica = wc_percela_aux
+                        wn_valor_entrada_unica = wc_entrada
+                        wn_valor_demais_parcelas_unica = wc_percela_aux
                     End If
                     ' Counts come from the full line in wc_linha, because wc_valor has lost blocks
                     ' above. Blocks 1 and 3 are added, so "1" and "9" give 10 instalments. Each
@@ -130,12 +130,12 @@ Partial Public Class frmImportacaoProposta
                     wc_percela_aux = bloco_da_linha(wc_linha, 3)
                     If IsNumeric(wc_valor) = True And IsNumeric(wc_percela_aux) = True Then
                         If Val(wc_valor) < 13 And Val(wc_percela_aux) < 13 Then
-                            wc_qtd_parcelas = CInt(wc_valor) + CInt(wc_percela_aux)
+                            wn_qtd_parcelas = CInt(wc_valor) + CInt(wc_percela_aux)
                         End If
                     End If
                 End If
                 'BUSCANDO FORMA DE PAGAMENTO
-                wc_linha = my_trim(conteudo_linha(TextBox1, wc_linha_dtvigencia))
+                wc_linha = my_trim(conteudo_linha(TextBox1, wn_linha_dtvigencia))
                 wc_linha = my_trim(conteudo_linha_apostexto(wc_linha, "Entrada:"))
 
                 ' The first three letters after "Entrada:" decide the method; anything other than
@@ -143,26 +143,26 @@ Partial Public Class frmImportacaoProposta
                 If Len(wc_linha) >= 3 Then
                     Select Case Mid(wc_linha, 1, 3)
                         Case "FCA"
-                            wc_id_formadepagamento_entrada = 3 'FCA
+                            wn_id_formadepagamento_entrada = 3 'FCA
                         Case "CAR"
-                            wc_id_formadepagamento_entrada = 5 'cartão
+                            wn_id_formadepagamento_entrada = 5 'cartão
                         Case Else
-                            wc_id_formadepagamento_entrada = 1 'débito
+                            wn_id_formadepagamento_entrada = 1 'débito
                     End Select
                 Else
                     ' With fewer than three characters after "Entrada:", the label line is
                     ' searched again for DÉBITO, FCA or CARTÃO, and debit is the default.
-                    wc_linha_dtvigencia = verifica_linha_texto(TextBox1, "Pagamento Entrada:")
-                    If wc_linha_dtvigencia <> 0 Then
-                        wc_linha = my_trim(conteudo_linha(TextBox1, wc_linha_dtvigencia))
+                    wn_linha_dtvigencia = verifica_linha_texto(TextBox1, "Pagamento Entrada:")
+                    If wn_linha_dtvigencia <> 0 Then
+                        wc_linha = my_trim(conteudo_linha(TextBox1, wn_linha_dtvigencia))
                         If verificar_texto_existe_string(wc_linha, "DÉBITO") = True Then
-                            wc_id_formadepagamento_entrada = 1 'débito
+                            wn_id_formadepagamento_entrada = 1 'débito
                         ElseIf verificar_texto_existe_string(wc_linha, "FCA") = True Then
-                            wc_id_formadepagamento_entrada = 3 'FCA
+                            wn_id_formadepagamento_entrada = 3 'FCA
                         ElseIf verificar_texto_existe_string(wc_linha, "CARTÃO") = True Then
-                            wc_id_formadepagamento_entrada = 5 'cartão
+                            wn_id_formadepagamento_entrada = 5 'cartão
                         Else
-                            wc_id_formadepagamento_entrada = 1 'débito
+                            wn_id_formadepagamento_entrada = 1 'débito
                         End If
                     End If
                 End If
@@ -170,26 +170,26 @@ Partial Public Class frmImportacaoProposta
 
             ' The later-instalment method and its bank data are read only when there is more than
             ' one instalment. A single instalment reads bank data only when the entry is debit.
-            If wc_qtd_parcelas > 1 Then
+            If wn_qtd_parcelas > 1 Then
 
                 'BUSCANDO FORMA DE PAGAMENTO DAS DEMAIS PARCELAS
-                wc_linha_dtvigencia = verifica_linha_texto(TextBox1, "Dados de Cobrança Demais Parcelas:")
-                If wc_linha_dtvigencia <> 0 Then
-                    wc_linha = my_trim(conteudo_linha(TextBox1, wc_linha_dtvigencia))
+                wn_linha_dtvigencia = verifica_linha_texto(TextBox1, "Dados de Cobrança Demais Parcelas:")
+                If wn_linha_dtvigencia <> 0 Then
+                    wc_linha = my_trim(conteudo_linha(TextBox1, wn_linha_dtvigencia))
                     If verificar_texto_existe_string(wc_linha, "CARTÃO") = True Then
-                        wc_id_formadepagamento_demais_parcelas = 5 'cartão
+                        wn_id_formadepagamento_demais_parcelas = 5 'cartão
 
                     Else
                         wc_linha = ultimo_bloco(wc_linha)
                         ' Only the last block is checked for a carnê. Anything that is neither
                         ' card nor carnê is treated as debit and needs the bank data below.
                         If Mid(wc_linha, 1, 5) = "CARNÊ" Then
-                            wc_id_formadepagamento_demais_parcelas = 3 'boleto
+                            wn_id_formadepagamento_demais_parcelas = 3 'boleto
                         Else
-                            wc_id_formadepagamento_demais_parcelas = 1 'débito
-                            wc_linha_dtvigencia = verifica_linha_texto(TextBox1, "Banco:")
-                            If wc_linha_dtvigencia <> 0 Then
-                                wc_linha = my_trim(conteudo_linha(TextBox1, wc_linha_dtvigencia))
+                            wn_id_formadepagamento_demais_parcelas = 1 'débito
+                            wn_linha_dtvigencia = verifica_linha_texto(TextBox1, "Banco:")
+                            If wn_linha_dtvigencia <> 0 Then
+                                wc_linha = my_trim(conteudo_linha(TextBox1, wn_linha_dtvigencia))
                                 wc_linha = my_trim(conteudo_linha_apostexto(wc_linha, "Banco:"))
                                 wc_linha = bloco_da_linha(wc_linha, 1)
                                 If IsNumeric(wc_linha) = True Then
@@ -199,9 +199,9 @@ Partial Public Class frmImportacaoProposta
                                 End If
                             End If
 
-                            wc_linha_dtvigencia = verifica_linha_texto(TextBox1, "Agência:")
-                            If wc_linha_dtvigencia <> 0 Then
-                                wc_linha = my_trim(conteudo_linha(TextBox1, wc_linha_dtvigencia))
+                            wn_linha_dtvigencia = verifica_linha_texto(TextBox1, "Agência:")
+                            If wn_linha_dtvigencia <> 0 Then
+                                wc_linha = my_trim(conteudo_linha(TextBox1, wn_linha_dtvigencia))
                                 campo = my_trim(conteudo_linha_entretexto(wc_linha, "Agência:", "Conta"))
                                 ' An empty capture, or one longer than 10 characters, leaves the
                                 ' previous value in place.
@@ -219,17 +219,17 @@ Partial Public Class frmImportacaoProposta
                             wc_pessoa = stImporta.pessoa
                             ' "F" reads a CPF; any other value reads a CNPJ.
                             If stImporta.pessoa = "F" Then
-                                wc_linha_dtvigencia = verifica_linha_texto(TextBox1, "CPF:")
-                                If wc_linha_dtvigencia <> 0 Then
-                                    wc_linha = my_trim(conteudo_linha(TextBox1, wc_linha_dtvigencia))
+                                wn_linha_dtvigencia = verifica_linha_texto(TextBox1, "CPF:")
+                                If wn_linha_dtvigencia <> 0 Then
+                                    wc_linha = my_trim(conteudo_linha(TextBox1, wn_linha_dtvigencia))
                                     wc_linha = my_trim(conteudo_linha_apostexto(wc_linha, "CPF:"))
                                     wc_linha = bloco_da_linha(wc_linha, 1)
                                     wc_cpfcnpj = wc_linha
                                 End If
                             Else
-                                wc_linha_dtvigencia = verifica_linha_texto(TextBox1, "CNPJ:")
-                                If wc_linha_dtvigencia <> 0 Then
-                                    wc_linha = my_trim(conteudo_linha(TextBox1, wc_linha_dtvigencia))
+                                wn_linha_dtvigencia = verifica_linha_texto(TextBox1, "CNPJ:")
+                                If wn_linha_dtvigencia <> 0 Then
+                                    wc_linha = my_trim(conteudo_linha(TextBox1, wn_linha_dtvigencia))
                                     wc_linha = my_trim(conteudo_linha_apostexto(wc_linha, "CNPJ:"))
                                     wc_linha = bloco_da_linha(wc_linha, 1)
                                     wc_cpfcnpj = wc_linha
@@ -239,11 +239,11 @@ Partial Public Class frmImportacaoProposta
                     End If
                 End If
             Else
-                If wc_id_formadepagamento_entrada = 1 Then
+                If wn_id_formadepagamento_entrada = 1 Then
 
-                    wc_linha_dtvigencia = verifica_linha_texto(TextBox1, "Banco:")
-                    If wc_linha_dtvigencia <> 0 Then
-                        wc_linha = my_trim(conteudo_linha(TextBox1, wc_linha_dtvigencia))
+                    wn_linha_dtvigencia = verifica_linha_texto(TextBox1, "Banco:")
+                    If wn_linha_dtvigencia <> 0 Then
+                        wc_linha = my_trim(conteudo_linha(TextBox1, wn_linha_dtvigencia))
                         wc_linha = my_trim(conteudo_linha_apostexto(wc_linha, "Banco:"))
                         wc_linha = bloco_da_linha(wc_linha, 1)
                         If IsNumeric(wc_linha) = True Then
@@ -251,9 +251,9 @@ Partial Public Class frmImportacaoProposta
                         End If
                     End If
 
-                    wc_linha_dtvigencia = verifica_linha_texto(TextBox1, "Agência:")
-                    If wc_linha_dtvigencia <> 0 Then
-                        wc_linha = my_trim(conteudo_linha(TextBox1, wc_linha_dtvigencia))
+                    wn_linha_dtvigencia = verifica_linha_texto(TextBox1, "Agência:")
+                    If wn_linha_dtvigencia <> 0 Then
+                        wc_linha = my_trim(conteudo_linha(TextBox1, wn_linha_dtvigencia))
                         campo = my_trim(conteudo_linha_entretexto(wc_linha, "Agência:", "Conta"))
                         If campo <> "" And Len(campo) <= 10 Then
                             wc_agencia = campo
@@ -266,17 +266,17 @@ Partial Public Class frmImportacaoProposta
 
                     wc_pessoa = stImporta.pessoa
                     If stImporta.pessoa = "F" Then
-                        wc_linha_dtvigencia = verifica_linha_texto(TextBox1, "CPF:")
-                        If wc_linha_dtvigencia <> 0 Then
-                            wc_linha = my_trim(conteudo_linha(TextBox1, wc_linha_dtvigencia))
+                        wn_linha_dtvigencia = verifica_linha_texto(TextBox1, "CPF:")
+                        If wn_linha_dtvigencia <> 0 Then
+                            wc_linha = my_trim(conteudo_linha(TextBox1, wn_linha_dtvigencia))
                             wc_linha = my_trim(conteudo_linha_apostexto(wc_linha, "CPF:"))
                             wc_linha = bloco_da_linha(wc_linha, 1)
                             wc_cpfcnpj = wc_linha
                         End If
                     Else
-                        wc_linha_dtvigencia = verifica_linha_texto(TextBox1, "CNPJ:")
-                        If wc_linha_dtvigencia <> 0 Then
-                            wc_linha = my_trim(conteudo_linha(TextBox1, wc_linha_dtvigencia))
+                        wn_linha_dtvigencia = verifica_linha_texto(TextBox1, "CNPJ:")
+                        If wn_linha_dtvigencia <> 0 Then
+                            wc_linha = my_trim(conteudo_linha(TextBox1, wn_linha_dtvigencia))
                             wc_linha = my_trim(conteudo_linha_apostexto(wc_linha, "CNPJ:"))
                             wc_linha = bloco_da_linha(wc_linha, 1)
                             wc_cpfcnpj = wc_linha
@@ -286,51 +286,51 @@ Partial Public Class frmImportacaoProposta
             End If
 
             'RETORNA NÚMERO QUE SERVE DE MODELO PARA AS DEMAIS PARCELAS CASO SEJA BOLETO
-            wc_linha_dtvigencia = verifica_linha_texto(TextBox1, "Melhor dia:")
-            If wc_linha_dtvigencia <> 0 Then
-                wc_linha = my_trim(conteudo_linha(TextBox1, wc_linha_dtvigencia))
+            wn_linha_dtvigencia = verifica_linha_texto(TextBox1, "Melhor dia:")
+            If wn_linha_dtvigencia <> 0 Then
+                wc_linha = my_trim(conteudo_linha(TextBox1, wn_linha_dtvigencia))
                 wc_linha = ultimo_bloco(wc_linha)
                 If IsNumeric(wc_linha) Then
                     ' Only days 1 to 31 are accepted; -1 means no best day was found.
                     If Val(wc_linha) < 32 And Val(wc_linha) > 0 Then
-                        wc_melhor_dia = wc_linha
+                        wn_melhor_dia = wc_linha
                     End If
                 End If
             End If
 
             ' A count of zero adds no header row. Rows(0) in the loop then throws unless a row is
             ' already there, and the import returns False.
-            If wc_qtd_parcelas <> 0 Then
+            If wn_qtd_parcelas <> 0 Then
                 dsImportaMemoria.cab_parcelas.Rows.Add()
                 ' Rows(0) is the row just added only if the table was empty on entry; the same
                 ' holds for premios below.
                 With dsImportaMemoria.cab_parcelas.Rows(0)
                     .Item("tipomovimento") = 1 'um novo tipo movimento que procura ou inclui agnci banco e conta e pessoa
-                    .Item("qtdparcelas") = wc_qtd_parcelas
+                    .Item("qtdparcelas") = wn_qtd_parcelas
                 End With
             End If
 
-            If wc_id_formadepagamento_entrada = 5 Or wc_id_formadepagamento_demais_parcelas = 5 Then
-                wc_linha_dtvigencia = verifica_linha_texto(TextBox1, "Número do Cartão de Crédito:")
-                If wc_linha_dtvigencia <> 0 Then
-                    wc_linha = conteudo_linha(TextBox1, wc_linha_dtvigencia)
+            If wn_id_formadepagamento_entrada = 5 Or wn_id_formadepagamento_demais_parcelas = 5 Then
+                wn_linha_dtvigencia = verifica_linha_texto(TextBox1, "Número do Cartão de Crédito:")
+                If wn_linha_dtvigencia <> 0 Then
+                    wc_linha = conteudo_linha(TextBox1, wn_linha_dtvigencia)
                     wc_linha = my_trim(conteudo_linha_apostexto(wc_linha, "Crédito:"))
                     ' Only the first 20 characters of the card number are kept.
                     wc_ncartao = Mid(wc_linha, 1, 20)
                 End If
             End If
 
-            ' The loop bound is read back from the header row rather than from wc_qtd_parcelas.
+            ' The loop bound is read back from the header row rather than from wn_qtd_parcelas.
             For z = 1 To dsImportaMemoria.cab_parcelas.Rows(0).Item("qtdparcelas")
                 dsImportaMemoria.parcelas.Rows.Add()
                 With dsImportaMemoria.parcelas.Rows(dsImportaMemoria.parcelas.Rows.Count - 1)
                     If z = 1 Then
-                        .Item("valor") = wc_valor_entrada_unica
-                        .Item("id_formapag") = wc_id_formadepagamento_entrada
+                        .Item("valor") = wn_valor_entrada_unica
+                        .Item("id_formapag") = wn_id_formadepagamento_entrada
                         ' The first instalment falls due on the coverage start date, or today when
                         ' none was read.
-                        .Item("vencimento") = wc_data_vigencia_date
-                        Select Case wc_id_formadepagamento_entrada
+                        .Item("vencimento") = wd_data_vigencia_date
+                        Select Case wn_id_formadepagamento_entrada
                             Case 1 'débito
                                 .Item("codbanco") = wc_banco
                                 .Item("agencia") = wc_agencia
@@ -345,19 +345,19 @@ Partial Public Class frmImportacaoProposta
                             Case 4
                         End Select
                     Else
-                        .Item("valor") = wc_valor_demais_parcelas_unica
-                        .Item("id_formapag") = wc_id_formadepagamento_demais_parcelas
+                        .Item("valor") = wn_valor_demais_parcelas_unica
+                        .Item("id_formapag") = wn_id_formadepagamento_demais_parcelas
 
                         ' The date advances one month per instalment and accumulates. Only its
                         ' month and year are used below, so a day clamped by AddMonths (31 Jan
                         ' becomes 28 Feb, then 28 Mar) never reaches the due date.
-                        wc_data_vigencia_date = wc_data_vigencia_date.AddMonths(1)
+                        wd_data_vigencia_date = wd_data_vigencia_date.AddMonths(1)
 
                         ' Without a valid best day, today's day of the month is used for every
                         ' later instalment, not the day of the coverage start.
-                        wc_dia = IIf(wc_melhor_dia = -1, VB.Today.Day, wc_melhor_dia)
-                        wc_mes = strzeron(VB.Month(wc_data_vigencia_date), 2)
-                        wc_ano = strzeron(VB.Year(wc_data_vigencia_date), 4)
+                        wc_dia = IIf(wn_melhor_dia = -1, VB.Today.Day, wn_melhor_dia)
+                        wc_mes = strzeron(VB.Month(wd_data_vigencia_date), 2)
+                        wc_ano = strzeron(VB.Year(wd_data_vigencia_date), 4)
                         ' Built day first, without padding the day, and then read by IsDate and
                         ' CDate under the current culture. That culture must read the day first
                         ' for these dates to come out right.
@@ -410,7 +410,7 @@ Partial Public Class frmImportacaoProposta
                             End If
                         End If
 
-                        Select Case wc_id_formadepagamento_demais_parcelas
+                        Select Case wn_id_formadepagamento_demais_parcelas
                             Case 1 'débito
                                 .Item("codbanco") = wc_banco
                                 .Item("agencia") = wc_agencia
@@ -426,13 +426,13 @@ Partial Public Class frmImportacaoProposta
             Next
             '=================================
             'LANÇA CALCULOS FINAIS NA GRID
-            Dim wc_valor_ajuste_final_calculo, wc_premio_liquido, wc_valor_total_vista As Single
-            wc_premio_liquido = 0.0
-            wc_valor_ajuste_final_calculo = 0.0
-            wc_valor_total_vista = 0.0
+            Dim wn_valor_ajuste_final_calculo, wn_premio_liquido, wn_valor_total_vista As Single
+            wn_premio_liquido = 0.0
+            wn_valor_ajuste_final_calculo = 0.0
+            wn_valor_total_vista = 0.0
 
             ' Converts the percentage to a multiplier: 7.38 becomes 1.0738.
-            wc_iof_ajustado = (wc_iof / 100) + 1
+            wn_iof_ajustado = (wn_iof / 100) + 1
 
 
             dsImportaMemoria.premios.Rows.Add()
@@ -447,21 +447,21 @@ Partial Public Class frmImportacaoProposta
                 .Item("descontocorretor") = 0
 
 
-                wc_linha_dtvigencia = verifica_linha_texto(TextBox1, "Valor Líquido:")
-                If wc_linha_dtvigencia <> 0 Then
-                    wc_linha = my_trim(conteudo_linha(TextBox1, wc_linha_dtvigencia))
+                wn_linha_dtvigencia = verifica_linha_texto(TextBox1, "Valor Líquido:")
+                If wn_linha_dtvigencia <> 0 Then
+                    wc_linha = my_trim(conteudo_linha(TextBox1, wn_linha_dtvigencia))
 
                     wc_linha = my_trim(conteudo_linha_apostexto(wc_linha, "Valor Líquido: R$"))
                     wc_linha = bloco_da_linha(wc_linha, 1)
                     If IsNumeric(wc_linha) Then
                         .Item("premioliquido") = wc_linha
-                        wc_premio_liquido = wc_linha
+                        wn_premio_liquido = wc_linha
                     End If
 
                 End If
-                wc_linha_dtvigencia = verifica_linha_texto(TextBox1, "Custo de Apólice:")
-                If wc_linha_dtvigencia <> 0 Then
-                    wc_linha = my_trim(conteudo_linha(TextBox1, wc_linha_dtvigencia))
+                wn_linha_dtvigencia = verifica_linha_texto(TextBox1, "Custo de Apólice:")
+                If wn_linha_dtvigencia <> 0 Then
+                    wc_linha = my_trim(conteudo_linha(TextBox1, wn_linha_dtvigencia))
                     wc_linha = my_trim(conteudo_linha_apostexto(wc_linha, "Custo de Apólice: R$"))
                     wc_linha = bloco_da_linha(wc_linha, 1)
                     If IsNumeric(wc_linha) Then
@@ -469,32 +469,32 @@ Partial Public Class frmImportacaoProposta
                     End If
                 End If
 
-                wc_linha_dtvigencia = verifica_linha_texto(TextBox1, "IOF:")
-                If wc_linha_dtvigencia <> 0 Then
-                    wc_linha = my_trim(conteudo_linha(TextBox1, wc_linha_dtvigencia))
+                wn_linha_dtvigencia = verifica_linha_texto(TextBox1, "IOF:")
+                If wn_linha_dtvigencia <> 0 Then
+                    wc_linha = my_trim(conteudo_linha(TextBox1, wn_linha_dtvigencia))
                     wc_linha = my_trim(conteudo_linha_apostexto(wc_linha, "IOF: R$"))
                     wc_linha = bloco_da_linha(wc_linha, 1)
                     If IsNumeric(wc_linha) Then .Item("IOF") = wc_linha
                 End If
 
 
-                wc_linha_dtvigencia = verifica_linha_texto(TextBox1, "Valor Total à vista:")
-                If wc_linha_dtvigencia <> 0 Then
-                    wc_linha = my_trim(conteudo_linha(TextBox1, wc_linha_dtvigencia))
+                wn_linha_dtvigencia = verifica_linha_texto(TextBox1, "Valor Total à vista:")
+                If wn_linha_dtvigencia <> 0 Then
+                    wc_linha = my_trim(conteudo_linha(TextBox1, wn_linha_dtvigencia))
                     wc_linha = my_trim(conteudo_linha_apostexto(wc_linha, "Valor Total à vista: R$"))
                     wc_linha = bloco_da_linha(wc_linha, 1)
                     If IsNumeric(wc_linha) Then
-                        wc_valor_total_vista = wc_linha
+                        wn_valor_total_vista = wc_linha
                     End If
                 End If
 
                 ' Solves total = (net + ca + surcharge) × f for the surcharge, with f = 1 +
                 ' IOF/100. With net 1000, ca 60 and IOF 7.38, a total of 1200 gives 1200 / 1.0738
                 ' − 1060 ≈ 57.53. A missing total makes the result negative.
-                wc_valor_ajuste_final_calculo = (wc_valor_total_vista - (wc_premio_liquido * wc_iof_ajustado) - (wc_ca * wc_iof_ajustado)) / wc_iof_ajustado
+                wn_valor_ajuste_final_calculo = (wn_valor_total_vista - (wn_premio_liquido * wn_iof_ajustado) - (wn_ca * wn_iof_ajustado)) / wn_iof_ajustado
                 ' Ten or less, negative results included, is recorded as no surcharge.
-                If wc_valor_ajuste_final_calculo <= 10 Then wc_valor_ajuste_final_calculo = 0
-                .Item("adicional") = wc_valor_ajuste_final_calculo
+                If wn_valor_ajuste_final_calculo <= 10 Then wn_valor_ajuste_final_calculo = 0
+                .Item("adicional") = wn_valor_ajuste_final_calculo
 
             End With
 
