@@ -10,94 +10,94 @@ Partial Public Class frmImportacaoProposta
         Try
             'posso testar cada parte e desviar pro próximo caso não tenha encontrado
 
-            Dim wc_iof As Single
+            Dim wn_iof As Single
             ' The IOF percentage comes from the first "ramos" row of frmFinanceiroProposta. If
             ' that table has no row, the exception makes this function return False.
-            wc_iof = frmFinanceiroProposta.DsetCadastro.ramos.Rows(0).Item("iof")
+            wn_iof = frmFinanceiroProposta.DsetCadastro.ramos.Rows(0).Item("iof")
 
-            Dim wc_custo_emissao As Single = 60
-            Dim wc_premioliquido_primeira As Single = 0
-            Dim wc_premioliquido_demais As Single = 0
-            Dim wc_tipomovimento_primeira As Integer = 3
-            Dim wc_tipomovimento_demais As Integer = 3
+            Dim wn_custo_emissao As Single = 60
+            Dim wn_premioliquido_primeira As Single = 0
+            Dim wn_premioliquido_demais As Single = 0
+            Dim wn_tipomovimento_primeira As Integer = 3
+            Dim wn_tipomovimento_demais As Integer = 3
             Dim wc_iniciovigencia As String = ""
-            Dim wc_pagamento_primeira As Date = Today
-            Dim wc_pagamento_demais As Date = Today
+            Dim wd_pagamento_primeira As Date = Today
+            Dim wd_pagamento_demais As Date = Today
             Dim wc_pagamento_data As String = ""
             Dim wc_pagamento_forma As String = ""
             Dim wc_pagamento_bloco As String = ""
 
-            Dim wc_linha As Integer
+            Dim wn_linha As Integer
             Dim wc_aux As String, wc_aux2 As String, wc_aux3 As String, wc_aux4 As String
-            Dim wc_parcelas_lidas As Integer = -1
+            Dim wn_parcelas_lidas As Integer = -1
             Dim wc_credito_validade As String = ""
-            Dim wc_numero_parcelas As Integer = 1
+            Dim wn_numero_parcelas As Integer = 1
 
             'nº do cartão de credito
             Dim wc_credito_numero As String = ""
 
-            wc_linha = verifica_linha_texto(Me.TextBox1, "Vigência:")
+            wn_linha = verifica_linha_texto(Me.TextBox1, "Vigência:")
             ' For an Integer, Nothing is 0, so this test passes only when the returned line number
-            ' is not 0. The same holds for every "<> Nothing" and "= Nothing" test on wc_linha
+            ' is not 0. The same holds for every "<> Nothing" and "= Nothing" test on wn_linha
             ' below.
-            If wc_linha <> Nothing Then
-                wc_aux = my_trim(conteudo_linha(Me.TextBox1, wc_linha))
+            If wn_linha <> Nothing Then
+                wc_aux = my_trim(conteudo_linha(Me.TextBox1, wn_linha))
                 wc_aux2 = bloco_da_linha(wc_aux, 2)
                 If IsDate(wc_aux2) Then
-                    wc_pagamento_primeira = CDate(wc_aux2)
-                    wc_pagamento_demais = CDate(wc_aux2)
+                    wd_pagamento_primeira = CDate(wc_aux2)
+                    wd_pagamento_demais = CDate(wc_aux2)
                 End If
             End If
 
-            wc_linha = verifica_linha_texto(Me.TextBox1, "Pagamento Entrada:")
-            If wc_linha <> Nothing Then
-                wc_aux = my_trim(conteudo_linha(Me.TextBox1, wc_linha))
+            wn_linha = verifica_linha_texto(Me.TextBox1, "Pagamento Entrada:")
+            If wn_linha <> Nothing Then
+                wc_aux = my_trim(conteudo_linha(Me.TextBox1, wn_linha))
                 wc_aux = my_trim(conteudo_linha_apostexto(wc_aux, "Pagamento Entrada:"))
                 wc_aux = UCase(wc_aux)
                 ' Only the first three letters decide: "CAR" gives 5 and "DEB" gives 1. Anything
                 ' else, or a missing label, keeps 3.
                 Select Case Mid(wc_aux, 1, 3)
                     Case "CAR"
-                        wc_tipomovimento_primeira = 5
+                        wn_tipomovimento_primeira = 5
                     ' UCase keeps accents, so both the plain and the accented spelling are listed.
                     Case "DEB", "DÉB"
-                        wc_tipomovimento_primeira = 1
+                        wn_tipomovimento_primeira = 1
                     Case Else
-                        wc_tipomovimento_primeira = 3
+                        wn_tipomovimento_primeira = 3
                 End Select
             End If
 
-            wc_linha = verifica_linha_texto(Me.TextBox1, "Dados de Cobrança Demais Parcelas:")
-            If wc_linha <> Nothing Then
-                wc_aux = my_trim(conteudo_linha(Me.TextBox1, wc_linha))
+            wn_linha = verifica_linha_texto(Me.TextBox1, "Dados de Cobrança Demais Parcelas:")
+            If wn_linha <> Nothing Then
+                wc_aux = my_trim(conteudo_linha(Me.TextBox1, wn_linha))
                 wc_aux = my_trim(conteudo_linha_apostexto(wc_aux, "Parcelas:"))
                 wc_aux = UCase(wc_aux)
                 Select Case Mid(wc_aux, 1, 3)
                     Case "CAR"
-                        wc_tipomovimento_demais = 5
+                        wn_tipomovimento_demais = 5
                     Case "DEB", "DÉB"
-                        wc_tipomovimento_demais = 1
+                        wn_tipomovimento_demais = 1
                     Case Else
-                        wc_tipomovimento_demais = 3
+                        wn_tipomovimento_demais = 3
                 End Select
             End If
 
             ' This runs after the "Vigência:" block, so a date found here overrides only the first
             ' installment's due date. Later installments keep the "Vigência:" date.
-            wc_linha = verifica_linha_texto(Me.TextBox1, "Data de Pagamento:")
-            If wc_linha <> Nothing Then
-                wc_aux = my_trim(conteudo_linha(Me.TextBox1, wc_linha + 1))
+            wn_linha = verifica_linha_texto(Me.TextBox1, "Data de Pagamento:")
+            If wn_linha <> Nothing Then
+                wc_aux = my_trim(conteudo_linha(Me.TextBox1, wn_linha + 1))
                 If IsDate(wc_aux) Then
-                    wc_pagamento_primeira = CDate(wc_aux)
+                    wd_pagamento_primeira = CDate(wc_aux)
                 End If
             End If
 
             ' Bank details are read only if at least one payment uses code 1.
-            If wc_tipomovimento_primeira = 1 Or wc_tipomovimento_demais = 1 Then
+            If wn_tipomovimento_primeira = 1 Or wn_tipomovimento_demais = 1 Then
 
-                wc_linha = verifica_linha_texto(Me.TextBox1, "Conta Corrente:")
-                If wc_linha <> Nothing Then
-                    wc_aux = my_trim(conteudo_linha(Me.TextBox1, wc_linha))
+                wn_linha = verifica_linha_texto(Me.TextBox1, "Conta Corrente:")
+                If wn_linha <> Nothing Then
+                    wc_aux = my_trim(conteudo_linha(Me.TextBox1, wn_linha))
                     wc_aux2 = my_trim(conteudo_linha_entretexto(wc_aux, "Agência:", "Conta"))
                     If wc_aux2 <> "" Then
                         ' An agency longer than 10 characters is ignored. The same applies to an
@@ -116,7 +116,7 @@ Partial Public Class frmImportacaoProposta
 
                 ' The bank code is taken from the line two above "Conta Corrente:". Only the
                 ' leading digits after "Banco:" are kept.
-                wc_aux = my_trim(conteudo_linha(Me.TextBox1, wc_linha - 2))
+                wc_aux = my_trim(conteudo_linha(Me.TextBox1, wn_linha - 2))
                 wc_aux = conteudo_linha_apostexto(wc_aux, "Banco:")
                 wc_aux = conteudo_linha_enquanto_cadeia(wc_aux, "0123456789")
                 If IsNumeric(wc_aux) Then
@@ -124,9 +124,9 @@ Partial Public Class frmImportacaoProposta
                     wc_banco = Val(wc_aux)
                 End If
 
-                wc_linha = verifica_linha_texto(Me.TextBox1, "CPF/CNPJ do Correntista:")
-                If wc_linha <> Nothing Then
-                    wc_aux = my_trim(conteudo_linha(Me.TextBox1, wc_linha))
+                wn_linha = verifica_linha_texto(Me.TextBox1, "CPF/CNPJ do Correntista:")
+                If wn_linha <> Nothing Then
+                    wc_aux = my_trim(conteudo_linha(Me.TextBox1, wn_linha))
                     wc_aux = ultimo_bloco(wc_aux)
                     ' A length of 14 matches a formatted CPF such as 000.000.000-00, and a length
                     ' of 18 matches a formatted CNPJ such as 00.000.000/0000-00. Any other length
@@ -146,18 +146,18 @@ Partial Public Class frmImportacaoProposta
             End If
 
 
-            wc_linha = verifica_linha_texto(Me.TextBox1, "Fracionamento")
-            If wc_linha <> Nothing Then
-                wc_aux = my_trim(conteudo_linha(Me.TextBox1, wc_linha + 1))
+            wn_linha = verifica_linha_texto(Me.TextBox1, "Fracionamento")
+            If wn_linha <> Nothing Then
+                wc_aux = my_trim(conteudo_linha(Me.TextBox1, wn_linha + 1))
                 wc_aux = UCase(wc_aux)
                 If verificar_texto_existe_string(wc_aux, "VISTA") Then
-                    wc_numero_parcelas = 1
+                    wn_numero_parcelas = 1
                     wc_aux3 = my_trim(conteudo_linha_apostexto(wc_aux, "VISTA"))
                     wc_aux3 = bloco_da_linha(wc_aux3, 1)
                     If IsNumeric(wc_aux3) Then
-                        wc_premioliquido_primeira = CSng(wc_aux3)
+                        wn_premioliquido_primeira = CSng(wc_aux3)
                     End If
-                    wc_premioliquido_demais = 0
+                    wn_premioliquido_demais = 0
                 Else
                     wc_aux2 = bloco_da_linha(wc_aux, 1)
                     wc_aux3 = bloco_da_linha(wc_aux, 3)
@@ -165,7 +165,7 @@ Partial Public Class frmImportacaoProposta
                         ' Each count must be below 13. For example, "1 + 9" in blocks 1 and 3
                         ' gives 10 installments.
                         If Val(wc_aux2) < 13 And Val(wc_aux3) < 13 Then
-                            wc_numero_parcelas = CInt(wc_aux2) + CInt(wc_aux3)
+                            wn_numero_parcelas = CInt(wc_aux2) + CInt(wc_aux3)
                         End If
                     End If
                     ' With no sixth block, the first installment and the later ones get the same
@@ -174,8 +174,8 @@ Partial Public Class frmImportacaoProposta
                         'se só tiver 5 blocos . então identifica o total pq é vista. pega o primeiro bloco como qtdade da 1a.pq a demais está em branco
                         wc_aux2 = tirar_ultimo_bloco(wc_aux)
                         wc_aux3 = ultimo_bloco(wc_aux2)
-                        wc_premioliquido_primeira = CSng(wc_aux3)
-                        wc_premioliquido_demais = CSng(wc_aux3)
+                        wn_premioliquido_primeira = CSng(wc_aux3)
+                        wn_premioliquido_demais = CSng(wc_aux3)
                     Else
                         ' With six or more blocks, the second-to-last block is the value of the
                         ' later installments and the third-to-last block is the first
@@ -186,8 +186,8 @@ Partial Public Class frmImportacaoProposta
                         wc_aux2 = tirar_ultimo_bloco(wc_aux2)
                         wc_aux4 = ultimo_bloco(wc_aux2)
 
-                        wc_premioliquido_primeira = CSng(wc_aux4)
-                        wc_premioliquido_demais = CSng(wc_aux3)
+                        wn_premioliquido_primeira = CSng(wc_aux4)
+                        wn_premioliquido_demais = CSng(wc_aux3)
                     End If
 
                 End If
@@ -195,21 +195,21 @@ Partial Public Class frmImportacaoProposta
 
             ' This starts at 1 and is replaced only by the sum of two counts. A sum of 0 adds no
             ' header row, and Rows(0) below then throws.
-            If wc_numero_parcelas <> Nothing Then
+            If wn_numero_parcelas <> Nothing Then
 
                 dsImportaMemoria.cab_parcelas.Rows.Add()
                 ' This assumes cab_parcelas was empty before the call, since Rows(0) is taken as
                 ' the row just added. The premios and cliente tables rely on the same assumption.
                 With dsImportaMemoria.cab_parcelas.Rows(0)
                     .Item("tipomovimento") = 1
-                    .Item("qtdparcelas") = wc_numero_parcelas
+                    .Item("qtdparcelas") = wn_numero_parcelas
                 End With
             End If
 
-            If wc_tipomovimento_primeira = 5 Or wc_tipomovimento_demais = 5 Then
-                wc_linha = verifica_linha_texto(Me.TextBox1, "Número do Cartão de Crédito:")
-                If wc_linha <> Nothing Then
-                    wc_aux = conteudo_linha(Me.TextBox1, wc_linha)
+            If wn_tipomovimento_primeira = 5 Or wn_tipomovimento_demais = 5 Then
+                wn_linha = verifica_linha_texto(Me.TextBox1, "Número do Cartão de Crédito:")
+                If wn_linha <> Nothing Then
+                    wc_aux = conteudo_linha(Me.TextBox1, wn_linha)
                     wc_aux = my_trim(conteudo_linha_apostexto(wc_aux, "Crédito:"))
                     ' The card number is cut to 20 characters. It is read only when a payment uses
                     ' code 5.
@@ -222,10 +222,10 @@ Partial Public Class frmImportacaoProposta
                 dsImportaMemoria.parcelas.Rows.Add()
                 With dsImportaMemoria.parcelas.Rows(dsImportaMemoria.parcelas.Rows.Count - 1)
                     If p1 = 1 Then
-                        .Item("valor") = wc_premioliquido_primeira
-                        .Item("id_formapag") = wc_tipomovimento_primeira
-                        .Item("vencimento") = wc_pagamento_primeira
-                        Select Case wc_tipomovimento_primeira
+                        .Item("valor") = wn_premioliquido_primeira
+                        .Item("id_formapag") = wn_tipomovimento_primeira
+                        .Item("vencimento") = wd_pagamento_primeira
+                        Select Case wn_tipomovimento_primeira
                             Case 1
                                 .Item("codbanco") = wc_banco
                                 .Item("agencia") = wc_agencia
@@ -239,14 +239,14 @@ Partial Public Class frmImportacaoProposta
                         End Select
                     Else
 
-                        .Item("valor") = wc_premioliquido_demais
-                        .Item("id_formapag") = wc_tipomovimento_demais
+                        .Item("valor") = wn_premioliquido_demais
+                        .Item("id_formapag") = wn_tipomovimento_demais
                         ' Later installments are due monthly from the "Vigência:" date, not from
                         ' the "Data de Pagamento:" date. AddMonths keeps the day and clamps it to
                         ' the month's end: with a start of 31/01, installment 2 is due 28/02 or
                         ' 29/02, and installment 3 is due 31/03.
-                        .Item("vencimento") = wc_pagamento_demais.AddMonths(p1 - 1)
-                        Select Case wc_tipomovimento_demais
+                        .Item("vencimento") = wd_pagamento_demais.AddMonths(p1 - 1)
+                        Select Case wn_tipomovimento_demais
                             Case 1
                                 .Item("codbanco") = wc_banco
                                 .Item("agencia") = wc_agencia
@@ -263,11 +263,11 @@ Partial Public Class frmImportacaoProposta
             Next
 
             'aqui comeca os premios e comissões
-            Dim wc_valor_liquido As Single = 0
-            Dim wc_adicional As Single = 0
-            Dim wc_valort_vista As Single = 0
+            Dim wn_valor_liquido As Single = 0
+            Dim wn_adicional As Single = 0
+            Dim wn_valort_vista As Single = 0
             ' This is the IOF multiplier. An IOF of 7.38 gives 1.0738.
-            Dim wc_valor_ii As Single = 1 + (wc_iof / 100)
+            Dim wn_valor_ii As Single = 1 + (wn_iof / 100)
 
 
             dsImportaMemoria.premios.Rows.Add()
@@ -277,48 +277,48 @@ Partial Public Class frmImportacaoProposta
                 .Item("adicional") = 0
                 .Item("descontocorretor") = 0
 
-                wc_linha = verifica_linha_texto(Me.TextBox1, "Valor Líquido:")
-                If wc_linha <> Nothing Then
-                    wc_aux = my_trim(conteudo_linha(Me.TextBox1, wc_linha))
+                wn_linha = verifica_linha_texto(Me.TextBox1, "Valor Líquido:")
+                If wn_linha <> Nothing Then
+                    wc_aux = my_trim(conteudo_linha(Me.TextBox1, wn_linha))
                     wc_aux = my_trim(conteudo_linha_apostexto(wc_aux, "Valor Líquido: R$"))
                     wc_aux = bloco_da_linha(wc_aux, 1)
-                    If IsNumeric(wc_aux) Then .Item("premioliquido") = wc_aux : wc_valor_liquido = wc_aux
+                    If IsNumeric(wc_aux) Then .Item("premioliquido") = wc_aux : wn_valor_liquido = wc_aux
                 End If
 
-                wc_linha = verifica_linha_texto(Me.TextBox1, "Custo de Apólice:")
-                If wc_linha <> Nothing Then
-                    wc_aux = my_trim(conteudo_linha(Me.TextBox1, wc_linha))
+                wn_linha = verifica_linha_texto(Me.TextBox1, "Custo de Apólice:")
+                If wn_linha <> Nothing Then
+                    wc_aux = my_trim(conteudo_linha(Me.TextBox1, wn_linha))
                     wc_aux = my_trim(conteudo_linha_apostexto(wc_aux, "Custo de Apólice: R$"))
                     wc_aux = bloco_da_linha(wc_aux, 1)
                     If IsNumeric(wc_aux) Then .Item("custoapolice") = wc_aux 'ok
                 End If
 
-                wc_linha = verifica_linha_texto(Me.TextBox1, "IOF:")
-                If wc_linha <> Nothing Then
-                    wc_aux = my_trim(conteudo_linha(Me.TextBox1, wc_linha))
+                wn_linha = verifica_linha_texto(Me.TextBox1, "IOF:")
+                If wn_linha <> Nothing Then
+                    wc_aux = my_trim(conteudo_linha(Me.TextBox1, wn_linha))
                     wc_aux = my_trim(conteudo_linha_apostexto(wc_aux, "IOF: R$"))
                     wc_aux = bloco_da_linha(wc_aux, 1)
                     If IsNumeric(wc_aux) Then .Item("IOF") = wc_aux 'ok
                 End If
 
-                wc_linha = verifica_linha_texto(Me.TextBox1, "Valor Total à vista:")
-                If wc_linha <> Nothing Then
-                    wc_aux = my_trim(conteudo_linha(Me.TextBox1, wc_linha))
+                wn_linha = verifica_linha_texto(Me.TextBox1, "Valor Total à vista:")
+                If wn_linha <> Nothing Then
+                    wc_aux = my_trim(conteudo_linha(Me.TextBox1, wn_linha))
                     wc_aux = my_trim(conteudo_linha_apostexto(wc_aux, "Valor Total à vista: R$"))
                     wc_aux = bloco_da_linha(wc_aux, 1)
-                    If IsNumeric(wc_aux) Then wc_valort_vista = CSng(wc_aux) 'ok
+                    If IsNumeric(wc_aux) Then wn_valort_vista = CSng(wc_aux) 'ok
                 End If
 
                 ' This simplifies to vista / ii - líquido - 60. With IOF 7.38 (ii = 1.0738), a
                 ' total of 1181.18 and a net premium of 1000, that gives 1100 - 1000 - 60 = 40.
-                ' The fixed 60 in wc_custo_emissao is used here, not the "Custo de Apólice" value
+                ' The fixed 60 in wn_custo_emissao is used here, not the "Custo de Apólice" value
                 ' read above.
-                wc_adicional = (wc_valort_vista - (wc_valor_liquido * wc_valor_ii) - (wc_custo_emissao * wc_valor_ii)) / wc_valor_ii
+                wn_adicional = (wn_valort_vista - (wn_valor_liquido * wn_valor_ii) - (wn_custo_emissao * wn_valor_ii)) / wn_valor_ii
                 ' Surcharges of 10 or less, including negative ones, become 0. This also covers a
                 ' missing "Valor Total à vista:" line, where the total stays 0.
-                If wc_adicional <= 10 Then wc_adicional = 0
+                If wn_adicional <= 10 Then wn_adicional = 0
 
-                .Item("adicional") = wc_adicional
+                .Item("adicional") = wn_adicional
 
             End With
 
@@ -348,7 +348,7 @@ Partial Public Class frmImportacaoProposta
 
             Dim wc_aux, wc_ddd, wc_fone As String
             Dim wc_aux2, wc_aux3 As String
-            Dim wc_linha As Integer
+            Dim wn_linha As Integer
 
             dsImportaMemoria.cliente.Rows.Add()
             With dsImportaMemoria.cliente.Rows(0)
@@ -359,9 +359,9 @@ Partial Public Class frmImportacaoProposta
                 .Item("nome") = stImporta.nomecliente
 
                 If stImporta.pessoa = "F" Then
-                    wc_linha = verifica_linha_texto(Me.TextBox1, "Sexo Estado Civil Profissão")
-                    If wc_linha <> Nothing Then
-                        wc_aux = my_trim(conteudo_linha(Me.TextBox1, wc_linha + 1))
+                    wn_linha = verifica_linha_texto(Me.TextBox1, "Sexo Estado Civil Profissão")
+                    If wn_linha <> Nothing Then
+                        wc_aux = my_trim(conteudo_linha(Me.TextBox1, wn_linha + 1))
                         ' Only title case and upper case spellings are matched.
                         If verificar_texto_existe_string(wc_aux, "Casado") Or verificar_texto_existe_string(wc_aux, "CASADO") Then
                             .Item("ecivil") = 2
@@ -380,16 +380,16 @@ Partial Public Class frmImportacaoProposta
                         End If
 
                         ' The birth date is the last block of the line above the header.
-                        wc_aux = my_trim(conteudo_linha(Me.TextBox1, wc_linha - 1))
+                        wc_aux = my_trim(conteudo_linha(Me.TextBox1, wn_linha - 1))
                         wc_aux = my_trim(ultimo_bloco(wc_aux))
                         If IsDate(wc_aux) Then
                             .Item("nascimento") = CDate(wc_aux)
                         End If
                     Else
                         '28/08/2013 para afinity que nao tem pessoa fisica
-                        wc_linha = verifica_linha_texto_apartirdalinha(Me.TextBox1, my_trim(stImporta.nomecliente), 50)
-                        If wc_linha <> Nothing Then
-                            wc_aux = my_trim(conteudo_linha(Me.TextBox1, wc_linha))
+                        wn_linha = verifica_linha_texto_apartirdalinha(Me.TextBox1, my_trim(stImporta.nomecliente), 50)
+                        If wn_linha <> Nothing Then
+                            wc_aux = my_trim(conteudo_linha(Me.TextBox1, wn_linha))
                             'aqui na real está a linha com o nome do cliente, então o estado civil deve estar aqui
 
                             If verificar_texto_existe_string(wc_aux, "Casado") Or verificar_texto_existe_string(wc_aux, "CASADO") Then
@@ -438,11 +438,11 @@ Partial Public Class frmImportacaoProposta
                     End If
 
 
-                    wc_linha = verifica_linha_texto(Me.TextBox1, "Nome do(a) Proponente/Segurado(a) CNPJ/CPF")
-                    If wc_linha = Nothing Then wc_linha = verifica_linha_texto(Me.TextBox1, "Nome do(a) Proponente/Segurado(a) CPF/CNPJ")
+                    wn_linha = verifica_linha_texto(Me.TextBox1, "Nome do(a) Proponente/Segurado(a) CNPJ/CPF")
+                    If wn_linha = Nothing Then wn_linha = verifica_linha_texto(Me.TextBox1, "Nome do(a) Proponente/Segurado(a) CPF/CNPJ")
 
-                    If wc_linha <> Nothing Then
-                        wc_aux = my_trim(conteudo_linha(Me.TextBox1, wc_linha + 1))
+                    If wn_linha <> Nothing Then
+                        wc_aux = my_trim(conteudo_linha(Me.TextBox1, wn_linha + 1))
                         wc_aux2 = my_trim(ultimo_bloco(wc_aux))
                         If Len(wc_aux2) < 10 Then 'pode ser que o ultimo bloco não seja cpf porque o nome do correntista pode ter mais de 4 partes
                             wc_aux = tirar_ultimo_bloco(wc_aux)
@@ -457,21 +457,21 @@ Partial Public Class frmImportacaoProposta
                     .Item("tipodoc") = 1
 
 
-                    wc_linha = verifica_linha_texto(Me.TextBox1, "RG Órgão Emissor Data de Emissão")
-                    If wc_linha <> Nothing Then
-                        wc_aux = my_trim(conteudo_linha(Me.TextBox1, wc_linha))
+                    wn_linha = verifica_linha_texto(Me.TextBox1, "RG Órgão Emissor Data de Emissão")
+                    If wn_linha <> Nothing Then
+                        wc_aux = my_trim(conteudo_linha(Me.TextBox1, wn_linha))
                         ' When the header also holds "Nascimento", the last block of the next line
                         ' is the birth date. It overrides any date found above and is removed
                         ' before the document is parsed.
                         If verificar_texto_existe_string(wc_aux, "Nascimento") Then
-                            wc_aux = my_trim(conteudo_linha(Me.TextBox1, wc_linha + 1))
+                            wc_aux = my_trim(conteudo_linha(Me.TextBox1, wn_linha + 1))
                             wc_aux2 = my_trim(ultimo_bloco(wc_aux))
                             If IsDate(wc_aux2) Then
                                 .Item("nascimento") = CDate(wc_aux2)
                             End If
                             wc_aux = my_trim(tirar_ultimo_bloco(wc_aux))
                         Else
-                            wc_aux = my_trim(conteudo_linha(Me.TextBox1, wc_linha + 1))
+                            wc_aux = my_trim(conteudo_linha(Me.TextBox1, wn_linha + 1))
                         End If
 
                         ' The document number is the leading run of digits, spaces, "-" and "X".
@@ -501,10 +501,10 @@ Partial Public Class frmImportacaoProposta
                     .Item("numerocnh") = ""
 
                 Else
-                    wc_linha = verifica_linha_texto(Me.TextBox1, "Nome do(a) Proponente/Segurado(a) CNPJ/CPF")
-                    If wc_linha = Nothing Then wc_linha = verifica_linha_texto(Me.TextBox1, "Nome do(a) Proponente/Segurado(a) CPF/CNPJ")
-                    If wc_linha <> Nothing Then
-                        wc_aux = my_trim(conteudo_linha(Me.TextBox1, wc_linha + 1))
+                    wn_linha = verifica_linha_texto(Me.TextBox1, "Nome do(a) Proponente/Segurado(a) CNPJ/CPF")
+                    If wn_linha = Nothing Then wn_linha = verifica_linha_texto(Me.TextBox1, "Nome do(a) Proponente/Segurado(a) CPF/CNPJ")
+                    If wn_linha <> Nothing Then
+                        wc_aux = my_trim(conteudo_linha(Me.TextBox1, wn_linha + 1))
                         wc_aux2 = my_trim(ultimo_bloco(wc_aux))
                         If Len(wc_aux2) < 10 Then 'pode ser que o ultimo bloco não seja cpf porque o nome do correntista pode ter mais de 4 partes
                             wc_aux = tirar_ultimo_bloco(wc_aux)
@@ -521,10 +521,10 @@ Partial Public Class frmImportacaoProposta
             End With
 
 
-            wc_linha = verifica_linha_texto(Me.TextBox1, "Cidade UF Telefone Fax E-mail")
-            If wc_linha <> Nothing Then
+            wn_linha = verifica_linha_texto(Me.TextBox1, "Cidade UF Telefone Fax E-mail")
+            If wn_linha <> Nothing Then
                 ' The postal code is the last block of the line above the city header.
-                wc_aux = my_trim(conteudo_linha(Me.TextBox1, wc_linha - 1))
+                wc_aux = my_trim(conteudo_linha(Me.TextBox1, wn_linha - 1))
                 wc_aux2 = my_trim(ultimo_bloco(wc_aux))
 
                 If Len(wc_aux2) = 8 Or Len(wc_aux2) = 9 Then
@@ -582,11 +582,11 @@ Partial Public Class frmImportacaoProposta
                 End If
             End If
 
-            wc_linha = verifica_linha_texto(Me.TextBox1, "Cidade UF Telefone Fax E-mail")
-            If wc_linha <> Nothing Then
+            wn_linha = verifica_linha_texto(Me.TextBox1, "Cidade UF Telefone Fax E-mail")
+            If wn_linha <> Nothing Then
                 ' Phones and e-mail are on the line below the header. At most two phones are read,
                 ' and each one consumes its part of wc_aux2.
-                wc_aux = my_trim(conteudo_linha(Me.TextBox1, wc_linha + 1))
+                wc_aux = my_trim(conteudo_linha(Me.TextBox1, wn_linha + 1))
                 wc_aux2 = wc_aux
                 If verificar_texto_existe_string(wc_aux2, "(") Then
                     wc_aux2 = my_trim(conteudo_linha_apostexto(wc_aux, "("))
