@@ -8,20 +8,20 @@ Partial Public Class frmImportacaoProposta
     ''' </summary>
     Public Function carregar_financeiro_05177_nova() As Boolean
         Try
-            Dim wc_iof As Single
-            Dim wc_parcela_val_demais As Single
-            Dim wc_parcela_val As Single
-            Dim wc_parcela_tipo As Integer
-            Dim wc_parcela_1 As Integer
+            Dim wn_iof As Single
+            Dim wn_parcela_val_demais As Single
+            Dim wn_parcela_val As Single
+            Dim wn_parcela_tipo As Integer
+            Dim wn_parcela_1 As Integer
             Dim wc_parcela_qtd_dia As String
             Dim result As Boolean
-            Dim wc_dia_demais As Integer
+            Dim wn_dia_demais As Integer
             Dim wcvencimento As String
             Dim linha_financeiro As Integer
             Dim wc_parcela_dia As String
             Dim wc_parcela_mes As String
             Dim wc_parcela_ano As String
-            Dim wc_parcela_tipo_debito As Boolean
+            Dim wl_parcela_tipo_debito As Boolean
             Dim EfetuarDebito As Boolean
             Dim Data1 As Date
             Dim qtd1 As Integer
@@ -30,25 +30,25 @@ Partial Public Class frmImportacaoProposta
             Dim val1 As String
             Dim k As Integer
 
-            wc_iof = FrmFinanceiroProposta.DsetCadastro.ramos.Rows(0)("iof")
+            wn_iof = FrmFinanceiroProposta.DsetCadastro.ramos.Rows(0)("iof")
 
-            wc_parcela_val = 0
-            wc_parcela_val_demais = 0
+            wn_parcela_val = 0
+            wn_parcela_val_demais = 0
             ' 3 is the default form of payment for both the first and the later instalments, until
             ' a "Débito" marker switches them to 1.
-            wc_parcela_tipo = 3
-            wc_parcela_1 = 3
+            wn_parcela_tipo = 3
+            wn_parcela_1 = 3
             wc_parcela_qtd_dia = ""
             Data1 = Today
             wc_parcela_dia = ""
             wc_parcela_mes = ""
             wc_parcela_ano = ""
             ' -1 means no due day was found for the later instalments.
-            wc_dia_demais = -1
+            wn_dia_demais = -1
             wcvencimento = ""
             result = False
             EfetuarDebito = True
-            wc_parcela_tipo_debito = False
+            wl_parcela_tipo_debito = False
             qtd1 = 1
 
             debito = ""
@@ -91,13 +91,13 @@ Partial Public Class frmImportacaoProposta
             ' header. Either line carrying "Débito" makes it debit (1); otherwise it keeps the
             ' default 3.
             If verificar_texto_existe_string(debito, "Débito") = True Then
-                wc_parcela_tipo_debito = True
-                wc_parcela_tipo = 1
+                wl_parcela_tipo_debito = True
+                wn_parcela_tipo = 1
             Else
                 debito2 = my_trim(conteudo_linha(TextBox1, linha_financeiro + 2))
                 If verificar_texto_existe_string(debito2, "Débito") = True Then
-                    wc_parcela_tipo_debito = True
-                    wc_parcela_tipo = 1
+                    wl_parcela_tipo_debito = True
+                    wn_parcela_tipo = 1
                 End If
             End If
 
@@ -106,7 +106,7 @@ Partial Public Class frmImportacaoProposta
             debito = my_trim(conteudo_linha_apostexto(debito, "vista"))
             debito = bloco_da_linha(debito, 1)
             If IsNumeric(debito) Then
-                wc_parcela_val = debito
+                wn_parcela_val = debito
             End If
             ''------------------------------------------------------------------------------------------
 
@@ -129,24 +129,24 @@ Partial Public Class frmImportacaoProposta
                             ' Days above 31 are ignored and keep the -1 sentinel, so today's day
                             ' is used instead. A day of 0 passes this check.
                             If Val(debito2) <= 31 Then
-                                wc_dia_demais = debito2
+                                wn_dia_demais = debito2
                             End If
                         End If
                         If IsNumeric(val1) Then
-                            wc_parcela_val_demais = val1
+                            wn_parcela_val_demais = val1
                         End If
                         ' A "Débito" marker on the same line or the next one makes the later
                         ' instalments debit (1). It also turns on the account parse below, even
                         ' when the first instalment is not debit.
                         If verificar_texto_existe_string(debito, "Débito") = True Then
-                            wc_parcela_tipo_debito = True
-                            wc_parcela_1 = 1
+                            wl_parcela_tipo_debito = True
+                            wn_parcela_1 = 1
                             Exit For
                         End If
                         debito2 = my_trim(conteudo_linha(TextBox1, linha_financeiro + k + 1))
                         If verificar_texto_existe_string(debito2, "Débito") = True Then
-                            wc_parcela_tipo_debito = True
-                            wc_parcela_1 = 1
+                            wl_parcela_tipo_debito = True
+                            wn_parcela_1 = 1
                         End If
                         Exit For
                     End If
@@ -160,7 +160,7 @@ Partial Public Class frmImportacaoProposta
             wc_conta = ""
             wc_pessoa = "F"
             wc_cpfcnpj = ""
-            If wc_parcela_tipo_debito Then
+            If wl_parcela_tipo_debito Then
                 linha_financeiro = verifica_linha_texto(TextBox1, "Autorizo o débito na conta")
                 If linha_financeiro <> 0 Then
                     debito = my_trim(conteudo_linha(TextBox1, linha_financeiro))
@@ -224,11 +224,11 @@ Partial Public Class frmImportacaoProposta
                 With VariaveisPublicas.dsImportaMemoria.parcelas.Rows(VariaveisPublicas.dsImportaMemoria.parcelas.Rows.Count - 1)
                     If k = 1 Then
                         'PARCELA 1------------------------------------------------------------------------------------------------------
-                        .Item("valor") = wc_parcela_val
-                        .Item("id_formapag") = wc_parcela_tipo
+                        .Item("valor") = wn_parcela_val
+                        .Item("id_formapag") = wn_parcela_tipo
                         ' The first instalment is always due today; no due date is read for it.
                         .Item("vencimento") = Data1
-                        If wc_parcela_tipo = 1 Then
+                        If wn_parcela_tipo = 1 Then
                             '1-Débito conta; 2-Boleto bancario; 3-Vinculo apolice de outra modalidade; 4-Carta de Credito
                             'PARCELA 1 TIPO DEBITO CONTA
                             .Item("codbanco") = wc_banco
@@ -239,15 +239,15 @@ Partial Public Class frmImportacaoProposta
                         End If
                     Else
                         '-------------------------------------------------------------------------------------
-                        .Item("valor") = wc_parcela_val_demais
-                        .Item("id_formapag") = wc_parcela_1
+                        .Item("valor") = wn_parcela_val_demais
+                        .Item("id_formapag") = wn_parcela_1
                         ' Only the month and year of Data1 are used. The day comes from
-                        ' wc_dia_demais or today's day, so AddMonths clamping a day (31 Jan to 28
+                        ' wn_dia_demais or today's day, so AddMonths clamping a day (31 Jan to 28
                         ' Feb) never shifts later due dates. Example: demais day 31 and three
                         ' instalments give today, then the last valid day of next month, then the
                         ' 31st (or fallback) of the month after.
                         Data1 = Data1.AddMonths(1)
-                        wc_parcela_dia = IIf(wc_dia_demais = -1, Today.Day, wc_dia_demais)
+                        wc_parcela_dia = IIf(wn_dia_demais = -1, Today.Day, wn_dia_demais)
                         wc_parcela_mes = Rotinas.strzeron(Month(Data1), 2)
                         wc_parcela_ano = Rotinas.strzeron(Year(Data1), 4)
                         ' The date string is built day first and parsed by IsDate/CDate under the
@@ -296,7 +296,7 @@ Partial Public Class frmImportacaoProposta
 
                         End If
                         'PARCELAS DEMAIS TIPO DEBITO CONTA
-                        If wc_parcela_1 = 1 Then
+                        If wn_parcela_1 = 1 Then
                             '1-Débito conta; 2-Boleto bancario; 3-Vinculo apolice de outra modalidade; 4-Carta de Credito
                             .Item("codbanco") = wc_banco
                             .Item("agencia") = wc_agencia
