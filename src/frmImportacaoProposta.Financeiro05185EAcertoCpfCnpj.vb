@@ -8,47 +8,47 @@ Partial Public Class frmImportacaoProposta
     ''' False on any exception, and rows already added stay in place.
     ''' </summary>
     Public Function carregar_financeiro_05185() As Boolean
-        Dim wc_data As Date
-        Dim WC_dia As Integer
+        Dim wd_data As Date
+        Dim WN_dia As Integer
         Dim WC_DiaRef As String
         Dim WC_mes As String
         Dim WC_AnoRef As String
         Dim WC_texto As String
         Dim WC_texto_bloco As String
-        Dim WC_primeira_mudou As Boolean
-        Dim wc_linha_rel As Integer
-        Dim wc_primeira_valor As Single
-        Dim wc_parcela_valor As Single
-        Dim wc_parcela_forma As Integer
-        Dim wc_parcela_forma_resto As Integer
-        Dim wc_iof_porcentagem As Single
-        Dim WC_CONTADOR As Integer
+        Dim WL_primeira_mudou As Boolean
+        Dim wn_linha_rel As Integer
+        Dim wn_primeira_valor As Single
+        Dim wn_parcela_valor As Single
+        Dim wn_parcela_forma As Integer
+        Dim wn_parcela_forma_resto As Integer
+        Dim wn_iof_porcentagem As Single
+        Dim WN_CONTADOR As Integer
 
 
         Try
 
             ' IOF percentage from the first ramos row. An empty table throws, and the function
             ' returns False.
-            wc_iof_porcentagem = frmFinanceiroProposta.DsetCadastro.ramos.Rows(0)("iof")
+            wn_iof_porcentagem = frmFinanceiroProposta.DsetCadastro.ramos.Rows(0)("iof")
 
-            wc_primeira_valor = 0
-            wc_parcela_valor = 0
+            wn_primeira_valor = 0
+            wn_parcela_valor = 0
             ' 1 is debit, 2 cheque and 3 carnê, and 3 is used when the text names no method.
-            wc_parcela_forma = 3
-            wc_parcela_forma_resto = 3
+            wn_parcela_forma = 3
+            wn_parcela_forma_resto = 3
 
             ' The start date defaults to today and is replaced only by a valid date found after
             ' the "Vigência" header.
-            wc_data = Today
+            wd_data = Today
             WC_DiaRef = ""
             WC_mes = ""
             WC_AnoRef = ""
-            WC_dia = -1
+            WN_dia = -1
             WC_texto = ""
-            WC_primeira_mudou = False
-            wc_linha_rel = verifica_linha_texto_2(TextBox1, "Proposta Nº Vigência", "Proposta No Vigência")
-            If wc_linha_rel <> 0 Then
-                WC_texto = my_trim(conteudo_linha(TextBox1, wc_linha_rel + 1))
+            WL_primeira_mudou = False
+            wn_linha_rel = verifica_linha_texto_2(TextBox1, "Proposta Nº Vigência", "Proposta No Vigência")
+            If wn_linha_rel <> 0 Then
+                WC_texto = my_trim(conteudo_linha(TextBox1, wn_linha_rel + 1))
 
                 WC_texto_bloco = bloco_da_linha(WC_texto, 2)
                 ' A trailing "a" is cut off so IsDate can read the rest of the block.
@@ -57,35 +57,35 @@ Partial Public Class frmImportacaoProposta
                 End If
 
                 If IsDate(WC_texto_bloco) Then
-                    wc_data = WC_texto_bloco
+                    wd_data = WC_texto_bloco
                 End If
             End If
 
-            wc_linha_rel = verifica_linha_texto(TextBox1, "Dia Preferencial para Pagamento")
-            If wc_linha_rel <> 0 Then
-                WC_texto = my_trim(conteudo_linha(TextBox1, wc_linha_rel + 1))
+            wn_linha_rel = verifica_linha_texto(TextBox1, "Dia Preferencial para Pagamento")
+            If wn_linha_rel <> 0 Then
+                WC_texto = my_trim(conteudo_linha(TextBox1, wn_linha_rel + 1))
                 If IsNumeric(WC_texto) Then
                     ' Only days up to 31 are taken. -1 marks that no preferred day was found.
                     If Val(WC_texto) <= 31 Then
-                        WC_dia = Val(WC_texto)
+                        WN_dia = Val(WC_texto)
                     End If
                 End If
             End If
 
 
-            Dim WC_PARCELADO As Boolean
+            Dim WL_PARCELADO As Boolean
             Dim WC_texto_parcela_bloco As String
             Dim WC_texto_parcela_bloco2 As String
 
-            WC_PARCELADO = False
+            WL_PARCELADO = False
             ' Row 0 is used below, so this assumes cab_parcelas is empty before this call.
             VariaveisPublicas.dsImportaMemoria.cab_parcelas.Rows.Add()
             With VariaveisPublicas.dsImportaMemoria.cab_parcelas.Rows(0)
                 .Item("tipomovimento") = 1
                 .Item("qtdparcelas") = 1
-                wc_linha_rel = verifica_linha_texto(TextBox1, "Tipo de Cobrança")
-                If wc_linha_rel <> 0 Then
-                    WC_texto = my_trim(conteudo_linha(TextBox1, wc_linha_rel + 1))
+                wn_linha_rel = verifica_linha_texto(TextBox1, "Tipo de Cobrança")
+                If wn_linha_rel <> 0 Then
+                    WC_texto = my_trim(conteudo_linha(TextBox1, wn_linha_rel + 1))
 
                     If Mid(WC_texto, 1, 7) = "À VISTA" Or Mid(WC_texto, 1, 7) = "(À VIST" Then
                         .Item("qtdparcelas") = 1
@@ -107,7 +107,7 @@ Partial Public Class frmImportacaoProposta
                             ' In the "n+m" form both counts are single digits at positions 1 and
                             ' 3, e.g. "1+9" gives 10 installments.
                             If Mid(WC_texto, 2, 1) = "+" Then
-                                WC_PARCELADO = True
+                                WL_PARCELADO = True
                                 WC_texto_parcela_bloco = Mid(WC_texto, 1, 1)
                                 WC_texto_parcela_bloco2 = Mid(WC_texto, 3, 1)
                             Else
@@ -122,69 +122,69 @@ Partial Public Class frmImportacaoProposta
                         If IsNumeric(WC_texto_parcela_bloco) And IsNumeric(WC_texto_parcela_bloco2) Then
                             .Item("qtdparcelas") = Val(WC_texto_parcela_bloco) + Val(WC_texto_parcela_bloco2)
                             If Val(WC_texto_parcela_bloco) = 0 Then
-                                WC_primeira_mudou = True
+                                WL_primeira_mudou = True
                             End If
                         End If
 
                     End If
 
                     ' montagem da primeira parcela
-                    If WC_PARCELADO Then
+                    If WL_PARCELADO Then
                         ' With "n+m" the first and later installments get the same amount, read
                         ' from the line before "Dia Preferencial".
-                        wc_linha_rel = verifica_linha_texto(TextBox1, "Dia Preferencial")
-                        If wc_linha_rel <> 0 Then
-                            WC_texto_parcela_bloco = my_trim(conteudo_linha(TextBox1, wc_linha_rel - 1))
+                        wn_linha_rel = verifica_linha_texto(TextBox1, "Dia Preferencial")
+                        If wn_linha_rel <> 0 Then
+                            WC_texto_parcela_bloco = my_trim(conteudo_linha(TextBox1, wn_linha_rel - 1))
                             WC_texto_parcela_bloco = ultimo_bloco(WC_texto_parcela_bloco)
                             If IsNumeric(WC_texto_parcela_bloco) Then
-                                wc_primeira_valor = WC_texto_parcela_bloco
-                                wc_parcela_valor = WC_texto_parcela_bloco
+                                wn_primeira_valor = WC_texto_parcela_bloco
+                                wn_parcela_valor = WC_texto_parcela_bloco
                             End If
                         End If
                     Else
                         If verificar_texto_existe_string(WC_texto, "Santander") Or verificar_texto_existe_string(WC_texto, "Caixa Economica") Then
-                            ' In this branch wc_linha_rel still points at the "Tipo de Cobrança"
+                            ' In this branch wn_linha_rel still points at the "Tipo de Cobrança"
                             ' line, so the amount is the last block three lines below it.
-                            WC_texto_parcela_bloco = my_trim(conteudo_linha(TextBox1, wc_linha_rel + 3))
+                            WC_texto_parcela_bloco = my_trim(conteudo_linha(TextBox1, wn_linha_rel + 3))
                             WC_texto_parcela_bloco = ultimo_bloco(WC_texto_parcela_bloco)
                             If IsNumeric(WC_texto_parcela_bloco) Then
-                                wc_primeira_valor = WC_texto_parcela_bloco
-                                wc_parcela_valor = WC_texto_parcela_bloco
+                                wn_primeira_valor = WC_texto_parcela_bloco
+                                wn_parcela_valor = WC_texto_parcela_bloco
                             End If
                         Else
                             WC_texto_parcela_bloco = ultimo_bloco(WC_texto)
                             If IsNumeric(WC_texto_parcela_bloco) Then
-                                wc_primeira_valor = ultimo_bloco(WC_texto)
-                                wc_parcela_valor = ultimo_bloco(WC_texto)
+                                wn_primeira_valor = ultimo_bloco(WC_texto)
+                                wn_parcela_valor = ultimo_bloco(WC_texto)
                             End If
                         End If
 
                     End If
 
                     ' montagem do default das outras parcelas
-                    wc_parcela_forma = 3
-                    wc_parcela_forma_resto = 3
+                    wn_parcela_forma = 3
+                    wn_parcela_forma_resto = 3
 
                     ' The first match wins: CHEQUE is tested before CARNÊ, and CARNÊ before
                     ' DÉBITO. Only DÉBITO (1) fills the bank data.
                     If verificar_texto_existe_string(WC_texto, "CHEQUE") Then
-                        wc_parcela_forma = 2
-                        wc_parcela_forma_resto = 2
+                        wn_parcela_forma = 2
+                        wn_parcela_forma_resto = 2
                     ElseIf verificar_texto_existe_string(WC_texto, "CARNÊ") Then
-                        wc_parcela_forma = 3
-                        wc_parcela_forma_resto = 3
+                        wn_parcela_forma = 3
+                        wn_parcela_forma_resto = 3
                     ElseIf verificar_texto_existe_string(WC_texto, "DÉBITO") Then
-                        wc_parcela_forma = 1
-                        wc_parcela_forma_resto = 1
+                        wn_parcela_forma = 1
+                        wn_parcela_forma_resto = 1
 
                         ' montagem do texto em conta
-                        If WC_PARCELADO Then
-                            ' wc_linha_rel may now point at the "Dia Preferencial" line read
+                        If WL_PARCELADO Then
+                            ' wn_linha_rel may now point at the "Dia Preferencial" line read
                             ' above, so "Tipo de Cobrança" is looked up again before reading the
                             ' bank line three rows below it.
-                            wc_linha_rel = verifica_linha_texto(TextBox1, "Tipo de Cobrança")
-                            If wc_linha_rel <> 0 Then
-                                WC_texto = my_trim(conteudo_linha(TextBox1, wc_linha_rel + 3))
+                            wn_linha_rel = verifica_linha_texto(TextBox1, "Tipo de Cobrança")
+                            If wn_linha_rel <> 0 Then
+                                WC_texto = my_trim(conteudo_linha(TextBox1, wn_linha_rel + 3))
                                 WC_texto_parcela_bloco = my_trim(conteudo_linha_enquanto_cadeia(WC_texto, "0123456789"))
                                 If IsNumeric(WC_texto_parcela_bloco) Then
                                     wc_banco = WC_texto_parcela_bloco
@@ -197,9 +197,9 @@ Partial Public Class frmImportacaoProposta
                                     wc_agencia = WC_texto_parcela_bloco
                                 End If
 
-                                wc_linha_rel = verifica_linha_texto(TextBox1, "Dia Preferencial")
-                                If wc_linha_rel <> 0 Then
-                                    WC_texto_parcela_bloco = my_trim(conteudo_linha(TextBox1, wc_linha_rel - 1))
+                                wn_linha_rel = verifica_linha_texto(TextBox1, "Dia Preferencial")
+                                If wn_linha_rel <> 0 Then
+                                    WC_texto_parcela_bloco = my_trim(conteudo_linha(TextBox1, wn_linha_rel - 1))
                                     ' The last block of this line is the amount read for the first
                                     ' installment, so it is dropped and the account is the last
                                     ' block left.
@@ -220,10 +220,10 @@ Partial Public Class frmImportacaoProposta
                             WC_texto_parcela_bloco = my_trim(conteudo_linha_enquanto_cadeia(WC_texto_parcela_bloco, "0123456789"))
                             wc_banco = WC_texto_parcela_bloco
                             If verificar_texto_existe_string(WC_texto, "Santander") Or verificar_texto_existe_string(WC_texto, "Caixa Economica") Then
-                                ' wc_linha_rel still holds the "Tipo de Cobrança" line here, so
+                                ' wn_linha_rel still holds the "Tipo de Cobrança" line here, so
                                 ' agency and account are the first two blocks three lines below
                                 ' it.
-                                WC_texto_parcela_bloco = my_trim(conteudo_linha(TextBox1, wc_linha_rel + 3))
+                                WC_texto_parcela_bloco = my_trim(conteudo_linha(TextBox1, wn_linha_rel + 3))
                                 wc_agencia = bloco_da_linha(WC_texto_parcela_bloco, 1)
                                 wc_conta = bloco_da_linha(WC_texto_parcela_bloco, 2)
                             Else
@@ -239,9 +239,9 @@ Partial Public Class frmImportacaoProposta
                         End If
 
                         ' montagem do cpfcnpj e pessoa
-                        wc_linha_rel = verifica_linha_texto(TextBox1, "Nome do Correntista")
-                        If wc_linha_rel <> 0 Then
-                            WC_texto = my_trim(conteudo_linha(TextBox1, wc_linha_rel + 1))
+                        wn_linha_rel = verifica_linha_texto(TextBox1, "Nome do Correntista")
+                        If wn_linha_rel <> 0 Then
+                            WC_texto = my_trim(conteudo_linha(TextBox1, wn_linha_rel + 1))
                             WC_texto_parcela_bloco = my_trim(ultimo_bloco(WC_texto))
                             ' A length of 14 matches a formatted CPF (11 digits plus 3 separators,
                             ' as acerto_cpf builds) and 18 a formatted CNPJ (14 digits plus 4). If
@@ -267,36 +267,36 @@ Partial Public Class frmImportacaoProposta
 
             ' montagem do vetor de parcelas
 
-            For WC_CONTADOR = 1 To VariaveisPublicas.dsImportaMemoria.cab_parcelas.Rows(0).Item("qtdparcelas")
+            For WN_CONTADOR = 1 To VariaveisPublicas.dsImportaMemoria.cab_parcelas.Rows(0).Item("qtdparcelas")
                 VariaveisPublicas.dsImportaMemoria.parcelas.Rows.Add()
                 With VariaveisPublicas.dsImportaMemoria.parcelas.Rows(VariaveisPublicas.dsImportaMemoria.parcelas.Rows.Count - 1)
                     ' The first installment falls on the start date unless the first count was 0.
-                    If WC_CONTADOR = 1 Then
-                        .Item("valor") = wc_primeira_valor
-                        .Item("id_formapag") = wc_parcela_forma
+                    If WN_CONTADOR = 1 Then
+                        .Item("valor") = wn_primeira_valor
+                        .Item("id_formapag") = wn_parcela_forma
 
-                        If WC_primeira_mudou Then
-                            If WC_dia = -1 Then
+                        If WL_primeira_mudou Then
+                            If WN_dia = -1 Then
                                 ' AddMonths keeps the day where the month allows it and otherwise
                                 ' uses the month's last day, e.g. the 31st plus one month gives
                                 ' the 30th in a 30-day month.
-                                wc_data = wc_data.AddMonths(1)
+                                wd_data = wd_data.AddMonths(1)
 
                             Else
-                                wc_data = wc_data.AddMonths(1)
+                                wd_data = wd_data.AddMonths(1)
                                 ' If the preferred day does not exist in that month, IsDate fails
                                 ' and the month-shifted date is kept.
-                                WC_texto = Rotinas.strzeron(WC_dia, 2) & "/" & Rotinas.strzeron(Month(wc_data), 2) & "/" & Rotinas.strzeron(Year(wc_data), 4)
+                                WC_texto = Rotinas.strzeron(WN_dia, 2) & "/" & Rotinas.strzeron(Month(wd_data), 2) & "/" & Rotinas.strzeron(Year(wd_data), 4)
                                 If IsDate(WC_texto) Then
-                                    wc_data = WC_texto
+                                    wd_data = WC_texto
                                 End If
 
                             End If
                         End If
 
-                        .Item("vencimento") = wc_data
+                        .Item("vencimento") = wd_data
 
-                        If wc_parcela_forma = 1 Then ' débito em conta
+                        If wn_parcela_forma = 1 Then ' débito em conta
                             .Item("codbanco") = wc_banco
                             .Item("agencia") = wc_agencia
                             .Item("conta") = wc_conta
@@ -304,18 +304,18 @@ Partial Public Class frmImportacaoProposta
                             .Item("cpfcnpj") = wc_cpfcnpj
                         End If
                     Else
-                        .Item("valor") = wc_parcela_valor
-                        .Item("id_formapag") = wc_parcela_forma_resto
+                        .Item("valor") = wn_parcela_valor
+                        .Item("id_formapag") = wn_parcela_forma_resto
 
                         ' montagem do vencimento
-                        wc_data = wc_data.AddMonths(1)
+                        wd_data = wd_data.AddMonths(1)
 
 
                         ' With no preferred day, later installments fall on today's day of the
                         ' month, not on the start date's day.
-                        WC_DiaRef = IIf(WC_dia = -1, Today.Day, WC_dia)
-                        WC_mes = Rotinas.strzeron(Month(wc_data), 2)
-                        WC_AnoRef = Rotinas.strzeron(Year(wc_data), 4)
+                        WC_DiaRef = IIf(WN_dia = -1, Today.Day, WN_dia)
+                        WC_mes = Rotinas.strzeron(Month(wd_data), 2)
+                        WC_AnoRef = Rotinas.strzeron(Year(wd_data), 4)
 
                         ' The date is built as day/month/year, so IsDate and CDate read it
                         ' correctly only under a culture that parses that order.
@@ -360,7 +360,7 @@ Partial Public Class frmImportacaoProposta
 
                         End If
 
-                        If wc_parcela_forma_resto = 1 Then ' débito em conta
+                        If wn_parcela_forma_resto = 1 Then ' débito em conta
                             .Item("codbanco") = wc_banco
                             .Item("agencia") = wc_agencia
                             .Item("conta") = wc_conta
@@ -380,9 +380,9 @@ Partial Public Class frmImportacaoProposta
                 .Item("adicional") = 0
                 .Item("IOF") = 0
 
-                wc_linha_rel = verifica_linha_texto(TextBox1, "DEMONSTRATIVO DE PRÊMIO")
-                If wc_linha_rel <> 0 Then
-                    WC_texto = my_trim(conteudo_linha(TextBox1, wc_linha_rel + 2))
+                wn_linha_rel = verifica_linha_texto(TextBox1, "DEMONSTRATIVO DE PRÊMIO")
+                If wn_linha_rel <> 0 Then
+                    WC_texto = my_trim(conteudo_linha(TextBox1, wn_linha_rel + 2))
 
                     WC_texto_bloco = my_trim(bloco_da_linha(WC_texto, 1))
                     If IsNumeric(WC_texto_bloco) Then
@@ -403,16 +403,16 @@ Partial Public Class frmImportacaoProposta
                     If IsNumeric(WC_texto_bloco) Then
                         ' IOF is calculated from the ramos percentage, not read from the text,
                         ' e.g. a net premium of 1000 at 7 percent gives 70.
-                        .Item("iof") = (.Item("premioliquido") + .Item("custoapolice")) * wc_iof_porcentagem / 100
+                        .Item("iof") = (.Item("premioliquido") + .Item("custoapolice")) * wn_iof_porcentagem / 100
                     End If
 
                 End If
 
 
                 .Item("descontocorretor") = 0
-                wc_linha_rel = verifica_linha_texto(TextBox1, "Desconto Especial")
-                If wc_linha_rel <> 0 Then
-                    WC_texto = my_trim(conteudo_linha(TextBox1, wc_linha_rel + 1))
+                wn_linha_rel = verifica_linha_texto(TextBox1, "Desconto Especial")
+                If wn_linha_rel <> 0 Then
+                    WC_texto = my_trim(conteudo_linha(TextBox1, wn_linha_rel + 1))
 
                     ' On a bonus line the discount is the third block. Otherwise it is the first
                     ' block.
