@@ -9,40 +9,40 @@ Partial Public Class frmImportacaoProposta
     Public Function carregar_financeiro_05185_VELHO() As Boolean
         Try
             Dim wc_aux, wc_dia_OK, wc_aux2 As String
-            Dim wc_valor1_OK, wc_valor2_OK As Single
-            Dim wc_diavenc As Integer
-            Dim wc_parcela1, wc_parcresto As Integer
-            Dim wc_iof As Single
-            Dim wc_parce_sa_lanca_carteira As Boolean
-            Dim wc_inx, xy As Integer
+            Dim wn_valor1_OK, wn_valor2_OK As Single
+            Dim wn_diavenc As Integer
+            Dim wn_parcela1, wn_parcresto As Integer
+            Dim wn_iof As Single
+            Dim wl_parce_sa_lanca_carteira As Boolean
+            Dim wn_inx, xy As Integer
             Dim wc_aux3, wc_ano_at, wc_mes_at, wc_venc_string As String
-            Dim wc_data As Date
-            Dim wc_dia_inicio As Integer
+            Dim wd_data As Date
+            Dim wn_dia_inicio As Integer
 
             ' Reading row 0 throws when ramos has no rows, so the function returns False before
             ' any row is added.
-            wc_iof = frmFinanceiroProposta.DsetCadastro.ramos.Rows(0)("iof")
-            wc_valor1_OK = 0
-            wc_valor2_OK = 0
-            wc_parcela1 = 3
-            wc_parcresto = 3
+            wn_iof = frmFinanceiroProposta.DsetCadastro.ramos.Rows(0)("iof")
+            wn_valor1_OK = 0
+            wn_valor2_OK = 0
+            wn_parcela1 = 3
+            wn_parcresto = 3
             wc_dia_OK = ""
-            wc_data = Today
+            wd_data = Today
             wc_mes_at = ""
             wc_ano_at = ""
             wc_aux2 = ""
             ' -1 means no preferred payment day was read.
-            wc_diavenc = -1
+            wn_diavenc = -1
             wc_venc_string = ""
-            wc_parce_sa_lanca_carteira = False
+            wl_parce_sa_lanca_carteira = False
 
             '------------------------ cab_parcelas
             '------------------------ cab_parcelas
-            wc_inx = verifica_linha_texto(Me.TextBox1, "Proposta Nº Vigência")
+            wn_inx = verifica_linha_texto(Me.TextBox1, "Proposta Nº Vigência")
             ' Any nonzero index from verifica_linha_texto counts as found. The value sits on the
             ' line after the label.
-            If wc_inx Then
-                wc_aux = my_trim(conteudo_linha(Me.TextBox1, wc_inx + 1))
+            If wn_inx Then
+                wc_aux = my_trim(conteudo_linha(Me.TextBox1, wn_inx + 1))
                 wc_aux2 = bloco_da_linha(wc_aux, 2)
                 ' A trailing "a" is dropped from the second block so IsDate can parse it. Without
                 ' a valid date the start stays Today.
@@ -50,17 +50,17 @@ Partial Public Class frmImportacaoProposta
                     wc_aux2 = Mid(wc_aux2, 1, Len(wc_aux2) - 1)
                 End If
                 If IsDate(wc_aux2) Then
-                    wc_data = wc_aux2
+                    wd_data = wc_aux2
                 End If
             End If
-            wc_dia_inicio = wc_data.Day
+            wn_dia_inicio = wd_data.Day
 
-            wc_inx = verifica_linha_texto(Me.TextBox1, "Dia Preferencial para Pagamento")
-            If wc_inx Then
-                wc_aux = my_trim(conteudo_linha(Me.TextBox1, wc_inx + 1))
-                ' Values above 31 leave wc_diavenc at -1.
+            wn_inx = verifica_linha_texto(Me.TextBox1, "Dia Preferencial para Pagamento")
+            If wn_inx Then
+                wc_aux = my_trim(conteudo_linha(Me.TextBox1, wn_inx + 1))
+                ' Values above 31 leave wn_diavenc at -1.
                 If IsNumeric(wc_aux) AndAlso Val(wc_aux) <= 31 Then
-                    wc_diavenc = Val(wc_aux)
+                    wn_diavenc = Val(wc_aux)
                 End If
             End If
             dsImportaMemoria.cab_parcelas.Rows.Add()
@@ -69,9 +69,9 @@ Partial Public Class frmImportacaoProposta
                 ' If the payment line is missing or its counts don't parse, the plan stays at one
                 ' installment.
                 .Item("qtdparcelas") = 1
-                wc_inx = verifica_linha_texto(Me.TextBox1, "Tipo de Cobrança")
-                If wc_inx Then
-                    wc_aux = my_trim(conteudo_linha(Me.TextBox1, wc_inx + 1))
+                wn_inx = verifica_linha_texto(Me.TextBox1, "Tipo de Cobrança")
+                If wn_inx Then
+                    wc_aux = my_trim(conteudo_linha(Me.TextBox1, wn_inx + 1))
                     If Mid(wc_aux, 1, 7) = "À VISTA" Or Mid(wc_aux, 1, 7) = "(À VIST" Then
                         .Item("qtdparcelas") = 1
                     Else
@@ -98,7 +98,7 @@ Partial Public Class frmImportacaoProposta
                             If Val(wc_aux2) = 0 Then
                                 ' A first count of 0 means no down payment, so the first
                                 ' installment is moved a month past the start.
-                                wc_parce_sa_lanca_carteira = True
+                                wl_parce_sa_lanca_carteira = True
                             End If
                         End If
                     End If
@@ -106,40 +106,40 @@ Partial Public Class frmImportacaoProposta
                     ' is the last block of the payment line. The first and remaining installments
                     ' get the same value.
                     If verificar_texto_existe_string(wc_aux, "Santander") Or verificar_texto_existe_string(wc_aux, "Caixa Economica") Then
-                        wc_aux2 = my_trim(conteudo_linha(Me.TextBox1, wc_inx + 3))
+                        wc_aux2 = my_trim(conteudo_linha(Me.TextBox1, wn_inx + 3))
                         wc_aux2 = ultimo_bloco(wc_aux2)
                         If IsNumeric(wc_aux2) Then
-                            wc_valor2_OK = wc_aux2
-                            wc_valor1_OK = wc_aux2
+                            wn_valor2_OK = wc_aux2
+                            wn_valor1_OK = wc_aux2
                         End If
                     Else
                         wc_aux2 = ultimo_bloco(wc_aux)
                         If IsNumeric(wc_aux2) Then
-                            wc_valor2_OK = ultimo_bloco(wc_aux)
-                            wc_valor1_OK = ultimo_bloco(wc_aux)
+                            wn_valor2_OK = ultimo_bloco(wc_aux)
+                            wn_valor1_OK = ultimo_bloco(wc_aux)
                         End If
                     End If
                     ' These become id_formapag: 2 cheque, 3 carnê, 1 debit. The checks run in this
                     ' order, so a line holding several of these words takes the first match.
-                    wc_parcela1 = 3
-                    wc_parcresto = 3
+                    wn_parcela1 = 3
+                    wn_parcresto = 3
 
                     If verificar_texto_existe_string(wc_aux, "CHEQUE") Then
-                        wc_parcela1 = 2
-                        wc_parcresto = 2
+                        wn_parcela1 = 2
+                        wn_parcresto = 2
                     ElseIf verificar_texto_existe_string(wc_aux, "CARNÊ") Then
-                        wc_parcela1 = 3
-                        wc_parcresto = 3
+                        wn_parcela1 = 3
+                        wn_parcresto = 3
                     ElseIf verificar_texto_existe_string(wc_aux, "DÉBITO") Then
-                        wc_parcela1 = 1
-                        wc_parcresto = 1
+                        wn_parcela1 = 1
+                        wn_parcresto = 1
                         ' The bank code is taken from the text after "EM CONTA". For other banks,
                         ' the agency and account are the first two blocks after that code.
                         wc_aux2 = my_trim(conteudo_linha_apostexto(wc_aux, "EM CONTA"))
                         wc_aux2 = my_trim(conteudo_linha_enquanto_cadeia(wc_aux2, "0123456789"))
                         wc_banco = wc_aux2
                         If verificar_texto_existe_string(wc_aux, "Santander") Or verificar_texto_existe_string(wc_aux, "Caixa Economica") Then
-                            wc_aux2 = my_trim(conteudo_linha(Me.TextBox1, wc_inx + 3))
+                            wc_aux2 = my_trim(conteudo_linha(Me.TextBox1, wn_inx + 3))
                             wc_agencia = bloco_da_linha(wc_aux2, 1)
                             wc_conta = bloco_da_linha(wc_aux2, 2)
 
@@ -150,9 +150,9 @@ Partial Public Class frmImportacaoProposta
                             wc_conta = bloco_da_linha(wc_aux2, 2)
                         End If
 
-                        wc_inx = verifica_linha_texto(Me.TextBox1, "Nome do Correntista")
-                        If wc_inx Then
-                            wc_aux = my_trim(conteudo_linha(Me.TextBox1, wc_inx + 1))
+                        wn_inx = verifica_linha_texto(Me.TextBox1, "Nome do Correntista")
+                        If wn_inx Then
+                            wc_aux = my_trim(conteudo_linha(Me.TextBox1, wn_inx + 1))
                             wc_aux = my_trim(ultimo_bloco(wc_aux))
                             ' A formatted CPF has 14 characters and a formatted CNPJ has 18. Both
                             ' are form fields, so when neither length matches they keep whatever
@@ -179,28 +179,28 @@ Partial Public Class frmImportacaoProposta
                 dsImportaMemoria.parcelas.Rows.Add()
                 With dsImportaMemoria.parcelas.Rows(dsImportaMemoria.parcelas.Rows.Count - 1)
                     If xy = 1 Then
-                        .Item("valor") = wc_valor2_OK
+                        .Item("valor") = wn_valor2_OK
 
-                        .Item("id_formapag") = wc_parcela1
-                        If wc_parce_sa_lanca_carteira Then
+                        .Item("id_formapag") = wn_parcela1
+                        If wl_parce_sa_lanca_carteira Then
                             ' Both branches add a month. With a preferred day, the date is moved
                             ' to that day if it exists in that month. Otherwise AddMonths keeps
                             ' the start day, clamped to the month's end.
-                            If wc_diavenc = -1 Then
-                                wc_data = wc_data.AddMonths(1)
+                            If wn_diavenc = -1 Then
+                                wd_data = wd_data.AddMonths(1)
                             Else
-                                wc_data = wc_data.AddMonths(1)
-                                wc_aux3 = strzeron(wc_diavenc, 2) & "/" & strzeron(Month(wc_data), 2) & "/" & strzeron(Year(wc_data), 4)
+                                wd_data = wd_data.AddMonths(1)
+                                wc_aux3 = strzeron(wn_diavenc, 2) & "/" & strzeron(Month(wd_data), 2) & "/" & strzeron(Year(wd_data), 4)
                                 If IsDate(wc_aux3) Then
-                                    wc_data = wc_aux3
+                                    wd_data = wc_aux3
                                 End If
                             End If
                         End If
 
-                        .Item("vencimento") = wc_data
+                        .Item("vencimento") = wd_data
 
                         ' Bank details are copied only for debit (form 1).
-                        If wc_parcela1 = 1 Then
+                        If wn_parcela1 = 1 Then
                             .Item("codbanco") = wc_banco
                             .Item("agencia") = wc_agencia
                             .Item("conta") = wc_conta
@@ -209,17 +209,17 @@ Partial Public Class frmImportacaoProposta
                         End If
 
                     Else
-                        .Item("valor") = wc_valor1_OK
-                        .Item("id_formapag") = wc_parcresto
-                        ' wc_data advances once per installment. Only its month and year are used
+                        .Item("valor") = wn_valor1_OK
+                        .Item("id_formapag") = wn_parcresto
+                        ' wd_data advances once per installment. Only its month and year are used
                         ' below.
-                        wc_data = wc_data.AddMonths(1)
+                        wd_data = wd_data.AddMonths(1)
                         ' Without a preferred day this uses the start date's day. The
                         ' day is not zero-padded, and the dd/mm/yyyy string relies on a culture
                         ' that reads the day first.
-                        wc_dia_OK = IIf(wc_diavenc = -1, wc_dia_inicio, wc_diavenc)
-                        wc_mes_at = strzeron(Month(wc_data), 2)
-                        wc_ano_at = strzeron(Year(wc_data), 4)
+                        wc_dia_OK = IIf(wn_diavenc = -1, wn_dia_inicio, wn_diavenc)
+                        wc_mes_at = strzeron(Month(wd_data), 2)
+                        wc_ano_at = strzeron(Year(wd_data), 4)
                         wc_venc_string = wc_dia_OK & "/" & wc_mes_at & "/" & wc_ano_at
 
                         ' A day missing from the month steps down until it parses, e.g. 31 in a
@@ -263,7 +263,7 @@ Partial Public Class frmImportacaoProposta
                             End If
                         End If
 
-                        If wc_parcresto = 1 Then
+                        If wn_parcresto = 1 Then
                             .Item("codbanco") = wc_banco
                             .Item("agencia") = wc_agencia
                             .Item("conta") = wc_conta
@@ -287,11 +287,11 @@ Partial Public Class frmImportacaoProposta
                 .Item("custoapolice") = 0
                 .Item("adicional") = 0
                 .Item("IOF") = 0
-                wc_inx = verifica_linha_texto(Me.TextBox1, "DEMONSTRATIVO DE PRÊMIO")
-                If wc_inx Then
+                wn_inx = verifica_linha_texto(Me.TextBox1, "DEMONSTRATIVO DE PRÊMIO")
+                If wn_inx Then
                     ' Values are on the second line after the header. The blocks are net premium,
                     ' additional, policy cost and IOF, in that order.
-                    wc_aux = my_trim(conteudo_linha(Me.TextBox1, wc_inx + 2))
+                    wc_aux = my_trim(conteudo_linha(Me.TextBox1, wn_inx + 2))
                     wc_aux2 = my_trim(bloco_da_linha(wc_aux, 1))
                     If IsNumeric(wc_aux2) Then
                         .Item("premioliquido") = wc_aux2
@@ -311,9 +311,9 @@ Partial Public Class frmImportacaoProposta
                 End If
 
                 .Item("descontocorretor") = 0
-                wc_inx = verifica_linha_texto(Me.TextBox1, "Desconto Especial")
-                If wc_inx Then
-                    wc_aux = my_trim(conteudo_linha(Me.TextBox1, wc_inx + 1))
+                wn_inx = verifica_linha_texto(Me.TextBox1, "Desconto Especial")
+                If wn_inx Then
+                    wc_aux = my_trim(conteudo_linha(Me.TextBox1, wn_inx + 1))
                     ' On a bonus line the discount is the third block.
                     If UCase(Mid(wc_aux, 1, 5)) = "BONUS" Or UCase(Mid(wc_aux, 1, 5)) = "BÔNUS" Then
                         wc_aux = my_trim(bloco_da_linha(wc_aux, 3))
