@@ -12,23 +12,23 @@ Partial Public Class frmImportacaoProposta
     Function carregar_financeiro_05886() As Boolean
         Try
             Dim wc_linha, wc_bloco2, wc_bloco1, wc_forma As String
-            Dim wc_iniciovigencia As DateTime
-            Dim wc_linhades, wc_linhaparcela As Integer
-            Dim wc_parcela As Boolean
-            Dim wc_val1, wc_val2, wc_desconto, wc_taxa, wc_pc, wc_iof As Single
-            Dim wc_z, wc_pos, wc_tam, wc_aux As Integer
+            Dim wd_iniciovigencia As DateTime
+            Dim wn_linhades, wn_linhaparcela As Integer
+            Dim wl_parcela As Boolean
+            Dim wn_val1, wn_val2, wn_desconto, wn_taxa, wn_pc, wn_iof As Single
+            Dim wn_z, wn_pos, wn_tam, wn_aux As Integer
 
             ' The tax rate is a percentage taken from the first branch row. It is used only for
             ' card form 97.
-            wc_taxa = frmFinanceiroProposta.DsetCadastro.ramos.Rows(0)("iof")
-            wc_val2 = 0 'preco total
-            wc_val1 = 0 'premiio liquido
+            wn_taxa = frmFinanceiroProposta.DsetCadastro.ramos.Rows(0)("iof")
+            wn_val2 = 0 'preco total
+            wn_val1 = 0 'premiio liquido
 
-            wc_parcela = False
+            wl_parcela = False
             ' Chooses between the two proposal layouts. Every line offset below depends on this
             ' flag.
             If verifica_proposta_nova_portoseguro_windows() = True Then
-                wc_parcela = True
+                wl_parcela = True
             End If
 
             'cria foto do proposta-financeiro
@@ -39,12 +39,12 @@ Partial Public Class frmImportacaoProposta
                 .Item("qtdparcelas") = 1
             End With
 
-            wc_linhades = verifica_linha_texto(TextBox1, "VALOR DAS PARCELAS")
-            If wc_linhades <> 0 Then
+            wn_linhades = verifica_linha_texto(TextBox1, "VALOR DAS PARCELAS")
+            If wn_linhades <> 0 Then
                 wc_forma = "11" 'boleto por padrao
 
-                If wc_parcela = True Then
-                    wc_linha = conteudo_linha(TextBox1, wc_linhades + 2)
+                If wl_parcela = True Then
+                    wc_linha = conteudo_linha(TextBox1, wn_linhades + 2)
                     wc_bloco2 = bloco_da_linha(wc_linha, 2)
                     ' "A" in the second block counts as a single installment.
                     If wc_bloco2 = "A" Then
@@ -60,7 +60,7 @@ Partial Public Class frmImportacaoProposta
                         wc_forma = wc_bloco1
                     End If
                 Else
-                    wc_linha = conteudo_linha(TextBox1, wc_linhades + 6)
+                    wc_linha = conteudo_linha(TextBox1, wn_linhades + 6)
                     ' Digits and "A" are kept, but IsNumeric rejects "A". In that case the default
                     ' count of 1 stays.
                     wc_linha = conteudo_linha_enquanto_cadeia(wc_linha, "0123456789A")
@@ -68,62 +68,62 @@ Partial Public Class frmImportacaoProposta
                         dsImportaMemoria.cab_parcelas.Rows(0).Item("qtdparcelas") = wc_linha 'qtde parcela
                     End If
 
-                    If wc_linhades <> 0 Then
-                        wc_forma = conteudo_linha(TextBox1, wc_linhades + 4) 'forma parcelamento (boleto, cheque...)
+                    If wn_linhades <> 0 Then
+                        wc_forma = conteudo_linha(TextBox1, wn_linhades + 4) 'forma parcelamento (boleto, cheque...)
                         wc_forma = conteudo_linha_enquanto_cadeia(wc_forma, "0123456789")
                     End If
                 End If
             End If
 
-            wc_linhaparcela = verifica_linha_texto(TextBox1, "Parcela Tipo")
-            If wc_linhaparcela = 0 Then
+            wn_linhaparcela = verifica_linha_texto(TextBox1, "Parcela Tipo")
+            If wn_linhaparcela = 0 Then
                 ' Without the "Parcela Tipo" header, the installment table is assumed to begin
                 ' seven lines below the values label.
-                wc_linhaparcela = wc_linhades + 7
+                wn_linhaparcela = wn_linhades + 7
             End If
 
-            wc_pc = 0 'parcela 1
-            wc_iof = 0 'parcelas pos 1
+            wn_pc = 0 'parcela 1
+            wn_iof = 0 'parcelas pos 1
 
-            If wc_parcela = True Then
-                wc_linhades = verifica_linha_texto(TextBox1, "1ª Parcela")
-                If wc_linhades <> 0 Then
-                    wc_linha = conteudo_linha(TextBox1, wc_linhades + 1)
+            If wl_parcela = True Then
+                wn_linhades = verifica_linha_texto(TextBox1, "1ª Parcela")
+                If wn_linhades <> 0 Then
+                    wc_linha = conteudo_linha(TextBox1, wn_linhades + 1)
                     wc_linha = bloco_da_linha(wc_linha, 1)
                     If IsNumeric(wc_linha) = True Then
-                        wc_pc = wc_linha
+                        wn_pc = wc_linha
                     End If
 
                     ' The value for installments 2..n is read three lines below "1ª Parcela". It
                     ' is only read when there is more than one installment.
                     If dsImportaMemoria.cab_parcelas.Rows(0).Item("qtdparcelas") <> 1 Then
-                        wc_linha = conteudo_linha(TextBox1, wc_linhades + 3)
+                        wc_linha = conteudo_linha(TextBox1, wn_linhades + 3)
                         wc_linha = bloco_da_linha(wc_linha, 1)
                         If IsNumeric(wc_linha) = True Then
-                            wc_iof = wc_linha
+                            wn_iof = wc_linha
                         End If
                     End If
                 End If
             End If
 
             ' One parcelas row is added per installment. An installment count of 0 adds none.
-            For wc_z = 1 To dsImportaMemoria.cab_parcelas.Rows(0).Item("qtdparcelas")
+            For wn_z = 1 To dsImportaMemoria.cab_parcelas.Rows(0).Item("qtdparcelas")
                 dsImportaMemoria.parcelas.Rows.Add()
                 With dsImportaMemoria.parcelas.Rows(dsImportaMemoria.parcelas.Rows.Count - 1)
-                    If wc_parcela = True Then
-                        If wc_z = 1 Then
-                            .Item("valor") = wc_pc
+                    If wl_parcela = True Then
+                        If wn_z = 1 Then
+                            .Item("valor") = wn_pc
                         Else
-                            .Item("valor") = wc_iof
+                            .Item("valor") = wn_iof
                         End If
                     Else
-                        ' In this older layout wc_linhades still points at the "VALOR DAS
+                        ' In this older layout wn_linhades still points at the "VALOR DAS
                         ' PARCELAS" label, and the values sit two lines below it. The first
                         ' installment takes the first number on that line. Every later installment
                         ' takes the first number after it, so installments 2..n all get the same
                         ' value.
-                        If wc_linhades <> 0 Then
-                            wc_linha = conteudo_linha(TextBox1, wc_linhades + 2) 'valor parcela
+                        If wn_linhades <> 0 Then
+                            wc_linha = conteudo_linha(TextBox1, wn_linhades + 2) 'valor parcela
                             wc_linha = my_trim(wc_linha)
                             If wc_forma = "21" Then
                                 ' Only form 21 lets a minus sign start the value, so a negative
@@ -133,7 +133,7 @@ Partial Public Class frmImportacaoProposta
                                 wc_bloco2 = conteudo_linha_enquanto_cadeia(wc_linha, "0123456789.,")
                             End If
 
-                            If wc_z <> 1 Then
+                            If wn_z <> 1 Then
                                 wc_bloco2 = conteudo_linha_apostexto(wc_linha, wc_bloco2)
                                 wc_bloco2 = my_trim(wc_bloco2)
                                 wc_bloco2 = conteudo_linha_enquanto_cadeia(wc_bloco2, "0123456789.,")
@@ -144,13 +144,13 @@ Partial Public Class frmImportacaoProposta
                                     ' A leading minus is dropped by removing only the first
                                     ' character. Example: "-250,00" has length 7, so Mid(…, 2, 6)
                                     ' gives "250,00".
-                                    wc_pos = Len(my_trim(wc_bloco2)) - 1
-                                    .Item("valor") = Mid(wc_bloco2, 2, wc_pos)
+                                    wn_pos = Len(my_trim(wc_bloco2)) - 1
+                                    .Item("valor") = Mid(wc_bloco2, 2, wn_pos)
                                 Else
                                     .Item("valor") = wc_bloco2
                                 End If
 
-                                wc_val2 = wc_val2 + .Item("valor")
+                                wn_val2 = wn_val2 + .Item("valor")
                             End If
                         End If
                     End If
@@ -160,11 +160,11 @@ Partial Public Class frmImportacaoProposta
                             .Item("id_formapag") = 5
                             .Item("codbandeira") = 5
 
-                            ' In the newer layout wc_linhades now holds the "1ª Parcela" line
+                            ' In the newer layout wn_linhades now holds the "1ª Parcela" line
                             ' found above, not the values label. Here it only acts as a
                             ' found/not-found flag.
-                            If wc_linhades <> 0 Then
-                                wc_linha = conteudo_linha(TextBox1, wc_linhaparcela + wc_z)
+                            If wn_linhades <> 0 Then
+                                wc_linha = conteudo_linha(TextBox1, wn_linhaparcela + wn_z)
                                 wc_linha = my_trim(wc_linha)
                                 wc_bloco1 = bloco_da_linha(wc_linha, 3)
                                 wc_bloco1 = my_trim(wc_bloco1)
@@ -182,24 +182,24 @@ Partial Public Class frmImportacaoProposta
                         Case "11" 'boleto
                             .Item("id_formapag") = 2 'boleto
 
-                            If wc_linhades <> 0 Then
-                                wc_linha = conteudo_linha(TextBox1, wc_linhaparcela)
+                            If wn_linhades <> 0 Then
+                                wc_linha = conteudo_linha(TextBox1, wn_linhaparcela)
                                 wc_linha = my_trim(wc_linha)
 
                                 If Mid(wc_linha, 1, 7) = "Parcela" Then
-                                    wc_linha = conteudo_linha(TextBox1, wc_linhaparcela + wc_z)
+                                    wc_linha = conteudo_linha(TextBox1, wn_linhaparcela + wn_z)
                                     wc_linha = my_trim(wc_linha)
 
                                     ' A space in the second column means a one-digit installment
                                     ' number. The date then starts one column earlier (10) than
                                     ' for a two-digit number (11).
                                     If Mid(wc_linha, 2, 1) = " " Then
-                                        wc_aux = 10
+                                        wn_aux = 10
                                     Else
-                                        wc_aux = 11
+                                        wn_aux = 11
                                     End If
 
-                                    wc_linha = Mid(wc_linha, wc_aux, 10)
+                                    wc_linha = Mid(wc_linha, wn_aux, 10)
                                     If IsDate(wc_linha) = True Then
                                         .Item("vencimento") = wc_linha
                                     End If
@@ -207,26 +207,26 @@ Partial Public Class frmImportacaoProposta
                             End If
 
                         Case "51" 'debito em conta, credito em conta
-                            If wc_z = 1 Then
+                            If wn_z = 1 Then
                                 .Item("id_formapag") = 1 'dinheiro
                             Else
                                 .Item("id_formapag") = 3 'credito em conta
                             End If
 
-                            If wc_z = 1 Then
-                                If wc_linhades <> 0 Then
-                                    wc_linha = conteudo_linha(TextBox1, wc_linhaparcela + wc_z)
+                            If wn_z = 1 Then
+                                If wn_linhades <> 0 Then
+                                    wc_linha = conteudo_linha(TextBox1, wn_linhaparcela + wn_z)
                                     wc_linha = my_trim(wc_linha)
 
                                     ' Same one-digit/two-digit shift as for boleto, but the date
                                     ' starts at column 7 or 8.
                                     If Mid(wc_linha, 2, 1) = " " Then
-                                        wc_aux = 7
+                                        wn_aux = 7
                                     Else
-                                        wc_aux = 8
+                                        wn_aux = 8
                                     End If
 
-                                    wc_bloco1 = Mid(wc_linha, wc_aux, 10)
+                                    wc_bloco1 = Mid(wc_linha, wn_aux, 10)
                                     If IsDate(wc_bloco1) = True Then
                                         .Item("vencimento") = wc_bloco1
                                     End If
@@ -247,17 +247,17 @@ Partial Public Class frmImportacaoProposta
                         Case "52" 'debito em conta
                             .Item("id_formapag") = 1 'dinheiro
 
-                            If wc_linhades <> 0 Then
-                                wc_linha = conteudo_linha(TextBox1, wc_linhaparcela + wc_z)
+                            If wn_linhades <> 0 Then
+                                wc_linha = conteudo_linha(TextBox1, wn_linhaparcela + wn_z)
                                 wc_linha = my_trim(wc_linha)
 
                                 If Mid(wc_linha, 2, 1) = " " Then
-                                    wc_aux = 7
+                                    wn_aux = 7
                                 Else
-                                    wc_aux = 8
+                                    wn_aux = 8
                                 End If
 
-                                wc_bloco1 = Mid(wc_linha, wc_aux, 10)
+                                wc_bloco1 = Mid(wc_linha, wn_aux, 10)
                                 If IsDate(wc_bloco1) = True Then
                                     .Item("vencimento") = wc_bloco1
                                 End If
@@ -272,14 +272,14 @@ Partial Public Class frmImportacaoProposta
 
                             End If
                         Case "53" 'cobranca direta
-                            If wc_z = 1 Then
+                            If wn_z = 1 Then
                                 .Item("id_formapag") = 2 'boleto
                             Else
                                 .Item("id_formapag") = 1 'dinheiro
                             End If
 
-                            If wc_z = 1 Then 'boleto a vista
-                                wc_linha = conteudo_linha(TextBox1, wc_linhaparcela + wc_z)
+                            If wn_z = 1 Then 'boleto a vista
+                                wc_linha = conteudo_linha(TextBox1, wn_linhaparcela + wn_z)
                                 wc_linha = my_trim(wc_linha)
                                 ' The cash boleto line always reads its date at column 10, without
                                 ' the one/two-digit check.
@@ -291,16 +291,16 @@ Partial Public Class frmImportacaoProposta
 
                                 'parcelas do meio
 
-                                wc_linha = conteudo_linha(TextBox1, wc_linhaparcela + wc_z)
+                                wc_linha = conteudo_linha(TextBox1, wn_linhaparcela + wn_z)
                                 wc_linha = my_trim(wc_linha)
 
                                 If Mid(wc_linha, 2, 1) = " " Then
-                                    wc_aux = 7
+                                    wn_aux = 7
                                 Else
-                                    wc_aux = 8
+                                    wn_aux = 8
                                 End If
 
-                                wc_bloco1 = Mid(wc_linha, wc_aux, 10)
+                                wc_bloco1 = Mid(wc_linha, wn_aux, 10)
                                 If IsDate(wc_bloco1) = True Then
                                     .Item("vencimento") = wc_bloco1
                                 End If
@@ -316,8 +316,8 @@ Partial Public Class frmImportacaoProposta
                         Case "62" 'cartao de credito
                             .Item("id_formapag") = 5 'cartao visa
 
-                            If wc_linhades <> 0 Then
-                                wc_linha = conteudo_linha(TextBox1, wc_linhaparcela + wc_z)
+                            If wn_linhades <> 0 Then
+                                wc_linha = conteudo_linha(TextBox1, wn_linhaparcela + wn_z)
                                 wc_linha = my_trim(wc_linha)
                                 wc_bloco1 = bloco_da_linha(wc_linha, 3)
                                 wc_bloco1 = my_trim(wc_bloco1)
@@ -344,14 +344,14 @@ Partial Public Class frmImportacaoProposta
                             End If
 
                         Case "81" 'cheque
-                            If wc_z = 1 Then
+                            If wn_z = 1 Then
                                 .Item("id_formapag") = 2 'boleto
                             Else
                                 .Item("id_formapag") = 3 'cheque
                             End If
 
                         Case "25" 'Cobrança Direta
-                            If wc_z = 1 Then
+                            If wn_z = 1 Then
                                 .Item("id_formapag") = 2 'boleto
                             Else
                                 .Item("id_formapag") = 3 'cartao de credito
@@ -362,12 +362,12 @@ Partial Public Class frmImportacaoProposta
                             wc_linha = conteudo_linha_enquanto_cadeia_inverso(wc_linha, "0123456789/")
                             wc_linha = conteudo_linha_enquanto_cadeia_inverso(wc_linha, "0123456789/")
                             If IsDate(wc_linha) = True Then
-                                wc_iniciovigencia = wc_linha
+                                wd_iniciovigencia = wc_linha
 
                                 ' The first installment falls due on the date found, and each
                                 ' later one is one month further on. For example, installment 3
                                 ' falls due two months after the first.
-                                .Item("vencimento") = wc_iniciovigencia.AddMonths(wc_z - 1)
+                                .Item("vencimento") = wd_iniciovigencia.AddMonths(wn_z - 1)
 
                             End If
 
@@ -390,37 +390,37 @@ Partial Public Class frmImportacaoProposta
                 End With
             Next
 
-            wc_z = 1
+            wn_z = 1
             dsImportaMemoria.premios.Rows.Add()
             ' Rows(0) is the row just added only when premios was empty before this call.
             With dsImportaMemoria.premios.Rows(0)
-                If wc_parcela = True Then
-                    wc_linhades = verifica_linha_texto(TextBox1, "Franquia:")
-                    If wc_linhades <> 0 Then
+                If wl_parcela = True Then
+                    wn_linhades = verifica_linha_texto(TextBox1, "Franquia:")
+                    If wn_linhades <> 0 Then
                         ' The net premium is four lines below "Franquia:".
-                        wc_linha = conteudo_linha(TextBox1, wc_linhades + 4)
+                        wc_linha = conteudo_linha(TextBox1, wn_linhades + 4)
                         If IsNumeric(wc_linha) = True Then
                             If Val(wc_linha) < 0 Then
-                                wc_z = Len(my_trim(wc_linha)) - 1
-                                .Item("premioliquido") = Mid(wc_linha, 2, wc_z)
+                                wn_z = Len(my_trim(wc_linha)) - 1
+                                .Item("premioliquido") = Mid(wc_linha, 2, wn_z)
                             Else
                                 .Item("premioliquido") = my_trim(wc_linha)
                             End If
 
                             If wc_forma = "97" Then
-                                wc_linhades = verifica_linha_texto(TextBox1, "108-Desconto Cartao Porto Visa")
-                                If wc_linhades <> 0 Then
-                                    wc_linha = conteudo_linha(TextBox1, wc_linhades)
+                                wn_linhades = verifica_linha_texto(TextBox1, "108-Desconto Cartao Porto Visa")
+                                If wn_linhades <> 0 Then
+                                    wc_linha = conteudo_linha(TextBox1, wn_linhades)
                                     wc_bloco1 = conteudo_linha_apostexto(wc_linha, "108-Desconto Cartao Porto Visa")
                                     wc_bloco1 = my_trim(wc_bloco1)
 
                                     wc_linha = conteudo_string_caracteres_validos(wc_bloco1, "0123456789.,")
                                     If IsNumeric(wc_linha) = True Then
-                                        wc_desconto = my_trim(wc_linha)
+                                        wn_desconto = my_trim(wc_linha)
                                         ' The discount is a percentage of the net premium.
                                         ' Example: 1000 with a discount of 5 gives 1000 × 95 / 100
                                         ' = 950.
-                                        .Item("premioliquido") = (.Item("premioliquido") * (100 - wc_desconto)) / 100
+                                        .Item("premioliquido") = (.Item("premioliquido") * (100 - wn_desconto)) / 100
 
                                     End If
                                 End If
@@ -428,11 +428,11 @@ Partial Public Class frmImportacaoProposta
 
                         End If
                     End If
-                    wc_linhades = verifica_linha_texto(TextBox1, "1ª Parcela")
-                    If wc_linhades <> 0 Then
+                    wn_linhades = verifica_linha_texto(TextBox1, "1ª Parcela")
+                    If wn_linhades <> 0 Then
                         ' The additional charge is the last block on the line three below "1ª
                         ' Parcela". This is the same line the later-installment value came from.
-                        wc_bloco1 = conteudo_linha(TextBox1, wc_linhades + 3)
+                        wc_bloco1 = conteudo_linha(TextBox1, wn_linhades + 3)
                         wc_bloco1 = ultimo_bloco(wc_bloco1)
 
                         If IsNumeric(wc_bloco1) = True Then
@@ -440,24 +440,24 @@ Partial Public Class frmImportacaoProposta
                         End If
                     End If
 
-                    wc_linhades = verifica_linha_texto(TextBox1, "Prêmio Total À Vista")
-                    If wc_linhades <> 0 Then
+                    wn_linhades = verifica_linha_texto(TextBox1, "Prêmio Total À Vista")
+                    If wn_linhades <> 0 Then
                         ' Policy cost and tax are the first and second lines after "Prêmio Total À
                         ' Vista".
-                        wc_bloco1 = conteudo_linha(TextBox1, wc_linhades + 1)
+                        wc_bloco1 = conteudo_linha(TextBox1, wn_linhades + 1)
                         If IsNumeric(wc_bloco1) = True Then
                             .Item("custoapolice") = my_trim(wc_bloco1)
                         End If
-                        wc_bloco1 = conteudo_linha(TextBox1, wc_linhades + 2)
+                        wc_bloco1 = conteudo_linha(TextBox1, wn_linhades + 2)
                         If IsNumeric(wc_bloco1) = True Then
                             .Item("iof") = my_trim(wc_bloco1)
                         End If
                     End If
                 Else
                     .Item("adicional") = 0 'rever
-                    wc_linhades = verifica_linha_texto(TextBox1, "VALOR DAS PARCELAS")
-                    If wc_linhades <> 0 Then
-                        wc_bloco1 = conteudo_linha(TextBox1, wc_linhades + 2)
+                    wn_linhades = verifica_linha_texto(TextBox1, "VALOR DAS PARCELAS")
+                    If wn_linhades <> 0 Then
+                        wc_bloco1 = conteudo_linha(TextBox1, wn_linhades + 2)
                         wc_linha = bloco_da_linha(wc_bloco1, 3)
 
                         If IsNumeric(wc_linha) = True Then
@@ -465,47 +465,47 @@ Partial Public Class frmImportacaoProposta
                         End If
                     End If
 
-                    wc_linhades = verifica_linha_texto(TextBox1, "PRÊMIOS ANUAIS")
-                    If wc_linhades <> 0 Then
-                        wc_pos = 0
-                        wc_linha = my_trim(conteudo_linha(TextBox1, wc_linhades - 1))
-                        wc_bloco1 = my_trim(conteudo_linha(TextBox1, wc_linhades - 2))
+                    wn_linhades = verifica_linha_texto(TextBox1, "PRÊMIOS ANUAIS")
+                    If wn_linhades <> 0 Then
+                        wn_pos = 0
+                        wc_linha = my_trim(conteudo_linha(TextBox1, wn_linhades - 1))
+                        wc_bloco1 = my_trim(conteudo_linha(TextBox1, wn_linhades - 2))
 
                         ' If the two lines above the label are identical, every offset below
                         ' shifts down by one so it lands on the same fields.
                         If wc_linha = wc_bloco1 Then
-                            wc_pos = 1
+                            wn_pos = 1
                         End If
 
                         .Item("custoapolice") = 0 'rever
                         ' Policy cost, net premium and tax sit 5, 6 and 4 lines above "PRÊMIOS
                         ' ANUAIS", plus the shift.
-                        wc_linha = my_trim(conteudo_linha(TextBox1, wc_linhades - 5 + wc_pos))
+                        wc_linha = my_trim(conteudo_linha(TextBox1, wn_linhades - 5 + wn_pos))
                         If IsNumeric(wc_linha) = True Then
                             .Item("custoapolice") = my_trim(wc_linha)
                         End If
 
                         .Item("premioliquido") = 0 'rever
-                        wc_linha = my_trim(conteudo_linha(TextBox1, wc_linhades - 6 + wc_pos))
+                        wc_linha = my_trim(conteudo_linha(TextBox1, wn_linhades - 6 + wn_pos))
                         If IsNumeric(wc_linha) = True Then
                             If Val(wc_linha) < 0 Then
-                                wc_tam = Len(my_trim(wc_linha)) - 1
-                                .Item("premioliquido") = Mid(wc_linha, 2, wc_tam)
+                                wn_tam = Len(my_trim(wc_linha)) - 1
+                                .Item("premioliquido") = Mid(wc_linha, 2, wn_tam)
                             Else
                                 .Item("premioliquido") = my_trim(wc_linha)
                             End If
 
                             If wc_forma = "97" Then
-                                wc_linhades = verifica_linha_texto(TextBox1, "108-Desconto Cartao Porto Visa")
-                                If wc_linhades <> 0 Then
-                                    wc_linha = conteudo_linha(TextBox1, wc_linhades)
+                                wn_linhades = verifica_linha_texto(TextBox1, "108-Desconto Cartao Porto Visa")
+                                If wn_linhades <> 0 Then
+                                    wc_linha = conteudo_linha(TextBox1, wn_linhades)
                                     wc_bloco1 = conteudo_linha_apostexto(wc_linha, "108-Desconto Cartao Porto Visa")
                                     wc_bloco1 = my_trim(wc_bloco1)
 
                                     wc_linha = conteudo_string_caracteres_validos(wc_bloco1, "0123456789.,")
                                     If IsNumeric(wc_linha) = True Then
-                                        wc_desconto = my_trim(wc_linha)
-                                        .Item("premioliquido") = (.Item("premioliquido") * (100 - wc_desconto)) / 100
+                                        wn_desconto = my_trim(wc_linha)
+                                        .Item("premioliquido") = (.Item("premioliquido") * (100 - wn_desconto)) / 100
 
                                     End If
                                 End If
@@ -518,9 +518,9 @@ Partial Public Class frmImportacaoProposta
                         If wc_forma = "97" Then
                             ' For form 97 the tax is computed from the branch rate instead of
                             ' being read. Example: (900 + 60 + 40) × 7.38 / 100 = 73.8.
-                            .Item("iof") = (.Item("premioliquido") + .Item("custoapolice") + .Item("adicional")) * wc_taxa / 100
+                            .Item("iof") = (.Item("premioliquido") + .Item("custoapolice") + .Item("adicional")) * wn_taxa / 100
                         Else
-                            wc_linha = my_trim(conteudo_linha(TextBox1, wc_linhades - 4 + wc_pos))
+                            wc_linha = my_trim(conteudo_linha(TextBox1, wn_linhades - 4 + wn_pos))
                             If IsNumeric(wc_linha) = True Then
                                 .Item("iof") = my_trim(wc_linha)
                             End If
@@ -531,9 +531,9 @@ Partial Public Class frmImportacaoProposta
                 ' The broker discount defaults to 0 in both layouts. It is replaced only when the
                 ' special-issue discount line holds a number.
                 .Item("descontocorretor") = 0 'rever
-                wc_linhades = verifica_linha_texto(TextBox1, "012-Desconto Emissão Especial")
-                If wc_linhades <> 0 Then
-                    wc_linha = conteudo_linha(TextBox1, wc_linhades)
+                wn_linhades = verifica_linha_texto(TextBox1, "012-Desconto Emissão Especial")
+                If wn_linhades <> 0 Then
+                    wc_linha = conteudo_linha(TextBox1, wn_linhades)
                     wc_bloco1 = conteudo_linha_apostexto(wc_linha, "012-Desconto Emissão Especial")
                     wc_bloco1 = my_trim(wc_bloco1)
 
@@ -555,7 +555,7 @@ Partial Public Class frmImportacaoProposta
 
     Function extrair_dados_conta_05886(ByVal wc_linha As String) As Boolean
         Try
-            Dim wc_aux As Integer
+            Dim wn_aux As Integer
 
             ' These form-level fields are reset on every call. A failed call can leave them partly
             ' filled, and the caller ignores them when the result is False.
@@ -568,10 +568,10 @@ Partial Public Class frmImportacaoProposta
             wc_banco = bloco_da_linha(wc_linha, 5)
             wc_agencia = bloco_da_linha(wc_linha, 6)
             wc_agencia = my_trim(wc_agencia)
-            wc_aux = Len(wc_agencia)
+            wn_aux = Len(wc_agencia)
 
-            If wc_aux > 5 Then
-                wc_aux = Len(wc_agencia)
+            If wn_aux > 5 Then
+                wn_aux = Len(wc_agencia)
                 Select Case wc_banco
                     Case "33", "151"
                         ' When the agency block is longer than five characters it also holds the
@@ -579,8 +579,8 @@ Partial Public Class frmImportacaoProposta
                         ' account, block 7 is added as the check digit, and the rest stays as the
                         ' agency. Example: "123412345678" with block 7 "9" gives account
                         ' "12345678-9" and agency "1234". Any other bank clears both fields.
-                        wc_conta = Mid(wc_agencia, wc_aux - 7, 8) & "-" & bloco_da_linha(wc_linha, 7)
-                        wc_agencia = Mid(wc_agencia, 1, wc_aux - 8)
+                        wc_conta = Mid(wc_agencia, wn_aux - 7, 8) & "-" & bloco_da_linha(wc_linha, 7)
+                        wc_agencia = Mid(wc_agencia, 1, wn_aux - 8)
                     Case Else
                         wc_agencia = ""
                         wc_conta = ""
@@ -673,12 +673,12 @@ Partial Public Class frmImportacaoProposta
 
     Function verifica_proposta_nova_portoseguro_windows() As Boolean
         Dim wc_versao As String
-        Dim wc_linhades As Integer
+        Dim wn_linhades As Integer
 
         verifica_proposta_nova_portoseguro_windows = False
-        wc_linhades = verifica_linha_texto(TextBox1, "Versão")
-        If wc_linhades <> 0 Then
-            wc_versao = conteudo_linha(TextBox1, wc_linhades)
+        wn_linhades = verifica_linha_texto(TextBox1, "Versão")
+        If wn_linhades <> 0 Then
+            wc_versao = conteudo_linha(TextBox1, wn_linhades)
             ' Any of the three later years returns False. Only the earlier year with one of the
             ' two month fragments returns True. No match, or no "Versão" line, also gives False.
             If verificar_texto_existe_string(wc_versao, "2013") = True Or verificar_texto_existe_string(wc_versao, "2014") = True Or verificar_texto_existe_string(wc_versao, "2015") = True Then
