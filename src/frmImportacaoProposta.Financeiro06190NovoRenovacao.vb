@@ -19,44 +19,44 @@ Partial Public Class frmImportacaoProposta
         Try
             ' Needs at least one row in ramos. With none, this throws and the function returns
             ' False.
-            Dim wc_iof As Single = frmFinanceiroProposta.DsetCadastro.ramos.Rows(0).Item("iof")
-            Dim wc_valor As Single = 0
-            Dim wc_valor_p As Single = 0
+            Dim wn_iof As Single = frmFinanceiroProposta.DsetCadastro.ramos.Rows(0).Item("iof")
+            Dim wn_valor As Single = 0
+            Dim wn_valor_p As Single = 0
             ' 3 is the payment method kept when no "Banco" heading is found at all. 1 is set only
             ' when the text mentions debit.
-            Dim wc_formapag As Integer = 3
+            Dim wn_formapag As Integer = 3
 
-            Dim wc_formapag_p As Integer = 3
+            Dim wn_formapag_p As Integer = 3
 
             Dim wc_codortn As String = ""
-            Dim wc_data As Date = Today
+            Dim wd_data As Date = Today
             Dim wc_mes As String = ""
             Dim wc_ano As String = ""
             Dim wc_diavenc As String = ""
             ' -1 means no payment day was read. Later instalments then fall back to today's day of
             ' the month.
-            Dim wc_diavenc_p As Integer = -1
+            Dim wn_diavenc_p As Integer = -1
             Dim wc_dvv As String = ""
-            Dim wc_qtd As Integer = 1
-            Dim wc_l As Integer
-            Dim wc_x As Integer
+            Dim wn_qtd As Integer = 1
+            Dim wn_l As Integer
+            Dim wn_x As Integer
             Dim wc_txt As String
             Dim wc_aux As String
 
             ' Layout with the combined header. The line below it names the method. The instalment
             ' line sits 4 lines below for debit and 3 lines below otherwise.
-            wc_l = verifica_linha_texto(TextBox1, "Banco Agência Conta Cobrança")
-            If (wc_l <> 0) Then
-                wc_aux = my_trim(conteudo_linha(TextBox1, wc_l + 1))
+            wn_l = verifica_linha_texto(TextBox1, "Banco Agência Conta Cobrança")
+            If (wn_l <> 0) Then
+                wc_aux = my_trim(conteudo_linha(TextBox1, wn_l + 1))
                 wc_aux = UCase(wc_aux)
                 If verificar_texto_existe_string(wc_aux, "DÉBITO") Or verificar_texto_existe_string(wc_aux, "DEBITO") Then
-                    wc_formapag = 1
-                    wc_formapag_p = 1
+                    wn_formapag = 1
+                    wn_formapag_p = 1
 
-                    wc_aux = my_trim(conteudo_linha(TextBox1, wc_l + 4))
+                    wc_aux = my_trim(conteudo_linha(TextBox1, wn_l + 4))
                     wc_txt = bloco_da_linha(wc_aux, 1)
                     If wc_txt <> "" And IsNumeric(wc_txt) Then
-                        wc_qtd = Val(wc_txt)
+                        wn_qtd = Val(wc_txt)
                     End If
                     wc_txt = conteudo_linha_apostexto(wc_aux, "R$")
                     wc_txt = conteudo_linha_enquanto_cadeia(wc_txt, "0123456789.,")
@@ -67,22 +67,22 @@ Partial Public Class frmImportacaoProposta
                         wc_txt = Mid(wc_txt, 1, Len(wc_txt) - 1)
                     End If
                     If IsNumeric(wc_txt) Then
-                        wc_valor_p = wc_txt
-                        wc_valor = wc_txt
+                        wn_valor_p = wc_txt
+                        wn_valor = wc_txt
                     End If
                     wc_txt = conteudo_linha_apostexto(wc_aux, "com vencimento em")
                     wc_txt = conteudo_linha_enquanto_cadeia(wc_txt, "0123456789/")
                     If IsDate(wc_txt) Then
-                        wc_data = wc_txt
+                        wd_data = wc_txt
                     End If
                 Else
-                    wc_formapag = 3
-                    wc_formapag_p = 3
+                    wn_formapag = 3
+                    wn_formapag_p = 3
 
-                    wc_aux = my_trim(conteudo_linha(TextBox1, wc_l + 3))
+                    wc_aux = my_trim(conteudo_linha(TextBox1, wn_l + 3))
                     wc_txt = bloco_da_linha(wc_aux, 1)
                     If wc_txt <> "" And IsNumeric(wc_txt) Then
-                        wc_qtd = Val(wc_txt)
+                        wn_qtd = Val(wc_txt)
                     End If
                     wc_txt = conteudo_linha_apostexto(wc_aux, "R$")
                     wc_txt = conteudo_linha_enquanto_cadeia(wc_txt, "0123456789.,")
@@ -90,55 +90,55 @@ Partial Public Class frmImportacaoProposta
                         wc_txt = Mid(wc_txt, 1, Len(wc_txt) - 1)
                     End If
                     If IsNumeric(wc_txt) Then
-                        wc_valor_p = wc_txt
-                        wc_valor = wc_txt
+                        wn_valor_p = wc_txt
+                        wn_valor = wc_txt
                     End If
                     wc_txt = conteudo_linha_apostexto(wc_aux, "vencendo em")
                     wc_txt = conteudo_linha_enquanto_cadeia(wc_txt, "0123456789/")
                     If IsDate(wc_txt) Then
-                        wc_data = wc_txt
+                        wd_data = wc_txt
                     End If
                 End If
-                wc_l = verifica_linha_texto(TextBox1, "Dia de Pagamento")
-                If wc_l <> 0 Then
-                    wc_aux = my_trim(conteudo_linha(TextBox1, wc_l + 1))
+                wn_l = verifica_linha_texto(TextBox1, "Dia de Pagamento")
+                If wn_l <> 0 Then
+                    wc_aux = my_trim(conteudo_linha(TextBox1, wn_l + 1))
                     If IsNumeric(wc_aux) Then
                         ' Only days 1 to 31 are kept. Anything else leaves the -1 marker.
                         If Val(wc_aux) >= 1 And Val(wc_aux) <= 31 Then
-                            wc_diavenc_p = Val(wc_aux)
+                            wn_diavenc_p = Val(wc_aux)
                         End If
                     End If
                 End If
             Else
                 ' Fallback layout. The line after "Banco" holds both the method text and, as its
                 ' first block, the payment day.
-                wc_l = verifica_linha_texto(TextBox1, "Banco")
-                If (wc_l <> 0) Then
-                    wc_aux = my_trim(conteudo_linha(TextBox1, wc_l + 1))
+                wn_l = verifica_linha_texto(TextBox1, "Banco")
+                If (wn_l <> 0) Then
+                    wc_aux = my_trim(conteudo_linha(TextBox1, wn_l + 1))
                     wc_aux = UCase(wc_aux)
                     If verificar_texto_existe_string(wc_aux, "DÉBITO") Or verificar_texto_existe_string(wc_aux, "DEBITO") Then
-                        wc_formapag = 1
-                        wc_formapag_p = 1
+                        wn_formapag = 1
+                        wn_formapag_p = 1
                     Else
-                        wc_formapag = 3
-                        wc_formapag_p = 3
+                        wn_formapag = 3
+                        wn_formapag_p = 3
                     End If
                     wc_txt = bloco_da_linha(wc_aux, 1)
                     If IsNumeric(wc_txt) Then
                         If Val(wc_txt) >= 1 And Val(wc_txt) <= 31 Then
-                            wc_diavenc_p = Val(wc_txt)
+                            wn_diavenc_p = Val(wc_txt)
                         End If
                     End If
-                    wc_l = verifica_linha_texto(TextBox1, "Forma de Pagamento")
-                    If wc_l <> 0 Then
+                    wn_l = verifica_linha_texto(TextBox1, "Forma de Pagamento")
+                    If wn_l <> 0 Then
                         ' The instalment line is the one just above "Forma de Pagamento". If its
                         ' first block is not a count, the next occurrence of the label is tried.
-                        wc_aux = my_trim(conteudo_linha(TextBox1, wc_l - 1))
+                        wc_aux = my_trim(conteudo_linha(TextBox1, wn_l - 1))
                         wc_txt = bloco_da_linha(wc_aux, 1)
                         If Not IsNumeric(wc_txt) Then
-                            wc_l = verifica_linha_texto_apartirdalinha(TextBox1, "Forma de Pagamento", wc_l + 1)
-                            If wc_l <> 0 Then
-                                wc_aux = my_trim(conteudo_linha(TextBox1, wc_l - 1))
+                            wn_l = verifica_linha_texto_apartirdalinha(TextBox1, "Forma de Pagamento", wn_l + 1)
+                            If wn_l <> 0 Then
+                                wc_aux = my_trim(conteudo_linha(TextBox1, wn_l - 1))
                             End If
                         End If
                     End If
@@ -147,7 +147,7 @@ Partial Public Class frmImportacaoProposta
 
                     wc_txt = bloco_da_linha(wc_aux, 1)
                     If wc_txt <> "" And IsNumeric(wc_txt) Then
-                        wc_qtd = Val(wc_txt)
+                        wn_qtd = Val(wc_txt)
                     End If
                     wc_txt = conteudo_linha_apostexto(wc_aux, "R$")
                     wc_txt = conteudo_linha_enquanto_cadeia(wc_txt, "0123456789.,")
@@ -155,20 +155,20 @@ Partial Public Class frmImportacaoProposta
                         wc_txt = Mid(wc_txt, 1, Len(wc_txt) - 1)
                     End If
                     If IsNumeric(wc_txt) Then
-                        wc_valor_p = wc_txt
-                        wc_valor = wc_txt
+                        wn_valor_p = wc_txt
+                        wn_valor = wc_txt
                     End If
                     If verificar_texto_existe_string(wc_aux, "vencimento em") Then
                         wc_txt = conteudo_linha_apostexto(wc_aux, "vencimento em")
                         wc_txt = conteudo_linha_enquanto_cadeia(wc_txt, "0123456789/")
                         If IsDate(wc_txt) Then
-                            wc_data = wc_txt
+                            wd_data = wc_txt
                         End If
                     ElseIf verificar_texto_existe_string(wc_aux, "vencendo dia") Then
                         wc_txt = conteudo_linha_apostexto(wc_aux, "vencendo dia")
                         wc_txt = conteudo_linha_enquanto_cadeia(wc_txt, "0123456789/")
                         If IsDate(wc_txt) Then
-                            wc_data = wc_txt
+                            wd_data = wc_txt
                         End If
                     End If
                 End If
@@ -176,10 +176,10 @@ Partial Public Class frmImportacaoProposta
 
             ' Bank details are read only when debit was detected. Otherwise the fields keep
             ' whatever they held before.
-            If wc_formapag = 1 Or wc_formapag_p = 1 Then
-                wc_l = verifica_linha_texto(TextBox1, "Autorização de débito")
-                If (wc_l <> 0) Then
-                    wc_aux = conteudo_linha(TextBox1, wc_l)
+            If wn_formapag = 1 Or wn_formapag_p = 1 Then
+                wn_l = verifica_linha_texto(TextBox1, "Autorização de débito")
+                If (wn_l <> 0) Then
+                    wc_aux = conteudo_linha(TextBox1, wn_l)
                     ' The bank number follows "banco" on the heading line, or else starts the next
                     ' line. Agency and account are always taken from the line after the heading.
                     If verificar_texto_existe_string(wc_aux, "banco") Then
@@ -190,7 +190,7 @@ Partial Public Class frmImportacaoProposta
                                 wc_banco = wc_aux
                             End If
                         Else
-                            wc_aux = conteudo_linha(TextBox1, wc_l + 1)
+                            wc_aux = conteudo_linha(TextBox1, wn_l + 1)
                             wc_aux = conteudo_linha_enquanto_cadeia(wc_aux, "0123456789")
                             If wc_aux <> "" Then
                                 If IsNumeric(wc_aux) Then
@@ -199,7 +199,7 @@ Partial Public Class frmImportacaoProposta
                             End If
                         End If
                     Else
-                        wc_aux = conteudo_linha(TextBox1, wc_l + 1)
+                        wc_aux = conteudo_linha(TextBox1, wn_l + 1)
                         If verificar_texto_existe_string(wc_aux, "banco") Then
                             wc_aux = conteudo_linha_apostexto(wc_aux, "banco")
                             wc_aux = conteudo_linha_enquanto_cadeia(wc_aux, "0123456789")
@@ -211,14 +211,14 @@ Partial Public Class frmImportacaoProposta
                         End If
                     End If
 
-                    wc_aux = conteudo_linha(TextBox1, wc_l + 1)
+                    wc_aux = conteudo_linha(TextBox1, wn_l + 1)
                     wc_txt = my_trim(conteudo_linha_apostexto(wc_aux, "agência nº"))
                     wc_txt = bloco_da_linha(wc_txt, 1)
                     If Len(wc_txt) > 0 AndAlso Mid(wc_txt, Len(wc_txt), 1) = "," Then
                         wc_txt = Mid(wc_txt, 1, Len(wc_txt) - 1)
                     End If
                     wc_agencia = wc_txt
-                    wc_aux = conteudo_linha(TextBox1, wc_l + 1)
+                    wc_aux = conteudo_linha(TextBox1, wn_l + 1)
                     wc_txt = my_trim(conteudo_linha_apostexto(wc_aux, "conta corrente nº"))
                     wc_txt = bloco_da_linha(wc_txt, 1)
                     If Len(wc_txt) > 0 AndAlso Mid(wc_txt, Len(wc_txt), 1) = "," Then
@@ -227,9 +227,9 @@ Partial Public Class frmImportacaoProposta
                     wc_conta = wc_txt
                 End If
                 ' The CPF/CNPJ number is the first block after the label on the same line.
-                wc_l = verifica_linha_texto(TextBox1, "portador do CPF/CNPJ")
-                If (wc_l <> 0) Then
-                    wc_aux = my_trim(conteudo_linha(TextBox1, wc_l))
+                wn_l = verifica_linha_texto(TextBox1, "portador do CPF/CNPJ")
+                If (wn_l <> 0) Then
+                    wc_aux = my_trim(conteudo_linha(TextBox1, wn_l))
                     wc_aux = my_trim(conteudo_linha_apostexto(wc_aux, "portador do CPF/CNPJ"))
                     wc_aux = bloco_da_linha(wc_aux, 1)
                     ' The length tells the formatted document apart: 14 chars is a CPF like
@@ -250,22 +250,22 @@ Partial Public Class frmImportacaoProposta
             dsImportaMemoria.cab_parcelas.Rows.Add()
             With dsImportaMemoria.cab_parcelas.Rows(0)
                 .Item("tipomovimento") = 1
-                .Item("qtdparcelas") = wc_qtd
+                .Item("qtdparcelas") = wn_qtd
             End With
 
             ' The bound comes from the stored count. A parsed count of 0 adds no instalments.
-            For wc_x = 1 To dsImportaMemoria.cab_parcelas.Rows(0).Item("qtdparcelas")
+            For wn_x = 1 To dsImportaMemoria.cab_parcelas.Rows(0).Item("qtdparcelas")
                 dsImportaMemoria.parcelas.Rows.Add()
                 With dsImportaMemoria.parcelas.Rows(dsImportaMemoria.parcelas.Rows.Count - 1)
                     ' The first instalment keeps the parsed due date and value. Later ones repeat
                     ' the value and step the date one month at a time.
-                    If wc_x = 1 Then
+                    If wn_x = 1 Then
 
-                        .Item("valor") = wc_valor_p
-                        .Item("id_formapag") = wc_formapag_p
+                        .Item("valor") = wn_valor_p
+                        .Item("id_formapag") = wn_formapag_p
 
-                        .Item("vencimento") = wc_data
-                        If wc_formapag_p = 1 Then
+                        .Item("vencimento") = wd_data
+                        If wn_formapag_p = 1 Then
                             .Item("codbanco") = wc_banco
                             .Item("agencia") = wc_agencia
                             .Item("conta") = wc_conta
@@ -273,18 +273,18 @@ Partial Public Class frmImportacaoProposta
                             .Item("cpfcnpj") = wc_cpfcnpj
                         End If
                     Else
-                        .Item("valor") = wc_valor
-                        .Item("id_formapag") = wc_formapag
+                        .Item("valor") = wn_valor
+                        .Item("id_formapag") = wn_formapag
 
-                        ' Only the month and year of wc_data are used below. So day clamping by
+                        ' Only the month and year of wd_data are used below. So day clamping by
                         ' AddMonths (31 to 28, say) does not shift later due dates.
-                        wc_data = wc_data.AddMonths(1)
+                        wd_data = wd_data.AddMonths(1)
 
                         ' Neither Today.Day nor the integer day carries a leading zero. This is
                         ' what lets the "29"/"30"/"31" string checks below match.
-                        wc_dvv = IIf(wc_diavenc_p = -1, Today.Day, wc_diavenc_p)
-                        wc_mes = Rotinas.strzeron(Month(wc_data), 2)
-                        wc_ano = Rotinas.strzeron(Year(wc_data), 4)
+                        wc_dvv = IIf(wn_diavenc_p = -1, Today.Day, wn_diavenc_p)
+                        wc_mes = Rotinas.strzeron(Month(wd_data), 2)
+                        wc_ano = Rotinas.strzeron(Year(wd_data), 4)
                         ' Built as day/month/year and parsed with the current culture, so a
                         ' day-first date format is assumed.
                         wc_diavenc = wc_dvv & "/" & wc_mes & "/" & wc_ano
@@ -325,7 +325,7 @@ Partial Public Class frmImportacaoProposta
                                 End If
                             End If
                         End If
-                        If wc_formapag = 1 Then
+                        If wn_formapag = 1 Then
                             .Item("codbanco") = wc_banco
                             .Item("agencia") = wc_agencia
                             .Item("conta") = wc_conta
@@ -344,9 +344,9 @@ Partial Public Class frmImportacaoProposta
                 .Item("adicional") = 0
                 .Item("IOF") = 0
                 'prêmio líquido
-                wc_l = verifica_linha_texto(TextBox1, "Prêmio Líquido Total")
-                If (wc_l <> 0) Then
-                    wc_aux = conteudo_linha(TextBox1, wc_l)
+                wn_l = verifica_linha_texto(TextBox1, "Prêmio Líquido Total")
+                If (wn_l <> 0) Then
+                    wc_aux = conteudo_linha(TextBox1, wn_l)
                     ' The net premium is the last block on the label line. When that is not
                     ' numeric, the CARGA version reads the line above "(*)Valor ajustado:", and
                     ' other versions read the line below the label.
@@ -355,15 +355,15 @@ Partial Public Class frmImportacaoProposta
                         .Item("premioliquido") = wc_aux
                     Else
                         If stImporta.versao = "CARGA" Then
-                            wc_l = verifica_linha_texto(TextBox1, "(*)Valor ajustado:")
-                            If (wc_l <> 0) Then
-                                wc_aux = conteudo_linha(TextBox1, wc_l - 1)
+                            wn_l = verifica_linha_texto(TextBox1, "(*)Valor ajustado:")
+                            If (wn_l <> 0) Then
+                                wc_aux = conteudo_linha(TextBox1, wn_l - 1)
                                 If IsNumeric(wc_aux) Then
                                     .Item("premioliquido") = wc_aux
                                 End If
                             End If
                         Else
-                            wc_aux = conteudo_linha(TextBox1, wc_l + 1)
+                            wc_aux = conteudo_linha(TextBox1, wn_l + 1)
                             wc_aux = ultimo_bloco(wc_aux)
                             If IsNumeric(wc_aux) Then
                                 .Item("premioliquido") = wc_aux
@@ -372,9 +372,9 @@ Partial Public Class frmImportacaoProposta
                     End If
                 End If
                 'custo de emissao
-                wc_l = verifica_linha_texto(TextBox1, "Custo de Emissão")
-                If (wc_l <> 0) Then
-                    wc_aux = conteudo_linha(TextBox1, wc_l + 1)
+                wn_l = verifica_linha_texto(TextBox1, "Custo de Emissão")
+                If (wn_l <> 0) Then
+                    wc_aux = conteudo_linha(TextBox1, wn_l + 1)
                     wc_aux = ultimo_bloco(wc_aux)
                     If IsNumeric(wc_aux) Then
                         .Item("custoapolice") = wc_aux
@@ -382,20 +382,20 @@ Partial Public Class frmImportacaoProposta
                 End If
 
                 'adicional 
-                wc_l = verifica_linha_texto(TextBox1, "Juros")
-                If (wc_l <> 0) Then
+                wn_l = verifica_linha_texto(TextBox1, "Juros")
+                If (wn_l <> 0) Then
                     ' The additional charge is taken from the line above "Juros", not from the
                     ' line below.
-                    wc_aux = conteudo_linha(TextBox1, wc_l - 1)
+                    wc_aux = conteudo_linha(TextBox1, wn_l - 1)
                     wc_aux = ultimo_bloco(wc_aux)
                     If IsNumeric(wc_aux) Then
                         .Item("adicional") = wc_aux
                     End If
                 End If
                 'Iof
-                wc_l = verifica_linha_texto(TextBox1, "IOF")
-                If (wc_l <> 0) Then
-                    wc_aux = conteudo_linha(TextBox1, wc_l + 1)
+                wn_l = verifica_linha_texto(TextBox1, "IOF")
+                If (wn_l <> 0) Then
+                    wc_aux = conteudo_linha(TextBox1, wn_l + 1)
                     ' The IOF amount is the second block of the line below the label.
                     wc_aux = bloco_da_linha(wc_aux, 2)
                     If IsNumeric(wc_aux) Then
