@@ -36,7 +36,7 @@ Partial Public Class frmImportacaoProposta
         Dim Fper_emp_demais As Single
         Dim i2 As Integer
         Dim fvalor As Single
-        Dim wc_descontoparcelas As Single
+        Dim wn_descontoparcelas As Single
         Dim esp_tipo_movimento As Integer
         Dim esp_tot_parcelas As Integer
 
