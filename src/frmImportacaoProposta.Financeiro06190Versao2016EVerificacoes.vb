@@ -22,11 +22,11 @@ Partial Public Class frmImportacaoProposta
 
             Dim wc_dia_primeiro_pagamento As String = ""
             ' Stays as today when no date is parsed from the proposal.
-            Dim wc_vencimento_primeira_parcela As Date = Today
+            Dim wd_vencimento_primeira_parcela As Date = Today
             Dim wc_ano_demais_parcelas As String = ""
             Dim wc_mes_demais_parcelas As String = ""
             Dim wc_vencimento_demais_parcelas As String = ""
-            Dim wd_dia_de_pagamento As Integer = -1
+            Dim wn_dia_de_pagamento As Integer = -1
             Dim wc_texto_vencimento As String = ""
             Dim wn_qtd_parcelas As Integer = 1
 
@@ -82,7 +82,7 @@ Partial Public Class frmImportacaoProposta
                     bloco = conteudo_linha_enquanto_cadeia(bloco, "0123456789/")
 
                     If IsDate(bloco) Then
-                        wc_vencimento_primeira_parcela = bloco
+                        wd_vencimento_primeira_parcela = bloco
                     End If
 
                 Else
@@ -116,7 +116,7 @@ Partial Public Class frmImportacaoProposta
                     bloco = conteudo_linha_enquanto_cadeia(bloco, "0123456789/")
 
                     If IsDate(bloco) Then
-                        wc_vencimento_primeira_parcela = bloco
+                        wd_vencimento_primeira_parcela = bloco
                     End If
                 End If
 
@@ -125,7 +125,7 @@ Partial Public Class frmImportacaoProposta
                     conteudo = my_trim(conteudo_linha(TextBox1, linha + 1))
                     If IsNumeric(conteudo) Then
                         If Val(conteudo) >= 1 And Val(conteudo) <= 31 Then
-                            wd_dia_de_pagamento = Val(conteudo)
+                            wn_dia_de_pagamento = Val(conteudo)
                         End If
                     End If
                 End If
@@ -157,7 +157,7 @@ Partial Public Class frmImportacaoProposta
                     bloco = my_trim(conteudo_linha(TextBox1, linha - 1))
                     If IsNumeric(bloco) Then
                         If Val(bloco) >= 1 And Val(bloco) <= 31 Then
-                            wd_dia_de_pagamento = Val(bloco)
+                            wn_dia_de_pagamento = Val(bloco)
                         End If
                     End If
 
@@ -207,7 +207,7 @@ Partial Public Class frmImportacaoProposta
                         bloco = conteudo_linha_enquanto_cadeia(bloco, "0123456789/")
 
                         If IsDate(bloco) Then
-                            wc_vencimento_primeira_parcela = bloco
+                            wd_vencimento_primeira_parcela = bloco
                         End If
 
                     ElseIf verificar_texto_existe_string(bloco_primeira_parcela, "vencendo dia") Then
@@ -217,7 +217,7 @@ Partial Public Class frmImportacaoProposta
                         bloco = conteudo_linha_enquanto_cadeia(bloco, "0123456789/")
 
                         If IsDate(bloco) Then
-                            wc_vencimento_primeira_parcela = bloco
+                            wd_vencimento_primeira_parcela = bloco
                         End If
                     End If
 
@@ -331,7 +331,7 @@ Partial Public Class frmImportacaoProposta
                     If i = 1 Then
                         .Item("valor") = valor_primeira_parcela
                         .Item("id_formapag") = wn_formapagamento_primeira_parcela
-                        .Item("vencimento") = wc_vencimento_primeira_parcela
+                        .Item("vencimento") = wd_vencimento_primeira_parcela
                         If wn_formapagamento_primeira_parcela = 1 Then
                             .Item("codbanco") = wc_banco
                             .Item("agencia") = wc_agencia
@@ -348,14 +348,14 @@ Partial Public Class frmImportacaoProposta
                         ' month and year are kept; the day comes from the payment day. With a
                         ' first due date of 10/01/2017 and payment day 15, the second instalment
                         ' gets 15/02/2017 and the third 15/03/2017.
-                        wc_vencimento_primeira_parcela = wc_vencimento_primeira_parcela.AddMonths(1)
+                        wd_vencimento_primeira_parcela = wd_vencimento_primeira_parcela.AddMonths(1)
 
                         ' When no payment day was found, today's day of the month is used for
                         ' every later instalment. IIf returns Object, so the day is held as text
                         ' and compared below with "29", "30" and "31".
-                        wc_dia_primeiro_pagamento = IIf(wd_dia_de_pagamento = -1, Today.Day, wd_dia_de_pagamento)
-                        wc_mes_demais_parcelas = strzeron(Month(wc_vencimento_primeira_parcela), 2)
-                        wc_ano_demais_parcelas = strzeron(Year(wc_vencimento_primeira_parcela), 4)
+                        wc_dia_primeiro_pagamento = IIf(wn_dia_de_pagamento = -1, Today.Day, wn_dia_de_pagamento)
+                        wc_mes_demais_parcelas = strzeron(Month(wd_vencimento_primeira_parcela), 2)
+                        wc_ano_demais_parcelas = strzeron(Year(wd_vencimento_primeira_parcela), 4)
 
                         ' The text is built day first and checked with IsDate/CDate, which use the
                         ' current culture. The result depends on the machine's date format reading
@@ -512,20 +512,20 @@ Partial Public Class frmImportacaoProposta
             stImporta.codseg = 0
 
             Dim wc_sql As String
-            Dim wc_comando As New OleDbCommand
-            wc_comando.Connection = cn
+            Dim wcmd_comando As New OleDbCommand
+            wcmd_comando.Connection = cn
 
             wc_sql = "select codseg from seguradoras where codigosusep=@pcodigosusep"
 
-            wc_comando.CommandText = wc_sql
+            wcmd_comando.CommandText = wc_sql
             ' OleDb matches parameters by position, not by name, so the order of Add calls must
             ' follow the order of the placeholders in the SQL.
-            wc_comando.Parameters.Add("pcodigosusep", OleDbType.VarChar)
-            wc_comando.Parameters("pcodigosusep").Value = stImporta.susepseguradora
+            wcmd_comando.Parameters.Add("pcodigosusep", OleDbType.VarChar)
+            wcmd_comando.Parameters("pcodigosusep").Value = stImporta.susepseguradora
 
             abrir_cn()
 
-            Dim wtbl_dr As OleDbDataReader = wc_comando.ExecuteReader()
+            Dim wtbl_dr As OleDbDataReader = wcmd_comando.ExecuteReader()
 
             If wtbl_dr.Read Then
                 stImporta.codseg = wtbl_dr.GetValue(0)
