@@ -18,22 +18,22 @@ Partial Public Class frmImportacaoProposta
         Dim wc_bloco2 As String
         Dim wc_bloco3 As String
         Dim wstr_ultimo_bloco As String
-        Dim wc_linha As Integer
-        Dim wc_linha_aux As Integer
-        Dim wc_vezes_parcelas As Integer
-        Dim wc_proximo_campo As Integer
-        Dim wc_valor_iof As Single
-        Dim wc_valor_primeiraparcela As Single
-        Dim wc_valor_outrasparcelas As Single
-        Dim wc_contador As Integer
-        Dim wc_parcela As Integer
+        Dim wn_linha As Integer
+        Dim wn_linha_aux As Integer
+        Dim wn_vezes_parcelas As Integer
+        Dim wn_proximo_campo As Integer
+        Dim wn_valor_iof As Single
+        Dim wn_valor_primeiraparcela As Single
+        Dim wn_valor_outrasparcelas As Single
+        Dim wn_contador As Integer
+        Dim wn_parcela As Integer
         Dim wdt_vencimento As DateTime
         Dim wstr_forma_pagamento As String
-        Dim wc_formapagamento As Integer
-        Dim wc_formapagamento_nasoutras As Integer
-        Dim wc_linha_fpgto As Integer
+        Dim wn_formapagamento As Integer
+        Dim wn_formapagamento_nasoutras As Integer
+        Dim wn_linha_fpgto As Integer
 
-        Dim wc_ultimo_bloco As Integer
+        Dim wn_ultimo_bloco As Integer
 
         Dim x As Exception
         Try
@@ -41,13 +41,13 @@ Partial Public Class frmImportacaoProposta
 
             ' If ramos has no rows, this line throws and the function returns False before any
             ' table is touched.
-            wc_valor_iof = My.Forms.frmFinanceiroProposta.DsetCadastro.ramos.Rows(0).Item("iof")
-            wc_valor_primeiraparcela = 0
-            wc_valor_outrasparcelas = 0
+            wn_valor_iof = My.Forms.frmFinanceiroProposta.DsetCadastro.ramos.Rows(0).Item("iof")
+            wn_valor_primeiraparcela = 0
+            wn_valor_outrasparcelas = 0
             ' Code 3 is the default payment method, which the code's own comment calls boleto. It
             ' is used when no collection type is recognised.
-            wc_formapagamento = 3
-            wc_formapagamento_nasoutras = 3
+            wn_formapagamento = 3
+            wn_formapagamento_nasoutras = 3
             wc_bloco = ""
             ' The due date stays as today when neither label is found or the text after it is not
             ' a date.
@@ -56,18 +56,18 @@ Partial Public Class frmImportacaoProposta
             wc_bloco2 = ""
             wc_bloco3 = ""
 
-            wc_linha_fpgto = -1
+            wn_linha_fpgto = -1
             wstr_ultimo_bloco = ""
 
             'primeiro vamos pegar o vencimento, e depois ir pegar a primeira parcela e as outras
-            wc_linha = verifica_linha_texto(TextBox1, "Vencimento:")
+            wn_linha = verifica_linha_texto(TextBox1, "Vencimento:")
 
-            If wc_linha = 0 Then
-                wc_linha = verifica_linha_texto(TextBox1, "Vencimento :")
+            If wn_linha = 0 Then
+                wn_linha = verifica_linha_texto(TextBox1, "Vencimento :")
 
             End If
-            If wc_linha <> 0 Then
-                wc_linha1 = (my_trim(conteudo_linha(TextBox1, wc_linha)))
+            If wn_linha <> 0 Then
+                wc_linha1 = (my_trim(conteudo_linha(TextBox1, wn_linha)))
                 ' The line may have been found by either spelling, so it is checked again to cut
                 ' after the label it actually holds.
                 If verificar_texto_existe_string(wc_linha1, "Vencimento:") Then
@@ -83,11 +83,11 @@ Partial Public Class frmImportacaoProposta
                 End If
 
             Else
-                wc_linha = verifica_linha_texto(TextBox1, "Período de Vigência")
-                If wc_linha <> 0 Then
+                wn_linha = verifica_linha_texto(TextBox1, "Período de Vigência")
+                If wn_linha <> 0 Then
                     ' This is the fallback when there is no due-date label. It takes the coverage
                     ' start date from the line after the heading, between the two quoted phrases.
-                    wc_linha1 = my_trim(conteudo_linha(TextBox1, wc_linha + 1))
+                    wc_linha1 = my_trim(conteudo_linha(TextBox1, wn_linha + 1))
 
                     wc_linha2 = my_trim(conteudo_linha_entretexto(wc_linha1, "Das 24 hs do dia", "às 24 hs do dia"))
                     If IsDate(wc_linha2) Then
@@ -104,20 +104,20 @@ Partial Public Class frmImportacaoProposta
                 ' later rule sets it otherwise.
                 .Item("qtdparcelas") = 1
 
-                wc_linha = verifica_linha_texto(TextBox1, "Dados de Cobrança")
-                If wc_linha <> 0 Then
-                    wc_linha1 = my_trim(conteudo_linha(TextBox1, wc_linha + 1))
+                wn_linha = verifica_linha_texto(TextBox1, "Dados de Cobrança")
+                If wn_linha <> 0 Then
+                    wc_linha1 = my_trim(conteudo_linha(TextBox1, wn_linha + 1))
                     ' Only the first four lines after the heading are scanned for "Parcela". If
                     ' none matches, wc_linha1 keeps the fourth line and the label tests below
                     ' simply fail on it.
                     If Mid(wc_linha1, 1, 7) <> "Parcela" Then
-                        wc_linha1 = my_trim(conteudo_linha(TextBox1, wc_linha + 2))
+                        wc_linha1 = my_trim(conteudo_linha(TextBox1, wn_linha + 2))
                     End If
                     If Mid(wc_linha1, 1, 7) <> "Parcela" Then
-                        wc_linha1 = my_trim(conteudo_linha(TextBox1, wc_linha + 3))
+                        wc_linha1 = my_trim(conteudo_linha(TextBox1, wn_linha + 3))
                     End If
                     If Mid(wc_linha1, 1, 7) <> "Parcela" Then
-                        wc_linha1 = my_trim(conteudo_linha(TextBox1, wc_linha + 4))
+                        wc_linha1 = my_trim(conteudo_linha(TextBox1, wn_linha + 4))
                     End If
 
                     If verificar_texto_existe_string(wc_linha1, "Parcela:") Then
@@ -130,22 +130,22 @@ Partial Public Class frmImportacaoProposta
                     ' "1.234,56" converts to 1234.56.
                     wc_linha2 = conteudo_linha_enquanto_cadeia(wc_linha2, "0123456789.,")
                     If IsNumeric(wc_linha2) Then
-                        wc_valor_primeiraparcela = CSng(wc_linha2)
+                        wn_valor_primeiraparcela = CSng(wc_linha2)
                         ' Every instalment gets the same amount; no separate amount for the later
                         ' instalments is parsed.
-                        wc_valor_outrasparcelas = CSng(wc_linha2)
+                        wn_valor_outrasparcelas = CSng(wc_linha2)
                     End If
                     ' A zero amount means none was found on the collection line. The whole text is
                     ' then searched, and if nothing follows the label, the amount is taken from
                     ' the next line.
-                    If wc_valor_primeiraparcela = 0 Then
+                    If wn_valor_primeiraparcela = 0 Then
                         'trata outro modelo de proposta
-                        wc_linha_aux = verifica_linha_texto(TextBox1, "Parcela :")
-                        If wc_linha_aux = 0 Then
-                            wc_linha_aux = verifica_linha_texto(TextBox1, "Parcela:")
+                        wn_linha_aux = verifica_linha_texto(TextBox1, "Parcela :")
+                        If wn_linha_aux = 0 Then
+                            wn_linha_aux = verifica_linha_texto(TextBox1, "Parcela:")
                         End If
-                        If wc_linha_aux <> 0 Then
-                            wc_linha2 = my_trim(conteudo_linha(TextBox1, wc_linha_aux))
+                        If wn_linha_aux <> 0 Then
+                            wc_linha2 = my_trim(conteudo_linha(TextBox1, wn_linha_aux))
                             If verificar_texto_existe_string(wc_linha2, "Parcela:") Then
                                 wc_linha2 = my_trim(conteudo_linha_apostexto(wc_linha2, "Parcela:"))
                             Else
@@ -154,15 +154,15 @@ Partial Public Class frmImportacaoProposta
                             If wc_linha2 <> "" Then
                                 wc_linha2 = conteudo_linha_enquanto_cadeia(wc_linha2, "0123456789.,")
                                 If IsNumeric(wc_linha2) Then
-                                    wc_valor_primeiraparcela = CSng(wc_linha2)
-                                    wc_valor_outrasparcelas = CSng(wc_linha2)
+                                    wn_valor_primeiraparcela = CSng(wc_linha2)
+                                    wn_valor_outrasparcelas = CSng(wc_linha2)
                                 End If
                             Else
-                                wc_linha2 = my_trim(conteudo_linha(TextBox1, wc_linha_aux + 1))
+                                wc_linha2 = my_trim(conteudo_linha(TextBox1, wn_linha_aux + 1))
                                 wc_linha2 = conteudo_linha_enquanto_cadeia(wc_linha2, "0123456789.,")
                                 If IsNumeric(wc_linha2) Then
-                                    wc_valor_primeiraparcela = CSng(wc_linha2)
-                                    wc_valor_outrasparcelas = CSng(wc_linha2)
+                                    wn_valor_primeiraparcela = CSng(wc_linha2)
+                                    wn_valor_outrasparcelas = CSng(wc_linha2)
                                 End If
                             End If
 
@@ -176,14 +176,14 @@ Partial Public Class frmImportacaoProposta
                     ElseIf verificar_texto_existe_string(wc_linha1, "Forma de Pagamento:") Then
                         wc_linha1 = my_trim(conteudo_linha_apostexto(wc_linha1, "Forma de Pagamento:"))
                     Else
-                        wc_linha_aux = verifica_linha_texto(TextBox1, "Forma de Pagamento:")
-                        If wc_linha_aux <> 0 Then
-                            wc_linha1 = my_trim(conteudo_linha(TextBox1, wc_linha_aux))
+                        wn_linha_aux = verifica_linha_texto(TextBox1, "Forma de Pagamento:")
+                        If wn_linha_aux <> 0 Then
+                            wc_linha1 = my_trim(conteudo_linha(TextBox1, wn_linha_aux))
                             wc_linha1 = my_trim(conteudo_linha_apostexto(wc_linha1, "Forma de Pagamento:"))
                         Else
-                            wc_linha_aux = verifica_linha_texto(TextBox1, "Forma de Pagamento :")
-                            If wc_linha_aux <> 0 Then
-                                wc_linha1 = my_trim(conteudo_linha(TextBox1, wc_linha_aux))
+                            wn_linha_aux = verifica_linha_texto(TextBox1, "Forma de Pagamento :")
+                            If wn_linha_aux <> 0 Then
+                                wc_linha1 = my_trim(conteudo_linha(TextBox1, wn_linha_aux))
                                 wc_linha1 = my_trim(conteudo_linha_apostexto(wc_linha1, "Forma de Pagamento :"))
                             End If
                         End If
@@ -209,19 +209,19 @@ Partial Public Class frmImportacaoProposta
                             .Item("qtdparcelas") = 1
                         Case Else
                             'tenta pegar o valor total e dividir pela primeira parcela
-                            wc_linha_aux = verifica_linha_texto(TextBox1, "Prêmio Total :")
-                            If wc_linha_aux <> 0 Then
-                                wc_linha2 = my_trim(conteudo_linha(TextBox1, wc_linha_aux))
+                            wn_linha_aux = verifica_linha_texto(TextBox1, "Prêmio Total :")
+                            If wn_linha_aux <> 0 Then
+                                wc_linha2 = my_trim(conteudo_linha(TextBox1, wn_linha_aux))
                                 wc_linha2 = my_trim(conteudo_linha_apostexto(wc_linha2, "Prêmio Total :"))
                                 If IsNumeric(wc_linha2) Then
-                                    If wc_valor_primeiraparcela <> 0 Then
+                                    If wn_valor_primeiraparcela <> 0 Then
                                         ' The total is divided by the instalment and rounded with
                                         ' Math.Round's default banker's rounding. For example,
                                         ' 1200 / 100 = 12, 1210 / 100 = 12.1 becomes 12, and 1250
                                         ' / 100 = 12.5 also becomes 12. A total below half an
                                         ' instalment rounds to 0, and then no instalment rows are
                                         ' generated.
-                                        .Item("qtdparcelas") = Math.Round(CDbl(wc_linha2) / wc_valor_primeiraparcela, 0)
+                                        .Item("qtdparcelas") = Math.Round(CDbl(wc_linha2) / wn_valor_primeiraparcela, 0)
                                     End If
                                 End If
                             End If
@@ -229,31 +229,31 @@ Partial Public Class frmImportacaoProposta
 
 
                     'agora vamos descobrir o tipo
-                    wc_linha1 = my_trim(conteudo_linha(TextBox1, wc_linha + 1))
+                    wc_linha1 = my_trim(conteudo_linha(TextBox1, wn_linha + 1))
                     ' The collection type is expected on the line right after "Dados de Cobrança".
                     ' The type is matched by its starting characters only.
                     If verificar_texto_existe_string(wc_linha1, "Tipo de Cobrança:") Then
                         wc_linha1 = my_trim(conteudo_linha_apostexto(wc_linha1, "Tipo de Cobrança:"))
                         If Mid(wc_linha1, 1, 5) = "Carnê" Then
-                            wc_formapagamento = 3 'boleto
-                            wc_formapagamento_nasoutras = 3
+                            wn_formapagamento = 3 'boleto
+                            wn_formapagamento_nasoutras = 3
                         End If
                         If Mid(wc_linha1, 1, 6) = "Cheque" Then
-                            wc_formapagamento = 2 'cheque
-                            wc_formapagamento_nasoutras = 2
+                            wn_formapagamento = 2 'cheque
+                            wn_formapagamento_nasoutras = 2
                         End If
                         If Mid(wc_linha1, 1, 6) = "Débito" Then
-                            wc_formapagamento = 1 'Debito em cc
-                            wc_formapagamento_nasoutras = 1
+                            wn_formapagamento = 1 'Debito em cc
+                            wn_formapagamento_nasoutras = 1
                             ' The bank code is the digits after "Banco:". The agency is on the
                             ' same line when that line mentions "Agência", otherwise on the next
                             ' line.
-                            wc_linha2 = my_trim(conteudo_linha(TextBox1, wc_linha + 1))
+                            wc_linha2 = my_trim(conteudo_linha(TextBox1, wn_linha + 1))
                             wc_linha2 = my_trim(conteudo_linha_apostexto(wc_linha2, "Banco:"))
                             wc_banco = conteudo_linha_enquanto_cadeia(wc_linha2, "0123456789")
 
                             If verificar_texto_existe_string(wc_linha2, "Agência") = False Then
-                                wc_linha1 = my_trim(conteudo_linha(TextBox1, wc_linha + 2))
+                                wc_linha1 = my_trim(conteudo_linha(TextBox1, wn_linha + 2))
                             End If
 
                             wc_linha2 = my_trim(conteudo_linha_apostexto(wc_linha1, "Agência"))
@@ -264,7 +264,7 @@ Partial Public Class frmImportacaoProposta
                             If wc_linha3 = "" Then
                                 ' With no third block, the whole line two below the heading is
                                 ' taken as the account.
-                                wc_linha3 = my_trim(conteudo_linha(TextBox1, wc_linha + 2))
+                                wc_linha3 = my_trim(conteudo_linha(TextBox1, wn_linha + 2))
                                 If Mid(wc_linha3, Len(wc_linha3), 1) = ")" Then
                                     wc_linha3 = Mid(wc_linha3, 1, Len(wc_linha3) - 1)
                                 End If
@@ -278,9 +278,9 @@ Partial Public Class frmImportacaoProposta
                             wc_pessoa = stImporta.pessoa
                             ' Pessoa "F" reads a CPF. Any other value reads a CNPJ.
                             If stImporta.pessoa = "F" Then
-                                wc_linha = verifica_linha_texto(TextBox1, "CPF :")
-                                If wc_linha <> 0 Then
-                                    wc_linha1 = my_trim(conteudo_linha(TextBox1, wc_linha))
+                                wn_linha = verifica_linha_texto(TextBox1, "CPF :")
+                                If wn_linha <> 0 Then
+                                    wc_linha1 = my_trim(conteudo_linha(TextBox1, wn_linha))
                                     wc_linha1 = my_trim(conteudo_linha_apostexto(wc_linha1, "CPF :"))
                                     If Len(wc_linha1) = 14 Then
                                         ' Only a 14-character CPF is kept. The first 11 characters
@@ -290,9 +290,9 @@ Partial Public Class frmImportacaoProposta
                                     End If
                                 End If
                             Else
-                                wc_linha = verifica_linha_texto(TextBox1, "CNPJ :")
-                                If wc_linha <> 0 Then
-                                    wc_linha1 = my_trim(conteudo_linha(TextBox1, wc_linha))
+                                wn_linha = verifica_linha_texto(TextBox1, "CNPJ :")
+                                If wn_linha <> 0 Then
+                                    wc_linha1 = my_trim(conteudo_linha(TextBox1, wn_linha))
                                     wc_linha1 = my_trim(conteudo_linha_apostexto(wc_linha1, "CNPJ :"))
                                     ' Only an 18-character CNPJ is kept, and it is kept unchanged.
                                     If Len(wc_linha1) = 18 Then
@@ -304,29 +304,29 @@ Partial Public Class frmImportacaoProposta
                         End If
 
                     ElseIf verificar_texto_existe_string(Me.TextBox1.Text, "Cheque Pré-datado") Then
-                        wc_formapagamento = 2 'cheque
-                        wc_formapagamento_nasoutras = 2
+                        wn_formapagamento = 2 'cheque
+                        wn_formapagamento_nasoutras = 2
                     ElseIf verificar_texto_existe_string(Me.TextBox1.Text, "Débito Em Conta") Then
-                        wc_formapagamento = 1 'Debito em cc
-                        wc_formapagamento_nasoutras = 1
+                        wn_formapagamento = 1 'Debito em cc
+                        wn_formapagamento_nasoutras = 1
                         Dim wstr_ As String
                         ' wstr_ records which spelling of the label matched, so the cut is made
                         ' after that same spelling.
                         wstr_ = "Banco :"
-                        wc_linha = verifica_linha_texto(TextBox1, "Banco :")
-                        If wc_linha = 0 Then
-                            wc_linha = verifica_linha_texto(TextBox1, "Banco:")
+                        wn_linha = verifica_linha_texto(TextBox1, "Banco :")
+                        If wn_linha = 0 Then
+                            wn_linha = verifica_linha_texto(TextBox1, "Banco:")
                             wstr_ = "Banco:"
                         End If
-                        If wc_linha <> 0 Then
-                            wc_linha2 = my_trim(conteudo_linha(TextBox1, wc_linha))
+                        If wn_linha <> 0 Then
+                            wc_linha2 = my_trim(conteudo_linha(TextBox1, wn_linha))
                             wc_linha2 = my_trim(conteudo_linha_apostexto(wc_linha2, wstr_))
                             wc_banco = conteudo_linha_enquanto_cadeia(wc_linha2, "0123456789")
                         End If
 
-                        wc_linha = verifica_linha_texto(TextBox1, "(Agência")
-                        If wc_linha <> 0 Then
-                            wc_linha2 = my_trim(conteudo_linha(TextBox1, wc_linha))
+                        wn_linha = verifica_linha_texto(TextBox1, "(Agência")
+                        If wn_linha <> 0 Then
+                            wc_linha2 = my_trim(conteudo_linha(TextBox1, wn_linha))
                             wc_linha2 = my_trim(conteudo_linha_apostexto(wc_linha2, "Agência"))
                             wc_agencia = bloco_da_linha(wc_linha2, 1)
                             ' If "Conta" is on the agency line, the account is block 3 there.
@@ -334,13 +334,13 @@ Partial Public Class frmImportacaoProposta
                             If verificar_texto_existe_string(wc_linha2, "Conta") Then
                                 wc_linha3 = bloco_da_linha(wc_linha2, 3)
                             Else
-                                wc_linha2 = my_trim(conteudo_linha(TextBox1, wc_linha + 1))
+                                wc_linha2 = my_trim(conteudo_linha(TextBox1, wn_linha + 1))
                                 wc_linha2 = my_trim(conteudo_linha_apostexto(wc_linha2, "Conta"))
                                 wc_linha3 = bloco_da_linha(wc_linha2, 1)
                             End If
 
                             If wc_linha3 = "" Then
-                                wc_linha3 = my_trim(conteudo_linha(TextBox1, wc_linha + 1))
+                                wc_linha3 = my_trim(conteudo_linha(TextBox1, wn_linha + 1))
                             End If
                             If Mid(wc_linha3, Len(wc_linha3), 1) = ")" Then
                                 wc_linha3 = Mid(wc_linha3, 1, Len(wc_linha3) - 1)
@@ -348,18 +348,18 @@ Partial Public Class frmImportacaoProposta
                             wc_conta = wc_linha3
                             wc_pessoa = stImporta.pessoa
                             If stImporta.pessoa = "F" Then
-                                wc_linha = verifica_linha_texto(TextBox1, "CPF :")
-                                If wc_linha <> 0 Then
-                                    wc_linha1 = my_trim(conteudo_linha(TextBox1, wc_linha))
+                                wn_linha = verifica_linha_texto(TextBox1, "CPF :")
+                                If wn_linha <> 0 Then
+                                    wc_linha1 = my_trim(conteudo_linha(TextBox1, wn_linha))
                                     wc_linha1 = my_trim(conteudo_linha_apostexto(wc_linha1, "CPF :"))
                                     If Len(wc_linha1) = 14 Then
                                         wc_cpfcnpj = Mid(wc_linha1, 1, 11) & "-" & Mid(wc_linha1, 13, 2)
                                     End If
                                 End If
                             Else
-                                wc_linha = verifica_linha_texto(TextBox1, "CNPJ :")
-                                If wc_linha <> 0 Then
-                                    wc_linha1 = my_trim(conteudo_linha(TextBox1, wc_linha))
+                                wn_linha = verifica_linha_texto(TextBox1, "CNPJ :")
+                                If wn_linha <> 0 Then
+                                    wc_linha1 = my_trim(conteudo_linha(TextBox1, wn_linha))
                                     wc_linha1 = my_trim(conteudo_linha_apostexto(wc_linha1, "CNPJ :"))
                                     If Len(wc_linha1) = 18 Then
                                         wc_cpfcnpj = wc_linha1
@@ -377,18 +377,18 @@ Partial Public Class frmImportacaoProposta
 
             'preenche a tabela de parcelas diferentes
             'preencher o vencimento correto baseado na quantidade de meses
-            For wc_contador = 1 To dsImportaMemoria.cab_parcelas.Rows(0).Item("qtdparcelas")
+            For wn_contador = 1 To dsImportaMemoria.cab_parcelas.Rows(0).Item("qtdparcelas")
                 ' Each instalment adds months to the first due date, so a day 31 becomes 28 or 29
                 ' only in a short month, and later instalments return to the original day.
                 dsImportaMemoria.parcelas.Rows.Add()
                 With dsImportaMemoria.parcelas.Rows(dsImportaMemoria.parcelas.Rows.Count - 1)
-                    If wc_contador = 1 Then
-                        .Item("valor") = wc_valor_primeiraparcela
-                        .Item("id_formapag") = wc_formapagamento
+                    If wn_contador = 1 Then
+                        .Item("valor") = wn_valor_primeiraparcela
+                        .Item("id_formapag") = wn_formapagamento
                         .Item("vencimento") = wdt_vencimento
 
                         ' Bank details are written only for debit (code 1).
-                        If wc_formapagamento = 1 Then
+                        If wn_formapagamento = 1 Then
                             .Item("codbanco") = wc_banco
                             .Item("agencia") = wc_agencia
                             .Item("conta") = wc_conta
@@ -397,10 +397,10 @@ Partial Public Class frmImportacaoProposta
                         End If
 
                     Else
-                        .Item("valor") = wc_valor_outrasparcelas
-                        .Item("id_formapag") = wc_formapagamento_nasoutras
-                        .Item("vencimento") = wdt_vencimento.AddMonths(wc_contador - 1)
-                        If wc_formapagamento_nasoutras = 1 Then
+                        .Item("valor") = wn_valor_outrasparcelas
+                        .Item("id_formapag") = wn_formapagamento_nasoutras
+                        .Item("vencimento") = wdt_vencimento.AddMonths(wn_contador - 1)
+                        If wn_formapagamento_nasoutras = 1 Then
                             .Item("codbanco") = wc_banco
                             .Item("agencia") = wc_agencia
                             .Item("conta") = wc_conta
@@ -410,7 +410,7 @@ Partial Public Class frmImportacaoProposta
 
                     End If
                 End With
-            Next wc_contador
+            Next wn_contador
 
 
             'prepara os premios
@@ -424,18 +424,18 @@ Partial Public Class frmImportacaoProposta
                 .Item("adicional") = 0
                 .Item("IOF") = 0
 
-                wc_ultimo_bloco = 0
-                wc_linha = verifica_linha_texto(TextBox1, "Cálculo do Prêmio")
-                If wc_linha = 0 Then
-                    wc_linha = verifica_linha_texto(TextBox1, "Conta Prêmio da Apólice")
+                wn_ultimo_bloco = 0
+                wn_linha = verifica_linha_texto(TextBox1, "Cálculo do Prêmio")
+                If wn_linha = 0 Then
+                    wn_linha = verifica_linha_texto(TextBox1, "Conta Prêmio da Apólice")
                 End If
-                If wc_linha <> 0 Then
+                If wn_linha <> 0 Then
                     'somar todas as partes do premio liquido que forem encontradas
-                    wc_ultimo_bloco = wc_linha 'esse sera a referencia para os outros blocos de premios
-                    wc_linha = verifica_linha_texto_apartirdalinha(TextBox1, "Prêmio Líquido de Automóvel :", wc_ultimo_bloco)
-                    wc_linha_aux = wc_linha
-                    If wc_linha <> 0 Then
-                        wc_linha1 = my_trim(conteudo_linha(TextBox1, wc_linha))
+                    wn_ultimo_bloco = wn_linha 'esse sera a referencia para os outros blocos de premios
+                    wn_linha = verifica_linha_texto_apartirdalinha(TextBox1, "Prêmio Líquido de Automóvel :", wn_ultimo_bloco)
+                    wn_linha_aux = wn_linha
+                    If wn_linha <> 0 Then
+                        wc_linha1 = my_trim(conteudo_linha(TextBox1, wn_linha))
                         wc_linha1 = my_trim(ultimo_bloco(wc_linha1))
                         If IsNumeric(wc_linha1) Then
                             ' The column value is numeric and the text is a String. Late binding
@@ -445,10 +445,10 @@ Partial Public Class frmImportacaoProposta
                         End If
                     End If
 
-                    wc_linha = verifica_linha_texto_apartirdalinha(TextBox1, "Prêmio Líquido de Residencial :", wc_ultimo_bloco)
-                    If wc_linha <> 0 Then
-                        wc_linha_aux = wc_linha
-                        wc_linha1 = my_trim(conteudo_linha(TextBox1, wc_linha))
+                    wn_linha = verifica_linha_texto_apartirdalinha(TextBox1, "Prêmio Líquido de Residencial :", wn_ultimo_bloco)
+                    If wn_linha <> 0 Then
+                        wn_linha_aux = wn_linha
+                        wc_linha1 = my_trim(conteudo_linha(TextBox1, wn_linha))
                         wc_linha1 = my_trim(ultimo_bloco(wc_linha1))
                         If IsNumeric(wc_linha1) Then
                             .Item("premioliquido") = .Item("premioliquido") + wc_linha1
@@ -458,16 +458,16 @@ Partial Public Class frmImportacaoProposta
                     ' The label "Prêmio Líquido :" does not match the automobile or residential
                     ' lines, because " de" follows "Líquido" on those lines. So none of the three
                     ' amounts is counted twice.
-                    wc_linha = verifica_linha_texto_apartirdalinha(TextBox1, "Prêmio Líquido :", wc_ultimo_bloco)
-                    If wc_linha <> 0 Then
-                        wc_linha1 = my_trim(conteudo_linha(TextBox1, wc_linha))
+                    wn_linha = verifica_linha_texto_apartirdalinha(TextBox1, "Prêmio Líquido :", wn_ultimo_bloco)
+                    If wn_linha <> 0 Then
+                        wc_linha1 = my_trim(conteudo_linha(TextBox1, wn_linha))
                         wc_linha1 = my_trim(ultimo_bloco(wc_linha1))
                         If IsNumeric(wc_linha1) Then
                             .Item("premioliquido") = .Item("premioliquido") + wc_linha1
                         End If
 
                     End If
-                    If wc_linha = 0 Then wc_linha = wc_linha_aux
+                    If wn_linha = 0 Then wn_linha = wn_linha_aux
 
                     If verificar_texto_existe_string(wc_linha1, "Adicional / Juros :") Then
                         wc_linha1 = my_trim(conteudo_linha_apostexto(wc_linha1, "Adicional / Juros :"))
@@ -478,7 +478,7 @@ Partial Public Class frmImportacaoProposta
                     End If
                     ' Additional/interest is expected three lines below the net premium line, and
                     ' policy cost four lines below.
-                    wc_linha1 = my_trim(conteudo_linha(TextBox1, wc_linha + 3))
+                    wc_linha1 = my_trim(conteudo_linha(TextBox1, wn_linha + 3))
                     If verificar_texto_existe_string(wc_linha1, "Adicional / Juros :") Then
                         wc_linha1 = my_trim(conteudo_linha_apostexto(wc_linha1, "Adicional / Juros :"))
                         If IsNumeric(wc_linha1) Then
@@ -493,7 +493,7 @@ Partial Public Class frmImportacaoProposta
                             .Item("custoapolice") = wc_linha1
                         End If
                     End If
-                    wc_linha1 = my_trim(conteudo_linha(TextBox1, wc_linha + 4))
+                    wc_linha1 = my_trim(conteudo_linha(TextBox1, wn_linha + 4))
                     If verificar_texto_existe_string(wc_linha1, "Custo de Apólice :") Then
                         wc_linha1 = my_trim(conteudo_linha_apostexto(wc_linha1, "Custo de Apólice :"))
                         If IsNumeric(wc_linha1) Then
@@ -503,9 +503,9 @@ Partial Public Class frmImportacaoProposta
 
                     'iofproposta
 
-                    wc_linha = verifica_linha_texto_apartirdalinha(TextBox1, "I.O.F. :", wc_ultimo_bloco)
-                    If wc_linha <> 0 Then
-                        wc_linha1 = my_trim(conteudo_linha(TextBox1, wc_linha))
+                    wn_linha = verifica_linha_texto_apartirdalinha(TextBox1, "I.O.F. :", wn_ultimo_bloco)
+                    If wn_linha <> 0 Then
+                        wc_linha1 = my_trim(conteudo_linha(TextBox1, wn_linha))
                         wc_linha1 = my_trim(ultimo_bloco(wc_linha1))
                         If IsNumeric(wc_linha1) Then
                             .Item("iof") = wc_linha1
@@ -518,13 +518,13 @@ Partial Public Class frmImportacaoProposta
 
                 .Item("descontocorretor") = 0
 
-                wc_linha = verifica_linha_texto(TextBox1, "Sist.Proteção :")
-                If wc_linha = 0 Then
-                    wc_linha = verifica_linha_texto(TextBox1, "Sist.Proteção:")
+                wn_linha = verifica_linha_texto(TextBox1, "Sist.Proteção :")
+                If wn_linha = 0 Then
+                    wn_linha = verifica_linha_texto(TextBox1, "Sist.Proteção:")
                     wc_linha3 = "Sist.Proteção:"
                 End If
-                If wc_linha <> 0 Then
-                    wc_linha1 = my_trim(conteudo_linha(TextBox1, wc_linha))
+                If wn_linha <> 0 Then
+                    wc_linha1 = my_trim(conteudo_linha(TextBox1, wn_linha))
                     ' The number is the digits of the second block after "H-". Below 2500 the
                     ' discount is 25 - n / 100, for example 2000 gives 5. At 2500 or above, the
                     ' discount stays 0.
