@@ -11,7 +11,7 @@ Partial Public Class frmImportacaoProposta
 
         Try
 
-            Dim wc_linha As Integer
+            Dim wn_linha As Integer
             Dim wc_string As String
 
             dsImportaMemoria.seguro.Rows.Add()
@@ -33,15 +33,15 @@ Partial Public Class frmImportacaoProposta
                 Dim wc_string1 As String
 
                 'Número da proposta 
-                wc_linha = verifica_linha_texto(Me.TextBox1, "Nº Proposta:")
+                wn_linha = verifica_linha_texto(Me.TextBox1, "Nº Proposta:")
                 ' The proposal number is on the line after its label and is cut to 25 characters.
-                wc_string = my_trim(conteudo_linha(Me.TextBox1, wc_linha + 1))
+                wc_string = my_trim(conteudo_linha(Me.TextBox1, wn_linha + 1))
                 .Item("nproposta") = Mid(wc_string, 1, 25)
 
                 'vigencia
-                wc_linha = verifica_linha_texto(Me.TextBox1, "Vigência das 24h de")
-                If wc_linha <> 0 Then
-                    wc_string = my_trim(conteudo_linha(Me.TextBox1, wc_linha))
+                wn_linha = verifica_linha_texto(Me.TextBox1, "Vigência das 24h de")
+                If wn_linha <> 0 Then
+                    wc_string = my_trim(conteudo_linha(Me.TextBox1, wn_linha))
 
                     wc_string = my_trim(conteudo_linha_apostexto(wc_string, "Vigência das 24h de"))
 
@@ -77,9 +77,9 @@ Partial Public Class frmImportacaoProposta
                 End If
 
                 'zerovf
-                wc_linha = verifica_linha_texto(Me.TextBox1, "Veículo zero km:")
-                If wc_linha <> 0 Then
-                    wc_string = my_trim(conteudo_linha(Me.TextBox1, wc_linha))
+                wn_linha = verifica_linha_texto(Me.TextBox1, "Veículo zero km:")
+                If wn_linha <> 0 Then
+                    wc_string = my_trim(conteudo_linha(Me.TextBox1, wn_linha))
                     wc_string = my_trim(conteudo_linha_apostexto(wc_string, "Veículo zero km:"))
                     ' Any answer not starting with "S" counts as False. When the label is missing,
                     ' zerovf is left unset.
@@ -93,10 +93,10 @@ Partial Public Class frmImportacaoProposta
                 'TipoFranquia
                 .Item("tipofranquia") = 1
 
-                wc_linha = verifica_linha_texto(Me.TextBox1, "Ano Modelo:")
-                If wc_linha <> 0 Then
+                wn_linha = verifica_linha_texto(Me.TextBox1, "Ano Modelo:")
+                If wn_linha <> 0 Then
 
-                    wc_string = my_trim(conteudo_linha(Me.TextBox1, wc_linha))
+                    wc_string = my_trim(conteudo_linha(Me.TextBox1, wn_linha))
                     ' Placa, Chassi and Franquia are all searched in this same line, after "Ano
                     ' Modelo:".
                     wc_string = my_trim(conteudo_linha_apostexto(wc_string, "Ano Modelo:"))
@@ -193,9 +193,9 @@ Partial Public Class frmImportacaoProposta
                 If .Item("tipofranquia") <> 0 Then
 
 
-                    wc_linha = verifica_linha_texto(Me.TextBox1, "Coberturas/Serviços agregados:")
-                    If wc_linha <> 0 Then
-                        wc_string = my_trim(conteudo_linha(Me.TextBox1, wc_linha + 1))
+                    wn_linha = verifica_linha_texto(Me.TextBox1, "Coberturas/Serviços agregados:")
+                    If wn_linha <> 0 Then
+                        wc_string = my_trim(conteudo_linha(Me.TextBox1, wn_linha + 1))
 
                         ' The deductible is taken as the last block of the line below the
                         ' coverages header.
@@ -213,10 +213,10 @@ Partial Public Class frmImportacaoProposta
                 .Item("renavam") = ""
 
                 'Bonus 
-                wc_linha = verifica_linha_texto(Me.TextBox1, "Classe bônus:")
-                If wc_linha <> 0 Then
+                wn_linha = verifica_linha_texto(Me.TextBox1, "Classe bônus:")
+                If wn_linha <> 0 Then
 
-                    wc_string = my_trim(conteudo_linha(Me.TextBox1, wc_linha))
+                    wc_string = my_trim(conteudo_linha(Me.TextBox1, wn_linha))
                     wc_string = my_trim(conteudo_linha_apostexto(wc_string, "bônus:"))
 
                     wc_string = bloco_da_linha(wc_string, 1)
@@ -240,8 +240,8 @@ Partial Public Class frmImportacaoProposta
             End With
 
             'Coberturas 
-            wc_linha = verifica_linha_texto(Me.TextBox1, "Coberturas/Serviços agregados:")
-            If wc_linha <> 0 Then
+            wn_linha = verifica_linha_texto(Me.TextBox1, "Coberturas/Serviços agregados:")
+            If wn_linha <> 0 Then
 
                 'Valor do veículo 
                 dsImportaMemoria.coberturas.Rows.Add()
@@ -253,7 +253,7 @@ Partial Public Class frmImportacaoProposta
 
 
 
-                wc_string = my_trim(conteudo_linha(Me.TextBox1, wc_linha + 1))
+                wc_string = my_trim(conteudo_linha(Me.TextBox1, wn_linha + 1))
 
 
                 wc_string = my_trim(conteudo_linha_apostexto(wc_string, "mercado"))
@@ -267,10 +267,10 @@ Partial Public Class frmImportacaoProposta
             End If
 
             'MATERIAIS 5
-            wc_linha = verifica_linha_texto(Me.TextBox1, "Materiais")
-            If wc_linha <> 0 Then
+            wn_linha = verifica_linha_texto(Me.TextBox1, "Materiais")
+            If wn_linha <> 0 Then
 
-                wc_string = my_trim(conteudo_linha(Me.TextBox1, wc_linha))
+                wc_string = my_trim(conteudo_linha(Me.TextBox1, wn_linha))
 
                 wc_string = my_trim(conteudo_linha_apostexto(wc_string, "Materiais"))
 
@@ -293,10 +293,10 @@ Partial Public Class frmImportacaoProposta
 
             'CORPORAIS 6
 
-            wc_linha = verifica_linha_texto(Me.TextBox1, "Corporais")
-            If wc_linha <> 0 Then
+            wn_linha = verifica_linha_texto(Me.TextBox1, "Corporais")
+            If wn_linha <> 0 Then
 
-                wc_string = my_trim(conteudo_linha(Me.TextBox1, wc_linha))
+                wc_string = my_trim(conteudo_linha(Me.TextBox1, wn_linha))
 
                 wc_string = my_trim(conteudo_linha_apostexto(wc_string, "Corporais"))
 
@@ -317,10 +317,10 @@ Partial Public Class frmImportacaoProposta
 
             'MORAIS 10
 
-            wc_linha = verifica_linha_texto(Me.TextBox1, "Morais")
-            If wc_linha <> 0 Then
+            wn_linha = verifica_linha_texto(Me.TextBox1, "Morais")
+            If wn_linha <> 0 Then
 
-                wc_string = my_trim(conteudo_linha(Me.TextBox1, wc_linha))
+                wc_string = my_trim(conteudo_linha(Me.TextBox1, wn_linha))
 
                 wc_string = my_trim(conteudo_linha_apostexto(wc_string, "Morais"))
 
@@ -340,10 +340,10 @@ Partial Public Class frmImportacaoProposta
 
             'MORTE 7
 
-            wc_linha = verifica_linha_texto(Me.TextBox1, "Morte")
-            If wc_linha <> 0 Then
+            wn_linha = verifica_linha_texto(Me.TextBox1, "Morte")
+            If wn_linha <> 0 Then
 
-                wc_string = my_trim(conteudo_linha(Me.TextBox1, wc_linha))
+                wc_string = my_trim(conteudo_linha(Me.TextBox1, wn_linha))
 
                 wc_string = my_trim(conteudo_linha_apostexto(wc_string, "Morte"))
 
@@ -363,10 +363,10 @@ Partial Public Class frmImportacaoProposta
 
             'PERMANENTE  8
 
-            wc_linha = verifica_linha_texto(Me.TextBox1, "Permanente")
-            If wc_linha <> 0 Then
+            wn_linha = verifica_linha_texto(Me.TextBox1, "Permanente")
+            If wn_linha <> 0 Then
 
-                wc_string = my_trim(conteudo_linha(Me.TextBox1, wc_linha))
+                wc_string = my_trim(conteudo_linha(Me.TextBox1, wn_linha))
 
                 wc_string = my_trim(conteudo_linha_apostexto(wc_string, "Permanente"))
 
@@ -408,49 +408,49 @@ Partial Public Class frmImportacaoProposta
 
             ' Single holds about 7 significant digits, so an amount like 123456,78 is stored
             ' rounded.
-            Dim wc_iof As Single
-            Dim wc_valor_parcela1 As Single = 0
-            Dim wc_valor_demais As Single = 0
+            Dim wn_iof As Single
+            Dim wn_valor_parcela1 As Single = 0
+            Dim wn_valor_demais As Single = 0
 
             ' Both forms stay 3 unless the payment line mentions "Débito", which sets both to 1.
             ' Bank details are written only to installments whose form is 1.
-            Dim wc_formapag_1 As Integer = 3
-            Dim wc_formapag_d As Integer = 3
+            Dim wn_formapag_1 As Integer = 3
+            Dim wn_formapag_d As Integer = 3
 
             'Vencimento 1a parcela 
             Dim wc_dia_venc As String = ""
             ' The first due date is always today. It is not read from the text.
-            Dim wc_venc_1a As Date = Today
+            Dim wd_venc_1a As Date = Today
             Dim wc_venc_mes As String = ""
             Dim wc_venc_ano As String = ""
             Dim wc_venc_day As String = ""
 
             ' -1 means no debit day was found, and later installments then use today's day of the
             ' month.
-            Dim wc_qtd_dir As Integer = -1
+            Dim wn_qtd_dir As Integer = -1
             Dim wc_dia_dir As String = ""
 
-            Dim wc_vence_dir As Boolean = False
+            Dim wl_vence_dir As Boolean = False
 
-            Dim wc_debito_1 As Boolean = True
-            Dim wc_debito_d As Boolean = False
+            Dim wl_debito_1 As Boolean = True
+            Dim wl_debito_d As Boolean = False
 
 
             Dim wc_string As String
             Dim wc_valor_texto As String
-            Dim wc_linha As Integer
+            Dim wn_linha As Integer
 
 
             ' This throws when the ramos table has no rows, and the method then returns False.
-            wc_iof = CydeVel.frmFinanceiroProposta.DsetCadastro.ramos.Rows(0).Item("iof")
+            wn_iof = CydeVel.frmFinanceiroProposta.DsetCadastro.ramos.Rows(0).Item("iof")
 
-            Dim wc_parcelas As Integer = 1
+            Dim wn_parcelas As Integer = 1
             Dim I As Integer
 
             wc_string = ""
-            wc_linha = verifica_linha_texto(Me.TextBox1, "Nº de parcelas:")
-            If wc_linha <> 0 Then
-                wc_string = my_trim(conteudo_linha(Me.TextBox1, wc_linha))
+            wn_linha = verifica_linha_texto(Me.TextBox1, "Nº de parcelas:")
+            If wn_linha <> 0 Then
+                wc_string = my_trim(conteudo_linha(Me.TextBox1, wn_linha))
                 wc_string = my_trim(conteudo_linha_apostexto(wc_string, "Nº de parcelas:"))
                 wc_string = bloco_da_linha(wc_string, 1)
             End If
@@ -470,37 +470,37 @@ Partial Public Class frmImportacaoProposta
                 Return False
             End If
 
-            wc_parcelas = Val(wc_string)
+            wn_parcelas = Val(wc_string)
 
 
             dsImportaMemoria.cab_parcelas.Rows.Add()
             ' Rows(0) is the new row only when cab_parcelas started empty.
             dsImportaMemoria.cab_parcelas.Rows(0).Item("tipomovimento") = 1
-            dsImportaMemoria.cab_parcelas.Rows(0).Item("qtdparcelas") = wc_parcelas
+            dsImportaMemoria.cab_parcelas.Rows(0).Item("qtdparcelas") = wn_parcelas
 
             'Parcelas 
-            wc_linha = verifica_linha_texto(Me.TextBox1, "Parc. Venc. *")
-            If wc_linha = 0 Then
+            wn_linha = verifica_linha_texto(Me.TextBox1, "Parc. Venc. *")
+            If wn_linha = 0 Then
                 mensagem("Não pode ser verificado o valor das parcelas.")
                 Return False
             End If
-            wc_string = my_trim(conteudo_linha(Me.TextBox1, wc_linha + 1))
+            wc_string = my_trim(conteudo_linha(Me.TextBox1, wn_linha + 1))
             ' The first installment amount is the first block after "vista" on the line below the
             ' header. When that block is not numeric, the amount stays 0.
             wc_string = my_trim(conteudo_linha_apostexto(wc_string, "vista"))
             wc_string = bloco_da_linha(wc_string, 1)
 
             If IsNumeric(wc_string) Then
-                wc_valor_parcela1 = wc_string
+                wn_valor_parcela1 = wc_string
             End If
 
-            If wc_parcelas > 1 Then
+            If wn_parcelas > 1 Then
 
                 ' Only the five lines below the header are scanned. The first line containing
                 ' "Demais Dia:" ends the scan.
                 For I = 1 To 5 'lá no máximo na 6º linha abaixo encontra o "Demais:"
 
-                    wc_string = my_trim(conteudo_linha(Me.TextBox1, wc_linha + I))
+                    wc_string = my_trim(conteudo_linha(Me.TextBox1, wn_linha + I))
 
                     If verificar_texto_existe_string(wc_string, "Demais Dia:") Then
 
@@ -513,14 +513,14 @@ Partial Public Class frmImportacaoProposta
                         wc_valor_texto = bloco_da_linha(wc_string, 2)
 
                         If IsNumeric(wc_dia_dir) Then
-                            ' A day above 31 is ignored and wc_qtd_dir stays -1.
+                            ' A day above 31 is ignored and wn_qtd_dir stays -1.
                             If Val(wc_dia_dir) <= 31 Then
-                                wc_qtd_dir = wc_dia_dir
+                                wn_qtd_dir = wc_dia_dir
                             End If
                         End If
 
                         If IsNumeric(wc_valor_texto) Then
-                            wc_valor_demais = wc_valor_texto
+                            wn_valor_demais = wc_valor_texto
                         Else
                             ' If the amount is not numeric, later installments get 0.
                             Exit For 'não encontrou o valor das parcelas
@@ -535,15 +535,15 @@ Partial Public Class frmImportacaoProposta
             '1-Financeira
             '2-Boleto
             '3-Débito em conta
-            wc_linha = verifica_linha_texto(Me.TextBox1, "Modo Pagamento:")
-            If wc_linha <> 0 Then
+            wn_linha = verifica_linha_texto(Me.TextBox1, "Modo Pagamento:")
+            If wn_linha <> 0 Then
 
-                wc_string = my_trim(conteudo_linha(Me.TextBox1, wc_linha))
+                wc_string = my_trim(conteudo_linha(Me.TextBox1, wn_linha))
 
                 If verificar_texto_existe_string(wc_string, "Débito") Then
-                    wc_vence_dir = True
-                    wc_formapag_1 = 1
-                    wc_formapag_d = 1
+                    wl_vence_dir = True
+                    wn_formapag_1 = 1
+                    wn_formapag_d = 1
                 End If
 
             End If
@@ -557,13 +557,13 @@ Partial Public Class frmImportacaoProposta
             wc_pessoa = "F"
             wc_cpfcnpj = ""
 
-            If wc_vence_dir Then
+            If wl_vence_dir Then
 
-                wc_linha = verifica_linha_texto(Me.TextBox1, "Autorizo o débito na conta")
+                wn_linha = verifica_linha_texto(Me.TextBox1, "Autorizo o débito na conta")
 
-                If wc_linha <> 0 Then
+                If wn_linha <> 0 Then
 
-                    wc_string = my_trim(conteudo_linha(Me.TextBox1, wc_linha))
+                    wc_string = my_trim(conteudo_linha(Me.TextBox1, wn_linha))
 
                     ' Each search runs on the remainder of the previous cut. The line must
                     ' therefore give account, agency and bank in that order, or later values come
@@ -594,9 +594,9 @@ Partial Public Class frmImportacaoProposta
 
                     If stImporta.pessoa = "F" Then
                         wc_pessoa = "F"
-                        wc_linha = verifica_linha_texto(Me.TextBox1, "CPF/CNPJ:")
-                        If wc_linha <> 0 Then
-                            wc_string = my_trim(conteudo_linha(Me.TextBox1, wc_linha))
+                        wn_linha = verifica_linha_texto(Me.TextBox1, "CPF/CNPJ:")
+                        If wn_linha <> 0 Then
+                            wc_string = my_trim(conteudo_linha(Me.TextBox1, wn_linha))
                             wc_string = my_trim(conteudo_linha_apostexto(wc_string, "CPF/CNPJ:"))
 
                             ' Only the formatted lengths are accepted: 14 for a CPF like
@@ -609,9 +609,9 @@ Partial Public Class frmImportacaoProposta
                         End If
                     Else
                         wc_pessoa = "J"
-                        wc_linha = verifica_linha_texto(Me.TextBox1, "CPF/CNPJ:")
-                        If wc_linha <> 0 Then
-                            wc_string = my_trim(conteudo_linha(Me.TextBox1, wc_linha))
+                        wn_linha = verifica_linha_texto(Me.TextBox1, "CPF/CNPJ:")
+                        If wn_linha <> 0 Then
+                            wc_string = my_trim(conteudo_linha(Me.TextBox1, wn_linha))
                             wc_string = my_trim(conteudo_linha_apostexto(wc_string, "CPF/CNPJ:"))
 
                             If Len(wc_string) = 18 Then
@@ -633,11 +633,11 @@ Partial Public Class frmImportacaoProposta
                     If I = 1 Then
 
 
-                        .Item("valor") = wc_valor_parcela1
-                        .Item("id_formapag") = wc_formapag_1
-                        .Item("vencimento") = wc_venc_1a
+                        .Item("valor") = wn_valor_parcela1
+                        .Item("id_formapag") = wn_formapag_1
+                        .Item("vencimento") = wd_venc_1a
 
-                        If wc_formapag_1 = 1 Then
+                        If wn_formapag_1 = 1 Then
                             .Item("codbanco") = wc_banco
                             .Item("agencia") = wc_agencia
                             .Item("conta") = wc_conta
@@ -647,17 +647,17 @@ Partial Public Class frmImportacaoProposta
 
                     Else
 
-                        .Item("valor") = wc_valor_demais
-                        .Item("id_formapag") = wc_formapag_d
+                        .Item("valor") = wn_valor_demais
+                        .Item("id_formapag") = wn_formapag_d
 
-                        ' Only the month and year of wc_venc_1a are used below. If AddMonths
+                        ' Only the month and year of wd_venc_1a are used below. If AddMonths
                         ' clamps the day (Jan 31 becomes Feb 28), the following months still
                         ' advance one at a time.
-                        wc_venc_1a = wc_venc_1a.AddMonths(1)
+                        wd_venc_1a = wd_venc_1a.AddMonths(1)
 
-                        wc_venc_day = IIf(wc_qtd_dir = -1, Today.Day, wc_qtd_dir)
-                        wc_venc_mes = strzeron(Month(wc_venc_1a), 2)
-                        wc_venc_ano = strzeron(Year(wc_venc_1a), 4)
+                        wc_venc_day = IIf(wn_qtd_dir = -1, Today.Day, wn_qtd_dir)
+                        wc_venc_mes = strzeron(Month(wd_venc_1a), 2)
+                        wc_venc_ano = strzeron(Year(wd_venc_1a), 4)
 
                         ' The string is day/month/year, so IsDate and CDate read it correctly only
                         ' under a day-first culture.
@@ -704,7 +704,7 @@ Partial Public Class frmImportacaoProposta
 
                         End If
 
-                        If wc_formapag_d = 1 Then
+                        If wn_formapag_d = 1 Then
                             .Item("codbanco") = wc_banco
                             .Item("agencia") = wc_agencia
                             .Item("conta") = wc_conta
@@ -731,9 +731,9 @@ Partial Public Class frmImportacaoProposta
                 .Item("IOF") = 0
 
                 'Prêmio líquido (R$)
-                wc_linha = verifica_linha_texto(Me.TextBox1, "Prêmio líquido (R$):")
-                If wc_linha <> 0 Then
-                    wc_string = my_trim(conteudo_linha(Me.TextBox1, wc_linha))
+                wn_linha = verifica_linha_texto(Me.TextBox1, "Prêmio líquido (R$):")
+                If wn_linha <> 0 Then
+                    wc_string = my_trim(conteudo_linha(Me.TextBox1, wn_linha))
                     wc_string = my_trim(conteudo_linha_apostexto(wc_string, "Prêmio líquido (R$):"))
                     wc_string = bloco_da_linha(wc_string, 1)
                     If IsNumeric(wc_string) Then
@@ -744,9 +744,9 @@ Partial Public Class frmImportacaoProposta
                 End If
 
                 'Custo da apólice (R$)
-                wc_linha = verifica_linha_texto(Me.TextBox1, "Custo da apólice (R$):")
-                If wc_linha <> 0 Then
-                    wc_string = my_trim(conteudo_linha(Me.TextBox1, wc_linha))
+                wn_linha = verifica_linha_texto(Me.TextBox1, "Custo da apólice (R$):")
+                If wn_linha <> 0 Then
+                    wc_string = my_trim(conteudo_linha(Me.TextBox1, wn_linha))
                     wc_string = my_trim(conteudo_linha_apostexto(wc_string, "Custo da apólice (R$):"))
                     wc_string = bloco_da_linha(wc_string, 1)
                     If IsNumeric(wc_string) Then
@@ -757,9 +757,9 @@ Partial Public Class frmImportacaoProposta
                 End If
 
                 'IOF (R$)
-                wc_linha = verifica_linha_texto(Me.TextBox1, "IOF (R$):")
-                If wc_linha <> 0 Then
-                    wc_string = my_trim(conteudo_linha(Me.TextBox1, wc_linha))
+                wn_linha = verifica_linha_texto(Me.TextBox1, "IOF (R$):")
+                If wn_linha <> 0 Then
+                    wc_string = my_trim(conteudo_linha(Me.TextBox1, wn_linha))
                     wc_string = my_trim(conteudo_linha_apostexto(wc_string, "IOF (R$):"))
                     wc_string = bloco_da_linha(wc_string, 1)
                     If IsNumeric(wc_string) Then
@@ -771,9 +771,9 @@ Partial Public Class frmImportacaoProposta
 
 
                 'Valor juros (R$) 
-                wc_linha = verifica_linha_texto(Me.TextBox1, "Valor juros (R$):")
-                If wc_linha <> 0 Then
-                    wc_string = my_trim(conteudo_linha(Me.TextBox1, wc_linha))
+                wn_linha = verifica_linha_texto(Me.TextBox1, "Valor juros (R$):")
+                If wn_linha <> 0 Then
+                    wc_string = my_trim(conteudo_linha(Me.TextBox1, wn_linha))
                     wc_string = my_trim(conteudo_linha_apostexto(wc_string, "Valor juros (R$):"))
                     wc_string = bloco_da_linha(wc_string, 1)
                     If IsNumeric(wc_string) Then
