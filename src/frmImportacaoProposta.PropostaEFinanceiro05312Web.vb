@@ -9,7 +9,7 @@ Partial Public Class frmImportacaoProposta
     Public Function carregar_proposta_05312_web() As Boolean
 
         Dim wc_msg As String
-        Dim wl_msg As String
+        Dim wc_linha As String
         Dim linha As Integer
         Dim wr_registro As DataRow
         Dim wc_fator_ajuste As String
@@ -24,17 +24,17 @@ Partial Public Class frmImportacaoProposta
 
             linha = verifica_linha_texto(TextBox1, "Vigência: das 24h de")
             If linha <> 0 Then
-                wl_msg = conteudo_linha(TextBox1, linha)
+                wc_linha = conteudo_linha(TextBox1, linha)
                 ' The start date is the text between "de" and "às" on the term line.
-                wc_msg = my_trim(conteudo_linha_entretexto(wl_msg, "de", "às"))
+                wc_msg = my_trim(conteudo_linha_entretexto(wc_linha, "de", "às"))
                 If IsDate(wc_msg) Then
                     wr_registro("dtiniciovig") = CDate(wc_msg)
                 End If
                 ' The end date follows "às 24h de" when present, else "às 24h".
-                If verificar_texto_existe_string(wl_msg, "às 24h de") Then
-                    wc_msg = my_trim(conteudo_linha_apostexto(wl_msg, "às 24h de"))
+                If verificar_texto_existe_string(wc_linha, "às 24h de") Then
+                    wc_msg = my_trim(conteudo_linha_apostexto(wc_linha, "às 24h de"))
                 Else
-                    wc_msg = my_trim(conteudo_linha_apostexto(wl_msg, "às 24h"))
+                    wc_msg = my_trim(conteudo_linha_apostexto(wc_linha, "às 24h"))
                 End If
                 If IsDate(wc_msg) Then
                     wr_registro("dtfinalvig") = CDate(wc_msg)
@@ -44,8 +44,8 @@ Partial Public Class frmImportacaoProposta
             wr_registro("tipoproposta") = 1
             linha = verifica_linha_texto(TextBox1, "Renovação?")
             If linha <> 0 Then
-                wl_msg = conteudo_linha(TextBox1, linha)
-                wc_msg = my_trim(conteudo_linha_apostexto(wl_msg, "Renovação?"))
+                wc_linha = conteudo_linha(TextBox1, linha)
+                wc_msg = my_trim(conteudo_linha_apostexto(wc_linha, "Renovação?"))
                 ' Only text starting with "Sim" marks a renewal (2). Anything else leaves a new
                 ' proposal (1).
                 If Mid(wc_msg, 1, 3) = "Sim" Then
@@ -55,12 +55,12 @@ Partial Public Class frmImportacaoProposta
 
             linha = verifica_linha_texto(TextBox1, "Proposta:")
             If linha <> 0 Then
-                wl_msg = my_trim(conteudo_linha(TextBox1, linha))
-                wl_msg = my_trim(conteudo_linha_apostexto(wl_msg, "Proposta:"))
+                wc_linha = my_trim(conteudo_linha(TextBox1, linha))
+                wc_linha = my_trim(conteudo_linha_apostexto(wc_linha, "Proposta:"))
                 ' Only the leading run of digits is kept, so trailing text after the number is
                 ' dropped.
-                wl_msg = conteudo_linha_enquanto_cadeia(wl_msg, "0123456789")
-                wr_registro("nproposta") = wl_msg
+                wc_linha = conteudo_linha_enquanto_cadeia(wc_linha, "0123456789")
+                wr_registro("nproposta") = wc_linha
             End If
 
             wr_registro("napolice") = ""
@@ -71,12 +71,12 @@ Partial Public Class frmImportacaoProposta
 
             linha = verifica_linha_texto(TextBox1, "Ano Fab.:")
             If linha <> 0 Then
-                wl_msg = conteudo_linha(TextBox1, linha)
-                wc_msg = my_trim(conteudo_linha_apostexto(wl_msg, "Fab.:"))
+                wc_linha = conteudo_linha(TextBox1, linha)
+                wc_msg = my_trim(conteudo_linha_apostexto(wc_linha, "Fab.:"))
                 wc_msg = conteudo_linha_enquanto_cadeia(wc_msg, "0123456789")
                 wr_registro("anofab") = wc_msg
 
-                wc_msg = my_trim(conteudo_linha_apostexto(wl_msg, "Mod.:"))
+                wc_msg = my_trim(conteudo_linha_apostexto(wc_linha, "Mod.:"))
                 wc_msg = conteudo_linha_enquanto_cadeia(wc_msg, "0123456789")
                 wr_registro("anomod") = wc_msg
             End If
@@ -86,35 +86,35 @@ Partial Public Class frmImportacaoProposta
             ' pasted layout shifts every value read here.
             linha = verifica_linha_texto(TextBox1, "Acessórios:")
             If linha <> 0 Then
-                wl_msg = conteudo_linha(TextBox1, linha - 2)
+                wc_linha = conteudo_linha(TextBox1, linha - 2)
                 ' Only a leading "N" clears zerovf. Any other text, including an empty line, sets
                 ' it to True.
-                If Mid(wl_msg, 1, 1) = "N" Then
+                If Mid(wc_linha, 1, 1) = "N" Then
                     wr_registro("zerovf") = False
                 Else
                     wr_registro("zerovf") = True
                 End If
 
-                wl_msg = conteudo_linha(TextBox1, linha - 4)
-                If IsNumeric(wl_msg) Then
+                wc_linha = conteudo_linha(TextBox1, linha - 4)
+                If IsNumeric(wc_linha) Then
                     ' A door count is taken to be at most 10, so a value above 10 four lines up is
                     ' the FIPE code, with doors one line below it. Otherwise that line holds the
                     ' doors and the FIPE code is one line higher. If the line four up is not
                     ' numeric, neither field is set.
-                    If Val(wl_msg) > 10 Then
-                        wl_msg = conteudo_linha(TextBox1, linha - 3)
-                        If IsNumeric(wl_msg) Then
-                            wr_registro("portas") = Val(wl_msg)
-                            wl_msg = conteudo_linha(TextBox1, linha - 4)
-                            If IsNumeric(wl_msg) Then
-                                wr_registro("codigofipe") = Val(wl_msg)
+                    If Val(wc_linha) > 10 Then
+                        wc_linha = conteudo_linha(TextBox1, linha - 3)
+                        If IsNumeric(wc_linha) Then
+                            wr_registro("portas") = Val(wc_linha)
+                            wc_linha = conteudo_linha(TextBox1, linha - 4)
+                            If IsNumeric(wc_linha) Then
+                                wr_registro("codigofipe") = Val(wc_linha)
                             End If
                         End If
                     Else
-                        wr_registro("portas") = Val(wl_msg)
-                        wl_msg = conteudo_linha(TextBox1, linha - 5)
-                        If IsNumeric(wl_msg) Then
-                            wr_registro("codigofipe") = Val(wl_msg)
+                        wr_registro("portas") = Val(wc_linha)
+                        wc_linha = conteudo_linha(TextBox1, linha - 5)
+                        If IsNumeric(wc_linha) Then
+                            wr_registro("codigofipe") = Val(wc_linha)
                         End If
                     End If
                 End If
@@ -122,11 +122,11 @@ Partial Public Class frmImportacaoProposta
 
             linha = verifica_linha_texto(TextBox1, "Combustível:")
             If linha <> 0 Then
-                wl_msg = conteudo_linha(TextBox1, linha)
-                wl_msg = my_trim(conteudo_linha_apostexto(wl_msg, "Combustível:"))
+                wc_linha = conteudo_linha(TextBox1, linha)
+                wc_linha = my_trim(conteudo_linha_apostexto(wc_linha, "Combustível:"))
                 ' Only these exact texts map to a fuel code. Any other wording leaves combustivel
                 ' unset.
-                Select Case wl_msg
+                Select Case wc_linha
                     Case "Alcool"
                         wr_registro("combustivel") = 1
                     Case "Gasolina"
@@ -140,8 +140,8 @@ Partial Public Class frmImportacaoProposta
 
             linha = verifica_linha_texto(TextBox1, "Licença:")
             If linha <> 0 Then
-                wl_msg = conteudo_linha(TextBox1, linha)
-                wc_msg = my_trim(conteudo_linha_apostexto(wl_msg, "Licença:"))
+                wc_linha = conteudo_linha(TextBox1, linha)
+                wc_msg = my_trim(conteudo_linha_apostexto(wc_linha, "Licença:"))
                 ' Only a 7-character plate whose last four characters are numeric is kept, e.g.
                 ' "ABC1234" becomes "ABC-1234". Letters among the last four leave placa unset.
                 If Len(wc_msg) = 7 Then
@@ -153,11 +153,11 @@ Partial Public Class frmImportacaoProposta
 
             linha = verifica_linha_texto(TextBox1, "Nº Eixos:")
             If linha <> 0 Then
-                wl_msg = conteudo_linha(TextBox1, linha - 1)
-                wl_msg = my_trim(wl_msg)
-                wc_msg = ultimo_bloco(wl_msg)
+                wc_linha = conteudo_linha(TextBox1, linha - 1)
+                wc_linha = my_trim(wc_linha)
+                wc_msg = ultimo_bloco(wc_linha)
                 If wc_msg = "" Then
-                    wc_msg = wl_msg
+                    wc_msg = wc_linha
                 End If
                 ' A chassis is kept only at exactly 17 characters. When the line above "Nº Eixos:"
                 ' has no separate blocks, the whole line is tested.
@@ -168,8 +168,8 @@ Partial Public Class frmImportacaoProposta
 
             linha = verifica_linha_texto(TextBox1, "Classe Bônus:")
             If linha <> 0 Then
-                wl_msg = conteudo_linha(TextBox1, linha)
-                wc_msg = my_trim(conteudo_linha_apostexto(wl_msg, "Classe Bônus:"))
+                wc_linha = conteudo_linha(TextBox1, linha)
+                wc_msg = my_trim(conteudo_linha_apostexto(wc_linha, "Classe Bônus:"))
                 If IsNumeric(wc_msg) Then
                     wr_registro("bonus") = Val(wc_msg)
                 End If
@@ -183,28 +183,28 @@ Partial Public Class frmImportacaoProposta
             linha = verifica_linha_texto(TextBox1, "FRANQUIAS (R$)")
             If linha <> 0 Then
                 linha = linha + 1
-                wl_msg = my_trim(conteudo_linha(TextBox1, linha))
-                If wl_msg <> "" Then
-                    If IsNumeric(wl_msg) = True Then
-                        wr_registro("vlfranquia") = wl_msg
+                wc_linha = my_trim(conteudo_linha(TextBox1, linha))
+                If wc_linha <> "" Then
+                    If IsNumeric(wc_linha) = True Then
+                        wr_registro("vlfranquia") = wc_linha
                     End If
                 End If
                 ' The search starts from the deductible value line, so an earlier "Veículo:" is
                 ' not picked up.
                 linha = verifica_linha_texto_apartirdalinha(TextBox1, "Veículo:", linha)
                 If linha <> 0 Then
-                    wl_msg = my_trim(conteudo_linha(TextBox1, linha))
-                    wl_msg = UCase(wl_msg)
-                    If verificar_texto_existe_string(wl_msg, "REDUZIDA") Then
+                    wc_linha = my_trim(conteudo_linha(TextBox1, linha))
+                    wc_linha = UCase(wc_linha)
+                    If verificar_texto_existe_string(wc_linha, "REDUZIDA") Then
                         wr_registro("tipofranquia") = 11
                     End If
-                    If verificar_texto_existe_string(wl_msg, "FACULTATIVA I") Then
+                    If verificar_texto_existe_string(wc_linha, "FACULTATIVA I") Then
                         wr_registro("tipofranquia") = 9
                     End If
                     ' "FACULTATIVA I" is also found inside "FACULTATIVA II", so this check must
                     ' stay after it for type 10 to win over 9. "REDUZIDA" is checked first, so
                     ' either facultative match overrides it.
-                    If verificar_texto_existe_string(wl_msg, "FACULTATIVA II") Then
+                    If verificar_texto_existe_string(wc_linha, "FACULTATIVA II") Then
                         wr_registro("tipofranquia") = 10
                     End If
                 End If
@@ -215,9 +215,9 @@ Partial Public Class frmImportacaoProposta
             If linha <> 0 Then
                 ' The gas kit value sits three lines below its label. Any nonzero number marks it
                 ' as present (2).
-                wl_msg = my_trim(conteudo_linha(TextBox1, linha + 3))
-                If IsNumeric(wl_msg) Then
-                    If Val(wl_msg) <> 0 Then
+                wc_linha = my_trim(conteudo_linha(TextBox1, linha + 3))
+                If IsNumeric(wc_linha) Then
+                    If Val(wc_linha) <> 0 Then
                         wr_registro("kitgas") = 2
                     End If
                 End If
@@ -229,13 +229,13 @@ Partial Public Class frmImportacaoProposta
             wr_registro("blindadovf") = False
             linha = verifica_linha_texto(TextBox1, "Blindagem:")
             If linha <> 0 Then
-                wl_msg = my_trim(conteudo_linha(TextBox1, linha))
-                wl_msg = my_trim(conteudo_linha_apostexto(wl_msg, "Blindagem:"))
-                wl_msg = bloco_da_linha(wl_msg, 1)
-                If my_trim(wl_msg) <> "" Then
-                    If IsNumeric(wl_msg) Then
+                wc_linha = my_trim(conteudo_linha(TextBox1, linha))
+                wc_linha = my_trim(conteudo_linha_apostexto(wc_linha, "Blindagem:"))
+                wc_linha = bloco_da_linha(wc_linha, 1)
+                If my_trim(wc_linha) <> "" Then
+                    If IsNumeric(wc_linha) Then
                         ' Only a nonzero first block after the label marks the vehicle as armored.
-                        If Val(wl_msg) <> 0 Then
+                        If Val(wc_linha) <> 0 Then
                             wr_registro("blindadovf") = True
                         End If
                     End If
@@ -247,12 +247,12 @@ Partial Public Class frmImportacaoProposta
 
             linha = verifica_linha_texto(TextBox1, "Lotação Oficial:")
             If linha <> 0 Then
-                wl_msg = conteudo_linha(TextBox1, linha)
-                wl_msg = conteudo_linha_apostexto(wl_msg, "Lotação Oficial:")
-                wl_msg = my_trim(wl_msg)
-                wl_msg = bloco_da_linha(wl_msg, 1)
-                If IsNumeric(wl_msg) Then
-                    wr_registro("passageiros") = Val(wl_msg)
+                wc_linha = conteudo_linha(TextBox1, linha)
+                wc_linha = conteudo_linha_apostexto(wc_linha, "Lotação Oficial:")
+                wc_linha = my_trim(wc_linha)
+                wc_linha = bloco_da_linha(wc_linha, 1)
+                If IsNumeric(wc_linha) Then
+                    wr_registro("passageiros") = Val(wc_linha)
                 End If
             End If
 
@@ -266,11 +266,11 @@ Partial Public Class frmImportacaoProposta
             If linha <> 0 Then
                 ' The adjustment factor sits five lines below its label. Only its first block is
                 ' used, and "100,00" stays when it is missing or not numeric.
-                wl_msg = my_trim(conteudo_linha(TextBox1, linha + 5))
-                If my_trim(wl_msg) <> "" Then
-                    wl_msg = bloco_da_linha(wl_msg, 1)
-                    If IsNumeric(wl_msg) Then
-                        wc_fator_ajuste = wl_msg
+                wc_linha = my_trim(conteudo_linha(TextBox1, linha + 5))
+                If my_trim(wc_linha) <> "" Then
+                    wc_linha = bloco_da_linha(wc_linha, 1)
+                    If IsNumeric(wc_linha) Then
+                        wc_fator_ajuste = wc_linha
                     End If
                 End If
             End If
@@ -311,8 +311,8 @@ Partial Public Class frmImportacaoProposta
             ' coletando danos materiais
             linha = verifica_linha_texto(TextBox1, "D.M.:")
             If linha <> 0 Then
-                wl_msg = conteudo_linha(TextBox1, linha)
-                wc_msg = my_trim(conteudo_linha_entretexto(wl_msg, "D.M.:", "D.C.:"))
+                wc_linha = conteudo_linha(TextBox1, linha)
+                wc_msg = my_trim(conteudo_linha_entretexto(wc_linha, "D.M.:", "D.C.:"))
                 ' Only an empty value or the literal text "0,00" is skipped. Any other spelling of
                 ' zero still adds a row.
                 If wc_msg <> "" And wc_msg <> "0,00" Then
@@ -321,14 +321,14 @@ Partial Public Class frmImportacaoProposta
                     dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("valor") = wc_msg
                 End If
 
-                wc_msg = my_trim(conteudo_linha_entretexto(wl_msg, "D.C.:", "G.U.:"))
+                wc_msg = my_trim(conteudo_linha_entretexto(wc_linha, "D.C.:", "G.U.:"))
                 If wc_msg <> "" And wc_msg <> "0,00" Then
                     dsImportaMemoria.coberturas.Rows.Add()
                     dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("id_importacao") = 6
                     dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("valor") = wc_msg
                 End If
 
-                wc_msg = my_trim(conteudo_linha_apostexto(wl_msg, "D. Morais:"))
+                wc_msg = my_trim(conteudo_linha_apostexto(wc_linha, "D. Morais:"))
                 If wc_msg <> "" And wc_msg <> "0,00" Then
                     dsImportaMemoria.coberturas.Rows.Add()
                     dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("id_importacao") = 10
@@ -339,15 +339,15 @@ Partial Public Class frmImportacaoProposta
             ' coletando danos pessoais
             linha = verifica_linha_texto(TextBox1, "Morte p/ Passageiro:")
             If linha <> 0 Then
-                wl_msg = conteudo_linha(TextBox1, linha)
-                wc_msg = my_trim(conteudo_linha_entretexto(wl_msg, "Morte p/ Passageiro:", "Invalidez p/ Passageiro:"))
+                wc_linha = conteudo_linha(TextBox1, linha)
+                wc_msg = my_trim(conteudo_linha_entretexto(wc_linha, "Morte p/ Passageiro:", "Invalidez p/ Passageiro:"))
                 If wc_msg <> "" And wc_msg <> "0,00" Then
                     dsImportaMemoria.coberturas.Rows.Add()
                     dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("id_importacao") = 7
                     dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("valor") = wc_msg
                 End If
 
-                wc_msg = my_trim(conteudo_linha_entretexto(wl_msg, "Invalidez p/ Passageiro:", "Lotação"))
+                wc_msg = my_trim(conteudo_linha_entretexto(wc_linha, "Invalidez p/ Passageiro:", "Lotação"))
                 If wc_msg <> "" And wc_msg <> "0,00" Then
                     dsImportaMemoria.coberturas.Rows.Add()
                     dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("id_importacao") = 8
@@ -374,22 +374,22 @@ Partial Public Class frmImportacaoProposta
     ''' </summary>
     Public Function carregar_financeiro_05312_web() As Boolean
         Dim wc_msg As String
-        Dim wl_msg As String
+        Dim wc_linha As String
         Dim linha As Integer
         Dim pc_iof As Single
-        Dim wc_primeira_parcela As Single
-        Dim wc_demais_parcelas As Single
-        Dim wc_forma_pagamento As Integer
-        Dim wc_forma_pagamento_demais As Integer
-        Dim wc_qtd_parcelas As Integer
+        Dim wn_primeira_parcela As Single
+        Dim wn_demais_parcelas As Single
+        Dim wn_forma_pagamento As Integer
+        Dim wn_forma_pagamento_demais As Integer
+        Dim wn_qtd_parcelas As Integer
         Try
 
             pc_iof = frmFinanceiroProposta.DsetCadastro.ramos.Rows(0)("iof")
-            wc_primeira_parcela = 0
-            wc_demais_parcelas = 0
+            wn_primeira_parcela = 0
+            wn_demais_parcelas = 0
             ' 3 is the default payment form. 1 is set below when the billing line mentions debit.
-            wc_forma_pagamento = 3
-            wc_forma_pagamento_demais = 3
+            wn_forma_pagamento = 3
+            wn_forma_pagamento_demais = 3
 
             dsImportaMemoria.cab_parcelas.Rows.Add()
             ' Row 0 is the row just added only when cab_parcelas was empty before the call.
@@ -401,37 +401,37 @@ Partial Public Class frmImportacaoProposta
                 If linha <> 0 Then
                     ' The installment count sits two lines below its label. The count stays 1 when
                     ' it is missing or not numeric.
-                    wl_msg = my_trim(conteudo_linha(TextBox1, linha + 2))
-                    If IsNumeric(wl_msg) = True Then
-                        .Item("qtdparcelas") = wl_msg
+                    wc_linha = my_trim(conteudo_linha(TextBox1, linha + 2))
+                    If IsNumeric(wc_linha) = True Then
+                        .Item("qtdparcelas") = wc_linha
                     End If
                 End If
             End With
 
             linha = verifica_linha_texto(TextBox1, "1ª Parcela:")
             If linha <> 0 Then
-                wl_msg = my_trim(conteudo_linha(TextBox1, linha))
-                wc_msg = my_trim(conteudo_linha_apostexto(wl_msg, "1ª Parcela:"))
+                wc_linha = my_trim(conteudo_linha(TextBox1, linha))
+                wc_msg = my_trim(conteudo_linha_apostexto(wc_linha, "1ª Parcela:"))
                 If IsNumeric(wc_msg) = True Then
-                    wc_primeira_parcela = wc_msg
+                    wn_primeira_parcela = wc_msg
                 End If
             End If
 
             linha = verifica_linha_texto(TextBox1, "Demais:")
             If linha <> 0 Then
-                wl_msg = my_trim(conteudo_linha(TextBox1, linha))
-                wc_msg = my_trim(conteudo_linha_apostexto(wl_msg, "Demais:"))
-                wl_msg = bloco_da_linha(wc_msg, 1)
-                If IsNumeric(wl_msg) = True Then
-                    If Val(wl_msg) = 0 Then
-                        wc_demais_parcelas = 0
+                wc_linha = my_trim(conteudo_linha(TextBox1, linha))
+                wc_msg = my_trim(conteudo_linha_apostexto(wc_linha, "Demais:"))
+                wc_linha = bloco_da_linha(wc_msg, 1)
+                If IsNumeric(wc_linha) = True Then
+                    If Val(wc_linha) = 0 Then
+                        wn_demais_parcelas = 0
                     Else
                         ' A first block of zero means there are no later installments. Otherwise
                         ' the amount is the third block, e.g. for a first block of 5, the third
                         ' block gives each later installment's value.
-                        wl_msg = bloco_da_linha(wc_msg, 3)
-                        If IsNumeric(wl_msg) = True Then
-                            wc_demais_parcelas = wl_msg
+                        wc_linha = bloco_da_linha(wc_msg, 3)
+                        If IsNumeric(wc_linha) = True Then
+                            wn_demais_parcelas = wc_linha
                         End If
                     End If
                 End If
@@ -439,46 +439,46 @@ Partial Public Class frmImportacaoProposta
 
             linha = verifica_linha_texto(TextBox1, "FORMAS DE COBRANÇA")
             If linha <> 0 Then
-                wl_msg = my_trim(conteudo_linha(TextBox1, linha + 1))
-                wl_msg = UCase(wl_msg)
+                wc_linha = my_trim(conteudo_linha(TextBox1, linha + 1))
+                wc_linha = UCase(wc_linha)
                 ' Both the accented and unaccented spellings are matched after upper-casing.
-                If verificar_texto_existe_string(wl_msg, "DEBITO") = True Or verificar_texto_existe_string(wl_msg, "DÉBITO") = True Then
-                    wc_forma_pagamento = 1
+                If verificar_texto_existe_string(wc_linha, "DEBITO") = True Or verificar_texto_existe_string(wc_linha, "DÉBITO") = True Then
+                    wn_forma_pagamento = 1
                     ' The bank code is read only from the first-installment line. If only the
                     ' later installments are by debit, wc_banco keeps whatever value it already
                     ' held.
-                    wc_msg = my_trim(conteudo_linha_apostexto(wl_msg, "BANCO:"))
+                    wc_msg = my_trim(conteudo_linha_apostexto(wc_linha, "BANCO:"))
                     If IsNumeric(wc_msg) = True Then
                         wc_banco = Val(wc_msg)
                     End If
                 Else
-                    wc_forma_pagamento = 3
+                    wn_forma_pagamento = 3
                 End If
-                wl_msg = my_trim(conteudo_linha(TextBox1, linha + 2))
-                wl_msg = UCase(wl_msg)
-                If verificar_texto_existe_string(wl_msg, "DEBITO") = True Or verificar_texto_existe_string(wl_msg, "DÉBITO") = True Then
-                    wc_forma_pagamento_demais = 1
+                wc_linha = my_trim(conteudo_linha(TextBox1, linha + 2))
+                wc_linha = UCase(wc_linha)
+                If verificar_texto_existe_string(wc_linha, "DEBITO") = True Or verificar_texto_existe_string(wc_linha, "DÉBITO") = True Then
+                    wn_forma_pagamento_demais = 1
                 Else
-                    wc_forma_pagamento_demais = 3
+                    wn_forma_pagamento_demais = 3
                 End If
-                If wc_forma_pagamento = 1 Or wc_forma_pagamento_demais = 1 Then
+                If wn_forma_pagamento = 1 Or wn_forma_pagamento_demais = 1 Then
                     ' Agency and account sit four and five lines below the header. Their check
                     ' digits sit two lines further down, after "Díg.:". E.g. agency "1234" with
                     ' digit "5" becomes "1234-5". With no digit, the bare number is kept.
-                    wl_msg = my_trim(conteudo_linha(TextBox1, linha + 4))
-                    wl_msg = ultimo_bloco(wl_msg)
-                    If IsNumeric(wl_msg) = True Then
-                        wc_agencia = wl_msg
+                    wc_linha = my_trim(conteudo_linha(TextBox1, linha + 4))
+                    wc_linha = ultimo_bloco(wc_linha)
+                    If IsNumeric(wc_linha) = True Then
+                        wc_agencia = wc_linha
                         wc_msg = my_trim(conteudo_linha(TextBox1, linha + 6))
                         wc_msg = my_trim(conteudo_linha_apostexto(wc_msg, "Díg.:"))
                         If wc_msg <> "" Then
                             wc_agencia = wc_agencia & "-" & wc_msg
                         End If
                     End If
-                    wl_msg = my_trim(conteudo_linha(TextBox1, linha + 5))
-                    wl_msg = ultimo_bloco(wl_msg)
-                    If IsNumeric(wl_msg) = True Then
-                        wc_conta = wl_msg
+                    wc_linha = my_trim(conteudo_linha(TextBox1, linha + 5))
+                    wc_linha = ultimo_bloco(wc_linha)
+                    If IsNumeric(wc_linha) = True Then
+                        wc_conta = wc_linha
                         wc_msg = my_trim(conteudo_linha(TextBox1, linha + 7))
                         wc_msg = my_trim(conteudo_linha_apostexto(wc_msg, "Díg.:"))
                         If wc_msg <> "" Then
@@ -493,13 +493,13 @@ Partial Public Class frmImportacaoProposta
 
             ' One row per installment. The first gets its own amount and payment form, and all
             ' others share the "Demais" values. A count of zero or less adds no rows.
-            For wc_qtd_parcelas = 1 To dsImportaMemoria.cab_parcelas.Rows(0)("qtdparcelas")
+            For wn_qtd_parcelas = 1 To dsImportaMemoria.cab_parcelas.Rows(0)("qtdparcelas")
                 dsImportaMemoria.parcelas.Rows.Add()
                 With dsImportaMemoria.parcelas.Rows(dsImportaMemoria.parcelas.Rows.Count - 1)
-                    If wc_qtd_parcelas = 1 Then
-                        .Item("valor") = wc_primeira_parcela
-                        .Item("id_formapag") = wc_forma_pagamento
-                        If wc_forma_pagamento = 1 Then
+                    If wn_qtd_parcelas = 1 Then
+                        .Item("valor") = wn_primeira_parcela
+                        .Item("id_formapag") = wn_forma_pagamento
+                        If wn_forma_pagamento = 1 Then
                             .Item("codbanco") = wc_banco
                             .Item("agencia") = wc_agencia
                             .Item("conta") = wc_conta
@@ -507,9 +507,9 @@ Partial Public Class frmImportacaoProposta
                             .Item("cpfcnpj") = wc_cpfcnpj
                         End If
                     Else
-                        .Item("valor") = wc_demais_parcelas
-                        .Item("id_formapag") = wc_forma_pagamento_demais
-                        If wc_forma_pagamento_demais = 1 Then
+                        .Item("valor") = wn_demais_parcelas
+                        .Item("id_formapag") = wn_forma_pagamento_demais
+                        If wn_forma_pagamento_demais = 1 Then
                             .Item("codbanco") = wc_banco
                             .Item("agencia") = wc_agencia
                             .Item("conta") = wc_conta
@@ -526,8 +526,8 @@ Partial Public Class frmImportacaoProposta
                 .Item("adicional") = 0
                 linha = verifica_linha_texto(TextBox1, "Adic. Fracionamento:")
                 If linha <> 0 Then
-                    wl_msg = my_trim(conteudo_linha(TextBox1, linha))
-                    wc_msg = my_trim(conteudo_linha_apostexto(wl_msg, "Fracionamento:"))
+                    wc_linha = my_trim(conteudo_linha(TextBox1, linha))
+                    wc_msg = my_trim(conteudo_linha_apostexto(wc_linha, "Fracionamento:"))
                     wc_msg = conteudo_linha_enquanto_cadeia(wc_msg, "0123456789,.")
                     If IsNumeric(wc_msg) = True Then
                         .Item("adicional") = my_trim(wc_msg)
@@ -537,8 +537,8 @@ Partial Public Class frmImportacaoProposta
                 .Item("custoapolice") = 0
                 linha = verifica_linha_texto(TextBox1, "Custo de Emissão:")
                 If linha <> 0 Then
-                    wl_msg = my_trim(conteudo_linha(TextBox1, linha))
-                    wc_msg = my_trim(conteudo_linha_apostexto(wl_msg, "Emissão:"))
+                    wc_linha = my_trim(conteudo_linha(TextBox1, linha))
+                    wc_msg = my_trim(conteudo_linha_apostexto(wc_linha, "Emissão:"))
                     wc_msg = conteudo_linha_enquanto_cadeia(wc_msg, "0123456789,.")
                     If IsNumeric(wc_msg) = True Then
                         .Item("custoapolice") = my_trim(wc_msg)
@@ -549,8 +549,8 @@ Partial Public Class frmImportacaoProposta
                 If .Item("custoapolice") = 0 Then
                     linha = verifica_linha_texto(TextBox1, "Custo de Apólice:")
                     If linha <> 0 Then
-                        wl_msg = my_trim(conteudo_linha(TextBox1, linha))
-                        wc_msg = my_trim(conteudo_linha_apostexto(wl_msg, "Apólice:"))
+                        wc_linha = my_trim(conteudo_linha(TextBox1, linha))
+                        wc_msg = my_trim(conteudo_linha_apostexto(wc_linha, "Apólice:"))
                         wc_msg = conteudo_linha_enquanto_cadeia(wc_msg, "0123456789,.")
                         If IsNumeric(wc_msg) = True Then
                             .Item("custoapolice") = my_trim(wc_msg)
@@ -565,8 +565,8 @@ Partial Public Class frmImportacaoProposta
                     linha = verifica_linha_texto(TextBox1, "LÍQUIDO (AUTO+RCF+APP):")
                 End If
                 If linha <> 0 Then
-                    wl_msg = my_trim(conteudo_linha(TextBox1, linha))
-                    wc_msg = my_trim(conteudo_linha_apostexto(wl_msg, "(AUTO+RCF+APP):"))
+                    wc_linha = my_trim(conteudo_linha(TextBox1, linha))
+                    wc_msg = my_trim(conteudo_linha_apostexto(wc_linha, "(AUTO+RCF+APP):"))
                     wc_msg = conteudo_linha_enquanto_cadeia(wc_msg, "0123456789,.")
                     If IsNumeric(wc_msg) = True Then
                         .Item("premioliquido") = my_trim(wc_msg)
@@ -577,35 +577,35 @@ Partial Public Class frmImportacaoProposta
                 linha = verifica_linha_texto(TextBox1, "IOF:")
                 If linha <> 0 Then
                     ' The IOF amount sits five lines below its label.
-                    wl_msg = my_trim(conteudo_linha(TextBox1, linha + 5))
-                    If IsNumeric(wl_msg) = True Then
-                        .Item("IOF") = my_trim(wl_msg)
+                    wc_linha = my_trim(conteudo_linha(TextBox1, linha + 5))
+                    If IsNumeric(wc_linha) = True Then
+                        .Item("IOF") = my_trim(wc_linha)
                     End If
                 End If
 
                 .Item("descontocorretor") = 0
                 linha = verifica_linha_texto(TextBox1, "FRANQUIAS (R$) DESCONTOS")
                 If linha <> 0 Then
-                    wl_msg = conteudo_linha(TextBox1, linha + 1)
+                    wc_linha = conteudo_linha(TextBox1, linha + 1)
                     ' The broker discount is the number after "AUTO:" on the line below the
                     ' header.
-                    wc_msg = conteudo_linha_apostexto(wl_msg, "AUTO:")
+                    wc_msg = conteudo_linha_apostexto(wc_linha, "AUTO:")
                     wc_msg = my_trim(wc_msg)
-                    wl_msg = conteudo_linha_enquanto_cadeia(wc_msg, "0123456789.,")
-                    If IsNumeric(wl_msg) = True Then
-                        .Item("descontocorretor") = my_trim(wl_msg)
+                    wc_linha = conteudo_linha_enquanto_cadeia(wc_msg, "0123456789.,")
+                    If IsNumeric(wc_linha) = True Then
+                        .Item("descontocorretor") = my_trim(wc_linha)
                     End If
                 End If
 
                 .Item("premiorebradesco") = 0
                 linha = verifica_linha_texto(TextBox1, "Prêmio Residencial:")
                 If linha <> 0 Then
-                    wl_msg = conteudo_linha(TextBox1, linha)
-                    wc_msg = conteudo_linha_apostexto(wl_msg, "Residencial:")
+                    wc_linha = conteudo_linha(TextBox1, linha)
+                    wc_msg = conteudo_linha_apostexto(wc_linha, "Residencial:")
                     wc_msg = my_trim(wc_msg)
-                    wl_msg = conteudo_linha_enquanto_cadeia(wc_msg, "0123456789.,")
-                    If IsNumeric(wl_msg) = True Then
-                        .Item("premiorebradesco") = my_trim(wl_msg)
+                    wc_linha = conteudo_linha_enquanto_cadeia(wc_msg, "0123456789.,")
+                    If IsNumeric(wc_linha) = True Then
+                        .Item("premiorebradesco") = my_trim(wc_linha)
                     End If
                 End If
 
@@ -614,8 +614,8 @@ Partial Public Class frmImportacaoProposta
 
                 linha = verifica_linha_texto(TextBox1, "Tipo de Cliente:")
                 If linha <> 0 Then
-                    wl_msg = conteudo_linha(TextBox1, linha)
-                    wc_msg = conteudo_linha_apostexto(wl_msg, "Tipo de Cliente:")
+                    wc_linha = conteudo_linha(TextBox1, linha)
+                    wc_msg = conteudo_linha_apostexto(wc_linha, "Tipo de Cliente:")
                     wc_msg = my_trim(wc_msg)
                     If wc_msg <> "" Then
                         .Item("tipoclientebradesco") = Mid(wc_msg, 1, 1)
