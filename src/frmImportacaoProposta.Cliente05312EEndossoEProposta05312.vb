@@ -5,8 +5,8 @@ Partial Public Class frmImportacaoProposta
 
     Public Function carregar_cliente_05312() As Boolean
 
-        Dim Linha, lin As Integer
-        Dim s1, s2, s3, s4, vcep As String
+        Dim Linha As Integer
+        Dim s1, s2, s3, vcep As String
         Dim vcodcidade As String
         Dim vcidade As String
 
@@ -311,9 +311,9 @@ Partial Public Class frmImportacaoProposta
 #Region " DADOS DA PROPOSTA "
     Public Function carregar_proposta_05312() As Boolean
 
-        Dim Linha, lin, x As Integer
+        Dim Linha As Integer
         Dim s1, s2 As String
-        Dim aten1, aten2 As String
+        Dim aten1 As String
         Dim valor1 As Double
 
         Try
