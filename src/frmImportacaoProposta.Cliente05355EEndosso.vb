@@ -202,7 +202,7 @@ Partial Public Class frmImportacaoProposta
             'ENDERECO DO CLIENTE
 
             Dim linha_endereco As Integer
-            Dim cpl2, cpl3, cpl4, cpl5 As String
+            Dim cpl2, cpl3, cpl5 As String
             Dim rst As DataRow
 
             linha_endereco = verifica_linha_texto(TextBox1, "Bairro Cidade U.F.:")
@@ -345,7 +345,7 @@ Partial Public Class frmImportacaoProposta
     ''' Same import for the endorsement layout, where values sit on the same line as their labels.
     ''' </summary>
     Public Function carregar_cliente_05355_endosso() As Boolean
-        Dim cpl, cpl2, cpl3, cpl4, cpl5, cpl6, cpl7 As String
+        Dim cpl, cpl2, cpl3, cpl5 As String
         Dim linhan As Integer
 
         Try
