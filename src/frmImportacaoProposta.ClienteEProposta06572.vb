@@ -13,16 +13,8 @@ Partial Public Class frmImportacaoProposta
         Try
             Dim cpf As String
             Dim li1 As Integer
-            Dim agenda As String
-            Dim especiepessoa As String
-            Dim telemp As String
-            Dim celular As String
-            Dim morador As String
             Dim aux1 As String
             Dim aux2 As String
-            Dim dataaux As Date
-            Dim examedeveiculo As Boolean
-            Dim ali As Integer
             dsImportaMemoria.cliente.Rows.Add()
             ' Values go into Rows(0), not the row just added, so the cliente table must be empty
             ' before this call.
