@@ -13,14 +13,13 @@ Partial Public Class frmImportacaoProposta
     Public Function carregar_financeiro_05321_web() As Boolean
         Try
             Dim tmpString, conteudolinha, codigoformapag As String
-            Dim inival, final, iniparc, iniapolice, lugarinicio As Integer
-            Dim parcx, tmpdata, datacalculo As Date
+            Dim inival, iniparc, iniapolice, lugarinicio As Integer
+            Dim datacalculo As Date
             Dim linhaatual, j, part_ini, i As Integer
-            Dim k, m, premio_liquido, parcela1, iof, iof_parcela1, premioliquidototal As Single
+            Dim premio_liquido, parcela1, iof, iof_parcela1, premioliquidototal As Single
             Dim premioliquidoparcela1 As Single
-            Dim inipremio, inivalorparcela, inivalurparcela1, inivalurultimaparcela, FimPremio, inicor, corretagem, inider As Integer
+            Dim inivalorparcela, inicor As Integer
             Dim proposta_certa As Boolean
-            Dim valorlinha, iofparc As String
             ' The tax rate is a percentage from the first ramos row. With no row, this throws and
             ' the function returns False.
             iof = frmFinanceiroProposta.DsetCadastro.ramos.Rows(0).Item("iof")
