@@ -20,7 +20,6 @@ Partial Public Class frmImportacaoProposta
     ''' </summary>
     Function carregar_financeiro_06190_todas() As Boolean
         Dim linha As String
-        Dim conteudo As String
         Dim premiob As String
         Dim datab As Date
         Dim i As Integer
@@ -31,12 +30,9 @@ Partial Public Class frmImportacaoProposta
         Dim textob1 As String
         Dim digito As String
         Dim datab2 As String
-        Dim totparcelas As Integer
         Dim Fper_emp As Single
         Dim Fper_emp_demais As Single
         Dim i2 As Integer
-        Dim fvalor As Single
-        Dim wn_descontoparcelas As Single
         Dim esp_tipo_movimento As Integer
         Dim esp_tot_parcelas As Integer
 
@@ -386,7 +382,7 @@ Partial Public Class frmImportacaoProposta
     ''' True when any of the three cargo phrases is found in TextBox1.
     ''' </summary>
     Public Function propostas_tokio_carga() As Boolean
-        Dim blocarga, obrigatorios_ok As Boolean
+        Dim blocarga As Boolean
 
         blocarga = False
 
