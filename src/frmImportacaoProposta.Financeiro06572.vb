@@ -20,13 +20,10 @@ Partial Public Class frmImportacaoProposta
         Dim wstr_ultimo_bloco As String
         Dim wn_linha As Integer
         Dim wn_linha_aux As Integer
-        Dim wn_vezes_parcelas As Integer
-        Dim wn_proximo_campo As Integer
         Dim wn_valor_iof As Single
         Dim wn_valor_primeiraparcela As Single
         Dim wn_valor_outrasparcelas As Single
         Dim wn_contador As Integer
-        Dim wn_parcela As Integer
         Dim wdt_vencimento As DateTime
         Dim wstr_forma_pagamento As String
         Dim wn_formapagamento As Integer
