@@ -56,7 +56,6 @@ Partial Public Class frmImportacaoProposta
                 If linha <> 0 Then
 
                     Dim resultado As String
-                    Dim total_espacos, inicio As Integer
                     resultado = my_trim(conteudo_linha(TextBox1, linha))
                     ' Block 2 is the start date. The end date is block 4, or block 5 when block 4
                     ' is not a date. A date is written only when IsDate accepts it, parsed by the
@@ -76,7 +75,6 @@ Partial Public Class frmImportacaoProposta
 
                 If stImporta.tipoproposta = "NR" Then
                     Dim proposta As String
-                    Dim proposta_num As Double
                     linha = verifica_linha_texto(TextBox1, "Nº Proposta:")
                     If linha <> 0 Then
                         proposta = my_trim(conteudo_linha(TextBox1, linha))
@@ -105,7 +103,6 @@ Partial Public Class frmImportacaoProposta
                     linha = verifica_linha_texto(TextBox1, "Nº Pedido Endosso:")
                     If linha <> 0 Then
                         Dim proposta As String
-                        Dim proposta_num As Double
                         proposta = my_trim(conteudo_linha(TextBox1, linha))
                         proposta = my_trim(conteudo_linha_apostexto(proposta, "Nº Pedido Endosso:"))
                         proposta = bloco_da_linha(proposta, 1)
@@ -133,7 +130,6 @@ Partial Public Class frmImportacaoProposta
                 If linha <> 0 Then
 
                     Dim resultado As String
-                    Dim total_espacos, inicio As Integer
                     resultado = my_trim(conteudo_linha(TextBox1, linha))
                     resultado = my_trim(conteudo_linha_apostexto(resultado, "Ano/Modelo:"))
 
@@ -152,7 +148,6 @@ Partial Public Class frmImportacaoProposta
                 If linha <> 0 Then
 
                     Dim resultado As String
-                    Dim total_espacos, inicio As Integer
                     resultado = my_trim(conteudo_linha(TextBox1, linha))
                     resultado = my_trim(conteudo_linha_apostexto(resultado, "Placa:"))
 
@@ -180,7 +175,6 @@ Partial Public Class frmImportacaoProposta
                 If linha <> 0 Then
 
                     Dim resultado As String
-                    Dim total_espacos, inicio As Integer
                     resultado = my_trim(conteudo_linha(TextBox1, linha))
                     resultado = my_trim(conteudo_linha_apostexto(resultado, "Zero KM:"))
 
@@ -193,7 +187,6 @@ Partial Public Class frmImportacaoProposta
                 If linha <> 0 Then
 
                     Dim resultado As String
-                    Dim total_espacos, inicio As Integer
                     resultado = my_trim(conteudo_linha(TextBox1, linha))
                     resultado = my_trim(conteudo_linha_apostexto(resultado, "Chassi:"))
 
@@ -205,7 +198,6 @@ Partial Public Class frmImportacaoProposta
                 If linha <> 0 Then
 
                     Dim resultado As String
-                    Dim total_espacos, inicio As Integer
                     resultado = my_trim(conteudo_linha(TextBox1, linha))
                     resultado = my_trim(conteudo_linha_apostexto(resultado, "Código FIPE:"))
 
@@ -226,7 +218,6 @@ Partial Public Class frmImportacaoProposta
                     If linha <> 0 Then
 
                         Dim resultado As String
-                        Dim total_espacos, inicio As Integer
                         resultado = my_trim(conteudo_linha(TextBox1, linha))
                         resultado = my_trim(conteudo_linha_apostexto(resultado, "Combustível:"))
 
