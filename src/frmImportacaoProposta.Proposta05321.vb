@@ -15,9 +15,7 @@ Partial Public Class frmImportacaoProposta
 
     Public Function carregar_proposta_05321() As Boolean
         Try
-            Dim dtaux As Date
             Dim staux As String
-            Dim intaux As Integer
             Dim dblaux As String
             Dim lngaux As Integer
             Dim intvoa As Integer
