@@ -22,7 +22,7 @@ Partial Public Class frmImportacaoProposta
             OpenFileDialog1.FileName = ""
             OpenFileDialog1.ShowDialog()
 
-            If OpenFileDialog1.FileName.ToString = "" Then Exit Sub
+            If OpenFileDialog1.FileName = "" Then Exit Sub
             wc_nomearquivo = my_trim(OpenFileDialog1.FileName)
 
             ' A three-letter extension has its dot fourth from the end. For example, "C:\a.pdf"
@@ -63,7 +63,7 @@ Partial Public Class frmImportacaoProposta
     End Sub
 
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
-        wc_formhelp = my_trim(Me.Name.ToString)
+        wc_formhelp = my_trim(Me.Name)
         frmHelp.Show()
     End Sub
     ''' <summary>
