@@ -144,8 +144,8 @@ Partial Public Class frmImportacaoProposta
                     esp_tipo_movimento = 2
 
                     ' TRAVA PARA INCLUIR PARCELA PREMIO A 0.00
-                    Fper_emp = CSng("0")
-                    Fper_emp_demais = CSng("0")
+                    Fper_emp = 0
+                    Fper_emp_demais = 0
                 End If
             End If
 
