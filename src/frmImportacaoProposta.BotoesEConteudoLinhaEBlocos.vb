@@ -11,8 +11,7 @@ Partial Public Class frmImportacaoProposta
 
     Private Sub cmdBucarProposta_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBucarProposta.Click
         Try
-            Dim wc_extensao, wc_cadeia As String
-            wc_cadeia = ""
+            Dim wc_extensao As String
 
             OpenFileDialog1.InitialDirectory = nome_pasta_digital()
             OpenFileDialog1.Filter = "Documentos|*.PDF"
