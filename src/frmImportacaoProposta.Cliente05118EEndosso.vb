@@ -124,8 +124,6 @@ Partial Public Class frmImportacaoProposta
 
                 Dim cep As String
                 cep = numero
-                Dim numeroendereco As String = ""
-                Dim complementoendereco As String = ""
 
                 ' Any failure in the lookup or while filling the address is swallowed, so email
                 ' and phone are still read. A row added before the failure stays partly filled.
@@ -303,7 +301,6 @@ Partial Public Class frmImportacaoProposta
             '/ DADOS DE ENDEREÇO 
             NumeroLinha = verifica_linha_texto(TextBox1, "Logradouro Domicílio")
             If NumeroLinha <> 0 Then
-                Dim complemento As Boolean = False
 
                 Dim st, numero As String
                 Dim cep As String
