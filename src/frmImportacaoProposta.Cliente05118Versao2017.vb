@@ -139,7 +139,6 @@ Partial Public Class frmImportacaoProposta
                 txt = conteudo_linha_apostexto(txt, "Cep:")
                 If Len(txt) = 9 Then
                     Dim cep As String = txt
-                    Dim tlog As String = "", logr As String = ""
                     Dim qtd_endereco As Integer = dsImportaMemoria.endereco.Rows.Count
 
                     ' A failed postal code lookup is swallowed, so the client is still imported,
