@@ -7,8 +7,6 @@ Partial Public Class frmImportacaoProposta
 
         Dim Linha As Integer
         Dim s1, s2, s3, vcep As String
-        Dim vcodcidade As String
-        Dim vcidade As String
 
         Try
 
@@ -131,8 +129,6 @@ Partial Public Class frmImportacaoProposta
             Linha = verifica_linha_texto(TextBox1, "CEP:")
             s1 = my_trim(conteudo_linha(TextBox1, Linha))
             vcep = my_trim(conteudo_linha_apostexto(s1, "CEP:"))
-            vcodcidade = ""
-            vcidade = ""
 
             ' This inner Try swallows any failure in the postal code lookup or street parsing, so
             ' phones and e-mail still load. A failure after the Rows.Add at 142 leaves a partly
