@@ -345,7 +345,7 @@ Partial Public Class frmImportacaoProposta
     ''' Same import for the endorsement layout, where values sit on the same line as their labels.
     ''' </summary>
     Public Function carregar_cliente_05355_endosso() As Boolean
-        Dim cpl, cpl2, cpl3, cpl5 As String
+        Dim cpl, cpl2, cpl5 As String
         Dim linhan As Integer
 
         Try
@@ -556,7 +556,7 @@ Partial Public Class frmImportacaoProposta
                 cpl5 = Mid(cpl, 1, 5) & "-" & Mid(cpl, 6, 3)
 
 
-                cpl3 = "" : cpl2 = ""
+                cpl2 = ""
                 Try
 
                     DsetCEP.cepRUA.Rows.Clear()
