@@ -12,7 +12,7 @@ Partial Public Class frmImportacaoProposta
         Try
             Dim traco As Boolean = False
             Dim contausers As Integer
-            Dim ststring, stgravastring, blinha, auxnruas As String
+            Dim ststring, stgravastring, blinha As String
             Dim stcep, stcepauxiliar As String
             dsImportaMemoria.cliente.Rows.Add()
             ' Assumes cliente is empty on entry; if it already has rows, the one at index 0 is
@@ -141,7 +141,6 @@ Partial Public Class frmImportacaoProposta
             ' A CEP written as 12345-678 is exactly 9 characters.
             stcep = VB.Mid(blinha, 1, 9)
             stcepauxiliar = ""
-            auxnruas = ""
             'pegar o restante do logradouro
             Try
                 ' Cleared so rows from an earlier lookup are never taken as this CEP's match.
