@@ -173,11 +173,7 @@ Partial Public Class frmImportacaoProposta
                 If Len(conteudo) = 8 Then
                     Dim cepfull As String
                     cepfull = Mid(conteudo, 1, 5) & "-" & Mid(conteudo, 6, 3)
-                    Dim vinculo_gestor As String
-                    Dim vinculo_estipulante As String
 
-                    vinculo_gestor = ""
-                    vinculo_estipulante = ""
                     ' A failed postal code lookup is swallowed so that phones and e-mail are still
                     ' imported. An address row already added may then be left partly filled.
                     Try
