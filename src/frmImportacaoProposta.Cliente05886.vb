@@ -10,7 +10,6 @@ Partial Public Class frmImportacaoProposta
 
         Dim stnumerodoc As String
         Dim stcep As String
-        Dim stcomplemento As String
         Dim stnumero As String
         Dim stemail As String
 
@@ -175,7 +174,6 @@ Partial Public Class frmImportacaoProposta
             ' "01310-100".
             stcep = Mid(stnumerodoc, 1, 9)
             stnumero = ""
-            stcomplemento = ""
 
             ' Any failure here is swallowed so that phones and e-mail are still imported.
             Try
