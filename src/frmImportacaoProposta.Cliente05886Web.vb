@@ -16,7 +16,6 @@ Partial Public Class frmImportacaoProposta
             Dim linha As Integer
             Dim nexwordemail As String
             Dim nexwordnumero As String
-            Dim nexwordcomplemento As String
             Dim nexwordCEP As String
             Dim nexwordddd As String
             Dim nexwordfone As String
@@ -187,7 +186,6 @@ Partial Public Class frmImportacaoProposta
             nexwordCEP = Mid(linha_cep, 1, 9)
             '--------------------
             nexwordnumero = ""
-            nexwordcomplemento = ""
             ' Failures in the lookup or address parsing are swallowed, so the import can succeed
             ' with a partial address or none.
             Try
