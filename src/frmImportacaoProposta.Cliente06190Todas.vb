@@ -184,8 +184,6 @@ Partial Public Class frmImportacaoProposta
                 Dim lin As Integer
                 Dim txt As String
                 Dim cep As String
-                Dim tip As String
-                Dim log As String
 
                 ' For NR the street, district, city and state come from the CEP lookup, not from
                 ' the text. An address row is added only when the lookup returns a row. Errors
@@ -196,8 +194,6 @@ Partial Public Class frmImportacaoProposta
                     txt = my_trim(conteudo_linha(Me.TextBox1, lin))
                     ' The first 9 characters fit a formatted CEP such as "00000-000".
                     cep = Mid(txt, 1, 9)
-                    tip = ""
-                    log = ""
                     Try
                         ' Cleared first so that row 0 holds this CEP's result and not an earlier
                         ' one.
