@@ -106,11 +106,7 @@ Partial Public Class frmImportacaoProposta
                 ' The lookup runs only for a 9-character postal code such as 12345-678.
                 If VB.Len(aux1) = 9 Then
                     Dim cep As String
-                    Dim messagem As String
-                    Dim campo As String
                     cep = aux1
-                    messagem = ""
-                    campo = ""
                     Try
                         ' Cleared first so that a row left by an earlier lookup is not taken as
                         ' this code's result.
