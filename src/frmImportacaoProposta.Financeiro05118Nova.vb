@@ -16,7 +16,7 @@ Partial Public Class frmImportacaoProposta
             Dim z As Integer
             Dim wn_iof, wn_ca As Single
             Dim campo, wc_entrada, wc_linha, wc_data_vigencia, wc_valor As String
-            Dim wc_vencimento, wc_mes, wc_ano, wc_dia, wc_vencimento_parcela As String
+            Dim wc_mes, wc_ano, wc_dia, wc_vencimento_parcela As String
             Dim wn_qtd_parcelas As Integer
             Dim wn_id_formadepagamento_entrada, wn_id_formadepagamento_demais_parcelas, wn_melhor_dia As Integer
             Dim wd_data_vigencia_date As Date
@@ -35,7 +35,6 @@ Partial Public Class frmImportacaoProposta
             wn_valor_demais_parcelas_unica = 0.0
             wn_id_formadepagamento_entrada = 3 'boleto
             wn_id_formadepagamento_demais_parcelas = 3 'boleto
-            wc_vencimento = ""
             wd_data_vigencia_date = VB.Today
             wc_dia = ""
             wc_mes = ""
