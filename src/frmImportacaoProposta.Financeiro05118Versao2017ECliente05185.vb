@@ -20,17 +20,11 @@ Partial Public Class frmImportacaoProposta
             Dim wn_premioliquido_demais As Single = 0
             Dim wn_tipomovimento_primeira As Integer = 3
             Dim wn_tipomovimento_demais As Integer = 3
-            Dim wc_iniciovigencia As String = ""
             Dim wd_pagamento_primeira As Date = Today
             Dim wd_pagamento_demais As Date = Today
-            Dim wc_pagamento_data As String = ""
-            Dim wc_pagamento_forma As String = ""
-            Dim wc_pagamento_bloco As String = ""
 
             Dim wn_linha As Integer
             Dim wc_aux As String, wc_aux2 As String, wc_aux3 As String, wc_aux4 As String
-            Dim wn_parcelas_lidas As Integer = -1
-            Dim wc_credito_validade As String = ""
             Dim wn_numero_parcelas As Integer = 1
 
             'nº do cartão de credito
@@ -537,12 +531,8 @@ Partial Public Class frmImportacaoProposta
 
                 If Len(wc_aux2) = 9 Then
                     Dim pCep As String
-                    Dim pEdificio As String
-                    Dim pComplemento As String
 
                     pCep = wc_aux2
-                    pEdificio = ""
-                    pComplemento = ""
 
                     Try
                         ' Cleared first, so Rows(0) below always belongs to this lookup.
