@@ -13,8 +13,6 @@ Partial Public Class frmImportacaoProposta
             Dim wn_parcela_val As Single
             Dim wn_parcela_tipo As Integer
             Dim wn_parcela_1 As Integer
-            Dim wc_parcela_qtd_dia As String
-            Dim result As Boolean
             Dim wn_dia_demais As Integer
             Dim wcvencimento As String
             Dim linha_financeiro As Integer
@@ -22,7 +20,6 @@ Partial Public Class frmImportacaoProposta
             Dim wc_parcela_mes As String
             Dim wc_parcela_ano As String
             Dim wl_parcela_tipo_debito As Boolean
-            Dim EfetuarDebito As Boolean
             Dim Data1 As Date
             Dim qtd1 As Integer
             Dim debito As String
@@ -38,7 +35,6 @@ Partial Public Class frmImportacaoProposta
             ' a "Débito" marker switches them to 1.
             wn_parcela_tipo = 3
             wn_parcela_1 = 3
-            wc_parcela_qtd_dia = ""
             Data1 = Today
             wc_parcela_dia = ""
             wc_parcela_mes = ""
@@ -46,8 +42,6 @@ Partial Public Class frmImportacaoProposta
             ' -1 means no due day was found for the later instalments.
             wn_dia_demais = -1
             wcvencimento = ""
-            result = False
-            EfetuarDebito = True
             wl_parcela_tipo_debito = False
             qtd1 = 1
 
