@@ -8,7 +8,7 @@ Partial Public Class frmImportacaoProposta
     ''' </summary>
     Public Function carregar_financeiro_05321_novorenovacao() As Boolean
         Try
-            Dim txt1, txt2, txt3, wmes, wdia, ano, dt_vencimento As String
+            Dim txt2, txt3, wmes, wdia, ano, dt_vencimento As String
             Dim dt_1aparcela As Date
             Dim i, retle, wdi As Integer
 
@@ -17,7 +17,6 @@ Partial Public Class frmImportacaoProposta
             Dim valor_2_ate_n As Single
             Dim valor_1aparc As Single
             Dim wfor_1, wfor_dp As Integer
-            Dim as_data As Boolean
 
             valor_2_ate_n = 0
             valor_1aparc = 0
@@ -32,8 +31,6 @@ Partial Public Class frmImportacaoProposta
             wdia = "" : wmes = "" : ano = ""
             ' -1 means no due day was read; later instalments then use today's day.
             wdi = -1
-            txt1 = ""
-            As_data = False
 
             Dim comAcento As Boolean = True
             If VariaveisPublicas.stImporta.versao = "SEMACENTO" Then comAcento = False
