@@ -13,10 +13,10 @@ Partial Public Class frmImportacaoProposta
     Public Function carregar_financeiro_05321_web() As Boolean
         Try
             Dim tmpString, conteudolinha, codigoformapag As String
-            Dim inival, iniparc, iniapolice, lugarinicio As Integer
+            Dim inival, iniparc, iniapolice As Integer
             Dim datacalculo As Date
             Dim linhaatual, j, part_ini, i As Integer
-            Dim premio_liquido, parcela1, iof, iof_parcela1, premioliquidototal As Single
+            Dim parcela1, iof, iof_parcela1, premioliquidototal As Single
             Dim premioliquidoparcela1 As Single
             Dim inivalorparcela, inicor As Integer
             Dim proposta_certa As Boolean
@@ -24,7 +24,6 @@ Partial Public Class frmImportacaoProposta
             ' the function returns False.
             iof = frmFinanceiroProposta.DsetCadastro.ramos.Rows(0).Item("iof")
             iof_parcela1 = 0
-            premio_liquido = 0
             premioliquidototal = 0
             premioliquidoparcela1 = 0
             parcela1 = 0
@@ -380,7 +379,6 @@ Partial Public Class frmImportacaoProposta
                     End Select
                 End With
             Next
-            lugarinicio = 1
             dsImportaMemoria.premios.Rows.Add()
             With dsImportaMemoria.premios.Rows(0)
                 .Item("adicional") = 0
