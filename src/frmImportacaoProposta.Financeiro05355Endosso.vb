@@ -19,7 +19,7 @@ Partial Public Class frmImportacaoProposta
     Public Function carregar_financeiro_05355_endosso() As Boolean
         Try
             Dim stvencimento As String
-            Dim valor As Single, varIOF As Single, totalpremio As Single
+            Dim varIOF As Single
             Dim stfp As String, Stempresa As String
             Dim stULinha As String, datavigencia As Date, stformapag As String
             Dim vlin As Integer, vform As Integer, stdata As String
@@ -30,8 +30,6 @@ Partial Public Class frmImportacaoProposta
             stvencimento = ""
             ' Throws, and so returns False, when the ramos table has no row.
             varIOF = frmFinanceiroProposta.DsetCadastro.ramos.Rows(0).Item("iof")
-            totalpremio = 0
-            valor = 0
             stULinha = ""
             stfp = ""
             Stempresa = ""
