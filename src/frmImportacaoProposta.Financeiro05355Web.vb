@@ -11,10 +11,9 @@ Partial Public Class frmImportacaoProposta
     Public Function carregar_financeiro_05355_web() As Boolean
         Dim ano_avanco, data_corrente, auxiliar, bloco, forma_pag, dia_vencimento, mes_avanco As String
         Dim data_vencimento, data_avanco As Date
-        Dim cartao_corrente As Boolean
         Dim linha, linha_parcela As Integer
         Dim valor, iof, valor_demais, imposto_iof, valor_total, valor_primeira As Decimal
-        Dim inicio, tipo_layout, cont, posicao As Integer
+        Dim cont, posicao As Integer
 
         Try
             data_corrente = ""
@@ -30,8 +29,6 @@ Partial Public Class frmImportacaoProposta
             dia_vencimento = ""
             mes_avanco = ""
             ano_avanco = ""
-            cartao_corrente = False
-            tipo_layout = 1
             data_avanco = Today
 
             ' The start date is taken five lines below the "VIGÊNCIA" label. If it is missing or
@@ -56,7 +53,6 @@ Partial Public Class frmImportacaoProposta
                 linha = verifica_linha_texto(TextBox1, "VALOR DAS PARCELAS")
                 If linha = 0 Then
                     linha = verifica_linha_texto(TextBox1, "VALORES EM REAIS PARCELAS")
-                    tipo_layout = 2
                 End If
                 If linha <> 0 Then
                     ' The third line after the header decides the layout. If its first block is
@@ -379,8 +375,6 @@ Partial Public Class frmImportacaoProposta
                     End Select
                 End With
             Next
-
-            inicio = 1
 
             dsImportaMemoria.premios.Rows.Add()
             With dsImportaMemoria.premios.Rows(0)
