@@ -21,7 +21,6 @@ Partial Public Class frmImportacaoProposta
         Dim pos_vigencia As Integer
         Dim texto_inverso As Boolean
         Dim inicio As Integer
-        Dim id_banco As Integer
         Dim x As Integer
         Dim p As Integer
         Try
@@ -431,7 +430,6 @@ Partial Public Class frmImportacaoProposta
                     End Select
                 End With
             Next
-            id_banco = 1
             dsImportaMemoria.premios.Rows.Add()
             'verificações de prêmios
 
