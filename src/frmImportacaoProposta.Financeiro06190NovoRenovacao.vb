@@ -28,7 +28,6 @@ Partial Public Class frmImportacaoProposta
 
             Dim wn_formapag_p As Integer = 3
 
-            Dim wc_codortn As String = ""
             Dim wd_data As Date = Today
             Dim wc_mes As String = ""
             Dim wc_ano As String = ""
