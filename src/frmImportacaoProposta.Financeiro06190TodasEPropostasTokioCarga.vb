@@ -20,7 +20,6 @@ Partial Public Class frmImportacaoProposta
     ''' </summary>
     Function carregar_financeiro_06190_todas() As Boolean
         Dim linha As String
-        Dim premiob As String
         Dim datab As Date
         Dim i As Integer
         Dim iof As Single
@@ -50,7 +49,6 @@ Partial Public Class frmImportacaoProposta
             digito = ""
             datab2 = ""
             diapag = -1
-            premiob = ""
             esp_tot_parcelas = 1
             esp_tipo_movimento = 1
             If verifica_linha_texto(TextBox1, "Endosso sem cobrança ou restituição de prêmio") Then
