@@ -27,7 +27,6 @@ Partial Public Class frmImportacaoProposta
             Dim wc_mes_demais_parcelas As String = ""
             Dim wc_vencimento_demais_parcelas As String = ""
             Dim wn_dia_de_pagamento As Integer = -1
-            Dim wc_texto_vencimento As String = ""
             Dim wn_qtd_parcelas As Integer = 1
 
             Dim linha As Integer
