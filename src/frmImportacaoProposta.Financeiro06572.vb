@@ -14,10 +14,6 @@ Partial Public Class frmImportacaoProposta
         Dim wc_linha1 As String
         Dim wc_linha2 As String
         Dim wc_linha3 As String
-        Dim wc_bloco As String
-        Dim wc_bloco2 As String
-        Dim wc_bloco3 As String
-        Dim wstr_ultimo_bloco As String
         Dim wn_linha As Integer
         Dim wn_linha_aux As Integer
         Dim wn_valor_iof As Single
@@ -25,10 +21,8 @@ Partial Public Class frmImportacaoProposta
         Dim wn_valor_outrasparcelas As Single
         Dim wn_contador As Integer
         Dim wdt_vencimento As DateTime
-        Dim wstr_forma_pagamento As String
         Dim wn_formapagamento As Integer
         Dim wn_formapagamento_nasoutras As Integer
-        Dim wn_linha_fpgto As Integer
 
         Dim wn_ultimo_bloco As Integer
 
@@ -45,16 +39,9 @@ Partial Public Class frmImportacaoProposta
             ' is used when no collection type is recognised.
             wn_formapagamento = 3
             wn_formapagamento_nasoutras = 3
-            wc_bloco = ""
             ' The due date stays as today when neither label is found or the text after it is not
             ' a date.
             wdt_vencimento = Today
-            wstr_forma_pagamento = ""
-            wc_bloco2 = ""
-            wc_bloco3 = ""
-
-            wn_linha_fpgto = -1
-            wstr_ultimo_bloco = ""
 
             'primeiro vamos pegar o vencimento, e depois ir pegar a primeira parcela e as outras
             wn_linha = verifica_linha_texto(TextBox1, "Vencimento:")
