@@ -77,14 +77,10 @@ Partial Public Class frmImportacaoProposta
 
             Dim LinhaAux As String
             Dim LinhaAux2 As String
-            Dim documento As String
             Dim Retorno As Integer
-            Dim tantos As Boolean
 
             LinhaAux = ""
             LinhaAux2 = ""
-            documento = ""
-            tantos = True
 
             stImporta.ramo = "AUTOMÓVEL"
             stImporta.susepseguradora = "06190"
@@ -222,16 +218,12 @@ Partial Public Class frmImportacaoProposta
 
             Dim LinhaAux As String
             Dim LinhaAux2 As String
-            Dim documento As String
             Dim Retorno As Integer
-            Dim tantos As Boolean
             Dim novaproposta As Boolean
             novaproposta = False
 
             LinhaAux = ""
             LinhaAux2 = ""
-            documento = ""
-            tantos = True
 
             stImporta.ramo = "AUTOMÓVEL"
             stImporta.susepseguradora = "06190"
@@ -393,16 +385,10 @@ Partial Public Class frmImportacaoProposta
 
             Dim LinhaAux As String
             Dim Documento As String
-            Dim LinhaAux2 As String
             Dim Retorno As Integer
-            Dim tantos As Boolean
-            Dim novaproposta As Boolean
-            novaproposta = False
 
             LinhaAux = ""
             Documento = ""
-            LinhaAux2 = ""
-            tantos = True
 
             stImporta.ramo = "AUTOMÓVEL"
             stImporta.susepseguradora = "06190"
