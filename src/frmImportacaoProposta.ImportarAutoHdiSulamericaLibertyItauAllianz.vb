@@ -106,7 +106,6 @@ Partial Public Class frmImportacaoProposta
         Try
             Dim c1_segurado1 As String = ""
             Dim c1_segurado2 As String = ""
-            Dim c1_segurado3 As String = ""
 
             stImporta.ramo = "AUTOMÓVEL" : stImporta.susepseguradora = "05118" : stImporta.seguradora = "SUL AMÉRICA" : stImporta.versao = "2017"
 
@@ -173,7 +172,6 @@ Partial Public Class frmImportacaoProposta
         Try
             Dim c1_segurado1 As String = ""
             Dim c1_segurado2 As String = ""
-            Dim c1_segurado3 As String = ""
 
             stImporta.ramo = "AUTOMÓVEL" : stImporta.susepseguradora = "05118" : stImporta.seguradora = "SUL AMÉRICA" : stImporta.versao = "VELHA"
 
@@ -304,7 +302,6 @@ Partial Public Class frmImportacaoProposta
         Try
             Dim c1_segurado1 As String = ""
             Dim c1_segurado2 As String = ""
-            Dim c1_segurado3 As String = ""
 
             stImporta.ramo = "AUTOMÓVEL" : stImporta.susepseguradora = "05118" : stImporta.seguradora = "SUL AMÉRICA" : stImporta.versao = "NOVA"
 
@@ -382,7 +379,6 @@ Partial Public Class frmImportacaoProposta
 
             Dim coluna1_segurado1 As String = ""
             Dim coluna1_segurado2 As String = ""
-            Dim coluna1_segurado3 As String = ""
 
             stImporta.ramo = "AUTOMÓVEL" : stImporta.susepseguradora = "05185" : stImporta.seguradora = "LIBERTY"
 
@@ -528,7 +524,6 @@ Partial Public Class frmImportacaoProposta
         Try
             Dim c1_segurado1 As String = ""
             Dim c1_segurado2 As String = ""
-            Dim c1_segurado3 As String = ""
 
             Dim veiculo As String
 
