@@ -397,14 +397,10 @@ Partial Public Class frmImportacaoProposta
             Dim p_loop As Integer
             Dim p_data As String
             Dim p_iof As Single
-            Dim p_premioliquido As Single
-            Dim p_premioarecolher As Single
             Dim p_vencimentos As Date
             p_data = ""
             ' This throws when ramos has no rows, which makes the whole import return False.
             p_iof = My.Forms.frmFinanceiroProposta.DsetCadastro.ramos.Rows(0).Item("iof")
-            p_premioliquido = 0
-            p_premioarecolher = 0
             p_dia = ""
             p_mes = ""
             p_ano = ""
