@@ -418,7 +418,6 @@ Partial Public Class frmImportacaoProposta
             Dim wn_formapag_d As Integer = 3
 
             'Vencimento 1a parcela 
-            Dim wc_dia_venc As String = ""
             ' The first due date is always today. It is not read from the text.
             Dim wd_venc_1a As Date = Today
             Dim wc_venc_mes As String = ""
@@ -431,9 +430,6 @@ Partial Public Class frmImportacaoProposta
             Dim wc_dia_dir As String = ""
 
             Dim wl_vence_dir As Boolean = False
-
-            Dim wl_debito_1 As Boolean = True
-            Dim wl_debito_d As Boolean = False
 
 
             Dim wc_string As String
