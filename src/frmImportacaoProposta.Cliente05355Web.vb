@@ -11,9 +11,9 @@ Partial Public Class frmImportacaoProposta
     Public Function carregar_cliente_05355_web() As Boolean
         Try
             Dim traco As Boolean = False
-            Dim contausers As Integer
+            Dim linha As Integer
             Dim ststring, stgravastring, blinha As String
-            Dim stcep, stcepauxiliar As String
+            Dim stcep, stnumero As String
             dsImportaMemoria.cliente.Rows.Add()
             ' Assumes cliente is empty on entry; if it already has rows, the one at index 0 is
             ' filled, not the row just added.
@@ -23,15 +23,15 @@ Partial Public Class frmImportacaoProposta
                 .Item("nome") = stImporta.nomecliente
                 If stImporta.pessoa = "F" Then
                     'cpf
-                    contausers = verifica_linha_texto(TextBox1, "PROPONENTE")
-                    If contausers <> 0 Then
+                    linha = verifica_linha_texto(TextBox1, "PROPONENTE")
+                    If linha <> 0 Then
                         'pega o cpf da pessoa
-                        blinha = my_trim(conteudo_linha(TextBox1, contausers + 2))
+                        blinha = my_trim(conteudo_linha(TextBox1, linha + 2))
                         ' When the line two below PROPONENTE lacks "Fisica"/"Física", the block
                         ' sits one line lower. traco records this so the document line below also
                         ' moves from +4 to +5.
                         If verificar_texto_existe_string(blinha, "Fisica") = False And verificar_texto_existe_string(blinha, "Física") = False Then
-                            blinha = my_trim(conteudo_linha(TextBox1, contausers + 3))
+                            blinha = my_trim(conteudo_linha(TextBox1, linha + 3))
                             traco = True
                         End If
                         ststring = blinha
@@ -65,9 +65,9 @@ Partial Public Class frmImportacaoProposta
                         End If
                         'documento e orgao
                         If traco = True Then
-                            blinha = my_trim(conteudo_linha(TextBox1, contausers + 5))
+                            blinha = my_trim(conteudo_linha(TextBox1, linha + 5))
                         Else
-                            blinha = my_trim(conteudo_linha(TextBox1, contausers + 4))
+                            blinha = my_trim(conteudo_linha(TextBox1, linha + 4))
                         End If
                         ' A line starting with "Pessoa" means there is no document line, so
                         ' document fields stay unset.
@@ -105,10 +105,10 @@ Partial Public Class frmImportacaoProposta
 
                     End If
                     'pegar o detran
-                    contausers = verifica_linha_texto(TextBox1, "CNH Principal Condutor")
-                    If contausers <> 0 Then
+                    linha = verifica_linha_texto(TextBox1, "CNH Principal Condutor")
+                    If linha <> 0 Then
                         'pega o numero da cnh
-                        blinha = my_trim(conteudo_linha(TextBox1, contausers + 1))
+                        blinha = my_trim(conteudo_linha(TextBox1, linha + 1))
                         ' A line starting with "Casco" means the licence number is absent.
                         If VB.Mid(blinha, 1, 5) <> "Casco" Then
                             If Len(blinha) > 20 Then
@@ -119,10 +119,10 @@ Partial Public Class frmImportacaoProposta
                     End If
                 Else
                     'cnpj
-                    contausers = verifica_linha_texto(TextBox1, "PROPONENTE")
-                    If contausers <> 0 Then
+                    linha = verifica_linha_texto(TextBox1, "PROPONENTE")
+                    If linha <> 0 Then
                         'pegar o cnpj
-                        ststring = my_trim(conteudo_linha_apostexto(TextBox1.Lines(contausers + 2), "Juridica"))
+                        ststring = my_trim(conteudo_linha_apostexto(TextBox1.Lines(linha + 2), "Juridica"))
                         ststring = conteudo_linha_enquanto_cadeia(ststring, "1234567890.-/")
                         .Item("cnpj") = completa_cpfcnpj(ststring, "J")
                     End If
@@ -130,17 +130,17 @@ Partial Public Class frmImportacaoProposta
             End With
             'cep
 
-            contausers = verifica_linha_texto(TextBox1, "CEP: Complemento Bairro")
-            ' The CEP heading appears in two wordings. If neither is found, contausers stays 0 and
+            linha = verifica_linha_texto(TextBox1, "CEP: Complemento Bairro")
+            ' The CEP heading appears in two wordings. If neither is found, linha stays 0 and
             ' the line at offset 2 is still read.
-            If contausers = 0 Then
-                contausers = verifica_linha_texto(TextBox1, "CEP: Endereço Residencial Complemento Bairro")
+            If linha = 0 Then
+                linha = verifica_linha_texto(TextBox1, "CEP: Endereço Residencial Complemento Bairro")
             End If
-            contausers = contausers + 2
-            blinha = my_trim(conteudo_linha(TextBox1, contausers))
+            linha = linha + 2
+            blinha = my_trim(conteudo_linha(TextBox1, linha))
             ' A CEP written as 12345-678 is exactly 9 characters.
             stcep = VB.Mid(blinha, 1, 9)
-            stcepauxiliar = ""
+            stnumero = ""
             'pegar o restante do logradouro
             Try
                 ' Cleared so rows from an earlier lookup are never taken as this CEP's match.
@@ -160,15 +160,15 @@ Partial Public Class frmImportacaoProposta
                         'pegar o nro
                         blinha = conteudo_linha_apostexto(blinha, "Nº")
                         blinha = my_trim(blinha)
-                        stcepauxiliar = blinha
+                        stnumero = blinha
                         'pegar o complemento
-                        blinha = my_trim(conteudo_linha(TextBox1, contausers + 2))
+                        blinha = my_trim(conteudo_linha(TextBox1, linha + 2))
                         ' The complement is the text on the line below before the neighbourhood
                         ' name. Both go through acentos so they are compared in the same form.
                         blinha = conteudo_linha_antestexto(acentos(blinha), my_trim(acentos(CStr(.Item("NOMEBAIRRO")))), True)
                         blinha = my_trim(blinha)
 
-                        dsImportaMemoria.endereco.Rows(dsImportaMemoria.endereco.Rows.Count - 1).Item("numero") = stcepauxiliar
+                        dsImportaMemoria.endereco.Rows(dsImportaMemoria.endereco.Rows.Count - 1).Item("numero") = stnumero
                         dsImportaMemoria.endereco.Rows(dsImportaMemoria.endereco.Rows.Count - 1).Item("complemento") = blinha
 
                     End With
@@ -179,13 +179,13 @@ Partial Public Class frmImportacaoProposta
             'pegar os telefones
             ststring = ""
             If stImporta.pessoa = "F" Then
-                contausers = verifica_linha_texto(TextBox1, "Profissão")
+                linha = verifica_linha_texto(TextBox1, "Profissão")
             Else
-                contausers = verifica_linha_texto(TextBox1, "Atividade da Empresa")
+                linha = verifica_linha_texto(TextBox1, "Atividade da Empresa")
             End If
-            If contausers <> 0 Then
-                contausers = contausers + 3
-                blinha = my_trim(conteudo_linha(TextBox1, contausers))
+            If linha <> 0 Then
+                linha = linha + 3
+                blinha = my_trim(conteudo_linha(TextBox1, linha))
                 ' Ends only through Exit Do below or an exception caught by the outer handler.
                 Do While 1
                     ' The first four characters are the label, e.g. "RES:" in "RES: (11) 1234-5678
@@ -228,11 +228,11 @@ Partial Public Class frmImportacaoProposta
                 Loop
             End If
             'pegar o email
-            contausers = verifica_linha_texto(TextBox1, "Email do segurado:")
-            If contausers <> 0 Then
+            linha = verifica_linha_texto(TextBox1, "Email do segurado:")
+            If linha <> 0 Then
                 ' The address sits four lines below its heading.
-                contausers = contausers + 4
-                blinha = my_trim(conteudo_linha(TextBox1, contausers))
+                linha = linha + 4
+                blinha = my_trim(conteudo_linha(TextBox1, linha))
                 If Len(blinha) > 10 Then
                     ' Drops the first three characters; a 15-character line keeps characters 4 to
                     ' 15.
