@@ -355,7 +355,6 @@ Partial Public Class frmImportacaoProposta
             Dim tmp_bloco_prim As String
             Dim tmp_bloco_sec As String
             Dim tmp_bloco_ter As String
-            Dim tmp_bloco_qua As String
 
             ' This flag is set only when the combined NR header is found. The e-mail is then taken
             ' from that same line, and the separate E-mail lookup further down is skipped.
@@ -370,7 +369,6 @@ Partial Public Class frmImportacaoProposta
                     tmp_bloco_prim = bloco_da_linha(tp1, 1)
                     tmp_bloco_sec = bloco_da_linha(tp1, 2)
                     tmp_bloco_ter = bloco_da_linha(tp1, 3)
-                    tmp_bloco_qua = bloco_da_linha(tp1, 4)
 
                     ' A block counts as a phone number when it starts with a digit or "(". With
                     ' two phone blocks, the first is stored as tipo 6 and the second as tipo 3,
