@@ -661,14 +661,11 @@ Partial Public Class frmImportacaoProposta
     ''' "1.234,56". Text without "R$" comes back trimmed only.
     ''' </summary>
     Public Function tirar_cifrao(wc_valor As String) As String
-        Dim valor As String
-        valor = ""
         wc_valor = Trim(wc_valor)
         If Mid(wc_valor, 1, 2) = "R$" Then
             wc_valor = Mid(wc_valor, 3, Len(wc_valor) - 2)
             wc_valor = Trim(wc_valor)
         End If
-        valor = Trim(wc_valor)
         Return wc_valor
 
     End Function
