@@ -546,14 +546,11 @@ Partial Public Class frmImportacaoProposta
     Public Function verificar_tokionovocomformatoendosso() As Boolean
         Try
             verificar_tokionovocomformatoendosso = False
-            Dim wc_proponente As String = ""
             Dim wc_contratante As String = ""
             Dim linha As Integer
             linha = verifica_linha_texto(TextBox1, "Proponente")
             If linha Then
                 If stImporta.tipoproposta = "NR" Then
-                    wc_proponente = my_trim(conteudo_linha(TextBox1, linha + 1))
-
                     If propostas_tokio_carga() = False Then
                         wc_contratante = my_trim(conteudo_linha(TextBox1, linha - 1))
 
