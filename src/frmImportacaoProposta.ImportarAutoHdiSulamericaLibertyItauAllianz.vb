@@ -13,8 +13,6 @@ Partial Public Class frmImportacaoProposta
             Dim c1_segurado1 As String
             Dim c1_segurado2 As String
             Dim c1_segurado3 As String
-            Dim c1_segurado4 As String
-            Dim c1_segurado5 As String
             Dim coluna As String = "Segurado :"
 
             ' Insurer fields are set before any parsing, so they stay filled even if the Try block
@@ -51,8 +49,6 @@ Partial Public Class frmImportacaoProposta
                     ' The person type can also come from the third line after the label.
                     If c1_segurado3 = "CPF" Then stImporta.pessoa = "F"
                     If c1_segurado3 = "CNPJ" Then stImporta.pessoa = "J"
-                    c1_segurado4 = my_trim(conteudo_linha(TextBox1, v + 4))
-                    c1_segurado5 = my_trim(conteudo_linha(TextBox1, v + 5))
 
 
                 Else
