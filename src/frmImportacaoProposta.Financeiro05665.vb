@@ -14,7 +14,7 @@ Partial Public Class frmImportacaoProposta
             iof = frmFinanceiroProposta.DsetCadastro.ramos.Rows(0)!iof
 
             Dim w_primpremioliquido As Decimal = 0
-            Dim w_pemais_premioliquido As Decimal = 0
+            Dim w_demais_premioliquido As Decimal = 0
             Dim id_fpparc_um As Integer = 3
             Dim id_fpparc_demais As Integer = 3
             Dim ws_premios_aux As String = ""
@@ -105,7 +105,7 @@ Partial Public Class frmImportacaoProposta
                     ws_aux = my_trim(conteudo_linha(TextBox1, x))
                     ws_aux = my_trim(conteudo_linha_enquanto_cadeia_inverso(ws_aux, "0123456789,."))
                     ws_aux = my_trim(conteudo_linha_enquanto_cadeia_inverso(ws_aux, "0123456789,."))
-                    If IsNumeric(ws_aux) Then w_pemais_premioliquido = ws_aux
+                    If IsNumeric(ws_aux) Then w_demais_premioliquido = ws_aux
                 End If
 
             End If
@@ -369,7 +369,7 @@ Partial Public Class frmImportacaoProposta
                         End If
 
                     Else
-                        !valor = w_pemais_premioliquido
+                        !valor = w_demais_premioliquido
                         !id_formapag = id_fpparc_demais
 
                         If id_fpparc_demais = 5 Then
