@@ -22,7 +22,7 @@ Partial Public Class frmImportacaoProposta
             Dim wd_data_vigencia_date As Date
             Dim wn_iof_ajustado, wn_valor_entrada_unica, wn_valor_demais_parcelas_unica As Single
             Dim wn_linha_dtvigencia As Integer
-            Dim wc_percela_aux As String
+            Dim wc_parcela_aux As String
             Dim wc_ncartao As String
 
 
@@ -95,10 +95,10 @@ Partial Public Class frmImportacaoProposta
                 ' A cash ("vista") payment is a single instalment. Its value is the first block
                 ' after "vista", and later instalments are zero.
                 If verificar_texto_existe_string(wc_valor, "vista") = True Then
-                    wc_percela_aux = my_trim(conteudo_linha_apostexto(wc_valor, "vista"))
-                    wc_percela_aux = bloco_da_linha(wc_percela_aux, 1)
-                    If IsNumeric(wc_percela_aux) = True Then
-                        wn_valor_entrada_unica = wc_percela_aux
+                    wc_parcela_aux = my_trim(conteudo_linha_apostexto(wc_valor, "vista"))
+                    wc_parcela_aux = bloco_da_linha(wc_parcela_aux, 1)
+                    If IsNumeric(wc_parcela_aux) = True Then
+                        wn_valor_entrada_unica = wc_parcela_aux
                     End If
                     wn_valor_demais_parcelas_unica = 0.0
                     wn_qtd_parcelas = 1
@@ -109,27 +109,27 @@ Partial Public Class frmImportacaoProposta
                     ' the entry.
                     If bloco_da_linha(wc_valor, 6) = "" Then 'SIGNIFICA QUE EXISTE 3 RECEBIMENTO DE ENTRADA (AMERICANO)
                         wc_valor = tirar_ultimo_bloco(wc_valor)
-                        wc_percela_aux = ultimo_bloco(wc_valor)
+                        wc_parcela_aux = ultimo_bloco(wc_valor)
                         ' Assigning text to a Single converts it implicitly; a non-numeric block
                         ' throws, and the import returns False.
-                        wn_valor_entrada_unica = wc_percela_aux
-                        wn_valor_demais_parcelas_unica = wc_percela_aux
+                        wn_valor_entrada_unica = wc_parcela_aux
+                        wn_valor_demais_parcelas_unica = wc_parcela_aux
                     Else
                         wc_valor = tirar_ultimo_bloco(wc_valor)
-                        wc_percela_aux = ultimo_bloco(wc_valor)
+                        wc_parcela_aux = ultimo_bloco(wc_valor)
                         wc_valor = tirar_ultimo_bloco(wc_valor)
                         wc_entrada = ultimo_bloco(wc_valor)
                         wn_valor_entrada_unica = wc_entrada
-                        wn_valor_demais_parcelas_unica = wc_percela_aux
+                        wn_valor_demais_parcelas_unica = wc_parcela_aux
                     End If
                     ' Counts come from the full line in wc_linha, because wc_valor has lost blocks
                     ' above. Blocks 1 and 3 are added, so "1" and "9" give 10 instalments. Each
                     ' part must be below 13, or the count stays 1.
                     wc_valor = bloco_da_linha(wc_linha, 1)
-                    wc_percela_aux = bloco_da_linha(wc_linha, 3)
-                    If IsNumeric(wc_valor) = True And IsNumeric(wc_percela_aux) = True Then
-                        If Val(wc_valor) < 13 And Val(wc_percela_aux) < 13 Then
-                            wn_qtd_parcelas = CInt(wc_valor) + CInt(wc_percela_aux)
+                    wc_parcela_aux = bloco_da_linha(wc_linha, 3)
+                    If IsNumeric(wc_valor) = True And IsNumeric(wc_parcela_aux) = True Then
+                        If Val(wc_valor) < 13 And Val(wc_parcela_aux) < 13 Then
+                            wn_qtd_parcelas = CInt(wc_valor) + CInt(wc_parcela_aux)
                         End If
                     End If
                 End If
