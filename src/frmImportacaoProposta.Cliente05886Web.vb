@@ -14,11 +14,11 @@ Partial Public Class frmImportacaoProposta
             Dim confere As Boolean
             Dim texto As String
             Dim linha As Integer
-            Dim nexwordemail As String
-            Dim nexwordnumero As String
-            Dim nexwordCEP As String
-            Dim nexwordddd As String
-            Dim nexwordfone As String
+            Dim stemail As String
+            Dim stnumero As String
+            Dim stcep As String
+            Dim stddd As String
+            Dim stfone As String
             Dim linha_cep As String
             Dim linha_fone1 As String
             Dim ex As Exception
@@ -183,14 +183,14 @@ Partial Public Class frmImportacaoProposta
             If linha <> 0 Then linha = linha + 2
             linha_cep = my_trim(conteudo_linha(TextBox1, linha))
             ' 9 characters fit a formatted CEP with hyphen, e.g. "01310-100".
-            nexwordCEP = Mid(linha_cep, 1, 9)
+            stcep = Mid(linha_cep, 1, 9)
             '--------------------
-            nexwordnumero = ""
+            stnumero = ""
             ' Failures in the lookup or address parsing are swallowed, so the import can succeed
             ' with a partial address or none.
             Try
                 DsetCEP.cepRUA.Rows.Clear()
-                If linha <> 0 Then popular_tabela_cep(nexwordCEP, TIPO_PESQUISA_CEP.PESQUISA_DIRETA, DsetCEP.cepRUA)
+                If linha <> 0 Then popular_tabela_cep(stcep, TIPO_PESQUISA_CEP.PESQUISA_DIRETA, DsetCEP.cepRUA)
                 ' With no match, no address row is added, and number and complement are not
                 ' stored.
                 If DsetCEP.cepRUA.Rows.Count = 0 Then
@@ -198,7 +198,7 @@ Partial Public Class frmImportacaoProposta
                     With DsetCEP.cepRUA.Rows(0)
                         dsImportaMemoria.endereco.Rows.Add()    '' carrega endereço no banco de dados
                         ' Each field goes to the last row, the one just added.
-                        dsImportaMemoria.endereco.Rows(dsImportaMemoria.endereco.Rows.Count - 1).Item("cep") = nexwordCEP        '' carrega cep correto
+                        dsImportaMemoria.endereco.Rows(dsImportaMemoria.endereco.Rows.Count - 1).Item("cep") = stcep        '' carrega cep correto
                         dsImportaMemoria.endereco.Rows(dsImportaMemoria.endereco.Rows.Count - 1).Item("tipologradouro") = .Item("tiporua")
                         dsImportaMemoria.endereco.Rows(dsImportaMemoria.endereco.Rows.Count - 1).Item("logradouro") = .Item("nomerua")
                         dsImportaMemoria.endereco.Rows(dsImportaMemoria.endereco.Rows.Count - 1).Item("bairro") = .Item("NOMEBAIRRO")
@@ -208,7 +208,7 @@ Partial Public Class frmImportacaoProposta
                         '---------------------------------------------------------------------------------------------------------
                         linha_cep = conteudo_linha_apostexto(linha_cep, "Nº")
                         linha_cep = my_trim(linha_cep)
-                        nexwordnumero = linha_cep
+                        stnumero = linha_cep
                         '---------------------------------------------------------------------------------------------------------
                         linha_cep = my_trim(conteudo_linha(TextBox1, linha + 2))
                         ' The complement is the text before the neighbourhood name; only its first
@@ -220,14 +220,14 @@ Partial Public Class frmImportacaoProposta
                             linha_cep = conteudo_linha_antestexto(acentos(linha_cep), my_trim(acentos(.Item("NOMEBAIRRO"))), True)
                         End If
                         linha_cep = my_trim(linha_cep)
-                        dsImportaMemoria.endereco.Rows(dsImportaMemoria.endereco.Rows.Count - 1).Item("numero") = nexwordnumero  '' carrega numero do endereço
+                        dsImportaMemoria.endereco.Rows(dsImportaMemoria.endereco.Rows.Count - 1).Item("numero") = stnumero  '' carrega numero do endereço
                         dsImportaMemoria.endereco.Rows(dsImportaMemoria.endereco.Rows.Count - 1).Item("complemento") = linha_cep    '' carrega complemento do endereço
                     End With
                 End If
             Catch ex
             End Try
             '----------------------------profissao---------------------------
-            nexwordfone = ""      '' zera os telefones para nova carga
+            stfone = ""      '' zera os telefones para nova carga
             If stImporta.pessoa = "F" Then
                 linha = verifica_linha_texto(TextBox1, "Profissão")
             Else
@@ -240,27 +240,27 @@ Partial Public Class frmImportacaoProposta
                 Do
                     ' The first 4 characters are the label, e.g. "RES:"; unknown labels are
                     ' consumed but store nothing.
-                    nexwordddd = Mid(linha_fone1, 1, 4)
-                    linha_fone1 = my_trim(conteudo_linha_apostexto(linha_fone1, nexwordddd))
-                    nexwordfone = conteudo_linha_enquanto_cadeia(linha_fone1, "01234567890 ()-")
-                    linha_fone1 = my_trim(conteudo_linha_apostexto(linha_fone1, nexwordfone))
-                    Select Case nexwordddd
+                    stddd = Mid(linha_fone1, 1, 4)
+                    linha_fone1 = my_trim(conteudo_linha_apostexto(linha_fone1, stddd))
+                    stfone = conteudo_linha_enquanto_cadeia(linha_fone1, "01234567890 ()-")
+                    linha_fone1 = my_trim(conteudo_linha_apostexto(linha_fone1, stfone))
+                    Select Case stddd
                         Case "RES:"
                             dsImportaMemoria.fones.Rows.Add()
                             dsImportaMemoria.fones.Rows(dsImportaMemoria.fones.Rows.Count - 1).Item("tipo") = 1
-                            dsImportaMemoria.fones.Rows(dsImportaMemoria.fones.Rows.Count - 1).Item("numero") = nexwordfone
+                            dsImportaMemoria.fones.Rows(dsImportaMemoria.fones.Rows.Count - 1).Item("numero") = stfone
                         Case "CEL:"
                             dsImportaMemoria.fones.Rows.Add()
                             dsImportaMemoria.fones.Rows(dsImportaMemoria.fones.Rows.Count - 1).Item("tipo") = 2
-                            dsImportaMemoria.fones.Rows(dsImportaMemoria.fones.Rows.Count - 1).Item("numero") = nexwordfone
+                            dsImportaMemoria.fones.Rows(dsImportaMemoria.fones.Rows.Count - 1).Item("numero") = stfone
                         Case "COM:"
                             dsImportaMemoria.fones.Rows.Add()
                             dsImportaMemoria.fones.Rows(dsImportaMemoria.fones.Rows.Count - 1).Item("tipo") = 3
-                            dsImportaMemoria.fones.Rows(dsImportaMemoria.fones.Rows.Count - 1).Item("numero") = nexwordfone
+                            dsImportaMemoria.fones.Rows(dsImportaMemoria.fones.Rows.Count - 1).Item("numero") = stfone
                         Case "FAX:"
                             dsImportaMemoria.fones.Rows.Add()
                             dsImportaMemoria.fones.Rows(dsImportaMemoria.fones.Rows.Count - 1).Item("tipo") = 5
-                            dsImportaMemoria.fones.Rows(dsImportaMemoria.fones.Rows.Count - 1).Item("numero") = nexwordfone
+                            dsImportaMemoria.fones.Rows(dsImportaMemoria.fones.Rows.Count - 1).Item("numero") = stfone
                     End Select
                     ' Stops once 10 or fewer characters remain; otherwise skips past the next "/"
                     ' to read the following phone.
@@ -277,12 +277,12 @@ Partial Public Class frmImportacaoProposta
                 ' The e-mail is four lines below its header. A line longer than 10 characters
                 ' loses its first 3, e.g. 20 characters gives 17.
                 linha = linha + 4
-                nexwordemail = my_trim(conteudo_linha(TextBox1, linha))
-                If Len(nexwordemail) > 10 Then
-                    nexwordemail = Mid(nexwordemail, 4, Len(nexwordemail) - 3)
-                    If Len(nexwordemail) > 2 Then
+                stemail = my_trim(conteudo_linha(TextBox1, linha))
+                If Len(stemail) > 10 Then
+                    stemail = Mid(stemail, 4, Len(stemail) - 3)
+                    If Len(stemail) > 2 Then
                         dsImportaMemoria.internet.Rows.Add() '' carrega email no banco de dados
-                        dsImportaMemoria.internet.Rows(dsImportaMemoria.internet.Rows.Count - 1).Item("email") = nexwordemail  '' carrega email do endereço
+                        dsImportaMemoria.internet.Rows(dsImportaMemoria.internet.Rows.Count - 1).Item("email") = stemail  '' carrega email do endereço
                     End If
                 End If
             End If
