@@ -6,7 +6,7 @@ Partial Public Class frmImportacaoProposta
     Public Function carregar_cliente_05312() As Boolean
 
         Dim Linha As Integer
-        Dim s1, s2, s3, vcep As String
+        Dim vlinha, vnumero, vcomplemento, vcep As String
 
         Try
 
@@ -23,19 +23,19 @@ Partial Public Class frmImportacaoProposta
                     Linha = verifica_linha_texto(TextBox1, "Nome:")
 
                     If Linha <> 0 Then
-                        s1 = conteudo_linha(TextBox1, Linha)
-                        s1 = my_trim(s1)
+                        vlinha = conteudo_linha(TextBox1, Linha)
+                        vlinha = my_trim(vlinha)
 
                         ' When the name line also holds a "Tipo" label, the document number is the
                         ' text between "CNPJ:" and "Tipo". Otherwise it is the last block of the
                         ' line.
-                        If verificar_texto_existe_string(s1, "Tipo") = True Then
+                        If verificar_texto_existe_string(vlinha, "Tipo") = True Then
 
                             .Item("cpf") = conteudo_linha_entretexto(TextBox1.Lines(Linha), "CNPJ:", "Tipo")
 
                         Else
 
-                            .Item("cpf") = ultimo_bloco(s1)
+                            .Item("cpf") = ultimo_bloco(vlinha)
 
                         End If
 
@@ -44,10 +44,10 @@ Partial Public Class frmImportacaoProposta
                     Linha = verifica_linha_texto(TextBox1, "Data Nasc.:")
 
                     If Linha <> 0 Then
-                        s1 = conteudo_linha_entretexto(TextBox1.Lines(Linha), "Nasc.:", "Est.")
+                        vlinha = conteudo_linha_entretexto(TextBox1.Lines(Linha), "Nasc.:", "Est.")
 
-                        If IsDate(s1) Then
-                            .Item("nascimento") = CDate(s1)
+                        If IsDate(vlinha) Then
+                            .Item("nascimento") = CDate(vlinha)
                         End If
 
                     End If
@@ -58,13 +58,13 @@ Partial Public Class frmImportacaoProposta
                     Linha = verifica_linha_texto(TextBox1, "Est. Civil:")
 
                     If Linha <> 0 Then
-                        s1 = conteudo_linha(TextBox1, Linha)
-                        s1 = my_trim(s1)
-                        s1 = conteudo_linha_apostexto(s1, "Est. Civil:")
-                        s1 = my_trim(s1)
+                        vlinha = conteudo_linha(TextBox1, Linha)
+                        vlinha = my_trim(vlinha)
+                        vlinha = conteudo_linha_apostexto(vlinha, "Est. Civil:")
+                        vlinha = my_trim(vlinha)
 
-                        If s1 <> "" Then
-                            Select Case UCase(s1)
+                        If vlinha <> "" Then
+                            Select Case UCase(vlinha)
                                 Case "CASADO" : .Item("ecivil") = 2
                             End Select
 
@@ -76,11 +76,11 @@ Partial Public Class frmImportacaoProposta
                     If Linha <> 0 Then
 
                         .Item("numerodoc") = conteudo_linha_entretexto(TextBox1.Lines(Linha), "Ident.:", "Natureza")
-                        s1 = conteudo_linha_entretexto(TextBox1.Lines(Linha), "Doc.:", "Órgão")
+                        vlinha = conteudo_linha_entretexto(TextBox1.Lines(Linha), "Doc.:", "Órgão")
 
                         ' The class-document spellings give 3 and the RNE spellings give 2.
                         ' Anything else, including an empty value, gives 1.
-                        Select Case UCase(s1)
+                        Select Case UCase(vlinha)
 
                             Case "CLASSE", "DOC.CLASSE", "DOC CLASSE", "DOCUMENTO D"
                                 .Item("tipodoc") = 3
@@ -99,9 +99,9 @@ Partial Public Class frmImportacaoProposta
                     If Linha <> 0 Then
                         ' The issue date is stored as the text read, and only when it parses as a
                         ' date.
-                        s1 = conteudo_linha_apostexto(TextBox1.Lines(Linha), "Exp.:")
-                        If IsDate(s1) Then
-                            .Item("emissaodoc") = s1
+                        vlinha = conteudo_linha_apostexto(TextBox1.Lines(Linha), "Exp.:")
+                        If IsDate(vlinha) Then
+                            .Item("emissaodoc") = vlinha
                         End If
                         ' Sex is read from the same "Data Exp.:" line, between "Sexo:" and "Data".
                         .Item("sexo") = conteudo_linha_entretexto(TextBox1.Lines(Linha), "Sexo:", "Data")
@@ -114,11 +114,11 @@ Partial Public Class frmImportacaoProposta
                     Linha = verifica_linha_texto(TextBox1, "Nome:")
 
                     If Linha <> 0 Then
-                        s1 = my_trim(conteudo_linha(TextBox1, Linha))
-                        If verificar_texto_existe_string(s1, "Tipo") = True Then
+                        vlinha = my_trim(conteudo_linha(TextBox1, Linha))
+                        If verificar_texto_existe_string(vlinha, "Tipo") = True Then
                             .Item("cnpj") = conteudo_linha_entretexto(TextBox1.Lines(Linha), "CNPJ:", "Tipo")
                         Else
-                            .Item("cnpj") = ultimo_bloco(s1)
+                            .Item("cnpj") = ultimo_bloco(vlinha)
                         End If
                     End If
 
@@ -127,8 +127,8 @@ Partial Public Class frmImportacaoProposta
             End With
 
             Linha = verifica_linha_texto(TextBox1, "CEP:")
-            s1 = my_trim(conteudo_linha(TextBox1, Linha))
-            vcep = my_trim(conteudo_linha_apostexto(s1, "CEP:"))
+            vlinha = my_trim(conteudo_linha(TextBox1, Linha))
+            vcep = my_trim(conteudo_linha_apostexto(vlinha, "CEP:"))
 
             ' This inner Try swallows any failure in the postal code lookup or street parsing, so
             ' phones and e-mail still load. A failure after the Rows.Add at 142 leaves a partly
@@ -158,22 +158,22 @@ Partial Public Class frmImportacaoProposta
                         ' line, between the upper-cased, accent-adjusted street name and "BAIRRO".
                         ' The first word is the number and the rest is the complement, so "123
                         ' APTO 4" gives "123" and "APTO 4". A single word is all number.
-                        s1 = my_trim(conteudo_linha(TextBox1, Linha - 1))
-                        s1 = conteudo_linha_entretexto(UCase(s1), acentos(.Item("nomerua")), "BAIRRO")
-                        s1 = my_trim(s1)
+                        vlinha = my_trim(conteudo_linha(TextBox1, Linha - 1))
+                        vlinha = conteudo_linha_entretexto(UCase(vlinha), acentos(.Item("nomerua")), "BAIRRO")
+                        vlinha = my_trim(vlinha)
 
-                        s2 = conteudo_linha_antestexto(s1, " ", True)
+                        vnumero = conteudo_linha_antestexto(vlinha, " ", True)
 
-                        If s2 = "" Then
-                            s2 = s1
-                            s3 = ""
+                        If vnumero = "" Then
+                            vnumero = vlinha
+                            vcomplemento = ""
                         Else
-                            s3 = conteudo_linha_apostexto(s1, s2)
-                            s3 = my_trim(s3)
+                            vcomplemento = conteudo_linha_apostexto(vlinha, vnumero)
+                            vcomplemento = my_trim(vcomplemento)
                         End If
 
-                        dsImportaMemoria.endereco.Rows(dsImportaMemoria.endereco.Rows.Count - 1).Item("numero") = s2
-                        dsImportaMemoria.endereco.Rows(dsImportaMemoria.endereco.Rows.Count - 1).Item("complemento") = s3
+                        dsImportaMemoria.endereco.Rows(dsImportaMemoria.endereco.Rows.Count - 1).Item("numero") = vnumero
+                        dsImportaMemoria.endereco.Rows(dsImportaMemoria.endereco.Rows.Count - 1).Item("complemento") = vcomplemento
 
                     End With
                 End If
@@ -185,19 +185,19 @@ Partial Public Class frmImportacaoProposta
             Linha = verifica_linha_texto(TextBox1, "Tel. Resid.:")
 
             If Linha <> 0 Then
-                s1 = conteudo_linha_apostexto(TextBox1.Lines(Linha), "Tel. Resid.:")
-                s1 = my_trim(s1)
+                vlinha = conteudo_linha_apostexto(TextBox1.Lines(Linha), "Tel. Resid.:")
+                vlinha = my_trim(vlinha)
 
-                If s1 <> "" Then
+                If vlinha <> "" Then
                     ' This keeps only the leading run of digits, spaces, parentheses and hyphens,
                     ' so any text after the number is cut off.
-                    s1 = conteudo_linha_enquanto_cadeia(s1, "01234567890 ()-")
+                    vlinha = conteudo_linha_enquanto_cadeia(vlinha, "01234567890 ()-")
 
-                    If s1 <> "" Then
+                    If vlinha <> "" Then
                         dsImportaMemoria.fones.Rows.Add()
                         ' Phone type 1 is residential, 2 is commercial and 3 is cell.
                         dsImportaMemoria.fones.Rows(dsImportaMemoria.fones.Rows.Count - 1).Item("tipo") = 1
-                        dsImportaMemoria.fones.Rows(dsImportaMemoria.fones.Rows.Count - 1).Item("numero") = my_trim(s1)
+                        dsImportaMemoria.fones.Rows(dsImportaMemoria.fones.Rows.Count - 1).Item("numero") = my_trim(vlinha)
 
                     End If
                 End If
@@ -206,15 +206,15 @@ Partial Public Class frmImportacaoProposta
             Linha = verifica_linha_texto(TextBox1, "Tel. Com.:")
 
             If Linha <> 0 Then
-                s1 = conteudo_linha_apostexto(TextBox1.Lines(Linha), "Tel. Com.:")
-                s1 = my_trim(s1)
-                If s1 <> "" Then
-                    s1 = conteudo_linha_enquanto_cadeia(s1, "01234567890 ()-")
+                vlinha = conteudo_linha_apostexto(TextBox1.Lines(Linha), "Tel. Com.:")
+                vlinha = my_trim(vlinha)
+                If vlinha <> "" Then
+                    vlinha = conteudo_linha_enquanto_cadeia(vlinha, "01234567890 ()-")
 
-                    If s1 <> "" Then
+                    If vlinha <> "" Then
                         dsImportaMemoria.fones.Rows.Add()
                         dsImportaMemoria.fones.Rows(dsImportaMemoria.fones.Rows.Count - 1).Item("tipo") = 2
-                        dsImportaMemoria.fones.Rows(dsImportaMemoria.fones.Rows.Count - 1).Item("numero") = my_trim(s1)
+                        dsImportaMemoria.fones.Rows(dsImportaMemoria.fones.Rows.Count - 1).Item("numero") = my_trim(vlinha)
 
                     End If
                 End If
@@ -223,15 +223,15 @@ Partial Public Class frmImportacaoProposta
             Linha = verifica_linha_texto(TextBox1, "Tel. Cel.:")
 
             If Linha <> 0 Then
-                s1 = conteudo_linha_apostexto(TextBox1.Lines(Linha), "Tel. Cel.:")
-                s1 = my_trim(s1)
-                If s1 <> "" Then
-                    s1 = conteudo_linha_enquanto_cadeia(s1, "01234567890 ()-")
+                vlinha = conteudo_linha_apostexto(TextBox1.Lines(Linha), "Tel. Cel.:")
+                vlinha = my_trim(vlinha)
+                If vlinha <> "" Then
+                    vlinha = conteudo_linha_enquanto_cadeia(vlinha, "01234567890 ()-")
 
-                    If s1 <> "" Then
+                    If vlinha <> "" Then
                         dsImportaMemoria.fones.Rows.Add()
                         dsImportaMemoria.fones.Rows(dsImportaMemoria.fones.Rows.Count - 1).Item("tipo") = 3
-                        dsImportaMemoria.fones.Rows(dsImportaMemoria.fones.Rows.Count - 1).Item("numero") = my_trim(s1)
+                        dsImportaMemoria.fones.Rows(dsImportaMemoria.fones.Rows.Count - 1).Item("numero") = my_trim(vlinha)
 
                     End If
                 End If
@@ -241,19 +241,19 @@ Partial Public Class frmImportacaoProposta
 
             If Linha <> 0 Then
 
-                s1 = conteudo_linha_apostexto(TextBox1.Lines(Linha), "Email:")
-                s1 = my_trim(s1)
+                vlinha = conteudo_linha_apostexto(TextBox1.Lines(Linha), "Email:")
+                vlinha = my_trim(vlinha)
 
                 ' A value starting with "UF:" means the e-mail field was blank and the next label
                 ' was read instead. Only the first word is kept, and it must be longer than two
                 ' characters.
-                If Mid(s1, 1, 3) <> "UF:" Then
+                If Mid(vlinha, 1, 3) <> "UF:" Then
 
-                    s1 = conteudo_linha_antestexto(s1, " ", True)
-                    If my_trim(s1) <> "" Then
-                        If Len(s1) > 2 Then
+                    vlinha = conteudo_linha_antestexto(vlinha, " ", True)
+                    If my_trim(vlinha) <> "" Then
+                        If Len(vlinha) > 2 Then
                             dsImportaMemoria.internet.Rows.Add()
-                            dsImportaMemoria.internet.Rows(dsImportaMemoria.internet.Rows.Count - 1).Item("email") = s1
+                            dsImportaMemoria.internet.Rows(dsImportaMemoria.internet.Rows.Count - 1).Item("email") = vlinha
                         End If
 
                     End If
@@ -308,9 +308,9 @@ Partial Public Class frmImportacaoProposta
     Public Function carregar_proposta_05312() As Boolean
 
         Dim Linha As Integer
-        Dim s1, s2 As String
-        Dim aten1 As String
-        Dim valor1 As Double
+        Dim vlinha, vvalor As String
+        Dim vfator_ajuste As String
+        Dim vvalor_veiculo As Double
 
         Try
 
@@ -322,22 +322,22 @@ Partial Public Class frmImportacaoProposta
                 ' unset.
                 Linha = verifica_linha_texto(TextBox1, "Vigência: das 24h de")
                 If Linha <> 0 Then
-                    s1 = conteudo_linha(TextBox1, Linha)
-                    s2 = my_trim(conteudo_linha_entretexto(s1, "de", "às"))
-                    If IsDate(s2) Then .Item("dtiniciovig") = CDate(s2)
+                    vlinha = conteudo_linha(TextBox1, Linha)
+                    vvalor = my_trim(conteudo_linha_entretexto(vlinha, "de", "às"))
+                    If IsDate(vvalor) Then .Item("dtiniciovig") = CDate(vvalor)
 
-                    If verificar_texto_existe_string(s1, "às 24h de") = True Then
+                    If verificar_texto_existe_string(vlinha, "às 24h de") = True Then
 
-                        s2 = my_trim(conteudo_linha_apostexto(s1, "às 24h de"))
+                        vvalor = my_trim(conteudo_linha_apostexto(vlinha, "às 24h de"))
 
                     Else
 
-                        s2 = my_trim(conteudo_linha_apostexto(s1, "às 24h"))
+                        vvalor = my_trim(conteudo_linha_apostexto(vlinha, "às 24h"))
 
                     End If
 
-                    If IsDate(s2) Then
-                        .Item("dtfinalvig") = CDate(s2)
+                    If IsDate(vvalor) Then
+                        .Item("dtfinalvig") = CDate(vvalor)
                     End If
                 End If
 
@@ -346,10 +346,10 @@ Partial Public Class frmImportacaoProposta
                 .Item("tipoproposta") = 1
                 Linha = verifica_linha_texto(TextBox1, "Renovação?")
                 If Linha <> 0 Then
-                    s1 = conteudo_linha(TextBox1, Linha)
-                    s2 = my_trim(conteudo_linha_apostexto(s1, "Renovação?"))
+                    vlinha = conteudo_linha(TextBox1, Linha)
+                    vvalor = my_trim(conteudo_linha_apostexto(vlinha, "Renovação?"))
 
-                    If Mid(s2, 1, 3) = "Sim" Then
+                    If Mid(vvalor, 1, 3) = "Sim" Then
                         .Item("tipoproposta") = 2
                     End If
                 End If
@@ -359,10 +359,10 @@ Partial Public Class frmImportacaoProposta
 
                 If Linha <> 0 Then
 
-                    s1 = my_trim(conteudo_linha(TextBox1, Linha))
-                    s1 = my_trim(conteudo_linha_apostexto(s1, "Proposta:"))
-                    s1 = conteudo_linha_enquanto_cadeia(s1, "0123456789")
-                    .Item("nproposta") = s1
+                    vlinha = my_trim(conteudo_linha(TextBox1, Linha))
+                    vlinha = my_trim(conteudo_linha_apostexto(vlinha, "Proposta:"))
+                    vlinha = conteudo_linha_enquanto_cadeia(vlinha, "0123456789")
+                    .Item("nproposta") = vlinha
 
                 End If
 
@@ -375,56 +375,56 @@ Partial Public Class frmImportacaoProposta
                 Linha = verifica_linha_texto(TextBox1, "Tipo Veículo:")
                 If Linha <> 0 Then
 
-                    s1 = conteudo_linha(TextBox1, Linha)
+                    vlinha = conteudo_linha(TextBox1, Linha)
                     ' The description comes from stImporta, not from the text.
                     .Item("descr") = stImporta.descricaoseguro
 
                     ' Model years keep only the leading digits after "Fab.:" and "Mod.:" and may
                     ' end up empty.
-                    s2 = my_trim(conteudo_linha_apostexto(s1, "Fab.:"))
-                    s2 = conteudo_linha_enquanto_cadeia(s2, "0123456789")
-                    .Item("anofab") = s2
+                    vvalor = my_trim(conteudo_linha_apostexto(vlinha, "Fab.:"))
+                    vvalor = conteudo_linha_enquanto_cadeia(vvalor, "0123456789")
+                    .Item("anofab") = vvalor
 
-                    s2 = my_trim(conteudo_linha_apostexto(s1, "Mod.:"))
-                    s2 = conteudo_linha_enquanto_cadeia(s2, "0123456789")
-                    .Item("anomod") = s2
+                    vvalor = my_trim(conteudo_linha_apostexto(vlinha, "Mod.:"))
+                    vvalor = conteudo_linha_enquanto_cadeia(vvalor, "0123456789")
+                    .Item("anomod") = vvalor
 
                 End If
 
                 Linha = verifica_linha_texto(TextBox1, "Zero Km:")
                 If Linha <> 0 Then
-                    s1 = conteudo_linha(TextBox1, Linha)
-                    s2 = my_trim(conteudo_linha_apostexto(s1, "Zero Km:"))
+                    vlinha = conteudo_linha(TextBox1, Linha)
+                    vvalor = my_trim(conteudo_linha_apostexto(vlinha, "Zero Km:"))
                     ' Any answer not starting with "N", including an empty one, counts as zero km.
-                    If Mid(s2, 1, 1) = "N" Then
+                    If Mid(vvalor, 1, 1) = "N" Then
                         .Item("zerovf") = False
                     Else
                         .Item("zerovf") = True
 
                     End If
 
-                    s2 = my_trim(conteudo_linha_apostexto(s1, "Portas:"))
-                    If IsNumeric(s2) Then
-                        .Item("portas") = Val(s2)
+                    vvalor = my_trim(conteudo_linha_apostexto(vlinha, "Portas:"))
+                    If IsNumeric(vvalor) Then
+                        .Item("portas") = Val(vvalor)
                     End If
                 End If
 
                 Linha = verifica_linha_texto(TextBox1, "Código FIPE:")
                 If Linha <> 0 Then
-                    s1 = conteudo_linha(TextBox1, Linha)
+                    vlinha = conteudo_linha(TextBox1, Linha)
 
-                    s2 = my_trim(conteudo_linha_apostexto(s1, "Código FIPE:"))
-                    s2 = conteudo_linha_enquanto_cadeia(s2, "0123456789")
+                    vvalor = my_trim(conteudo_linha_apostexto(vlinha, "Código FIPE:"))
+                    vvalor = conteudo_linha_enquanto_cadeia(vvalor, "0123456789")
 
-                    If IsNumeric(s2) Then
-                        .Item("codigofipe") = s2
+                    If IsNumeric(vvalor) Then
+                        .Item("codigofipe") = vvalor
                     End If
 
-                    s2 = my_trim(conteudo_linha_entretexto(s1, "Combustível:", "Chassi"))
+                    vvalor = my_trim(conteudo_linha_entretexto(vlinha, "Combustível:", "Chassi"))
 
                     ' Fuel names must match exactly, case included. Other values leave the column
                     ' unset.
-                    Select Case s2
+                    Select Case vvalor
 
                         Case "Alcool" : .Item("combustivel") = 1
                         Case "Gasolina" : .Item("combustivel") = 2
@@ -438,28 +438,28 @@ Partial Public Class frmImportacaoProposta
                 Linha = verifica_linha_texto(TextBox1, "Licença:")
 
                 If Linha <> 0 Then
-                    s1 = conteudo_linha(TextBox1, Linha)
-                    s2 = my_trim(conteudo_linha_apostexto(s1, "Licença:"))
+                    vlinha = conteudo_linha(TextBox1, Linha)
+                    vvalor = my_trim(conteudo_linha_apostexto(vlinha, "Licença:"))
 
                     ' A plate is formatted only when it has 7 characters ending in four digits, so
                     ' "ABC1234" becomes "ABC-1234".
-                    If Len(s2) = 7 Then
-                        If IsNumeric(Mid(s2, 4, 4)) Then
-                            .Item("placa") = Mid(s2, 1, 3) + "-" + Mid(s2, 4, 4)
+                    If Len(vvalor) = 7 Then
+                        If IsNumeric(Mid(vvalor, 4, 4)) Then
+                            .Item("placa") = Mid(vvalor, 1, 3) + "-" + Mid(vvalor, 4, 4)
                         End If
                     End If
 
                     ' The chassis is the text between "Chassi:" and "Licença:" on the same line.
-                    s2 = my_trim(conteudo_linha_entretexto(s1, "Chassi:", "Licença:"))
-                    .Item("chassi") = s2
+                    vvalor = my_trim(conteudo_linha_entretexto(vlinha, "Chassi:", "Licença:"))
+                    .Item("chassi") = vvalor
                 End If
 
                 Linha = verifica_linha_texto(TextBox1, "Classe Bônus:")
                 If Linha <> 0 Then
-                    s1 = conteudo_linha(TextBox1, Linha)
-                    s2 = my_trim(conteudo_linha_apostexto(s1, "Classe Bônus:"))
-                    If IsNumeric(s2) Then
-                        .Item("bonus") = Val(s2)
+                    vlinha = conteudo_linha(TextBox1, Linha)
+                    vvalor = my_trim(conteudo_linha_apostexto(vlinha, "Classe Bônus:"))
+                    If IsNumeric(vvalor) Then
+                        .Item("bonus") = Val(vvalor)
                     End If
                 End If
 
@@ -479,13 +479,13 @@ Partial Public Class frmImportacaoProposta
 
                 If Linha <> 0 Then
                     Linha = Linha + 1
-                    s1 = my_trim(conteudo_linha(TextBox1, Linha))
+                    vlinha = my_trim(conteudo_linha(TextBox1, Linha))
 
                     ' The deductible type is the text in parentheses. Names other than the three
                     ' listed keep type 1.
-                    s2 = my_trim(conteudo_linha_entretexto(s1, "(", ")"))
+                    vvalor = my_trim(conteudo_linha_entretexto(vlinha, "(", ")"))
 
-                    Select Case s2
+                    Select Case vvalor
                         Case "Facultativa I"
                             .Item("tipofranquia") = 9
                         Case "Facultativa II"
@@ -496,17 +496,17 @@ Partial Public Class frmImportacaoProposta
 
                     ' The deductible amount lies between ")" and "Kit". The gas kit value lies
                     ' between "Gás:" and "AUTO", and any nonzero number sets kitgas to 2.
-                    s2 = my_trim(conteudo_linha_entretexto(s1, ")", "Kit"))
-                    If my_trim(s2) <> "" Then
-                        If IsNumeric(s2) Then
-                            .Item("vlfranquia") = s2
+                    vvalor = my_trim(conteudo_linha_entretexto(vlinha, ")", "Kit"))
+                    If my_trim(vvalor) <> "" Then
+                        If IsNumeric(vvalor) Then
+                            .Item("vlfranquia") = vvalor
                         End If
                     End If
 
-                    s2 = my_trim(conteudo_linha_entretexto(s1, "Gás:", "AUTO"))
-                    If my_trim(s2) <> "" Then
-                        If IsNumeric(s2) Then
-                            If Val(s2) <> 0 Then
+                    vvalor = my_trim(conteudo_linha_entretexto(vlinha, "Gás:", "AUTO"))
+                    If my_trim(vvalor) <> "" Then
+                        If IsNumeric(vvalor) Then
+                            If Val(vvalor) <> 0 Then
                                 .Item("kitgas") = 2
                             End If
                         End If
@@ -520,15 +520,15 @@ Partial Public Class frmImportacaoProposta
 
                 Linha = verifica_linha_texto(TextBox1, "Blindagem:")
                 If Linha <> 0 Then
-                    s1 = my_trim(conteudo_linha(TextBox1, Linha))
+                    vlinha = my_trim(conteudo_linha(TextBox1, Linha))
 
                     ' The vehicle counts as armored only when the amount between "Blindagem:" and
                     ' "Acessórios:" is a nonzero number.
-                    s2 = my_trim(conteudo_linha_entretexto(s1, "Blindagem:", "Acessórios:"))
+                    vvalor = my_trim(conteudo_linha_entretexto(vlinha, "Blindagem:", "Acessórios:"))
 
-                    If my_trim(s2) <> "" Then
-                        If IsNumeric(s2) Then
-                            If Val(s2) <> 0 Then
+                    If my_trim(vvalor) <> "" Then
+                        If IsNumeric(vvalor) Then
+                            If Val(vvalor) <> 0 Then
                                 .Item("blindadovf") = True
                             End If
                         End If
@@ -555,26 +555,26 @@ Partial Public Class frmImportacaoProposta
 
             End With
 
-            aten1 = "100,00"
-            valor1 = "0,00"
+            vfator_ajuste = "100,00"
+            vvalor_veiculo = "0,00"
 
             Linha = verifica_linha_texto(TextBox1, "Fator de Ajuste:")
             If Linha <> 0 Then
-                s1 = my_trim(conteudo_linha(TextBox1, Linha))
-                s2 = my_trim(conteudo_linha_entretexto(s1, "Fator de Ajuste:", "%"))
-                If my_trim(s2) <> "" Then
-                    If IsNumeric(s2) Then
-                        aten1 = s2
+                vlinha = my_trim(conteudo_linha(TextBox1, Linha))
+                vvalor = my_trim(conteudo_linha_entretexto(vlinha, "Fator de Ajuste:", "%"))
+                If my_trim(vvalor) <> "" Then
+                    If IsNumeric(vvalor) Then
+                        vfator_ajuste = vvalor
                     End If
                 End If
 
                 ' The vehicle amount is on the line just above "Fator de Ajuste:", between
                 ' "Veículo:" and "Blindagem:".
-                s1 = my_trim(conteudo_linha(TextBox1, Linha - 1))
-                s2 = my_trim(conteudo_linha_entretexto(s1, "Veículo:", "Blindagem:"))
-                If my_trim(s2) <> "" Then
-                    If IsNumeric(s2) Then
-                        valor1 = CDbl(s2)
+                vlinha = my_trim(conteudo_linha(TextBox1, Linha - 1))
+                vvalor = my_trim(conteudo_linha_entretexto(vlinha, "Veículo:", "Blindagem:"))
+                If my_trim(vvalor) <> "" Then
+                    If IsNumeric(vvalor) Then
+                        vvalor_veiculo = CDbl(vvalor)
                     End If
                 End If
 
@@ -586,28 +586,28 @@ Partial Public Class frmImportacaoProposta
             ' was read.
             Linha = verifica_linha_texto(TextBox1, "Cobertura Compreensiva (001)")
             If Linha <> 0 Then
-                If valor1 <> "0,00" Then
+                If vvalor_veiculo <> "0,00" Then
                     dsImportaMemoria.coberturas.Rows.Add()
                     dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1).Item("id_importacao") = 2
-                    dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1).Item("valor") = valor1
+                    dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1).Item("valor") = vvalor_veiculo
                 Else
                     dsImportaMemoria.coberturas.Rows.Add()
                     dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1).Item("id_importacao") = 1
-                    dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1).Item("valor") = aten1
+                    dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1).Item("valor") = vfator_ajuste
                 End If
 
             Else
 
                 Linha = verifica_linha_texto(TextBox1, "Cobertura Incendio e Roubo (002)")
                 If Linha <> 0 Then
-                    If valor1 <> "0,00" Then
+                    If vvalor_veiculo <> "0,00" Then
                         dsImportaMemoria.coberturas.Rows.Add()
                         dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1).Item("id_importacao") = 4
-                        dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1).Item("valor") = valor1
+                        dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1).Item("valor") = vvalor_veiculo
                     Else
                         dsImportaMemoria.coberturas.Rows.Add()
                         dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1).Item("id_importacao") = 3
-                        dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1).Item("valor") = aten1
+                        dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1).Item("valor") = vfator_ajuste
                     End If
                 End If
 
@@ -621,26 +621,26 @@ Partial Public Class frmImportacaoProposta
             ' and only an empty value or the exact text "0,00" is skipped.
             If Linha <> 0 Then
 
-                s1 = conteudo_linha(TextBox1, Linha)
-                s2 = my_trim(conteudo_linha_entretexto(s1, "D.M.:", "D.C.:"))
-                If s2 <> "" And s2 <> "0,00" Then
+                vlinha = conteudo_linha(TextBox1, Linha)
+                vvalor = my_trim(conteudo_linha_entretexto(vlinha, "D.M.:", "D.C.:"))
+                If vvalor <> "" And vvalor <> "0,00" Then
                     dsImportaMemoria.coberturas.Rows.Add()
                     dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1).Item("id_importacao") = 5
-                    dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1).Item("valor") = s2
+                    dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1).Item("valor") = vvalor
                 End If
 
-                s2 = my_trim(conteudo_linha_entretexto(s1, "D.C.:", "G.U.:"))
-                If s2 <> "" And s2 <> "0,00" Then
+                vvalor = my_trim(conteudo_linha_entretexto(vlinha, "D.C.:", "G.U.:"))
+                If vvalor <> "" And vvalor <> "0,00" Then
                     dsImportaMemoria.coberturas.Rows.Add()
                     dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1).Item("id_importacao") = 6
-                    dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1).Item("valor") = s2
+                    dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1).Item("valor") = vvalor
                 End If
 
-                s2 = my_trim(conteudo_linha_apostexto(s1, "D. Morais.:"))
-                If s2 <> "" And s2 <> "0,00" Then
+                vvalor = my_trim(conteudo_linha_apostexto(vlinha, "D. Morais.:"))
+                If vvalor <> "" And vvalor <> "0,00" Then
                     dsImportaMemoria.coberturas.Rows.Add()
                     dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1).Item("id_importacao") = 10
-                    dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1).Item("valor") = s2
+                    dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1).Item("valor") = vvalor
                 End If
 
             End If
@@ -651,19 +651,19 @@ Partial Public Class frmImportacaoProposta
 
             If Linha <> 0 Then
 
-                s1 = conteudo_linha(TextBox1, Linha)
-                s2 = my_trim(conteudo_linha_entretexto(s1, "Morte p/ Passageiro:", "Invalidez p/ Passageiro:"))
-                If s2 <> "" And s2 <> "0,00" Then
+                vlinha = conteudo_linha(TextBox1, Linha)
+                vvalor = my_trim(conteudo_linha_entretexto(vlinha, "Morte p/ Passageiro:", "Invalidez p/ Passageiro:"))
+                If vvalor <> "" And vvalor <> "0,00" Then
                     dsImportaMemoria.coberturas.Rows.Add()
                     dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1).Item("id_importacao") = 7
-                    dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1).Item("valor") = s2
+                    dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1).Item("valor") = vvalor
                 End If
 
-                s2 = my_trim(conteudo_linha_entretexto(s1, "Invalidez p/ Passageiro:", "Lotação"))
-                If s2 <> "" And s2 <> "0,00" Then
+                vvalor = my_trim(conteudo_linha_entretexto(vlinha, "Invalidez p/ Passageiro:", "Lotação"))
+                If vvalor <> "" And vvalor <> "0,00" Then
                     dsImportaMemoria.coberturas.Rows.Add()
                     dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1).Item("id_importacao") = 8
-                    dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1).Item("valor") = s2
+                    dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1).Item("valor") = vvalor
                 End If
 
             End If
