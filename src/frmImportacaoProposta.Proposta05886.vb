@@ -5,9 +5,9 @@ Partial Public Class frmImportacaoProposta
 
         Try
 
-            Dim b As String
-            Dim b2 As String
-            Dim MesAno As String
+            Dim texto As String
+            Dim codigofipe As String
+            Dim numero_apolice As String
             Dim Linha_renovacao As Integer
             Dim Linha_apolice As Integer
             Dim Linha_franquia As Integer
@@ -33,16 +33,16 @@ Partial Public Class frmImportacaoProposta
 
                     ' In the first layout, the date is on the label line itself once only digits
                     ' and "/" are kept, and the end date is on the next line.
-                    b = conteudo_linha_caracteres_validos(TextBox1, Linha_iniciovig, "0123456789/")
+                    texto = conteudo_linha_caracteres_validos(TextBox1, Linha_iniciovig, "0123456789/")
 
-                    If IsDate(b) Then
+                    If IsDate(texto) Then
 
-                        .Item("dtiniciovig") = CDate(b)
+                        .Item("dtiniciovig") = CDate(texto)
 
-                        b = conteudo_linha_caracteres_validos(TextBox1, Linha_iniciovig + 1, "0123456789/")
+                        texto = conteudo_linha_caracteres_validos(TextBox1, Linha_iniciovig + 1, "0123456789/")
 
-                        If IsDate(b) Then
-                            .Item("dtfinalvig") = CDate(b)
+                        If IsDate(texto) Then
+                            .Item("dtfinalvig") = CDate(texto)
                         End If
 
                     Else
@@ -50,25 +50,25 @@ Partial Public Class frmImportacaoProposta
                         ' In the second layout, the label sits alone on its line and may repeat up
                         ' to twice more. Those label lines are skipped before the two dates are
                         ' read.
-                        b = my_trim(conteudo_linha(TextBox1, Linha_iniciovig))
+                        texto = my_trim(conteudo_linha(TextBox1, Linha_iniciovig))
 
-                        If b = "DO DIA" Then
+                        If texto = "DO DIA" Then
                             Linha_iniciovig = Linha_iniciovig + 1
-                            b = my_trim(conteudo_linha(TextBox1, Linha_iniciovig))
+                            texto = my_trim(conteudo_linha(TextBox1, Linha_iniciovig))
 
-                            If b = "DO DIA" Then
+                            If texto = "DO DIA" Then
                                 Linha_iniciovig = Linha_iniciovig + 1
-                                b = my_trim(conteudo_linha(TextBox1, Linha_iniciovig))
+                                texto = my_trim(conteudo_linha(TextBox1, Linha_iniciovig))
                             End If
                         End If
 
-                        If IsDate(b) Then
-                            .Item("dtiniciovig") = CDate(b)
+                        If IsDate(texto) Then
+                            .Item("dtiniciovig") = CDate(texto)
 
                             Linha_iniciovig = Linha_iniciovig + 1
-                            b = my_trim(conteudo_linha(TextBox1, Linha_iniciovig))
-                            If IsDate(b) Then
-                                .Item("dtfinalvig") = CDate(b)
+                            texto = my_trim(conteudo_linha(TextBox1, Linha_iniciovig))
+                            If IsDate(texto) Then
+                                .Item("dtfinalvig") = CDate(texto)
                             End If
                         End If
 
@@ -92,14 +92,14 @@ Partial Public Class frmImportacaoProposta
                             ' RENOVA gives 2. If none of these is present, the default of 1 stays.
                             Linha_renovacao = verifica_linha_texto(TextBox1, "Tipo de Operação")
                             If Linha_renovacao Then
-                                b = my_trim(conteudo_linha(TextBox1, Linha_renovacao - 2))
-                                If verificar_texto_existe_string(b, "Endossa Apólice") Then
+                                texto = my_trim(conteudo_linha(TextBox1, Linha_renovacao - 2))
+                                If verificar_texto_existe_string(texto, "Endossa Apólice") Then
                                     .Item("tipoproposta") = 3
                                 Else
-                                    b = my_trim(conteudo_linha(TextBox1, Linha_renovacao))
-                                    If verificar_texto_existe_string(b, "SUBSTITUIÇÃO") Then
+                                    texto = my_trim(conteudo_linha(TextBox1, Linha_renovacao))
+                                    If verificar_texto_existe_string(texto, "SUBSTITUIÇÃO") Then
                                         .Item("tipoproposta") = 3
-                                    ElseIf verificar_texto_existe_string(b, "RENOVA") Then
+                                    ElseIf verificar_texto_existe_string(texto, "RENOVA") Then
                                         .Item("tipoproposta") = 2
                                     End If
                                 End If
@@ -110,22 +110,22 @@ Partial Public Class frmImportacaoProposta
 
                 Dim Linha_proposta As Integer = verifica_linha_texto(TextBox1, "Nº da Proposta na CIA")
                 If Linha_proposta Then
-                    b = my_trim(conteudo_linha(TextBox1, Linha_proposta))
-                    b = my_trim(conteudo_linha_apostexto(b, "na CIA"))
-                    b = my_trim(conteudo_linha_enquanto_cadeia(b, "0123456789 /-."))
+                    texto = my_trim(conteudo_linha(TextBox1, Linha_proposta))
+                    texto = my_trim(conteudo_linha_apostexto(texto, "na CIA"))
+                    texto = my_trim(conteudo_linha_enquanto_cadeia(texto, "0123456789 /-."))
                     ' A proposal number longer than 25 characters is discarded, and nproposta is
                     ' left unset.
-                    If Len(b) <= 25 Then
-                        .Item("nproposta") = b
+                    If Len(texto) <= 25 Then
+                        .Item("nproposta") = texto
                     End If
                 Else
                     Linha_proposta = verifica_linha_texto(TextBox1, "Nº da Proposta de Renovação")
                     If Linha_proposta Then
-                        b = my_trim(conteudo_linha(TextBox1, Linha_proposta))
-                        b = my_trim(conteudo_linha_apostexto(b, "Renovação"))
-                        b = my_trim(conteudo_linha_enquanto_cadeia(b, "0123456789 /-."))
-                        If Len(b) <= 25 Then
-                            .Item("nproposta") = b
+                        texto = my_trim(conteudo_linha(TextBox1, Linha_proposta))
+                        texto = my_trim(conteudo_linha_apostexto(texto, "Renovação"))
+                        texto = my_trim(conteudo_linha_enquanto_cadeia(texto, "0123456789 /-."))
+                        If Len(texto) <= 25 Then
+                            .Item("nproposta") = texto
                         End If
                     End If
                 End If
@@ -142,10 +142,10 @@ Partial Public Class frmImportacaoProposta
                     Linha_apolice = verifica_linha_texto(TextBox1, "Sob a sucursal/apólice nº")
                     If Linha_apolice Then
 
-                        b = conteudo_linha_apostexto(TextBox1.Lines(Linha_apolice), "Sob a sucursal/apólice nº")
-                        b = conteudo_linha_enquanto_cadeia(b, "01234567890 /-.")
-                        b = my_trim(b)
-                        .Item("napolice") = b
+                        texto = conteudo_linha_apostexto(TextBox1.Lines(Linha_apolice), "Sob a sucursal/apólice nº")
+                        texto = conteudo_linha_enquanto_cadeia(texto, "01234567890 /-.")
+                        texto = my_trim(texto)
+                        .Item("napolice") = texto
                     End If
 
 
@@ -154,24 +154,24 @@ Partial Public Class frmImportacaoProposta
                     Linha_apolice = verifica_linha_texto(TextBox1, "Sob a sucursal/apólice/endosso nº")
                     If Linha_apolice Then
 
-                        b = conteudo_linha_apostexto(TextBox1.Lines(Linha_apolice), "Sob a sucursal/apólice/endosso nº")
-                        b = conteudo_linha_enquanto_cadeia(b, "01234567890 /-.")
-                        b = my_trim(b)
+                        texto = conteudo_linha_apostexto(TextBox1.Lines(Linha_apolice), "Sob a sucursal/apólice/endosso nº")
+                        texto = conteudo_linha_enquanto_cadeia(texto, "01234567890 /-.")
+                        texto = my_trim(texto)
 
                         ' The endorsement reference splits after its second numeric group. The
                         ' first two groups, joined by ".", become napolice, and whatever follows
                         ' the next "." becomes nendosso. For 31.12345.7 this gives napolice
                         ' "31.12345" and nendosso "7".
-                        MesAno = conteudo_linha_enquanto_cadeia(b, "0123456789")
-                        MesAno = MesAno + "."
+                        numero_apolice = conteudo_linha_enquanto_cadeia(texto, "0123456789")
+                        numero_apolice = numero_apolice + "."
 
-                        Dim nmm As String = conteudo_linha_apostexto(b, MesAno)
-                        nmm = conteudo_linha_enquanto_cadeia(nmm, "0123456789")
-                        MesAno = MesAno + nmm
+                        Dim segundo_grupo As String = conteudo_linha_apostexto(texto, numero_apolice)
+                        segundo_grupo = conteudo_linha_enquanto_cadeia(segundo_grupo, "0123456789")
+                        numero_apolice = numero_apolice + segundo_grupo
 
-                        Dim nmm2 As String = conteudo_linha_apostexto(b, MesAno + ".")
-                        .Item("napolice") = MesAno
-                        .Item("nendosso") = nmm2
+                        Dim numero_endosso As String = conteudo_linha_apostexto(texto, numero_apolice + ".")
+                        .Item("napolice") = numero_apolice
+                        .Item("nendosso") = numero_endosso
 
                     End If
 
@@ -180,10 +180,10 @@ Partial Public Class frmImportacaoProposta
                 Linha_renovacao = verifica_linha_texto(TextBox1, "Tipo de Operação")
                 If Linha_renovacao Then
 
-                    b = conteudo_linha(TextBox1, Linha_renovacao + 1)
+                    texto = conteudo_linha(TextBox1, Linha_renovacao + 1)
                     ' Only the first 23 characters are compared, so text after "SUBSTITUIÇÃO DE
                     ' VEÍCULO" on the same line still matches.
-                    If Mid(b, 1, 23) = "SUBSTITUIÇÃO DE VEÍCULO" Then
+                    If Mid(texto, 1, 23) = "SUBSTITUIÇÃO DE VEÍCULO" Then
                         .Item("tipoendosso") = "SUBSTITUIÇÃO DE VEÍCULO"
                     End If
 
@@ -199,11 +199,11 @@ Partial Public Class frmImportacaoProposta
                     yy = 1
                 End If
                 If Linha_codigo Then
-                    b = conteudo_linha(TextBox1, Linha_codigo + 3 - yy)
-                    b = my_trim(b)
-                    Dim pp1 As String = ""
-                    Dim pp2 As String = ""
-                    Dim pp3 As String = ""
+                    texto = conteudo_linha(TextBox1, Linha_codigo + 3 - yy)
+                    texto = my_trim(texto)
+                    Dim bloco1 As String = ""
+                    Dim bloco2 As String = ""
+                    Dim bloco3 As String = ""
                     Dim anos As String = ""
                     Dim pags As String = ""
                     Dim zero As String = ""
@@ -212,57 +212,57 @@ Partial Public Class frmImportacaoProposta
                     ' as two. A block longer than 3 characters is the year pair, a block of at
                     ' most 2 is the passenger count, and "0KM" is 3 characters so it matches
                     ' neither. When several blocks qualify, the later one wins.
-                    If Len(b) >= 15 Then
-                        pp1 = my_trim(bloco_da_linha(b, 1))
-                        pp2 = my_trim(bloco_da_linha(b, 2))
-                        pp3 = my_trim(bloco_da_linha(b, 3))
+                    If Len(texto) >= 15 Then
+                        bloco1 = my_trim(bloco_da_linha(texto, 1))
+                        bloco2 = my_trim(bloco_da_linha(texto, 2))
+                        bloco3 = my_trim(bloco_da_linha(texto, 3))
 
-                        If Len(pp1) > 3 Then
-                            anos = pp1
+                        If Len(bloco1) > 3 Then
+                            anos = bloco1
                         End If
-                        If Len(pp2) > 3 Then
-                            anos = pp2
+                        If Len(bloco2) > 3 Then
+                            anos = bloco2
                         End If
-                        If Len(pp3) > 3 Then
-                            anos = pp3
-                        End If
-
-                        If Len(pp1) <= 2 Then
-                            pags = pp1
-                        End If
-                        If Len(pp2) <= 2 Then
-                            pags = pp2
-                        End If
-                        If Len(pp3) <= 2 Then
-                            pags = pp3
+                        If Len(bloco3) > 3 Then
+                            anos = bloco3
                         End If
 
-                        If my_trim(pp1) = "0KM" Then
-                            zero = pp1
+                        If Len(bloco1) <= 2 Then
+                            pags = bloco1
                         End If
-                        If my_trim(pp2) = "0KM" Then
-                            zero = pp2
+                        If Len(bloco2) <= 2 Then
+                            pags = bloco2
                         End If
-                        If my_trim(pp3) = "0KM" Then
-                            zero = pp3
+                        If Len(bloco3) <= 2 Then
+                            pags = bloco3
+                        End If
+
+                        If my_trim(bloco1) = "0KM" Then
+                            zero = bloco1
+                        End If
+                        If my_trim(bloco2) = "0KM" Then
+                            zero = bloco2
+                        End If
+                        If my_trim(bloco3) = "0KM" Then
+                            zero = bloco3
                         End If
                     Else
 
-                        pp1 = my_trim(bloco_da_linha(b, 1))
-                        pp2 = my_trim(bloco_da_linha(b, 2))
+                        bloco1 = my_trim(bloco_da_linha(texto, 1))
+                        bloco2 = my_trim(bloco_da_linha(texto, 2))
 
-                        If Len(pp1) > 3 Then
-                            anos = pp1
+                        If Len(bloco1) > 3 Then
+                            anos = bloco1
                         End If
-                        If Len(pp2) > 3 Then
-                            anos = pp2
+                        If Len(bloco2) > 3 Then
+                            anos = bloco2
                         End If
 
-                        If Len(pp1) <= 2 Then
-                            pags = pp1
+                        If Len(bloco1) <= 2 Then
+                            pags = bloco1
                         End If
-                        If Len(pp2) <= 2 Then
-                            pags = pp2
+                        If Len(bloco2) <= 2 Then
+                            pags = bloco2
                         End If
 
 
@@ -282,18 +282,18 @@ Partial Public Class frmImportacaoProposta
 
                     ' The word after the first space is the FIPE code, and the description is
                     ' whatever follows the code.
-                    b = conteudo_linha(TextBox1, Linha_codigo + 2 - yy)
-                    b2 = conteudo_linha_apostexto(b, " ")
-                    b2 = my_trim(b2)
-                    b2 = conteudo_linha_antestexto(b2, " ", True)
-                    .Item("codigofipe") = Val(b2)
+                    texto = conteudo_linha(TextBox1, Linha_codigo + 2 - yy)
+                    codigofipe = conteudo_linha_apostexto(texto, " ")
+                    codigofipe = my_trim(codigofipe)
+                    codigofipe = conteudo_linha_antestexto(codigofipe, " ", True)
+                    .Item("codigofipe") = Val(codigofipe)
 
                     ' A bare "0" could match a digit earlier in the line, so it is searched with a
                     ' space on each side.
-                    If my_trim(b2) = "0" Then
-                        .Item("descr") = conteudo_linha_apostexto(b, " " + b2 + " ")
+                    If my_trim(codigofipe) = "0" Then
+                        .Item("descr") = conteudo_linha_apostexto(texto, " " + codigofipe + " ")
                     Else
-                        .Item("descr") = conteudo_linha_apostexto(b, b2)
+                        .Item("descr") = conteudo_linha_apostexto(texto, codigofipe)
                     End If
 
                 End If
@@ -302,16 +302,16 @@ Partial Public Class frmImportacaoProposta
                 ' block 20 lines below the label.
                 Linha_base = verifica_linha_texto(TextBox1, "Portas")
                 If Linha_base Then
-                    b = conteudo_linha(TextBox1, Linha_base + 1)
+                    texto = conteudo_linha(TextBox1, Linha_base + 1)
 
-                    If IsNumeric(b) Then
-                        .Item("portas") = Val(b)
+                    If IsNumeric(texto) Then
+                        .Item("portas") = Val(texto)
                     Else
 
-                        b = conteudo_linha(TextBox1, Linha_base + 20)
-                        b = ultimo_bloco(b)
-                        If IsNumeric(b) Then
-                            .Item("portas") = Val(b)
+                        texto = conteudo_linha(TextBox1, Linha_base + 20)
+                        texto = ultimo_bloco(texto)
+                        If IsNumeric(texto) Then
+                            .Item("portas") = Val(texto)
                         End If
 
                     End If
@@ -321,15 +321,15 @@ Partial Public Class frmImportacaoProposta
                 Linha_base = verifica_linha_texto(TextBox1, "Licença")
                 If Linha_base Then
 
-                    b = conteudo_linha(TextBox1, Linha_base + 1)
-                    b = my_trim(b)
+                    texto = conteudo_linha(TextBox1, Linha_base + 1)
+                    texto = my_trim(texto)
                     ' A leading "*" means there is no plate to read. Only 7-character plates whose
                     ' last four characters are digits are stored, so ABC1234 becomes ABC-1234 and
                     ' a plate with a letter among its last four is left unset.
-                    If Mid(b, 1, 1) <> "*" Then
-                        b = bloco_da_linha(b, 1)
-                        If Len(b) = 7 AndAlso IsNumeric(Mid(b, 4, 4)) Then
-                            .Item("placa") = Mid(b, 1, 3) + "-" + Mid(b, 4, 4)
+                    If Mid(texto, 1, 1) <> "*" Then
+                        texto = bloco_da_linha(texto, 1)
+                        If Len(texto) = 7 AndAlso IsNumeric(Mid(texto, 4, 4)) Then
+                            .Item("placa") = Mid(texto, 1, 3) + "-" + Mid(texto, 4, 4)
                         End If
                     End If
 
@@ -337,8 +337,8 @@ Partial Public Class frmImportacaoProposta
 
                 Linha_base = verifica_linha_texto(TextBox1, "Chassi")
                 If Linha_base Then
-                    b = conteudo_linha(TextBox1, Linha_base + 1)
-                    .Item("chassi") = my_trim(b)
+                    texto = conteudo_linha(TextBox1, Linha_base + 1)
+                    .Item("chassi") = my_trim(texto)
                 End If
 
                 ' The "Licença" line is read again. When it has a second block, the Renavam is its
@@ -346,12 +346,12 @@ Partial Public Class frmImportacaoProposta
                 Linha_base = verifica_linha_texto(TextBox1, "Licença")
                 If Linha_base Then
 
-                    b = conteudo_linha(TextBox1, Linha_base + 1)
-                    b = my_trim(b)
-                    If bloco_da_linha(b, 2) <> "" Then
-                        b = ultimo_bloco(b)
-                        If Len(b) >= 8 And Len(b) <= 20 Then
-                            .Item("renavam") = Val(b)
+                    texto = conteudo_linha(TextBox1, Linha_base + 1)
+                    texto = my_trim(texto)
+                    If bloco_da_linha(texto, 2) <> "" Then
+                        texto = ultimo_bloco(texto)
+                        If Len(texto) >= 8 And Len(texto) <= 20 Then
+                            .Item("renavam") = Val(texto)
                         End If
                     Else
                         ' The next two lines after "Franquia:" must both be numeric. The first
@@ -360,20 +360,20 @@ Partial Public Class frmImportacaoProposta
                         Linha_base = verifica_linha_texto(TextBox1, "Franquia:")
                         If Linha_base Then
 
-                            b = my_trim(conteudo_linha(TextBox1, Linha_base + 1))
-                            Dim bb2 As String = my_trim(conteudo_linha(TextBox1, Linha_base + 2))
-                            If IsNumeric(b) And IsNumeric(bb2) Then
-                                If Len(b) >= 8 And Len(b) <= 20 Then
-                                    If Not (verificar_texto_existe_string(b, ".") Or verificar_texto_existe_string(b, ",")) Then
-                                        .Item("renavam") = Val(b)
+                            texto = my_trim(conteudo_linha(TextBox1, Linha_base + 1))
+                            Dim linha_seguinte As String = my_trim(conteudo_linha(TextBox1, Linha_base + 2))
+                            If IsNumeric(texto) And IsNumeric(linha_seguinte) Then
+                                If Len(texto) >= 8 And Len(texto) <= 20 Then
+                                    If Not (verificar_texto_existe_string(texto, ".") Or verificar_texto_existe_string(texto, ",")) Then
+                                        .Item("renavam") = Val(texto)
                                     End If
                                 End If
                             Else
-                                ' Here b has passed neither the numeric nor the length test. Val
+                                ' Here texto has passed neither the numeric nor the length test. Val
                                 ' keeps only its leading number, which is 0 when there is none.
                                 Linha_base = verifica_linha_texto(TextBox1, "Trânsito + Gentil")
                                 If Linha_base = 0 Then
-                                    .Item("renavam") = Val(b)
+                                    .Item("renavam") = Val(texto)
                                 End If
                             End If
                         End If
@@ -386,9 +386,9 @@ Partial Public Class frmImportacaoProposta
                 ' fuel alone.
                 Linha_base = verifica_linha_texto(TextBox1, "Renavam")
                 If Linha_base Then
-                    b = conteudo_linha(TextBox1, Linha_base + 1)
-                    b = my_trim(b)
-                    Select Case b
+                    texto = conteudo_linha(TextBox1, Linha_base + 1)
+                    texto = my_trim(texto)
+                    Select Case texto
                         Case "Álcool"
                             .Item("combustivel") = 1
                         Case "Gasolina"
@@ -414,9 +414,9 @@ Partial Public Class frmImportacaoProposta
                 ' The bonus class is the number after "Classe", two lines above "Bônus Único".
                 Linha_base = verifica_linha_texto(TextBox1, "Bônus Único")
                 If Linha_base Then
-                    b = conteudo_linha(TextBox1, Linha_base - 2)
-                    b = conteudo_linha_apostexto(b, "Classe")
-                    .Item("bonus") = Val(b)
+                    texto = conteudo_linha(TextBox1, Linha_base - 2)
+                    texto = conteudo_linha_apostexto(texto, "Classe")
+                    .Item("bonus") = Val(texto)
                 End If
 
                 .Item("tipofranquia") = 1
@@ -427,12 +427,12 @@ Partial Public Class frmImportacaoProposta
                 ' of 1.
                 Linha_franquia = verifica_linha_texto(TextBox1, "Franquia:")
                 If Linha_franquia Then
-                    b = conteudo_linha(TextBox1, Linha_franquia)
-                    b = conteudo_linha_numero(b)
-                    b = Mid(b, 1, 1)
-                    If my_trim(b) <> "" Then
-                        If IsNumeric(b) Then
-                            Select Case b
+                    texto = conteudo_linha(TextBox1, Linha_franquia)
+                    texto = conteudo_linha_numero(texto)
+                    texto = Mid(texto, 1, 1)
+                    If my_trim(texto) <> "" Then
+                        If IsNumeric(texto) Then
+                            Select Case texto
                                 Case "1" : .Item("tipofranquia") = 1
                                 Case "2" : .Item("tipofranquia") = 8
                                 Case "3" : .Item("tipofranquia") = 3
@@ -457,44 +457,44 @@ Partial Public Class frmImportacaoProposta
                     ' lines above otherwise. It is used only when that line has a second block and
                     ' ends in a number.
                     If .Item("tipoproposta") = 3 Then
-                        b = conteudo_linha(TextBox1, Linha_base - 5)
+                        texto = conteudo_linha(TextBox1, Linha_base - 5)
                     Else
-                        b = conteudo_linha(TextBox1, Linha_base - 3)
+                        texto = conteudo_linha(TextBox1, Linha_base - 3)
                     End If
-                    If (bloco_da_linha(b, 2) <> "") And IsNumeric(ultimo_bloco(b)) Then
-                        b = conteudo_linha_enquanto_cadeia_inverso(b, "0123456789.,")
-                        b = conteudo_linha_enquanto_cadeia_inverso(b, "0123456789.,")
-                        If my_trim(b) <> "" Then
-                            If IsNumeric(b) Then
-                                .Item("vlfranquia") = b
+                    If (bloco_da_linha(texto, 2) <> "") And IsNumeric(ultimo_bloco(texto)) Then
+                        texto = conteudo_linha_enquanto_cadeia_inverso(texto, "0123456789.,")
+                        texto = conteudo_linha_enquanto_cadeia_inverso(texto, "0123456789.,")
+                        If my_trim(texto) <> "" Then
+                            If IsNumeric(texto) Then
+                                .Item("vlfranquia") = texto
                             End If
                         End If
                     Else
                         Linha_base = verifica_linha_texto(TextBox1, "Kit Gás")
                         If Linha_base Then
-                            b = conteudo_linha(TextBox1, Linha_base - 3)
-                            If bloco_da_linha(b, 3) <> "" Then
-                                b = ultimo_bloco(b)
+                            texto = conteudo_linha(TextBox1, Linha_base - 3)
+                            If bloco_da_linha(texto, 3) <> "" Then
+                                texto = ultimo_bloco(texto)
                             Else
-                                b = conteudo_linha(TextBox1, Linha_base - 4)
-                                If bloco_da_linha(b, 3) <> "" Then
-                                    b = ultimo_bloco(b)
+                                texto = conteudo_linha(TextBox1, Linha_base - 4)
+                                If bloco_da_linha(texto, 3) <> "" Then
+                                    texto = ultimo_bloco(texto)
                                 Else
-                                    b = conteudo_linha(TextBox1, Linha_base - 5)
-                                    If bloco_da_linha(b, 3) <> "" Then
-                                        b = ultimo_bloco(b)
+                                    texto = conteudo_linha(TextBox1, Linha_base - 5)
+                                    If bloco_da_linha(texto, 3) <> "" Then
+                                        texto = ultimo_bloco(texto)
                                     Else
-                                        b = conteudo_linha(TextBox1, Linha_base - 6)
-                                        If bloco_da_linha(b, 3) <> "" Then
-                                            b = ultimo_bloco(b)
+                                        texto = conteudo_linha(TextBox1, Linha_base - 6)
+                                        If bloco_da_linha(texto, 3) <> "" Then
+                                            texto = ultimo_bloco(texto)
                                         End If
                                     End If
                                 End If
                             End If
                         End If
-                        If my_trim(b) <> "" Then
-                            If IsNumeric(b) Then
-                                .Item("vlfranquia") = b
+                        If my_trim(texto) <> "" Then
+                            If IsNumeric(texto) Then
+                                .Item("vlfranquia") = texto
                             End If
                         End If
                     End If
@@ -521,14 +521,14 @@ Partial Public Class frmImportacaoProposta
                 ' PARTICULAR is reduced to "PARTICULAR", and other values keep the whole line.
                 Linha_base = verifica_linha_texto(TextBox1, "CLÁUSULAS")
                 If Linha_base Then
-                    b = conteudo_linha(TextBox1, Linha_base - 1)
-                    b = UCase(b)
+                    texto = conteudo_linha(TextBox1, Linha_base - 1)
+                    texto = UCase(texto)
 
-                    If Mid(b, 1, 10) = "PARTICULAR" Then
-                        b = "PARTICULAR"
+                    If Mid(texto, 1, 10) = "PARTICULAR" Then
+                        texto = "PARTICULAR"
                     End If
 
-                    .Item("tipouso") = b
+                    .Item("tipouso") = texto
 
                 End If
 
@@ -543,7 +543,7 @@ Partial Public Class frmImportacaoProposta
 
             End With
 
-            Dim nvf As Integer
+            Dim id_importacao As Integer
 
             Linha_base = verifica_linha_texto(TextBox1, "Cobertura do Veículo Franquia")
 
@@ -559,40 +559,40 @@ Partial Public Class frmImportacaoProposta
 
                     If verificar_texto_existe(TextBox1, "Determinado", Linha_base + 1) Then
                         '------------- Determinado
-                        nvf = 2
+                        id_importacao = 2
                     Else
                         '----------------- Integral
 
-                        nvf = 1
+                        id_importacao = 1
 
                     End If
 
                 Else
 
                     If verificar_texto_existe(TextBox1, "Determinado", Linha_base + 1) Then
-                        nvf = 4
+                        id_importacao = 4
                     Else
-                        nvf = 3
+                        id_importacao = 3
                     End If
 
                 End If
 
                 ' Ids 1 and 3 read the amount from the integral-indemnity sentence, while ids 2
                 ' and 4 read it from "Determinado ( R$". An empty amount adds no row.
-                If nvf = 1 Or nvf = 3 Then
+                If id_importacao = 1 Or id_importacao = 3 Then
                     'Integral
                     Linha_base = verifica_linha_texto(TextBox1, "Em caso de indenização integral, a mesma, será de")
 
                     If Linha_base Then
-                        b = conteudo_linha(TextBox1, Linha_base)
-                        b = conteudo_linha_apostexto(b, "Em caso de indenização integral, a mesma, será de")
-                        b = conteudo_linha_enquanto_cadeia(b, "01234567890.,")
-                        b = my_trim(b)
+                        texto = conteudo_linha(TextBox1, Linha_base)
+                        texto = conteudo_linha_apostexto(texto, "Em caso de indenização integral, a mesma, será de")
+                        texto = conteudo_linha_enquanto_cadeia(texto, "01234567890.,")
+                        texto = my_trim(texto)
 
-                        If b <> "" Then
+                        If texto <> "" Then
                             dsImportaMemoria.coberturas.Rows.Add()
-                            dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("id_importacao") = nvf
-                            dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("valor") = b
+                            dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("id_importacao") = id_importacao
+                            dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("valor") = texto
                         End If
 
                     End If
@@ -602,15 +602,15 @@ Partial Public Class frmImportacaoProposta
                     Dim linha As Integer = verifica_linha_texto(TextBox1, "Determinado ( R$")
 
                     If linha Then
-                        b = conteudo_linha(TextBox1, linha)
-                        b = conteudo_linha_apostexto(b, "Determinado ( R$")
-                        b = conteudo_linha_enquanto_cadeia(b, "01234567890.,")
-                        b = my_trim(b)
+                        texto = conteudo_linha(TextBox1, linha)
+                        texto = conteudo_linha_apostexto(texto, "Determinado ( R$")
+                        texto = conteudo_linha_enquanto_cadeia(texto, "01234567890.,")
+                        texto = my_trim(texto)
 
-                        If b <> "" Then
+                        If texto <> "" Then
                             dsImportaMemoria.coberturas.Rows.Add()
-                            dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("id_importacao") = nvf
-                            dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("valor") = b
+                            dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("id_importacao") = id_importacao
+                            dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("valor") = texto
                         End If
                     End If
                 End If
@@ -631,111 +631,111 @@ Partial Public Class frmImportacaoProposta
 
                     If dsImportaMemoria.seguro.Rows(0)("tipoproposta") <> 3 Then
 
-                        b = conteudo_linha(TextBox1, Linha_base - 7)
-                        b = conteudo_linha_enquanto_cadeia(b, "01234567890.,")
-                        b = my_trim(b)
+                        texto = conteudo_linha(TextBox1, Linha_base - 7)
+                        texto = conteudo_linha_enquanto_cadeia(texto, "01234567890.,")
+                        texto = my_trim(texto)
 
-                        If b <> "" And b <> "0,00" Then
+                        If texto <> "" And texto <> "0,00" Then
                             dsImportaMemoria.coberturas.Rows.Add()
                             dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("id_importacao") = 5
-                            dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("valor") = b
+                            dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("valor") = texto
                         End If
 
-                        b = conteudo_linha(TextBox1, Linha_base - 3)
-                        b = conteudo_linha_enquanto_cadeia(b, "01234567890.,")
-                        b = my_trim(b)
+                        texto = conteudo_linha(TextBox1, Linha_base - 3)
+                        texto = conteudo_linha_enquanto_cadeia(texto, "01234567890.,")
+                        texto = my_trim(texto)
 
-                        If b <> "" And b <> "0,00" Then
+                        If texto <> "" And texto <> "0,00" Then
                             dsImportaMemoria.coberturas.Rows.Add()
                             dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("id_importacao") = 6
-                            dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("valor") = b
+                            dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("valor") = texto
                         End If
 
-                        b = conteudo_linha(TextBox1, Linha_base - 6)
-                        b = conteudo_linha_enquanto_cadeia(b, "01234567890.,")
-                        b = my_trim(b)
+                        texto = conteudo_linha(TextBox1, Linha_base - 6)
+                        texto = conteudo_linha_enquanto_cadeia(texto, "01234567890.,")
+                        texto = my_trim(texto)
 
-                        If b <> "" And b <> "0,00" Then
+                        If texto <> "" And texto <> "0,00" Then
                             dsImportaMemoria.coberturas.Rows.Add()
                             dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("id_importacao") = 7
-                            dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("valor") = b
+                            dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("valor") = texto
                         End If
 
-                        b = conteudo_linha(TextBox1, Linha_base - 4)
-                        b = conteudo_linha_enquanto_cadeia(b, "01234567890.,")
-                        b = my_trim(b)
+                        texto = conteudo_linha(TextBox1, Linha_base - 4)
+                        texto = conteudo_linha_enquanto_cadeia(texto, "01234567890.,")
+                        texto = my_trim(texto)
 
-                        If b <> "" And b <> "0,00" Then
+                        If texto <> "" And texto <> "0,00" Then
                             dsImportaMemoria.coberturas.Rows.Add()
                             dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("id_importacao") = 8
-                            dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("valor") = b
+                            dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("valor") = texto
                         End If
 
                     Else
                         ' Exceção Renovação
 
-                        b = conteudo_linha(TextBox1, Linha_base - 9)
-                        b = my_trim(b)
-                        If Mid(b, 1, 10) = "Inalterada" Then
+                        texto = conteudo_linha(TextBox1, Linha_base - 9)
+                        texto = my_trim(texto)
+                        If Mid(texto, 1, 10) = "Inalterada" Then
                             dsImportaMemoria.coberturas.Rows.Add()
                             dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("id_importacao") = 5
                             dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("valor") = -1
                         Else
-                            b = conteudo_linha_enquanto_cadeia(b, "01234567890.,")
-                            b = my_trim(b)
-                            If b <> "" And b <> "0,00" Then
+                            texto = conteudo_linha_enquanto_cadeia(texto, "01234567890.,")
+                            texto = my_trim(texto)
+                            If texto <> "" And texto <> "0,00" Then
                                 dsImportaMemoria.coberturas.Rows.Add()
                                 dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("id_importacao") = 5
-                                dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("valor") = b
+                                dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("valor") = texto
                             End If
                         End If
 
-                        b = conteudo_linha(TextBox1, Linha_base - 5)
-                        b = my_trim(b)
-                        If Mid(b, 1, 10) = "Inalterada" Then
+                        texto = conteudo_linha(TextBox1, Linha_base - 5)
+                        texto = my_trim(texto)
+                        If Mid(texto, 1, 10) = "Inalterada" Then
                             dsImportaMemoria.coberturas.Rows.Add()
                             dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("id_importacao") = 6
                             dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("valor") = -1
                         Else
-                            b = conteudo_linha_enquanto_cadeia(b, "01234567890.,")
-                            b = my_trim(b)
+                            texto = conteudo_linha_enquanto_cadeia(texto, "01234567890.,")
+                            texto = my_trim(texto)
 
-                            If b <> "" And b <> "0,00" Then
+                            If texto <> "" And texto <> "0,00" Then
                                 dsImportaMemoria.coberturas.Rows.Add()
                                 dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("id_importacao") = 6
-                                dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("valor") = b
+                                dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("valor") = texto
                             End If
                         End If
 
-                        b = conteudo_linha(TextBox1, Linha_base - 8)
-                        b = my_trim(b)
-                        If Mid(b, 1, 10) = "Inalterada" Then
+                        texto = conteudo_linha(TextBox1, Linha_base - 8)
+                        texto = my_trim(texto)
+                        If Mid(texto, 1, 10) = "Inalterada" Then
                             dsImportaMemoria.coberturas.Rows.Add()
                             dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("id_importacao") = 7
                             dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("valor") = -1
                         Else
-                            b = conteudo_linha_enquanto_cadeia(b, "01234567890.,")
-                            b = my_trim(b)
-                            If b <> "" And b <> "0,00" Then
+                            texto = conteudo_linha_enquanto_cadeia(texto, "01234567890.,")
+                            texto = my_trim(texto)
+                            If texto <> "" And texto <> "0,00" Then
                                 dsImportaMemoria.coberturas.Rows.Add()
                                 dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("id_importacao") = 7
-                                dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("valor") = b
+                                dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("valor") = texto
                             End If
                         End If
 
-                        b = conteudo_linha(TextBox1, Linha_base - 6)
-                        b = my_trim(b)
-                        If Mid(b, 1, 10) = "Inalterada" Then
+                        texto = conteudo_linha(TextBox1, Linha_base - 6)
+                        texto = my_trim(texto)
+                        If Mid(texto, 1, 10) = "Inalterada" Then
                             dsImportaMemoria.coberturas.Rows.Add()
                             dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("id_importacao") = 8
                             dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("valor") = -1
                         Else
-                            b = conteudo_linha_enquanto_cadeia(b, "01234567890.,")
-                            b = my_trim(b)
-                            If b <> "" And b <> "0,00" Then
+                            texto = conteudo_linha_enquanto_cadeia(texto, "01234567890.,")
+                            texto = my_trim(texto)
+                            If texto <> "" And texto <> "0,00" Then
                                 dsImportaMemoria.coberturas.Rows.Add()
                                 dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("id_importacao") = 8
-                                dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("valor") = b
+                                dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("valor") = texto
                             End If
                         End If
 
@@ -751,99 +751,99 @@ Partial Public Class frmImportacaoProposta
 
                 If Linha_base Then
 
-                    b = conteudo_linha(TextBox1, Linha_base - 3)
+                    texto = conteudo_linha(TextBox1, Linha_base - 3)
 
-                    If bloco_da_linha(b, 3) <> "" Then
+                    If bloco_da_linha(texto, 3) <> "" Then
                         Linha_base = Linha_base - 3
                     Else
-                        b = conteudo_linha(TextBox1, Linha_base - 4)
+                        texto = conteudo_linha(TextBox1, Linha_base - 4)
 
-                        If bloco_da_linha(b, 3) <> "" Then
+                        If bloco_da_linha(texto, 3) <> "" Then
                             Linha_base = Linha_base - 4
                         Else
-                            b = conteudo_linha(TextBox1, Linha_base - 5)
+                            texto = conteudo_linha(TextBox1, Linha_base - 5)
 
-                            If bloco_da_linha(b, 3) <> "" Then
+                            If bloco_da_linha(texto, 3) <> "" Then
                                 Linha_base = Linha_base - 5
                             Else
-                                b = conteudo_linha(TextBox1, Linha_base - 6)
+                                texto = conteudo_linha(TextBox1, Linha_base - 6)
 
-                                If bloco_da_linha(b, 3) <> "" Then
+                                If bloco_da_linha(texto, 3) <> "" Then
                                     Linha_base = Linha_base - 6
                                 End If
                             End If
                         End If
                     End If
 
-                    b = conteudo_linha(TextBox1, Linha_base - 4)
-                    b = my_trim(b)
+                    texto = conteudo_linha(TextBox1, Linha_base - 4)
+                    texto = my_trim(texto)
 
-                    If Mid(b, 1, 10) = "Inalterada" Then
+                    If Mid(texto, 1, 10) = "Inalterada" Then
                         dsImportaMemoria.coberturas.Rows.Add()
                         dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("id_importacao") = 5
                         dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("valor") = -1
                     Else
-                        b = conteudo_linha_enquanto_cadeia(b, "01234567890.,")
-                        b = my_trim(b)
+                        texto = conteudo_linha_enquanto_cadeia(texto, "01234567890.,")
+                        texto = my_trim(texto)
 
-                        If b <> "" And b <> "0,00" Then
+                        If texto <> "" And texto <> "0,00" Then
                             dsImportaMemoria.coberturas.Rows.Add()
                             dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("id_importacao") = 5
-                            dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("valor") = b
+                            dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("valor") = texto
                         End If
                     End If
 
-                    b = conteudo_linha(TextBox1, Linha_base)
-                    b = my_trim(b)
+                    texto = conteudo_linha(TextBox1, Linha_base)
+                    texto = my_trim(texto)
 
-                    If Mid(b, 1, 10) = "Inalterada" Then
+                    If Mid(texto, 1, 10) = "Inalterada" Then
                         dsImportaMemoria.coberturas.Rows.Add()
                         dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("id_importacao") = 6
                         dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("valor") = -1
                     Else
-                        b = conteudo_linha_enquanto_cadeia(b, "01234567890.,")
-                        b = my_trim(b)
+                        texto = conteudo_linha_enquanto_cadeia(texto, "01234567890.,")
+                        texto = my_trim(texto)
 
-                        If b <> "" And b <> "0,00" Then
+                        If texto <> "" And texto <> "0,00" Then
                             dsImportaMemoria.coberturas.Rows.Add()
                             dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("id_importacao") = 6
-                            dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("valor") = b
+                            dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("valor") = texto
                         End If
                     End If
 
-                    b = conteudo_linha(TextBox1, Linha_base - 3)
-                    b = my_trim(b)
+                    texto = conteudo_linha(TextBox1, Linha_base - 3)
+                    texto = my_trim(texto)
 
-                    If Mid(b, 1, 10) = "Inalterada" Then
+                    If Mid(texto, 1, 10) = "Inalterada" Then
                         dsImportaMemoria.coberturas.Rows.Add()
                         dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("id_importacao") = 7
                         dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("valor") = -1
                     Else
-                        b = conteudo_linha_enquanto_cadeia(b, "01234567890.,")
-                        b = my_trim(b)
+                        texto = conteudo_linha_enquanto_cadeia(texto, "01234567890.,")
+                        texto = my_trim(texto)
 
-                        If b <> "" And b <> "0,00" Then
+                        If texto <> "" And texto <> "0,00" Then
                             dsImportaMemoria.coberturas.Rows.Add()
                             dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("id_importacao") = 7
-                            dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("valor") = b
+                            dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("valor") = texto
                         End If
                     End If
 
-                    b = conteudo_linha(TextBox1, Linha_base - 1)
-                    b = my_trim(b)
+                    texto = conteudo_linha(TextBox1, Linha_base - 1)
+                    texto = my_trim(texto)
 
-                    If Mid(b, 1, 10) = "Inalterada" Then
+                    If Mid(texto, 1, 10) = "Inalterada" Then
                         dsImportaMemoria.coberturas.Rows.Add()
                         dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("id_importacao") = 8
                         dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("valor") = -1
                     Else
-                        b = conteudo_linha_enquanto_cadeia(b, "01234567890.,")
-                        b = my_trim(b)
+                        texto = conteudo_linha_enquanto_cadeia(texto, "01234567890.,")
+                        texto = my_trim(texto)
 
-                        If b <> "" And b <> "0,00" Then
+                        If texto <> "" And texto <> "0,00" Then
                             dsImportaMemoria.coberturas.Rows.Add()
                             dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("id_importacao") = 8
-                            dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("valor") = b
+                            dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("valor") = texto
                         End If
                     End If
 
@@ -858,16 +858,16 @@ Partial Public Class frmImportacaoProposta
             ' Moral damages are stored as coverage id 10, skipped when the amount is empty or
             ' "0,00".
             If Linha_base Then
-                b = conteudo_linha(TextBox1, Linha_base)
-                b = conteudo_linha_apostexto(b, "DANOS MORAIS - COBERTURA ATÉ R$")
+                texto = conteudo_linha(TextBox1, Linha_base)
+                texto = conteudo_linha_apostexto(texto, "DANOS MORAIS - COBERTURA ATÉ R$")
 
-                b = conteudo_linha_enquanto_cadeia(b, "01234567890.,")
-                b = my_trim(b)
+                texto = conteudo_linha_enquanto_cadeia(texto, "01234567890.,")
+                texto = my_trim(texto)
 
-                If b <> "" And b <> "0,00" Then
+                If texto <> "" And texto <> "0,00" Then
                     dsImportaMemoria.coberturas.Rows.Add()
                     dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("id_importacao") = 10
-                    dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("valor") = b
+                    dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("valor") = texto
                 End If
 
             End If
