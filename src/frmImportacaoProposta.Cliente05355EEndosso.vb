@@ -202,7 +202,7 @@ Partial Public Class frmImportacaoProposta
             'ENDERECO DO CLIENTE
 
             Dim linha_endereco As Integer
-            Dim cpl2, cpl3, cpl5 As String
+            Dim cpl2, numero, cep As String
             Dim rst As DataRow
 
             linha_endereco = verifica_linha_texto(TextBox1, "Bairro Cidade U.F.:")
@@ -211,10 +211,10 @@ Partial Public Class frmImportacaoProposta
                 cpl = my_trim(conteudo_linha(TextBox1, linha_endereco + 1))
                 ' The first 9 characters are taken as the CEP, enough for the hyphenated form,
                 ' e.g. "12345-678".
-                cpl5 = Mid(cpl, 1, 9)
+                cep = Mid(cpl, 1, 9)
 
 
-                cpl3 = "" : cpl2 = ""
+                numero = "" : cpl2 = ""
                 ' Lookup errors are swallowed so that phones and email are still imported. The
                 ' address row is simply not added.
                 Try
@@ -222,7 +222,7 @@ Partial Public Class frmImportacaoProposta
                     ' Cleared first, so row 0 belongs to this CEP only. The email step further
                     ' down reads CODIGOUF from this same table, so it must run after this lookup.
                     DsetCEP.cepRUA.Rows.Clear()
-                    popular_tabela_cep(cpl5, TIPO_PESQUISA_CEP.PESQUISA_DIRETA, DsetCEP.cepRUA)
+                    popular_tabela_cep(cep, TIPO_PESQUISA_CEP.PESQUISA_DIRETA, DsetCEP.cepRUA)
 
                     ' An address row is only added when the CEP lookup returns at least one row.
                     ' Only the first match is used.
@@ -230,7 +230,7 @@ Partial Public Class frmImportacaoProposta
                         rst = DsetCEP.cepRUA.Rows(0)
 
                         dsImportaMemoria.endereco.Rows.Add()
-                        dsImportaMemoria.endereco.Rows(dsImportaMemoria.endereco.Rows.Count - 1).Item("cep") = cpl5
+                        dsImportaMemoria.endereco.Rows(dsImportaMemoria.endereco.Rows.Count - 1).Item("cep") = cep
                         dsImportaMemoria.endereco.Rows(dsImportaMemoria.endereco.Rows.Count - 1).Item("tipologradouro") = rst.Item("tiporua")
                         dsImportaMemoria.endereco.Rows(dsImportaMemoria.endereco.Rows.Count - 1).Item("logradouro") = rst.Item("nomerua")
                         dsImportaMemoria.endereco.Rows(dsImportaMemoria.endereco.Rows.Count - 1).Item("bairro") = rst.Item("NOMEBAIRRO")
@@ -242,13 +242,13 @@ Partial Public Class frmImportacaoProposta
                         ' follows "Complemento:" on the CEP line.
                         cpl = my_trim(conteudo_linha(TextBox1, linha_endereco + 3))
                         cpl = conteudo_linha_apostexto(cpl, "Nº")
-                        cpl3 = my_trim(cpl)
+                        numero = my_trim(cpl)
 
                         cpl = my_trim(conteudo_linha(TextBox1, linha_endereco + 1))
                         cpl = conteudo_linha_apostexto(cpl, "Complemento:")
                         cpl = my_trim(cpl)
 
-                        dsImportaMemoria.endereco.Rows(dsImportaMemoria.endereco.Rows.Count - 1).Item("numero") = cpl3
+                        dsImportaMemoria.endereco.Rows(dsImportaMemoria.endereco.Rows.Count - 1).Item("numero") = numero
                         dsImportaMemoria.endereco.Rows(dsImportaMemoria.endereco.Rows.Count - 1).Item("complemento") = cpl
 
                     End If
@@ -345,7 +345,7 @@ Partial Public Class frmImportacaoProposta
     ''' Same import for the endorsement layout, where values sit on the same line as their labels.
     ''' </summary>
     Public Function carregar_cliente_05355_endosso() As Boolean
-        Dim cpl, cpl2, cpl5 As String
+        Dim cpl, cpl2, cep As String
         Dim linhan As Integer
 
         Try
@@ -553,14 +553,14 @@ Partial Public Class frmImportacaoProposta
                 ' "12345678" both give "12345-678".
                 If Mid(cpl, 6, 1) = "-" Then cpl = Mid(cpl, 1, 5) & Mid(cpl, 7, 3)
 
-                cpl5 = Mid(cpl, 1, 5) & "-" & Mid(cpl, 6, 3)
+                cep = Mid(cpl, 1, 5) & "-" & Mid(cpl, 6, 3)
 
 
                 cpl2 = ""
                 Try
 
                     DsetCEP.cepRUA.Rows.Clear()
-                    popular_tabela_cep(cpl5, TIPO_PESQUISA_CEP.PESQUISA_DIRETA, DsetCEP.cepRUA)
+                    popular_tabela_cep(cep, TIPO_PESQUISA_CEP.PESQUISA_DIRETA, DsetCEP.cepRUA)
 
                     If DsetCEP.cepRUA.Rows.Count <> 0 Then
                         Dim rst As DataRow
@@ -568,7 +568,7 @@ Partial Public Class frmImportacaoProposta
                         rst = DsetCEP.cepRUA.Rows(0)
 
                         dsImportaMemoria.endereco.Rows.Add()
-                        dsImportaMemoria.endereco.Rows(dsImportaMemoria.endereco.Rows.Count - 1).Item("cep") = cpl5
+                        dsImportaMemoria.endereco.Rows(dsImportaMemoria.endereco.Rows.Count - 1).Item("cep") = cep
                         dsImportaMemoria.endereco.Rows(dsImportaMemoria.endereco.Rows.Count - 1).Item("tipologradouro") = rst.Item("tiporua")
                         dsImportaMemoria.endereco.Rows(dsImportaMemoria.endereco.Rows.Count - 1).Item("logradouro") = rst.Item("nomerua")
                         dsImportaMemoria.endereco.Rows(dsImportaMemoria.endereco.Rows.Count - 1).Item("bairro") = rst.Item("NOMEBAIRRO")
