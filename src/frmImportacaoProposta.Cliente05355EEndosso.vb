@@ -202,7 +202,7 @@ Partial Public Class frmImportacaoProposta
             'ENDERECO DO CLIENTE
 
             Dim linha_endereco As Integer
-            Dim cpl2, numero, cep As String
+            Dim numero, cep As String
             Dim rst As DataRow
 
             linha_endereco = verifica_linha_texto(TextBox1, "Bairro Cidade U.F.:")
@@ -214,7 +214,7 @@ Partial Public Class frmImportacaoProposta
                 cep = Mid(cpl, 1, 9)
 
 
-                numero = "" : cpl2 = ""
+                numero = ""
                 ' Lookup errors are swallowed so that phones and email are still imported. The
                 ' address row is simply not added.
                 Try
