@@ -285,7 +285,7 @@ Partial Public Class frmImportacaoProposta
             Dim linha As Integer
             Dim linha_texto As String
             Dim te1 As String
-            Dim aux01, aux02, aux03 As String
+            Dim numero, aux02, tipo_fone As String
             Dim e_moral As Boolean = False
 
             Dim wc_cep As String
@@ -428,7 +428,7 @@ Partial Public Class frmImportacaoProposta
             linha_texto = my_trim(conteudo_linha(TextBox1, linha))
             ' The first nine characters hold the CEP in the 00000-000 form.
             wc_cep = Mid(linha_texto, 1, 9)
-            aux01 = "" : aux02 = ""
+            numero = "" : aux02 = ""
             ' Failures here are swallowed, so a missing or unknown CEP only skips the address. The
             ' client row and the rest of the import go on.
             Try
@@ -451,7 +451,7 @@ Partial Public Class frmImportacaoProposta
                         ' The street number is the whole remainder of the CEP line after "Nº".
                         linha_texto = conteudo_linha_apostexto(linha_texto, "Nº")
                         linha_texto = my_trim(linha_texto)
-                        aux01 = linha_texto
+                        numero = linha_texto
 
                         linha_texto = my_trim(conteudo_linha(TextBox1, linha + 2))
                         ' The complement is the text before the neighbourhood name on the line two
@@ -464,7 +464,7 @@ Partial Public Class frmImportacaoProposta
                         End If
                         linha_texto = my_trim(linha_texto)
 
-                        VariaveisPublicas.dsImportaMemoria.endereco.Rows(VariaveisPublicas.dsImportaMemoria.endereco.Rows.Count - 1).Item("numero") = aux01
+                        VariaveisPublicas.dsImportaMemoria.endereco.Rows(VariaveisPublicas.dsImportaMemoria.endereco.Rows.Count - 1).Item("numero") = numero
                         VariaveisPublicas.dsImportaMemoria.endereco.Rows(VariaveisPublicas.dsImportaMemoria.endereco.Rows.Count - 1).Item("complemento") = linha_texto
                     End With
                 End If
@@ -472,7 +472,7 @@ Partial Public Class frmImportacaoProposta
             End Try
             'fones
             'Telefones: RES:(DDD)numero CEL:(DDD)numero
-            aux03 = ""
+            tipo_fone = ""
             If stImporta.pessoa = "F" Then
                 linha = verifica_linha_texto(TextBox1, "Profissão")
             Else
@@ -489,11 +489,11 @@ Partial Public Class frmImportacaoProposta
                 ' The loop stops once 10 characters or fewer remain; otherwise it jumps past the
                 ' next "/".
                 Do
-                    aux03 = Mid(linha_texto, 1, 4) 'pega tipo
-                    linha_texto = my_trim(conteudo_linha_apostexto(linha_texto, aux03))
+                    tipo_fone = Mid(linha_texto, 1, 4) 'pega tipo
+                    linha_texto = my_trim(conteudo_linha_apostexto(linha_texto, tipo_fone))
                     te1 = conteudo_linha_enquanto_cadeia(linha_texto, "01234567890 ()-")
                     linha_texto = my_trim(conteudo_linha_apostexto(linha_texto, te1))
-                    Select Case aux03
+                    Select Case tipo_fone
                         Case "RES:"
                             VariaveisPublicas.dsImportaMemoria.fones.Rows.Add()
                             VariaveisPublicas.dsImportaMemoria.fones.Rows(VariaveisPublicas.dsImportaMemoria.fones.Rows.Count - 1).Item("tipo") = 1
