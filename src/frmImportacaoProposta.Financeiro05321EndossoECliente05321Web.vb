@@ -285,7 +285,7 @@ Partial Public Class frmImportacaoProposta
             Dim linha As Integer
             Dim linha_texto As String
             Dim te1 As String
-            Dim numero, aux02, tipo_fone As String
+            Dim numero, tipo_fone As String
             Dim e_moral As Boolean = False
 
             Dim wc_cep As String
@@ -428,7 +428,7 @@ Partial Public Class frmImportacaoProposta
             linha_texto = my_trim(conteudo_linha(TextBox1, linha))
             ' The first nine characters hold the CEP in the 00000-000 form.
             wc_cep = Mid(linha_texto, 1, 9)
-            numero = "" : aux02 = ""
+            numero = ""
             ' Failures here are swallowed, so a missing or unknown CEP only skips the address. The
             ' client row and the rest of the import go on.
             Try
