@@ -7,9 +7,9 @@ Partial Public Class frmImportacaoProposta
     ''' </summary>
     Public Function carregar_cliente_06190_todas_2016() As Boolean
         Try
-            Dim tp1 As String
-            Dim tp3 As String
-            Dim tp4 As Integer
+            Dim texto As String
+            Dim bloco As String
+            Dim linha As Integer
 
             dsImportaMemoria.cliente.Rows.Add()
             ' Row 0 is edited rather than the row just added, so this assumes cliente was empty
@@ -24,25 +24,25 @@ Partial Public Class frmImportacaoProposta
 
                 If stImporta.pessoa = "F" Then
                     Dim tmp_relacao_prin As String
-                    tp4 = verifica_linha_texto(TextBox1, "O principal condutor é o próprio segurado?")
-                    ' tp4 is an Integer used as a condition. Any nonzero value is a found line,
+                    linha = verifica_linha_texto(TextBox1, "O principal condutor é o próprio segurado?")
+                    ' linha is an Integer used as a condition. Any nonzero value is a found line,
                     ' and 0 means the label is absent.
-                    If tp4 Then
-                        tmp_relacao_prin = my_trim(conteudo_linha(TextBox1, tp4 + 1))
+                    If linha Then
+                        tmp_relacao_prin = my_trim(conteudo_linha(TextBox1, linha + 1))
                         ' Only these two spellings are tested for the yes answer.
                         If verificar_texto_existe_string(tmp_relacao_prin, "Sim") Or _
                            verificar_texto_existe_string(tmp_relacao_prin, "sim") Then
-                            tp4 = verifica_linha_texto(TextBox1, "Estado civil:")
-                            If tp4 = 0 Then
-                                tp4 = verifica_linha_texto(TextBox1, "Estado Civil:")
+                            linha = verifica_linha_texto(TextBox1, "Estado civil:")
+                            If linha = 0 Then
+                                linha = verifica_linha_texto(TextBox1, "Estado Civil:")
                             End If
-                            If tp4 Then
+                            If linha Then
                                 ' In NR proposals the status is on the label line itself. In the
                                 ' other layout it is two lines above the label.
                                 If stImporta.tipoproposta = "NR" Then
-                                    tmp_relacao_prin = my_trim(conteudo_linha(TextBox1, tp4))
+                                    tmp_relacao_prin = my_trim(conteudo_linha(TextBox1, linha))
                                 Else
-                                    tmp_relacao_prin = my_trim(conteudo_linha(TextBox1, tp4 - 2))
+                                    tmp_relacao_prin = my_trim(conteudo_linha(TextBox1, linha - 2))
                                 End If
 
                                 tmp_relacao_prin = UCase(tmp_relacao_prin)
@@ -74,16 +74,16 @@ Partial Public Class frmImportacaoProposta
                             ' When the insured is not the principal driver, the status can only be
                             ' inferred as married (2), from the driver being the spouse. "ônjuge"
                             ' matches the word with either an upper- or lower-case first letter.
-                            tp4 = verifica_linha_texto(TextBox1, "relação dele com o segurado")
-                            If tp4 Then
-                                tmp_relacao_prin = my_trim(conteudo_linha(TextBox1, tp4 + 1))
+                            linha = verifica_linha_texto(TextBox1, "relação dele com o segurado")
+                            If linha Then
+                                tmp_relacao_prin = my_trim(conteudo_linha(TextBox1, linha + 1))
                                 If verificar_texto_existe_string(tmp_relacao_prin, "ônjuge") Then
                                     .Item("ecivil") = 2
                                 End If
                             Else
-                                tp4 = verifica_linha_texto(TextBox1, "relação do principal condutor com o segurado")
-                                If tp4 Then
-                                    tmp_relacao_prin = my_trim(conteudo_linha(TextBox1, tp4 + 1))
+                                linha = verifica_linha_texto(TextBox1, "relação do principal condutor com o segurado")
+                                If linha Then
+                                    tmp_relacao_prin = my_trim(conteudo_linha(TextBox1, linha + 1))
                                     If verificar_texto_existe_string(tmp_relacao_prin, "ônjuge") Then
                                         .Item("ecivil") = 2
                                     End If
@@ -94,32 +94,32 @@ Partial Public Class frmImportacaoProposta
                     End If
 
 
-                    tp4 = verifica_linha_texto(TextBox1, "Proponente")
-                    If tp4 Then
+                    linha = verifica_linha_texto(TextBox1, "Proponente")
+                    If linha Then
                         If stImporta.tipoproposta = "NR" Then
-                            tp1 = my_trim(conteudo_linha(TextBox1, tp4 + 3))
+                            texto = my_trim(conteudo_linha(TextBox1, linha + 3))
                         Else
-                            tp1 = my_trim(conteudo_linha(TextBox1, tp4 + 4))
+                            texto = my_trim(conteudo_linha(TextBox1, linha + 4))
                         End If
 
 
                         ' A formatted CPF has 11 digits plus 3 separators, which is 14 characters.
                         ' Any other length means the offset landed on the wrong line, so the value
                         ' is dropped.
-                        If Len(tp1) = 14 Then
-                            .Item("cpf") = tp1
+                        If Len(texto) = 14 Then
+                            .Item("cpf") = texto
                         End If
                     End If
 
 
-                    tp4 = verifica_linha_texto(TextBox1, "Data Nasc")
-                    If tp4 Then
-                        tp1 = my_trim(conteudo_linha(TextBox1, tp4 + 1))
+                    linha = verifica_linha_texto(TextBox1, "Data Nasc")
+                    If linha Then
+                        texto = my_trim(conteudo_linha(TextBox1, linha + 1))
                         ' Only the first block is tested as a date, so anything after it on the
                         ' line is ignored.
-                        tp1 = bloco_da_linha(tp1, 1)
-                        If IsDate(tp1) Then
-                            .Item("nascimento") = CDate(tp1)
+                        texto = bloco_da_linha(texto, 1)
+                        If IsDate(texto) Then
+                            .Item("nascimento") = CDate(texto)
                         End If
                     End If
                     ' tipodoc defaults to 1. It is set again before the document block and may
@@ -127,37 +127,37 @@ Partial Public Class frmImportacaoProposta
                     .Item("tipodoc") = 1
 
 
-                    tp4 = verifica_linha_texto(TextBox1, "Sexo")
-                    If tp4 Then
-                        tp1 = my_trim(conteudo_linha(TextBox1, tp4 + 1))
-                        tp1 = UCase(tp1)
+                    linha = verifica_linha_texto(TextBox1, "Sexo")
+                    If linha Then
+                        texto = my_trim(conteudo_linha(TextBox1, linha + 1))
+                        texto = UCase(texto)
                         ' When neither word is present, sexo is left unset.
-                        If verificar_texto_existe_string(tp1, "MASCULINO") Then
+                        If verificar_texto_existe_string(texto, "MASCULINO") Then
                             .Item("sexo") = "M"
-                        ElseIf verificar_texto_existe_string(tp1, "FEMININO") Then
+                        ElseIf verificar_texto_existe_string(texto, "FEMININO") Then
                             .Item("sexo") = "F"
                         End If
                     End If
                     .Item("numerocnh") = ""
                     .Item("tipodoc") = 1
-                    tp4 = verifica_linha_texto(TextBox1, "Órgão Exp")
-                    If tp4 Then
+                    linha = verifica_linha_texto(TextBox1, "Órgão Exp")
+                    If linha Then
                         If stImporta.tipoproposta = "NR" Then
-                            tp1 = my_trim(conteudo_linha(TextBox1, tp4 + 1))
+                            texto = my_trim(conteudo_linha(TextBox1, linha + 1))
                             ' When the line after the label mentions CNH, the number line above is
                             ' also kept as numerocnh. numerodoc takes that same line in every
                             ' case.
-                            If verificar_texto_existe_string(tp1, "CNH") Then
-                                tp1 = my_trim(conteudo_linha(TextBox1, tp4 - 1))
-                                .Item("numerocnh") = tp1
+                            If verificar_texto_existe_string(texto, "CNH") Then
+                                texto = my_trim(conteudo_linha(TextBox1, linha - 1))
+                                .Item("numerocnh") = texto
                             End If
-                            tp1 = my_trim(conteudo_linha(TextBox1, tp4 - 1))
-                            .Item("numerodoc") = tp1
+                            texto = my_trim(conteudo_linha(TextBox1, linha - 1))
+                            .Item("numerodoc") = texto
 
-                            tp1 = my_trim(conteudo_linha(TextBox1, tp4 - 2))
+                            texto = my_trim(conteudo_linha(TextBox1, linha - 2))
                             ' "IDENT" in the type line means tipodoc 1. Anything else is stored as
                             ' 3.
-                            If verificar_texto_existe_string(tp1, "IDENT") Then
+                            If verificar_texto_existe_string(texto, "IDENT") Then
                                 .Item("tipodoc") = 1
                             Else
                                 .Item("tipodoc") = 3
@@ -165,31 +165,31 @@ Partial Public Class frmImportacaoProposta
 
                             ' In NR, the line three below the label supplies both the issue date,
                             ' if it parses, and the issuing body from its first block.
-                            tp1 = my_trim(conteudo_linha(TextBox1, tp4 + 3))
-                            If IsDate(tp1) Then
+                            texto = my_trim(conteudo_linha(TextBox1, linha + 3))
+                            If IsDate(texto) Then
                                 ' The issue date is stored as the text read, while nascimento is
                                 ' converted with CDate.
-                                .Item("emissaodoc") = tp1
+                                .Item("emissaodoc") = texto
                             End If
-                            tp3 = bloco_da_linha(tp1, 1)
-                            .Item("orgaodoc") = Mid(tp3, 1, 10)
+                            bloco = bloco_da_linha(texto, 1)
+                            .Item("orgaodoc") = Mid(bloco, 1, 10)
                         Else
                             ' In this layout the issuing body follows the label. The number is the
                             ' last block of the line above, and the document type is read six
                             ' lines below.
-                            tp1 = my_trim(conteudo_linha(TextBox1, tp4 + 1))
-                            .Item("orgaodoc") = Mid(tp1, 1, 10)
-                            tp1 = my_trim(conteudo_linha(TextBox1, tp4 - 1))
-                            tp1 = ultimo_bloco(tp1)
-                            .Item("numerodoc") = Mid(tp1, 1, 15)
+                            texto = my_trim(conteudo_linha(TextBox1, linha + 1))
+                            .Item("orgaodoc") = Mid(texto, 1, 10)
+                            texto = my_trim(conteudo_linha(TextBox1, linha - 1))
+                            texto = ultimo_bloco(texto)
+                            .Item("numerodoc") = Mid(texto, 1, 15)
 
-                            tp1 = my_trim(conteudo_linha(TextBox1, tp4 + 3))
-                            If IsDate(tp1) Then
-                                .Item("emissaodoc") = tp1
+                            texto = my_trim(conteudo_linha(TextBox1, linha + 3))
+                            If IsDate(texto) Then
+                                .Item("emissaodoc") = texto
                             End If
 
-                            tp1 = my_trim(conteudo_linha(TextBox1, tp4 + 6))
-                            If verificar_texto_existe_string(tp1, "IDENT") Then
+                            texto = my_trim(conteudo_linha(TextBox1, linha + 6))
+                            If verificar_texto_existe_string(texto, "IDENT") Then
                                 .Item("tipodoc") = 1
                             Else
                                 .Item("tipodoc") = 3
@@ -203,18 +203,18 @@ Partial Public Class frmImportacaoProposta
                 Else
                     ' A company's tax number sits one line above the label in NR proposals and
                     ' four lines below it in the other layout.
-                    tp4 = verifica_linha_texto(TextBox1, "Proponente")
-                    If tp4 Then
+                    linha = verifica_linha_texto(TextBox1, "Proponente")
+                    If linha Then
                         If stImporta.tipoproposta = "NR" Then
-                            tp1 = my_trim(conteudo_linha(TextBox1, tp4 - 1))
+                            texto = my_trim(conteudo_linha(TextBox1, linha - 1))
                         Else
-                            tp1 = my_trim(conteudo_linha(TextBox1, tp4 + 4))
+                            texto = my_trim(conteudo_linha(TextBox1, linha + 4))
                         End If
 
                         ' A formatted CNPJ has 14 digits plus 4 separators, which is 18
                         ' characters. Any other length is ignored.
-                        If Len(tp1) = 18 Then
-                            .Item("cnpj") = tp1
+                        If Len(texto) = 18 Then
+                            .Item("cnpj") = texto
                         End If
                     End If
                 End If
@@ -222,65 +222,65 @@ Partial Public Class frmImportacaoProposta
 
 
             If stImporta.tipoproposta = "NR" Then
-                tp4 = verifica_linha_texto(TextBox1, "Endereço de Correspondência")
-                If tp4 Then
+                linha = verifica_linha_texto(TextBox1, "Endereço de Correspondência")
+                If linha Then
                     dsImportaMemoria.endereco.Rows.Add()
 
-                    tp1 = my_trim(conteudo_linha(TextBox1, tp4 + 1))
+                    texto = my_trim(conteudo_linha(TextBox1, linha + 1))
 
-                    tp3 = my_trim(bloco_da_linha(tp1, 1))
+                    bloco = my_trim(bloco_da_linha(texto, 1))
 
-                    tp1 = conteudo_linha_apostexto(tp1, tp3)
-                    tp1 = my_trim(tp1)
-                    dsImportaMemoria.endereco.Rows(dsImportaMemoria.endereco.Rows.Count - 1).Item("tipologradouro") = tp3
-                    dsImportaMemoria.endereco.Rows(dsImportaMemoria.endereco.Rows.Count - 1).Item("logradouro") = tp1
+                    texto = conteudo_linha_apostexto(texto, bloco)
+                    texto = my_trim(texto)
+                    dsImportaMemoria.endereco.Rows(dsImportaMemoria.endereco.Rows.Count - 1).Item("tipologradouro") = bloco
+                    dsImportaMemoria.endereco.Rows(dsImportaMemoria.endereco.Rows.Count - 1).Item("logradouro") = texto
 
 
                     ' Each label is searched from where the previous one was found, so the labels
-                    ' must appear in this order. tp4 is reassigned even when a label is missing,
+                    ' must appear in this order. linha is reassigned even when a label is missing,
                     ' which changes where the next search starts.
-                    tp4 = verifica_linha_texto_apartirdalinha(TextBox1, "Número", tp4)
-                    If tp4 Then
-                        tp1 = my_trim(conteudo_linha(TextBox1, tp4 + 1))
-                        dsImportaMemoria.endereco.Rows(dsImportaMemoria.endereco.Rows.Count - 1).Item("numero") = Mid(tp1, 1, 10)
+                    linha = verifica_linha_texto_apartirdalinha(TextBox1, "Número", linha)
+                    If linha Then
+                        texto = my_trim(conteudo_linha(TextBox1, linha + 1))
+                        dsImportaMemoria.endereco.Rows(dsImportaMemoria.endereco.Rows.Count - 1).Item("numero") = Mid(texto, 1, 10)
                     End If
 
-                    tp4 = verifica_linha_texto_apartirdalinha(TextBox1, "Complemento", tp4)
-                    If tp4 Then
-                        tp1 = my_trim(conteudo_linha(TextBox1, tp4 + 1))
+                    linha = verifica_linha_texto_apartirdalinha(TextBox1, "Complemento", linha)
+                    If linha Then
+                        texto = my_trim(conteudo_linha(TextBox1, linha + 1))
                         ' If the next line is the "Bairro" label, the complement was blank in the
                         ' text, so an empty value is stored instead of the label.
-                        If tp1 <> "Bairro" Then
-                            dsImportaMemoria.endereco.Rows(dsImportaMemoria.endereco.Rows.Count - 1).Item("complemento") = Mid(tp1, 1, 20)
+                        If texto <> "Bairro" Then
+                            dsImportaMemoria.endereco.Rows(dsImportaMemoria.endereco.Rows.Count - 1).Item("complemento") = Mid(texto, 1, 20)
                         Else
                             dsImportaMemoria.endereco.Rows(dsImportaMemoria.endereco.Rows.Count - 1).Item("complemento") = ""
                         End If
                     End If
 
-                    tp4 = verifica_linha_texto_apartirdalinha(TextBox1, "Bairro", tp4)
-                    If tp4 Then
+                    linha = verifica_linha_texto_apartirdalinha(TextBox1, "Bairro", linha)
+                    If linha Then
 
-                        tp1 = my_trim(conteudo_linha(TextBox1, tp4 + 1))
-                        dsImportaMemoria.endereco.Rows(dsImportaMemoria.endereco.Rows.Count - 1).Item("bairro") = Mid(tp1, 1, 40)
+                        texto = my_trim(conteudo_linha(TextBox1, linha + 1))
+                        dsImportaMemoria.endereco.Rows(dsImportaMemoria.endereco.Rows.Count - 1).Item("bairro") = Mid(texto, 1, 40)
                     End If
 
-                    tp4 = verifica_linha_texto_apartirdalinha(TextBox1, "Cidade", tp4)
-                    If tp4 Then
-                        tp1 = my_trim(conteudo_linha(TextBox1, tp4 + 1))
-                        dsImportaMemoria.endereco.Rows(dsImportaMemoria.endereco.Rows.Count - 1).Item("cidade") = Mid(tp1, 1, 40)
+                    linha = verifica_linha_texto_apartirdalinha(TextBox1, "Cidade", linha)
+                    If linha Then
+                        texto = my_trim(conteudo_linha(TextBox1, linha + 1))
+                        dsImportaMemoria.endereco.Rows(dsImportaMemoria.endereco.Rows.Count - 1).Item("cidade") = Mid(texto, 1, 40)
                     End If
-                    tp4 = verifica_linha_texto_apartirdalinha(TextBox1, "Estado", tp4)
-                    If tp4 Then
-                        tp1 = my_trim(conteudo_linha(TextBox1, tp4 + 1))
-                        dsImportaMemoria.endereco.Rows(dsImportaMemoria.endereco.Rows.Count - 1).Item("estado") = Mid(tp1, 1, 2)
+                    linha = verifica_linha_texto_apartirdalinha(TextBox1, "Estado", linha)
+                    If linha Then
+                        texto = my_trim(conteudo_linha(TextBox1, linha + 1))
+                        dsImportaMemoria.endereco.Rows(dsImportaMemoria.endereco.Rows.Count - 1).Item("estado") = Mid(texto, 1, 2)
                     End If
 
-                    tp4 = verifica_linha_texto_apartirdalinha(TextBox1, "Telefone", tp4)
-                    If tp4 Then
-                        tp1 = my_trim(conteudo_linha(TextBox1, tp4 - 1))
+                    linha = verifica_linha_texto_apartirdalinha(TextBox1, "Telefone", linha)
+                    If linha Then
+                        texto = my_trim(conteudo_linha(TextBox1, linha - 1))
                         ' The postal code is the line just before the "Telefone" label, cut to 9
                         ' characters, for example "01310-100".
-                        dsImportaMemoria.endereco.Rows(dsImportaMemoria.endereco.Rows.Count - 1).Item("cep") = Mid(tp1, 1, 9)
+                        dsImportaMemoria.endereco.Rows(dsImportaMemoria.endereco.Rows.Count - 1).Item("cep") = Mid(texto, 1, 9)
                     End If
 
                 End If
@@ -290,57 +290,57 @@ Partial Public Class frmImportacaoProposta
                 ' This layout uses fixed offsets from the "Endereço" label: postal code at -4,
                 ' street at -1, district at +3, city at +5, number at +7 and state at +9. A value
                 ' that fails its length check is skipped rather than truncated.
-                tp4 = verifica_linha_texto(TextBox1, "Endereço")
-                If tp4 Then
+                linha = verifica_linha_texto(TextBox1, "Endereço")
+                If linha Then
                     dsImportaMemoria.endereco.Rows.Add()
 
                     With dsImportaMemoria.endereco.Rows(dsImportaMemoria.endereco.Rows.Count - 1)
 
-                        tp1 = my_trim(conteudo_linha(TextBox1, tp4 - 1))
-                        tp3 = bloco_da_linha(tp1, 1)
-                        If Len(tp3) <= 10 Then
-                            .Item("tipologradouro") = tp3
+                        texto = my_trim(conteudo_linha(TextBox1, linha - 1))
+                        bloco = bloco_da_linha(texto, 1)
+                        If Len(bloco) <= 10 Then
+                            .Item("tipologradouro") = bloco
                         End If
 
-                        tp3 = my_trim(conteudo_linha_apostexto(tp1, .Item("tipologradouro")))
-                        If Len(tp3) <= 60 Then
-                            .Item("logradouro") = tp3
+                        bloco = my_trim(conteudo_linha_apostexto(texto, .Item("tipologradouro")))
+                        If Len(bloco) <= 60 Then
+                            .Item("logradouro") = bloco
                         End If
 
-                        tp1 = my_trim(conteudo_linha(TextBox1, tp4 + 5))
-                        If Len(tp1) <= 40 Then
-                            .Item("cidade") = tp1
+                        texto = my_trim(conteudo_linha(TextBox1, linha + 5))
+                        If Len(texto) <= 40 Then
+                            .Item("cidade") = texto
                         End If
 
-                        tp1 = my_trim(conteudo_linha(TextBox1, tp4 - 4))
-                        If Len(tp1) = 9 Then
-                            .Item("cep") = tp1
+                        texto = my_trim(conteudo_linha(TextBox1, linha - 4))
+                        If Len(texto) = 9 Then
+                            .Item("cep") = texto
                         End If
 
-                        tp1 = my_trim(conteudo_linha(TextBox1, tp4 + 3))
-                        If Len(tp1) <= 40 Then
-                            .Item("bairro") = tp1
+                        texto = my_trim(conteudo_linha(TextBox1, linha + 3))
+                        If Len(texto) <= 40 Then
+                            .Item("bairro") = texto
                         End If
 
-                        tp1 = my_trim(conteudo_linha(TextBox1, tp4 + 7))
-                        If Len(tp1) <= 10 Then
-                            .Item("numero") = tp1
+                        texto = my_trim(conteudo_linha(TextBox1, linha + 7))
+                        If Len(texto) <= 10 Then
+                            .Item("numero") = texto
                         End If
 
 
-                        tp1 = my_trim(conteudo_linha(TextBox1, tp4 + 9))
-                        If Len(tp1) = 2 Then
-                            .Item("estado") = tp1
+                        texto = my_trim(conteudo_linha(TextBox1, linha + 9))
+                        If Len(texto) = 2 Then
+                            .Item("estado") = texto
                         End If
 
                         ' This search starts from the top of the text, not from the address label.
                         ' A following "CEP" line means the complement was blank.
-                        tp4 = verifica_linha_texto(TextBox1, "Complemento")
-                        If tp4 Then
-                            tp1 = my_trim(conteudo_linha(TextBox1, tp4 + 1))
-                            If tp1 <> "CEP" Then
-                                If Len(tp1) <= 20 Then
-                                    .Item("complemento") = tp1
+                        linha = verifica_linha_texto(TextBox1, "Complemento")
+                        If linha Then
+                            texto = my_trim(conteudo_linha(TextBox1, linha + 1))
+                            If texto <> "CEP" Then
+                                If Len(texto) <= 20 Then
+                                    .Item("complemento") = texto
 
                                 End If
                             End If
@@ -361,14 +361,14 @@ Partial Public Class frmImportacaoProposta
             Dim tel_rest As Boolean = False
 
             If stImporta.tipoproposta = "NR" Then
-                tp4 = verifica_linha_texto(TextBox1, "Telefone Celular E-mail")
-                If tp4 Then
+                linha = verifica_linha_texto(TextBox1, "Telefone Celular E-mail")
+                If linha Then
                     tel_rest = True
-                    tp1 = my_trim(conteudo_linha(TextBox1, tp4 + 1))
+                    texto = my_trim(conteudo_linha(TextBox1, linha + 1))
 
-                    tmp_bloco_prim = bloco_da_linha(tp1, 1)
-                    tmp_bloco_sec = bloco_da_linha(tp1, 2)
-                    tmp_bloco_ter = bloco_da_linha(tp1, 3)
+                    tmp_bloco_prim = bloco_da_linha(texto, 1)
+                    tmp_bloco_sec = bloco_da_linha(texto, 2)
+                    tmp_bloco_ter = bloco_da_linha(texto, 3)
 
                     ' A block counts as a phone number when it starts with a digit or "(". With
                     ' two phone blocks, the first is stored as tipo 6 and the second as tipo 3,
@@ -419,58 +419,58 @@ Partial Public Class frmImportacaoProposta
                     ' Without the combined header, the phone and mobile numbers come from their
                     ' own labels. Each line is filtered to phone characters, and an empty result
                     ' adds no row.
-                    tp4 = verifica_linha_texto(TextBox1, "Telefone")
-                    If tp4 Then
-                        tp1 = my_trim(conteudo_linha(TextBox1, tp4 + 1))
-                        If IsNumeric(Mid(tp1, 1, 1)) Or (Mid(tp1, 1, 1) = "(") Then
-                            tp1 = conteudo_linha_enquanto_cadeia(tp1, "01234567890 ()-")
-                            If my_trim(tp1) <> "" Then
+                    linha = verifica_linha_texto(TextBox1, "Telefone")
+                    If linha Then
+                        texto = my_trim(conteudo_linha(TextBox1, linha + 1))
+                        If IsNumeric(Mid(texto, 1, 1)) Or (Mid(texto, 1, 1) = "(") Then
+                            texto = conteudo_linha_enquanto_cadeia(texto, "01234567890 ()-")
+                            If my_trim(texto) <> "" Then
                                 dsImportaMemoria.fones.Rows.Add()
                                 dsImportaMemoria.fones.Rows(dsImportaMemoria.fones.Rows.Count - 1).Item("tipo") = 6
-                                dsImportaMemoria.fones.Rows(dsImportaMemoria.fones.Rows.Count - 1).Item("numero") = tp1
+                                dsImportaMemoria.fones.Rows(dsImportaMemoria.fones.Rows.Count - 1).Item("numero") = texto
                             End If
                         End If
                     End If
 
-                    tp4 = verifica_linha_texto(TextBox1, "Celular")
-                    If tp4 Then
-                        tp1 = my_trim(conteudo_linha(TextBox1, tp4 + 1))
-                        If IsNumeric(Mid(tp1, 1, 1)) Or (Mid(tp1, 1, 1) = "(") Then
-                            tp1 = conteudo_linha_enquanto_cadeia(tp1, "01234567890 ()-")
-                            If my_trim(tp1) <> "" Then
+                    linha = verifica_linha_texto(TextBox1, "Celular")
+                    If linha Then
+                        texto = my_trim(conteudo_linha(TextBox1, linha + 1))
+                        If IsNumeric(Mid(texto, 1, 1)) Or (Mid(texto, 1, 1) = "(") Then
+                            texto = conteudo_linha_enquanto_cadeia(texto, "01234567890 ()-")
+                            If my_trim(texto) <> "" Then
                                 dsImportaMemoria.fones.Rows.Add()
                                 dsImportaMemoria.fones.Rows(dsImportaMemoria.fones.Rows.Count - 1).Item("tipo") = 3
-                                dsImportaMemoria.fones.Rows(dsImportaMemoria.fones.Rows.Count - 1).Item("numero") = tp1
+                                dsImportaMemoria.fones.Rows(dsImportaMemoria.fones.Rows.Count - 1).Item("numero") = texto
                             End If
                         End If
                     End If
                 End If
             Else
                 ' Both numbers in this layout are stored as tipo 6.
-                tp4 = verifica_linha_texto(TextBox1, "Telefone 1")
-                If tp4 Then
-                    tp1 = my_trim(conteudo_linha(TextBox1, tp4 + 1))
-                    If my_trim(tp1) <> "" Then
-                        tp1 = conteudo_linha_enquanto_cadeia(tp1, "01234567890 ()-")
+                linha = verifica_linha_texto(TextBox1, "Telefone 1")
+                If linha Then
+                    texto = my_trim(conteudo_linha(TextBox1, linha + 1))
+                    If my_trim(texto) <> "" Then
+                        texto = conteudo_linha_enquanto_cadeia(texto, "01234567890 ()-")
 
-                        If my_trim(tp1) <> "" Then
+                        If my_trim(texto) <> "" Then
                             dsImportaMemoria.fones.Rows.Add()
                             dsImportaMemoria.fones.Rows(dsImportaMemoria.fones.Rows.Count - 1).Item("tipo") = 6
-                            dsImportaMemoria.fones.Rows(dsImportaMemoria.fones.Rows.Count - 1).Item("numero") = tp1
+                            dsImportaMemoria.fones.Rows(dsImportaMemoria.fones.Rows.Count - 1).Item("numero") = texto
                         End If
                     End If
                 End If
 
-                tp4 = verifica_linha_texto(TextBox1, "Telefone 2")
-                If tp4 Then
-                    tp1 = my_trim(conteudo_linha(TextBox1, tp4 + 1))
-                    If my_trim(tp1) <> "" Then
-                        tp1 = conteudo_linha_enquanto_cadeia(tp1, "01234567890 ()-")
+                linha = verifica_linha_texto(TextBox1, "Telefone 2")
+                If linha Then
+                    texto = my_trim(conteudo_linha(TextBox1, linha + 1))
+                    If my_trim(texto) <> "" Then
+                        texto = conteudo_linha_enquanto_cadeia(texto, "01234567890 ()-")
 
-                        If my_trim(tp1) <> "" Then
+                        If my_trim(texto) <> "" Then
                             dsImportaMemoria.fones.Rows.Add()
                             dsImportaMemoria.fones.Rows(dsImportaMemoria.fones.Rows.Count - 1).Item("tipo") = 6
-                            dsImportaMemoria.fones.Rows(dsImportaMemoria.fones.Rows.Count - 1).Item("numero") = tp1
+                            dsImportaMemoria.fones.Rows(dsImportaMemoria.fones.Rows.Count - 1).Item("numero") = texto
                         End If
                     End If
                 End If
@@ -479,29 +479,29 @@ Partial Public Class frmImportacaoProposta
             If tel_rest = False Then
 
                 If stImporta.tipoproposta = "NR" Then
-                    tp4 = verifica_linha_texto(TextBox1, "E-mail")
-                    If tp4 Then
-                        tp1 = my_trim(conteudo_linha(TextBox1, tp4 + 1))
-                        If verificar_texto_existe_string(tp1, "@") Then
+                    linha = verifica_linha_texto(TextBox1, "E-mail")
+                    If linha Then
+                        texto = my_trim(conteudo_linha(TextBox1, linha + 1))
+                        If verificar_texto_existe_string(texto, "@") Then
                             dsImportaMemoria.internet.Rows.Add()
-                            dsImportaMemoria.internet.Rows(dsImportaMemoria.internet.Rows.Count - 1).Item("email") = tp1
+                            dsImportaMemoria.internet.Rows(dsImportaMemoria.internet.Rows.Count - 1).Item("email") = texto
                         End If
                     End If
                 Else
                     ' In this layout the e-mail may be on the line before or after the label. Both
                     ' lines are checked, so up to two rows can be added.
-                    tp4 = verifica_linha_texto(TextBox1, "E-mail")
-                    If tp4 Then
-                        tp1 = my_trim(conteudo_linha(TextBox1, tp4 - 1))
-                        If verificar_texto_existe_string(tp1, "@") Then
+                    linha = verifica_linha_texto(TextBox1, "E-mail")
+                    If linha Then
+                        texto = my_trim(conteudo_linha(TextBox1, linha - 1))
+                        If verificar_texto_existe_string(texto, "@") Then
                             dsImportaMemoria.internet.Rows.Add()
-                            dsImportaMemoria.internet.Rows(dsImportaMemoria.internet.Rows.Count - 1).Item("email") = tp1
+                            dsImportaMemoria.internet.Rows(dsImportaMemoria.internet.Rows.Count - 1).Item("email") = texto
                         End If
 
-                        tp1 = my_trim(conteudo_linha(TextBox1, tp4 + 1))
-                        If verificar_texto_existe_string(tp1, "@") Then
+                        texto = my_trim(conteudo_linha(TextBox1, linha + 1))
+                        If verificar_texto_existe_string(texto, "@") Then
                             dsImportaMemoria.internet.Rows.Add()
-                            dsImportaMemoria.internet.Rows(dsImportaMemoria.internet.Rows.Count - 1).Item("email") = tp1
+                            dsImportaMemoria.internet.Rows(dsImportaMemoria.internet.Rows.Count - 1).Item("email") = texto
                         End If
 
                     End If
