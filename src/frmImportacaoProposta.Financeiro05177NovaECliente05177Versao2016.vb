@@ -20,11 +20,11 @@ Partial Public Class frmImportacaoProposta
             Dim wc_parcela_mes As String
             Dim wc_parcela_ano As String
             Dim wl_parcela_tipo_debito As Boolean
-            Dim Data1 As Date
-            Dim qtd1 As Integer
+            Dim data_vencimento As Date
+            Dim qtd_parcelas As Integer
             Dim debito As String
             Dim debito2 As String
-            Dim val1 As String
+            Dim valor_demais As String
             Dim k As Integer
 
             wn_iof = FrmFinanceiroProposta.DsetCadastro.ramos.Rows(0)("iof")
@@ -35,7 +35,7 @@ Partial Public Class frmImportacaoProposta
             ' a "Débito" marker switches them to 1.
             wn_parcela_tipo = 3
             wn_parcela_1 = 3
-            Data1 = Today
+            data_vencimento = Today
             wc_parcela_dia = ""
             wc_parcela_mes = ""
             wc_parcela_ano = ""
@@ -43,7 +43,7 @@ Partial Public Class frmImportacaoProposta
             wn_dia_demais = -1
             wcvencimento = ""
             wl_parcela_tipo_debito = False
-            qtd1 = 1
+            qtd_parcelas = 1
 
             debito = ""
             ' verifica_linha_texto returning 0 is treated as label not found throughout.
@@ -67,11 +67,11 @@ Partial Public Class frmImportacaoProposta
                 Rotinas.mensagem("Não pode ser determinada a quantidade de parcelas.")
                 Return False
             End If
-            qtd1 = Val(debito)
+            qtd_parcelas = Val(debito)
 
             VariaveisPublicas.dsImportaMemoria.cab_parcelas.Rows.Add()
             VariaveisPublicas.dsImportaMemoria.cab_parcelas.Rows(0).Item("tipomovimento") = 1
-            VariaveisPublicas.dsImportaMemoria.cab_parcelas.Rows(0).Item("qtdparcelas") = qtd1
+            VariaveisPublicas.dsImportaMemoria.cab_parcelas.Rows(0).Item("qtdparcelas") = qtd_parcelas
 
             linha_financeiro = verifica_linha_texto(TextBox1, "Valor Modo Pagamento")
             If linha_financeiro = 0 Then
@@ -105,7 +105,7 @@ Partial Public Class frmImportacaoProposta
             ''------------------------------------------------------------------------------------------
 
             '2ª linha
-            If qtd1 > 1 Then
+            If qtd_parcelas > 1 Then
                 ' Only the five lines after the "Valor Modo Pagamento" header are scanned. The
                 ' first "Demais Dia:" line wins, and the loop exits after it whether or not a
                 ' debit marker is found.
@@ -118,7 +118,7 @@ Partial Public Class frmImportacaoProposta
                         ' 150,00" gives day 10 and value 150,00.
                         debito = my_trim(conteudo_linha_apostexto(debito, "ia:"))
                         debito2 = bloco_da_linha(debito, 1)
-                        val1 = bloco_da_linha(debito, 2)
+                        valor_demais = bloco_da_linha(debito, 2)
                         If IsNumeric(debito2) Then
                             ' Days above 31 are ignored and keep the -1 sentinel, so today's day
                             ' is used instead. A day of 0 passes this check.
@@ -126,8 +126,8 @@ Partial Public Class frmImportacaoProposta
                                 wn_dia_demais = debito2
                             End If
                         End If
-                        If IsNumeric(val1) Then
-                            wn_parcela_val_demais = val1
+                        If IsNumeric(valor_demais) Then
+                            wn_parcela_val_demais = valor_demais
                         End If
                         ' A "Débito" marker on the same line or the next one makes the later
                         ' instalments debit (1). It also turns on the account parse below, even
@@ -211,7 +211,7 @@ Partial Public Class frmImportacaoProposta
                 End If
             End If
 
-            ' The loop bound is read back from cab_parcelas, which holds qtd1.
+            ' The loop bound is read back from cab_parcelas, which holds qtd_parcelas.
             For k = 1 To VariaveisPublicas.dsImportaMemoria.cab_parcelas.Rows(0).Item("qtdparcelas")
 
                 VariaveisPublicas.dsImportaMemoria.parcelas.Rows.Add()
@@ -221,7 +221,7 @@ Partial Public Class frmImportacaoProposta
                         .Item("valor") = wn_parcela_val
                         .Item("id_formapag") = wn_parcela_tipo
                         ' The first instalment is always due today; no due date is read for it.
-                        .Item("vencimento") = Data1
+                        .Item("vencimento") = data_vencimento
                         If wn_parcela_tipo = 1 Then
                             '1-Débito conta; 2-Boleto bancario; 3-Vinculo apolice de outra modalidade; 4-Carta de Credito
                             'PARCELA 1 TIPO DEBITO CONTA
@@ -235,15 +235,15 @@ Partial Public Class frmImportacaoProposta
                         '-------------------------------------------------------------------------------------
                         .Item("valor") = wn_parcela_val_demais
                         .Item("id_formapag") = wn_parcela_1
-                        ' Only the month and year of Data1 are used. The day comes from
+                        ' Only the month and year of data_vencimento are used. The day comes from
                         ' wn_dia_demais or today's day, so AddMonths clamping a day (31 Jan to 28
                         ' Feb) never shifts later due dates. Example: demais day 31 and three
                         ' instalments give today, then the last valid day of next month, then the
                         ' 31st (or fallback) of the month after.
-                        Data1 = Data1.AddMonths(1)
+                        data_vencimento = data_vencimento.AddMonths(1)
                         wc_parcela_dia = IIf(wn_dia_demais = -1, Today.Day, wn_dia_demais)
-                        wc_parcela_mes = Rotinas.strzeron(Month(Data1), 2)
-                        wc_parcela_ano = Rotinas.strzeron(Year(Data1), 4)
+                        wc_parcela_mes = Rotinas.strzeron(Month(data_vencimento), 2)
+                        wc_parcela_ano = Rotinas.strzeron(Year(data_vencimento), 4)
                         ' The date string is built day first and parsed by IsDate/CDate under the
                         ' current culture, so it relies on a day-first culture. The day is not
                         ' zero-padded, e.g. "5/03/2025".
