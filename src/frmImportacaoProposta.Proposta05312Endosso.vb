@@ -22,7 +22,7 @@ Partial Public Class frmImportacaoProposta
         Dim txaux As String
         Dim txaux1 As String
         Dim linha As Integer
-        Dim ch As Integer
+        Dim linha_item As Integer
         Dim achoucob As Boolean
         Dim r As DataRow
         Dim i As Integer
@@ -280,16 +280,16 @@ Partial Public Class frmImportacaoProposta
 
             'Buscar valores das coberturas em cada item
             If frmPropostaAuto.GridView1.FocusedRowHandle < 0 Then
-                ch = 0
+                linha_item = 0
             Else
-                ch = wn_linhadev(frmPropostaAuto.GridView1)
+                linha_item = wn_linhadev(frmPropostaAuto.GridView1)
             End If
 
             dadosAuto = frmPropostaAuto.DsetAuto
             ' Copies the insured value of every coverage that belongs to the selected item. These
             ' rows are the base that the limits parsed below overwrite or extend.
             For Each r In dadosAuto.seg_itenscobertura.Rows
-                If r("chaveitem") = dadosAuto.seg_itensauto.Rows(ch)("chaveitem") Then
+                If r("chaveitem") = dadosAuto.seg_itensauto.Rows(linha_item)("chaveitem") Then
                     dsImportaMemoria.coberturas.Rows.Add()
                     dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("id_importacao") = r("id_importacao")
                     dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1)("valor") = r("valorsegurado")
