@@ -17,7 +17,7 @@ Partial Public Class frmImportacaoProposta
         Dim comissao As Single
         Dim total As Single
         Dim parcela As Single
-        Dim data2 As Date
+        Dim data_vencimento As Date
         Dim pos_vigencia As Integer
         Dim texto_inverso As Boolean
         Dim inicio As Integer
@@ -405,8 +405,8 @@ Partial Public Class frmImportacaoProposta
                             conteudo = conteudo_linha_enquanto_cadeia_inverso(conteudo, "0123456789/")
                             conteudo = conteudo_linha_enquanto_cadeia_inverso(conteudo, "0123456789/")
                             If IsDate(conteudo) Then
-                                data2 = CDate(conteudo)
-                                .Item("vencimento") = data2.AddMonths(p - 1)
+                                data_vencimento = CDate(conteudo)
+                                .Item("vencimento") = data_vencimento.AddMonths(p - 1)
                             End If
 
                         Case "21"
