@@ -26,7 +26,7 @@ Partial Public Class frmImportacaoProposta
 
         Dim wn_ultimo_bloco As Integer
 
-        Dim x As Exception
+        Dim ex As Exception
         Try
 
 
@@ -530,7 +530,7 @@ Partial Public Class frmImportacaoProposta
             stImporta.confirma = True
             carregar_financeiro_06572 = True
 
-        Catch x
+        Catch ex
             ' Any exception ends up here. Rows already added to the tables before the failure are
             ' not removed.
             carregar_financeiro_06572 = False
