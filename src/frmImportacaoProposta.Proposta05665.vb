@@ -8,7 +8,7 @@ Partial Public Class frmImportacaoProposta
     Function carregar_proposta_05665() As Boolean
         Dim conteudo, txt As String
         Dim linha_f As Integer
-        Dim campo_5 As Integer
+        Dim id_importacao As Integer
         Try
             dsImportaMemoria.seguro.Rows.Add()
             ' Row 0 is the row just added only when the seguro table starts empty. Otherwise the
@@ -292,19 +292,19 @@ Partial Public Class frmImportacaoProposta
 
             ' Coberturas.
             linha_f = verifica_linha_texto(Me.TextBox1, "Coberturas Lim. Máx")
-            ' campo_5 starts at 0 on each call. It becomes 1 when the line after the heading has
+            ' id_importacao starts at 0 on each call. It becomes 1 when the line after the heading has
             ' both "Casco" and "Mercado", and 2 when it has "Casco" only.
             If linha_f <> 0 Then
                 If verificar_texto_existe(Me.TextBox1, "Casco", linha_f + 1) = True Then
                     If verificar_texto_existe(Me.TextBox1, "Mercado", linha_f + 1) = True Then
-                        campo_5 = 1
+                        id_importacao = 1
                     Else
-                        campo_5 = 2
+                        id_importacao = 2
                     End If
                 End If
-                ' Only campo_5 = 1 adds a row, with the adjustment factor as its value and 1 as
+                ' Only id_importacao = 1 adds a row, with the adjustment factor as its value and 1 as
                 ' its id_importacao. A value of 2 or 0 adds nothing.
-                If campo_5 = 1 Then
+                If id_importacao = 1 Then
                     linha_f = verifica_linha_texto(Me.TextBox1, "Fator de Ajuste:")
                     If linha_f <> 0 Then
                         conteudo = my_trim(conteudo_linha(Me.TextBox1, linha_f))
@@ -314,7 +314,7 @@ Partial Public Class frmImportacaoProposta
                         If conteudo <> "" Then
                             dsImportaMemoria.coberturas.Rows.Add()
                             ' Rows.Count - 1 addresses the row added on the line above.
-                            dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1).Item("id_importacao") = campo_5
+                            dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1).Item("id_importacao") = id_importacao
                             dsImportaMemoria.coberturas.Rows(dsImportaMemoria.coberturas.Rows.Count - 1).Item("valor") = conteudo
                         End If
                     End If
