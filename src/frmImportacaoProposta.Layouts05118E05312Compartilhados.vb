@@ -61,9 +61,9 @@ Partial Public Class frmImportacaoProposta
     Private Function premio_negativo(ByVal wc_rotulo As String) As Boolean
         Dim Linha As Integer = verifica_linha_texto(TextBox1, wc_rotulo)
         If Linha = 0 Then Return False
-        Dim s1 As String = my_trim(conteudo_linha_apostexto(my_trim(conteudo_linha(TextBox1, Linha)), wc_rotulo))
-        If InStr(s1, "R$") > 0 Then s1 = my_trim(conteudo_linha_apostexto(s1, "R$"))
-        Return Mid(s1, 1, 1) = "-"
+        Dim wc_valor As String = my_trim(conteudo_linha_apostexto(my_trim(conteudo_linha(TextBox1, Linha)), wc_rotulo))
+        If InStr(wc_valor, "R$") > 0 Then wc_valor = my_trim(conteudo_linha_apostexto(wc_valor, "R$"))
+        Return Mid(wc_valor, 1, 1) = "-"
     End Function
 
     ' A returned premium is a restitution (movement 2), carried with positive values as in the other endorsement loaders.
