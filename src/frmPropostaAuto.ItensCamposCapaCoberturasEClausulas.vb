@@ -152,7 +152,7 @@ Partial Public Class frmPropostaAuto
 
     Private Sub chkEmitido_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles chkEmitido.KeyPress
         ' Enter moves focus on to the insurer field.
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = Convert.ToChar(Keys.Enter) Then
             cmbSeguradora.Focus()
         End If
     End Sub
@@ -387,7 +387,7 @@ Partial Public Class frmPropostaAuto
     End Sub
 
     Private Sub txtVeiculo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtVeiculo.KeyPress
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = Convert.ToChar(Keys.Enter) Then
             busca_veiculo()
         End If
     End Sub
