@@ -496,7 +496,7 @@ Partial Public Class frmPropostaRE
     End Function
 
     Private Sub chkEmitido_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles chkEmitido.KeyPress
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = Convert.ToChar(Keys.Enter) Then
             cmbSeguradora.Focus()
         End If
     End Sub
