@@ -264,7 +264,7 @@ Partial Public Class frmPropostaAuto
     If wn_auxtipoproposta = 2 Then
       ' The issued flag is reflected only when changing or viewing a proposal. Every other
       ' operation starts unchecked.
-      chkEmitido.Checked = IIf(DsetPropostas.proposta.Rows(0)("emitido") = 1, True, False)
+      chkEmitido.Checked = (DsetPropostas.proposta.Rows(0)("emitido") = 1)
     Else
       chkEmitido.Checked = False
     End If
