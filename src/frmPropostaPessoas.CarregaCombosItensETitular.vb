@@ -187,7 +187,7 @@ Partial Public Class frmPropostaPessoas
         If wn_auxtipoproposta = 2 Then
             ' emitido is read only when wn_auxtipoproposta is 2. In every other case the box
             ' starts unchecked.
-            chkEmitido.Checked = IIf(DsetPropostas.proposta.Rows(0).Item("emitido") = 1, True, False)
+            chkEmitido.Checked = (DsetPropostas.proposta.Rows(0).Item("emitido") = 1)
 
         Else
             chkEmitido.Checked = False
