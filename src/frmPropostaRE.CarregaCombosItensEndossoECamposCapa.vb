@@ -167,7 +167,7 @@ Partial Public Class frmPropostaRE
         If wn_auxtipoproposta = 2 Then
             ' The stored issued flag is used only when editing an endorsement (type 2). Any other
             ' type starts unchecked.
-            chkEmitido.Checked = IIf(DsetPropostas.proposta.Rows(0)("emitido") = 1, True, False)
+            chkEmitido.Checked = (DsetPropostas.proposta.Rows(0)("emitido") = 1)
         Else
             chkEmitido.Checked = False
         End If
