@@ -152,7 +152,7 @@ Partial Public Class frmPropostaAuto
 
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
         ' The help form reads wc_formhelp to know which screen asked for help.
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
     Private Sub cmdImportarProposta_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdImportarProposta.Click
