@@ -346,7 +346,7 @@ Partial Public Class frmPropostaAuto
     ''' </summary>
     Function exibe_perfil_do_item(ByVal wn_linha As Integer)
         If Not exibe_perfil_perguntas(wn_linha) Then Return False
-        exibe_peril_respostas(wn_linha)
+        exibe_perfil_respostas(wn_linha)
         Return True
     End Function
     Function exibe_perfil_perguntas(ByVal wn_linha As Integer)

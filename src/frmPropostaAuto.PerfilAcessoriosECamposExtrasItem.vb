@@ -8,7 +8,7 @@ Partial Public Class frmPropostaAuto
     ''' several perfil rows answer the same question, their texts are joined with CrLf; for example,
     ''' answers "A" then "B" give "A" &amp; vbCrLf &amp; "B". Always returns True.
     ''' </summary>
-    Public Function exibe_peril_respostas(ByVal wn_linha As Integer)
+    Public Function exibe_perfil_respostas(ByVal wn_linha As Integer)
         Dim la_contador As Integer
         Dim li_contador As Integer
         Dim li_contadormestre As Integer
