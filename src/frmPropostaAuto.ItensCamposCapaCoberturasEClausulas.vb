@@ -102,21 +102,21 @@ Partial Public Class frmPropostaAuto
 
         ' Read the key now, because the grid row it comes from is removed further down and the
         ' position would then point at another item or at nothing.
-        Dim wn_nitem As Integer = DsetAuto.seg_itensauto.Rows.Item(wn_linhadev(GridView1)).Item("chaveitem")
+        Dim wn_chaveitem As Integer = DsetAuto.seg_itensauto.Rows.Item(wn_linhadev(GridView1)).Item("chaveitem")
 
         ' Child rows in every table are found by the item key; in camposseguroitem the same key is
         ' held in codorigem, not chaveitem.
-        deletar_item_datasets(wn_nitem)
-        deletar_item_dataset(DsetAuto.perfil, "chaveitem", wn_nitem)
+        deletar_item_datasets(wn_chaveitem)
+        deletar_item_dataset(DsetAuto.perfil, "chaveitem", wn_chaveitem)
 
-        deletar_item_dataset(DsetAuto.seg_itenscondutor, "chaveitem", wn_nitem)
-        deletar_item_dataset(DsetAuto.acessorios, "chaveitem", wn_nitem)
-        deletar_item_dataset(DsetPropostas.camposseguroitem, "codorigem", wn_nitem)
+        deletar_item_dataset(DsetAuto.seg_itenscondutor, "chaveitem", wn_chaveitem)
+        deletar_item_dataset(DsetAuto.acessorios, "chaveitem", wn_chaveitem)
+        deletar_item_dataset(DsetPropostas.camposseguroitem, "codorigem", wn_chaveitem)
 
         ' The removed key is kept in itens_excluir, which is in DsetPropostas and so is not
         ' affected by the AcceptChanges on DsetAuto below.
         DsetPropostas.itens_excluir.Rows.Add()
-        DsetPropostas.itens_excluir.Rows.Item(DsetPropostas.itens_excluir.Rows.Count - 1).Item("chaveitem") = wn_nitem
+        DsetPropostas.itens_excluir.Rows.Item(DsetPropostas.itens_excluir.Rows.Count - 1).Item("chaveitem") = wn_chaveitem
 
         DsetAuto.seg_itensauto.Rows.Remove(DsetAuto.seg_itensauto.Rows.Item(wn_linhadev(GridView1)))
         ' After this call the removals count as the original state in DsetAuto, so the row states
