@@ -238,13 +238,13 @@ Partial Public Class frmPropostaAuto
         Dim li_cont As Integer
 
         For li_cont = 0 To (DsetAuto.acessorios.Rows.Count - 1)
-            Dim ldr2 As DataRow
-            ldr2 = DsetAuto.acessorios.Rows(li_cont)
+            Dim ldr As DataRow
+            ldr = DsetAuto.acessorios.Rows(li_cont)
 
             ' Duplicates are judged on the accessory and item pair, so the same accessory may be
             ' insured on different items but only once per item.
-            If ldr2.Item("chaveacessorio") = DsetCadastro.acessorios.Rows(wn_linhadev(GridView10))("chaveacessorio") _
-                    And ldr2.Item("chaveitem") = DsetAuto.seg_itensauto.Rows(wn_linhadev(GridView1))("chaveitem") Then
+            If ldr.Item("chaveacessorio") = DsetCadastro.acessorios.Rows(wn_linhadev(GridView10))("chaveacessorio") _
+                    And ldr.Item("chaveitem") = DsetAuto.seg_itensauto.Rows(wn_linhadev(GridView1))("chaveitem") Then
 
                 lConsiste = False
                 Exit For
@@ -402,10 +402,10 @@ Partial Public Class frmPropostaAuto
         ' Delete then re-insert keeps at most one camposseguroitem row per item and field pair. An
         ' empty or whitespace text, or a null or non-date value, leaves the pair with no row, so
         ' editing a cell to blank clears the saved value.
-        For Each moview As DataRow In DsetPropostas.camposseguroitem.Rows
-            If moview("codorigem") = li_chaveitem And moview("codcampo") = li_chavecamposeguro Then
+        For Each linha As DataRow In DsetPropostas.camposseguroitem.Rows
+            If linha("codorigem") = li_chaveitem And linha("codcampo") = li_chavecamposeguro Then
 
-                moview.Delete()
+                linha.Delete()
 
             End If
         Next
@@ -478,10 +478,10 @@ Partial Public Class frmPropostaAuto
         li_chaveitem = DsetAuto.seg_itensauto.Rows(wn_linhadev(GridView1))("chaveitem")
         li_chavecamposeguro = DsetPropostas.apoiocamposseguroitem.Rows(wn_linhadev(GridView11))("chavecampo")
 
-        For Each moview As DataRow In DsetPropostas.camposseguroitem.Rows
-            If moview("codorigem") = li_chaveitem And moview("codcampo") = li_chavecamposeguro Then
+        For Each linha As DataRow In DsetPropostas.camposseguroitem.Rows
+            If linha("codorigem") = li_chaveitem And linha("codcampo") = li_chavecamposeguro Then
 
-                moview.Delete()
+                linha.Delete()
 
             End If
         Next
@@ -492,7 +492,7 @@ Partial Public Class frmPropostaAuto
 
     Private Sub cmdNovoCampoItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdNovoCampoItem.Click
 
-        Dim loversiontum As OleDbCommand
+        Dim oCmd As OleDbCommand
 
         wc_tipocampoextra = "I"
 
@@ -504,18 +504,18 @@ Partial Public Class frmPropostaAuto
             Dim ods As New DataSet
             Dim oda As New OleDbDataAdapter
 
-            loversiontum = New OleDbCommand
+            oCmd = New OleDbCommand
 
-            loversiontum.Connection = cn
+            oCmd.Connection = cn
 
             ' Rereads all field definitions of the branch after the dialog confirms, in ordem
             ' order.
-            loversiontum.CommandText = "select * from apoiocamposseguroitem where codramo=@pcodramo order by ordem"
-            loversiontum.Parameters.Add("pcodramo", OleDbType.Integer)
-            loversiontum.Parameters("pcodramo").Value = DsetCadastro.ramos.Rows(0).Item("codramo")
+            oCmd.CommandText = "select * from apoiocamposseguroitem where codramo=@pcodramo order by ordem"
+            oCmd.Parameters.Add("pcodramo", OleDbType.Integer)
+            oCmd.Parameters("pcodramo").Value = DsetCadastro.ramos.Rows(0).Item("codramo")
 
             abrir_cn()
-            oda = New OleDbDataAdapter(loversiontum)
+            oda = New OleDbDataAdapter(oCmd)
             oda.Fill(ods)
             ' Fill leaves a connection it did not open itself still open, so it is closed here
             ' after abrir_cn opened it.
