@@ -418,15 +418,15 @@ Partial Public Class frmPropostaAuto
         ExcluirProcessoCmd.Parameters.Add("pchaveitem", OleDbType.Integer)
         ExcluirProcessoCmd.Parameters("pchaveproposta").Value = wn_auxchaveproposta
 
-        Dim ExcluirHistoricoCmd1 As New OleDbCommand
-        ExcluirHistoricoCmd1.Connection = cn
-        ExcluirHistoricoCmd1.CommandText = "delete from sinistro_historico where chavesinistro=@pchavesinistro"
-        ExcluirHistoricoCmd1.Parameters.Add("pchavesinistro", OleDbType.Integer)
+        Dim ExcluirHistoricoCmd As New OleDbCommand
+        ExcluirHistoricoCmd.Connection = cn
+        ExcluirHistoricoCmd.CommandText = "delete from sinistro_historico where chavesinistro=@pchavesinistro"
+        ExcluirHistoricoCmd.Parameters.Add("pchavesinistro", OleDbType.Integer)
 
-        Dim ExcluirBensCmd1 As New OleDbCommand
-        ExcluirBensCmd1.Connection = cn
-        ExcluirBensCmd1.CommandText = "delete from seg_itensauto where chaveitem=@pchaveitem"
-        ExcluirBensCmd1.Parameters.Add("pchaveitem", OleDbType.Integer)
+        Dim ExcluirBensCmd As New OleDbCommand
+        ExcluirBensCmd.Connection = cn
+        ExcluirBensCmd.CommandText = "delete from seg_itensauto where chaveitem=@pchaveitem"
+        ExcluirBensCmd.Parameters.Add("pchaveitem", OleDbType.Integer)
 
         'abre a conexao com o banco de dados antes de iniciar a transacao abaixo.
         abrir_cn()
@@ -464,8 +464,8 @@ Partial Public Class frmPropostaAuto
         ExcluirPerdasCmd.Transaction = MinhaTransacao
         SelectSinistroCmd.Transaction = MinhaTransacao
         ExcluirProcessoCmd.Transaction = MinhaTransacao
-        ExcluirHistoricoCmd1.Transaction = MinhaTransacao
-        ExcluirBensCmd1.Transaction = MinhaTransacao
+        ExcluirHistoricoCmd.Transaction = MinhaTransacao
+        ExcluirBensCmd.Transaction = MinhaTransacao
 
 
         Try
@@ -583,14 +583,14 @@ Partial Public Class frmPropostaAuto
                             ' ExcluirProcessoCmd runs on the same connection.
                             DReader = SelectSinistroCmd.ExecuteReader
                             Do While DReader.Read()
-                                ExcluirHistoricoCmd1.Parameters("pchavesinistro").Value = DReader.GetInt32(0)
-                                ExcluirHistoricoCmd1.ExecuteNonQuery()
+                                ExcluirHistoricoCmd.Parameters("pchavesinistro").Value = DReader.GetInt32(0)
+                                ExcluirHistoricoCmd.ExecuteNonQuery()
                             Loop
                             DReader.Close()
                             ExcluirProcessoCmd.ExecuteNonQuery()
                             'excluir bens
-                            ExcluirBensCmd1.Parameters("pchaveitem").Value = .Item("chaveitem")
-                            ExcluirBensCmd1.ExecuteNonQuery()
+                            ExcluirBensCmd.Parameters("pchaveitem").Value = .Item("chaveitem")
+                            ExcluirBensCmd.ExecuteNonQuery()
                         End If
                     End With
                 Next
