@@ -135,15 +135,15 @@ Partial Public Class frmPropostaAuto
         Next
 
         ' campos extras do Item
-        Dim registroex2 As DataRow
+        Dim registroexitem As DataRow
         For i = 0 To DsetPropostas.camposseguroitem.Rows.Count - 1
-            registroex2 = DsetPropostas.camposseguroitem.Rows(i)
-            If Not verifica_existe("apoiocamposseguroitem", "chavecampo", registroex2.Item("codcampo"), False) Then
+            registroexitem = DsetPropostas.camposseguroitem.Rows(i)
+            If Not verifica_existe("apoiocamposseguroitem", "chavecampo", registroexitem.Item("codcampo"), False) Then
                 cn.Close()
                 mensagem("Existe campo extra do item da proposta que foi excluído por outro usuário.")
                 Return False
             End If
-            registroex2 = Nothing
+            registroexitem = Nothing
         Next
 
         cn.Close()
