@@ -306,22 +306,22 @@ Partial Public Class frmPropostaPessoas
         End If
 
         'captura dtinclusao e dtinicio dos itens
-        Dim wn_dtinclusao, wn_dtiniciovig As Date
+        Dim wd_dtinclusao, wd_dtiniciovig As Date
 
         ' A new holder copies the inclusion and start dates of the last holder. If those are
         ' DBNull, the conversion to Date throws, and both dates fall back to Today.
         If DsetPessoas.seg_itenspessoas.Rows.Count <> 0 Then
             Try
-                wn_dtinclusao = DsetPessoas.seg_itenspessoas.Rows(DsetPessoas.seg_itenspessoas.Rows.Count - 1).Item("dtinclusao")
-                wn_dtiniciovig = _
+                wd_dtinclusao = DsetPessoas.seg_itenspessoas.Rows(DsetPessoas.seg_itenspessoas.Rows.Count - 1).Item("dtinclusao")
+                wd_dtiniciovig = _
                 DsetPessoas.seg_itenspessoas.Rows(DsetPessoas.seg_itenspessoas.Rows.Count - 1).Item("dtiniciovig")
             Catch ex As Exception
-                wn_dtinclusao = Today
-                wn_dtiniciovig = Today
+                wd_dtinclusao = Today
+                wd_dtiniciovig = Today
             End Try
         Else
-            wn_dtinclusao = Today
-            wn_dtiniciovig = Today
+            wd_dtinclusao = Today
+            wd_dtiniciovig = Today
         End If
 
         'cria um novo item de dependente
@@ -331,8 +331,8 @@ Partial Public Class frmPropostaPessoas
         With DsetPessoas.seg_itenspessoas.Rows(DsetPessoas.seg_itenspessoas.Rows.Count - 1)
             .Item("chaveitem") = wn_novachave
             .Item("chaveproposta") = wn_auxchaveproposta
-            .Item("dtinclusao") = wn_dtinclusao
-            .Item("dtiniciovig") = wn_dtiniciovig
+            .Item("dtinclusao") = wd_dtinclusao
+            .Item("dtiniciovig") = wd_dtiniciovig
         End With
 
         ' Marks the new holder Unchanged, so its RowState no longer tells it apart from loaded
@@ -508,9 +508,9 @@ Partial Public Class frmPropostaPessoas
                 ' then gives the last day of the month, for example the 31st in March or the 29th
                 ' in a leap-year February.
                 wc_mes = "01" & "/" & data_mes.ToString("MM/yyyy")
-                Dim wn_fimmes As Date
-                wn_fimmes = CDate(wc_mes)
-                Me.DateEdit4.DateTime = wn_fimmes.AddMonths(1).AddDays(-1)
+                Dim wd_iniciomes As Date
+                wd_iniciomes = CDate(wc_mes)
+                Me.DateEdit4.DateTime = wd_iniciomes.AddMonths(1).AddDays(-1)
             End If
         End If
 
