@@ -67,9 +67,6 @@ Partial Public Class frmPropostaPessoas
     End Sub
 
     Private Sub chkAutomatica_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkAutomatica.CheckedChanged
-        Dim row As DataRow
-        row = DsetPropostas.proposta.Rows(0)
-
         If chkAutomatica.Checked Then
             dteFinal.Visible = False
             lblFinal.Visible = False
@@ -77,7 +74,6 @@ Partial Public Class frmPropostaPessoas
             dteFinal.Visible = True
             lblFinal.Visible = True
         End If
-        row = Nothing
     End Sub
 
     Private Sub GridView4_FocusedRowChanged(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles GridView4.FocusedRowChanged
