@@ -231,7 +231,7 @@ Partial Public Class frmPropostaPessoas
 
         Dim scm As OleDbCommand
         Dim dsApoiocampossegurocapa As New DataSet
-        Dim ApoiocampossegurocapaTableAdapter As New OleDbDataAdapter
+        Dim daApoiocampossegurocapa As New OleDbDataAdapter
         scm = New OleDbCommand
         scm.Connection = cn
         ' OleDb binds parameters by position, not by name, so this single parameter fills the one
@@ -241,8 +241,8 @@ Partial Public Class frmPropostaPessoas
         scm.Parameters("pcodramo").Value = DsetCadastro.ramos(0)("codramo")
 
         abrir_cn()
-        ApoiocampossegurocapaTableAdapter = New System.Data.OleDb.OleDbDataAdapter(scm)
-        ApoiocampossegurocapaTableAdapter.Fill(dsApoiocampossegurocapa)
+        daApoiocampossegurocapa = New System.Data.OleDb.OleDbDataAdapter(scm)
+        daApoiocampossegurocapa.Fill(dsApoiocampossegurocapa)
         cn.Close()
 
         Dim wn_linha As Integer
