@@ -235,7 +235,7 @@ Partial Public Class frmPropostaPessoas
     End Sub
 
     Private Sub cmdNovoCampoItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNovoCampoItem.Click
-        Dim cnn As OleDb.OleDbCommand
+        Dim cmd As OleDb.OleDbCommand
         Dim Data As DataSet = New DataSet
         Dim oAdapter As OleDb.OleDbDataAdapter = New OleDb.OleDbDataAdapter
 
@@ -251,15 +251,15 @@ Partial Public Class frmPropostaPessoas
             Dim l_campoigual As Boolean
 
 
-            cnn = New OleDb.OleDbCommand
-            cnn.Connection = cn
-            cnn.CommandText = "select * from apoiocamposseguroitem where codramo=@pcodramo order by ordem"
-            cnn.Parameters.Add("pcodramo", OleDb.OleDbType.Integer)
-            cnn.Parameters("pcodramo").Value = DsetCadastro.ramos.Rows(0).Item("codramo")
+            cmd = New OleDb.OleDbCommand
+            cmd.Connection = cn
+            cmd.CommandText = "select * from apoiocamposseguroitem where codramo=@pcodramo order by ordem"
+            cmd.Parameters.Add("pcodramo", OleDb.OleDbType.Integer)
+            cmd.Parameters("pcodramo").Value = DsetCadastro.ramos.Rows(0).Item("codramo")
 
             abrir_cn()
 
-            oAdapter = New OleDb.OleDbDataAdapter(cnn)
+            oAdapter = New OleDb.OleDbDataAdapter(cmd)
 
             oAdapter.Fill(Data)
 
