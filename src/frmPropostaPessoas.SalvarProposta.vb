@@ -190,49 +190,49 @@ Partial Public Class frmPropostaPessoas
         sCommandinsertca.Parameters.Add("pdata", OleDb.OleDbType.Date)
         '
         'itens pessoas
-        Dim sCommandinsertSegur2 As New OleDb.OleDbCommand
-        sCommandinsertSegur2.Connection = cn
-        sCommandinsertSegur2.CommandText = "insert into seg_itenspessoas (chaveproposta,titular,nascimento,ecivil,sexo,dtinclusao,dtiniciovig,status,dtexclusao,dtfinalvig,nomemae,ci,cpftitular,obsitem) values (@pchaveproposta,@ptitular,@pnascimento,@pecivil,@psexo,@pdtinclusao,@pdtiniciovig,@pstatus,@pdtexclusao,@pdtfinalvig,@pnomemae,@pci,@pcpftitular,@pobsitem)"
-        sCommandinsertSegur2.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
-        sCommandinsertSegur2.Parameters.Add("ptitular", OleDb.OleDbType.VarChar)
-        sCommandinsertSegur2.Parameters.Add("pnascimento", OleDb.OleDbType.Date)
-        sCommandinsertSegur2.Parameters.Add("pecivil", OleDb.OleDbType.Integer)
-        sCommandinsertSegur2.Parameters.Add("psexo", OleDb.OleDbType.VarChar)
-        sCommandinsertSegur2.Parameters.Add("pdtinclusao", OleDb.OleDbType.Date)
-        sCommandinsertSegur2.Parameters.Add("pdtiniciovig", OleDb.OleDbType.Date)
-        sCommandinsertSegur2.Parameters.Add("pstatus", OleDb.OleDbType.VarChar)
-        sCommandinsertSegur2.Parameters.Add("pdtexclusao", OleDb.OleDbType.Date)
-        sCommandinsertSegur2.Parameters.Add("pdtfinalvig", OleDb.OleDbType.Date)
-        sCommandinsertSegur2.Parameters.Add("pnomemae", OleDb.OleDbType.VarChar)
-        sCommandinsertSegur2.Parameters.Add("pci", OleDb.OleDbType.VarChar)
-        sCommandinsertSegur2.Parameters.Add("pcpftitular", OleDb.OleDbType.VarChar)
-        sCommandinsertSegur2.Parameters.Add("pobsitem", OleDb.OleDbType.VarChar)
+        Dim sCommandinsertitem As New OleDb.OleDbCommand
+        sCommandinsertitem.Connection = cn
+        sCommandinsertitem.CommandText = "insert into seg_itenspessoas (chaveproposta,titular,nascimento,ecivil,sexo,dtinclusao,dtiniciovig,status,dtexclusao,dtfinalvig,nomemae,ci,cpftitular,obsitem) values (@pchaveproposta,@ptitular,@pnascimento,@pecivil,@psexo,@pdtinclusao,@pdtiniciovig,@pstatus,@pdtexclusao,@pdtfinalvig,@pnomemae,@pci,@pcpftitular,@pobsitem)"
+        sCommandinsertitem.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
+        sCommandinsertitem.Parameters.Add("ptitular", OleDb.OleDbType.VarChar)
+        sCommandinsertitem.Parameters.Add("pnascimento", OleDb.OleDbType.Date)
+        sCommandinsertitem.Parameters.Add("pecivil", OleDb.OleDbType.Integer)
+        sCommandinsertitem.Parameters.Add("psexo", OleDb.OleDbType.VarChar)
+        sCommandinsertitem.Parameters.Add("pdtinclusao", OleDb.OleDbType.Date)
+        sCommandinsertitem.Parameters.Add("pdtiniciovig", OleDb.OleDbType.Date)
+        sCommandinsertitem.Parameters.Add("pstatus", OleDb.OleDbType.VarChar)
+        sCommandinsertitem.Parameters.Add("pdtexclusao", OleDb.OleDbType.Date)
+        sCommandinsertitem.Parameters.Add("pdtfinalvig", OleDb.OleDbType.Date)
+        sCommandinsertitem.Parameters.Add("pnomemae", OleDb.OleDbType.VarChar)
+        sCommandinsertitem.Parameters.Add("pci", OleDb.OleDbType.VarChar)
+        sCommandinsertitem.Parameters.Add("pcpftitular", OleDb.OleDbType.VarChar)
+        sCommandinsertitem.Parameters.Add("pobsitem", OleDb.OleDbType.VarChar)
         '
-        Dim sCommandaltersegur2 As New OleDb.OleDbCommand
-        sCommandaltersegur2.Connection = cn
+        Dim sCommandalteritem As New OleDb.OleDbCommand
+        sCommandalteritem.Connection = cn
         scommand = "update seg_itenspessoas set "
         scommand = scommand + "titular=@ptitular,nascimento=@pnascimento,ecivil=@pecivil,sexo=@psexo,dtinclusao=@pdtinclusao,dtiniciovig=@pdtiniciovig,status=@pstatus,dtexclusao=@pdtexclusao,dtfinalvig=@pdtfinalvig,nomemae=@pnomemae,ci=@pci,cpftitular=@pcpftitular,obsitem=@pobsitem"
         scommand = scommand + " where chaveitem=@pchaveitem"
-        sCommandaltersegur2.CommandText = scommand
-        sCommandaltersegur2.Parameters.Add("ptitular", OleDb.OleDbType.VarChar)
-        sCommandaltersegur2.Parameters.Add("pnascimento", OleDb.OleDbType.Date)
-        sCommandaltersegur2.Parameters.Add("pecivil", OleDb.OleDbType.Integer)
-        sCommandaltersegur2.Parameters.Add("psexo", OleDb.OleDbType.VarChar)
-        sCommandaltersegur2.Parameters.Add("pdtinclusao", OleDb.OleDbType.Date)
-        sCommandaltersegur2.Parameters.Add("pdtiniciovig", OleDb.OleDbType.Date)
-        sCommandaltersegur2.Parameters.Add("pstatus", OleDb.OleDbType.VarChar)
-        sCommandaltersegur2.Parameters.Add("pdtexclusao", OleDb.OleDbType.Date)
-        sCommandaltersegur2.Parameters.Add("pdtfinalvig", OleDb.OleDbType.Date)
-        sCommandaltersegur2.Parameters.Add("pnomemae", OleDb.OleDbType.VarChar)
-        sCommandaltersegur2.Parameters.Add("pci", OleDb.OleDbType.VarChar)
-        sCommandaltersegur2.Parameters.Add("pcpftitular", OleDb.OleDbType.VarChar)
-        sCommandaltersegur2.Parameters.Add("pobsitem", OleDb.OleDbType.VarChar)
-        sCommandaltersegur2.Parameters.Add("pchaveitem", OleDb.OleDbType.Double)
+        sCommandalteritem.CommandText = scommand
+        sCommandalteritem.Parameters.Add("ptitular", OleDb.OleDbType.VarChar)
+        sCommandalteritem.Parameters.Add("pnascimento", OleDb.OleDbType.Date)
+        sCommandalteritem.Parameters.Add("pecivil", OleDb.OleDbType.Integer)
+        sCommandalteritem.Parameters.Add("psexo", OleDb.OleDbType.VarChar)
+        sCommandalteritem.Parameters.Add("pdtinclusao", OleDb.OleDbType.Date)
+        sCommandalteritem.Parameters.Add("pdtiniciovig", OleDb.OleDbType.Date)
+        sCommandalteritem.Parameters.Add("pstatus", OleDb.OleDbType.VarChar)
+        sCommandalteritem.Parameters.Add("pdtexclusao", OleDb.OleDbType.Date)
+        sCommandalteritem.Parameters.Add("pdtfinalvig", OleDb.OleDbType.Date)
+        sCommandalteritem.Parameters.Add("pnomemae", OleDb.OleDbType.VarChar)
+        sCommandalteritem.Parameters.Add("pci", OleDb.OleDbType.VarChar)
+        sCommandalteritem.Parameters.Add("pcpftitular", OleDb.OleDbType.VarChar)
+        sCommandalteritem.Parameters.Add("pobsitem", OleDb.OleDbType.VarChar)
+        sCommandalteritem.Parameters.Add("pchaveitem", OleDb.OleDbType.Double)
         '
-        Dim sCommandlocaliten2 As New OleDb.OleDbCommand
-        sCommandlocaliten2.Connection = cn
-        sCommandlocaliten2.CommandText = "select top 1 chaveitem from seg_itenspessoas where chaveproposta=@pchaveproposta order by chaveitem desc"
-        sCommandlocaliten2.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
+        Dim sCommandlocalitem As New OleDb.OleDbCommand
+        sCommandlocalitem.Connection = cn
+        sCommandlocalitem.CommandText = "select top 1 chaveitem from seg_itenspessoas where chaveproposta=@pchaveproposta order by chaveitem desc"
+        sCommandlocalitem.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
         '
         'coberturas
         Dim sCommandexcluircob As New OleDb.OleDbCommand
@@ -243,15 +243,15 @@ Partial Public Class frmPropostaPessoas
         sCommandexcluircob.Parameters("pcodramo").Value = stRamo.codramo
         sCommandexcluircob.Parameters.Add("pchaveitem", OleDb.OleDbType.Integer)
         '
-        Dim sCommandinsertSegur5 As New OleDb.OleDbCommand
-        sCommandinsertSegur5.Connection = cn
-        sCommandinsertSegur5.CommandText = "insert into seg_itenscobertura (codramo,chaveitem,chavecobertura,valorsegurado,contribuicao) values (@pcodramo,@pchaveitem,@pchavecobertura,@pvalorsegurado,@pcontribuicao)"
-        sCommandinsertSegur5.Parameters.Add("pcodramo", OleDb.OleDbType.Integer)
-        sCommandinsertSegur5.Parameters("pcodramo").Value = stRamo.codramo
-        sCommandinsertSegur5.Parameters.Add("pchaveitem", OleDb.OleDbType.Integer)
-        sCommandinsertSegur5.Parameters.Add("pchavecobertura", OleDb.OleDbType.Integer)
-        sCommandinsertSegur5.Parameters.Add("pvalorsegurado", OleDb.OleDbType.Double)
-        sCommandinsertSegur5.Parameters.Add("pcontribuicao", OleDb.OleDbType.Single)
+        Dim sCommandinsertcob As New OleDb.OleDbCommand
+        sCommandinsertcob.Connection = cn
+        sCommandinsertcob.CommandText = "insert into seg_itenscobertura (codramo,chaveitem,chavecobertura,valorsegurado,contribuicao) values (@pcodramo,@pchaveitem,@pchavecobertura,@pvalorsegurado,@pcontribuicao)"
+        sCommandinsertcob.Parameters.Add("pcodramo", OleDb.OleDbType.Integer)
+        sCommandinsertcob.Parameters("pcodramo").Value = stRamo.codramo
+        sCommandinsertcob.Parameters.Add("pchaveitem", OleDb.OleDbType.Integer)
+        sCommandinsertcob.Parameters.Add("pchavecobertura", OleDb.OleDbType.Integer)
+        sCommandinsertcob.Parameters.Add("pvalorsegurado", OleDb.OleDbType.Double)
+        sCommandinsertcob.Parameters.Add("pcontribuicao", OleDb.OleDbType.Single)
         '
         'clausulas
         Dim sCommandexcluirclau As New OleDb.OleDbCommand
@@ -261,13 +261,13 @@ Partial Public Class frmPropostaPessoas
         sCommandexcluirclau.Parameters("pcodramo").Value = stRamo.codramo
         sCommandexcluirclau.Parameters.Add("pchaveitem", OleDb.OleDbType.Integer)
         '
-        Dim sCommandinsertSegur2c As New OleDb.OleDbCommand
-        sCommandinsertSegur2c.Connection = cn
-        sCommandinsertSegur2c.CommandText = "insert into seg_itensclausula (codramo,chaveitem,chaveclausula) values (@pcodramo,@pchaveitem,@pchaveclausula)"
-        sCommandinsertSegur2c.Parameters.Add("pcodramo", OleDb.OleDbType.Integer)
-        sCommandinsertSegur2c.Parameters("pcodramo").Value = stRamo.codramo
-        sCommandinsertSegur2c.Parameters.Add("pchaveitem", OleDb.OleDbType.Integer)
-        sCommandinsertSegur2c.Parameters.Add("pchaveclausula", OleDb.OleDbType.Integer)
+        Dim sCommandinsertclau As New OleDb.OleDbCommand
+        sCommandinsertclau.Connection = cn
+        sCommandinsertclau.CommandText = "insert into seg_itensclausula (codramo,chaveitem,chaveclausula) values (@pcodramo,@pchaveitem,@pchaveclausula)"
+        sCommandinsertclau.Parameters.Add("pcodramo", OleDb.OleDbType.Integer)
+        sCommandinsertclau.Parameters("pcodramo").Value = stRamo.codramo
+        sCommandinsertclau.Parameters.Add("pchaveitem", OleDb.OleDbType.Integer)
+        sCommandinsertclau.Parameters.Add("pchaveclausula", OleDb.OleDbType.Integer)
         '
         'campos customizados do item
         Dim sCommandexcluirca As New OleDb.OleDbCommand
@@ -345,11 +345,11 @@ Partial Public Class frmPropostaPessoas
         sPropostaCommandsql.Parameters("porigem").Value = DsetPropostas.proposta.Rows(0)("origem")
         Dim drAuxproposta As OleDb.OleDbDataReader
         '
-        Dim s2Commandupdatepc As New OleDb.OleDbCommand
-        s2Commandupdatepc.Connection = cn
-        s2Commandupdatepc.CommandText = "update com_parcelas set status=2,propostacancela=@ppropostacancela where chaveproposta=@pchaveproposta and status=0"
-        s2Commandupdatepc.Parameters.Add("ppropostacancela", OleDb.OleDbType.Integer)
-        s2Commandupdatepc.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
+        Dim sCommandupdatepc As New OleDb.OleDbCommand
+        sCommandupdatepc.Connection = cn
+        sCommandupdatepc.CommandText = "update com_parcelas set status=2,propostacancela=@ppropostacancela where chaveproposta=@pchaveproposta and status=0"
+        sCommandupdatepc.Parameters.Add("ppropostacancela", OleDb.OleDbType.Integer)
+        sCommandupdatepc.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
         'renovar parcelas automaticas
         Dim sCommandespecupdatep As New OleDb.OleDbCommand
         sCommandespecupdatep.Connection = cn
@@ -405,11 +405,11 @@ Partial Public Class frmPropostaPessoas
         sPropostaCommandquery.Transaction = scbcdim
         sCommandinsertca.Transaction = scbcdim
         sCommandexcluirco.Transaction = scbcdim
-        sCommandinsertSegur2.Transaction = scbcdim
-        sCommandaltersegur2.Transaction = scbcdim
-        sCommandlocaliten2.Transaction = scbcdim
-        sCommandinsertSegur5.Transaction = scbcdim
-        sCommandinsertSegur2c.Transaction = scbcdim
+        sCommandinsertitem.Transaction = scbcdim
+        sCommandalteritem.Transaction = scbcdim
+        sCommandlocalitem.Transaction = scbcdim
+        sCommandinsertcob.Transaction = scbcdim
+        sCommandinsertclau.Transaction = scbcdim
         sCommandinsertci.Transaction = scbcdim
         sCommandexcluircob.Transaction = scbcdim
         sCommandexcluirclau.Transaction = scbcdim
@@ -417,7 +417,7 @@ Partial Public Class frmPropostaPessoas
         sPropostaCommandinsertcompl.Transaction = scbcdim
         sPropostaCommandupdateorigem.Transaction = scbcdim
         sPropostaCommandcancela.Transaction = scbcdim
-        s2Commandupdatepc.Transaction = scbcdim
+        sCommandupdatepc.Transaction = scbcdim
         sCommandespecupdatep.Transaction = scbcdim
         sPropostaCommandsql.Transaction = scbcdim
         sCoberturapjCommanddelete.Transaction = scbcdim
@@ -497,14 +497,14 @@ Partial Public Class frmPropostaPessoas
                 'parcelas
                 'query auxiliar
                 drAuxproposta = sPropostaCommandsql.ExecuteReader()
-                s2Commandupdatepc.Parameters("ppropostacancela").Value = wi_chaveproposta
+                sCommandupdatepc.Parameters("ppropostacancela").Value = wi_chaveproposta
                 sCommandespecupdatep.Parameters("ppropostacancela").Value = wi_chaveproposta
                 ' For each proposal of the chain, every open (status 0) row in com_parcelas is
                 ' cancelled. A row in seg_parcelas is cancelled only when due strictly after the
                 ' new start date: one due on that same date stays open.
                 While drAuxproposta.Read()
-                    s2Commandupdatepc.Parameters("pchaveproposta").Value = drAuxproposta.GetInt32(0)
-                    s2Commandupdatepc.ExecuteNonQuery()
+                    sCommandupdatepc.Parameters("pchaveproposta").Value = drAuxproposta.GetInt32(0)
+                    sCommandupdatepc.ExecuteNonQuery()
                     '
                     sCommandespecupdatep.Parameters("pchaveproposta").Value = drAuxproposta.GetInt32(0)
                     sCommandespecupdatep.Parameters("pdata").Value = dteInicio.DateTime
@@ -618,45 +618,45 @@ Partial Public Class frmPropostaPessoas
                 ' updated in place under its existing key. In every other mode all rows are
                 ' inserted, because the proposal itself is new.
                 If wn_auxtipoproposta <> 2 Or ctrl_linha("chaveitem") >= 100000000 Then
-                    sCommandinsertSegur2.Parameters("pchaveproposta").Value = wi_chaveproposta
-                    sCommandinsertSegur2.Parameters("ptitular").Value = ctrl_linha("titular")
-                    sCommandinsertSegur2.Parameters("pnascimento").Value = ctrl_linha("nascimento")
-                    sCommandinsertSegur2.Parameters("pecivil").Value = ctrl_linha("ecivil")
-                    sCommandinsertSegur2.Parameters("psexo").Value = ctrl_linha("sexo")
-                    sCommandinsertSegur2.Parameters("pdtinclusao").Value = ctrl_linha("dtinclusao")
-                    sCommandinsertSegur2.Parameters("pdtiniciovig").Value = ctrl_linha("dtiniciovig")
-                    sCommandinsertSegur2.Parameters("pstatus").Value = ctrl_linha("status")
-                    sCommandinsertSegur2.Parameters("pdtexclusao").Value = ctrl_linha("dtexclusao")
-                    sCommandinsertSegur2.Parameters("pdtfinalvig").Value = ctrl_linha("dtfinalvig")
-                    sCommandinsertSegur2.Parameters("pnomemae").Value = ctrl_linha("nomemae")
-                    sCommandinsertSegur2.Parameters("pci").Value = ctrl_linha("ci")
-                    sCommandinsertSegur2.Parameters("pcpftitular").Value = ctrl_linha("cpftitular")
-                    sCommandinsertSegur2.Parameters("pobsitem").Value = ctrl_linha("obsitem")
-                    sCommandinsertSegur2.ExecuteNonQuery()
+                    sCommandinsertitem.Parameters("pchaveproposta").Value = wi_chaveproposta
+                    sCommandinsertitem.Parameters("ptitular").Value = ctrl_linha("titular")
+                    sCommandinsertitem.Parameters("pnascimento").Value = ctrl_linha("nascimento")
+                    sCommandinsertitem.Parameters("pecivil").Value = ctrl_linha("ecivil")
+                    sCommandinsertitem.Parameters("psexo").Value = ctrl_linha("sexo")
+                    sCommandinsertitem.Parameters("pdtinclusao").Value = ctrl_linha("dtinclusao")
+                    sCommandinsertitem.Parameters("pdtiniciovig").Value = ctrl_linha("dtiniciovig")
+                    sCommandinsertitem.Parameters("pstatus").Value = ctrl_linha("status")
+                    sCommandinsertitem.Parameters("pdtexclusao").Value = ctrl_linha("dtexclusao")
+                    sCommandinsertitem.Parameters("pdtfinalvig").Value = ctrl_linha("dtfinalvig")
+                    sCommandinsertitem.Parameters("pnomemae").Value = ctrl_linha("nomemae")
+                    sCommandinsertitem.Parameters("pci").Value = ctrl_linha("ci")
+                    sCommandinsertitem.Parameters("pcpftitular").Value = ctrl_linha("cpftitular")
+                    sCommandinsertitem.Parameters("pobsitem").Value = ctrl_linha("obsitem")
+                    sCommandinsertitem.ExecuteNonQuery()
                     'pegando a chave do item
-                    sCommandlocaliten2.Parameters("pchaveproposta").Value = wi_chaveproposta
+                    sCommandlocalitem.Parameters("pchaveproposta").Value = wi_chaveproposta
                     ' The new item key is read back as the highest chaveitem under this proposal.
                     ' This must run right after the insert above and inside the same transaction.
                     ' The child rows below are written with this key, not with the key shown on
                     ' screen.
-                    wi_chaveitem = sCommandlocaliten2.ExecuteScalar()
+                    wi_chaveitem = sCommandlocalitem.ExecuteScalar()
                 Else
                     'demais itens pode alterar
-                    sCommandaltersegur2.Parameters("ptitular").Value = ctrl_linha("titular")
-                    sCommandaltersegur2.Parameters("pnascimento").Value = ctrl_linha("nascimento")
-                    sCommandaltersegur2.Parameters("pecivil").Value = ctrl_linha("ecivil")
-                    sCommandaltersegur2.Parameters("psexo").Value = ctrl_linha("sexo")
-                    sCommandaltersegur2.Parameters("pdtinclusao").Value = ctrl_linha("dtinclusao")
-                    sCommandaltersegur2.Parameters("pdtiniciovig").Value = ctrl_linha("dtiniciovig")
-                    sCommandaltersegur2.Parameters("pstatus").Value = ctrl_linha("status")
-                    sCommandaltersegur2.Parameters("pdtexclusao").Value = ctrl_linha("dtexclusao")
-                    sCommandaltersegur2.Parameters("pdtfinalvig").Value = ctrl_linha("dtfinalvig")
-                    sCommandaltersegur2.Parameters("pnomemae").Value = ctrl_linha("nomemae")
-                    sCommandaltersegur2.Parameters("pci").Value = ctrl_linha("ci")
-                    sCommandaltersegur2.Parameters("pcpftitular").Value = ctrl_linha("cpftitular")
-                    sCommandaltersegur2.Parameters("pobsitem").Value = ctrl_linha("obsitem")
-                    sCommandaltersegur2.Parameters("pchaveitem").Value = ctrl_linha("chaveitem")
-                    sCommandaltersegur2.ExecuteNonQuery()
+                    sCommandalteritem.Parameters("ptitular").Value = ctrl_linha("titular")
+                    sCommandalteritem.Parameters("pnascimento").Value = ctrl_linha("nascimento")
+                    sCommandalteritem.Parameters("pecivil").Value = ctrl_linha("ecivil")
+                    sCommandalteritem.Parameters("psexo").Value = ctrl_linha("sexo")
+                    sCommandalteritem.Parameters("pdtinclusao").Value = ctrl_linha("dtinclusao")
+                    sCommandalteritem.Parameters("pdtiniciovig").Value = ctrl_linha("dtiniciovig")
+                    sCommandalteritem.Parameters("pstatus").Value = ctrl_linha("status")
+                    sCommandalteritem.Parameters("pdtexclusao").Value = ctrl_linha("dtexclusao")
+                    sCommandalteritem.Parameters("pdtfinalvig").Value = ctrl_linha("dtfinalvig")
+                    sCommandalteritem.Parameters("pnomemae").Value = ctrl_linha("nomemae")
+                    sCommandalteritem.Parameters("pci").Value = ctrl_linha("ci")
+                    sCommandalteritem.Parameters("pcpftitular").Value = ctrl_linha("cpftitular")
+                    sCommandalteritem.Parameters("pobsitem").Value = ctrl_linha("obsitem")
+                    sCommandalteritem.Parameters("pchaveitem").Value = ctrl_linha("chaveitem")
+                    sCommandalteritem.ExecuteNonQuery()
                     ' An existing item keeps its key, so its child rows are rewritten under the
                     ' key they already had.
                     wi_chaveitem = ctrl_linha("chaveitem")
@@ -680,11 +680,11 @@ Partial Public Class frmPropostaPessoas
                     ' wi_chaveitem, the database key, which is how newly added people keep their
                     ' coverages and other child rows.
                     If ctrl_linha("chaveitem") = DsetPessoas.seg_itenspessoas.Rows(wi)("chaveitem") Then
-                        sCommandinsertSegur5.Parameters("pchaveitem").Value = wi_chaveitem
-                        sCommandinsertSegur5.Parameters("pchavecobertura").Value = ctrl_linha("chavecobertura")
-                        sCommandinsertSegur5.Parameters("pvalorsegurado").Value = ctrl_linha("valorsegurado")
-                        sCommandinsertSegur5.Parameters("pcontribuicao").Value = ctrl_linha("contribuicao")
-                        sCommandinsertSegur5.ExecuteNonQuery()
+                        sCommandinsertcob.Parameters("pchaveitem").Value = wi_chaveitem
+                        sCommandinsertcob.Parameters("pchavecobertura").Value = ctrl_linha("chavecobertura")
+                        sCommandinsertcob.Parameters("pvalorsegurado").Value = ctrl_linha("valorsegurado")
+                        sCommandinsertcob.Parameters("pcontribuicao").Value = ctrl_linha("contribuicao")
+                        sCommandinsertcob.ExecuteNonQuery()
                     End If
                     ctrl_linha = Nothing
                 Next
@@ -708,9 +708,9 @@ Partial Public Class frmPropostaPessoas
                     ' Clauses are matched by screen key and stored under the database key, the
                     ' same way as coverages.
                     If DsetPessoas.seg_itensclausula.Rows(wi2)("chaveitem") = DsetPessoas.seg_itenspessoas.Rows(wi)("chaveitem") Then
-                        sCommandinsertSegur2c.Parameters("pchaveitem").Value = wi_chaveitem
-                        sCommandinsertSegur2c.Parameters("pchaveclausula").Value = DsetPessoas.seg_itensclausula.Rows(wi2)("chaveclausula")
-                        sCommandinsertSegur2c.ExecuteNonQuery()
+                        sCommandinsertclau.Parameters("pchaveitem").Value = wi_chaveitem
+                        sCommandinsertclau.Parameters("pchaveclausula").Value = DsetPessoas.seg_itensclausula.Rows(wi2)("chaveclausula")
+                        sCommandinsertclau.ExecuteNonQuery()
                     End If
                 Next
                 'dependentes
