@@ -145,11 +145,11 @@ Partial Public Class frmPropostaPessoas
         '
         'altera proposta
         '
-        Dim sPropostaCommandinsertcompl As New OleDb.OleDbCommand
-        sPropostaCommandinsertcompl.Connection = cn
-        sPropostaCommandinsertcompl.CommandText = "update seg_proposta set origem=@porigem where chaveproposta=@pchaveproposta"
-        sPropostaCommandinsertcompl.Parameters.Add("porigem", OleDb.OleDbType.Integer)
-        sPropostaCommandinsertcompl.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
+        Dim sPropostaCommandupdatecompl As New OleDb.OleDbCommand
+        sPropostaCommandupdatecompl.Connection = cn
+        sPropostaCommandupdatecompl.CommandText = "update seg_proposta set origem=@porigem where chaveproposta=@pchaveproposta"
+        sPropostaCommandupdatecompl.Parameters.Add("porigem", OleDb.OleDbType.Integer)
+        sPropostaCommandupdatecompl.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
         '
         'cancelar proposta origem - automatica
         '
@@ -414,7 +414,7 @@ Partial Public Class frmPropostaPessoas
         sCommandexcluircob.Transaction = scbcdim
         sCommandexcluirclau.Transaction = scbcdim
         sCommandexcluirca.Transaction = scbcdim
-        sPropostaCommandinsertcompl.Transaction = scbcdim
+        sPropostaCommandupdatecompl.Transaction = scbcdim
         sPropostaCommandupdateorigem.Transaction = scbcdim
         sPropostaCommandcancela.Transaction = scbcdim
         sCommandupdatepc.Transaction = scbcdim
@@ -474,19 +474,19 @@ Partial Public Class frmPropostaPessoas
                 wi_chaveproposta = wn_auxchaveproposta
             End If
             If wn_auxtipoproposta <> 2 Then
-                sPropostaCommandinsertcompl.Parameters("pchaveproposta").Value = wi_chaveproposta
+                sPropostaCommandupdatecompl.Parameters("pchaveproposta").Value = wi_chaveproposta
                 ' Modes 1, 3 and 4 make the proposal the origin of its own chain. Modes 5 and 6
                 ' join the chain of the proposal loaded on screen. Mode 2 never reaches this
                 ' point, so an edit leaves origem unchanged.
                 Select Case wn_auxtipoproposta
                     Case 1, 3, 4
-                        sPropostaCommandinsertcompl.Parameters("porigem").Value = wi_chaveproposta
+                        sPropostaCommandupdatecompl.Parameters("porigem").Value = wi_chaveproposta
                     Case 5, 6
-                        sPropostaCommandinsertcompl.Parameters("porigem").Value = DsetPropostas.proposta.Rows(0)("origem")
+                        sPropostaCommandupdatecompl.Parameters("porigem").Value = DsetPropostas.proposta.Rows(0)("origem")
                 End Select
                 ' This runs for every mode except 2, so a new proposal always gets its origem
                 ' before the renewal step below reads origins.
-                sPropostaCommandinsertcompl.ExecuteNonQuery()
+                sPropostaCommandupdatecompl.ExecuteNonQuery()
             End If
             '****************************************************
             '***********RENOVAÇÃO DE PARCELAS*********************
