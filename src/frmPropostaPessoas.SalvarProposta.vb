@@ -394,43 +394,43 @@ Partial Public Class frmPropostaPessoas
         '********************************FIM COMANDOS DE GRAVACAO***************************************
         '
         '
-        Dim scbcdim As OleDb.OleDbTransaction
+        Dim sTransacao As OleDb.OleDbTransaction
         ' abrir_cn must leave cn open, since BeginTransaction fails on a closed connection.
         Call abrir_cn()
-        scbcdim = cn.BeginTransaction 'INICIO DA TRANSACAO
+        sTransacao = cn.BeginTransaction 'INICIO DA TRANSACAO
         '
-        sPastaCommandinsert.Transaction = scbcdim
-        sPastaCommandquery.Transaction = scbcdim
-        sPropostaCommandinsert.Transaction = scbcdim
-        sPropostaCommandquery.Transaction = scbcdim
-        sCommandinsertca.Transaction = scbcdim
-        sCommandexcluirco.Transaction = scbcdim
-        sCommandinsertitem.Transaction = scbcdim
-        sCommandalteritem.Transaction = scbcdim
-        sCommandlocalitem.Transaction = scbcdim
-        sCommandinsertcob.Transaction = scbcdim
-        sCommandinsertclau.Transaction = scbcdim
-        sCommandinsertci.Transaction = scbcdim
-        sCommandexcluircob.Transaction = scbcdim
-        sCommandexcluirclau.Transaction = scbcdim
-        sCommandexcluirca.Transaction = scbcdim
-        sPropostaCommandupdatecompl.Transaction = scbcdim
-        sPropostaCommandupdateorigem.Transaction = scbcdim
-        sPropostaCommandcancela.Transaction = scbcdim
-        sCommandupdatepc.Transaction = scbcdim
-        sCommandespecupdatep.Transaction = scbcdim
-        sPropostaCommandsql.Transaction = scbcdim
-        sCoberturapjCommanddelete.Transaction = scbcdim
-        sSinistroCommandselect.Transaction = scbcdim
-        sSinistroCommanddeleteprocesso.Transaction = scbcdim
-        sSinistroCommanddeletehistoric.Transaction = scbcdim
-        sComandItens.Transaction = scbcdim
-        sCommandinsertdep.Transaction = scbcdim
-        sCommandinsertben.Transaction = scbcdim
-        sCommandinsertmov.Transaction = scbcdim
-        sCommandexcluirdep.Transaction = scbcdim
-        sCommandexcluirben.Transaction = scbcdim
-        sCommandexcluirmov.Transaction = scbcdim
+        sPastaCommandinsert.Transaction = sTransacao
+        sPastaCommandquery.Transaction = sTransacao
+        sPropostaCommandinsert.Transaction = sTransacao
+        sPropostaCommandquery.Transaction = sTransacao
+        sCommandinsertca.Transaction = sTransacao
+        sCommandexcluirco.Transaction = sTransacao
+        sCommandinsertitem.Transaction = sTransacao
+        sCommandalteritem.Transaction = sTransacao
+        sCommandlocalitem.Transaction = sTransacao
+        sCommandinsertcob.Transaction = sTransacao
+        sCommandinsertclau.Transaction = sTransacao
+        sCommandinsertci.Transaction = sTransacao
+        sCommandexcluircob.Transaction = sTransacao
+        sCommandexcluirclau.Transaction = sTransacao
+        sCommandexcluirca.Transaction = sTransacao
+        sPropostaCommandupdatecompl.Transaction = sTransacao
+        sPropostaCommandupdateorigem.Transaction = sTransacao
+        sPropostaCommandcancela.Transaction = sTransacao
+        sCommandupdatepc.Transaction = sTransacao
+        sCommandespecupdatep.Transaction = sTransacao
+        sPropostaCommandsql.Transaction = sTransacao
+        sCoberturapjCommanddelete.Transaction = sTransacao
+        sSinistroCommandselect.Transaction = sTransacao
+        sSinistroCommanddeleteprocesso.Transaction = sTransacao
+        sSinistroCommanddeletehistoric.Transaction = sTransacao
+        sComandItens.Transaction = sTransacao
+        sCommandinsertdep.Transaction = sTransacao
+        sCommandinsertben.Transaction = sTransacao
+        sCommandinsertmov.Transaction = sTransacao
+        sCommandexcluirdep.Transaction = sTransacao
+        sCommandexcluirben.Transaction = sTransacao
+        sCommandexcluirmov.Transaction = sTransacao
         '
         Try
             '
@@ -806,7 +806,7 @@ Partial Public Class frmPropostaPessoas
                 '
             Next
             '
-            scbcdim.Commit() 'COMMIT NO BANCO DE DADOS
+            sTransacao.Commit() 'COMMIT NO BANCO DE DADOS
             ' The commit comes before closing and disposing. wl_confirma tells the caller that the
             ' save went through.
             cn.Close()
@@ -815,7 +815,7 @@ Partial Public Class frmPropostaPessoas
         Catch ex As Exception
             ' Everything done since BeginTransaction is undone, wl_confirma stays False and the
             ' form remains open, so the user can try again.
-            scbcdim.Rollback() 'ROOL BACK NO BANCO DE DADOS
+            sTransacao.Rollback() 'ROOL BACK NO BANCO DE DADOS
             Call erro_comum()
             wl_confirma = False
         End Try
