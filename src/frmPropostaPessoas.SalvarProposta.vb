@@ -387,10 +387,10 @@ Partial Public Class frmPropostaPessoas
         '
         '*****************ITENS SEGUROS************************
         '
-        Dim sComandItens As New OleDb.OleDbCommand
-        sComandItens.Connection = cn
-        sComandItens.CommandText = "delete from seg_itenspessoas where chaveitem=@pchaveitem"
-        sComandItens.Parameters.Add("pchaveitem", OleDb.OleDbType.Integer)
+        Dim sCommandexcluiritem As New OleDb.OleDbCommand
+        sCommandexcluiritem.Connection = cn
+        sCommandexcluiritem.CommandText = "delete from seg_itenspessoas where chaveitem=@pchaveitem"
+        sCommandexcluiritem.Parameters.Add("pchaveitem", OleDb.OleDbType.Integer)
         '********************************FIM COMANDOS DE GRAVACAO***************************************
         '
         '
@@ -424,7 +424,7 @@ Partial Public Class frmPropostaPessoas
         sSinistroCommandselect.Transaction = sTransacao
         sSinistroCommanddeleteprocesso.Transaction = sTransacao
         sSinistroCommanddeletehistoric.Transaction = sTransacao
-        sComandItens.Transaction = sTransacao
+        sCommandexcluiritem.Transaction = sTransacao
         sCommandinsertdep.Transaction = sTransacao
         sCommandinsertben.Transaction = sTransacao
         sCommandinsertmov.Transaction = sTransacao
@@ -598,9 +598,9 @@ Partial Public Class frmPropostaPessoas
                         sSinistroCommanddeleteprocesso.ExecuteNonQuery()
                         '
                         'excluir item
-                        sComandItens.Parameters("pchaveitem").Value = ctrl_item("chaveitem")
+                        sCommandexcluiritem.Parameters("pchaveitem").Value = ctrl_item("chaveitem")
                         ' The person row goes last, after all rows that refer to its chaveitem.
-                        sComandItens.ExecuteNonQuery()
+                        sCommandexcluiritem.ExecuteNonQuery()
                     End If
                     ctrl_item = Nothing
                 Next
