@@ -34,14 +34,14 @@ Partial Public Class frmPropostaRE
             fraEndereco.Visible = False
         End If
 
-        Dim cm1 As New OleDb.OleDbCommand
-        cm1.Connection = cn
-        cm1.CommandText = "select tipoproposta from seg_proposta where chaveproposta=@pchaveproposta"
-        cm1.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
-        cm1.Parameters("pchaveproposta").Value = wn_auxchaveproposta
+        Dim cmd As New OleDb.OleDbCommand
+        cmd.Connection = cn
+        cmd.CommandText = "select tipoproposta from seg_proposta where chaveproposta=@pchaveproposta"
+        cmd.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
+        cmd.Parameters("pchaveproposta").Value = wn_auxchaveproposta
         ' A new proposal has no row, so the result is Nothing, which becomes 0 here. Only the
         ' value 4, a cancellation, changes the list loaded below.
-        Dim wn_tipopropostaexistente As Integer = cm1.ExecuteScalar
+        Dim wn_tipopropostaexistente As Integer = cmd.ExecuteScalar
 
         ApoiotipopropostaTableAdapter.Connection = cn
         ' Type 2 edits an endorsement, whose existing type picks the list. Type 6 creates a
@@ -507,17 +507,17 @@ Partial Public Class frmPropostaRE
 
     Function carrega_tipos_endosso()
         ApoiotipoendossoTableAdapter.Connection = cn
-        Dim wn_tmp As Integer
+        Dim wn_tipocombo As Integer
         ' With nothing selected, the first proposal type decides the endorsement frame.
         If cmbTipoProposta.ItemIndex = -1 Then
-            wn_tmp = 0
+            wn_tipocombo = 0
         Else
-            wn_tmp = cmbTipoProposta.ItemIndex
+            wn_tipocombo = cmbTipoProposta.ItemIndex
         End If
         ' Flag "N" means no endorsement: reasons and texts are cleared. "E" loads reasons without
         ' cancellation, and "C" loads cancellation reasons. Any other value leaves the frame as it
         ' is.
-        Select Case DsetApoio.apoiotipoproposta.Rows(wn_tmp)("endosso")
+        Select Case DsetApoio.apoiotipoproposta.Rows(wn_tipocombo)("endosso")
             Case "N"
                 DsetApoio.apoiotipoendosso.Rows.Clear()
                 txtComplemento.Text = ""
