@@ -52,7 +52,7 @@ Partial Public Class frmPropostaRE
         Dim comm1 As New OleDb.OleDbCommand
         Dim li_i As Integer
         Dim li_x As Integer
-        Dim wn_gravar As Boolean
+        Dim wl_gravar As Boolean
         Dim wrw As DataRow
 
         ' "C" marks a proposal-level field for the shared field dialog; the item-level button sets
@@ -75,17 +75,17 @@ Partial Public Class frmPropostaRE
             cn.Close()
             For li_i = 0 To wDs1.Tables(0).Rows.Count - 1
                 With wDs1.Tables(0)
-                    wn_gravar = True
+                    wl_gravar = True
                     ' Existing rows are kept, so values already typed in unb_descricao or unb_data
                     ' survive, and only chavecampo values not yet listed are appended. Example:
                     ' with 1 and 2 listed and 1, 2 and 5 in the database, only 5 is appended.
                     For li_x = 0 To DsetPropostas.apoiocampossegurocapa.Rows.Count - 1
                         If .Rows(li_i).Item("chavecampo") = DsetPropostas.apoiocampossegurocapa.Rows(li_x).Item("chavecampo") Then
-                            wn_gravar = False
+                            wl_gravar = False
                             Exit For
                         End If
                     Next
-                    If wn_gravar Then
+                    If wl_gravar Then
                         wrw = DsetPropostas.apoiocampossegurocapa.NewRow
                         wrw.Item("chavecampo") = wDs1.Tables(0).Rows(li_i).Item("chavecampo")
                         wrw.Item("codramo") = wDs1.Tables(0).Rows(li_i).Item("codramo")
@@ -407,7 +407,7 @@ Partial Public Class frmPropostaRE
         Dim comm1 As New OleDb.OleDbCommand
         Dim li_i As Integer
         Dim li_x As Integer
-        Dim wn_gravar As Boolean
+        Dim wl_gravar As Boolean
         Dim wrw As DataRow
 
         ' "I" marks an item-level field for the shared field dialog.
@@ -425,16 +425,16 @@ Partial Public Class frmPropostaRE
             cn.Close()
             For li_i = 0 To wDs1.Tables(0).Rows.Count - 1
                 With wDs1.Tables(0)
-                    wn_gravar = True
+                    wl_gravar = True
                     ' Same merge as the proposal-level list: only unseen chavecampo values are
                     ' appended, so answers already typed stay in place.
                     For li_x = 0 To DsetPropostas.apoiocamposseguroitem.Rows.Count - 1
                         If .Rows(li_i).Item("chavecampo") = DsetPropostas.apoiocamposseguroitem.Rows(li_x).Item("chavecampo") Then
-                            wn_gravar = False
+                            wl_gravar = False
                             Exit For
                         End If
                     Next
-                    If wn_gravar Then
+                    If wl_gravar Then
                         wrw = DsetPropostas.apoiocamposseguroitem.NewRow
                         wrw.Item("chavecampo") = wDs1.Tables(0).Rows(li_i).Item("chavecampo")
                         wrw.Item("codramo") = wDs1.Tables(0).Rows(li_i).Item("codramo")
