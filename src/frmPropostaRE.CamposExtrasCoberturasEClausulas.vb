@@ -47,9 +47,9 @@ Partial Public Class frmPropostaRE
     End Sub
     Private Sub cmdNovoCampoCapa_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNovoCampoCapa.Click
 
-        Dim wDs1 As New DataSet
-        Dim sqlDa1 As New OleDb.OleDbDataAdapter
-        Dim comm1 As New OleDb.OleDbCommand
+        Dim wDs As New DataSet
+        Dim sqlDa As New OleDb.OleDbDataAdapter
+        Dim comm As New OleDb.OleDbCommand
         Dim li_i As Integer
         Dim li_x As Integer
         Dim wl_gravar As Boolean
@@ -63,18 +63,18 @@ Partial Public Class frmPropostaRE
         wl_confirmanivel2 = False
         frmCamposSeguroManutencao.ShowDialog()
         If wl_confirmanivel2 Then
-            comm1.Connection = cn
+            comm.Connection = cn
             ' The field list for the branch in ramos row 0 is read again. The connection is opened
             ' just for the fill and closed right after.
-            comm1.CommandText = "select * from apoiocampossegurocapa where codramo=@pcodramo order by ordem"
-            comm1.Parameters.Add("pcodramo", OleDb.OleDbType.Integer)
-            comm1.Parameters.Item("pcodramo").Value = DsetCadastro.ramos.Rows(0).Item("codramo")
+            comm.CommandText = "select * from apoiocampossegurocapa where codramo=@pcodramo order by ordem"
+            comm.Parameters.Add("pcodramo", OleDb.OleDbType.Integer)
+            comm.Parameters.Item("pcodramo").Value = DsetCadastro.ramos.Rows(0).Item("codramo")
             abrir_cn()
-            sqlDa1 = New OleDb.OleDbDataAdapter(comm1)
-            sqlDa1.Fill(wDs1)
+            sqlDa = New OleDb.OleDbDataAdapter(comm)
+            sqlDa.Fill(wDs)
             cn.Close()
-            For li_i = 0 To wDs1.Tables(0).Rows.Count - 1
-                With wDs1.Tables(0)
+            For li_i = 0 To wDs.Tables(0).Rows.Count - 1
+                With wDs.Tables(0)
                     wl_gravar = True
                     ' Existing rows are kept, so values already typed in unb_descricao or unb_data
                     ' survive, and only chavecampo values not yet listed are appended. Example:
@@ -87,11 +87,11 @@ Partial Public Class frmPropostaRE
                     Next
                     If wl_gravar Then
                         wrw = DsetPropostas.apoiocampossegurocapa.NewRow
-                        wrw.Item("chavecampo") = wDs1.Tables(0).Rows(li_i).Item("chavecampo")
-                        wrw.Item("codramo") = wDs1.Tables(0).Rows(li_i).Item("codramo")
-                        wrw.Item("descricao") = wDs1.Tables(0).Rows(li_i).Item("descricao")
-                        wrw.Item("tipodado") = wDs1.Tables(0).Rows(li_i).Item("tipodado")
-                        wrw.Item("ordem") = wDs1.Tables(0).Rows(li_i).Item("ordem")
+                        wrw.Item("chavecampo") = wDs.Tables(0).Rows(li_i).Item("chavecampo")
+                        wrw.Item("codramo") = wDs.Tables(0).Rows(li_i).Item("codramo")
+                        wrw.Item("descricao") = wDs.Tables(0).Rows(li_i).Item("descricao")
+                        wrw.Item("tipodado") = wDs.Tables(0).Rows(li_i).Item("tipodado")
+                        wrw.Item("ordem") = wDs.Tables(0).Rows(li_i).Item("ordem")
                         DsetPropostas.apoiocampossegurocapa.Rows.Add(wrw)
                     End If
                 End With
@@ -402,9 +402,9 @@ Partial Public Class frmPropostaRE
 
     Private Sub cmdNovoCampoItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNovoCampoItem.Click
 
-        Dim wDs1 As New DataSet
-        Dim sqlDa1 As New OleDb.OleDbDataAdapter
-        Dim comm1 As New OleDb.OleDbCommand
+        Dim wDs As New DataSet
+        Dim sqlDa As New OleDb.OleDbDataAdapter
+        Dim comm As New OleDb.OleDbCommand
         Dim li_i As Integer
         Dim li_x As Integer
         Dim wl_gravar As Boolean
@@ -415,16 +415,16 @@ Partial Public Class frmPropostaRE
         wl_confirmanivel2 = False
         frmCamposSeguroManutencao.ShowDialog()
         If wl_confirmanivel2 Then
-            comm1.Connection = cn
-            comm1.CommandText = "select * from apoiocamposseguroitem where codramo=@pcodramo order by ordem"
-            comm1.Parameters.Add("pcodramo", OleDb.OleDbType.Integer)
-            comm1.Parameters.Item("pcodramo").Value = DsetCadastro.ramos.Rows(0).Item("codramo")
+            comm.Connection = cn
+            comm.CommandText = "select * from apoiocamposseguroitem where codramo=@pcodramo order by ordem"
+            comm.Parameters.Add("pcodramo", OleDb.OleDbType.Integer)
+            comm.Parameters.Item("pcodramo").Value = DsetCadastro.ramos.Rows(0).Item("codramo")
             abrir_cn()
-            sqlDa1 = New OleDb.OleDbDataAdapter(comm1)
-            sqlDa1.Fill(wDs1)
+            sqlDa = New OleDb.OleDbDataAdapter(comm)
+            sqlDa.Fill(wDs)
             cn.Close()
-            For li_i = 0 To wDs1.Tables(0).Rows.Count - 1
-                With wDs1.Tables(0)
+            For li_i = 0 To wDs.Tables(0).Rows.Count - 1
+                With wDs.Tables(0)
                     wl_gravar = True
                     ' Same merge as the proposal-level list: only unseen chavecampo values are
                     ' appended, so answers already typed stay in place.
@@ -436,11 +436,11 @@ Partial Public Class frmPropostaRE
                     Next
                     If wl_gravar Then
                         wrw = DsetPropostas.apoiocamposseguroitem.NewRow
-                        wrw.Item("chavecampo") = wDs1.Tables(0).Rows(li_i).Item("chavecampo")
-                        wrw.Item("codramo") = wDs1.Tables(0).Rows(li_i).Item("codramo")
-                        wrw.Item("descricao") = wDs1.Tables(0).Rows(li_i).Item("descricao")
-                        wrw.Item("tipodado") = wDs1.Tables(0).Rows(li_i).Item("tipodado")
-                        wrw.Item("ordem") = wDs1.Tables(0).Rows(li_i).Item("ordem")
+                        wrw.Item("chavecampo") = wDs.Tables(0).Rows(li_i).Item("chavecampo")
+                        wrw.Item("codramo") = wDs.Tables(0).Rows(li_i).Item("codramo")
+                        wrw.Item("descricao") = wDs.Tables(0).Rows(li_i).Item("descricao")
+                        wrw.Item("tipodado") = wDs.Tables(0).Rows(li_i).Item("tipodado")
+                        wrw.Item("ordem") = wDs.Tables(0).Rows(li_i).Item("ordem")
                         DsetPropostas.apoiocamposseguroitem.Rows.Add(wrw)
                     End If
                 End With
