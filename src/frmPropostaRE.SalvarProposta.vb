@@ -33,47 +33,47 @@ Partial Public Class frmPropostaRE
         'que depois irá limpar as coberturas, clausulas, etc
         'montado em modo desbound na funcao consiste_novas_inclusoes
         Dim cmdPasta As New OleDbCommand()
-        Dim cmdPasta1 As New OleDbCommand()
+        Dim cmdBuscaPasta As New OleDbCommand()
         Dim cmdProposta As New OleDbCommand()
-        Dim cmdProposta1 As New OleDbCommand()
+        Dim cmdBuscaProposta As New OleDbCommand()
         Dim cmdDeletaCampos As New OleDbCommand()
         Dim cmdCampos As New OleDbCommand()
         Dim cmdItensRE As New OleDbCommand()
-        Dim cmdItensRE1 As New OleDbCommand()
-        Dim cmdItensRE2 As New OleDbCommand()
+        Dim cmdAtualizaItensRE As New OleDbCommand()
+        Dim cmdBuscaItensRE As New OleDbCommand()
         Dim cmdItensCobertura As New OleDbCommand()
         Dim cmdItensClausulas As New OleDbCommand()
         Dim cmdCamposItem As New OleDbCommand()
         Dim cmdExcluiCoberturas As New OleDbCommand()
         Dim cmdExcluiLigacao As New OleDbCommand()
-        Dim cmdCamposItem1 As New OleDbCommand()
-        Dim cmdProposta2 As New OleDbCommand()
+        Dim cmdExcluiCamposItem As New OleDbCommand()
+        Dim cmdAtualizaOrigem As New OleDbCommand()
         Dim cmdAtualizaStatusPropostaOriginal As New OleDbCommand()
         Dim cmdAtualizaStatusEndosso As New OleDbCommand()
         Dim cmdParcelas As New OleDbCommand()
-        Dim cmdParcelas1 As New OleDbCommand()
+        Dim cmdParcelasSeguro As New OleDbCommand()
         Dim cmdPropostaOriginal As New OleDbCommand()
 
         cmdPasta.Connection = cn
-        cmdPasta1.Connection = cn
+        cmdBuscaPasta.Connection = cn
         cmdProposta.Connection = cn
-        cmdProposta1.Connection = cn
+        cmdBuscaProposta.Connection = cn
         cmdDeletaCampos.Connection = cn
         cmdCampos.Connection = cn
         cmdItensRE.Connection = cn
-        cmdItensRE1.Connection = cn
-        cmdItensRE2.Connection = cn
+        cmdAtualizaItensRE.Connection = cn
+        cmdBuscaItensRE.Connection = cn
         cmdItensCobertura.Connection = cn
         cmdItensClausulas.Connection = cn
         cmdCamposItem.Connection = cn
         cmdExcluiCoberturas.Connection = cn
         cmdExcluiLigacao.Connection = cn
-        cmdCamposItem1.Connection = cn
-        cmdProposta2.Connection = cn
+        cmdExcluiCamposItem.Connection = cn
+        cmdAtualizaOrigem.Connection = cn
         cmdAtualizaStatusPropostaOriginal.Connection = cn
         cmdAtualizaStatusEndosso.Connection = cn
         cmdParcelas.Connection = cn
-        cmdParcelas1.Connection = cn
+        cmdParcelasSeguro.Connection = cn
         cmdPropostaOriginal.Connection = cn
 
         '****************pasta**************************************
@@ -87,9 +87,9 @@ Partial Public Class frmPropostaRE
         ' The new folder key is taken as the highest chavepasta for this codramo, so this read
         ' must come right after the insert, inside the same transaction, with no other seg_pasta
         ' insert for that codramo in between.
-        cmdPasta1.CommandText = "select top 1 chavepasta from seg_pasta where codramo=@pcodramo order by chavepasta desc"
-        cmdPasta1.Parameters.Add("pcodramo", OleDbType.Integer)
-        cmdPasta1.Parameters("pcodramo").Value = stRamo.codramo
+        cmdBuscaPasta.CommandText = "select top 1 chavepasta from seg_pasta where codramo=@pcodramo order by chavepasta desc"
+        cmdBuscaPasta.Parameters.Add("pcodramo", OleDbType.Integer)
+        cmdBuscaPasta.Parameters("pcodramo").Value = stRamo.codramo
 
         Dim dr As OleDbDataReader
         Dim trans As OleDbTransaction
@@ -213,9 +213,9 @@ Partial Public Class frmPropostaRE
         '************************************************
         'proposta origem, passo 6. ajuste endosso de cancelamento alterção
 
-        cmdProposta2.CommandText = "update seg_proposta set origem=@porigem where chaveproposta=@pchaveproposta"
-        cmdProposta2.Parameters.Add("porigem", OleDbType.Integer)
-        cmdProposta2.Parameters.Add("pchaveproposta", OleDbType.Integer)
+        cmdAtualizaOrigem.CommandText = "update seg_proposta set origem=@porigem where chaveproposta=@pchaveproposta"
+        cmdAtualizaOrigem.Parameters.Add("porigem", OleDbType.Integer)
+        cmdAtualizaOrigem.Parameters.Add("pchaveproposta", OleDbType.Integer)
 
         cmdAtualizaStatusPropostaOriginal.CommandText = "update seg_proposta set status=3 where origem=@porigem"
         cmdAtualizaStatusPropostaOriginal.Parameters.Add("porigem", OleDbType.Integer)
@@ -228,9 +228,9 @@ Partial Public Class frmPropostaRE
 
         ' The new proposal key is read as the highest chaveproposta in the folder, so it has to
         ' run right after the proposal insert.
-        cmdProposta1.CommandText = "select top 1 chaveproposta from seg_proposta where chavepasta=@pchavepasta " & _
+        cmdBuscaProposta.CommandText = "select top 1 chaveproposta from seg_proposta where chavepasta=@pchavepasta " & _
                                     "order by chaveproposta desc"
-        cmdProposta1.Parameters.Add("pchavepasta", OleDbType.Integer)
+        cmdBuscaProposta.Parameters.Add("pchavepasta", OleDbType.Integer)
         '******************************************************************
         '******************************************************************
         '******************************************************************
@@ -282,26 +282,26 @@ Partial Public Class frmPropostaRE
         str_sql = str_sql & "bairro=@pbairro,cidade=@pcidade,estado=@pestado,ci=@pci,obsitem=@pobsitem"
         str_sql = str_sql & " where chaveitem=@pchaveitem"
 
-        cmdItensRE1.CommandText = str_sql
+        cmdAtualizaItensRE.CommandText = str_sql
 
-        cmdItensRE1.Parameters.Add("pnitem", OleDbType.Integer)
-        cmdItensRE1.Parameters.Add("pcep", OleDbType.VarChar)
-        cmdItensRE1.Parameters.Add("ptipologradouro", OleDbType.VarChar)
-        cmdItensRE1.Parameters.Add("plogradouro", OleDbType.VarChar)
-        cmdItensRE1.Parameters.Add("pnumero", OleDbType.VarChar)
-        cmdItensRE1.Parameters.Add("pcomplemento", OleDbType.VarChar)
-        cmdItensRE1.Parameters.Add("pbairro", OleDbType.VarChar)
-        cmdItensRE1.Parameters.Add("pcidade", OleDbType.VarChar)
-        cmdItensRE1.Parameters.Add("pestado", OleDbType.VarChar)
-        cmdItensRE1.Parameters.Add("pci", OleDbType.VarChar)
-        cmdItensRE1.Parameters.Add("pobsitem", OleDbType.VarChar)
-        cmdItensRE1.Parameters.Add("pchaveitem", OleDbType.Integer)
+        cmdAtualizaItensRE.Parameters.Add("pnitem", OleDbType.Integer)
+        cmdAtualizaItensRE.Parameters.Add("pcep", OleDbType.VarChar)
+        cmdAtualizaItensRE.Parameters.Add("ptipologradouro", OleDbType.VarChar)
+        cmdAtualizaItensRE.Parameters.Add("plogradouro", OleDbType.VarChar)
+        cmdAtualizaItensRE.Parameters.Add("pnumero", OleDbType.VarChar)
+        cmdAtualizaItensRE.Parameters.Add("pcomplemento", OleDbType.VarChar)
+        cmdAtualizaItensRE.Parameters.Add("pbairro", OleDbType.VarChar)
+        cmdAtualizaItensRE.Parameters.Add("pcidade", OleDbType.VarChar)
+        cmdAtualizaItensRE.Parameters.Add("pestado", OleDbType.VarChar)
+        cmdAtualizaItensRE.Parameters.Add("pci", OleDbType.VarChar)
+        cmdAtualizaItensRE.Parameters.Add("pobsitem", OleDbType.VarChar)
+        cmdAtualizaItensRE.Parameters.Add("pchaveitem", OleDbType.Integer)
 
         ' The new item key is read as the highest chaveitem of the proposal, so it has to run
         ' right after each item insert and before the next one.
-        cmdItensRE2.CommandText = "select top 1 chaveitem from seg_itensre where chaveproposta=@pchaveproposta " & _
+        cmdBuscaItensRE.CommandText = "select top 1 chaveitem from seg_itensre where chaveproposta=@pchaveproposta " & _
                                 "order by chaveitem desc"
-        cmdItensRE2.Parameters.Add("pchaveproposta", OleDbType.Integer)
+        cmdBuscaItensRE.Parameters.Add("pchaveproposta", OleDbType.Integer)
 
         '******************************************************************
         'COBERTURAS DO ITEM
@@ -340,10 +340,10 @@ Partial Public Class frmPropostaRE
         '******************************************************************
         '******************************************************************
         'CAMPOS RE NO PRODUTO
-        cmdCamposItem1.CommandText = "delete from camposseguroitem where codorigem=@pcodorigem and codramo=@pcodramo"
-        cmdCamposItem1.Parameters.Add("pcodorigem", OleDbType.Integer)
-        cmdCamposItem1.Parameters.Add("pcodramo", OleDbType.Integer)
-        cmdCamposItem1.Parameters("pcodramo").Value = stRamo.codramo
+        cmdExcluiCamposItem.CommandText = "delete from camposseguroitem where codorigem=@pcodorigem and codramo=@pcodramo"
+        cmdExcluiCamposItem.Parameters.Add("pcodorigem", OleDbType.Integer)
+        cmdExcluiCamposItem.Parameters.Add("pcodramo", OleDbType.Integer)
+        cmdExcluiCamposItem.Parameters("pcodramo").Value = stRamo.codramo
 
         cmdCamposItem.CommandText = "insert into camposseguroitem " & _
                                     "(codorigem,codramo,codcampo,descricao,data) " & _
@@ -377,11 +377,11 @@ Partial Public Class frmPropostaRE
 
         ' Only seg_parcelas due strictly after the start date are cancelled. With a start on the
         ' 10th, an instalment due on the 10th stays open and one due on the 11th is cancelled.
-        cmdParcelas1.CommandText = "update seg_parcelas set status=2,propostacancela=@ppropostacancela " & _
+        cmdParcelasSeguro.CommandText = "update seg_parcelas set status=2,propostacancela=@ppropostacancela " & _
                                     "where chaveproposta=@pchaveproposta and status=0 and vencimento > @pdata"
-        cmdParcelas1.Parameters.Add("ppropostacancela", OleDbType.Integer)
-        cmdParcelas1.Parameters.Add("pchaveproposta", OleDbType.Integer)
-        cmdParcelas1.Parameters.Add("pdata", OleDbType.Date)
+        cmdParcelasSeguro.Parameters.Add("ppropostacancela", OleDbType.Integer)
+        cmdParcelasSeguro.Parameters.Add("pchaveproposta", OleDbType.Integer)
+        cmdParcelasSeguro.Parameters.Add("pdata", OleDbType.Date)
         '******************************************************************
 
         '******************************************************************
@@ -430,25 +430,25 @@ Partial Public Class frmPropostaRE
         ' would roll the whole save back.
         trans = cn.BeginTransaction
         cmdPasta.Transaction = trans
-        cmdPasta1.Transaction = trans
+        cmdBuscaPasta.Transaction = trans
         cmdProposta.Transaction = trans
-        cmdProposta1.Transaction = trans
+        cmdBuscaProposta.Transaction = trans
         cmdCampos.Transaction = trans
         cmdDeletaCampos.Transaction = trans
         cmdItensRE.Transaction = trans
-        cmdItensRE1.Transaction = trans
-        cmdItensRE2.Transaction = trans
+        cmdAtualizaItensRE.Transaction = trans
+        cmdBuscaItensRE.Transaction = trans
         cmdItensCobertura.Transaction = trans
         cmdItensClausulas.Transaction = trans
         cmdCamposItem.Transaction = trans
         cmdExcluiCoberturas.Transaction = trans
         cmdExcluiLigacao.Transaction = trans
-        cmdCamposItem1.Transaction = trans
-        cmdProposta2.Transaction = trans
+        cmdExcluiCamposItem.Transaction = trans
+        cmdAtualizaOrigem.Transaction = trans
         cmdAtualizaStatusPropostaOriginal.Transaction = trans
         cmdAtualizaStatusEndosso.Transaction = trans
         cmdParcelas.Transaction = trans
-        cmdParcelas1.Transaction = trans
+        cmdParcelasSeguro.Transaction = trans
         cmdPropostaOriginal.Transaction = trans
         cmdLimpaPrejuizos.Transaction = trans
         cmdBuscaSinistro.Transaction = trans
@@ -465,7 +465,7 @@ Partial Public Class frmPropostaRE
 
             Dim wn_chavepasta As Integer
             If wn_auxtipoproposta = 1 Then 'nova inclusao
-                wn_chavepasta = cmdPasta1.ExecuteScalar
+                wn_chavepasta = cmdBuscaPasta.ExecuteScalar
             Else
                 wn_chavepasta = wn_auxchavepasta 'ja existe a pasta por causa de endossos dentro da proposta
             End If
@@ -476,31 +476,31 @@ Partial Public Class frmPropostaRE
 
             cmdProposta.ExecuteNonQuery()
             If wn_auxtipoproposta <> 2 Then
-                cmdProposta1.Parameters("pchavepasta").Value = wn_chavepasta
+                cmdBuscaProposta.Parameters("pchavepasta").Value = wn_chavepasta
             End If
 
             Dim Novachaveproposta As Integer
 
             If wn_auxtipoproposta <> 2 Then
-                Novachaveproposta = cmdProposta1.ExecuteScalar
+                Novachaveproposta = cmdBuscaProposta.ExecuteScalar
             Else
                 Novachaveproposta = wn_auxchaveproposta
             End If
 
             'proposta origem, passo 7. ajuste endosso de cancelamento alterção
             If wn_auxtipoproposta <> 2 Then 'não é alteração
-                cmdProposta2.Parameters("pchaveproposta").Value = Novachaveproposta
+                cmdAtualizaOrigem.Parameters("pchaveproposta").Value = Novachaveproposta
 
                 ' Types 1, 3 and 4 start their own origem group with their own new key. Types 5
                 ' and 6 join the group of the proposal they come from, and that group is what the
                 ' cancellation steps below work on.
                 Select Case wn_auxtipoproposta
                     Case 1, 3, 4 'endosso
-                        cmdProposta2.Parameters("porigem").Value = Novachaveproposta
+                        cmdAtualizaOrigem.Parameters("porigem").Value = Novachaveproposta
                     Case 5, 6 'cancelamento
-                        cmdProposta2.Parameters("porigem").Value = DsetPropostas.proposta.Rows(0).Item("origem")
+                        cmdAtualizaOrigem.Parameters("porigem").Value = DsetPropostas.proposta.Rows(0).Item("origem")
                 End Select
-                cmdProposta2.ExecuteNonQuery()
+                cmdAtualizaOrigem.ExecuteNonQuery()
 
             End If
 
@@ -515,13 +515,13 @@ Partial Public Class frmPropostaRE
                 ' open instalments cancelled with propostacancela pointing at the new proposal.
                 dr = cmdPropostaOriginal.ExecuteReader()
                 cmdParcelas.Parameters("ppropostacancela").Value = Novachaveproposta
-                cmdParcelas1.Parameters("ppropostacancela").Value = Novachaveproposta
+                cmdParcelasSeguro.Parameters("ppropostacancela").Value = Novachaveproposta
                 While dr.Read()
                     cmdParcelas.Parameters("pchaveproposta").Value = dr.GetInt32(0)
                     cmdParcelas.ExecuteNonQuery()
-                    cmdParcelas1.Parameters("pchaveproposta").Value = dr.GetInt32(0)
-                    cmdParcelas1.Parameters("pdata").Value = dteInicio.DateTime
-                    cmdParcelas1.ExecuteNonQuery()
+                    cmdParcelasSeguro.Parameters("pchaveproposta").Value = dr.GetInt32(0)
+                    cmdParcelasSeguro.Parameters("pdata").Value = dteInicio.DateTime
+                    cmdParcelasSeguro.ExecuteNonQuery()
                 End While
                 dr.Close()
             End If
@@ -572,8 +572,8 @@ Partial Public Class frmPropostaRE
                             cmdExcluiLigacao.Parameters("pchaveitem").Value = .Item("chaveitem")
                             cmdExcluiLigacao.ExecuteNonQuery()
 
-                            cmdCamposItem1.Parameters("pcodorigem").Value = .Item("chaveitem")
-                            cmdCamposItem1.ExecuteNonQuery()
+                            cmdExcluiCamposItem.Parameters("pcodorigem").Value = .Item("chaveitem")
+                            cmdExcluiCamposItem.ExecuteNonQuery()
 
 
                             'buscando sinistros existentes no item em referencia
@@ -646,36 +646,36 @@ Partial Public Class frmPropostaRE
 
                         cmdItensRE.ExecuteNonQuery()
 
-                        cmdItensRE2.Parameters("pchaveproposta").Value = Novachaveproposta
+                        cmdBuscaItensRE.Parameters("pchaveproposta").Value = Novachaveproposta
                         ' novachaveitem is the key every child row of this item is written with:
                         ' freshly read for inserts, the existing key for updates.
-                        novachaveitem = cmdItensRE2.ExecuteScalar
+                        novachaveitem = cmdBuscaItensRE.ExecuteScalar
                     Else
-                        cmdItensRE1.Parameters("pnitem").Value = .Item("nitem")
-                        cmdItensRE1.Parameters("plogradouro").Value = .Item("logradouro")
-                        cmdItensRE1.Parameters("pci").Value = .Item("ci")
-                        cmdItensRE1.Parameters("pobsitem").Value = .Item("obsitem")
+                        cmdAtualizaItensRE.Parameters("pnitem").Value = .Item("nitem")
+                        cmdAtualizaItensRE.Parameters("plogradouro").Value = .Item("logradouro")
+                        cmdAtualizaItensRE.Parameters("pci").Value = .Item("ci")
+                        cmdAtualizaItensRE.Parameters("pobsitem").Value = .Item("obsitem")
 
                         If DsetCadastro.ramos.Rows(0).Item("tiporamoitem") = "L" Then
-                            cmdItensRE1.Parameters("pcep").Value = .Item("cep")
-                            cmdItensRE1.Parameters("ptipologradouro").Value = .Item("tipologradouro")
-                            cmdItensRE1.Parameters("pnumero").Value = .Item("numero")
-                            cmdItensRE1.Parameters("pcomplemento").Value = .Item("complemento")
-                            cmdItensRE1.Parameters("pbairro").Value = .Item("bairro")
-                            cmdItensRE1.Parameters("pcidade").Value = .Item("cidade")
-                            cmdItensRE1.Parameters("pestado").Value = .Item("estado")
+                            cmdAtualizaItensRE.Parameters("pcep").Value = .Item("cep")
+                            cmdAtualizaItensRE.Parameters("ptipologradouro").Value = .Item("tipologradouro")
+                            cmdAtualizaItensRE.Parameters("pnumero").Value = .Item("numero")
+                            cmdAtualizaItensRE.Parameters("pcomplemento").Value = .Item("complemento")
+                            cmdAtualizaItensRE.Parameters("pbairro").Value = .Item("bairro")
+                            cmdAtualizaItensRE.Parameters("pcidade").Value = .Item("cidade")
+                            cmdAtualizaItensRE.Parameters("pestado").Value = .Item("estado")
                         Else
-                            cmdItensRE1.Parameters("pcep").Value = ""
-                            cmdItensRE1.Parameters("ptipologradouro").Value = ""
-                            cmdItensRE1.Parameters("pnumero").Value = ""
-                            cmdItensRE1.Parameters("pcomplemento").Value = ""
-                            cmdItensRE1.Parameters("pbairro").Value = ""
-                            cmdItensRE1.Parameters("pcidade").Value = ""
-                            cmdItensRE1.Parameters("pestado").Value = ""
+                            cmdAtualizaItensRE.Parameters("pcep").Value = ""
+                            cmdAtualizaItensRE.Parameters("ptipologradouro").Value = ""
+                            cmdAtualizaItensRE.Parameters("pnumero").Value = ""
+                            cmdAtualizaItensRE.Parameters("pcomplemento").Value = ""
+                            cmdAtualizaItensRE.Parameters("pbairro").Value = ""
+                            cmdAtualizaItensRE.Parameters("pcidade").Value = ""
+                            cmdAtualizaItensRE.Parameters("pestado").Value = ""
                         End If
 
-                        cmdItensRE1.Parameters("pchaveitem").Value = .Item("chaveitem")
-                        cmdItensRE1.ExecuteNonQuery()
+                        cmdAtualizaItensRE.Parameters("pchaveitem").Value = .Item("chaveitem")
+                        cmdAtualizaItensRE.ExecuteNonQuery()
                         novachaveitem = .Item("chaveitem")
 
                     End If
@@ -744,8 +744,8 @@ Partial Public Class frmPropostaRE
                 If wn_auxtipoproposta = 2 Then
                     ' Item fields are replaced wholesale in edit mode too. The delete is limited
                     ' to stRamo.codramo, while the insert takes codramo from each row.
-                    cmdCamposItem1.Parameters("pcodorigem").Value = novachaveitem
-                    cmdCamposItem1.ExecuteNonQuery()
+                    cmdExcluiCamposItem.Parameters("pcodorigem").Value = novachaveitem
+                    cmdExcluiCamposItem.ExecuteNonQuery()
                 End If
 
                 'campos item da proposta
