@@ -15,10 +15,10 @@ Partial Public Class frmPropostaAuto
         ' With As New, each name in the list gets its own command instance.
         Dim IncluirPastaCmd, VerificarPropostaCmd, IncluirPropostaCmd As New OleDbCommand
         Dim VerificarPastaCmd, ExcluirCapaCmd, IncluirCapaCmd As New OleDbCommand
-        Dim VerificarAutoCmd, IncluirAutoCmd, AlterarAutoCmd, VerificarItemCmd, ExcluirCoberturasCmd As New OleDbCommand
+        Dim VerificarAutoCmd, IncluirAutoCmd, AlterarAutoCmd, ExcluirCoberturasCmd As New OleDbCommand
         Dim IncluirCoberturasCmd, ExcluirClausulasCmd, IncluirClausulasCmd, ExcluirCondutoresCmd As New OleDbCommand
         Dim IncluirCondutoresCmd, ExcluirAcessoriosCmd, IncluirAcessoriosCmd, ExcluirPerfilCmd, IncluirPerfilCmd As New OleDbCommand
-        Dim ZerarOrigemCmd, AlterarOrigemCmd, ExcluirItemCapaCmd, IncluiritemCapaCmd, RenovadaCmd As New OleDbCommand
+        Dim ZerarOrigemCmd, ExcluirItemCapaCmd, IncluiritemCapaCmd, RenovadaCmd As New OleDbCommand
         Dim CorrespondentesCmd, CancelarParcelasCmd, CancelarSeguroCmd As New OleDbCommand
         Dim SelectPropostaCmd As OleDbCommand
 
