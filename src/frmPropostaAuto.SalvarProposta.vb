@@ -18,7 +18,7 @@ Partial Public Class frmPropostaAuto
         Dim VerificarAutoCmd, IncluirAutoCmd, AlterarAutoCmd, ExcluirCoberturasCmd As New OleDbCommand
         Dim IncluirCoberturasCmd, ExcluirClausulasCmd, IncluirClausulasCmd, ExcluirCondutoresCmd As New OleDbCommand
         Dim IncluirCondutoresCmd, ExcluirAcessoriosCmd, IncluirAcessoriosCmd, ExcluirPerfilCmd, IncluirPerfilCmd As New OleDbCommand
-        Dim ZerarOrigemCmd, ExcluirItemCapaCmd, IncluiritemCapaCmd, RenovadaCmd As New OleDbCommand
+        Dim AlterarOrigemCmd, ExcluirItemCapaCmd, IncluiritemCapaCmd, RenovadaCmd As New OleDbCommand
         Dim CorrespondentesCmd, CancelarParcelasCmd, CancelarSeguroCmd As New OleDbCommand
         Dim SelectPropostaCmd As OleDbCommand
 
@@ -59,7 +59,7 @@ Partial Public Class frmPropostaAuto
         ExcluirAcessoriosCmd.Connection = cn
         ExcluirPerfilCmd.Connection = cn
         ExcluirItemCapaCmd.Connection = cn
-        ZerarOrigemCmd.Connection = cn
+        AlterarOrigemCmd.Connection = cn
         RenovadaCmd.Connection = cn
         CancelarSeguroCmd.Connection = cn
         CancelarParcelasCmd.Connection = cn
@@ -179,10 +179,10 @@ Partial Public Class frmPropostaAuto
 
         End With
 
-        'ZerarOrigemCmd
-        ZerarOrigemCmd.CommandText = "update seg_proposta set origem=@porigem where chaveproposta=@pchaveproposta"
-        ZerarOrigemCmd.Parameters.Add("porigem", OleDbType.Integer)
-        ZerarOrigemCmd.Parameters.Add("pchaveproposta", OleDbType.Integer)
+        'AlterarOrigemCmd
+        AlterarOrigemCmd.CommandText = "update seg_proposta set origem=@porigem where chaveproposta=@pchaveproposta"
+        AlterarOrigemCmd.Parameters.Add("porigem", OleDbType.Integer)
+        AlterarOrigemCmd.Parameters.Add("pchaveproposta", OleDbType.Integer)
 
         'RenovadaCmd
         RenovadaCmd.CommandText = "update seg_proposta set status=3 where origem=@porigem"
@@ -455,7 +455,7 @@ Partial Public Class frmPropostaAuto
         ExcluirAcessoriosCmd.Transaction = MinhaTransacao
         ExcluirPerfilCmd.Transaction = MinhaTransacao
         ExcluirItemCapaCmd.Transaction = MinhaTransacao
-        ZerarOrigemCmd.Transaction = MinhaTransacao
+        AlterarOrigemCmd.Transaction = MinhaTransacao
         CancelarParcelasCmd.Transaction = MinhaTransacao
         CorrespondentesCmd.Transaction = MinhaTransacao
         RenovadaCmd.Transaction = MinhaTransacao
@@ -497,19 +497,19 @@ Partial Public Class frmPropostaAuto
                 codproposta = wn_auxchaveproposta
             End If
             If wn_auxtipoproposta <> 2 Then
-                ZerarOrigemCmd.Parameters("pchaveproposta").Value = codproposta
+                AlterarOrigemCmd.Parameters("pchaveproposta").Value = codproposta
                 ' Types 1, 3 and 4 start their own chain, with origem set to their own key. Types
                 ' 5 and 6 join the chain of the origem held in the dataset row.
                 Select Case wn_auxtipoproposta
                     Case 1, 3, 4 'inclusao
-                        ZerarOrigemCmd.Parameters("porigem").Value = codproposta
+                        AlterarOrigemCmd.Parameters("porigem").Value = codproposta
                     Case 5, 6 'renovacao e reintegro
-                        ZerarOrigemCmd.Parameters("porigem").Value = DsetPropostas.proposta.Rows(0).Item("origem")
+                        AlterarOrigemCmd.Parameters("porigem").Value = DsetPropostas.proposta.Rows(0).Item("origem")
                 End Select
-                ZerarOrigemCmd.ExecuteNonQuery()
+                AlterarOrigemCmd.ExecuteNonQuery()
             End If
             If wn_auxtipoproposta = 6 Then 'renovacao
-                ' RenovadaCmd runs after ZerarOrigemCmd, so the proposal just saved already
+                ' RenovadaCmd runs after AlterarOrigemCmd, so the proposal just saved already
                 ' carries this origem and gets status 3 together with the rest of the chain.
                 RenovadaCmd.Parameters("porigem").Value = DsetPropostas.proposta.Rows(0).Item("origem")
                 RenovadaCmd.ExecuteNonQuery()
