@@ -226,7 +226,7 @@ Partial Public Class frmBaixaComissoes
         If GridView1.FocusedRowHandle < 0 Then Exit Sub
         ' Enter starts a settlement only on the client or policy column. Other columns keep normal
         ' editing.
-        If e.KeyChar = Convert.ToChar(13) AndAlso (GridView1.FocusedColumn.FieldName = "segurado" Or _
+        If e.KeyChar = Convert.ToChar(Keys.Enter) AndAlso (GridView1.FocusedColumn.FieldName = "segurado" Or _
             GridView1.FocusedColumn.FieldName = "apolice") Then
             ' Reset before the dialog so a True left from an earlier settlement does not reload
             ' the list by itself.

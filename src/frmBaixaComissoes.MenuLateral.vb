@@ -162,7 +162,7 @@ Partial Public Class frmBaixaComissoes
             mensagem("Operação não permitida para lançamentos extras.")
             Exit Sub
         End If
-        wn_digitalorigem = 31
+        wn_digitalorigem = enumTipoDigital.EmissaoApolice
         wn_digitalcodorigem = DsDevFinanceiro.baixa_comissoes_tb.Rows(DsDevFinanceiro.baixa_comissoes(wn_linhadev(GridView1))("indice"))("codchaveproposta")
         wn_auxchavepasta = DsDevFinanceiro.baixa_comissoes_tb.Rows(DsDevFinanceiro.baixa_comissoes(wn_linhadev(GridView1))("indice"))("codchavepasta")
         wc_formdigital = Me.Name
