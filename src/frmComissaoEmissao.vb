@@ -75,7 +75,7 @@ Partial Public Class frmComissaoEmissao
         cn.Close()
         Me.ProdutoresTableAdapter.Connection = cn
         ' For type 3 users the list holds only their CODPRODUTOR, so index 0 is that producer.
-        If stUsuario.TIPOUSUARIO = 3 Then
+        If stUsuario.TIPOUSUARIO = enumTipoPerfil.Produtor Then
             Me.ProdutoresTableAdapter.Fill_codprod(Me.DsetCadastro.produtores, stUsuario.CODPRODUTOR)
         Else
             Me.ProdutoresTableAdapter.Fill(Me.DsetCadastro.produtores)
