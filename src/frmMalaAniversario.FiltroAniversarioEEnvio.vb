@@ -28,8 +28,8 @@ Partial Public Class frmMalaAniversario
         cmbDia.SelectedIndex = Today.Day - 1
         chkDia.Checked = False
         cmbDia.Enabled = False
-        chkProdutor.Checked = (stUsuario.TIPOUSUARIO = 3)
-        chkProdutor.Enabled = (stUsuario.TIPOUSUARIO <> 3)
+        chkProdutor.Checked = (stUsuario.TIPOUSUARIO = enumTipoPerfil.Produtor)
+        chkProdutor.Enabled = (stUsuario.TIPOUSUARIO <> enumTipoPerfil.Produtor)
         cmbProdutor.Enabled = chkProdutor.Checked
         chkAtivos.Checked = True
         DsCarta.cnh.Rows.Clear()
