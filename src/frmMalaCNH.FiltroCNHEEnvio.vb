@@ -24,8 +24,8 @@ Partial Public Class frmMalaCNH
         If ds.Tables("apoiotipocarta").Rows.Count > 0 Then lblTipo.Text = ds.Tables("apoiotipocarta").Rows(0).Item("descrtipocarta")
         dteInicio.EditValue = Today
         dteFinal.EditValue = Today.AddMonths(1)
-        chkProdutor.Checked = (stUsuario.TIPOUSUARIO = 3)
-        chkProdutor.Enabled = (stUsuario.TIPOUSUARIO <> 3)
+        chkProdutor.Checked = (stUsuario.TIPOUSUARIO = enumTipoPerfil.Produtor)
+        chkProdutor.Enabled = (stUsuario.TIPOUSUARIO <> enumTipoPerfil.Produtor)
         cmbProdutor.Enabled = chkProdutor.Checked
         chkAtivos.Checked = True
         DsCarta.cnh.Rows.Clear()
