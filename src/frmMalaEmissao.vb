@@ -11,7 +11,7 @@ Public Class frmMalaEmissao
         Try
             carrega_tabela("parametros", "parametros", "nome", ds)
             carrega_tabela_pint("cartas", "cartas", "titulo", ds, "tipocarta", 7)
-            If stUsuario.TIPOUSUARIO = 3 Then
+            If stUsuario.TIPOUSUARIO = enumTipoPerfil.Produtor Then
                 carrega_tabela_pint("produtores", "produtores", "ordem", ds, "codprod", stUsuario.CODPRODUTOR)
             Else
                 carrega_tabela("produtores", "produtores", "ordem", ds)
@@ -31,8 +31,8 @@ Public Class frmMalaEmissao
         End If
         preenche_combo(cmbCarta, "cartas", "titulo", ds)
         preenche_combo(cmbProdutor, "produtores", "nome", ds)
-        chkProdutor.Checked = (stUsuario.TIPOUSUARIO = 3)
-        chkProdutor.Enabled = (stUsuario.TIPOUSUARIO <> 3)
+        chkProdutor.Checked = (stUsuario.TIPOUSUARIO = enumTipoPerfil.Produtor)
+        chkProdutor.Enabled = (stUsuario.TIPOUSUARIO <> enumTipoPerfil.Produtor)
         cmbProdutor.Enabled = chkProdutor.Checked
         dteInicio.Value = Today.AddDays(-7)
         dteFinal.Value = Today
