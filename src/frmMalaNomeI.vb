@@ -107,7 +107,7 @@ Public Class frmMalaNomeI
         End If
 
         ' Users of type 3 see only clients whose produtor is their own CODPRODUTOR.
-        If stUsuario.TIPOUSUARIO = 3 Then
+        If stUsuario.TIPOUSUARIO = enumTipoPerfil.Produtor Then
             cmdcli.CommandText = "select clientes.codcli,clientes.nome,clientes.pessoa,produtores.nome as nomeprodutor from clientes inner join produtores on clientes.produtor=produtores.codprod where produtor=@pprodutor and " & pesquisa & " and " & condicaoativo & " order by clientes.nome"
             cmdcli.Parameters.Add("pprodutor", OleDbType.Integer)
             ' OleDb binds parameters by the order they are added, not by name, so pprodutor
@@ -545,7 +545,7 @@ Public Class frmMalaNomeI
 
     Private Sub txtCliente_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtCliente.KeyPress
         ' Enter in the name box runs the search.
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = Convert.ToChar(Keys.Enter) Then
             filtrar_clientes()
         End If
     End Sub
