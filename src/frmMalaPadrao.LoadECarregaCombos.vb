@@ -125,7 +125,7 @@ Partial Public Class frmMalaPadrao
         carrega_tabela("licenciamento", "licenciamento", "final", ds)
 
         'Carrega os dados da tabela produtor, para uso dentro do programa
-        If stUsuario.TIPOUSUARIO = 3 Then
+        If stUsuario.TIPOUSUARIO = enumTipoPerfil.Produtor Then
             carrega_tabela_pint("produtores", "produtores", "ordem", ds, "codprod", stUsuario.CODPRODUTOR)
         Else
             carrega_tabela("produtores", "produtores", "ordem", ds)

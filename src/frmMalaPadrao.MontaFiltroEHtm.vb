@@ -6,7 +6,7 @@ Partial Public Class frmMalaPadrao
         cmbRamo.Enabled = False
         chkSeguradora.Checked = False
         cmbSeguradora.Enabled = False
-        If stUsuario.TIPOUSUARIO = 3 Then
+        If stUsuario.TIPOUSUARIO = enumTipoPerfil.Produtor Then
             chkProdutor.Enabled = False
             chkProdutor.Checked = True
             cmbProdutor.Enabled = True
