@@ -237,8 +237,8 @@ Partial Public Class frmMalaPadraoI
     Function monta_filtro()
         chkRamo.Checked = False
         chkSeguradora.Checked = False
-        chkProdutor.Checked = (stUsuario.TIPOUSUARIO = 3)
-        chkProdutor.Enabled = (stUsuario.TIPOUSUARIO <> 3)
+        chkProdutor.Checked = (stUsuario.TIPOUSUARIO = enumTipoPerfil.Produtor)
+        chkProdutor.Enabled = (stUsuario.TIPOUSUARIO <> enumTipoPerfil.Produtor)
         chkBase.Checked = False
         chkDia.Checked = False
         cmbDia.SelectedIndex = Today.Day - 1
