@@ -52,8 +52,8 @@ Partial Public Class frmMalaPersonalizadaI
         chkRamo.Checked = False
         chkRamoNao.Checked = False
         chkSeguradora.Checked = False
-        chkProdutor.Checked = (stUsuario.TIPOUSUARIO = 3)
-        chkProdutor.Enabled = (stUsuario.TIPOUSUARIO <> 3)
+        chkProdutor.Checked = (stUsuario.TIPOUSUARIO = enumTipoPerfil.Produtor)
+        chkProdutor.Enabled = (stUsuario.TIPOUSUARIO <> enumTipoPerfil.Produtor)
         chkStatus.Checked = False
         chkSexo.Checked = False
         chkPessoa.Checked = False
