@@ -149,7 +149,7 @@ Partial Public Class frmProducaoDetalhada
         If GridView1.RowCount = 0 Then Exit Sub
         If GridView1.FocusedRowHandle < 0 Then Exit Sub
         With DsDevFinanceiro.pDetalhada.Rows(wn_linhadev(GridView1))
-            wn_digitalorigem = 31
+            wn_digitalorigem = enumTipoDigital.EmissaoApolice
             wn_digitalcodorigem = .Item("proposta")
             wn_auxchavepasta = .Item("pasta")
             wc_formdigital = Me.Name

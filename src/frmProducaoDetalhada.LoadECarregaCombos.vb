@@ -74,7 +74,7 @@ Partial Public Class frmProducaoDetalhada
         Me.ProdutoresTableAdapter.Connection = cn
         'encontrando o codigo referente ao produtor deste usuário
         'stUsuario.TIPOUSUARIO IGUAL A PRODUCAO DE PRODUTOR
-        If stUsuario.TIPOUSUARIO = 3 Then
+        If stUsuario.TIPOUSUARIO = enumTipoPerfil.Produtor Then
             Me.ProdutoresTableAdapter.Fill_codprod(Me.DsetCadastro.produtores, stUsuario.CODPRODUTOR)
             chkProdutor.Checked = True
             chkProdutor.Enabled = False
