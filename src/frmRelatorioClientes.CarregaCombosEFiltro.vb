@@ -41,7 +41,7 @@ Partial Public Class frmRelatorioClientes
         ProdutoresTableAdapter.Connection = cn
         ' Users of type 3 only see their own producer in the list. monta_filtro also locks the
         ' producer filter on for them, so it is always applied.
-        If stUsuario.TIPOUSUARIO = 3 Then
+        If stUsuario.TIPOUSUARIO = enumTipoPerfil.Produtor Then
             ProdutoresTableAdapter.Fill_codprod(DsetCadastro.produtores, stUsuario.CODPRODUTOR)
         Else
             ProdutoresTableAdapter.Fill(DsetCadastro.produtores)
@@ -72,7 +72,7 @@ Partial Public Class frmRelatorioClientes
 
         ' Must run after carrega_combos, so that cmbProdutor already holds the only producer these
         ' users may filter by.
-        If stUsuario.TIPOUSUARIO = 3 Then
+        If stUsuario.TIPOUSUARIO = enumTipoPerfil.Produtor Then
             chkProdutor.Enabled = False
             chkProdutor.Checked = True
             cmbProdutor.Enabled = True
