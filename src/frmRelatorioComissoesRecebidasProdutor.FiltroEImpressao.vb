@@ -173,7 +173,7 @@ Partial Public Class frmRelatorioComissoesRecebidasProdutor
                 mensagem("Arquivo digital inexistente para este lançamento.")
                 Exit Sub
             End If
-            wn_digitalorigem = 31
+            wn_digitalorigem = enumTipoDigital.EmissaoApolice
             wn_digitalcodorigem = .Item("proposta")
             wn_auxchavepasta = .Item("pasta")
             wc_formdigital = Me.Name

@@ -71,7 +71,7 @@ Partial Public Class frmRelatorioComissoesRecebidasProdutor
         Me.ProdutoresTableAdapter.Connection = VariaveisPublicas.cn
         ' Producer users (type 3) see only their own producer in the selector, and the other user
         ' types see every producer.
-        If VariaveisPublicas.stUsuario.TIPOUSUARIO = 3 Then
+        If VariaveisPublicas.stUsuario.TIPOUSUARIO = enumTipoPerfil.Produtor Then
             Me.ProdutoresTableAdapter.Fill_codprod(Me.DsetCadastro.produtores, VariaveisPublicas.stUsuario.CODPRODUTOR)
         Else
             Me.ProdutoresTableAdapter.Fill(Me.DsetCadastro.produtores)
