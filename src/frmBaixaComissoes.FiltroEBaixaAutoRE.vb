@@ -63,7 +63,7 @@ Partial Public Class frmBaixaComissoes
         End If
         Return True
     End Function
-    Private Sub cmdFiltar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFiltrar.Click
+    Private Sub cmdFiltrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFiltrar.Click
         ' At least one filter is required, so the full table is never loaded unfiltered.
         If chkInicio.Checked = False And chkFinal.Checked = False And chkSeguradora.Checked = False And chkCliente.Checked = False Then
             mensagem("Selecione pelo menos um filtro para fazer a consulta.")
