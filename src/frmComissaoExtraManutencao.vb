@@ -1,6 +1,6 @@
 Public Class frmComissaoExtraManutencao
 
-    Private Sub frmCoberturasManutencao_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmComissaoExtraManutencao_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Any operation other than "I" is treated as an edit of the selected row.
         If wc_auxoperacao = "I" Then
             txtDescricao.Text = ""
