@@ -427,7 +427,7 @@ Public Class frmMalaNomeI
 
     End Sub
 
-    Private Sub cmbEnvelope_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEnvelope.Click
+    Private Sub cmdEnvelope_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEnvelope.Click
         Dim posend As Integer
 
         If dbgEnvio.Rows.Count = 0 Then
