@@ -38,7 +38,7 @@ Partial Public Class frmMalaPadrao
         End With
     End Sub
 
-    Private Sub cmbIncluirTodos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdIncluirTodos.Click
+    Private Sub cmdIncluirTodos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdIncluirTodos.Click
         Dim iii As Integer
         With dbgFiltro
             If .Rows.Count = 0 Then
