@@ -7,9 +7,9 @@ Partial Public Class frmBaixaComissoes
     ''' cannot be opened or any step fails; nothing is written in that case.
     ''' </summary>
     Public Function baixa_Extra(ByVal wd_datarecebimento As Date) As Boolean
-        Dim cn_baixaextra As OleDb.OleDbCommand
-        Dim cn_extrato As OleDb.OleDbCommand
-        Dim cn_saldo As OleDb.OleDbCommand
+        Dim cmdbaixaextra As OleDb.OleDbCommand
+        Dim cmdextrato As OleDb.OleDbCommand
+        Dim cmdsaldo As OleDb.OleDbCommand
         Dim dr As OleDb.OleDbDataReader
         Dim trans As OleDb.OleDbTransaction
         Dim wf_saldo As Single
@@ -19,38 +19,38 @@ Partial Public Class frmBaixaComissoes
         ' rounded value is stored as vlrecebido and posted to the statement.
         wf_recebimento = Math.Round(DsDevFinanceiro.baixa_comissao_extra_tb.Rows(wn_indicegrid).Item("valor"), 2)
 
-        cn_baixaextra = New OleDb.OleDbCommand
-        cn_baixaextra.Connection = cn
+        cmdbaixaextra = New OleDb.OleDbCommand
+        cmdbaixaextra.Connection = cn
         ' OleDb binds parameters by position, not by name, so the Parameters.Add order must match
         ' the order of the @ placeholders in the SQL.
-        cn_baixaextra.CommandText = "update com_extra set status=1,dtrecebimento=@pdtrecebimento,vlrecebido=@pvlrecebido where chaveextra=@pchaveextra"
-        cn_baixaextra.Parameters.Add("pdtrecebimento", OleDb.OleDbType.Date)
-        cn_baixaextra.Parameters.Add("pvlrecebido", OleDb.OleDbType.Single)
-        cn_baixaextra.Parameters.Add("pchaveextra", OleDb.OleDbType.Integer)
-        cn_baixaextra.Parameters("pdtrecebimento").Value = wd_datarecebimento
-        cn_baixaextra.Parameters("pvlrecebido").Value = wf_recebimento
-        cn_baixaextra.Parameters("pchaveextra").Value = DsDevFinanceiro.baixa_comissao_extra_tb.Rows(wn_indicegrid).Item("chaveextra")
+        cmdbaixaextra.CommandText = "update com_extra set status=1,dtrecebimento=@pdtrecebimento,vlrecebido=@pvlrecebido where chaveextra=@pchaveextra"
+        cmdbaixaextra.Parameters.Add("pdtrecebimento", OleDb.OleDbType.Date)
+        cmdbaixaextra.Parameters.Add("pvlrecebido", OleDb.OleDbType.Single)
+        cmdbaixaextra.Parameters.Add("pchaveextra", OleDb.OleDbType.Integer)
+        cmdbaixaextra.Parameters("pdtrecebimento").Value = wd_datarecebimento
+        cmdbaixaextra.Parameters("pvlrecebido").Value = wf_recebimento
+        cmdbaixaextra.Parameters("pchaveextra").Value = DsDevFinanceiro.baixa_comissao_extra_tb.Rows(wn_indicegrid).Item("chaveextra")
 
-        cn_extrato = New OleDb.OleDbCommand
-        cn_extrato.Connection = cn
-        cn_extrato.CommandText = "insert into com_extrato (codprod,dtlanca,descrlanca,vllanca,tipodc,vlsaldo,tipolancamento,origem,status) values (@pcodprod,@pdtlanca,@pdescrlanca,@pvllanca,@ptipodc,@pvlsaldo,'E',@porigem,'A')"
-        cn_extrato.Parameters.Add("pcodprod", OleDb.OleDbType.Integer)
-        cn_extrato.Parameters.Add("pdtlanca", OleDb.OleDbType.Date)
-        cn_extrato.Parameters.Add("pdescrlanca", OleDb.OleDbType.VarChar)
-        cn_extrato.Parameters.Add("pvllanca", OleDb.OleDbType.Single)
-        cn_extrato.Parameters.Add("ptipodc", OleDb.OleDbType.VarChar)
-        cn_extrato.Parameters.Add("pvlsaldo", OleDb.OleDbType.Single)
-        cn_extrato.Parameters.Add("porigem", OleDb.OleDbType.Integer)
-        cn_extrato.Parameters("pcodprod").Value = DsDevFinanceiro.baixa_comissao_extra_tb.Rows(wn_indicegrid).Item("codigoprodutor")
-        cn_extrato.Parameters("porigem").Value = DsDevFinanceiro.baixa_comissao_extra_tb.Rows(wn_indicegrid).Item("chaveextra")
+        cmdextrato = New OleDb.OleDbCommand
+        cmdextrato.Connection = cn
+        cmdextrato.CommandText = "insert into com_extrato (codprod,dtlanca,descrlanca,vllanca,tipodc,vlsaldo,tipolancamento,origem,status) values (@pcodprod,@pdtlanca,@pdescrlanca,@pvllanca,@ptipodc,@pvlsaldo,'E',@porigem,'A')"
+        cmdextrato.Parameters.Add("pcodprod", OleDb.OleDbType.Integer)
+        cmdextrato.Parameters.Add("pdtlanca", OleDb.OleDbType.Date)
+        cmdextrato.Parameters.Add("pdescrlanca", OleDb.OleDbType.VarChar)
+        cmdextrato.Parameters.Add("pvllanca", OleDb.OleDbType.Single)
+        cmdextrato.Parameters.Add("ptipodc", OleDb.OleDbType.VarChar)
+        cmdextrato.Parameters.Add("pvlsaldo", OleDb.OleDbType.Single)
+        cmdextrato.Parameters.Add("porigem", OleDb.OleDbType.Integer)
+        cmdextrato.Parameters("pcodprod").Value = DsDevFinanceiro.baixa_comissao_extra_tb.Rows(wn_indicegrid).Item("codigoprodutor")
+        cmdextrato.Parameters("porigem").Value = DsDevFinanceiro.baixa_comissao_extra_tb.Rows(wn_indicegrid).Item("chaveextra")
 
-        cn_saldo = New OleDb.OleDbCommand
-        cn_saldo.Connection = cn
+        cmdsaldo = New OleDb.OleDbCommand
+        cmdsaldo.Connection = cn
         ' The producer's current balance is the vlsaldo of their most recent statement row, the
         ' one with the highest chaveextrato.
-        cn_saldo.CommandText = "select top 1 vlsaldo from com_extrato where codprod=@pcodprod order by chaveextrato desc"
-        cn_saldo.Parameters.Add("pcodprod", OleDb.OleDbType.Integer)
-        cn_saldo.Parameters("pcodprod").Value = DsDevFinanceiro.baixa_comissao_extra_tb.Rows(wn_indicegrid).Item("codigoprodutor")
+        cmdsaldo.CommandText = "select top 1 vlsaldo from com_extrato where codprod=@pcodprod order by chaveextrato desc"
+        cmdsaldo.Parameters.Add("pcodprod", OleDb.OleDbType.Integer)
+        cmdsaldo.Parameters("pcodprod").Value = DsDevFinanceiro.baixa_comissao_extra_tb.Rows(wn_indicegrid).Item("codigoprodutor")
 
         Try
             abrir_cn()
@@ -61,17 +61,17 @@ Partial Public Class frmBaixaComissoes
         ' OleDb requires every command on a connection with an open transaction to have that
         ' transaction assigned, or the command fails.
         trans = cn.BeginTransaction
-        cn_baixaextra.Transaction = trans 'Garantindo que as duas operações se darão sobre o mesmo contexto.
-        cn_extrato.Transaction = trans
-        cn_saldo.Transaction = trans
+        cmdbaixaextra.Transaction = trans 'Garantindo que as duas operações se darão sobre o mesmo contexto.
+        cmdextrato.Transaction = trans
+        cmdsaldo.Transaction = trans
 
         Try
-            cn_baixaextra.ExecuteNonQuery()
+            cmdbaixaextra.ExecuteNonQuery()
 
             ' The balance must be read before the new entry is inserted, because the inserted row
             ' becomes the latest one. For example, a last balance of 150.00 and a receipt of 40.00
             ' give 190.00.
-            dr = cn_saldo.ExecuteReader
+            dr = cmdsaldo.ExecuteReader
             If dr.Read Then
                 wf_saldo = dr.GetValue(0) + wf_recebimento
             Else
@@ -81,14 +81,14 @@ Partial Public Class frmBaixaComissoes
             dr.Close()
 
             ' The entry is dated on the day of posting, not on wd_datarecebimento.
-            cn_extrato.Parameters("pdtlanca").Value = Today
+            cmdextrato.Parameters("pdtlanca").Value = Today
             ' A value of exactly zero fails the "> 0" test, so it is posted as "DESCONTO EXTRA"
             ' with type "D".
-            cn_extrato.Parameters("pdescrlanca").Value = IIf(wf_recebimento > 0, "RECEBIMENTO EXTRA", "DESCONTO EXTRA")
-            cn_extrato.Parameters("pvllanca").Value = wf_recebimento
-            cn_extrato.Parameters("ptipodc").Value = IIf(wf_recebimento > 0, "C", "D")
-            cn_extrato.Parameters("pvlsaldo").Value = Math.Round(wf_saldo, 2)
-            cn_extrato.ExecuteNonQuery()
+            cmdextrato.Parameters("pdescrlanca").Value = IIf(wf_recebimento > 0, "RECEBIMENTO EXTRA", "DESCONTO EXTRA")
+            cmdextrato.Parameters("pvllanca").Value = wf_recebimento
+            cmdextrato.Parameters("ptipodc").Value = IIf(wf_recebimento > 0, "C", "D")
+            cmdextrato.Parameters("pvlsaldo").Value = Math.Round(wf_saldo, 2)
+            cmdextrato.ExecuteNonQuery()
 
             trans.Commit()
             cn.Close()
@@ -111,14 +111,14 @@ Partial Public Class frmBaixaComissoes
     ''' Everything happens in a single transaction.
     ''' </summary>
     Public Function baixa_pessoas(ByVal wd_datarecebimento As Date) As Boolean
-        Dim cn_primeiro As OleDb.OleDbCommand
-        Dim cn_baixascomissoes As OleDb.OleDbCommand
-        Dim cn_nParcelas As OleDb.OleDbCommand
-        Dim cn_extrato As OleDb.OleDbCommand
+        Dim cmdprimeiro As OleDb.OleDbCommand
+        Dim cmdbaixascomissoes As OleDb.OleDbCommand
+        Dim cmdnParcelas As OleDb.OleDbCommand
+        Dim cmdextrato As OleDb.OleDbCommand
         Dim dr As OleDb.OleDbDataReader
         Dim dp As OleDb.OleDbDataReader
         Dim ds As DataSet
-        Dim cn_adapter As OleDb.OleDbDataAdapter
+        Dim da As OleDb.OleDbDataAdapter
         Dim trans As OleDb.OleDbTransaction
         Dim ws_auto As String
         Dim wi_ultima As Integer
@@ -131,124 +131,124 @@ Partial Public Class frmBaixaComissoes
         ' commission instalment.
         wf_comissao = Math.Round(DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("vlprevisto"), 2)
 
-        cn_baixascomissoes = New OleDb.OleDbCommand
-        cn_baixascomissoes.Connection = cn
-        cn_baixascomissoes.CommandText = "update com_parcelas set status=1,dtrecebimento=@pdtrecebimento,vlrecebido=@pvlrecebido where chavecomissao=@pchavecomissao"
-        cn_baixascomissoes.Parameters.Add("pdtrecebimento", OleDb.OleDbType.Date)
-        cn_baixascomissoes.Parameters.Add("pvlrecebido", OleDb.OleDbType.Single)
-        cn_baixascomissoes.Parameters.Add("pchavecomissao", OleDb.OleDbType.Integer)
-        cn_baixascomissoes.Parameters("pdtrecebimento").Value = wd_datarecebimento
-        cn_baixascomissoes.Parameters("pvlrecebido").Value = wf_comissao
-        cn_baixascomissoes.Parameters("pchavecomissao").Value = DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("chavecomissao")
+        cmdbaixascomissoes = New OleDb.OleDbCommand
+        cmdbaixascomissoes.Connection = cn
+        cmdbaixascomissoes.CommandText = "update com_parcelas set status=1,dtrecebimento=@pdtrecebimento,vlrecebido=@pvlrecebido where chavecomissao=@pchavecomissao"
+        cmdbaixascomissoes.Parameters.Add("pdtrecebimento", OleDb.OleDbType.Date)
+        cmdbaixascomissoes.Parameters.Add("pvlrecebido", OleDb.OleDbType.Single)
+        cmdbaixascomissoes.Parameters.Add("pchavecomissao", OleDb.OleDbType.Integer)
+        cmdbaixascomissoes.Parameters("pdtrecebimento").Value = wd_datarecebimento
+        cmdbaixascomissoes.Parameters("pvlrecebido").Value = wf_comissao
+        cmdbaixascomissoes.Parameters("pchavecomissao").Value = DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("chavecomissao")
 
-        cn_primeiro = New OleDb.OleDbCommand
-        cn_primeiro.Connection = cn
-        cn_primeiro.CommandText = "select automatica,optdatas from faturas where chavefatura=@pchavefatura"
-        cn_primeiro.Parameters.Add("pchavefatura", OleDb.OleDbType.Integer)
-        cn_primeiro.Parameters("pchavefatura").Value = DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("chavefatura")
+        cmdprimeiro = New OleDb.OleDbCommand
+        cmdprimeiro.Connection = cn
+        cmdprimeiro.CommandText = "select automatica,optdatas from faturas where chavefatura=@pchavefatura"
+        cmdprimeiro.Parameters.Add("pchavefatura", OleDb.OleDbType.Integer)
+        cmdprimeiro.Parameters("pchavefatura").Value = DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("chavefatura")
 
-        cn_nParcelas = New OleDb.OleDbCommand
-        cn_nParcelas.Connection = cn
+        cmdnParcelas = New OleDb.OleDbCommand
+        cmdnParcelas.Connection = cn
         ' The highest nparcela for the invoice tells whether the instalment being paid is the last
         ' one.
-        cn_nParcelas.CommandText = "select top 1 nparcela,vencimento,valor from seg_parcelas where chavefatura=@pchavefatura order by nparcela desc"
-        cn_nParcelas.Parameters.Add("pchavefatura", OleDb.OleDbType.Integer)
-        cn_nParcelas.Parameters("pchavefatura").Value = DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("chavefatura")
+        cmdnParcelas.CommandText = "select top 1 nparcela,vencimento,valor from seg_parcelas where chavefatura=@pchavefatura order by nparcela desc"
+        cmdnParcelas.Parameters.Add("pchavefatura", OleDb.OleDbType.Integer)
+        cmdnParcelas.Parameters("pchavefatura").Value = DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("chavefatura")
 
-        Dim cn_segparcelas As OleDb.OleDbCommand
-        cn_segparcelas = New OleDb.OleDbCommand
-        cn_segparcelas.Connection = cn
-        cn_segparcelas.CommandText = "insert into seg_parcelas (chaveproposta,chavefatura,nparcela,vencimento,valor,impostoretido,agencia,conta,pessoa,formapag,parcelacalculo) values (@pchaveproposta,@pchavefatura,@pnparcela,@pvencimento,@pvalor,@pimpostoretido,'','','F',@pformapag,@pparcelacalculo)"
-        cn_segparcelas.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
-        cn_segparcelas.Parameters.Add("pchavefatura", OleDb.OleDbType.Integer)
-        cn_segparcelas.Parameters.Add("pnparcela", OleDb.OleDbType.Integer)
-        cn_segparcelas.Parameters.Add("pvencimento", OleDb.OleDbType.Date)
-        cn_segparcelas.Parameters.Add("pvalor", OleDb.OleDbType.Single)
-        cn_segparcelas.Parameters.Add("pimpostoretido", OleDb.OleDbType.Single)
-        cn_segparcelas.Parameters.Add("pformapag", OleDb.OleDbType.Integer)
-        cn_segparcelas.Parameters.Add("pparcelacalculo", OleDb.OleDbType.Single)
-        cn_segparcelas.Parameters("pchaveproposta").Value = DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("codchaveproposta")
-        cn_segparcelas.Parameters("pchavefatura").Value = DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("chavefatura")
+        Dim cmdsegparcelas As OleDb.OleDbCommand
+        cmdsegparcelas = New OleDb.OleDbCommand
+        cmdsegparcelas.Connection = cn
+        cmdsegparcelas.CommandText = "insert into seg_parcelas (chaveproposta,chavefatura,nparcela,vencimento,valor,impostoretido,agencia,conta,pessoa,formapag,parcelacalculo) values (@pchaveproposta,@pchavefatura,@pnparcela,@pvencimento,@pvalor,@pimpostoretido,'','','F',@pformapag,@pparcelacalculo)"
+        cmdsegparcelas.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
+        cmdsegparcelas.Parameters.Add("pchavefatura", OleDb.OleDbType.Integer)
+        cmdsegparcelas.Parameters.Add("pnparcela", OleDb.OleDbType.Integer)
+        cmdsegparcelas.Parameters.Add("pvencimento", OleDb.OleDbType.Date)
+        cmdsegparcelas.Parameters.Add("pvalor", OleDb.OleDbType.Single)
+        cmdsegparcelas.Parameters.Add("pimpostoretido", OleDb.OleDbType.Single)
+        cmdsegparcelas.Parameters.Add("pformapag", OleDb.OleDbType.Integer)
+        cmdsegparcelas.Parameters.Add("pparcelacalculo", OleDb.OleDbType.Single)
+        cmdsegparcelas.Parameters("pchaveproposta").Value = DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("codchaveproposta")
+        cmdsegparcelas.Parameters("pchavefatura").Value = DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("chavefatura")
 
-        Dim cn_segparcelas_getdadosporcentagem As OleDb.OleDbCommand
-        cn_segparcelas_getdadosporcentagem = New OleDb.OleDbCommand
-        cn_segparcelas_getdadosporcentagem.Connection = cn
-        cn_segparcelas_getdadosporcentagem.CommandText = "select impostoretido,formapag,parcelacalculo from seg_parcelas where chaveproposta=@pchaveproposta and chavefatura=@pchavefatura and nparcela=@pnparcela"
-        cn_segparcelas_getdadosporcentagem.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
-        cn_segparcelas_getdadosporcentagem.Parameters.Add("pchavefatura", OleDb.OleDbType.Integer)
+        Dim cmdsegparcelas_getdadosporcentagem As OleDb.OleDbCommand
+        cmdsegparcelas_getdadosporcentagem = New OleDb.OleDbCommand
+        cmdsegparcelas_getdadosporcentagem.Connection = cn
+        cmdsegparcelas_getdadosporcentagem.CommandText = "select impostoretido,formapag,parcelacalculo from seg_parcelas where chaveproposta=@pchaveproposta and chavefatura=@pchavefatura and nparcela=@pnparcela"
+        cmdsegparcelas_getdadosporcentagem.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
+        cmdsegparcelas_getdadosporcentagem.Parameters.Add("pchavefatura", OleDb.OleDbType.Integer)
         ' This parameter has no "p" prefix, but because OleDb binds by position it still fills the
         ' third placeholder.
-        cn_segparcelas_getdadosporcentagem.Parameters.Add("nparcela", OleDb.OleDbType.Integer)
-        cn_segparcelas_getdadosporcentagem.Parameters("pchaveproposta").Value = DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("codchaveproposta")
-        cn_segparcelas_getdadosporcentagem.Parameters("pchavefatura").Value = DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("chavefatura")
-        cn_segparcelas_getdadosporcentagem.Parameters("nparcela").Value = DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("nparcela")
+        cmdsegparcelas_getdadosporcentagem.Parameters.Add("nparcela", OleDb.OleDbType.Integer)
+        cmdsegparcelas_getdadosporcentagem.Parameters("pchaveproposta").Value = DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("codchaveproposta")
+        cmdsegparcelas_getdadosporcentagem.Parameters("pchavefatura").Value = DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("chavefatura")
+        cmdsegparcelas_getdadosporcentagem.Parameters("nparcela").Value = DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("nparcela")
 
-        Dim cn_segparcelas_getultimachaveparcela As OleDb.OleDbCommand
-        cn_segparcelas_getultimachaveparcela = New OleDb.OleDbCommand
-        cn_segparcelas_getultimachaveparcela.Connection = cn
-        cn_segparcelas_getultimachaveparcela.CommandText = "select top 1 chaveparcela from seg_parcelas order by chaveparcela desc"
+        Dim cmdsegparcelas_getultimachaveparcela As OleDb.OleDbCommand
+        cmdsegparcelas_getultimachaveparcela = New OleDb.OleDbCommand
+        cmdsegparcelas_getultimachaveparcela.Connection = cn
+        cmdsegparcelas_getultimachaveparcela.CommandText = "select top 1 chaveparcela from seg_parcelas order by chaveparcela desc"
 
-        Dim cn_calendario As OleDb.OleDbCommand
-        cn_calendario = New OleDb.OleDbCommand
-        cn_calendario.Connection = cn
+        Dim cmdcalendario As OleDb.OleDbCommand
+        cmdcalendario = New OleDb.OleDbCommand
+        cmdcalendario.Connection = cn
         ' The renewed commission row goes under seq + 1, which links it to the split rows
-        ' cn_rateio writes under that same seq.
-        cn_calendario.CommandText = "insert into com_parcelas (chaveproposta,chavefatura,seq,nparcela,valor,data) values (@pchaveproposta,@pchavefatura,@pseq,@pnparcela,@pvalor,@pdata)"
-        cn_calendario.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
-        cn_calendario.Parameters.Add("pchavefatura", OleDb.OleDbType.Integer)
-        cn_calendario.Parameters.Add("pseq", OleDb.OleDbType.Integer)
-        cn_calendario.Parameters.Add("pnparcela", OleDb.OleDbType.Integer)
-        cn_calendario.Parameters.Add("pvalor", OleDb.OleDbType.Single)
-        cn_calendario.Parameters.Add("pdata", OleDb.OleDbType.Date)
-        cn_calendario.Parameters("pchaveproposta").Value = DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("codchaveproposta")
-        cn_calendario.Parameters("pchavefatura").Value = DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("chavefatura")
-        cn_calendario.Parameters("pseq").Value = 1 + DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("seq")
-        cn_calendario.Parameters("pvalor").Value = wf_comissao
+        ' cmdrateio writes under that same seq.
+        cmdcalendario.CommandText = "insert into com_parcelas (chaveproposta,chavefatura,seq,nparcela,valor,data) values (@pchaveproposta,@pchavefatura,@pseq,@pnparcela,@pvalor,@pdata)"
+        cmdcalendario.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
+        cmdcalendario.Parameters.Add("pchavefatura", OleDb.OleDbType.Integer)
+        cmdcalendario.Parameters.Add("pseq", OleDb.OleDbType.Integer)
+        cmdcalendario.Parameters.Add("pnparcela", OleDb.OleDbType.Integer)
+        cmdcalendario.Parameters.Add("pvalor", OleDb.OleDbType.Single)
+        cmdcalendario.Parameters.Add("pdata", OleDb.OleDbType.Date)
+        cmdcalendario.Parameters("pchaveproposta").Value = DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("codchaveproposta")
+        cmdcalendario.Parameters("pchavefatura").Value = DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("chavefatura")
+        cmdcalendario.Parameters("pseq").Value = 1 + DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("seq")
+        cmdcalendario.Parameters("pvalor").Value = wf_comissao
 
-        Dim cn_rateio As OleDb.OleDbCommand
-        cn_rateio = New OleDb.OleDbCommand
-        cn_rateio.Connection = cn
-        cn_rateio.CommandText = "insert into com_rateio (chaveproposta,chavefatura,seq,codprod,porcentagem,porcentagemgrade) values (@pchaveproposta,@pchavefatura,@pseq,@pcodprod,@pporcentagem,@pporcentagemgrade)"
-        cn_rateio.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
-        cn_rateio.Parameters.Add("pchavefatura", OleDb.OleDbType.Integer)
-        cn_rateio.Parameters.Add("pseq", OleDb.OleDbType.Integer)
-        cn_rateio.Parameters.Add("pcodprod", OleDb.OleDbType.Integer)
-        cn_rateio.Parameters.Add("pporcentagem", OleDb.OleDbType.Single)
-        cn_rateio.Parameters.Add("pporcentagemgrade", OleDb.OleDbType.Single)
-        cn_rateio.Parameters("pchaveproposta").Value = DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("codchaveproposta")
-        cn_rateio.Parameters("pchavefatura").Value = DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("chavefatura")
-        cn_rateio.Parameters("pseq").Value = 1 + DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("seq")
+        Dim cmdrateio As OleDb.OleDbCommand
+        cmdrateio = New OleDb.OleDbCommand
+        cmdrateio.Connection = cn
+        cmdrateio.CommandText = "insert into com_rateio (chaveproposta,chavefatura,seq,codprod,porcentagem,porcentagemgrade) values (@pchaveproposta,@pchavefatura,@pseq,@pcodprod,@pporcentagem,@pporcentagemgrade)"
+        cmdrateio.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
+        cmdrateio.Parameters.Add("pchavefatura", OleDb.OleDbType.Integer)
+        cmdrateio.Parameters.Add("pseq", OleDb.OleDbType.Integer)
+        cmdrateio.Parameters.Add("pcodprod", OleDb.OleDbType.Integer)
+        cmdrateio.Parameters.Add("pporcentagem", OleDb.OleDbType.Single)
+        cmdrateio.Parameters.Add("pporcentagemgrade", OleDb.OleDbType.Single)
+        cmdrateio.Parameters("pchaveproposta").Value = DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("codchaveproposta")
+        cmdrateio.Parameters("pchavefatura").Value = DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("chavefatura")
+        cmdrateio.Parameters("pseq").Value = 1 + DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("seq")
 
-        cn_extrato = New OleDb.OleDbCommand
-        cn_extrato.Connection = cn
-        cn_extrato.CommandText = "insert into com_extrato (codprod,dtlanca,descrlanca,vllanca,tipodc,vlsaldo,tipolancamento,origem,status) values (@pcodprod,@pdtlanca,@pdescrlanca,@pvllanca,@ptipodc,@pvlsaldo,'C',@porigem,'A')"
-        cn_extrato.Parameters.Add("pcodprod", OleDb.OleDbType.Integer)
-        cn_extrato.Parameters.Add("pdtlanca", OleDb.OleDbType.Date)
-        cn_extrato.Parameters.Add("pdescrlanca", OleDb.OleDbType.VarChar)
-        cn_extrato.Parameters.Add("pvllanca", OleDb.OleDbType.Single)
-        cn_extrato.Parameters.Add("ptipodc", OleDb.OleDbType.VarChar)
-        cn_extrato.Parameters.Add("pvlsaldo", OleDb.OleDbType.Single)
-        cn_extrato.Parameters.Add("porigem", OleDb.OleDbType.Integer)
-        cn_extrato.Parameters("porigem").Value = DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("codchaveproposta")
+        cmdextrato = New OleDb.OleDbCommand
+        cmdextrato.Connection = cn
+        cmdextrato.CommandText = "insert into com_extrato (codprod,dtlanca,descrlanca,vllanca,tipodc,vlsaldo,tipolancamento,origem,status) values (@pcodprod,@pdtlanca,@pdescrlanca,@pvllanca,@ptipodc,@pvlsaldo,'C',@porigem,'A')"
+        cmdextrato.Parameters.Add("pcodprod", OleDb.OleDbType.Integer)
+        cmdextrato.Parameters.Add("pdtlanca", OleDb.OleDbType.Date)
+        cmdextrato.Parameters.Add("pdescrlanca", OleDb.OleDbType.VarChar)
+        cmdextrato.Parameters.Add("pvllanca", OleDb.OleDbType.Single)
+        cmdextrato.Parameters.Add("ptipodc", OleDb.OleDbType.VarChar)
+        cmdextrato.Parameters.Add("pvlsaldo", OleDb.OleDbType.Single)
+        cmdextrato.Parameters.Add("porigem", OleDb.OleDbType.Integer)
+        cmdextrato.Parameters("porigem").Value = DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("codchaveproposta")
 
-        Dim cn_seleciona_produtores_comissao As OleDb.OleDbCommand
-        cn_seleciona_produtores_comissao = New OleDb.OleDbCommand
-        cn_seleciona_produtores_comissao.Connection = cn
+        Dim cmdseleciona_produtores_comissao As OleDb.OleDbCommand
+        cmdseleciona_produtores_comissao = New OleDb.OleDbCommand
+        cmdseleciona_produtores_comissao.Connection = cn
         ' These are the split rows for the current seq. They are loaded once and used twice:
         ' copied to seq + 1 on renewal, and used to divide the commission.
-        cn_seleciona_produtores_comissao.CommandText = "select codprod,porcentagem,porcentagemgrade from com_rateio where chaveproposta=@pchaveproposta and chavefatura=@pchavefatura and seq=@pseq order by codprod"
-        cn_seleciona_produtores_comissao.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
-        cn_seleciona_produtores_comissao.Parameters.Add("pchavefatura", OleDb.OleDbType.Integer)
-        cn_seleciona_produtores_comissao.Parameters.Add("pseq", OleDb.OleDbType.Integer)
-        cn_seleciona_produtores_comissao.Parameters("pchaveproposta").Value = DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("codchaveproposta")
-        cn_seleciona_produtores_comissao.Parameters("pchavefatura").Value = DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("chavefatura")
-        cn_seleciona_produtores_comissao.Parameters("pseq").Value = DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("seq")
+        cmdseleciona_produtores_comissao.CommandText = "select codprod,porcentagem,porcentagemgrade from com_rateio where chaveproposta=@pchaveproposta and chavefatura=@pchavefatura and seq=@pseq order by codprod"
+        cmdseleciona_produtores_comissao.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
+        cmdseleciona_produtores_comissao.Parameters.Add("pchavefatura", OleDb.OleDbType.Integer)
+        cmdseleciona_produtores_comissao.Parameters.Add("pseq", OleDb.OleDbType.Integer)
+        cmdseleciona_produtores_comissao.Parameters("pchaveproposta").Value = DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("codchaveproposta")
+        cmdseleciona_produtores_comissao.Parameters("pchavefatura").Value = DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("chavefatura")
+        cmdseleciona_produtores_comissao.Parameters("pseq").Value = DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("seq")
 
-        Dim cn_saldo As OleDb.OleDbCommand
-        cn_saldo = New OleDb.OleDbCommand
-        cn_saldo.Connection = cn
-        cn_saldo.CommandText = "select top 1 vlsaldo from com_extrato where codprod=@pcodprod order by chaveextrato desc"
-        cn_saldo.Parameters.Add("pcodprod", OleDb.OleDbType.Integer)
+        Dim cmdsaldo As OleDb.OleDbCommand
+        cmdsaldo = New OleDb.OleDbCommand
+        cmdsaldo.Connection = cn
+        cmdsaldo.CommandText = "select top 1 vlsaldo from com_extrato where codprod=@pcodprod order by chaveextrato desc"
+        cmdsaldo.Parameters.Add("pcodprod", OleDb.OleDbType.Integer)
 
         ds = New DataSet
         wb_optdata = 0
@@ -265,28 +265,28 @@ Partial Public Class frmBaixaComissoes
         End Try
 
         trans = cn.BeginTransaction
-        cn_baixascomissoes.Transaction = trans 'Garantindo que as duas operações se darão sobre o mesmo contexto.
-        cn_segparcelas_getdadosporcentagem.Transaction = trans
-        cn_primeiro.Transaction = trans
-        cn_nParcelas.Transaction = trans
-        cn_segparcelas.Transaction = trans
-        cn_calendario.Transaction = trans
-        cn_rateio.Transaction = trans
-        cn_extrato.Transaction = trans
-        cn_seleciona_produtores_comissao.Transaction = trans
-        cn_saldo.Transaction = trans
-        cn_segparcelas_getultimachaveparcela.Transaction = trans
+        cmdbaixascomissoes.Transaction = trans 'Garantindo que as duas operações se darão sobre o mesmo contexto.
+        cmdsegparcelas_getdadosporcentagem.Transaction = trans
+        cmdprimeiro.Transaction = trans
+        cmdnParcelas.Transaction = trans
+        cmdsegparcelas.Transaction = trans
+        cmdcalendario.Transaction = trans
+        cmdrateio.Transaction = trans
+        cmdextrato.Transaction = trans
+        cmdseleciona_produtores_comissao.Transaction = trans
+        cmdsaldo.Transaction = trans
+        cmdsegparcelas_getultimachaveparcela.Transaction = trans
 
         Try
-            cn_baixascomissoes.ExecuteNonQuery()
+            cmdbaixascomissoes.ExecuteNonQuery()
 
             ' Filling a table here, instead of holding a reader open, leaves the connection free
             ' for the readers and inserts inside the loops.
-            cn_adapter = New OleDb.OleDbDataAdapter(cn_seleciona_produtores_comissao)
-            cn_adapter.Fill(ds.Tables("rateio"))
+            da = New OleDb.OleDbDataAdapter(cmdseleciona_produtores_comissao)
+            da.Fill(ds.Tables("rateio"))
 
             'Pegar na fatura
-            dr = cn_primeiro.ExecuteReader
+            dr = cmdprimeiro.ExecuteReader
             ' If the invoice row is missing, ws_auto stays "" and wb_optdata stays 0, so no
             ' renewal happens.
             If dr.Read Then
@@ -297,66 +297,66 @@ Partial Public Class frmBaixaComissoes
 
             If ws_auto = "S" Then
                 'Pegar o valor da última parcela
-                dr = cn_nParcelas.ExecuteReader
+                dr = cmdnParcelas.ExecuteReader
                 If dr.Read Then
                     wi_ultima = DsDevFinanceiro.baixa_comissoes_tb.Rows(wn_indicegrid).Item("nparcela")
                     ' Renewal only happens when the paid instalment is the last one. Paying an
                     ' earlier instalment never creates another.
                     If dr.GetValue(0) = wi_ultima Then
                         'Garantir que o que está sendo pago seja a última parcela
-                        cn_segparcelas.Parameters("pnparcela").Value = wi_ultima + 1
+                        cmdsegparcelas.Parameters("pnparcela").Value = wi_ultima + 1
 
                         ' optdatas 1 selects maisummes. Any other value selects mais30dias.
                         If wb_optdata = 1 Then
                             ' The next premium instalment's due date is counted from the previous
                             ' last due date, and its value is copied from that instalment.
-                            cn_segparcelas.Parameters("pvencimento").Value = maisummes(dr.GetDateTime(1))
+                            cmdsegparcelas.Parameters("pvencimento").Value = maisummes(dr.GetDateTime(1))
                         Else
-                            cn_segparcelas.Parameters("pvencimento").Value = mais30dias(dr.GetDateTime(1))
+                            cmdsegparcelas.Parameters("pvencimento").Value = mais30dias(dr.GetDateTime(1))
                         End If
-                        cn_segparcelas.Parameters("pvalor").Value = dr.GetValue(2)
+                        cmdsegparcelas.Parameters("pvalor").Value = dr.GetValue(2)
                         ' The reader must be closed before dp and the insert run on the same
                         ' connection.
                         dr.Close()
 
                         ' Retained tax, payment form and calculation base are copied from the
                         ' instalment being paid.
-                        dp = cn_segparcelas_getdadosporcentagem.ExecuteReader()
+                        dp = cmdsegparcelas_getdadosporcentagem.ExecuteReader()
                         If dp.Read() Then
-                            cn_segparcelas.Parameters("pimpostoretido").Value = Math.Round(dp.GetValue(0), 2)
-                            cn_segparcelas.Parameters("pformapag").Value = dp.GetValue(1)
-                            cn_segparcelas.Parameters("pparcelacalculo").Value = dp.GetValue(2)
+                            cmdsegparcelas.Parameters("pimpostoretido").Value = Math.Round(dp.GetValue(0), 2)
+                            cmdsegparcelas.Parameters("pformapag").Value = dp.GetValue(1)
+                            cmdsegparcelas.Parameters("pparcelacalculo").Value = dp.GetValue(2)
                         Else
                             ' If that instalment is not found, all three are written as 0.
-                            cn_segparcelas.Parameters("pimpostoretido").Value = 0
-                            cn_segparcelas.Parameters("pformapag").Value = 0
-                            cn_segparcelas.Parameters("pparcelacalculo").Value = 0
+                            cmdsegparcelas.Parameters("pimpostoretido").Value = 0
+                            cmdsegparcelas.Parameters("pformapag").Value = 0
+                            cmdsegparcelas.Parameters("pparcelacalculo").Value = 0
                         End If
                         dp.Close()
 
-                        cn_segparcelas.ExecuteNonQuery()
+                        cmdsegparcelas.ExecuteNonQuery()
 
-                        cn_calendario.Parameters("pnparcela").Value = wi_ultima + 1
+                        cmdcalendario.Parameters("pnparcela").Value = wi_ultima + 1
 
 
                         ' Unlike the premium instalment, the next commission date is counted from
                         ' the receipt date.
                         If wb_optdata = 1 Then
-                            cn_calendario.Parameters("pdata").Value = maisummes(wd_datarecebimento)
+                            cmdcalendario.Parameters("pdata").Value = maisummes(wd_datarecebimento)
                         Else
-                            cn_calendario.Parameters("pdata").Value = mais30dias(wd_datarecebimento)
+                            cmdcalendario.Parameters("pdata").Value = mais30dias(wd_datarecebimento)
                         End If
 
-                        cn_calendario.ExecuteNonQuery()
+                        cmdcalendario.ExecuteNonQuery()
 
                         ' The split is copied unchanged so the new instalment keeps the same
                         ' producers and percentages.
                         For wi_indice_30dias = 0 To ds.Tables("rateio").Rows.Count - 1
                             With ds.Tables("rateio").Rows(wi_indice_30dias)
-                                cn_rateio.Parameters("pcodprod").Value = .Item("codprod")
-                                cn_rateio.Parameters("pporcentagem").Value = .Item("porcentagem")
-                                cn_rateio.Parameters("pporcentagemgrade").Value = .Item("porcentagemgrade")
-                                cn_rateio.ExecuteNonQuery()
+                                cmdrateio.Parameters("pcodprod").Value = .Item("codprod")
+                                cmdrateio.Parameters("pporcentagem").Value = .Item("porcentagem")
+                                cmdrateio.Parameters("pporcentagemgrade").Value = .Item("porcentagemgrade")
+                                cmdrateio.ExecuteNonQuery()
                             End With
                         Next wi_indice_30dias
                     Else
@@ -370,8 +370,8 @@ Partial Public Class frmBaixaComissoes
             For wi_indice_30dias = 0 To ds.Tables("rateio").Rows.Count - 1              'Contar qts rotinas tenho que gerar com_extrato
                 With ds.Tables("rateio").Rows(wi_indice_30dias)
 
-                    cn_saldo.Parameters("pcodprod").Value = .Item("codprod")
-                    dr = cn_saldo.ExecuteReader
+                    cmdsaldo.Parameters("pcodprod").Value = .Item("codprod")
+                    dr = cmdsaldo.ExecuteReader
                     If dr.Read Then
                         ' The balance adds the unrounded share, and the result is rounded only
                         ' when stored. For example, a commission of 200.00 at 30 percent gives
@@ -382,17 +382,17 @@ Partial Public Class frmBaixaComissoes
                     End If
                     dr.Close()
 
-                    cn_extrato.Parameters("pcodprod").Value = .Item("codprod")
-                    cn_extrato.Parameters("pdtlanca").Value = Today
+                    cmdextrato.Parameters("pcodprod").Value = .Item("codprod")
+                    cmdextrato.Parameters("pdtlanca").Value = Today
                     ' Zero counts as a receipt here ("C"), while the extras method treats zero as
                     ' a debit.
-                    cn_extrato.Parameters("pdescrlanca").Value = IIf(wf_comissao < 0, "RESTITUIÇÃO DE COMISSÃO", "RECEBIMENTO DE COMISSÃO")
+                    cmdextrato.Parameters("pdescrlanca").Value = IIf(wf_comissao < 0, "RESTITUIÇÃO DE COMISSÃO", "RECEBIMENTO DE COMISSÃO")
                     ' The entry value is each share rounded on its own, so the rounded shares need
                     ' not add up exactly to wf_comissao.
-                    cn_extrato.Parameters("pvllanca").Value = Math.Round(wf_comissao * .Item("porcentagem") / 100, 2)
-                    cn_extrato.Parameters("ptipodc").Value = IIf(wf_comissao < 0, "D", "C")
-                    cn_extrato.Parameters("pvlsaldo").Value = Math.Round(wf_saldo, 2)
-                    cn_extrato.ExecuteNonQuery()
+                    cmdextrato.Parameters("pvllanca").Value = Math.Round(wf_comissao * .Item("porcentagem") / 100, 2)
+                    cmdextrato.Parameters("ptipodc").Value = IIf(wf_comissao < 0, "D", "C")
+                    cmdextrato.Parameters("pvlsaldo").Value = Math.Round(wf_saldo, 2)
+                    cmdextrato.ExecuteNonQuery()
                 End With
             Next wi_indice_30dias
 
@@ -414,31 +414,31 @@ Partial Public Class frmBaixaComissoes
     ''' in-memory grid table. wd_dataparcela must be set before this is called.
     ''' </summary>
     Function altera_vencimento() As Boolean
-        Dim cn_altera_vencimento As OleDb.OleDbCommand
+        Dim cmdaltera_vencimento As OleDb.OleDbCommand
 
-        cn_altera_vencimento = New OleDb.OleDbCommand
-        cn_altera_vencimento.Connection = cn
+        cmdaltera_vencimento = New OleDb.OleDbCommand
+        cmdaltera_vencimento.Connection = cn
 
         ' A "ds" value of 1 marks a regular instalment from com_parcelas. Any other value is
         ' treated as an extra from com_extra.
         If DsDevFinanceiro.baixa_comissoes(wn_linhadev(GridView1)).Item("ds") = 1 Then
-            cn_altera_vencimento.CommandText = "update com_parcelas set data=@pdata where chavecomissao=@pchavecomissao"
-            cn_altera_vencimento.Parameters.Add("pdata", OleDb.OleDbType.Date)
-            cn_altera_vencimento.Parameters.Add("pchavecomissao", OleDb.OleDbType.Integer)
-            cn_altera_vencimento.Parameters("pdata").Value = wd_dataparcela
+            cmdaltera_vencimento.CommandText = "update com_parcelas set data=@pdata where chavecomissao=@pchavecomissao"
+            cmdaltera_vencimento.Parameters.Add("pdata", OleDb.OleDbType.Date)
+            cmdaltera_vencimento.Parameters.Add("pchavecomissao", OleDb.OleDbType.Integer)
+            cmdaltera_vencimento.Parameters("pdata").Value = wd_dataparcela
             ' The "indice" column maps the grid row to its position in the source table.
-            cn_altera_vencimento.Parameters("pchavecomissao").Value = DsDevFinanceiro.baixa_comissoes_tb.Rows(DsDevFinanceiro.baixa_comissoes(wn_linhadev(GridView1)).Item("indice")).Item("chavecomissao")
+            cmdaltera_vencimento.Parameters("pchavecomissao").Value = DsDevFinanceiro.baixa_comissoes_tb.Rows(DsDevFinanceiro.baixa_comissoes(wn_linhadev(GridView1)).Item("indice")).Item("chavecomissao")
         Else
-            cn_altera_vencimento.CommandText = "update com_extra set data=@pdata where chaveextra=@pchaveextra"
-            cn_altera_vencimento.Parameters.Add("pdata", OleDb.OleDbType.Date)
-            cn_altera_vencimento.Parameters.Add("pchaveextra", OleDb.OleDbType.Integer)
-            cn_altera_vencimento.Parameters("pdata").Value = wd_dataparcela
-            cn_altera_vencimento.Parameters("pchaveextra").Value = DsDevFinanceiro.baixa_comissao_extra_tb.Rows(DsDevFinanceiro.baixa_comissoes(wn_linhadev(GridView1)).Item("indice")).Item("chaveextra")
+            cmdaltera_vencimento.CommandText = "update com_extra set data=@pdata where chaveextra=@pchaveextra"
+            cmdaltera_vencimento.Parameters.Add("pdata", OleDb.OleDbType.Date)
+            cmdaltera_vencimento.Parameters.Add("pchaveextra", OleDb.OleDbType.Integer)
+            cmdaltera_vencimento.Parameters("pdata").Value = wd_dataparcela
+            cmdaltera_vencimento.Parameters("pchaveextra").Value = DsDevFinanceiro.baixa_comissao_extra_tb.Rows(DsDevFinanceiro.baixa_comissoes(wn_linhadev(GridView1)).Item("indice")).Item("chaveextra")
         End If
 
         Try
             abrir_cn()
-            cn_altera_vencimento.ExecuteNonQuery()
+            cmdaltera_vencimento.ExecuteNonQuery()
             cn.Close()
 
             'Por causa da opção de Ordenar por Status, temos que acertar na data de vencimento também no AccessDev.
