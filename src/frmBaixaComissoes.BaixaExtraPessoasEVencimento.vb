@@ -125,7 +125,7 @@ Partial Public Class frmBaixaComissoes
         Dim wf_saldo As Single
         Dim wf_comissao As Double
         Dim wb_optdata As Byte
-        Dim wi_indice_30dias As Integer
+        Dim wi_indice As Integer
 
         ' The rounded value is the amount split among producers and also the value of any renewed
         ' commission instalment.
@@ -351,14 +351,14 @@ Partial Public Class frmBaixaComissoes
 
                         ' The split is copied unchanged so the new instalment keeps the same
                         ' producers and percentages.
-                        For wi_indice_30dias = 0 To ds.Tables("rateio").Rows.Count - 1
-                            With ds.Tables("rateio").Rows(wi_indice_30dias)
+                        For wi_indice = 0 To ds.Tables("rateio").Rows.Count - 1
+                            With ds.Tables("rateio").Rows(wi_indice)
                                 cmdrateio.Parameters("pcodprod").Value = .Item("codprod")
                                 cmdrateio.Parameters("pporcentagem").Value = .Item("porcentagem")
                                 cmdrateio.Parameters("pporcentagemgrade").Value = .Item("porcentagemgrade")
                                 cmdrateio.ExecuteNonQuery()
                             End With
-                        Next wi_indice_30dias
+                        Next wi_indice
                     Else
                         dr.Close()
                     End If
@@ -367,8 +367,8 @@ Partial Public Class frmBaixaComissoes
 
             ' With no split rows for this seq, no statement entry is written, but the instalment
             ' is still settled.
-            For wi_indice_30dias = 0 To ds.Tables("rateio").Rows.Count - 1              'Contar qts rotinas tenho que gerar com_extrato
-                With ds.Tables("rateio").Rows(wi_indice_30dias)
+            For wi_indice = 0 To ds.Tables("rateio").Rows.Count - 1              'Contar qts rotinas tenho que gerar com_extrato
+                With ds.Tables("rateio").Rows(wi_indice)
 
                     cmdsaldo.Parameters("pcodprod").Value = .Item("codprod")
                     dr = cmdsaldo.ExecuteReader
@@ -394,7 +394,7 @@ Partial Public Class frmBaixaComissoes
                     cmdextrato.Parameters("pvlsaldo").Value = Math.Round(wf_saldo, 2)
                     cmdextrato.ExecuteNonQuery()
                 End With
-            Next wi_indice_30dias
+            Next wi_indice
 
             trans.Commit()
             cn.Close()

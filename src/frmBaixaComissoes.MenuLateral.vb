@@ -14,10 +14,10 @@ Partial Public Class frmBaixaComissoes
         If GridView1.FocusedRowHandle < 0 Then
             Exit Sub
         End If
-        Dim folder As String
-        folder = "Cancelar"
+        Dim titulo As String
+        titulo = "Cancelar"
         Dim resp As Integer
-        resp = MsgBox("Confirma cancelamento do lançamento " & Trim(DsDevFinanceiro.baixa_comissoes(wn_linhadev(GridView1))("descricao")) & " ?", MsgBoxStyle.YesNo, folder)
+        resp = MsgBox("Confirma cancelamento do lançamento " & Trim(DsDevFinanceiro.baixa_comissoes(wn_linhadev(GridView1))("descricao")) & " ?", MsgBoxStyle.YesNo, titulo)
         ' 7 is the value MsgBox returns for No.
         If resp = 7 Then
             Exit Sub
@@ -62,10 +62,10 @@ Partial Public Class frmBaixaComissoes
             mensagem("Só podem ser excluídos lançamentos extras. Para excluir lançamentos de seguros, acesse a proposta de seguro ou a fatura de comissão e faça o acerto de valores.")
             Exit Sub
         End If
-        Dim folder As String
-        folder = "Excluir"
+        Dim titulo As String
+        titulo = "Excluir"
         Dim resp As Integer
-        resp = MsgBox("Confirma exclusão do lançamento " & Trim(DsDevFinanceiro.baixa_comissoes(wn_linhadev(GridView1))("descricao")) & " ?", MsgBoxStyle.YesNo, folder)
+        resp = MsgBox("Confirma exclusão do lançamento " & Trim(DsDevFinanceiro.baixa_comissoes(wn_linhadev(GridView1))("descricao")) & " ?", MsgBoxStyle.YesNo, titulo)
         If resp = 7 Then
             Exit Sub
         End If
@@ -276,7 +276,7 @@ Partial Public Class frmBaixaComissoes
         ' remaining rows from being processed.
         Dim Resp As Boolean
         Dim crt As DataRow()
-        Dim wl_baixados As New System.Collections.Generic.List(Of DataRow)
+        Dim lst_baixados As New System.Collections.Generic.List(Of DataRow)
         Resp = True
         For i = 0 To GridView1.RowCount - 1
             With DsDevFinanceiro.baixa_comissoes.Rows(GridView1.GetDataSourceRowIndex(i))
@@ -306,7 +306,7 @@ Partial Public Class frmBaixaComissoes
                         End If
                     End If
                     If wl_ok = True Then
-                        wl_baixados.Add(DsDevFinanceiro.baixa_comissoes.Rows(GridView1.GetDataSourceRowIndex(i)))
+                        lst_baixados.Add(DsDevFinanceiro.baixa_comissoes.Rows(GridView1.GetDataSourceRowIndex(i)))
                     End If
                 End If
             End With
@@ -316,7 +316,7 @@ Partial Public Class frmBaixaComissoes
             ' grid. Only marked rows whose settlement returned True are removed locally.
             crt = DsDevFinanceiro.baixa_comissoes.Select
             For i = 0 To crt.GetUpperBound(0)
-                If crt(i)("baixa") = True AndAlso wl_baixados.Contains(crt(i)) Then
+                If crt(i)("baixa") = True AndAlso lst_baixados.Contains(crt(i)) Then
                     crt(i).Delete()
                 End If
             Next
