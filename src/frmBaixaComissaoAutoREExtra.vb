@@ -59,11 +59,11 @@ Public Class frmBaixaComissaoAutoREExtra
     End Sub
 
     Private Sub cmdConfirma_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdConfirma.Click
-        Dim wcd_cmd As OleDb.OleDbCommand
-        Dim wcd_cmd1 As OleDb.OleDbCommand
-        Dim wcd_cmd2 As OleDb.OleDbCommand
+        Dim wcd_baixa As OleDb.OleDbCommand
+        Dim wcd_extrato As OleDb.OleDbCommand
+        Dim wcd_saldo As OleDb.OleDbCommand
         Dim wrd_dr As OleDb.OleDbDataReader
-        Dim wcd_cmd3 As OleDb.OleDbCommand
+        Dim wcd_rateio As OleDb.OleDbCommand
         Dim wds_ds As DataSet
         Dim wda_da As OleDb.OleDbDataAdapter
         Dim wtr_tr As OleDb.OleDbTransaction
@@ -89,54 +89,54 @@ Public Class frmBaixaComissaoAutoREExtra
         End If
 
         'cmd de update na comissao
-        wcd_cmd = New OleDb.OleDbCommand
-        wcd_cmd.Connection = cn
-        wcd_cmd.CommandText = "update com_parcelas set status=1,dtrecebimento=@pdtrecebimento,vlrecebido=@pvlrecebido where chavecomissao=@pchavecomissao"
-        wcd_cmd.Parameters.Add("pdtrecebimento", OleDb.OleDbType.Date)
-        wcd_cmd.Parameters.Add("pvlrecebido", OleDb.OleDbType.Single)
-        wcd_cmd.Parameters.Add("pchavecomissao", OleDb.OleDbType.Integer)
+        wcd_baixa = New OleDb.OleDbCommand
+        wcd_baixa.Connection = cn
+        wcd_baixa.CommandText = "update com_parcelas set status=1,dtrecebimento=@pdtrecebimento,vlrecebido=@pvlrecebido where chavecomissao=@pchavecomissao"
+        wcd_baixa.Parameters.Add("pdtrecebimento", OleDb.OleDbType.Date)
+        wcd_baixa.Parameters.Add("pvlrecebido", OleDb.OleDbType.Single)
+        wcd_baixa.Parameters.Add("pchavecomissao", OleDb.OleDbType.Integer)
         'se for restituicao itempor item basta mudar getvalue acima e os parametros abaixo
 
         With frmBaixaComissoes
-            wcd_cmd.Parameters("pdtrecebimento").Value = Me.dteData.DateTime
-            wcd_cmd.Parameters("pvlrecebido").Value = Math.Round(Me.calLiquido.Value, 2)
-            wcd_cmd.Parameters("pchavecomissao").Value = .DsDevFinanceiro.baixa_comissoes_tb.Rows(.wn_indicegrid)("chavecomissao")
+            wcd_baixa.Parameters("pdtrecebimento").Value = Me.dteData.DateTime
+            wcd_baixa.Parameters("pvlrecebido").Value = Math.Round(Me.calLiquido.Value, 2)
+            wcd_baixa.Parameters("pchavecomissao").Value = .DsDevFinanceiro.baixa_comissoes_tb.Rows(.wn_indicegrid)("chavecomissao")
         End With
 
         'cmd de extrato do produtor
-        wcd_cmd1 = New OleDb.OleDbCommand
-        wcd_cmd1.Connection = cn
-        wcd_cmd1.CommandText = "insert into com_extrato (codprod,dtlanca,descrlanca,vllanca,tipodc,vlsaldo,tipolancamento,origem,status) values (@pcodprod,@pdtlanca,@pdescrlanca,@pvllanca,@ptipodc,@pvlsaldo,'C',@porigem,'A')"
-        wcd_cmd1.Parameters.Add("pcodprod", OleDb.OleDbType.Integer)
-        wcd_cmd1.Parameters.Add("pdtlanca", OleDb.OleDbType.Date)
-        wcd_cmd1.Parameters.Add("pdescrlanca", OleDb.OleDbType.VarChar)
-        wcd_cmd1.Parameters.Add("pvllanca", OleDb.OleDbType.Single)
-        wcd_cmd1.Parameters.Add("ptipodc", OleDb.OleDbType.VarChar)
-        wcd_cmd1.Parameters.Add("pvlsaldo", OleDb.OleDbType.Single)
-        wcd_cmd1.Parameters.Add("porigem", OleDb.OleDbType.Integer)
+        wcd_extrato = New OleDb.OleDbCommand
+        wcd_extrato.Connection = cn
+        wcd_extrato.CommandText = "insert into com_extrato (codprod,dtlanca,descrlanca,vllanca,tipodc,vlsaldo,tipolancamento,origem,status) values (@pcodprod,@pdtlanca,@pdescrlanca,@pvllanca,@ptipodc,@pvlsaldo,'C',@porigem,'A')"
+        wcd_extrato.Parameters.Add("pcodprod", OleDb.OleDbType.Integer)
+        wcd_extrato.Parameters.Add("pdtlanca", OleDb.OleDbType.Date)
+        wcd_extrato.Parameters.Add("pdescrlanca", OleDb.OleDbType.VarChar)
+        wcd_extrato.Parameters.Add("pvllanca", OleDb.OleDbType.Single)
+        wcd_extrato.Parameters.Add("ptipodc", OleDb.OleDbType.VarChar)
+        wcd_extrato.Parameters.Add("pvlsaldo", OleDb.OleDbType.Single)
+        wcd_extrato.Parameters.Add("porigem", OleDb.OleDbType.Integer)
 
         With frmBaixaComissoes
-            wcd_cmd1.Parameters("porigem").Value = .DsDevFinanceiro.baixa_comissoes_tb.Rows(.wn_indicegrid)("codchaveproposta")
+            wcd_extrato.Parameters("porigem").Value = .DsDevFinanceiro.baixa_comissoes_tb.Rows(.wn_indicegrid)("codchaveproposta")
         End With
 
 
         'cmd de rateio
-        wcd_cmd3 = New OleDb.OleDbCommand
-        wcd_cmd3.Connection = cn
-        wcd_cmd3.CommandText = "select codprod,porcentagem from com_rateio where chaveproposta=@pchaveproposta order by codprod"
-        wcd_cmd3.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
+        wcd_rateio = New OleDb.OleDbCommand
+        wcd_rateio.Connection = cn
+        wcd_rateio.CommandText = "select codprod,porcentagem from com_rateio where chaveproposta=@pchaveproposta order by codprod"
+        wcd_rateio.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
         'se for restituicao itempor item basta mudar getvalue acima e os parametros abaixo
         With frmBaixaComissoes
-            wcd_cmd3.Parameters("pchaveproposta").Value = .DsDevFinanceiro.baixa_comissoes_tb.Rows(.wn_indicegrid)("codchaveproposta")
+            wcd_rateio.Parameters("pchaveproposta").Value = .DsDevFinanceiro.baixa_comissoes_tb.Rows(.wn_indicegrid)("codchaveproposta")
         End With
 
         'cmd de ultimo saldo
-        wcd_cmd2 = New OleDb.OleDbCommand
-        wcd_cmd2.Connection = cn
+        wcd_saldo = New OleDb.OleDbCommand
+        wcd_saldo.Connection = cn
         ' The running balance is the vlsaldo of the producer's highest chaveextrato. It runs on
         ' the open transaction, so it sees rows inserted earlier in this loop.
-        wcd_cmd2.CommandText = "select top 1 vlsaldo from com_extrato where codprod=@pcodprod order by chaveextrato desc"
-        wcd_cmd2.Parameters.Add("pcodprod", OleDb.OleDbType.Integer)
+        wcd_saldo.CommandText = "select top 1 vlsaldo from com_extrato where codprod=@pcodprod order by chaveextrato desc"
+        wcd_saldo.Parameters.Add("pcodprod", OleDb.OleDbType.Integer)
 
         wds_ds = New DataSet
         criar_tabela("rateio", wds_ds)
@@ -153,23 +153,23 @@ Public Class frmBaixaComissaoAutoREExtra
         ' The installment update and every statement insert commit together. On any failure, the
         ' rollback leaves the installment unsettled and no entries posted.
         wtr_tr = cn.BeginTransaction
-        wcd_cmd.Transaction = wtr_tr
-        wcd_cmd1.Transaction = wtr_tr
-        wcd_cmd3.Transaction = wtr_tr
-        wcd_cmd2.Transaction = wtr_tr
+        wcd_baixa.Transaction = wtr_tr
+        wcd_extrato.Transaction = wtr_tr
+        wcd_rateio.Transaction = wtr_tr
+        wcd_saldo.Transaction = wtr_tr
         Try
-            wcd_cmd.ExecuteNonQuery()
+            wcd_baixa.ExecuteNonQuery()
 
             If wn_auxprodutorextra = 0 Then
-                wda_da = New OleDb.OleDbDataAdapter(wcd_cmd3)
+                wda_da = New OleDb.OleDbDataAdapter(wcd_rateio)
                 wda_da.Fill(wds_ds.Tables("rateio"))
 
                 For wn_cont = 0 To wds_ds.Tables("rateio").Rows.Count - 1
                     With wds_ds.Tables("rateio").Rows(wn_cont)
 
-                        wcd_cmd2.Parameters("pcodprod").Value = .Item("codprod")
+                        wcd_saldo.Parameters("pcodprod").Value = .Item("codprod")
 
-                        wrd_dr = wcd_cmd2.ExecuteReader
+                        wrd_dr = wcd_saldo.ExecuteReader
                         If wrd_dr.Read Then
                             ' The new balance is the last balance plus this producer's share. For
                             ' example, 200 + 85 * 40 / 100 = 234. With no earlier entry, it starts
@@ -179,41 +179,41 @@ Public Class frmBaixaComissaoAutoREExtra
                             wn_valor = Me.calLiquido.Value * .Item("porcentagem") / 100
                         End If
                         wrd_dr.Close()
-                        wcd_cmd1.Parameters("pcodprod").Value = .Item("codprod")
+                        wcd_extrato.Parameters("pcodprod").Value = .Item("codprod")
                         ' Statement entries are dated the day of posting, not the receipt date
                         ' entered.
-                        wcd_cmd1.Parameters("pdtlanca").Value = Today
+                        wcd_extrato.Parameters("pdtlanca").Value = Today
                         ' A negative net is posted as a refund debit and keeps its negative sign
                         ' in vllanca.
-                        wcd_cmd1.Parameters("pdescrlanca").Value = IIf(Me.calLiquido.Value < 0, "RESTITUIÇÃO DE COMISSÃO", "RECEBIMENTO DE COMISSÃO")
+                        wcd_extrato.Parameters("pdescrlanca").Value = IIf(Me.calLiquido.Value < 0, "RESTITUIÇÃO DE COMISSÃO", "RECEBIMENTO DE COMISSÃO")
                         ' The entry amount and the balance are rounded separately, each from the
                         ' unrounded share.
-                        wcd_cmd1.Parameters("pvllanca").Value = Math.Round(Me.calLiquido.Value * .Item("porcentagem") / 100, 2)
-                        wcd_cmd1.Parameters("ptipodc").Value = IIf(Me.calLiquido.Value < 0, "D", "C")
-                        wcd_cmd1.Parameters("pvlsaldo").Value = Math.Round(wn_valor, 2)
+                        wcd_extrato.Parameters("pvllanca").Value = Math.Round(Me.calLiquido.Value * .Item("porcentagem") / 100, 2)
+                        wcd_extrato.Parameters("ptipodc").Value = IIf(Me.calLiquido.Value < 0, "D", "C")
+                        wcd_extrato.Parameters("pvlsaldo").Value = Math.Round(wn_valor, 2)
 
-                        wcd_cmd1.ExecuteNonQuery()
+                        wcd_extrato.ExecuteNonQuery()
 
                     End With
                 Next
 
             Else
-                wcd_cmd2.Parameters("pcodprod").Value = wn_auxprodutorextra
-                wrd_dr = wcd_cmd2.ExecuteReader
+                wcd_saldo.Parameters("pcodprod").Value = wn_auxprodutorextra
+                wrd_dr = wcd_saldo.ExecuteReader
                 If wrd_dr.Read Then
                     wn_valor = wrd_dr.GetValue(0) + Me.calLiquido.Value
                 Else
                     wn_valor = Me.calLiquido.Value
                 End If
                 wrd_dr.Close()
-                wcd_cmd1.Parameters("pcodprod").Value = wn_auxprodutorextra
-                wcd_cmd1.Parameters("pdtlanca").Value = Today
-                wcd_cmd1.Parameters("pdescrlanca").Value = IIf(Me.calLiquido.Value < 0, "RESTITUIÇÃO DE COMISSÃO", "RECEBIMENTO DE COMISSÃO")
-                wcd_cmd1.Parameters("pvllanca").Value = Math.Round(Me.calLiquido.Value, 2)
-                wcd_cmd1.Parameters("ptipodc").Value = IIf(Me.calLiquido.Value < 0, "D", "C")
-                wcd_cmd1.Parameters("pvlsaldo").Value = Math.Round(wn_valor, 2)
+                wcd_extrato.Parameters("pcodprod").Value = wn_auxprodutorextra
+                wcd_extrato.Parameters("pdtlanca").Value = Today
+                wcd_extrato.Parameters("pdescrlanca").Value = IIf(Me.calLiquido.Value < 0, "RESTITUIÇÃO DE COMISSÃO", "RECEBIMENTO DE COMISSÃO")
+                wcd_extrato.Parameters("pvllanca").Value = Math.Round(Me.calLiquido.Value, 2)
+                wcd_extrato.Parameters("ptipodc").Value = IIf(Me.calLiquido.Value < 0, "D", "C")
+                wcd_extrato.Parameters("pvlsaldo").Value = Math.Round(wn_valor, 2)
 
-                wcd_cmd1.ExecuteNonQuery()
+                wcd_extrato.ExecuteNonQuery()
 
             End If
 
