@@ -56,29 +56,29 @@ Public Class frmBaixaComissaoPessoas
         If MsgBox("Confirma Baixa da Comissão ?", vbYesNo, "Baixar") = vbNo Then
             Exit Sub
         End If
-        Dim cm_gravacao0 As New OleDbCommand
-        cm_gravacao0.Connection = cn
-        cm_gravacao0.CommandText = "update com_parcelas set status=1,dtrecebimento=@pdtrecebimento,vlrecebido=@pvlrecebido where chavecomissao=@pchavecomissao"
-        cm_gravacao0.Parameters.Add("pdtrecebimento", OleDbType.Date)
-        cm_gravacao0.Parameters.Add("pvlrecebido", OleDbType.[Single])
-        cm_gravacao0.Parameters.Add("pchavecomissao", OleDbType.Integer)
+        Dim cm_baixa As New OleDbCommand
+        cm_baixa.Connection = cn
+        cm_baixa.CommandText = "update com_parcelas set status=1,dtrecebimento=@pdtrecebimento,vlrecebido=@pvlrecebido where chavecomissao=@pchavecomissao"
+        cm_baixa.Parameters.Add("pdtrecebimento", OleDbType.Date)
+        cm_baixa.Parameters.Add("pvlrecebido", OleDbType.[Single])
+        cm_baixa.Parameters.Add("pchavecomissao", OleDbType.Integer)
         With frmBaixaComissoes
-            cm_gravacao0.Parameters("pdtrecebimento").Value = dteData.DateTime
-            cm_gravacao0.Parameters("pvlrecebido").Value = Math.Round(calLiquido.Value, 2)
-            cm_gravacao0.Parameters("pchavecomissao").Value = .DsDevFinanceiro.baixa_comissoes_tb.Rows(.wn_indicegrid).Item("chavecomissao")
+            cm_baixa.Parameters("pdtrecebimento").Value = dteData.DateTime
+            cm_baixa.Parameters("pvlrecebido").Value = Math.Round(calLiquido.Value, 2)
+            cm_baixa.Parameters("pchavecomissao").Value = .DsDevFinanceiro.baixa_comissoes_tb.Rows(.wn_indicegrid).Item("chavecomissao")
         End With
 
-        Dim cm_gravacao1 As New OleDbCommand
-        cm_gravacao1.Connection = cn
+        Dim cm_imposto As New OleDbCommand
+        cm_imposto.Connection = cn
         ' Matched by invoice and instalment number only, without the proposal key.
-        cm_gravacao1.CommandText = "update seg_parcelas set impostoretido=@pimpostoretido where chavefatura=@pchavefatura and nparcela=@pnparcela"
-        cm_gravacao1.Parameters.Add("pimpostoretido", OleDbType.[Single])
-        cm_gravacao1.Parameters.Add("pchavefatura", OleDbType.Integer)
-        cm_gravacao1.Parameters.Add("nparcela", OleDbType.Integer)
+        cm_imposto.CommandText = "update seg_parcelas set impostoretido=@pimpostoretido where chavefatura=@pchavefatura and nparcela=@pnparcela"
+        cm_imposto.Parameters.Add("pimpostoretido", OleDbType.[Single])
+        cm_imposto.Parameters.Add("pchavefatura", OleDbType.Integer)
+        cm_imposto.Parameters.Add("nparcela", OleDbType.Integer)
         With frmBaixaComissoes
-            cm_gravacao1.Parameters("pimpostoretido").Value = Math.Round(calImposto.Value, 2)
-            cm_gravacao1.Parameters("pchavefatura").Value = .DsDevFinanceiro.baixa_comissoes_tb.Rows(.wn_indicegrid).Item("chavefatura")
-            cm_gravacao1.Parameters("nparcela").Value = .DsDevFinanceiro.baixa_comissoes_tb.Rows(.wn_indicegrid).Item("nparcela")
+            cm_imposto.Parameters("pimpostoretido").Value = Math.Round(calImposto.Value, 2)
+            cm_imposto.Parameters("pchavefatura").Value = .DsDevFinanceiro.baixa_comissoes_tb.Rows(.wn_indicegrid).Item("chavefatura")
+            cm_imposto.Parameters("nparcela").Value = .DsDevFinanceiro.baixa_comissoes_tb.Rows(.wn_indicegrid).Item("nparcela")
         End With
 
         Dim cm_faturas As New OleDbCommand
@@ -199,8 +199,8 @@ Public Class frmBaixaComissaoPessoas
         ' Once a transaction is pending on cn, every command run on it needs this transaction
         ' assigned, or ADO.NET refuses to run it. Any command added below must be listed here too.
         tr_transacao = cn.BeginTransaction
-        cm_gravacao0.Transaction = tr_transacao
-        cm_gravacao1.Transaction = tr_transacao
+        cm_baixa.Transaction = tr_transacao
+        cm_imposto.Transaction = tr_transacao
         cm_faturas.Transaction = tr_transacao
         cm_parcelas.Transaction = tr_transacao
         cm_ultparcela.Transaction = tr_transacao
@@ -211,8 +211,8 @@ Public Class frmBaixaComissaoPessoas
         cm_saldo.Transaction = tr_transacao
         cm_chaveparcela.Transaction = tr_transacao
         Try
-            cm_gravacao0.ExecuteNonQuery() 'grava dados da baixa
-            cm_gravacao1.ExecuteNonQuery() 'grava imposto retido
+            cm_baixa.ExecuteNonQuery() 'grava dados da baixa
+            cm_imposto.ExecuteNonQuery() 'grava imposto retido
             Dim da_rateio As New OleDbDataAdapter(cm_rateio)
             da_rateio.Fill(ds_rateio.Tables("rateio"))
             Dim dr_faturas As OleDb.OleDbDataReader
