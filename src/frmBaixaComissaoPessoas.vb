@@ -14,7 +14,7 @@ Public Class frmBaixaComissaoPessoas
         cm_consulta.Parameters.Add("pchaveproposta", OleDbType.Integer)
         cm_consulta.Parameters.Add("pchavefatura", OleDbType.Integer)
         cm_consulta.Parameters.Add("nparcela", OleDbType.Integer)
-        Dim ws_imposto As Single
+        Dim wn_imposto As Single
         ' All keys come from the frmBaixaComissoes grid row at wn_indicegrid. That index must
         ' point at the chosen row before this dialog loads.
         With frmBaixaComissoes
@@ -25,20 +25,20 @@ Public Class frmBaixaComissaoPessoas
         End With
         Try
             abrir_cn()
-            ws_imposto = cm_consulta.ExecuteScalar
+            wn_imposto = cm_consulta.ExecuteScalar
             cn.Close()
         Catch ex As Exception
             ' If the tax lookup fails, the error is reported and confirming is disabled.
-            ws_imposto = 0
+            wn_imposto = 0
             erro_comum()
             cmdConfirma.Enabled = False
         End Try
-        calImposto.Value = ws_imposto
+        calImposto.Value = wn_imposto
         calLiquido.Value = wn_auxliquido
         ' Setting calImposto and calLiquido first fires calcula_valores with a zero gross.
         ' calBruto must be set last so its change recomputes the net back to the expected value.
         ' Gross is the inverse of calcula_valores: net 90 with 10 tax gives 90 / 90 * 100 = 100.
-        calBruto.Value = (wn_auxliquido / (100 - ws_imposto)) * 100
+        calBruto.Value = (wn_auxliquido / (100 - wn_imposto)) * 100
     End Sub
 
     Private Sub cmdConfirma_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdConfirma.Click
@@ -187,7 +187,7 @@ Public Class frmBaixaComissaoPessoas
 
         Dim ds_rateio As New DataSet
         Dim wn_tipo As Byte = 0
-        Dim wc_per30 As String = ""
+        Dim wc_automatica As String = ""
         criar_tabela("rateio", ds_rateio)
         Try
             abrir_cn()
@@ -220,11 +220,11 @@ Public Class frmBaixaComissaoPessoas
             If dr_faturas.Read Then
                 ' automatica = "S" marks an automatic invoice. When no invoice row is found, both
                 ' stay at their defaults and nothing new is created.
-                wc_per30 = dr_faturas.GetValue(0)
+                wc_automatica = dr_faturas.GetValue(0)
                 wn_tipo = dr_faturas.GetValue(1)
             End If
             dr_faturas.Close()
-            If wc_per30 = "S" Then
+            If wc_automatica = "S" Then
                 Dim dr_parcela As OleDb.OleDbDataReader
                 dr_parcela = cm_parcelas.ExecuteReader
                 If dr_parcela.Read Then
