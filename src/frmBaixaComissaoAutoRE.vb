@@ -18,8 +18,6 @@ Public Class frmBaixaComissaoAutoRE
 
         With frmBaixaComissoes
             wn_tipovencimento = .DsDevFinanceiro.baixa_comissoes_tb.Rows(.wn_indicegrid).Item("tipovencimento")
-
-            wn_tipovencimento = .DsDevFinanceiro.baixa_comissoes_tb.Rows(.wn_indicegrid).Item("tipovencimento")
             wn_impostoretido = .DsDevFinanceiro.baixa_comissoes_tb.Rows(.wn_indicegrid).Item("impostoretido")
             wn_auxliquido = .DsDevFinanceiro.baixa_comissoes_tb.Rows(.wn_indicegrid).Item("vlprevisto")
             calImposto.Value = wn_impostoretido
