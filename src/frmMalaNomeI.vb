@@ -71,9 +71,7 @@ Public Class frmMalaNomeI
 
     Function filtrar_clientes()
         Dim endereco As String = ""
-        Dim bairro As String
         Dim cidade As String = ""
-        Dim linha As String
         Dim estado As String = ""
         Dim cep As String = ""
         Dim cmdcli As OleDbCommand
