@@ -70,7 +70,7 @@ Public Class frmMalaNomeI
     End Sub
 
     Function filtrar_clientes()
-        Dim endereco As String = ""
+        Dim bairro As String = ""
         Dim cidade As String = ""
         Dim estado As String = ""
         Dim cep As String = ""
@@ -131,7 +131,7 @@ Public Class frmMalaNomeI
         For i As Integer = 0 To ds.Tables("filtro").Rows.Count - 1
             Dim drFiltro As DataRow = ds.Tables("filtro").Rows(i)
             Dim enderecofiltro As String = ""
-            endereco = ""
+            bairro = ""
             cidade = ""
             estado = ""
             cep = ""
@@ -161,11 +161,11 @@ Public Class frmMalaNomeI
 
 
                     If Not IsDBNull(rsend.GetValue(4)) Then
-                        ' Despite its name, endereco receives column 4 (bairro), which is
+                        ' bairro receives column 4, which is
                         ' written to BAIRROF.
-                        endereco = Trim(rsend.GetString(4))
+                        bairro = Trim(rsend.GetString(4))
                     Else
-                        endereco = ""
+                        bairro = ""
                     End If
 
                     If Not IsDBNull(rsend.GetValue(5)) Then
@@ -199,7 +199,7 @@ Public Class frmMalaNomeI
                 ' "(NÃO CADASTRADO)" is a marker that the include routines compare against
                 ' literally, so the text must match exactly in all three places.
                 dbgFiltro.Item("ENDERECOF", dbgFiltro.Rows.Count - 1).Value = IIf(enderecofiltro <> "", enderecofiltro, "(NÃO CADASTRADO)")
-                dbgFiltro.Item("BAIRROF", dbgFiltro.Rows.Count - 1).Value = endereco
+                dbgFiltro.Item("BAIRROF", dbgFiltro.Rows.Count - 1).Value = bairro
                 dbgFiltro.Item("CIDADEF", dbgFiltro.Rows.Count - 1).Value = cidade
                 dbgFiltro.Item("ESTADOF", dbgFiltro.Rows.Count - 1).Value = estado
                 dbgFiltro.Item("CEPF", dbgFiltro.Rows.Count - 1).Value = cep
