@@ -112,7 +112,7 @@ Partial Public Class frmMalaPadrao
 
     Private Sub cmdEnviar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEnviar.Click
         Dim w_1 As Integer
-        Dim wc_qtde As Integer
+        Dim wn_qtde As Integer
 
         If dbgEnvio.Rows.Count = 0 Then
             Exit Sub
@@ -167,7 +167,7 @@ Partial Public Class frmMalaPadrao
             wc_fonte = Str(.Item("letra"))
             ' The title is three points larger than the body. For example, 12 gives 15, and the
             ' string " 15" is converted into the Integer field.
-            wc_fontetitulo = Str(Val(wc_fonte) + 3)
+            wn_fontetitulo = Str(Val(wc_fonte) + 3)
             wc_titulo = .Item("titulo")
             wc_carta = texto_enter(.Item("descricao"))
             wc_alinha = .Item("alinhamento")
@@ -188,21 +188,21 @@ Partial Public Class frmMalaPadrao
         wc_data = ds.Tables("parametros").Rows(0).Item("cidade") + ", " + formatdate(Today)
 
         'DEFINIR QUANTOS E-MAIL
-        wc_qtde = 0
+        wn_qtde = 0
         ' Counts the rows that will actually be sent, so the progress bar fills exactly. Rows
         ' marked FALHA are still pending, so pressing send again retries them and skips rows
         ' already ENVIADO.
         For w_1 = 0 To dbgEnvio.Rows.Count - 1
             If dbgEnvio.Item("STATUS", w_1).Value <> "ENVIADO" Then
-                wc_qtde = wc_qtde + 1
+                wn_qtde = wn_qtde + 1
             End If
         Next
-        If wc_qtde = 0 Then
+        If wn_qtde = 0 Then
             mensagem("Todos os emails já foram enviado. Para fazer um novo envio, filtre os clientes novamente.")
             Exit Sub
         End If
         ' Must equal the number of increments below, or setting Value past Maximum throws.
-        ProgressBar1.Maximum = wc_qtde
+        ProgressBar1.Maximum = wn_qtde
         For w_1 = 0 To dbgEnvio.Rows.Count - 1
             If dbgEnvio.Item("STATUS", w_1).Value <> "ENVIADO" Then
 
@@ -291,23 +291,23 @@ Partial Public Class frmMalaPadrao
     ''' returns True.
     ''' </summary>
     Shared Function grava_envio(ByVal carta As Integer, ByVal cliente As Integer)
-        Dim wc_sql As New OleDbCommand
+        Dim cmdenvio As New OleDbCommand
 
-        wc_sql.Connection = cn
-        wc_sql.CommandText = "insert into cartas_envio" & _
+        cmdenvio.Connection = cn
+        cmdenvio.CommandText = "insert into cartas_envio" & _
                     " (codcarta,codcliente,dataemail)" & _
                     " values (@pcodcarta,@pcodcliente,@pdataemail)"
-        wc_sql.Parameters.Add("pcodcarta", OleDbType.Integer)
-        wc_sql.Parameters.Add("pcodcliente", OleDbType.Integer)
-        wc_sql.Parameters.Add("pdataemail", OleDbType.Date)
+        cmdenvio.Parameters.Add("pcodcarta", OleDbType.Integer)
+        cmdenvio.Parameters.Add("pcodcliente", OleDbType.Integer)
+        cmdenvio.Parameters.Add("pdataemail", OleDbType.Date)
 
-        wc_sql.Parameters("pcodcarta").Value = carta
-        wc_sql.Parameters("pcodcliente").Value = cliente
-        wc_sql.Parameters("pdataemail").Value = Today
+        cmdenvio.Parameters("pcodcarta").Value = carta
+        cmdenvio.Parameters("pcodcliente").Value = cliente
+        cmdenvio.Parameters("pdataemail").Value = Today
 
         Try
             abrir_cn()
-            wc_sql.ExecuteNonQuery()
+            cmdenvio.ExecuteNonQuery()
             cn.Close()
         Catch ex As Exception
         End Try

@@ -105,7 +105,7 @@ Partial Public Class frmMalaPadrao
         ' CLIENTE, TÍTULO E TEXTO
         linha1("<b>" & dbgEnvio.Item("CLIENTE", x).Value & "</b>", wc_letracliente, wc_fundocliente, "left", 9)
         htm &= "&nbsp;" & vbCrLf
-        linha1("<b>" & wc_titulo & "</b>", wc_letracarta, wc_fundocarta, "center", Val(wc_fontetitulo))
+        linha1("<b>" & wc_titulo & "</b>", wc_letracarta, wc_fundocarta, "center", Val(wn_fontetitulo))
         htm &= "&nbsp;" & vbCrLf
         linha1(wc_carta & detalhes_htm(x), wc_letracarta, wc_fundocarta, wc_alinha, Val(wc_fonte))
 

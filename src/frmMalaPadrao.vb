@@ -26,7 +26,7 @@ Partial Public Class frmMalaPadrao
     ''' <summary>
     ''' This is the only numeric setting, and it defaults to 0 until it is set.
     ''' </summary>
-    Dim wc_fontetitulo As Integer
+    Dim wn_fontetitulo As Integer
     Dim wc_logoCorretora As String
     Dim wc_Assinatura As String
     Dim wc_AssinaturaCorretora As String
