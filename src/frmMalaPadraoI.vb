@@ -112,7 +112,7 @@ Partial Public Class frmMalaPadraoI
     ''' <summary>
     ''' Unlike the fields around it, this is an Integer and starts at 0 until assigned.
     ''' </summary>
-    Dim wc_fontetitulo As Integer
+    Dim wn_fontetitulo As Integer
     Dim wc_logoCorretora As String
     Dim wc_Assinatura As String
     Dim wc_AssinaturaCorretora As String
