@@ -89,9 +89,9 @@ Partial Public Class frmMalaPadraoI
             End If
             If wn_base <> 0 Then
                 cmdrelacao.Parameters("pcodcli").Value = dr("codcli")
-                Dim da2 As New OleDb.OleDbDataAdapter(cmdrelacao)
+                Dim darelacao As New OleDb.OleDbDataAdapter(cmdrelacao)
                 ds.Tables("filtrorelacao").Clear()
-                da2.Fill(ds.Tables("filtrorelacao"))
+                darelacao.Fill(ds.Tables("filtrorelacao"))
                 For Each rel As DataRow In ds.Tables("filtrorelacao").Rows
                     ' Birthday letters go to the relationships born in the month (and day) chosen.
                     If wn_tipocarta = 2 Then
@@ -106,13 +106,13 @@ Partial Public Class frmMalaPadraoI
         ' Relationships whose client was not listed (birthday of a relative of a client born in
         ' another month).
         If wn_tipocarta = 2 And wn_base <> 0 Then
-            Dim cmdrel2 As New OleDb.OleDbCommand
-            cmdrel2.Connection = cn
-            cmdrel2.CommandText = "select relacaocliente.*,clientes.produtor from relacaocliente inner join clientes on relacaocliente.codcli=clientes.codcli where Month(relacaocliente.nascimento)=@pmes" & IIf(chkAtivos.Checked, " and clientes.status=1", "") & " order by relacaocliente.nome"
-            cmdrel2.Parameters.Add("pmes", OleDb.OleDbType.Integer).Value = cmbMes.SelectedIndex + 1
+            Dim cmdrelmes As New OleDb.OleDbCommand
+            cmdrelmes.Connection = cn
+            cmdrelmes.CommandText = "select relacaocliente.*,clientes.produtor from relacaocliente inner join clientes on relacaocliente.codcli=clientes.codcli where Month(relacaocliente.nascimento)=@pmes" & IIf(chkAtivos.Checked, " and clientes.status=1", "") & " order by relacaocliente.nome"
+            cmdrelmes.Parameters.Add("pmes", OleDb.OleDbType.Integer).Value = cmbMes.SelectedIndex + 1
             ds.Tables("filtrorelacao").Clear()
-            Dim da3 As New OleDb.OleDbDataAdapter(cmdrel2)
-            da3.Fill(ds.Tables("filtrorelacao"))
+            Dim darelmes As New OleDb.OleDbDataAdapter(cmdrelmes)
+            darelmes.Fill(ds.Tables("filtrorelacao"))
             For Each rel As DataRow In ds.Tables("filtrorelacao").Rows
                 If chkDia.Checked And DateAndTime.Day(rel("nascimento")) <> cmbDia.SelectedIndex + 1 Then Continue For
                 If chkProdutor.Checked AndAlso Val(rel("produtor") & "") <> ds.Tables("produtores").Rows(cmbProdutor.SelectedIndex).Item("codprod") Then Continue For
