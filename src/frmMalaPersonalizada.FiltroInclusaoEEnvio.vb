@@ -230,15 +230,15 @@ Partial Public Class frmMalaPersonalizada
         wc_RemetenteCorretora = ds.Tables("parametros").Rows(0).Item("email")
         prepara_carta(ds, chkLogo.Checked, cmbCor.SelectedIndex, chkMoldura.Checked, cmbCarta.SelectedIndex)
         wc_data = ds.Tables("parametros").Rows(0).Item("cidade") & ", " & formatdate(Today)
-        Dim wc_qtde As Integer = 0
+        Dim wn_qtde As Integer = 0
         For i As Integer = 0 To dbgEnvio.Rows.Count - 1
-            If dbgEnvio.Item("STATUS", i).Value <> "ENVIADO" Then wc_qtde += 1
+            If dbgEnvio.Item("STATUS", i).Value <> "ENVIADO" Then wn_qtde += 1
         Next
-        If wc_qtde = 0 Then
+        If wn_qtde = 0 Then
             mensagem("Todos os emails já foram enviado. Para fazer um novo envio, filtre os clientes novamente.")
             Exit Sub
         End If
-        ProgressBar1.Maximum = wc_qtde
+        ProgressBar1.Maximum = wn_qtde
         For i As Integer = 0 To dbgEnvio.Rows.Count - 1
             If dbgEnvio.Item("STATUS", i).Value = "ENVIADO" Then Continue For
             wc_Assinatura = ""

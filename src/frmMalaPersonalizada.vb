@@ -69,10 +69,10 @@ Partial Public Class frmMalaPersonalizada
     Dim wc_fonte As String
     Dim wc_titulo, wc_data As String
     ''' <summary>
-    ''' wc_fontetitulo is the only Integer among the wc_ settings; all the others are held as
+    ''' wn_fontetitulo is the only Integer among these settings; all the others are held as
     ''' String.
     ''' </summary>
-    Dim wc_fontetitulo As Integer
+    Dim wn_fontetitulo As Integer
     Dim wc_logoCorretora, wc_Assinatura, wc_AssinaturaCorretora, wc_remetente, wc_RemetenteCorretora As String
     Dim wc_carta, wc_alinha As String
 
