@@ -163,8 +163,8 @@ Partial Public Class frmMalaPersonalizadaI
             If cmbBase.SelectedIndex <> 0 Then
                 cmdrelacao.Parameters("pcodcli").Value = dr("codcli")
                 ds.Tables("filtrorelacao").Clear()
-                Dim da2 As New OleDb.OleDbDataAdapter(cmdrelacao)
-                da2.Fill(ds.Tables("filtrorelacao"))
+                Dim darelacao As New OleDb.OleDbDataAdapter(cmdrelacao)
+                darelacao.Fill(ds.Tables("filtrorelacao"))
                 For Each rel As DataRow In ds.Tables("filtrorelacao").Rows
                     inclui_filtro(dr, rel("nome"), rel, -rel("chave"))
                 Next
