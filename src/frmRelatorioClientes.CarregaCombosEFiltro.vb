@@ -270,19 +270,19 @@ Partial Public Class frmRelatorioClientes
         End If
 
         ' These three commands are built once and reused for every client; only pcodcli changes.
-        Dim cmtel As New OleDb.OleDbCommand
-        cmtel.Connection = cn
-        cmtel.CommandText = "select tipologradouro,logradouro,numero,complemento,bairro,cidade,estado,cep " & _
+        Dim cmendereco As New OleDb.OleDbCommand
+        cmendereco.Connection = cn
+        cmendereco.CommandText = "select tipologradouro,logradouro,numero,complemento,bairro,cidade,estado,cep " & _
                             "from enderecoscliente where padrao='S' and codcli=@pcodcli"
-        cmtel.Parameters.Add("pcodcli", OleDb.OleDbType.Integer)
-        Dim cmtel2 As New OleDb.OleDbCommand
-        cmtel2.Connection = cn
-        cmtel2.CommandText = "select apoiofone.descricao,fonescliente.telefone from fonescliente inner join apoiofone on fonescliente.codtipotelefone=apoiofone.codigo where codcli=@pcodcli"
-        cmtel2.Parameters.Add("pcodcli", OleDb.OleDbType.Integer)
-        Dim cmtel3 As New OleDb.OleDbCommand
-        cmtel3.Connection = cn
-        cmtel3.CommandText = "select internet from internetcliente where padrao='S' and codcli=@pcodcli"
-        cmtel3.Parameters.Add("pcodcli", OleDb.OleDbType.Integer)
+        cmendereco.Parameters.Add("pcodcli", OleDb.OleDbType.Integer)
+        Dim cmfone As New OleDb.OleDbCommand
+        cmfone.Connection = cn
+        cmfone.CommandText = "select apoiofone.descricao,fonescliente.telefone from fonescliente inner join apoiofone on fonescliente.codtipotelefone=apoiofone.codigo where codcli=@pcodcli"
+        cmfone.Parameters.Add("pcodcli", OleDb.OleDbType.Integer)
+        Dim cmemail As New OleDb.OleDbCommand
+        cmemail.Connection = cn
+        cmemail.CommandText = "select internet from internetcliente where padrao='S' and codcli=@pcodcli"
+        cmemail.Parameters.Add("pcodcli", OleDb.OleDbType.Integer)
 
 
         ' TRAZENDO OS REGISTROS PARA FILTRAR
@@ -293,9 +293,9 @@ Partial Public Class frmRelatorioClientes
         ad.Fill(ds.Tables("filtro"))
 
         Dim l, li, lin As Integer
-        Dim s1, s2 As String
-        Dim dr2 As OleDb.OleDbDataReader
-        Dim dr3 As DataRow
+        Dim sendereco, sfone As String
+        Dim rscliente As OleDb.OleDbDataReader
+        Dim drfone As DataRow
 
         ' Clears the previous run so repeated filtering does not add rows on top of old results.
         DsDevClientes.clientes_relatorio.Rows.Clear()
@@ -308,64 +308,64 @@ Partial Public Class frmRelatorioClientes
             DsDevClientes.clientes_relatorio.Rows(l)("cliente") = dr("nome")
             DsDevClientes.clientes_relatorio.Rows(l)("produtor") = dr("nomeprodutor")
 
-            s1 = ""
+            sendereco = ""
             ' PEGANDO ENDERECOS PADRAO
-            cmtel.Parameters("pcodcli").Value = dr("codcli")
+            cmendereco.Parameters("pcodcli").Value = dr("codcli")
 
             ' Only the first row is read, so one default address is shown even if several are
             ' marked 'S'. The address is built only when logradouro is present. For example,
             ' "Rua", "A" and "10" give "Rua A 10".
-            dr2 = cmtel.ExecuteReader
-            If dr2.Read Then
-                If Not IsDBNull(dr2.GetValue(1)) Then
-                    If Not IsDBNull(dr2.GetValue(0)) Then s1 = s1 & Trim(dr2.GetString(0)) & " "
-                    s1 = s1 & Trim(dr2.GetString(1)) & " "
-                    If Not IsDBNull(dr2.GetValue(2)) Then s1 = s1 & Trim(dr2.GetString(2)) & " "
-                    If Not IsDBNull(dr2.GetValue(3)) Then s1 = s1 & Trim(dr2.GetString(3)) & " "
-                    If Not IsDBNull(dr2.GetValue(4)) Then s1 = s1 & Trim(dr2.GetString(4)) & " "
-                    If Not IsDBNull(dr2.GetValue(5)) Then s1 = s1 & Trim(dr2.GetString(5)) & " "
-                    If Not IsDBNull(dr2.GetValue(6)) Then s1 = s1 & Trim(dr2.GetString(6)) & " "
-                    If Not IsDBNull(dr2.GetValue(7)) Then s1 = s1 & Trim(dr2.GetString(7)) & " "
-                    s1 = Trim(s1)
+            rscliente = cmendereco.ExecuteReader
+            If rscliente.Read Then
+                If Not IsDBNull(rscliente.GetValue(1)) Then
+                    If Not IsDBNull(rscliente.GetValue(0)) Then sendereco = sendereco & Trim(rscliente.GetString(0)) & " "
+                    sendereco = sendereco & Trim(rscliente.GetString(1)) & " "
+                    If Not IsDBNull(rscliente.GetValue(2)) Then sendereco = sendereco & Trim(rscliente.GetString(2)) & " "
+                    If Not IsDBNull(rscliente.GetValue(3)) Then sendereco = sendereco & Trim(rscliente.GetString(3)) & " "
+                    If Not IsDBNull(rscliente.GetValue(4)) Then sendereco = sendereco & Trim(rscliente.GetString(4)) & " "
+                    If Not IsDBNull(rscliente.GetValue(5)) Then sendereco = sendereco & Trim(rscliente.GetString(5)) & " "
+                    If Not IsDBNull(rscliente.GetValue(6)) Then sendereco = sendereco & Trim(rscliente.GetString(6)) & " "
+                    If Not IsDBNull(rscliente.GetValue(7)) Then sendereco = sendereco & Trim(rscliente.GetString(7)) & " "
+                    sendereco = Trim(sendereco)
                 End If
             End If
-            DsDevClientes.clientes_relatorio.Rows(l)("endereco") = s1
+            DsDevClientes.clientes_relatorio.Rows(l)("endereco") = sendereco
             ' The reader must be closed before the next command runs on the same connection.
-            dr2.Close()
+            rscliente.Close()
 
             ' PEGANDO TELEFONES
-            s2 = ""
-            cmtel2.Parameters("pcodcli").Value = dr("codcli")
+            sfone = ""
+            cmfone.Parameters("pcodcli").Value = dr("codcli")
             ' Cleared for each client, so phones from the previous client do not carry over.
             ds.Tables("fones").Clear()
 
-            ad = New OleDb.OleDbDataAdapter(cmtel2)
+            ad = New OleDb.OleDbDataAdapter(cmfone)
             ad.Fill(ds.Tables("fones"))
             For lin = 0 To ds.Tables("fones").Rows.Count - 1
-                dr3 = ds.Tables("fones").Rows(lin)
+                drfone = ds.Tables("fones").Rows(lin)
                 ' Phones are separated by two spaces. For example, "Cel 999" and "Com 888" give
                 ' "Cel 999  Com 888" once trimmed.
-                s2 = s2 & dr3("descricao") & " " & dr3("telefone") & "  "
+                sfone = sfone & drfone("descricao") & " " & drfone("telefone") & "  "
             Next
             ' SE FOR EMPRESA INSERE CONTATO
             If dr("pessoa") = "J" Then
-                If Trim(s2) <> "" Then
-                    s2 = Trim(s2) & " - Contato: " & dr("contato")
+                If Trim(sfone) <> "" Then
+                    sfone = Trim(sfone) & " - Contato: " & dr("contato")
                 End If
             End If
-            s2 = Trim(s2)
-            DsDevClientes.clientes_relatorio.Rows(l)("fone") = s2
+            sfone = Trim(sfone)
+            DsDevClientes.clientes_relatorio.Rows(l)("fone") = sfone
 
             ' PEGANDO EMAIL
-            cmtel3.Parameters("pcodcli").Value = dr("codcli")
-            dr2 = cmtel3.ExecuteReader
-            If dr2.Read Then
+            cmemail.Parameters("pcodcli").Value = dr("codcli")
+            rscliente = cmemail.ExecuteReader
+            If rscliente.Read Then
                 ' With no default e-mail, the column stays DBNull.
-                If Not IsDBNull(dr2.GetValue(0)) Then
-                    DsDevClientes.clientes_relatorio.Rows(l)("email") = dr2.GetValue(0)
+                If Not IsDBNull(rscliente.GetValue(0)) Then
+                    DsDevClientes.clientes_relatorio.Rows(l)("email") = rscliente.GetValue(0)
                 End If
             End If
-            dr2.Close()
+            rscliente.Close()
         Next
 
         cn.Close()
