@@ -159,7 +159,7 @@ Partial Public Class frmRelatorioClientes
     End Function
 
     Private Sub cmdImprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdImprimir.Click
-        Dim swl As rptlistaclientes
+        Dim rptLista As rptlistaclientes
         Dim wc_end As String
 
         ' Printing needs a filled grid with a focused row, even though the loop below prints every
@@ -233,21 +233,21 @@ Partial Public Class frmRelatorioClientes
 
         Next i
 
-        swl = New rptlistaclientes
+        rptLista = New rptlistaclientes
         Try
             ' A logo that fails to load is ignored, and the report prints without it.
-            swl.pctLogo.Image = New Bitmap(Rotinas.logo_relatorio)
+            rptLista.pctLogo.Image = New Bitmap(Rotinas.logo_relatorio)
         Catch ex As Exception
         End Try
-        swl.DataSource = dsrel
+        rptLista.DataSource = dsrel
 
         ' The text ends in "Página:" so the report's page number can follow it.
-        swl.lblDataHora.Text = Rotinas.formatdate(Today) & " - " & Rotinas.hora_atual & " - Página:"
+        rptLista.lblDataHora.Text = Rotinas.formatdate(Today) & " - " & Rotinas.hora_atual & " - Página:"
         ' The brokerage name comes from the first row of parametros, so that table needs at least
         ' one row.
-        swl.lblCorretora.Text = elimina_nulo(ds.Tables("parametros").Rows(0).Item("nome"))
+        rptLista.lblCorretora.Text = elimina_nulo(ds.Tables("parametros").Rows(0).Item("nome"))
 
-        swl.ShowPreview()
+        rptLista.ShowPreview()
 
     End Sub
 
