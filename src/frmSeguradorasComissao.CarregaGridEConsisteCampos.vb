@@ -308,18 +308,17 @@ Partial Public Class frmSeguradorasComissao
             Exit Sub
         End If
 
-        Dim da As New OleDb.OleDbCommand
-        da.Connection = cn
-        da.CommandText = "delete from seguradorascomissao where codseg=@pcodseg"
-        da.Parameters.Add("pcodseg", OleDb.OleDbType.Integer)
-        da.Parameters("pcodseg").Value = wn_codseg
+        Dim cmddeletecomissao As New OleDb.OleDbCommand
+        cmddeletecomissao.Connection = cn
+        cmddeletecomissao.CommandText = "delete from seguradorascomissao where codseg=@pcodseg"
+        cmddeletecomissao.Parameters.Add("pcodseg", OleDb.OleDbType.Integer)
+        cmddeletecomissao.Parameters("pcodseg").Value = wn_codseg
 
-        ' Inside this method, ds is the flow delete command. It shadows the form's DataSet.
-        Dim ds As New OleDb.OleDbCommand
-        ds.Connection = cn
-        ds.CommandText = "delete from seguradorasfluxo where codseg=@pcodseg"
-        ds.Parameters.Add("pcodseg", OleDb.OleDbType.Integer)
-        ds.Parameters("pcodseg").Value = wn_codseg
+        Dim cmddeletefluxo As New OleDb.OleDbCommand
+        cmddeletefluxo.Connection = cn
+        cmddeletefluxo.CommandText = "delete from seguradorasfluxo where codseg=@pcodseg"
+        cmddeletefluxo.Parameters.Add("pcodseg", OleDb.OleDbType.Integer)
+        cmddeletefluxo.Parameters("pcodseg").Value = wn_codseg
 
         Try
             abrir_cn()
@@ -333,13 +332,13 @@ Partial Public Class frmSeguradorasComissao
         ' together or not at all.
         Dim t As OleDb.OleDbTransaction = cn.BeginTransaction
 
-        da.Transaction = t
-        ds.Transaction = t
+        cmddeletecomissao.Transaction = t
+        cmddeletefluxo.Transaction = t
 
         Try
 
-            da.ExecuteNonQuery()
-            ds.ExecuteNonQuery()
+            cmddeletecomissao.ExecuteNonQuery()
+            cmddeletefluxo.ExecuteNonQuery()
 
             t.Commit()
             cn.Close()
