@@ -27,77 +27,77 @@ Partial Public Class frmSeguradorasComissao
             Exit Sub
         End If
 
-        Dim cmd1 As New OleDb.OleDbCommand
-        cmd1.Connection = cn
-        cmd1.CommandText = "update seguradoras set tipocalculo=@ptipocalculo where codseg=@pcodseg"
-        cmd1.Parameters.Add("ptipocalculo", OleDb.OleDbType.VarChar)
-        cmd1.Parameters.Add("pcodseg", OleDb.OleDbType.Integer)
+        Dim cmdtipocalculo As New OleDb.OleDbCommand
+        cmdtipocalculo.Connection = cn
+        cmdtipocalculo.CommandText = "update seguradoras set tipocalculo=@ptipocalculo where codseg=@pcodseg"
+        cmdtipocalculo.Parameters.Add("ptipocalculo", OleDb.OleDbType.VarChar)
+        cmdtipocalculo.Parameters.Add("pcodseg", OleDb.OleDbType.Integer)
 
         ' "P" is saved when the simple discount option is checked and "D" otherwise. Boolean
         ' fields in these tables are stored as "S"/"N" text.
-        cmd1.Parameters("ptipocalculo").Value = IIf(optDescontoSimples.Checked, "P", "D")
-        cmd1.Parameters("pcodseg").Value = (wn_codseg)
+        cmdtipocalculo.Parameters("ptipocalculo").Value = IIf(optDescontoSimples.Checked, "P", "D")
+        cmdtipocalculo.Parameters("pcodseg").Value = (wn_codseg)
 
-        Dim cmdI1 As New OleDb.OleDbCommand
-        cmdI1.Connection = cn
+        Dim cmdinsertcomissao As New OleDb.OleDbCommand
+        cmdinsertcomissao.Connection = cn
         ' OleDb binds parameters by position, not by name. The order of the Add calls below must
         ' match the order of the placeholders in this statement.
-        cmdI1.CommandText = "insert into seguradorascomissao (codramo,codseg,pcomissao,ca,pagaca,pca,imposto,tiporateio,codprod,parcelada,percentualiss) " & _
+        cmdinsertcomissao.CommandText = "insert into seguradorascomissao (codramo,codseg,pcomissao,ca,pagaca,pca,imposto,tiporateio,codprod,parcelada,percentualiss) " & _
             "values (@pcodramo,@pcodseg,@ppcomissao,@pca,@ppagaca,@ppca,@pimposto,@ptiporateio,@pcodprod,@pparcelada,@ppercentualiss)"
 
-        cmdI1.Parameters.Add("pcodramo", OleDb.OleDbType.Integer)
-        cmdI1.Parameters.Add("pcodseg", OleDb.OleDbType.Integer)
-        cmdI1.Parameters.Add("ppcomissao", OleDb.OleDbType.Single)
-        cmdI1.Parameters.Add("pca", OleDb.OleDbType.Single)
-        cmdI1.Parameters.Add("ppagaca", OleDb.OleDbType.VarChar)
-        cmdI1.Parameters.Add("ppca", OleDb.OleDbType.Single)
-        cmdI1.Parameters.Add("pimposto", OleDb.OleDbType.VarChar)
-        cmdI1.Parameters.Add("ptiporateio", OleDb.OleDbType.Integer)
-        cmdI1.Parameters.Add("pcodprod", OleDb.OleDbType.Integer)
-        cmdI1.Parameters.Add("pparcelada", OleDb.OleDbType.Integer)
-        cmdI1.Parameters.Add("ppercentualiss", OleDb.OleDbType.Single)
+        cmdinsertcomissao.Parameters.Add("pcodramo", OleDb.OleDbType.Integer)
+        cmdinsertcomissao.Parameters.Add("pcodseg", OleDb.OleDbType.Integer)
+        cmdinsertcomissao.Parameters.Add("ppcomissao", OleDb.OleDbType.Single)
+        cmdinsertcomissao.Parameters.Add("pca", OleDb.OleDbType.Single)
+        cmdinsertcomissao.Parameters.Add("ppagaca", OleDb.OleDbType.VarChar)
+        cmdinsertcomissao.Parameters.Add("ppca", OleDb.OleDbType.Single)
+        cmdinsertcomissao.Parameters.Add("pimposto", OleDb.OleDbType.VarChar)
+        cmdinsertcomissao.Parameters.Add("ptiporateio", OleDb.OleDbType.Integer)
+        cmdinsertcomissao.Parameters.Add("pcodprod", OleDb.OleDbType.Integer)
+        cmdinsertcomissao.Parameters.Add("pparcelada", OleDb.OleDbType.Integer)
+        cmdinsertcomissao.Parameters.Add("ppercentualiss", OleDb.OleDbType.Single)
 
-        cmdI1.Parameters("pcodseg").Value = (wn_codseg)
+        cmdinsertcomissao.Parameters("pcodseg").Value = (wn_codseg)
 
-        Dim cmd2 As New OleDb.OleDbCommand
-        cmd2.Connection = cn
-        cmd2.CommandText = "delete from seguradorascomissao where codseg=@pcodseg"
-        cmd2.Parameters.Add("pcodseg", OleDb.OleDbType.Integer)
-        cmd2.Parameters("pcodseg").Value = wn_codseg
+        Dim cmddeletecomissao As New OleDb.OleDbCommand
+        cmddeletecomissao.Connection = cn
+        cmddeletecomissao.CommandText = "delete from seguradorascomissao where codseg=@pcodseg"
+        cmddeletecomissao.Parameters.Add("pcodseg", OleDb.OleDbType.Integer)
+        cmddeletecomissao.Parameters("pcodseg").Value = wn_codseg
 
-        Dim cmdI2 As New OleDb.OleDbCommand
-        cmdI2.Connection = cn
-        cmdI2.CommandText = "insert into seguradorasfluxo (codseg,qtdp,qtdc,tipofluxo,pliquida,pagaadicional,simples,por01,por02,por03,por04,por05,por06,por07,por08,por09,por10,por11,por12,ca_primeira,esgotamentodiferente) " & _
+        Dim cmdinsertfluxo As New OleDb.OleDbCommand
+        cmdinsertfluxo.Connection = cn
+        cmdinsertfluxo.CommandText = "insert into seguradorasfluxo (codseg,qtdp,qtdc,tipofluxo,pliquida,pagaadicional,simples,por01,por02,por03,por04,por05,por06,por07,por08,por09,por10,por11,por12,ca_primeira,esgotamentodiferente) " & _
             "values (@pcodseg,@pqtdp,@pqtdc,@ptipofluxo,@ppliquida,@ppagaadicional,@psimples,@ppor01,@ppor02,@ppor03,@ppor04,@ppor05,@ppor06,@ppor07,@ppor08,@ppor09,@ppor10,@ppor11,@ppor12,@pca_primeira,@pesgotamentodiferente)"
-        cmdI2.Parameters.Add("pcodseg", OleDb.OleDbType.Integer)
-        cmdI2.Parameters.Add("pqtdp", OleDb.OleDbType.Integer)
-        cmdI2.Parameters.Add("pqtdc", OleDb.OleDbType.Integer)
-        cmdI2.Parameters.Add("ptipofluxo", OleDb.OleDbType.VarChar)
-        cmdI2.Parameters.Add("ppliquida", OleDb.OleDbType.Single)
-        cmdI2.Parameters.Add("ppagaadicional", OleDb.OleDbType.VarChar)
-        cmdI2.Parameters.Add("psimples", OleDb.OleDbType.VarChar)
-        cmdI2.Parameters.Add("ppor01", OleDb.OleDbType.Single)
-        cmdI2.Parameters.Add("ppor02", OleDb.OleDbType.Single)
-        cmdI2.Parameters.Add("ppor03", OleDb.OleDbType.Single)
-        cmdI2.Parameters.Add("ppor04", OleDb.OleDbType.Single)
-        cmdI2.Parameters.Add("ppor05", OleDb.OleDbType.Single)
-        cmdI2.Parameters.Add("ppor06", OleDb.OleDbType.Single)
-        cmdI2.Parameters.Add("ppor07", OleDb.OleDbType.Single)
-        cmdI2.Parameters.Add("ppor08", OleDb.OleDbType.Single)
-        cmdI2.Parameters.Add("ppor09", OleDb.OleDbType.Single)
-        cmdI2.Parameters.Add("ppor10", OleDb.OleDbType.Single)
-        cmdI2.Parameters.Add("ppor11", OleDb.OleDbType.Single)
-        cmdI2.Parameters.Add("ppor12", OleDb.OleDbType.Single)
-        cmdI2.Parameters.Add("pca_primeira", OleDb.OleDbType.VarChar)
-        cmdI2.Parameters.Add("pesgotamentodiferente", OleDb.OleDbType.VarChar)
-        cmdI2.Parameters("pcodseg").Value = (wn_codseg)
+        cmdinsertfluxo.Parameters.Add("pcodseg", OleDb.OleDbType.Integer)
+        cmdinsertfluxo.Parameters.Add("pqtdp", OleDb.OleDbType.Integer)
+        cmdinsertfluxo.Parameters.Add("pqtdc", OleDb.OleDbType.Integer)
+        cmdinsertfluxo.Parameters.Add("ptipofluxo", OleDb.OleDbType.VarChar)
+        cmdinsertfluxo.Parameters.Add("ppliquida", OleDb.OleDbType.Single)
+        cmdinsertfluxo.Parameters.Add("ppagaadicional", OleDb.OleDbType.VarChar)
+        cmdinsertfluxo.Parameters.Add("psimples", OleDb.OleDbType.VarChar)
+        cmdinsertfluxo.Parameters.Add("ppor01", OleDb.OleDbType.Single)
+        cmdinsertfluxo.Parameters.Add("ppor02", OleDb.OleDbType.Single)
+        cmdinsertfluxo.Parameters.Add("ppor03", OleDb.OleDbType.Single)
+        cmdinsertfluxo.Parameters.Add("ppor04", OleDb.OleDbType.Single)
+        cmdinsertfluxo.Parameters.Add("ppor05", OleDb.OleDbType.Single)
+        cmdinsertfluxo.Parameters.Add("ppor06", OleDb.OleDbType.Single)
+        cmdinsertfluxo.Parameters.Add("ppor07", OleDb.OleDbType.Single)
+        cmdinsertfluxo.Parameters.Add("ppor08", OleDb.OleDbType.Single)
+        cmdinsertfluxo.Parameters.Add("ppor09", OleDb.OleDbType.Single)
+        cmdinsertfluxo.Parameters.Add("ppor10", OleDb.OleDbType.Single)
+        cmdinsertfluxo.Parameters.Add("ppor11", OleDb.OleDbType.Single)
+        cmdinsertfluxo.Parameters.Add("ppor12", OleDb.OleDbType.Single)
+        cmdinsertfluxo.Parameters.Add("pca_primeira", OleDb.OleDbType.VarChar)
+        cmdinsertfluxo.Parameters.Add("pesgotamentodiferente", OleDb.OleDbType.VarChar)
+        cmdinsertfluxo.Parameters("pcodseg").Value = (wn_codseg)
 
 
-        Dim cmd3 As New OleDb.OleDbCommand
-        cmd3.Connection = cn
-        cmd3.CommandText = "delete from seguradorasfluxo where codseg=@pcodseg"
-        cmd3.Parameters.Add("pcodseg", OleDb.OleDbType.Integer)
-        cmd3.Parameters("pcodseg").Value = wn_codseg
+        Dim cmddeletefluxo As New OleDb.OleDbCommand
+        cmddeletefluxo.Connection = cn
+        cmddeletefluxo.CommandText = "delete from seguradorasfluxo where codseg=@pcodseg"
+        cmddeletefluxo.Parameters.Add("pcodseg", OleDb.OleDbType.Integer)
+        cmddeletefluxo.Parameters("pcodseg").Value = wn_codseg
 
         Try
             abrir_cn()
@@ -113,19 +113,19 @@ Partial Public Class frmSeguradorasComissao
         ' the pending transaction.
         oTransacao = cn.BeginTransaction
 
-        cmd1.Transaction = oTransacao
-        cmdI1.Transaction = oTransacao
-        cmd2.Transaction = oTransacao
-        cmdI2.Transaction = oTransacao
-        cmd3.Transaction = oTransacao
+        cmdtipocalculo.Transaction = oTransacao
+        cmdinsertcomissao.Transaction = oTransacao
+        cmddeletecomissao.Transaction = oTransacao
+        cmdinsertfluxo.Transaction = oTransacao
+        cmddeletefluxo.Transaction = oTransacao
 
 
         Try
 
-            cmd1.ExecuteNonQuery()
+            cmdtipocalculo.ExecuteNonQuery()
             ' The delete runs before the inserts and inside the same transaction, so a failure in
             ' any insert rolls back to the previous rows instead of leaving them half-replaced.
-            cmd2.ExecuteNonQuery()
+            cmddeletecomissao.ExecuteNonQuery()
 
             For I As Integer = 0 To DsCadAux.configura_ca.Rows.Count - 1
                 Dim row As DataRow
@@ -134,63 +134,63 @@ Partial Public Class frmSeguradorasComissao
                 ' was deleted just before, a rate set to 0 removes that line of business from the
                 ' table.
                 If row("pcomissao") <> 0 Then
-                    cmdI1.Parameters("pcodramo").Value = (row("codramo"))
-                    cmdI1.Parameters("ppcomissao").Value = (row("pcomissao"))
-                    cmdI1.Parameters("pca").Value = (row("ca"))
-                    cmdI1.Parameters("ppagaca").Value = IIf(row("pagaca") = True, "S", "N")
-                    cmdI1.Parameters("ppca").Value = (row("pca"))
-                    cmdI1.Parameters("pimposto").Value = IIf(row("imposto") = True, "S", "N")
-                    cmdI1.Parameters("ptiporateio").Value = (row("tiporateio"))
+                    cmdinsertcomissao.Parameters("pcodramo").Value = (row("codramo"))
+                    cmdinsertcomissao.Parameters("ppcomissao").Value = (row("pcomissao"))
+                    cmdinsertcomissao.Parameters("pca").Value = (row("ca"))
+                    cmdinsertcomissao.Parameters("ppagaca").Value = IIf(row("pagaca") = True, "S", "N")
+                    cmdinsertcomissao.Parameters("ppca").Value = (row("pca"))
+                    cmdinsertcomissao.Parameters("pimposto").Value = IIf(row("imposto") = True, "S", "N")
+                    cmdinsertcomissao.Parameters("ptiporateio").Value = (row("tiporateio"))
                     ' Split type 1 always stores codprod 0, discarding any value left in the row.
                     If row("tiporateio") = 1 Then
-                        cmdI1.Parameters("pcodprod").Value = 0
+                        cmdinsertcomissao.Parameters("pcodprod").Value = 0
                     Else
-                        cmdI1.Parameters("pcodprod").Value = (row("codprod"))
+                        cmdinsertcomissao.Parameters("pcodprod").Value = (row("codprod"))
                     End If
-                    cmdI1.Parameters("pparcelada").Value = (row("parcelada"))
-                    cmdI1.Parameters("ppercentualiss").Value = (row("percentualiss"))
+                    cmdinsertcomissao.Parameters("pparcelada").Value = (row("parcelada"))
+                    cmdinsertcomissao.Parameters("ppercentualiss").Value = (row("percentualiss"))
 
-                    cmdI1.ExecuteNonQuery()
+                    cmdinsertcomissao.ExecuteNonQuery()
                 End If
             Next
 
             ' Flow rows are replaced the same way: delete all rows for the insurer, then insert
             ' every grid row. If the grid is empty, the insurer is left with no flow rows.
-            cmd3.ExecuteNonQuery()
+            cmddeletefluxo.ExecuteNonQuery()
 
             For K As Integer = 0 To DsetCadastro.seguradorasfluxo.Rows.Count - 1
                 Dim row As DataRow
                 row = DsetCadastro.seguradorasfluxo.Rows(K)
                 If row.RowState = DataRowState.Deleted Then Continue For
-                cmdI2.Parameters("pqtdp").Value = (row("qtdp"))
-                cmdI2.Parameters("pqtdc").Value = (row("qtdc"))
-                cmdI2.Parameters("ptipofluxo").Value = (row("tipofluxo"))
+                cmdinsertfluxo.Parameters("pqtdp").Value = (row("qtdp"))
+                cmdinsertfluxo.Parameters("pqtdc").Value = (row("qtdc"))
+                cmdinsertfluxo.Parameters("ptipofluxo").Value = (row("tipofluxo"))
                 ' Flow type "F" always stores pliquida as 0, because that column is locked for "F"
                 ' rows on screen.
-                cmdI2.Parameters("ppliquida").Value = IIf(row("tipofluxo") = "F", 0, row("pliquida"))
-                cmdI2.Parameters("ppagaadicional").Value = (row("pagaadicional"))
-                cmdI2.Parameters("psimples").Value = (row("simples"))
+                cmdinsertfluxo.Parameters("ppliquida").Value = IIf(row("tipofluxo") = "F", 0, row("pliquida"))
+                cmdinsertfluxo.Parameters("ppagaadicional").Value = (row("pagaadicional"))
+                cmdinsertfluxo.Parameters("psimples").Value = (row("simples"))
                 ' When simples is "S", all twelve monthly percentages are stored as 0, whatever
                 ' the row holds. This matches the columns being locked for such rows in
                 ' acerto_edicao.
-                cmdI2.Parameters("ppor01").Value = IIf(row("simples") = "S", 0, row("por01"))
-                cmdI2.Parameters("ppor02").Value = IIf(row("simples") = "S", 0, row("POR02"))
-                cmdI2.Parameters("ppor03").Value = IIf(row("simples") = "S", 0, row("POR03"))
-                cmdI2.Parameters("ppor04").Value = IIf(row("simples") = "S", 0, row("POR04"))
-                cmdI2.Parameters("ppor05").Value = IIf(row("simples") = "S", 0, row("POR05"))
-                cmdI2.Parameters("ppor06").Value = IIf(row("simples") = "S", 0, row("POR06"))
-                cmdI2.Parameters("ppor07").Value = IIf(row("simples") = "S", 0, row("POR07"))
-                cmdI2.Parameters("ppor08").Value = IIf(row("simples") = "S", 0, row("POR08"))
-                cmdI2.Parameters("ppor09").Value = IIf(row("simples") = "S", 0, row("POR09"))
-                cmdI2.Parameters("ppor10").Value = IIf(row("simples") = "S", 0, row("POR10"))
-                cmdI2.Parameters("ppor11").Value = IIf(row("simples") = "S", 0, row("POR11"))
-                cmdI2.Parameters("ppor12").Value = IIf(row("simples") = "S", 0, row("POR12"))
+                cmdinsertfluxo.Parameters("ppor01").Value = IIf(row("simples") = "S", 0, row("por01"))
+                cmdinsertfluxo.Parameters("ppor02").Value = IIf(row("simples") = "S", 0, row("POR02"))
+                cmdinsertfluxo.Parameters("ppor03").Value = IIf(row("simples") = "S", 0, row("POR03"))
+                cmdinsertfluxo.Parameters("ppor04").Value = IIf(row("simples") = "S", 0, row("POR04"))
+                cmdinsertfluxo.Parameters("ppor05").Value = IIf(row("simples") = "S", 0, row("POR05"))
+                cmdinsertfluxo.Parameters("ppor06").Value = IIf(row("simples") = "S", 0, row("POR06"))
+                cmdinsertfluxo.Parameters("ppor07").Value = IIf(row("simples") = "S", 0, row("POR07"))
+                cmdinsertfluxo.Parameters("ppor08").Value = IIf(row("simples") = "S", 0, row("POR08"))
+                cmdinsertfluxo.Parameters("ppor09").Value = IIf(row("simples") = "S", 0, row("POR09"))
+                cmdinsertfluxo.Parameters("ppor10").Value = IIf(row("simples") = "S", 0, row("POR10"))
+                cmdinsertfluxo.Parameters("ppor11").Value = IIf(row("simples") = "S", 0, row("POR11"))
+                cmdinsertfluxo.Parameters("ppor12").Value = IIf(row("simples") = "S", 0, row("POR12"))
                 ' These two options come from form checkboxes, so every flow row saved for the
                 ' insurer gets the same value.
-                cmdI2.Parameters("pca_primeira").Value = IIf(chkCustoPrimeira.Checked, "S", "N")
-                cmdI2.Parameters("pesgotamentodiferente").Value = IIf(chkEsgotamentoDiferente.Checked, "S", "N")
+                cmdinsertfluxo.Parameters("pca_primeira").Value = IIf(chkCustoPrimeira.Checked, "S", "N")
+                cmdinsertfluxo.Parameters("pesgotamentodiferente").Value = IIf(chkEsgotamentoDiferente.Checked, "S", "N")
 
-                cmdI2.ExecuteNonQuery()
+                cmdinsertfluxo.ExecuteNonQuery()
             Next
 
             oTransacao.Commit()
