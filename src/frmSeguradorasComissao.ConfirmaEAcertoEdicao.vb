@@ -233,11 +233,11 @@ Partial Public Class frmSeguradorasComissao
 
         ' The result of wn_linhadev is used as the index into the seguradorasfluxo rows, not the
         ' grid handle itself.
-        Dim ln_focusedrowhandle As Integer = wn_linhadev(GridView2)
-        Dim row1 As DataRow
-        row1 = DsetCadastro.seguradorasfluxo.Rows(ln_focusedrowhandle)
+        Dim wn_linha As Integer = wn_linhadev(GridView2)
+        Dim rowfocada As DataRow
+        rowfocada = DsetCadastro.seguradorasfluxo.Rows(wn_linha)
 
-        If row1("tipofluxo") = "F" Then
+        If rowfocada("tipofluxo") = "F" Then
             GridView2.Columns("pliquida").OptionsColumn.AllowEdit = False
             GridView2.Columns("pliquida").OptionsColumn.AllowFocus = False
             GridView2.Columns("qtdc").OptionsColumn.AllowEdit = True
@@ -249,10 +249,10 @@ Partial Public Class frmSeguradorasComissao
             GridView2.Columns("pliquida").OptionsColumn.AllowFocus = True
             GridView2.Columns("qtdc").OptionsColumn.AllowEdit = False
             GridView2.Columns("qtdc").OptionsColumn.AllowFocus = False
-            row1("qtdc") = 1
+            rowfocada("qtdc") = 1
             GridView2.Columns("simples").OptionsColumn.AllowEdit = False
             GridView2.Columns("simples").OptionsColumn.AllowFocus = False
-            row1("simples") = "S"
+            rowfocada("simples") = "S"
         End If
 
         ' This read happens after the block above, so a row just forced to "S" is treated as
