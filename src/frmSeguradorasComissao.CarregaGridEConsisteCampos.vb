@@ -108,7 +108,6 @@ Partial Public Class frmSeguradorasComissao
         'carrega dados da tabela seguradoracomissao
         Dim sqr As New OleDb.OleDbCommand
         Dim sq As New OleDb.OleDbCommand
-        Dim sg As New OleDb.OleDbCommand
         Dim da As OleDb.OleDbDataAdapter
 
         sqr.Connection = cn
@@ -188,13 +187,13 @@ Partial Public Class frmSeguradorasComissao
                 End If
                 If Not IsDBNull(.Item("pagaca")) Then
                     ' Saved "S" becomes True. Any other non-null value becomes False.
-                    DsCadAux.configura_ca.Rows(DsCadAux.configura_ca.Rows.Count - 1)("pagaca") = IIf(.Item("pagaca") = "S", True, False)
+                    DsCadAux.configura_ca.Rows(DsCadAux.configura_ca.Rows.Count - 1)("pagaca") = (.Item("pagaca") = "S")
                 End If
                 If Not IsDBNull(.Item("pca")) Then
                     DsCadAux.configura_ca.Rows(DsCadAux.configura_ca.Rows.Count - 1)("pca") = .Item("pca")
                 End If
                 If Not IsDBNull(.Item("imposto")) Then
-                    DsCadAux.configura_ca.Rows(DsCadAux.configura_ca.Rows.Count - 1)("imposto") = IIf(.Item("imposto") = "S", True, False)
+                    DsCadAux.configura_ca.Rows(DsCadAux.configura_ca.Rows.Count - 1)("imposto") = (.Item("imposto") = "S")
                 End If
                 If Not IsDBNull(.Item("tiporateio")) Then
                     DsCadAux.configura_ca.Rows(DsCadAux.configura_ca.Rows.Count - 1)("tiporateio") = .Item("tiporateio")

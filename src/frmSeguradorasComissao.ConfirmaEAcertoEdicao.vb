@@ -383,7 +383,7 @@ Partial Public Class frmSeguradorasComissao
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
 
         ' The help form uses wc_formhelp to know which screen called it.
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
 
         frmHelp.Show()
 
