@@ -322,7 +322,6 @@ Partial Public Class frmMalaPadrao
     ''' </summary>
     Public Function envia_email(ByVal x As Integer) As Object
         Try
-            Dim ret As Boolean
             ' mail is shared across the whole batch, so recipients, headers and views from the
             ' previous letter are cleared before each one.
             mail.To.Clear()
@@ -414,7 +413,7 @@ Partial Public Class frmMalaPadrao
 
                     If Not IsDBNull(.Item("ssl")) Then
                         ' Zero turns SSL off, and any other value turns it on.
-                        smtp.EnableSsl = IIf(.Item("ssl") = 0, False, True)
+                        smtp.EnableSsl = (.Item("ssl") <> 0)
                     Else
                         smtp.EnableSsl = False
                     End If
@@ -425,8 +424,7 @@ Partial Public Class frmMalaPadrao
 
             smtp.Send(mail)
 
-            ret = True
-            Return ret
+            Return True
         Catch ex As Exception
             Return False
         Finally

@@ -96,11 +96,11 @@ Partial Public Class frmMalaPadrao
         If dtrc.Read Then
 
             If Not IsDBNull(dtrc.GetValue(0)) Then
-                wc_AssinaturaCorretora = dtrc.GetString(0).ToString
+                wc_AssinaturaCorretora = dtrc.GetString(0)
             End If
 
             If Not IsDBNull(dtrc.GetValue(1)) Then
-                wc_NomeAssinaturaCorretora = dtrc.GetString(1).ToString
+                wc_NomeAssinaturaCorretora = dtrc.GetString(1)
             End If
 
         End If
