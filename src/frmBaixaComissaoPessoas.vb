@@ -339,7 +339,7 @@ Public Class frmBaixaComissaoPessoas
 
     Private Sub pctHelp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pctHelp.Click
         ' wc_formhelp must be set before frmHelp opens.
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 End Class
