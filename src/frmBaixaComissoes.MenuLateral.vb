@@ -339,7 +339,7 @@ Partial Public Class frmBaixaComissoes
     End Sub
 
     Private Sub help_LinkClicked(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles help.LinkClicked
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 
