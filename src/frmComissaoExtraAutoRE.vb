@@ -203,7 +203,7 @@ Public Class frmComissaoExtraAutoRE
 
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
         ' The help screen looks up its topic by this form's name.
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
 
     End Sub
