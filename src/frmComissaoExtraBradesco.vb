@@ -125,7 +125,7 @@ Public Class frmComissaoExtraBradesco
         If e.KeyChar = Convert.ToChar("-") Then e.Handled = True
     End Sub
     Private Sub pctHelp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pctHelp.Click
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 
