@@ -554,12 +554,12 @@ Public Class frmMalaNomeI
 
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
         ' frmHelp reads wc_formhelp to know which form's help to show.
-        VariaveisPublicas.wc_formhelp = Trim(Me.Name.ToString)
+        VariaveisPublicas.wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 
     Private Sub pctHelp2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp2.Click
-        VariaveisPublicas.wc_formhelp = Trim(Me.Name.ToString)
+        VariaveisPublicas.wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 
