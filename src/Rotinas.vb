@@ -5,7 +5,7 @@ Imports System.Data.OleDb
 Partial Module Rotinas
     Public Function verifica_usuario_produtor_cliente(ByVal wn_codigocliente As Integer, ByVal wn_codigoprodutor As Integer) As Boolean
         ' Only users of type 3 are checked; every other type is allowed.
-        If stUsuario.TIPOUSUARIO <> 3 Then 'Produtor.
+        If stUsuario.TIPOUSUARIO <> enumTipoPerfil.Produtor Then 'Produtor.
             Return True
         End If
         'Para consultor, verificar se ele é responsável pelo cliente/pasta/proposta.
@@ -51,7 +51,7 @@ Partial Module Rotinas
     End Function
     'Antes de abrir uma pasta exibir apenas sua pasta ou pasta de um cliente associado;
     Public Function verifica_usuario_produtor_pasta(ByVal wn_codigopasta As Integer, ByVal wn_codigoprodutor As Integer) As Boolean
-        If stUsuario.TIPOUSUARIO <> 3 Then 'Produtor.
+        If stUsuario.TIPOUSUARIO <> enumTipoPerfil.Produtor Then 'Produtor.
             Return True
         End If
         'Para consultor, verificar se ele é responsável pelo cliente/pasta/proposta.
@@ -94,7 +94,7 @@ Partial Module Rotinas
     End Function
     'Antes de abrir uma proposta exibir apenas sua proposta ou proposta de um cliente associado;
     Public Function verifica_usuario_produtor_proposta(ByVal wn_codigoproposta As Integer, ByVal wn_codigoprodutor As Integer) As Boolean
-        If stUsuario.TIPOUSUARIO <> 3 Then 'Produtor.
+        If stUsuario.TIPOUSUARIO <> enumTipoPerfil.Produtor Then 'Produtor.
             Return True
         End If
         'Para consultor, verificar se ele é responsável pelo cliente/pasta/proposta.
