@@ -291,7 +291,6 @@ Partial Module Rotinas
             wc_linha = my_trim(txtBox)
             wc_texano1 = my_trim(wc_texto)
             wc_texano2 = my_trim(wc_texto2)
-            wc_linha = wc_linha.ToString
             Dim wn_tamanho, wn_comeco, i As Integer
             wn_tamanho = Len(wc_texto)
             wn_comeco = 0
