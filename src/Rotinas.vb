@@ -427,19 +427,19 @@ TRIM2:
     ''' </summary>
     Public Function corrige_padrao(ByVal tbTabela As DataTable) As Boolean
         Dim i, k, j As Integer
-        Dim wl_exesso As Boolean = False
+        Dim wl_excesso As Boolean = False
         For i = 0 To tbTabela.Rows.Count - 1
             With tbTabela.Rows(i)
-                If wl_exesso Then
+                If wl_excesso Then
                     .Item("unb_check") = False
                 End If
                 If .Item("unb_check") = True Then
-                    wl_exesso = True
+                    wl_excesso = True
                 End If
             End With
 
         Next
-        If Not wl_exesso Then
+        If Not wl_excesso Then
             If tbTabela.Rows.Count <> 0 Then
                 tbTabela.Rows(0).Item("unb_check") = True
             End If
