@@ -426,7 +426,7 @@ TRIM2:
     ''' cleared. If none is checked, row 0 is checked, and an empty table is left as it is.
     ''' </summary>
     Public Function corrige_padrao(ByVal tbTabela As DataTable) As Boolean
-        Dim i, k, j As Integer
+        Dim i As Integer
         Dim wl_excesso As Boolean = False
         For i = 0 To tbTabela.Rows.Count - 1
             With tbTabela.Rows(i)
