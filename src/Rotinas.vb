@@ -464,16 +464,16 @@ TRIM2:
     Public Function find_dataset_string(ByVal tbTabela As DataTable, ByVal wc_campoprocura As String, ByVal wc_camporetorno As String, ByVal wc_valor As String) As Integer
         Dim i As Integer
         ' -1 means not found, so -1 must never be a real value of the return column.
-        Dim wc_retorno As Integer = -1
+        Dim wn_retorno As Integer = -1
         For i = 0 To tbTabela.Rows.Count - 1
             With tbTabela.Rows(i)
                 If .Item(wc_campoprocura) = wc_valor Then
-                    wc_retorno = .Item(wc_camporetorno)
+                    wn_retorno = .Item(wc_camporetorno)
                     Exit For
                 End If
             End With
         Next
-        Return wc_retorno
+        Return wn_retorno
     End Function
     Public Function find_dataset_int(ByVal tbTabela As DataTable, ByVal wc_campoprocura As String, ByVal wc_camporetorno As String, ByVal wn_valor As Integer) As Integer
         Dim i As Integer
