@@ -182,53 +182,53 @@ Module Rotinas
             Return "0"
         End If
         wc_var = Trim(wc_var)
-        Dim am As String
-        Dim an As String
-        Dim ak As String = ""
-        Dim Aj As Integer = 1
-        Dim Ai As Boolean
-        Dim Ah As Byte
-        Dim Ag As Byte
-        Dim Af As Byte
-        Dim Ae As Double
-        Dim Ad As Byte
-        Dim Ac As Byte
+        Dim wc_decimal As String
+        Dim wc_inteiro As String
+        Dim wc_teste As String = ""
+        Dim wn_contador As Integer = 1
+        Dim wl_negativo As Boolean
+        Dim wn_tamint As Byte
+        Dim wn_tamdecimal As Byte
+        Dim wn_tambruto As Byte
+        Dim wn_div As Double
+        Dim wn_pos As Byte
+        Dim wn_casa As Byte
 
         ' The counters are Byte, so input longer than 255 characters overflows.
-        For Ad = Aj To Len(wc_var)
-            If (Mid(wc_var, Ad, 1) <> ".") Then
-                ak = ak & Mid(wc_var, Ad, 1)
+        For wn_pos = wn_contador To Len(wc_var)
+            If (Mid(wc_var, wn_pos, 1) <> ".") Then
+                wc_teste = wc_teste & Mid(wc_var, wn_pos, 1)
             End If
-        Next Ad
-        wc_var = ak
+        Next wn_pos
+        wc_var = wc_teste
         If (Mid(wc_var, 1, 1) = "-") Then
-            Ai = True
+            wl_negativo = True
         Else
-            Ai = False
+            wl_negativo = False
         End If
-        Ad = InStr(wc_var, ",")
-        If ((Ad = 0)) Then
+        wn_pos = InStr(wc_var, ",")
+        If ((wn_pos = 0)) Then
             Return (Trim(wc_var))
         End If
 
-        an = Mid(wc_var, 1, Ad - 1)
-        Af = Len(wc_var)
-        Ah = Len(an)
-        Ag = Af - Ah - 1I
-        If ((Ag = 0)) Then
-            Return (Trim(an))
+        wc_inteiro = Mid(wc_var, 1, wn_pos - 1)
+        wn_tambruto = Len(wc_var)
+        wn_tamint = Len(wc_inteiro)
+        wn_tamdecimal = wn_tambruto - wn_tamint - 1I
+        If ((wn_tamdecimal = 0)) Then
+            Return (Trim(wc_inteiro))
         End If
-        am = Mid(wc_var, Ad + 1, Ag)
-        Ae = 1.0R
-        For Ac = 1 To Ag
-            Ae = Ae * 10.0R
-        Next Ac
-        If Ai Then
+        wc_decimal = Mid(wc_var, wn_pos + 1, wn_tamdecimal)
+        wn_div = 1.0R
+        For wn_casa = 1 To wn_tamdecimal
+            wn_div = wn_div * 10.0R
+        Next wn_casa
+        If wl_negativo Then
             ' The integer part already carries the sign, so the fraction is subtracted: "-1,5"
             ' gives -1 - 0.5.
-            Return CStr(Val(an) + (Val(am) / Ae) * -1)
+            Return CStr(Val(wc_inteiro) + (Val(wc_decimal) / wn_div) * -1)
         Else
-            Return CStr(Val(an) + (Val(am) / Ae))
+            Return CStr(Val(wc_inteiro) + (Val(wc_decimal) / wn_div))
         End If
 
     End Function
