@@ -207,21 +207,21 @@ Module Rotinas
             wl_negativo = False
         End If
         wn_pos = InStr(wc_var, ",")
-        If ((wn_pos = 0)) Then
+        If (wn_pos = 0) Then
             Return (Trim(wc_var))
         End If
 
         wc_inteiro = Mid(wc_var, 1, wn_pos - 1)
         wn_tambruto = Len(wc_var)
         wn_tamint = Len(wc_inteiro)
-        wn_tamdecimal = wn_tambruto - wn_tamint - 1I
-        If ((wn_tamdecimal = 0)) Then
+        wn_tamdecimal = wn_tambruto - wn_tamint - 1
+        If (wn_tamdecimal = 0) Then
             Return (Trim(wc_inteiro))
         End If
         wc_decimal = Mid(wc_var, wn_pos + 1, wn_tamdecimal)
-        wn_div = 1.0R
+        wn_div = 1.0
         For wn_casa = 1 To wn_tamdecimal
-            wn_div = wn_div * 10.0R
+            wn_div = wn_div * 10.0
         Next wn_casa
         If wl_negativo Then
             ' The integer part already carries the sign, so the fraction is subtracted: "-1,5"
