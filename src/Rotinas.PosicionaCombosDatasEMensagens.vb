@@ -109,22 +109,22 @@ Module Rotinas
     ''' shorter: 31/01/2023 gives 28/02/2023, 31/03 gives 30/04, and 15/12/2023 gives 15/01/2024.
     ''' </summary>
     Function maisummes(ByVal wd_data As Date) As Date
-        Dim wc_dataforamtada As String
+        Dim wc_dataformatada As String
         Dim wc_dianovo As String
-        wc_dataforamtada = formatdate(wd_data)
+        wc_dataformatada = formatdate(wd_data)
 
         Dim wd_ano, wd_mes As Integer
         Dim wc_ano, wc_mes, wc_dia As String
         ' The positions assume formatdate returns dd/MM/yyyy.
-        wd_ano = Mid(wc_dataforamtada, 7, 4)
-        wd_mes = Mid(wc_dataforamtada, 4, 2)
+        wd_ano = Mid(wc_dataformatada, 7, 4)
+        wd_mes = Mid(wc_dataformatada, 4, 2)
         If wd_mes = 12 Then
             wd_mes = 1
             wd_ano = wd_ano + 1
         Else
             wd_mes = wd_mes + 1
         End If
-        wc_dia = Mid(wc_dataforamtada, 1, 2)
+        wc_dia = Mid(wc_dataformatada, 1, 2)
         wc_ano = Trim(Str(wd_ano))
         wc_ano = strzero(wc_ano, 4)
         wc_mes = Trim(Str(wd_mes))
