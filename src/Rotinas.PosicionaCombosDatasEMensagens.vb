@@ -113,21 +113,21 @@ Module Rotinas
         Dim wc_dianovo As String
         wc_dataformatada = formatdate(wd_data)
 
-        Dim wd_ano, wd_mes As Integer
+        Dim wn_ano, wn_mes As Integer
         Dim wc_ano, wc_mes, wc_dia As String
         ' The positions assume formatdate returns dd/MM/yyyy.
-        wd_ano = Mid(wc_dataformatada, 7, 4)
-        wd_mes = Mid(wc_dataformatada, 4, 2)
-        If wd_mes = 12 Then
-            wd_mes = 1
-            wd_ano = wd_ano + 1
+        wn_ano = Mid(wc_dataformatada, 7, 4)
+        wn_mes = Mid(wc_dataformatada, 4, 2)
+        If wn_mes = 12 Then
+            wn_mes = 1
+            wn_ano = wn_ano + 1
         Else
-            wd_mes = wd_mes + 1
+            wn_mes = wn_mes + 1
         End If
         wc_dia = Mid(wc_dataformatada, 1, 2)
-        wc_ano = Trim(Str(wd_ano))
+        wc_ano = Trim(Str(wn_ano))
         wc_ano = strzero(wc_ano, 4)
-        wc_mes = Trim(Str(wd_mes))
+        wc_mes = Trim(Str(wn_mes))
         wc_mes = strzero(wc_mes, 2)
         If (wc_dia = "29" Or wc_dia = "30" Or wc_dia = "31") And wc_mes = "02" Then
             If IsDate("29/02/" & wc_ano) Then
@@ -148,11 +148,11 @@ Module Rotinas
     End Function
 
     Function maisumano(ByVal wd_data As Date) As Date
-        Dim wd_ano As Integer
+        Dim wn_ano As Integer
         Dim wc_ano As String
-        wd_ano = Mid(Format(wd_data, "dd/MM/yyyy"), 7, 4)
-        wd_ano = wd_ano + 1
-        wc_ano = Trim(Str(wd_ano))
+        wn_ano = Mid(Format(wd_data, "dd/MM/yyyy"), 7, 4)
+        wn_ano = wn_ano + 1
+        wc_ano = Trim(Str(wn_ano))
         wc_ano = strzeron(wc_ano, 4)
 
         ' Only 29/02 can reach this branch. 29/02/2024 gives 28/02/2025.
