@@ -254,7 +254,7 @@ Partial Module Rotinas
         cmdwk17.Connection = cn
 
         abrir_cn()
-        Dim wn_vers As String = CType(cmdwk17.ExecuteScalar(), String)
+        Dim wc_versao_banco As String = CType(cmdwk17.ExecuteScalar(), String)
         Dim rsQuery As OleDb.OleDbDataReader = cmd.ExecuteReader()
         Dim wl_acha As Boolean
 
@@ -266,7 +266,7 @@ Partial Module Rotinas
         rsQuery.Close()
         cn.Close()
 
-        If Trim(wc_versao) <> Trim(wn_vers) Then
+        If Trim(wc_versao) <> Trim(wc_versao_banco) Then
             'versao diferente do sistema
             Return 1
         End If
