@@ -288,8 +288,8 @@ Partial Module Rotinas
     End Function
 
     Public Function Criptografa_Senha(ByVal wc_senha As String, ByVal wn_codaux As Long) As String
-        Dim wn_aux1 As String = ((Val(wc_senha) * wn_codaux + 1500) * 4 + 320) * 8
-        Return wn_aux1
+        Dim wc_aux1 As String = ((Val(wc_senha) * wn_codaux + 1500) * 4 + 320) * 8
+        Return wc_aux1
     End Function
 
     Public Function formatdate(ByVal wd_dataformat As System.DateTime) As String
