@@ -494,22 +494,22 @@ Partial Module Rotinas
         strzero = wc_return + Trim(wc_var)
     End Function
 
-    Public Function strzeron(ByVal wc_var As Integer, ByVal wn_len As Byte)
+    Public Function strzeron(ByVal wn_var As Integer, ByVal wn_len As Byte)
         Dim wc_return As String = ""
         Dim wi As Byte
-        For wi = 1 To wn_len - Len(Trim(Str(wc_var)))
+        For wi = 1 To wn_len - Len(Trim(Str(wn_var)))
             wc_return = wc_return + "0"
         Next wi
-        strzeron = wc_return + Trim(wc_var)
+        strzeron = wc_return + Trim(wn_var)
     End Function
 
-    Public Function strzeronl(ByVal wc_var As Long, ByVal wn_len As Byte)
+    Public Function strzeronl(ByVal wn_var As Long, ByVal wn_len As Byte)
         Dim wc_return As String = ""
         Dim wi As Byte
-        For wi = 1 To wn_len - Len(Trim(Str(wc_var)))
+        For wi = 1 To wn_len - Len(Trim(Str(wn_var)))
             wc_return = wc_return + "0"
         Next wi
-        Return wc_return + Trim(wc_var)
+        Return wc_return + Trim(wn_var)
     End Function
 
     Public Function trava_grid(ByVal dbgPadrao As System.Windows.Forms.DataGridView) As Boolean
