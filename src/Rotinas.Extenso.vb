@@ -199,12 +199,12 @@ Partial Module Rotinas
                     If (resto = 0) Then
                         ' The thousands count is spelled by recursion, and every piece ends in a
                         ' space, so 25000 gives "Vinte e Cinco Mil ".
-                        str = getInteger(CType(number \ 1000, Int64)) & "Mil "
+                        str = getInteger(number \ 1000) & "Mil "
                     Else
                         If (resto <= 100) Then
-                            str = getInteger(CType(number \ 1000, Int64)) & "Mil e " & getInteger(number Mod 1000)
+                            str = getInteger(number \ 1000) & "Mil e " & getInteger(number Mod 1000)
                         Else
-                            str = getInteger(CType(number \ 1000, Int64)) & "Mil, " & getInteger(number Mod 1000)
+                            str = getInteger(number \ 1000) & "Mil, " & getInteger(number Mod 1000)
                         End If
                     End If
                 Case 1000000 To 1999999
@@ -215,20 +215,20 @@ Partial Module Rotinas
                         If (resto <= 100) Then
                             ' The millions count here is 1, so the recursion puts "Um " before
                             ' "Milhão".
-                            str = getInteger(CType(number \ 1000000, Int64)) & "Milhão e " & getInteger(number Mod 1000000)
+                            str = getInteger(number \ 1000000) & "Milhão e " & getInteger(number Mod 1000000)
                         Else
-                            str = getInteger(CType(number \ 1000000, Int64)) & "Milhão, " & getInteger(number Mod 1000000)
+                            str = getInteger(number \ 1000000) & "Milhão, " & getInteger(number Mod 1000000)
                         End If
                     End If
                 Case 2000000 To 999999999
                     resto = (number Mod 1000000)
                     If (resto = 0) Then
-                        str = getInteger(CType(number \ 1000000, Int64)) & "Milhões "
+                        str = getInteger(number \ 1000000) & "Milhões "
                     Else
                         If (resto <= 100) Then
-                            str = getInteger(CType(number \ 1000000, Int64)) & "Milhões e " & getInteger(number Mod 1000000)
+                            str = getInteger(number \ 1000000) & "Milhões e " & getInteger(number Mod 1000000)
                         Else
-                            str = getInteger(CType(number \ 1000000, Int64)) & "Milhões, " & getInteger(number Mod 1000000)
+                            str = getInteger(number \ 1000000) & "Milhões, " & getInteger(number Mod 1000000)
                         End If
                     End If
                 Case 1000000000 To 1999999999
@@ -237,20 +237,20 @@ Partial Module Rotinas
                         str = "Um Bilião "
                     Else
                         If (resto <= 100) Then
-                            str = getInteger(CType(number \ 1000000000, Int64)) & "Bilião e " & getInteger(number Mod 1000000000)
+                            str = getInteger(number \ 1000000000) & "Bilião e " & getInteger(number Mod 1000000000)
                         Else
-                            str = getInteger(CType(number \ 1000000000, Int64)) & "Bilião, " & getInteger(number Mod 1000000000)
+                            str = getInteger(number \ 1000000000) & "Bilião, " & getInteger(number Mod 1000000000)
                         End If
                     End If
                 Case Else
                     resto = (number Mod 1000000000)
                     If (resto = 0) Then
-                        str = getInteger(CType(number \ 1000000000, Int64)) & "Biliões "
+                        str = getInteger(number \ 1000000000) & "Biliões "
                     Else
                         If (resto <= 100) Then
-                            str = getInteger(CType(number \ 1000000000, Int64)) & "Biliões e " & getInteger(number Mod 1000000000)
+                            str = getInteger(number \ 1000000000) & "Biliões e " & getInteger(number Mod 1000000000)
                         Else
-                            str = getInteger(CType(number \ 1000000000, Int64)) & "Biliões, " & getInteger(number Mod 1000000000)
+                            str = getInteger(number \ 1000000000) & "Biliões, " & getInteger(number Mod 1000000000)
                         End If
                     End If
             End Select
