@@ -156,7 +156,7 @@ Partial Module Rotinas
                 Case 20 To 99
                     array2 = New String(7) {"Vinte", "Trinta", "Quarenta", "Cinquenta", "Sessenta", "Setenta", "Oitenta", _
                                           "Noventa"}
-                    If (((number Mod 10)) = 0) Then
+                    If ((number Mod 10) = 0) Then
                         ' The index is the tens digit minus two, so 20 maps to "Vinte" and 90 to
                         ' "Noventa".
                         str = array2((CType(number, Int64)) \ 10 - 2) & " "
@@ -171,7 +171,7 @@ Partial Module Rotinas
                 Case 101 To 999
                     array3 = New String(8) {"Cento", "Duzentos", "Trezentos", "Quatrocentos", "Quinhentos", "Seiscentos", _
                                           "Setecentos", "Oitocentos", "Novecentos"}
-                    If (((number Mod 100)) = 0) Then
+                    If ((number Mod 100) = 0) Then
                         ' The index is the hundreds digit minus one, so 345 picks "Trezentos" and
                         ' recurses on 45.
                         str = array3((CType(number, Int64)) \ 100 - 1) & " "
