@@ -9,7 +9,7 @@ Partial Module Rotinas
 
         Dim wl_negativo As Boolean
         Dim wc_inteiro, wc_decimal As String
-        Dim wn_pos, wn_numcaracteres, wn_tambruto, wn_tamint, wn_tamdecimal As Byte
+        Dim wn_pos, wn_tambruto, wn_tamint, wn_tamdecimal As Byte
         Dim wn_div As Double
 
         If wc_var = "" Then
@@ -82,7 +82,7 @@ Partial Module Rotinas
 
         Dim wl_negativo As Boolean
         Dim wc_inteiro, wc_decimal As String
-        Dim wn_pos, wn_numcaracteres, wn_tambruto, wn_tamint, wn_tamdecimal As Byte
+        Dim wn_pos, wn_tambruto, wn_tamint, wn_tamdecimal As Byte
         Dim wn_div As Double
 
         If wc_var = "" Then
