@@ -256,11 +256,9 @@ Partial Module Rotinas
         cmbAux.Text = ""
 
         Dim wdr As DataRow
-        Dim x As Integer = 0
 
         For Each wdr In dsAux.Tables(wc_tbds).Rows
             cmbAux.Properties.Items.Add(wdr(wc_campo))
-            x = x + 1
         Next
 
         cmbAux.SelectedIndex = 0
