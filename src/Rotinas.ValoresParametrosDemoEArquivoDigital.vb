@@ -401,9 +401,9 @@ Partial Module Rotinas
             End If
 
             ' A tipodoc of 1 goes to the documentos folder and anything else to imagens.
-            Dim wc_file As New System.IO.FileInfo(wc_curdir & "\" & IIf(dr.GetByte(1) = 1, "documentos", "imagens") & "\" & wc_prefixo & wc_sequencial & "." & wc_ext)
-            If wc_file.Exists Then
-                wc_file.Delete()
+            Dim arquivo As New System.IO.FileInfo(wc_curdir & "\" & IIf(dr.GetByte(1) = 1, "documentos", "imagens") & "\" & wc_prefixo & wc_sequencial & "." & wc_ext)
+            If arquivo.Exists Then
+                arquivo.Delete()
             End If
 
         End While
