@@ -19,7 +19,7 @@ Module MalaDireta
         carrega_tabela("cartas_cores", "cartas_cores", "descricao", ds)
         carrega_tabela_pint("cartas", "cartas", "titulo", ds, "tipocarta", wn_tipocarta)
         carrega_tabela_pint("apoiotipocarta", "apoiotipocarta", "descrtipocarta", ds, "tipocarta", wn_tipocarta)
-        If stUsuario.TIPOUSUARIO = 3 Then
+        If stUsuario.TIPOUSUARIO = enumTipoPerfil.Produtor Then
             carrega_tabela_pint("produtores", "produtores", "ordem", ds, "codprod", stUsuario.CODPRODUTOR)
         Else
             carrega_tabela("produtores", "produtores", "ordem", ds)
