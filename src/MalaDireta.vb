@@ -445,7 +445,7 @@ Module MalaDireta
 
     Private wc_borda, wc_letracliente, wc_letracarta, wc_fundocliente, wc_fundocarta As String
     Private wc_fonte, wc_titulo, wc_carta, wc_alinha, wc_logoCorretora As String
-    Private wc_fontetitulo As Integer
+    Private wn_fontetitulo As Integer
     Private mail As New System.Net.Mail.MailMessage()
     Private smtp As New System.Net.Mail.SmtpClient()
 
@@ -469,7 +469,7 @@ Module MalaDireta
         End With
         With ds.Tables("cartas").Rows(wn_carta)
             wc_fonte = Str(.Item("letra"))
-            wc_fontetitulo = Val(wc_fonte) + 3
+            wn_fontetitulo = Val(wc_fonte) + 3
             wc_titulo = .Item("titulo")
             wc_carta = Replace(Trim(.Item("descricao") & ""), vbCrLf, "<br>")
             wc_alinha = .Item("alinhamento") & ""
@@ -497,7 +497,7 @@ Module MalaDireta
                 htm &= "</tr></table><hr color='#000000' width='620' size='2'><p align='right'><font face='Arial' style='font-size: 9pt'>" & wc_data & "</font>" & vbCrLf
             End With
             htm &= linha_htm("<b>" & wc_cliente & "</b>", wc_letracliente, wc_fundocliente, "left", 9) & "&nbsp;"
-            htm &= linha_htm("<b>" & wc_titulo & "</b>", wc_letracarta, wc_fundocarta, "center", wc_fontetitulo) & "&nbsp;"
+            htm &= linha_htm("<b>" & wc_titulo & "</b>", wc_letracarta, wc_fundocarta, "center", wn_fontetitulo) & "&nbsp;"
             htm &= linha_htm(wc_carta & wc_extra, wc_letracarta, wc_fundocarta, wc_alinha, Val(wc_fonte))
             If wc_Assinatura <> "" Or Trim(wc_NomeAssinatura) <> "" Then
                 htm &= "<p align='center'>" & IIf(wc_Assinatura <> "", "<img border='0' src='cid:assinatura'><br>", "") & "<font face='Arial' style='font-size: 9pt'>" & wc_NomeAssinatura & "</font>"
