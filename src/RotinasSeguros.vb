@@ -149,7 +149,7 @@ Module RotinasSeguros
         Try
             'EXCLUIR ITENS
 
-            excluir_arquivo_digital(cmd_arquivodigital, 31, wn_varproposta)
+            excluir_arquivo_digital(cmd_arquivodigital, enumTipoDigital.EmissaoApolice, wn_varproposta)
             ' The branch code must be read before any delete runs, because the lookup joins
             ' seg_proposta to seg_pasta and seg_proposta is deleted further down. It also has to
             ' be set before camposseguroitem is deleted.
@@ -314,7 +314,7 @@ Module RotinasSeguros
         Try
             'EXCLUIR ITENS
 
-            excluir_arquivo_digital(cmd_arquivodigital, 31, wn_varproposta)
+            excluir_arquivo_digital(cmd_arquivodigital, enumTipoDigital.EmissaoApolice, wn_varproposta)
             ' The branch code is read while seg_proposta still exists, as in the auto deletion.
             cmd_camposseguroitem.Parameters("pcodramo").Value = cmd_ramo.ExecuteScalar
             cmd_itenscobertura.ExecuteNonQuery()
@@ -484,7 +484,7 @@ Module RotinasSeguros
 
         Try
             'EXCLUIR ITENS
-            excluir_arquivo_digital(cmd_arquivodigital, 31, wn_varproposta)
+            excluir_arquivo_digital(cmd_arquivodigital, enumTipoDigital.EmissaoApolice, wn_varproposta)
             ' The branch code is read first, while the proposal row still exists.
             cmd_camposseguroitem.Parameters("pcodramo").Value = cmd_ramo.ExecuteScalar
             cmd_itenscobertura.ExecuteNonQuery()
