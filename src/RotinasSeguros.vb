@@ -663,7 +663,7 @@ Module RotinasSeguros
                             ' Only the first row is read, with no ORDER BY, so the database
                             ' decides which item names the folder. The result has the form
                             ' "description - fabrication year/model year - plate".
-                            wc_textoperfil = leitor_dadosproposta.GetString(0).ToString & " - " & leitor_dadosproposta.GetInt16(1).ToString & "/" & leitor_dadosproposta.GetInt16(2).ToString & " - " & leitor_dadosproposta.GetString(3).ToString
+                            wc_textoperfil = leitor_dadosproposta.GetString(0) & " - " & leitor_dadosproposta.GetInt16(1).ToString & "/" & leitor_dadosproposta.GetInt16(2).ToString & " - " & leitor_dadosproposta.GetString(3)
                             wn_totalicalculo = 1
                         End If
                         leitor_dadosproposta.Close()
@@ -679,7 +679,7 @@ Module RotinasSeguros
                         cmd_auximensagem.CommandText = "select tipologradouro,logradouro,numero from seg_itensre where chaveproposta=@pchaveproposta"
                         leitor_dadosproposta = cmd_auximensagem.ExecuteReader
                         If leitor_dadosproposta.Read Then
-                            wc_textoperfil = Trim(leitor_dadosproposta.GetString(0).ToString) & " " & Trim(leitor_dadosproposta.GetString(1).ToString) & " " & Trim(leitor_dadosproposta.GetString(2).ToString)
+                            wc_textoperfil = Trim(leitor_dadosproposta.GetString(0)) & " " & Trim(leitor_dadosproposta.GetString(1)) & " " & Trim(leitor_dadosproposta.GetString(2))
                             wn_totalicalculo = 1
                         End If
                         leitor_dadosproposta.Close()
@@ -701,7 +701,7 @@ Module RotinasSeguros
                         leitor_dadosproposta = cmd_auximensagem.ExecuteReader
                         If leitor_dadosproposta.Read Then
                             wn_chaveitem = leitor_dadosproposta.GetInt32(0)
-                            wc_textoperfil = Trim(leitor_dadosproposta.GetString(1).ToString)
+                            wc_textoperfil = Trim(leitor_dadosproposta.GetString(1))
                             wn_totalicalculo = 1
                         End If
                         leitor_dadosproposta.Close()
