@@ -806,17 +806,17 @@ Module RotinasSeguros
         cmd_placa.CommandText = "select placa from seg_itensauto where chaveproposta=@pchaveproposta"
         cmd_placa.Parameters.Add("pchaveproposta", OleDbType.Integer)
         cmd_placa.Parameters("pchaveproposta").Value = wn_chaveproposta
-        Dim dr_place As OleDbDataReader
+        Dim dr_placa As OleDbDataReader
         Dim wc_placa As String = ""
-        dr_place = cmd_placa.ExecuteReader
+        dr_placa = cmd_placa.ExecuteReader
 
-        If dr_place.Read Then
-            If Not IsDBNull(dr_place.GetValue(0)) Then
-                wc_placa = dr_place.GetString(0)
+        If dr_placa.Read Then
+            If Not IsDBNull(dr_placa.GetValue(0)) Then
+                wc_placa = dr_placa.GetString(0)
             End If
         End If
 
-        dr_place.Close()
+        dr_placa.Close()
         Return wc_placa
     End Function
     ''' <summary>
