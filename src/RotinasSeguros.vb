@@ -553,7 +553,7 @@ Module RotinasSeguros
     ''' The policy number is added only when wl_pasta and wl_apolice are both True.
     ''' </summary>
     Public Function gerar_nome_pastaproposta(ByVal wc_tiporamo As String, ByVal wn_chavepasta As Integer, ByVal wl_pasta As Boolean, ByVal wl_apolice As Boolean) As String
-        Dim cmd_dadosproposta, cmd_auximensagem As OleDbCommand
+        Dim cmd_dadosproposta, cmd_descricaoitem As OleDbCommand
         Dim leitor_dadosproposta As OleDbDataReader
         Dim wc_nomepasta As String = "NOVA PASTA"
         Dim wc_complementoapólice As String = ""
@@ -632,7 +632,7 @@ Module RotinasSeguros
         End If
 
         'CRIAR COMANDOS DE TOTAIS
-        cmd_auximensagem = New OleDbCommand
+        cmd_descricaoitem = New OleDbCommand
         wn_totalicalculo = 0
         wc_textoperfil = ""
         wc_textoitens = ""
@@ -642,14 +642,14 @@ Module RotinasSeguros
         If wn_chaveproposta = 0 Then
             wc_nomepasta = "Pasta Vazia"
         Else
-            Dim cmd_totaltempss As New OleDbCommand
-            cmd_totaltempss.Connection = cn
-            cmd_totaltempss.Parameters.Add("pchaveproposta", OleDbType.Integer)
-            cmd_totaltempss.Parameters("pchaveproposta").Value = wn_chaveproposta
+            Dim cmd_totalitens As New OleDbCommand
+            cmd_totalitens.Connection = cn
+            cmd_totalitens.Parameters.Add("pchaveproposta", OleDbType.Integer)
+            cmd_totalitens.Parameters("pchaveproposta").Value = wn_chaveproposta
             'CRIAR COMANDOS DE TOTAIS
-            cmd_auximensagem.Connection = cn
-            cmd_auximensagem.Parameters.Add("pchaveproposta", OleDbType.Integer)
-            cmd_auximensagem.Parameters("pchaveproposta").Value = wn_chaveproposta
+            cmd_descricaoitem.Connection = cn
+            cmd_descricaoitem.Parameters.Add("pchaveproposta", OleDbType.Integer)
+            cmd_descricaoitem.Parameters("pchaveproposta").Value = wn_chaveproposta
 
             'DETERMINAR TEXTO DE ACORDO COM TIPO DO RAMO
 
@@ -657,8 +657,8 @@ Module RotinasSeguros
                 Case "A"
                     wc_textoitens = "FROTA "
                     If wc_iscalculo = "N" Then
-                        cmd_auximensagem.CommandText = "select descr,anofab,anomod,placa from seg_itensauto where chaveproposta=@pchaveproposta"
-                        leitor_dadosproposta = cmd_auximensagem.ExecuteReader
+                        cmd_descricaoitem.CommandText = "select descr,anofab,anomod,placa from seg_itensauto where chaveproposta=@pchaveproposta"
+                        leitor_dadosproposta = cmd_descricaoitem.ExecuteReader
                         If leitor_dadosproposta.Read Then
                             ' Only the first row is read, with no ORDER BY, so the database
                             ' decides which item names the folder. The result has the form
@@ -669,15 +669,15 @@ Module RotinasSeguros
                         leitor_dadosproposta.Close()
                     Else
                         'CONTAR NUMERO DE ITENS NÃO CÁLCULO
-                        cmd_totaltempss.CommandText = "select count(chaveitem) as totalitens from seg_itensauto where chaveproposta=@pchaveproposta"
+                        cmd_totalitens.CommandText = "select count(chaveitem) as totalitens from seg_itensauto where chaveproposta=@pchaveproposta"
                         ' In count mode wn_totalicalculo holds the number of items rather than 1.
-                        wn_totalicalculo = cmd_totaltempss.ExecuteScalar
+                        wn_totalicalculo = cmd_totalitens.ExecuteScalar
                     End If
                 Case "R"
                     wc_textoitens = "COLETIVA "
                     If wc_iscalculo = "N" Then
-                        cmd_auximensagem.CommandText = "select tipologradouro,logradouro,numero from seg_itensre where chaveproposta=@pchaveproposta"
-                        leitor_dadosproposta = cmd_auximensagem.ExecuteReader
+                        cmd_descricaoitem.CommandText = "select tipologradouro,logradouro,numero from seg_itensre where chaveproposta=@pchaveproposta"
+                        leitor_dadosproposta = cmd_descricaoitem.ExecuteReader
                         If leitor_dadosproposta.Read Then
                             wc_textoperfil = Trim(leitor_dadosproposta.GetString(0)) & " " & Trim(leitor_dadosproposta.GetString(1)) & " " & Trim(leitor_dadosproposta.GetString(2))
                             wn_totalicalculo = 1
@@ -685,8 +685,8 @@ Module RotinasSeguros
                         leitor_dadosproposta.Close()
                     Else
                         'CONTAR NUMERO DE ITENS NÃO CÁLCULO
-                        cmd_totaltempss.CommandText = "select count(chaveitem) as totalitens from seg_itensre where chaveproposta=@pchaveproposta"
-                        wn_totalicalculo = cmd_totaltempss.ExecuteScalar
+                        cmd_totalitens.CommandText = "select count(chaveitem) as totalitens from seg_itensre where chaveproposta=@pchaveproposta"
+                        wn_totalicalculo = cmd_totalitens.ExecuteScalar
                     End If
 
                 Case "P"
@@ -697,8 +697,8 @@ Module RotinasSeguros
                         wn_chaveitem = 0
                         ' Only items with status 'A' are considered, and only the first holder
                         ' returned names the folder.
-                        cmd_auximensagem.CommandText = "select chaveitem,titular from seg_itenspessoas where chaveproposta=@pchaveproposta and status='A'"
-                        leitor_dadosproposta = cmd_auximensagem.ExecuteReader
+                        cmd_descricaoitem.CommandText = "select chaveitem,titular from seg_itenspessoas where chaveproposta=@pchaveproposta and status='A'"
+                        leitor_dadosproposta = cmd_descricaoitem.ExecuteReader
                         If leitor_dadosproposta.Read Then
                             wn_chaveitem = leitor_dadosproposta.GetInt32(0)
                             wc_textoperfil = Trim(leitor_dadosproposta.GetString(1))
@@ -723,10 +723,10 @@ Module RotinasSeguros
                         ' The life count is active holders plus active dependants of active
                         ' holders. For example, 2 holders with 3 dependants gives 5, shown as
                         ' "GRUPO 5 VIDA(S)".
-                        cmd_totaltempss.CommandText = "select count(chaveitem) as totalitens from seg_itenspessoas where chaveproposta=@pchaveproposta and status='A'"
-                        wn_totalicalculo = cmd_totaltempss.ExecuteScalar
-                        cmd_totaltempss.CommandText = "select count(seg_dependentes.chaveitem) as total from seg_dependentes inner join seg_itenspessoas on seg_dependentes.chaveitem=seg_itenspessoas.chaveitem where chaveproposta=@pchaveproposta and seg_dependentes.status='A' and seg_itenspessoas.status='A'"
-                        wn_totalicalculo = wn_totalicalculo + cmd_totaltempss.ExecuteScalar
+                        cmd_totalitens.CommandText = "select count(chaveitem) as totalitens from seg_itenspessoas where chaveproposta=@pchaveproposta and status='A'"
+                        wn_totalicalculo = cmd_totalitens.ExecuteScalar
+                        cmd_totalitens.CommandText = "select count(seg_dependentes.chaveitem) as total from seg_dependentes inner join seg_itenspessoas on seg_dependentes.chaveitem=seg_itenspessoas.chaveitem where chaveproposta=@pchaveproposta and seg_dependentes.status='A' and seg_itenspessoas.status='A'"
+                        wn_totalicalculo = wn_totalicalculo + cmd_totalitens.ExecuteScalar
                     End If
             End Select
 
