@@ -137,7 +137,7 @@ Module VariaveisPublicas
     Public wc_portasfipeaux As String
     Public wc_codigofipeaux As Integer
     Public wc_zerofipeaux As String
-    Public wn_consultaproposta As String
+    Public wc_consultaproposta As String
     Public wc_mensagem_1 As String
     Public wc_link_1 As String
     Public wc_link_2 As String

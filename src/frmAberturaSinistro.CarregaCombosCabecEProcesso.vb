@@ -290,7 +290,7 @@ Partial Public Class frmAberturaSinistro
     Private Sub cmdCancela_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancela.Click
         ' In consultation mode the form closes at once. Otherwise it closes only when the user
         ' answers Yes, and No keeps it open with its edits.
-        If wn_consultaproposta = "S" Then
+        If wc_consultaproposta = "S" Then
             Me.Dispose()
         Else
             If MsgBox("Pode sair sem salvar ?", MsgBoxStyle.YesNo, "Sair") = MsgBoxResult.Yes Then

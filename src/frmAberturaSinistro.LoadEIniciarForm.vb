@@ -29,7 +29,7 @@ Partial Public Class frmAberturaSinistro
         wl_primeira = False
         ' Only "S" locks the workshop and confirm buttons. Any other value, including an empty
         ' one, leaves them enabled.
-        If wn_consultaproposta = "S" Then
+        If wc_consultaproposta = "S" Then
             Me.cmdOficina.Enabled = False
             Me.cmdConfirma.Enabled = False
         Else

@@ -21,7 +21,7 @@ Public Class frmAberturaSinistroRE
         End If
         wl_primeira = False
         ' In query mode the form is read-only, so saving is blocked.
-        If wn_consultaproposta = "S" Then
+        If wc_consultaproposta = "S" Then
             cmdConfirma.Enabled = False
         Else
             cmdConfirma.Enabled = True
@@ -191,7 +191,7 @@ Public Class frmAberturaSinistroRE
 
     Private Sub cmdCancela_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancela.Click
         ' In query mode nothing can be saved, so the form closes without asking.
-        If wn_consultaproposta = "S" Then
+        If wc_consultaproposta = "S" Then
             Dispose()
         Else
             If MsgBox("Pode sair sem salvar ?", MsgBoxStyle.YesNo, "Sair") = MsgBoxResult.Yes Then

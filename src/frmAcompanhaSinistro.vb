@@ -314,7 +314,7 @@ Public Class frmAcompanhaSinistro
         End With
         ' Same setup as cmdConsulta_Click except for this flag, N here and S there. Only this
         ' handler reloads the list afterwards.
-        wn_consultaproposta = "N"
+        wc_consultaproposta = "N"
         ' Branch type A opens the auto form; every other type, R or P, opens the RE form.
         If stRamo.tiporamo = "A" Then
             frmAberturaSinistro.ShowDialog()
@@ -340,7 +340,7 @@ Public Class frmAcompanhaSinistro
             stRamo.tiporamo = .Item("tiporamo")
             stRamo.tiporamoitem = .Item("tiporamoitem")
         End With
-        wn_consultaproposta = "S"
+        wc_consultaproposta = "S"
         If stRamo.tiporamo = "A" Then
             frmAberturaSinistro.ShowDialog()
         Else

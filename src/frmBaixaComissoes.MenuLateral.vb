@@ -102,7 +102,7 @@ Partial Public Class frmBaixaComissoes
             Exit Sub
         End If
         wn_auxchaveproposta = DsDevFinanceiro.baixa_comissoes_tb.Rows(DsDevFinanceiro.baixa_comissoes(wn_linhadev(GridView1))("indice"))("codchaveproposta")
-        wn_consultaproposta = "S"
+        wc_consultaproposta = "S"
         wn_auxtipoproposta = 2
         wc_baixacomissaoproposta = "S"
         stRamo.codramo = DsDevFinanceiro.baixa_comissoes_tb.Rows(DsDevFinanceiro.baixa_comissoes(wn_linhadev(GridView1))("indice"))("codramo")

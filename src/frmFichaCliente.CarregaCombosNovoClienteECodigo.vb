@@ -13,7 +13,7 @@ Partial Public Class frmFichaCliente
 
         cmdImportarRelacionamento.Enabled = True
         'classificação proposta
-        If wn_consultaproposta = "S" Then
+        If wc_consultaproposta = "S" Then
             cmdSalvar.Enabled = False
             cmdImportarRelacionamento.Enabled = False
         Else

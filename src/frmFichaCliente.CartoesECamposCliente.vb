@@ -246,9 +246,9 @@ Partial Public Class frmFichaCliente
     End Sub
 
     Private Sub cmdVoltar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdVoltar.Click
-        ' When wn_consultaproposta is "S" the form closes without asking; otherwise the user must
+        ' When wc_consultaproposta is "S" the form closes without asking; otherwise the user must
         ' confirm, and closing drops the form's unsaved edits.
-        If wn_consultaproposta = "S" Then
+        If wc_consultaproposta = "S" Then
             Me.Dispose()
         Else
             If MsgBox("Pode cancelar operação ?", MsgBoxStyle.YesNo, "Sair") = MsgBoxResult.Yes Then

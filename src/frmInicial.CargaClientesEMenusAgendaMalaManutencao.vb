@@ -77,7 +77,7 @@ Partial Public Class frmInicial
     End Function
 
     Function abre_ficha(ByVal wc_consulta As String) As Boolean
-        wn_consultaproposta = wc_consulta
+        wc_consultaproposta = wc_consulta
         wl_confirma = False
         frmFichaCliente.Dispose()
         frmFichaCliente.ShowDialog()

@@ -66,7 +66,7 @@ Public Class frmItensSinistro
     Function abre_sinistro() As Boolean
         wn_chaveitemsinistro = DsSinistro.sinistro_itens.Rows(wn_linhadev(GridView1)).Item("chaveitem")
         wn_chavepropostasinistro = wn_chaveproposta
-        wn_consultaproposta = "N"
+        wc_consultaproposta = "N"
         wl_confirma = False
         If stRamo.tiporamo = "A" Then
             frmAberturaSinistro.ShowDialog()

@@ -37,7 +37,7 @@ Partial Public Class frmPropostaAuto
 
       Case 2
         ' Consulta mode is read-only, so saving stays disabled.
-        If wn_consultaproposta = "S" Then
+        If wc_consultaproposta = "S" Then
           lblOperacao.Text = "Consulta"
           cmdSalvar.Enabled = False
         Else

@@ -567,7 +567,7 @@ Partial Public Class frmPropostaAuto
 
         ' In this combination the form closes without asking; every other case needs a Yes before
         ' discarding the entry.
-        If wn_auxtipoproposta = 2 And wn_consultaproposta = "S" Then
+        If wn_auxtipoproposta = 2 And wc_consultaproposta = "S" Then
             Me.Dispose()
             Exit Sub
         End If

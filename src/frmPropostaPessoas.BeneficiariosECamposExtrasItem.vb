@@ -298,7 +298,7 @@ Partial Public Class frmPropostaPessoas
     Private Sub cmdSair_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSair.Click
         ' In this mode the screen closes without asking. Otherwise the user must confirm leaving
         ' without saving.
-        If wn_auxtipoproposta = 2 And wn_consultaproposta = "S" Then
+        If wn_auxtipoproposta = 2 And wc_consultaproposta = "S" Then
             Dispose()
         Else
             If MsgBox("Tem certeza que deseja cancelar a digitação e sair sem salvar ?", MsgBoxStyle.YesNo, "Sair sem Salvar") = MsgBoxResult.Yes Then

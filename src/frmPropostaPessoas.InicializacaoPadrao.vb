@@ -43,7 +43,7 @@ Partial Public Class frmPropostaPessoas
             Case 2
                 ' A consultation shows the proposal read-only by disabling save; an alteration
                 ' keeps every stored value.
-                If wn_consultaproposta = "S" Then
+                If wc_consultaproposta = "S" Then
                     lblOperacao.Text = "Consulta"
                     cmdSalvar.Enabled = False
                 Else

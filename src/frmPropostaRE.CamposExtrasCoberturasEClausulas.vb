@@ -450,9 +450,9 @@ Partial Public Class frmPropostaRE
     End Sub
 
     Private Sub cmdSair_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSair.Click
-        ' Type 2 with wn_consultaproposta "S" closes at once, without confirmation. Every other
+        ' Type 2 with wc_consultaproposta "S" closes at once, without confirmation. Every other
         ' case asks before discarding what was typed.
-        If wn_auxtipoproposta = 2 And wn_consultaproposta = "S" Then
+        If wn_auxtipoproposta = 2 And wc_consultaproposta = "S" Then
             Me.Dispose()
             Exit Sub
         End If

@@ -52,7 +52,7 @@ Partial Public Class frmPropostaRE
 
                 ' Case 2 changes no field of the row, so the stored dates and numbers are shown as
                 ' saved.
-                If wn_consultaproposta = "S" Then
+                If wc_consultaproposta = "S" Then
                     lblOperacao.Text = "Consulta"
                     cmdSalvar.Enabled = False
                 Else

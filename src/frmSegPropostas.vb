@@ -489,7 +489,7 @@ Public Class frmSegPropostas
         wn_statusproposta = verifica_status(2)
         wc_baixacomissaoproposta = "N"
         ' "S" opens the dialog read-only. Every other action passes "N".
-        wn_consultaproposta = "S"
+        wc_consultaproposta = "S"
         stProposta.nomecliente = frmSegurosPastas.lblCliente.Text
         stProposta.nomeformulario = Me.Name
         Select Case stRamo.tiporamo
@@ -526,7 +526,7 @@ Public Class frmSegPropostas
         wn_auxtipoproposta = 2
         wn_statusproposta = verifica_status(2)
         wc_baixacomissaoproposta = "N"
-        wn_consultaproposta = "N"
+        wc_consultaproposta = "N"
         stProposta.nomecliente = frmSegurosPastas.lblCliente.Text
         stProposta.nomeformulario = Me.Name
         Select Case stRamo.tiporamo
@@ -574,7 +574,7 @@ Public Class frmSegPropostas
         wc_baixacomissaoproposta = "N"
         stProposta.nomecliente = frmSegurosPastas.lblCliente.Text
         stProposta.nomeformulario = Me.Name
-        wn_consultaproposta = "N"
+        wc_consultaproposta = "N"
         Select Case stRamo.tiporamo
             Case "A"
                 frmPropostaAuto.Dispose()
@@ -637,7 +637,7 @@ Public Class frmSegPropostas
         wn_auxtipoproposta = 5
         wn_statusproposta = verifica_status(5)
         wc_baixacomissaoproposta = "N"
-        wn_consultaproposta = "N"
+        wc_consultaproposta = "N"
         stProposta.nomecliente = frmSegurosPastas.lblCliente.Text
         stProposta.nomeformulario = Me.Name
         Select Case stRamo.tiporamo
@@ -692,7 +692,7 @@ Public Class frmSegPropostas
         wn_auxtipoproposta = 6
         wn_statusproposta = verifica_status(6)
         wc_baixacomissaoproposta = "N"
-        wn_consultaproposta = "N"
+        wc_consultaproposta = "N"
         stProposta.nomecliente = frmSegurosPastas.lblCliente.Text
         stProposta.nomeformulario = Me.Name
         Select Case stRamo.tiporamo
@@ -729,7 +729,7 @@ Public Class frmSegPropostas
         ' state is handed over.
         If Not verifica_vigencia(3) Then Exit Sub
         wn_statusproposta = verifica_status(3)
-        wn_consultaproposta = "N"
+        wc_consultaproposta = "N"
         stProposta.nomecliente = frmSegurosPastas.lblCliente.Text
         stProposta.nomeformulario = Me.Name
         Select Case stRamo.tiporamo

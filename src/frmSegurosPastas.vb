@@ -320,7 +320,7 @@ Public Class frmSegurosPastas
                     wd_vigenciaminima = "01/01/1900"
                     wd_vigenciamaxima = "31/12/2070"
                     wn_statusproposta = enumStatusProposta.Ativa
-                    wn_consultaproposta = "N"
+                    wc_consultaproposta = "N"
                     wc_baixacomissaoproposta = "N"
                     stProposta.nomecliente = Me.lblCliente.Text()
                     stProposta.nomeformulario = Me.Name
