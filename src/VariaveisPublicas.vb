@@ -57,7 +57,7 @@ Module VariaveisPublicas
     Public wn_digitalcodorigem As Integer
     Public wc_digital_selecionado As String
     Public wc_auxdescricaodigital As String
-    Public wc_auxcodigodigital As Integer
+    Public wn_auxcodigodigital As Integer
     Public wn_auxchavepasta As Integer
     Public wn_auxchaveproposta As Integer
     Public wn_auxpropostaorigem As Integer

@@ -365,12 +365,12 @@ Public Class frmArqDigital
         wn_integrador = 2
         wc_auxdescricaodigital = ""
         wn_integrador = 3
-        wc_auxcodigodigital = 0
+        wn_auxcodigodigital = 0
         wn_integrador = 4
         wl_confirma = False
         wn_integrador = 5
         ' The description dialog exchanges data only through wc_auxoperacao,
-        ' wc_auxdescricaodigital, wc_auxcodigodigital and wl_confirma. They are reset first so
+        ' wc_auxdescricaodigital, wn_auxcodigodigital and wl_confirma. They are reset first so
         ' values from an earlier use don't carry over.
         frmDescricaoArquivoDigital.ShowDialog()
         wn_integrador = 6
@@ -510,7 +510,7 @@ Public Class frmArqDigital
         wn_integrador = 64
         comando.Parameters.Item("pdata").Value = Today
         wn_integrador = 65
-        comando.Parameters.Item("pcoddoc").Value = wc_auxcodigodigital
+        comando.Parameters.Item("pcoddoc").Value = wn_auxcodigodigital
         wn_integrador = 66
         'Procura o codigo do digital incluido
         wn_integrador = 67
@@ -579,7 +579,7 @@ Public Class frmArqDigital
         wc_auxoperacao = "A"
 
         wc_auxdescricaodigital = CStr(DsDigital1.arquivodigital.Rows(wn_linhadev(GridView1)).Item("descricao"))
-        wc_auxcodigodigital = CInt(DsDigital1.arquivodigital.Rows(wn_linhadev(GridView1)).Item("coddoc"))
+        wn_auxcodigodigital = CInt(DsDigital1.arquivodigital.Rows(wn_linhadev(GridView1)).Item("coddoc"))
 
         wl_confirma = False
         frmDescricaoArquivoDigital.ShowDialog()
@@ -594,7 +594,7 @@ Public Class frmArqDigital
         comando.Parameters.Add("pcoddoc", OleDb.OleDbType.Integer)
         comando.Parameters.Add("pchave", OleDb.OleDbType.Integer)
         comando.Parameters.Item("pdescricao").Value = wc_auxdescricaodigital
-        comando.Parameters.Item("pcoddoc").Value = wc_auxcodigodigital
+        comando.Parameters.Item("pcoddoc").Value = wn_auxcodigodigital
         comando.Parameters.Item("pchave").Value = DsDigital1.arquivodigital.Rows(wn_linhadev(GridView1)).Item("chave")
 
         'Valores que serao alterados: coddoc,descricao

@@ -8,8 +8,8 @@ Public Class frmDescricaoArquivoDigital
         ' here.
         carrega_combos()
 
-        If wc_auxcodigodigital <> 0 Then
-            Me.LookUpEdit1.EditValue = wc_auxcodigodigital
+        If wn_auxcodigodigital <> 0 Then
+            Me.LookUpEdit1.EditValue = wn_auxcodigodigital
         End If
 
         CheckEdit1.Checked = False
@@ -50,7 +50,7 @@ Public Class frmDescricaoArquivoDigital
 
     Private Sub cmdIncluir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdIncluir.Click
         wc_auxdescricaodigital = txtDescricao.Text
-        wc_auxcodigodigital = Me.LookUpEdit1.EditValue
+        wn_auxcodigodigital = Me.LookUpEdit1.EditValue
 
         ' Only Confirm sets this flag; Cancel closes without touching any shared value.
         wl_confirma = True
