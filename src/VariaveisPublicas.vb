@@ -63,7 +63,7 @@ Module VariaveisPublicas
     Public wn_auxpropostaorigem As Integer
     Public wn_auxchavefatura As Integer
     Public wn_auxcodprodutor As Integer
-    Public wn_auxnomeprodutor As String
+    Public wc_auxnomeprodutor As String
     Public wn_auxcomissaoprodutor As Single
     Public wn_widthform As Integer
     Public wn_heightform As Integer

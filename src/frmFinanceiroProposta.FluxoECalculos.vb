@@ -583,7 +583,7 @@ Partial Public Class frmFinanceiroProposta
 
                 With .Rows(.Rows.Count - 1)
                     .Item("codprod") = wn_auxcodprodutor
-                    .Item("nome") = wn_auxnomeprodutor
+                    .Item("nome") = wc_auxnomeprodutor
                     .Item("porcentagem") = wn_auxcomissaoprodutor
                     ' New producers start at value 0; their percentage comes from the selected
                     ' producer.

@@ -1,6 +1,6 @@
 Public Class frmProdutoresSelecionar
 
-    ' The choice goes back in wn_auxcodprodutor, wn_auxnomeprodutor and wn_auxcomissaoprodutor, with wl_confirma True.
+    ' The choice goes back in wn_auxcodprodutor, wc_auxnomeprodutor and wn_auxcomissaoprodutor, with wl_confirma True.
     Private Sub frmProdutoresSelecionar_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.ProdutoresTableAdapter.Connection = cn
         Me.ProdutoresTableAdapter.Fill(Me.DsetCadastro.produtores)
@@ -11,7 +11,7 @@ Public Class frmProdutoresSelecionar
         If GridView1.FocusedRowHandle < 0 Then Exit Sub
         With DsetCadastro.produtores.Rows(wn_linhadev(GridView1))
             wn_auxcodprodutor = .Item("codprod")
-            wn_auxnomeprodutor = .Item("nome").ToString
+            wc_auxnomeprodutor = .Item("nome").ToString
             wn_auxcomissaoprodutor = IIf(IsDBNull(.Item("porcentagem")), 0, .Item("porcentagem"))
         End With
         wl_confirma = True
