@@ -135,7 +135,7 @@ Module VariaveisPublicas
     Public wn_anomodfipeaux As Integer
     Public wc_veiculofipeaux As String
     Public wc_portasfipeaux As String
-    Public wc_codigofipeaux As Integer
+    Public wn_codigofipeaux As Integer
     Public wc_zerofipeaux As String
     Public wc_consultaproposta As String
     Public wc_mensagem_1 As String

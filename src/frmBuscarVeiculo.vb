@@ -32,10 +32,10 @@ Public Class frmBuscarVeiculo
         If Me.GridView1.FocusedRowHandle < 0 Then Exit Sub
         With DsetAuto.veiculos.Rows(wn_linhadev(Me.GridView1))
             wc_veiculofipeaux = Trim(.Item("marca").ToString & " " & .Item("descr").ToString)
-            wc_codigofipeaux = IIf(IsDBNull(.Item("codigofipe")), 0, .Item("codigofipe"))
+            wn_codigofipeaux = IIf(IsDBNull(.Item("codigofipe")), 0, .Item("codigofipe"))
         End With
         frmPropostaAuto.txtVeiculo.Text = wc_veiculofipeaux
-        frmPropostaAuto.SpinEdit7.EditValue = wc_codigofipeaux
+        frmPropostaAuto.SpinEdit7.EditValue = wn_codigofipeaux
         frmPropostaAuto.SegitensautoBindingSource.EndEdit()
         wl_confirmanivel2 = True
         Me.Dispose()
