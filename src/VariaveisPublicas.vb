@@ -120,7 +120,7 @@ Module VariaveisPublicas
     Public wn_auxconta As Integer
     Public wn_auxgrupo As Integer
     Public wn_auxcodfor As Integer
-    Public wc_auxchavecpagar As Integer
+    Public wn_auxchavecpagar As Integer
     Public wc_auxchavedpagar As Integer
     Public wn_tipolanca As Integer
     Public wn_valororiginal As Single

@@ -137,13 +137,13 @@ Public Class frmBaixarConta
                           "inner join cabpagar on detpagar.chavecpagar=cabpagar.chavecpagar " & _
                           "where detpagar.chavedpagar=@Pchavedpagar"
         cmd.Parameters.Add("pchavedpagar", OleDbType.Integer)
-        cmd.Parameters("pchavedpagar").Value = wc_auxchavecpagar
+        cmd.Parameters("pchavedpagar").Value = wn_auxchavecpagar
         Dim da As New OleDbDataAdapter(cmd)
         abrir_cn()
         da.Fill(ds.Tables("detpagar"))
         carrega_tabela_pchar("tipopagamento", "tipopagamento", "ordem", ds, "status", "A")
         carrega_tabela("contacorrente", "contacorrente", "ordem", ds)
-        carrega_tabela_pint("pagpagar", "pagpagar", "chaveppagar", ds, "chavedpagar", wc_auxchavecpagar)
+        carrega_tabela_pint("pagpagar", "pagpagar", "chaveppagar", ds, "chavedpagar", wn_auxchavecpagar)
         ' This must run after the detpagar fill, because the header key is read from that row.
         carrega_tabela_pint("cabpagar", "cabpagar", "chavecpagar", ds, "chavecpagar", ds.Tables("detpagar").Rows(0).Item("chavecpagar"))
         cn.Close()

@@ -448,7 +448,7 @@ Public Class frmConsultaLancamento
         ' The edit dialogs read these globals. wl_confirma is reset here so the grid reloads only
         ' if the dialog sets it.
         wc_auxoperacao = "A"
-        wc_auxchavecpagar = ds.Tables("cabpagar").Rows(dbg.CurrentRow.Index).Item("chavecpagar")
+        wn_auxchavecpagar = ds.Tables("cabpagar").Rows(dbg.CurrentRow.Index).Item("chavecpagar")
         wn_tipolanca = ds.Tables("cabpagar").Rows(dbg.CurrentRow.Index).Item("tipolanca")
         wl_confirma = False
         ' tipolanca 1, 2 and 3 choose the edit form. Any other type opens nothing.

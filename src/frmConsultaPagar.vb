@@ -483,7 +483,7 @@ Public Class frmConsultaPagar
         ' though the same global is filled with chavecpagar by the edit button. The grid row index
         ' is used as the dataset row index. This holds only while the grid rows stay in the order
         ' carrega_grid_filtro added them.
-        wc_auxchavecpagar = ds.Tables("cabpagar").Rows(dbg.CurrentRow.Index)("chavedpagar")
+        wn_auxchavecpagar = ds.Tables("cabpagar").Rows(dbg.CurrentRow.Index)("chavedpagar")
         wl_confirma = False
         frmBaixarConta.ShowDialog()
         If wl_confirma = True Then
@@ -589,7 +589,7 @@ Public Class frmConsultaPagar
 
         wc_auxoperacao = "A"
 
-        wc_auxchavecpagar = ds.Tables("cabpagar").Rows(dbg.CurrentRow.Index)("chavecpagar")
+        wn_auxchavecpagar = ds.Tables("cabpagar").Rows(dbg.CurrentRow.Index)("chavecpagar")
 
         wn_tipolanca = ds.Tables("cabpagar").Rows(dbg.CurrentRow.Index)("tipolanca")
 

@@ -25,19 +25,19 @@ Partial Public Class frmInicial
                 ' The shared values must be set before ShowDialog: the dialog is modal, so
                 ' anything assigned afterwards lands only after it closes.
                 wc_auxoperacao = "I"
-                wc_auxchavecpagar = 0
+                wn_auxchavecpagar = 0
                 frmLancarConta.ShowDialog()
                 '************ LAN«AMENTO DE CHEQUES ************************************************
             Case "lstComprasCheque"                                        ' Tela de cadastro de Cheques
                 If Libera_Acesso(20, 305) = False Then Exit Sub
                 wc_auxoperacao = "I"
-                wc_auxchavecpagar = 0
+                wn_auxchavecpagar = 0
                 frmLancarCheque.ShowDialog()
                 '************ LAN«AMENTO DE CONTAS A PAGAR  ****************************************
             Case "lstLancamentoSimples"                                    ' Tela cadastro de conta a pagar
                 If Libera_Acesso(20, 310) = False Then Exit Sub
                 wc_auxoperacao = "I"
-                wc_auxchavecpagar = 0
+                wn_auxchavecpagar = 0
                 frmLancarSimples.ShowDialog()
             Case "lstEditarLancamento"
                 If Libera_Acesso(20, 315) = False Then Exit Sub

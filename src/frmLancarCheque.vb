@@ -38,7 +38,7 @@ Public Class frmLancarCheque
             If wc_auxoperacao = "I" Then
                 lblNumero.Text = "Lançamento: NOVO"
             Else
-                lblNumero.Text = "Lançamento: " & wc_auxchavecpagar
+                lblNumero.Text = "Lançamento: " & wn_auxchavecpagar
                 carrega_lancamento()
             End If
             wl_primeira = False
@@ -76,7 +76,7 @@ Public Class frmLancarCheque
                 "detpagar.chavecpagar=@pchavecpagar"
 
         CMD.Parameters.Add("pchavecpagar", OleDbType.Integer)
-        CMD.Parameters("pchavecpagar").Value = wc_auxchavecpagar
+        CMD.Parameters("pchavecpagar").Value = wn_auxchavecpagar
 
         Dim da As OleDbDataAdapter = New OleDbDataAdapter(CMD)
 
@@ -94,7 +94,7 @@ Public Class frmLancarCheque
         carrega_tabela_cm("formas", "tipopagamento", "ordem", ds, "select chavetipopagto,descrtipo from tipopagamento where icheque='S' order by ordem")
 
         If wc_auxoperacao = "A" Then
-            carrega_tabela_pint("cabpagar", "cabpagar", "chavecpagar", ds, "chavecpagar", wc_auxchavecpagar)
+            carrega_tabela_pint("cabpagar", "cabpagar", "chavecpagar", ds, "chavecpagar", wn_auxchavecpagar)
             ' The table is cleared first so Fill does not append to rows from an earlier load.
             ds.Tables("detpagar").Clear()
             da.Fill(ds.Tables("detpagar"))
@@ -387,7 +387,7 @@ Public Class frmLancarCheque
         cmdcab.Parameters.Add("pultimaparcela", OleDbType.Integer)
         If wc_auxoperacao = "A" Then
             cmdcab.Parameters.Add("pchavecpagar", OleDbType.Integer)
-            cmdcab.Parameters("pchavecpagar").Value = wc_auxchavecpagar
+            cmdcab.Parameters("pchavecpagar").Value = wn_auxchavecpagar
         End If
         cmdcab.Parameters("pchavecusto").Value = ds.Tables("lojas").Rows(cmbLojas.SelectedIndex)("chave")
         cmdcab.Parameters("pchavegrupo").Value = ds.Tables("grupos").Rows(cmbGrupos.SelectedIndex)("chavegrupo")
@@ -443,7 +443,7 @@ Public Class frmLancarCheque
         CMDDETDEL.Connection = cn
         CMDDETDEL.CommandText = "delete from detpagar where chavecpagar=@pchavecpagar"
         CMDDETDEL.Parameters.Add("pchavecpagar", OleDbType.Integer)
-        CMDDETDEL.Parameters("pchavecpagar").Value = wc_auxchavecpagar
+        CMDDETDEL.Parameters("pchavecpagar").Value = wn_auxchavecpagar
 
         Dim CMDPAG As OleDbCommand = New OleDbCommand
         CMDPAG.Connection = cn
@@ -499,7 +499,7 @@ Public Class frmLancarCheque
                 ' linked to the wrong header.
                 wn_chavecentas = CMDCABK.ExecuteScalar
             Else
-                wn_chavecentas = wc_auxchavecpagar
+                wn_chavecentas = wn_auxchavecpagar
             End If
             ' For an edit with nothing paid, every old instalment is removed and rebuilt from the
             ' grid. pagpagar rows are deleted first, by the keys loaded with detpagar, and only
@@ -688,7 +688,7 @@ Public Class frmLancarCheque
         cmd.Parameters.Add("pdtvenc", OleDbType.Date)
         If wc_auxoperacao = "A" Then
             cmd.Parameters.Add("pchavecpagar", OleDbType.Integer)
-            cmd.Parameters("pchavecpagar").Value = wc_auxchavecpagar
+            cmd.Parameters("pchavecpagar").Value = wn_auxchavecpagar
         End If
 
         cmd.Parameters("pcodfor").Value = ds.Tables("fornecedores").Rows(cmbFornecedores.SelectedIndex)("codfor")

@@ -2,7 +2,7 @@ Imports System.Data.OleDb
 
 ''' <summary>
 ''' Entry dialog for one payable. wc_auxoperacao selects the mode: "I" inserts a new entry, "A"
-''' edits the entry whose key is wc_auxchavecpagar.
+''' edits the entry whose key is wn_auxchavecpagar.
 ''' </summary>
 Public Class frmLancarConta
 
@@ -62,7 +62,7 @@ Public Class frmLancarConta
 
             Else
 
-                lblNumero.Text = "Lançamento: " & wc_auxchavecpagar
+                lblNumero.Text = "Lançamento: " & wn_auxchavecpagar
                 carrega_lancamento()
                 cmdExcluirLinha.Visible = True
 
@@ -121,8 +121,8 @@ Public Class frmLancarConta
 
         If wc_auxoperacao = "A" Then
 
-            carrega_tabela_pint("cabpagar", "cabpagar", "chavecpagar", Me.ds, "chavecpagar", wc_auxchavecpagar) '' 5
-            carrega_tabela_pint("detpagar", "detpagar", "nparcela", Me.ds, "chavecpagar", wc_auxchavecpagar)    '' 6
+            carrega_tabela_pint("cabpagar", "cabpagar", "chavecpagar", Me.ds, "chavecpagar", wn_auxchavecpagar) '' 5
+            carrega_tabela_pint("detpagar", "detpagar", "nparcela", Me.ds, "chavecpagar", wn_auxchavecpagar)    '' 6
             ' The accounts depend on the header's group, so cabpagar must be loaded before this
             ' line.
             carrega_tabela_pint("contas", "conta", "descrconta", Me.ds, "chavegrupo", ds.Tables("cabpagar").Rows(0).Item("chavegrupo")) '' 3
@@ -593,7 +593,7 @@ Public Class frmLancarConta
         If wc_auxoperacao = "A" Then
 
             cmd.Parameters.Add("pchavecpagar", OleDbType.Integer)
-            cmd.Parameters("pchavecpagar").Value = wc_auxchavecpagar
+            cmd.Parameters("pchavecpagar").Value = wn_auxchavecpagar
 
         End If
 
@@ -656,7 +656,7 @@ Public Class frmLancarConta
         cmd4.Connection = cn
         cmd4.CommandText = "delete from detpagar where chavecpagar=@pchavecpagar"
         cmd4.Parameters.Add("pchavecpagar", OleDbType.Integer)
-        cmd4.Parameters("pchavecpagar").Value = wc_auxchavecpagar
+        cmd4.Parameters("pchavecpagar").Value = wn_auxchavecpagar
 
         Dim cmd5 As New Data.OleDb.OleDbCommand
 
@@ -696,7 +696,7 @@ Public Class frmLancarConta
 
             Else
 
-                wn_numoperac = wc_auxchavecpagar
+                wn_numoperac = wn_auxchavecpagar
 
             End If
 
@@ -949,7 +949,7 @@ Public Class frmLancarConta
         If wc_auxoperacao = "A" Then
 
             cmdx.Parameters.Add("pchavecpagar", OleDbType.Integer)
-            cmdx.Parameters("pchavecpagar").Value = wc_auxchavecpagar
+            cmdx.Parameters("pchavecpagar").Value = wn_auxchavecpagar
 
         End If
 

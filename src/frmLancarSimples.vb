@@ -36,7 +36,7 @@ Public Class frmLancarSimples
 
         If carrega_combos() Then
             ' "I" means a new entry. Otherwise the form edits the record whose key is
-            ' wc_auxchavecpagar.
+            ' wn_auxchavecpagar.
             If wc_auxoperacao = "I" Then
                 lblNumero.Text = "Lançamento: NOVO"
                 lblStatus.Text = ""
@@ -44,7 +44,7 @@ Public Class frmLancarSimples
                 ' Payments can only be recorded when inserting. In edit mode, payment data is
                 ' shown and never written.
                 chkBaixar.Enabled = False
-                lblNumero.Text = "Lançamento: " & wc_auxchavecpagar
+                lblNumero.Text = "Lançamento: " & wn_auxchavecpagar
                 carrega_lancamento()
                 If wl_tempago Then
                     lblStatus.Text = "Lançamento com pagamento efetuado em " & _
@@ -102,9 +102,9 @@ Public Class frmLancarSimples
         If wc_auxoperacao = "A" Then
             ' Edit mode loads the header, its detail and the accounts of its saved group, so
             ' cmbContas can be positioned before any group change.
-            carrega_tabela_pint("cabpagar", "cabpagar", "chavecpagar", ds, "chavecpagar", wc_auxchavecpagar)
-            carrega_tabela_pint("detpagar", "detpagar", "nparcela", ds, "chavecpagar", wc_auxchavecpagar)
-            ' Rows(0) assumes the key in wc_auxchavecpagar matched a header.
+            carrega_tabela_pint("cabpagar", "cabpagar", "chavecpagar", ds, "chavecpagar", wn_auxchavecpagar)
+            carrega_tabela_pint("detpagar", "detpagar", "nparcela", ds, "chavecpagar", wn_auxchavecpagar)
+            ' Rows(0) assumes the key in wn_auxchavecpagar matched a header.
             carrega_tabela_pint("contas", "conta", "descrconta", ds, "chavegrupo", ds.Tables("cabpagar").Rows(0).Item("chavegrupo"))
             ' A group with no accounts leaves cmbContas empty instead of filled.
             If ds.Tables("contas").Rows.Count = 0 Then
@@ -365,7 +365,7 @@ Public Class frmLancarSimples
 
         If wc_auxoperacao = "A" Then
             cmdcabpagar.Parameters.Add("pchavecpagar", OleDbType.Integer)
-            cmdcabpagar.Parameters("pchavecpagar").Value = wc_auxchavecpagar
+            cmdcabpagar.Parameters("pchavecpagar").Value = wn_auxchavecpagar
         End If
 
         cmdcabpagar.Parameters("pchavecusto").Value = ds.Tables("lojas").Rows(cmbLojas.SelectedIndex).Item("chave")
@@ -563,7 +563,7 @@ Public Class frmLancarSimples
                 ' key is taken to be the highest chavecpagar.
                 ln_chavecpagar = cmdseek_ultc.ExecuteScalar
             Else
-                ln_chavecpagar = wc_auxchavecpagar
+                ln_chavecpagar = wn_auxchavecpagar
             End If
             cmddetpagar.Parameters("pchavecpagar").Value = ln_chavecpagar
 
@@ -742,7 +742,7 @@ Public Class frmLancarSimples
         cmdseek.Parameters.Add("pdtvenc", OleDbType.Date)
         If wc_auxoperacao = "A" Then
             cmdseek.Parameters.Add("pchavecpagar", OleDbType.Integer)
-            cmdseek.Parameters("pchavecpagar").Value = wc_auxchavecpagar
+            cmdseek.Parameters("pchavecpagar").Value = wn_auxchavecpagar
         End If
 
         cmdseek.Parameters("pcodfor").Value = ds.Tables("fornecedores").Rows(cmbFornecedores.SelectedIndex).Item("codfor")
