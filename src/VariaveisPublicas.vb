@@ -121,7 +121,7 @@ Module VariaveisPublicas
     Public wn_auxgrupo As Integer
     Public wn_auxcodfor As Integer
     Public wn_auxchavecpagar As Integer
-    Public wc_auxchavedpagar As Integer
+    Public wn_auxchavedpagar As Integer
     Public wn_tipolanca As Integer
     Public wn_valororiginal As Single
     Public wc_nomebanco As String

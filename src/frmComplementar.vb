@@ -56,7 +56,7 @@ Public Class frmComplementar
         wl_primeira = False
     End Sub
     ''' <summary>
-    ''' Loads the payments of wc_auxchavedpagar with their type name; the inner join leaves out
+    ''' Loads the payments of wn_auxchavedpagar with their type name; the inner join leaves out
     ''' payments whose type has no tipopagamento row. Always returns True.
     ''' </summary>
     Public Function carrega_lancamento()
@@ -66,7 +66,7 @@ Public Class frmComplementar
                           "on pagpagar.codtipopagamento=tipopagamento.chavetipopagto where chavedpagar=@pchavedpagar"
         cmm.Parameters.Add("pchavedpagar", OleDb.OleDbType.Integer)
 
-        cmm.Parameters("pchavedpagar").Value = wc_auxchavedpagar
+        cmm.Parameters("pchavedpagar").Value = wn_auxchavedpagar
 
         Dim da As New OleDb.OleDbDataAdapter(cmm)
         ds.Tables("pagpagar").Clear()
@@ -208,7 +208,7 @@ Public Class frmComplementar
         cm2.Transaction = tr
         Try
 
-            cmm.Parameters("pchavedpagar").Value = wc_auxchavedpagar
+            cmm.Parameters("pchavedpagar").Value = wn_auxchavedpagar
             cmm.Parameters("pcodtipopagamento").Value = ds.Tables("tipopagamento").Rows(cmbForma.SelectedIndex).Item("chavetipopagto")
             If ds.Tables("tipopagamento").Rows(cmbForma.SelectedIndex).Item("iterceiros") = "S" Then
                 ' Third-party types have no debited account and are saved with 0.
@@ -243,7 +243,7 @@ Public Class frmComplementar
             ' detpagar receives the total computed in consiste_campos, not a sum read back from
             ' the database.
             cm2.Parameters("pvlpago").Value = wn_totpago
-            cm2.Parameters("pchavedpagar").Value = wc_auxchavedpagar
+            cm2.Parameters("pchavedpagar").Value = wn_auxchavedpagar
             cm2.ExecuteNonQuery()
 
 

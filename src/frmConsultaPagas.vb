@@ -577,7 +577,7 @@ Public Class frmConsultaPagas
         ' columns changes which action runs.
         Select Case e.ColumnIndex
             Case 0
-                wc_auxchavedpagar = ds.Tables("cabpagar").Rows(dbg.CurrentRow.Index).Item("chavedpagar")
+                wn_auxchavedpagar = ds.Tables("cabpagar").Rows(dbg.CurrentRow.Index).Item("chavedpagar")
                 frmDetalhePagamento.ShowDialog()
             Case 1
                 ' These shared variables must be set before frmArqDigital opens, because the
@@ -601,7 +601,7 @@ Public Class frmConsultaPagas
             mensagem("Não pode haver complemento para compras com emissão de cheques.")
             Exit Sub
         End If
-        wc_auxchavedpagar = ds.Tables("cabpagar").Rows(dbg.CurrentRow.Index).Item("chavedpagar")
+        wn_auxchavedpagar = ds.Tables("cabpagar").Rows(dbg.CurrentRow.Index).Item("chavedpagar")
         wl_confirma = False
         frmComplementar.ShowDialog()
         If wl_confirma = True Then

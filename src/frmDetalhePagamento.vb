@@ -15,7 +15,7 @@ Public Class frmDetalhePagamento
         cm.CommandText = "select pagpagar.*,tipopagamento.descrtipo as nomepagamento from pagpagar inner join tipopagamento " & _
         "on pagpagar.codtipopagamento=tipopagamento.chavetipopagto where chavedpagar=@pchavedpagar"
         cm.Parameters.Add("pchavedpagar", OleDbType.Integer)
-        cm.Parameters("pchavedpagar").Value = wc_auxchavedpagar
+        cm.Parameters("pchavedpagar").Value = wn_auxchavedpagar
 
         Dim da As New OleDbDataAdapter(cm)
 

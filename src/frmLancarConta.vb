@@ -1066,7 +1066,7 @@ Public Class frmLancarConta
 
     ''' <summary>
     ''' Details open only for rows with a payment date. The row's chavedpagar is passed through
-    ''' wc_auxchavedpagar.
+    ''' wn_auxchavedpagar.
     ''' </summary>
     Private Sub RepositoryItemImageEdit2_Click(sender As Object, e As System.EventArgs) Handles RepositoryItemImageEdit2.Click
 
@@ -1077,7 +1077,7 @@ Public Class frmLancarConta
         If IsDBNull(Me.DsGrid.LancaConta.Rows(wn).Item("pagamento")) Then Exit Sub
         If Trim(Me.DsGrid.LancaConta.Rows(wn).Item("pagamento")) = "" Then Exit Sub
 
-        wc_auxchavedpagar = Me.DsGrid.LancaConta.Rows(wn).Item("chavedpagar")
+        wn_auxchavedpagar = Me.DsGrid.LancaConta.Rows(wn).Item("chavedpagar")
         frmDetalhePagamento.ShowDialog()
 
     End Sub

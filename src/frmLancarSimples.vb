@@ -815,9 +815,9 @@ Public Class frmLancarSimples
     End Function
 
     Private Sub cmdDetalhar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDetalhar.Click
-        ' The detail key is passed through wc_auxchavedpagar. This button is shown only for paid
+        ' The detail key is passed through wn_auxchavedpagar. This button is shown only for paid
         ' entries.
-        wc_auxchavedpagar = ds.Tables("detpagar").Rows(0).Item("chavedpagar")
+        wn_auxchavedpagar = ds.Tables("detpagar").Rows(0).Item("chavedpagar")
         frmDetalhePagamento.ShowDialog()
     End Sub
 

@@ -268,7 +268,7 @@ Public Class frmPagasCheque
                 ' current index selects the matching table row. Sorting or filtering the grid
                 ' would break this mapping.
                 If ds.Tables("cabpagar").Rows(dbg.CurrentRow.Index).Item("status") = "P" Then
-                    wc_auxchavedpagar = ds.Tables("cabpagar").Rows(dbg.CurrentRow.Index).Item("chavedpagar")
+                    wn_auxchavedpagar = ds.Tables("cabpagar").Rows(dbg.CurrentRow.Index).Item("chavedpagar")
                     frmDetalhePagamento.ShowDialog()
                     Exit Sub
                 Else
