@@ -8,7 +8,7 @@ Partial Public Class frmAtualizacao
     ''' when at least one step ran and all of them succeeded. False covers three cases: nothing to
     ''' do, a failed step, or an unrecognised version.
     ''' </summary>
-    Public Function altualiza_versao() As Boolean
+    Public Function atualiza_versao() As Boolean
         Dim cm As New OleDb.OleDbCommand
         ' The version is read from parametros and held in wc_versaomdb. It is compared at the end
         ' to tell whether any step matched.
@@ -558,7 +558,7 @@ Partial Public Class frmAtualizacao
 
     ''' <summary>
     ''' The 3.10 -&gt; 3.11 step returns whatever troca_versao returns for the target version. False
-    ''' stops the chain in altualiza_versao.
+    ''' stops the chain in atualiza_versao.
     ''' </summary>
     Public Function atualiza_versao_310_311(ByVal wc_versaotroca As String) As Boolean
         Return troca_versao(wc_versaotroca)

@@ -95,7 +95,7 @@ Partial Public Class frmAtualizacao
             Exit Sub
         End If
 
-        wl_confirma = altualiza_versao()
+        wl_confirma = atualiza_versao()
         Me.Dispose()
 
     End Sub

@@ -85,7 +85,7 @@ Public Module Ambiente
         If _modelo Is Nothing Then
             Dim m As String = PastaNova()
             Conectar(m)
-            If Not Telas.frmAtualizacao.altualiza_versao() Then Throw New Exception("a atualização da base falhou")
+            If Not Telas.frmAtualizacao.atualiza_versao() Then Throw New Exception("a atualização da base falhou")
             ' The registration number, as frmRegistro stores it on the first access.
             Dim r As frmRegistro = Telas.frmRegistro
             r.Show()

@@ -7,10 +7,10 @@ Public Class InicioTests
     Public Sub CadeiaDeAtualizacaoLevaABaseDe300A470()
         Conectar(PastaNova())
         Assert.AreEqual("3.00", Trim(dsParametros.Tables("parametros").Rows(0)("versao")))
-        Assert.IsTrue(Telas.frmAtualizacao.altualiza_versao())
+        Assert.IsTrue(Telas.frmAtualizacao.atualiza_versao())
         Conectar(CurDir())
         Assert.AreEqual("4.70", Trim(dsParametros.Tables("parametros").Rows(0)("versao")))
-        Assert.IsFalse(Telas.frmAtualizacao.altualiza_versao(), "a base já atualizada não é atualizada de novo")
+        Assert.IsFalse(Telas.frmAtualizacao.atualiza_versao(), "a base já atualizada não é atualizada de novo")
     End Sub
 
     <Test>
