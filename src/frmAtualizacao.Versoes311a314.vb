@@ -177,7 +177,7 @@ Partial Public Class frmAtualizacao
 
         Dim wt_transacao As OleDbTransaction
 
-        Dim ws_sql As String = ""
+        Dim wc_textocarta As String = ""
 
         ' As in the previous step, a failure to open returns False before any change is made.
         Try
@@ -591,32 +591,32 @@ Partial Public Class frmAtualizacao
             cmd_cartas.Parameters.Add("palinhamento", OleDbType.VarChar)
             cmd_cartas.Parameters.Add("pletra", OleDbType.Integer)
 
-            ' Despite its name, ws_sql holds the letter body, not SQL. Paragraphs are separated by
+            ' wc_textocarta holds the letter body. Paragraphs are separated by
             ' a blank line (two vbCrLf), and the last paragraph has no trailing break.
-            ws_sql = ""
-            ws_sql = ws_sql & "Prezado Cliente," & vbCrLf & vbCrLf
-            ws_sql = ws_sql & "O vencimento do exame médico de sua Carteria Nacional de Habilitação (CNH) está próximo, estamos avisando com antecedência para que não corra o risco de esquecer." & vbCrLf & vbCrLf
-            ws_sql = ws_sql & "A partir de 28 de junho de 2005, os motoristas que possuem Carteira Nacional de Habilitação (CNH) anterior a 19 de novembro de 1999, que precisarem renovar suas carteiras terão que fazer os cursos de Primeiros Socorros e Direção Defensiva. " & vbCrLf & vbCrLf
-            ws_sql = ws_sql & "Essa medida faz parte da resolução 168/04, aprovada pelo Contran (Conselho Nacional de Trânsito), em dezembro de 2004, prevista no Código de Trânsito Brasileiro e alterada pela Portaria 54, publicada em 17 de setembro de 2007. " & vbCrLf & vbCrLf
-            ws_sql = ws_sql & "Lembramos que a realização do exame médico é o primeiro procedimento a ser obedecido." & vbCrLf & vbCrLf
-            ws_sql = ws_sql & "Evite problemas, renove sua CNH."
+            wc_textocarta = ""
+            wc_textocarta = wc_textocarta & "Prezado Cliente," & vbCrLf & vbCrLf
+            wc_textocarta = wc_textocarta & "O vencimento do exame médico de sua Carteria Nacional de Habilitação (CNH) está próximo, estamos avisando com antecedência para que não corra o risco de esquecer." & vbCrLf & vbCrLf
+            wc_textocarta = wc_textocarta & "A partir de 28 de junho de 2005, os motoristas que possuem Carteira Nacional de Habilitação (CNH) anterior a 19 de novembro de 1999, que precisarem renovar suas carteiras terão que fazer os cursos de Primeiros Socorros e Direção Defensiva. " & vbCrLf & vbCrLf
+            wc_textocarta = wc_textocarta & "Essa medida faz parte da resolução 168/04, aprovada pelo Contran (Conselho Nacional de Trânsito), em dezembro de 2004, prevista no Código de Trânsito Brasileiro e alterada pela Portaria 54, publicada em 17 de setembro de 2007. " & vbCrLf & vbCrLf
+            wc_textocarta = wc_textocarta & "Lembramos que a realização do exame médico é o primeiro procedimento a ser obedecido." & vbCrLf & vbCrLf
+            wc_textocarta = wc_textocarta & "Evite problemas, renove sua CNH."
             ' Type 4 is the CNH expiry letter type inserted into apoiotipocarta above.
             cmd_cartas.Parameters("ptipocarta").Value = 4
             cmd_cartas.Parameters("ptitulo").Value = "AVISO DE VENCIMENTO CNH"
-            cmd_cartas.Parameters("pdescricao").Value = ws_sql
+            cmd_cartas.Parameters("pdescricao").Value = wc_textocarta
             cmd_cartas.Parameters("palinhamento").Value = "J"
             ' Both new templates use the same alignment and letra values.
             cmd_cartas.Parameters("pletra").Value = 9
             cmd_cartas.ExecuteNonQuery()
 
-            ws_sql = ""
-            ws_sql = ws_sql & "Prezado Cliente," & vbCrLf & vbCrLf
-            ws_sql = ws_sql & "O vencimento da parcela de seu seguro está próximo, estamos avisando com antecedência para que não corra o risco de esquecer." & vbCrLf & vbCrLf
-            ws_sql = ws_sql & "Caso tenha alguma dúvida entre em contato."
+            wc_textocarta = ""
+            wc_textocarta = wc_textocarta & "Prezado Cliente," & vbCrLf & vbCrLf
+            wc_textocarta = wc_textocarta & "O vencimento da parcela de seu seguro está próximo, estamos avisando com antecedência para que não corra o risco de esquecer." & vbCrLf & vbCrLf
+            wc_textocarta = wc_textocarta & "Caso tenha alguma dúvida entre em contato."
             ' Type 6 is the parcel-due type freed by the update on cartas above.
             cmd_cartas.Parameters("ptipocarta").Value = 6
             cmd_cartas.Parameters("ptitulo").Value = "AVISO DE VENCIMENTO DE PARCELA"
-            cmd_cartas.Parameters("pdescricao").Value = ws_sql
+            cmd_cartas.Parameters("pdescricao").Value = wc_textocarta
             cmd_cartas.Parameters("palinhamento").Value = "J"
             cmd_cartas.Parameters("pletra").Value = 9
             cmd_cartas.ExecuteNonQuery()
