@@ -19,17 +19,17 @@ Partial Public Class frmAtualizacao
         cm.Parameters.Add("pversao", OleDbType.VarChar)
         cm.Parameters.Item("pversao").Value = wc_versaotroca
 
-        Dim cm2 As New OleDbCommand
-        cm2.Connection = cn
+        Dim cm_padroes As New OleDbCommand
+        cm_padroes.Connection = cn
 
-        Dim cm3 As New OleDbCommand
-        cm3.Connection = cn
-        Dim cm2_2 As New OleDbCommand
-        cm2_2.Connection = cn
+        Dim cm_tabela As New OleDbCommand
+        cm_tabela.Connection = cn
+        Dim cm_acesso As New OleDbCommand
+        cm_acesso.Connection = cn
         Dim cm3_2 As New OleDbCommand
         cm3_2.Connection = cn
-        Dim cm4 As New OleDbCommand
-        cm4.Connection = cn
+        Dim cm_help As New OleDbCommand
+        cm_help.Connection = cn
 
         Dim wc_erro As String = ""
         ' If the connection cannot be opened, no transaction exists yet, so the method only closes
@@ -49,12 +49,12 @@ Partial Public Class frmAtualizacao
         Trans = cn.BeginTransaction
 
         cm.Transaction = Trans
-        cm2.Transaction = Trans
-        cm3.Transaction = Trans
-        cm2_2.Transaction = Trans
+        cm_padroes.Transaction = Trans
+        cm_tabela.Transaction = Trans
+        cm_acesso.Transaction = Trans
         cm3_2.Transaction = Trans
-        cm2_2.Transaction = Trans
-        cm4.Transaction = Trans
+        cm_acesso.Transaction = Trans
+        cm_help.Transaction = Trans
         '******************************************************************************************************************************************
         Dim wi_sql As String = ""
         Dim wi_sql1 As String = ""
@@ -66,32 +66,32 @@ Partial Public Class frmAtualizacao
             cm.ExecuteNonQuery()
 
             '******************************************************************************************************************************************
-            cm4.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmFichaAuto','0177','Ficha de Seguro Auto')"
-            cm4.ExecuteNonQuery()
-            cm4.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmFichaRE','0178','Ficha de Seguro RE')"
-            cm4.ExecuteNonQuery()
-            cm4.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmFichaPessoas','0179','Ficha de Seguros Pessoais')"
-            cm4.ExecuteNonQuery()
-            cm4.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmProducaoSeguradora','0180','Produção por Seguradora')"
-            cm4.ExecuteNonQuery()
-            cm4.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmProducaoRamo','0181','Produção por Ramo')"
-            cm4.ExecuteNonQuery()
-            cm4.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmProducaoProdutor','0182','Produção por Produtor')"
-            cm4.ExecuteNonQuery()
-            cm4.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmEmissaoApolice','0183','Emissão de Apólice')"
-            cm4.ExecuteNonQuery()
+            cm_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmFichaAuto','0177','Ficha de Seguro Auto')"
+            cm_help.ExecuteNonQuery()
+            cm_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmFichaRE','0178','Ficha de Seguro RE')"
+            cm_help.ExecuteNonQuery()
+            cm_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmFichaPessoas','0179','Ficha de Seguros Pessoais')"
+            cm_help.ExecuteNonQuery()
+            cm_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmProducaoSeguradora','0180','Produção por Seguradora')"
+            cm_help.ExecuteNonQuery()
+            cm_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmProducaoRamo','0181','Produção por Ramo')"
+            cm_help.ExecuteNonQuery()
+            cm_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmProducaoProdutor','0182','Produção por Produtor')"
+            cm_help.ExecuteNonQuery()
+            cm_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmEmissaoApolice','0183','Emissão de Apólice')"
+            cm_help.ExecuteNonQuery()
             '****************************************************************************************************************************************************
             '****************************************************************************************************************************************************
-            cm2_2.CommandText = "insert into acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (1000,97,'PROPOSTAS DE SEGUROS','IMPRIMIR FICHA DO SEGURO')"
-            cm2_2.ExecuteNonQuery()
-            cm2_2.CommandText = "insert into acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (20,216,'PRODUÇÃO PARCELAS CLIENTE','EMISSÃO DE APÓLICES')"
-            cm2_2.ExecuteNonQuery()
-            cm2_2.CommandText = "insert into acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (20,217,'PRODUÇÃO PARCELAS CLIENTE','PRODUÇÃO TOTAL POR SEGURADORA')"
-            cm2_2.ExecuteNonQuery()
-            cm2_2.CommandText = "insert into acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (20,218,'PRODUÇÃO PARCELAS CLIENTE','PRODUÇÃO TOTAL POR RAMO')"
-            cm2_2.ExecuteNonQuery()
-            cm2_2.CommandText = "insert into acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (20,219,'PRODUÇÃO PARCELAS CLIENTE','PRODUÇÃO TOTAL POR PRODUTOR')"
-            cm2_2.ExecuteNonQuery()
+            cm_acesso.CommandText = "insert into acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (1000,97,'PROPOSTAS DE SEGUROS','IMPRIMIR FICHA DO SEGURO')"
+            cm_acesso.ExecuteNonQuery()
+            cm_acesso.CommandText = "insert into acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (20,216,'PRODUÇÃO PARCELAS CLIENTE','EMISSÃO DE APÓLICES')"
+            cm_acesso.ExecuteNonQuery()
+            cm_acesso.CommandText = "insert into acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (20,217,'PRODUÇÃO PARCELAS CLIENTE','PRODUÇÃO TOTAL POR SEGURADORA')"
+            cm_acesso.ExecuteNonQuery()
+            cm_acesso.CommandText = "insert into acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (20,218,'PRODUÇÃO PARCELAS CLIENTE','PRODUÇÃO TOTAL POR RAMO')"
+            cm_acesso.ExecuteNonQuery()
+            cm_acesso.CommandText = "insert into acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (20,219,'PRODUÇÃO PARCELAS CLIENTE','PRODUÇÃO TOTAL POR PRODUTOR')"
+            cm_acesso.ExecuteNonQuery()
             '****************************************************************************************************************************************************
 
             wi_sql = "A_COR char(01),A_CLIENTEPF char(01),A_CLIENTEPJ char(01),A_ENDERECO char(01),A_TELEFONES char(01),A_INTERNET char(01),A_PARCELAS char(01),A_PREMIOS char(01),A_COMISSOES char(01),A_EXTRAPROPOSTA char(01),A_OBSPROPOSTA char(01),A_COBERTURAS char(01),A_CLAUSULAS char(01),A_CONDUTORES char(01),A_PERFIL char(01),A_ACESSORIOS char(01),A_OBSITEM char(01),A_EXTRAITEM char(01),A_TITULO varchar(50),A_ASSINA char(01),"
@@ -100,9 +100,9 @@ Partial Public Class frmAtualizacao
             ' The create statement fails if padroesimpressao already exists, so running this
             ' upgrade a second time ends in the Catch and rolls back this run's version, help and
             ' access rows.
-            cm3.CommandText = "create table padroesimpressao (" + wi_sql + ")"
+            cm_tabela.CommandText = "create table padroesimpressao (" + wi_sql + ")"
             '*****24082010
-            cm3.ExecuteNonQuery()
+            cm_tabela.ExecuteNonQuery()
 
             ' Column list and value list are built in parallel and must stay in the same order and
             ' count: 20 A_ columns, 19 P_ columns, then 17 R_ columns plus localbackup, 57 in all.
@@ -116,9 +116,9 @@ Partial Public Class frmAtualizacao
             wi_sql2 = wi_sql2 + "'N','S','S','P','S','P','S','S','N','N','N','S','S','N','N','Ficha de Seguro','N',''"
 
 
-            cm2.CommandText = "insert into padroesimpressao (" + wi_sql1 + ") values (" + wi_sql2 + ")"
+            cm_padroes.CommandText = "insert into padroesimpressao (" + wi_sql1 + ") values (" + wi_sql2 + ")"
             '*****24082010
-            cm2.ExecuteNonQuery()
+            cm_padroes.ExecuteNonQuery()
 
             Trans.Commit()
 
