@@ -26,8 +26,6 @@ Partial Public Class frmAtualizacao
         cm_tabela.Connection = cn
         Dim cm_acesso As New OleDbCommand
         cm_acesso.Connection = cn
-        Dim cm3_2 As New OleDbCommand
-        cm3_2.Connection = cn
         Dim cm_help As New OleDbCommand
         cm_help.Connection = cn
 
@@ -52,7 +50,6 @@ Partial Public Class frmAtualizacao
         cm_padroes.Transaction = Trans
         cm_tabela.Transaction = Trans
         cm_acesso.Transaction = Trans
-        cm3_2.Transaction = Trans
         cm_acesso.Transaction = Trans
         cm_help.Transaction = Trans
         '******************************************************************************************************************************************
