@@ -29,7 +29,6 @@ Partial Public Class frmAtualizacao
         Dim cm_help As New OleDbCommand
         cm_help.Connection = cn
 
-        Dim wc_erro As String = ""
         ' If the connection cannot be opened, no transaction exists yet, so the method only closes
         ' and returns False.
         Try
