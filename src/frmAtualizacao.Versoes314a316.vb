@@ -52,9 +52,9 @@ Partial Public Class frmAtualizacao
         cm_acesso.Transaction = Trans
         cm_help.Transaction = Trans
         '******************************************************************************************************************************************
-        Dim wi_sql As String = ""
-        Dim wi_sql1 As String = ""
-        Dim wi_sql2 As String = ""
+        Dim wc_colunas As String = ""
+        Dim wc_campos As String = ""
+        Dim wc_valores As String = ""
         Try
 
             ' The version is written first but only takes effect at the commit, so a later failure
@@ -90,13 +90,13 @@ Partial Public Class frmAtualizacao
             cm_acesso.ExecuteNonQuery()
             '****************************************************************************************************************************************************
 
-            wi_sql = "A_COR char(01),A_CLIENTEPF char(01),A_CLIENTEPJ char(01),A_ENDERECO char(01),A_TELEFONES char(01),A_INTERNET char(01),A_PARCELAS char(01),A_PREMIOS char(01),A_COMISSOES char(01),A_EXTRAPROPOSTA char(01),A_OBSPROPOSTA char(01),A_COBERTURAS char(01),A_CLAUSULAS char(01),A_CONDUTORES char(01),A_PERFIL char(01),A_ACESSORIOS char(01),A_OBSITEM char(01),A_EXTRAITEM char(01),A_TITULO varchar(50),A_ASSINA char(01),"
-            wi_sql = wi_sql + "P_COR char(01),P_CLIENTEPF char(01),P_CLIENTEPJ char(01),P_ENDERECO char(01),P_TELEFONES char(01),P_INTERNET char(01),P_PARCELAS char(01),P_COMISSOES char(01),P_EXTRAPROPOSTA char(01),P_OBSPROPOSTA char(01),P_COBERTURAS char(01),P_CLAUSULAS char(01),P_DEPENDENTES char(01),P_ALTERACOES char(01),P_BENEFICIARIOS char(01),P_OBSITEM char(01),P_EXTRAITEM char(01),P_TITULO varchar(50),P_ASSINA char(01),"
-            wi_sql = wi_sql + "R_COR char(01),R_CLIENTEPF char(01),R_CLIENTEPJ char(01),R_ENDERECO char(01),R_TELEFONES char(01),R_INTERNET char(01),R_PARCELAS char(01),R_PREMIOS char(01),R_COMISSOES char(01),R_EXTRAPROPOSTA char(01),R_OBSPROPOSTA char(01),R_COBERTURAS char(01),R_CLAUSULAS char(01),R_OBSITEM char(01),R_EXTRAITEM char(01),R_TITULO varchar(50),R_ASSINA char(01),localbackup varchar(200)"
+            wc_colunas = "A_COR char(01),A_CLIENTEPF char(01),A_CLIENTEPJ char(01),A_ENDERECO char(01),A_TELEFONES char(01),A_INTERNET char(01),A_PARCELAS char(01),A_PREMIOS char(01),A_COMISSOES char(01),A_EXTRAPROPOSTA char(01),A_OBSPROPOSTA char(01),A_COBERTURAS char(01),A_CLAUSULAS char(01),A_CONDUTORES char(01),A_PERFIL char(01),A_ACESSORIOS char(01),A_OBSITEM char(01),A_EXTRAITEM char(01),A_TITULO varchar(50),A_ASSINA char(01),"
+            wc_colunas = wc_colunas + "P_COR char(01),P_CLIENTEPF char(01),P_CLIENTEPJ char(01),P_ENDERECO char(01),P_TELEFONES char(01),P_INTERNET char(01),P_PARCELAS char(01),P_COMISSOES char(01),P_EXTRAPROPOSTA char(01),P_OBSPROPOSTA char(01),P_COBERTURAS char(01),P_CLAUSULAS char(01),P_DEPENDENTES char(01),P_ALTERACOES char(01),P_BENEFICIARIOS char(01),P_OBSITEM char(01),P_EXTRAITEM char(01),P_TITULO varchar(50),P_ASSINA char(01),"
+            wc_colunas = wc_colunas + "R_COR char(01),R_CLIENTEPF char(01),R_CLIENTEPJ char(01),R_ENDERECO char(01),R_TELEFONES char(01),R_INTERNET char(01),R_PARCELAS char(01),R_PREMIOS char(01),R_COMISSOES char(01),R_EXTRAPROPOSTA char(01),R_OBSPROPOSTA char(01),R_COBERTURAS char(01),R_CLAUSULAS char(01),R_OBSITEM char(01),R_EXTRAITEM char(01),R_TITULO varchar(50),R_ASSINA char(01),localbackup varchar(200)"
             ' The create statement fails if padroesimpressao already exists, so running this
             ' upgrade a second time ends in the Catch and rolls back this run's version, help and
             ' access rows.
-            cm_tabela.CommandText = "create table padroesimpressao (" + wi_sql + ")"
+            cm_tabela.CommandText = "create table padroesimpressao (" + wc_colunas + ")"
             '*****24082010
             cm_tabela.ExecuteNonQuery()
 
@@ -104,15 +104,15 @@ Partial Public Class frmAtualizacao
             ' count: 20 A_ columns, 19 P_ columns, then 17 R_ columns plus localbackup, 57 in all.
             ' Adding a column to the create statement means adding it to both lists at the same
             ' position.
-            wi_sql1 = wi_sql1 + "A_COR,A_CLIENTEPF,A_CLIENTEPJ,A_ENDERECO,A_TELEFONES,A_INTERNET,A_PARCELAS,A_PREMIOS,A_COMISSOES,A_EXTRAPROPOSTA,A_OBSPROPOSTA,A_COBERTURAS,A_CLAUSULAS,A_CONDUTORES,A_PERFIL,A_ACESSORIOS,A_OBSITEM,A_EXTRAITEM,A_TITULO,A_ASSINA,"
-            wi_sql2 = wi_sql2 + "'N','S','S','P','S','P','S','S','N','N','N','S','S','S','S','S','N','N','Ficha de Seguro','N',"
-            wi_sql1 = wi_sql1 + "P_COR,P_CLIENTEPF,P_CLIENTEPJ,P_ENDERECO,P_TELEFONES,P_INTERNET,P_PARCELAS,P_COMISSOES,P_EXTRAPROPOSTA,P_OBSPROPOSTA,P_COBERTURAS,P_CLAUSULAS,P_DEPENDENTES,P_ALTERACOES,P_BENEFICIARIOS,P_OBSITEM,P_EXTRAITEM,P_TITULO,P_ASSINA,"
-            wi_sql2 = wi_sql2 + "'N','S','S','P','S','P','S','N','N','N','S','S','S','N','S','N','N','Ficha de Seguro','N',"
-            wi_sql1 = wi_sql1 + "R_COR,R_CLIENTEPF,R_CLIENTEPJ,R_ENDERECO,R_TELEFONES,R_INTERNET,R_PARCELAS,R_PREMIOS,R_COMISSOES,R_EXTRAPROPOSTA,R_OBSPROPOSTA,R_COBERTURAS,R_CLAUSULAS,R_OBSITEM,R_EXTRAITEM,R_TITULO,R_ASSINA,localbackup"
-            wi_sql2 = wi_sql2 + "'N','S','S','P','S','P','S','S','N','N','N','S','S','N','N','Ficha de Seguro','N',''"
+            wc_campos = wc_campos + "A_COR,A_CLIENTEPF,A_CLIENTEPJ,A_ENDERECO,A_TELEFONES,A_INTERNET,A_PARCELAS,A_PREMIOS,A_COMISSOES,A_EXTRAPROPOSTA,A_OBSPROPOSTA,A_COBERTURAS,A_CLAUSULAS,A_CONDUTORES,A_PERFIL,A_ACESSORIOS,A_OBSITEM,A_EXTRAITEM,A_TITULO,A_ASSINA,"
+            wc_valores = wc_valores + "'N','S','S','P','S','P','S','S','N','N','N','S','S','S','S','S','N','N','Ficha de Seguro','N',"
+            wc_campos = wc_campos + "P_COR,P_CLIENTEPF,P_CLIENTEPJ,P_ENDERECO,P_TELEFONES,P_INTERNET,P_PARCELAS,P_COMISSOES,P_EXTRAPROPOSTA,P_OBSPROPOSTA,P_COBERTURAS,P_CLAUSULAS,P_DEPENDENTES,P_ALTERACOES,P_BENEFICIARIOS,P_OBSITEM,P_EXTRAITEM,P_TITULO,P_ASSINA,"
+            wc_valores = wc_valores + "'N','S','S','P','S','P','S','N','N','N','S','S','S','N','S','N','N','Ficha de Seguro','N',"
+            wc_campos = wc_campos + "R_COR,R_CLIENTEPF,R_CLIENTEPJ,R_ENDERECO,R_TELEFONES,R_INTERNET,R_PARCELAS,R_PREMIOS,R_COMISSOES,R_EXTRAPROPOSTA,R_OBSPROPOSTA,R_COBERTURAS,R_CLAUSULAS,R_OBSITEM,R_EXTRAITEM,R_TITULO,R_ASSINA,localbackup"
+            wc_valores = wc_valores + "'N','S','S','P','S','P','S','S','N','N','N','S','S','N','N','Ficha de Seguro','N',''"
 
 
-            cm_padroes.CommandText = "insert into padroesimpressao (" + wi_sql1 + ") values (" + wi_sql2 + ")"
+            cm_padroes.CommandText = "insert into padroesimpressao (" + wc_campos + ") values (" + wc_valores + ")"
             '*****24082010
             cm_padroes.ExecuteNonQuery()
 
