@@ -20,13 +20,13 @@ Partial Public Class frmAtualizacao
 
         Dim cmd_insere As New OleDb.OleDbCommand
         cmd_insere.Connection = cn
-        Dim cmd_cabeprevi As New OleDb.OleDbCommand
-        cmd_cabeprevi.Connection = cn
+        Dim cmd_criatabela As New OleDb.OleDbCommand
+        cmd_criatabela.Connection = cn
         Dim cmd_altera As New OleDb.OleDbCommand
         cmd_altera.Connection = cn
 
-        Dim cmd_mpre As New OleDb.OleDbCommand
-        cmd_mpre.Connection = cn
+        Dim cmd_help As New OleDb.OleDbCommand
+        cmd_help.Connection = cn
 
         Dim cmd_verifica_apoio As New OleDb.OleDbCommand
         cmd_verifica_apoio.Connection = cn
@@ -65,9 +65,9 @@ Partial Public Class frmAtualizacao
 
         cmd_versao.Transaction = trans
         cmd_insere.Transaction = trans
-        cmd_cabeprevi.Transaction = trans
+        cmd_criatabela.Transaction = trans
         cmd_altera.Transaction = trans
-        cmd_mpre.Transaction = trans
+        cmd_help.Transaction = trans
         cmd_verifica_apoio.Transaction = trans
         cmd_atualiza_apoio.Transaction = trans
         cmd_atualiza_contasc.Transaction = trans
@@ -146,32 +146,32 @@ Partial Public Class frmAtualizacao
             ' These CREATE TABLE statements must run before the seed inserts further down. Those
             ' inserts write into centrocusto, tipolanca, tipopagamento, fornecedor, contacorrente,
             ' grupoconta and conta.
-            cmd_cabeprevi.CommandText = "CREATE TABLE cabpagar (chavecpagar int IDENTITY(1,1),chavecusto int,chaveconta int,codfor int,ndocc varchar(15),dtemissao smalldatetime,valorc Single,qtdparcelas int,chavegrupo int,obs text,tipolanca int,automatico char(1) DEFAULT N,ultimaparcela int,temextra char(1) DEFAULT N,qtdparcelasextra int,ultimaparcelaextra int,valorcextra Single)"
-            cmd_cabeprevi.ExecuteNonQuery()
-            cmd_cabeprevi.CommandText = "CREATE TABLE centrocusto (chave int IDENTITY(1,1),codigo char(3),nome varchar(25))"
-            cmd_cabeprevi.ExecuteNonQuery()
-            cmd_cabeprevi.CommandText = "CREATE TABLE conta (chaveconta int IDENTITY(1,1),chavegrupo int,descrconta varchar(25))"
-            cmd_cabeprevi.ExecuteNonQuery()
-            cmd_cabeprevi.CommandText = "CREATE TABLE contacorrente (chave int IDENTITY(1,1),nome varchar(20),codbanco int,agencia varchar(10),conta varchar(15),pessoa varchar(15),cpf varchar(14),cnpj varchar(18),caixa char(1),ordem int)"
-            cmd_cabeprevi.ExecuteNonQuery()
-            cmd_cabeprevi.CommandText = "CREATE TABLE contasfor (chave int IDENTITY(1,1),codfor int,codbanco int,agencia varchar(10),conta varchar(15),pessoa char(1),cpf varchar(14),cnpj varchar(18),obs varchar(30))"
-            cmd_cabeprevi.ExecuteNonQuery()
-            cmd_cabeprevi.CommandText = "CREATE TABLE detpagar (chavedpagar int IDENTITY(1,1),chavecpagar int,nparcela int,ndocd varchar(17),dtvenc smalldatetime,valord Single,recebido char(1),dtpagto smalldatetime,vlpago Single,status char(1),pextra char(1) DEFAULT N)"
-            cmd_cabeprevi.ExecuteNonQuery()
-            cmd_cabeprevi.CommandText = "CREATE TABLE fonesfor (chave int IDENTITY(1,1),codfor int,codtipotelefone int,telefone varchar(20),obs varchar(20))"
-            cmd_cabeprevi.ExecuteNonQuery()
-            cmd_cabeprevi.CommandText = "CREATE TABLE fornecedor (codfor int IDENTITY(1,1),fantasia varchar(30),razao varchar(60),contato varchar(30),obs text,RESUMO varchar(100),indefinido char(1)DEFAULT N)"
-            cmd_cabeprevi.ExecuteNonQuery()
-            cmd_cabeprevi.CommandText = "CREATE TABLE grupoconta (chavegrupo int IDENTITY(1,1),nomegrupo varchar(25),ordem int)"
-            cmd_cabeprevi.ExecuteNonQuery()
-            cmd_cabeprevi.CommandText = "CREATE TABLE internetfor (chave int IDENTITY(1,1),codfor int,codtipointernet int,internet varchar(50),obs varchar(30),padrao varchar(01))"
-            cmd_cabeprevi.ExecuteNonQuery()
-            cmd_cabeprevi.CommandText = "CREATE TABLE pagpagar (chaveppagar int IDENTITY(1,1),chavedpagar int,codtipopagamento int,contadebitada int,valor Single,chequepagto char(6),chequecompensado char(1) DEFAULT N,multiplo char(1) DEFAULT N,emissaocheque smalldatetime)"
-            cmd_cabeprevi.ExecuteNonQuery()
-            cmd_cabeprevi.CommandText = "CREATE TABLE tipolanca (codigo int,descr varchar(16))"
-            cmd_cabeprevi.ExecuteNonQuery()
-            cmd_cabeprevi.CommandText = "CREATE TABLE tipopagamento (chavetipopagto int IDENTITY(1,1),descrtipo varchar(25),iterceiros char(1) DEFAULT N,padrao char(1) DEFAULT N,ordem int,status char(1),icheque char(1) DEFAULT N)"
-            cmd_cabeprevi.ExecuteNonQuery()
+            cmd_criatabela.CommandText = "CREATE TABLE cabpagar (chavecpagar int IDENTITY(1,1),chavecusto int,chaveconta int,codfor int,ndocc varchar(15),dtemissao smalldatetime,valorc Single,qtdparcelas int,chavegrupo int,obs text,tipolanca int,automatico char(1) DEFAULT N,ultimaparcela int,temextra char(1) DEFAULT N,qtdparcelasextra int,ultimaparcelaextra int,valorcextra Single)"
+            cmd_criatabela.ExecuteNonQuery()
+            cmd_criatabela.CommandText = "CREATE TABLE centrocusto (chave int IDENTITY(1,1),codigo char(3),nome varchar(25))"
+            cmd_criatabela.ExecuteNonQuery()
+            cmd_criatabela.CommandText = "CREATE TABLE conta (chaveconta int IDENTITY(1,1),chavegrupo int,descrconta varchar(25))"
+            cmd_criatabela.ExecuteNonQuery()
+            cmd_criatabela.CommandText = "CREATE TABLE contacorrente (chave int IDENTITY(1,1),nome varchar(20),codbanco int,agencia varchar(10),conta varchar(15),pessoa varchar(15),cpf varchar(14),cnpj varchar(18),caixa char(1),ordem int)"
+            cmd_criatabela.ExecuteNonQuery()
+            cmd_criatabela.CommandText = "CREATE TABLE contasfor (chave int IDENTITY(1,1),codfor int,codbanco int,agencia varchar(10),conta varchar(15),pessoa char(1),cpf varchar(14),cnpj varchar(18),obs varchar(30))"
+            cmd_criatabela.ExecuteNonQuery()
+            cmd_criatabela.CommandText = "CREATE TABLE detpagar (chavedpagar int IDENTITY(1,1),chavecpagar int,nparcela int,ndocd varchar(17),dtvenc smalldatetime,valord Single,recebido char(1),dtpagto smalldatetime,vlpago Single,status char(1),pextra char(1) DEFAULT N)"
+            cmd_criatabela.ExecuteNonQuery()
+            cmd_criatabela.CommandText = "CREATE TABLE fonesfor (chave int IDENTITY(1,1),codfor int,codtipotelefone int,telefone varchar(20),obs varchar(20))"
+            cmd_criatabela.ExecuteNonQuery()
+            cmd_criatabela.CommandText = "CREATE TABLE fornecedor (codfor int IDENTITY(1,1),fantasia varchar(30),razao varchar(60),contato varchar(30),obs text,RESUMO varchar(100),indefinido char(1)DEFAULT N)"
+            cmd_criatabela.ExecuteNonQuery()
+            cmd_criatabela.CommandText = "CREATE TABLE grupoconta (chavegrupo int IDENTITY(1,1),nomegrupo varchar(25),ordem int)"
+            cmd_criatabela.ExecuteNonQuery()
+            cmd_criatabela.CommandText = "CREATE TABLE internetfor (chave int IDENTITY(1,1),codfor int,codtipointernet int,internet varchar(50),obs varchar(30),padrao varchar(01))"
+            cmd_criatabela.ExecuteNonQuery()
+            cmd_criatabela.CommandText = "CREATE TABLE pagpagar (chaveppagar int IDENTITY(1,1),chavedpagar int,codtipopagamento int,contadebitada int,valor Single,chequepagto char(6),chequecompensado char(1) DEFAULT N,multiplo char(1) DEFAULT N,emissaocheque smalldatetime)"
+            cmd_criatabela.ExecuteNonQuery()
+            cmd_criatabela.CommandText = "CREATE TABLE tipolanca (codigo int,descr varchar(16))"
+            cmd_criatabela.ExecuteNonQuery()
+            cmd_criatabela.CommandText = "CREATE TABLE tipopagamento (chavetipopagto int IDENTITY(1,1),descrtipo varchar(25),iterceiros char(1) DEFAULT N,padrao char(1) DEFAULT N,ordem int,status char(1),icheque char(1) DEFAULT N)"
+            cmd_criatabela.ExecuteNonQuery()
 
             ' The new marital-status entry takes ordem 7. The existing row with codigo 4 only has
             ' its description changed.
@@ -421,104 +421,104 @@ Partial Public Class frmAtualizacao
             ' Each help row maps a form name to a help page number. List and maintenance forms of
             ' the same register share a page; for example, frmContaCorrente and
             ' frmContaCorrenteManutencao both use 0185.
-            cmd_mpre.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmBuscarConta','0213','Buscar Conta')"
-            cmd_mpre.ExecuteNonQuery()
-            cmd_mpre.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmBuscarFornecedor','0214','Buscar Fornecedor')"
-            cmd_mpre.ExecuteNonQuery()
-            cmd_mpre.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmContaCorrente','0185','Conta Corrente')"
-            cmd_mpre.ExecuteNonQuery()
-            cmd_mpre.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmContaCorrenteManutencao','0185','Conta Corrente - Manutenção')"
-            cmd_mpre.ExecuteNonQuery()
-            cmd_mpre.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmContaF','0220','Conta Corrente Fornecedor')"
-            cmd_mpre.ExecuteNonQuery()
-            cmd_mpre.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmFormaPagamento','0189','Forma Pagamento')"
-            cmd_mpre.ExecuteNonQuery()
-            cmd_mpre.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmFormaPagamentoManutencao','0189','Forma Pagamento - Manutenção')"
-            cmd_mpre.ExecuteNonQuery()
-            cmd_mpre.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmFornecedores','0188','Fornecedores')"
-            cmd_mpre.ExecuteNonQuery()
-            cmd_mpre.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmGrupos','0186','Grupos Contas')"
-            cmd_mpre.ExecuteNonQuery()
-            cmd_mpre.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmGruposManutencao','0186','Grupos Contas - Manutenção')"
-            cmd_mpre.ExecuteNonQuery()
-            cmd_mpre.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmListarPlano','0190','Plano de Contas')"
-            cmd_mpre.ExecuteNonQuery()
-            cmd_mpre.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmLojas','0184','Centro de Custo')"
-            cmd_mpre.ExecuteNonQuery()
-            cmd_mpre.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmLojasManutencao','0184','Centro de Custo - Manutenção')"
-            cmd_mpre.ExecuteNonQuery()
-            cmd_mpre.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmManutencaoFornecedor','0188','Fornecedores - Manutençào')"
-            cmd_mpre.ExecuteNonQuery()
-            cmd_mpre.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmTipoConta','0187','Contas')"
-            cmd_mpre.ExecuteNonQuery()
-            cmd_mpre.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmTipoContaManutencao','0187','Contas - Manutenção')"
-            cmd_mpre.ExecuteNonQuery()
-            cmd_mpre.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmTrocaGrupo','0219','Trocar Grupo')"
-            cmd_mpre.ExecuteNonQuery()
-            cmd_mpre.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmFluxodeCaixa','0218','Fluxo de Caixa')"
-            cmd_mpre.ExecuteNonQuery()
-            cmd_mpre.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmAcumuladoDia','0203','Pagar Acumulado por Dia')"
-            cmd_mpre.ExecuteNonQuery()
-            cmd_mpre.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmAnual','0206','Pagas Anual')"
-            cmd_mpre.ExecuteNonQuery()
-            cmd_mpre.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmChequesEmitidos','0202','Cheques Emitidos')"
-            cmd_mpre.ExecuteNonQuery()
-            cmd_mpre.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmConsultaLancamento_consulta','0199','Consulta Lançamento')"
-            cmd_mpre.ExecuteNonQuery()
-            cmd_mpre.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmConsultaLancamento_operacao','0194','Editar Lançamento')"
-            cmd_mpre.ExecuteNonQuery()
-            cmd_mpre.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmConsultaPagar_consulta','0200','Consulta a Pagar')"
-            cmd_mpre.ExecuteNonQuery()
-            cmd_mpre.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmConsultaPagar_operacao','0195','Consulta Contas a Pagar - Baixa')"
-            cmd_mpre.ExecuteNonQuery()
-            cmd_mpre.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmConsultaPagas_consulta','0201','Consulta Contas Pagas')"
-            cmd_mpre.ExecuteNonQuery()
-            cmd_mpre.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmConsultaPagas_operacao','0196','Estornar Baixa')"
-            cmd_mpre.ExecuteNonQuery()
-            cmd_mpre.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmDetalheLancamento','0210','Detalhes do Lançamento')"
-            cmd_mpre.ExecuteNonQuery()
-            cmd_mpre.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmDetalhePagamento','0211','Detalhes  do Pagamento')"
-            cmd_mpre.ExecuteNonQuery()
-            cmd_mpre.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmGraficoAnual','0209','Gráfico Anual')"
-            cmd_mpre.ExecuteNonQuery()
-            cmd_mpre.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmGraficoConta','0208','Gráfico Conta')"
-            cmd_mpre.ExecuteNonQuery()
-            cmd_mpre.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmGraficoGrupo','0207','Gráfico Grupo de Conta')"
-            cmd_mpre.ExecuteNonQuery()
-            cmd_mpre.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmPagasCheque','0212','Detalhes do Cheque')"
-            cmd_mpre.ExecuteNonQuery()
-            cmd_mpre.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmQuinzenal','0205','A pagar 15 Dias')"
-            cmd_mpre.ExecuteNonQuery()
-            cmd_mpre.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmSemanal','0204','A Pagar Semanal')"
-            cmd_mpre.ExecuteNonQuery()
-            cmd_mpre.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmBaixarConta','0215','Baixar Conta')"
-            cmd_mpre.ExecuteNonQuery()
-            cmd_mpre.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmCalcular','0216','Calcular Valor')"
-            cmd_mpre.ExecuteNonQuery()
-            cmd_mpre.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmComplementar','0217','Complementar Baixa')"
-            cmd_mpre.ExecuteNonQuery()
-            cmd_mpre.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmEstornoMultiplo','0221','Estorno de Pagamento Múltiplo')"
-            cmd_mpre.ExecuteNonQuery()
-            cmd_mpre.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmLancarCheque','0192','Compras com Cheque')"
-            cmd_mpre.ExecuteNonQuery()
-            cmd_mpre.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmLancarConta','0191','Contas Parceladas')"
-            cmd_mpre.ExecuteNonQuery()
-            cmd_mpre.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmLancarSimples','0193','Lançamentos Simples')"
-            cmd_mpre.ExecuteNonQuery()
-            cmd_mpre.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmMultiplos_cheque','0197','Pagamentos Múltiplos Cheque')"
-            cmd_mpre.ExecuteNonQuery()
-            cmd_mpre.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmMultiplos_generico','0198','Pagamentos Múltiplos Genérico')"
-            cmd_mpre.ExecuteNonQuery()
+            cmd_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmBuscarConta','0213','Buscar Conta')"
+            cmd_help.ExecuteNonQuery()
+            cmd_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmBuscarFornecedor','0214','Buscar Fornecedor')"
+            cmd_help.ExecuteNonQuery()
+            cmd_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmContaCorrente','0185','Conta Corrente')"
+            cmd_help.ExecuteNonQuery()
+            cmd_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmContaCorrenteManutencao','0185','Conta Corrente - Manutenção')"
+            cmd_help.ExecuteNonQuery()
+            cmd_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmContaF','0220','Conta Corrente Fornecedor')"
+            cmd_help.ExecuteNonQuery()
+            cmd_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmFormaPagamento','0189','Forma Pagamento')"
+            cmd_help.ExecuteNonQuery()
+            cmd_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmFormaPagamentoManutencao','0189','Forma Pagamento - Manutenção')"
+            cmd_help.ExecuteNonQuery()
+            cmd_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmFornecedores','0188','Fornecedores')"
+            cmd_help.ExecuteNonQuery()
+            cmd_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmGrupos','0186','Grupos Contas')"
+            cmd_help.ExecuteNonQuery()
+            cmd_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmGruposManutencao','0186','Grupos Contas - Manutenção')"
+            cmd_help.ExecuteNonQuery()
+            cmd_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmListarPlano','0190','Plano de Contas')"
+            cmd_help.ExecuteNonQuery()
+            cmd_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmLojas','0184','Centro de Custo')"
+            cmd_help.ExecuteNonQuery()
+            cmd_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmLojasManutencao','0184','Centro de Custo - Manutenção')"
+            cmd_help.ExecuteNonQuery()
+            cmd_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmManutencaoFornecedor','0188','Fornecedores - Manutençào')"
+            cmd_help.ExecuteNonQuery()
+            cmd_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmTipoConta','0187','Contas')"
+            cmd_help.ExecuteNonQuery()
+            cmd_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmTipoContaManutencao','0187','Contas - Manutenção')"
+            cmd_help.ExecuteNonQuery()
+            cmd_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmTrocaGrupo','0219','Trocar Grupo')"
+            cmd_help.ExecuteNonQuery()
+            cmd_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmFluxodeCaixa','0218','Fluxo de Caixa')"
+            cmd_help.ExecuteNonQuery()
+            cmd_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmAcumuladoDia','0203','Pagar Acumulado por Dia')"
+            cmd_help.ExecuteNonQuery()
+            cmd_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmAnual','0206','Pagas Anual')"
+            cmd_help.ExecuteNonQuery()
+            cmd_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmChequesEmitidos','0202','Cheques Emitidos')"
+            cmd_help.ExecuteNonQuery()
+            cmd_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmConsultaLancamento_consulta','0199','Consulta Lançamento')"
+            cmd_help.ExecuteNonQuery()
+            cmd_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmConsultaLancamento_operacao','0194','Editar Lançamento')"
+            cmd_help.ExecuteNonQuery()
+            cmd_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmConsultaPagar_consulta','0200','Consulta a Pagar')"
+            cmd_help.ExecuteNonQuery()
+            cmd_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmConsultaPagar_operacao','0195','Consulta Contas a Pagar - Baixa')"
+            cmd_help.ExecuteNonQuery()
+            cmd_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmConsultaPagas_consulta','0201','Consulta Contas Pagas')"
+            cmd_help.ExecuteNonQuery()
+            cmd_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmConsultaPagas_operacao','0196','Estornar Baixa')"
+            cmd_help.ExecuteNonQuery()
+            cmd_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmDetalheLancamento','0210','Detalhes do Lançamento')"
+            cmd_help.ExecuteNonQuery()
+            cmd_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmDetalhePagamento','0211','Detalhes  do Pagamento')"
+            cmd_help.ExecuteNonQuery()
+            cmd_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmGraficoAnual','0209','Gráfico Anual')"
+            cmd_help.ExecuteNonQuery()
+            cmd_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmGraficoConta','0208','Gráfico Conta')"
+            cmd_help.ExecuteNonQuery()
+            cmd_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmGraficoGrupo','0207','Gráfico Grupo de Conta')"
+            cmd_help.ExecuteNonQuery()
+            cmd_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmPagasCheque','0212','Detalhes do Cheque')"
+            cmd_help.ExecuteNonQuery()
+            cmd_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmQuinzenal','0205','A pagar 15 Dias')"
+            cmd_help.ExecuteNonQuery()
+            cmd_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmSemanal','0204','A Pagar Semanal')"
+            cmd_help.ExecuteNonQuery()
+            cmd_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmBaixarConta','0215','Baixar Conta')"
+            cmd_help.ExecuteNonQuery()
+            cmd_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmCalcular','0216','Calcular Valor')"
+            cmd_help.ExecuteNonQuery()
+            cmd_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmComplementar','0217','Complementar Baixa')"
+            cmd_help.ExecuteNonQuery()
+            cmd_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmEstornoMultiplo','0221','Estorno de Pagamento Múltiplo')"
+            cmd_help.ExecuteNonQuery()
+            cmd_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmLancarCheque','0192','Compras com Cheque')"
+            cmd_help.ExecuteNonQuery()
+            cmd_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmLancarConta','0191','Contas Parceladas')"
+            cmd_help.ExecuteNonQuery()
+            cmd_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmLancarSimples','0193','Lançamentos Simples')"
+            cmd_help.ExecuteNonQuery()
+            cmd_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmMultiplos_cheque','0197','Pagamentos Múltiplos Cheque')"
+            cmd_help.ExecuteNonQuery()
+            cmd_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmMultiplos_generico','0198','Pagamentos Múltiplos Genérico')"
+            cmd_help.ExecuteNonQuery()
 
-            cmd_mpre.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmTipoDocumentoDigital_ContasPagar','0222','Tipo Doc Digital - Contas a Pagar')"
-            cmd_mpre.ExecuteNonQuery()
-            cmd_mpre.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmDocDigitalManutencao_ContasPagar','0222','Tipo Doc Digital Manutenção - Contas a Pagar')"
-            cmd_mpre.ExecuteNonQuery()
+            cmd_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmTipoDocumentoDigital_ContasPagar','0222','Tipo Doc Digital - Contas a Pagar')"
+            cmd_help.ExecuteNonQuery()
+            cmd_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmDocDigitalManutencao_ContasPagar','0222','Tipo Doc Digital Manutenção - Contas a Pagar')"
+            cmd_help.ExecuteNonQuery()
 
-            cmd_mpre.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmComissaoEmissao','0224','Comissao por Emissao')"
-            cmd_mpre.ExecuteNonQuery()
-            cmd_mpre.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmComissaoEmissaoRecibo','0225','Comissao por Emissao - Recibo')"
-            cmd_mpre.ExecuteNonQuery()
+            cmd_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmComissaoEmissao','0224','Comissao por Emissao')"
+            cmd_help.ExecuteNonQuery()
+            cmd_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmComissaoEmissaoRecibo','0225','Comissao por Emissao - Recibo')"
+            cmd_help.ExecuteNonQuery()
 
             ' The commit happens only after every statement above has succeeded, and True is
             ' returned only on this path.
