@@ -258,15 +258,15 @@ Partial Public Class frmAtualizacao
                 cmd_atualiza_seg_parcela.Parameters.Add("pcodbanco", OleDbType.Integer)
 
                 Dim num_banco As Integer
-                Dim contador1 As Integer
-                contador1 = 0
-                ' Candidate codes run downward from 999. contador1 takes 0 through 100, so codes
+                Dim contador As Integer
+                contador = 0
+                ' Candidate codes run downward from 999. contador takes 0 through 100, so codes
                 ' 999 to 899 are tried, 101 lookups in all, and the first code not found in
                 ' apoiobanco is taken.
                 Do
                     ' Reuses the lookup command prepared for code 0, changing only its parameter
                     ' value.
-                    cmd_verifica_apoio.Parameters("pcodigo").Value = 999 - contador1
+                    cmd_verifica_apoio.Parameters("pcodigo").Value = 999 - contador
                     dr = cmd_verifica_apoio.ExecuteReader
                     If dr.Read Then
                         existeconta = True
@@ -279,7 +279,7 @@ Partial Public Class frmAtualizacao
                     ' rows with code 0, and the update filtered on codigo=0 would then move both
                     ' of them.
                     If Not existeconta Then
-                        num_banco = 999 - contador1
+                        num_banco = 999 - contador
 
                         ' num_banco is the first free code found, for example 998 when 999 is
                         ' already taken.
@@ -303,8 +303,8 @@ Partial Public Class frmAtualizacao
 
                         Exit Do
                     End If
-                    contador1 += 1
-                Loop Until contador1 > 100
+                    contador += 1
+                Loop Until contador > 100
                 ' existeconta is True here only when every code from 999 down to 899 already
                 ' exists in apoiobanco.
                 If existeconta Then
