@@ -673,9 +673,6 @@ Partial Public Class frmAtualizacao
         cmd_Grava1.Parameters.Add("pversao", OleDbType.VarChar)
         cmd_Grava1.Parameters("pversao").Value = wc_versaotroca
 
-        Dim cmd_Grava2 As New OleDbCommand
-        cmd_Grava2.Connection = cn
-
         Dim cmd_Grava3 As New OleDbCommand
         cmd_Grava3.Connection = cn
         Dim cmd_Grava4 As New OleDbCommand
@@ -698,7 +695,6 @@ Partial Public Class frmAtualizacao
         End Try
         trans = cn.BeginTransaction()
         cmd_Grava1.Transaction = trans
-        cmd_Grava2.Transaction = trans
 
         cmd_Grava3.Transaction = trans
         cmd_Grava4.Transaction = trans
