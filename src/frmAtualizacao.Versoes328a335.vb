@@ -56,10 +56,10 @@ Partial Public Class frmAtualizacao
 
         Dim comando_ver As New OleDbCommand
         Dim comando_ins As OleDbCommand
-        Dim comando_upd As OleDbCommand
+        Dim comando_ins_acesso As OleDbCommand
         Dim comando_alt As OleDbCommand
         Dim comando_altaux As OleDbCommand
-        Dim comando_todas_tabelas As OleDbCommand
+        Dim comando_ins_help As OleDbCommand
         Dim comando_cria_tab As OleDbCommand
         Dim corpo_carta As String = ""
 
@@ -83,10 +83,10 @@ Partial Public Class frmAtualizacao
         comando_altaux.Connection = cn
         comando_ins = New OleDbCommand
         comando_ins.Connection = cn
-        comando_upd = New OleDbCommand()
-        comando_upd.Connection = cn
-        comando_todas_tabelas = New OleDbCommand
-        comando_todas_tabelas.Connection = cn
+        comando_ins_acesso = New OleDbCommand()
+        comando_ins_acesso.Connection = cn
+        comando_ins_help = New OleDbCommand
+        comando_ins_help.Connection = cn
 
         Try
             abrir_cn()
@@ -104,8 +104,8 @@ Partial Public Class frmAtualizacao
         comando_alt.Transaction = tr
         comando_altaux.Transaction = tr
         comando_ins.Transaction = tr
-        comando_upd.Transaction = tr
-        comando_todas_tabelas.Transaction = tr
+        comando_ins_acesso.Transaction = tr
+        comando_ins_help.Transaction = tr
 
         Try
             comando_ver.ExecuteNonQuery()
@@ -136,12 +136,12 @@ Partial Public Class frmAtualizacao
             comando_cria_tab.ExecuteNonQuery()
             ' The option key pair (30,44) is fixed, so running this insert again would add a
             ' second row with the same keys.
-            comando_upd.CommandText = "insert into acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (30,44,'','EMAIL - EMISSÃO DE APÓLICE')"
-            comando_upd.ExecuteNonQuery()
-            comando_todas_tabelas.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmSeguradorasAgenda','0236','Agenda Seguradoras')"
-            comando_todas_tabelas.ExecuteNonQuery()
-            comando_todas_tabelas.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmSeguradorasAgendaManutencao','0237','Agenda Seguradoras Manutenção')"
-            comando_todas_tabelas.ExecuteNonQuery()
+            comando_ins_acesso.CommandText = "insert into acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (30,44,'','EMAIL - EMISSÃO DE APÓLICE')"
+            comando_ins_acesso.ExecuteNonQuery()
+            comando_ins_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmSeguradorasAgenda','0236','Agenda Seguradoras')"
+            comando_ins_help.ExecuteNonQuery()
+            comando_ins_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmSeguradorasAgendaManutencao','0237','Agenda Seguradoras Manutenção')"
+            comando_ins_help.ExecuteNonQuery()
             tr.Commit()
             cn.Close()
             Return True
@@ -161,7 +161,7 @@ Partial Public Class frmAtualizacao
 
         Dim comando_ver As New OleDbCommand
         Dim comando_altaux As New OleDbCommand
-        Dim comando_todas_tabelas As OleDbCommand
+        Dim comando_ins_help As OleDbCommand
         Dim comando_ins_acesso As OleDbCommand
 
         comando_ver.Connection = cn
@@ -171,8 +171,8 @@ Partial Public Class frmAtualizacao
         comando_ins_acesso = New OleDbCommand()
         comando_ins_acesso.Connection = cn
         comando_altaux.Connection = cn
-        comando_todas_tabelas = New OleDbCommand
-        comando_todas_tabelas.Connection = cn
+        comando_ins_help = New OleDbCommand
+        comando_ins_help.Connection = cn
 
         Try
             abrir_cn()
@@ -186,7 +186,7 @@ Partial Public Class frmAtualizacao
         comando_ver.Transaction = tr
         comando_altaux.Transaction = tr
         comando_ins_acesso.Transaction = tr
-        comando_todas_tabelas.Transaction = tr
+        comando_ins_help.Transaction = tr
 
         Try
             comando_ver.ExecuteNonQuery()
@@ -196,8 +196,8 @@ Partial Public Class frmAtualizacao
             comando_ins_acesso.ExecuteNonQuery()
             comando_ins_acesso.CommandText = "insert into acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (50,80,'','LIMPEZA BASE LOCAL')"
             comando_ins_acesso.ExecuteNonQuery()
-            comando_todas_tabelas.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmAtualizaLocal','0238','Atualização Local')"
-            comando_todas_tabelas.ExecuteNonQuery()
+            comando_ins_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmAtualizaLocal','0238','Atualização Local')"
+            comando_ins_help.ExecuteNonQuery()
             tr.Commit()
             cn.Close()
             Return True
@@ -292,8 +292,8 @@ Partial Public Class frmAtualizacao
         comando_alterar_exec.Connection = cn
         Dim comando_ins_acesso As New OleDbCommand
         comando_ins_acesso.Connection = cn
-        Dim comando_tabelas As New OleDbCommand
-        comando_tabelas.Connection = cn
+        Dim comando_ins_help As New OleDbCommand
+        comando_ins_help.Connection = cn
         Dim comando_cria_prejuizo As New OleDbCommand
         comando_cria_prejuizo.Connection = cn
         comando_cria_prejuizo.CommandText = "create table sinistro_prejuizo (chavesinistro int default 0,codramo int default 0,chaveitem int default 0,chavecobertura int default 0,sinistro int default 0,franquia single default 0,prejuizo double default 0)"
@@ -351,7 +351,7 @@ Partial Public Class frmAtualizacao
         comando_sel_processo.Transaction = tr
         comando_upd_chavesinistro.Transaction = tr
         comando_ins_acesso.Transaction = tr
-        comando_tabelas.Transaction = tr
+        comando_ins_help.Transaction = tr
 
         Try
             comando_ver.ExecuteNonQuery()
@@ -420,10 +420,10 @@ Partial Public Class frmAtualizacao
             comando_ins_acesso.ExecuteNonQuery()
             comando_ins_acesso.CommandText = "insert into acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (1000,120,'PROPOSTAS DE SEGUROS','SALVAR CÓPIA DE PROPOSTA')"
             comando_ins_acesso.ExecuteNonQuery()
-            comando_tabelas.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmEvolucaoProducao','0239','Evolução da Produção')"
-            comando_tabelas.ExecuteNonQuery()
-            comando_tabelas.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmExportarProposta','0240','Exportar Proposta')"
-            comando_tabelas.ExecuteNonQuery()
+            comando_ins_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmEvolucaoProducao','0239','Evolução da Produção')"
+            comando_ins_help.ExecuteNonQuery()
+            comando_ins_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmExportarProposta','0240','Exportar Proposta')"
+            comando_ins_help.ExecuteNonQuery()
             tr.Commit()
             cn.Close()
             Return True
