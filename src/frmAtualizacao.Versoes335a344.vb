@@ -24,9 +24,6 @@ Partial Public Class frmAtualizacao
         Dim cmd4 As New System.Data.OleDb.OleDbCommand
         cmd4.Connection = cn
 
-        Dim cmd1 As New System.Data.OleDb.OleDbCommand
-        cmd1.Connection = cn
-
         Dim cmd5 As New System.Data.OleDb.OleDbCommand
         cmd5.Connection = cn
 
@@ -55,7 +52,6 @@ Partial Public Class frmAtualizacao
         cmdacesso.Transaction = trans
         cmd4.Transaction = trans
         cmd2.Transaction = trans
-        cmd1.Transaction = trans
         cmd5.Transaction = trans
 
 
