@@ -18,17 +18,17 @@ Partial Public Class frmAtualizacao
         cmd.Parameters.Add("pversao", OleDbType.VarChar)
         cmd.Parameters("pversao").Value = wc_versaotroca
 
-        Dim cmdacesso As New System.Data.OleDb.OleDbCommand
-        cmdacesso.Connection = cn
+        Dim cmdalter As New System.Data.OleDb.OleDbCommand
+        cmdalter.Connection = cn
 
-        Dim cmd4 As New System.Data.OleDb.OleDbCommand
-        cmd4.Connection = cn
+        Dim cmddados As New System.Data.OleDb.OleDbCommand
+        cmddados.Connection = cn
 
-        Dim cmd5 As New System.Data.OleDb.OleDbCommand
-        cmd5.Connection = cn
+        Dim cmdhelp As New System.Data.OleDb.OleDbCommand
+        cmdhelp.Connection = cn
 
-        Dim cmd2 As New System.Data.OleDb.OleDbCommand
-        cmd2.Connection = cn
+        Dim cmdcria As New System.Data.OleDb.OleDbCommand
+        cmdcria.Connection = cn
 
         Dim trans As OleDbTransaction
         Try
@@ -49,16 +49,16 @@ Partial Public Class frmAtualizacao
         ' connection that has a pending local transaction unless that command's Transaction is
         ' set.
         cmd.Transaction = trans
-        cmdacesso.Transaction = trans
-        cmd4.Transaction = trans
-        cmd2.Transaction = trans
-        cmd5.Transaction = trans
+        cmdalter.Transaction = trans
+        cmddados.Transaction = trans
+        cmdcria.Transaction = trans
+        cmdhelp.Transaction = trans
 
 
         Try
             ' vbTab only separates tokens inside the DDL. ID is an identity(1,1) key, so the first
             ' row gets 1.
-            cmd2.CommandText = "create table agenda (ID" & vbTab & "int identity(1,1) primary key," & _
+            cmdcria.CommandText = "create table agenda (ID" & vbTab & "int identity(1,1) primary key," & _
                                 "codigousuario int default 0," & _
                                 "Status int default 0," & _
                                 "Subject varchar(50),Description text," & _
@@ -66,29 +66,29 @@ Partial Public Class frmAtualizacao
                                 "EndTime date,Location varchar(50),AllDay" & vbTab & "bit," & _
                                 "EventType int default 0,RecurrenceInfo text," & _
                                 "ReminderInfo text)"
-            cmd2.ExecuteNonQuery()
+            cmdcria.ExecuteNonQuery()
 
-            cmd2.CommandText = "create table agenda_permissao (proprietario int default 0,libera_para int default 0)"
-            cmd2.ExecuteNonQuery()
+            cmdcria.CommandText = "create table agenda_permissao (proprietario int default 0,libera_para int default 0)"
+            cmdcria.ExecuteNonQuery()
 
-            cmdacesso.CommandText = "alter table usuarios add autoagenda varchar(01) default N,visualagenda varchar(01) default D,icone_lista int default 0"
-            cmdacesso.ExecuteNonQuery()
+            cmdalter.CommandText = "alter table usuarios add autoagenda varchar(01) default N,visualagenda varchar(01) default D,icone_lista int default 0"
+            cmdalter.ExecuteNonQuery()
             ' The DEFAULT clause covers rows inserted later. This update writes the values into
             ' rows that already exist.
-            cmd4.CommandText = "update usuarios set autoagenda='N',visualagenda='D',icone_lista=0"
-            cmd4.ExecuteNonQuery()
+            cmddados.CommandText = "update usuarios set autoagenda='N',visualagenda='D',icone_lista=0"
+            cmddados.ExecuteNonQuery()
 
-            cmdacesso.CommandText = "alter table seg_proposta add bloqueio int default 0"
-            cmdacesso.ExecuteNonQuery()
-            cmd4.CommandText = "update seg_proposta set bloqueio=0"
-            cmd4.ExecuteNonQuery()
+            cmdalter.CommandText = "alter table seg_proposta add bloqueio int default 0"
+            cmdalter.ExecuteNonQuery()
+            cmddados.CommandText = "update seg_proposta set bloqueio=0"
+            cmddados.ExecuteNonQuery()
 
-            cmdacesso.CommandText = "alter table parametros add porta int default 0,ssl int default 0"
-            cmdacesso.ExecuteNonQuery()
+            cmdalter.CommandText = "alter table parametros add porta int default 0,ssl int default 0"
+            cmdalter.ExecuteNonQuery()
             ' Rows that already exist get porta 25, while rows inserted later get the column
             ' default of 0.
-            cmd4.CommandText = "update parametros set porta=25,ssl=0"
-            cmd4.ExecuteNonQuery()
+            cmddados.CommandText = "update parametros set porta=25,ssl=0"
+            cmddados.ExecuteNonQuery()
 
             ' The version row changes inside the same transaction as the schema work, so a failure
             ' anywhere leaves versao at its old value and the step can run again.
@@ -96,29 +96,29 @@ Partial Public Class frmAtualizacao
 
             ' The nomehtm codes continue one sequence across the steps, from '0241' up to '0259'
             ' in the 342 to 343 step, each as a four-digit zero-padded string.
-            cmd5.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmAgenda','0241','Agenda')"
-            cmd5.ExecuteNonQuery()
+            cmdhelp.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmAgenda','0241','Agenda')"
+            cmdhelp.ExecuteNonQuery()
 
-            cmd5.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmConfiguraAgenda','0242','Configurar Agenda')"
-            cmd5.ExecuteNonQuery()
+            cmdhelp.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmConfiguraAgenda','0242','Configurar Agenda')"
+            cmdhelp.ExecuteNonQuery()
 
-            cmd5.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmPermissaoAgenda','0243','Permissão Agenda')"
-            cmd5.ExecuteNonQuery()
+            cmdhelp.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmPermissaoAgenda','0243','Permissão Agenda')"
+            cmdhelp.ExecuteNonQuery()
 
-            cmd5.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmSelecionarOutroUsuario','0244','Outro Usuário Agenda')"
-            cmd5.ExecuteNonQuery()
+            cmdhelp.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmSelecionarOutroUsuario','0244','Outro Usuário Agenda')"
+            cmdhelp.ExecuteNonQuery()
 
-            cmd5.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmClientesEndereco','0245','Clientes/Endereço')"
-            cmd5.ExecuteNonQuery()
+            cmdhelp.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmClientesEndereco','0245','Clientes/Endereço')"
+            cmdhelp.ExecuteNonQuery()
 
-            cmd5.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmEscolhaRelatorio','0246','Escolha de Relatório')"
-            cmd5.ExecuteNonQuery()
+            cmdhelp.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmEscolhaRelatorio','0246','Escolha de Relatório')"
+            cmdhelp.ExecuteNonQuery()
 
-            cmd5.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmClientesFones','0247','Clientes/Fones')"
-            cmd5.ExecuteNonQuery()
+            cmdhelp.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmClientesFones','0247','Clientes/Fones')"
+            cmdhelp.ExecuteNonQuery()
 
-            cmd5.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmClientesInternet','0248','Clientes/Internet')"
-            cmd5.ExecuteNonQuery()
+            cmdhelp.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmClientesInternet','0248','Clientes/Internet')"
+            cmdhelp.ExecuteNonQuery()
 
             ' Nothing above becomes permanent until this Commit. Any statement that fails before
             ' it lands in the Catch below.
@@ -205,17 +205,17 @@ Partial Public Class frmAtualizacao
         cmd.Parameters.Add("pversao", OleDbType.VarChar)
         cmd.Parameters("pversao").Value = wc_versaotroca
 
-        Dim cmd1 As New System.Data.OleDb.OleDbCommand
-        cmd1.Connection = cn
+        Dim cmdalter As New System.Data.OleDb.OleDbCommand
+        cmdalter.Connection = cn
 
-        Dim cmd4 As New System.Data.OleDb.OleDbCommand
-        cmd4.Connection = cn
+        Dim cmddados As New System.Data.OleDb.OleDbCommand
+        cmddados.Connection = cn
 
-        Dim cmd5 As New System.Data.OleDb.OleDbCommand
-        cmd5.Connection = cn
+        Dim cmdacesso As New System.Data.OleDb.OleDbCommand
+        cmdacesso.Connection = cn
 
-        Dim cmd6 As New System.Data.OleDb.OleDbCommand
-        cmd6.Connection = cn
+        Dim cmdhelp As New System.Data.OleDb.OleDbCommand
+        cmdhelp.Connection = cn
 
         Dim trans As OleDbTransaction
         Try
@@ -229,10 +229,10 @@ Partial Public Class frmAtualizacao
 
         trans = cn.BeginTransaction()
         cmd.Transaction = trans
-        cmd1.Transaction = trans
-        cmd4.Transaction = trans
-        cmd5.Transaction = trans
-        cmd6.Transaction = trans
+        cmdalter.Transaction = trans
+        cmddados.Transaction = trans
+        cmdacesso.Transaction = trans
+        cmdhelp.Transaction = trans
 
         Try
             ' The version update runs first here, unlike the 335 to 336 step. Because it shares
@@ -241,22 +241,22 @@ Partial Public Class frmAtualizacao
 
             ' The update after this statement sets valor to 0 on existing rows, and the column
             ' default covers new rows.
-            cmd1.CommandText = "alter table seg_dependentes add valor single default 0"
-            cmd1.ExecuteNonQuery()
-            cmd4.CommandText = "update seg_dependentes set valor=0"
-            cmd4.ExecuteNonQuery()
+            cmdalter.CommandText = "alter table seg_dependentes add valor single default 0"
+            cmdalter.ExecuteNonQuery()
+            cmddados.CommandText = "update seg_dependentes set valor=0"
+            cmddados.ExecuteNonQuery()
 
-            cmd4.CommandText = "insert into apoiotipofranquia (descrfranquia) values ('SEM FRANQUIA')"
-            cmd4.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoiotipofranquia (descrfranquia) values ('SEM FRANQUIA')"
+            cmddados.ExecuteNonQuery()
 
-            cmd4.CommandText = "insert into parametros_opcoes (codigo,descricao,valor) values (110,'Imprimir Logotipo da Corretora nos Relatórios','S')"
-            cmd4.ExecuteNonQuery()
+            cmddados.CommandText = "insert into parametros_opcoes (codigo,descricao,valor) values (110,'Imprimir Logotipo da Corretora nos Relatórios','S')"
+            cmddados.ExecuteNonQuery()
 
-            cmd5.CommandText = "insert into acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (40,104,'CADASTROS GERAIS','TIPO DE UTILIZAÇÃO')"
-            cmd5.ExecuteNonQuery()
+            cmdacesso.CommandText = "insert into acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (40,104,'CADASTROS GERAIS','TIPO DE UTILIZAÇÃO')"
+            cmdacesso.ExecuteNonQuery()
 
-            cmd6.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmUsoVeiculos','0249','Uso de Veículos')"
-            cmd6.ExecuteNonQuery()
+            cmdhelp.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmUsoVeiculos','0249','Uso de Veículos')"
+            cmdhelp.ExecuteNonQuery()
 
             trans.Commit()
 
@@ -284,17 +284,17 @@ Partial Public Class frmAtualizacao
         cmd.Parameters.Add("pversao", OleDbType.VarChar)
         cmd.Parameters("pversao").Value = wc_versaotroca
 
-        Dim cmd1 As New System.Data.OleDb.OleDbCommand
-        cmd1.Connection = cn
+        Dim cmdalter As New System.Data.OleDb.OleDbCommand
+        cmdalter.Connection = cn
 
-        Dim cmd4 As New System.Data.OleDb.OleDbCommand
-        cmd4.Connection = cn
+        Dim cmddados As New System.Data.OleDb.OleDbCommand
+        cmddados.Connection = cn
 
-        Dim cmd5 As New System.Data.OleDb.OleDbCommand
-        cmd5.Connection = cn
+        Dim cmdhelp As New System.Data.OleDb.OleDbCommand
+        cmdhelp.Connection = cn
 
-        Dim cmd6 As New System.Data.OleDb.OleDbCommand
-        cmd6.Connection = cn
+        Dim cmdcria As New System.Data.OleDb.OleDbCommand
+        cmdcria.Connection = cn
 
         Dim trans As OleDbTransaction
         Try
@@ -308,71 +308,71 @@ Partial Public Class frmAtualizacao
 
         trans = cn.BeginTransaction()
         cmd.Transaction = trans
-        cmd1.Transaction = trans
-        cmd4.Transaction = trans
-        cmd5.Transaction = trans
-        cmd6.Transaction = trans
+        cmdalter.Transaction = trans
+        cmddados.Transaction = trans
+        cmdhelp.Transaction = trans
+        cmdcria.Transaction = trans
 
         Try
             cmd.ExecuteNonQuery()
 
-            cmd4.CommandText = "insert into parametros_opcoes (codigo,descricao,valor) values (120,'Deixar a tela de Renovações aberta constantemente.','N')"
-            cmd4.ExecuteNonQuery()
+            cmddados.CommandText = "insert into parametros_opcoes (codigo,descricao,valor) values (120,'Deixar a tela de Renovações aberta constantemente.','N')"
+            cmddados.ExecuteNonQuery()
 
-            cmd4.CommandText = "insert into parametros_opcoes (codigo,descricao,valor) values (130,'Exibir somente clientes ativos na tela inicial.','N')"
-            cmd4.ExecuteNonQuery()
+            cmddados.CommandText = "insert into parametros_opcoes (codigo,descricao,valor) values (130,'Exibir somente clientes ativos na tela inicial.','N')"
+            cmddados.ExecuteNonQuery()
 
-            cmd1.CommandText = "alter table seg_parcelas add ntitulo varchar(10)"
-            cmd1.ExecuteNonQuery()
+            cmdalter.CommandText = "alter table seg_parcelas add ntitulo varchar(10)"
+            cmdalter.ExecuteNonQuery()
             ' Existing rows get an empty string rather than null in the new column.
-            cmd4.CommandText = "update seg_parcelas set ntitulo=''"
-            cmd4.ExecuteNonQuery()
+            cmddados.CommandText = "update seg_parcelas set ntitulo=''"
+            cmddados.ExecuteNonQuery()
 
-            cmd1.CommandText = "alter table com_parcelas add ntitulo varchar(10)"
-            cmd1.ExecuteNonQuery()
-            cmd1.CommandText = "alter table com_parcelas add lancamentoca int default 0"
-            cmd1.ExecuteNonQuery()
-            cmd4.CommandText = "update com_parcelas set ntitulo='',lancamentoca=0"
-            cmd4.ExecuteNonQuery()
+            cmdalter.CommandText = "alter table com_parcelas add ntitulo varchar(10)"
+            cmdalter.ExecuteNonQuery()
+            cmdalter.CommandText = "alter table com_parcelas add lancamentoca int default 0"
+            cmdalter.ExecuteNonQuery()
+            cmddados.CommandText = "update com_parcelas set ntitulo='',lancamentoca=0"
+            cmddados.ExecuteNonQuery()
 
-            cmd1.CommandText = "alter table seguradorascomissao add pagaca varchar(01) default 'N'"
-            cmd1.ExecuteNonQuery()
+            cmdalter.CommandText = "alter table seguradorascomissao add pagaca varchar(01) default 'N'"
+            cmdalter.ExecuteNonQuery()
             ' The column default and the backfill both use 20, so old rows and new rows start at
             ' the same pca.
-            cmd1.CommandText = "alter table seguradorascomissao add pca single default 20"
-            cmd1.ExecuteNonQuery()
-            cmd1.CommandText = "alter table seguradorascomissao add imposto varchar(01) default 'S'"
-            cmd1.ExecuteNonQuery()
-            cmd1.CommandText = "alter table seguradorascomissao add tiporateio int default 1"
-            cmd1.ExecuteNonQuery()
-            cmd1.CommandText = "alter table seguradorascomissao add codprod int default 0"
-            cmd1.ExecuteNonQuery()
-            cmd4.CommandText = "update seguradorascomissao set pagaca='N',pca=20,imposto='S',tiporateio=1,codprod=0"
-            cmd4.ExecuteNonQuery()
+            cmdalter.CommandText = "alter table seguradorascomissao add pca single default 20"
+            cmdalter.ExecuteNonQuery()
+            cmdalter.CommandText = "alter table seguradorascomissao add imposto varchar(01) default 'S'"
+            cmdalter.ExecuteNonQuery()
+            cmdalter.CommandText = "alter table seguradorascomissao add tiporateio int default 1"
+            cmdalter.ExecuteNonQuery()
+            cmdalter.CommandText = "alter table seguradorascomissao add codprod int default 0"
+            cmdalter.ExecuteNonQuery()
+            cmddados.CommandText = "update seguradorascomissao set pagaca='N',pca=20,imposto='S',tiporateio=1,codprod=0"
+            cmddados.ExecuteNonQuery()
 
             ' This statement assumes agenda already exists, so the 335 to 336 step must have run
             ' first.
-            cmd1.CommandText = "alter table agenda alter column Subject text"
-            cmd1.ExecuteNonQuery()
+            cmdalter.CommandText = "alter table agenda alter column Subject text"
+            cmdalter.ExecuteNonQuery()
 
-            cmd1.CommandText = "alter table com_extrato alter column descrlanca varchar(150)"
-            cmd1.ExecuteNonQuery()
+            cmdalter.CommandText = "alter table com_extrato alter column descrlanca varchar(150)"
+            cmdalter.ExecuteNonQuery()
 
-            cmd6.CommandText = "CREATE TABLE apoiorateio (codigo int,descricao varchar(20))"
-            cmd6.ExecuteNonQuery()
+            cmdcria.CommandText = "CREATE TABLE apoiorateio (codigo int,descricao varchar(20))"
+            cmdcria.ExecuteNonQuery()
             ' Existing seguradorascomissao rows were set to tiporateio=1 above, which matches the
             ' codigo of this first row.
-            cmd4.CommandText = "insert into apoiorateio (codigo,descricao) values (1,'MESMO DA PROPOSTA')"
-            cmd4.ExecuteNonQuery()
-            cmd4.CommandText = "insert into apoiorateio (codigo,descricao) values (2,'ESCOLHER PRODUTOR')"
-            cmd4.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoiorateio (codigo,descricao) values (1,'MESMO DA PROPOSTA')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoiorateio (codigo,descricao) values (2,'ESCOLHER PRODUTOR')"
+            cmddados.ExecuteNonQuery()
 
             ' The existing help row is kept under another form name before the new row is
             ' inserted, so only the new row carries the name frmAjustedePremio.
-            cmd5.CommandText = "update help set nomeformulario='frmAjustedePremioERRO' where nomeformulario='frmAjustedePremio'"
-            cmd5.ExecuteNonQuery()
-            cmd5.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmAjustedePremio','0250','Ajuste de Prêmio')"
-            cmd5.ExecuteNonQuery()
+            cmdhelp.CommandText = "update help set nomeformulario='frmAjustedePremioERRO' where nomeformulario='frmAjustedePremio'"
+            cmdhelp.ExecuteNonQuery()
+            cmdhelp.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmAjustedePremio','0250','Ajuste de Prêmio')"
+            cmdhelp.ExecuteNonQuery()
 
             trans.Commit()
 
@@ -400,8 +400,8 @@ Partial Public Class frmAtualizacao
         cmd.Parameters.Add("pversao", OleDbType.VarChar)
         cmd.Parameters("pversao").Value = wc_versaotroca
 
-        Dim cmd1 As New System.Data.OleDb.OleDbCommand
-        cmd1.Connection = cn
+        Dim cmdalter As New System.Data.OleDb.OleDbCommand
+        cmdalter.Connection = cn
 
         Dim trans As OleDbTransaction
         Try
@@ -415,13 +415,13 @@ Partial Public Class frmAtualizacao
 
         trans = cn.BeginTransaction()
         cmd.Transaction = trans
-        cmd1.Transaction = trans
+        cmdalter.Transaction = trans
 
         Try
             cmd.ExecuteNonQuery()
 
-            cmd1.CommandText = "alter table seg_itenspessoas add cpftitular varchar(14)"
-            cmd1.ExecuteNonQuery()
+            cmdalter.CommandText = "alter table seg_itenspessoas add cpftitular varchar(14)"
+            cmdalter.ExecuteNonQuery()
 
             trans.Commit()
 
@@ -531,20 +531,20 @@ Partial Public Class frmAtualizacao
         cmd.Parameters.Add("pversao", OleDbType.VarChar)
         cmd.Parameters("pversao").Value = wc_versaotroca
 
-        Dim cmd1 As New System.Data.OleDb.OleDbCommand
-        cmd1.Connection = cn
+        Dim cmdalter As New System.Data.OleDb.OleDbCommand
+        cmdalter.Connection = cn
 
-        Dim cmd3 As New System.Data.OleDb.OleDbCommand
-        cmd3.Connection = cn
+        Dim cmddados As New System.Data.OleDb.OleDbCommand
+        cmddados.Connection = cn
 
-        Dim cmd4 As New System.Data.OleDb.OleDbCommand
-        cmd4.Connection = cn
+        Dim cmdacesso As New System.Data.OleDb.OleDbCommand
+        cmdacesso.Connection = cn
 
-        Dim cmd5 As New System.Data.OleDb.OleDbCommand
-        cmd5.Connection = cn
+        Dim cmdcria As New System.Data.OleDb.OleDbCommand
+        cmdcria.Connection = cn
 
-        Dim cmd6 As New System.Data.OleDb.OleDbCommand
-        cmd6.Connection = cn
+        Dim cmdhelp As New System.Data.OleDb.OleDbCommand
+        cmdhelp.Connection = cn
 
         Dim trans As OleDbTransaction
         Try
@@ -558,101 +558,101 @@ Partial Public Class frmAtualizacao
 
         trans = cn.BeginTransaction()
         cmd.Transaction = trans
-        cmd1.Transaction = trans
-        cmd3.Transaction = trans
-        cmd4.Transaction = trans
-        cmd5.Transaction = trans
-        cmd6.Transaction = trans
+        cmdalter.Transaction = trans
+        cmddados.Transaction = trans
+        cmdacesso.Transaction = trans
+        cmdcria.Transaction = trans
+        cmdhelp.Transaction = trans
 
         Try
             cmd.ExecuteNonQuery()
 
             ' The seed row below is the first insert into this identity table, so it gets
             ' chaverecibo 1.
-            cmd5.CommandText = "create table recibos (chaverecibo int identity(1,1) primary key,nomerecibo varchar(30),titulorecibo varchar(60),obsrecibo text)"
-            cmd5.ExecuteNonQuery()
+            cmdcria.CommandText = "create table recibos (chaverecibo int identity(1,1) primary key,nomerecibo varchar(30),titulorecibo varchar(60),obsrecibo text)"
+            cmdcria.ExecuteNonQuery()
 
-            cmd3.CommandText = "insert into recibos (nomerecibo,titulorecibo,obsrecibo) values ('ENTREGA APÓLICE','RECIBO DE ENTREGA DE APÓLICE','CONFIRMO O RECEBIMENTO DA APÓLICE ACIMA CITADA.')"
-            cmd3.ExecuteNonQuery()
+            cmddados.CommandText = "insert into recibos (nomerecibo,titulorecibo,obsrecibo) values ('ENTREGA APÓLICE','RECIBO DE ENTREGA DE APÓLICE','CONFIRMO O RECEBIMENTO DA APÓLICE ACIMA CITADA.')"
+            cmddados.ExecuteNonQuery()
 
-            cmd5.CommandText = "create table gruposproposta (codigogrupo int identity(1,1) primary key,descricaogrupo varchar(20))"
-            cmd5.ExecuteNonQuery()
+            cmdcria.CommandText = "create table gruposproposta (codigogrupo int identity(1,1) primary key,descricaogrupo varchar(20))"
+            cmdcria.ExecuteNonQuery()
 
             ' This is the first row of a new identity(1,1) table, so it receives codigogrupo 1.
-            cmd3.CommandText = "insert into gruposproposta (descricaogrupo) values ('INDEFINIDO')"
-            cmd3.ExecuteNonQuery()
+            cmddados.CommandText = "insert into gruposproposta (descricaogrupo) values ('INDEFINIDO')"
+            cmddados.ExecuteNonQuery()
 
-            cmd4.CommandText = "insert into acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (20,225,'PRODUÇÃO PARCELAS CLIENTE','CONTAGEM DE PROPOSTAS')"
-            cmd4.ExecuteNonQuery()
+            cmdacesso.CommandText = "insert into acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (20,225,'PRODUÇÃO PARCELAS CLIENTE','CONTAGEM DE PROPOSTAS')"
+            cmdacesso.ExecuteNonQuery()
 
-            cmd4.CommandText = "insert into acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (40,95,'CADASTROS GERAIS','CADASTRO DE RECIBOS')"
-            cmd4.ExecuteNonQuery()
-            cmd4.CommandText = "insert into acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (40,96,'CADASTROS GERAIS','GRUPOS DE PROPOSTA')"
-            cmd4.ExecuteNonQuery()
+            cmdacesso.CommandText = "insert into acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (40,95,'CADASTROS GERAIS','CADASTRO DE RECIBOS')"
+            cmdacesso.ExecuteNonQuery()
+            cmdacesso.CommandText = "insert into acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (40,96,'CADASTROS GERAIS','GRUPOS DE PROPOSTA')"
+            cmdacesso.ExecuteNonQuery()
             ' acesso_opcoes rows are told apart by the pair (chaveguia, chaveopcao). Option 96
             ' here sits under guia 1000, so it does not clash with option 96 under guia 40.
-            cmd4.CommandText = "insert into acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (1000,96,'PROPOSTAS DE SEGUROS','IMPRIMIR RECIBO DE PAGAMENTO DE PARCELA')"
-            cmd4.ExecuteNonQuery()
+            cmdacesso.CommandText = "insert into acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (1000,96,'PROPOSTAS DE SEGUROS','IMPRIMIR RECIBO DE PAGAMENTO DE PARCELA')"
+            cmdacesso.ExecuteNonQuery()
             ' This update only renames the existing (1000, 95) option. It inserts nothing, so if
             ' that row is missing, no rows change.
-            cmd4.CommandText = "update acesso_opcoes set descricao='IMPRIMIR RECIBOS GERAIS' where chaveguia=1000 and chaveopcao=95"
-            cmd4.ExecuteNonQuery()
+            cmdacesso.CommandText = "update acesso_opcoes set descricao='IMPRIMIR RECIBOS GERAIS' where chaveguia=1000 and chaveopcao=95"
+            cmdacesso.ExecuteNonQuery()
 
-            cmd3.CommandText = "Alter table seg_itensauto alter column descr varchar(100)"
-            cmd3.ExecuteNonQuery()
+            cmddados.CommandText = "Alter table seg_itensauto alter column descr varchar(100)"
+            cmddados.ExecuteNonQuery()
 
             ' Existing padroesimpressao rows receive the default receipt title and text through
             ' the update that follows.
-            cmd1.CommandText = "alter table padroesimpressao add titreciboparcela varchar(60),obsreciboparcela text"
-            cmd1.ExecuteNonQuery()
-            cmd3.CommandText = "update padroesimpressao set titreciboparcela='RECIBO DE PAGAMENTO DE PARCELA',obsreciboparcela='RECEBEMOS O VALOR SUPRA CONFORME INFORMAÇÕES CONSTANTES NO RECIBO.'"
-            cmd3.ExecuteNonQuery()
+            cmdalter.CommandText = "alter table padroesimpressao add titreciboparcela varchar(60),obsreciboparcela text"
+            cmdalter.ExecuteNonQuery()
+            cmddados.CommandText = "update padroesimpressao set titreciboparcela='RECIBO DE PAGAMENTO DE PARCELA',obsreciboparcela='RECEBEMOS O VALOR SUPRA CONFORME INFORMAÇÕES CONSTANTES NO RECIBO.'"
+            cmddados.ExecuteNonQuery()
 
-            cmd1.CommandText = "alter table relacaocliente add tipodocrel int default 0,numdocrel varchar(15),datadocrel smalldatetime,orgaodocrel varchar(10),ecivilrel int default 0,cpfrel varchar(14)"
-            cmd1.ExecuteNonQuery()
+            cmdalter.CommandText = "alter table relacaocliente add tipodocrel int default 0,numdocrel varchar(15),datadocrel smalldatetime,orgaodocrel varchar(10),ecivilrel int default 0,cpfrel varchar(14)"
+            cmdalter.ExecuteNonQuery()
             ' Existing rows get tipodocrel and ecivilrel of 1, while the column default for new
             ' rows is 0. The text columns are set to '' rather than left null.
-            cmd3.CommandText = "update relacaocliente set tipodocrel=1,numdocrel='',orgaodocrel='',ecivilrel=1,cpfrel=''"
-            cmd3.ExecuteNonQuery()
+            cmddados.CommandText = "update relacaocliente set tipodocrel=1,numdocrel='',orgaodocrel='',ecivilrel=1,cpfrel=''"
+            cmddados.ExecuteNonQuery()
 
-            cmd1.CommandText = "alter table seg_parcelas add parcelacalculo single default 0"
-            cmd1.ExecuteNonQuery()
+            cmdalter.CommandText = "alter table seg_parcelas add parcelacalculo single default 0"
+            cmdalter.ExecuteNonQuery()
             ' Existing instalments start with their calculation value equal to their stored value,
             ' for example a valor of 150.5 gives a parcelacalculo of 150.5.
-            cmd3.CommandText = "update seg_parcelas set parcelacalculo=valor"
-            cmd3.ExecuteNonQuery()
+            cmddados.CommandText = "update seg_parcelas set parcelacalculo=valor"
+            cmddados.ExecuteNonQuery()
 
-            cmd1.CommandText = "alter table seg_proposta add codigogrupo int default 0"
-            cmd1.ExecuteNonQuery()
+            cmdalter.CommandText = "alter table seg_proposta add codigogrupo int default 0"
+            cmdalter.ExecuteNonQuery()
             ' Every proposal that already exists goes into group 1. On the newly created identity
             ' table that is the 'INDEFINIDO' row inserted above. Proposals inserted later default
             ' to 0.
-            cmd3.CommandText = "update seg_proposta set codigogrupo=1"
-            cmd3.ExecuteNonQuery()
+            cmddados.CommandText = "update seg_proposta set codigogrupo=1"
+            cmddados.ExecuteNonQuery()
 
-            cmd1.CommandText = "alter table seguradorascomissao add parcelada tinyint default 0"
-            cmd1.ExecuteNonQuery()
-            cmd3.CommandText = "update seguradorascomissao set parcelada=0"
-            cmd3.ExecuteNonQuery()
+            cmdalter.CommandText = "alter table seguradorascomissao add parcelada tinyint default 0"
+            cmdalter.ExecuteNonQuery()
+            cmddados.CommandText = "update seguradorascomissao set parcelada=0"
+            cmddados.ExecuteNonQuery()
 
-            cmd6.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmCadastrodeRecibos','0251','Cadastro de Recibos')"
-            cmd6.ExecuteNonQuery()
-            cmd6.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmCadastrodeRecibosManutencao','0252','Cadastro de Recibos Manutenção')"
-            cmd6.ExecuteNonQuery()
-            cmd6.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmReciboParcela','0253','Recibo de Parcela')"
-            cmd6.ExecuteNonQuery()
-            cmd6.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmImportarRelacionamento','0254','Importar Relacionamento')"
-            cmd6.ExecuteNonQuery()
-            cmd6.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmImportarCliente','0255','Importar Cliente')"
-            cmd6.ExecuteNonQuery()
-            cmd6.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmEndercosdoClienteRelacionamento','0256','Endereços')"
-            cmd6.ExecuteNonQuery()
-            cmd6.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmRateioComissao100','0257','Rateio Fatura 100%')"
-            cmd6.ExecuteNonQuery()
-            cmd6.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmGruposProposta','0258','Grupos de Proposta')"
-            cmd6.ExecuteNonQuery()
-            cmd6.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmPropostasProdutor','0259','Contagem de Propostas')"
-            cmd6.ExecuteNonQuery()
+            cmdhelp.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmCadastrodeRecibos','0251','Cadastro de Recibos')"
+            cmdhelp.ExecuteNonQuery()
+            cmdhelp.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmCadastrodeRecibosManutencao','0252','Cadastro de Recibos Manutenção')"
+            cmdhelp.ExecuteNonQuery()
+            cmdhelp.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmReciboParcela','0253','Recibo de Parcela')"
+            cmdhelp.ExecuteNonQuery()
+            cmdhelp.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmImportarRelacionamento','0254','Importar Relacionamento')"
+            cmdhelp.ExecuteNonQuery()
+            cmdhelp.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmImportarCliente','0255','Importar Cliente')"
+            cmdhelp.ExecuteNonQuery()
+            cmdhelp.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmEndercosdoClienteRelacionamento','0256','Endereços')"
+            cmdhelp.ExecuteNonQuery()
+            cmdhelp.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmRateioComissao100','0257','Rateio Fatura 100%')"
+            cmdhelp.ExecuteNonQuery()
+            cmdhelp.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmGruposProposta','0258','Grupos de Proposta')"
+            cmdhelp.ExecuteNonQuery()
+            cmdhelp.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmPropostasProdutor','0259','Contagem de Propostas')"
+            cmdhelp.ExecuteNonQuery()
 
             trans.Commit()
 
@@ -679,8 +679,8 @@ Partial Public Class frmAtualizacao
         cmd.Parameters.Add("pversao", OleDbType.VarChar)
         cmd.Parameters("pversao").Value = wc_versaotroca
 
-        Dim cmd1 As New System.Data.OleDb.OleDbCommand
-        cmd1.Connection = cn
+        Dim cmdalter As New System.Data.OleDb.OleDbCommand
+        cmdalter.Connection = cn
 
         Dim trans As OleDbTransaction
         Try
@@ -694,7 +694,7 @@ Partial Public Class frmAtualizacao
 
         trans = cn.BeginTransaction()
         cmd.Transaction = trans
-        cmd1.Transaction = trans
+        cmdalter.Transaction = trans
 
         Try
             cmd.ExecuteNonQuery()
@@ -702,18 +702,18 @@ Partial Public Class frmAtualizacao
             ' Single holds about 7 significant digits and double about 15, so a price like
             ' 123456.78 held as single reads back as 123456.78125. Changing the type does not
             ' restore digits that were already rounded when the values were stored as single.
-            cmd1.CommandText = "Alter table seg_parcelas alter column valor double"
-            cmd1.ExecuteNonQuery()
+            cmdalter.CommandText = "Alter table seg_parcelas alter column valor double"
+            cmdalter.ExecuteNonQuery()
 
             ' This column was added as single in the 342 to 343 step and seeded from valor, so it
             ' is widened together with valor to keep both columns the same type.
-            cmd1.CommandText = "Alter table seg_parcelas alter column parcelacalculo double"
-            cmd1.ExecuteNonQuery()
+            cmdalter.CommandText = "Alter table seg_parcelas alter column parcelacalculo double"
+            cmdalter.ExecuteNonQuery()
 
             ' Only valor in com_parcelas is widened. No other column of that table changes in this
             ' step.
-            cmd1.CommandText = "Alter table com_parcelas alter column valor double"
-            cmd1.ExecuteNonQuery()
+            cmdalter.CommandText = "Alter table com_parcelas alter column valor double"
+            cmdalter.ExecuteNonQuery()
 
             trans.Commit()
 
