@@ -13,10 +13,10 @@ Partial Public Class frmAtualizacao
             .Parameters.Add("pversao", OleDb.OleDbType.VarChar)
             .Parameters("pversao").Value = wc_versaotroca
         End With
-        Dim comando_con_cod As New OleDb.OleDbCommand
-        comando_con_cod.Connection = cn
-        Dim comando_ccs As New OleDb.OleDbCommand
-        comando_ccs.Connection = cn
+        Dim comando_upd As New OleDb.OleDbCommand
+        comando_upd.Connection = cn
+        Dim comando_alt As New OleDb.OleDbCommand
+        comando_alt.Connection = cn
         Dim comando_ins_par As New OleDb.OleDbCommand
         comando_ins_par.Connection = cn
         Dim transacao As OleDb.OleDbTransaction
@@ -39,13 +39,13 @@ Partial Public Class frmAtualizacao
         comando_atualiza.Transaction = transacao
         ' OleDb rejects a command run on a connection with a pending transaction unless that
         ' command is enlisted, so every command is given the transaction before use.
-        comando_con_cod.Transaction = transacao
-        comando_ccs.Transaction = transacao
+        comando_upd.Transaction = transacao
+        comando_alt.Transaction = transacao
         comando_ins_par.Transaction = transacao
 
 
         Try
-            With comando_ccs
+            With comando_alt
                 ' The statements are not conditional. If the column or row already exists, the
                 ' statement fails and the step rolls back and returns False.
                 .CommandText = "alter table parametros add dtbkpautomatico smalldatetime"
@@ -58,8 +58,8 @@ Partial Public Class frmAtualizacao
             ' The version is written inside the same transaction, so its position among the
             ' statements does not affect what gets committed.
             comando_atualiza.ExecuteNonQuery()
-            comando_con_cod.CommandText = "update seg_proposta set codigogrupo=1 where codigogrupo=0"
-            comando_con_cod.ExecuteNonQuery()
+            comando_upd.CommandText = "update seg_proposta set codigogrupo=1 where codigogrupo=0"
+            comando_upd.ExecuteNonQuery()
             transacao.Commit()
             cn.Close()
             Return True
@@ -85,16 +85,16 @@ Partial Public Class frmAtualizacao
             .Parameters.Add("pversao", OleDb.OleDbType.VarChar)
             .Parameters("pversao").Value = wc_versaotroca
         End With
-        Dim comando_con_cod As New OleDb.OleDbCommand
-        comando_con_cod.Connection = cn
-        Dim comando_ccs As New OleDb.OleDbCommand
-        comando_ccs.Connection = cn
-        Dim comando_ins_par As New OleDb.OleDbCommand
-        comando_ins_par.Connection = cn
-        Dim comando_ins_ao As New OleDb.OleDbCommand
-        comando_ins_ao.Connection = cn
-        Dim comando_ins_ao_help As New OleDb.OleDbCommand
-        comando_ins_ao_help.Connection = cn
+        Dim comando_upd As New OleDb.OleDbCommand
+        comando_upd.Connection = cn
+        Dim comando_alt As New OleDb.OleDbCommand
+        comando_alt.Connection = cn
+        Dim comando_ins_help As New OleDb.OleDbCommand
+        comando_ins_help.Connection = cn
+        Dim comando_cria_tab As New OleDb.OleDbCommand
+        comando_cria_tab.Connection = cn
+        Dim comando_dados As New OleDb.OleDbCommand
+        comando_dados.Connection = cn
         Dim comando_acesso As New OleDb.OleDbCommand
         comando_acesso.Connection = cn
         Dim transacao As OleDb.OleDbTransaction
@@ -111,22 +111,22 @@ Partial Public Class frmAtualizacao
         transacao = cn.BeginTransaction
 
         comando_atualiza.Transaction = transacao
-        comando_con_cod.Transaction = transacao
-        comando_ccs.Transaction = transacao
-        comando_ins_par.Transaction = transacao
-        comando_ins_ao.Transaction = transacao
-        comando_ins_ao_help.Transaction = transacao
+        comando_upd.Transaction = transacao
+        comando_alt.Transaction = transacao
+        comando_ins_help.Transaction = transacao
+        comando_cria_tab.Transaction = transacao
+        comando_dados.Transaction = transacao
         comando_acesso.Transaction = transacao
 
         Try
-            With comando_ins_ao
+            With comando_cria_tab
                 ' Identity numbers rows from 1 in insert order, so the rows below get codes 1 to
                 ' 6. Assistance to the vehicle is 1 and other requests is 6. Reordering the
                 ' inserts changes what each code means.
                 .CommandText = "create table apoioatendimento (codigo int identity(1,1),descricao varchar(50))"
                 .ExecuteNonQuery()
             End With
-            With comando_ins_ao_help
+            With comando_dados
                 .CommandText = "insert into apoioatendimento (descricao) values ('PEDIDO DE ASSISTÊNCIA AO VEÍCULO')"
                 .ExecuteNonQuery()
                 .CommandText = "insert into apoioatendimento (descricao) values ('PEDIDO DE ASSISTÊNCIA A RESIDÊNCIA')"
@@ -141,17 +141,17 @@ Partial Public Class frmAtualizacao
                 .ExecuteNonQuery()
             End With
 
-            With comando_ins_ao
+            With comando_cria_tab
                 .CommandText = "create table apoiostatusatendimento (codigo int identity(1,1),descricao varchar(20))"
                 .ExecuteNonQuery()
             End With
-            With comando_ins_ao_help
+            With comando_dados
                 ' This is the only status seeded, so it takes code 1 in the new table.
                 .CommandText = "insert into apoiostatusatendimento (descricao) values ('INDEFINIDO')"
                 .ExecuteNonQuery()
             End With
 
-            With comando_ins_ao
+            With comando_cria_tab
                 ' Hora holds at most five characters, such as "14:30".
                 .CommandText = "create table atendimentocliente (chave int identity(1,1),codcli int default 0,codigotipo int default 0,codigostatus int default 0,codigousuario int default 0,data smalldatetime,hora varchar(05),historico text)"
                 .ExecuteNonQuery()
@@ -185,52 +185,52 @@ Partial Public Class frmAtualizacao
 
             ' The column is added and filled by separate commands. A single batch that mentions
             ' the new column is compiled before the column exists.
-            With comando_ccs
+            With comando_alt
                 .CommandText = "alter table seg_proposta add datacadastroproposta smalldatetime"
                 .ExecuteNonQuery()
             End With
-            With comando_ins_ao_help
+            With comando_dados
                 ' Existing proposals take their issue date as the registration date, so the new
                 ' column is never empty for old rows.
                 .CommandText = "Update seg_proposta set datacadastroproposta=dtemissao"
                 .ExecuteNonQuery()
             End With
 
-            With comando_ccs
+            With comando_alt
                 .CommandText = "alter table padroesimpressao add A_SINISTRO varchar(01)"
                 .ExecuteNonQuery()
             End With
-            With comando_ins_ao_help
+            With comando_dados
                 ' Existing print settings start at 'N'. The column has no default, so rows added
                 ' later get null unless the insert sets it.
                 .CommandText = "Update padroesimpressao set A_SINISTRO='N'"
                 .ExecuteNonQuery()
             End With
 
-            With comando_ccs
+            With comando_alt
                 .CommandText = "alter table padroesimpressao add R_SINISTRO varchar(01)"
                 .ExecuteNonQuery()
             End With
-            With comando_ins_ao_help
+            With comando_dados
                 .CommandText = "Update padroesimpressao set R_SINISTRO='N'"
                 .ExecuteNonQuery()
             End With
 
-            With comando_ccs
+            With comando_alt
                 .CommandText = "alter table padroesimpressao add P_SINISTRO varchar(01)"
                 .ExecuteNonQuery()
             End With
-            With comando_ins_ao_help
+            With comando_dados
                 .CommandText = "Update padroesimpressao set P_SINISTRO='N'"
                 .ExecuteNonQuery()
             End With
 
             ' Only rows with exactly 0 are filled from valor. Rows with any other value are left
             ' alone, and null rows are not matched by "= 0".
-            comando_con_cod.CommandText = "Update seg_parcelas set parcelacalculo=valor where parcelacalculo=0"
-            comando_con_cod.ExecuteNonQuery()
+            comando_upd.CommandText = "Update seg_parcelas set parcelacalculo=valor where parcelacalculo=0"
+            comando_upd.ExecuteNonQuery()
 
-            With comando_ins_par
+            With comando_ins_help
                 ' Help page numbers are stored as text so that the leading zero in '0260' is kept.
                 .CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmStatusTelemarketing','0260','Status de Telemarketing')"
                 .ExecuteNonQuery()
