@@ -310,12 +310,12 @@ Partial Public Class frmAtualizacao
             .Parameters("pversao").Value = wc_versaotroca
         End With
 
-        Dim comando_fix1 As New OleDb.OleDbCommand
-        comando_fix1.Connection = cn
-        Dim comando_con1 As New OleDb.OleDbCommand
-        comando_con1.Connection = cn
-        Dim comando_fix2 As New OleDb.OleDbCommand
-        comando_fix2.Connection = cn
+        Dim comando_fix_data As New OleDb.OleDbCommand
+        comando_fix_data.Connection = cn
+        Dim comando_con_grupo As New OleDb.OleDbCommand
+        comando_con_grupo.Connection = cn
+        Dim comando_fix_grupo As New OleDb.OleDbCommand
+        comando_fix_grupo.Connection = cn
 
         Dim transacao As OleDb.OleDbTransaction
 
@@ -331,30 +331,30 @@ Partial Public Class frmAtualizacao
         transacao = cn.BeginTransaction
 
         comando_atualiza.Transaction = transacao
-        comando_fix1.Transaction = transacao
-        comando_con1.Transaction = transacao
-        comando_fix2.Transaction = transacao
+        comando_fix_data.Transaction = transacao
+        comando_con_grupo.Transaction = transacao
+        comando_fix_grupo.Transaction = transacao
 
         Try
             comando_atualiza.ExecuteNonQuery()
 
             ' Only rows that do not hold a valid date are touched, so registration dates already
             ' set are kept.
-            comando_fix1.CommandText = "update seg_proposta set datacadastroproposta=dtemissao where not isdate(datacadastroproposta)"
-            comando_fix1.ExecuteNonQuery()
+            comando_fix_data.CommandText = "update seg_proposta set datacadastroproposta=dtemissao where not isdate(datacadastroproposta)"
+            comando_fix_data.ExecuteNonQuery()
 
-            comando_con1.CommandText = "select top 1 codigogrupo from gruposproposta order by codigogrupo"
+            comando_con_grupo.CommandText = "select top 1 codigogrupo from gruposproposta order by codigogrupo"
             ' Only the lowest existing group code is read. If gruposproposta is empty,
             ' ExecuteScalar returns Nothing and CInt gives 0, so the update below sets 0 where it
             ' is already 0 and changes nothing. A DBNull code makes CInt throw, which rolls back
             ' the whole step.
-            Dim codigogrupo As Integer = CInt(comando_con1.ExecuteScalar)
+            Dim codigogrupo As Integer = CInt(comando_con_grupo.ExecuteScalar)
             ' Proposals with group 0 move to the lowest group. For example, with groups 3 and 7
             ' they become 3, whereas the 344 to 345 step hard-coded 1.
-            comando_fix2.CommandText = "update seg_proposta set codigogrupo=@pcodigogrupo where codigogrupo=0"
-            comando_fix2.Parameters.Add("pcodigogrupo", OleDb.OleDbType.Integer)
-            comando_fix2.Parameters("pcodigogrupo").Value = codigogrupo
-            comando_fix2.ExecuteNonQuery()
+            comando_fix_grupo.CommandText = "update seg_proposta set codigogrupo=@pcodigogrupo where codigogrupo=0"
+            comando_fix_grupo.Parameters.Add("pcodigogrupo", OleDb.OleDbType.Integer)
+            comando_fix_grupo.Parameters("pcodigogrupo").Value = codigogrupo
+            comando_fix_grupo.ExecuteNonQuery()
 
             transacao.Commit()
             cn.Close()
