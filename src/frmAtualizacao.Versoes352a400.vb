@@ -39,9 +39,6 @@ Partial Public Class frmAtualizacao
         cmdalterversao.Parameters.Add("pversao", OleDb.OleDbType.VarChar)
         cmdalterversao.Parameters("pversao").Value = wc_versaotroca
 
-        Dim cmdalterdoc As New OleDb.OleDbCommand
-        cmdalterdoc.Connection = cn
-
         Dim cmdalter As New OleDb.OleDbCommand
         cmdalter.Connection = cn
 
@@ -54,9 +51,6 @@ Partial Public Class frmAtualizacao
 
         Dim cmdacessoweb As New OleDb.OleDbCommand
         cmdacessoweb.Connection = cn
-
-        Dim cmdfluxoseguradora As New OleDb.OleDbCommand
-        cmdfluxoseguradora.Connection = cn
 
 
         ' abrir_cn may leave cn open before it throws. It is closed here so a failed open does not
@@ -78,13 +72,11 @@ Partial Public Class frmAtualizacao
 
         'associar todas as transacoes
         cmdalterversao.Transaction = transacao
-        cmdalterdoc.Transaction = transacao
         cmdtabelas.Transaction = transacao 'criar tabelas
         cmdalter.Transaction = transacao  'alterar campos
         cmdhelp.Transaction = transacao
         cmdacessoweb.Transaction = transacao
         cmdsegcliente.Transaction = transacao
-        cmdfluxoseguradora.Transaction = transacao
         cmdlercliente.Transaction = transacao
         Dim cmdlercli As OleDb.OleDbDataAdapter
 
