@@ -49,8 +49,8 @@ Partial Public Class frmAtualizacao
         Dim cmdhelp As New OleDb.OleDbCommand
         cmdhelp.Connection = cn
 
-        Dim cmdacessoweb As New OleDb.OleDbCommand
-        cmdacessoweb.Connection = cn
+        Dim cmddados As New OleDb.OleDbCommand
+        cmddados.Connection = cn
 
 
         ' abrir_cn may leave cn open before it throws. It is closed here so a failed open does not
@@ -75,7 +75,7 @@ Partial Public Class frmAtualizacao
         cmdtabelas.Transaction = transacao 'criar tabelas
         cmdalter.Transaction = transacao  'alterar campos
         cmdhelp.Transaction = transacao
-        cmdacessoweb.Transaction = transacao
+        cmddados.Transaction = transacao
         cmdsegcliente.Transaction = transacao
         cmdlercliente.Transaction = transacao
         Dim cmdlercli As OleDb.OleDbDataAdapter
@@ -85,32 +85,32 @@ Partial Public Class frmAtualizacao
             ''CRIAR CONTROLE DE OPERACAO DA PROPOSTA
             cmdtabelas.CommandText = "create table apoiooperacaoproposta (codigo int primary key,descricao varchar(20))"
             cmdtabelas.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoiooperacaoproposta (codigo,descricao) values (1,'NOVO')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoiooperacaoproposta (codigo,descricao) values (2,'ALTERAÇÃO')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoiooperacaoproposta (codigo,descricao) values (3,'NOVO')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoiooperacaoproposta (codigo,descricao) values (4,'RENOVAÇÃO')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoiooperacaoproposta (codigo,descricao) values (5,'ENDOSSO')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoiooperacaoproposta (codigo,descricao) values (6,'CANCELAMENTO')"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoiooperacaoproposta (codigo,descricao) values (1,'NOVO')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoiooperacaoproposta (codigo,descricao) values (2,'ALTERAÇÃO')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoiooperacaoproposta (codigo,descricao) values (3,'NOVO')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoiooperacaoproposta (codigo,descricao) values (4,'RENOVAÇÃO')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoiooperacaoproposta (codigo,descricao) values (5,'ENDOSSO')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoiooperacaoproposta (codigo,descricao) values (6,'CANCELAMENTO')"
+            cmddados.ExecuteNonQuery()
 
             ''CONTROLE DA BANDEIRA DE CARTÃO
             cmdtabelas.CommandText = "create table apoiobandeiracartao (codigo int identity(1,1) primary key,descricao varchar(25))"
             cmdtabelas.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoiobandeiracartao (descricao) values ('VISA')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoiobandeiracartao (descricao) values ('MASTERCARD')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoiobandeiracartao (descricao) values ('AMERICAN EXPRESS')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoiobandeiracartao (descricao) values ('DINERS')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoiobandeiracartao (descricao) values ('PORTO SEGURO VISA')"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoiobandeiracartao (descricao) values ('VISA')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoiobandeiracartao (descricao) values ('MASTERCARD')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoiobandeiracartao (descricao) values ('AMERICAN EXPRESS')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoiobandeiracartao (descricao) values ('DINERS')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoiobandeiracartao (descricao) values ('PORTO SEGURO VISA')"
+            cmddados.ExecuteNonQuery()
 
             ''CRIAR TABELA DE CARTÕES DO CLIENTE
             cmdtabelas.CommandText = "create table cartoescliente (chave int identity(1,1) primary key,codcli int,codbandeira int, ncartao varchar(20),validade varchar(5),obs varchar(20))"
@@ -121,538 +121,538 @@ Partial Public Class frmAtualizacao
             cmdtabelas.ExecuteNonQuery()
             ' This row goes in first, so on the new table it holds chcodsusep 1. The whole list
             ' adds 100 rows, keyed 1 to 100 in insertion order.
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('00000','INDETERMINADO')"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('00000','INDETERMINADO')"
+            cmddados.ExecuteNonQuery()
 
             ' nomesusep is varchar(20), and several names in this list are exactly 20 characters
             ' long. A longer name added here would not fit the column.
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06513','ACE SEGURADORA')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('00515','AGF SAÚDE')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('08737','AIG BRASIL')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06467','ALFA SEGUROS')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05045','ALIANÇA DA BAHIA')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06785','ALIANÇA DO BRASIL')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05177','ALLIANZ')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05819','AMERICAN LIFE')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06777','APS SEGURADORA')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('02143','ASSURANT')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05533','ATLÂNTICA SEGUROS')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06998','ÁUREA SEGUROS')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05355','AZUL SEGUROS')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05274','BANESTES SEGUROS')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05231','BCS SEGUROS')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('01414','BERKLEY SEGUROS')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05312','BRADESCO AUTO/RE')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06866','BRADESCO PREVIDÊNCIA')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05711','BRADESCO SAÚDE')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05444','BRADESCO SEGUROS')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('04707','BRASILPREV')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05622','BRASILSAÚDE')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06181','BRASILVEÍCULOS')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('02119','BVA SEGUROS')"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06513','ACE SEGURADORA')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('00515','AGF SAÚDE')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('08737','AIG BRASIL')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06467','ALFA SEGUROS')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05045','ALIANÇA DA BAHIA')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06785','ALIANÇA DO BRASIL')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05177','ALLIANZ')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05819','AMERICAN LIFE')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06777','APS SEGURADORA')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('02143','ASSURANT')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05533','ATLÂNTICA SEGUROS')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06998','ÁUREA SEGUROS')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05355','AZUL SEGUROS')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05274','BANESTES SEGUROS')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05231','BCS SEGUROS')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('01414','BERKLEY SEGUROS')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05312','BRADESCO AUTO/RE')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06866','BRADESCO PREVIDÊNCIA')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05711','BRADESCO SAÚDE')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05444','BRADESCO SEGUROS')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('04707','BRASILPREV')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05622','BRASILSAÚDE')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06181','BRASILVEÍCULOS')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('02119','BVA SEGUROS')"
+            cmddados.ExecuteNonQuery()
 
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05631','CAIXA SEGUROS')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('08141','CAIXA VIDA')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06548','CARDIF')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06017','CENTAURO')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05011','CHUBB DO BRASIL')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06246','CIA. SAÚDE')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06122','CIGNA')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06912','CONAPP')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05053','CONFIANÇA SEGUROS')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06688','COSESP')"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05631','CAIXA SEGUROS')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('08141','CAIXA VIDA')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06548','CARDIF')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06017','CENTAURO')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05011','CHUBB DO BRASIL')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06246','CIA. SAÚDE')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06122','CIGNA')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06912','CONAPP')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05053','CONFIANÇA SEGUROS')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06688','COSESP')"
+            cmddados.ExecuteNonQuery()
 
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05690','EXCELSIOR')"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05690','EXCELSIOR')"
+            cmddados.ExecuteNonQuery()
 
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05002','FEDERAL DE SEGUROS')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('01147','FEDERAL VIDA')"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05002','FEDERAL DE SEGUROS')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('01147','FEDERAL VIDA')"
+            cmddados.ExecuteNonQuery()
 
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05908','GENERALI')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06696','GERLING')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06955','GRALHA AZUL')"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05908','GENERALI')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06696','GERLING')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06955','GRALHA AZUL')"
+            cmddados.ExecuteNonQuery()
 
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06572','HDI SEGUROS')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06106','HSBC SEGUROS')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('04740','HSBC VIDA')"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06572','HDI SEGUROS')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06106','HSBC SEGUROS')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('04740','HSBC VIDA')"
+            cmddados.ExecuteNonQuery()
 
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05142','ICATU')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05843','INDIANA')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06173','INVESTPREV')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05321','ITAUSEG')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('00884','ITAUSEG SAÚDE')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05215','ITAUVIDA')"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05142','ICATU')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05843','INDIANA')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06173','INVESTPREV')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05321','ITAUSEG')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('00884','ITAUSEG SAÚDE')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05215','ITAUVIDA')"
+            cmddados.ExecuteNonQuery()
 
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05436','J. MALUCELLI')"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05436','J. MALUCELLI')"
+            cmddados.ExecuteNonQuery()
 
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06360','KYOEI')"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06360','KYOEI')"
+            cmddados.ExecuteNonQuery()
 
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05185','LIBERTY')"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05185','LIBERTY')"
+            cmddados.ExecuteNonQuery()
 
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05665','MAPFRE')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('04561','MAPFRE NOSSA CAIXA')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06238','MAPFRE VERA CRUZ')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06858','MARES-MAPFRE')"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05665','MAPFRE')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('04561','MAPFRE NOSSA CAIXA')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06238','MAPFRE VERA CRUZ')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06858','MARES-MAPFRE')"
+            cmddados.ExecuteNonQuery()
 
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05720','MARÍTIMA')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('00477','MARÍTIMA SAÚDE')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06084','MBM SEGURADORA')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06351','METLIFE BRASIL')"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05720','MARÍTIMA')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('00477','MARÍTIMA SAÚDE')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06084','MBM SEGURADORA')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06351','METLIFE BRASIL')"
+            cmddados.ExecuteNonQuery()
 
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05495','MINAS BRASIL')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06157','MINAS-BRASIL VIDA')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06602','MITSUI SUMITOMO')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('02101','MONGERAL')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06131','MUTUAL SEGUROS')"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05495','MINAS BRASIL')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06157','MINAS-BRASIL VIDA')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06602','MITSUI SUMITOMO')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('02101','MONGERAL')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06131','MUTUAL SEGUROS')"
+            cmddados.ExecuteNonQuery()
 
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05754','NOBRE SEGUROS')"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05754','NOBRE SEGUROS')"
+            cmddados.ExecuteNonQuery()
 
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06980','NOTRE DAME')"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06980','NOTRE DAME')"
+            cmddados.ExecuteNonQuery()
 
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06653','PANAMERICANA')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06041','PARANASEG')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05886','PORTO SEGURO')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('00582','PORTO SEGURO SAÚDE')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06033','PORTO VIDA')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05193','PREVIDÊNCIA DO SUL')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05282','PRUDENTIAL DO BRASIL')"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06653','PANAMERICANA')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06041','PARANASEG')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05886','PORTO SEGURO')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('00582','PORTO SEGURO SAÚDE')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06033','PORTO VIDA')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05193','PREVIDÊNCIA DO SUL')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05282','PRUDENTIAL DO BRASIL')"
+            cmddados.ExecuteNonQuery()
 
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05941','QBE BRASIL')"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05941','QBE BRASIL')"
+            cmddados.ExecuteNonQuery()
 
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('03816','REAL TOKIO MARINE')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06751','ROYAL & SUNALLIANCE')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06921','RURAL')"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('03816','REAL TOKIO MARINE')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06751','ROYAL & SUNALLIANCE')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06921','RURAL')"
+            cmddados.ExecuteNonQuery()
 
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('01007','SABEMI')"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('01007','SABEMI')"
+            cmddados.ExecuteNonQuery()
 
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('09938','SAFRA VIDA')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05118','SALIC')"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('09938','SAFRA VIDA')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05118','SALIC')"
+            cmddados.ExecuteNonQuery()
 
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05070','SANTANDER SEGUROS')"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05070','SANTANDER SEGUROS')"
+            cmddados.ExecuteNonQuery()
 
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('00043','SAÚDE S/A')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06335','SBCE')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('02763','SECREB')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06831','SINAF')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06220','SULASEG')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05878','SULINA SEGURADORA')"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('00043','SAÚDE S/A')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06335','SBCE')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('02763','SECREB')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06831','SINAF')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06220','SULASEG')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05878','SULINA SEGURADORA')"
+            cmddados.ExecuteNonQuery()
 
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05151','TOKIO MARINE BRASIL')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06190','TOKIO MARINE SEGUROS')"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05151','TOKIO MARINE BRASIL')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06190','TOKIO MARINE SEGUROS')"
+            cmddados.ExecuteNonQuery()
 
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06769','UBF SEGUROS')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05983','UNIBANCO')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('00361','UNIBANCO AIG SAÚDE')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05096','UNIBANCO AIG VIDA')"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06769','UBF SEGUROS')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05983','UNIBANCO')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('00361','UNIBANCO AIG SAÚDE')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('05096','UNIBANCO AIG VIDA')"
+            cmddados.ExecuteNonQuery()
 
 
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06947','UNIMED')"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06947','UNIMED')"
+            cmddados.ExecuteNonQuery()
 
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('00701','UNIMED SAÚDE')"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('00701','UNIMED SAÚDE')"
+            cmddados.ExecuteNonQuery()
 
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06378','VIDA SEGURADORA')"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06378','VIDA SEGURADORA')"
+            cmddados.ExecuteNonQuery()
 
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06416','YASUDA')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06203','ZURICH SEGUROS')"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06416','YASUDA')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into seguradoras_susep (codigosusep,nomesusep) values ('06203','ZURICH SEGUROS')"
+            cmddados.ExecuteNonQuery()
 
             ''CRIAR TABELA DE LICENCAS
             cmdtabelas.CommandText = "create table apoiolicencia (codigo int primary key,descricao varchar(10))"
             cmdtabelas.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoiolicencia (codigo,descricao) values (1,'AUTOMÓVEL')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoiolicencia (codigo,descricao) values (2,'CAMINHÃO')"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoiolicencia (codigo,descricao) values (1,'AUTOMÓVEL')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoiolicencia (codigo,descricao) values (2,'CAMINHÃO')"
+            cmddados.ExecuteNonQuery()
 
             ''CRIAR TABELA DE PROFISSÃO
             ''Classificação Brasileira de Ocupações - www.mtecbo.gov.br
             cmdtabelas.CommandText = "create table apoioprofissao (codigo int identity(1,1) primary key,descricao varchar(60))"
             cmdtabelas.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioprofissao (descricao) values ('INDEFINIDO')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioprofissao (descricao) values ('ADMINISTRADOR DE EMPRESA')"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioprofissao (descricao) values ('INDEFINIDO')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioprofissao (descricao) values ('ADMINISTRADOR DE EMPRESA')"
+            cmddados.ExecuteNonQuery()
 
-            cmdacessoweb.CommandText = "insert into apoioprofissao (descricao) values ('ADVOGADO')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioprofissao (descricao) values ('ANALISTA DE SISTEMA')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioprofissao (descricao) values ('ARQUITETO')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioprofissao (descricao) values ('ATOR')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioprofissao (descricao) values ('BANCÁRIO')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioprofissao (descricao) values ('CABELEIREIRO')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioprofissao (descricao) values ('CONSULTOR')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioprofissao (descricao) values ('CORRETOR DE IMÓVEIS')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioprofissao (descricao) values ('CORRETOR DE SEGUROS')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioprofissao (descricao) values ('CORRETOR DE VALORES')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioprofissao (descricao) values ('DENTISTA')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioprofissao (descricao) values ('DESIGNER')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioprofissao (descricao) values ('EMPRESÁRIO COMÉRCIO')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioprofissao (descricao) values ('EMPRESÁRIO INDÚSTRIA')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioprofissao (descricao) values ('EMPRESÁRIO SERVIÇOS')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioprofissao (descricao) values ('ENFERMEIRO')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioprofissao (descricao) values ('ENGENHEIRO')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioprofissao (descricao) values ('ESTAGIÁRIO')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioprofissao (descricao) values ('ESTETICISTA')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioprofissao (descricao) values ('FARMACÊUTICO')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioprofissao (descricao) values ('FISIOTERAPEUTA')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioprofissao (descricao) values ('FONOAUDIÓLOGO')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioprofissao (descricao) values ('FOTÓGRAFO')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioprofissao (descricao) values ('FUNCIONÁRIO EMPRESA PRIVADA')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioprofissao (descricao) values ('FUNCIONÁRIO PÚBLICO ESTADUAL')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioprofissao (descricao) values ('FUNCIONÁRIO PÚBLICO FEDERAL')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioprofissao (descricao) values ('FUNCIONÁRIO PÚBLICO MUNICIPAL')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioprofissao (descricao) values ('JORNALISTA/RADIALISTA')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioprofissao (descricao) values ('MECÂNICO')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioprofissao (descricao) values ('MÉDICO')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioprofissao (descricao) values ('METALÚRGICO')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioprofissao (descricao) values ('MILITAR')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioprofissao (descricao) values ('MOTORISTA')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioprofissao (descricao) values ('NUTRICIONISTA')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioprofissao (descricao) values ('POLICIAL')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioprofissao (descricao) values ('PROFESSOR (ED FÍSICA/PERSONAL TRAINER)')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioprofissao (descricao) values ('PROFESSOR (ENSINO BÁSICO/MÉDIO/FUND/SUPERIOR)')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioprofissao (descricao) values ('PSICÓLOGO')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioprofissao (descricao) values ('PUBLICITÁRIO')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioprofissao (descricao) values ('REPRESENTANTE COMERCIAL')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioprofissao (descricao) values ('SECRETÁRIA')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioprofissao (descricao) values ('VENDEDOR')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioprofissao (descricao) values ('VETERINÁRIO')"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioprofissao (descricao) values ('ADVOGADO')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioprofissao (descricao) values ('ANALISTA DE SISTEMA')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioprofissao (descricao) values ('ARQUITETO')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioprofissao (descricao) values ('ATOR')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioprofissao (descricao) values ('BANCÁRIO')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioprofissao (descricao) values ('CABELEIREIRO')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioprofissao (descricao) values ('CONSULTOR')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioprofissao (descricao) values ('CORRETOR DE IMÓVEIS')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioprofissao (descricao) values ('CORRETOR DE SEGUROS')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioprofissao (descricao) values ('CORRETOR DE VALORES')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioprofissao (descricao) values ('DENTISTA')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioprofissao (descricao) values ('DESIGNER')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioprofissao (descricao) values ('EMPRESÁRIO COMÉRCIO')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioprofissao (descricao) values ('EMPRESÁRIO INDÚSTRIA')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioprofissao (descricao) values ('EMPRESÁRIO SERVIÇOS')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioprofissao (descricao) values ('ENFERMEIRO')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioprofissao (descricao) values ('ENGENHEIRO')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioprofissao (descricao) values ('ESTAGIÁRIO')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioprofissao (descricao) values ('ESTETICISTA')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioprofissao (descricao) values ('FARMACÊUTICO')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioprofissao (descricao) values ('FISIOTERAPEUTA')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioprofissao (descricao) values ('FONOAUDIÓLOGO')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioprofissao (descricao) values ('FOTÓGRAFO')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioprofissao (descricao) values ('FUNCIONÁRIO EMPRESA PRIVADA')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioprofissao (descricao) values ('FUNCIONÁRIO PÚBLICO ESTADUAL')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioprofissao (descricao) values ('FUNCIONÁRIO PÚBLICO FEDERAL')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioprofissao (descricao) values ('FUNCIONÁRIO PÚBLICO MUNICIPAL')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioprofissao (descricao) values ('JORNALISTA/RADIALISTA')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioprofissao (descricao) values ('MECÂNICO')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioprofissao (descricao) values ('MÉDICO')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioprofissao (descricao) values ('METALÚRGICO')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioprofissao (descricao) values ('MILITAR')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioprofissao (descricao) values ('MOTORISTA')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioprofissao (descricao) values ('NUTRICIONISTA')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioprofissao (descricao) values ('POLICIAL')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioprofissao (descricao) values ('PROFESSOR (ED FÍSICA/PERSONAL TRAINER)')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioprofissao (descricao) values ('PROFESSOR (ENSINO BÁSICO/MÉDIO/FUND/SUPERIOR)')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioprofissao (descricao) values ('PSICÓLOGO')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioprofissao (descricao) values ('PUBLICITÁRIO')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioprofissao (descricao) values ('REPRESENTANTE COMERCIAL')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioprofissao (descricao) values ('SECRETÁRIA')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioprofissao (descricao) values ('VENDEDOR')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioprofissao (descricao) values ('VETERINÁRIO')"
+            cmddados.ExecuteNonQuery()
 
             ''CRIAR TABELA DE RAMO DE ATIVIDADE (SISTEMA AVISA)
             cmdtabelas.CommandText = "create table apoioatividade (codigo int identity(1,1) primary key,descricao varchar(60))"
             cmdtabelas.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('INDEFINIDO')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('ADMINISTRACAO,EMPREENDIMENTOS E REPRESENTACOES')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('AGROPECUARIA E AGRICOLA')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('ALIMENTICIO')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('ATACADO E VAREJO')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('AUTO ESCOLA')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('BANCOS')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('CERAMICA, PISOS, AZULEJOS')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('COLETORES DE LIXO')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('COMERCIO AUTOMOVEIS')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('COMERCIO DE PLASTICOS')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('COMERCIO DE SUCATAS, FERRO, ACO, METAIS, ETC')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('CONFECCOES (COMERCIO DE ROUPAS, OUTROS)')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('CONSTRUTORA / TERRAPLENAGEM')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('CORRETORAS (SEGUROS/BOLSA DE VALORES/OUTROS)')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('DISTRIBUIDORA DE BEBIDAS')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('DISTRIBUIDORA DE GAS')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('DISTRIBUIDORA DE VIDROS')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('EDITORAS / GRAFICAS')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('EMBALAGENS')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('ENGENHARIA')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('ESCOLA, COLEGIO, FACULDADE')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('FERTILIZANTES')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('FLORICULTURA (FLORES, PLANTAS, ETC)')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('HORTIFRUTIGRANJEIRO')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('IGREJAS')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('IMPORTACAO E EXPORTACAO')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('INDUSTRIA E COMERCIO')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('INDUSTRIA METALURGICA')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('INDUSTRIA TEXTIL')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('INFORMATICA')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('LABORATORIOS (FARMACEUTICOS, QUIMICOS E OUTROS')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('LATICINIOS')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('LOCADORA BALCAO')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('LOCADORA COM CONTRATO')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('MATERIAL DE CONSTRUCAO')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('MINERACAO')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('MOVEIS (COMERCIO DE MOVEIS, LOJAS))')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('ONIBUS DE TURISMO')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('ORGAO PUBLICO (EXCLUINDO PREFEITURAS)')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('OUTROS RAMOS')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('PAPEL E CELULOSE')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('PESSOA FISICA')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('PNEUS')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('PREFEITURA')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('PRODUTOS QUIMICOS')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('PUBLICIDADE')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('RADIO, TELEVISAO E JORNAL')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('SEGURADORAS')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('SEGURANCA E VIGILANCIA')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('SINDICATOS, COOPERATIVAS E ASSOCIACOES')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('SUPERMERCADOS')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('TELECOMUNICACOES')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('TRANSPORTADORAS/DISTRIBUIDORA DIVERSAS')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('TRANSPORTES DE VALORES')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('TURISMO')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioatividade (descricao) values ('USINAS ACUCAREIRAS')"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('INDEFINIDO')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('ADMINISTRACAO,EMPREENDIMENTOS E REPRESENTACOES')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('AGROPECUARIA E AGRICOLA')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('ALIMENTICIO')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('ATACADO E VAREJO')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('AUTO ESCOLA')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('BANCOS')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('CERAMICA, PISOS, AZULEJOS')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('COLETORES DE LIXO')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('COMERCIO AUTOMOVEIS')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('COMERCIO DE PLASTICOS')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('COMERCIO DE SUCATAS, FERRO, ACO, METAIS, ETC')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('CONFECCOES (COMERCIO DE ROUPAS, OUTROS)')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('CONSTRUTORA / TERRAPLENAGEM')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('CORRETORAS (SEGUROS/BOLSA DE VALORES/OUTROS)')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('DISTRIBUIDORA DE BEBIDAS')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('DISTRIBUIDORA DE GAS')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('DISTRIBUIDORA DE VIDROS')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('EDITORAS / GRAFICAS')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('EMBALAGENS')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('ENGENHARIA')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('ESCOLA, COLEGIO, FACULDADE')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('FERTILIZANTES')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('FLORICULTURA (FLORES, PLANTAS, ETC)')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('HORTIFRUTIGRANJEIRO')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('IGREJAS')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('IMPORTACAO E EXPORTACAO')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('INDUSTRIA E COMERCIO')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('INDUSTRIA METALURGICA')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('INDUSTRIA TEXTIL')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('INFORMATICA')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('LABORATORIOS (FARMACEUTICOS, QUIMICOS E OUTROS')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('LATICINIOS')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('LOCADORA BALCAO')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('LOCADORA COM CONTRATO')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('MATERIAL DE CONSTRUCAO')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('MINERACAO')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('MOVEIS (COMERCIO DE MOVEIS, LOJAS))')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('ONIBUS DE TURISMO')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('ORGAO PUBLICO (EXCLUINDO PREFEITURAS)')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('OUTROS RAMOS')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('PAPEL E CELULOSE')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('PESSOA FISICA')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('PNEUS')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('PREFEITURA')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('PRODUTOS QUIMICOS')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('PUBLICIDADE')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('RADIO, TELEVISAO E JORNAL')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('SEGURADORAS')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('SEGURANCA E VIGILANCIA')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('SINDICATOS, COOPERATIVAS E ASSOCIACOES')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('SUPERMERCADOS')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('TELECOMUNICACOES')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('TRANSPORTADORAS/DISTRIBUIDORA DIVERSAS')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('TRANSPORTES DE VALORES')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('TURISMO')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioatividade (descricao) values ('USINAS ACUCAREIRAS')"
+            cmddados.ExecuteNonQuery()
 
 
             ''CRIAR TABELA DE COMISSÕES ADIANTADA
             cmdtabelas.CommandText = "create table apoiocomissaoad (codigo varchar(01) primary key,descricao varchar(3))"
             cmdtabelas.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoiocomissaoad (codigo,descricao) values ('N','NÃO')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoiocomissaoad (codigo,descricao) values ('S','SIM')"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoiocomissaoad (codigo,descricao) values ('N','NÃO')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoiocomissaoad (codigo,descricao) values ('S','SIM')"
+            cmddados.ExecuteNonQuery()
 
             ''CRIAR TABELA DE COMISSÕES DIVIDIDA
             cmdtabelas.CommandText = "create table apoiocomissaodivide (codigo varchar(01) primary key,descricao varchar(3))"
             cmdtabelas.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoiocomissaodivide (codigo,descricao) values ('N','NÃO')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoiocomissaodivide (codigo,descricao) values ('S','SIM')"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoiocomissaodivide (codigo,descricao) values ('N','NÃO')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoiocomissaodivide (codigo,descricao) values ('S','SIM')"
+            cmddados.ExecuteNonQuery()
 
             ''OUTRO FORMATO PARA A QUANTIDADE
             cmdtabelas.CommandText = "create table apoiocomissaoqtd (codigo tinyint primary key,descricao varchar(5))"
             cmdtabelas.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoiocomissaoqtd (codigo,descricao) values (0,'LIVRE')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoiocomissaoqtd (codigo,descricao) values (1,'01')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoiocomissaoqtd (codigo,descricao) values (2,'02')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoiocomissaoqtd (codigo,descricao) values (3,'03')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoiocomissaoqtd (codigo,descricao) values (4,'04')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoiocomissaoqtd (codigo,descricao) values (5,'05')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoiocomissaoqtd (codigo,descricao) values (6,'06')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoiocomissaoqtd (codigo,descricao) values (7,'07')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoiocomissaoqtd (codigo,descricao) values (8,'08')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoiocomissaoqtd (codigo,descricao) values (9,'09')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoiocomissaoqtd (codigo,descricao) values (10,'10')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoiocomissaoqtd (codigo,descricao) values (11,'11')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoiocomissaoqtd (codigo,descricao) values (12,'12')"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoiocomissaoqtd (codigo,descricao) values (0,'LIVRE')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoiocomissaoqtd (codigo,descricao) values (1,'01')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoiocomissaoqtd (codigo,descricao) values (2,'02')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoiocomissaoqtd (codigo,descricao) values (3,'03')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoiocomissaoqtd (codigo,descricao) values (4,'04')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoiocomissaoqtd (codigo,descricao) values (5,'05')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoiocomissaoqtd (codigo,descricao) values (6,'06')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoiocomissaoqtd (codigo,descricao) values (7,'07')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoiocomissaoqtd (codigo,descricao) values (8,'08')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoiocomissaoqtd (codigo,descricao) values (9,'09')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoiocomissaoqtd (codigo,descricao) values (10,'10')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoiocomissaoqtd (codigo,descricao) values (11,'11')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoiocomissaoqtd (codigo,descricao) values (12,'12')"
+            cmddados.ExecuteNonQuery()
 
             ''CRIAR TABELA DE COMISSOES POR TIPO
             cmdtabelas.CommandText = "create table apoiocomissaotipo (codigo varchar(01) primary key,descricao varchar(12))"
             cmdtabelas.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoiocomissaotipo (codigo,descricao) values ('E','ESGOTAMENTO')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoiocomissaotipo (codigo,descricao) values ('F','PARCELADA')"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoiocomissaotipo (codigo,descricao) values ('E','ESGOTAMENTO')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoiocomissaotipo (codigo,descricao) values ('F','PARCELADA')"
+            cmddados.ExecuteNonQuery()
 
             ''STATUS DO RETORNO DA PENDENCIA
             cmdtabelas.CommandText = "create table apoiostatuspendencia (codigo int primary key,descricao varchar(20))"
             cmdtabelas.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoiostatuspendencia (codigo,descricao) values (0,'NOVO')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoiostatuspendencia (codigo,descricao) values (1,'EM ANDAMENTO')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoiostatuspendencia (codigo,descricao) values (2,'NOVO/EM ANDAMENTO')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoiostatuspendencia (codigo,descricao) values (3,'FECHADO')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoiostatuspendencia (codigo,descricao) values (4,'TODOS')"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoiostatuspendencia (codigo,descricao) values (0,'NOVO')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoiostatuspendencia (codigo,descricao) values (1,'EM ANDAMENTO')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoiostatuspendencia (codigo,descricao) values (2,'NOVO/EM ANDAMENTO')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoiostatuspendencia (codigo,descricao) values (3,'FECHADO')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoiostatuspendencia (codigo,descricao) values (4,'TODOS')"
+            cmddados.ExecuteNonQuery()
 
             ''STATUS DAS ETAPAS REAL DA PENDENCIA
             cmdtabelas.CommandText = "create table apoiostatuspendenciareal (codigo int primary key,descricao varchar(20))"
             cmdtabelas.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoiostatuspendenciareal (codigo,descricao) values (1,'NOVO')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoiostatuspendenciareal (codigo,descricao) values (2,'EM ANDAMENTO')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoiostatuspendenciareal (codigo,descricao) values (3,'FECHADO')"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoiostatuspendenciareal (codigo,descricao) values (1,'NOVO')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoiostatuspendenciareal (codigo,descricao) values (2,'EM ANDAMENTO')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoiostatuspendenciareal (codigo,descricao) values (3,'FECHADO')"
+            cmddados.ExecuteNonQuery()
 
             ''TABELAS DA AGENDA TELEFONICA
             cmdtabelas.CommandText = "create table tel_cab (chcabtel int identity(1,1) primary key,nome varchar(60),contato varchar(60),obs varchar(100))"
@@ -665,29 +665,29 @@ Partial Public Class frmAtualizacao
             ''TABELA DE RENDA
             cmdtabelas.CommandText = "create table apoiorenda (codigo int identity(1,1) primary key,descricao varchar(30))"
             cmdtabelas.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoiorenda (descricao) values ('NÃO INFORMADO')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoiorenda (descricao) values ('SEM RENDA')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoiorenda (descricao) values ('ATÉ R$ 2.500,00')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoiorenda (descricao) values ('DE R$ 2.500,01 A R$ 5.000,00')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoiorenda (descricao) values ('DE R$ 5.000,01 A R$ 10.000,00')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoiorenda (descricao) values ('ACIMA DE R$ 10.000,00')"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoiorenda (descricao) values ('NÃO INFORMADO')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoiorenda (descricao) values ('SEM RENDA')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoiorenda (descricao) values ('ATÉ R$ 2.500,00')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoiorenda (descricao) values ('DE R$ 2.500,01 A R$ 5.000,00')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoiorenda (descricao) values ('DE R$ 5.000,01 A R$ 10.000,00')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoiorenda (descricao) values ('ACIMA DE R$ 10.000,00')"
+            cmddados.ExecuteNonQuery()
 
 
             ''TABELA DE CONTA OU CARTÃO DO CLIENTE 
             cmdtabelas.CommandText = "create table apoioformapagcmp (codigo char(1) primary key,descricao varchar(30))"
             cmdtabelas.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioformapagcmp (codigo,descricao) values ('B','DADOS DE CONTA CORRENTE')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioformapagcmp (codigo,descricao) values ('C','DADOS DE CARTÃO DE CRÉDITO')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into apoioformapagcmp (codigo,descricao) values ('N','NENHUM')"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioformapagcmp (codigo,descricao) values ('B','DADOS DE CONTA CORRENTE')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioformapagcmp (codigo,descricao) values ('C','DADOS DE CARTÃO DE CRÉDITO')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into apoioformapagcmp (codigo,descricao) values ('N','NENHUM')"
+            cmddados.ExecuteNonQuery()
 
 
             ''INCLUIR CAMPOS EM TABELAS EXISTENTES
@@ -696,54 +696,54 @@ Partial Public Class frmAtualizacao
             cmdalter.ExecuteNonQuery()
             ' Only codtipoproposta 1 to 4 receive a value: 1 and 2 get 'N', 3 gets 'E', 4 gets
             ' 'C'. The column has no default, so any other proposal type row stays null.
-            cmdacessoweb.CommandText = "update apoiotipoproposta set endosso='N' where codtipoproposta=1 or codtipoproposta=2"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "update apoiotipoproposta set endosso='E' where codtipoproposta=3"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "update apoiotipoproposta set endosso='C' where codtipoproposta=4"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "update apoiotipoproposta set endosso='N' where codtipoproposta=1 or codtipoproposta=2"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "update apoiotipoproposta set endosso='E' where codtipoproposta=3"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "update apoiotipoproposta set endosso='C' where codtipoproposta=4"
+            cmddados.ExecuteNonQuery()
 
 
             ''incluir em forma de pagamento quais dados serao solcitados para pagamento
             cmdalter.CommandText = "alter table apoioformapag add tipodedado varchar(1)"
             cmdalter.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "update apoioformapag set tipodedado='N'"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "update apoioformapag set tipodedado='N'"
+            cmddados.ExecuteNonQuery()
             ' Order matters: the blanket 'N' above runs first, then these exact-description
             ' updates override it. A payment form spelled any other way, for example without the
             ' accent, stays 'N'. 'B' and 'C' match the codes of the new apoioformapagcmp table.
-            cmdacessoweb.CommandText = "update apoioformapag set tipodedado='B' where descricao='DÉBITO'"  ''conta corrente
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "update apoioformapag set tipodedado='C' where descricao='CARTÃO'"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "update apoioformapag set tipodedado='B' where descricao='DÉBITO'"  ''conta corrente
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "update apoioformapag set tipodedado='C' where descricao='CARTÃO'"
+            cmddados.ExecuteNonQuery()
 
             ''NÚMERICO
             cmdalter.CommandText = "alter table seg_parcelas add codbandeira int default 0"
             cmdalter.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "update seg_parcelas set codbandeira=0"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "update seg_parcelas set codbandeira=0"
+            cmddados.ExecuteNonQuery()
 
             ''CARACTER
             cmdalter.CommandText = "alter table seg_parcelas add ncartao varchar(20)"
             cmdalter.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "update seg_parcelas set ncartao=''"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "update seg_parcelas set ncartao=''"
+            cmddados.ExecuteNonQuery()
 
             cmdalter.CommandText = "alter table seg_parcelas add validadecartao varchar(5)"
             cmdalter.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "update seg_parcelas set validadecartao=''"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "update seg_parcelas set validadecartao=''"
+            cmddados.ExecuteNonQuery()
 
             cmdalter.CommandText = "alter table seg_parcelas add obscartao varchar(20)"
             cmdalter.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "update seg_parcelas set obscartao=''"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "update seg_parcelas set obscartao=''"
+            cmddados.ExecuteNonQuery()
 
             ''SEGURADORAS COMISSAO
             cmdalter.CommandText = "alter table seguradorascomissao add percentualiss single"
             cmdalter.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "update seguradorascomissao set percentualiss=0"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "update seguradorascomissao set percentualiss=0"
+            cmddados.ExecuteNonQuery()
 
             ''CODIGO SUSEP
             cmdalter.CommandText = "alter table seguradoras add codigosusep varchar(5)"
@@ -751,104 +751,104 @@ Partial Public Class frmAtualizacao
             ' Every insurer first gets '00000', the code of the 'INDETERMINADO' row inserted into
             ' seguradoras_susep above. Names the updates below do not match keep '00000', so each
             ' insurer still resolves to a row in seguradoras_susep.
-            cmdacessoweb.CommandText = "update seguradoras set codigosusep='00000'"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "update seguradoras set codigosusep='00000'"
+            cmddados.ExecuteNonQuery()
 
             ' Matches are exact comparisons on seguradoras.descricao, with the spellings used in
             ' that table. These spellings differ from the nomesusep spellings in
             ' seguradoras_susep, so only codigosusep links the two tables, not the name. An
             ' insurer whose description differs even in accents or spacing stays at '00000'.
-            cmdacessoweb.CommandText = "update seguradoras set codigosusep='06467' where descricao='ALFA'"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "update seguradoras set codigosusep='05177' where descricao='ALLIANZ'"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "update seguradoras set codigosusep='05355' where descricao='AZUL'"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "update seguradoras set codigosusep='05312' where descricao='BRADESCO SEGUROS'"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "update seguradoras set codigosusep='06181' where descricao='BRASIL VEICULOS'"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "update seguradoras set codigosusep='05631' where descricao='CAIXA SEGUROS'"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "update seguradoras set codigosusep='05011' where descricao='CHUBB'"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "update seguradoras set codigosusep='05053' where descricao='CONFIANCA'"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "update seguradoras set codigosusep='05908' where descricao='GENERALLI'"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "update seguradoras set codigosusep='06572' where descricao='HDI SEGUROS'"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "update seguradoras set codigosusep='06106' where descricao='HSBC SEGUROS'"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "update seguradoras set codigosusep='05843' where descricao='INDIANA'"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "update seguradoras set codigosusep='05321' where descricao='ITAU'"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "update seguradoras set codigosusep='05185' where descricao='LIBERTY PAULISTA'"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "update seguradoras set codigosusep='05665' where descricao='MAPFRE'"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "update seguradoras set codigosusep='05720' where descricao='MARITIMA'"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "update seguradoras set codigosusep='06351' where descricao='METLIFE'"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "update seguradoras set codigosusep='05495' where descricao='MINAS-BRASIL'"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "update seguradoras set codigosusep='06602' where descricao='MITSUI SUMITOMO'"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "update seguradoras set codigosusep='05754' where descricao='NOBRE SEGURADORA'"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "update seguradoras set codigosusep='05886' where descricao='PORTO SEGURO'"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "update seguradoras set codigosusep='05193' where descricao='PREVIDENCIA DO SUL'"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "update seguradoras set codigosusep='03816' where descricao='REAL SEGURADORA'"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "update seguradoras set codigosusep='06751' where descricao='ROYAL E SUNALLIANCE'"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "update seguradoras set codigosusep='05070' where descricao='SANTANDER'"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "update seguradoras set codigosusep='00000' where descricao='SOMA'"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "update seguradoras set codigosusep='05118' where descricao='SUL AMERICA'"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "update seguradoras set codigosusep='06190' where descricao='TOKIO MARINE'"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "update seguradoras set codigosusep='05983' where descricao='UNIBANCO AIG'"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "update seguradoras set codigosusep='06947' where descricao='UNIMED'"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "update seguradoras set codigosusep='06378' where descricao='VIDA SEGURADORA'"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "update seguradoras set codigosusep='06416' where descricao='YASUDA'"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "update seguradoras set codigosusep='06203' where descricao='ZURICH'"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "update seguradoras set codigosusep='06467' where descricao='ALFA'"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "update seguradoras set codigosusep='05177' where descricao='ALLIANZ'"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "update seguradoras set codigosusep='05355' where descricao='AZUL'"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "update seguradoras set codigosusep='05312' where descricao='BRADESCO SEGUROS'"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "update seguradoras set codigosusep='06181' where descricao='BRASIL VEICULOS'"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "update seguradoras set codigosusep='05631' where descricao='CAIXA SEGUROS'"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "update seguradoras set codigosusep='05011' where descricao='CHUBB'"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "update seguradoras set codigosusep='05053' where descricao='CONFIANCA'"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "update seguradoras set codigosusep='05908' where descricao='GENERALLI'"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "update seguradoras set codigosusep='06572' where descricao='HDI SEGUROS'"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "update seguradoras set codigosusep='06106' where descricao='HSBC SEGUROS'"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "update seguradoras set codigosusep='05843' where descricao='INDIANA'"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "update seguradoras set codigosusep='05321' where descricao='ITAU'"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "update seguradoras set codigosusep='05185' where descricao='LIBERTY PAULISTA'"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "update seguradoras set codigosusep='05665' where descricao='MAPFRE'"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "update seguradoras set codigosusep='05720' where descricao='MARITIMA'"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "update seguradoras set codigosusep='06351' where descricao='METLIFE'"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "update seguradoras set codigosusep='05495' where descricao='MINAS-BRASIL'"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "update seguradoras set codigosusep='06602' where descricao='MITSUI SUMITOMO'"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "update seguradoras set codigosusep='05754' where descricao='NOBRE SEGURADORA'"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "update seguradoras set codigosusep='05886' where descricao='PORTO SEGURO'"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "update seguradoras set codigosusep='05193' where descricao='PREVIDENCIA DO SUL'"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "update seguradoras set codigosusep='03816' where descricao='REAL SEGURADORA'"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "update seguradoras set codigosusep='06751' where descricao='ROYAL E SUNALLIANCE'"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "update seguradoras set codigosusep='05070' where descricao='SANTANDER'"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "update seguradoras set codigosusep='00000' where descricao='SOMA'"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "update seguradoras set codigosusep='05118' where descricao='SUL AMERICA'"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "update seguradoras set codigosusep='06190' where descricao='TOKIO MARINE'"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "update seguradoras set codigosusep='05983' where descricao='UNIBANCO AIG'"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "update seguradoras set codigosusep='06947' where descricao='UNIMED'"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "update seguradoras set codigosusep='06378' where descricao='VIDA SEGURADORA'"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "update seguradoras set codigosusep='06416' where descricao='YASUDA'"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "update seguradoras set codigosusep='06203' where descricao='ZURICH'"
+            cmddados.ExecuteNonQuery()
 
             ''SEG_ITENSAUTO  CARRO ZERO  BLIDADO
             cmdalter.CommandText = "alter table seg_itensauto add zerovf bit default false"
             ' Existing rows are set to false first, then only rows with zero exactly 'S' become
             ' true. Null, 'N' or any other value ends up false.
             cmdalter.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "update seg_itensauto set zerovf=false"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "update seg_itensauto set zerovf=true where zero='S'"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "update seg_itensauto set zerovf=false"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "update seg_itensauto set zerovf=true where zero='S'"
+            cmddados.ExecuteNonQuery()
 
             ' Same mapping as zerovf: only blindado exactly 'S' becomes true, everything else
             ' false.
             cmdalter.CommandText = "alter table seg_itensauto add blindadovf bit default false"
             cmdalter.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "update seg_itensauto set blindadovf=false"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "update seg_itensauto set blindadovf=true where blindado='S'"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "update seg_itensauto set blindadovf=false"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "update seg_itensauto set blindadovf=true where blindado='S'"
+            cmddados.ExecuteNonQuery()
 
             ' Existing invoices get an empty string instead of null in the new observation column.
             cmdalter.CommandText = "alter table faturas add obsfatura varchar(30)"
             cmdalter.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "update faturas set obsfatura=''"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "update faturas set obsfatura=''"
+            cmddados.ExecuteNonQuery()
 
             ' apoioprofissao is created earlier in this same upgrade with identity(1,1), and
             ' 'INDEFINIDO' is its first insert, so that row holds codigo 1. The default of 1 plus
@@ -857,16 +857,16 @@ Partial Public Class frmAtualizacao
             ' profession.
             cmdalter.CommandText = "alter table clientes add profissao int default 1"
             cmdalter.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "update clientes set profissao=1"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "update clientes set profissao=1"
+            cmddados.ExecuteNonQuery()
 
             ' Same link as for profissao: 'INDEFINIDO' is the first row inserted into the new
             ' apoioatividade, so it holds codigo 1. Every existing client is set to that row, and
             ' new rows without a value get it through the default.
             cmdalter.CommandText = "alter table clientes add ramoatividade int default 1"
             cmdalter.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "update clientes set ramoatividade=1"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "update clientes set ramoatividade=1"
+            cmddados.ExecuteNonQuery()
 
             ' 'NÃO INFORMADO' is the first insert into the new apoiorenda, so 1 means "not
             ' informed". The codes run 1 NÃO INFORMADO, 2 SEM RENDA, 3 ATÉ R$ 2.500,00, 4 and 5
@@ -874,8 +874,8 @@ Partial Public Class frmAtualizacao
             ' what 1 means here.
             cmdalter.CommandText = "alter table clientes add renda int default 1"
             cmdalter.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "update clientes set renda=1"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "update clientes set renda=1"
+            cmddados.ExecuteNonQuery()
 
             ' No default is given, so codigocliente stays null for every client until the loop
             ' below fills it from codcli.
@@ -912,21 +912,21 @@ Partial Public Class frmAtualizacao
             'sinistro terceiro resumido
             cmdalter.CommandText = "alter table sinistro_terceiros add status int"
             cmdalter.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "update sinistro_terceiros set status=1"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "update sinistro_terceiros set status=1"
+            cmddados.ExecuteNonQuery()
 
             'SEGURADORAS FLUXO SEÇÃO DADOS ESGOTAMENTO DIFERENTE
             cmdalter.CommandText = "alter table seguradorasfluxo add esgotamentodiferente varchar(1) default 'N'"
             cmdalter.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "update seguradorasfluxo set esgotamentodiferente='N'"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "update seguradorasfluxo set esgotamentodiferente='N'"
+            cmddados.ExecuteNonQuery()
 
 
             'SEGURADORAS FLUXO SEÇÃO DADOS ESGOTAMENTO DIFERENTE
             cmdalter.CommandText = "alter table seguradorasramosfluxo add esgotamentodiferente varchar(1) default 'N'"
             cmdalter.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "update seguradorasramosfluxo set esgotamentodiferente='N'"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "update seguradorasramosfluxo set esgotamentodiferente='N'"
+            cmddados.ExecuteNonQuery()
 
             ' This must run after codigocliente was added to clientes above, because each update
             ' writes that column. Each client is updated by its own command inside the
@@ -952,94 +952,94 @@ Partial Public Class frmAtualizacao
             ' Only rows with pessoa exactly 'F' or 'J' are touched. A 'F' client loses any cnpj
             ' and a 'J' client loses any cpf. Rows with any other pessoa value keep both
             ' documents.
-            cmdacessoweb.CommandText = "update clientes set cnpj='' where pessoa='F'"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "update clientes set cpf='' where pessoa='J'"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "update clientes set cnpj='' where pessoa='F'"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "update clientes set cpf='' where pessoa='J'"
+            cmddados.ExecuteNonQuery()
 
             ''alterar o trecho que menciona NÃO RENOVA
-            cmdacessoweb.CommandText = "update acesso_opcoes set descricao='ACESSAR PRÊMIOS DA PROPOSTA' where chaveguia=1000 and chaveopcao=110"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "update acesso_opcoes set descricao='ACESSAR PRÊMIOS DA PROPOSTA' where chaveguia=1000 and chaveopcao=110"
+            cmddados.ExecuteNonQuery()
 
             ' The old zero and blindado columns are dropped only here, after zerovf and blindadovf
             ' were filled from them. If these drops moved above those updates, the updates would
             ' fail on the missing columns and the whole upgrade would roll back. The 'S' flags
             ' would never be copied.
-            cmdacessoweb.CommandText = "alter table seg_itensauto drop column zero"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "alter table seg_itensauto drop column blindado"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "alter table seg_itensauto drop column zero"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "alter table seg_itensauto drop column blindado"
+            cmddados.ExecuteNonQuery()
 
             ' Overwrites any existing ordem, so the display order of usoveiculo becomes the coduso
             ' order.
-            cmdacessoweb.CommandText = "update usoveiculo set ordem=coduso"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "update usoveiculo set ordem=coduso"
+            cmddados.ExecuteNonQuery()
 
             'Excluir os Itens não preenchidos
-            cmdacessoweb.CommandText = "DELETE FROM SEG_ITENSAUTO WHERE CHAVEPROPOSTA=0"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "DELETE FROM SEG_ITENSAUTO WHERE CHAVEPROPOSTA=0"
+            cmddados.ExecuteNonQuery()
 
-            cmdacessoweb.CommandText = "DELETE FROM SEG_ITENSRE WHERE CHAVEPROPOSTA=0"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "DELETE FROM SEG_ITENSRE WHERE CHAVEPROPOSTA=0"
+            cmddados.ExecuteNonQuery()
 
-            cmdacessoweb.CommandText = "DELETE FROM SEG_ITENSPESSOAS WHERE CHAVEPROPOSTA=0"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "DELETE FROM SEG_ITENSPESSOAS WHERE CHAVEPROPOSTA=0"
+            cmddados.ExecuteNonQuery()
 
             ' This runs after the tipouso 8 rows were inserted into digital_doc above, so those
             ' new document types also get ordem equal to their codigo. Any earlier tipouso 8 rows
             ' are renumbered the same way.
-            cmdacessoweb.CommandText = "update digital_doc set ordem=codigo where tipouso=8"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "update digital_doc set ordem=codigo where tipouso=8"
+            cmddados.ExecuteNonQuery()
 
             ' A table can have only one primary key, so this requires seg_movimento to have none
             ' yet. Existing rows receive identity numbers from 1 as the column is added.
-            cmdacessoweb.CommandText = "alter table seg_movimento add chavemovimento int identity(1,1) primary key"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "alter table seg_movimento add chavemovimento int identity(1,1) primary key"
+            cmddados.ExecuteNonQuery()
 
             ' Only rows whose ca is exactly 60 become 100. Any other value is left alone.
-            cmdacessoweb.CommandText = "Update seguradorascomissao set ca=100 where ca=60"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "Update seguradorascomissao set ca=100 where ca=60"
+            cmddados.ExecuteNonQuery()
 
             ' Sets qualsmtp to 'C' on every parametros row, replacing whatever was chosen before.
-            cmdacessoweb.CommandText = "Update parametros set qualsmtp='C'"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "Update parametros set qualsmtp='C'"
+            cmddados.ExecuteNonQuery()
 
             ' Type changes convert the values already stored. One value that cannot convert to the
             ' new type or fit the new width throws, and the whole upgrade rolls back.
-            cmdacessoweb.CommandText = "alter table seg_proposta alter column tipomovimento int"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "alter table seg_proposta alter column tipomovimento int"
+            cmddados.ExecuteNonQuery()
 
             ' nproposta is set to varchar(25). Any stored value longer than that would make this
             ' statement fail.
-            cmdacessoweb.CommandText = "alter table seg_proposta alter column nproposta varchar(25)"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "alter table seg_proposta alter column nproposta varchar(25)"
+            cmddados.ExecuteNonQuery()
 
-            cmdacessoweb.CommandText = "alter table seg_parcelas alter column codbanco int"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "alter table seg_parcelas alter column codbanco int"
+            cmddados.ExecuteNonQuery()
 
-            cmdacessoweb.CommandText = "alter table contascliente alter column codbanco int"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "alter table contascliente alter column codbanco int"
+            cmddados.ExecuteNonQuery()
 
             ' digital.descricao becomes varchar(70). Values already stored must fit within 70
             ' characters.
-            cmdacessoweb.CommandText = "alter table digital alter column descricao varchar(70)"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "alter table digital alter column descricao varchar(70)"
+            cmddados.ExecuteNonQuery()
 
             'MENU BARRAS AGENDA TELEFONICA E OPÇÃO ADM-APOIO
-            cmdacessoweb.CommandText = "insert into acesso_guias (chaveguia,descricao) values (1200,'AGÊNDA TELEFÔNICA')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (40,472,'CADASTROS DE APOIO','PROFISSÕES')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (40,473,'CADASTROS DE APOIO','RAMOS DE ATIVIDADE')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (40,91,'CADASTROS DE APOIO','STATUS DO SINISTRO')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (40,585,'CADASTROS DE APOIO','TIPO DE DOCUMENTO DIGITAL TITULARES SEG. PESSOAIS')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (1200,10,'AGENDA TELEFÔNICA','PERMITIR ACESSO')"
-            cmdacessoweb.ExecuteNonQuery()
-            cmdacessoweb.CommandText = "insert into acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (1200,20,'AGENDA TELEFÔNICA','PERMITIR ALTERAÇÕES')"
-            cmdacessoweb.ExecuteNonQuery()
+            cmddados.CommandText = "insert into acesso_guias (chaveguia,descricao) values (1200,'AGÊNDA TELEFÔNICA')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (40,472,'CADASTROS DE APOIO','PROFISSÕES')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (40,473,'CADASTROS DE APOIO','RAMOS DE ATIVIDADE')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (40,91,'CADASTROS DE APOIO','STATUS DO SINISTRO')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (40,585,'CADASTROS DE APOIO','TIPO DE DOCUMENTO DIGITAL TITULARES SEG. PESSOAIS')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (1200,10,'AGENDA TELEFÔNICA','PERMITIR ACESSO')"
+            cmddados.ExecuteNonQuery()
+            cmddados.CommandText = "insert into acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (1200,20,'AGENDA TELEFÔNICA','PERMITIR ALTERAÇÕES')"
+            cmddados.ExecuteNonQuery()
 
             ''DELETAR TODOS OS HELPs
             cmdhelp.CommandText = "delete from help"
