@@ -78,7 +78,7 @@ Partial Public Class frmAtualizacao
         cmddados.Transaction = transacao
         cmdsegcliente.Transaction = transacao
         cmdlercliente.Transaction = transacao
-        Dim cmdlercli As OleDb.OleDbDataAdapter
+        Dim dalercli As OleDb.OleDbDataAdapter
 
 
         Try
@@ -931,15 +931,15 @@ Partial Public Class frmAtualizacao
             ' This must run after codigocliente was added to clientes above, because each update
             ' writes that column. Each client is updated by its own command inside the
             ' transaction. An empty clientes table simply runs no updates.
-            cmdlercli = New OleDb.OleDbDataAdapter
+            dalercli = New OleDb.OleDbDataAdapter
             ' The adapter's select command is cmdlercliente, already bound to the transaction.
             ' Because cn is already open, Fill reads within the transaction and leaves cn open for
             ' the statements that follow.
-            cmdlercli = New OleDb.OleDbDataAdapter(cmdlercliente)
+            dalercli = New OleDb.OleDbDataAdapter(cmdlercliente)
             ' Fill targets Tables("clientes") of tabelaclientes. That table must already exist in
             ' the DataSet, which is why Criar_Tabela is called with "clientes" before anything
             ' else.
-            cmdlercli.Fill(tabelaclientes.Tables("clientes"))
+            dalercli.Fill(tabelaclientes.Tables("clientes"))
             Dim rst As DataRow
             For Each rst In tabelaclientes.Tables("clientes").Rows
                 ' codigocliente is varchar(5), the same width passed to strzeron here. Changing
