@@ -287,11 +287,11 @@ Partial Public Class frmAtualizacao
             ' values.
             dap.Fill(ds.Tables("seg_parcelas"))
 
-            Dim linha0 As Integer
-            For linha0 = 0 To ds.Tables("seg_parcelas").Rows.Count - 1
+            Dim linha_proposta As Integer
+            For linha_proposta = 0 To ds.Tables("seg_parcelas").Rows.Count - 1
 
                 Dim dr As DataRow
-                dr = ds.Tables("seg_parcelas").Rows(linha0)
+                dr = ds.Tables("seg_parcelas").Rows(linha_proposta)
 
                 ' Fill adds to rows already in the table. Without this clear, the previous
                 ' proposta's instalments would be renumbered again under the current one.
@@ -302,13 +302,13 @@ Partial Public Class frmAtualizacao
                 dap = New OleDbDataAdapter(cmd_parcelas)
                 dap.Fill(ds.Tables("proposta"))
 
-                Dim linha1 As Integer
-                For linha1 = 0 To ds.Tables("proposta").Rows.Count - 1
+                Dim linha_parcela As Integer
+                For linha_parcela = 0 To ds.Tables("proposta").Rows.Count - 1
 
                     ' Numbers follow chaveparcela order. For example, instalments with keys 17, 20
                     ' and 31 get nparcela 1, 2 and 3, whatever their old numbers were.
-                    cmd_up_parcela.Parameters("pnparcela").Value = linha1 + 1
-                    cmd_up_parcela.Parameters("pchaveparcela").Value = ds.Tables("proposta").Rows(linha1)("chaveparcela")
+                    cmd_up_parcela.Parameters("pnparcela").Value = linha_parcela + 1
+                    cmd_up_parcela.Parameters("pchaveparcela").Value = ds.Tables("proposta").Rows(linha_parcela)("chaveparcela")
                     cmd_up_parcela.ExecuteNonQuery()
 
                 Next
@@ -400,11 +400,11 @@ Partial Public Class frmAtualizacao
             Dim dap As New OleDbDataAdapter(cmd_proposta)
             dap.Fill(ds.Tables("seg_parcelas"))
 
-            Dim linha0 As Integer
-            For linha0 = 0 To ds.Tables("seg_parcelas").Rows.Count - 1
+            Dim linha_proposta As Integer
+            For linha_proposta = 0 To ds.Tables("seg_parcelas").Rows.Count - 1
 
                 Dim dr As DataRow
-                dr = ds.Tables("seg_parcelas").Rows(linha0)
+                dr = ds.Tables("seg_parcelas").Rows(linha_proposta)
 
                 ds.Tables("proposta").Rows.Clear()
 
@@ -413,11 +413,11 @@ Partial Public Class frmAtualizacao
                 dap = New OleDbDataAdapter(cmd_parcelas)
                 dap.Fill(ds.Tables("proposta"))
 
-                Dim linha1 As Integer
-                For linha1 = 0 To ds.Tables("proposta").Rows.Count - 1
+                Dim linha_parcela As Integer
+                For linha_parcela = 0 To ds.Tables("proposta").Rows.Count - 1
 
-                    cmd_up_parcela.Parameters("pnparcela").Value = linha1 + 1
-                    cmd_up_parcela.Parameters("pchaveparcela").Value = ds.Tables("proposta").Rows(linha1)("chaveparcela")
+                    cmd_up_parcela.Parameters("pnparcela").Value = linha_parcela + 1
+                    cmd_up_parcela.Parameters("pchaveparcela").Value = ds.Tables("proposta").Rows(linha_parcela)("chaveparcela")
                     cmd_up_parcela.ExecuteNonQuery()
 
                 Next
