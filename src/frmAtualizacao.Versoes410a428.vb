@@ -182,12 +182,6 @@ Partial Public Class frmAtualizacao
         Dim comando3 As New System.Data.OleDb.OleDbCommand
         comando3.Connection = cn
 
-        Dim comando4 As New System.Data.OleDb.OleDbCommand
-        comando4.Connection = cn
-
-        Dim comando5 As New System.Data.OleDb.OleDbCommand
-        comando5.Connection = cn
-
         Try
 
             Rotinas.abrir_cn()
@@ -205,9 +199,7 @@ Partial Public Class frmAtualizacao
         comando1.Transaction = transacao
         comando2.Transaction = transacao
         comando3.Transaction = transacao
-        comando4.Transaction = transacao
         comando3.Transaction = transacao
-        comando5.Transaction = transacao
 
         Try
 
