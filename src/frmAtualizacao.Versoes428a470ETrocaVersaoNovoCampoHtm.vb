@@ -144,13 +144,6 @@ Partial Public Class frmAtualizacao
         'atualização extra
         Dim cmmd_atualizaextra As New OleDbCommand
         cmmd_atualizaextra.Connection = cn
-        '
-        Dim cmdInsere As New OleDbCommand
-        cmdInsere.Connection = cn
-        '
-        Dim cmmd_leitura As OleDbCommand
-        cmmd_leitura = New OleDbCommand
-        cmmd_leitura.Connection = cn
         '--------------------------------------------------------------
         Try
             Call abrir_cn()
@@ -208,9 +201,6 @@ Partial Public Class frmAtualizacao
         cmmd_Geral.Parameters.Add("pversao", OleDbType.VarChar)
         cmmd_Geral.Parameters("pversao").Value = wc_versaotroca
         'atualização extra
-        Dim cmmd_atualizaextra As New OleDbCommand
-        cmmd_atualizaextra.Connection = cn
-        '
         Dim cmmd_atualizaextra1 As New OleDbCommand
         cmmd_atualizaextra1.Connection = cn
         '
