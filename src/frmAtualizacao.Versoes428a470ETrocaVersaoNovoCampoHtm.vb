@@ -201,18 +201,18 @@ Partial Public Class frmAtualizacao
         cmmd_Geral.Parameters.Add("pversao", OleDbType.VarChar)
         cmmd_Geral.Parameters("pversao").Value = wc_versaotroca
         'atualização extra
-        Dim cmmd_atualizaextra1 As New OleDbCommand
-        cmmd_atualizaextra1.Connection = cn
+        Dim cmmd_opcao As New OleDbCommand
+        cmmd_opcao.Connection = cn
         '
-        Dim cmmd_atualizaextra2 As New OleDbCommand
-        cmmd_atualizaextra2.Connection = cn
+        Dim cmmd_acesso As New OleDbCommand
+        cmmd_acesso.Connection = cn
         '
-        Dim cmmd_atualizaextra3 As New OleDbCommand
-        cmmd_atualizaextra3.Connection = cn
+        Dim cmmd_help As New OleDbCommand
+        cmmd_help.Connection = cn
         '
-        Dim cmmd_atualizaextra4 As New OleDbCommand
-        cmmd_atualizaextra4.Connection = cn
-        cmmd_atualizaextra4.CommandText = "insert into apoiobandeiracartao (descricao) values ('OUTROS')"
+        Dim cmmd_bandeira As New OleDbCommand
+        cmmd_bandeira.Connection = cn
+        cmmd_bandeira.CommandText = "insert into apoiobandeiracartao (descricao) values ('OUTROS')"
         '--------------------------------------------------------------
         Try
             Call abrir_cn()
@@ -223,24 +223,24 @@ Partial Public Class frmAtualizacao
         End Try
         transgrav = cn.BeginTransaction()
         cmmd_Geral.Transaction = transgrav
-        cmmd_atualizaextra1.Transaction = transgrav
-        cmmd_atualizaextra2.Transaction = transgrav
-        cmmd_atualizaextra3.Transaction = transgrav
-        cmmd_atualizaextra4.Transaction = transgrav
+        cmmd_opcao.Transaction = transgrav
+        cmmd_acesso.Transaction = transgrav
+        cmmd_help.Transaction = transgrav
+        cmmd_bandeira.Transaction = transgrav
         Try
             'gravações obrigatórias
             cmmd_Geral.ExecuteNonQuery()
             ' These inserts do not check for existing rows. novo_htm is the checked form for
             ' adding help entries.
-            cmmd_atualizaextra1.CommandText = "insert into parametros_opcoes (codigo,descricao,valor) values (150,'Apenas usuários Administradores podem alterar/excluir atendimentos ao cliente.','N')"
-            cmmd_atualizaextra1.ExecuteNonQuery()
-            cmmd_atualizaextra2.CommandText = "insert into acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (40,506,'CADASTROS DE APOIO','BANDEIRAS CARTÃO DE CRÉDITO')"
-            cmmd_atualizaextra2.ExecuteNonQuery()
-            cmmd_atualizaextra3.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmBandeiras','0307','Bandeiras Cartão de Crédito')"
-            cmmd_atualizaextra3.ExecuteNonQuery()
-            cmmd_atualizaextra3.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmBandeirasManutencao','0307','Bandeiras Cartão de Crédito Manutenção')"
-            cmmd_atualizaextra3.ExecuteNonQuery()
-            cmmd_atualizaextra4.ExecuteNonQuery()
+            cmmd_opcao.CommandText = "insert into parametros_opcoes (codigo,descricao,valor) values (150,'Apenas usuários Administradores podem alterar/excluir atendimentos ao cliente.','N')"
+            cmmd_opcao.ExecuteNonQuery()
+            cmmd_acesso.CommandText = "insert into acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (40,506,'CADASTROS DE APOIO','BANDEIRAS CARTÃO DE CRÉDITO')"
+            cmmd_acesso.ExecuteNonQuery()
+            cmmd_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmBandeiras','0307','Bandeiras Cartão de Crédito')"
+            cmmd_help.ExecuteNonQuery()
+            cmmd_help.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmBandeirasManutencao','0307','Bandeiras Cartão de Crédito Manutenção')"
+            cmmd_help.ExecuteNonQuery()
+            cmmd_bandeira.ExecuteNonQuery()
             transgrav.Commit()
             cn.Close()
             atualiza_versao_443_444 = True
