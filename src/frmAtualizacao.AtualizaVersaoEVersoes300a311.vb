@@ -450,31 +450,31 @@ Partial Public Class frmAtualizacao
         ln_cmdversao.Parameters.Add("pversao", OleDb.OleDbType.VarChar)
         ln_cmdversao.Parameters("pversao").Value = wc_versaotroca
         '
-        Dim ln_cmdacesso310 As New OleDb.OleDbCommand
-        ln_cmdacesso310.Connection = cn
+        Dim ln_cmdacesso As New OleDb.OleDbCommand
+        ln_cmdacesso.Connection = cn
         '
-        Dim ln_cmdparametro310 As New OleDb.OleDbCommand
-        ln_cmdparametro310.Connection = cn
+        Dim ln_cmdparametro As New OleDb.OleDbCommand
+        ln_cmdparametro.Connection = cn
         '
-        Dim ln_cmdacesso311 As New OleDb.OleDbCommand
-        ln_cmdacesso311.Connection = cn
+        Dim ln_cmdguia As New OleDb.OleDbCommand
+        ln_cmdguia.Connection = cn
         '
-        Dim ln_cmdacesso312 As New OleDb.OleDbCommand
-        ln_cmdacesso312.Connection = cn
+        Dim ln_cmdacessoextras As New OleDb.OleDbCommand
+        ln_cmdacessoextras.Connection = cn
         '
-        Dim ln_cmdhelp311 As New OleDb.OleDbCommand
-        ln_cmdhelp311.Connection = cn
+        Dim ln_cmdhelp As New OleDb.OleDbCommand
+        ln_cmdhelp.Connection = cn
         '
-        Dim ln_cmdseg311_bd As New OleDb.OleDbCommand
-        ln_cmdseg311_bd.Connection = cn
+        Dim ln_cmdreplica_bd As New OleDb.OleDbCommand
+        ln_cmdreplica_bd.Connection = cn
         ' The column is added with default N.
-        ln_cmdseg311_bd.CommandText = "alter table pen_pedido add replica char(01) default N"
+        ln_cmdreplica_bd.CommandText = "alter table pen_pedido add replica char(01) default N"
         '
-        Dim ln_cmdseg311_tb As New OleDb.OleDbCommand
-        ln_cmdseg311_tb.Connection = cn
+        Dim ln_cmdreplica_tb As New OleDb.OleDbCommand
+        ln_cmdreplica_tb.Connection = cn
         ' Every existing row is set to 'N', so rows written before the column existed hold the
         ' same value as the default.
-        ln_cmdseg311_tb.CommandText = "update pen_pedido set replica='N'"
+        ln_cmdreplica_tb.CommandText = "update pen_pedido set replica='N'"
         '
         Try
             ' A failure to open returns False before any transaction exists, so there is nothing
@@ -488,59 +488,59 @@ Partial Public Class frmAtualizacao
         Dim tr As OleDb.OleDbTransaction = cn.BeginTransaction
 
         ln_cmdversao.Transaction = tr
-        ln_cmdacesso310.Transaction = tr
-        ln_cmdparametro310.Transaction = tr
-        ln_cmdacesso311.Transaction = tr
-        ln_cmdacesso312.Transaction = tr
-        ln_cmdhelp311.Transaction = tr
-        ln_cmdseg311_bd.Transaction = tr
-        ln_cmdseg311_tb.Transaction = tr
+        ln_cmdacesso.Transaction = tr
+        ln_cmdparametro.Transaction = tr
+        ln_cmdguia.Transaction = tr
+        ln_cmdacessoextras.Transaction = tr
+        ln_cmdhelp.Transaction = tr
+        ln_cmdreplica_bd.Transaction = tr
+        ln_cmdreplica_tb.Transaction = tr
         Try
             ' The version is written first but commits only together with the other changes. It
             ' never advances without them.
             ln_cmdversao.ExecuteNonQuery()
             ' Tab 10 option keys 55 and 95 must not already exist, or the insert fails and the
             ' whole step rolls back.
-            ln_cmdacesso310.CommandText = "insert into acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (10,55,'','IMPRIMIR FICHA DO CLIENTE')"
-            ln_cmdacesso310.ExecuteNonQuery()
-            ln_cmdacesso310.CommandText = "insert into acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (10,95,'','RELATÓRIO DE CLIENTES')"
-            ln_cmdacesso310.ExecuteNonQuery()
+            ln_cmdacesso.CommandText = "insert into acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (10,55,'','IMPRIMIR FICHA DO CLIENTE')"
+            ln_cmdacesso.ExecuteNonQuery()
+            ln_cmdacesso.CommandText = "insert into acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (10,95,'','RELATÓRIO DE CLIENTES')"
+            ln_cmdacesso.ExecuteNonQuery()
             '
-            ln_cmdparametro310.CommandText = "insert into parametros_opcoes (codigo,descricao,valor) values (80,'Ordenar/Buscar clientes por código. Terá efeito após fechar o sistema e entrar novamente.','N')"
-            ln_cmdparametro310.ExecuteNonQuery()
+            ln_cmdparametro.CommandText = "insert into parametros_opcoes (codigo,descricao,valor) values (80,'Ordenar/Buscar clientes por código. Terá efeito após fechar o sistema e entrar novamente.','N')"
+            ln_cmdparametro.ExecuteNonQuery()
             '
-            ln_cmdacesso311.CommandText = "insert into  acesso_guias (chaveguia,descricao) values (1000,'EXTRAS')"
-            ln_cmdacesso311.ExecuteNonQuery()
+            ln_cmdguia.CommandText = "insert into  acesso_guias (chaveguia,descricao) values (1000,'EXTRAS')"
+            ln_cmdguia.ExecuteNonQuery()
             ' The options under tab 1000 use keys 10 to 110 in steps of 10 (11 options), all with
             ' subguia 'PROPOSTAS DE SEGUROS'.
-            ln_cmdacesso312.CommandText = "insert into  acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (1000,10,'PROPOSTAS DE SEGUROS','LANÇAR SEGURO NOVO')"
-            ln_cmdacesso312.ExecuteNonQuery()
-            ln_cmdacesso312.CommandText = "insert into  acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (1000,20,'PROPOSTAS DE SEGUROS','ALTERAR PROPOSTA')"
-            ln_cmdacesso312.ExecuteNonQuery()
-            ln_cmdacesso312.CommandText = "insert into  acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (1000,30,'PROPOSTAS DE SEGUROS','RENOVAR SEGURO')"
-            ln_cmdacesso312.ExecuteNonQuery()
-            ln_cmdacesso312.CommandText = "insert into  acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (1000,40,'PROPOSTAS DE SEGUROS','ENDOSSAR SEGURO')"
-            ln_cmdacesso312.ExecuteNonQuery()
-            ln_cmdacesso312.CommandText = "insert into  acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (1000,50,'PROPOSTAS DE SEGUROS','CANCELAR SEGURO')"
-            ln_cmdacesso312.ExecuteNonQuery()
-            ln_cmdacesso312.CommandText = "insert into  acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (1000,60,'PROPOSTAS DE SEGUROS','LANÇAR PROPOSTAS ANTERIORES')"
-            ln_cmdacesso312.ExecuteNonQuery()
-            ln_cmdacesso312.CommandText = "insert into  acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (1000,70,'PROPOSTAS DE SEGUROS','ALTERAR STATUS DA PROPOSTA')"
-            ln_cmdacesso312.ExecuteNonQuery()
-            ln_cmdacesso312.CommandText = "insert into  acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (1000,80,'PROPOSTAS DE SEGUROS','EXCLUIR PROPOSTA')"
-            ln_cmdacesso312.ExecuteNonQuery()
-            ln_cmdacesso312.CommandText = "insert into  acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (1000,90,'PROPOSTAS DE SEGUROS','IMPRIMIR ITENS')"
-            ln_cmdacesso312.ExecuteNonQuery()
-            ln_cmdacesso312.CommandText = "insert into  acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (1000,100,'PROPOSTAS DE SEGUROS','LANÇAR FATURA DE SEGUROS PESSOAIS')"
-            ln_cmdacesso312.ExecuteNonQuery()
-            ln_cmdacesso312.CommandText = "insert into  acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (1000,110,'PROPOSTAS DE SEGUROS','VISUALIZAR COMISSÃO NA ALTERAÇÃO DE PROPOSTA')"
-            ln_cmdacesso312.ExecuteNonQuery()
+            ln_cmdacessoextras.CommandText = "insert into  acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (1000,10,'PROPOSTAS DE SEGUROS','LANÇAR SEGURO NOVO')"
+            ln_cmdacessoextras.ExecuteNonQuery()
+            ln_cmdacessoextras.CommandText = "insert into  acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (1000,20,'PROPOSTAS DE SEGUROS','ALTERAR PROPOSTA')"
+            ln_cmdacessoextras.ExecuteNonQuery()
+            ln_cmdacessoextras.CommandText = "insert into  acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (1000,30,'PROPOSTAS DE SEGUROS','RENOVAR SEGURO')"
+            ln_cmdacessoextras.ExecuteNonQuery()
+            ln_cmdacessoextras.CommandText = "insert into  acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (1000,40,'PROPOSTAS DE SEGUROS','ENDOSSAR SEGURO')"
+            ln_cmdacessoextras.ExecuteNonQuery()
+            ln_cmdacessoextras.CommandText = "insert into  acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (1000,50,'PROPOSTAS DE SEGUROS','CANCELAR SEGURO')"
+            ln_cmdacessoextras.ExecuteNonQuery()
+            ln_cmdacessoextras.CommandText = "insert into  acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (1000,60,'PROPOSTAS DE SEGUROS','LANÇAR PROPOSTAS ANTERIORES')"
+            ln_cmdacessoextras.ExecuteNonQuery()
+            ln_cmdacessoextras.CommandText = "insert into  acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (1000,70,'PROPOSTAS DE SEGUROS','ALTERAR STATUS DA PROPOSTA')"
+            ln_cmdacessoextras.ExecuteNonQuery()
+            ln_cmdacessoextras.CommandText = "insert into  acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (1000,80,'PROPOSTAS DE SEGUROS','EXCLUIR PROPOSTA')"
+            ln_cmdacessoextras.ExecuteNonQuery()
+            ln_cmdacessoextras.CommandText = "insert into  acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (1000,90,'PROPOSTAS DE SEGUROS','IMPRIMIR ITENS')"
+            ln_cmdacessoextras.ExecuteNonQuery()
+            ln_cmdacessoextras.CommandText = "insert into  acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (1000,100,'PROPOSTAS DE SEGUROS','LANÇAR FATURA DE SEGUROS PESSOAIS')"
+            ln_cmdacessoextras.ExecuteNonQuery()
+            ln_cmdacessoextras.CommandText = "insert into  acesso_opcoes (chaveguia,chaveopcao,subguia,descricao) values (1000,110,'PROPOSTAS DE SEGUROS','VISUALIZAR COMISSÃO NA ALTERAÇÃO DE PROPOSTA')"
+            ln_cmdacessoextras.ExecuteNonQuery()
             '
-            ln_cmdhelp311.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmRelatorioClientes','0162','Relatório de Clientes')"
-            ln_cmdhelp311.ExecuteNonQuery()
+            ln_cmdhelp.CommandText = "insert into help (nomeformulario,nomehtm,obs) values ('frmRelatorioClientes','0162','Relatório de Clientes')"
+            ln_cmdhelp.ExecuteNonQuery()
             '
-            ln_cmdseg311_bd.ExecuteNonQuery()
-            ln_cmdseg311_tb.ExecuteNonQuery()
+            ln_cmdreplica_bd.ExecuteNonQuery()
+            ln_cmdreplica_tb.ExecuteNonQuery()
             tr.Commit()
             cn.Close()
             ' Success is returned through the function name, and only after the commit.
