@@ -204,12 +204,12 @@ Partial Public Class frmInicial
         cm_letraatual.Parameters.Add("pcodusuario", OleDb.OleDbType.Integer)
         cm_letraatual.Parameters("pcodusuario").Value = stUsuario.CODUSUARIO
 
-        Dim cm_letrapasssou As New OleDb.OleDbCommand
-        cm_letrapasssou.Connection = cn
-        cm_letrapasssou.CommandText = "update usuarios set letragrid=@pletragrid where codusuario=@pcodusuario"
-        cm_letrapasssou.Parameters.Add("pletragrid", OleDb.OleDbType.Integer)
-        cm_letrapasssou.Parameters.Add("pcodusuario", OleDb.OleDbType.Integer)
-        cm_letrapasssou.Parameters("pcodusuario").Value = stUsuario.CODUSUARIO
+        Dim cm_letrapassou As New OleDb.OleDbCommand
+        cm_letrapassou.Connection = cn
+        cm_letrapassou.CommandText = "update usuarios set letragrid=@pletragrid where codusuario=@pcodusuario"
+        cm_letrapassou.Parameters.Add("pletragrid", OleDb.OleDbType.Integer)
+        cm_letrapassou.Parameters.Add("pcodusuario", OleDb.OleDbType.Integer)
+        cm_letrapassou.Parameters("pcodusuario").Value = stUsuario.CODUSUARIO
 
         Dim dr As OleDb.OleDbDataReader
         Dim wn_letraatual As Integer = 7
@@ -261,8 +261,8 @@ Partial Public Class frmInicial
 
             ' The new size is saved before it is applied. If the read or the update throws, the
             ' grid font and stUsuario.LETRAGRID keep their old values and the error is shown.
-            cm_letrapasssou.Parameters("pletragrid").Value = wn_letraproxima
-            cm_letrapasssou.ExecuteNonQuery()
+            cm_letrapassou.Parameters("pletragrid").Value = wn_letraproxima
+            cm_letrapassou.ExecuteNonQuery()
             cn.Close()
             letra_grid(wn_letraproxima)
 
