@@ -60,7 +60,7 @@ Partial Public Class frmInicial
         Else
             ClientesTableAdapter.Fill(DsDevClientes.clientes)
         End If
-        If stUsuario.TIPOUSUARIO = 3 Then
+        If stUsuario.TIPOUSUARIO = enumTipoPerfil.Produtor Then
             GridView1.Columns("produtor").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[produtor] = '" & stUsuario.CODPRODUTOR & "'")
         End If
         GridView1.FocusedRowHandle = 0
