@@ -113,7 +113,7 @@ Partial Public Class frmInicial
 
     Private Sub txtCliente_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtCliente.KeyPress
         ' Enter in the name box runs the search.
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = Convert.ToChar(Keys.Enter) Then
             carrega_clientes("FILTRO")
         End If
     End Sub
