@@ -290,7 +290,7 @@ Partial Public Class frmInicial
                 If Not Libera_Acesso(10, 90) Then Exit Sub
                 frmAcompanhaSinistro.ShowDialog()
             Case "lstHelp"
-                wc_formhelp = Trim(Me.Name.ToString)
+                wc_formhelp = Trim(Me.Name)
                 frmHelp.Show()
             Case "lstImprimirFicha"
                 If Not Libera_Acesso(10, 55) Then Exit Sub
