@@ -115,7 +115,7 @@ Partial Public Class frmMigrarWinseg
             ' row with neither stops the run.
             For linha = 0 To .Rows.Count - 1
                 If Trim(.Item("RENSARA", linha).Value) = "" And .Item("NOVA", linha).Value = False Then
-                    mensagem("Não foi determinada a seguradora do RensaRa que será usada para migração quando a seguradora do WinSeg for " & Trim(Trim(.Item("WINSEG", linha).Value)) & ".")
+                    mensagem("Não foi determinada a seguradora do RensaRa que será usada para migração quando a seguradora do WinSeg for " & Trim(.Item("WINSEG", linha).Value) & ".")
                     Exit Sub
                 End If
             Next linha
