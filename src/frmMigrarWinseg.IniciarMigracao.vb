@@ -612,7 +612,7 @@ Partial Public Class frmMigrarWinseg
                         End If
                     End If
 
-                    Dim wc_email_migra As Boolean = False
+                    Dim wl_email_migra As Boolean = False
                     Dim wc_email_grava As String = ""
 
                     'configurar cliente sem EMAIL para o sistema
@@ -623,7 +623,7 @@ Partial Public Class frmMigrarWinseg
                             ' the raw trimmed address goes into the notes.
                             wc_email_grava = valida_email(Trim(.Item("email")))
                             If wc_email_grava <> "" Then
-                                wc_email_migra = True
+                                wl_email_migra = True
                             Else
                                 wc_email_grava = Trim(.Item("email"))
                             End If
@@ -689,7 +689,7 @@ Partial Public Class frmMigrarWinseg
                     cmd_cli_finaliza.ExecuteNonQuery()
 
                     'transfere o registro de NET do cliente
-                    If wc_email_migra Then
+                    If wl_email_migra Then
                         cmd_cli_grava_net.Parameters("pcodcli").Value = wn_codcli
                         cmd_cli_grava_net.Parameters("pinternet").Value = LCase(wc_email_grava)
                         cmd_cli_grava_net.ExecuteNonQuery()
