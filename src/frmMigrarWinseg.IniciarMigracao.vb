@@ -12,7 +12,7 @@ Partial Public Class frmMigrarWinseg
     ''' or when any exception occurs inside the main Try.
     ''' </summary>
     Public Function iniciar_migracao()
-        Dim wps_anterior As String
+        Dim wc_mensagemerro As String
         Dim wpc_razao As Boolean
         Dim wc_syswin_prop As String
         Dim wc_obs As String
@@ -1600,7 +1600,7 @@ Partial Public Class frmMigrarWinseg
             Me.Dispose()
             Return True
         Catch ex As Exception
-            wps_anterior = ""
+            wc_mensagemerro = ""
             ' Rollback undoes only database writes. Rows appended to dbgSeguradoras and
             ' dbgProdutores during the run, and the cleared or refilled dsParametros tables, stay
             ' as they are in memory.
@@ -1609,12 +1609,12 @@ Partial Public Class frmMigrarWinseg
                 cn.Close()
             End If
             ccn.Close()
-            wps_anterior = "Não foi possível fazer a migração dos dados. Entre em contato com nosso suporte via email (suporte@empresa.example) ou pelo nosso chat em www.empresa.example que estaremos a disposição para fazer a migração em nosso servidor."
+            wc_mensagemerro = "Não foi possível fazer a migração dos dados. Entre em contato com nosso suporte via email (suporte@empresa.example) ou pelo nosso chat em www.empresa.example que estaremos a disposição para fazer a migração em nosso servidor."
             ' In this Catch, Err.Description carries the message of the exception that ended the
             ' migration.
-            wps_anterior += vbCrLf + vbCrLf + "O erro gerado pelo sistema foi:" + vbCrLf + vbCrLf + Err.Description
+            wc_mensagemerro += vbCrLf + vbCrLf + "O erro gerado pelo sistema foi:" + vbCrLf + vbCrLf + Err.Description
 
-            mensagem(wps_anterior)
+            mensagem(wc_mensagemerro)
             Return False
 
         End Try
