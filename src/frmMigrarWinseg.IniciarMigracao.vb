@@ -13,10 +13,10 @@ Partial Public Class frmMigrarWinseg
     ''' </summary>
     Public Function iniciar_migracao()
         Dim wc_mensagemerro As String
-        Dim wpc_razao As Boolean
+        Dim wl_mesmoprodutor As Boolean
         Dim wc_syswin_prop As String
         Dim wc_obs As String
-        Dim wpc_final As Integer
+        Dim wn_produtor As Integer
         ' Default for clients with no pessoa value, which is read again for each people policy.
         Dim tp_pessoa As String = "F"
         Dim wc_obs_clie As String = ""
@@ -1570,16 +1570,16 @@ Partial Public Class frmMigrarWinseg
                     ' migrated in this run, that is the literal 1 written by the insert.
                     If dsWinSeg.Tables("produtorespossiveis").Rows.Count <> 0 Then
 
-                        wpc_razao = True
-                        wpc_final = dsWinSeg.Tables("produtorespossiveis").Rows(0).Item("codprod")
+                        wl_mesmoprodutor = True
+                        wn_produtor = dsWinSeg.Tables("produtorespossiveis").Rows(0).Item("codprod")
                         For wn_cont_veic = 0 To dsWinSeg.Tables("produtorespossiveis").Rows.Count - 1
-                            If wpc_final <> dsWinSeg.Tables("produtorespossiveis").Rows(wn_cont_veic).Item("codprod") Then
-                                wpc_razao = False
+                            If wn_produtor <> dsWinSeg.Tables("produtorespossiveis").Rows(wn_cont_veic).Item("codprod") Then
+                                wl_mesmoprodutor = False
                                 Exit For
                             End If
                         Next
-                        If wpc_razao Then
-                            cmd_atuaprodcliente.Parameters("pprodutor").Value = wpc_final
+                        If wl_mesmoprodutor Then
+                            cmd_atuaprodcliente.Parameters("pprodutor").Value = wn_produtor
                             cmd_atuaprodcliente.Parameters("pcodcli").Value = .Item("codcli")
                             cmd_atuaprodcliente.ExecuteNonQuery()
                         End If
