@@ -27,11 +27,6 @@ Partial Public Class frmMigrarWinseg
         ' file dados.mdb is read from the folder in wc_pasta.
         ccn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + wc_pasta + "\dados.mdb"
 
-        'so serve para verificar se ja foi migrado
-        Dim cmd_verifica_migra As OleDb.OleDbCommand = New OleDb.OleDbCommand
-        cmd_verifica_migra.Connection = cn
-        cmd_verifica_migra.CommandText = "select seguradora from seguros group by seguradora"
-
         'AREA DE COMANDOS DO DATABASE WINSEG
         Try
             ccn.Open()
