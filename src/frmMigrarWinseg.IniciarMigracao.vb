@@ -1002,10 +1002,10 @@ Partial Public Class frmMigrarWinseg
                         ' Only ativo = 1 gives status 1 with motivonaorenova 0. Every other value
                         ' gives status 4 with motivonaorenova 6.
                         If dsWinSeg.Tables("seguros").Rows(wn_cont_seg).Item("ativo") = 1 Then
-                            cmd_prop_grava.Parameters("pstatus").Value = 1
+                            cmd_prop_grava.Parameters("pstatus").Value = enumStatusProposta.Ativa
                             cmd_prop_grava.Parameters("pmotivonaorenova").Value = 0
                         Else
-                            cmd_prop_grava.Parameters("pstatus").Value = 4
+                            cmd_prop_grava.Parameters("pstatus").Value = enumStatusProposta.Inativada
                             cmd_prop_grava.Parameters("pmotivonaorenova").Value = 6
                         End If
 
