@@ -1163,7 +1163,7 @@ Partial Public Class frmMigrarWinseg
                                     End Select
                                 End If
 
-                                cmd_itemauto_grava.Parameters("prastreador").Value = 1
+                                cmd_itemauto_grava.Parameters("prastreador").Value = Rastreador.NaoFez
 
                                 cmd_itemauto_grava.Parameters("pblindadovf").Value = 0
 
