@@ -126,8 +126,6 @@ Partial Public Class frmMigrarWinseg
             Exit Sub
         End Try
 
-        Dim wn_contador As Integer
-        wn_contador = 0
         ' Resetting to 0 here picks the prefix matching in the loop below. In
         ' preencher_seguradora_rensara the value 211 changes where WinSeg code 8 maps.
         Me.wn_versaoseg = 0
