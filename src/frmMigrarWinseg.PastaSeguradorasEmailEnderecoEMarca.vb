@@ -16,7 +16,7 @@ Partial Public Class frmMigrarWinseg
 
     Private Sub cmdWinSeg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdWinSeg.Click
 
-        Dim cmd_versao As OleDbCommand, rs_seg As OleDbDataReader, da_SEGW As OleDbDataAdapter, cn_WinSeg As OleDbConnection, cmd_cli_w, cmd_seg_w, cmd_segs_seg As OleDbCommand, wc_versaoseg As String, wn_cotador, wn_seguro, wn_linha As Integer, fi As FileInfo
+        Dim cmd_versao As OleDbCommand, rs_seg As OleDbDataReader, da_SEGW As OleDbDataAdapter, cn_WinSeg As OleDbConnection, cmd_cli_w, cmd_seg_w, cmd_segs_seg As OleDbCommand, wc_versaoseg As String, wn_contador, wn_seguro, wn_linha As Integer, fi As FileInfo
         wc_pasta = ""
         'LEITURA DA PASTA DO WINSEG
         Do
@@ -40,7 +40,7 @@ Partial Public Class frmMigrarWinseg
         cn_WinSeg.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & wc_pasta & "\dados.mdb"
 
         'LEITURA PARA VER QUANTOS CLIENTES E SEGUROS ESTÃO REGISTRADOS
-        wn_cotador = 0
+        wn_contador = 0
         wn_seguro = 0
         cmd_cli_w = New OleDbCommand
         cmd_cli_w.Connection = cn_WinSeg
@@ -68,9 +68,9 @@ Partial Public Class frmMigrarWinseg
 
             rs_seg = cmd_cli_w.ExecuteReader
             If rs_seg.Read = True Then
-                wn_cotador = rs_seg.GetInt32(0)
+                wn_contador = rs_seg.GetInt32(0)
             Else
-                wn_cotador = 0
+                wn_contador = 0
             End If
             rs_seg.Close()
 
@@ -103,7 +103,7 @@ Partial Public Class frmMigrarWinseg
 
             ' With zero clients the labels and check box are reset, but the routine goes on to the
             ' insurer grid.
-            If wn_cotador = 0 Then
+            If wn_contador = 0 Then
                 Me.lblClientes.Text = "Não existem clientes cadastrados para serem migrados."
                 Me.lblPasta.Text = ""
                 Me.chkVerificado.Checked = False
@@ -111,8 +111,8 @@ Partial Public Class frmMigrarWinseg
             Else
                 ' The progress bar is sized to the client count, and only when there is at least
                 ' one client.
-                Me.barra.Maximum = wn_cotador
-                Me.lblClientes.Text = "Serão migrados " & wn_cotador & " cliente(s) e " & wn_seguro & " seguro(s)."
+                Me.barra.Maximum = wn_contador
+                Me.lblClientes.Text = "Serão migrados " & wn_contador & " cliente(s) e " & wn_seguro & " seguro(s)."
             End If
 
 
