@@ -322,7 +322,7 @@ Partial Public Class frmMigrarWinseg
         Dim ret_select As Windows.Forms.DialogResult
         ret_select = Me.FolderBrowserDialog1.ShowDialog
         If ret_select = Windows.Forms.DialogResult.OK Then
-            Return Me.FolderBrowserDialog1.SelectedPath.ToString
+            Return Me.FolderBrowserDialog1.SelectedPath
         End If
         Return ""
     End Function
@@ -736,7 +736,7 @@ Partial Public Class frmMigrarWinseg
 
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
         ' The help key is the form's Name, and it is set before frmHelp is shown.
-        VariaveisPublicas.wc_formhelp = Trim(Me.Name.ToString)
+        VariaveisPublicas.wc_formhelp = Trim(Me.Name)
         Call frmHelp.Show()
     End Sub
 
