@@ -690,8 +690,8 @@ Partial Public Class frmMigrarWinseg
                         cmd_cli_grava_net.ExecuteNonQuery()
                     End If
 
-                    Dim tl_endereco1 As String = ""
-                    Dim tl_endereco2 As String = ""
+                    Dim tl_tipologradouro As String = ""
+                    Dim tl_logradouro As String = ""
                     Dim tl_bairro As String = ""
                     Dim tl_cidade As String = ""
                     Dim tl_estado As String = ""
@@ -708,13 +708,13 @@ Partial Public Class frmMigrarWinseg
                             If separa_endereco(.Item("endereco")) = True Then
                                 cmd_cli_grava_end.Parameters("ptipologradouro").Value = Trim(wc_endparte1)
                                 cmd_cli_grava_end.Parameters("plogradouro").Value = Trim(wc_endparte2)
-                                tl_endereco1 = Trim(wc_endparte1)
-                                tl_endereco2 = Trim(wc_endparte2)
+                                tl_tipologradouro = Trim(wc_endparte1)
+                                tl_logradouro = Trim(wc_endparte2)
                             Else
                                 cmd_cli_grava_end.Parameters("ptipologradouro").Value = "RUA"
                                 cmd_cli_grava_end.Parameters("plogradouro").Value = Trim(.Item("endereco"))
-                                tl_endereco1 = "RUA"
-                                tl_endereco2 = Trim(.Item("endereco"))
+                                tl_tipologradouro = "RUA"
+                                tl_logradouro = Trim(.Item("endereco"))
                             End If
 
                             'aqui a situacao, queria garantir que o tipo do endereco, x fisica e x juridica esteja batendo certinho
@@ -773,22 +773,22 @@ Partial Public Class frmMigrarWinseg
                             ' Records whether the first address gave a street. The second address
                             ' feeds the tl_ values, used later for home policy items, only when
                             ' the first one did not.
-                            Dim wl_sem_endereco As Boolean = (tl_endereco2 = "")
+                            Dim wl_sem_endereco As Boolean = (tl_logradouro = "")
                             cmd_cli_grava_end.Parameters("pcodcli").Value = wn_codcli
                             If separa_endereco(.Item("oendereco")) = True Then
                                 cmd_cli_grava_end.Parameters("ptipologradouro").Value = Trim(wc_endparte1)
                                 cmd_cli_grava_end.Parameters("plogradouro").Value = Trim(wc_endparte2)
                                 If wl_sem_endereco Then
-                                    tl_endereco1 = Trim(wc_endparte1)
-                                    tl_endereco2 = Trim(wc_endparte2)
+                                    tl_tipologradouro = Trim(wc_endparte1)
+                                    tl_logradouro = Trim(wc_endparte2)
                                 End If
 
                             Else
                                 cmd_cli_grava_end.Parameters("ptipologradouro").Value = "RUA"
                                 cmd_cli_grava_end.Parameters("plogradouro").Value = Trim(.Item("oendereco"))
                                 If wl_sem_endereco Then
-                                    tl_endereco1 = "RUA"
-                                    tl_endereco2 = Trim(.Item("oendereco"))
+                                    tl_tipologradouro = "RUA"
+                                    tl_logradouro = Trim(.Item("oendereco"))
                                 End If
                             End If
 
@@ -1393,10 +1393,10 @@ Partial Public Class frmMigrarWinseg
                                 ' Home-type items copy the client's first usable address, taken
                                 ' from endereco or else oendereco. Without one, the item gets only
                                 ' modelo as its street, or "NÃO INFORMADO".
-                                If tl_endereco2 <> "" Then
+                                If tl_logradouro <> "" Then
                                     cmd_itemre_grava.Parameters("pcep").Value = tl_cep
-                                    cmd_itemre_grava.Parameters("ptipologradouro").Value = tl_endereco1
-                                    cmd_itemre_grava.Parameters("plogradouro").Value = tl_endereco2
+                                    cmd_itemre_grava.Parameters("ptipologradouro").Value = tl_tipologradouro
+                                    cmd_itemre_grava.Parameters("plogradouro").Value = tl_logradouro
                                     cmd_itemre_grava.Parameters("pnumero").Value = ""
                                     cmd_itemre_grava.Parameters("pcomplemento").Value = ""
                                     cmd_itemre_grava.Parameters("pbairro").Value = tl_bairro
