@@ -285,28 +285,28 @@ Module VariaveisPublicas
     Public Function botao_imprimir(ByVal objGridDev As DevExpress.XtraGrid.GridControl, ByVal wc_titulogridp As String, ByVal wl_orientacao As Boolean)
         ' Each call builds its own PrintingSystem and link, so the handler added below is attached
         ' only once per document.
-        Dim link1 As PrintableComponentLink = New PrintableComponentLink(New PrintingSystem())
+        Dim linkGrid As PrintableComponentLink = New PrintableComponentLink(New PrintingSystem())
 
-        link1.Component = objGridDev
+        linkGrid.Component = objGridDev
         ' The header handler reads this field, so it must be set before CreateDocument. The title
         ' and the brokerage name from the first parameters row go on two lines, as in "Clientes"
         ' then the name below. This needs a "parametros" table with at least one row, or the
         ' indexing throws.
         wc_auxtitulogrid = wc_titulogridp & vbNewLine & Trim(dsParametros.Tables("parametros").Rows(0)("nome"))
 
-        AddHandler link1.CreateMarginalHeaderArea, AddressOf Link_CreateMarginalHeaderArea
-        link1.Margins.Left = 40
-        link1.Margins.Right = 40
+        AddHandler linkGrid.CreateMarginalHeaderArea, AddressOf Link_CreateMarginalHeaderArea
+        linkGrid.Margins.Left = 40
+        linkGrid.Margins.Right = 40
         ' The header handler cannot see this method's parameters, so the orientation is copied to
         ' the module field it reads. This must be set before CreateDocument, or the logo is placed
         ' for the previous call's orientation.
         wl_landscape = wl_orientacao
 
-        link1.Landscape = wl_orientacao  'False '--> Retrato para paisagem    
+        linkGrid.Landscape = wl_orientacao  'False '--> Retrato para paisagem    
         ' This raises CreateMarginalHeaderArea, so the handler and the module fields it reads must
         ' be in place before this call.
-        link1.CreateDocument()
-        link1.ShowPreview()
+        linkGrid.CreateDocument()
+        linkGrid.ShowPreview()
         ' This always returns True. The result carries no success or failure of the preview.
         Return True
     End Function
@@ -329,11 +329,11 @@ Module VariaveisPublicas
 
         ' With PageInfo.NumberOfTotal, {0} is the current page and {1} the page count, giving for
         ' example "Página 2 de 5".
-        Dim string1 As String = "Página {0} de {1}"
+        Dim formatoPagina As String = "Página {0} de {1}"
 
         ' The page counter sits below the two-line title box, which ends at 60, and the print date
         ' follows it at x 100.
-        Dim Cabecalho As PageInfoBrick = e.Graph.DrawPageInfo(PageInfo.NumberOfTotal, string1, Color.Black, New RectangleF(0, 60, 100, 15), BorderSide.None)
+        Dim Cabecalho As PageInfoBrick = e.Graph.DrawPageInfo(PageInfo.NumberOfTotal, formatoPagina, Color.Black, New RectangleF(0, 60, 100, 15), BorderSide.None)
         Cabecalho.Alignment = BrickAlignment.Near
         Cabecalho.AutoWidth = True
         Cabecalho.Font = New Font("Tahoma", 8)
@@ -355,11 +355,11 @@ Module VariaveisPublicas
                 If wl_landscape = True Then
                     ' The landscape logo sits 240 units further right than the portrait one, so it
                     ' stays near the right edge of the wider page. In both cases it is 110 by 55.
-                    Dim imageBrick1 As ImageBrick = e.Graph.DrawImage(logo, New RectangleF(867, 20, 110, 55))
-                    imageBrick1.BorderColor = Color.White
+                    Dim imagemLogo As ImageBrick = e.Graph.DrawImage(logo, New RectangleF(867, 20, 110, 55))
+                    imagemLogo.BorderColor = Color.White
                 Else
-                    Dim imageBrick1 As ImageBrick = e.Graph.DrawImage(logo, New RectangleF(627, 20, 110, 55))
-                    imageBrick1.BorderColor = Color.White
+                    Dim imagemLogo As ImageBrick = e.Graph.DrawImage(logo, New RectangleF(627, 20, 110, 55))
+                    imagemLogo.BorderColor = Color.White
                 End If
             Catch ex As Exception
             End Try
