@@ -4,10 +4,10 @@ Partial Public Class frmFaturaDetalhe
     ''' <summary>
     ''' Total of the six producer shares for a DataTable row index, with null or blank counted as 0.
     ''' </summary>
-    Public Function soma_percentuais_produtoes(ByVal wn_linha As Integer) As Double
-        soma_percentuais_produtoes = 0
+    Public Function soma_percentuais_produtores(ByVal wn_linha As Integer) As Double
+        soma_percentuais_produtores = 0
         With Me.DsDevSeguros.fatura_detalhe.Rows.Item(wn_linha)
-            soma_percentuais_produtoes = nulo_zero(.Item("prod01")) + nulo_zero(.Item("prod02")) + nulo_zero(.Item("prod03")) + nulo_zero(.Item("prod04")) + nulo_zero(.Item("prod05")) + nulo_zero(.Item("prod06"))
+            soma_percentuais_produtores = nulo_zero(.Item("prod01")) + nulo_zero(.Item("prod02")) + nulo_zero(.Item("prod03")) + nulo_zero(.Item("prod04")) + nulo_zero(.Item("prod05")) + nulo_zero(.Item("prod06"))
         End With
     End Function
 

@@ -259,8 +259,8 @@ Partial Public Class frmFaturaDetalhe
         Next
 
         For n_linha = 0 To DsDevSeguros.fatura_detalhe.Rows.Count - 1
-            wn_perc = soma_percentuais_produtoes(n_linha)
-            ' comissao is left empty when soma_percentuais_produtoes returns 0.
+            wn_perc = soma_percentuais_produtores(n_linha)
+            ' comissao is left empty when soma_percentuais_produtores returns 0.
             If wn_perc <> 0 Then
                 DsDevSeguros.fatura_detalhe.Rows(n_linha)("comissao") = wn_perc
             End If

@@ -328,7 +328,7 @@ Partial Public Class frmFaturaDetalhe
             For wn_j = 0 To DsDevSeguros.fatura_detalhe.Rows.Count - 1
                 wn_debug = 140
                 'Verifica a soma dos percentuais, pois podee ser uma segunda parcela
-                wn_soma_percentuais = soma_percentuais_produtoes(wn_j)
+                wn_soma_percentuais = soma_percentuais_produtores(wn_j)
                 wn_debug = 141
 
                 ' A row whose producer percentages sum to zero gets no commission instalment, no
@@ -530,7 +530,7 @@ Partial Public Class frmFaturaDetalhe
                     Return False
                 End If
 
-                wnsoma = soma_percentuais_produtoes(wn_j)
+                wnsoma = soma_percentuais_produtores(wn_j)
                 ' A commission date is required only when the row carries a producer percentage.
                 If IsDBNull(.Item("dtcomissao")) AndAlso wnsoma <> 0 Then
                     mensagem("Data de vencimento da comissão da parcela número " & .Item("parcela") & " inválida.")

@@ -134,7 +134,7 @@ Partial Public Class frmFaturaDetalhe
                 '                     ESSE PERCENTUAL INDICA QUANTO % DA PARCELA(VALOR) FOI DIVIDIDO PARA
                 '                     AS COMISSADAS
                 'W_IMPOSTO = PERCENTUAL DE IMPOSTO QUE FOI DEFINIDO PARA ESSA PARCELA
-                w_porcentagemtotal = soma_percentuais_produtoes(w_frow)
+                w_porcentagemtotal = soma_percentuais_produtores(w_frow)
 
                 ' A nonzero Single counts as True, so lines whose percentages add up to zero get
                 ' no commission and no split rows.
