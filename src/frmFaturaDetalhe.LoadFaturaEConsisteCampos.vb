@@ -371,24 +371,24 @@ Partial Public Class frmFaturaDetalhe
         End If
     End Sub
     Public Function consiste_campos() As Boolean
-        Dim wn_qtdpredutores As Integer
+        Dim wn_qtdprodutoresmarcados As Integer
         Dim n_lista As Integer
 
 
-        wn_qtdpredutores = 0
+        wn_qtdprodutoresmarcados = 0
         For n_lista = 0 To cmbCheck.Properties.Items.Count - 1
             If cmbCheck.Properties.Items(n_lista).CheckState = CheckState.Checked Then
-                wn_qtdpredutores = wn_qtdpredutores + 1
+                wn_qtdprodutoresmarcados = wn_qtdprodutoresmarcados + 1
             End If
         Next
 
-        If wn_qtdpredutores = 0 Then
+        If wn_qtdprodutoresmarcados = 0 Then
             mensagem("Selecione pelo menos um produtor.")
             cmbCheck.Focus()
             Return False
         End If
 
-        If wn_qtdpredutores > 6 Then
+        If wn_qtdprodutoresmarcados > 6 Then
             mensagem("Selecione no máximo 6 produtores.")
             cmbCheck.Focus()
             Return False
