@@ -102,7 +102,7 @@ Partial Public Class frmFaturaDetalhe
                 Next i
 
             Case 2 'dtvenc
-                Dim wn_dtvenc As Date = Me.DsDevSeguros.fatura_detalhe.Item(GridView1.FocusedRowHandle).Item("dtvenc")
+                Dim wd_dtvenc As Date = Me.DsDevSeguros.fatura_detalhe.Item(GridView1.FocusedRowHandle).Item("dtvenc")
 
                 ' Each unpaid row from the edited one down gets the running date, then the date
                 ' steps once by the chosen option. Paid rows keep their date and do not take a
@@ -110,26 +110,26 @@ Partial Public Class frmFaturaDetalhe
                 For i = GridView1.FocusedRowHandle To GridView1.RowCount - 1
                     If nulo_ou_vazio(Me.DsDevSeguros.fatura_detalhe.Rows.Item(i).Item("dtpagto")) Then
                         If Me.optMesmoDia.Checked Then
-                            Me.DsDevSeguros.fatura_detalhe.Rows.Item(i).Item("dtvenc") = wn_dtvenc
-                            wn_dtvenc = maisummes(wn_dtvenc)
+                            Me.DsDevSeguros.fatura_detalhe.Rows.Item(i).Item("dtvenc") = wd_dtvenc
+                            wd_dtvenc = maisummes(wd_dtvenc)
                         Else
-                            Me.DsDevSeguros.fatura_detalhe.Rows.Item(i).Item("dtvenc") = wn_dtvenc
-                            wn_dtvenc = mais30dias(wn_dtvenc)
+                            Me.DsDevSeguros.fatura_detalhe.Rows.Item(i).Item("dtvenc") = wd_dtvenc
+                            wd_dtvenc = mais30dias(wd_dtvenc)
                         End If
                     End If
                 Next i
 
             Case 3 'dtcomissao
-                Dim wn_dtcomissao As Date = Me.DsDevSeguros.fatura_detalhe.Item(GridView1.FocusedRowHandle).Item("dtcomissao")
+                Dim wd_dtcomissao As Date = Me.DsDevSeguros.fatura_detalhe.Item(GridView1.FocusedRowHandle).Item("dtcomissao")
 
                 For i = GridView1.FocusedRowHandle To GridView1.RowCount - 1
                     If nulo_ou_vazio(Me.DsDevSeguros.fatura_detalhe.Rows.Item(i).Item("dtpagto")) Then
                         If Me.optMesmoDia.Checked Then
-                            Me.DsDevSeguros.fatura_detalhe.Rows.Item(i).Item("dtcomissao") = wn_dtcomissao
-                            wn_dtcomissao = maisummes(wn_dtcomissao)
+                            Me.DsDevSeguros.fatura_detalhe.Rows.Item(i).Item("dtcomissao") = wd_dtcomissao
+                            wd_dtcomissao = maisummes(wd_dtcomissao)
                         Else
-                            Me.DsDevSeguros.fatura_detalhe.Rows.Item(i).Item("dtcomissao") = wn_dtcomissao
-                            wn_dtcomissao = mais30dias(wn_dtcomissao)
+                            Me.DsDevSeguros.fatura_detalhe.Rows.Item(i).Item("dtcomissao") = wd_dtcomissao
+                            wd_dtcomissao = mais30dias(wd_dtcomissao)
                         End If
                     End If
                 Next i
