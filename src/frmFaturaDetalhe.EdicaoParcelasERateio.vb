@@ -78,7 +78,7 @@ Partial Public Class frmFaturaDetalhe
     End Sub
 
     Private Sub GridView1_CellValueChanged(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs) Handles GridView1.CellValueChanged
-        Dim i As Integer, wn_coluna_alterada As Integer, wn_primeira_vez As Integer = 0
+        Dim i As Integer, wn_coluna_alterada As Integer, wn_incremento As Integer = 0
 
         ' EndEdit pushes the just-edited cell into the DataTable first; otherwise the reads below
         ' would still see the old value.
@@ -90,14 +90,14 @@ Partial Public Class frmFaturaDetalhe
         Select Case wn_coluna_alterada
 
             Case 0 'parcela
-                Dim wn_linha As Integer = Me.DsDevSeguros.fatura_detalhe.Item(GridView1.FocusedRowHandle).Item("parcela")
+                Dim wn_parcela As Integer = Me.DsDevSeguros.fatura_detalhe.Item(GridView1.FocusedRowHandle).Item("parcela")
 
                 ' Paid rows are skipped and use up no number. Example: rows 2, 3 and 4, with row 3
                 ' paid, and row 2 set to 3: row 2 stays 3 and row 4 becomes 4.
                 For i = GridView1.FocusedRowHandle To GridView1.RowCount - 1
                     If nulo_ou_vazio(Me.DsDevSeguros.fatura_detalhe.Rows.Item(i).Item("dtpagto")) Then
-                        Me.DsDevSeguros.fatura_detalhe.Rows.Item(i).Item("parcela") = wn_linha + wn_primeira_vez
-                        wn_primeira_vez = wn_primeira_vez + 1
+                        Me.DsDevSeguros.fatura_detalhe.Rows.Item(i).Item("parcela") = wn_parcela + wn_incremento
+                        wn_incremento = wn_incremento + 1
                     End If
                 Next i
 
