@@ -492,7 +492,7 @@ Partial Public Class frmFaturaDetalhe
     ''' </summary>
     Public Function consiste_grade() As Boolean
         Dim wl_parcela_duplicada As Boolean = False
-        Dim wlvalor As Single
+        Dim wnvalor As Single
         Dim wnsoma As Single
         Dim wn_i, wn_j As Integer
 
@@ -543,33 +543,33 @@ Partial Public Class frmFaturaDetalhe
                     Return False
                 End If
 
-                wlvalor = 0
+                wnvalor = 0
                 For wn_i = 1 To 6
                     If GridView1.Columns(wn_i + 8).Visible Then
-                        wlvalor += preenche_comissao_celula(wn_j, wn_i + 8)
+                        wnvalor += preenche_comissao_celula(wn_j, wn_i + 8)
                     End If
                 Next
 
                 If IsDBNull(.Item("comissao")) Then
-                    .Item("comissao") = wlvalor
+                    .Item("comissao") = wnvalor
                 ElseIf .Item("comissao") = 0 Then
-                    .Item("comissao") = wlvalor
+                    .Item("comissao") = wnvalor
                 End If
 
             End With
         Next
         'Verifica o percentual comissao preenchido
-        wlvalor = 0
+        wnvalor = 0
         For wn_j = 0 To DsDevSeguros.fatura_detalhe.Rows.Count - 1
             With DsDevSeguros.fatura_detalhe.Rows(wn_j)
                 ' Every row reaching this loop passed the first loop, so comissao is no longer
                 ' null here.
-                wlvalor += .Item("comissao")
+                wnvalor += .Item("comissao")
             End With
         Next
 
         ' At least one instalment must carry a commission percentage.
-        If wlvalor = 0 Then
+        If wnvalor = 0 Then
             mensagem("O percentual de comissão deve ser informado.")
             Return False
         End If
