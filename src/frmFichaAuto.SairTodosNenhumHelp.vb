@@ -23,7 +23,7 @@ Partial Public Class frmFichaAuto
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
         ' wc_formhelp is set before frmHelp.Show, so this form's name is in place when the help
         ' window opens.
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 
