@@ -38,7 +38,7 @@ Partial Class frmFichaRE
 
         ' Mostrar o Tópico de Help referente à tela em questão
 
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
 
     End Sub
