@@ -133,13 +133,13 @@ Partial Public Class frmFinanceiroProposta
     End Sub
 
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
         ' The suffix selects a separate help entry for the surcharge topic.
-        wc_formhelp = Trim(Me.Name.ToString) & "_Adicional"
+        wc_formhelp = Trim(Me.Name) & "_Adicional"
         frmHelp.Show()
     End Sub
 
