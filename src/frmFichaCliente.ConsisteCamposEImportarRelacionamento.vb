@@ -269,7 +269,7 @@ Partial Public Class frmFichaCliente
             ldr = wcom.ExecuteReader()
 
             If ldr.Read Then
-                wc_cpf_retorna = ldr.GetString(0).ToString
+                wc_cpf_retorna = ldr.GetString(0)
             Else
                 wc_cpf_retorna = ""
             End If
@@ -310,7 +310,7 @@ Partial Public Class frmFichaCliente
             ldr = wcom.ExecuteReader()
 
             If ldr.Read Then
-                wc_cnpj_retorna = ldr.GetString(0).ToString
+                wc_cnpj_retorna = ldr.GetString(0)
             Else
                 wc_cnpj_retorna = ""
             End If
