@@ -318,7 +318,7 @@ Partial Public Class frmMultiplos
 
         ' Enter reloads the filtered list. A single match is marked at once and focus moves to
         ' cmdIncluir to speed up entry.
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = Convert.ToChar(Keys.Enter) Then
             carrega_dataset_filtro()
             carrega_grid_filtro()
             If dbg.Rows.Count = 1 Then
