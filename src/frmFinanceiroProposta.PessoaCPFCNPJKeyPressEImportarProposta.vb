@@ -185,7 +185,7 @@ Partial Public Class frmFinanceiroProposta
         End If
 
         ' Enter moves focus to the calculate button, so a second Enter presses it.
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = Convert.ToChar(Keys.Enter) Then
             cmdCalcularComissao.Focus()
         End If
 
