@@ -7,7 +7,7 @@ Partial Public Class frmFichaPessoas
     ''' Order matters: the lists are emptied, the data is loaded, and only then are the defaults
     ''' applied, because the defaults step counts the rows in impressao_proposta_fatura.
     ''' </summary>
-    Private Sub frmFichaAuto_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+    Private Sub frmFichaPessoas_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         wn_chavefatura = 0
         ' Both print lists start empty on each load, so rows from an earlier load are not kept
         ' alongside the new ones.
