@@ -45,7 +45,7 @@ Partial Public Class frmFinanceiroProposta
     End Function
 
 
-    Private Sub SimpleButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRecalculo.Click
+    Private Sub cmdRecalculo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRecalculo.Click
         Dim wn_equacao As Single
         Dim wn_equacao_porcentagem As Single
 
