@@ -79,7 +79,7 @@ Partial Public Class frmFichaCliente
         End If
     End Sub
 
-    Private Sub cmdLimparCampoCapa_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdLimparCampo.Click
+    Private Sub cmdLimparCampo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdLimparCampo.Click
         If GridView8.RowCount = 0 Then
             Exit Sub
         End If
@@ -178,7 +178,7 @@ Partial Public Class frmFichaCliente
 
     End Sub
 
-    Private Sub cmdNovoCampoCapa_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNovoCampo.Click
+    Private Sub cmdNovoCampo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNovoCampo.Click
         Dim wl_jatem As Boolean
 
         ' Reset before the dialog so a True left over from an earlier dialog is not read as a
