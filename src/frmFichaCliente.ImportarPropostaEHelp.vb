@@ -3,7 +3,7 @@ Partial Public Class frmFichaCliente
 
     Private Sub cmdImportarProposta_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdImportarProposta.Click
         Dim codctrc As String
-        Dim confima As Boolean
+        Dim confirma As Boolean
         Dim novoREgistro As DataRow
         Dim i As Integer
 
@@ -59,18 +59,18 @@ Partial Public Class frmFichaCliente
 
                 If dsImportaMemoria.endereco.Rows.Count Then
                     'VERIFICA DUPLICIDADE
-                    confima = True
+                    confirma = True
                     If DsetCliente.enderecoscliente.Rows.Count Then
                         For i = 0 To DsetCliente.enderecoscliente.Rows.Count - 1
                             If Trim(acentos(DsetCliente.enderecoscliente.Rows(i).Item("logradouro"))) = _
                               Trim(acentos(dsImportaMemoria.endereco.Rows(0).Item("logradouro"))) Then
-                                confima = False
+                                confirma = False
                                 Exit For
                             End If
                         Next
                     End If
 
-                    If confima Then
+                    If confirma Then
                         wl_confirma = False
                         frmNumeroComplemento.ShowDialog()
                         If wl_confirma Then
@@ -101,17 +101,17 @@ Partial Public Class frmFichaCliente
                 For i = 0 To dsImportaMemoria.fones.Rows.Count - 1
                     With dsImportaMemoria.fones.Rows(i)
                         'VERIFICA DUPLICIDADE
-                        confima = True
+                        confirma = True
                         If DsetCliente.fonescliente.Rows.Count Then
                             For j As Integer = 0 To DsetCliente.fonescliente.Rows.Count - 1
                                 If Trim(DsetCliente.fonescliente.Rows(j).Item("telefone")) = Trim(.Item("numero")) Then
-                                    confima = False
+                                    confirma = False
                                     Exit For
                                 End If
                             Next
                         End If
 
-                        If confima Then
+                        If confirma Then
                             novoREgistroFone = DsetCliente.fonescliente.NewRow
 
                             novoREgistroFone("tipotelefone") = find_dataset(DsetApoio.apoiofone, "codigo", "descricao", .Item("tipo"))
@@ -128,17 +128,17 @@ Partial Public Class frmFichaCliente
                 If dsImportaMemoria.internet.Rows.Count Then
                     With dsImportaMemoria.internet.Rows(0)
                         'VERIFICA DUPLICIDADE
-                        confima = True
+                        confirma = True
                         If DsetCliente.internetcliente.Rows.Count Then
                             For j As Integer = 0 To DsetCliente.internetcliente.Rows.Count - 1
                                 If DsetCliente.internetcliente.Rows(j).Item("internet") = .Item("email") Then
-                                    confima = False
+                                    confirma = False
                                     Exit For
                                 End If
                             Next
                         End If
 
-                        If confima Then
+                        If confirma Then
                             novoREgistroFone = DsetCliente.internetcliente.NewRow
 
                             novoREgistroFone("tipointernet") = find_dataset(DsetApoio.apoiointernet, "codigo", "descricao", 1)
