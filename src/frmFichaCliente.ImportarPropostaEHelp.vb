@@ -2,7 +2,7 @@ Partial Public Class frmFichaCliente
     Inherits System.Windows.Forms.Form
 
     Private Sub cmdImportarProposta_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdImportarProposta.Click
-        Dim codctrc As String
+        Dim wc_codigocliente As String
         Dim confirma As Boolean
         Dim novoREgistro As DataRow
         Dim i As Integer
@@ -14,7 +14,7 @@ Partial Public Class frmFichaCliente
 
         If stImporta.confirma Then
             Try
-                codctrc = txtCodigo.Text
+                wc_codigocliente = txtCodigo.Text
 
                 With dsImportaMemoria.cliente.Rows(0)
                     If .Item("pessoa") = "F" Then
@@ -55,7 +55,7 @@ Partial Public Class frmFichaCliente
                     DsetCliente.clientes.Rows(0)("nome") = UCase(.Item("nome"))
                 End With
 
-                DsetCliente.clientes.Rows(0)("codigocliente") = codctrc
+                DsetCliente.clientes.Rows(0)("codigocliente") = wc_codigocliente
 
                 If dsImportaMemoria.endereco.Rows.Count Then
                     'VERIFICA DUPLICIDADE
