@@ -179,7 +179,7 @@ Partial Public Class frmFichaCliente
     End Sub
 
     Private Sub cmdNovoCampo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNovoCampo.Click
-        Dim wl_jatem As Boolean
+        Dim wl_naotem As Boolean
 
         ' Reset before the dialog so a True left over from an earlier dialog is not read as a
         ' confirmation.
@@ -211,20 +211,20 @@ Partial Public Class frmFichaCliente
             With Ds.Tables(0)
                 For wi = 0 To .Rows.Count - 1
 
-                    ' wl_jatem stays True only when no row with this codigo is on screen yet, so
+                    ' wl_naotem stays True only when no row with this codigo is on screen yet, so
                     ' fields already shown and their entered values are left untouched.
-                    wl_jatem = True
+                    wl_naotem = True
 
                     With DsetCliente.apoiocamposcliente
                         For wj = 0 To .Rows.Count - 1
                             If Ds.Tables(0).Rows(wi).Item("codigo") = DsetCliente.apoiocamposcliente.Rows(wj).Item("codigo") Then
-                                wl_jatem = False
+                                wl_naotem = False
                                 Exit For
                             End If
                         Next
                     End With
 
-                    If wl_jatem Then
+                    If wl_naotem Then
 
                         With DsetCliente.apoiocamposcliente
                             w_linha = .NewRow
