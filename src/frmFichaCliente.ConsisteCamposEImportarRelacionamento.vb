@@ -322,7 +322,6 @@ Partial Public Class frmFichaCliente
     End Function
 
     Private Sub cmdImportarRelacionamento_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdImportarRelacionamento.Click
-        Dim wc_tabela_auxiliar As String
         Dim ex As Exception
         Dim dblocal As DataSet
         Dim dr As DataRow
