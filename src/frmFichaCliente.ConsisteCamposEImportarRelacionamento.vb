@@ -13,7 +13,7 @@ Partial Public Class frmFichaCliente
         Dim wn_i As Integer
         Dim wcom As OleDbCommand
         Dim wl_retorno As Boolean
-        Dim lerClientes As OleDbDataReader
+        Dim lerPropostas As OleDbDataReader
         Dim ex As Exception
 
         Try
@@ -142,8 +142,8 @@ Partial Public Class frmFichaCliente
                 ' save goes on.
                 Try
                     abrir_cn()
-                    lerClientes = wcom.ExecuteReader()
-                    wl_retorno = lerClientes.Read
+                    lerPropostas = wcom.ExecuteReader()
+                    wl_retorno = lerPropostas.Read
 
                 Catch ex
 
