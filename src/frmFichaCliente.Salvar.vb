@@ -27,12 +27,12 @@ Partial Public Class frmFichaCliente
         Dim SQLConsisteCodCli As New OleDb.OleDbCommand
         SQLConsisteCodCli.Connection = cn
 
-        Dim sqlde, sqlfone, sqlinternet, sqlrelacao, sqlconta, sqlcartao, sqlcampos As New OleDb.OleDbCommand
+        Dim sqlendereco, sqlfone, sqlinternet, sqlrelacao, sqlconta, sqlcartao, sqlcampos As New OleDb.OleDbCommand
 
         Dim sqlclientedeleteconta, sqlclientedeletecartao, sqlClientedeletecampos As New OleDb.OleDbCommand
 
 
-        Dim sqlClientedeletede, sqlClientedeletefone, sqlClientedeleteinternet, sqlClientedeleterelacao As New OleDb.OleDbCommand
+        Dim sqlClientedeleteendereco, sqlClientedeletefone, sqlClientedeleteinternet, sqlClientedeleterelacao As New OleDb.OleDbCommand
 
         Dim leitorConsisteCod As OleDb.OleDbDataReader
         Dim leitorCliente As OleDb.OleDbDataReader
@@ -186,25 +186,25 @@ Partial Public Class frmFichaCliente
         '------------------------------------------------------------------------------------------------------------
 
         'DELETE E  INSERT: ENDEREÇO--------------------------------------------
-        sqlClientedeletede.Connection = cn
-        sqlClientedeletede.CommandText = "delete from enderecoscliente where codcli=@pcodcli"
-        sqlClientedeletede.Parameters.Add("pcodcli", Data.OleDb.OleDbType.Integer)
+        sqlClientedeleteendereco.Connection = cn
+        sqlClientedeleteendereco.CommandText = "delete from enderecoscliente where codcli=@pcodcli"
+        sqlClientedeleteendereco.Parameters.Add("pcodcli", Data.OleDb.OleDbType.Integer)
         ' For a new customer this value is 0, but the delete is then never executed.
-        sqlClientedeletede.Parameters("pcodcli").Value = wn_codcli
+        sqlClientedeleteendereco.Parameters("pcodcli").Value = wn_codcli
 
-        sqlde.Connection = cn
-        sqlde.CommandText = "insert into enderecoscliente (codcli,codtipoendereco,cep,tipologradouro,logradouro,numero,complemento,bairro,cidade,estado,padrao) values (@pcodcli,@pcodtipoendereco,@pcep,@ptipologradouro,@plogradouro,@pnumero,@pcomplemento,@pbairro,@pcidade,@pestado,@ppadrao)"
-        sqlde.Parameters.Add("pcodcli", Data.OleDb.OleDbType.Integer)
-        sqlde.Parameters.Add("pcodtipoendereco", Data.OleDb.OleDbType.Integer)
-        sqlde.Parameters.Add("pcep", Data.OleDb.OleDbType.VarChar)
-        sqlde.Parameters.Add("ptipologradouro", Data.OleDb.OleDbType.VarChar)
-        sqlde.Parameters.Add("plogradouro", Data.OleDb.OleDbType.VarChar)
-        sqlde.Parameters.Add("pnumero", Data.OleDb.OleDbType.VarChar)
-        sqlde.Parameters.Add("pcomplemento", Data.OleDb.OleDbType.VarChar)
-        sqlde.Parameters.Add("pbairro", Data.OleDb.OleDbType.VarChar)
-        sqlde.Parameters.Add("pcidade", Data.OleDb.OleDbType.VarChar)
-        sqlde.Parameters.Add("pestado", Data.OleDb.OleDbType.VarChar)
-        sqlde.Parameters.Add("ppadrao", Data.OleDb.OleDbType.VarChar)
+        sqlendereco.Connection = cn
+        sqlendereco.CommandText = "insert into enderecoscliente (codcli,codtipoendereco,cep,tipologradouro,logradouro,numero,complemento,bairro,cidade,estado,padrao) values (@pcodcli,@pcodtipoendereco,@pcep,@ptipologradouro,@plogradouro,@pnumero,@pcomplemento,@pbairro,@pcidade,@pestado,@ppadrao)"
+        sqlendereco.Parameters.Add("pcodcli", Data.OleDb.OleDbType.Integer)
+        sqlendereco.Parameters.Add("pcodtipoendereco", Data.OleDb.OleDbType.Integer)
+        sqlendereco.Parameters.Add("pcep", Data.OleDb.OleDbType.VarChar)
+        sqlendereco.Parameters.Add("ptipologradouro", Data.OleDb.OleDbType.VarChar)
+        sqlendereco.Parameters.Add("plogradouro", Data.OleDb.OleDbType.VarChar)
+        sqlendereco.Parameters.Add("pnumero", Data.OleDb.OleDbType.VarChar)
+        sqlendereco.Parameters.Add("pcomplemento", Data.OleDb.OleDbType.VarChar)
+        sqlendereco.Parameters.Add("pbairro", Data.OleDb.OleDbType.VarChar)
+        sqlendereco.Parameters.Add("pcidade", Data.OleDb.OleDbType.VarChar)
+        sqlendereco.Parameters.Add("pestado", Data.OleDb.OleDbType.VarChar)
+        sqlendereco.Parameters.Add("ppadrao", Data.OleDb.OleDbType.VarChar)
         '----------------------------------------------------------------------------
 
         'DELETE E  INSERT: TELEFONE-----------------------------------------------
@@ -368,8 +368,8 @@ Partial Public Class frmFichaCliente
         cmd.Transaction = trans
         sqlClientePegaCodCU.Transaction = trans
 
-        sqlde.Transaction = trans
-        sqlClientedeletede.Transaction = trans
+        sqlendereco.Transaction = trans
+        sqlClientedeleteendereco.Transaction = trans
         sqlfone.Transaction = trans
         sqlClientedeletefone.Transaction = trans
 
@@ -449,7 +449,7 @@ Partial Public Class frmFichaCliente
                 ' On edit, child rows are replaced wholesale: all are deleted, then whatever is in
                 ' the grid is inserted again, so a row removed from the grid disappears on save. A
                 ' new customer has no children yet, so the delete is skipped.
-                sqlClientedeletede.ExecuteNonQuery()
+                sqlClientedeleteendereco.ExecuteNonQuery()
             End If
             '-------------------------------------------------------------------------
 
@@ -457,23 +457,23 @@ Partial Public Class frmFichaCliente
                 Dim rowende As DataRow = DsetCliente.enderecoscliente.Rows(i)
                 ' ultimocli is the key for every child row: the new codcli on insert, wn_codcli on
                 ' edit.
-                sqlde.Parameters("pcodcli").Value = ultimocli
-                sqlde.Parameters("pcodtipoendereco").Value = rowende("CODTIPOENDERECO")
-                sqlde.Parameters("pcep").Value = rowende("CEP")
+                sqlendereco.Parameters("pcodcli").Value = ultimocli
+                sqlendereco.Parameters("pcodtipoendereco").Value = rowende("CODTIPOENDERECO")
+                sqlendereco.Parameters("pcep").Value = rowende("CEP")
                 ' Mid(text, 1, n) keeps at most n characters and leaves shorter text unchanged, so
                 ' these lengths cap what reaches each column; the state, for example, is cut to 2.
-                sqlde.Parameters("ptipologradouro").Value = Mid(rowende("TIPOLOGRADOURO"), 1, 10)
-                sqlde.Parameters("plogradouro").Value = Mid(rowende("LOGRADOURO"), 1, 60)
-                sqlde.Parameters("pnumero").Value = Mid(rowende("NUMERO"), 1, 10)
-                sqlde.Parameters("pcomplemento").Value = Mid(rowende("COMPLEMENTO"), 1, 20)
-                sqlde.Parameters("pbairro").Value = Mid(rowende("BAIRRO"), 1, 40)
-                sqlde.Parameters("pcidade").Value = Mid(rowende("CIDADE"), 1, 40)
-                sqlde.Parameters("pestado").Value = Mid(rowende("ESTADO"), 1, 2)
+                sqlendereco.Parameters("ptipologradouro").Value = Mid(rowende("TIPOLOGRADOURO"), 1, 10)
+                sqlendereco.Parameters("plogradouro").Value = Mid(rowende("LOGRADOURO"), 1, 60)
+                sqlendereco.Parameters("pnumero").Value = Mid(rowende("NUMERO"), 1, 10)
+                sqlendereco.Parameters("pcomplemento").Value = Mid(rowende("COMPLEMENTO"), 1, 20)
+                sqlendereco.Parameters("pbairro").Value = Mid(rowende("BAIRRO"), 1, 40)
+                sqlendereco.Parameters("pcidade").Value = Mid(rowende("CIDADE"), 1, 40)
+                sqlendereco.Parameters("pestado").Value = Mid(rowende("ESTADO"), 1, 2)
                 ' The grid check box marks the default address, stored as "S" or "N".
-                sqlde.Parameters("ppadrao").Value = IIf(rowende("unb_check") = True, "S", "N")
+                sqlendereco.Parameters("ppadrao").Value = IIf(rowende("unb_check") = True, "S", "N")
 
 
-                sqlde.ExecuteNonQuery()
+                sqlendereco.ExecuteNonQuery()
             Next
             '---------------------------------------------------------------------------------------
 
