@@ -425,7 +425,7 @@ Partial Public Class frmFichaCliente
                 ' The duplicate code is replaced with the highest stored code plus one. For
                 ' example, a highest code of "00042" gives Val 42, so 43 is passed to strzero with
                 ' width 5. With no rows, ultimocodcli stays 0 and the new code is built from 1.
-                cmd.Parameters("pcodigocliente").Value = strzero((ultimocodcli + 1), 5)
+                cmd.Parameters("pcodigocliente").Value = strzero(ultimocodcli + 1, 5)
 
             End If
 
@@ -634,7 +634,7 @@ Partial Public Class frmFichaCliente
                 ' the other must change with it, or the message will show a code other than the
                 ' one saved.
                 mensagem("O código do cliente foi substituído pois o informado já estava em uso. Novo código: " & _
-                          strzero((ultimocodcli + 1), 5) & ".")
+                          strzero(ultimocodcli + 1, 5) & ".")
 
             End If
 
