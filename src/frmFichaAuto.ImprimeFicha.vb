@@ -14,8 +14,8 @@ Partial Public Class frmFichaAuto
     ''' </summary>
     Function imprime_ficha()
 
-        Dim ds1 As New dsSeguro
-        Dim r As CydeVel.rptPropostaAuto
+        Dim dsrel As New dsSeguro
+        Dim rpt As CydeVel.rptPropostaAuto
         Dim endereco As String
         Dim telefones As String
         Dim contatos As String
@@ -23,8 +23,8 @@ Partial Public Class frmFichaAuto
         Dim tipofpag As String
         Dim wd_numero_pasta As String = ""
 
-        ds1.capa.Rows.Add()
-        With ds1.capa.Rows(0)
+        dsrel.capa.Rows.Add()
+        With dsrel.capa.Rows(0)
 
             ' An automatic renewal ("S") prints only the start date, with no end date.
             If ds.Tables("seg_proposta").Rows(0).Item("automatica") = "S" Then
@@ -79,8 +79,8 @@ Partial Public Class frmFichaAuto
         ' Only one client detail section is filled, chosen by pessoa and then by its own checkbox.
         If ds.Tables("clientes").Rows(0).Item("pessoa") = "F" Then
             If chkClientePF.Checked Then
-                ds1.clientepf.Rows.Add()
-                With ds1.clientepf.Rows(0)
+                dsrel.clientepf.Rows.Add()
+                With dsrel.clientepf.Rows(0)
 
                     .Item("nascimento") = formatdatenull(ds.Tables("clientes").Rows(0).Item("nascimento"))
                     .Item("documento") = ds.Tables("clientes").Rows(0).Item("numdoc")
@@ -101,8 +101,8 @@ Partial Public Class frmFichaAuto
             End If
         Else
             If chkClientePJ.Checked Then
-                ds1.clientepj.Rows.Add()
-                With ds1.clientepj.Rows(0)
+                dsrel.clientepj.Rows.Add()
+                With dsrel.clientepj.Rows(0)
                     .Item("contato") = ds.Tables("clientes").Rows(0).Item("contato")
                 End With
             End If
@@ -115,8 +115,8 @@ Partial Public Class frmFichaAuto
                 If (optEnderecoPadrao.Checked = True And ds.Tables("enderecos").Rows(i).Item("padrao") = "S") Or optEnderecoTodos.Checked = True Then
                     Dim wd_endereco As String
 
-                    ds1.contatos.Rows.Add()
-                    With ds1.contatos.Rows(ds1.contatos.Rows.Count - 1)
+                    dsrel.contatos.Rows.Add()
+                    With dsrel.contatos.Rows(dsrel.contatos.Rows.Count - 1)
                         .Item("literal") = "END. " & Trim(ds.Tables("enderecos").Rows(i).Item("descricao"))
                         ' Parts are joined with single spaces and only the ends are trimmed. An
                         ' empty part, such as a blank complemento, leaves a double space inside
@@ -144,8 +144,8 @@ Partial Public Class frmFichaAuto
                 telefones = telefones & ds.Tables("fones").Rows(i).Item("descricao") & ": " & ds.Tables("fones").Rows(i).Item("telefone") & "  "
             Next
             If telefones <> "" Then
-                ds1.contatos.Rows.Add()
-                With ds1.contatos.Rows(ds1.contatos.Rows.Count - 1)
+                dsrel.contatos.Rows.Add()
+                With dsrel.contatos.Rows(dsrel.contatos.Rows.Count - 1)
                     .Item("literal") = "TELEFONES"
                     .Item("descricao") = Trim(telefones)
                 End With
@@ -155,8 +155,8 @@ Partial Public Class frmFichaAuto
         If optInternetNao.Checked = False Then
             For i = 0 To ds.Tables("internet").Rows.Count - 1
                 If (optInternetPadrao.Checked = True And ds.Tables("internet").Rows(i).Item("padrao") = "S") Or optInternetTodos.Checked = True Then
-                    ds1.contatos.Rows.Add()
-                    With ds1.contatos.Rows(ds1.contatos.Rows.Count - 1)
+                    dsrel.contatos.Rows.Add()
+                    With dsrel.contatos.Rows(dsrel.contatos.Rows.Count - 1)
                         .Item("literal") = ds.Tables("internet").Rows(i).Item("descricao")
                         .Item("descricao") = ds.Tables("internet").Rows(i).Item("internet")
                     End With
@@ -168,8 +168,8 @@ Partial Public Class frmFichaAuto
             Dim wd_tipodado As String
             wd_banco = ""
             For i = 0 To ds.Tables("parcelas").Rows.Count - 1
-                ds1.parcelas.Rows.Add()
-                With ds1.parcelas.Rows(ds1.parcelas.Rows.Count - 1)
+                dsrel.parcelas.Rows.Add()
+                With dsrel.parcelas.Rows(dsrel.parcelas.Rows.Count - 1)
                     .Item("parcela") = ds.Tables("parcelas").Rows(i).Item("nparcela")
                     .Item("vencimento") = formatdatenull(ds.Tables("parcelas").Rows(i).Item("vencimento"))
                     .Item("valor") = Format(ds.Tables("parcelas").Rows(i).Item("valor"), "###,###,##0.00")
@@ -266,10 +266,10 @@ Partial Public Class frmFichaAuto
         If ds.Tables("seg_proposta").Rows(0).Item("tipomovimento") <> 3 And ds.Tables("seg_proposta").Rows(0).Item("tipomovimento") <> 4 Then
             If chkPremios.Checked Then
                 Dim vltotal As Double
-                ds1.premios.Rows.Add()
-                ' Rows(0) is safe because ds1 is new and this is the first row added to premios.
+                dsrel.premios.Rows.Add()
+                ' Rows(0) is safe because dsrel is new and this is the first row added to premios.
                 ' The same applies to capa, clientepf, clientepj, comissoes and obsproposta.
-                With ds1.premios.Rows(0)
+                With dsrel.premios.Rows(0)
                     .Item("premioliquido") = Format(ds.Tables("seg_proposta").Rows(0).Item("premioliquido"), "###,###,##0.00")
                     .Item("ca") = Format(ds.Tables("seg_proposta").Rows(0).Item("ca"), "###,###,##0.00")
                     .Item("adicional") = Format(ds.Tables("seg_proposta").Rows(0).Item("adicional"), "###,###,##0.00")
@@ -288,8 +288,8 @@ Partial Public Class frmFichaAuto
             End If
 
             If chkComissoes.Checked Then
-                ds1.comissoes.Rows.Add()
-                With ds1.comissoes.Rows(0)
+                dsrel.comissoes.Rows.Add()
+                With dsrel.comissoes.Rows(0)
 
                     .Item("desccorretor") = Format(ds.Tables("seg_proposta").Rows(0).Item("desccorretor"), "###,###,##0.00")
                     .Item("comissaotrab") = Format(ds.Tables("seg_proposta").Rows(0).Item("comissaotrab"), "###,###,##0.00")
@@ -304,8 +304,8 @@ Partial Public Class frmFichaAuto
 
         If chkExtraProposta.Checked Then
             For i = 0 To ds.Tables("camposcapa").Rows.Count - 1
-                ds1.extraproposta.Rows.Add()
-                With ds1.extraproposta.Rows(ds1.extraproposta.Rows.Count - 1)
+                dsrel.extraproposta.Rows.Add()
+                With dsrel.extraproposta.Rows(dsrel.extraproposta.Rows.Count - 1)
                     .Item("literal") = ds.Tables("camposcapa").Rows(i).Item("literal")
                     ' "T" rows print their text. Any other tipodado is treated as a date and read
                     ' from the data column.
@@ -321,8 +321,8 @@ Partial Public Class frmFichaAuto
         ' A row is added only when the note has more than blank spaces.
         If chkObsProposta.Checked Then
             If Not IsDBNull(ds.Tables("seg_proposta").Rows(0).Item("obs")) AndAlso Trim(ds.Tables("seg_proposta").Rows(0).Item("obs")) <> "" Then
-                ds1.obsproposta.Rows.Add()
-                With ds1.obsproposta.Rows(0)
+                dsrel.obsproposta.Rows.Add()
+                With dsrel.obsproposta.Rows(0)
                     .Item("descricao") = ds.Tables("seg_proposta").Rows(0).Item("obs")
                 End With
             End If
@@ -338,9 +338,9 @@ Partial Public Class frmFichaAuto
             ' fails.
             If DsetOutros.impressao_proposta.Rows(i).Item("imprimir") = True Then
 
-                ds1.itens.Rows.Add()
+                dsrel.itens.Rows.Add()
 
-                With ds1.itens.Rows(ds1.itens.Rows.Count - 1)
+                With dsrel.itens.Rows(dsrel.itens.Rows.Count - 1)
                     .Item("chaveitem") = ds.Tables("itens").Rows(i).Item("chaveitem")
                     .Item("nitem") = "ITEM Nº " & ds.Tables("itens").Rows(i).Item("nitem")
                     .Item("anofab") = ds.Tables("itens").Rows(i).Item("anofab")
@@ -408,8 +408,8 @@ Partial Public Class frmFichaAuto
         ' item print flag.
         If chkCoberturas.Checked Then
             For i = 0 To ds.Tables("coberturas").Rows.Count - 1
-                ds1.coberturas.Rows.Add()
-                With ds1.coberturas.Rows(ds1.coberturas.Rows.Count - 1)
+                dsrel.coberturas.Rows.Add()
+                With dsrel.coberturas.Rows(dsrel.coberturas.Rows.Count - 1)
                     .Item("chaveitem") = ds.Tables("coberturas").Rows(i).Item("chaveitem")
                     .Item("descricao") = ds.Tables("coberturas").Rows(i).Item("descr")
                     .Item("valorsegurado") = Format(ds.Tables("coberturas").Rows(i).Item("valorsegurado"), "###,###,##0.00")
@@ -434,8 +434,8 @@ Partial Public Class frmFichaAuto
                     Else
                         ' A change of key closes the previous run before the current clause starts
                         ' a new one.
-                        ds1.clausulas.Rows.Add()
-                        With ds1.clausulas.Rows(ds1.clausulas.Rows.Count - 1)
+                        dsrel.clausulas.Rows.Add()
+                        With dsrel.clausulas.Rows(dsrel.clausulas.Rows.Count - 1)
                             .Item("chaveitem") = chave
                             .Item("descricao") = Trim(contatos)
                         End With
@@ -447,8 +447,8 @@ Partial Public Class frmFichaAuto
                 ' The last run is never written inside the loop, so it is flushed here. Trim
                 ' removes only the trailing space, so the final ";" stays.
                 If contatos <> "" Then
-                    ds1.clausulas.Rows.Add()
-                    With ds1.clausulas.Rows(ds1.clausulas.Rows.Count - 1)
+                    dsrel.clausulas.Rows.Add()
+                    With dsrel.clausulas.Rows(dsrel.clausulas.Rows.Count - 1)
                         .Item("chaveitem") = chave
                         .Item("descricao") = Trim(contatos)
                     End With
@@ -458,8 +458,8 @@ Partial Public Class frmFichaAuto
 
         If chkCondutores.Checked Then
             For i = 0 To ds.Tables("condutores").Rows.Count - 1
-                ds1.condutores.Rows.Add()
-                With ds1.condutores.Rows(ds1.condutores.Rows.Count - 1)
+                dsrel.condutores.Rows.Add()
+                With dsrel.condutores.Rows(dsrel.condutores.Rows.Count - 1)
                     .Item("chaveitem") = ds.Tables("condutores").Rows(i).Item("chaveitem")
                     ' Relation 0 means the insured person. Any other code is looked up in
                     ' apoiorelacao and stays unset when no code matches.
@@ -531,8 +531,8 @@ Partial Public Class frmFichaAuto
             ' Profile answers come from the dbg grid rather than the dataset, so the sheet shows
             ' whatever the grid holds at this moment. chaveitem must convert to an integer.
             For i = 0 To dbg.Rows.Count - 1
-                ds1.perfil.Rows.Add()
-                With ds1.perfil.Rows(ds1.perfil.Rows.Count - 1)
+                dsrel.perfil.Rows.Add()
+                With dsrel.perfil.Rows(dsrel.perfil.Rows.Count - 1)
                     .Item("chaveitem") = CInt(dbg.Item("chaveitem", i).Value)
                     .Item("pergunta") = dbg.Item("pergunta", i).Value
                     .Item("resposta") = dbg.Item("resposta", i).Value
@@ -542,8 +542,8 @@ Partial Public Class frmFichaAuto
 
         If chkAcessorios.Checked Then
             For i = 0 To ds.Tables("acessorios").Rows.Count - 1
-                ds1.acessorios.Rows.Add()
-                With ds1.acessorios.Rows(ds1.acessorios.Rows.Count - 1)
+                dsrel.acessorios.Rows.Add()
+                With dsrel.acessorios.Rows(dsrel.acessorios.Rows.Count - 1)
                     .Item("chaveitem") = ds.Tables("acessorios").Rows(i).Item("chaveitem")
                     .Item("grupo") = ds.Tables("acessorios").Rows(i).Item("descrgrupo")
                     .Item("acessorio") = ds.Tables("acessorios").Rows(i).Item("descracessorio")
@@ -554,8 +554,8 @@ Partial Public Class frmFichaAuto
 
         If chkExtraItem.Checked Then
             For i = 0 To ds.Tables("campositem").Rows.Count - 1
-                ds1.extraitem.Rows.Add()
-                With ds1.extraitem.Rows(ds1.extraitem.Rows.Count - 1)
+                dsrel.extraitem.Rows.Add()
+                With dsrel.extraitem.Rows(dsrel.extraitem.Rows.Count - 1)
                     .Item("chaveitem") = ds.Tables("campositem").Rows(i).Item("chaveitem")
                     .Item("literal") = ds.Tables("campositem").Rows(i).Item("literal")
                     If ds.Tables("campositem").Rows(i).Item("tipodado") = "T" Then
@@ -571,8 +571,8 @@ Partial Public Class frmFichaAuto
             For i = 0 To ds.Tables("itens").Rows.Count - 1
                 ' Items whose note is blank after Trim get no obsitem row.
                 If Not IsDBNull(ds.Tables("itens").Rows(i).Item("obsitem")) AndAlso Trim(ds.Tables("itens").Rows(i).Item("obsitem")) <> "" Then
-                    ds1.obsitem.Rows.Add()
-                    With ds1.obsitem.Rows(ds1.obsitem.Rows.Count - 1)
+                    dsrel.obsitem.Rows.Add()
+                    With dsrel.obsitem.Rows(dsrel.obsitem.Rows.Count - 1)
                         .Item("chaveitem") = ds.Tables("itens").Rows(i).Item("chaveitem")
                         .Item("descricao") = ds.Tables("itens").Rows(i).Item("obsitem")
                     End With
@@ -581,8 +581,8 @@ Partial Public Class frmFichaAuto
         End If
 
         ' The signature row is always added. Removing the footer below is what hides it.
-        ds1.assina.Rows.Add()
-        With ds1.assina.Rows(ds1.assina.Rows.Count - 1)
+        dsrel.assina.Rows.Add()
+        With dsrel.assina.Rows(dsrel.assina.Rows.Count - 1)
             .Item("local") = ds.Tables("parametros").Rows(0).Item("cidade")
             ' The sheet's date is the day it is printed, not the proposal's issue date.
             .Item("data") = formatdate(Today)
@@ -593,76 +593,76 @@ Partial Public Class frmFichaAuto
             End If
         End With
 
-        r = New CydeVel.rptPropostaAuto
+        rpt = New CydeVel.rptPropostaAuto
 
         ' If the logo cannot be loaded, the error is ignored and the report prints without it.
         Try
-            r.pctLogo.Image = New Bitmap(logo_relatorio)
+            rpt.pctLogo.Image = New Bitmap(logo_relatorio)
         Catch ex As Exception
 
         End Try
 
-        r.lblTitulo.Text = Trim(txtTitulo.Text)
-        r.lblCorretora.Text = ds.Tables("parametros").Rows(0).Item("nome")
+        rpt.lblTitulo.Text = Trim(txtTitulo.Text)
+        rpt.lblCorretora.Text = ds.Tables("parametros").Rows(0).Item("nome")
 
         ' With chkCor ticked, these rows and cells lose their background fill.
         If chkCor.Checked Then
-            r.XrTableRow11.BackColor = Color.Transparent
-            r.XrTableRow13.BackColor = Color.Transparent
-            r.XrTableRow7.BackColor = Color.Transparent
-            r.XrTableRow3.BackColor = Color.Transparent
-            r.XrTableRow5.BackColor = Color.Transparent
-            r.XrTableRow10.BackColor = Color.Transparent
-            r.XrTableRow2.BackColor = Color.Transparent
-            r.XrTableRow1.BackColor = Color.Transparent
-            r.XrTableRow16.BackColor = Color.Transparent
-            r.XrTableRow19.BackColor = Color.Transparent
-            r.XrTableRow18.BackColor = Color.Transparent
-            r.XrTableRow45.BackColor = Color.Transparent
-            r.XrTableRow40.BackColor = Color.Transparent
-            r.XrTableRow43.BackColor = Color.Transparent
-            r.XrTableRow33.BackColor = Color.Transparent
-            r.XrTableRow35.BackColor = Color.Transparent
-            r.XrTableRow21.BackColor = Color.Transparent
-            r.XrTableRow32.BackColor = Color.Transparent
-            r.XrTableRow37.BackColor = Color.Transparent
-            r.XrTableRow23.BackColor = Color.Transparent
-            r.XrTableRow27.BackColor = Color.Transparent
-            r.XrTableRow28.BackColor = Color.Transparent
-            r.XrTableRow29.BackColor = Color.Transparent
-            r.XrTableRow42.BackColor = Color.Transparent
-            r.XrTableRow26.BackColor = Color.Transparent
+            rpt.XrTableRow11.BackColor = Color.Transparent
+            rpt.XrTableRow13.BackColor = Color.Transparent
+            rpt.XrTableRow7.BackColor = Color.Transparent
+            rpt.XrTableRow3.BackColor = Color.Transparent
+            rpt.XrTableRow5.BackColor = Color.Transparent
+            rpt.XrTableRow10.BackColor = Color.Transparent
+            rpt.XrTableRow2.BackColor = Color.Transparent
+            rpt.XrTableRow1.BackColor = Color.Transparent
+            rpt.XrTableRow16.BackColor = Color.Transparent
+            rpt.XrTableRow19.BackColor = Color.Transparent
+            rpt.XrTableRow18.BackColor = Color.Transparent
+            rpt.XrTableRow45.BackColor = Color.Transparent
+            rpt.XrTableRow40.BackColor = Color.Transparent
+            rpt.XrTableRow43.BackColor = Color.Transparent
+            rpt.XrTableRow33.BackColor = Color.Transparent
+            rpt.XrTableRow35.BackColor = Color.Transparent
+            rpt.XrTableRow21.BackColor = Color.Transparent
+            rpt.XrTableRow32.BackColor = Color.Transparent
+            rpt.XrTableRow37.BackColor = Color.Transparent
+            rpt.XrTableRow23.BackColor = Color.Transparent
+            rpt.XrTableRow27.BackColor = Color.Transparent
+            rpt.XrTableRow28.BackColor = Color.Transparent
+            rpt.XrTableRow29.BackColor = Color.Transparent
+            rpt.XrTableRow42.BackColor = Color.Transparent
+            rpt.XrTableRow26.BackColor = Color.Transparent
 
-            r.XrTableCell28.BackColor = Color.Transparent
-            r.XrTableCell84.BackColor = Color.Transparent
-            r.XrTableCell109.BackColor = Color.Transparent
+            rpt.XrTableCell28.BackColor = Color.Transparent
+            rpt.XrTableCell84.BackColor = Color.Transparent
+            rpt.XrTableCell109.BackColor = Color.Transparent
 
         End If
 
         ' The heading matches the document chosen for cpfcnpj above.
         If ds.Tables("clientes").Rows(0).Item("pessoa") = "F" Then
-            r.XrTableCell48.Text = "CPF"
+            rpt.XrTableCell48.Text = "CPF"
         Else
-            r.XrTableCell48.Text = "CNPJ"
+            rpt.XrTableCell48.Text = "CNPJ"
         End If
         ' The label is always assigned, so an empty folder number prints nothing.
         If wd_numero_pasta <> "" Then
-            r.XrLabel1.Text = "Número da Pasta: " & wd_numero_pasta
+            rpt.XrLabel1.Text = "Número da Pasta: " & wd_numero_pasta
         Else
-            r.XrLabel1.Text = ""
+            rpt.XrLabel1.Text = ""
         End If
 
         ' Disposing the footer removes the signature block from this report instance only.
         If chkAssina.Checked = False Then
-            r.ReportFooter.Dispose()
+            rpt.ReportFooter.Dispose()
         End If
 
-        r.lblDataHora.Text = formatdate(Today) & " - " & hora_atual() & " - Página:"
+        rpt.lblDataHora.Text = formatdate(Today) & " - " & hora_atual() & " - Página:"
 
-        ' Assigned only after every ds1 table is filled, just before the preview.
-        r.DataSource = ds1
+        ' Assigned only after every dsrel table is filled, just before the preview.
+        rpt.DataSource = dsrel
 
-        r.ShowPreview()
+        rpt.ShowPreview()
 
         imprime_ficha = True
 
