@@ -165,7 +165,6 @@ Partial Public Class frmFichaAuto
         End If
 
         If chkParcelas.Checked Then
-            Dim wd_tipodado As String
             wd_banco = ""
             For i = 0 To ds.Tables("parcelas").Rows.Count - 1
                 dsrel.parcelas.Rows.Add()
@@ -187,9 +186,8 @@ Partial Public Class frmFichaAuto
                     ' Reset for each parcel so bank or card text from a previous parcel never
                     ' carries over.
                     wd_banco = ""
-                    wd_tipodado = tipofpag
 
-                    Select Case wd_tipodado
+                    Select Case tipofpag
                         Case "B"
                             If ds.Tables("parcelas").Rows(i).Item("codbanco") <> 0 Then
                                 wd_banco = "Banco: " & Trim(find_dataset(ds.Tables("apoiobanco"), "codigo", "descricao", ds.Tables("parcelas").Rows(i).Item("codbanco")))
