@@ -19,9 +19,9 @@ Partial Public Class frmFichaAuto
         Dim endereco As String
         Dim telefones As String
         Dim contatos As String
-        Dim wd_banco As String
+        Dim wc_banco As String
         Dim tipofpag As String
-        Dim wd_numero_pasta As String = ""
+        Dim wc_numero_pasta As String = ""
 
         dsrel.capa.Rows.Add()
         With dsrel.capa.Rows(0)
@@ -37,7 +37,7 @@ Partial Public Class frmFichaAuto
             ' end of the function.
             If Not IsDBNull(ds.Tables("seg_proposta").Rows(0).Item("numeropasta")) Then
                 If Trim(ds.Tables("seg_proposta").Rows(0).Item("numeropasta")) <> "" Then
-                    wd_numero_pasta = Trim(ds.Tables("seg_proposta").Rows(0).Item("numeropasta"))
+                    wc_numero_pasta = Trim(ds.Tables("seg_proposta").Rows(0).Item("numeropasta"))
                 End If
             End If
             ' A tipoendosso of 0 prints just the proposal type. Otherwise the endorsement type is
@@ -113,7 +113,7 @@ Partial Public Class frmFichaAuto
         If optEnderecoNao.Checked = False Then
             For i = 0 To ds.Tables("enderecos").Rows.Count - 1
                 If (optEnderecoPadrao.Checked = True And ds.Tables("enderecos").Rows(i).Item("padrao") = "S") Or optEnderecoTodos.Checked = True Then
-                    Dim wd_endereco As String
+                    Dim wc_endereco As String
 
                     dsrel.contatos.Rows.Add()
                     With dsrel.contatos.Rows(dsrel.contatos.Rows.Count - 1)
@@ -121,15 +121,15 @@ Partial Public Class frmFichaAuto
                         ' Parts are joined with single spaces and only the ends are trimmed. An
                         ' empty part, such as a blank complemento, leaves a double space inside
                         ' the line.
-                        wd_endereco = Trim(ds.Tables("enderecos").Rows(i).Item("tipologradouro"))
-                        wd_endereco = wd_endereco & " " & Trim(ds.Tables("enderecos").Rows(i).Item("logradouro"))
-                        wd_endereco = wd_endereco & " " & Trim(ds.Tables("enderecos").Rows(i).Item("numero"))
-                        wd_endereco = wd_endereco & " " & Trim(ds.Tables("enderecos").Rows(i).Item("complemento"))
-                        wd_endereco = wd_endereco & " " & Trim(ds.Tables("enderecos").Rows(i).Item("bairro"))
-                        wd_endereco = wd_endereco & " " & Trim(ds.Tables("enderecos").Rows(i).Item("cidade"))
-                        wd_endereco = wd_endereco & " " & Trim(ds.Tables("enderecos").Rows(i).Item("estado"))
-                        wd_endereco = wd_endereco & " " & Trim(ds.Tables("enderecos").Rows(i).Item("cep"))
-                        .Item("descricao") = Trim(wd_endereco)
+                        wc_endereco = Trim(ds.Tables("enderecos").Rows(i).Item("tipologradouro"))
+                        wc_endereco = wc_endereco & " " & Trim(ds.Tables("enderecos").Rows(i).Item("logradouro"))
+                        wc_endereco = wc_endereco & " " & Trim(ds.Tables("enderecos").Rows(i).Item("numero"))
+                        wc_endereco = wc_endereco & " " & Trim(ds.Tables("enderecos").Rows(i).Item("complemento"))
+                        wc_endereco = wc_endereco & " " & Trim(ds.Tables("enderecos").Rows(i).Item("bairro"))
+                        wc_endereco = wc_endereco & " " & Trim(ds.Tables("enderecos").Rows(i).Item("cidade"))
+                        wc_endereco = wc_endereco & " " & Trim(ds.Tables("enderecos").Rows(i).Item("estado"))
+                        wc_endereco = wc_endereco & " " & Trim(ds.Tables("enderecos").Rows(i).Item("cep"))
+                        .Item("descricao") = Trim(wc_endereco)
                     End With
 
                 End If
@@ -165,7 +165,7 @@ Partial Public Class frmFichaAuto
         End If
 
         If chkParcelas.Checked Then
-            wd_banco = ""
+            wc_banco = ""
             For i = 0 To ds.Tables("parcelas").Rows.Count - 1
                 dsrel.parcelas.Rows.Add()
                 With dsrel.parcelas.Rows(dsrel.parcelas.Rows.Count - 1)
@@ -185,76 +185,76 @@ Partial Public Class frmFichaAuto
                     End If
                     ' Reset for each parcel so bank or card text from a previous parcel never
                     ' carries over.
-                    wd_banco = ""
+                    wc_banco = ""
 
                     Select Case tipofpag
                         Case "B"
                             If ds.Tables("parcelas").Rows(i).Item("codbanco") <> 0 Then
-                                wd_banco = "Banco: " & Trim(find_dataset(ds.Tables("apoiobanco"), "codigo", "descricao", ds.Tables("parcelas").Rows(i).Item("codbanco")))
+                                wc_banco = "Banco: " & Trim(find_dataset(ds.Tables("apoiobanco"), "codigo", "descricao", ds.Tables("parcelas").Rows(i).Item("codbanco")))
                             End If
                             ' Each filled field is appended with " - " only when text already
                             ' precedes it. With a bank but a blank agency, the result is "Banco: X
                             ' - Conta: 123".
                             If Not IsDBNull(ds.Tables("parcelas").Rows(i).Item("agencia")) Then
                                 If Trim(ds.Tables("parcelas").Rows(i).Item("agencia")) <> "" Then
-                                    If Trim(wd_banco) <> "" Then
-                                        wd_banco = wd_banco & " - Agência: " & Trim(ds.Tables("parcelas").Rows(i).Item("agencia"))
+                                    If Trim(wc_banco) <> "" Then
+                                        wc_banco = wc_banco & " - Agência: " & Trim(ds.Tables("parcelas").Rows(i).Item("agencia"))
                                     Else
-                                        wd_banco = "Agência: " & Trim(ds.Tables("parcelas").Rows(i).Item("agencia"))
+                                        wc_banco = "Agência: " & Trim(ds.Tables("parcelas").Rows(i).Item("agencia"))
                                     End If
                                 End If
                             End If
                             If Not IsDBNull(ds.Tables("parcelas").Rows(i).Item("conta")) Then
                                 If Trim(ds.Tables("parcelas").Rows(i).Item("conta")) <> "" Then
-                                    If Trim(wd_banco) <> "" Then
-                                        wd_banco = wd_banco & " - Conta: " & Trim(ds.Tables("parcelas").Rows(i).Item("conta"))
+                                    If Trim(wc_banco) <> "" Then
+                                        wc_banco = wc_banco & " - Conta: " & Trim(ds.Tables("parcelas").Rows(i).Item("conta"))
                                     Else
-                                        wd_banco = "Conta: " & Trim(ds.Tables("parcelas").Rows(i).Item("conta"))
+                                        wc_banco = "Conta: " & Trim(ds.Tables("parcelas").Rows(i).Item("conta"))
                                     End If
                                 End If
                             End If
                             If Not IsDBNull(ds.Tables("parcelas").Rows(i).Item("cpfcnpj")) Then
                                 If Trim(ds.Tables("parcelas").Rows(i).Item("cpfcnpj")) <> "" Then
-                                    If Trim(wd_banco) <> "" Then
-                                        wd_banco = wd_banco & " - CPF/CNPJ: " & Trim(ds.Tables("parcelas").Rows(i).Item("cpfcnpj"))
+                                    If Trim(wc_banco) <> "" Then
+                                        wc_banco = wc_banco & " - CPF/CNPJ: " & Trim(ds.Tables("parcelas").Rows(i).Item("cpfcnpj"))
                                     Else
-                                        wd_banco = "CPF/CNPJ: " & Trim(ds.Tables("parcelas").Rows(i).Item("cpfcnpj"))
+                                        wc_banco = "CPF/CNPJ: " & Trim(ds.Tables("parcelas").Rows(i).Item("cpfcnpj"))
                                     End If
                                 End If
                             End If
                         Case "C"
                             If ds.Tables("parcelas").Rows(i).Item("codbandeira") <> 0 Then
-                                wd_banco = "Bandeira: " & Trim(find_dataset(ds.Tables("apoiobandeiracartao"), "codigo", "descricao", ds.Tables("parcelas").Rows(i).Item("codbandeira")))
+                                wc_banco = "Bandeira: " & Trim(find_dataset(ds.Tables("apoiobandeiracartao"), "codigo", "descricao", ds.Tables("parcelas").Rows(i).Item("codbandeira")))
                             End If
                             If Not IsDBNull(ds.Tables("parcelas").Rows(i).Item("ncartao")) Then
                                 If Trim(ds.Tables("parcelas").Rows(i).Item("ncartao")) <> "" Then
-                                    If Trim(wd_banco) <> "" Then
-                                        wd_banco = wd_banco & " - Nº Cartão: " & Trim(ds.Tables("parcelas").Rows(i).Item("ncartao"))
+                                    If Trim(wc_banco) <> "" Then
+                                        wc_banco = wc_banco & " - Nº Cartão: " & Trim(ds.Tables("parcelas").Rows(i).Item("ncartao"))
                                     Else
-                                        wd_banco = "Nº Cartão: " & Trim(ds.Tables("parcelas").Rows(i).Item("ncartao"))
+                                        wc_banco = "Nº Cartão: " & Trim(ds.Tables("parcelas").Rows(i).Item("ncartao"))
                                     End If
                                 End If
                             End If
                             If Not IsDBNull(ds.Tables("parcelas").Rows(i).Item("validadecartao")) Then
                                 If Trim(ds.Tables("parcelas").Rows(i).Item("validadecartao")) <> "" Then
-                                    If Trim(wd_banco) <> "" Then
-                                        wd_banco = wd_banco & " - Validade: " & Trim(ds.Tables("parcelas").Rows(i).Item("validadecartao"))
+                                    If Trim(wc_banco) <> "" Then
+                                        wc_banco = wc_banco & " - Validade: " & Trim(ds.Tables("parcelas").Rows(i).Item("validadecartao"))
                                     Else
-                                        wd_banco = "Validade: " & Trim(ds.Tables("parcelas").Rows(i).Item("validadecartao"))
+                                        wc_banco = "Validade: " & Trim(ds.Tables("parcelas").Rows(i).Item("validadecartao"))
                                     End If
                                 End If
                             End If
                             If Not IsDBNull(ds.Tables("parcelas").Rows(i).Item("obscartao")) Then
                                 If Trim(ds.Tables("parcelas").Rows(i).Item("obscartao")) <> "" Then
-                                    If Trim(wd_banco) <> "" Then
-                                        wd_banco = wd_banco & " - Obs: " & Trim(ds.Tables("parcelas").Rows(i).Item("obscartao"))
+                                    If Trim(wc_banco) <> "" Then
+                                        wc_banco = wc_banco & " - Obs: " & Trim(ds.Tables("parcelas").Rows(i).Item("obscartao"))
                                     Else
-                                        wd_banco = "Obs: " & Trim(ds.Tables("parcelas").Rows(i).Item("obscartao"))
+                                        wc_banco = "Obs: " & Trim(ds.Tables("parcelas").Rows(i).Item("obscartao"))
                                     End If
                                 End If
                             End If
                     End Select
-                    .Item("banco") = wd_banco
+                    .Item("banco") = wc_banco
                 End With
             Next
         End If
@@ -356,16 +356,16 @@ Partial Public Class frmFichaAuto
                     End If
 
                     If chkSinistro.Checked Then
-                        Dim wd_sinistros As Integer = 0
+                        Dim wn_sinistros As Integer = 0
                         ' Claims are counted by matching chaveitem across all itens_sinistro rows.
                         ' The line is added only when the count is not zero.
                         For x = 0 To ds.Tables("itens_sinistro").Rows.Count - 1
                             If ds.Tables("itens_sinistro").Rows(x).Item("chaveitem") = ds.Tables("itens").Rows(i).Item("chaveitem") Then
-                                wd_sinistros = wd_sinistros + 1
+                                wn_sinistros = wn_sinistros + 1
                             End If
                         Next
-                        If wd_sinistros <> 0 Then
-                            .Item("descr") = .Item("descr") & vbNewLine & "Qtd.Sinistros: " & wd_sinistros
+                        If wn_sinistros <> 0 Then
+                            .Item("descr") = .Item("descr") & vbNewLine & "Qtd.Sinistros: " & wn_sinistros
                         End If
                     End If
 
@@ -644,8 +644,8 @@ Partial Public Class frmFichaAuto
             rpt.XrTableCell48.Text = "CNPJ"
         End If
         ' The label is always assigned, so an empty folder number prints nothing.
-        If wd_numero_pasta <> "" Then
-            rpt.XrLabel1.Text = "Número da Pasta: " & wd_numero_pasta
+        If wc_numero_pasta <> "" Then
+            rpt.XrLabel1.Text = "Número da Pasta: " & wc_numero_pasta
         Else
             rpt.XrLabel1.Text = ""
         End If
