@@ -16,9 +16,9 @@ Partial Public Class frmFichaAuto
 
         Dim dsrel As New dsSeguro
         Dim rpt As CydeVel.rptPropostaAuto
-        Dim endereco As String
+        Dim cnh As String
         Dim telefones As String
-        Dim contatos As String
+        Dim clausulas As String
         Dim wc_banco As String
         Dim tipofpag As String
         Dim wc_numero_pasta As String = ""
@@ -417,7 +417,7 @@ Partial Public Class frmFichaAuto
 
         If chkClausulas.Checked Then
             Dim chave As Double
-            contatos = ""
+            clausulas = ""
             chave = 0
             ' Clauses are merged into one report row per run of equal chaveitem values, so the
             ' source rows must be grouped by item. With keys 1,1,2 and texts A,B,C the result is
@@ -425,30 +425,30 @@ Partial Public Class frmFichaAuto
             ' rows for item 1.
             If ds.Tables("clausulas").Rows.Count <> 0 Then
                 chave = ds.Tables("clausulas").Rows(0).Item("chaveitem")
-                contatos = ""
+                clausulas = ""
                 For i = 0 To ds.Tables("clausulas").Rows.Count - 1
                     If chave = ds.Tables("clausulas").Rows(i).Item("chaveitem") Then
-                        contatos = contatos & ds.Tables("clausulas").Rows(i).Item("descr") & "; "
+                        clausulas = clausulas & ds.Tables("clausulas").Rows(i).Item("descr") & "; "
                     Else
                         ' A change of key closes the previous run before the current clause starts
                         ' a new one.
                         dsrel.clausulas.Rows.Add()
                         With dsrel.clausulas.Rows(dsrel.clausulas.Rows.Count - 1)
                             .Item("chaveitem") = chave
-                            .Item("descricao") = Trim(contatos)
+                            .Item("descricao") = Trim(clausulas)
                         End With
                         chave = ds.Tables("clausulas").Rows(i).Item("chaveitem")
-                        contatos = ""
-                        contatos = contatos & ds.Tables("clausulas").Rows(i).Item("descr") & "; "
+                        clausulas = ""
+                        clausulas = clausulas & ds.Tables("clausulas").Rows(i).Item("descr") & "; "
                     End If
                 Next
                 ' The last run is never written inside the loop, so it is flushed here. Trim
                 ' removes only the trailing space, so the final ";" stays.
-                If contatos <> "" Then
+                If clausulas <> "" Then
                     dsrel.clausulas.Rows.Add()
                     With dsrel.clausulas.Rows(dsrel.clausulas.Rows.Count - 1)
                         .Item("chaveitem") = chave
-                        .Item("descricao") = Trim(contatos)
+                        .Item("descricao") = Trim(clausulas)
                     End With
                 End If
             End If
@@ -477,45 +477,45 @@ Partial Public Class frmFichaAuto
                     .Item("nascimento") = formatdatenull(ds.Tables("condutores").Rows(i).Item("nascimento"))
                     .Item("sexo") = IIf(ds.Tables("condutores").Rows(i).Item("sexo") = "M", "MASCULINO", "FEMININO")
                     .Item("ecivil") = ds.Tables("condutores").Rows(i).Item("descrecivil")
-                    ' The endereco variable is reused here to build the CNH summary line, with the
+                    ' The cnh variable is used here to build the CNH summary line, with the
                     ' pieces joined by " - ".
-                    endereco = ""
+                    cnh = ""
                     .Item("cnh1") = ""
                     If Not IsDBNull(ds.Tables("condutores").Rows(i).Item("numerocnh")) Then
                         If Trim((ds.Tables("condutores").Rows(i).Item("numerocnh"))) <> "" Then
-                            If endereco = "" Then
-                                endereco = "Número CNH: " & Trim(ds.Tables("condutores").Rows(i).Item("numerocnh"))
+                            If cnh = "" Then
+                                cnh = "Número CNH: " & Trim(ds.Tables("condutores").Rows(i).Item("numerocnh"))
                             Else
-                                endereco = endereco & " - Número CNH: " & Trim(ds.Tables("condutores").Rows(i).Item("numerocnh"))
+                                cnh = cnh & " - Número CNH: " & Trim(ds.Tables("condutores").Rows(i).Item("numerocnh"))
                             End If
                         End If
                     End If
                     ' The validity date and first licence date are checked only for DBNull, while
                     ' number and category are also checked for blank text.
                     If Not IsDBNull(ds.Tables("condutores").Rows(i).Item("validadecnh")) Then
-                        If endereco = "" Then
-                            endereco = "Validade CNH: " & formatdate(ds.Tables("condutores").Rows(i).Item("validadecnh"))
+                        If cnh = "" Then
+                            cnh = "Validade CNH: " & formatdate(ds.Tables("condutores").Rows(i).Item("validadecnh"))
                         Else
-                            endereco = endereco & " - Validade CNH: " & formatdate(ds.Tables("condutores").Rows(i).Item("validadecnh"))
+                            cnh = cnh & " - Validade CNH: " & formatdate(ds.Tables("condutores").Rows(i).Item("validadecnh"))
                         End If
                     End If
                     If Not IsDBNull(ds.Tables("condutores").Rows(i).Item("categoriacnh")) Then
                         If Trim((ds.Tables("condutores").Rows(i).Item("categoriacnh"))) <> "" Then
-                            If endereco = "" Then
-                                endereco = "Categoria CNH: " & Trim(ds.Tables("condutores").Rows(i).Item("categoriacnh"))
+                            If cnh = "" Then
+                                cnh = "Categoria CNH: " & Trim(ds.Tables("condutores").Rows(i).Item("categoriacnh"))
                             Else
-                                endereco = endereco & " - Categoria CNH: " & Trim(ds.Tables("condutores").Rows(i).Item("categoriacnh"))
+                                cnh = cnh & " - Categoria CNH: " & Trim(ds.Tables("condutores").Rows(i).Item("categoriacnh"))
                             End If
                         End If
                     End If
                     If Not IsDBNull(ds.Tables("condutores").Rows(i).Item("primeiracnh")) Then
-                        If endereco = "" Then
-                            endereco = "Primeira CNH: " & formatdate(ds.Tables("condutores").Rows(i).Item("primeiracnh"))
+                        If cnh = "" Then
+                            cnh = "Primeira CNH: " & formatdate(ds.Tables("condutores").Rows(i).Item("primeiracnh"))
                         Else
-                            endereco = endereco & " - Primeira CNH: " & formatdate(ds.Tables("condutores").Rows(i).Item("primeiracnh"))
+                            cnh = cnh & " - Primeira CNH: " & formatdate(ds.Tables("condutores").Rows(i).Item("primeiracnh"))
                         End If
                     End If
-                    .Item("cnh1") = endereco
+                    .Item("cnh1") = cnh
                     .Item("cnh2") = ""
                     ' A non-null email prints even when it is blank, giving just "EMAIL: ".
                     If Not IsDBNull(ds.Tables("condutores").Rows(i).Item("email")) Then
