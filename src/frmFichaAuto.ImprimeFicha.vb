@@ -295,7 +295,7 @@ Partial Public Class frmFichaAuto
                     .Item("qtdparccomissao") = ds.Tables("seg_proposta").Rows(0).Item("qtdparccomissao")
                     ' The total commission comes from wn_comissaototal rather than from
                     ' seg_proposta, so that value must be set before this function runs.
-                    .Item("comissaototal") = Format((wn_comissaototal), "###,###,##0.00")
+                    .Item("comissaototal") = Format(wn_comissaototal, "###,###,##0.00")
                 End With
             End If
         End If
@@ -482,7 +482,7 @@ Partial Public Class frmFichaAuto
                     cnh = ""
                     .Item("cnh1") = ""
                     If Not IsDBNull(ds.Tables("condutores").Rows(i).Item("numerocnh")) Then
-                        If Trim((ds.Tables("condutores").Rows(i).Item("numerocnh"))) <> "" Then
+                        If Trim(ds.Tables("condutores").Rows(i).Item("numerocnh")) <> "" Then
                             If cnh = "" Then
                                 cnh = "Número CNH: " & Trim(ds.Tables("condutores").Rows(i).Item("numerocnh"))
                             Else
@@ -500,7 +500,7 @@ Partial Public Class frmFichaAuto
                         End If
                     End If
                     If Not IsDBNull(ds.Tables("condutores").Rows(i).Item("categoriacnh")) Then
-                        If Trim((ds.Tables("condutores").Rows(i).Item("categoriacnh"))) <> "" Then
+                        If Trim(ds.Tables("condutores").Rows(i).Item("categoriacnh")) <> "" Then
                             If cnh = "" Then
                                 cnh = "Categoria CNH: " & Trim(ds.Tables("condutores").Rows(i).Item("categoriacnh"))
                             Else
