@@ -262,13 +262,13 @@ Partial Public Class frmFichaAuto
         End Try
         '-------------------------------------------------
         Dim drperfil As DataRow
-        Dim wla As Boolean
+        Dim wl_diferente As Boolean
         Dim I As Integer
         Dim II As Integer
         For I = 0 To ds.Tables("perfil").Rows.Count - 1
             drperfil = ds.Tables("perfil").Rows(I)
             'verifica se o item da pergunta deverá ser adicionada na grid ou não 
-            wla = True
+            wl_diferente = True
             ' Perfil rows come sorted by chaveitem, chavepergunta and chaveresposta, so all
             ' answers to one question for one vehicle are adjacent. A row that repeats the
             ' previous row's question and vehicle is merged into the grid row already added, not
@@ -276,10 +276,10 @@ Partial Public Class frmFichaAuto
             If I <> 0 Then
                 If ds.Tables("perfil").Rows(I).Item("chavepergunta") = ds.Tables("perfil").Rows(I - 1).Item("chavepergunta") And _
                         ds.Tables("perfil").Rows(I).Item("chaveitem") = ds.Tables("perfil").Rows(I - 1).Item("chaveitem") Then
-                    wla = False
+                    wl_diferente = False
                 End If
             End If
-            If wla = True Then
+            If wl_diferente = True Then
                 dbg.Rows.Add()
                 dbg.Item("pergunta", dbg.Rows.Count - 1).Value = drperfil.Item("pergunta")
                 dbg.Item("chavepergunta", dbg.Rows.Count - 1).Value = drperfil.Item("chavepergunta")
