@@ -343,13 +343,11 @@ Partial Public Class frmFichaAuto
         'preenche dataset que determina quais itens imprimir
         '----------------------------------------------------------
         For I = 0 To ds.Tables("itens").Rows.Count - 1
-            Dim Dritens As DataRow = ds.Tables("itens").Rows(I)
             DsetOutros.impressao_proposta.Rows.Add()
             ' Every vehicle starts marked for printing.
             DsetOutros.impressao_proposta.Rows(I).Item("imprimir") = True
             DsetOutros.impressao_proposta.Rows(I).Item("descricao") = Trim(ds.Tables("itens").Rows(I).Item("descr"))
             DsetOutros.impressao_proposta.Rows(I).Item("placa") = Trim(ds.Tables("itens").Rows(I).Item("placa"))
-            Dritens = Nothing
         Next
         ' The function has no declared return type, so it returns Object. Every path that reaches
         ' here returns True.
