@@ -310,15 +310,11 @@ Partial Public Class frmFichaTodas
         ' Adds one print row per item. Rows(X) only points at the row just added if
         ' impressao_proposta starts this loop empty.
         For X As Integer = 0 To ds.Tables("itens").Rows.Count - 1
-            Dim drItem As DataRow = ds.Tables("itens").Rows(X)
-
             DsetOutros.impressao_proposta.Rows.Add()
             ' Every item starts marked for printing.
             DsetOutros.impressao_proposta.Rows(X).Item("imprimir") = True
             DsetOutros.impressao_proposta.Rows(X).Item("descricao") = Trim(ds.Tables("itens").Rows(X).Item("descr"))
             DsetOutros.impressao_proposta.Rows(X).Item("placa") = Trim(ds.Tables("itens").Rows(X).Item("placa"))
-
-            drItem = Nothing
         Next
 
         Return True
