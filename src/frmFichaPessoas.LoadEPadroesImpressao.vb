@@ -22,15 +22,15 @@ Partial Public Class frmFichaPessoas
     Public Function padroes_impressao()
         ' Only the first row of padroesimpressao is read, and the table must hold at least one row
         ' or this line throws.
-        Dim wl_padroes As Data.DataRow = ds.Tables("padroesimpressao").Rows(0)
-        txtTitulo.Text = Trim(wl_padroes.Item("p_titulo"))
-        chkCor.Checked = marcarcheck(wl_padroes.Item("p_cor"))
-        chkClientePF.Checked = marcarcheck(wl_padroes.Item("p_clientepf"))
-        chkClientePJ.Checked = marcarcheck(wl_padroes.Item("p_clientepj"))
-        chkTelefones.Checked = marcarcheck(wl_padroes.Item("p_telefones"))
+        Dim drpadroes As Data.DataRow = ds.Tables("padroesimpressao").Rows(0)
+        txtTitulo.Text = Trim(drpadroes.Item("p_titulo"))
+        chkCor.Checked = marcarcheck(drpadroes.Item("p_cor"))
+        chkClientePF.Checked = marcarcheck(drpadroes.Item("p_clientepf"))
+        chkClientePJ.Checked = marcarcheck(drpadroes.Item("p_clientepj"))
+        chkTelefones.Checked = marcarcheck(drpadroes.Item("p_telefones"))
         ' Any value other than P, T or N leaves the address options as they were set in the
         ' designer.
-        Select Case wl_padroes.Item("p_endereco")
+        Select Case drpadroes.Item("p_endereco")
             Case "P"
                 optEnderecoPadrao.Checked = True
             Case "T"
@@ -39,7 +39,7 @@ Partial Public Class frmFichaPessoas
                 optEnderecoNao.Checked = True
         End Select
         ' Same rule as the address options: an unknown value leaves the group unchanged.
-        Select Case wl_padroes.Item("p_internet")
+        Select Case drpadroes.Item("p_internet")
             Case "P"
                 optInternetPadrao.Checked = True
             Case "T"
@@ -47,23 +47,23 @@ Partial Public Class frmFichaPessoas
             Case "N"
                 optInternetNao.Checked = True
         End Select
-        chkParcelas.Checked = marcarcheck(wl_padroes.Item("p_parcelas"))
-        chkComissoes.Checked = marcarcheck(wl_padroes.Item("p_comissoes"))
-        chkObsProposta.Checked = marcarcheck(wl_padroes.Item("p_obsproposta"))
-        chkExtraProposta.Checked = marcarcheck(wl_padroes.Item("p_extraproposta"))
-        chkCoberturas.Checked = marcarcheck(wl_padroes.Item("p_coberturas"))
-        chkClausulas.Checked = marcarcheck(wl_padroes.Item("p_clausulas"))
-        chkDependentes.Checked = marcarcheck(wl_padroes.Item("p_dependentes"))
-        chkAlteracoes.Checked = marcarcheck(wl_padroes.Item("p_alteracoes"))
-        chkBeneficiarios.Checked = marcarcheck(wl_padroes.Item("p_beneficiarios"))
-        chkObsItem.Checked = marcarcheck(wl_padroes.Item("p_obsitem"))
-        chkExtraItem.Checked = marcarcheck(wl_padroes.Item("p_extraitem"))
-        chkAssina.Checked = marcarcheck(wl_padroes.Item("p_assina"))
-        chkSinistro.Checked = marcarcheck(wl_padroes.Item("p_sinistro"))
+        chkParcelas.Checked = marcarcheck(drpadroes.Item("p_parcelas"))
+        chkComissoes.Checked = marcarcheck(drpadroes.Item("p_comissoes"))
+        chkObsProposta.Checked = marcarcheck(drpadroes.Item("p_obsproposta"))
+        chkExtraProposta.Checked = marcarcheck(drpadroes.Item("p_extraproposta"))
+        chkCoberturas.Checked = marcarcheck(drpadroes.Item("p_coberturas"))
+        chkClausulas.Checked = marcarcheck(drpadroes.Item("p_clausulas"))
+        chkDependentes.Checked = marcarcheck(drpadroes.Item("p_dependentes"))
+        chkAlteracoes.Checked = marcarcheck(drpadroes.Item("p_alteracoes"))
+        chkBeneficiarios.Checked = marcarcheck(drpadroes.Item("p_beneficiarios"))
+        chkObsItem.Checked = marcarcheck(drpadroes.Item("p_obsitem"))
+        chkExtraItem.Checked = marcarcheck(drpadroes.Item("p_extraitem"))
+        chkAssina.Checked = marcarcheck(drpadroes.Item("p_assina"))
+        chkSinistro.Checked = marcarcheck(drpadroes.Item("p_sinistro"))
         ' The signatory always starts as the insured; no saved default is read for it.
         optAssinaSegurado.Checked = True
 
-        wl_padroes = Nothing
+        drpadroes = Nothing
 
 
 
