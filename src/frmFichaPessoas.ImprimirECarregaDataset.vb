@@ -156,101 +156,101 @@ Partial Public Class frmFichaPessoas
         criar_tabela("itens_sinistro", ds)
         criar_tabela("apoioprofissao", ds)
         criar_tabela("apoiorenda", ds)
-        Dim cmd1 As OleDb.OleDbCommand
-        cmd1 = New OleDb.OleDbCommand
-        cmd1.Connection = cn
+        Dim cmdenderecos As OleDb.OleDbCommand
+        cmdenderecos = New OleDb.OleDbCommand
+        cmdenderecos.Connection = cn
         ' Sorted by padrao descending, then by chave, so rows flagged padrao come ahead of the
         ' others.
-        cmd1.CommandText = "select * from enderecoscliente inner join apoioendereco on enderecoscliente.codtipoendereco=apoioendereco.codigo where enderecoscliente.codcli=@pcodcli order by enderecoscliente.padrao desc,enderecoscliente.chave"
-        cmd1.Parameters.Add("pcodcli", OleDb.OleDbType.Integer)
-        Dim cmd2 As OleDb.OleDbCommand
-        cmd2 = New OleDb.OleDbCommand
-        cmd2.Connection = cn
-        cmd2.CommandText = "select * from fonescliente inner join apoiofone on fonescliente.codtipotelefone=apoiofone.codigo where fonescliente.codcli=@pcodcli order by fonescliente.chave"
-        cmd2.Parameters.Add("pcodcli", OleDb.OleDbType.Integer)
-        Dim cmd3 As OleDb.OleDbCommand
-        cmd3 = New OleDb.OleDbCommand
-        cmd3.Connection = cn
-        cmd3.CommandText = "select * from internetcliente inner join apoiointernet on internetcliente.codtipointernet=apoiointernet.codigo where internetcliente.codcli=@pcodcli order by internetcliente.padrao desc,internetcliente.chave"
-        cmd3.Parameters.Add("pcodcli", OleDb.OleDbType.Integer)
-        Dim cmd4 As OleDb.OleDbCommand
-        Dim cmd5 As OleDb.OleDbCommand
-        Dim cmd6 As OleDb.OleDbCommand
-        Dim cmd7 As OleDb.OleDbCommand
-        Dim cmd8 As OleDb.OleDbCommand
-        Dim cmd9 As OleDb.OleDbCommand
-        Dim cmd10 As OleDb.OleDbCommand
-        Dim cmd13 As OleDb.OleDbCommand
+        cmdenderecos.CommandText = "select * from enderecoscliente inner join apoioendereco on enderecoscliente.codtipoendereco=apoioendereco.codigo where enderecoscliente.codcli=@pcodcli order by enderecoscliente.padrao desc,enderecoscliente.chave"
+        cmdenderecos.Parameters.Add("pcodcli", OleDb.OleDbType.Integer)
+        Dim cmdfones As OleDb.OleDbCommand
+        cmdfones = New OleDb.OleDbCommand
+        cmdfones.Connection = cn
+        cmdfones.CommandText = "select * from fonescliente inner join apoiofone on fonescliente.codtipotelefone=apoiofone.codigo where fonescliente.codcli=@pcodcli order by fonescliente.chave"
+        cmdfones.Parameters.Add("pcodcli", OleDb.OleDbType.Integer)
+        Dim cmdinternet As OleDb.OleDbCommand
+        cmdinternet = New OleDb.OleDbCommand
+        cmdinternet.Connection = cn
+        cmdinternet.CommandText = "select * from internetcliente inner join apoiointernet on internetcliente.codtipointernet=apoiointernet.codigo where internetcliente.codcli=@pcodcli order by internetcliente.padrao desc,internetcliente.chave"
+        cmdinternet.Parameters.Add("pcodcli", OleDb.OleDbType.Integer)
+        Dim cmdclausulas As OleDb.OleDbCommand
+        Dim cmddependentes As OleDb.OleDbCommand
+        Dim cmdalteracoes As OleDb.OleDbCommand
+        Dim cmdbeneficiarios As OleDb.OleDbCommand
+        Dim cmdcamposcapa As OleDb.OleDbCommand
+        Dim cmditens As OleDb.OleDbCommand
+        Dim cmdcoberturas As OleDb.OleDbCommand
+        Dim cmdcampositem As OleDb.OleDbCommand
         Dim da As OleDb.OleDbDataAdapter
         Dim nref As Integer
         Dim drx As DataRow
-        cmd8 = New OleDb.OleDbCommand
-        cmd8.Connection = cn
-        cmd8.CommandText = "select apoiocampossegurocapa.descricao as literal,apoiocampossegurocapa.tipodado,campossegurocapa.* from campossegurocapa inner join apoiocampossegurocapa on campossegurocapa.codcampo=apoiocampossegurocapa.chavecampo where campossegurocapa.codorigem=@pchaveproposta order by apoiocampossegurocapa.ordem"
-        cmd8.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
-        cmd8.Parameters("pchaveproposta").Value = wn_auxchaveproposta
-        cmd9 = New OleDb.OleDbCommand
-        cmd9.Connection = cn
+        cmdcamposcapa = New OleDb.OleDbCommand
+        cmdcamposcapa.Connection = cn
+        cmdcamposcapa.CommandText = "select apoiocampossegurocapa.descricao as literal,apoiocampossegurocapa.tipodado,campossegurocapa.* from campossegurocapa inner join apoiocampossegurocapa on campossegurocapa.codcampo=apoiocampossegurocapa.chavecampo where campossegurocapa.codorigem=@pchaveproposta order by apoiocampossegurocapa.ordem"
+        cmdcamposcapa.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
+        cmdcamposcapa.Parameters("pchaveproposta").Value = wn_auxchaveproposta
+        cmditens = New OleDb.OleDbCommand
+        cmditens.Connection = cn
         ' Only items with status 'A' are loaded, ordered by titular. Each row later becomes one
         ' line of impressao_proposta, in the same order.
-        cmd9.CommandText = "select apoioecivil.descricao as descrecivil,seg_itenspessoas.* from seg_itenspessoas inner join apoioecivil on seg_itenspessoas.ecivil=apoioecivil.codigo where seg_itenspessoas.status='A' and seg_itenspessoas.chaveproposta=@pchaveproposta order by seg_itenspessoas.titular"
-        cmd9.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
-        cmd9.Parameters("pchaveproposta").Value = wn_auxchaveproposta
-        cmd10 = New OleDb.OleDbCommand
-        cmd10.Connection = cn
+        cmditens.CommandText = "select apoioecivil.descricao as descrecivil,seg_itenspessoas.* from seg_itenspessoas inner join apoioecivil on seg_itenspessoas.ecivil=apoioecivil.codigo where seg_itenspessoas.status='A' and seg_itenspessoas.chaveproposta=@pchaveproposta order by seg_itenspessoas.titular"
+        cmditens.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
+        cmditens.Parameters("pchaveproposta").Value = wn_auxchaveproposta
+        cmdcoberturas = New OleDb.OleDbCommand
+        cmdcoberturas.Connection = cn
         ' A table name cannot be a parameter, so wc_tabelaitens is concatenated into the SQL. It
         ' must name a table that has chaveitem and chaveproposta columns. Here @pchaveproposta
         ' appears before @pcodramo, matching the Add order below.
-        cmd10.CommandText = "select seg_itenscobertura.chaveitem,coberturas.descr,seg_itenscobertura.valorsegurado,seg_itenscobertura.contribuicao from (seg_itenscobertura inner join " & Me.wc_tabelaitens & " on seg_itenscobertura.chaveitem=" & Me.wc_tabelaitens & ".chaveitem) inner join coberturas on seg_itenscobertura.chavecobertura=coberturas.chavecobertura where " & Me.wc_tabelaitens & ".chaveproposta=@pchaveproposta and seg_itenscobertura.codramo=@pcodramo order by coberturas.ordem"
-        cmd10.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
-        cmd10.Parameters.Add("pcodramo", OleDb.OleDbType.Integer)
-        cmd10.Parameters("pchaveproposta").Value = wn_auxchaveproposta
-        cmd10.Parameters("pcodramo").Value = stRamo.codramo
-        cmd4 = New OleDb.OleDbCommand
-        cmd4.Connection = cn
+        cmdcoberturas.CommandText = "select seg_itenscobertura.chaveitem,coberturas.descr,seg_itenscobertura.valorsegurado,seg_itenscobertura.contribuicao from (seg_itenscobertura inner join " & Me.wc_tabelaitens & " on seg_itenscobertura.chaveitem=" & Me.wc_tabelaitens & ".chaveitem) inner join coberturas on seg_itenscobertura.chavecobertura=coberturas.chavecobertura where " & Me.wc_tabelaitens & ".chaveproposta=@pchaveproposta and seg_itenscobertura.codramo=@pcodramo order by coberturas.ordem"
+        cmdcoberturas.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
+        cmdcoberturas.Parameters.Add("pcodramo", OleDb.OleDbType.Integer)
+        cmdcoberturas.Parameters("pchaveproposta").Value = wn_auxchaveproposta
+        cmdcoberturas.Parameters("pcodramo").Value = stRamo.codramo
+        cmdclausulas = New OleDb.OleDbCommand
+        cmdclausulas.Connection = cn
         ' This has the same positional order as the coverage query: proposal first, then branch.
-        cmd4.CommandText = "select seg_itensclausula.chaveitem,clausulas.descr from (seg_itensclausula inner join " & Me.wc_tabelaitens & " on seg_itensclausula.chaveitem=" & Me.wc_tabelaitens & ".chaveitem) inner join clausulas on seg_itensclausula.chaveclausula=clausulas.chaveclausula where " & Me.wc_tabelaitens & ".chaveproposta=@pchaveproposta and seg_itensclausula.codramo=@pcodramo order by seg_itensclausula.chaveitem,clausulas.ordem"
-        cmd4.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
-        cmd4.Parameters.Add("pcodramo", OleDb.OleDbType.Integer)
-        cmd4.Parameters("pchaveproposta").Value = wn_auxchaveproposta
-        cmd4.Parameters("pcodramo").Value = stRamo.codramo
-        cmd5 = New OleDb.OleDbCommand
-        cmd5.Connection = cn
-        cmd5.CommandText = "select apoioecivil.descricao as descrecivil,apoiorelacao.descricao as descrrelacao,seg_dependentes.* from ((seg_dependentes inner join seg_itenspessoas on seg_dependentes.chaveitem=seg_itenspessoas.chaveitem) inner join apoioecivil on seg_dependentes.ecivil=apoioecivil.codigo) inner join apoiorelacao on seg_dependentes.relacao=apoiorelacao.codigo where seg_dependentes.status='A' and seg_itenspessoas.chaveproposta=@pchaveproposta order by seg_dependentes.ordem"
-        cmd5.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
-        cmd5.Parameters("pchaveproposta").Value = wn_auxchaveproposta
-        cmd6 = New OleDb.OleDbCommand
-        cmd6.Connection = cn
-        cmd6.CommandText = "select seg_movimento.* from seg_movimento inner join seg_itenspessoas on seg_movimento.chaveitem=seg_itenspessoas.chaveitem where seg_itenspessoas.chaveproposta=@pchaveproposta order by seg_movimento.datamovimento"
-        cmd6.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
-        cmd6.Parameters("pchaveproposta").Value = wn_auxchaveproposta
-        cmd7 = New OleDb.OleDbCommand
-        cmd7.Connection = cn
-        cmd7.CommandText = "select apoiorelacao.descricao as descrrelacao,seg_beneficiarios.* from (seg_beneficiarios inner join seg_itenspessoas on seg_beneficiarios.chaveitem=seg_itenspessoas.chaveitem) inner join apoiorelacao on seg_beneficiarios.relacao=apoiorelacao.codigo where seg_itenspessoas.chaveproposta=@pchaveproposta order by seg_beneficiarios.ordem"
-        cmd7.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
-        cmd7.Parameters("pchaveproposta").Value = wn_auxchaveproposta
-        cmd13 = New OleDb.OleDbCommand
-        cmd13.Connection = cn
+        cmdclausulas.CommandText = "select seg_itensclausula.chaveitem,clausulas.descr from (seg_itensclausula inner join " & Me.wc_tabelaitens & " on seg_itensclausula.chaveitem=" & Me.wc_tabelaitens & ".chaveitem) inner join clausulas on seg_itensclausula.chaveclausula=clausulas.chaveclausula where " & Me.wc_tabelaitens & ".chaveproposta=@pchaveproposta and seg_itensclausula.codramo=@pcodramo order by seg_itensclausula.chaveitem,clausulas.ordem"
+        cmdclausulas.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
+        cmdclausulas.Parameters.Add("pcodramo", OleDb.OleDbType.Integer)
+        cmdclausulas.Parameters("pchaveproposta").Value = wn_auxchaveproposta
+        cmdclausulas.Parameters("pcodramo").Value = stRamo.codramo
+        cmddependentes = New OleDb.OleDbCommand
+        cmddependentes.Connection = cn
+        cmddependentes.CommandText = "select apoioecivil.descricao as descrecivil,apoiorelacao.descricao as descrrelacao,seg_dependentes.* from ((seg_dependentes inner join seg_itenspessoas on seg_dependentes.chaveitem=seg_itenspessoas.chaveitem) inner join apoioecivil on seg_dependentes.ecivil=apoioecivil.codigo) inner join apoiorelacao on seg_dependentes.relacao=apoiorelacao.codigo where seg_dependentes.status='A' and seg_itenspessoas.chaveproposta=@pchaveproposta order by seg_dependentes.ordem"
+        cmddependentes.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
+        cmddependentes.Parameters("pchaveproposta").Value = wn_auxchaveproposta
+        cmdalteracoes = New OleDb.OleDbCommand
+        cmdalteracoes.Connection = cn
+        cmdalteracoes.CommandText = "select seg_movimento.* from seg_movimento inner join seg_itenspessoas on seg_movimento.chaveitem=seg_itenspessoas.chaveitem where seg_itenspessoas.chaveproposta=@pchaveproposta order by seg_movimento.datamovimento"
+        cmdalteracoes.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
+        cmdalteracoes.Parameters("pchaveproposta").Value = wn_auxchaveproposta
+        cmdbeneficiarios = New OleDb.OleDbCommand
+        cmdbeneficiarios.Connection = cn
+        cmdbeneficiarios.CommandText = "select apoiorelacao.descricao as descrrelacao,seg_beneficiarios.* from (seg_beneficiarios inner join seg_itenspessoas on seg_beneficiarios.chaveitem=seg_itenspessoas.chaveitem) inner join apoiorelacao on seg_beneficiarios.relacao=apoiorelacao.codigo where seg_itenspessoas.chaveproposta=@pchaveproposta order by seg_beneficiarios.ordem"
+        cmdbeneficiarios.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
+        cmdbeneficiarios.Parameters("pchaveproposta").Value = wn_auxchaveproposta
+        cmdcampositem = New OleDb.OleDbCommand
+        cmdcampositem.Connection = cn
         ' This has the same positional order: proposal first, then branch.
-        cmd13.CommandText = "select apoiocamposseguroitem.descricao as literal,apoiocamposseguroitem.tipodado,camposseguroitem.*,seg_itenspessoas.chaveitem from (camposseguroitem inner join apoiocamposseguroitem on camposseguroitem.codcampo=apoiocamposseguroitem.chavecampo) inner join seg_itenspessoas on camposseguroitem.codorigem=seg_itenspessoas.chaveitem where seg_itenspessoas.chaveproposta=@pchaveproposta and camposseguroitem.codramo=@pcodramo order by apoiocamposseguroitem.ordem"
-        cmd13.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
-        cmd13.Parameters.Add("pcodramo", OleDb.OleDbType.Integer)
-        cmd13.Parameters("pchaveproposta").Value = wn_auxchaveproposta
-        cmd13.Parameters("pcodramo").Value = stRamo.codramo
-        Dim cmd11 As OleDb.OleDbCommand
-        cmd11 = New OleDb.OleDbCommand
-        cmd11.Connection = cn
+        cmdcampositem.CommandText = "select apoiocamposseguroitem.descricao as literal,apoiocamposseguroitem.tipodado,camposseguroitem.*,seg_itenspessoas.chaveitem from (camposseguroitem inner join apoiocamposseguroitem on camposseguroitem.codcampo=apoiocamposseguroitem.chavecampo) inner join seg_itenspessoas on camposseguroitem.codorigem=seg_itenspessoas.chaveitem where seg_itenspessoas.chaveproposta=@pchaveproposta and camposseguroitem.codramo=@pcodramo order by apoiocamposseguroitem.ordem"
+        cmdcampositem.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
+        cmdcampositem.Parameters.Add("pcodramo", OleDb.OleDbType.Integer)
+        cmdcampositem.Parameters("pchaveproposta").Value = wn_auxchaveproposta
+        cmdcampositem.Parameters("pcodramo").Value = stRamo.codramo
+        Dim cmdfaturas As OleDb.OleDbCommand
+        cmdfaturas = New OleDb.OleDbCommand
+        cmdfaturas.Connection = cn
         ' Newest invoice first. The preselected first row of the invoice grid is therefore the
         ' most recent by dtlancamento.
-        cmd11.CommandText = "select * from faturas where chaveproposta=@pchaveproposta order by dtlancamento desc"
-        cmd11.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
-        cmd11.Parameters("pchaveproposta").Value = wn_auxchaveproposta
-        Dim cmd12 As OleDb.OleDbCommand
-        cmd12 = New OleDb.OleDbCommand
-        cmd12.Connection = cn
-        cmd12.CommandText = "select chaveitem from sinistro_processo where chaveproposta=@pchaveproposta"
-        cmd12.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
-        cmd12.Parameters("pchaveproposta").Value = wn_auxchaveproposta
+        cmdfaturas.CommandText = "select * from faturas where chaveproposta=@pchaveproposta order by dtlancamento desc"
+        cmdfaturas.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
+        cmdfaturas.Parameters("pchaveproposta").Value = wn_auxchaveproposta
+        Dim cmdsinistro As OleDb.OleDbCommand
+        cmdsinistro = New OleDb.OleDbCommand
+        cmdsinistro.Connection = cn
+        cmdsinistro.CommandText = "select chaveitem from sinistro_processo where chaveproposta=@pchaveproposta"
+        cmdsinistro.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
+        cmdsinistro.Parameters("pchaveproposta").Value = wn_auxchaveproposta
 
         ' One connection stays open across all the loads below and is closed after the last Fill.
         cn.Open()
@@ -283,34 +283,34 @@ Partial Public Class frmFichaPessoas
         carrega_tabela_pint("gruposproposta", "gruposproposta", "codigogrupo", ds, "codigogrupo", ds.Tables("seg_proposta").Rows(0).Item("codigogrupo"))
 
         ' Addresses, phones and internet contacts all use the same client key from seg_pasta.
-        cmd1.Parameters("pcodcli").Value = ds.Tables("seg_pasta").Rows(0).Item("codcli")
-        da = New OleDb.OleDbDataAdapter(cmd1)
+        cmdenderecos.Parameters("pcodcli").Value = ds.Tables("seg_pasta").Rows(0).Item("codcli")
+        da = New OleDb.OleDbDataAdapter(cmdenderecos)
         da.Fill(ds.Tables("enderecos"))
-        cmd2.Parameters("pcodcli").Value = ds.Tables("seg_pasta").Rows(0).Item("codcli")
-        da = New OleDb.OleDbDataAdapter(cmd2)
+        cmdfones.Parameters("pcodcli").Value = ds.Tables("seg_pasta").Rows(0).Item("codcli")
+        da = New OleDb.OleDbDataAdapter(cmdfones)
         da.Fill(ds.Tables("fones"))
-        cmd3.Parameters("pcodcli").Value = ds.Tables("seg_pasta").Rows(0).Item("codcli")
-        da = New OleDb.OleDbDataAdapter(cmd3)
+        cmdinternet.Parameters("pcodcli").Value = ds.Tables("seg_pasta").Rows(0).Item("codcli")
+        da = New OleDb.OleDbDataAdapter(cmdinternet)
         da.Fill(ds.Tables("internet"))
-        da = New OleDb.OleDbDataAdapter(cmd8)
+        da = New OleDb.OleDbDataAdapter(cmdcamposcapa)
         da.Fill(ds.Tables("camposcapa"))
-        da = New OleDb.OleDbDataAdapter(cmd9)
+        da = New OleDb.OleDbDataAdapter(cmditens)
         da.Fill(ds.Tables("itens"))
-        da = New OleDb.OleDbDataAdapter(cmd10)
+        da = New OleDb.OleDbDataAdapter(cmdcoberturas)
         da.Fill(ds.Tables("coberturas"))
-        da = New OleDb.OleDbDataAdapter(cmd4)
+        da = New OleDb.OleDbDataAdapter(cmdclausulas)
         da.Fill(ds.Tables("clausulas"))
-        da = New OleDb.OleDbDataAdapter(cmd5)
+        da = New OleDb.OleDbDataAdapter(cmddependentes)
         da.Fill(ds.Tables("dependentes"))
-        da = New OleDb.OleDbDataAdapter(cmd6)
+        da = New OleDb.OleDbDataAdapter(cmdalteracoes)
         da.Fill(ds.Tables("alteracoes"))
-        da = New OleDb.OleDbDataAdapter(cmd7)
+        da = New OleDb.OleDbDataAdapter(cmdbeneficiarios)
         da.Fill(ds.Tables("beneficiarios"))
-        da = New OleDb.OleDbDataAdapter(cmd13)
+        da = New OleDb.OleDbDataAdapter(cmdcampositem)
         da.Fill(ds.Tables("campositem"))
-        da = New OleDb.OleDbDataAdapter(cmd11)
+        da = New OleDb.OleDbDataAdapter(cmdfaturas)
         da.Fill(ds.Tables("faturas"))
-        da = New OleDb.OleDbDataAdapter(cmd12)
+        da = New OleDb.OleDbDataAdapter(cmdsinistro)
         da.Fill(ds.Tables("itens_sinistro"))
         Finally
         cn.Close()
