@@ -18,8 +18,8 @@ Partial Public Class frmFichaPessoas
         Dim dsrel As New dsSeguro
         Dim i, r, i2 As Integer
         Dim c, con As String
-        Dim dr7, dr6, dr39, dr8, dr13, dr2, dr4, dr14, dr15, dr29, dr5, dr16 As System.Data.DataRow
-        Dim dr10, dr11, dr69, dr95 As System.Data.DataRow
+        Dim drcliente, drcapa, dralteracao, drcontato, dritem, drdependente, drbeneficiario, drcobertura, drclausula, drextraitem, drobsitem, drassina As System.Data.DataRow
+        Dim drparcela, drcomissao, drextraproposta, drobsproposta As System.Data.DataRow
         Dim rptapp As rptPropostaPessoas
         Dim clp As Decimal
         Dim e As Double
@@ -27,16 +27,16 @@ Partial Public Class frmFichaPessoas
 
         ' The cover table always gets exactly one row, and every field below writes to it.
         dsrel.capa.Rows.Add()
-        dr6 = dsrel.capa.Rows(0)
+        drcapa = dsrel.capa.Rows(0)
 
         ' An open-ended policy ("S") shows only the start date after the caption. Otherwise start
         ' and end dates go on separate lines, joined by CR+LF.
         If ds.Tables("seg_proposta").Rows(0).Item("automatica") = "S" Then
-            dr6("vigencia") = "A PARTIR DE" & Chr(13) & Chr(10) & formatdate(ds.Tables("seg_proposta").Rows(0).Item("dtiniciovig"))
+            drcapa("vigencia") = "A PARTIR DE" & Chr(13) & Chr(10) & formatdate(ds.Tables("seg_proposta").Rows(0).Item("dtiniciovig"))
         Else
-            dr6("vigencia") = formatdate(ds.Tables("seg_proposta").Rows(0).Item("dtiniciovig")) & Chr(13) & Chr(10) & formatdate(ds.Tables("seg_proposta").Rows(0).Item("dtfinalvig"))
+            drcapa("vigencia") = formatdate(ds.Tables("seg_proposta").Rows(0).Item("dtiniciovig")) & Chr(13) & Chr(10) & formatdate(ds.Tables("seg_proposta").Rows(0).Item("dtfinalvig"))
         End If
-        dr6("emissao") = formatdate(ds.Tables("seg_proposta").Rows(0).Item("dtemissao"))
+        drcapa("emissao") = formatdate(ds.Tables("seg_proposta").Rows(0).Item("dtemissao"))
         ' pasta stays "" when numeropasta is null or blank, and the folder label is cleared later.
         If IsDBNull(ds.Tables("seg_proposta").Rows(0).Item("numeropasta")) = False Then
             If Trim(ds.Tables("seg_proposta").Rows(0).Item("numeropasta")) <> "" Then
@@ -47,62 +47,62 @@ Partial Public Class frmFichaPessoas
         ' Type 0 shows only the proposal type. Any other value adds the endorsement type on a new
         ' line, plus cmpendosso when it is not empty.
         If ds.Tables("seg_proposta").Rows(0).Item("tipoendosso") = 0 Then
-            dr6("tipoproposta") = ds.Tables("apoiotipoproposta").Rows(0).Item("descricaotipoproposta")
+            drcapa("tipoproposta") = ds.Tables("apoiotipoproposta").Rows(0).Item("descricaotipoproposta")
         Else
-            dr6("tipoproposta") = ds.Tables("apoiotipoproposta").Rows(0).Item("descricaotipoproposta") & Chr(13) & Chr(10) & ds.Tables("apoiotipoendosso").Rows(0).Item("descricaotipoendosso")
+            drcapa("tipoproposta") = ds.Tables("apoiotipoproposta").Rows(0).Item("descricaotipoproposta") & Chr(13) & Chr(10) & ds.Tables("apoiotipoendosso").Rows(0).Item("descricaotipoendosso")
             If ds.Tables("seg_proposta").Rows(0).Item("cmpendosso") <> "" Then
-                dr6("tipoproposta") = dr6("tipoproposta") & Chr(13) & Chr(10) & ds.Tables("seg_proposta").Rows(0).Item("cmpendosso")
+                drcapa("tipoproposta") = drcapa("tipoproposta") & Chr(13) & Chr(10) & ds.Tables("seg_proposta").Rows(0).Item("cmpendosso")
             End If
         End If
 
-        dr6("produtor") = ds.Tables("produtores").Rows(0).Item("nome")
-        dr6("seguradora") = ds.Tables("seguradoras").Rows(0).Item("descricao")
-        dr6("ramo") = ds.Tables("ramos").Rows(0).Item("nomeramo")
-        dr6("nproposta") = ds.Tables("seg_proposta").Rows(0).Item("nproposta")
-        dr6("napolice") = ds.Tables("seg_proposta").Rows(0).Item("napolice")
-        dr6("nendosso") = ds.Tables("seg_proposta").Rows(0).Item("nendosso")
+        drcapa("produtor") = ds.Tables("produtores").Rows(0).Item("nome")
+        drcapa("seguradora") = ds.Tables("seguradoras").Rows(0).Item("descricao")
+        drcapa("ramo") = ds.Tables("ramos").Rows(0).Item("nomeramo")
+        drcapa("nproposta") = ds.Tables("seg_proposta").Rows(0).Item("nproposta")
+        drcapa("napolice") = ds.Tables("seg_proposta").Rows(0).Item("napolice")
+        drcapa("nendosso") = ds.Tables("seg_proposta").Rows(0).Item("nendosso")
         ' With order "C" the client code comes first, e.g. "123 - NAME".
         If wc_ordempadrao = "C" Then
-            dr6("nomecliente") = ds.Tables("clientes").Rows(0).Item("codigocliente") & " - " & ds.Tables("clientes").Rows(0).Item("nome")
+            drcapa("nomecliente") = ds.Tables("clientes").Rows(0).Item("codigocliente") & " - " & ds.Tables("clientes").Rows(0).Item("nome")
         Else
-            dr6("nomecliente") = ds.Tables("clientes").Rows(0).Item("nome")
+            drcapa("nomecliente") = ds.Tables("clientes").Rows(0).Item("nome")
         End If
         ' "F" prints the CPF and anything else prints the CNPJ. The caption set near the end uses
         ' the same test, so change both together.
         If ds.Tables("clientes").Rows(0).Item("pessoa") = "F" Then
-            dr6("cpfcnpj") = ds.Tables("clientes").Rows(0).Item("cpf")
+            drcapa("cpfcnpj") = ds.Tables("clientes").Rows(0).Item("cpf")
         Else
-            dr6("cpfcnpj") = ds.Tables("clientes").Rows(0).Item("cnpj")
+            drcapa("cpfcnpj") = ds.Tables("clientes").Rows(0).Item("cnpj")
         End If
-        dr6("descricaogrupo") = ds.Tables("gruposproposta").Rows(0).Item("descricaogrupo")
-        dr6 = Nothing
+        drcapa("descricaogrupo") = ds.Tables("gruposproposta").Rows(0).Item("descricaogrupo")
+        drcapa = Nothing
 
         If ds.Tables("clientes").Rows(0).Item("pessoa") = "F" Then
             If chkClientePF.Checked = True Then
                 dsrel.clientepf.Rows.Add()
-                dr7 = dsrel.clientepf.Rows(0)
+                drcliente = dsrel.clientepf.Rows(0)
 
-                dr7("nascimento") = formatdatenull(ds.Tables("clientes").Rows(0).Item("nascimento"))
-                dr7("documento") = ds.Tables("clientes").Rows(0).Item("numdoc")
-                dr7("tipodoc") = ds.Tables("apoiotipodocumento").Rows(0).Item("descricao")
-                dr7("emissao") = formatdatenull(ds.Tables("clientes").Rows(0).Item("datadoc"))
-                dr7("orgao") = ds.Tables("clientes").Rows(0).Item("orgaodoc")
+                drcliente("nascimento") = formatdatenull(ds.Tables("clientes").Rows(0).Item("nascimento"))
+                drcliente("documento") = ds.Tables("clientes").Rows(0).Item("numdoc")
+                drcliente("tipodoc") = ds.Tables("apoiotipodocumento").Rows(0).Item("descricao")
+                drcliente("emissao") = formatdatenull(ds.Tables("clientes").Rows(0).Item("datadoc"))
+                drcliente("orgao") = ds.Tables("clientes").Rows(0).Item("orgaodoc")
                 ' Any value other than "M" prints FEMININO.
-                dr7("sexo") = IIf(ds.Tables("clientes").Rows(0).Item("sexo") = "M", "MASCULINO", "FEMININO")
-                dr7("ecivil") = ds.Tables("apoioecivil").Rows(0).Item("descricao")
-                dr7("cnh") = ds.Tables("clientes").Rows(0).Item("numerocnh")
-                dr7("validade") = formatdatenull(ds.Tables("clientes").Rows(0).Item("validadecnh"))
-                dr7("categoria") = ds.Tables("clientes").Rows(0).Item("categoriacnh")
-                dr7("profissao") = ds.Tables("apoioprofissao").Rows(0).Item("descricao")
-                dr7("renda") = ds.Tables("apoiorenda").Rows(0).Item("descricao")
-                dr7 = Nothing
+                drcliente("sexo") = IIf(ds.Tables("clientes").Rows(0).Item("sexo") = "M", "MASCULINO", "FEMININO")
+                drcliente("ecivil") = ds.Tables("apoioecivil").Rows(0).Item("descricao")
+                drcliente("cnh") = ds.Tables("clientes").Rows(0).Item("numerocnh")
+                drcliente("validade") = formatdatenull(ds.Tables("clientes").Rows(0).Item("validadecnh"))
+                drcliente("categoria") = ds.Tables("clientes").Rows(0).Item("categoriacnh")
+                drcliente("profissao") = ds.Tables("apoioprofissao").Rows(0).Item("descricao")
+                drcliente("renda") = ds.Tables("apoiorenda").Rows(0).Item("descricao")
+                drcliente = Nothing
             End If
         Else
             If chkClientePJ.Checked = True Then
                 dsrel.clientepj.Rows.Add()
-                dr7 = dsrel.clientepj.Rows(0)
-                dr7("contato") = ds.Tables("clientes").Rows(0).Item("contato")
-                dr7 = Nothing
+                drcliente = dsrel.clientepj.Rows(0)
+                drcliente("contato") = ds.Tables("clientes").Rows(0).Item("contato")
+                drcliente = Nothing
             End If
         End If
 
@@ -110,8 +110,8 @@ Partial Public Class frmFichaPessoas
             For i = 0 To ds.Tables("enderecos").Rows.Count - 1
                 If (optEnderecoPadrao.Checked = True And ds.Tables("enderecos").Rows(i).Item("padrao") = "S") Or optEnderecoTodos.Checked = True Then
                     dsrel.contatos.Rows.Add()
-                    dr8 = dsrel.contatos.Rows(dsrel.contatos.Rows.Count - 1)
-                    dr8("literal") = "END. " & Trim(ds.Tables("enderecos").Rows(i).Item("descricao"))
+                    drcontato = dsrel.contatos.Rows(dsrel.contatos.Rows.Count - 1)
+                    drcontato("literal") = "END. " & Trim(ds.Tables("enderecos").Rows(i).Item("descricao"))
                     ' The parts are joined with single spaces and only the ends are trimmed. A
                     ' blank part leaves two spaces inside the text.
                     c = Trim(ds.Tables("enderecos").Rows(i).Item("tipologradouro"))
@@ -122,8 +122,8 @@ Partial Public Class frmFichaPessoas
                     c = c & " " & Trim(ds.Tables("enderecos").Rows(i).Item("cidade"))
                     c = c & " " & Trim(ds.Tables("enderecos").Rows(i).Item("estado"))
                     c = c & " " & Trim(ds.Tables("enderecos").Rows(i).Item("cep"))
-                    dr8("descricao") = Trim(c)
-                    dr8 = Nothing
+                    drcontato("descricao") = Trim(c)
+                    drcontato = Nothing
                 End If
             Next
         End If
@@ -137,10 +137,10 @@ Partial Public Class frmFichaPessoas
             Next
             If c <> "" Then
                 dsrel.contatos.Rows.Add()
-                dr8 = dsrel.contatos.Rows(dsrel.contatos.Rows.Count - 1)
-                dr8("literal") = "TELEFONES"
-                dr8("descricao") = Trim(c)
-                dr8 = Nothing
+                drcontato = dsrel.contatos.Rows(dsrel.contatos.Rows.Count - 1)
+                drcontato("literal") = "TELEFONES"
+                drcontato("descricao") = Trim(c)
+                drcontato = Nothing
             End If
         End If
 
@@ -148,10 +148,10 @@ Partial Public Class frmFichaPessoas
             For i = 0 To ds.Tables("internet").Rows.Count - 1
                 If (optInternetPadrao.Checked = True And ds.Tables("internet").Rows(i).Item("padrao") = "S") Or optInternetTodos.Checked = True Then
                     dsrel.contatos.Rows.Add()
-                    dr8 = dsrel.contatos.Rows(dsrel.contatos.Rows.Count - 1)
-                    dr8("literal") = ds.Tables("internet").Rows(i).Item("descricao")
-                    dr8("descricao") = ds.Tables("internet").Rows(i).Item("internet")
-                    dr8 = Nothing
+                    drcontato = dsrel.contatos.Rows(dsrel.contatos.Rows.Count - 1)
+                    drcontato("literal") = ds.Tables("internet").Rows(i).Item("descricao")
+                    drcontato("descricao") = ds.Tables("internet").Rows(i).Item("internet")
+                    drcontato = Nothing
                 End If
             Next
         End If
@@ -159,24 +159,24 @@ Partial Public Class frmFichaPessoas
         If chkExtraProposta.Checked = True Then
             For i = 0 To ds.Tables("camposcapa").Rows.Count - 1
                 dsrel.extraproposta.Rows.Add()
-                dr69 = dsrel.extraproposta.Rows(dsrel.extraproposta.Rows.Count - 1)
-                dr69("literal") = ds.Tables("camposcapa").Rows(i).Item("literal")
+                drextraproposta = dsrel.extraproposta.Rows(dsrel.extraproposta.Rows.Count - 1)
+                drextraproposta("literal") = ds.Tables("camposcapa").Rows(i).Item("literal")
                 ' "T" is read from descricao. Any other type is taken as a date from data.
                 If ds.Tables("camposcapa").Rows(i).Item("tipodado") = "T" Then
-                    dr69("descricao") = ds.Tables("camposcapa").Rows(i).Item("descricao")
+                    drextraproposta("descricao") = ds.Tables("camposcapa").Rows(i).Item("descricao")
                 Else
-                    dr69("descricao") = formatdatenull(ds.Tables("camposcapa").Rows(i).Item("data"))
+                    drextraproposta("descricao") = formatdatenull(ds.Tables("camposcapa").Rows(i).Item("data"))
                 End If
-                dr69 = Nothing
+                drextraproposta = Nothing
             Next
         End If
 
         If chkObsProposta.Checked = True Then
             If Not IsDBNull(ds.Tables("seg_proposta").Rows(0).Item("obs")) AndAlso Trim(ds.Tables("seg_proposta").Rows(0).Item("obs")) <> "" Then
                 dsrel.obsproposta.Rows.Add()
-                dr95 = dsrel.obsproposta.Rows(0)
-                dr95("descricao") = ds.Tables("seg_proposta").Rows(0).Item("obs")
-                dr95 = Nothing
+                drobsproposta = dsrel.obsproposta.Rows(0)
+                drobsproposta("descricao") = ds.Tables("seg_proposta").Rows(0).Item("obs")
+                drobsproposta = Nothing
             End If
         End If
 
@@ -186,25 +186,25 @@ Partial Public Class frmFichaPessoas
                 ' invoices in the same table are skipped.
                 If ds.Tables("parcelas").Rows(i).Item("chavefatura") = wn_chavefatura Then
                     dsrel.parcelas.Rows.Add()
-                    dr10 = dsrel.parcelas.Rows(dsrel.parcelas.Rows.Count - 1)
-                    dr10("parcela") = ds.Tables("parcelas").Rows(i).Item("nparcela")
-                    dr10("vencimento") = formatdatenull(ds.Tables("parcelas").Rows(i).Item("vencimento"))
+                    drparcela = dsrel.parcelas.Rows(dsrel.parcelas.Rows.Count - 1)
+                    drparcela("parcela") = ds.Tables("parcelas").Rows(i).Item("nparcela")
+                    drparcela("vencimento") = formatdatenull(ds.Tables("parcelas").Rows(i).Item("vencimento"))
                     ' The format uses the current culture's separators, e.g. 1234.5 gives
                     ' "1,234.50" under en-US.
-                    dr10("valor") = Format(ds.Tables("parcelas").Rows(i).Item("valor"), "###,###,##0.00")
+                    drparcela("valor") = Format(ds.Tables("parcelas").Rows(i).Item("valor"), "###,###,##0.00")
                     ' Form code 0 prints INDEFINIDO. A nonzero code with no match in apoioformapag
                     ' leaves forma unset.
                     If ds.Tables("parcelas").Rows(i).Item("formapag") <> 0 Then
                         For i2 = 0 To ds.Tables("apoioformapag").Rows.Count - 1
                             If ds.Tables("apoioformapag").Rows(i2).Item("codigo") = ds.Tables("parcelas").Rows(i).Item("formapag") Then
-                                dr10("forma") = ds.Tables("apoioformapag").Rows(i2).Item("descricao")
+                                drparcela("forma") = ds.Tables("apoioformapag").Rows(i2).Item("descricao")
                                 Exit For
                             End If
                         Next
                     Else
-                        dr10("forma") = "INDEFINIDO"
+                        drparcela("forma") = "INDEFINIDO"
                     End If
-                    dr10 = Nothing
+                    drparcela = Nothing
                 End If
             Next
         End If
@@ -215,22 +215,22 @@ Partial Public Class frmFichaPessoas
             For i = 0 To ds.Tables("comissoes").Rows.Count - 1
                 If ds.Tables("comissoes").Rows(i).Item("chavefatura") = wn_chavefatura Then
                     dsrel.comissoespessoas.Rows.Add()
-                    dr11 = dsrel.comissoespessoas.Rows(dsrel.comissoespessoas.Rows.Count - 1)
-                    dr11("parcela") = ds.Tables("comissoes").Rows(i).Item("nparcela")
-                    dr11("vencimento") = formatdatenull(ds.Tables("comissoes").Rows(i).Item("data"))
-                    dr11("valor") = Format(ds.Tables("comissoes").Rows(i).Item("valor"), "###,###,##0.00")
+                    drcomissao = dsrel.comissoespessoas.Rows(dsrel.comissoespessoas.Rows.Count - 1)
+                    drcomissao("parcela") = ds.Tables("comissoes").Rows(i).Item("nparcela")
+                    drcomissao("vencimento") = formatdatenull(ds.Tables("comissoes").Rows(i).Item("data"))
+                    drcomissao("valor") = Format(ds.Tables("comissoes").Rows(i).Item("valor"), "###,###,##0.00")
                     clp = clp + ds.Tables("comissoes").Rows(i).Item("valor")
-                    dr11 = Nothing
+                    drcomissao = Nothing
                 End If
             Next
             ' The TOTAL row is added only when the sum is above zero. A total of zero or less, or no
             ' matching commissions, prints no total. Example: 150.25 + 150.25 gives TOTAL 300.50.
             If clp > 0 Then
                 dsrel.comissoespessoas.Rows.Add()
-                dr11 = dsrel.comissoespessoas.Rows(dsrel.comissoespessoas.Rows.Count - 1)
-                dr11("vencimento") = "TOTAL"
-                dr11("valor") = Format(clp, "###,###,##0.00")
-                dr11 = Nothing
+                drcomissao = dsrel.comissoespessoas.Rows(dsrel.comissoespessoas.Rows.Count - 1)
+                drcomissao("vencimento") = "TOTAL"
+                drcomissao("valor") = Format(clp, "###,###,##0.00")
+                drcomissao = Nothing
             End If
         End If
 
@@ -240,9 +240,9 @@ Partial Public Class frmFichaPessoas
         For i = 0 To ds.Tables("itens").Rows.Count - 1
             If DsetOutros.impressao_proposta.Rows(i).Item("imprimir") = True Then
                 dsrel.itenspessoas.Rows.Add()
-                dr13 = dsrel.itenspessoas.Rows(dsrel.itenspessoas.Rows.Count - 1)
-                dr13("chaveitem") = ds.Tables("itens").Rows(i).Item("chaveitem")
-                dr13("titular") = ds.Tables("itens").Rows(i).Item("titular")
+                dritem = dsrel.itenspessoas.Rows(dsrel.itenspessoas.Rows.Count - 1)
+                dritem("chaveitem") = ds.Tables("itens").Rows(i).Item("chaveitem")
+                dritem("titular") = ds.Tables("itens").Rows(i).Item("titular")
                 ' Counts the claims whose chaveitem matches this item and appends the count on a
                 ' new line only when it is not zero.
                 If chkSinistro.Checked = True Then
@@ -253,34 +253,34 @@ Partial Public Class frmFichaPessoas
                         End If
                     Next
                     If r <> 0 Then
-                        dr13("titular") = dr13("titular") & Chr(13) & Chr(10) & "Qtd.Sinistros: " & r
+                        dritem("titular") = dritem("titular") & Chr(13) & Chr(10) & "Qtd.Sinistros: " & r
                     End If
                 End If
-                dr13("sexo") = IIf(ds.Tables("itens").Rows(i).Item("sexo").ToString() = "M", "MASCULINO", "FEMININO")
-                dr13("nascimento") = formatdatenull(ds.Tables("itens").Rows(i).Item("nascimento"))
-                dr13("ecivil") = ds.Tables("itens").Rows(i).Item("descrecivil")
-                dr13("dtinclusao") = formatdatenull(ds.Tables("itens").Rows(i).Item("dtinclusao"))
-                dr13("dtinicio") = formatdatenull(ds.Tables("itens").Rows(i).Item("dtiniciovig"))
-                dr13("ci") = ds.Tables("itens").Rows(i).Item("ci")
-                dr13("mae") = ds.Tables("itens").Rows(i).Item("nomemae")
-                dr13 = Nothing
+                dritem("sexo") = IIf(ds.Tables("itens").Rows(i).Item("sexo").ToString() = "M", "MASCULINO", "FEMININO")
+                dritem("nascimento") = formatdatenull(ds.Tables("itens").Rows(i).Item("nascimento"))
+                dritem("ecivil") = ds.Tables("itens").Rows(i).Item("descrecivil")
+                dritem("dtinclusao") = formatdatenull(ds.Tables("itens").Rows(i).Item("dtinclusao"))
+                dritem("dtinicio") = formatdatenull(ds.Tables("itens").Rows(i).Item("dtiniciovig"))
+                dritem("ci") = ds.Tables("itens").Rows(i).Item("ci")
+                dritem("mae") = ds.Tables("itens").Rows(i).Item("nomemae")
+                dritem = Nothing
             End If
         Next
 
         If chkCoberturas.Checked = True Then
             For i = 0 To ds.Tables("coberturas").Rows.Count - 1
                 dsrel.coberturasp.Rows.Add()
-                dr14 = dsrel.coberturasp.Rows(dsrel.coberturasp.Rows.Count - 1)
-                dr14("chaveitem") = ds.Tables("coberturas").Rows(i).Item("chaveitem")
-                dr14("descricao") = ds.Tables("coberturas").Rows(i).Item("descr")
-                dr14("valorsegurado") = Format(ds.Tables("coberturas").Rows(i).Item("valorsegurado"), "###,###,##0.00")
+                drcobertura = dsrel.coberturasp.Rows(dsrel.coberturasp.Rows.Count - 1)
+                drcobertura("chaveitem") = ds.Tables("coberturas").Rows(i).Item("chaveitem")
+                drcobertura("descricao") = ds.Tables("coberturas").Rows(i).Item("descr")
+                drcobertura("valorsegurado") = Format(ds.Tables("coberturas").Rows(i).Item("valorsegurado"), "###,###,##0.00")
                 ' A null contribution prints as a formatted zero.
                 If IsDBNull(ds.Tables("coberturas").Rows(i).Item("contribuicao")) Then
-                    dr14("contribuicao") = Format(0, "###,###,##0.00")
+                    drcobertura("contribuicao") = Format(0, "###,###,##0.00")
                 Else
-                    dr14("contribuicao") = Format(ds.Tables("coberturas").Rows(i).Item("contribuicao"), "###,###,##0.00")
+                    drcobertura("contribuicao") = Format(ds.Tables("coberturas").Rows(i).Item("contribuicao"), "###,###,##0.00")
                 End If
-                dr14 = Nothing
+                drcobertura = Nothing
             Next
         End If
 
@@ -300,11 +300,11 @@ Partial Public Class frmFichaPessoas
                         con = con & ds.Tables("clausulas").Rows(i).Item("descr") & "; "
                     Else
                         dsrel.clausulasp.Rows.Add()
-                        dr15 = dsrel.clausulasp.Rows(dsrel.clausulasp.Rows.Count - 1)
-                        dr15("chaveitem") = e
+                        drclausula = dsrel.clausulasp.Rows(dsrel.clausulasp.Rows.Count - 1)
+                        drclausula("chaveitem") = e
                         ' Trim drops only the trailing space, so the final ";" stays.
-                        dr15("descricao") = Trim(con)
-                        dr15 = Nothing
+                        drclausula("descricao") = Trim(con)
+                        drclausula = Nothing
                         e = ds.Tables("clausulas").Rows(i).Item("chaveitem")
                         con = ""
                         con = con & ds.Tables("clausulas").Rows(i).Item("descr") & "; "
@@ -314,10 +314,10 @@ Partial Public Class frmFichaPessoas
                 ' con is never empty here.
                 If con <> "" Then
                     dsrel.clausulasp.Rows.Add()
-                    dr15 = dsrel.clausulasp.Rows(dsrel.clausulasp.Rows.Count - 1)
-                    dr15("chaveitem") = e
-                    dr15("descricao") = Trim(con)
-                    dr15 = Nothing
+                    drclausula = dsrel.clausulasp.Rows(dsrel.clausulasp.Rows.Count - 1)
+                    drclausula("chaveitem") = e
+                    drclausula("descricao") = Trim(con)
+                    drclausula = Nothing
                 End If
             End If
         End If
@@ -325,56 +325,56 @@ Partial Public Class frmFichaPessoas
         If chkDependentes.Checked = True Then
             For i = 0 To ds.Tables("dependentes").Rows.Count - 1
                 dsrel.dependentes.Rows.Add()
-                dr2 = dsrel.dependentes.Rows(dsrel.dependentes.Rows.Count - 1)
-                dr2("chaveitem") = ds.Tables("dependentes").Rows(i).Item("chaveitem")
-                dr2("relacao") = ds.Tables("dependentes").Rows(i).Item("descrrelacao")
-                dr2("dependente") = ds.Tables("dependentes").Rows(i).Item("dependente")
-                dr2("nascimento") = formatdatenull(ds.Tables("dependentes").Rows(i).Item("nascimento"))
-                dr2("sexo") = IIf(ds.Tables("dependentes").Rows(i).Item("sexo").ToString() = "M", "MASCULINO", "FEMININO")
-                dr2("ecivil") = ds.Tables("dependentes").Rows(i).Item("descrecivil")
-                dr2("dtinclusao") = formatdatenull(ds.Tables("dependentes").Rows(i).Item("dtinclusao"))
-                dr2("dtiniciovig") = formatdatenull(ds.Tables("dependentes").Rows(i).Item("dtiniciovig"))
-                dr2 = Nothing
+                drdependente = dsrel.dependentes.Rows(dsrel.dependentes.Rows.Count - 1)
+                drdependente("chaveitem") = ds.Tables("dependentes").Rows(i).Item("chaveitem")
+                drdependente("relacao") = ds.Tables("dependentes").Rows(i).Item("descrrelacao")
+                drdependente("dependente") = ds.Tables("dependentes").Rows(i).Item("dependente")
+                drdependente("nascimento") = formatdatenull(ds.Tables("dependentes").Rows(i).Item("nascimento"))
+                drdependente("sexo") = IIf(ds.Tables("dependentes").Rows(i).Item("sexo").ToString() = "M", "MASCULINO", "FEMININO")
+                drdependente("ecivil") = ds.Tables("dependentes").Rows(i).Item("descrecivil")
+                drdependente("dtinclusao") = formatdatenull(ds.Tables("dependentes").Rows(i).Item("dtinclusao"))
+                drdependente("dtiniciovig") = formatdatenull(ds.Tables("dependentes").Rows(i).Item("dtiniciovig"))
+                drdependente = Nothing
             Next
         End If
 
         If chkAlteracoes.Checked = True Then
             For i = 0 To ds.Tables("alteracoes").Rows.Count - 1
                 dsrel.alteracoes.Rows.Add()
-                dr39 = dsrel.alteracoes.Rows(dsrel.alteracoes.Rows.Count - 1)
-                dr39("chaveitem") = ds.Tables("alteracoes").Rows(i).Item("chaveitem")
-                dr39("datamovimento") = formatdatenull(ds.Tables("alteracoes").Rows(i).Item("datamovimento"))
-                dr39("descricaomovimento") = ds.Tables("alteracoes").Rows(i).Item("descricaomovimento")
-                dr39 = Nothing
+                dralteracao = dsrel.alteracoes.Rows(dsrel.alteracoes.Rows.Count - 1)
+                dralteracao("chaveitem") = ds.Tables("alteracoes").Rows(i).Item("chaveitem")
+                dralteracao("datamovimento") = formatdatenull(ds.Tables("alteracoes").Rows(i).Item("datamovimento"))
+                dralteracao("descricaomovimento") = ds.Tables("alteracoes").Rows(i).Item("descricaomovimento")
+                dralteracao = Nothing
             Next
         End If
 
         If chkBeneficiarios.Checked = True Then
             For i = 0 To ds.Tables("beneficiarios").Rows.Count - 1
                 dsrel.beneficiarios.Rows.Add()
-                dr4 = dsrel.beneficiarios.Rows(dsrel.beneficiarios.Rows.Count - 1)
-                dr4("chaveitem") = ds.Tables("beneficiarios").Rows(i).Item("chaveitem")
-                dr4("relacao") = ds.Tables("beneficiarios").Rows(i).Item("descrrelacao")
-                dr4("beneficiario") = ds.Tables("beneficiarios").Rows(i).Item("beneficiario")
-                dr4("nascimento") = formatdatenull(ds.Tables("beneficiarios").Rows(i).Item("nascimento"))
+                drbeneficiario = dsrel.beneficiarios.Rows(dsrel.beneficiarios.Rows.Count - 1)
+                drbeneficiario("chaveitem") = ds.Tables("beneficiarios").Rows(i).Item("chaveitem")
+                drbeneficiario("relacao") = ds.Tables("beneficiarios").Rows(i).Item("descrrelacao")
+                drbeneficiario("beneficiario") = ds.Tables("beneficiarios").Rows(i).Item("beneficiario")
+                drbeneficiario("nascimento") = formatdatenull(ds.Tables("beneficiarios").Rows(i).Item("nascimento"))
                 ' The percentage keeps two decimals, e.g. 50 gives "50.00" under en-US.
-                dr4("percentual") = Format(ds.Tables("beneficiarios").Rows(i).Item("percentual"), "##0.00")
-                dr4 = Nothing
+                drbeneficiario("percentual") = Format(ds.Tables("beneficiarios").Rows(i).Item("percentual"), "##0.00")
+                drbeneficiario = Nothing
             Next
         End If
 
         If chkExtraItem.Checked = True Then
             For i = 0 To ds.Tables("campositem").Rows.Count - 1
                 dsrel.extraitemp.Rows.Add()
-                dr29 = dsrel.extraitemp.Rows(dsrel.extraitemp.Rows.Count - 1)
-                dr29("chaveitem") = ds.Tables("campositem").Rows(i).Item("chaveitem")
-                dr29("literal") = ds.Tables("campositem").Rows(i).Item("literal")
+                drextraitem = dsrel.extraitemp.Rows(dsrel.extraitemp.Rows.Count - 1)
+                drextraitem("chaveitem") = ds.Tables("campositem").Rows(i).Item("chaveitem")
+                drextraitem("literal") = ds.Tables("campositem").Rows(i).Item("literal")
                 If ds.Tables("campositem").Rows(i).Item("tipodado") = "T" Then
-                    dr29("descricao") = ds.Tables("campositem").Rows(i).Item("descricao")
+                    drextraitem("descricao") = ds.Tables("campositem").Rows(i).Item("descricao")
                 Else
-                    dr29("descricao") = formatdatenull(ds.Tables("campositem").Rows(i).Item("data"))
+                    drextraitem("descricao") = formatdatenull(ds.Tables("campositem").Rows(i).Item("data"))
                 End If
-                dr29 = Nothing
+                drextraitem = Nothing
             Next
         End If
 
@@ -383,10 +383,10 @@ Partial Public Class frmFichaPessoas
                 ' Items with a blank note add no row.
                 If Not IsDBNull(ds.Tables("itens").Rows(i).Item("obsitem")) AndAlso Trim(ds.Tables("itens").Rows(i).Item("obsitem")) <> "" Then
                     dsrel.obsitemp.Rows.Add()
-                    dr5 = dsrel.obsitemp.Rows(dsrel.obsitemp.Rows.Count - 1)
-                    dr5("chaveitem") = ds.Tables("itens").Rows(i).Item("chaveitem")
-                    dr5("descricao") = ds.Tables("itens").Rows(i).Item("obsitem")
-                    dr5 = Nothing
+                    drobsitem = dsrel.obsitemp.Rows(dsrel.obsitemp.Rows.Count - 1)
+                    drobsitem("chaveitem") = ds.Tables("itens").Rows(i).Item("chaveitem")
+                    drobsitem("descricao") = ds.Tables("itens").Rows(i).Item("obsitem")
+                    drobsitem = Nothing
                 End If
             Next
         End If
@@ -394,16 +394,16 @@ Partial Public Class frmFichaPessoas
         ' The signature row is always filled. Turning off chkAssina removes the footer further
         ' down instead.
         dsrel.assina.Rows.Add()
-        dr16 = dsrel.assina.Rows(dsrel.assina.Rows.Count - 1)
-        dr16("local") = ds.Tables("parametros").Rows(0).Item("cidade")
-        dr16("data") = formatdate(Today())
+        drassina = dsrel.assina.Rows(dsrel.assina.Rows.Count - 1)
+        drassina("local") = ds.Tables("parametros").Rows(0).Item("cidade")
+        drassina("data") = formatdate(Today())
         ' Prints the client's name under the line. Otherwise it prints a generic caption.
         If optAssinaSegurado.Checked = True Then
-            dr16("cliente") = ds.Tables("clientes").Rows(0).Item("nome")
+            drassina("cliente") = ds.Tables("clientes").Rows(0).Item("nome")
         Else
-            dr16("cliente") = "Assinatura do Segurado/Representante Legal"
+            drassina("cliente") = "Assinatura do Segurado/Representante Legal"
         End If
-        dr16 = Nothing
+        drassina = Nothing
 
         rptapp = New rptPropostaPessoas
         ' If the logo fails to load, the error is ignored and the report prints without it.
