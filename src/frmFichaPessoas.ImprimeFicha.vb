@@ -16,13 +16,13 @@ Partial Public Class frmFichaPessoas
     Public Function imprime_ficha()
 
         Dim dsrel As New dsSeguro
-        Dim i, r, i2 As Integer
-        Dim c, con As String
+        Dim i, qtdsinistros, i2 As Integer
+        Dim contato, clausulas As String
         Dim drcliente, drcapa, dralteracao, drcontato, dritem, drdependente, drbeneficiario, drcobertura, drclausula, drextraitem, drobsitem, drassina As System.Data.DataRow
         Dim drparcela, drcomissao, drextraproposta, drobsproposta As System.Data.DataRow
         Dim rptapp As rptPropostaPessoas
-        Dim clp As Decimal
-        Dim e As Double
+        Dim totalcomissao As Decimal
+        Dim chave As Double
         Dim pasta As String = ""
 
         ' The cover table always gets exactly one row, and every field below writes to it.
@@ -114,32 +114,32 @@ Partial Public Class frmFichaPessoas
                     drcontato("literal") = "END. " & Trim(ds.Tables("enderecos").Rows(i).Item("descricao"))
                     ' The parts are joined with single spaces and only the ends are trimmed. A
                     ' blank part leaves two spaces inside the text.
-                    c = Trim(ds.Tables("enderecos").Rows(i).Item("tipologradouro"))
-                    c = c & " " & Trim(ds.Tables("enderecos").Rows(i).Item("logradouro"))
-                    c = c & " " & Trim(ds.Tables("enderecos").Rows(i).Item("numero"))
-                    c = c & " " & Trim(ds.Tables("enderecos").Rows(i).Item("complemento"))
-                    c = c & " " & Trim(ds.Tables("enderecos").Rows(i).Item("bairro"))
-                    c = c & " " & Trim(ds.Tables("enderecos").Rows(i).Item("cidade"))
-                    c = c & " " & Trim(ds.Tables("enderecos").Rows(i).Item("estado"))
-                    c = c & " " & Trim(ds.Tables("enderecos").Rows(i).Item("cep"))
-                    drcontato("descricao") = Trim(c)
+                    contato = Trim(ds.Tables("enderecos").Rows(i).Item("tipologradouro"))
+                    contato = contato & " " & Trim(ds.Tables("enderecos").Rows(i).Item("logradouro"))
+                    contato = contato & " " & Trim(ds.Tables("enderecos").Rows(i).Item("numero"))
+                    contato = contato & " " & Trim(ds.Tables("enderecos").Rows(i).Item("complemento"))
+                    contato = contato & " " & Trim(ds.Tables("enderecos").Rows(i).Item("bairro"))
+                    contato = contato & " " & Trim(ds.Tables("enderecos").Rows(i).Item("cidade"))
+                    contato = contato & " " & Trim(ds.Tables("enderecos").Rows(i).Item("estado"))
+                    contato = contato & " " & Trim(ds.Tables("enderecos").Rows(i).Item("cep"))
+                    drcontato("descricao") = Trim(contato)
                     drcontato = Nothing
                 End If
             Next
         End If
 
         If chkTelefones.Checked = True Then
-            c = ""
+            contato = ""
             ' All phones go into one contacts row, each as "DESC: NUMBER" followed by two spaces.
             ' The row is added only when at least one phone exists.
             For i = 0 To ds.Tables("fones").Rows.Count - 1
-                c = c & ds.Tables("fones").Rows(i).Item("descricao") & ": " & ds.Tables("fones").Rows(i).Item("telefone") & "  "
+                contato = contato & ds.Tables("fones").Rows(i).Item("descricao") & ": " & ds.Tables("fones").Rows(i).Item("telefone") & "  "
             Next
-            If c <> "" Then
+            If contato <> "" Then
                 dsrel.contatos.Rows.Add()
                 drcontato = dsrel.contatos.Rows(dsrel.contatos.Rows.Count - 1)
                 drcontato("literal") = "TELEFONES"
-                drcontato("descricao") = Trim(c)
+                drcontato("descricao") = Trim(contato)
                 drcontato = Nothing
             End If
         End If
@@ -210,7 +210,7 @@ Partial Public Class frmFichaPessoas
         End If
 
         ' Sums the commissions of the current invoice as they are listed.
-        clp = 0
+        totalcomissao = 0
         If chkComissoes.Checked = True Then
             For i = 0 To ds.Tables("comissoes").Rows.Count - 1
                 If ds.Tables("comissoes").Rows(i).Item("chavefatura") = wn_chavefatura Then
@@ -219,17 +219,17 @@ Partial Public Class frmFichaPessoas
                     drcomissao("parcela") = ds.Tables("comissoes").Rows(i).Item("nparcela")
                     drcomissao("vencimento") = formatdatenull(ds.Tables("comissoes").Rows(i).Item("data"))
                     drcomissao("valor") = Format(ds.Tables("comissoes").Rows(i).Item("valor"), "###,###,##0.00")
-                    clp = clp + ds.Tables("comissoes").Rows(i).Item("valor")
+                    totalcomissao = totalcomissao + ds.Tables("comissoes").Rows(i).Item("valor")
                     drcomissao = Nothing
                 End If
             Next
             ' The TOTAL row is added only when the sum is above zero. A total of zero or less, or no
             ' matching commissions, prints no total. Example: 150.25 + 150.25 gives TOTAL 300.50.
-            If clp > 0 Then
+            If totalcomissao > 0 Then
                 dsrel.comissoespessoas.Rows.Add()
                 drcomissao = dsrel.comissoespessoas.Rows(dsrel.comissoespessoas.Rows.Count - 1)
                 drcomissao("vencimento") = "TOTAL"
-                drcomissao("valor") = Format(clp, "###,###,##0.00")
+                drcomissao("valor") = Format(totalcomissao, "###,###,##0.00")
                 drcomissao = Nothing
             End If
         End If
@@ -246,14 +246,14 @@ Partial Public Class frmFichaPessoas
                 ' Counts the claims whose chaveitem matches this item and appends the count on a
                 ' new line only when it is not zero.
                 If chkSinistro.Checked = True Then
-                    r = 0
+                    qtdsinistros = 0
                     For i2 = 0 To ds.Tables("itens_sinistro").Rows.Count - 1
                         If ds.Tables("itens_sinistro").Rows(i2).Item("chaveitem") = ds.Tables("itens").Rows(i).Item("chaveitem") Then
-                            r = r + 1
+                            qtdsinistros = qtdsinistros + 1
                         End If
                     Next
-                    If r <> 0 Then
-                        dritem("titular") = dritem("titular") & Chr(13) & Chr(10) & "Qtd.Sinistros: " & r
+                    If qtdsinistros <> 0 Then
+                        dritem("titular") = dritem("titular") & Chr(13) & Chr(10) & "Qtd.Sinistros: " & qtdsinistros
                     End If
                 End If
                 dritem("sexo") = IIf(ds.Tables("itens").Rows(i).Item("sexo").ToString() = "M", "MASCULINO", "FEMININO")
@@ -288,35 +288,35 @@ Partial Public Class frmFichaPessoas
         ' A key that shows up again after another key starts a second row. Example: keys 1,1,2
         ' with texts A,B,C give (1,"A; B;") and (2,"C;").
         If chkClausulas.Checked = True Then
-            con = ""
-            e = 0
+            clausulas = ""
+            chave = 0
             If ds.Tables("clausulas").Rows.Count <> 0 Then
                 ' Starts the first group with the first row's key, so the first comparison in the
                 ' loop always matches.
-                e = ds.Tables("clausulas").Rows(0).Item("chaveitem")
-                con = ""
+                chave = ds.Tables("clausulas").Rows(0).Item("chaveitem")
+                clausulas = ""
                 For i = 0 To ds.Tables("clausulas").Rows.Count - 1
-                    If e = ds.Tables("clausulas").Rows(i).Item("chaveitem") Then
-                        con = con & ds.Tables("clausulas").Rows(i).Item("descr") & "; "
+                    If chave = ds.Tables("clausulas").Rows(i).Item("chaveitem") Then
+                        clausulas = clausulas & ds.Tables("clausulas").Rows(i).Item("descr") & "; "
                     Else
                         dsrel.clausulasp.Rows.Add()
                         drclausula = dsrel.clausulasp.Rows(dsrel.clausulasp.Rows.Count - 1)
-                        drclausula("chaveitem") = e
+                        drclausula("chaveitem") = chave
                         ' Trim drops only the trailing space, so the final ";" stays.
-                        drclausula("descricao") = Trim(con)
+                        drclausula("descricao") = Trim(clausulas)
                         drclausula = Nothing
-                        e = ds.Tables("clausulas").Rows(i).Item("chaveitem")
-                        con = ""
-                        con = con & ds.Tables("clausulas").Rows(i).Item("descr") & "; "
+                        chave = ds.Tables("clausulas").Rows(i).Item("chaveitem")
+                        clausulas = ""
+                        clausulas = clausulas & ds.Tables("clausulas").Rows(i).Item("descr") & "; "
                     End If
                 Next
                 ' Closes the last group, which the loop never writes out. When the table has rows,
-                ' con is never empty here.
-                If con <> "" Then
+                ' clausulas is never empty here.
+                If clausulas <> "" Then
                     dsrel.clausulasp.Rows.Add()
                     drclausula = dsrel.clausulasp.Rows(dsrel.clausulasp.Rows.Count - 1)
-                    drclausula("chaveitem") = e
-                    drclausula("descricao") = Trim(con)
+                    drclausula("chaveitem") = chave
+                    drclausula("descricao") = Trim(clausulas)
                     drclausula = Nothing
                 End If
             End If
