@@ -10,12 +10,12 @@ Partial Class frmFichaRE
 
     Private Sub cmdTodos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdTodos.Click
 
-        Dim qws_item As Integer
+        Dim wn_item As Integer
 
         ' With an empty table Count - 1 is -1, so the loop never runs and nothing is marked.
-        For qws_item = 0 To DsetOutros.impressao_proposta.Rows.Count - 1 Step 1
+        For wn_item = 0 To DsetOutros.impressao_proposta.Rows.Count - 1 Step 1
 
-            DsetOutros.impressao_proposta.Rows.Item(qws_item).Item("IMPRIMIR") = True
+            DsetOutros.impressao_proposta.Rows.Item(wn_item).Item("IMPRIMIR") = True
 
         Next
 
@@ -23,12 +23,12 @@ Partial Class frmFichaRE
 
     Private Sub cmdNenhum_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNenhum.Click
 
-        Dim qws_item As Integer
+        Dim wn_item As Integer
 
         ' Walks the same rows as cmdTodos but clears every IMPRIMIR mark instead.
-        For qws_item = 0 To DsetOutros.impressao_proposta.Rows.Count - 1 Step 1
+        For wn_item = 0 To DsetOutros.impressao_proposta.Rows.Count - 1 Step 1
 
-            DsetOutros.impressao_proposta.Rows.Item(qws_item).Item("IMPRIMIR") = False
+            DsetOutros.impressao_proposta.Rows.Item(wn_item).Item("IMPRIMIR") = False
 
         Next
 
