@@ -210,8 +210,8 @@ Partial Public Class frmFichaRE
         '******************************************************
 
         '***Enderecos
-        Dim cmsel1 As New OleDbCommand
-        With cmsel1
+        Dim cmenderecos As New OleDbCommand
+        With cmenderecos
             .Connection = cn
             ' padrao descending lists default-flagged addresses ahead of the others, then by
             ' chave.
@@ -223,8 +223,8 @@ Partial Public Class frmFichaRE
         End With
 
         '***fones
-        Dim cmsel2 As New OleDbCommand
-        With cmsel2
+        Dim cmfones As New OleDbCommand
+        With cmfones
             .Connection = cn
             .CommandText = "select * from fonescliente " & _
             "inner join apoiofone on fonescliente.codtipotelefone=apoiofone.codigo " & _
@@ -233,8 +233,8 @@ Partial Public Class frmFichaRE
         End With
 
         '***internet
-        Dim cmsel3 As New OleDbCommand
-        With cmsel3
+        Dim cminternet As New OleDbCommand
+        With cminternet
             .Connection = cn
             .CommandText = "select * from internetcliente " & _
             "inner join apoiointernet on internetcliente.codtipointernet=apoiointernet.codigo " & _
@@ -264,8 +264,8 @@ Partial Public Class frmFichaRE
         End With
 
         '***camposcapa
-        Dim cmsel5 As New OleDbCommand
-        With cmsel5
+        Dim cmcamposcapa As New OleDbCommand
+        With cmcamposcapa
             .Connection = cn
             .CommandText = "select apoiocampossegurocapa.descricao as literal," & _
             "apoiocampossegurocapa.tipodado,campossegurocapa.* " & _
@@ -277,8 +277,8 @@ Partial Public Class frmFichaRE
         End With
 
         '***itens
-        Dim cmsel6 As New OleDbCommand
-        With cmsel6
+        Dim cmitens As New OleDbCommand
+        With cmitens
             .Connection = cn
             .CommandText = "select * from seg_itensre where " & _
             "seg_itensre.chaveproposta=@pchaveproposta order by nitem"
@@ -287,8 +287,8 @@ Partial Public Class frmFichaRE
         End With
 
         '***coberturas
-        Dim cmsel7 As New OleDbCommand
-        With cmsel7
+        Dim cmcoberturas As New OleDbCommand
+        With cmcoberturas
             .Connection = cn
             ' A table name cannot be a parameter, so wc_tabelaitens is concatenated into the text.
             ' It is read when this text is built, so it must be set before carrega_dataset runs,
@@ -308,8 +308,8 @@ Partial Public Class frmFichaRE
         End With
 
         '***clausulas
-        Dim cmsel9 As New OleDbCommand
-        With cmsel9
+        Dim cmclausulas As New OleDbCommand
+        With cmclausulas
             .Connection = cn
             .CommandText = "select seg_itensclausula.chaveitem,clausulas.descr from " & _
             "(seg_itensclausula inner join " & wc_tabelaitens & " on " & _
@@ -324,8 +324,8 @@ Partial Public Class frmFichaRE
         End With
 
         '***campositem
-        Dim cmsel8 As New OleDbCommand
-        With cmsel8
+        Dim cmcampositem As New OleDbCommand
+        With cmcampositem
             .Connection = cn
             .CommandText = "select apoiocamposseguroitem.descricao as literal," & _
             "apoiocamposseguroitem.tipodado,camposseguroitem.*,seg_itensre.chaveitem " & _
@@ -342,8 +342,8 @@ Partial Public Class frmFichaRE
         End With
 
         '***faturas
-        Dim cmsel11 As New OleDbCommand
-        With cmsel11
+        Dim cmfaturas As New OleDbCommand
+        With cmfaturas
             .Connection = cn
             .CommandText = "select * from faturas where chaveproposta=@pchaveproposta " & _
             "order by dtlancamento desc"
@@ -352,8 +352,8 @@ Partial Public Class frmFichaRE
         End With
 
         '***itens_sinistro
-        Dim cmsel12 As New OleDbCommand
-        With cmsel12
+        Dim cmsinistro As New OleDbCommand
+        With cmsinistro
             .Connection = cn
             .CommandText = "select chaveitem from sinistro_processo where " & _
             "chaveproposta=@pchaveproposta"
@@ -488,50 +488,50 @@ Partial Public Class frmFichaRE
         '*************************************************
 
         '***enderecos
-        cmsel1.Parameters("pcodcli").Value = _
+        cmenderecos.Parameters("pcodcli").Value = _
         ds.Tables("seg_pasta").Rows(0)("codcli")
         ' The client key is read from seg_pasta, the same source used to load clientes.
-        Dim da1 As New OleDbDataAdapter(cmsel1)
+        Dim da1 As New OleDbDataAdapter(cmenderecos)
         da1.Fill(ds.Tables("enderecos"))
 
         '*** fones
-        cmsel2.Parameters("pcodcli").Value = _
+        cmfones.Parameters("pcodcli").Value = _
         ds.Tables("seg_pasta").Rows(0)("codcli")
-        Dim da2 As New OleDbDataAdapter(cmsel2)
+        Dim da2 As New OleDbDataAdapter(cmfones)
         da2.Fill(ds.Tables("fones"))
 
         '*** internet
-        cmsel3.Parameters("pcodcli").Value = _
+        cminternet.Parameters("pcodcli").Value = _
         ds.Tables("seg_pasta").Rows(0)("codcli")
-        Dim da3 As New OleDbDataAdapter(cmsel3)
+        Dim da3 As New OleDbDataAdapter(cminternet)
         da3.Fill(ds.Tables("internet"))
 
         '***camposcapa
-        Dim da5 As New OleDbDataAdapter(cmsel5)
+        Dim da5 As New OleDbDataAdapter(cmcamposcapa)
         da5.Fill(ds.Tables("camposcapa"))
 
         '***itens
-        Dim da6 As New OleDbDataAdapter(cmsel6)
+        Dim da6 As New OleDbDataAdapter(cmitens)
         da6.Fill(ds.Tables("itens"))
 
         '***coberturas
-        Dim da7 As New OleDbDataAdapter(cmsel7)
+        Dim da7 As New OleDbDataAdapter(cmcoberturas)
         da7.Fill(ds.Tables("coberturas"))
 
         '***clausulas
-        Dim da9 As New OleDbDataAdapter(cmsel9)
+        Dim da9 As New OleDbDataAdapter(cmclausulas)
         da9.Fill(ds.Tables("clausulas"))
 
         '***campositem
-        Dim da8 As New OleDbDataAdapter(cmsel8)
+        Dim da8 As New OleDbDataAdapter(cmcampositem)
         da8.Fill(ds.Tables("campositem"))
 
         '***faturas
-        Dim da11 As New OleDbDataAdapter(cmsel11)
+        Dim da11 As New OleDbDataAdapter(cmfaturas)
         da11.Fill(ds.Tables("faturas"))
 
         '***itens_sinistro
-        Dim da18 As New OleDbDataAdapter(cmsel12)
+        Dim da18 As New OleDbDataAdapter(cmsinistro)
         da18.Fill(ds.Tables("itens_sinistro"))
 
         Finally
