@@ -465,22 +465,22 @@ Partial Public Class frmFichaRE
         '*** para a proposta
         '******************************************************
         wn_comissaototal = 0
-        Dim dm1, dm2 As OleDbDataReader
-        dm1 = cmvlrareceber.ExecuteReader
+        Dim dmvlrareceber, dmvlrrecebido As OleDbDataReader
+        dmvlrareceber = cmvlrareceber.ExecuteReader
         ' SUM returns one row holding NULL when no installment matches, so the total then stays 0.
-        If dm1.Read() Then
-            If Not IsDBNull(dm1.GetValue(0)) Then
-                wn_comissaototal = dm1.GetValue(0)
+        If dmvlrareceber.Read() Then
+            If Not IsDBNull(dmvlrareceber.GetValue(0)) Then
+                wn_comissaototal = dmvlrareceber.GetValue(0)
             End If
         End If
-        dm1.Close()
-        dm2 = cmvlrrecebido.ExecuteReader
-        If dm2.Read() Then
-            If Not IsDBNull(dm2.GetValue(0)) Then
-                wn_comissaototal = wn_comissaototal + dm2.GetValue(0)
+        dmvlrareceber.Close()
+        dmvlrrecebido = cmvlrrecebido.ExecuteReader
+        If dmvlrrecebido.Read() Then
+            If Not IsDBNull(dmvlrrecebido.GetValue(0)) Then
+                wn_comissaototal = wn_comissaototal + dmvlrrecebido.GetValue(0)
             End If
         End If
-        dm2.Close()
+        dmvlrrecebido.Close()
 
         '*************************************************
         '***Preenchemos as tabelas que exigem tratamento
@@ -491,48 +491,48 @@ Partial Public Class frmFichaRE
         cmenderecos.Parameters("pcodcli").Value = _
         ds.Tables("seg_pasta").Rows(0)("codcli")
         ' The client key is read from seg_pasta, the same source used to load clientes.
-        Dim da1 As New OleDbDataAdapter(cmenderecos)
-        da1.Fill(ds.Tables("enderecos"))
+        Dim daenderecos As New OleDbDataAdapter(cmenderecos)
+        daenderecos.Fill(ds.Tables("enderecos"))
 
         '*** fones
         cmfones.Parameters("pcodcli").Value = _
         ds.Tables("seg_pasta").Rows(0)("codcli")
-        Dim da2 As New OleDbDataAdapter(cmfones)
-        da2.Fill(ds.Tables("fones"))
+        Dim dafones As New OleDbDataAdapter(cmfones)
+        dafones.Fill(ds.Tables("fones"))
 
         '*** internet
         cminternet.Parameters("pcodcli").Value = _
         ds.Tables("seg_pasta").Rows(0)("codcli")
-        Dim da3 As New OleDbDataAdapter(cminternet)
-        da3.Fill(ds.Tables("internet"))
+        Dim dainternet As New OleDbDataAdapter(cminternet)
+        dainternet.Fill(ds.Tables("internet"))
 
         '***camposcapa
-        Dim da5 As New OleDbDataAdapter(cmcamposcapa)
-        da5.Fill(ds.Tables("camposcapa"))
+        Dim dacamposcapa As New OleDbDataAdapter(cmcamposcapa)
+        dacamposcapa.Fill(ds.Tables("camposcapa"))
 
         '***itens
-        Dim da6 As New OleDbDataAdapter(cmitens)
-        da6.Fill(ds.Tables("itens"))
+        Dim daitens As New OleDbDataAdapter(cmitens)
+        daitens.Fill(ds.Tables("itens"))
 
         '***coberturas
-        Dim da7 As New OleDbDataAdapter(cmcoberturas)
-        da7.Fill(ds.Tables("coberturas"))
+        Dim dacoberturas As New OleDbDataAdapter(cmcoberturas)
+        dacoberturas.Fill(ds.Tables("coberturas"))
 
         '***clausulas
-        Dim da9 As New OleDbDataAdapter(cmclausulas)
-        da9.Fill(ds.Tables("clausulas"))
+        Dim daclausulas As New OleDbDataAdapter(cmclausulas)
+        daclausulas.Fill(ds.Tables("clausulas"))
 
         '***campositem
-        Dim da8 As New OleDbDataAdapter(cmcampositem)
-        da8.Fill(ds.Tables("campositem"))
+        Dim dacampositem As New OleDbDataAdapter(cmcampositem)
+        dacampositem.Fill(ds.Tables("campositem"))
 
         '***faturas
-        Dim da11 As New OleDbDataAdapter(cmfaturas)
-        da11.Fill(ds.Tables("faturas"))
+        Dim dafaturas As New OleDbDataAdapter(cmfaturas)
+        dafaturas.Fill(ds.Tables("faturas"))
 
         '***itens_sinistro
-        Dim da18 As New OleDbDataAdapter(cmsinistro)
-        da18.Fill(ds.Tables("itens_sinistro"))
+        Dim dasinistro As New OleDbDataAdapter(cmsinistro)
+        dasinistro.Fill(ds.Tables("itens_sinistro"))
 
         Finally
             ' After this point only the in-memory dataset is used.
