@@ -545,44 +545,44 @@ Partial Public Class frmFichaRE
         '*********************************************
 
         '*** criamos os registros para a tabela de itens
-        Dim li_cont01 As Integer
+        Dim li_item As Integer
         ' Rows are addressed by the loop index, so impressao_proposta must be empty here. Every
         ' item starts marked for printing. The outer Trim drops leading and trailing blanks from
         ' empty parts: "Rua", "Flores", "10", "" gives "Rua Flores 10".
-        For li_cont01 = 0 To ds.Tables("itens").Rows.Count - 1
-            With ds.Tables("itens").Rows(li_cont01)
+        For li_item = 0 To ds.Tables("itens").Rows.Count - 1
+            With ds.Tables("itens").Rows(li_item)
                 DsetOutros.impressao_proposta.Rows.Add()
-                DsetOutros.impressao_proposta.Rows(li_cont01)("imprimir") = True
-                DsetOutros.impressao_proposta.Rows(li_cont01)("descricao") = _
-                Trim(Trim(Convert.ToString(ds.Tables("itens").Rows(li_cont01)("tipologradouro"))) & _
-                " " & Trim(Convert.ToString(ds.Tables("itens").Rows(li_cont01)("logradouro"))) & _
-                " " & Trim(Convert.ToString(ds.Tables("itens").Rows(li_cont01)("numero"))) & _
-                " " & Trim(Convert.ToString(ds.Tables("itens").Rows(li_cont01)("complemento"))))
+                DsetOutros.impressao_proposta.Rows(li_item)("imprimir") = True
+                DsetOutros.impressao_proposta.Rows(li_item)("descricao") = _
+                Trim(Trim(Convert.ToString(ds.Tables("itens").Rows(li_item)("tipologradouro"))) & _
+                " " & Trim(Convert.ToString(ds.Tables("itens").Rows(li_item)("logradouro"))) & _
+                " " & Trim(Convert.ToString(ds.Tables("itens").Rows(li_item)("numero"))) & _
+                " " & Trim(Convert.ToString(ds.Tables("itens").Rows(li_item)("complemento"))))
             End With
         Next
 
 
         '* criamos os registros para a tabela de faturas
-        Dim li_cont02 As Integer
+        Dim li_fatura As Integer
         ' Rows are addressed by the loop index, so impressao_proposta_fatura must be empty when
         ' this runs. Otherwise the values land on older rows and the index mapping used when
         ' printing no longer holds.
-        For li_cont02 = 0 To ds.Tables("faturas").Rows.Count - 1
-            With ds.Tables("faturas").Rows(li_cont02)
+        For li_fatura = 0 To ds.Tables("faturas").Rows.Count - 1
+            With ds.Tables("faturas").Rows(li_fatura)
                 DsetOutros.impressao_proposta_fatura.Rows.Add()
                 ' Faturas come newest first, so the newest one is pre-marked. By default exactly
                 ' one is marked, which is what the print check requires.
-                If li_cont02 = 0 Then
+                If li_fatura = 0 Then
                     DsetOutros.impressao_proposta_fatura. _
-                    Rows(li_cont02)("IMPRIMIR") = True
+                    Rows(li_fatura)("IMPRIMIR") = True
                 Else
                     DsetOutros.impressao_proposta_fatura. _
-                    Rows(li_cont02)("IMPRIMIR") = False
+                    Rows(li_fatura)("IMPRIMIR") = False
                 End If
 
                 DsetOutros.impressao_proposta_fatura. _
-                Rows(li_cont02)("DATA") = _
-                ds.Tables("faturas").Rows(li_cont02)("DTLANCAMENTO")
+                Rows(li_fatura)("DATA") = _
+                ds.Tables("faturas").Rows(li_fatura)("DTLANCAMENTO")
 
             End With
         Next
