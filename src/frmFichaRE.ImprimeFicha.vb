@@ -512,111 +512,111 @@ Partial Public Class frmFichaRE
         ' Both branches set up the report the same way, except the invoice layout also clears rows
         ' 50 and 51.
         If DsetOutros.impressao_proposta_fatura.Rows.Count = 0 Then
-            Dim relatori As rptPropostaRE = New rptPropostaRE
+            Dim relatorio As rptPropostaRE = New rptPropostaRE
             ' If the logo file cannot be loaded the error is ignored and the report shows no logo.
             Try
-                relatori.pctLogo.Image = New System.Drawing.Bitmap(Rotinas.logo_relatorio) 'Carrega em tempo de execução
+                relatorio.pctLogo.Image = New System.Drawing.Bitmap(Rotinas.logo_relatorio) 'Carrega em tempo de execução
             Catch ex As Exception
 
             End Try
-            relatori.lblTitulo.Text = Trim(txtTitulo.Text)
-            relatori.lblCorretora.Text = ds.Tables("parametros").Rows(0).Item("nome") 'Corretor
+            relatorio.lblTitulo.Text = Trim(txtTitulo.Text)
+            relatorio.lblCorretora.Text = ds.Tables("parametros").Rows(0).Item("nome") 'Corretor
             ' With chkCor checked the shaded rows and cells lose their background so the sheet
             ' prints without colour.
             If chkCor.Checked = True Then
-                relatori.XrTableRow11.BackColor = Color.Transparent 'ITENS
-                relatori.XrTableRow13.BackColor = Color.Transparent 'ITENS
-                relatori.XrTableRow7.BackColor = Color.Transparent
-                relatori.XrTableRow3.BackColor = Color.Transparent
-                relatori.XrTableRow5.BackColor = Color.Transparent
-                relatori.XrTableRow10.BackColor = Color.Transparent
-                relatori.XrTableRow2.BackColor = Color.Transparent
-                relatori.XrTableRow1.BackColor = Color.Transparent
-                relatori.XrTableRow16.BackColor = Color.Transparent
-                relatori.XrTableRow19.BackColor = Color.Transparent
-                relatori.XrTableRow18.BackColor = Color.Transparent
-                relatori.XrTableRow45.BackColor = Color.Transparent
-                relatori.XrTableRow33.BackColor = Color.Transparent
-                relatori.XrTableRow35.BackColor = Color.Transparent
-                relatori.XrTableRow29.BackColor = Color.Transparent
-                relatori.XrTableRow42.BackColor = Color.Transparent
-                relatori.XrTableRow26.BackColor = Color.Transparent
-                relatori.XrTableCell28.BackColor = Color.Transparent
-                relatori.XrTableCell84.BackColor = Color.Transparent
-                relatori.XrTableCell109.BackColor = Color.Transparent
+                relatorio.XrTableRow11.BackColor = Color.Transparent 'ITENS
+                relatorio.XrTableRow13.BackColor = Color.Transparent 'ITENS
+                relatorio.XrTableRow7.BackColor = Color.Transparent
+                relatorio.XrTableRow3.BackColor = Color.Transparent
+                relatorio.XrTableRow5.BackColor = Color.Transparent
+                relatorio.XrTableRow10.BackColor = Color.Transparent
+                relatorio.XrTableRow2.BackColor = Color.Transparent
+                relatorio.XrTableRow1.BackColor = Color.Transparent
+                relatorio.XrTableRow16.BackColor = Color.Transparent
+                relatorio.XrTableRow19.BackColor = Color.Transparent
+                relatorio.XrTableRow18.BackColor = Color.Transparent
+                relatorio.XrTableRow45.BackColor = Color.Transparent
+                relatorio.XrTableRow33.BackColor = Color.Transparent
+                relatorio.XrTableRow35.BackColor = Color.Transparent
+                relatorio.XrTableRow29.BackColor = Color.Transparent
+                relatorio.XrTableRow42.BackColor = Color.Transparent
+                relatorio.XrTableRow26.BackColor = Color.Transparent
+                relatorio.XrTableCell28.BackColor = Color.Transparent
+                relatorio.XrTableCell84.BackColor = Color.Transparent
+                relatorio.XrTableCell109.BackColor = Color.Transparent
             End If
             If ds.Tables("clientes").Rows(0).Item("pessoa") = "F" Then
-                relatori.XrTableCell48.Text = "CPF"
+                relatorio.XrTableCell48.Text = "CPF"
             Else
-                relatori.XrTableCell48.Text = "CNPJ"
+                relatorio.XrTableCell48.Text = "CNPJ"
             End If
             If wc_numeropasta <> "" Then
-                relatori.XrLabel1.Text = "Número da Pasta: " + wc_numeropasta
+                relatorio.XrLabel1.Text = "Número da Pasta: " + wc_numeropasta
             Else
-                relatori.XrLabel1.Text = "" 'Não mostrar informação
+                relatorio.XrLabel1.Text = "" 'Não mostrar informação
             End If
             If chkAssina.Checked = False Then
                 ' With chkAssina unchecked the footer holding the signature block is disposed
                 ' before preview.
-                relatori.ReportFooter.Dispose()
+                relatorio.ReportFooter.Dispose()
             End If
 
             ' Date and time are taken once when the report is built, not when each page prints.
-            relatori.lblDataHora.Text = Rotinas.formatdate(Today) + " - " + Rotinas.hora_atual + " - Página:" 'coloca no rodapé
+            relatorio.lblDataHora.Text = Rotinas.formatdate(Today) + " - " + Rotinas.hora_atual + " - Página:" 'coloca no rodapé
             ' The data source is set only after every table is filled, so the preview sees the
             ' complete data.
-            relatori.DataSource = ds_fatura
-            relatori.ShowPreview()
+            relatorio.DataSource = ds_fatura
+            relatorio.ShowPreview()
         Else
-            Dim relatori As rptPropostaREFatura = New rptPropostaREFatura
+            Dim relatorio As rptPropostaREFatura = New rptPropostaREFatura
             Try
-                relatori.pctLogo.Image = New System.Drawing.Bitmap(Rotinas.logo_relatorio) 'Carrega em tempo de execução
+                relatorio.pctLogo.Image = New System.Drawing.Bitmap(Rotinas.logo_relatorio) 'Carrega em tempo de execução
             Catch ex As Exception
 
             End Try
-            relatori.lblTitulo.Text = Trim(txtTitulo.Text)
-            relatori.lblCorretora.Text = ds.Tables("parametros").Rows(0).Item("nome") 'Corretor
+            relatorio.lblTitulo.Text = Trim(txtTitulo.Text)
+            relatorio.lblCorretora.Text = ds.Tables("parametros").Rows(0).Item("nome") 'Corretor
             If chkCor.Checked = True Then
-                relatori.XrTableRow11.BackColor = Color.Transparent 'ITENS
-                relatori.XrTableRow13.BackColor = Color.Transparent 'ITENS
-                relatori.XrTableRow7.BackColor = Color.Transparent
-                relatori.XrTableRow3.BackColor = Color.Transparent
-                relatori.XrTableRow5.BackColor = Color.Transparent
-                relatori.XrTableRow10.BackColor = Color.Transparent
-                relatori.XrTableRow2.BackColor = Color.Transparent
-                relatori.XrTableRow1.BackColor = Color.Transparent
-                relatori.XrTableRow16.BackColor = Color.Transparent
-                relatori.XrTableRow19.BackColor = Color.Transparent
-                relatori.XrTableRow18.BackColor = Color.Transparent
-                relatori.XrTableRow45.BackColor = Color.Transparent
-                relatori.XrTableRow33.BackColor = Color.Transparent
-                relatori.XrTableRow35.BackColor = Color.Transparent
-                relatori.XrTableRow29.BackColor = Color.Transparent
-                relatori.XrTableRow42.BackColor = Color.Transparent
-                relatori.XrTableRow26.BackColor = Color.Transparent
-                relatori.XrTableRow50.BackColor = Color.Transparent
-                relatori.XrTableRow51.BackColor = Color.Transparent
-                relatori.XrTableCell28.BackColor = Color.Transparent
-                relatori.XrTableCell84.BackColor = Color.Transparent
-                relatori.XrTableCell109.BackColor = Color.Transparent
+                relatorio.XrTableRow11.BackColor = Color.Transparent 'ITENS
+                relatorio.XrTableRow13.BackColor = Color.Transparent 'ITENS
+                relatorio.XrTableRow7.BackColor = Color.Transparent
+                relatorio.XrTableRow3.BackColor = Color.Transparent
+                relatorio.XrTableRow5.BackColor = Color.Transparent
+                relatorio.XrTableRow10.BackColor = Color.Transparent
+                relatorio.XrTableRow2.BackColor = Color.Transparent
+                relatorio.XrTableRow1.BackColor = Color.Transparent
+                relatorio.XrTableRow16.BackColor = Color.Transparent
+                relatorio.XrTableRow19.BackColor = Color.Transparent
+                relatorio.XrTableRow18.BackColor = Color.Transparent
+                relatorio.XrTableRow45.BackColor = Color.Transparent
+                relatorio.XrTableRow33.BackColor = Color.Transparent
+                relatorio.XrTableRow35.BackColor = Color.Transparent
+                relatorio.XrTableRow29.BackColor = Color.Transparent
+                relatorio.XrTableRow42.BackColor = Color.Transparent
+                relatorio.XrTableRow26.BackColor = Color.Transparent
+                relatorio.XrTableRow50.BackColor = Color.Transparent
+                relatorio.XrTableRow51.BackColor = Color.Transparent
+                relatorio.XrTableCell28.BackColor = Color.Transparent
+                relatorio.XrTableCell84.BackColor = Color.Transparent
+                relatorio.XrTableCell109.BackColor = Color.Transparent
             End If
             If ds.Tables("clientes").Rows(0).Item("pessoa") = "F" Then
-                relatori.XrTableCell48.Text = "CPF"
+                relatorio.XrTableCell48.Text = "CPF"
             Else
-                relatori.XrTableCell48.Text = "CNPJ"
+                relatorio.XrTableCell48.Text = "CNPJ"
             End If
             If wc_numeropasta <> "" Then
-                relatori.XrLabel1.Text = "Número da Pasta: " + wc_numeropasta
+                relatorio.XrLabel1.Text = "Número da Pasta: " + wc_numeropasta
             Else
-                relatori.XrLabel1.Text = "" 'Não mostrar informação
+                relatorio.XrLabel1.Text = "" 'Não mostrar informação
             End If
             If chkAssina.Checked = False Then
-                relatori.ReportFooter.Dispose()
+                relatorio.ReportFooter.Dispose()
             End If
 
-            relatori.lblDataHora.Text = Rotinas.formatdate(Today) + " - " + Rotinas.hora_atual + " - Página:" 'coloca no rodapé
-            relatori.DataSource = ds_fatura
-            relatori.ShowPreview()
+            relatorio.lblDataHora.Text = Rotinas.formatdate(Today) + " - " + Rotinas.hora_atual + " - Página:" 'coloca no rodapé
+            relatorio.DataSource = ds_fatura
+            relatorio.ShowPreview()
         End If
 
         ' Always returns True; failures surface as exceptions instead.
