@@ -14,13 +14,13 @@ Partial Public Class frmFichaRE
     ''' endorsement.
     ''' </summary>
     Function imprime_ficha()
-        Dim nlin As Integer
+        Dim wn_sinistros As Integer
 
         ' A new dataset on each call, so Rows(0) right after a single Add is the row just added.
         Dim ds_fatura As New dsSeguro() 'DATASET DA FATURA com as adições de clientes/endereços/telefones...
-        Dim wf_cidade, wf_banco As String
-        Dim wf_clidesc As String, wnv_tabela As String, wc_numeropasta As String
-        Dim wn_vlrtotal As Double, wc_numero As Double, wn_comissaofatura As Decimal
+        Dim wf_endereco, wf_banco As String
+        Dim wf_clidesc As String, wf_tipodado As String, wc_numeropasta As String
+        Dim wn_vlrtotal As Double, wn_chaveitem As Double, wn_comissaofatura As Decimal
         wc_numeropasta = ""
 
         ' The header table always holds exactly one row.
@@ -111,15 +111,15 @@ Partial Public Class frmFichaRE
                         .Item("literal") = "END. " + Trim(ds.Tables("enderecos").Rows(i).Item("descricao"))
                         ' Address parts are joined with single spaces. Trim only strips the ends,
                         ' so an empty part such as complemento leaves a double space inside.
-                        wf_cidade = Trim(ds.Tables("enderecos").Rows(i).Item("tipologradouro"))
-                        wf_cidade = wf_cidade + " " + Trim(ds.Tables("enderecos").Rows(i).Item("logradouro"))
-                        wf_cidade = wf_cidade + " " + Trim(ds.Tables("enderecos").Rows(i).Item("numero"))
-                        wf_cidade = wf_cidade + " " + Trim(ds.Tables("enderecos").Rows(i).Item("complemento"))
-                        wf_cidade = wf_cidade + " " + Trim(ds.Tables("enderecos").Rows(i).Item("bairro"))
-                        wf_cidade = wf_cidade + " " + Trim(ds.Tables("enderecos").Rows(i).Item("cidade"))
-                        wf_cidade = wf_cidade + " " + Trim(ds.Tables("enderecos").Rows(i).Item("estado"))
-                        wf_cidade = wf_cidade + " " + Trim(ds.Tables("enderecos").Rows(i).Item("cep"))
-                        .Item("descricao") = Trim(wf_cidade)
+                        wf_endereco = Trim(ds.Tables("enderecos").Rows(i).Item("tipologradouro"))
+                        wf_endereco = wf_endereco + " " + Trim(ds.Tables("enderecos").Rows(i).Item("logradouro"))
+                        wf_endereco = wf_endereco + " " + Trim(ds.Tables("enderecos").Rows(i).Item("numero"))
+                        wf_endereco = wf_endereco + " " + Trim(ds.Tables("enderecos").Rows(i).Item("complemento"))
+                        wf_endereco = wf_endereco + " " + Trim(ds.Tables("enderecos").Rows(i).Item("bairro"))
+                        wf_endereco = wf_endereco + " " + Trim(ds.Tables("enderecos").Rows(i).Item("cidade"))
+                        wf_endereco = wf_endereco + " " + Trim(ds.Tables("enderecos").Rows(i).Item("estado"))
+                        wf_endereco = wf_endereco + " " + Trim(ds.Tables("enderecos").Rows(i).Item("cep"))
+                        .Item("descricao") = Trim(wf_endereco)
                     End With
                 End If
             Next
@@ -172,15 +172,15 @@ Partial Public Class frmFichaRE
                         ' The default "N" means an installment with formapag 0 gets no bank or
                         ' card line. Only "B" (bank) and "C" (card) fill banco; any other
                         ' tipodedado leaves it empty.
-                        wnv_tabela = "N"
+                        wf_tipodado = "N"
                         .Item("forma") = ""
                         If ds.Tables("parcelas").Rows(i).Item("formapag") <> 0 Then
                             .Item("forma") = Rotinas.find_dataset(ds.Tables("apoioformapag"), "codigo", "descricao", ds.Tables("parcelas").Rows(i).Item("formapag"))
-                            wnv_tabela = Rotinas.find_dataset(ds.Tables("apoioformapag"), "codigo", "tipodedado", ds.Tables("parcelas").Rows(i).Item("formapag"))
+                            wf_tipodado = Rotinas.find_dataset(ds.Tables("apoioformapag"), "codigo", "tipodedado", ds.Tables("parcelas").Rows(i).Item("formapag"))
                         End If
 
                         wf_banco = ""
-                        Select Case wnv_tabela
+                        Select Case wf_tipodado
                             Case "B"
                                 'dados da conta
                                 If ds.Tables("parcelas").Rows(i).Item("codbanco") <> 0 Then
@@ -389,16 +389,16 @@ Partial Public Class frmFichaRE
                     .Item("nitem") = "ITEM Nº " & ds.Tables("itens").Rows(i).Item("nitem")
                     .Item("descricao") = Trim(Trim(ds.Tables("itens").Rows(i).Item("tipologradouro")) + " " + Trim(ds.Tables("itens").Rows(i).Item("logradouro")) + " " + Trim(ds.Tables("itens").Rows(i).Item("numero").ToString()) + " " + Trim(ds.Tables("itens").Rows(i).Item("complemento").ToString()))
                     If chkSinistro.Checked = True Then
-                        nlin = 0
+                        wn_sinistros = 0
                         ' Counts claims linked to this item. The count is appended only when it is
                         ' not zero.
                         For j = 0 To ds.Tables("itens_sinistro").Rows.Count - 1
                             If ds.Tables("itens_sinistro").Rows(j).Item("chaveitem") = ds.Tables("itens").Rows(i).Item("chaveitem") Then
-                                nlin = nlin + 1
+                                wn_sinistros = wn_sinistros + 1
                             End If
                         Next
-                        If nlin <> 0 Then
-                            .Item("descricao") = .Item("descricao") & vbCrLf & "Qtd.Sinistros: " & nlin
+                        If wn_sinistros <> 0 Then
+                            .Item("descricao") = .Item("descricao") & vbCrLf & "Qtd.Sinistros: " & wn_sinistros
                         End If
                     End If
                     .Item("ci") = ds.Tables("itens").Rows(i).Item("ci")
@@ -427,24 +427,24 @@ Partial Public Class frmFichaRE
         'Gravação de todas de uma cláusula que está vinculada a vários itens em uma única linha
         If chkClausulas.Checked = True Then
             wf_clidesc = ""
-            wc_numero = 0
+            wn_chaveitem = 0
             ' Clauses are grouped by runs of equal chaveitem, so rows must arrive sorted by item.
             ' If they don't, the same item gets several rows. Example: keys 5,5,7 with texts A,B,C
             ' give (5, "A; B;") and (7, "C;"). Trim drops only the final space and keeps the last
             ' semicolon.
             If ds.Tables("clausulas").Rows.Count <> 0 Then
-                wc_numero = ds.Tables("clausulas").Rows(0).Item("chaveitem")
+                wn_chaveitem = ds.Tables("clausulas").Rows(0).Item("chaveitem")
                 wf_clidesc = ""
                 For i = 0 To ds.Tables("clausulas").Rows.Count - 1
-                    If wc_numero = ds.Tables("clausulas").Rows(i).Item("chaveitem") Then
+                    If wn_chaveitem = ds.Tables("clausulas").Rows(i).Item("chaveitem") Then
                         wf_clidesc = wf_clidesc & ds.Tables("clausulas").Rows(i).Item("descr") & "; "
                     Else
                         ds_fatura.clausulasr.Rows.Add()
                         With ds_fatura.clausulasr.Rows(ds_fatura.clausulasr.Rows.Count - 1)
-                            .Item("chaveitem") = wc_numero
+                            .Item("chaveitem") = wn_chaveitem
                             .Item("descricao") = Trim(wf_clidesc)
                         End With
-                        wc_numero = ds.Tables("clausulas").Rows(i).Item("chaveitem")
+                        wn_chaveitem = ds.Tables("clausulas").Rows(i).Item("chaveitem")
                         wf_clidesc = ""
                         wf_clidesc = wf_clidesc & ds.Tables("clausulas").Rows(i).Item("descr") & "; "
                     End If
@@ -454,7 +454,7 @@ Partial Public Class frmFichaRE
                 If wf_clidesc <> "" Then
                     ds_fatura.clausulasr.Rows.Add()
                     With ds_fatura.clausulasr.Rows(ds_fatura.clausulasr.Rows.Count - 1)
-                        .Item("chaveitem") = wc_numero
+                        .Item("chaveitem") = wn_chaveitem
                         .Item("descricao") = Trim(wf_clidesc)
                     End With
                 End If
