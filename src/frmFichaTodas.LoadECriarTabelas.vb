@@ -8,15 +8,15 @@ Partial Public Class frmFichaTodas
         ' The count is the number of rows in the renewals table held by frmRenovacoes. The form
         ' counts one sheet per row. If that table's contents change after this form has loaded,
         ' the label does not refresh, because the count is taken only once, on Load.
-        Dim wl_qtd As Integer = frmRenovacoes.DsDevSeguros.renovacoes.Rows.Count
+        Dim wn_qtd As Integer = frmRenovacoes.DsDevSeguros.renovacoes.Rows.Count
         ' Only exactly one row uses the singular wording. Zero rows fall to the plural branch and
         ' show "Total: 0 fichas". For example, 3 rows show "Total: 3 fichas".
-        If wl_qtd = 1 Then
+        If wn_qtd = 1 Then
             Me.LabelControl2.Text = "Total: 1 ficha"
         Else
             ' The & operator converts the Integer to text, so no explicit formatting is applied to
             ' the count.
-            Me.LabelControl2.Text = "Total: " & wl_qtd & " fichas"
+            Me.LabelControl2.Text = "Total: " & wn_qtd & " fichas"
         End If
 
     End Sub
