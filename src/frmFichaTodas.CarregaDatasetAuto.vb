@@ -178,18 +178,18 @@ Partial Public Class frmFichaTodas
 
         ' Total commission is the unpaid non-extra instalments plus everything received on
         ' non-extra instalments. For example, 100 + 100 still due and 98 received gives 298.
-        Dim rd As OleDb.OleDbDataReader = cmdParcelasAVencer.ExecuteReader
-        If rd.Read Then
+        Dim rdParcelasAVencer As OleDb.OleDbDataReader = cmdParcelasAVencer.ExecuteReader
+        If rdParcelasAVencer.Read Then
             ' SUM returns NULL when no instalment matches, and the total then stays 0.
-            If Not IsDBNull(rd.GetValue(0)) Then
-                wn_comissaototal = rd.GetValue(0)
+            If Not IsDBNull(rdParcelasAVencer.GetValue(0)) Then
+                wn_comissaototal = rdParcelasAVencer.GetValue(0)
             End If
         End If
 
-        Dim rd2 As OleDb.OleDbDataReader = cmdParcelasRecebidas.ExecuteReader
-        If rd2.Read Then
-            If Not IsDBNull(rd2.GetValue(0)) Then
-                wn_comissaototal += rd2.GetValue(0)
+        Dim rdParcelasRecebidas As OleDb.OleDbDataReader = cmdParcelasRecebidas.ExecuteReader
+        If rdParcelasRecebidas.Read Then
+            If Not IsDBNull(rdParcelasRecebidas.GetValue(0)) Then
+                wn_comissaototal += rdParcelasRecebidas.GetValue(0)
             End If
         End If
 
