@@ -7,29 +7,29 @@ Partial Public Class frmFichaTodas
     ''' commission. It returns True whenever it finishes without an exception.
     ''' </summary>
     Public Function carrega_dataset_R()
-        Dim cm1 As OleDb.OleDbCommand
-        Dim cm2 As OleDb.OleDbCommand
-        Dim cm3 As OleDb.OleDbCommand
-        Dim cm4 As OleDb.OleDbCommand
+        Dim cmenderecos As OleDb.OleDbCommand
+        Dim cmfones As OleDb.OleDbCommand
+        Dim cmcamposcapa As OleDb.OleDbCommand
+        Dim cmitens As OleDb.OleDbCommand
         Dim cmsoma As OleDb.OleDbCommand
         Dim cmsomaRecebido As OleDb.OleDbCommand
 
         'criando select para os endereços
-        cm1 = New OleDb.OleDbCommand
-        cm1.Connection = cn
-        cm1.CommandText = "select * from enderecoscliente inner join apoioendereco on enderecoscliente.codtipoendereco=apoioendereco.codigo where enderecoscliente.codcli=@pcodcli order by enderecoscliente.padrao desc,enderecoscliente.chave"
-        cm1.Parameters.Add("pcodcli", OleDb.OleDbType.Integer)
+        cmenderecos = New OleDb.OleDbCommand
+        cmenderecos.Connection = cn
+        cmenderecos.CommandText = "select * from enderecoscliente inner join apoioendereco on enderecoscliente.codtipoendereco=apoioendereco.codigo where enderecoscliente.codcli=@pcodcli order by enderecoscliente.padrao desc,enderecoscliente.chave"
+        cmenderecos.Parameters.Add("pcodcli", OleDb.OleDbType.Integer)
         'criando select para os fones
-        cm2 = New OleDb.OleDbCommand
-        cm2.Connection = cn
-        cm2.CommandText = "select * from fonescliente inner join apoiofone on fonescliente.codtipotelefone=apoiofone.codigo where fonescliente.codcli=@pcodcli order by fonescliente.chave"
-        cm2.Parameters.Add("pcodcli", OleDb.OleDbType.Integer)
+        cmfones = New OleDb.OleDbCommand
+        cmfones.Connection = cn
+        cmfones.CommandText = "select * from fonescliente inner join apoiofone on fonescliente.codtipotelefone=apoiofone.codigo where fonescliente.codcli=@pcodcli order by fonescliente.chave"
+        cmfones.Parameters.Add("pcodcli", OleDb.OleDbType.Integer)
         'criando select para os endereços de email
-        Dim cm3a As OleDb.OleDbCommand
-        cm3a = New OleDb.OleDbCommand
-        cm3a.Connection = cn
-        cm3a.CommandText = "select * from internetcliente inner join apoiointernet on internetcliente.codtipointernet=apoiointernet.codigo where internetcliente.codcli=@pcodcli order by internetcliente.padrao desc,internetcliente.chave"
-        cm3a.Parameters.Add("pcodcli", OleDb.OleDbType.Integer)
+        Dim cminternet As OleDb.OleDbCommand
+        cminternet = New OleDb.OleDbCommand
+        cminternet.Connection = cn
+        cminternet.CommandText = "select * from internetcliente inner join apoiointernet on internetcliente.codtipointernet=apoiointernet.codigo where internetcliente.codcli=@pcodcli order by internetcliente.padrao desc,internetcliente.chave"
+        cminternet.Parameters.Add("pcodcli", OleDb.OleDbType.Integer)
         'define variaveis para calculo dos percentuais
         cmsoma = New OleDb.OleDbCommand
         cmsoma.Connection = cn
@@ -46,67 +46,67 @@ Partial Public Class frmFichaTodas
         cmsomaRecebido.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
         cmsomaRecebido.Parameters("pchaveproposta").Value = wn_auxchaveproposta
         'criando select para os campos de personalizacao che capa
-        cm3 = New OleDb.OleDbCommand
-        cm3.Connection = cn
-        cm3.CommandText = "select apoiocampossegurocapa.descricao as literal,apoiocampossegurocapa.tipodado,campossegurocapa.* from campossegurocapa inner join apoiocampossegurocapa on campossegurocapa.codcampo=apoiocampossegurocapa.chavecampo where campossegurocapa.codorigem=@pchaveproposta order by apoiocampossegurocapa.ordem"
-        cm3.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
-        cm3.Parameters("pchaveproposta").Value = wn_auxchaveproposta
+        cmcamposcapa = New OleDb.OleDbCommand
+        cmcamposcapa.Connection = cn
+        cmcamposcapa.CommandText = "select apoiocampossegurocapa.descricao as literal,apoiocampossegurocapa.tipodado,campossegurocapa.* from campossegurocapa inner join apoiocampossegurocapa on campossegurocapa.codcampo=apoiocampossegurocapa.chavecampo where campossegurocapa.codorigem=@pchaveproposta order by apoiocampossegurocapa.ordem"
+        cmcamposcapa.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
+        cmcamposcapa.Parameters("pchaveproposta").Value = wn_auxchaveproposta
         'criando select para os itens segurados da proposta selecionada
-        cm4 = New OleDb.OleDbCommand
-        cm4.Connection = cn
-        cm4.CommandText = "select * from seg_itensre where seg_itensre.chaveproposta=@pchaveproposta order by nitem"
-        cm4.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
-        cm4.Parameters("pchaveproposta").Value = wn_auxchaveproposta
+        cmitens = New OleDb.OleDbCommand
+        cmitens.Connection = cn
+        cmitens.CommandText = "select * from seg_itensre where seg_itensre.chaveproposta=@pchaveproposta order by nitem"
+        cmitens.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
+        cmitens.Parameters("pchaveproposta").Value = wn_auxchaveproposta
         'criando select para as coberturas quando resid
-        Dim cm5 As OleDb.OleDbCommand
-        cm5 = New OleDb.OleDbCommand
-        cm5.Connection = cn
+        Dim cmcoberturas As OleDb.OleDbCommand
+        cmcoberturas = New OleDb.OleDbCommand
+        cmcoberturas.Connection = cn
         ' The table name in wc_tabelaitens is joined into the SQL text because OleDb parameters
         ' bind only values, so it must name a table that has chaveitem and chaveproposta columns
         ' before this method runs.
-        cm5.CommandText = "select seg_itenscobertura.chaveitem,coberturas.descr,seg_itenscobertura.valorsegurado,seg_itenscobertura.franquiapadrao from (seg_itenscobertura inner join " & wc_tabelaitens & " on seg_itenscobertura.chaveitem=" & wc_tabelaitens & ".chaveitem) inner join coberturas on seg_itenscobertura.chavecobertura=coberturas.chavecobertura where " & wc_tabelaitens & ".chaveproposta=@pchaveproposta and seg_itenscobertura.codramo=@pcodramo order by coberturas.ordem"
+        cmcoberturas.CommandText = "select seg_itenscobertura.chaveitem,coberturas.descr,seg_itenscobertura.valorsegurado,seg_itenscobertura.franquiapadrao from (seg_itenscobertura inner join " & wc_tabelaitens & " on seg_itenscobertura.chaveitem=" & wc_tabelaitens & ".chaveitem) inner join coberturas on seg_itenscobertura.chavecobertura=coberturas.chavecobertura where " & wc_tabelaitens & ".chaveproposta=@pchaveproposta and seg_itenscobertura.codramo=@pcodramo order by coberturas.ordem"
         ' OleDb binds parameters by position, not by name, so they are added in the order the
         ' placeholders appear in the text: chaveproposta first, codramo second.
-        cm5.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
-        cm5.Parameters.Add("pcodramo", OleDb.OleDbType.Integer)
-        cm5.Parameters("pchaveproposta").Value = wn_auxchaveproposta
+        cmcoberturas.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
+        cmcoberturas.Parameters.Add("pcodramo", OleDb.OleDbType.Integer)
+        cmcoberturas.Parameters("pchaveproposta").Value = wn_auxchaveproposta
         ' Coverages, clauses and item fields are filtered by stRamo.codramo, not by the codramo of
         ' the folder loaded into ds.
-        cm5.Parameters("pcodramo").Value = stRamo.codramo
+        cmcoberturas.Parameters("pcodramo").Value = stRamo.codramo
         'criando select para as clausulas quando resid
-        Dim cm6 As OleDb.OleDbCommand
-        cm6 = New OleDb.OleDbCommand
-        cm6.Connection = cn
-        cm6.CommandText = "select seg_itensclausula.chaveitem,clausulas.descr from (seg_itensclausula inner join " & wc_tabelaitens & " on seg_itensclausula.chaveitem=" & wc_tabelaitens & ".chaveitem) inner join clausulas on seg_itensclausula.chaveclausula=clausulas.chaveclausula where " & wc_tabelaitens & ".chaveproposta=@pchaveproposta and seg_itensclausula.codramo=@pcodramo order by seg_itensclausula.chaveitem,clausulas.ordem"
-        cm6.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
-        cm6.Parameters.Add("pcodramo", OleDb.OleDbType.Integer)
-        cm6.Parameters("pchaveproposta").Value = wn_auxchaveproposta
-        cm6.Parameters("pcodramo").Value = stRamo.codramo
+        Dim cmclausulas As OleDb.OleDbCommand
+        cmclausulas = New OleDb.OleDbCommand
+        cmclausulas.Connection = cn
+        cmclausulas.CommandText = "select seg_itensclausula.chaveitem,clausulas.descr from (seg_itensclausula inner join " & wc_tabelaitens & " on seg_itensclausula.chaveitem=" & wc_tabelaitens & ".chaveitem) inner join clausulas on seg_itensclausula.chaveclausula=clausulas.chaveclausula where " & wc_tabelaitens & ".chaveproposta=@pchaveproposta and seg_itensclausula.codramo=@pcodramo order by seg_itensclausula.chaveitem,clausulas.ordem"
+        cmclausulas.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
+        cmclausulas.Parameters.Add("pcodramo", OleDb.OleDbType.Integer)
+        cmclausulas.Parameters("pchaveproposta").Value = wn_auxchaveproposta
+        cmclausulas.Parameters("pcodramo").Value = stRamo.codramo
         'obtendo os dados de personalização do item
-        Dim cm7 As OleDb.OleDbCommand
-        cm7 = New OleDb.OleDbCommand
-        cm7.Connection = cn
-        ' Unlike cm5 and cm6, this query always joins seg_itensre, whatever wc_tabelaitens holds.
-        cm7.CommandText = "select apoiocamposseguroitem.descricao as literal,apoiocamposseguroitem.tipodado,camposseguroitem.*,seg_itensre.chaveitem from (camposseguroitem inner join apoiocamposseguroitem on camposseguroitem.codcampo=apoiocamposseguroitem.chavecampo) inner join seg_itensre on camposseguroitem.codorigem=seg_itensre.chaveitem where seg_itensre.chaveproposta=@pchaveproposta and camposseguroitem.codramo=@pcodramo order by apoiocamposseguroitem.ordem"
-        cm7.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
-        cm7.Parameters.Add("pcodramo", OleDb.OleDbType.Integer)
-        cm7.Parameters("pchaveproposta").Value = wn_auxchaveproposta
-        cm7.Parameters("pcodramo").Value = stRamo.codramo
+        Dim cmcampositem As OleDb.OleDbCommand
+        cmcampositem = New OleDb.OleDbCommand
+        cmcampositem.Connection = cn
+        ' Unlike cmcoberturas and cmclausulas, this query always joins seg_itensre, whatever wc_tabelaitens holds.
+        cmcampositem.CommandText = "select apoiocamposseguroitem.descricao as literal,apoiocamposseguroitem.tipodado,camposseguroitem.*,seg_itensre.chaveitem from (camposseguroitem inner join apoiocamposseguroitem on camposseguroitem.codcampo=apoiocamposseguroitem.chavecampo) inner join seg_itensre on camposseguroitem.codorigem=seg_itensre.chaveitem where seg_itensre.chaveproposta=@pchaveproposta and camposseguroitem.codramo=@pcodramo order by apoiocamposseguroitem.ordem"
+        cmcampositem.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
+        cmcampositem.Parameters.Add("pcodramo", OleDb.OleDbType.Integer)
+        cmcampositem.Parameters("pchaveproposta").Value = wn_auxchaveproposta
+        cmcampositem.Parameters("pcodramo").Value = stRamo.codramo
         'criando select para as faturas desta proposta
-        Dim cm4a As OleDb.OleDbCommand
-        cm4a = New OleDb.OleDbCommand
-        cm4a.Connection = cn
-        cm4a.CommandText = "select * from faturas where chaveproposta=@pchaveproposta order by dtlancamento desc"
-        cm4a.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
-        cm4a.Parameters("pchaveproposta").Value = wn_auxchaveproposta
+        Dim cmfaturas As OleDb.OleDbCommand
+        cmfaturas = New OleDb.OleDbCommand
+        cmfaturas.Connection = cn
+        cmfaturas.CommandText = "select * from faturas where chaveproposta=@pchaveproposta order by dtlancamento desc"
+        cmfaturas.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
+        cmfaturas.Parameters("pchaveproposta").Value = wn_auxchaveproposta
         'criando select para os itens segurados baixados por sinistro
-        Dim cm8 As OleDb.OleDbCommand
-        cm8 = New OleDb.OleDbCommand
-        cm8.Connection = cn
+        Dim cmsinistro As OleDb.OleDbCommand
+        cmsinistro = New OleDb.OleDbCommand
+        cmsinistro.Connection = cn
         ' An item with more than one claim process comes back once per process.
-        cm8.CommandText = "select chaveitem from sinistro_processo where chaveproposta=@pchaveproposta"
-        cm8.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
-        cm8.Parameters("pchaveproposta").Value = wn_auxchaveproposta
+        cmsinistro.CommandText = "select chaveitem from sinistro_processo where chaveproposta=@pchaveproposta"
+        cmsinistro.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
+        cmsinistro.Parameters("pchaveproposta").Value = wn_auxchaveproposta
         ' One open connection serves every load below and is closed only after the last Fill.
         cn.Open()
         Try
@@ -159,40 +159,40 @@ Partial Public Class frmFichaTodas
         ' define a comissão = valor não resgatado + valor resgatado - inicializado com zero 
 
         'carrega enderecos do segurado
-        cm1.Parameters("pcodcli").Value = ds.Tables("seg_pasta").Rows(0).Item("codcli")
+        cmenderecos.Parameters("pcodcli").Value = ds.Tables("seg_pasta").Rows(0).Item("codcli")
         Dim adat As OleDb.OleDbDataAdapter
-        adat = New OleDb.OleDbDataAdapter(cm1)
+        adat = New OleDb.OleDbDataAdapter(cmenderecos)
         ' Fill writes into tables that must already exist in ds under these names, such as
         ' enderecos, fones and itens.
         adat.Fill(ds.Tables("enderecos"))
         'carrega fones do segurado
-        cm2.Parameters("pcodcli").Value = ds.Tables("seg_pasta").Rows(0).Item("codcli")
-        adat = New OleDb.OleDbDataAdapter(cm2)
+        cmfones.Parameters("pcodcli").Value = ds.Tables("seg_pasta").Rows(0).Item("codcli")
+        adat = New OleDb.OleDbDataAdapter(cmfones)
         adat.Fill(ds.Tables("fones"))
         'carrega emails do segurado
-        cm3a.Parameters("pcodcli").Value = ds.Tables("seg_pasta").Rows(0).Item("codcli")
-        adat = New OleDb.OleDbDataAdapter(cm3a)
+        cminternet.Parameters("pcodcli").Value = ds.Tables("seg_pasta").Rows(0).Item("codcli")
+        adat = New OleDb.OleDbDataAdapter(cminternet)
         adat.Fill(ds.Tables("internet"))
         'carrega dataset de personalizacao da capa da proposta
-        adat = New OleDb.OleDbDataAdapter(cm3)
+        adat = New OleDb.OleDbDataAdapter(cmcamposcapa)
         adat.Fill(ds.Tables("camposcapa"))
         'carrega itens segurados desta proposta
-        adat = New OleDb.OleDbDataAdapter(cm4)
+        adat = New OleDb.OleDbDataAdapter(cmitens)
         adat.Fill(ds.Tables("itens"))
         'carrega coberturas dos itens segurados
-        adat = New OleDb.OleDbDataAdapter(cm5)
+        adat = New OleDb.OleDbDataAdapter(cmcoberturas)
         adat.Fill(ds.Tables("coberturas"))
         'carrega clausulas quando resid
-        adat = New OleDb.OleDbDataAdapter(cm6)
+        adat = New OleDb.OleDbDataAdapter(cmclausulas)
         adat.Fill(ds.Tables("clausulas"))
         'carrega campos de personalizacao dos itens da proposta
-        adat = New OleDb.OleDbDataAdapter(cm7)
+        adat = New OleDb.OleDbDataAdapter(cmcampositem)
         adat.Fill(ds.Tables("campositem"))
         'carrefa faturas relativas a proposta
-        adat = New OleDb.OleDbDataAdapter(cm4a)
+        adat = New OleDb.OleDbDataAdapter(cmfaturas)
         adat.Fill(ds.Tables("faturas"))
         'carrega itens baixados por sinistro
-        adat = New OleDb.OleDbDataAdapter(cm8)
+        adat = New OleDb.OleDbDataAdapter(cmsinistro)
         adat.Fill(ds.Tables("itens_sinistro"))
         Finally
         cn.Close()
