@@ -200,11 +200,9 @@ Partial Public Class frmFichaTodas
 
         'carrega configuração de impressao da proposta para que os reports tenham informação de qual página deve imprimir habilitada
         Dim irp As Integer
-        Dim rw1 As DataRow
 
         'carrega impressao_proposta com os itens relativos a proposta
         For irp = 0 To ds.Tables("itens").Rows.Count - 1
-            rw1 = ds.Tables("itens").Rows(irp)
             'carrega configuracao de impressao de proposta de seguros
             DsetOutros.impressao_proposta.Rows.Add()
             'deixa todas as configurações de impressao default como true
@@ -212,12 +210,10 @@ Partial Public Class frmFichaTodas
             ' The outer Trim removes the trailing space left when complemento is blank, e.g.
             ' "Rua", "A", "10", "" gives "Rua A 10".
             DsetOutros.impressao_proposta.Rows(irp).Item("descricao") = Trim(Trim(ds.Tables("itens").Rows(irp).Item("tipologradouro")) & " " & Trim(ds.Tables("itens").Rows(irp).Item("logradouro")) & " " & Trim(ds.Tables("itens").Rows(irp).Item("numero").ToString()) & " " & Trim(ds.Tables("itens").Rows(irp).Item("complemento").ToString()))
-            rw1 = Nothing
         Next
 
         'carrega impressao_proposta_fatura com as faturas relativas a proposta
         For irp = 0 To ds.Tables("faturas").Rows.Count - 1
-            rw1 = ds.Tables("faturas").Rows(irp)
             'carrega configuracao de impressao de proposta de seguros
             DsetOutros.impressao_proposta_fatura.Rows.Add()
             'deixa a primeira fatura sempre como marcada para impressão
@@ -227,7 +223,6 @@ Partial Public Class frmFichaTodas
                 DsetOutros.impressao_proposta_fatura.Rows(irp).Item("IMPRIMIR") = False
             End If
             DsetOutros.impressao_proposta_fatura.Rows(irp).Item("DATA") = (ds.Tables("faturas").Rows(irp).Item("DTLANCAMENTO"))
-            rw1 = Nothing
         Next
         Return True
     End Function
