@@ -16,7 +16,6 @@ Partial Public Class frmFichaTodas
 
         Dim ender As String
         Dim banco As String
-        Dim cpf_rg As String
 
 
         Dim num_pasta As String = ""
@@ -205,38 +204,38 @@ Partial Public Class frmFichaTodas
 
 
                     'banco
-                    cpf_rg = ""
+                    banco = ""
                     ' Only the parts that are present get added, joined with " - ", and the first
                     ' part has no separator. For example: "Banco: X - Agência: 123 - Conta: 456".
                     Select Case tipodado
                         Case "B"
                             If ds.Tables("parcelas").Rows(x).Item("codbanco") <> 0 Then
-                                cpf_rg = "Banco: " & Trim(find_dataset(ds.Tables("apoiobanco"), "codigo", "descricao", ds.Tables("parcelas").Rows(x).Item("codbanco")))
+                                banco = "Banco: " & Trim(find_dataset(ds.Tables("apoiobanco"), "codigo", "descricao", ds.Tables("parcelas").Rows(x).Item("codbanco")))
                             End If
                             If Not IsDBNull(ds.Tables("parcelas").Rows(x).Item("agencia")) Then
                                 If Trim(ds.Tables("parcelas").Rows(x).Item("agencia")) <> "" Then
-                                    If Trim(cpf_rg) <> "" Then
-                                        cpf_rg = cpf_rg & " - Agência: " & Trim(ds.Tables("parcelas").Rows(x).Item("agencia"))
+                                    If Trim(banco) <> "" Then
+                                        banco = banco & " - Agência: " & Trim(ds.Tables("parcelas").Rows(x).Item("agencia"))
                                     Else
-                                        cpf_rg = "Agência: " & Trim(ds.Tables("parcelas").Rows(x).Item("agencia"))
+                                        banco = "Agência: " & Trim(ds.Tables("parcelas").Rows(x).Item("agencia"))
                                     End If
                                 End If
                             End If
                             If Not IsDBNull(ds.Tables("parcelas").Rows(x).Item("conta")) Then
                                 If Trim(ds.Tables("parcelas").Rows(x).Item("conta")) <> "" Then
-                                    If Trim(cpf_rg) <> "" Then
-                                        cpf_rg = cpf_rg & " - Conta: " & Trim(ds.Tables("parcelas").Rows(x).Item("conta"))
+                                    If Trim(banco) <> "" Then
+                                        banco = banco & " - Conta: " & Trim(ds.Tables("parcelas").Rows(x).Item("conta"))
                                     Else
-                                        cpf_rg = "Conta: " & Trim(ds.Tables("parcelas").Rows(x).Item("conta"))
+                                        banco = "Conta: " & Trim(ds.Tables("parcelas").Rows(x).Item("conta"))
                                     End If
                                 End If
                             End If
                             If Not IsDBNull(ds.Tables("parcelas").Rows(x).Item("cpfcnpj")) Then
                                 If Trim(ds.Tables("parcelas").Rows(x).Item("cpfcnpj")) <> "" Then
-                                    If Trim(cpf_rg) <> "" Then
-                                        cpf_rg = cpf_rg & " - CPF/CNPJ: " & Trim(ds.Tables("parcelas").Rows(x).Item("cpfcnpj"))
+                                    If Trim(banco) <> "" Then
+                                        banco = banco & " - CPF/CNPJ: " & Trim(ds.Tables("parcelas").Rows(x).Item("cpfcnpj"))
                                     Else
-                                        cpf_rg = "CPF/CNPJ: " & Trim(ds.Tables("parcelas").Rows(x).Item("cpfcnpj"))
+                                        banco = "CPF/CNPJ: " & Trim(ds.Tables("parcelas").Rows(x).Item("cpfcnpj"))
                                     End If
                                 End If
                             End If
@@ -244,38 +243,38 @@ Partial Public Class frmFichaTodas
 
                         Case "C"
                             If ds.Tables("parcelas").Rows(x).Item("codbandeira") <> 0 Then
-                                cpf_rg = "Bandeira: " & Trim(find_dataset(ds.Tables("apoiobandeiracartao"), "codigo", "descricao", ds.Tables("parcelas").Rows(x).Item("codbandeira")))
+                                banco = "Bandeira: " & Trim(find_dataset(ds.Tables("apoiobandeiracartao"), "codigo", "descricao", ds.Tables("parcelas").Rows(x).Item("codbandeira")))
                             End If
                             If Not IsDBNull(ds.Tables("parcelas").Rows(x).Item("ncartao")) Then
                                 If Trim(ds.Tables("parcelas").Rows(x).Item("ncartao")) <> "" Then
-                                    If Trim(cpf_rg) <> "" Then
-                                        cpf_rg = cpf_rg & " - Nº Cartão: " & Trim(ds.Tables("parcelas").Rows(x).Item("ncartao"))
+                                    If Trim(banco) <> "" Then
+                                        banco = banco & " - Nº Cartão: " & Trim(ds.Tables("parcelas").Rows(x).Item("ncartao"))
                                     Else
-                                        cpf_rg = "Nº Cartão: " & Trim(ds.Tables("parcelas").Rows(x).Item("ncartao"))
+                                        banco = "Nº Cartão: " & Trim(ds.Tables("parcelas").Rows(x).Item("ncartao"))
                                     End If
                                 End If
                             End If
                             If Not IsDBNull(ds.Tables("parcelas").Rows(x).Item("validadecartao")) Then
                                 If Trim(ds.Tables("parcelas").Rows(x).Item("validadecartao")) <> "" Then
-                                    If Trim(cpf_rg) <> "" Then
-                                        cpf_rg = cpf_rg & " - Validade: " & Trim(ds.Tables("parcelas").Rows(x).Item("validadecartao"))
+                                    If Trim(banco) <> "" Then
+                                        banco = banco & " - Validade: " & Trim(ds.Tables("parcelas").Rows(x).Item("validadecartao"))
                                     Else
-                                        cpf_rg = "Validade: " & Trim(ds.Tables("parcelas").Rows(x).Item("validadecartao"))
+                                        banco = "Validade: " & Trim(ds.Tables("parcelas").Rows(x).Item("validadecartao"))
                                     End If
                                 End If
                             End If
                             If Not IsDBNull(ds.Tables("parcelas").Rows(x).Item("obscartao")) Then
                                 If Trim(ds.Tables("parcelas").Rows(x).Item("obscartao")) <> "" Then
-                                    If Trim(cpf_rg) <> "" Then
-                                        cpf_rg = cpf_rg & " - Obs: " & Trim(ds.Tables("parcelas").Rows(x).Item("obscartao"))
+                                    If Trim(banco) <> "" Then
+                                        banco = banco & " - Obs: " & Trim(ds.Tables("parcelas").Rows(x).Item("obscartao"))
                                     Else
-                                        cpf_rg = "Obs: " & Trim(ds.Tables("parcelas").Rows(x).Item("obscartao"))
+                                        banco = "Obs: " & Trim(ds.Tables("parcelas").Rows(x).Item("obscartao"))
                                     End If
                                 End If
                             End If
                     End Select
 
-                    .Item("banco") = cpf_rg
+                    .Item("banco") = banco
                 End With
             Next
         End If
