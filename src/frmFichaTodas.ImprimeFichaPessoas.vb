@@ -235,7 +235,7 @@ Partial Public Class frmFichaTodas
 
 
         'Dados dos Segurados
-        Dim tx1 As Integer
+        Dim wQtdSinistros As Integer
         For t1 = 0 To ds.Tables("itens").Rows.Count - 1
             ' The flags in DsetOutros.impressao_proposta are read by the same index as the itens
             ' rows, so both tables must hold the same items in the same order, with at least as
@@ -246,16 +246,16 @@ Partial Public Class frmFichaTodas
                     .Item("chaveitem") = ds.Tables("itens").Rows(t1)("chaveitem")
                     .Item("titular") = ds.Tables("itens").Rows(t1)("titular")
                     If chkSinistro.Checked Then
-                        tx1 = 0
+                        wQtdSinistros = 0
                         ' Counts the claims of this item. The count is appended under the holder's
                         ' name only when it is at least one.
                         For t3 = 0 To ds.Tables("itens_sinistro").Rows.Count - 1
                             If ds.Tables("itens_sinistro").Rows(t3)("chaveitem") = ds.Tables("itens").Rows(t1)("chaveitem") Then
-                                tx1 = tx1 + 1
+                                wQtdSinistros = wQtdSinistros + 1
                             End If
                         Next
-                        If tx1 <> 0 Then
-                            .Item("titular") = .Item("titular") & Chr(13) & Chr(10) & "Qtd.Sinistros: " & tx1
+                        If wQtdSinistros <> 0 Then
+                            .Item("titular") = .Item("titular") & Chr(13) & Chr(10) & "Qtd.Sinistros: " & wQtdSinistros
                         End If
                     End If
                     .Item("sexo") = IIf(ds.Tables("itens").Rows(t1)("sexo").ToString() = "M", "MASCULINO", "FEMININO")
