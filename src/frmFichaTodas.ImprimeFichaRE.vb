@@ -15,8 +15,8 @@ Partial Public Class frmFichaTodas
 
         Dim dsRel As New dsSeguro
         Dim lt, sTmp As String
-        Dim nI As String = ""
-        Dim i, J, x, y As Integer
+        Dim sPasta As String = ""
+        Dim i, J, nSinistros, y As Integer
         ' Every report table starts empty. The code below can then use Rows(0) as the row just
         ' added for the single-row tables.
         For i = 0 To dsRel.Tables.Count - 1
@@ -36,10 +36,10 @@ Partial Public Class frmFichaTodas
                 .Item("vigencia") = formatdate(ds.Tables("seg_proposta").Rows(0).Item("dtiniciovig")) & vbCrLf & formatdate(ds.Tables("seg_proposta").Rows(0).Item("dtfinalvig"))
             End If
             .Item("emissao") = formatdate(ds.Tables("seg_proposta").Rows(0).Item("dtemissao"))
-            ' nI stays "" when numeropasta is null or blank. In that case the folder-number label
+            ' sPasta stays "" when numeropasta is null or blank. In that case the folder-number label
             ' is cleared before printing.
             If Not IsDBNull(ds.Tables("seg_proposta").Rows(0).Item("numeropasta")) Then
-                If Trim(ds.Tables("seg_proposta").Rows(0).Item("numeropasta")) <> "" Then nI = Trim(ds.Tables("seg_proposta").Rows(0).Item("numeropasta"))
+                If Trim(ds.Tables("seg_proposta").Rows(0).Item("numeropasta")) <> "" Then sPasta = Trim(ds.Tables("seg_proposta").Rows(0).Item("numeropasta"))
             End If
             ' A tipoendosso of 0 prints only the proposal type. Any other value adds the
             ' endorsement type and, when present, cmpendosso, each on its own line.
@@ -293,12 +293,12 @@ Partial Public Class frmFichaTodas
                         ' The total is summed from the raw numeric fields, not from the formatted
                         ' strings above. Example: 1000 + 50 + 20 + 74.85 = 1144.85, printed as
                         ' "1,144.85" under a culture that uses "," for thousands.
-                        Dim pt As Double = 0
-                        pt = pt + ds.Tables("seg_proposta").Rows(0).Item("premioliquido")
-                        pt = pt + ds.Tables("seg_proposta").Rows(0).Item("ca")
-                        pt = pt + ds.Tables("seg_proposta").Rows(0).Item("adicional")
-                        pt = pt + ds.Tables("seg_proposta").Rows(0).Item("iof")
-                        .Item("premiototal") = Format(pt, "###,###,##0.00")
+                        Dim totPremio As Double = 0
+                        totPremio = totPremio + ds.Tables("seg_proposta").Rows(0).Item("premioliquido")
+                        totPremio = totPremio + ds.Tables("seg_proposta").Rows(0).Item("ca")
+                        totPremio = totPremio + ds.Tables("seg_proposta").Rows(0).Item("adicional")
+                        totPremio = totPremio + ds.Tables("seg_proposta").Rows(0).Item("iof")
+                        .Item("premiototal") = Format(totPremio, "###,###,##0.00")
                     End With
                 End If
                 If chkComissoes.Checked Then
@@ -440,15 +440,15 @@ Partial Public Class frmFichaTodas
                     If chkSinistro.Checked Then
                         ' Counts the claims whose chaveitem matches this item. The count is added
                         ' only when it is not zero, e.g. "Qtd.Sinistros: 2".
-                        x = 0
+                        nSinistros = 0
                         For y = 0 To ds.Tables("itens_sinistro").Rows.Count - 1
                             If ds.Tables("itens_sinistro").Rows(y).Item("chaveitem") = ds.Tables("itens").Rows(i).Item("chaveitem") Then
-                                x = x + 1
+                                nSinistros = nSinistros + 1
 
                             End If
                         Next
-                        If x <> 0 Then
-                            .Item("descricao") = .Item("descricao") & vbCrLf & "Qtd.Sinistros: " & x
+                        If nSinistros <> 0 Then
+                            .Item("descricao") = .Item("descricao") & vbCrLf & "Qtd.Sinistros: " & nSinistros
                         End If
                     End If
                     .Item("ci") = ds.Tables("itens").Rows(i).Item("ci")
@@ -485,30 +485,30 @@ Partial Public Class frmFichaTodas
         '------------------------------------------------------------------------------------------------------
         If chkClausulas.Checked Then
             lt = ""
-            Dim wc As Double = 0
+            Dim wItem As Double = 0
             ' With no clauses the grouping is skipped, because Rows(0) below would fail on an
             ' empty table.
             If ds.Tables("clausulas").Rows.Count = 0 Then GoTo SAI_CLAUSULAS
 
-            wc = ds.Tables("clausulas").Rows(0).Item("chaveitem")
+            wItem = ds.Tables("clausulas").Rows(0).Item("chaveitem")
             lt = ""
             ' Clauses are grouped by runs of equal chaveitem, so the rows must arrive ordered by
             ' chaveitem. A key that appears again after another key gets a second clausulasr row.
             ' Example: keys 1,1,2 with descr A,B,C give (1, "A; B;") and (2, "C;"). Trim removes
             ' only the trailing space, so the last ";" stays.
             For i = 0 To ds.Tables("clausulas").Rows.Count - 1
-                If wc = ds.Tables("clausulas").Rows(i).Item("chaveitem") Then
+                If wItem = ds.Tables("clausulas").Rows(i).Item("chaveitem") Then
                     lt = lt & ds.Tables("clausulas").Rows(i).Item("descr") & "; "
                 Else
                     Dim drClausulas As DataRow
                     dsRel.clausulasr.Rows.Add()
                     drClausulas = dsRel.clausulasr.Rows(dsRel.clausulasr.Rows.Count - 1)
                     With drClausulas
-                        .Item("chaveitem") = wc
+                        .Item("chaveitem") = wItem
                         .Item("descricao") = Trim(lt)
                     End With
 
-                    wc = ds.Tables("clausulas").Rows(i).Item("chaveitem")
+                    wItem = ds.Tables("clausulas").Rows(i).Item("chaveitem")
                     lt = ""
                     lt = lt & ds.Tables("clausulas").Rows(i).Item("descr") & "; "
 
@@ -523,7 +523,7 @@ Partial Public Class frmFichaTodas
                 dsRel.clausulasr.Rows.Add()
                 drClausulas = dsRel.clausulasr.Rows(dsRel.clausulasr.Rows.Count - 1)
                 With drClausulas
-                    .Item("chaveitem") = wc
+                    .Item("chaveitem") = wItem
                     .Item("descricao") = Trim(lt)
                 End With
             End If
@@ -637,8 +637,8 @@ SAI_CLAUSULAS:
                 rpt.XrTableCell48.Text = "CNPJ"
             End If
 
-            If nI <> "" Then
-                rpt.XrLabel1.Text = "Número da Pasta: " & nI
+            If sPasta <> "" Then
+                rpt.XrLabel1.Text = "Número da Pasta: " & sPasta
             Else
                 rpt.XrLabel1.Text = ""
             End If
@@ -701,8 +701,8 @@ SAI_CLAUSULAS:
                 rpt.XrTableCell48.Text = "CNPJ"
             End If
 
-            If nI <> "" Then
-                rpt.XrLabel1.Text = "Número da Pasta: " & nI
+            If sPasta <> "" Then
+                rpt.XrLabel1.Text = "Número da Pasta: " & sPasta
             Else
                 rpt.XrLabel1.Text = ""
             End If
