@@ -26,7 +26,7 @@ Partial Public Class frmFinanceiroProposta
 
     Function carrega_combos()
         Dim xrow As DataRow
-        Dim wcmd As OleDbCommand
+        Dim wcmdcomparcelas As OleDbCommand
         Dim wrsparc As OleDbDataReader
         '
         cn.Open()
@@ -135,33 +135,33 @@ Partial Public Class frmFinanceiroProposta
         ' pelo financeiro para não permitir que seja arrumado indiretamente
         ' seja por alteração, inclusão ou exclusão de movimento
         '
-        wcmd = New OleDbCommand
-        wcmd.Connection = cn
-        wcmd.CommandText = "select top 1 chavecomissao from com_parcelas where parcelaextra='N' and status<>0 and chaveproposta=@pchaveprosta"
+        wcmdcomparcelas = New OleDbCommand
+        wcmdcomparcelas.Connection = cn
+        wcmdcomparcelas.CommandText = "select top 1 chavecomissao from com_parcelas where parcelaextra='N' and status<>0 and chaveproposta=@pchaveprosta"
         ' OleDb binds parameters by position, not by name, so each command's values must be added
         ' in the order their placeholders appear in the SQL text.
-        wcmd.Parameters.Add("pchaveproposta", OleDbType.Integer)
-        wcmd.Parameters.Item("pchaveproposta").Value = wn_auxchaveproposta
-        Dim wcmd2 As New OleDbCommand
-        wcmd2.Connection = cn
-        wcmd2.CommandText = "select top 1 chaveparcela from seg_parcelas where status<>0 and chaveproposta=@pchaveprosta"
-        wcmd2.Parameters.Add("pchaveproposta", OleDbType.Integer)
-        wcmd2.Parameters.Item("pchaveproposta").Value = wn_auxchaveproposta
-        Dim wcmd3 As New OleDbCommand
-        wcmd3.Connection = cn
-        wcmd3.CommandText = "select top 1 chaveextra from com_extra where origem=@porigem"
-        wcmd3.Parameters.Add("porigem", OleDbType.Integer)
-        wcmd3.Parameters.Item("porigem").Value = wn_auxchaveproposta
+        wcmdcomparcelas.Parameters.Add("pchaveproposta", OleDbType.Integer)
+        wcmdcomparcelas.Parameters.Item("pchaveproposta").Value = wn_auxchaveproposta
+        Dim wcmdsegparcelas As New OleDbCommand
+        wcmdsegparcelas.Connection = cn
+        wcmdsegparcelas.CommandText = "select top 1 chaveparcela from seg_parcelas where status<>0 and chaveproposta=@pchaveprosta"
+        wcmdsegparcelas.Parameters.Add("pchaveproposta", OleDbType.Integer)
+        wcmdsegparcelas.Parameters.Item("pchaveproposta").Value = wn_auxchaveproposta
+        Dim wcmdcomextra As New OleDbCommand
+        wcmdcomextra.Connection = cn
+        wcmdcomextra.CommandText = "select top 1 chaveextra from com_extra where origem=@porigem"
+        wcmdcomextra.Parameters.Add("porigem", OleDbType.Integer)
+        wcmdcomextra.Parameters.Item("porigem").Value = wn_auxchaveproposta
         ' The lock is set when any official (non-extra) commission instalment or any client
         ' instalment of this proposal has a status other than 0, which is ABERTO in
         ' acertar_unb_comissao_extra. Extra commission instalments never set it.
         wl_bloqueiofinanceiro = False
-        wrsparc = wcmd.ExecuteReader()
+        wrsparc = wcmdcomparcelas.ExecuteReader()
         If wrsparc.Read Then
             wl_bloqueiofinanceiro = True
         End If
         wrsparc.Close()
-        wrsparc = wcmd2.ExecuteReader()
+        wrsparc = wcmdsegparcelas.ExecuteReader()
         If wrsparc.Read Then
             wl_bloqueiofinanceiro = True
         End If
@@ -170,7 +170,7 @@ Partial Public Class frmFinanceiroProposta
         ' Extra
         '
         Me.chkComissaoSobreAdicional.Checked = False
-        wrsparc = wcmd3.ExecuteReader()
+        wrsparc = wcmdcomextra.ExecuteReader()
         If wrsparc.Read Then
             ' The box is checked when at least one com_extra row has origem equal to this proposal
             ' key.
@@ -186,14 +186,14 @@ Partial Public Class frmFinanceiroProposta
         ' proposal, and only when its comissaotrab is null or 0; a non-zero value is kept.
         If DsetPropostas.proposta.Rows(0).Item("tipoproposta") = 3 Or DsetPropostas.proposta.Rows(0).Item("tipoproposta") = 4 Then
             ' carrega dados da última movimentação
-            Dim wcmd4 As New OleDbCommand
-            wcmd4.Connection = cn
-            wcmd4.CommandText = "select top 1 desccorretor,comissaotrab from seg_proposta where origem=@porigem and chaveproposta<>@pchaveproposta order by chaveproposta desc"
-            wcmd4.Parameters.Add("porigem", OleDbType.Integer)
-            wcmd4.Parameters.Add("pchaveproposta", OleDbType.Integer)
-            wcmd4.Parameters.Item("porigem").Value = DsetPropostas.proposta.Rows(0).Item("origem")
-            wcmd4.Parameters.Item("pchaveproposta").Value = DsetPropostas.proposta.Rows(0).Item("chaveproposta")
-            Dim wrec As OleDbDataReader = wcmd4.ExecuteReader()
+            Dim wcmdultimomovimento As New OleDbCommand
+            wcmdultimomovimento.Connection = cn
+            wcmdultimomovimento.CommandText = "select top 1 desccorretor,comissaotrab from seg_proposta where origem=@porigem and chaveproposta<>@pchaveproposta order by chaveproposta desc"
+            wcmdultimomovimento.Parameters.Add("porigem", OleDbType.Integer)
+            wcmdultimomovimento.Parameters.Add("pchaveproposta", OleDbType.Integer)
+            wcmdultimomovimento.Parameters.Item("porigem").Value = DsetPropostas.proposta.Rows(0).Item("origem")
+            wcmdultimomovimento.Parameters.Item("pchaveproposta").Value = DsetPropostas.proposta.Rows(0).Item("chaveproposta")
+            Dim wrec As OleDbDataReader = wcmdultimomovimento.ExecuteReader()
             If wrec.Read Then
                 wn_desccorretor = wrec.GetValue(0)
                 wn_comissaotrab = wrec.GetValue(1)
