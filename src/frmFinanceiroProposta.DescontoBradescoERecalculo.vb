@@ -5,40 +5,40 @@ Partial Public Class frmFinanceiroProposta
 
 
     Function puxa_desconto_proposta_bradesco() As Single
-        Dim rstTemp1 As OleDbDataReader = Nothing
+        Dim rstUltimoMovimento As OleDbDataReader = Nothing
         Dim wb_conexao_aberta As Boolean = False
         Try
-            Dim wc_cmLocta As New OleDbCommand
+            Dim wcmdultimomovimento As New OleDbCommand
             Dim wn_desccorretor_aux As Single = 0
 
             wn_desccorretor = 0
 
-            wc_cmLocta.Connection = cn
-            wc_cmLocta.CommandText = "select top 1 desccorretor,comissaotrab from seg_proposta " & _
+            wcmdultimomovimento.Connection = cn
+            wcmdultimomovimento.CommandText = "select top 1 desccorretor,comissaotrab from seg_proposta " & _
                                      "where origem=@porigem and chaveproposta<>@pchaveproposta " & _
                                      "order by chaveproposta desc"
             ' OleDb binds parameters by position, so the Add order must match the order of the
             ' placeholders in the query.
-            wc_cmLocta.Parameters.Add("porigem", OleDbType.Integer)
-            wc_cmLocta.Parameters.Add("pchaveproposta", OleDbType.Integer)
-            wc_cmLocta.Parameters("porigem").Value = DsetPropostas.proposta.Rows(0).Item("origem")
-            wc_cmLocta.Parameters("pchaveproposta").Value = DsetPropostas.proposta.Rows(0).Item("chaveproposta")
+            wcmdultimomovimento.Parameters.Add("porigem", OleDbType.Integer)
+            wcmdultimomovimento.Parameters.Add("pchaveproposta", OleDbType.Integer)
+            wcmdultimomovimento.Parameters("porigem").Value = DsetPropostas.proposta.Rows(0).Item("origem")
+            wcmdultimomovimento.Parameters("pchaveproposta").Value = DsetPropostas.proposta.Rows(0).Item("chaveproposta")
 
             cn.Open()
             wb_conexao_aberta = True
-            rstTemp1 = wc_cmLocta.ExecuteReader()
-            If rstTemp1.Read = True Then
+            rstUltimoMovimento = wcmdultimomovimento.ExecuteReader()
+            If rstUltimoMovimento.Read = True Then
                 ' Stays 0 when the origin has no other proposal.
-                wn_desccorretor_aux = rstTemp1.GetValue(0)
+                wn_desccorretor_aux = rstUltimoMovimento.GetValue(0)
             End If
-            rstTemp1.Close()
+            rstUltimoMovimento.Close()
             cn.Close()
 
             Return wn_desccorretor_aux
 
         Catch ex As Exception
             ' Any failure also returns 0, the same as having no previous discount.
-            If rstTemp1 IsNot Nothing AndAlso Not rstTemp1.IsClosed Then rstTemp1.Close()
+            If rstUltimoMovimento IsNot Nothing AndAlso Not rstUltimoMovimento.IsClosed Then rstUltimoMovimento.Close()
             If wb_conexao_aberta AndAlso cn.State <> ConnectionState.Closed Then cn.Close()
             Return 0
         End Try
