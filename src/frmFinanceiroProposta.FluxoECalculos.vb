@@ -151,10 +151,10 @@ Partial Public Class frmFinanceiroProposta
         Dim wn_comissaoparcelaliquida As Single
         Dim wn_resto As Single
         Dim wn_valor As Single
-        Dim wn_comissao_2 As Single = 0
+        Dim wn_comissaoprimeira As Single = 0
         Dim wn_marcador As Single
         Dim wn_valor_marcador As Single
-        Dim wn_comissao_1 As Single
+        Dim wn_parcelacliente As Single
         Dim wn_marcador_iof As Single
         Dim wn_marcador_adicional As Single
 
@@ -222,15 +222,15 @@ Partial Public Class frmFinanceiroProposta
                     ' subtracted, then the commission rate applies. Example: 1210 in 2 instalments
                     ' gives 605; at 10% IOF that is 550, less CA 50 is 500, at 20% is 100, and a
                     ' 10% tax leaves 90.
-                    wn_comissao_2 = ((((((wn_comissaoparcela / (1 + (DsetCadastro.ramos.Rows(0)("iof") / 100)))) - calCA.Value) * calComissaoTrabalhada.Value) / 100))
+                    wn_comissaoprimeira = ((((((wn_comissaoparcela / (1 + (DsetCadastro.ramos.Rows(0)("iof") / 100)))) - calCA.Value) * calComissaoTrabalhada.Value) / 100))
 
-                    wn_comissao_2 = wn_comissao_2 * (1 - (calImposto.Value / 100))
+                    wn_comissaoprimeira = wn_comissaoprimeira * (1 - (calImposto.Value / 100))
 
                     If Rotinas.valor(cmbQtdParcelasComissao.Text) > 1 Then
                         ' The other instalments split evenly what is left of the taxed total after
                         ' the first; with a single instalment only the first is paid. Example:
                         ' taxed total 180, first 90, 3 instalments give 45 each.
-                        wn_comissaoparcela_pliquida = (wn_comissaototal - wn_comissao_2) / (Rotinas.valor(cmbQtdParcelasComissao.Text) - 1)
+                        wn_comissaoparcela_pliquida = (wn_comissaototal - wn_comissaoprimeira) / (Rotinas.valor(cmbQtdParcelasComissao.Text) - 1)
                     Else
                         wn_comissaoparcela_pliquida = 0
                     End If
@@ -254,7 +254,7 @@ Partial Public Class frmFinanceiroProposta
                             DsetFinanceiroProposta.com_parcelas_oficial.Rows(wn_parcela)("valor") = wn_comissaoparcelaliquida
                         Else
                             If wn_parcela = 0 Then
-                                DsetFinanceiroProposta.com_parcelas_oficial.Rows(wn_parcela)("valor") = wn_comissao_2
+                                DsetFinanceiroProposta.com_parcelas_oficial.Rows(wn_parcela)("valor") = wn_comissaoprimeira
                             Else
                                 DsetFinanceiroProposta.com_parcelas_oficial.Rows(wn_parcela)("valor") = wn_comissaoparcela_pliquida
                             End If
@@ -290,7 +290,7 @@ Partial Public Class frmFinanceiroProposta
                 If DsetCadastro.seguradoras.Rows(0)("codseg") = wn_segbradesco Then
                     ' For the insurer matching wn_segbradesco every client instalment is taken as
                     ' equal: total premium divided by the client instalment count.
-                    wn_comissao_1 = calPremioTotal.Value / cmbParcelasCliente.Value
+                    wn_parcelacliente = calPremioTotal.Value / cmbParcelasCliente.Value
                 End If
 
                 ' Type 5 gets one instalment holding the whole taxed commission on the expected
@@ -308,7 +308,7 @@ Partial Public Class frmFinanceiroProposta
                         If wn_resto >= 0.1 Then
                             If DsetCadastro.seguradoras.Rows(0)("codseg") <> wn_segbradesco Then
                                 ' Other insurers use the value typed for this instalment.
-                                wn_comissao_1 = valor_da_parcela(wn_parcela + 1) 'Valor parcela integral com adicional
+                                wn_parcelacliente = valor_da_parcela(wn_parcela + 1) 'Valor parcela integral com adicional
                             End If
 
                             ' Share of this client instalment in the total premium, in percent,
@@ -316,7 +316,7 @@ Partial Public Class frmFinanceiroProposta
                             ' Example: total 1100 and instalment 550 give 50; with CA 40 and IOF
                             ' 60 the instalment loses 20 and 30, leaving 500, and a pliquida of 20
                             ' makes 100 of commission.
-                            wn_valor_marcador = (((wn_comissao_1) * 100) / CType(calPremioTotal.Value, Single))
+                            wn_valor_marcador = (((wn_parcelacliente) * 100) / CType(calPremioTotal.Value, Single))
 
                             wn_marcador = ((CType(calCA.Value, Single) * wn_valor_marcador) / 100)
                             wn_marcador_iof = ((CType(calIOF.Value, Single) * wn_valor_marcador) / 100)
