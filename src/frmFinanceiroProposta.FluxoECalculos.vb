@@ -152,7 +152,7 @@ Partial Public Class frmFinanceiroProposta
         Dim wn_resto As Single
         Dim wn_valor As Single
         Dim wn_comissaoprimeira As Single = 0
-        Dim wn_marcador As Single
+        Dim wn_marcador_ca As Single
         Dim wn_valor_marcador As Single
         Dim wn_parcelacliente As Single
         Dim wn_marcador_iof As Single
@@ -282,7 +282,7 @@ Partial Public Class frmFinanceiroProposta
                 wn_valor = 0
                 wn_valor_marcador = 0
                 wn_marcador_iof = 0
-                wn_marcador = 0
+                wn_marcador_ca = 0
                 wn_marcador_adicional = 0
 
                 'SE FOR BRADESCO, VERIFICA SE o valor da parcela do cliente É LINEAR, como não sabemos, forçamos o calculo
@@ -318,16 +318,16 @@ Partial Public Class frmFinanceiroProposta
                             ' makes 100 of commission.
                             wn_valor_marcador = (((wn_parcelacliente) * 100) / CType(calPremioTotal.Value, Single))
 
-                            wn_marcador = ((CType(calCA.Value, Single) * wn_valor_marcador) / 100)
+                            wn_marcador_ca = ((CType(calCA.Value, Single) * wn_valor_marcador) / 100)
                             wn_marcador_iof = ((CType(calIOF.Value, Single) * wn_valor_marcador) / 100)
                             wn_marcador_adicional = ((CType(calAdicional.Value, Single)) * wn_valor_marcador) / 100
 
                             ' With esgotamentodiferente "N" the additional stays in the base;
                             ' otherwise its share is also removed.
                             If wc_esgotamentodiferente = "N" Then
-                                wn_comissaoparcelaliquida = valor_da_parcela(wn_parcela + 1) - (wn_marcador + wn_marcador_iof)
+                                wn_comissaoparcelaliquida = valor_da_parcela(wn_parcela + 1) - (wn_marcador_ca + wn_marcador_iof)
                             Else
-                                wn_comissaoparcelaliquida = valor_da_parcela(wn_parcela + 1) - (wn_marcador + wn_marcador_iof + wn_marcador_adicional)
+                                wn_comissaoparcelaliquida = valor_da_parcela(wn_parcela + 1) - (wn_marcador_ca + wn_marcador_iof + wn_marcador_adicional)
                             End If
 
                             wn_comissaoparcelaliquida = (wn_comissaoparcelaliquida * wn_pliquida) / 100
