@@ -460,7 +460,7 @@ Partial Public Class frmFinanceiroProposta
                 End With
             Case 2
                 Dim wn_total As Single
-                Dim wn_linha As Single
+                Dim wn_valor As Single
                 Dim wn_porcentagem As Single
                 'atualiza o percentual
                 If wn_linhadev(GridView1) = 0 Then
@@ -468,22 +468,22 @@ Partial Public Class frmFinanceiroProposta
                     DsetFinanceiroProposta.com_rateio.Rows(0)("valor") = 0
                 End If
                 wn_index = wn_linhadev(GridView1)
-                wn_linha = DsetFinanceiroProposta.com_rateio.Rows(wn_index)("valor")
+                wn_valor = DsetFinanceiroProposta.com_rateio.Rows(wn_index)("valor")
                 ' The cap and the percentage use the column total, which already includes the
                 ' edited value. Example: 30 out of a total of 200 gives 15%.
                 wn_total = CType(GridView1.Columns("valor").SummaryItem.SummaryValue, Single)
-                If wn_linha > wn_total Then
+                If wn_valor > wn_total Then
                     mensagem("Valor da comissão para o produtor não pode ser maior que o valor total de comissão.")
-                    wn_linha = wn_total
+                    wn_valor = wn_total
                 End If
                 If wn_total = 0 Then
                     wn_porcentagem = 0
                 Else
-                    wn_porcentagem = wn_linha * 100 / wn_total
+                    wn_porcentagem = wn_valor * 100 / wn_total
                 End If
                 DsetFinanceiroProposta.com_rateio.Rows(wn_index)("porcentagem") = wn_porcentagem
 
-                DsetFinanceiroProposta.com_rateio.Rows(wn_index)("valor") = wn_linha
+                DsetFinanceiroProposta.com_rateio.Rows(wn_index)("valor") = wn_valor
                 atualiza_percentual_rateio()
 
         End Select
