@@ -208,7 +208,7 @@ Partial Public Class frmFinanceiroProposta
                             ' cmbFluxo needs at least one entry per commission instalment; they
                             ' apply to the taxed total and are rounded to cents, while the even
                             ' split is not rounded.
-                            wn_comissaoparcelaliquida = Round((wn_comissaototal * CSng(cmbFluxo.Properties.Items(wn_parcela)) / 100), 2)
+                            wn_comissaoparcelaliquida = Round(wn_comissaototal * CSng(cmbFluxo.Properties.Items(wn_parcela)) / 100, 2)
                             DsetFinanceiroProposta.com_parcelas_oficial.Rows(wn_parcela)("valor") = wn_comissaoparcelaliquida
                         Else
                             DsetFinanceiroProposta.com_parcelas_oficial.Rows(wn_parcela)("valor") = wn_comissaoparcela
@@ -250,7 +250,7 @@ Partial Public Class frmFinanceiroProposta
                         End If
 
                         If cmbFluxo.Properties.Items.Count <> 0 Then
-                            wn_comissaoparcelaliquida = Round((wn_comissaototal * CSng(cmbFluxo.Properties.Items(wn_parcela)) / 100), 2)
+                            wn_comissaoparcelaliquida = Round(wn_comissaototal * CSng(cmbFluxo.Properties.Items(wn_parcela)) / 100, 2)
                             DsetFinanceiroProposta.com_parcelas_oficial.Rows(wn_parcela)("valor") = wn_comissaoparcelaliquida
                         Else
                             If wn_parcela = 0 Then
