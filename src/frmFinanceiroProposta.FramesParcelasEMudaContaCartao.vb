@@ -417,16 +417,16 @@ Partial Public Class frmFinanceiroProposta
     End Function
 
     Private Sub txtValidade01_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtValidade01.EditValueChanged
-        muda_obs_cartao(txtValidade01)
+        muda_validade_cartao(txtValidade01)
     End Sub
     Private Sub txtValidade02_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtValidade02.EditValueChanged
-        muda_obs_cartao(txtValidade02)
+        muda_validade_cartao(txtValidade02)
     End Sub
 
     ''' <summary>
     ''' Copies the txtValidade text into rows 2 to 12. Only rows 1 and 2 feed it.
     ''' </summary>
-    Public Function muda_obs_cartao(ByVal txtValidadeDev As DevExpress.XtraEditors.TextEdit) As Object
+    Public Function muda_validade_cartao(ByVal txtValidadeDev As DevExpress.XtraEditors.TextEdit) As Object
         txtValidade02.Text = txtValidadeDev.Text
         txtValidade03.Text = txtValidadeDev.Text
         txtValidade04.Text = txtValidadeDev.Text
@@ -445,16 +445,16 @@ Partial Public Class frmFinanceiroProposta
     End Function
 
     Private Sub txtObs01_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtObs01.EditValueChanged
-        muda_validade_cartao(txtObs01)
+        muda_obs_cartao(txtObs01)
     End Sub
     Private Sub txtObs02_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtObs02.EditValueChanged
-        muda_validade_cartao(txtObs02)
+        muda_obs_cartao(txtObs02)
     End Sub
 
     ''' <summary>
     ''' Copies the txtObs text into rows 2 to 12. Only rows 1 and 2 feed it.
     ''' </summary>
-    Public Function muda_validade_cartao(ByVal txtObsDev As DevExpress.XtraEditors.TextEdit) As Object
+    Public Function muda_obs_cartao(ByVal txtObsDev As DevExpress.XtraEditors.TextEdit) As Object
         txtObs02.Text = txtObsDev.Text
         txtObs03.Text = txtObsDev.Text
         txtObs04.Text = txtObsDev.Text
