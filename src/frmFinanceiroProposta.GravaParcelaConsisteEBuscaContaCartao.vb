@@ -95,7 +95,7 @@ Partial Public Class frmFinanceiroProposta
                 cmSegParcelasAux.Parameters("pvalidadecartao").Value = txtValidadeAux.Text
                 cmSegParcelasAux.Parameters("pobscartao").Value = txtObsAux.Text
                 Dim wm_reader As OleDbDataReader
-                Dim wl_cartao_nvo As Boolean = True
+                Dim wl_cartao_novo As Boolean = True
 
                 ' The card lookup compares only the card number and client. Brand, expiry and
                 ' notes are not compared, so a known number with a new expiry is not stored again.
@@ -105,12 +105,12 @@ Partial Public Class frmFinanceiroProposta
 
                     wm_reader = cmBuscaCartaoAux.ExecuteReader
                     If wm_reader.Read = True Then
-                        wl_cartao_nvo = False
+                        wl_cartao_novo = False
                     End If
 
                     wm_reader.Close()
 
-                    If wl_cartao_nvo = True Then
+                    If wl_cartao_novo = True Then
                         cmIncluiCartaoAux.Parameters("pcodcli").Value = DsetPropostas.seg_pasta.Rows(0)("codcli")
                         cmIncluiCartaoAux.Parameters("pcodbandeira").Value = cmbBandeiraAux.EditValue
                         cmIncluiCartaoAux.Parameters("pncartao").Value = Trim(txtCartaoAux.Text)
