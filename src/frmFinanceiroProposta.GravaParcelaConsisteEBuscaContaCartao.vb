@@ -36,9 +36,9 @@ Partial Public Class frmFinanceiroProposta
                 cmSegParcelasAux.Parameters("pvalidadecartao").Value = ""
                 cmSegParcelasAux.Parameters("pobscartao").Value = ""
 
-                ' Despite the name, True here means the account was not found and must be
+                ' True here means the account was not found and must be
                 ' inserted. The read below sets it to False when a matching row exists.
-                Dim wl_conta_ja_cadastrada As Boolean = True
+                Dim wl_conta_nova As Boolean = True
                 Dim wk_reader As OleDbDataReader
                 ' The lookup and automatic insert happen only when both branch and account are
                 ' filled. The instalment itself is saved either way, with whatever was typed.
@@ -53,14 +53,14 @@ Partial Public Class frmFinanceiroProposta
 
                     wk_reader = cmBuscaContaAux.ExecuteReader
                     If wk_reader.Read = True Then
-                        wl_conta_ja_cadastrada = False
+                        wl_conta_nova = False
                     End If
 
                     ' An open data reader holds its connection, so it is closed before the insert
                     ' command executes.
                     wk_reader.Close()
 
-                    If wl_conta_ja_cadastrada = True Then
+                    If wl_conta_nova = True Then
                         cmIncluiContaAux.Parameters("pcodcli").Value = DsetPropostas.seg_pasta.Rows(0)("codcli")
                         cmIncluiContaAux.Parameters("pcodbanco").Value = cmbBancoAux.EditValue
                         ' The stored account gets trimmed values, while the instalment parameters
