@@ -432,18 +432,18 @@ Partial Public Class frmFinanceiroProposta
                 Next
 
 
-                Dim wl_codigo As Integer
+                Dim wn_codigo As Integer
                 'Parcelas
                 For i As Integer = 1 To cmbParcelasCliente.Value
                     'Busca a combo proporcional ao número da parcela no projeto. EX: PARCELA 1 -> COMBOFORMA01
-                    wl_codigo = find_dataset_int(DsetApoio.apoioformapag, "id_importacao", "codigo", dsImportaMemoria.parcelas.Rows(i - 1).Item("id_formapag"))
+                    wn_codigo = find_dataset_int(DsetApoio.apoioformapag, "id_importacao", "codigo", dsImportaMemoria.parcelas.Rows(i - 1).Item("id_formapag"))
 
 
                     Select Case i
                         Case 1
                             ' A result of -1 leaves the combo's current payment method in place.
-                            If wl_codigo <> -1 Then
-                                cmbForma01.EditValue = wl_codigo
+                            If wn_codigo <> -1 Then
+                                cmbForma01.EditValue = wn_codigo
                             End If
                             dteVencimento01.DateTime = dsImportaMemoria.parcelas.Rows(i - 1).Item("vencimento")
                             calValor01.Value = dsImportaMemoria.parcelas.Rows(i - 1).Item("valor")
@@ -472,8 +472,8 @@ Partial Public Class frmFinanceiroProposta
                             End If
 
                         Case 2
-                            If wl_codigo <> -1 Then
-                                cmbForma02.EditValue = wl_codigo
+                            If wn_codigo <> -1 Then
+                                cmbForma02.EditValue = wn_codigo
                             End If
                             dteVencimento02.DateTime = dsImportaMemoria.parcelas.Rows(i - 1).Item("vencimento")
                             calValor02.Value = dsImportaMemoria.parcelas.Rows(i - 1).Item("valor")
@@ -485,64 +485,64 @@ Partial Public Class frmFinanceiroProposta
                                 txtCPFCNPJ02.Text = dsImportaMemoria.parcelas.Rows(i - 1).Item("cpfcnpj")
                             End If
                         Case 3
-                            If wl_codigo <> -1 Then
-                                cmbForma03.EditValue = wl_codigo
+                            If wn_codigo <> -1 Then
+                                cmbForma03.EditValue = wn_codigo
                             End If
                             ' From the third instalment on, only the payment method, due date and
                             ' value are imported.
                             dteVencimento03.DateTime = dsImportaMemoria.parcelas.Rows(i - 1).Item("vencimento")
                             calValor03.Value = dsImportaMemoria.parcelas.Rows(i - 1).Item("valor")
                         Case 4
-                            If wl_codigo <> -1 Then
-                                cmbForma04.EditValue = wl_codigo
+                            If wn_codigo <> -1 Then
+                                cmbForma04.EditValue = wn_codigo
                             End If
                             dteVencimento04.DateTime = dsImportaMemoria.parcelas.Rows(i - 1).Item("vencimento")
                             calValor04.Value = dsImportaMemoria.parcelas.Rows(i - 1).Item("valor")
                         Case 5
-                            If wl_codigo <> -1 Then
-                                cmbForma05.EditValue = wl_codigo
+                            If wn_codigo <> -1 Then
+                                cmbForma05.EditValue = wn_codigo
                             End If
                             dteVencimento05.DateTime = dsImportaMemoria.parcelas.Rows(i - 1).Item("vencimento")
                             calValor05.Value = dsImportaMemoria.parcelas.Rows(i - 1).Item("valor")
                         Case 6
-                            If wl_codigo <> -1 Then
-                                cmbForma06.EditValue = wl_codigo
+                            If wn_codigo <> -1 Then
+                                cmbForma06.EditValue = wn_codigo
                             End If
                             dteVencimento06.DateTime = dsImportaMemoria.parcelas.Rows(i - 1).Item("vencimento")
                             calValor06.Value = dsImportaMemoria.parcelas.Rows(i - 1).Item("valor")
                         Case 7
-                            If wl_codigo <> -1 Then
-                                cmbForma07.EditValue = wl_codigo
+                            If wn_codigo <> -1 Then
+                                cmbForma07.EditValue = wn_codigo
                             End If
                             dteVencimento07.DateTime = dsImportaMemoria.parcelas.Rows(i - 1).Item("vencimento")
                             calValor07.Value = dsImportaMemoria.parcelas.Rows(i - 1).Item("valor")
                         Case 8
-                            If wl_codigo <> -1 Then
-                                cmbForma08.EditValue = wl_codigo
+                            If wn_codigo <> -1 Then
+                                cmbForma08.EditValue = wn_codigo
                             End If
                             dteVencimento08.DateTime = dsImportaMemoria.parcelas.Rows(i - 1).Item("vencimento")
                             calValor08.Value = dsImportaMemoria.parcelas.Rows(i - 1).Item("valor")
                         Case 9
-                            If wl_codigo <> -1 Then
-                                cmbForma09.EditValue = wl_codigo
+                            If wn_codigo <> -1 Then
+                                cmbForma09.EditValue = wn_codigo
                             End If
                             dteVencimento09.DateTime = dsImportaMemoria.parcelas.Rows(i - 1).Item("vencimento")
                             calValor09.Value = dsImportaMemoria.parcelas.Rows(i - 1).Item("valor")
                         Case 10
-                            If wl_codigo <> -1 Then
-                                cmbForma10.EditValue = wl_codigo
+                            If wn_codigo <> -1 Then
+                                cmbForma10.EditValue = wn_codigo
                             End If
                             dteVencimento10.DateTime = dsImportaMemoria.parcelas.Rows(i - 1).Item("vencimento")
                             calValor10.Value = dsImportaMemoria.parcelas.Rows(i - 1).Item("valor")
                         Case 11
-                            If wl_codigo <> -1 Then
-                                cmbForma11.EditValue = wl_codigo
+                            If wn_codigo <> -1 Then
+                                cmbForma11.EditValue = wn_codigo
                             End If
                             dteVencimento11.DateTime = dsImportaMemoria.parcelas.Rows(i - 1).Item("vencimento")
                             calValor11.Value = dsImportaMemoria.parcelas.Rows(i - 1).Item("valor")
                         Case 12
-                            If wl_codigo <> -1 Then
-                                cmbForma12.EditValue = wl_codigo
+                            If wn_codigo <> -1 Then
+                                cmbForma12.EditValue = wn_codigo
                             End If
                             dteVencimento12.DateTime = dsImportaMemoria.parcelas.Rows(i - 1).Item("vencimento")
                             calValor12.Value = dsImportaMemoria.parcelas.Rows(i - 1).Item("valor")
