@@ -85,7 +85,7 @@ Partial Public Class frmFinanceiroProposta
                         DsetPropostas.proposta.Rows(0)("impostoretido") = DsetCadastro.seguradorascomissao.Rows(0)("percentualiss")
                     End If
 
-                    rateio_produto()
+                    rateio_produtor()
                 End If
             Else
                 SplitComissao.Visible = False
@@ -138,12 +138,12 @@ Partial Public Class frmFinanceiroProposta
 
 
                 ' Rotina que gera o rateio de produtor  
-                rateio_produto()
+                rateio_produtor()
             End If
         End If
     End Sub
 
-    Function rateio_produto()
+    Function rateio_produtor()
 
         DsetFinanceiroProposta.com_rateio.Rows.Clear()
         DsetCadastro.produtores.Rows.Clear()
