@@ -33,7 +33,7 @@ Partial Public Class frmFinanceiroProposta
         Dim comdel_rateio As New OleDb.OleDbCommand
         Dim comdel_parpropini As New OleDb.OleDbCommand
         Dim comdel_parpropextra As New OleDb.OleDbCommand
-        Dim cominip_parcprop As New OleDb.OleDbCommand
+        Dim comdel_parcprop As New OleDb.OleDbCommand
         Dim comsel As New OleDb.OleDbCommand
         Dim cominip_contacliente As New OleDb.OleDbCommand
         Dim comsel_cartao As New OleDb.OleDbCommand
@@ -47,7 +47,7 @@ Partial Public Class frmFinanceiroProposta
         comdel_rateio.Connection = cn
         comdel_parpropini.Connection = cn
         comdel_parpropextra.Connection = cn
-        cominip_parcprop.Connection = cn
+        comdel_parcprop.Connection = cn
         comsel.Connection = cn
         cominip_contacliente.Connection = cn
         comsel_cartao.Connection = cn
@@ -174,9 +174,9 @@ Partial Public Class frmFinanceiroProposta
         cominip_parpropextra.Parameters.Add("plancamentoca", OleDb.OleDbType.Integer)
         '
         'DELETE SEGPARCELAS
-        cominip_parcprop.CommandText = "delete from seg_parcelas where chaveproposta=@pchavepropostä"
-        cominip_parcprop.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
-        cominip_parcprop.Parameters("pchaveproposta").Value = wn_auxchaveproposta
+        comdel_parcprop.CommandText = "delete from seg_parcelas where chaveproposta=@pchavepropostä"
+        comdel_parcprop.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
+        comdel_parcprop.Parameters("pchaveproposta").Value = wn_auxchaveproposta
         '
         'INSERT SEGPARCELAS
         cominip_segparcelas.CommandText = "insert into seg_parcelas (chaveproposta,nparcela,vencimento,valor,formapag,codbanco,agencia,conta,pessoa,cpfcnpj,codbandeira,ncartao,validadecartao,obscartao) values (@pchaveproposta,@pnparcela,@pvencimento,@pvalor,@pformapag,@pcodbanco,@pagencia,@pconta,@ppessoa,@pcpfcnpj,@pcodbandeira,@pncartao,@pvalidadecartao,@pobscartao)"
@@ -281,7 +281,7 @@ Partial Public Class frmFinanceiroProposta
         comdel_rateio.Transaction = tran
         comdel_parpropini.Transaction = tran
         comdel_parpropextra.Transaction = tran
-        cominip_parcprop.Transaction = tran
+        comdel_parcprop.Transaction = tran
         comsel.Transaction = tran
         cominip_contacliente.Transaction = tran
         comsel_cartao.Transaction = tran
@@ -362,7 +362,7 @@ Partial Public Class frmFinanceiroProposta
                 End If
                 '
                 'DELETE SEGPARCELAS
-                cominip_parcprop.ExecuteNonQuery()
+                comdel_parcprop.ExecuteNonQuery()
 
                 ' Client installments are reinserted only for types 1 and 2. For type 5 and types
                 ' 3 and 4 they have just been deleted and nothing replaces them.
