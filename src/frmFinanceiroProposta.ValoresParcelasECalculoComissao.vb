@@ -350,47 +350,47 @@ Partial Public Class frmFinanceiroProposta
     End Function
 
     Function somar_valores_parcelas() As Double
-        Dim t1_total_pares As Double = 0
+        Dim total_parcelas As Double = 0
         ' Adds the first cmbParcelasCliente values. A count of 0 sums nothing, and counts above 12
         ' stop at the twelfth field.
         If cmbParcelasCliente.Value >= 1 Then
-            t1_total_pares += calValor01.Value
+            total_parcelas += calValor01.Value
         End If
         If cmbParcelasCliente.Value >= 2 Then
-            t1_total_pares += calValor02.Value
+            total_parcelas += calValor02.Value
         End If
         If cmbParcelasCliente.Value >= 3 Then
-            t1_total_pares += calValor03.Value
+            total_parcelas += calValor03.Value
         End If
         If cmbParcelasCliente.Value >= 4 Then
-            t1_total_pares += calValor04.Value
+            total_parcelas += calValor04.Value
         End If
         If cmbParcelasCliente.Value >= 5 Then
-            t1_total_pares += calValor05.Value
+            total_parcelas += calValor05.Value
         End If
         If cmbParcelasCliente.Value >= 6 Then
-            t1_total_pares += calValor06.Value
+            total_parcelas += calValor06.Value
         End If
         If cmbParcelasCliente.Value >= 7 Then
-            t1_total_pares += calValor07.Value
+            total_parcelas += calValor07.Value
         End If
         If cmbParcelasCliente.Value >= 8 Then
-            t1_total_pares += calValor08.Value
+            total_parcelas += calValor08.Value
         End If
         If cmbParcelasCliente.Value >= 9 Then
-            t1_total_pares += calValor09.Value
+            total_parcelas += calValor09.Value
         End If
         If cmbParcelasCliente.Value >= 10 Then
-            t1_total_pares += calValor10.Value
+            total_parcelas += calValor10.Value
         End If
         If cmbParcelasCliente.Value >= 11 Then
-            t1_total_pares += calValor11.Value
+            total_parcelas += calValor11.Value
         End If
         If cmbParcelasCliente.Value >= 12 Then
-            t1_total_pares += calValor12.Value
+            total_parcelas += calValor12.Value
         End If
         ' The total is written to calSomatoria.
-        Me.calSomatoria.Value = t1_total_pares
+        Me.calSomatoria.Value = total_parcelas
     End Function
 
 End Class
