@@ -34,14 +34,14 @@ Partial Public Class frmMultiplos
         End If
         If MsgBox("Confirma Baixa ?", vbYesNo, "Confirmar") = vbNo Then Exit Sub
         'A BAIXA TAMBÉM REALIZA A INCLUSÃO DA CONTA
-        Dim cmdupdatecpagar As New OleDbCommand
-        cmdupdatecpagar.Connection = cn
-        cmdupdatecpagar.CommandText = "update detpagar set dtpagto=@pdtpagto,vlpago=@pvlpago,status='P' where chavedpagar=@pchavedpagar"
+        Dim cmdupdatedpagar As New OleDbCommand
+        cmdupdatedpagar.Connection = cn
+        cmdupdatedpagar.CommandText = "update detpagar set dtpagto=@pdtpagto,vlpago=@pvlpago,status='P' where chavedpagar=@pchavedpagar"
         ' OleDb binds parameters by position, not by name, so each Parameters.Add must follow the
         ' order of the placeholders in the SQL. The same holds for every command below.
-        cmdupdatecpagar.Parameters.Add("pdtpagto", OleDbType.Date)
-        cmdupdatecpagar.Parameters.Add("pvlpago", OleDbType.Double)
-        cmdupdatecpagar.Parameters.Add("pchavedpagar", OleDbType.Integer)
+        cmdupdatedpagar.Parameters.Add("pdtpagto", OleDbType.Date)
+        cmdupdatedpagar.Parameters.Add("pvlpago", OleDbType.Double)
+        cmdupdatedpagar.Parameters.Add("pchavedpagar", OleDbType.Integer)
 
 
         'INSERT TABELA PAGAR
@@ -113,7 +113,7 @@ Partial Public Class frmMultiplos
         ' A command on a connection with a pending OleDb transaction must have its Transaction
         ' set, or it throws. That is why every command is enlisted here.
         tran = cn.BeginTransaction
-        cmdupdatecpagar.Transaction = tran
+        cmdupdatedpagar.Transaction = tran
         cmdpagar.Transaction = tran
         cmdcselect.Transaction = tran
         cmddselect.Transaction = tran
@@ -126,10 +126,10 @@ Partial Public Class frmMultiplos
         For la = 0 To dbg2.Rows.Count - 1
             '1º - LOCALIZAR O DPAGAR
             '2º - PARA CADA REGISTRO ENCONTRADO: ATUALIZAR O DPAGAR, INSERIR NO PAGAR 
-            cmdupdatecpagar.Parameters.Item("pdtpagto").Value = dtePagto.DateTime
-            cmdupdatecpagar.Parameters.Item("pvlpago").Value = Rotinas.valorc(dbg2.Item("VALORPAGO", la).Value)
-            cmdupdatecpagar.Parameters.Item("pchavedpagar").Value = CInt(dbg2.Item("CHAVECONTA2", la).Value)
-            cmdupdatecpagar.ExecuteNonQuery()
+            cmdupdatedpagar.Parameters.Item("pdtpagto").Value = dtePagto.DateTime
+            cmdupdatedpagar.Parameters.Item("pvlpago").Value = Rotinas.valorc(dbg2.Item("VALORPAGO", la).Value)
+            cmdupdatedpagar.Parameters.Item("pchavedpagar").Value = CInt(dbg2.Item("CHAVECONTA2", la).Value)
+            cmdupdatedpagar.ExecuteNonQuery()
 
             cmdpagar.Parameters.Item("pchavedpagar").Value = CInt(dbg2.Item("CHAVECONTA2", la).Value)
             ' SelectedIndex is used as a row index, so the combo items must be in the same order
