@@ -283,15 +283,15 @@ Partial Public Class frmMultiplos
             cmdachacheque.Parameters.Item("pcontadebitada").Value = ds.Tables("contacorrente").Rows(cmbContaDebitada.SelectedIndex).Item("chave")
             cmdachacheque.Parameters.Item("pchavepagto").Value = txtCheque.Text
             dr = cmdachacheque.ExecuteReader
-            Dim wltemp As Boolean
-            wltemp = False
+            Dim wl_chequelivre As Boolean
+            wl_chequelivre = False
             If dr.Read Then
-                wltemp = False
+                wl_chequelivre = False
             Else
-                wltemp = True
+                wl_chequelivre = True
             End If
             dr.Close()
-            If wltemp = False Then
+            If wl_chequelivre = False Then
                 cn.Close()
                 Rotinas.mensagem("Cheque " & txtCheque.Text & " da conta " & ds.Tables("contacorrente").Rows(cmbContaDebitada.SelectedIndex).Item("nome") & " já foi emitido. Não pode ser emitido novamente.")
                 Return False
