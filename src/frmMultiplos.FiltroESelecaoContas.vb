@@ -311,26 +311,26 @@ Partial Public Class frmMultiplos
 
     Private Sub cmdIncluir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdIncluir.Click
         Dim i As Integer
-        Dim ws_inclui As Boolean
-        Dim ws_int_incluidos As Integer
-        ws_int_incluidos = 0
+        Dim wl_inclui As Boolean
+        Dim wn_incluidos As Integer
+        wn_incluidos = 0
         For i = 0 To dbg.Rows.Count - 1
             If dbg.Item("MARCAR", i).Value = True Then
                 ' The mark is cleared whether or not the row is added, and the label below is
                 ' reset to zero to match.
                 dbg.Item("MARCAR", i).Value = False
                 Dim j As Integer
-                ws_inclui = True
+                wl_inclui = True
                 ' A bill already in the payment list (same installment key) is skipped, so each
                 ' installment can be included only once.
                 For j = 0 To dbg2.Rows.Count - 1
                     If dbg.Item("chaveconta", i).Value = dbg2.Item("chaveconta2", j).Value Then
-                        ws_inclui = False
+                        wl_inclui = False
                         Exit For
                     End If
                 Next
-                If ws_inclui Then
-                    ws_int_incluidos = ws_int_incluidos + 1
+                If wl_inclui Then
+                    wn_incluidos = wn_incluidos + 1
                     dbg2.Rows.Add()
                     dbg2.Item("chaveconta2", dbg2.Rows.Count - 1).Value = dbg.Item("chaveconta", i).Value
                     dbg2.Item("conta2", dbg2.Rows.Count - 1).Value = dbg.Item("conta", i).Value
@@ -349,7 +349,7 @@ Partial Public Class frmMultiplos
         Next
         lblTotal.Text = "Total Marcado para Seleção: R$ " & Format(0, "###,###,##0.00")
         ' Zero additions means nothing was marked, or every marked bill was already in the list.
-        If ws_int_incluidos = 0 Then
+        If wn_incluidos = 0 Then
             mensagem("Não foi incluida nenhuma conta. Verifique se você marcou alguma conta para inclusão ou se as contas marcadas já foram incluídas na relação de pagamento.")
             Exit Sub
         End If
