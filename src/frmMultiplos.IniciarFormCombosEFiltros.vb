@@ -39,7 +39,7 @@ Partial Public Class frmMultiplos
         ' wl_primeira is never cleared and the grid is never locked.
         If carrega_combos() Then
             wl_primeira = False
-            Call trava_grid(CType(dbg, Control))
+            Call trava_grid(dbg)
         Else
             Me.Close()
             Exit Sub
