@@ -320,7 +320,7 @@ Partial Public Class frmFinanceiroProposta
 
                             wn_marcador_ca = ((CType(calCA.Value, Single) * wn_valor_marcador) / 100)
                             wn_marcador_iof = ((CType(calIOF.Value, Single) * wn_valor_marcador) / 100)
-                            wn_marcador_adicional = ((CType(calAdicional.Value, Single)) * wn_valor_marcador) / 100
+                            wn_marcador_adicional = (CType(calAdicional.Value, Single) * wn_valor_marcador) / 100
 
                             ' With esgotamentodiferente "N" the additional stays in the base;
                             ' otherwise its share is also removed.
