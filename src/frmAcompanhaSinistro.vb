@@ -80,7 +80,7 @@ Public Class frmAcompanhaSinistro
         Me.Sinistro_processoTableAdapter.Connection = cn
         ' Users of type 3 see only the claims of their own producer code; everyone else sees every
         ' claim in the period.
-        If stUsuario.TIPOUSUARIO = 3 Then
+        If stUsuario.TIPOUSUARIO = enumTipoPerfil.Produtor Then
             Me.Sinistro_processoTableAdapter.FillBy_produtor(Me.DsSinistro.sinistro_processo, wd_inicio, wd_final, stUsuario.CODPRODUTOR)
         Else
             Me.Sinistro_processoTableAdapter.Fill(Me.DsSinistro.sinistro_processo, wd_inicio, wd_final)
