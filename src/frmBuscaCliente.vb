@@ -115,7 +115,7 @@ Public Class frmBuscaCliente
         'Carrega combo produtores
         ProdutoresTableAdapter.Connection = cn
         ' Type 3 users can pick only their own producer. Everyone else gets the full list.
-        If stUsuario.TIPOUSUARIO = 3 Then
+        If stUsuario.TIPOUSUARIO = enumTipoPerfil.Produtor Then
             ProdutoresTableAdapter.Fill_codprod(DsetCadastro.produtores, stUsuario.CODPRODUTOR)
         Else
             ProdutoresTableAdapter.Fill(DsetCadastro.produtores)
@@ -334,7 +334,7 @@ Public Class frmBuscaCliente
 
         ' Grid filters are reapplied after every search, whatever option was used. A type 3 user
         ' sees only their own producer's clients unless option 160 is "S".
-        If stUsuario.TIPOUSUARIO = 3 Then
+        If stUsuario.TIPOUSUARIO = enumTipoPerfil.Produtor Then
             If confere_parametros_opcoes(160, True) = "S" Then
                 frmInicial.GridView1.Columns("produtor").ClearFilter()
             Else
