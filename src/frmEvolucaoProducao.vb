@@ -56,7 +56,7 @@ Public Class frmEvolucaoProducao
         ProdutoresTableAdapter.Connection = cn
         ' A user of type 3 sees only their own producer, and the producer filter is forced on and
         ' locked.
-        If stUsuario.TIPOUSUARIO = 3 Then
+        If stUsuario.TIPOUSUARIO = enumTipoPerfil.Produtor Then
             ProdutoresTableAdapter.Fill_codprod(DsetCadastro.produtores, stUsuario.CODPRODUTOR)
             chkProdutor.Checked = True
             chkProdutor.Enabled = False
