@@ -73,7 +73,7 @@ Public Class frmIncluirProspect
         cmbStatus.ItemIndex = 0
         ProdutoresTableAdapter.Connection = cn
         ' Users of type 3 only get their own producer in the list.
-        If stUsuario.TIPOUSUARIO = 3 Then
+        If stUsuario.TIPOUSUARIO = enumTipoPerfil.Produtor Then
             ProdutoresTableAdapter.Fill_codprod(DsetCadastro.produtores, stUsuario.CODPRODUTOR)
         Else
             ProdutoresTableAdapter.Fill(DsetCadastro.produtores)
@@ -86,7 +86,7 @@ Public Class frmIncluirProspect
         ' current client unchanged. wn_auxvarint carries the producer filter in and the chosen
         ' client code back.
         wl_confirmanivel3 = False
-        If stUsuario.TIPOUSUARIO = 3 Then
+        If stUsuario.TIPOUSUARIO = enumTipoPerfil.Produtor Then
             wn_auxvarint = stUsuario.CODPRODUTOR
         Else
             wn_auxvarint = -1
