@@ -27,7 +27,7 @@ Public Class frmExtratoDetalhado
         abrir_cn()
         ProdutoresTableAdapter.Connection = cn
         ' Type 3 users see only their own producer, so they get a single item in the combo.
-        If stUsuario.TIPOUSUARIO = 3 Then
+        If stUsuario.TIPOUSUARIO = enumTipoPerfil.Produtor Then
             ProdutoresTableAdapter.Fill_codprod(DsetCadastro.produtores, stUsuario.CODPRODUTOR)
         Else
             ProdutoresTableAdapter.Fill(DsetCadastro.produtores)
@@ -180,7 +180,7 @@ Public Class frmExtratoDetalhado
             ' Only commission entries with a proposal that was found (chavepasta not 0) can open
             ' documents.
             ElseIf .Item("origem") <> 0 AndAlso .Item("tipolancamento") = "C" AndAlso .Item("chavepasta") <> 0 Then
-                wn_digitalorigem = 31
+                wn_digitalorigem = enumTipoDigital.EmissaoApolice
                 wn_digitalcodorigem = .Item("origem")
                 wn_auxchavepasta = .Item("chavepasta")
                 wc_formdigital = Me.Name
