@@ -823,7 +823,7 @@ jump_comum:
         ' These shared variables must all be set before frmArqDigital opens, since it is shown
         ' with no arguments.
         wc_formdigital = Me.Name
-        wn_digitalorigem = 31
+        wn_digitalorigem = enumTipoDigital.EmissaoApolice
 
         If DsDevFinanceiro.baixa_comissoes(wn_linhadev(GridView1))("ds") = 1 Then
             With ds.Tables("comissoes").Rows(DsDevFinanceiro.baixa_comissoes(wn_linhadev(GridView1))("indice"))
