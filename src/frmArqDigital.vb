@@ -36,7 +36,7 @@ Public Class frmArqDigital
             cmdIncluir.Enabled = True
             cmdAlterar.Enabled = True
             cmdScanner.Enabled = True
-            If wn_digitalorigem = 31 Then 'Seguros
+            If wn_digitalorigem = enumTipoDigital.EmissaoApolice Then 'Seguros
                 'Somente na tela de propostas pode manipular arquivo registros de seguros
                 If wc_formdigital = "frmSegPropostas" Then
                     cmdIncluir.Enabled = True
