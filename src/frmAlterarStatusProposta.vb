@@ -39,7 +39,7 @@ Public Class frmAlterarStatusProposta
 
             ' Status 4 is what this form writes for an inactive proposal, so an inactive one gets
             ' back its saved follow-up answer and date.
-            If ord.GetByte(5) = 4 Then
+            If ord.GetByte(5) = enumStatusProposta.Inativada Then
                 If ord.GetString(2) = "S" Then
                     dteData.DateTime = ord.GetDateTime(3)
                 Else
