@@ -28,7 +28,7 @@ Public Class frmBuscarFornecedor
     End Function
 
     Private Sub txtBusca_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtBusca.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = Convert.ToChar(Keys.Enter) Then
             e.Handled = True
             carrega_grid()
             dbg.Focus()
