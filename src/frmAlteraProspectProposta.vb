@@ -4,7 +4,7 @@ Public Class frmAlteraProspectProposta
 
     Dim wn_indice As Integer
 
-    Private Sub frmIncluirProspect_Activated(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Activated
+    Private Sub frmAlteraProspectProposta_Activated(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Activated
         ' Activated runs whenever the form regains focus, so focus returns to the date each time.
         dteData.Focus()
     End Sub
