@@ -7,7 +7,7 @@ Public Class frmApoioManutencao
     Dim wc_tabela As String = ""
     Dim wn_codigo As Integer = 0
     Dim wc_descricao As String = ""
-    Private Sub frmCamposSeguroAlterar_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub frmApoioManutencao_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         txtDescricao.Focus()
         txtDescricao.SelectionLength = 0
     End Sub
