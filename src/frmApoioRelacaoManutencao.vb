@@ -17,7 +17,7 @@ Public Class frmApoioRelacaoManutencao
         txtDescricao.SelectionLength = 0
     End Sub
 
-    Private Sub frmApoioManutencao_Load( _
+    Private Sub frmApoioRelacaoManutencao_Load( _
         ByVal sender As System.Object, _
         ByVal e As System.EventArgs _
     ) Handles MyBase.Load
