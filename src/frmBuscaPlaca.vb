@@ -9,7 +9,7 @@ Public Class frmBuscaPlaca
         txtPlaca.Focus()
     End Sub
 
-    Private Sub frmBuscaCliente_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmBuscaPlaca_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The "pastas" table is cleared and refilled on every confirm, so it must exist before the
         ' first search.
         Call criar_tabela("pastas", ds)
