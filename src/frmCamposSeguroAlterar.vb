@@ -4,14 +4,14 @@ Imports System.Data.OleDb
 
 Public Class frmCamposSeguroAlterar
 
-    Private Sub frmApoioManutencao_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub frmCamposSeguroAlterar_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
 
         txtDescricao.Focus()
         txtDescricao.SelectionLength = 0
 
     End Sub
 
-    Private Sub frmApoioManutencao_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmCamposSeguroAlterar_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
 
         ' Both wc_auxvarchar (current name) and wn_auxvarint (field key) must be set before this
         ' form opens.
