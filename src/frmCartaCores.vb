@@ -12,7 +12,7 @@ Public Class frmCartaCores
     ''' </summary>
     Dim wn_cori As Integer = 0, wn_core As Integer = 0
 
-    Private Sub frmCores_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmCartaCores_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Call criar_tabela("cartas_cores", ds)
         Call carrega_grid()
