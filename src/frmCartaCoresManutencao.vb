@@ -6,14 +6,14 @@ Imports System.Data.OleDb
 ''' </summary>
 Public Class frmCartaCoresManutencao
 
-    Private Sub frmCoresManutencao_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
+    Private Sub frmCartaCoresManutencao_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
         txtCor.Focus()
         ' Clearing the selection leaves an existing name unselected, so typing does not replace
         ' it.
         txtCor.SelectionLength = 0
     End Sub
 
-    Private Sub frmCoresManutencao_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmCartaCoresManutencao_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim linha As DataRow
 
         ' Any value other than "A" opens as a new scheme, so the fields get the same defaults the
@@ -166,7 +166,7 @@ Public Class frmCartaCoresManutencao
         muda_enter(e, cmbFundoCarta)
     End Sub
 
-    Private Sub cmbfundodes_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles cmbFundoCarta.KeyPress
+    Private Sub cmbFundoCarta_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles cmbFundoCarta.KeyPress
         muda_enter(e, cmbBorda)
     End Sub
 
