@@ -4,7 +4,7 @@ Public Class frmConsultaPagar
     Private wl_primeira As Boolean = True
     Private wn_tot As Decimal
 
-    Private Sub frmConsultaLancamento_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmConsultaPagar_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Only when wn_auxvarint is 1 are the settle and edit buttons offered. Otherwise the
         ' screen is query-only.
