@@ -4,7 +4,7 @@ Public Class frmConsultaPagas
     Private wn_tot As Decimal
     Private wn_tot2 As Decimal
 
-    Private Sub frmConsultaLancamento_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmConsultaPagas_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Size = New Point(wn_widthform, wn_heightform)
         Me.CenterToParent()
         ' Reversal and complement are shown only when wn_auxvarint is 1. Otherwise the screen is
