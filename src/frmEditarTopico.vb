@@ -31,7 +31,7 @@ Public Class frmEditarTopico
         Me.Dispose()
     End Sub
 
-    Private Sub cmbConfirma_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdConfirma.Click
+    Private Sub cmdConfirma_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdConfirma.Click
 
 
         ' Only an empty text is rejected; a description of just spaces passes.
