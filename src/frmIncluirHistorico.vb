@@ -41,7 +41,7 @@ Public Class frmIncluirHistorico
     Private Sub chkProrrogar_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkProrrogar.CheckedChanged
         fraProrroga.Visible = IIf(chkProrrogar.Checked, True, False)
     End Sub
-    Private Sub cmbConfirma_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdConfirma.Click
+    Private Sub cmdConfirma_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdConfirma.Click
         If valida_campos_historico() = False Then Exit Sub
         Dim cmd_hist As New OleDb.OleDbCommand
         cmd_hist.Connection = cn
