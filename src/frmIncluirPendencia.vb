@@ -36,7 +36,7 @@ Public Class frmIncluirPendencia
             Me.Dispose()
         End If
     End Sub
-    Private Sub cmbConfirma_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdConfirma.Click
+    Private Sub cmdConfirma_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdConfirma.Click
         If Not valida_campos_pendencia() Then Exit Sub
         Dim cm_pedido As New OleDb.OleDbCommand
         cm_pedido.Connection = cn
