@@ -527,7 +527,7 @@ jump_comum:
             Return False
         End Try
     End Function
-    Private Sub cmdFiltar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFiltrar.Click
+    Private Sub cmdFiltrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFiltrar.Click
         filtrar_comissoes()
     End Sub
 
