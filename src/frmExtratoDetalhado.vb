@@ -39,7 +39,7 @@ Public Class frmExtratoDetalhado
         Return True
     End Function
 
-    Private Sub cmdFiltar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFiltrar.Click
+    Private Sub cmdFiltrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFiltrar.Click
         Dim cmdextrato As New OleDb.OleDbCommand
         Dim cmdsegurado As New OleDb.OleDbCommand
         Dim cmdcomplemento As New OleDb.OleDbCommand
