@@ -34,7 +34,7 @@ Public Class frmGraficoComissao
 
     End Sub
 
-    Private Sub cmdFiltar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFiltrar.Click
+    Private Sub cmdFiltrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFiltrar.Click
 
         If Not consiste_filtro() Then
             Exit Sub
@@ -142,7 +142,7 @@ Public Class frmGraficoComissao
             lc_total = lc_total + rw("VALORTOTAL")
 
             ' The row added here is read back as Rows(vloop), so DsGrafico.comissoes must be empty
-            ' when the loop starts. cmdFiltar_Click clears it first.
+            ' when the loop starts. cmdFiltrar_Click clears it first.
             DsGrafico.comissoes.Rows.Add()
 
             DsGrafico.comissoes.Rows(vloop)("descricao") = rw("NOMERAMO")
