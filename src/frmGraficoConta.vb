@@ -3,7 +3,7 @@ Imports System.Data.OleDb
 Public Class frmGraficoConta
     Public ds As New DataSet
 
-    Private Sub frmGraficoGrupo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmGraficoConta_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.Size = New System.Drawing.Point(wn_widthform, wn_heightform)
         Me.CenterToParent()
