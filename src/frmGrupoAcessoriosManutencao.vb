@@ -1,6 +1,6 @@
 Public Class frmGrupoAcessoriosManutencao
 
-    Private Sub frmTipoPendenciaManutencao_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmGrupoAcessoriosManutencao_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         With frmGrupoAcessorios
             If wc_auxoperacao = "I" Then
                 txtDescricao.Text = ""
