@@ -1,6 +1,6 @@
 Public Class frmGrupos
     Public ds As New DataSet
-    Private Sub frmClausulas_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmGrupos_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         criar_tabela("grupos", ds)
         carrega_tab()
         trava_grid(dbgApoio)
