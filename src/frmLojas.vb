@@ -5,7 +5,7 @@ Imports System.Data.OleDb
 Public Class frmLojas
     Public ds As New DataSet
 
-    Private Sub frmClausulas_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmLojas_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         criar_tabela("lojas", ds)
         carrega_tab()
         trava_grid(Me.dbgApoio)
