@@ -6,7 +6,7 @@ Public Class frmLojasManutencao
     ''' <summary>
     ''' Edit mode starts on the name because the code box is disabled.
     ''' </summary>
-    Private Sub frmTelefone_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub frmLojasManutencao_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         If wc_auxoperacao = "I" Then
             txtCodigo.Focus()
         Else
@@ -14,7 +14,7 @@ Public Class frmLojasManutencao
         End If
     End Sub
 
-    Private Sub frmTelefone_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmLojasManutencao_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         If wc_auxoperacao = "I" Then
             txtCodigo.Clear()
             txtNome.Clear()
