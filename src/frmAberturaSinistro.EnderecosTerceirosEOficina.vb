@@ -196,7 +196,7 @@ Partial Public Class frmAberturaSinistro
 
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
         ' The help form reads this name, so it is set before Show.
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
 
 

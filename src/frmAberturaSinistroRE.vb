@@ -335,7 +335,7 @@ Public Class frmAberturaSinistroRE
     End Sub
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
         ' The help form reads wc_formhelp to pick the topic for this form by its name.
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         My.Forms.frmHelp.Show()
     End Sub
 End Class

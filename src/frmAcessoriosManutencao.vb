@@ -107,7 +107,7 @@ Public Class frmAcessoriosManutencao
 
         ' The form name is stored before the help form is shown so it identifies which screen
         ' asked for help.
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
 
 

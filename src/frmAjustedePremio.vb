@@ -76,7 +76,7 @@ Public Class frmAjustedePremio
 
         'Help do Form
 
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
 
     End Sub

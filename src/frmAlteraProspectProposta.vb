@@ -79,7 +79,7 @@ Public Class frmAlteraProspectProposta
 
     Private Sub pctHelp_Click(ByVal sender As Object, ByVal e As EventArgs) Handles pctHelp.Click
 
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 

@@ -247,7 +247,7 @@ Public Class frmAlterarStatusProposta
 
     Private Sub pctHelp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pctHelp.Click
         ' The help form picks its content from this form's name.
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 

@@ -409,7 +409,7 @@ Public Class frmAnual
         w_rpt.ShowPreview()
     End Sub
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
-        wc_formhelp = Trim(Me.Name.ToString())
+        wc_formhelp = Trim(Me.Name)
         My.Forms.frmHelp.Show()
     End Sub
 

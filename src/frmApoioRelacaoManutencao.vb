@@ -220,7 +220,7 @@ Public Class frmApoioRelacaoManutencao
         ByVal e As System.EventArgs _
     ) Handles pctHelp.Click
 
-        wc_formhelp = Trim(Me.Name.ToString())
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
 
     End Sub

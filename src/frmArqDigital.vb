@@ -635,7 +635,7 @@ Public Class frmArqDigital
 
     Private Sub pctHelp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pctHelp.Click
         ' The help screen reads the form name from this global.
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 

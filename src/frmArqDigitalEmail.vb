@@ -941,7 +941,7 @@ Public Class frmArqDigitalEmail
 
     Private Sub pctHelp_Click(sender As System.Object, e As System.EventArgs) Handles pctHelp.Click
         ' The form name must be set before frmHelp opens.
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 

@@ -75,7 +75,7 @@ Public Class frmCalculadoraPremioRestituicao
 
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
 
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
 
         frmHelp.Show()
 

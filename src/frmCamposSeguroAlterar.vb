@@ -123,7 +123,7 @@ Public Class frmCamposSeguroAlterar
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
 
         ' Help is looked up by this form's Name.
-        wc_formhelp = Trim((Me.Name.ToString))
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
 
     End Sub

@@ -162,7 +162,7 @@ Public Class frmCarta
 
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
         ' The help window is chosen by this form's name.
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         My.Forms.frmHelp.Show()
     End Sub
 End Class

@@ -176,7 +176,7 @@ Public Class frmCartaCoresManutencao
 
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
         ' The form's Name is stored in wc_formhelp before the help screen is shown.
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 

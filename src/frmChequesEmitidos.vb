@@ -330,7 +330,7 @@ Public Class frmChequesEmitidos
     End Sub
     Private Sub pctHelp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pctHelp.Click
 
-        WC_FORMHELP = Trim(Me.Name.ToString)
+        WC_FORMHELP = Trim(Me.Name)
         frmHelp.Show()
 
     End Sub

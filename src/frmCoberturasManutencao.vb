@@ -101,7 +101,7 @@ Public Class frmCoberturasManutencao
     Private Sub pctHelp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pctHelp.Click
         ' Help is looked up by this form's name, so renaming the form changes which help topic
         ' opens.
-        wc_formhelp = Trim(Me.Name.ToString())
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 

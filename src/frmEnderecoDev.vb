@@ -185,7 +185,7 @@ Public Class frmEnderecoDev
     End Sub
 
     Private Sub pctHelp_Click(sender As System.Object, e As System.EventArgs) Handles pctHelp.Click
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 End Class

@@ -29,7 +29,7 @@ Public Class frmEscolhaRelatorio
 
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
         ' wc_formhelp is set to this form's Name before frmHelp is shown.
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 End Class

@@ -533,7 +533,7 @@ Public Class frmEvolucaoProducao
     End Sub
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
         ' The form name is passed to the help form through wc_formhelp before it is shown.
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 End Class

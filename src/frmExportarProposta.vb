@@ -500,7 +500,7 @@ Public Class frmExportarProposta
 
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
         ' Tells frmHelp which form asked for help through the shared wc_formhelp.
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 

@@ -599,7 +599,7 @@ Public Class frmGraficoComissao
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
         ' The help form is keyed by this form's Name, so renaming the form changes which help
         ' entry opens.
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 End Class

@@ -281,7 +281,7 @@ Public Class frmGraficoConta
 
     End Sub
     Private Sub pctHelp_Click(sender As Object, e As EventArgs) Handles pctHelp.Click
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 End Class

@@ -918,7 +918,7 @@ Public Class frmGraficoProducao
 
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
         ' The form name is stored in wc_formhelp before frmHelp is shown.
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         Call frmHelp.Show()
     End Sub
 

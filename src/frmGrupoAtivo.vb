@@ -223,7 +223,7 @@ Public Class frmGrupoAtivo
 
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
 
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         My.Forms.frmHelp.Show()
 
     End Sub

@@ -84,7 +84,7 @@ Public Class frmHistoricoManutencao
 
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
         ' The help window finds its topic by this form's name.
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         My.Forms.frmHelp.Show()
     End Sub
 

@@ -131,7 +131,7 @@ Public Class frmImpostosManutencao
     End Sub
 
     Private Sub pctHelp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pctHelp.Click
-        VariaveisPublicas.wc_formhelp = Trim(Me.Name.ToString)
+        VariaveisPublicas.wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 

@@ -59,7 +59,7 @@ Public Class frmIncluirResposta
 
     End Sub
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
-        VariaveisPublicas.wc_formhelp = Trim(Me.Name.ToString)
+        VariaveisPublicas.wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 End Class

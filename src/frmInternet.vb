@@ -56,7 +56,7 @@ Public Class frmInternet
 
 
   Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
-    wc_formhelp = Trim(Me.Name.ToString)
+    wc_formhelp = Trim(Me.Name)
     My.Forms.frmHelp.Show()
   End Sub
 End Class

@@ -1117,7 +1117,7 @@ Public Class frmLancarConta
 
     Private Sub pctHelp_Click(sender As System.Object, e As System.EventArgs) Handles pctHelp.Click
 
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
 
     End Sub

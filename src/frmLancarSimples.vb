@@ -883,7 +883,7 @@ Public Class frmLancarSimples
 
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
         ' The help form reads this form's name from wc_formhelp.
-        wc_formhelp = Trim(Me.Name.ToString())
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 
