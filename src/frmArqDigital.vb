@@ -404,7 +404,7 @@ Public Class frmArqDigital
             OpenFileDialog1.ShowDialog()
             wn_integrador = 17
             ' FileName was cleared above, so an empty value here means the user cancelled.
-            If OpenFileDialog1.FileName.ToString = "" Then
+            If OpenFileDialog1.FileName = "" Then
                 Exit Sub
             End If
             wn_integrador = 19
