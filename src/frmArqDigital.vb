@@ -95,10 +95,8 @@ Public Class frmArqDigital
     End Function
 
     Function carrega_grid() As Boolean
-        Dim ds_str As String = ""
         lblTitulo.Text = wc_tituloarqdigital
         lblSubTitulo.Text = wc_subarqdigital
-        Dim comando As New OleDb.OleDbCommand
 
         'Carrega GridView1
         Select Case wn_digitalorigem
