@@ -166,7 +166,7 @@ Public Class frmArqDigital
                 ' the same rule cmdIncluir_Click uses when choosing where to copy.
                 .Item("localarmazenamento") = wc_curdir + "\" & IIf(.Item("tipodoc") = 1, "documentos", "imagens")
                 ' This holds the proposal key returned by descricao_sinistro.
-                Dim wc_prefixosig As Integer
+                Dim wn_chaveproposta As Integer
                 If wn_digitalorigem = 100 Then
                     ' For origin 31, codorigem is a proposal key. For origin 5 it is looked up as
                     ' a chavesinistro and mapped to its proposal first.
@@ -174,8 +174,8 @@ Public Class frmArqDigital
                         Case 31
                             .Item("descricaoseguro") = descricao_seguro(.Item("codorigem"))
                         Case 5
-                            wc_prefixosig = descricao_sinistro(.Item("codorigem"))
-                            .Item("descricaoseguro") = descricao_seguro(wc_prefixosig)
+                            wn_chaveproposta = descricao_sinistro(.Item("codorigem"))
+                            .Item("descricaoseguro") = descricao_seguro(wn_chaveproposta)
                     End Select
                 End If
             End With
