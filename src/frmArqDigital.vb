@@ -512,15 +512,15 @@ Public Class frmArqDigital
         wn_integrador = 66
         'Procura o codigo do digital incluido
         wn_integrador = 67
-        Dim comando1 As New OleDb.OleDbCommand
+        Dim comando_identity As New OleDb.OleDbCommand
         wn_integrador = 68
 
         wn_integrador = 69
         ' The key that the insert just generated on this connection. The file copy below is named
         ' after it, so it must run right after the insert on the same connection.
-        comando1.CommandText = "select @@IDENTITY"
+        comando_identity.CommandText = "select @@IDENTITY"
         wn_integrador = 70
-        comando1.Connection = cn
+        comando_identity.Connection = cn
         wn_integrador = 71
 
         wn_integrador = 72
@@ -534,7 +534,7 @@ Public Class frmArqDigital
             wn_integrador = 75
             comando.ExecuteNonQuery()
             wn_integrador = 76
-            resultado = comando1.ExecuteReader
+            resultado = comando_identity.ExecuteReader
             wn_integrador = 77
             ' If the key query returns no row, the file is copied under this fixed name instead.
             wc_erro = "erro.txt"
