@@ -95,7 +95,7 @@ Public Class frmBackup
 
         FolderBrowserDialog1.Description = wc_titulo
         If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then
-            Return FolderBrowserDialog1.SelectedPath.ToString
+            Return FolderBrowserDialog1.SelectedPath
         Else
             ' Cancelling the dialog keeps the previous folder, and the file list is still rebuilt
             ' from it.
