@@ -79,7 +79,7 @@ Public Class frmBuscaServidor
         dr = FolderBrowserDialog1.ShowDialog()
         If dr = Windows.Forms.DialogResult.OK Then
             ' The caller treats an empty string as a cancel.
-            selecionar_pasta_trabalho = FolderBrowserDialog1.SelectedPath.ToString
+            selecionar_pasta_trabalho = FolderBrowserDialog1.SelectedPath
         Else
             selecionar_pasta_trabalho = ""
         End If
