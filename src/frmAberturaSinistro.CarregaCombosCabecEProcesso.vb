@@ -136,7 +136,7 @@ Partial Public Class frmAberturaSinistro
                         ' A coverage is marked affected only when the loss row's sinistro value is
                         ' 1. Any other value leaves it unchecked while still copying its
                         ' deductible and loss amounts.
-                        wdr.Item("afetada") = IIf(ds.Tables("prejuizo").Rows(y).Item("sinistro") = 1, True, False)
+                        wdr.Item("afetada") = ds.Tables("prejuizo").Rows(y).Item("sinistro") = 1
                         wdr.Item("franquia") = ds.Tables("prejuizo").Rows(y).Item("franquia")
                         wdr.Item("prejuizo") = ds.Tables("prejuizo").Rows(y).Item("prejuizo")
                     End If
