@@ -106,7 +106,7 @@ Public Class frmAberturaSinistroRE
                        .Item("chavecobertura") = ds.Tables("prejuizo").Rows(y).Item("chavecobertura") Then
                         ' Stored sinistro 1 means checked. Any other value means unchecked,
                         ' mirroring the 1/0 written on save.
-                        .Item("afetada") = IIf(ds.Tables("prejuizo").Rows(y).Item("sinistro") = 1, True, False)
+                        .Item("afetada") = ds.Tables("prejuizo").Rows(y).Item("sinistro") = 1
                         .Item("franquia") = ds.Tables("prejuizo").Rows(y).Item("franquia")
                         .Item("prejuizo") = ds.Tables("prejuizo").Rows(y).Item("prejuizo")
                     End If
