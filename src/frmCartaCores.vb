@@ -52,8 +52,8 @@ Public Class frmCartaCores
                 dbgCores.Item("DESCRICAO", wn_l).Value = .Item("descricao")
                 ' Grid rows are added in table order, so a grid row index is also the index into
                 ' the cartas_cores table; the other handlers rely on this.
-                dbgCores.Item("PADRAOIMP", wn_l).Value = IIf(wn_cori = .Item("codcor"), True, False)
-                dbgCores.Item("PADRAOEMAIL", wn_l).Value = IIf(wn_core = .Item("codcor"), True, False)
+                dbgCores.Item("PADRAOIMP", wn_l).Value = wn_cori = .Item("codcor")
+                dbgCores.Item("PADRAOEMAIL", wn_l).Value = wn_core = .Item("codcor")
             End With
         Next
         ' With no rows there is no current cell, and carrega_preview then leaves the colours
