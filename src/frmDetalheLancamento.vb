@@ -68,7 +68,7 @@ Public Class frmDetalheLancamento
                 dbg.Item("DOCUMENTO", d).Value = .Item("ndocd")
                 dbg.Item("VENCIMENTO", d).Value = formatdate(.Item("dtvenc"))
                 dbg.Item("VALOR", d).Value = Format(.Item("valord"), "##0.00")
-                dbg.Item("STATUS", d).Value = IIf(.Item("recebido") = "S", True, False)
+                dbg.Item("STATUS", d).Value = .Item("recebido") = "S"
                 ' Payment date and amount are shown only for paid installments; otherwise the
                 ' cells stay blank.
                 If .Item("status") = "P" Then
