@@ -39,7 +39,7 @@ Public Class frmIncluirHistorico
         End If
     End Sub
     Private Sub chkProrrogar_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkProrrogar.CheckedChanged
-        fraProrroga.Visible = IIf(chkProrrogar.Checked, True, False)
+        fraProrroga.Visible = chkProrrogar.Checked
     End Sub
     Private Sub cmdConfirma_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdConfirma.Click
         If valida_campos_historico() = False Then Exit Sub
