@@ -259,7 +259,7 @@ Public Class frmLancarConta
             Me.DsGrid.LancaConta.Rows(x).Item("DOCUMENTO") = dRow.Item("ndocd")
             Me.DsGrid.LancaConta.Rows(x).Item("VENCIMENTO") = dRow.Item("dtvenc")
             Me.DsGrid.LancaConta.Rows(x).Item("VALOR") = dRow.Item("valord")
-            Me.DsGrid.LancaConta.Rows(x).Item("recebido") = IIf(dRow.Item("recebido") = "S", True, False)
+            Me.DsGrid.LancaConta.Rows(x).Item("recebido") = dRow.Item("recebido") = "S"
 
             ' A paid instalment shows its payment date and amount. It also disables rebuilding the
             ' schedule, because a rebuild would discard the paid rows.
@@ -386,7 +386,7 @@ Public Class frmLancarConta
 
         For x = 0 To Me.DsGrid.LancaConta.Rows.Count - 1
 
-            Me.DsGrid.LancaConta.Rows(x).Item("recebido") = IIf(optRecebido.Checked, True, False)
+            Me.DsGrid.LancaConta.Rows(x).Item("recebido") = optRecebido.Checked
 
         Next
 
