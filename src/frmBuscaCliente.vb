@@ -279,7 +279,7 @@ Public Class frmBuscaCliente
                         mensagem("Não existem respostas cadastradas para o campo extra selecionado.")
                         Exit Sub
                     Else
-                        frmInicial.ClientesTableAdapter.Fill_ExtraCliente(frmInicial.DsDevClientes.clientes, Trim(CType(cmbConteudoCliente, DevExpress.XtraEditors.TextEdit).Text), ds.Tables("cliente").Rows(cmbExtraCliente.SelectedIndex).Item("codigo"))
+                        frmInicial.ClientesTableAdapter.Fill_ExtraCliente(frmInicial.DsDevClientes.clientes, Trim(cmbConteudoCliente.Text), ds.Tables("cliente").Rows(cmbExtraCliente.SelectedIndex).Item("codigo"))
                     End If
                 End If
             Case optExtraCapa.Checked
@@ -295,7 +295,7 @@ Public Class frmBuscaCliente
                         mensagem("Não existem respostas cadastradas para o campo extra selecionado.")
                         Exit Sub
                     Else
-                        frmInicial.ClientesTableAdapter.Fill_ExtraCapa(frmInicial.DsDevClientes.clientes, Trim(CType(cmbConteudoCapa, DevExpress.XtraEditors.TextEdit).Text), ds.Tables("capa").Rows(cmbExtraCapa.SelectedIndex).Item("chavecampo"))
+                        frmInicial.ClientesTableAdapter.Fill_ExtraCapa(frmInicial.DsDevClientes.clientes, Trim(cmbConteudoCapa.Text), ds.Tables("capa").Rows(cmbExtraCapa.SelectedIndex).Item("chavecampo"))
                     End If
                 End If
             Case optExtraItem.Checked
@@ -322,11 +322,11 @@ Public Class frmBuscaCliente
                     Else
                         Select Case ds.Tables("item").Rows(cmbExtraItem.SelectedIndex).Item("tiporamo")
                             Case "A"
-                                frmInicial.ClientesTableAdapter.Fill_ExtraAuto(frmInicial.DsDevClientes.clientes, Trim(CType(cmbConteudoItem, DevExpress.XtraEditors.TextEdit).Text), ds.Tables("item").Rows(cmbExtraItem.SelectedIndex).Item("chavecampo"))
+                                frmInicial.ClientesTableAdapter.Fill_ExtraAuto(frmInicial.DsDevClientes.clientes, Trim(cmbConteudoItem.Text), ds.Tables("item").Rows(cmbExtraItem.SelectedIndex).Item("chavecampo"))
                             Case "R"
-                                frmInicial.ClientesTableAdapter.Fill_ExtraRE(frmInicial.DsDevClientes.clientes, Trim(CType(cmbConteudoItem, DevExpress.XtraEditors.TextEdit).Text), ds.Tables("item").Rows(cmbExtraItem.SelectedIndex).Item("chavecampo"))
+                                frmInicial.ClientesTableAdapter.Fill_ExtraRE(frmInicial.DsDevClientes.clientes, Trim(cmbConteudoItem.Text), ds.Tables("item").Rows(cmbExtraItem.SelectedIndex).Item("chavecampo"))
                             Case "P"
-                                frmInicial.ClientesTableAdapter.Fill_ExtraPessoas(frmInicial.DsDevClientes.clientes, Trim(CType(cmbConteudoItem, DevExpress.XtraEditors.TextEdit).Text), ds.Tables("item").Rows(cmbExtraItem.SelectedIndex).Item("chavecampo"))
+                                frmInicial.ClientesTableAdapter.Fill_ExtraPessoas(frmInicial.DsDevClientes.clientes, Trim(cmbConteudoItem.Text), ds.Tables("item").Rows(cmbExtraItem.SelectedIndex).Item("chavecampo"))
                         End Select
                     End If
                 End If
@@ -609,7 +609,7 @@ Public Class frmBuscaCliente
         Else
             ' With no answers, the text is blanked. The confirm step detects this case through
             ' Items.Count = 0.
-            CType(cmbconteudo, DevExpress.XtraEditors.TextEdit).Text = ""
+            cmbconteudo.Text = ""
         End If
 
         Return True
