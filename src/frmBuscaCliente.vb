@@ -577,7 +577,7 @@ Public Class frmBuscaCliente
     Function carrega_extra(ByVal wc_tabela As String, ByVal wc_tabelaconteudo As String, ByVal wn_linha As Integer, ByVal wc_nomecampo As String, ByRef cmbconteudo As DevExpress.XtraEditors.ComboBoxEdit, ByVal wc_tabelaconteudods As String)
 
         Dim cmAux As OleDb.OleDbCommand
-        Dim dr As OleDb.OleDbDataAdapter
+        Dim da As OleDb.OleDbDataAdapter
         Dim n As Integer
 
         cmAux = New OleDb.OleDbCommand
@@ -595,8 +595,8 @@ Public Class frmBuscaCliente
         ' field has no registered answers.
         Try
             abrir_cn()
-            dr = New OleDb.OleDbDataAdapter(cmAux)
-            dr.Fill(ds.Tables(wc_tabelaconteudods))
+            da = New OleDb.OleDbDataAdapter(cmAux)
+            da.Fill(ds.Tables(wc_tabelaconteudods))
         Catch ex As Exception
         Finally
             cn.Close()
