@@ -130,7 +130,6 @@ Public Class frmGraficoAnual
         ' the day first.
         Dim ld_ini As Date = CDate("01/01/" + cmbAno.Text)
         Dim ld_fim As Date = CDate("31/12/" + cmbAno.Text)
-        Dim wn_posarray As Integer
         Dim wc_query As String
         Dim wc_where As String
 
@@ -263,7 +262,6 @@ Public Class frmGraficoAnual
     ''' in dbg and pizza, or the indexed writes miss the new row.
     ''' </summary>
     Function quebra_galho(ByVal x As Integer, ByVal valor As Single, ByVal wn_tot As Single)
-        Dim wn_tot2 As Single
 
         dbg.Rows.Add()
         dbg.Item("valorpago", x).Value = valor
