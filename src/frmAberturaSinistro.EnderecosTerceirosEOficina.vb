@@ -83,9 +83,9 @@ Partial Public Class frmAberturaSinistro
         If GridView4.FocusedRowHandle < 0 Then
             Exit Sub
         End If
-        Dim ret1 As Integer
-        ret1 = MsgBox("Pode excluir o endereço " & DsetCliente.enderecoscliente.Rows(Rotinas.wn_linhadev(GridView4))("endereco_completo") & " ?", MsgBoxStyle.YesNo, "Excluir Endereço")
-        If ret1 <> vbYes Then
+        Dim resposta As Integer
+        resposta = MsgBox("Pode excluir o endereço " & DsetCliente.enderecoscliente.Rows(Rotinas.wn_linhadev(GridView4))("endereco_completo") & " ?", MsgBoxStyle.YesNo, "Excluir Endereço")
+        If resposta <> vbYes Then
             Exit Sub
         End If
         ' Remove detaches the row instead of marking it deleted, and AcceptChanges then commits
