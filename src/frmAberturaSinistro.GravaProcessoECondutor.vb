@@ -23,213 +23,213 @@ Partial Public Class frmAberturaSinistro
             Exit Sub
         End If
 
-        Dim cmd1 As New OleDbCommand
-        cmd1.Connection = cn
+        Dim cmd_processo As New OleDbCommand
+        cmd_processo.Connection = cn
         ' wc_auxoperacao is "I" for a new claim. Any other value takes the update path, but the
         ' key parameter is only added for "A".
         If wc_auxoperacao = "I" Then
             'Insert
-            cmd1.CommandText = "insert into sinistro_processo (status,chaveproposta,chaveitem,dtsinistro,naturezasinistro,avisosinistro,vistoriasinistro,obssinistro,dtaviso,horasinistro,numerobo,localbo,optculpado,optguincho,localsinistro,descrsinistro,danossinistro,co_codrelacao,co_nome,co_cnh,co_validade,co_categoria,co_nascimento,co_ecivil,co_sexo,co_fones,codoficina,contatooficina,impactobonus,numdoc,emissaorg,orgaorg,mskcpf,codtipoendereco,cep,tipologradouro,logradouro,numero,complemento,bairro,cidade,estado) values (@pstatus,@pchaveproposta,@pchaveitem,@pdtsinistro,@pnaturezasinistro,@pavisosinistro,@pvistoriasinistro,@pobssinistrodtaviso,@pdtaviso,@phorasinistro,@pnumerobo,@plocalbo,@poptculpado,@poptguincho,@plocalsinistro,@pdescrsinistro,@pdanossinistro,@pco_codrelacao,@pco_nome,@pco_cnh,@pco_validade,@pco_categoria,@pco_nascimento,@pco_ecivil,@pco_sexo,@pco_fones,@pcodoficina,@pcontatooficina,@pimpactobonus,@pnumdoc,@pemissaorg,@porgaorg,@pmskcpf,@pcodtipoendereco,@pcep,@ptipologradouro,@plogradouro,@pnumero,@pcomplemento,@pbairro,@pcidade,@pestado)"
+            cmd_processo.CommandText = "insert into sinistro_processo (status,chaveproposta,chaveitem,dtsinistro,naturezasinistro,avisosinistro,vistoriasinistro,obssinistro,dtaviso,horasinistro,numerobo,localbo,optculpado,optguincho,localsinistro,descrsinistro,danossinistro,co_codrelacao,co_nome,co_cnh,co_validade,co_categoria,co_nascimento,co_ecivil,co_sexo,co_fones,codoficina,contatooficina,impactobonus,numdoc,emissaorg,orgaorg,mskcpf,codtipoendereco,cep,tipologradouro,logradouro,numero,complemento,bairro,cidade,estado) values (@pstatus,@pchaveproposta,@pchaveitem,@pdtsinistro,@pnaturezasinistro,@pavisosinistro,@pvistoriasinistro,@pobssinistrodtaviso,@pdtaviso,@phorasinistro,@pnumerobo,@plocalbo,@poptculpado,@poptguincho,@plocalsinistro,@pdescrsinistro,@pdanossinistro,@pco_codrelacao,@pco_nome,@pco_cnh,@pco_validade,@pco_categoria,@pco_nascimento,@pco_ecivil,@pco_sexo,@pco_fones,@pcodoficina,@pcontatooficina,@pimpactobonus,@pnumdoc,@pemissaorg,@porgaorg,@pmskcpf,@pcodtipoendereco,@pcep,@ptipologradouro,@plogradouro,@pnumero,@pcomplemento,@pbairro,@pcidade,@pestado)"
         Else
             'Update
-            cmd1.CommandText = "update sinistro_processo set status=@pstatus,chaveproposta=@pchaveproposta,chaveitem=@pchaveitem,dtsinistro=@pdtsinistro,naturezasinistro=@pnaturezasinistro,avisosinistro=@pavisosinistro,vistoriasinistro=@pvistoriasinistro,obssinistro=@pobssinistro,dtaviso=@pdtaviso,horasinistro=@phorasinistro,numerobo=@pnumerobo,localbo=@plocalbo,optculpado=@poptculpado,optguincho=@poptguincho,localsinistro=@plocalsinistro,descrsinistro=@pdescrsinistro,danossinistro=@pdanossinistro,co_codrelacao=@pco_codrelacao,co_nome=@pco_nome,co_cnh=@pco_cnh,co_validade=@pco_validade,co_categoria=@pco_categoria,co_nascimento=@pco_nascimento,co_ecivil=@pco_ecivil,co_sexo=@pco_sexo,co_fones=@pco_fones,codoficina=@pcodoficina,contatooficina=@pcontatooficina,impactobonus=@pimpactobonus,numdoc=@pnumdoc,emissaorg=@pemissaorg,orgaorg=@porgaorg,mskcpf=@pmskcpf,codtipoendereco=@pcodtipoendereco,cep=@pcep,tipologradouro=@ptipologradouro,logradouro=@plogradouro,numero=@pnumero,complemento=@pcomplemento,bairro=@pbairro,cidade=@pcidade,estado=@pestado where chavesinistro=@pchavesinistro"
+            cmd_processo.CommandText = "update sinistro_processo set status=@pstatus,chaveproposta=@pchaveproposta,chaveitem=@pchaveitem,dtsinistro=@pdtsinistro,naturezasinistro=@pnaturezasinistro,avisosinistro=@pavisosinistro,vistoriasinistro=@pvistoriasinistro,obssinistro=@pobssinistro,dtaviso=@pdtaviso,horasinistro=@phorasinistro,numerobo=@pnumerobo,localbo=@plocalbo,optculpado=@poptculpado,optguincho=@poptguincho,localsinistro=@plocalsinistro,descrsinistro=@pdescrsinistro,danossinistro=@pdanossinistro,co_codrelacao=@pco_codrelacao,co_nome=@pco_nome,co_cnh=@pco_cnh,co_validade=@pco_validade,co_categoria=@pco_categoria,co_nascimento=@pco_nascimento,co_ecivil=@pco_ecivil,co_sexo=@pco_sexo,co_fones=@pco_fones,codoficina=@pcodoficina,contatooficina=@pcontatooficina,impactobonus=@pimpactobonus,numdoc=@pnumdoc,emissaorg=@pemissaorg,orgaorg=@porgaorg,mskcpf=@pmskcpf,codtipoendereco=@pcodtipoendereco,cep=@pcep,tipologradouro=@ptipologradouro,logradouro=@plogradouro,numero=@pnumero,complemento=@pcomplemento,bairro=@pbairro,cidade=@pcidade,estado=@pestado where chavesinistro=@pchavesinistro"
         End If
         ' OLE DB binds parameters by position, not by name. The order of these Add calls must
         ' match the order of the placeholders in the SQL text above.
-        cmd1.Parameters.Add("pstatus", OleDbType.Integer)
-        cmd1.Parameters.Add("pchaveproposta", OleDbType.Integer)
-        cmd1.Parameters.Add("pchaveitem", OleDbType.Integer)
-        cmd1.Parameters.Add("pdtsinistro", OleDbType.Date)
-        cmd1.Parameters.Add("pnaturezasinistro", OleDbType.Integer)
-        cmd1.Parameters.Add("pavisosinistro", OleDbType.VarChar)
-        cmd1.Parameters.Add("pvistoriasinistro", OleDbType.VarChar)
-        cmd1.Parameters.Add("pobssinistro", OleDbType.VarChar)
-        cmd1.Parameters.Add("pdtaviso", OleDbType.Date)
-        cmd1.Parameters.Add("phorasinistro", OleDbType.VarChar)
-        cmd1.Parameters.Add("pnumerobo", OleDbType.VarChar)
-        cmd1.Parameters.Add("plocalbo", OleDbType.VarChar)
-        cmd1.Parameters.Add("poptculpado", OleDbType.VarChar)
-        cmd1.Parameters.Add("poptguincho", OleDbType.VarChar)
-        cmd1.Parameters.Add("plocalsinistro", OleDbType.VarChar)
-        cmd1.Parameters.Add("pdescrsinistro", OleDbType.VarChar)
-        cmd1.Parameters.Add("pdanossinistro", OleDbType.VarChar)
-        cmd1.Parameters.Add("pco_codrelacao", OleDbType.Integer)
-        cmd1.Parameters.Add("pco_nome", OleDbType.VarChar)
-        cmd1.Parameters.Add("pco_cnh", OleDbType.VarChar)
-        cmd1.Parameters.Add("pco_validade", OleDbType.Date)
-        cmd1.Parameters.Add("pco_categoria", OleDbType.VarChar)
-        cmd1.Parameters.Add("pco_nascimento", OleDbType.Date)
-        cmd1.Parameters.Add("pco_ecivil", OleDbType.Integer)
-        cmd1.Parameters.Add("pco_sexo", OleDbType.VarChar)
-        cmd1.Parameters.Add("pco_fones", OleDbType.VarChar)
-        cmd1.Parameters.Add("pcodoficina", OleDbType.Integer)
-        cmd1.Parameters.Add("pcontatooficina", OleDbType.VarChar)
-        cmd1.Parameters.Add("pimpactobonus", OleDbType.Integer)
-        cmd1.Parameters.Add("pnumdoc", OleDbType.VarChar)
-        cmd1.Parameters.Add("pemissaorg", OleDbType.Date)
-        cmd1.Parameters.Add("porgaorg", OleDbType.VarChar)
-        cmd1.Parameters.Add("pmskcpf", OleDbType.VarChar)
-        cmd1.Parameters.Add("pcodtipoendereco", OleDbType.Integer)
-        cmd1.Parameters.Add("pcep", OleDbType.VarChar)
-        cmd1.Parameters.Add("ptipologradouro", OleDbType.VarChar)
-        cmd1.Parameters.Add("plogradouro", OleDbType.VarChar)
-        cmd1.Parameters.Add("pnumero", OleDbType.VarChar)
-        cmd1.Parameters.Add("pcomplemento", OleDbType.VarChar)
-        cmd1.Parameters.Add("pbairro", OleDbType.VarChar)
-        cmd1.Parameters.Add("pcidade", OleDbType.VarChar)
-        cmd1.Parameters.Add("pestado", OleDbType.VarChar)
+        cmd_processo.Parameters.Add("pstatus", OleDbType.Integer)
+        cmd_processo.Parameters.Add("pchaveproposta", OleDbType.Integer)
+        cmd_processo.Parameters.Add("pchaveitem", OleDbType.Integer)
+        cmd_processo.Parameters.Add("pdtsinistro", OleDbType.Date)
+        cmd_processo.Parameters.Add("pnaturezasinistro", OleDbType.Integer)
+        cmd_processo.Parameters.Add("pavisosinistro", OleDbType.VarChar)
+        cmd_processo.Parameters.Add("pvistoriasinistro", OleDbType.VarChar)
+        cmd_processo.Parameters.Add("pobssinistro", OleDbType.VarChar)
+        cmd_processo.Parameters.Add("pdtaviso", OleDbType.Date)
+        cmd_processo.Parameters.Add("phorasinistro", OleDbType.VarChar)
+        cmd_processo.Parameters.Add("pnumerobo", OleDbType.VarChar)
+        cmd_processo.Parameters.Add("plocalbo", OleDbType.VarChar)
+        cmd_processo.Parameters.Add("poptculpado", OleDbType.VarChar)
+        cmd_processo.Parameters.Add("poptguincho", OleDbType.VarChar)
+        cmd_processo.Parameters.Add("plocalsinistro", OleDbType.VarChar)
+        cmd_processo.Parameters.Add("pdescrsinistro", OleDbType.VarChar)
+        cmd_processo.Parameters.Add("pdanossinistro", OleDbType.VarChar)
+        cmd_processo.Parameters.Add("pco_codrelacao", OleDbType.Integer)
+        cmd_processo.Parameters.Add("pco_nome", OleDbType.VarChar)
+        cmd_processo.Parameters.Add("pco_cnh", OleDbType.VarChar)
+        cmd_processo.Parameters.Add("pco_validade", OleDbType.Date)
+        cmd_processo.Parameters.Add("pco_categoria", OleDbType.VarChar)
+        cmd_processo.Parameters.Add("pco_nascimento", OleDbType.Date)
+        cmd_processo.Parameters.Add("pco_ecivil", OleDbType.Integer)
+        cmd_processo.Parameters.Add("pco_sexo", OleDbType.VarChar)
+        cmd_processo.Parameters.Add("pco_fones", OleDbType.VarChar)
+        cmd_processo.Parameters.Add("pcodoficina", OleDbType.Integer)
+        cmd_processo.Parameters.Add("pcontatooficina", OleDbType.VarChar)
+        cmd_processo.Parameters.Add("pimpactobonus", OleDbType.Integer)
+        cmd_processo.Parameters.Add("pnumdoc", OleDbType.VarChar)
+        cmd_processo.Parameters.Add("pemissaorg", OleDbType.Date)
+        cmd_processo.Parameters.Add("porgaorg", OleDbType.VarChar)
+        cmd_processo.Parameters.Add("pmskcpf", OleDbType.VarChar)
+        cmd_processo.Parameters.Add("pcodtipoendereco", OleDbType.Integer)
+        cmd_processo.Parameters.Add("pcep", OleDbType.VarChar)
+        cmd_processo.Parameters.Add("ptipologradouro", OleDbType.VarChar)
+        cmd_processo.Parameters.Add("plogradouro", OleDbType.VarChar)
+        cmd_processo.Parameters.Add("pnumero", OleDbType.VarChar)
+        cmd_processo.Parameters.Add("pcomplemento", OleDbType.VarChar)
+        cmd_processo.Parameters.Add("pbairro", OleDbType.VarChar)
+        cmd_processo.Parameters.Add("pcidade", OleDbType.VarChar)
+        cmd_processo.Parameters.Add("pestado", OleDbType.VarChar)
         ' The WHERE key comes last in the update text, so it has to be added after every SET
         ' parameter and only for an update.
         If wc_auxoperacao = "A" Then
-            cmd1.Parameters.Add("pchavesinistro", OleDbType.Integer)
+            cmd_processo.Parameters.Add("pchavesinistro", OleDbType.Integer)
         End If
-        cmd1.Parameters("pstatus").Value = cmbStatus.EditValue
-        cmd1.Parameters("pchaveproposta").Value = wn_chavepropostasinistro
-        cmd1.Parameters("pchaveitem").Value = wn_chaveitemsinistro
-        cmd1.Parameters("pdtsinistro").Value = dteData.DateTime
-        cmd1.Parameters("pnaturezasinistro").Value = cmbNatureza.EditValue
-        cmd1.Parameters("pavisosinistro").Value = txtAviso.Text
-        cmd1.Parameters("pvistoriasinistro").Value = txtVistoria.Text
-        cmd1.Parameters("pobssinistro").Value = txtObs.Text
-        cmd1.Parameters("pdtaviso").Value = dteAviso.DateTime
-        cmd1.Parameters("phorasinistro").Value = timeSinistro.Text
-        cmd1.Parameters("pnumerobo").Value = txtNumeroBO.Text
-        cmd1.Parameters("plocalbo").Value = txtLocalBO.Text
+        cmd_processo.Parameters("pstatus").Value = cmbStatus.EditValue
+        cmd_processo.Parameters("pchaveproposta").Value = wn_chavepropostasinistro
+        cmd_processo.Parameters("pchaveitem").Value = wn_chaveitemsinistro
+        cmd_processo.Parameters("pdtsinistro").Value = dteData.DateTime
+        cmd_processo.Parameters("pnaturezasinistro").Value = cmbNatureza.EditValue
+        cmd_processo.Parameters("pavisosinistro").Value = txtAviso.Text
+        cmd_processo.Parameters("pvistoriasinistro").Value = txtVistoria.Text
+        cmd_processo.Parameters("pobssinistro").Value = txtObs.Text
+        cmd_processo.Parameters("pdtaviso").Value = dteAviso.DateTime
+        cmd_processo.Parameters("phorasinistro").Value = timeSinistro.Text
+        cmd_processo.Parameters("pnumerobo").Value = txtNumeroBO.Text
+        cmd_processo.Parameters("plocalbo").Value = txtLocalBO.Text
         Select Case True
             Case optCulpadoSegurado.Checked = True
-                cmd1.Parameters("poptculpado").Value = "S"
+                cmd_processo.Parameters("poptculpado").Value = "S"
             Case optCulpadoTerceiro.Checked = True
-                cmd1.Parameters("poptculpado").Value = "T"
+                cmd_processo.Parameters("poptculpado").Value = "T"
             Case optCulpadoIndefinido.Checked = True
-                cmd1.Parameters("poptculpado").Value = "I"
+                cmd_processo.Parameters("poptculpado").Value = "I"
         End Select
         Select Case True
             Case optGuinchoNao.Checked = True
-                cmd1.Parameters("poptguincho").Value = "N"
+                cmd_processo.Parameters("poptguincho").Value = "N"
             Case optGuinchoCia.Checked = True
-                cmd1.Parameters("poptguincho").Value = "C"
+                cmd_processo.Parameters("poptguincho").Value = "C"
             Case optGuinchoParticular.Checked = True
-                cmd1.Parameters("poptguincho").Value = "P"
+                cmd_processo.Parameters("poptguincho").Value = "P"
         End Select
-        cmd1.Parameters("plocalsinistro").Value = txtLocalSinistro.Text
-        cmd1.Parameters("pdescrsinistro").Value = txtDescricaoSinistro.Text
-        cmd1.Parameters("pdanossinistro").Value = txtDanosSinistro.Text
-        cmd1.Parameters("pco_codrelacao").Value = cmbRelacao.EditValue
-        cmd1.Parameters("pco_nome").Value = txtCondutor.Text
-        cmd1.Parameters("pco_cnh").Value = txtCNH.Text
+        cmd_processo.Parameters("plocalsinistro").Value = txtLocalSinistro.Text
+        cmd_processo.Parameters("pdescrsinistro").Value = txtDescricaoSinistro.Text
+        cmd_processo.Parameters("pdanossinistro").Value = txtDanosSinistro.Text
+        cmd_processo.Parameters("pco_codrelacao").Value = cmbRelacao.EditValue
+        cmd_processo.Parameters("pco_nome").Value = txtCondutor.Text
+        cmd_processo.Parameters("pco_cnh").Value = txtCNH.Text
         ' An empty date editor is stored as NULL, not as a default date.
         If dteCNH.EditValue = Nothing Then
-            cmd1.Parameters("pco_validade").Value = System.DBNull.Value
+            cmd_processo.Parameters("pco_validade").Value = System.DBNull.Value
         Else
-            cmd1.Parameters("pco_validade").Value = dteCNH.DateTime
+            cmd_processo.Parameters("pco_validade").Value = dteCNH.DateTime
         End If
-        cmd1.Parameters("pco_categoria").Value = txtCategoria.Text
+        cmd_processo.Parameters("pco_categoria").Value = txtCategoria.Text
         If dteNascimento.EditValue = Nothing Then
-            cmd1.Parameters("pco_nascimento").Value = System.DBNull.Value
+            cmd_processo.Parameters("pco_nascimento").Value = System.DBNull.Value
         Else
-            cmd1.Parameters("pco_nascimento").Value = dteNascimento.DateTime
+            cmd_processo.Parameters("pco_nascimento").Value = dteNascimento.DateTime
         End If
-        cmd1.Parameters("pco_ecivil").Value = cmbEcivil.EditValue
+        cmd_processo.Parameters("pco_ecivil").Value = cmbEcivil.EditValue
         ' Any state other than the masculine option checked is stored as "F".
-        cmd1.Parameters("pco_sexo").Value = IIf(optMasculino.Checked = True, "M", "F")
-        cmd1.Parameters("pco_fones").Value = txtFonesCondutor.Text
-        cmd1.Parameters("pcodoficina").Value = cmbOficinas.EditValue
-        cmd1.Parameters("pcontatooficina").Value = txtContatoOficina.Text
+        cmd_processo.Parameters("pco_sexo").Value = IIf(optMasculino.Checked = True, "M", "F")
+        cmd_processo.Parameters("pco_fones").Value = txtFonesCondutor.Text
+        cmd_processo.Parameters("pcodoficina").Value = cmbOficinas.EditValue
+        cmd_processo.Parameters("pcontatooficina").Value = txtContatoOficina.Text
         ' Stored codes are 0 for the insured's option, 1 for the third party's and 2 for no
         ' indemnity.
         Select Case True
             Case optAPSegurado.Checked = True
-                cmd1.Parameters("pimpactobonus").Value = 0
+                cmd_processo.Parameters("pimpactobonus").Value = 0
             Case optAPTerceiro.Checked = True
-                cmd1.Parameters("pimpactobonus").Value = 1
+                cmd_processo.Parameters("pimpactobonus").Value = 1
             Case optSemIndenizacao.Checked = True
-                cmd1.Parameters("pimpactobonus").Value = 2
+                cmd_processo.Parameters("pimpactobonus").Value = 2
         End Select
-        cmd1.Parameters("pnumdoc").Value = txtNumdoc.Text
+        cmd_processo.Parameters("pnumdoc").Value = txtNumdoc.Text
         ' As with the other dates, an empty issue date is stored as NULL.
-        cmd1.Parameters("pemissaorg").Value = IIf(dteEmissaoRG.EditValue = Nothing, System.DBNull.Value, dteEmissaoRG.DateTime)
-        cmd1.Parameters("porgaorg").Value = txtOrgaodoc.Text
-        cmd1.Parameters("pmskcpf").Value = mskCPF.Text
+        cmd_processo.Parameters("pemissaorg").Value = IIf(dteEmissaoRG.EditValue = Nothing, System.DBNull.Value, dteEmissaoRG.DateTime)
+        cmd_processo.Parameters("porgaorg").Value = txtOrgaodoc.Text
+        cmd_processo.Parameters("pmskcpf").Value = mskCPF.Text
 
         ' With no address rows, zero and empty strings are stored so the address columns are never
         ' left unset. Otherwise the first address row is copied.
         If GridView4.RowCount = 0 Then
-            cmd1.Parameters("pcodtipoendereco").Value = 0
-            cmd1.Parameters("pcep").Value = ""
-            cmd1.Parameters("ptipologradouro").Value = ""
-            cmd1.Parameters("plogradouro").Value = ""
-            cmd1.Parameters("pnumero").Value = ""
-            cmd1.Parameters("pcomplemento").Value = ""
-            cmd1.Parameters("pbairro").Value = ""
-            cmd1.Parameters("pcidade").Value = ""
-            cmd1.Parameters("pestado").Value = ""
+            cmd_processo.Parameters("pcodtipoendereco").Value = 0
+            cmd_processo.Parameters("pcep").Value = ""
+            cmd_processo.Parameters("ptipologradouro").Value = ""
+            cmd_processo.Parameters("plogradouro").Value = ""
+            cmd_processo.Parameters("pnumero").Value = ""
+            cmd_processo.Parameters("pcomplemento").Value = ""
+            cmd_processo.Parameters("pbairro").Value = ""
+            cmd_processo.Parameters("pcidade").Value = ""
+            cmd_processo.Parameters("pestado").Value = ""
         Else
             With DsetCliente.enderecoscliente.Rows(0)
-                cmd1.Parameters("pcodtipoendereco").Value = .Item("codtipoendereco")
-                cmd1.Parameters("pcep").Value = .Item("cep")
-                cmd1.Parameters("ptipologradouro").Value = .Item("tipologradouro")
-                cmd1.Parameters("plogradouro").Value = .Item("logradouro")
-                cmd1.Parameters("pnumero").Value = .Item("numero")
-                cmd1.Parameters("pcomplemento").Value = .Item("complemento")
-                cmd1.Parameters("pbairro").Value = .Item("bairro")
-                cmd1.Parameters("pcidade").Value = .Item("cidade")
-                cmd1.Parameters("pestado").Value = .Item("estado")
+                cmd_processo.Parameters("pcodtipoendereco").Value = .Item("codtipoendereco")
+                cmd_processo.Parameters("pcep").Value = .Item("cep")
+                cmd_processo.Parameters("ptipologradouro").Value = .Item("tipologradouro")
+                cmd_processo.Parameters("plogradouro").Value = .Item("logradouro")
+                cmd_processo.Parameters("pnumero").Value = .Item("numero")
+                cmd_processo.Parameters("pcomplemento").Value = .Item("complemento")
+                cmd_processo.Parameters("pbairro").Value = .Item("bairro")
+                cmd_processo.Parameters("pcidade").Value = .Item("cidade")
+                cmd_processo.Parameters("pestado").Value = .Item("estado")
             End With
         End If
 
         If wc_auxoperacao = "A" Then
-            cmd1.Parameters("pchavesinistro").Value = wn_chavesinistro
+            cmd_processo.Parameters("pchavesinistro").Value = wn_chavesinistro
         End If
 
 
         ' On an update the claim's coverages are deleted and then re-inserted from the grid, so
         ' rows the user cleared disappear.
-        Dim cmd3 As New OleDbCommand
-        cmd3.Connection = cn
-        cmd3.CommandText = "delete from sinistro_prejuizo where chavesinistro=@pchavesinistro"
-        cmd3.Parameters.Add("pchavesinistro", OleDbType.Integer)
-        cmd3.Parameters("pchavesinistro").Value = wn_chavesinistro
+        Dim cmd_excprejuizo As New OleDbCommand
+        cmd_excprejuizo.Connection = cn
+        cmd_excprejuizo.CommandText = "delete from sinistro_prejuizo where chavesinistro=@pchavesinistro"
+        cmd_excprejuizo.Parameters.Add("pchavesinistro", OleDbType.Integer)
+        cmd_excprejuizo.Parameters("pchavesinistro").Value = wn_chavesinistro
 
-        Dim cmd4 As New OleDbCommand
-        cmd4.Connection = cn
-        cmd4.CommandText = "insert into sinistro_prejuizo (chavesinistro,codramo,chaveitem,chavecobertura,sinistro,franquia,prejuizo) values (@pchavesinistro,@pcodramo,@pchaveitem,@pchavecobertura,@psinistro,@pfranquia,@pprejuizo)"
-        cmd4.Parameters.Add("pchavesinistro", OleDbType.Integer)
-        cmd4.Parameters.Add("pcodramo", OleDbType.Integer)
-        cmd4.Parameters.Add("pchaveitem", OleDbType.Integer)
-        cmd4.Parameters.Add("pchavecobertura", OleDbType.Integer)
-        cmd4.Parameters.Add("psinistro", OleDbType.Integer)
-        cmd4.Parameters.Add("pfranquia", OleDbType.Single)
-        cmd4.Parameters.Add("pprejuizo", OleDbType.Double)
+        Dim cmd_insprejuizo As New OleDbCommand
+        cmd_insprejuizo.Connection = cn
+        cmd_insprejuizo.CommandText = "insert into sinistro_prejuizo (chavesinistro,codramo,chaveitem,chavecobertura,sinistro,franquia,prejuizo) values (@pchavesinistro,@pcodramo,@pchaveitem,@pchavecobertura,@psinistro,@pfranquia,@pprejuizo)"
+        cmd_insprejuizo.Parameters.Add("pchavesinistro", OleDbType.Integer)
+        cmd_insprejuizo.Parameters.Add("pcodramo", OleDbType.Integer)
+        cmd_insprejuizo.Parameters.Add("pchaveitem", OleDbType.Integer)
+        cmd_insprejuizo.Parameters.Add("pchavecobertura", OleDbType.Integer)
+        cmd_insprejuizo.Parameters.Add("psinistro", OleDbType.Integer)
+        cmd_insprejuizo.Parameters.Add("pfranquia", OleDbType.Single)
+        cmd_insprejuizo.Parameters.Add("pprejuizo", OleDbType.Double)
 
         ' This is only used on insert, to read back the key of the claim just written.
-        Dim cmd2 As New OleDbCommand
-        cmd2.Connection = cn
-        cmd2.CommandText = "select @@identity"
+        Dim cmd_identity As New OleDbCommand
+        cmd_identity.Connection = cn
+        cmd_identity.CommandText = "select @@identity"
 
-        Dim cmd5 As New OleDbCommand
-        cmd5.Connection = cn
-        cmd5.CommandText = "insert into sinistro_terceiros (chavesinistro,nome,veiculo,fones,codcor,placa,codseg,descricao,danos,codoficina,contato,aviso,status) values (@pchavesinistro,@pnome,@pveiculo,@pfones,@pcodcor,@pplaca,@pcodseg,@pdescricao,@pdanos,@pcodoficina,@pcontato,@paviso,@pstatus)"
-        cmd5.Parameters.Add("pchavesinistro", OleDbType.Integer)
-        cmd5.Parameters.Add("pnome", OleDbType.VarChar)
-        cmd5.Parameters.Add("pveiculo", OleDbType.VarChar)
-        cmd5.Parameters.Add("pfones", OleDbType.VarChar)
-        cmd5.Parameters.Add("pcodcor", OleDbType.Integer)
-        cmd5.Parameters.Add("pplaca", OleDbType.VarChar)
-        cmd5.Parameters.Add("pcodseg", OleDbType.Integer)
-        cmd5.Parameters.Add("pdescricao", OleDbType.VarChar)
-        cmd5.Parameters.Add("pdanos", OleDbType.VarChar)
-        cmd5.Parameters.Add("pcodoficina", OleDbType.Integer)
-        cmd5.Parameters.Add("pcontato", OleDbType.VarChar)
-        cmd5.Parameters.Add("paviso", OleDbType.VarChar)
-        cmd5.Parameters.Add("pstatus", OleDbType.Integer)
+        Dim cmd_insterceiros As New OleDbCommand
+        cmd_insterceiros.Connection = cn
+        cmd_insterceiros.CommandText = "insert into sinistro_terceiros (chavesinistro,nome,veiculo,fones,codcor,placa,codseg,descricao,danos,codoficina,contato,aviso,status) values (@pchavesinistro,@pnome,@pveiculo,@pfones,@pcodcor,@pplaca,@pcodseg,@pdescricao,@pdanos,@pcodoficina,@pcontato,@paviso,@pstatus)"
+        cmd_insterceiros.Parameters.Add("pchavesinistro", OleDbType.Integer)
+        cmd_insterceiros.Parameters.Add("pnome", OleDbType.VarChar)
+        cmd_insterceiros.Parameters.Add("pveiculo", OleDbType.VarChar)
+        cmd_insterceiros.Parameters.Add("pfones", OleDbType.VarChar)
+        cmd_insterceiros.Parameters.Add("pcodcor", OleDbType.Integer)
+        cmd_insterceiros.Parameters.Add("pplaca", OleDbType.VarChar)
+        cmd_insterceiros.Parameters.Add("pcodseg", OleDbType.Integer)
+        cmd_insterceiros.Parameters.Add("pdescricao", OleDbType.VarChar)
+        cmd_insterceiros.Parameters.Add("pdanos", OleDbType.VarChar)
+        cmd_insterceiros.Parameters.Add("pcodoficina", OleDbType.Integer)
+        cmd_insterceiros.Parameters.Add("pcontato", OleDbType.VarChar)
+        cmd_insterceiros.Parameters.Add("paviso", OleDbType.VarChar)
+        cmd_insterceiros.Parameters.Add("pstatus", OleDbType.Integer)
 
         ' As with coverages, an update replaces all third parties instead of matching rows one by
         ' one.
-        Dim cmd6 As New OleDbCommand
-        cmd6.Connection = cn
-        cmd6.CommandText = "delete from sinistro_terceiros where chavesinistro=@pchavesinistro"
-        cmd6.Parameters.Add("pchavesinistro", OleDbType.Integer)
-        cmd6.Parameters("pchavesinistro").Value = wn_chavesinistro
+        Dim cmd_excterceiros As New OleDbCommand
+        cmd_excterceiros.Connection = cn
+        cmd_excterceiros.CommandText = "delete from sinistro_terceiros where chavesinistro=@pchavesinistro"
+        cmd_excterceiros.Parameters.Add("pchavesinistro", OleDbType.Integer)
+        cmd_excterceiros.Parameters("pchavesinistro").Value = wn_chavesinistro
 
         Try
             abrir_cn()
@@ -242,24 +242,24 @@ Partial Public Class frmAberturaSinistro
         ' Transaction is set.
         Dim tran As OleDb.OleDbTransaction
         tran = cn.BeginTransaction
-        cmd1.Transaction = tran
-        cmd2.Transaction = tran
-        cmd5.Transaction = tran
-        cmd6.Transaction = tran
-        cmd3.Transaction = tran
-        cmd4.Transaction = tran
+        cmd_processo.Transaction = tran
+        cmd_identity.Transaction = tran
+        cmd_insterceiros.Transaction = tran
+        cmd_excterceiros.Transaction = tran
+        cmd_excprejuizo.Transaction = tran
+        cmd_insprejuizo.Transaction = tran
         Try
             ' The header is written first so that child rows can use its key. On insert the key is
             ' read after the insert. On update the old children are removed before new ones are
             ' added.
-            cmd1.ExecuteNonQuery()
+            cmd_processo.ExecuteNonQuery()
             If wc_auxoperacao = "A" Then
-                cmd6.ExecuteNonQuery()
-                cmd3.ExecuteNonQuery()
+                cmd_excterceiros.ExecuteNonQuery()
+                cmd_excprejuizo.ExecuteNonQuery()
             Else
                 ' This takes the key generated by this connection's insert, read inside the same
                 ' transaction right after the insert.
-                wn_chavesinistro = cmd2.ExecuteScalar
+                wn_chavesinistro = cmd_identity.ExecuteScalar
             End If
 
             Dim i As Integer
@@ -267,15 +267,15 @@ Partial Public Class frmAberturaSinistro
                 ' A coverage is saved if it is marked affected or has a nonzero loss or
                 ' deductible. Rows with all three empty are dropped.
                 If DsSinistro.coberturas.Rows(i).Item("afetada") = True Or DsSinistro.coberturas.Rows(i).Item("prejuizo") <> 0 Or DsSinistro.coberturas.Rows(i).Item("franquia") <> 0 Then
-                    cmd4.Parameters("pchavesinistro").Value = wn_chavesinistro
-                    cmd4.Parameters("pcodramo").Value = DsSinistro.coberturas.Rows(i).Item("codramo")
-                    cmd4.Parameters("pchaveitem").Value = DsSinistro.coberturas.Rows(i).Item("chaveitem")
-                    cmd4.Parameters("pchavecobertura").Value = DsSinistro.coberturas.Rows(i).Item("chavecobertura")
+                    cmd_insprejuizo.Parameters("pchavesinistro").Value = wn_chavesinistro
+                    cmd_insprejuizo.Parameters("pcodramo").Value = DsSinistro.coberturas.Rows(i).Item("codramo")
+                    cmd_insprejuizo.Parameters("pchaveitem").Value = DsSinistro.coberturas.Rows(i).Item("chaveitem")
+                    cmd_insprejuizo.Parameters("pchavecobertura").Value = DsSinistro.coberturas.Rows(i).Item("chavecobertura")
                     ' The sinistro column stores the affected flag as 1 or 0.
-                    cmd4.Parameters("psinistro").Value = IIf(DsSinistro.coberturas.Rows(i).Item("afetada") = True, 1, 0)
-                    cmd4.Parameters("pfranquia").Value = DsSinistro.coberturas.Rows(i).Item("franquia")
-                    cmd4.Parameters("pprejuizo").Value = DsSinistro.coberturas.Rows(i).Item("prejuizo")
-                    cmd4.ExecuteNonQuery()
+                    cmd_insprejuizo.Parameters("psinistro").Value = IIf(DsSinistro.coberturas.Rows(i).Item("afetada") = True, 1, 0)
+                    cmd_insprejuizo.Parameters("pfranquia").Value = DsSinistro.coberturas.Rows(i).Item("franquia")
+                    cmd_insprejuizo.Parameters("pprejuizo").Value = DsSinistro.coberturas.Rows(i).Item("prejuizo")
+                    cmd_insprejuizo.ExecuteNonQuery()
                 End If
             Next
 
@@ -283,20 +283,20 @@ Partial Public Class frmAberturaSinistro
             ' Every third-party row in the dataset is inserted under the claim key, whatever its
             ' state in the grid.
             For Each row_sinterceiros In DsSinistro.sinistro_terceiros1.Rows
-                cmd5.Parameters("pchavesinistro").Value = wn_chavesinistro
-                cmd5.Parameters("pnome").Value = row_sinterceiros.Item("nome")
-                cmd5.Parameters("pveiculo").Value = row_sinterceiros.Item("veiculo")
-                cmd5.Parameters("pfones").Value = row_sinterceiros.Item("fones")
-                cmd5.Parameters("pcodcor").Value = row_sinterceiros.Item("codcor")
-                cmd5.Parameters("pplaca").Value = row_sinterceiros.Item("placa")
-                cmd5.Parameters("pcodseg").Value = row_sinterceiros.Item("codseg")
-                cmd5.Parameters("pdescricao").Value = row_sinterceiros.Item("descricao")
-                cmd5.Parameters("pdanos").Value = row_sinterceiros.Item("danos")
-                cmd5.Parameters("pcodoficina").Value = row_sinterceiros.Item("codoficina")
-                cmd5.Parameters("pcontato").Value = row_sinterceiros.Item("contato")
-                cmd5.Parameters("paviso").Value = row_sinterceiros.Item("aviso")
-                cmd5.Parameters("pstatus").Value = row_sinterceiros.Item("status")
-                cmd5.ExecuteNonQuery()
+                cmd_insterceiros.Parameters("pchavesinistro").Value = wn_chavesinistro
+                cmd_insterceiros.Parameters("pnome").Value = row_sinterceiros.Item("nome")
+                cmd_insterceiros.Parameters("pveiculo").Value = row_sinterceiros.Item("veiculo")
+                cmd_insterceiros.Parameters("pfones").Value = row_sinterceiros.Item("fones")
+                cmd_insterceiros.Parameters("pcodcor").Value = row_sinterceiros.Item("codcor")
+                cmd_insterceiros.Parameters("pplaca").Value = row_sinterceiros.Item("placa")
+                cmd_insterceiros.Parameters("pcodseg").Value = row_sinterceiros.Item("codseg")
+                cmd_insterceiros.Parameters("pdescricao").Value = row_sinterceiros.Item("descricao")
+                cmd_insterceiros.Parameters("pdanos").Value = row_sinterceiros.Item("danos")
+                cmd_insterceiros.Parameters("pcodoficina").Value = row_sinterceiros.Item("codoficina")
+                cmd_insterceiros.Parameters("pcontato").Value = row_sinterceiros.Item("contato")
+                cmd_insterceiros.Parameters("paviso").Value = row_sinterceiros.Item("aviso")
+                cmd_insterceiros.Parameters("pstatus").Value = row_sinterceiros.Item("status")
+                cmd_insterceiros.ExecuteNonQuery()
             Next
 
             ' The commit happens before wl_confirma is set, so the caller only sees a confirmation
