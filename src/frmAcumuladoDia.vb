@@ -256,7 +256,7 @@ consulta:
         Return True
     End Function
     Function carrega_grid_filtro()
-        Dim r0 As DataRow
+        Dim dr As DataRow
         Dim i As Integer
 
         dbg.Rows.Clear()
@@ -265,17 +265,17 @@ consulta:
 
 
         For i = 0 To ds.Tables("cabpagar").Rows.Count - 1
-            r0 = ds.Tables("cabpagar").Rows(i)
+            dr = ds.Tables("cabpagar").Rows(i)
             ' Grid row i matches result row i because the grid was just cleared and users cannot
             ' add rows.
             dbg.Rows.Add()
-            dbg.Item("valor", i).Value = Format(r0("totaldia"), "###,##0.00")
-            dbg.Item("vencimento", i).Value = formatdate(CDate(r0("dtvenc")))
+            dbg.Item("valor", i).Value = Format(dr("totaldia"), "###,##0.00")
+            dbg.Item("vencimento", i).Value = formatdate(CDate(dr("dtvenc")))
             ' Rows come in ascending due-date order, so each Acumulado value is the sum up to that
             ' day. Daily totals of 100.00 and 50.00 give 100.00 and 150.00.
-            wn_tot = wn_tot + r0("totaldia")
+            wn_tot = wn_tot + dr("totaldia")
             dbg.Item("acumulado", i).Value = Format(wn_tot, "###,##0.00")
-            r0 = Nothing
+            dr = Nothing
         Next
 
         Return True
