@@ -60,14 +60,14 @@ Public Class frmAgendaTelefone
         If GridView1.FocusedRowHandle < 0 Then Exit Sub
         With SfdbDataSet.tel_cab.Rows(wn_linhadev(GridView1))
             If MsgBox("Pode excluir o contato " & Trim(.Item("nome").ToString) & " ?", MsgBoxStyle.YesNo, "Excluir") = MsgBoxResult.No Then Exit Sub
-            Dim cmd As New OleDbCommand With {.Connection = cn, .CommandText = "delete from tel_det where chcabtel=@pchcabtel"}
-            Dim cmd2 As New OleDbCommand With {.Connection = cn, .CommandText = "delete from tel_cab where chcabtel=@pchcabtel"}
-            cmd.Parameters.Add("pchcabtel", OleDbType.Integer).Value = .Item("chcabtel")
-            cmd2.Parameters.Add("pchcabtel", OleDbType.Integer).Value = .Item("chcabtel")
+            Dim cmddet As New OleDbCommand With {.Connection = cn, .CommandText = "delete from tel_det where chcabtel=@pchcabtel"}
+            Dim cmdcab As New OleDbCommand With {.Connection = cn, .CommandText = "delete from tel_cab where chcabtel=@pchcabtel"}
+            cmddet.Parameters.Add("pchcabtel", OleDbType.Integer).Value = .Item("chcabtel")
+            cmdcab.Parameters.Add("pchcabtel", OleDbType.Integer).Value = .Item("chcabtel")
             Try
                 abrir_cn()
-                cmd.ExecuteNonQuery()
-                cmd2.ExecuteNonQuery()
+                cmddet.ExecuteNonQuery()
+                cmdcab.ExecuteNonQuery()
                 cn.Close()
             Catch ex As Exception
                 erro_comum()
