@@ -158,7 +158,7 @@ Public Class frmAnual
         Return True
     End Function
     Public Function carrega_grid_grupos()
-        Dim w_estilo1, w_estilo2 As DataGridViewCellStyle
+        Dim w_estilo1 As DataGridViewCellStyle
         Dim w_row As DataRow
         Dim i, j, k As Integer
 
@@ -169,10 +169,6 @@ Public Class frmAnual
             .BackColor = Color.CadetBlue
             .Font = New Font("Tahoma", 8)
             .ForeColor = Color.White
-        End With
-        w_estilo2 = New DataGridViewCellStyle
-        With w_estilo2
-            .BackColor = Color.PaleGoldenrod
         End With
         ' Grid layout rule: each group row has codconta = "" and is followed by its account rows,
         ' which carry a codconta key. Filling, totals and printing all tell group rows from
