@@ -158,14 +158,14 @@ Public Class frmAnual
         Return True
     End Function
     Public Function carrega_grid_grupos()
-        Dim w_estilo1 As DataGridViewCellStyle
+        Dim w_estilogrupo As DataGridViewCellStyle
         Dim w_row As DataRow
         Dim i, j, k As Integer
 
         dbg.Rows.Clear()
 
-        w_estilo1 = New DataGridViewCellStyle
-        With w_estilo1
+        w_estilogrupo = New DataGridViewCellStyle
+        With w_estilogrupo
             .BackColor = Color.CadetBlue
             .Font = New Font("Tahoma", 8)
             .ForeColor = Color.White
@@ -184,7 +184,7 @@ Public Class frmAnual
             ' columns current throws, so the loop must not reach them.
             For i = 0 To 13
                 dbg.CurrentCell = dbg.Item(i, dbg.Rows.Count - 1)
-                dbg.CurrentCell.Style = w_estilo1
+                dbg.CurrentCell.Style = w_estilogrupo
             Next
             If optContas.Checked = True Then
                 For k = 0 To ds.Tables("contas").Rows.Count - 1
