@@ -126,16 +126,16 @@ Public Class frmArqDigitalEmail
 
 
     Function carrega_email()
-        Dim wk_cmd As New OleDbCommand
-        wk_cmd.Connection = VariaveisPublicas.cn
-        wk_cmd.CommandText = "select logoe,nomeassi from produtores where codprod=@pcodprod"
-        wk_cmd.Parameters.Add("pcodprod", OleDbType.Integer)
-        wk_cmd.Parameters("pcodprod").Value = "1"
+        Dim wk_cmdcorretora As New OleDbCommand
+        wk_cmdcorretora.Connection = VariaveisPublicas.cn
+        wk_cmdcorretora.CommandText = "select logoe,nomeassi from produtores where codprod=@pcodprod"
+        wk_cmdcorretora.Parameters.Add("pcodprod", OleDbType.Integer)
+        wk_cmdcorretora.Parameters("pcodprod").Value = "1"
 
-        Dim wk_cmd2 As New OleDbCommand
-        wk_cmd2.Connection = VariaveisPublicas.cn
-        wk_cmd2.CommandText = "select logoe,nomeassi from produtores where codprod=@pcodprod"
-        wk_cmd2.Parameters.Add("pcodprod", OleDbType.Integer)
+        Dim wk_cmdprodutor As New OleDbCommand
+        wk_cmdprodutor.Connection = VariaveisPublicas.cn
+        wk_cmdprodutor.CommandText = "select logoe,nomeassi from produtores where codprod=@pcodprod"
+        wk_cmdprodutor.Parameters.Add("pcodprod", OleDbType.Integer)
 
         Dim wk_cmdemailprod As New OleDbCommand
         wk_cmdemailprod.Connection = VariaveisPublicas.cn
@@ -163,24 +163,24 @@ Public Class frmArqDigitalEmail
         wk_cmdnome.CommandText = "select nome from clientes where codcli=@pcocli"
         wk_cmdnome.Parameters.Add("pcodcli", OleDbType.Integer)
 
-        Dim wk_cmd4_porproposta As New OleDbCommand
-        wk_cmd4_porproposta.Connection = VariaveisPublicas.cn
-        wk_cmd4_porproposta.CommandText = "select seg_pasta.codcli from seg_proposta " & _
+        Dim wk_cmdcliproposta As New OleDbCommand
+        wk_cmdcliproposta.Connection = VariaveisPublicas.cn
+        wk_cmdcliproposta.CommandText = "select seg_pasta.codcli from seg_proposta " & _
                                           "inner join seg_pasta on " & _
                                           "seg_proposta.chavepasta=seg_pasta.chavepasta " & _
                                           "where seg_proposta.chaveproposta=@pchaveproposta"
-        wk_cmd4_porproposta.Parameters.Add("pchaveproposta", OleDbType.Integer)
+        wk_cmdcliproposta.Parameters.Add("pchaveproposta", OleDbType.Integer)
 
-        Dim wk_cmd4 As New OleDbCommand
-        wk_cmd4.Connection = VariaveisPublicas.cn
-        wk_cmd4.CommandText = "select codprod from seg_proposta " & _
+        Dim wk_cmdprodproposta As New OleDbCommand
+        wk_cmdprodproposta.Connection = VariaveisPublicas.cn
+        wk_cmdprodproposta.CommandText = "select codprod from seg_proposta " & _
                                           "where chaveproposta=@pchaveproposta"
-        wk_cmd4.Parameters.Add("pchaveproposta", OleDbType.Integer)
+        wk_cmdprodproposta.Parameters.Add("pchaveproposta", OleDbType.Integer)
 
-        Dim wk_cmd5 As New OleDbCommand
-        wk_cmd5.Connection = VariaveisPublicas.cn
-        wk_cmd5.CommandText = "select produtor from clientes where codcli=@pcodcli"
-        wk_cmd5.Parameters.Add("pcodcli", OleDbType.Integer)
+        Dim wk_cmdprodcli As New OleDbCommand
+        wk_cmdprodcli.Connection = VariaveisPublicas.cn
+        wk_cmdprodcli.CommandText = "select produtor from clientes where codcli=@pcodcli"
+        wk_cmdprodcli.Parameters.Add("pcodcli", OleDbType.Integer)
 
         Abrir_cn()
 
@@ -194,9 +194,9 @@ Public Class frmArqDigitalEmail
         Select Case VariaveisPublicas.wn_digitalorigem
 
             Case 30, 100 'cliente ou clm
-                wk_cmd5.Parameters("pcodcli").Value = VariaveisPublicas.wn_digitalcodorigem
+                wk_cmdprodcli.Parameters("pcodcli").Value = VariaveisPublicas.wn_digitalcodorigem
                 ' ExecuteScalar with no row gives Nothing, which converts to 0 here.
-                wk_codprod = wk_cmd5.ExecuteScalar
+                wk_codprod = wk_cmdprodcli.ExecuteScalar
 
                 wk_cmdemailcli.Parameters("pcodcli").Value = VariaveisPublicas.wn_digitalcodorigem
                 Dim wr_dr As OleDbDataReader = wk_cmdemailcli.ExecuteReader
@@ -214,11 +214,11 @@ Public Class frmArqDigitalEmail
 
             Case 31 'cliente, seguro
 
-                wk_cmd4.Parameters("pchaveproposta").Value = VariaveisPublicas.wn_digitalcodorigem
-                wk_codprod = wk_cmd4.ExecuteScalar
+                wk_cmdprodproposta.Parameters("pchaveproposta").Value = VariaveisPublicas.wn_digitalcodorigem
+                wk_codprod = wk_cmdprodproposta.ExecuteScalar
 
-                wk_cmd4_porproposta.Parameters("pchaveproposta").Value = VariaveisPublicas.wn_digitalcodorigem
-                Dim wn_codcli As Integer = wk_cmd4_porproposta.ExecuteScalar
+                wk_cmdcliproposta.Parameters("pchaveproposta").Value = VariaveisPublicas.wn_digitalcodorigem
+                Dim wn_codcli As Integer = wk_cmdcliproposta.ExecuteScalar
 
                 wk_cmdemailcli.Parameters("pcodcli").Value = wn_codcli
                 Dim wr_dr As OleDbDataReader = wk_cmdemailcli.ExecuteReader
@@ -248,13 +248,13 @@ Public Class frmArqDigitalEmail
 
         wr_dr2.Close()
 
-        wk_cmd2.Parameters("pcodprod").Value = wk_codprod
+        wk_cmdprodutor.Parameters("pcodprod").Value = wk_codprod
 
         wc_LogoAssinaturaCorretora = ""
         wc_NomeAssinaturaCorretora = ""
-        ' wk_cmd always reads producer 1 and uses that row as the brokerage's logo and signature
-        ' name. wk_cmd2 reads the resolved producer.
-        wr_dr2 = wk_cmd.ExecuteReader
+        ' wk_cmdcorretora always reads producer 1 and uses that row as the brokerage's logo and signature
+        ' name. wk_cmdprodutor reads the resolved producer.
+        wr_dr2 = wk_cmdcorretora.ExecuteReader
         If wr_dr2.Read Then
             If Not IsDBNull(wr_dr2.GetValue(0)) Then
                 wc_LogoAssinaturaCorretora = wr_dr2.GetString(0)
@@ -267,7 +267,7 @@ Public Class frmArqDigitalEmail
         wc_NomeAssinaturaProdutor = ""
 
 
-        wr_dr2 = wk_cmd2.ExecuteReader
+        wr_dr2 = wk_cmdprodutor.ExecuteReader
 
         If wr_dr2.Read Then
             If Not IsDBNull(wr_dr2.GetValue(0)) Then
