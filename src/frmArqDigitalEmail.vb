@@ -238,15 +238,15 @@ Public Class frmArqDigitalEmail
 
         wk_cmdemailprod.Parameters("pcodprod").Value = wk_codprod
 
-        Dim wr_dr2 As OleDbDataReader = wk_cmdemailprod.ExecuteReader
+        Dim wr_drprod As OleDbDataReader = wk_cmdemailprod.ExecuteReader
 
-        If wr_dr2.Read Then
-            If Not IsDBNull(wr_dr2.GetValue(0)) Then
-                wc_EmailProdutor = wr_dr2.GetString(0)
+        If wr_drprod.Read Then
+            If Not IsDBNull(wr_drprod.GetValue(0)) Then
+                wc_EmailProdutor = wr_drprod.GetString(0)
             End If
         End If
 
-        wr_dr2.Close()
+        wr_drprod.Close()
 
         wk_cmdprodutor.Parameters("pcodprod").Value = wk_codprod
 
@@ -254,45 +254,45 @@ Public Class frmArqDigitalEmail
         wc_NomeAssinaturaCorretora = ""
         ' wk_cmdcorretora always reads producer 1 and uses that row as the brokerage's logo and signature
         ' name. wk_cmdprodutor reads the resolved producer.
-        wr_dr2 = wk_cmdcorretora.ExecuteReader
-        If wr_dr2.Read Then
-            If Not IsDBNull(wr_dr2.GetValue(0)) Then
-                wc_LogoAssinaturaCorretora = wr_dr2.GetString(0)
-                wc_NomeAssinaturaCorretora = wr_dr2.GetString(1)
+        wr_drprod = wk_cmdcorretora.ExecuteReader
+        If wr_drprod.Read Then
+            If Not IsDBNull(wr_drprod.GetValue(0)) Then
+                wc_LogoAssinaturaCorretora = wr_drprod.GetString(0)
+                wc_NomeAssinaturaCorretora = wr_drprod.GetString(1)
             End If
         End If
-        wr_dr2.Close()
+        wr_drprod.Close()
 
         wc_LogoAssinaturaProdutor = ""
         wc_NomeAssinaturaProdutor = ""
 
 
-        wr_dr2 = wk_cmdprodutor.ExecuteReader
+        wr_drprod = wk_cmdprodutor.ExecuteReader
 
-        If wr_dr2.Read Then
-            If Not IsDBNull(wr_dr2.GetValue(0)) Then
-                wc_LogoAssinaturaProdutor = wr_dr2.GetString(0)
-                wc_NomeAssinaturaProdutor = wr_dr2.GetString(1)
+        If wr_drprod.Read Then
+            If Not IsDBNull(wr_drprod.GetValue(0)) Then
+                wc_LogoAssinaturaProdutor = wr_drprod.GetString(0)
+                wc_NomeAssinaturaProdutor = wr_drprod.GetString(1)
             End If
         End If
-        wr_dr2.Close()
+        wr_drprod.Close()
 
         wk_cmdfoneprod.Parameters("pcodprod").Value = wk_codprod
         wc_FoneProdutor = ""
 
-        wr_dr2 = wk_cmdfoneprod.ExecuteReader
+        wr_drprod = wk_cmdfoneprod.ExecuteReader
         ' Joins all non-null producer phones. For example, "1111" and "2222" give "1111 - 2222",
         ' which later becomes "Fone: 1111 - 2222".
-        Do While wr_dr2.Read
-            If Not IsDBNull(wr_dr2.GetValue(0)) Then
+        Do While wr_drprod.Read
+            If Not IsDBNull(wr_drprod.GetValue(0)) Then
                 If wc_FoneProdutor = "" Then
-                    wc_FoneProdutor = Trim(wr_dr2.GetString(0))
+                    wc_FoneProdutor = Trim(wr_drprod.GetString(0))
                 Else
-                    wc_FoneProdutor = wc_FoneProdutor & " - " & Trim(wr_dr2.GetString(0))
+                    wc_FoneProdutor = wc_FoneProdutor & " - " & Trim(wr_drprod.GetString(0))
                 End If
             End If
         Loop
-        wr_dr2.Close()
+        wr_drprod.Close()
 
         cn.Close()
 
