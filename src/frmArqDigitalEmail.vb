@@ -539,10 +539,10 @@ Public Class frmArqDigitalEmail
             End If
 
             If wc_LogoAssinatura <> "" Then
-                Dim pic2 As System.Net.Mail.LinkedResource = New System.Net.Mail.LinkedResource(wc_LogoAssinatura)
+                Dim pic_assinatura As System.Net.Mail.LinkedResource = New System.Net.Mail.LinkedResource(wc_LogoAssinatura)
                 ' This ContentId must stay equal to the cid:assinatura written in monta_htm.
-                pic2.ContentId = "assinatura"
-                avHtml.LinkedResources.Add(pic2)
+                pic_assinatura.ContentId = "assinatura"
+                avHtml.LinkedResources.Add(pic_assinatura)
             End If
 
 
