@@ -29,8 +29,8 @@ Public Class frmCadastroPrestadoresManutencao
         ' and "___".
         ws_mask1 = Mid(Trim(txtCEP.Text), 1, 5)
         ws_mask2 = Mid(Trim(txtCEP.Text), 7, 3)
-        wl_ok1 = IIf(InStr(ws_mask1, "_") = 0, True, False)
-        wl_ok2 = IIf(InStr(ws_mask2, "_") = 0, True, False)
+        wl_ok1 = InStr(ws_mask1, "_") = 0
+        wl_ok2 = InStr(ws_mask2, "_") = 0
         If wl_ok1 And wl_ok2 Then
             'Popular tabelas
             DsetCEP.cepRUA.Rows.Clear()
