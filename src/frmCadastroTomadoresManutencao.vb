@@ -29,8 +29,8 @@ Public Class frmCadastroTomadoresManutencao
         Dim wl1, wl2 As Boolean
         ' Unfilled mask positions show as "_". For example, "01234-5__" has a full first part but
         ' a partial second part, so it falls through to "CEP incorreto."
-        wl1 = IIf(InStr(wd_parte1, "_") = 0, True, False)
-        wl2 = IIf(InStr(wd_parte2, "_") = 0, True, False)
+        wl1 = InStr(wd_parte1, "_") = 0
+        wl2 = InStr(wd_parte2, "_") = 0
         If wl1 And wl2 Then
             DsetCEP.cepRUA.Rows.Clear()
             popular_tabela_cep(txtCEP.Text, 1, DsetCEP.cepRUA)
