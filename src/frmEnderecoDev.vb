@@ -117,8 +117,8 @@ Public Class frmEnderecoDev
         Dim wc_cep2 As String = Mid(Trim(txtCEP.Text), 7, 3)
         Dim wl_cep_ok1, wl_cep_ok2 As Boolean
 
-        wl_cep_ok1 = IIf(InStr(wc_cep1, "_") = 0, True, False)
-        wl_cep_ok2 = IIf(InStr(wc_cep2, "_") = 0, True, False)
+        wl_cep_ok1 = InStr(wc_cep1, "_") = 0
+        wl_cep_ok2 = InStr(wc_cep2, "_") = 0
 
         If wl_cep_ok1 And wl_cep_ok2 Then
 
