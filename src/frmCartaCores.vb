@@ -204,30 +204,30 @@ Public Class frmCartaCores
         Call acerta_grid(e.RowIndex, e.ColumnIndex)
     End Sub
     Public Function acerta_grid(ByVal wn_l As Integer, ByVal wn_c As Integer)
-        Dim cmdaux As New OleDbCommand
-        cmdaux.Connection = cn
+        Dim cmdauximp As New OleDbCommand
+        cmdauximp.Connection = cn
 
-        Dim cmdaux2 As New OleDbCommand
-        cmdaux2.Connection = cn
+        Dim cmdauxemail As New OleDbCommand
+        cmdauxemail.Connection = cn
 
         ' No WHERE clause, so every row of parametros gets the new code.
-        cmdaux.CommandText = "update parametros set corpadraoimp=@pcorpadraoimp"
+        cmdauximp.CommandText = "update parametros set corpadraoimp=@pcorpadraoimp"
 
-        cmdaux.Parameters.Add("pcorpadraoimp", OleDbType.Integer)
+        cmdauximp.Parameters.Add("pcorpadraoimp", OleDbType.Integer)
 
-        cmdaux2.CommandText = "update parametros set corpadraoemail=@pcorpadraoemail"
+        cmdauxemail.CommandText = "update parametros set corpadraoemail=@pcorpadraoemail"
 
-        cmdaux2.Parameters.Add("pcorpadraoemail", OleDbType.Integer)
+        cmdauxemail.Parameters.Add("pcorpadraoemail", OleDbType.Integer)
 
 
         ' Column 1 is PADRAOIMP and column 2 is PADRAOEMAIL; clicks on column 0 do nothing. One
         ' stored code per purpose makes each check column act like a radio button.
         Select Case wn_c
             Case 1
-                cmdaux.Parameters("pcorpadraoimp").Value = ds.Tables("cartas_cores").Rows(wn_l).Item("codcor")
+                cmdauximp.Parameters("pcorpadraoimp").Value = ds.Tables("cartas_cores").Rows(wn_l).Item("codcor")
 
                 Call abrir_cn()
-                cmdaux.ExecuteNonQuery()
+                cmdauximp.ExecuteNonQuery()
                 cn.Close()
 
                 ' The reload redraws the checks from the stored value and moves the current cell
@@ -238,10 +238,10 @@ Public Class frmCartaCores
                 Call carrega_preview()
 
             Case 2
-                cmdaux2.Parameters("pcorpadraoemail").Value = ds.Tables("cartas_cores").Rows(wn_l).Item("codcor")
+                cmdauxemail.Parameters("pcorpadraoemail").Value = ds.Tables("cartas_cores").Rows(wn_l).Item("codcor")
 
                 Call abrir_cn()
-                cmdaux2.ExecuteNonQuery()
+                cmdauxemail.ExecuteNonQuery()
                 cn.Close()
 
                 Call carrega_grid()
