@@ -19,8 +19,8 @@ Public Class frmCoberturasManutencao
             Exit Sub
         End If
         Dim comando As New OleDb.OleDbCommand
-        Dim comando2 As New OleDb.OleDbCommand
-        Dim comando4 As New OleDb.OleDbCommand
+        Dim comando_ultima As New OleDb.OleDbCommand
+        Dim comando_ordem As New OleDb.OleDbCommand
         comando.Connection = cn
         If wc_auxoperacao = "I" Then
             ' usopadrao is set to 'N' only on insert. Editing leaves it unchanged.
@@ -32,18 +32,18 @@ Public Class frmCoberturasManutencao
             comando.Parameters.Item("pdescr").Value = txtDescricao.Text
             comando.Parameters.Item("pvlpadrao").Value = calValor.Value
             'recupera a chave da cobertura
-            comando2.Connection = cn
+            comando_ultima.Connection = cn
             ' Runs after the insert in the same transaction, and takes the highest key in this
             ' ramo as the new row's key.
-            comando2.CommandText = "select top 1 chavecobertura from coberturas where codramo=@pcodramo order by chavecobertura desc"
-            comando2.Parameters.Add("pcodramo", OleDb.OleDbType.Integer)
-            comando2.Parameters.Item("pcodramo").Value = stRamo.codramo
+            comando_ultima.CommandText = "select top 1 chavecobertura from coberturas where codramo=@pcodramo order by chavecobertura desc"
+            comando_ultima.Parameters.Add("pcodramo", OleDb.OleDbType.Integer)
+            comando_ultima.Parameters.Item("pcodramo").Value = stRamo.codramo
             'fim recupera a chave da cobertura
-            comando4.Connection = cn
+            comando_ordem.Connection = cn
             ' The new coverage's display order is set to its own key, so new entries sort after
             ' the coverages already there.
-            comando4.CommandText = "update coberturas set ordem=@pordem where chavecobertura=@pordem"
-            comando4.Parameters.Add("pordem", OleDb.OleDbType.Integer)
+            comando_ordem.CommandText = "update coberturas set ordem=@pordem where chavecobertura=@pordem"
+            comando_ordem.Parameters.Add("pordem", OleDb.OleDbType.Integer)
 
         Else
             comando.CommandText = "update coberturas set descr=@pdescr,vlpadrao=@pvlpadrao where chavecobertura=@pchavecobertura"
@@ -69,14 +69,14 @@ Public Class frmCoberturasManutencao
         ' insert.
         Dim stran = cn.BeginTransaction
         comando.Transaction = stran
-        comando2.Transaction = stran
-        comando4.Transaction = stran
+        comando_ultima.Transaction = stran
+        comando_ordem.Transaction = stran
         Try
             comando.ExecuteNonQuery()
             If wc_auxoperacao = "I" Then
                 ' inserção da ordem
-                comando4.Parameters.Item("pordem").Value = comando2.ExecuteScalar
-                comando4.ExecuteNonQuery()
+                comando_ordem.Parameters.Item("pordem").Value = comando_ultima.ExecuteScalar
+                comando_ordem.ExecuteNonQuery()
                 ' fim inserção da ordem
             End If
             stran.Commit()
