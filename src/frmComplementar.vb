@@ -180,17 +180,17 @@ Public Class frmComplementar
         cmm.Parameters.Add("pchequecompensado", OleDb.OleDbType.VarChar)
         cmm.Parameters.Add("pemissaocheque", OleDb.OleDbType.Date)
 
-        Dim cmm1 As New OleDb.OleDbCommand
-        cmm1.Connection = cn
-        cmm1.CommandText = "update pagpagar set valor=@pvalor where chaveppagar=@pchaveppagar"
-        cmm1.Parameters.Add("pvalor", OleDb.OleDbType.Double)
-        cmm1.Parameters.Add("pchaveppagar", OleDb.OleDbType.Integer)
+        Dim cmm_pagpagar As New OleDb.OleDbCommand
+        cmm_pagpagar.Connection = cn
+        cmm_pagpagar.CommandText = "update pagpagar set valor=@pvalor where chaveppagar=@pchaveppagar"
+        cmm_pagpagar.Parameters.Add("pvalor", OleDb.OleDbType.Double)
+        cmm_pagpagar.Parameters.Add("pchaveppagar", OleDb.OleDbType.Integer)
 
-        Dim cm2 As New OleDb.OleDbCommand
-        cm2.Connection = cn
-        cm2.CommandText = "update detpagar set vlpago=@pvlpago where chavedpagar=@pchavedpagar"
-        cm2.Parameters.Add("pvlpago", OleDb.OleDbType.Double)
-        cm2.Parameters.Add("pchavedpagar", OleDb.OleDbType.Integer)
+        Dim cmm_detpagar As New OleDb.OleDbCommand
+        cmm_detpagar.Connection = cn
+        cmm_detpagar.CommandText = "update detpagar set vlpago=@pvlpago where chavedpagar=@pchavedpagar"
+        cmm_detpagar.Parameters.Add("pvlpago", OleDb.OleDbType.Double)
+        cmm_detpagar.Parameters.Add("pchavedpagar", OleDb.OleDbType.Integer)
 
         ' If the connection cannot open, nothing is written and the dialog stays open.
         Try
@@ -204,8 +204,8 @@ Public Class frmComplementar
         ' rejects a command whose Transaction is not set.
         tr = cn.BeginTransaction
         cmm.Transaction = tr
-        cmm1.Transaction = tr
-        cm2.Transaction = tr
+        cmm_pagpagar.Transaction = tr
+        cmm_detpagar.Transaction = tr
         Try
 
             cmm.Parameters("pchavedpagar").Value = wn_auxchavedpagar
@@ -235,16 +235,16 @@ Public Class frmComplementar
             cmm.ExecuteNonQuery()
 
             For x As Integer = 0 To dbg.Rows.Count - 1
-                cmm1.Parameters("pvalor").Value = valorc(dbg.Item("VALORPAGO", x).Value)
-                cmm1.Parameters("pchaveppagar").Value = CInt(dbg.Item("chaveppagar", x).Value)
-                cmm1.ExecuteNonQuery()
+                cmm_pagpagar.Parameters("pvalor").Value = valorc(dbg.Item("VALORPAGO", x).Value)
+                cmm_pagpagar.Parameters("pchaveppagar").Value = CInt(dbg.Item("chaveppagar", x).Value)
+                cmm_pagpagar.ExecuteNonQuery()
             Next
 
             ' detpagar receives the total computed in consiste_campos, not a sum read back from
             ' the database.
-            cm2.Parameters("pvlpago").Value = wn_totpago
-            cm2.Parameters("pchavedpagar").Value = wn_auxchavedpagar
-            cm2.ExecuteNonQuery()
+            cmm_detpagar.Parameters("pvlpago").Value = wn_totpago
+            cmm_detpagar.Parameters("pchavedpagar").Value = wn_auxchavedpagar
+            cmm_detpagar.ExecuteNonQuery()
 
 
             tr.Commit()
