@@ -513,32 +513,32 @@ Public Class frmConsultaPagar
             Exit Sub
         End If
 
-        Dim ds1 As New dsRelatorios
+        Dim ds_rel As New dsRelatorios
         Dim wnx As Integer
 
         For wnx = 0 To dbg.Rows.Count - 1
-            ds1.lancamentos.Rows.Add()
-            ds1.lancamentos.Rows(wnx)("chavecpagar") = dbg.Item("chavecpagar", wnx).Value
-            ds1.lancamentos.Rows(wnx)("loja") = dbg.Item("loja", wnx).Value
-            ds1.lancamentos.Rows(wnx)("conta") = dbg.Item("conta", wnx).Value
-            ds1.lancamentos.Rows(wnx)("fornecedor") = dbg.Item("fornecedor", wnx).Value
-            ds1.lancamentos.Rows(wnx)("emissao") = dbg.Item("emissao", wnx).Value
-            ds1.lancamentos.Rows(wnx)("valor") = dbg.Item("valor", wnx).Value
-            ds1.lancamentos.Rows(wnx)("parcelas") = dbg.Item("parcela", wnx).Value
-            ds1.lancamentos.Rows(wnx)("vencimento") = dbg.Item("vencimento", wnx).Value
+            ds_rel.lancamentos.Rows.Add()
+            ds_rel.lancamentos.Rows(wnx)("chavecpagar") = dbg.Item("chavecpagar", wnx).Value
+            ds_rel.lancamentos.Rows(wnx)("loja") = dbg.Item("loja", wnx).Value
+            ds_rel.lancamentos.Rows(wnx)("conta") = dbg.Item("conta", wnx).Value
+            ds_rel.lancamentos.Rows(wnx)("fornecedor") = dbg.Item("fornecedor", wnx).Value
+            ds_rel.lancamentos.Rows(wnx)("emissao") = dbg.Item("emissao", wnx).Value
+            ds_rel.lancamentos.Rows(wnx)("valor") = dbg.Item("valor", wnx).Value
+            ds_rel.lancamentos.Rows(wnx)("parcelas") = dbg.Item("parcela", wnx).Value
+            ds_rel.lancamentos.Rows(wnx)("vencimento") = dbg.Item("vencimento", wnx).Value
         Next
 
 
         ' After the loop, wnx equals dbg.Rows.Count. With 3 data rows, the appended TOTAL row
         ' lands at index 3.
-        If ds1.lancamentos.Rows.Count <> 0 Then
-            ds1.lancamentos.Rows.Add()
-            ds1.lancamentos.Rows(wnx)("vencimento") = "TOTAL"
-            ds1.lancamentos.Rows(wnx)("valor") = Format(wn_tot, "###,###,##0.00")
+        If ds_rel.lancamentos.Rows.Count <> 0 Then
+            ds_rel.lancamentos.Rows.Add()
+            ds_rel.lancamentos.Rows(wnx)("vencimento") = "TOTAL"
+            ds_rel.lancamentos.Rows(wnx)("valor") = Format(wn_tot, "###,###,##0.00")
         End If
 
         Dim rpt As New rptPagar
-        rpt.DataSource = ds1
+        rpt.DataSource = ds_rel
         rpt.lblDataHora.Text = formatdate(Today()) & " - " & hora_atual() & " - Página:"
         ' The first parametros row supplies the report header name.
         rpt.lblNome.Text = ds.Tables("parametros").Rows(0)("nome")
