@@ -2,7 +2,7 @@ Public Class frmConsultaPagas
     Public ds As DataSet = New DataSet
     Private wl_primeira As Boolean = True
     Private wn_tot As Decimal
-    Private wn_tot2 As Decimal
+    Private wn_totpago As Decimal
 
     Private Sub frmConsultaPagas_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Size = New Point(wn_widthform, wn_heightform)
@@ -270,7 +270,7 @@ Public Class frmConsultaPagas
         Dim dtrow As DataRow
         dbg.Rows.Clear()
         wn_tot = 0
-        wn_tot2 = 0
+        wn_totpago = 0
         For Each dtrow In ds.Tables("cabpagar").Rows
             dbg.Rows.Add()
             ' Grid row i is filled from table row i. Every later lookup of
@@ -293,10 +293,10 @@ Public Class frmConsultaPagas
             End If
             dbg.Item("vlpago", dtrow.Table.Rows.IndexOf(dtrow)).Value = Format(dtrow.Item("vlpago"), "###,##0.00")
             dbg.Item("pagamento", dtrow.Table.Rows.IndexOf(dtrow)).Value = formatdate(dtrow.Item("dtpagto"))
-            ' wn_tot sums the amount due and wn_tot2 the amount paid. Both are reset on each load
+            ' wn_tot sums the amount due and wn_totpago the amount paid. Both are reset on each load
             ' and are read by Total and Print.
             wn_tot = wn_tot + CDec(dtrow.Item("valord"))
-            wn_tot2 = wn_tot2 + CDec(dtrow.Item("vlpago"))
+            wn_totpago = wn_totpago + CDec(dtrow.Item("vlpago"))
         Next
         Return True
     End Function
@@ -522,7 +522,7 @@ Public Class frmConsultaPagas
         End If
         Dim c_msg As String = "Total da consulta:" & vbCrLf & vbCrLf
         c_msg = c_msg & "A pagar: " & Format(wn_tot, "###,###,##0.00") & vbCrLf
-        c_msg = c_msg & "Pago: " & Format(wn_tot2, "###,###,##0.00")
+        c_msg = c_msg & "Pago: " & Format(wn_totpago, "###,###,##0.00")
         mensagem(c_msg)
     End Sub
 
@@ -557,7 +557,7 @@ Public Class frmConsultaPagas
             ds_rel.lancamentos.Rows.Add()
             ds_rel.lancamentos.Rows(nrgrid).Item("emissao") = "TOTAL"
             ds_rel.lancamentos.Rows(nrgrid).Item("valor") = Format(wn_tot, "###,###,##0.00")
-            ds_rel.lancamentos.Rows(nrgrid).Item("vlpago") = Format(wn_tot2, "###,###,##0.00")
+            ds_rel.lancamentos.Rows(nrgrid).Item("vlpago") = Format(wn_totpago, "###,###,##0.00")
         End If
         Dim rpt As rptPagas = New rptPagas
         rpt.DataSource = ds_rel
