@@ -50,20 +50,20 @@ Public Class frmEmissaoApolice
       End If
     End If
 
-    Dim dt1 As Date, dt2 As Date
+    Dim dt_inicio As Date, dt_final As Date
 
     If chkInicio.Checked = True Then
-      dt1 = dteInicio.DateTime
+      dt_inicio = dteInicio.DateTime
     Else
       ' An unchecked bound becomes a far-off date, so the same Fill query serves open-ended
       ' periods.
-      dt1 = "01/01/1850"
+      dt_inicio = "01/01/1850"
     End If
 
     If chkFinal.Checked = True Then
-      dt2 = dteFinal.DateTime
+      dt_final = dteFinal.DateTime
     Else
-      dt2 = "31/12/2150"
+      dt_final = "31/12/2150"
     End If
 
     abrir_cn()
@@ -77,15 +77,15 @@ Public Class frmEmissaoApolice
       ' Index 0 is "Data de Emissão" and 1 is "Início de Vigência" in the designer's item order,
       ' so reordering those items swaps which query runs.
       If cmbData.SelectedIndex = 0 Then ' data de emissao
-        Emissao_apolicesTableAdapter.Fill_emissao_produtor(DsDevFinanceiro.emissao_apolices, dt1, dt2, stUsuario.CODPRODUTOR)
+        Emissao_apolicesTableAdapter.Fill_emissao_produtor(DsDevFinanceiro.emissao_apolices, dt_inicio, dt_final, stUsuario.CODPRODUTOR)
       Else
-        Emissao_apolicesTableAdapter.Fill_vigencia_produtor(DsDevFinanceiro.emissao_apolices, dt1, dt2, stUsuario.CODPRODUTOR)
+        Emissao_apolicesTableAdapter.Fill_vigencia_produtor(DsDevFinanceiro.emissao_apolices, dt_inicio, dt_final, stUsuario.CODPRODUTOR)
       End If
     Else
       If cmbData.SelectedIndex = 0 Then ' data de emissao
-        Emissao_apolicesTableAdapter.Fill_emissao(DsDevFinanceiro.emissao_apolices, dt1, dt2)
+        Emissao_apolicesTableAdapter.Fill_emissao(DsDevFinanceiro.emissao_apolices, dt_inicio, dt_final)
       Else
-        Emissao_apolicesTableAdapter.Fill_vigencia(DsDevFinanceiro.emissao_apolices, dt1, dt2)
+        Emissao_apolicesTableAdapter.Fill_vigencia(DsDevFinanceiro.emissao_apolices, dt_inicio, dt_final)
       End If
     End If
 
