@@ -14,10 +14,10 @@ Public Class frmEstornoMultiplo
     ''' cheque, and fills the grid and the header boxes. The result is always True.
     ''' </summary>
     Function carrega_dataset()
-        Dim cmd1, cmd As New OleDb.OleDbCommand
-        cmd1.Connection = cn
-        cmd1.CommandText = "select * from detpagar inner join pagpagar on detpagar.chavedpagar=pagpagar.chavedpagar where detpagar.chavedpagar=@pchavedpagar"
-        cmd1.Parameters.Add("pchavedpagar", OleDb.OleDbType.Integer)
+        Dim cmddetpagar, cmd As New OleDb.OleDbCommand
+        cmddetpagar.Connection = cn
+        cmddetpagar.CommandText = "select * from detpagar inner join pagpagar on detpagar.chavedpagar=pagpagar.chavedpagar where detpagar.chavedpagar=@pchavedpagar"
+        cmddetpagar.Parameters.Add("pchavedpagar", OleDb.OleDbType.Integer)
         cmd.Connection = cn
         ' The join returns several chavedpagar columns, so the detpagar key gets the alias
         ' chavedpagaruso, which the reversal loop reads.
@@ -29,10 +29,10 @@ Public Class frmEstornoMultiplo
         With frmConsultaPagas
             ' The grid row index is used as the row index into frmConsultaPagas' cabpagar table,
             ' so that grid must list the table rows in order and have a current row.
-            cmd1.Parameters("pchavedpagar").Value = .ds.Tables("cabpagar").Rows(.dbg.CurrentRow.Index).Item("chavedpagar")
+            cmddetpagar.Parameters("pchavedpagar").Value = .ds.Tables("cabpagar").Rows(.dbg.CurrentRow.Index).Item("chavedpagar")
         End With
 
-        Dim da As New OleDb.OleDbDataAdapter(cmd1)
+        Dim da As New OleDb.OleDbDataAdapter(cmddetpagar)
         da.Fill(ds.Tables("detpagar"))
         ' Rows(0) throws if no detpagar row matched the key. The first row's account and cheque
         ' define which payments belong to the group.
@@ -75,16 +75,16 @@ Public Class frmEstornoMultiplo
     End Sub
     Private Sub cmdEditar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEditar.Click
 
-    Dim cmd1, cmd As New OleDb.OleDbCommand
-    cmd1.Connection = cn
-    cmd1.CommandText = "update detpagar set dtpagto=@pdtpagto,vlpago=@pvlpago,status='A' where chavedpagar=@pchavedpagar"
+    Dim cmdupddetpagar, cmd As New OleDb.OleDbCommand
+    cmdupddetpagar.Connection = cn
+    cmdupddetpagar.CommandText = "update detpagar set dtpagto=@pdtpagto,vlpago=@pvlpago,status='A' where chavedpagar=@pchavedpagar"
     ' OleDb binds parameters by position, not by name, so they must be added in the order the
     ' placeholders appear in the SQL.
-    cmd1.Parameters.Add("pdtpagto", OleDb.OleDbType.Date)
-    cmd1.Parameters.Add("pvlpago", OleDb.OleDbType.Double)
-    cmd1.Parameters.Add("pchavedpagar", OleDb.OleDbType.Integer)
-    cmd1.Parameters("pdtpagto").Value = DBNull.Value
-    cmd1.Parameters("pvlpago").Value = DBNull.Value
+    cmdupddetpagar.Parameters.Add("pdtpagto", OleDb.OleDbType.Date)
+    cmdupddetpagar.Parameters.Add("pvlpago", OleDb.OleDbType.Double)
+    cmdupddetpagar.Parameters.Add("pchavedpagar", OleDb.OleDbType.Integer)
+    cmdupddetpagar.Parameters("pdtpagto").Value = DBNull.Value
+    cmdupddetpagar.Parameters("pvlpago").Value = DBNull.Value
     cmd.Connection = cn
     cmd.CommandText = "delete from pagpagar where chaveppagar=@pchaveppagar"
     cmd.Parameters.Add("pchaveppagar", OleDb.OleDbType.Integer)
@@ -112,12 +112,12 @@ Public Class frmEstornoMultiplo
       ' Each bill update and its payment delete run in one transaction, so a failure on any row
       ' rolls back every row.
       tra = cn.BeginTransaction
-      cmd1.Transaction = tra
+      cmdupddetpagar.Transaction = tra
       cmd.Transaction = tra
       Try
         For i = 0 To ds.Tables("pagpagar").Rows.Count - 1
-          cmd1.Parameters("pchavedpagar").Value = ds.Tables("pagpagar").Rows(i).Item("chavedpagaruso")
-          cmd1.ExecuteNonQuery()
+          cmdupddetpagar.Parameters("pchavedpagar").Value = ds.Tables("pagpagar").Rows(i).Item("chavedpagaruso")
+          cmdupddetpagar.ExecuteNonQuery()
           cmd.Parameters("pchaveppagar").Value = ds.Tables("pagpagar").Rows(i).Item("chaveppagar")
           cmd.ExecuteNonQuery()
         Next
