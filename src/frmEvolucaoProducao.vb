@@ -112,13 +112,13 @@ Public Class frmEvolucaoProducao
             ChartControl1.SeriesTemplate.ChangeView(ViewType.Bar)
         End If
 
-        Dim wc_sql11 As String
-        Dim wc_sql22 As String
-        Dim wc_sql111 As String
-        Dim wc_sql222 As String
+        Dim wc_camposautore As String
+        Dim wc_campospessoas As String
+        Dim wc_fromautore As String
+        Dim wc_frompessoas As String
 
-        Dim wc_sql33 As String
-        Dim wc_sql666 As String
+        Dim wc_camposrefatura As String
+        Dim wc_fromrefatura As String
 
         ' Three row sets feed the chart. Lines of type other than 'P' with a nonzero premioliquido
         ' come from the proposal query. 'P' lines come from the instalment query. 'R' lines with a
@@ -164,15 +164,15 @@ Public Class frmEvolucaoProducao
                 wc_where3 = wc_where3 & " and seg_proposta.emitido=0"
         End Select
 
-        wc_sql11 = "produtores.codprod as xcodprod,seguradoras.codseg as xcodseg,ramos.codramo as xcodramo,seguradoras.descricao as nomeseguradora,produtores.nome as nomeprodutor,seg_proposta.chaveproposta as codchaveproposta,seg_proposta.chavepasta as codchavepasta,*"
-        wc_sql111 = "from ((((seg_proposta inner join seg_pasta on seg_pasta.chavepasta=seg_proposta.chavepasta) inner join ramos on seg_pasta.codramo=ramos.codramo) inner join seguradoras on seg_proposta.codseg=seguradoras.codseg) inner join produtores on seg_proposta.codprod=produtores.codprod) inner join apoiotipoproposta on seg_proposta.tipoproposta=apoiotipoproposta.codtipoproposta"
+        wc_camposautore = "produtores.codprod as xcodprod,seguradoras.codseg as xcodseg,ramos.codramo as xcodramo,seguradoras.descricao as nomeseguradora,produtores.nome as nomeprodutor,seg_proposta.chaveproposta as codchaveproposta,seg_proposta.chavepasta as codchavepasta,*"
+        wc_fromautore = "from ((((seg_proposta inner join seg_pasta on seg_pasta.chavepasta=seg_proposta.chavepasta) inner join ramos on seg_pasta.codramo=ramos.codramo) inner join seguradoras on seg_proposta.codseg=seguradoras.codseg) inner join produtores on seg_proposta.codprod=produtores.codprod) inner join apoiotipoproposta on seg_proposta.tipoproposta=apoiotipoproposta.codtipoproposta"
 
         Dim cmdparcelas As OleDbCommand = New OleDbCommand()
         cmdparcelas.Connection = cn
         If cmbData.SelectedIndex = 0 Then
-            cmdparcelas.CommandText = "select " & wc_sql11 & "  " & wc_sql111 & " where seg_proposta.dtemissao >= @pinicio and seg_proposta.dtemissao <= @pfinal and " & wc_where1
+            cmdparcelas.CommandText = "select " & wc_camposautore & "  " & wc_fromautore & " where seg_proposta.dtemissao >= @pinicio and seg_proposta.dtemissao <= @pfinal and " & wc_where1
         Else
-            cmdparcelas.CommandText = "select " & wc_sql11 & "  " & wc_sql111 & " where seg_proposta.dtiniciovig >= @pinicio and seg_proposta.dtiniciovig <= @pfinal and " & wc_where1
+            cmdparcelas.CommandText = "select " & wc_camposautore & "  " & wc_fromautore & " where seg_proposta.dtiniciovig >= @pinicio and seg_proposta.dtiniciovig <= @pfinal and " & wc_where1
         End If
         ' OleDb binds parameters by position, not by name, so pinicio must be added before pfinal
         ' to follow their order in the command text.
@@ -191,8 +191,8 @@ Public Class frmEvolucaoProducao
             cmdparcelas.Parameters("pfinal").Value = CDate("31/12/2150")
         End If
 
-        wc_sql22 = "produtores.codprod as xcodprod,seguradoras.codseg as xcodseg,ramos.codramo as xcodramo,seguradoras.descricao as nomeseguradora,produtores.nome as nomeprodutor,seg_proposta.chaveproposta as codchaveproposta,seg_proposta.chavepasta as codchavepasta,*"
-        wc_sql222 = "from (((((seg_parcelas inner join seg_proposta on seg_parcelas.chaveproposta=seg_proposta.chaveproposta) inner join seg_pasta on seg_pasta.chavepasta=seg_proposta.chavepasta) inner join ramos on seg_pasta.codramo=ramos.codramo) inner join seguradoras on seg_proposta.codseg=seguradoras.codseg) inner join produtores on seg_proposta.codprod=produtores.codprod) inner join apoiotipoproposta on seg_proposta.tipoproposta=apoiotipoproposta.codtipoproposta"
+        wc_campospessoas = "produtores.codprod as xcodprod,seguradoras.codseg as xcodseg,ramos.codramo as xcodramo,seguradoras.descricao as nomeseguradora,produtores.nome as nomeprodutor,seg_proposta.chaveproposta as codchaveproposta,seg_proposta.chavepasta as codchavepasta,*"
+        wc_frompessoas = "from (((((seg_parcelas inner join seg_proposta on seg_parcelas.chaveproposta=seg_proposta.chaveproposta) inner join seg_pasta on seg_pasta.chavepasta=seg_proposta.chavepasta) inner join ramos on seg_pasta.codramo=ramos.codramo) inner join seguradoras on seg_proposta.codseg=seguradoras.codseg) inner join produtores on seg_proposta.codprod=produtores.codprod) inner join apoiotipoproposta on seg_proposta.tipoproposta=apoiotipoproposta.codtipoproposta"
 
         Dim cmdparcelas_seguro As OleDbCommand = New OleDbCommand()
         cmdparcelas_seguro.Connection = cn
@@ -200,12 +200,12 @@ Public Class frmEvolucaoProducao
         ' same date field as the proposal query. The proposal query always uses emission or start
         ' of cover.
         If chkDataPessoas.Checked = True Then
-            cmdparcelas_seguro.CommandText = "select " & wc_sql22 & "  " & wc_sql222 & " where seg_parcelas.vencimento >= @pinicio and seg_parcelas.vencimento <= @pfinal and " & wc_where2
+            cmdparcelas_seguro.CommandText = "select " & wc_campospessoas & "  " & wc_frompessoas & " where seg_parcelas.vencimento >= @pinicio and seg_parcelas.vencimento <= @pfinal and " & wc_where2
         Else
             If cmbData.SelectedIndex = 0 Then
-                cmdparcelas_seguro.CommandText = "select " & wc_sql22 & "  " & wc_sql222 & " where seg_proposta.dtemissao >= @pinicio and seg_proposta.dtemissao <= @pfinal and " & wc_where2
+                cmdparcelas_seguro.CommandText = "select " & wc_campospessoas & "  " & wc_frompessoas & " where seg_proposta.dtemissao >= @pinicio and seg_proposta.dtemissao <= @pfinal and " & wc_where2
             Else
-                cmdparcelas_seguro.CommandText = "select " & wc_sql22 & "  " & wc_sql222 & " where seg_proposta.dtiniciovig >= @pinicio and seg_proposta.dtiniciovig <= @pfinal and " & wc_where2
+                cmdparcelas_seguro.CommandText = "select " & wc_campospessoas & "  " & wc_frompessoas & " where seg_proposta.dtiniciovig >= @pinicio and seg_proposta.dtiniciovig <= @pfinal and " & wc_where2
             End If
         End If
         cmdparcelas_seguro.Parameters.Add("pinicio", OleDbType.Date)
@@ -221,18 +221,18 @@ Public Class frmEvolucaoProducao
             cmdparcelas_seguro.Parameters("pfinal").Value = CDate("31/12/2150")
         End If
 
-        wc_sql33 = "produtores.codprod as xcodprod,seguradoras.codseg as xcodseg,ramos.codramo as xcodramo,seguradoras.descricao as nomeseguradora,produtores.nome as nomeprodutor,seg_proposta.chaveproposta as codchaveproposta,seg_proposta.chavepasta as codchavepasta,*"
-        wc_sql666 = "from (((((seg_parcelas inner join seg_proposta on seg_parcelas.chaveproposta=seg_proposta.chaveproposta) inner join seg_pasta on seg_pasta.chavepasta=seg_proposta.chavepasta) inner join ramos on seg_pasta.codramo=ramos.codramo) inner join seguradoras on seg_proposta.codseg=seguradoras.codseg) inner join produtores on seg_proposta.codprod=produtores.codprod) inner join apoiotipoproposta on seg_proposta.tipoproposta=apoiotipoproposta.codtipoproposta"
+        wc_camposrefatura = "produtores.codprod as xcodprod,seguradoras.codseg as xcodseg,ramos.codramo as xcodramo,seguradoras.descricao as nomeseguradora,produtores.nome as nomeprodutor,seg_proposta.chaveproposta as codchaveproposta,seg_proposta.chavepasta as codchavepasta,*"
+        wc_fromrefatura = "from (((((seg_parcelas inner join seg_proposta on seg_parcelas.chaveproposta=seg_proposta.chaveproposta) inner join seg_pasta on seg_pasta.chavepasta=seg_proposta.chavepasta) inner join ramos on seg_pasta.codramo=ramos.codramo) inner join seguradoras on seg_proposta.codseg=seguradoras.codseg) inner join produtores on seg_proposta.codprod=produtores.codprod) inner join apoiotipoproposta on seg_proposta.tipoproposta=apoiotipoproposta.codtipoproposta"
 
         Dim cmdparcelas_refatura As OleDbCommand = New OleDbCommand()
         cmdparcelas_refatura.Connection = cn
         If chkDataPessoas.Checked = True Then
-            cmdparcelas_refatura.CommandText = "select " & wc_sql33 & "  " & wc_sql666 & " where seg_parcelas.vencimento >= @pinicio and seg_parcelas.vencimento <= @pfinal and " & wc_where3
+            cmdparcelas_refatura.CommandText = "select " & wc_camposrefatura & "  " & wc_fromrefatura & " where seg_parcelas.vencimento >= @pinicio and seg_parcelas.vencimento <= @pfinal and " & wc_where3
         Else
             If cmbData.SelectedIndex = 0 Then
-                cmdparcelas_refatura.CommandText = "select " & wc_sql33 & "  " & wc_sql666 & " where seg_proposta.dtemissao >= @pinicio and seg_proposta.dtemissao <= @pfinal and " & wc_where3
+                cmdparcelas_refatura.CommandText = "select " & wc_camposrefatura & "  " & wc_fromrefatura & " where seg_proposta.dtemissao >= @pinicio and seg_proposta.dtemissao <= @pfinal and " & wc_where3
             Else
-                cmdparcelas_refatura.CommandText = "select " & wc_sql33 & "  " & wc_sql666 & " where seg_proposta.dtiniciovig >= @pinicio and seg_proposta.dtiniciovig <= @pfinal and " & wc_where3
+                cmdparcelas_refatura.CommandText = "select " & wc_camposrefatura & "  " & wc_fromrefatura & " where seg_proposta.dtiniciovig >= @pinicio and seg_proposta.dtiniciovig <= @pfinal and " & wc_where3
             End If
         End If
         cmdparcelas_refatura.Parameters.Add("pinicio", OleDbType.Date)
