@@ -65,13 +65,13 @@ Public Class frmExportarProposta
         Dim adapter As OleDb.OleDbDataAdapter
 
         Dim cmdPasta As New OleDb.OleDbCommand
-        Dim cmdPasta2 As New OleDb.OleDbCommand
+        Dim cmdUltimaPasta As New OleDb.OleDbCommand
         Dim cmdProposta As New OleDb.OleDbCommand
-        Dim cmdProposta2 As New OleDb.OleDbCommand
+        Dim cmdSelProposta As New OleDb.OleDbCommand
         Dim cmdOrigem As New OleDb.OleDbCommand
         Dim cmdAtualizaOrigem As New OleDb.OleDbCommand
         Dim cmdItensPessoas As New OleDb.OleDbCommand
-        Dim cmdItensPessoas2 As New OleDb.OleDbCommand
+        Dim cmdSelItensPessoas As New OleDb.OleDbCommand
         Dim cmdUltimoItem As New OleDb.OleDbCommand
         Dim cmdDependentes As New OleDb.OleDbCommand
         Dim cmdMovimento As New OleDb.OleDbCommand
@@ -81,13 +81,13 @@ Public Class frmExportarProposta
         Dim cmdBnf As New OleDb.OleDbCommand
 
         cmdPasta.Connection = cn
-        cmdPasta2.Connection = cn
+        cmdUltimaPasta.Connection = cn
         cmdProposta.Connection = cn
-        cmdProposta2.Connection = cn
+        cmdSelProposta.Connection = cn
         cmdOrigem.Connection = cn
         cmdAtualizaOrigem.Connection = cn
         cmdItensPessoas.Connection = cn
-        cmdItensPessoas2.Connection = cn
+        cmdSelItensPessoas.Connection = cn
         cmdUltimoItem.Connection = cn
         cmdDependentes.Connection = cn
         cmdMovimento.Connection = cn
@@ -103,7 +103,7 @@ Public Class frmExportarProposta
         cmdPasta.Parameters.Add("pcodramo", OleDb.OleDbType.Integer)
         cmdPasta.Parameters.Add("pcodcli", OleDb.OleDbType.Integer)
 
-        cmdPasta2.CommandText = "select top 1 chavepasta from seg_pasta order by chavepasta desc"
+        cmdUltimaPasta.CommandText = "select top 1 chavepasta from seg_pasta order by chavepasta desc"
 
         cmdProposta.CommandText = "insert into seg_proposta (chavepasta,codseg,tipoproposta,tipoendosso,cmpendosso,dtemissao,dtiniciovig,dtfinalvig,automatica,nproposta,napolice,nendosso,desccorretor,emitido,frota,obs,tipomovimento,tipovencimento,comissaotrab,numeropasta,codigogrupo,datacadastroproposta,codprod) " & _
                                        "values (@pchavepasta,@pcodseg,@ptipoproposta,@ptipoendosso,@pcmpendosso,@pdtemissao,@pdtiniciovig,@pdtfinalvig,@pautomatica,@pnproposta,@pnapolice,@pnendosso,@pdesccorretor,@pemitido,@pfrota,@pobs,@ptipomovimento,@ptipovencimento,@pcomissaotrab,@pnumeropasta,@pcodigogrupo,@pdatacadastroproposta,@pcodprod)"
@@ -131,9 +131,9 @@ Public Class frmExportarProposta
         cmdProposta.Parameters.Add("pdatacadastroproposta", OleDb.OleDbType.Date)
         cmdProposta.Parameters.Add("pcodprod", OleDb.OleDbType.Integer)
 
-        cmdProposta2.CommandText = "select * from seg_proposta where chaveproposta=@pchaveproposta"
-        cmdProposta2.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
-        cmdProposta2.Parameters("pchaveproposta").Value = wn_varproposta
+        cmdSelProposta.CommandText = "select * from seg_proposta where chaveproposta=@pchaveproposta"
+        cmdSelProposta.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
+        cmdSelProposta.Parameters("pchaveproposta").Value = wn_varproposta
 
         cmdOrigem.CommandText = "select top 1 chaveproposta from seg_proposta where chavepasta=@pchavepasta order by chaveproposta desc"
         cmdOrigem.Parameters.Add("pchavepasta", OleDb.OleDbType.Integer)
@@ -158,8 +158,8 @@ Public Class frmExportarProposta
         cmdItensPessoas.Parameters.Add("pobsitem", OleDb.OleDbType.VarChar)
         cmdItensPessoas.Parameters.Add("pcpftitular", OleDb.OleDbType.VarChar)
 
-        cmdItensPessoas2.CommandText = "select * from seg_itenspessoas where chaveproposta=@pchaveproposta"
-        cmdItensPessoas2.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
+        cmdSelItensPessoas.CommandText = "select * from seg_itenspessoas where chaveproposta=@pchaveproposta"
+        cmdSelItensPessoas.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
 
         cmdUltimoItem.CommandText = "select top 1 chaveitem from seg_itenspessoas where chaveproposta=@pchaveproposta order by chaveitem desc"
         cmdUltimoItem.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
@@ -209,13 +209,13 @@ Public Class frmExportarProposta
         ' command run on a connection with a pending transaction must carry it or it throws.
         wt_transacao = cn.BeginTransaction
         cmdPasta.Transaction = wt_transacao
-        cmdPasta2.Transaction = wt_transacao
+        cmdUltimaPasta.Transaction = wt_transacao
         cmdProposta.Transaction = wt_transacao
-        cmdProposta2.Transaction = wt_transacao
+        cmdSelProposta.Transaction = wt_transacao
         cmdOrigem.Transaction = wt_transacao
         cmdAtualizaOrigem.Transaction = wt_transacao
         cmdItensPessoas.Transaction = wt_transacao
-        cmdItensPessoas2.Transaction = wt_transacao
+        cmdSelItensPessoas.Transaction = wt_transacao
         cmdUltimoItem.Transaction = wt_transacao
         cmdDependentes.Transaction = wt_transacao
         cmdMovimento.Transaction = wt_transacao
@@ -232,11 +232,11 @@ Public Class frmExportarProposta
             cmdPasta.ExecuteNonQuery()
             ' Takes the highest chavepasta as the key of the folder just inserted. The result is
             ' kept in the outer wn_auxchavepasta, so it stays set after this method returns.
-            wn_auxchavepasta = CInt(cmdPasta2.ExecuteScalar)
+            wn_auxchavepasta = CInt(cmdUltimaPasta.ExecuteScalar)
 
             dset.Clear()
 
-            adapter = New OleDb.OleDbDataAdapter(cmdProposta2)
+            adapter = New OleDb.OleDbDataAdapter(cmdSelProposta)
             adapter.Fill(dset)
             ' Rows(0) throws when wn_varproposta matches no proposal, which ends in the rollback
             ' below.
@@ -299,12 +299,12 @@ Public Class frmExportarProposta
             ' source row is not updated.
             cmdAtualizaOrigem.ExecuteNonQuery()
 
-            cmdItensPessoas2.Parameters("pchaveproposta").Value = wn_varproposta
+            cmdSelItensPessoas.Parameters("pchaveproposta").Value = wn_varproposta
             ' Drops the proposal table so the items fill a fresh Tables(0). Filling the same
             ' DataSet again would otherwise merge item rows into the proposal's table.
             dset.Tables.Clear()
 
-            adapter = New OleDb.OleDbDataAdapter(cmdItensPessoas2)
+            adapter = New OleDb.OleDbDataAdapter(cmdSelItensPessoas)
             adapter.Fill(dset)
 
             Dim t1 As DataTable
