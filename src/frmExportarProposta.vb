@@ -307,9 +307,9 @@ Public Class frmExportarProposta
             adapter = New OleDb.OleDbDataAdapter(cmdSelItensPessoas)
             adapter.Fill(dset)
 
-            Dim t1 As DataTable
+            Dim tbItens As DataTable
 
-            t1 = dset.Tables(0)
+            tbItens = dset.Tables(0)
 
             ' The new proposal key is set once here; only the per-item values change inside the
             ' loop.
@@ -322,21 +322,21 @@ Public Class frmExportarProposta
 
             ' With no items the loop does nothing, and the proposal without items is still
             ' committed.
-            For I = 0 To t1.Rows.Count - 1
+            For I = 0 To tbItens.Rows.Count - 1
 
-                cmdItensPessoas.Parameters("ptitular").Value = t1.Rows(I).Item("titular")
-                cmdItensPessoas.Parameters("pnascimento").Value = t1.Rows(I).Item("nascimento")
-                cmdItensPessoas.Parameters("pecivil").Value = t1.Rows(I).Item("ecivil")
-                cmdItensPessoas.Parameters("psexo").Value = t1.Rows(I).Item("sexo")
-                cmdItensPessoas.Parameters("pdtinclusao").Value = t1.Rows(I).Item("dtinclusao")
-                cmdItensPessoas.Parameters("pdtiniciovig").Value = t1.Rows(I).Item("dtiniciovig")
-                cmdItensPessoas.Parameters("pdtexclusao").Value = t1.Rows(I).Item("dtexclusao")
-                cmdItensPessoas.Parameters("pdtfinalvig").Value = t1.Rows(I).Item("dtfinalvig")
-                cmdItensPessoas.Parameters("pnomemae").Value = t1.Rows(I).Item("nomemae")
-                cmdItensPessoas.Parameters("pstatus").Value = t1.Rows(I).Item("status")
-                cmdItensPessoas.Parameters("pci").Value = t1.Rows(I).Item("ci")
-                cmdItensPessoas.Parameters("pobsitem").Value = t1.Rows(I).Item("obsitem")
-                cmdItensPessoas.Parameters("pcpftitular").Value = t1.Rows(I).Item("cpftitular")
+                cmdItensPessoas.Parameters("ptitular").Value = tbItens.Rows(I).Item("titular")
+                cmdItensPessoas.Parameters("pnascimento").Value = tbItens.Rows(I).Item("nascimento")
+                cmdItensPessoas.Parameters("pecivil").Value = tbItens.Rows(I).Item("ecivil")
+                cmdItensPessoas.Parameters("psexo").Value = tbItens.Rows(I).Item("sexo")
+                cmdItensPessoas.Parameters("pdtinclusao").Value = tbItens.Rows(I).Item("dtinclusao")
+                cmdItensPessoas.Parameters("pdtiniciovig").Value = tbItens.Rows(I).Item("dtiniciovig")
+                cmdItensPessoas.Parameters("pdtexclusao").Value = tbItens.Rows(I).Item("dtexclusao")
+                cmdItensPessoas.Parameters("pdtfinalvig").Value = tbItens.Rows(I).Item("dtfinalvig")
+                cmdItensPessoas.Parameters("pnomemae").Value = tbItens.Rows(I).Item("nomemae")
+                cmdItensPessoas.Parameters("pstatus").Value = tbItens.Rows(I).Item("status")
+                cmdItensPessoas.Parameters("pci").Value = tbItens.Rows(I).Item("ci")
+                cmdItensPessoas.Parameters("pobsitem").Value = tbItens.Rows(I).Item("obsitem")
+                cmdItensPessoas.Parameters("pcpftitular").Value = tbItens.Rows(I).Item("cpftitular")
 
                 cmdItensPessoas.ExecuteNonQuery()
                 ' Must run right after each item insert. The highest chaveitem under the new
@@ -361,7 +361,7 @@ Public Class frmExportarProposta
                     If Not cmdDpt.Parameters.Contains("pchaveitem") Then
                         cmdDpt.Parameters.Add("pchaveitem", OleDb.OleDbType.Integer)
                     End If
-                    cmdDpt.Parameters("pchaveitem").Value = t1.Rows(I).Item("chaveitem")
+                    cmdDpt.Parameters("pchaveitem").Value = tbItens.Rows(I).Item("chaveitem")
 
                     dtr = cmdDpt.ExecuteReader
                     Try
@@ -420,7 +420,7 @@ Public Class frmExportarProposta
                     If Not cmdMvt.Parameters.Contains("pchaveitem") Then
                         cmdMvt.Parameters.Add("pchaveitem", OleDb.OleDbType.Integer)
                     End If
-                    cmdMvt.Parameters("pchaveitem").Value = t1.Rows(I).Item("chaveitem")
+                    cmdMvt.Parameters("pchaveitem").Value = tbItens.Rows(I).Item("chaveitem")
 
                     dtr = cmdMvt.ExecuteReader
                     Try
@@ -447,7 +447,7 @@ Public Class frmExportarProposta
                     If Not cmdBnf.Parameters.Contains("pchaveitem") Then
                         cmdBnf.Parameters.Add("pchaveitem", OleDb.OleDbType.Integer)
                     End If
-                    cmdBnf.Parameters("pchaveitem").Value = t1.Rows(I).Item("chaveitem")
+                    cmdBnf.Parameters("pchaveitem").Value = tbItens.Rows(I).Item("chaveitem")
 
                     dtr = cmdBnf.ExecuteReader
                     Try
@@ -473,7 +473,7 @@ Public Class frmExportarProposta
 
             Next I
 
-            t1 = Nothing
+            tbItens = Nothing
 
             ' Commit happens only after every item and its chosen children were copied.
             wt_transacao.Commit()
