@@ -314,44 +314,44 @@ Public Class frmGraficoComissao
         '------------------------------------------------------------------------------
         '   SEGUNDA PARTE --> PRODUTOR RECEBENDO POR QUALQUER OUTRO RATEIO
         '------------------------------------------------------------------------------
-        Dim mcomando1 As Data.OleDb.OleDbCommand
+        Dim mcomandoextra As Data.OleDb.OleDbCommand
         '--------------------------------------------------------------------------------------------------------------------
         mfrom = "from com_parcelas inner join produtores " & _
                 "on com_parcelas.codprodextra=produtores.codprod"
         '------
-        mcomando1 = New Data.OleDb.OleDbCommand
-        mcomando1.Connection = cn
+        mcomandoextra = New Data.OleDb.OleDbCommand
+        mcomandoextra.Connection = cn
 
         If optReceber.Checked Then
             mwhere = "com_parcelas.status=0"
             ' When the apportionment is not equal, only installments marked as extra count here,
             ' and the whole value goes to the producer in codprodextra.
-            mcomando1.CommandText = "select produtores.codprod,produtores.nome,sum(com_parcelas.valor) as valortotal " & mfrom & _
+            mcomandoextra.CommandText = "select produtores.codprod,produtores.nome,sum(com_parcelas.valor) as valortotal " & mfrom & _
                                    " where rateioigual='N' and parcelaextra='S' and com_parcelas.data >= @pinicio and com_parcelas.data <= @pfinal and " & mwhere & _
                                    " group by produtores.codprod,produtores.nome"
         Else
             mwhere = "com_parcelas.status=1"
-            mcomando1.CommandText = "select produtores.codprod,produtores.nome,sum(com_parcelas.vlrecebido) as valortotal " & mfrom & _
+            mcomandoextra.CommandText = "select produtores.codprod,produtores.nome,sum(com_parcelas.vlrecebido) as valortotal " & mfrom & _
                                    " where rateioigual='N' and parcelaextra='S' and com_parcelas.dtrecebimento >= @pinicio and com_parcelas.dtrecebimento <= @pfinal and " & mwhere & _
                                    " group by produtores.codprod,produtores.nome"
         End If
 
 
-        With mcomando1.Parameters
+        With mcomandoextra.Parameters
             .Add("pinicio", Data.OleDb.OleDbType.Date)
             .Add("pfinal", Data.OleDb.OleDbType.Date)
         End With
 
         If chkInicio.Checked Then
-            mcomando1.Parameters("pinicio").Value = CDate(dteInicio.DateTime)
+            mcomandoextra.Parameters("pinicio").Value = CDate(dteInicio.DateTime)
         Else
-            mcomando1.Parameters("pinicio").Value = CDate("01/01/1850")
+            mcomandoextra.Parameters("pinicio").Value = CDate("01/01/1850")
         End If
 
         If chkFinal.Checked Then
-            mcomando1.Parameters("pfinal").Value = CDate(dteFinal.DateTime)
+            mcomandoextra.Parameters("pfinal").Value = CDate(dteFinal.DateTime)
         Else
-            mcomando1.Parameters("pfinal").Value = CDate("31/12/2150")
+            mcomandoextra.Parameters("pfinal").Value = CDate("31/12/2150")
         End If
 
         Call abrir_cn()
@@ -361,7 +361,7 @@ Public Class frmGraficoComissao
         mdata = New Data.OleDb.OleDbDataAdapter(mcomando)
         mdata.Fill(ds.Tables("comissoes"))
 
-        mdata = New Data.OleDb.OleDbDataAdapter(mcomando1)
+        mdata = New Data.OleDb.OleDbDataAdapter(mcomandoextra)
         mdata.Fill(ds.Tables("extras"))
 
         Call carrega_tabela_cm("parametros", "parametros", "nome", ds, "select nome from parametros")
