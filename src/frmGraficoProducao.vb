@@ -100,9 +100,9 @@ Public Class frmGraficoProducao
         ' Column 0 is the description column, and its caption follows the chosen grouping.
         GridView2.Columns(0).Caption = "Ramo"
 
-        Dim sqlr, sqlr1, sqlr2 As Data.OleDb.OleDbCommand
+        Dim sqlr, sqlrpessoas, sqlrrefatura As Data.OleDb.OleDbCommand
         Dim dar As Data.OleDb.OleDbDataAdapter
-        Dim from1, where1, from2, where2 As String
+        Dim frompessoas, whereautore, fromrefatura, whereparcelas As String
 
         ' Inner joins leave out any proposal without a matching seg_pasta or ramos row.
         Dim from_pro As String = "from (seg_proposta inner join seg_pasta on seg_pasta.chavepasta=seg_proposta.chavepasta) inner join ramos on seg_pasta.codramo=ramos.codramo"
@@ -113,14 +113,14 @@ Public Class frmGraficoProducao
 
         ' The first query covers every line whose tiporamo is not 'P', summed by net premium, and
         ' leaves out proposals with zero premium.
-        where1 = "ramos.tiporamo<>'P' and premioliquido<>0"
+        whereautore = "ramos.tiporamo<>'P' and premioliquido<>0"
 
         ' Index 0 is "Data de Emissão" and filters on dtemissao. Any other index filters on
         ' dtiniciovig.
         If cmbData.SelectedIndex = 0 Then
-            sqlr.CommandText = "select ramos.codramo,ramos.nomeramo,sum(seg_proposta.premioliquido) as valortotal " & from_pro & " where seg_proposta.dtemissao >= @pinicio and seg_proposta.dtemissao <= @pfinal and " & where1 & " group by ramos.codramo,ramos.nomeramo"
+            sqlr.CommandText = "select ramos.codramo,ramos.nomeramo,sum(seg_proposta.premioliquido) as valortotal " & from_pro & " where seg_proposta.dtemissao >= @pinicio and seg_proposta.dtemissao <= @pfinal and " & whereautore & " group by ramos.codramo,ramos.nomeramo"
         Else
-            sqlr.CommandText = "select ramos.codramo,ramos.nomeramo,sum(seg_proposta.premioliquido) as valortotal " & from_pro & " where seg_proposta.dtiniciovig >= @pinicio and seg_proposta.dtiniciovig <= @pfinal and " & where1 & " group by ramos.codramo,ramos.nomeramo"
+            sqlr.CommandText = "select ramos.codramo,ramos.nomeramo,sum(seg_proposta.premioliquido) as valortotal " & from_pro & " where seg_proposta.dtiniciovig >= @pinicio and seg_proposta.dtiniciovig <= @pfinal and " & whereautore & " group by ramos.codramo,ramos.nomeramo"
         End If
         ' OleDb binds parameters by position, not by name, so pinicio must be added before pfinal
         ' to match the order in which @pinicio and @pfinal appear in the command text.
@@ -140,78 +140,78 @@ Public Class frmGraficoProducao
         End If
 
         ' The second query covers tiporamo 'P' through its installments, summing parcelacalculo.
-        sqlr1 = New Data.OleDb.OleDbCommand
-        sqlr1.Connection = cn
+        sqlrpessoas = New Data.OleDb.OleDbCommand
+        sqlrpessoas.Connection = cn
 
         ' Installments with status 2 are excluded. The first-installment restriction is appended
         ' only when chkPrimeiraParcela is checked.
-        where2 = "ramos.tiporamo='P' and seg_parcelas.status<>2"
+        whereparcelas = "ramos.tiporamo='P' and seg_parcelas.status<>2"
         If chkPrimeiraParcela.Checked = True Then
-            where2 = where2 & " and seg_parcelas.nparcela=1"
+            whereparcelas = whereparcelas & " and seg_parcelas.nparcela=1"
         End If
 
-        from1 = "from ((seg_parcelas inner join seg_proposta on seg_parcelas.chaveproposta=seg_proposta.chaveproposta) inner join seg_pasta on seg_pasta.chavepasta=seg_proposta.chavepasta) inner join ramos on seg_pasta.codramo=ramos.codramo"
+        frompessoas = "from ((seg_parcelas inner join seg_proposta on seg_parcelas.chaveproposta=seg_proposta.chaveproposta) inner join seg_pasta on seg_pasta.chavepasta=seg_proposta.chavepasta) inner join ramos on seg_pasta.codramo=ramos.codramo"
 
         ' chkDataPessoas switches only the two installment queries to each installment's due date.
         ' The first query always filters on the proposal date chosen in cmbData.
         If chkDataPessoas.Checked = True Then
-            sqlr1.CommandText = "select ramos.codramo,ramos.nomeramo,sum(seg_parcelas.parcelacalculo) as valortotal " & from1 & " where seg_parcelas.vencimento >= @pinicio and seg_parcelas.vencimento <= @pfinal and " & where2 & " group by ramos.codramo,ramos.nomeramo"
+            sqlrpessoas.CommandText = "select ramos.codramo,ramos.nomeramo,sum(seg_parcelas.parcelacalculo) as valortotal " & frompessoas & " where seg_parcelas.vencimento >= @pinicio and seg_parcelas.vencimento <= @pfinal and " & whereparcelas & " group by ramos.codramo,ramos.nomeramo"
         Else
             Select Case cmbData.SelectedIndex
                 Case Is = 0
-                    sqlr1.CommandText = "select ramos.codramo,ramos.nomeramo,sum(seg_parcelas.parcelacalculo) as valortotal " & from1 & " where seg_proposta.dtemissao >= @pinicio and seg_proposta.dtemissao <= @pfinal and " & where2 & " group by ramos.codramo,ramos.nomeramo"
+                    sqlrpessoas.CommandText = "select ramos.codramo,ramos.nomeramo,sum(seg_parcelas.parcelacalculo) as valortotal " & frompessoas & " where seg_proposta.dtemissao >= @pinicio and seg_proposta.dtemissao <= @pfinal and " & whereparcelas & " group by ramos.codramo,ramos.nomeramo"
                 Case Is = 1
-                    sqlr1.CommandText = "select ramos.codramo,ramos.nomeramo,sum(seg_parcelas.parcelacalculo) as valortotal " & from1 & " where seg_proposta.dtiniciovig >= @pinicio and seg_proposta.dtiniciovig <= @pfinal and " & where2 & " group by ramos.codramo,ramos.nomeramo"
+                    sqlrpessoas.CommandText = "select ramos.codramo,ramos.nomeramo,sum(seg_parcelas.parcelacalculo) as valortotal " & frompessoas & " where seg_proposta.dtiniciovig >= @pinicio and seg_proposta.dtiniciovig <= @pfinal and " & whereparcelas & " group by ramos.codramo,ramos.nomeramo"
             End Select
         End If
 
-        sqlr1.Parameters.Add("pinicio", OleDbType.Date)
-        sqlr1.Parameters.Add("pfinal", OleDbType.Date)
+        sqlrpessoas.Parameters.Add("pinicio", OleDbType.Date)
+        sqlrpessoas.Parameters.Add("pfinal", OleDbType.Date)
         If chkInicio.Checked Then
-            sqlr1.Parameters.Item("pinicio").Value = dteInicio.DateTime
+            sqlrpessoas.Parameters.Item("pinicio").Value = dteInicio.DateTime
         Else
-            sqlr1.Parameters.Item("pinicio").Value = CDate("01/01/1850")
+            sqlrpessoas.Parameters.Item("pinicio").Value = CDate("01/01/1850")
         End If
         If chkFinal.Checked Then
-            sqlr1.Parameters.Item("pfinal").Value = dteFinal.DateTime
+            sqlrpessoas.Parameters.Item("pfinal").Value = dteFinal.DateTime
         Else
-            sqlr1.Parameters.Item("pfinal").Value = CDate("31/12/2150")
+            sqlrpessoas.Parameters.Item("pfinal").Value = CDate("31/12/2150")
         End If
 
-        sqlr2 = New Data.OleDb.OleDbCommand
-        sqlr2.Connection = cn
+        sqlrrefatura = New Data.OleDb.OleDbCommand
+        sqlrrefatura.Connection = cn
 
-        ' premioliquido=0 mirrors premioliquido<>0 in where1. A proposal is therefore summed
+        ' premioliquido=0 mirrors premioliquido<>0 in whereautore. A proposal is therefore summed
         ' either by its net premium in the first query or by its installments here, never both.
-        where2 = "ramos.tiporamo='R' and seg_parcelas.status<>2 and premioliquido=0"
+        whereparcelas = "ramos.tiporamo='R' and seg_parcelas.status<>2 and premioliquido=0"
         If chkPrimeiraParcela.Checked = True Then
-            where2 = where2 & " and seg_parcelas.nparcela=1"
+            whereparcelas = whereparcelas & " and seg_parcelas.nparcela=1"
         End If
 
-        from2 = "from ((seg_parcelas inner join seg_proposta on seg_parcelas.chaveproposta=seg_proposta.chaveproposta) inner join seg_pasta on seg_pasta.chavepasta=seg_proposta.chavepasta) inner join ramos on seg_pasta.codramo=ramos.codramo"
+        fromrefatura = "from ((seg_parcelas inner join seg_proposta on seg_parcelas.chaveproposta=seg_proposta.chaveproposta) inner join seg_pasta on seg_pasta.chavepasta=seg_proposta.chavepasta) inner join ramos on seg_pasta.codramo=ramos.codramo"
 
         If chkDataPessoas.Checked = True Then
-            sqlr2.CommandText = "select ramos.codramo,ramos.nomeramo,sum(seg_parcelas.parcelacalculo) as valortotal " & from2 & " where seg_parcelas.vencimento >= @pinicio and seg_parcelas.vencimento <= @pfinal and " & where2 & " group by ramos.codramo,ramos.nomeramo"
+            sqlrrefatura.CommandText = "select ramos.codramo,ramos.nomeramo,sum(seg_parcelas.parcelacalculo) as valortotal " & fromrefatura & " where seg_parcelas.vencimento >= @pinicio and seg_parcelas.vencimento <= @pfinal and " & whereparcelas & " group by ramos.codramo,ramos.nomeramo"
         Else
             Select Case cmbData.SelectedIndex
                 Case Is = 0
-                    sqlr2.CommandText = "select ramos.codramo,ramos.nomeramo,sum(seg_parcelas.parcelacalculo) as valortotal " & from2 & " where seg_proposta.dtemissao >= @pinicio and seg_proposta.dtemissao <= @pfinal and " & where2 & " group by ramos.codramo,ramos.nomeramo"
+                    sqlrrefatura.CommandText = "select ramos.codramo,ramos.nomeramo,sum(seg_parcelas.parcelacalculo) as valortotal " & fromrefatura & " where seg_proposta.dtemissao >= @pinicio and seg_proposta.dtemissao <= @pfinal and " & whereparcelas & " group by ramos.codramo,ramos.nomeramo"
                 Case Is = 1
-                    sqlr2.CommandText = "select ramos.codramo,ramos.nomeramo,sum(seg_parcelas.parcelacalculo) as valortotal " & from2 & " where seg_proposta.dtiniciovig >= @pinicio and seg_proposta.dtiniciovig <= @pfinal and " & where2 & " group by ramos.codramo,ramos.nomeramo"
+                    sqlrrefatura.CommandText = "select ramos.codramo,ramos.nomeramo,sum(seg_parcelas.parcelacalculo) as valortotal " & fromrefatura & " where seg_proposta.dtiniciovig >= @pinicio and seg_proposta.dtiniciovig <= @pfinal and " & whereparcelas & " group by ramos.codramo,ramos.nomeramo"
             End Select
         End If
 
-        sqlr2.Parameters.Add("pinicio", OleDbType.Date)
-        sqlr2.Parameters.Add("pfinal", OleDbType.Date)
+        sqlrrefatura.Parameters.Add("pinicio", OleDbType.Date)
+        sqlrrefatura.Parameters.Add("pfinal", OleDbType.Date)
         If chkInicio.Checked Then
-            sqlr2.Parameters.Item("pinicio").Value = dteInicio.DateTime
+            sqlrrefatura.Parameters.Item("pinicio").Value = dteInicio.DateTime
         Else
-            sqlr2.Parameters.Item("pinicio").Value = CDate("01/01/1850")
+            sqlrrefatura.Parameters.Item("pinicio").Value = CDate("01/01/1850")
         End If
         If chkFinal.Checked Then
-            sqlr2.Parameters.Item("pfinal").Value = dteFinal.DateTime
+            sqlrrefatura.Parameters.Item("pfinal").Value = dteFinal.DateTime
         Else
-            sqlr2.Parameters.Item("pfinal").Value = CDate("31/12/2150")
+            sqlrrefatura.Parameters.Item("pfinal").Value = CDate("31/12/2150")
         End If
         ' The three commands share cn. It is opened once for all fills and closed before the
         ' in-memory merge.
@@ -221,9 +221,9 @@ Public Class frmGraficoProducao
         dar = New OleDbDataAdapter(sqlr)
         'Preeche Tabela vinda do SIC e salva no DataSet
         dar.Fill(ds.Tables("autore"))
-        dar = New OleDbDataAdapter(sqlr1)
+        dar = New OleDbDataAdapter(sqlrpessoas)
         dar.Fill(ds.Tables("pessoas"))
-        dar = New OleDbDataAdapter(sqlr2)
+        dar = New OleDbDataAdapter(sqlrrefatura)
         dar.Fill(ds.Tables("refatura"))
         ' parametros is loaded here and in the other filtra_ functions. The print header reads
         ' its first row and loads the table itself when no filter has run yet.
@@ -330,9 +330,9 @@ Public Class frmGraficoProducao
     Public Function filtra_seguradora()
         GridView2.Columns(0).Caption = "Seguradora"
 
-        Dim sqlr, sqlr1, sqlr2 As Data.OleDb.OleDbCommand
+        Dim sqlr, sqlrpessoas, sqlrrefatura As Data.OleDb.OleDbCommand
         Dim dar As Data.OleDb.OleDbDataAdapter
-        Dim from1, where1, from2, where2 As String
+        Dim frompessoas, whereautore, fromrefatura, whereparcelas As String
 
         ' The extra inner join leaves out proposals whose codseg has no seguradoras row.
         Dim from_pro As String = "from ((seg_proposta inner join seg_pasta on seg_pasta.chavepasta=seg_proposta.chavepasta) inner join ramos on seg_pasta.codramo=ramos.codramo) inner join seguradoras on seg_proposta.codseg=seguradoras.codseg"
@@ -341,12 +341,12 @@ Public Class frmGraficoProducao
         sqlr = New Data.OleDb.OleDbCommand
         sqlr.Connection = cn
 
-        where1 = "ramos.tiporamo<>'P' and premioliquido<>0"
+        whereautore = "ramos.tiporamo<>'P' and premioliquido<>0"
 
         If cmbData.SelectedIndex = 0 Then
-            sqlr.CommandText = "select seguradoras.codseg,seguradoras.descricao,sum(seg_proposta.premioliquido) as valortotal " & from_pro & " where seg_proposta.dtemissao >= @pinicio and seg_proposta.dtemissao <= @pfinal and " & where1 & " group by seguradoras.codseg,seguradoras.descricao"
+            sqlr.CommandText = "select seguradoras.codseg,seguradoras.descricao,sum(seg_proposta.premioliquido) as valortotal " & from_pro & " where seg_proposta.dtemissao >= @pinicio and seg_proposta.dtemissao <= @pfinal and " & whereautore & " group by seguradoras.codseg,seguradoras.descricao"
         Else
-            sqlr.CommandText = "select seguradoras.codseg,seguradoras.descricao,sum(seg_proposta.premioliquido) as valortotal " & from_pro & " where seg_proposta.dtiniciovig >= @pinicio and seg_proposta.dtiniciovig <= @pfinal and " & where1 & " group by seguradoras.codseg,seguradoras.descricao"
+            sqlr.CommandText = "select seguradoras.codseg,seguradoras.descricao,sum(seg_proposta.premioliquido) as valortotal " & from_pro & " where seg_proposta.dtiniciovig >= @pinicio and seg_proposta.dtiniciovig <= @pfinal and " & whereautore & " group by seguradoras.codseg,seguradoras.descricao"
         End If
         sqlr.Parameters.Add("pinicio", OleDbType.Date)
         sqlr.Parameters.Add("pfinal", OleDbType.Date)
@@ -361,72 +361,72 @@ Public Class frmGraficoProducao
             sqlr.Parameters.Item("pfinal").Value = CDate("31/12/2150")
         End If
 
-        sqlr1 = New Data.OleDb.OleDbCommand
-        sqlr1.Connection = cn
+        sqlrpessoas = New Data.OleDb.OleDbCommand
+        sqlrpessoas.Connection = cn
 
-        where2 = "ramos.tiporamo='P' and seg_parcelas.status<>2"
+        whereparcelas = "ramos.tiporamo='P' and seg_parcelas.status<>2"
         If chkPrimeiraParcela.Checked = True Then
-            where2 = where2 & " and seg_parcelas.nparcela=1"
+            whereparcelas = whereparcelas & " and seg_parcelas.nparcela=1"
         End If
 
-        from1 = "from (((seg_parcelas inner join seg_proposta on seg_parcelas.chaveproposta=seg_proposta.chaveproposta) inner join seg_pasta on seg_pasta.chavepasta=seg_proposta.chavepasta) inner join ramos on seg_pasta.codramo=ramos.codramo) inner join seguradoras on seg_proposta.codseg=seguradoras.codseg"
+        frompessoas = "from (((seg_parcelas inner join seg_proposta on seg_parcelas.chaveproposta=seg_proposta.chaveproposta) inner join seg_pasta on seg_pasta.chavepasta=seg_proposta.chavepasta) inner join ramos on seg_pasta.codramo=ramos.codramo) inner join seguradoras on seg_proposta.codseg=seguradoras.codseg"
 
         If chkDataPessoas.Checked = True Then
-            sqlr1.CommandText = "select seguradoras.codseg,seguradoras.descricao,sum(seg_parcelas.parcelacalculo) as valortotal " & from1 & " where seg_parcelas.vencimento >= @pinicio and seg_parcelas.vencimento <= @pfinal and " & where2 & " group by seguradoras.codseg,seguradoras.descricao"
+            sqlrpessoas.CommandText = "select seguradoras.codseg,seguradoras.descricao,sum(seg_parcelas.parcelacalculo) as valortotal " & frompessoas & " where seg_parcelas.vencimento >= @pinicio and seg_parcelas.vencimento <= @pfinal and " & whereparcelas & " group by seguradoras.codseg,seguradoras.descricao"
         Else
             Select Case cmbData.SelectedIndex
                 Case Is = 0
-                    sqlr1.CommandText = "select seguradoras.codseg,seguradoras.descricao,sum(seg_parcelas.parcelacalculo) as valortotal " & from1 & " where seg_proposta.dtemissao >= @pinicio and seg_proposta.dtemissao <= @pfinal and " & where2 & " group by seguradoras.codseg,seguradoras.descricao"
+                    sqlrpessoas.CommandText = "select seguradoras.codseg,seguradoras.descricao,sum(seg_parcelas.parcelacalculo) as valortotal " & frompessoas & " where seg_proposta.dtemissao >= @pinicio and seg_proposta.dtemissao <= @pfinal and " & whereparcelas & " group by seguradoras.codseg,seguradoras.descricao"
                 Case Is = 1
-                    sqlr1.CommandText = "select seguradoras.codseg,seguradoras.descricao,sum(seg_parcelas.parcelacalculo) as valortotal " & from1 & " where seg_proposta.dtiniciovig >= @pinicio and seg_proposta.dtiniciovig <= @pfinal and " & where2 & " group by seguradoras.codseg,seguradoras.descricao"
+                    sqlrpessoas.CommandText = "select seguradoras.codseg,seguradoras.descricao,sum(seg_parcelas.parcelacalculo) as valortotal " & frompessoas & " where seg_proposta.dtiniciovig >= @pinicio and seg_proposta.dtiniciovig <= @pfinal and " & whereparcelas & " group by seguradoras.codseg,seguradoras.descricao"
             End Select
         End If
 
-        sqlr1.Parameters.Add("pinicio", OleDbType.Date)
-        sqlr1.Parameters.Add("pfinal", OleDbType.Date)
+        sqlrpessoas.Parameters.Add("pinicio", OleDbType.Date)
+        sqlrpessoas.Parameters.Add("pfinal", OleDbType.Date)
         If chkInicio.Checked Then
-            sqlr1.Parameters.Item("pinicio").Value = dteInicio.DateTime
+            sqlrpessoas.Parameters.Item("pinicio").Value = dteInicio.DateTime
         Else
-            sqlr1.Parameters.Item("pinicio").Value = CDate("01/01/1850")
+            sqlrpessoas.Parameters.Item("pinicio").Value = CDate("01/01/1850")
         End If
         If chkFinal.Checked Then
-            sqlr1.Parameters.Item("pfinal").Value = dteFinal.DateTime
+            sqlrpessoas.Parameters.Item("pfinal").Value = dteFinal.DateTime
         Else
-            sqlr1.Parameters.Item("pfinal").Value = CDate("31/12/2150")
+            sqlrpessoas.Parameters.Item("pfinal").Value = CDate("31/12/2150")
         End If
 
-        sqlr2 = New Data.OleDb.OleDbCommand
-        sqlr2.Connection = cn
+        sqlrrefatura = New Data.OleDb.OleDbCommand
+        sqlrrefatura.Connection = cn
 
-        where2 = "ramos.tiporamo='R' and seg_parcelas.status<>2 and premioliquido=0"
+        whereparcelas = "ramos.tiporamo='R' and seg_parcelas.status<>2 and premioliquido=0"
         If chkPrimeiraParcela.Checked = True Then
-            where2 = where2 & " and seg_parcelas.nparcela=1"
+            whereparcelas = whereparcelas & " and seg_parcelas.nparcela=1"
         End If
 
-        from2 = "from (((seg_parcelas inner join seg_proposta on seg_parcelas.chaveproposta=seg_proposta.chaveproposta) inner join seg_pasta on seg_pasta.chavepasta=seg_proposta.chavepasta) inner join ramos on seg_pasta.codramo=ramos.codramo) inner join seguradoras on seg_proposta.codseg=seguradoras.codseg"
+        fromrefatura = "from (((seg_parcelas inner join seg_proposta on seg_parcelas.chaveproposta=seg_proposta.chaveproposta) inner join seg_pasta on seg_pasta.chavepasta=seg_proposta.chavepasta) inner join ramos on seg_pasta.codramo=ramos.codramo) inner join seguradoras on seg_proposta.codseg=seguradoras.codseg"
 
         If chkDataPessoas.Checked = True Then
-            sqlr2.CommandText = "select seguradoras.codseg,seguradoras.descricao,sum(seg_parcelas.parcelacalculo) as valortotal " & from2 & " where seg_parcelas.vencimento >= @pinicio and seg_parcelas.vencimento <= @pfinal and " & where2 & " group by seguradoras.codseg,seguradoras.descricao"
+            sqlrrefatura.CommandText = "select seguradoras.codseg,seguradoras.descricao,sum(seg_parcelas.parcelacalculo) as valortotal " & fromrefatura & " where seg_parcelas.vencimento >= @pinicio and seg_parcelas.vencimento <= @pfinal and " & whereparcelas & " group by seguradoras.codseg,seguradoras.descricao"
         Else
             Select Case cmbData.SelectedIndex
                 Case Is = 0
-                    sqlr2.CommandText = "select seguradoras.codseg,seguradoras.descricao,sum(seg_parcelas.parcelacalculo) as valortotal " & from2 & " where seg_proposta.dtemissao >= @pinicio and seg_proposta.dtemissao <= @pfinal and " & where2 & " group by seguradoras.codseg,seguradoras.descricao"
+                    sqlrrefatura.CommandText = "select seguradoras.codseg,seguradoras.descricao,sum(seg_parcelas.parcelacalculo) as valortotal " & fromrefatura & " where seg_proposta.dtemissao >= @pinicio and seg_proposta.dtemissao <= @pfinal and " & whereparcelas & " group by seguradoras.codseg,seguradoras.descricao"
                 Case Is = 1
-                    sqlr2.CommandText = "select seguradoras.codseg,seguradoras.descricao,sum(seg_parcelas.parcelacalculo) as valortotal " & from2 & " where seg_proposta.dtiniciovig >= @pinicio and seg_proposta.dtiniciovig <= @pfinal and " & where2 & " group by seguradoras.codseg,seguradoras.descricao"
+                    sqlrrefatura.CommandText = "select seguradoras.codseg,seguradoras.descricao,sum(seg_parcelas.parcelacalculo) as valortotal " & fromrefatura & " where seg_proposta.dtiniciovig >= @pinicio and seg_proposta.dtiniciovig <= @pfinal and " & whereparcelas & " group by seguradoras.codseg,seguradoras.descricao"
             End Select
         End If
 
-        sqlr2.Parameters.Add("pinicio", OleDbType.Date)
-        sqlr2.Parameters.Add("pfinal", OleDbType.Date)
+        sqlrrefatura.Parameters.Add("pinicio", OleDbType.Date)
+        sqlrrefatura.Parameters.Add("pfinal", OleDbType.Date)
         If chkInicio.Checked Then
-            sqlr2.Parameters.Item("pinicio").Value = dteInicio.DateTime
+            sqlrrefatura.Parameters.Item("pinicio").Value = dteInicio.DateTime
         Else
-            sqlr2.Parameters.Item("pinicio").Value = CDate("01/01/1850")
+            sqlrrefatura.Parameters.Item("pinicio").Value = CDate("01/01/1850")
         End If
         If chkFinal.Checked Then
-            sqlr2.Parameters.Item("pfinal").Value = dteFinal.DateTime
+            sqlrrefatura.Parameters.Item("pfinal").Value = dteFinal.DateTime
         Else
-            sqlr2.Parameters.Item("pfinal").Value = CDate("31/12/2150")
+            sqlrrefatura.Parameters.Item("pfinal").Value = CDate("31/12/2150")
         End If
         abrir_cn()
 
@@ -434,9 +434,9 @@ Public Class frmGraficoProducao
         dar = New OleDbDataAdapter(sqlr)
         'Preeche Tabela vinda do SIC e salva no DataSet
         dar.Fill(ds.Tables("autore"))
-        dar = New OleDbDataAdapter(sqlr1)
+        dar = New OleDbDataAdapter(sqlrpessoas)
         dar.Fill(ds.Tables("pessoas"))
-        dar = New OleDbDataAdapter(sqlr2)
+        dar = New OleDbDataAdapter(sqlrrefatura)
         dar.Fill(ds.Tables("refatura"))
         carrega_tabela_cm("parametros", "parametros", "nome", ds, "select nome from parametros")
         cn.Close()
@@ -522,9 +522,9 @@ Public Class frmGraficoProducao
     Public Function filtra_produtor()
         GridView2.Columns(0).Caption = "Produtor"
 
-        Dim sqlr, sqlr1, sqlr2 As Data.OleDb.OleDbCommand
+        Dim sqlr, sqlrpessoas, sqlrrefatura As Data.OleDb.OleDbCommand
         Dim dar As Data.OleDb.OleDbDataAdapter
-        Dim from1, where1, from2, where2 As String
+        Dim frompessoas, whereautore, fromrefatura, whereparcelas As String
 
         ' Proposals whose codprod has no produtores row are not counted in this grouping.
         Dim from_pro As String = "from ((seg_proposta inner join seg_pasta on seg_pasta.chavepasta=seg_proposta.chavepasta) inner join ramos on seg_pasta.codramo=ramos.codramo) inner join produtores on seg_proposta.codprod=produtores.codprod"
@@ -533,12 +533,12 @@ Public Class frmGraficoProducao
         sqlr = New Data.OleDb.OleDbCommand
         sqlr.Connection = cn
 
-        where1 = "ramos.tiporamo<>'P' and premioliquido<>0"
+        whereautore = "ramos.tiporamo<>'P' and premioliquido<>0"
 
         If cmbData.SelectedIndex = 0 Then
-            sqlr.CommandText = "select produtores.codprod,produtores.nome,sum(seg_proposta.premioliquido) as valortotal " & from_pro & " where seg_proposta.dtemissao >= @pinicio and seg_proposta.dtemissao <= @pfinal and " & where1 & " group by produtores.codprod,produtores.nome"
+            sqlr.CommandText = "select produtores.codprod,produtores.nome,sum(seg_proposta.premioliquido) as valortotal " & from_pro & " where seg_proposta.dtemissao >= @pinicio and seg_proposta.dtemissao <= @pfinal and " & whereautore & " group by produtores.codprod,produtores.nome"
         Else
-            sqlr.CommandText = "select produtores.codprod,produtores.nome,sum(seg_proposta.premioliquido) as valortotal " & from_pro & " where seg_proposta.dtiniciovig >= @pinicio and seg_proposta.dtiniciovig <= @pfinal and " & where1 & " group by produtores.codprod,produtores.nome"
+            sqlr.CommandText = "select produtores.codprod,produtores.nome,sum(seg_proposta.premioliquido) as valortotal " & from_pro & " where seg_proposta.dtiniciovig >= @pinicio and seg_proposta.dtiniciovig <= @pfinal and " & whereautore & " group by produtores.codprod,produtores.nome"
         End If
         sqlr.Parameters.Add("pinicio", OleDbType.Date)
         sqlr.Parameters.Add("pfinal", OleDbType.Date)
@@ -553,72 +553,72 @@ Public Class frmGraficoProducao
             sqlr.Parameters.Item("pfinal").Value = CDate("31/12/2150")
         End If
 
-        sqlr1 = New Data.OleDb.OleDbCommand
-        sqlr1.Connection = cn
+        sqlrpessoas = New Data.OleDb.OleDbCommand
+        sqlrpessoas.Connection = cn
 
-        where2 = "ramos.tiporamo='P' and seg_parcelas.status<>2"
+        whereparcelas = "ramos.tiporamo='P' and seg_parcelas.status<>2"
         If chkPrimeiraParcela.Checked = True Then
-            where2 = where2 & " and seg_parcelas.nparcela=1"
+            whereparcelas = whereparcelas & " and seg_parcelas.nparcela=1"
         End If
 
-        from1 = "from (((seg_parcelas inner join seg_proposta on seg_parcelas.chaveproposta=seg_proposta.chaveproposta) inner join seg_pasta on seg_pasta.chavepasta=seg_proposta.chavepasta) inner join ramos on seg_pasta.codramo=ramos.codramo) inner join produtores on seg_proposta.codprod=produtores.codprod"
+        frompessoas = "from (((seg_parcelas inner join seg_proposta on seg_parcelas.chaveproposta=seg_proposta.chaveproposta) inner join seg_pasta on seg_pasta.chavepasta=seg_proposta.chavepasta) inner join ramos on seg_pasta.codramo=ramos.codramo) inner join produtores on seg_proposta.codprod=produtores.codprod"
 
         If chkDataPessoas.Checked = True Then
-            sqlr1.CommandText = "select produtores.codprod,produtores.nome,sum(seg_parcelas.parcelacalculo) as valortotal " & from1 & " where seg_parcelas.vencimento >= @pinicio and seg_parcelas.vencimento <= @pfinal and " & where2 & " group by produtores.codprod,produtores.nome"
+            sqlrpessoas.CommandText = "select produtores.codprod,produtores.nome,sum(seg_parcelas.parcelacalculo) as valortotal " & frompessoas & " where seg_parcelas.vencimento >= @pinicio and seg_parcelas.vencimento <= @pfinal and " & whereparcelas & " group by produtores.codprod,produtores.nome"
         Else
             Select Case cmbData.SelectedIndex
                 Case Is = 0
-                    sqlr1.CommandText = "select produtores.codprod,produtores.nome,sum(seg_parcelas.parcelacalculo) as valortotal " & from1 & " where seg_proposta.dtemissao >= @pinicio and seg_proposta.dtemissao <= @pfinal and " & where2 & " group by produtores.codprod,produtores.nome"
+                    sqlrpessoas.CommandText = "select produtores.codprod,produtores.nome,sum(seg_parcelas.parcelacalculo) as valortotal " & frompessoas & " where seg_proposta.dtemissao >= @pinicio and seg_proposta.dtemissao <= @pfinal and " & whereparcelas & " group by produtores.codprod,produtores.nome"
                 Case Is = 1
-                    sqlr1.CommandText = "select produtores.codprod,produtores.nome,sum(seg_parcelas.parcelacalculo) as valortotal " & from1 & " where seg_proposta.dtiniciovig >= @pinicio and seg_proposta.dtiniciovig <= @pfinal and " & where2 & " group by produtores.codprod,produtores.nome"
+                    sqlrpessoas.CommandText = "select produtores.codprod,produtores.nome,sum(seg_parcelas.parcelacalculo) as valortotal " & frompessoas & " where seg_proposta.dtiniciovig >= @pinicio and seg_proposta.dtiniciovig <= @pfinal and " & whereparcelas & " group by produtores.codprod,produtores.nome"
             End Select
         End If
 
-        sqlr1.Parameters.Add("pinicio", OleDbType.Date)
-        sqlr1.Parameters.Add("pfinal", OleDbType.Date)
+        sqlrpessoas.Parameters.Add("pinicio", OleDbType.Date)
+        sqlrpessoas.Parameters.Add("pfinal", OleDbType.Date)
         If chkInicio.Checked Then
-            sqlr1.Parameters.Item("pinicio").Value = dteInicio.DateTime
+            sqlrpessoas.Parameters.Item("pinicio").Value = dteInicio.DateTime
         Else
-            sqlr1.Parameters.Item("pinicio").Value = CDate("01/01/1850")
+            sqlrpessoas.Parameters.Item("pinicio").Value = CDate("01/01/1850")
         End If
         If chkFinal.Checked Then
-            sqlr1.Parameters.Item("pfinal").Value = dteFinal.DateTime
+            sqlrpessoas.Parameters.Item("pfinal").Value = dteFinal.DateTime
         Else
-            sqlr1.Parameters.Item("pfinal").Value = CDate("31/12/2150")
+            sqlrpessoas.Parameters.Item("pfinal").Value = CDate("31/12/2150")
         End If
 
-        sqlr2 = New Data.OleDb.OleDbCommand
-        sqlr2.Connection = cn
+        sqlrrefatura = New Data.OleDb.OleDbCommand
+        sqlrrefatura.Connection = cn
 
-        where2 = "ramos.tiporamo='R' and seg_parcelas.status<>2 and premioliquido=0"
+        whereparcelas = "ramos.tiporamo='R' and seg_parcelas.status<>2 and premioliquido=0"
         If chkPrimeiraParcela.Checked = True Then
-            where2 = where2 & " and seg_parcelas.nparcela=1"
+            whereparcelas = whereparcelas & " and seg_parcelas.nparcela=1"
         End If
 
-        from2 = "from (((seg_parcelas inner join seg_proposta on seg_parcelas.chaveproposta=seg_proposta.chaveproposta) inner join seg_pasta on seg_pasta.chavepasta=seg_proposta.chavepasta) inner join ramos on seg_pasta.codramo=ramos.codramo) inner join produtores on seg_proposta.codprod=produtores.codprod"
+        fromrefatura = "from (((seg_parcelas inner join seg_proposta on seg_parcelas.chaveproposta=seg_proposta.chaveproposta) inner join seg_pasta on seg_pasta.chavepasta=seg_proposta.chavepasta) inner join ramos on seg_pasta.codramo=ramos.codramo) inner join produtores on seg_proposta.codprod=produtores.codprod"
 
         If chkDataPessoas.Checked = True Then
-            sqlr2.CommandText = "select produtores.codprod,produtores.nome,sum(seg_parcelas.parcelacalculo) as valortotal " & from2 & " where seg_parcelas.vencimento >= @pinicio and seg_parcelas.vencimento <= @pfinal and " & where2 & " group by produtores.codprod,produtores.nome"
+            sqlrrefatura.CommandText = "select produtores.codprod,produtores.nome,sum(seg_parcelas.parcelacalculo) as valortotal " & fromrefatura & " where seg_parcelas.vencimento >= @pinicio and seg_parcelas.vencimento <= @pfinal and " & whereparcelas & " group by produtores.codprod,produtores.nome"
         Else
             Select Case cmbData.SelectedIndex
                 Case Is = 0
-                    sqlr2.CommandText = "select produtores.codprod,produtores.nome,sum(seg_parcelas.parcelacalculo) as valortotal " & from2 & " where seg_proposta.dtemissao >= @pinicio and seg_proposta.dtemissao <= @pfinal and " & where2 & " group by produtores.codprod,produtores.nome"
+                    sqlrrefatura.CommandText = "select produtores.codprod,produtores.nome,sum(seg_parcelas.parcelacalculo) as valortotal " & fromrefatura & " where seg_proposta.dtemissao >= @pinicio and seg_proposta.dtemissao <= @pfinal and " & whereparcelas & " group by produtores.codprod,produtores.nome"
                 Case Is = 1
-                    sqlr2.CommandText = "select produtores.codprod,produtores.nome,sum(seg_parcelas.parcelacalculo) as valortotal " & from2 & " where seg_proposta.dtiniciovig >= @pinicio and seg_proposta.dtiniciovig <= @pfinal and " & where2 & " group by produtores.codprod,produtores.nome"
+                    sqlrrefatura.CommandText = "select produtores.codprod,produtores.nome,sum(seg_parcelas.parcelacalculo) as valortotal " & fromrefatura & " where seg_proposta.dtiniciovig >= @pinicio and seg_proposta.dtiniciovig <= @pfinal and " & whereparcelas & " group by produtores.codprod,produtores.nome"
             End Select
         End If
 
-        sqlr2.Parameters.Add("pinicio", OleDbType.Date)
-        sqlr2.Parameters.Add("pfinal", OleDbType.Date)
+        sqlrrefatura.Parameters.Add("pinicio", OleDbType.Date)
+        sqlrrefatura.Parameters.Add("pfinal", OleDbType.Date)
         If chkInicio.Checked Then
-            sqlr2.Parameters.Item("pinicio").Value = dteInicio.DateTime
+            sqlrrefatura.Parameters.Item("pinicio").Value = dteInicio.DateTime
         Else
-            sqlr2.Parameters.Item("pinicio").Value = CDate("01/01/1850")
+            sqlrrefatura.Parameters.Item("pinicio").Value = CDate("01/01/1850")
         End If
         If chkFinal.Checked Then
-            sqlr2.Parameters.Item("pfinal").Value = dteFinal.DateTime
+            sqlrrefatura.Parameters.Item("pfinal").Value = dteFinal.DateTime
         Else
-            sqlr2.Parameters.Item("pfinal").Value = CDate("31/12/2150")
+            sqlrrefatura.Parameters.Item("pfinal").Value = CDate("31/12/2150")
         End If
         abrir_cn()
 
@@ -626,9 +626,9 @@ Public Class frmGraficoProducao
         dar = New OleDbDataAdapter(sqlr)
         'Preeche Tabela vinda do SIC e salva no DataSet
         dar.Fill(ds.Tables("autore"))
-        dar = New OleDbDataAdapter(sqlr1)
+        dar = New OleDbDataAdapter(sqlrpessoas)
         dar.Fill(ds.Tables("pessoas"))
-        dar = New OleDbDataAdapter(sqlr2)
+        dar = New OleDbDataAdapter(sqlrrefatura)
         dar.Fill(ds.Tables("refatura"))
         carrega_tabela_cm("parametros", "parametros", "nome", ds, "select nome from parametros")
         cn.Close()
@@ -712,9 +712,9 @@ Public Class frmGraficoProducao
     Public Function filtra_grupo()
         GridView2.Columns(0).Caption = "Grupo"
 
-        Dim sqlr, sqlr1, sqlr2 As Data.OleDb.OleDbCommand
+        Dim sqlr, sqlrpessoas, sqlrrefatura As Data.OleDb.OleDbCommand
         Dim dar As Data.OleDb.OleDbDataAdapter
-        Dim from1, where1, from2, where2 As String
+        Dim frompessoas, whereautore, fromrefatura, whereparcelas As String
 
         ' The inner join on gruposproposta leaves out proposals without a matching group, so this
         ' total can be lower than the totals by line.
@@ -724,12 +724,12 @@ Public Class frmGraficoProducao
         sqlr = New Data.OleDb.OleDbCommand
         sqlr.Connection = cn
 
-        where1 = "ramos.tiporamo<>'P' and premioliquido<>0"
+        whereautore = "ramos.tiporamo<>'P' and premioliquido<>0"
 
         If cmbData.SelectedIndex = 0 Then
-            sqlr.CommandText = "select gruposproposta.codigogrupo,gruposproposta.descricaogrupo,sum(seg_proposta.premioliquido) as valortotal " & from_pro & " where seg_proposta.dtemissao >= @pinicio and seg_proposta.dtemissao <= @pfinal and " & where1 & " group by gruposproposta.codigogrupo,gruposproposta.descricaogrupo"
+            sqlr.CommandText = "select gruposproposta.codigogrupo,gruposproposta.descricaogrupo,sum(seg_proposta.premioliquido) as valortotal " & from_pro & " where seg_proposta.dtemissao >= @pinicio and seg_proposta.dtemissao <= @pfinal and " & whereautore & " group by gruposproposta.codigogrupo,gruposproposta.descricaogrupo"
         Else
-            sqlr.CommandText = "select gruposproposta.codigogrupo,gruposproposta.descricaogrupo,sum(seg_proposta.premioliquido) as valortotal " & from_pro & " where seg_proposta.dtiniciovig >= @pinicio and seg_proposta.dtiniciovig <= @pfinal and " & where1 & " group by gruposproposta.codigogrupo,gruposproposta.descricaogrupo"
+            sqlr.CommandText = "select gruposproposta.codigogrupo,gruposproposta.descricaogrupo,sum(seg_proposta.premioliquido) as valortotal " & from_pro & " where seg_proposta.dtiniciovig >= @pinicio and seg_proposta.dtiniciovig <= @pfinal and " & whereautore & " group by gruposproposta.codigogrupo,gruposproposta.descricaogrupo"
         End If
         sqlr.Parameters.Add("pinicio", OleDbType.Date)
         sqlr.Parameters.Add("pfinal", OleDbType.Date)
@@ -744,72 +744,72 @@ Public Class frmGraficoProducao
             sqlr.Parameters.Item("pfinal").Value = CDate("31/12/2150")
         End If
 
-        sqlr1 = New Data.OleDb.OleDbCommand
-        sqlr1.Connection = cn
+        sqlrpessoas = New Data.OleDb.OleDbCommand
+        sqlrpessoas.Connection = cn
 
-        where2 = "ramos.tiporamo='P' and seg_parcelas.status<>2"
+        whereparcelas = "ramos.tiporamo='P' and seg_parcelas.status<>2"
         If chkPrimeiraParcela.Checked = True Then
-            where2 = where2 & " and seg_parcelas.nparcela=1"
+            whereparcelas = whereparcelas & " and seg_parcelas.nparcela=1"
         End If
 
-        from1 = "from (((seg_parcelas inner join seg_proposta on seg_parcelas.chaveproposta=seg_proposta.chaveproposta) inner join seg_pasta on seg_pasta.chavepasta=seg_proposta.chavepasta) inner join ramos on seg_pasta.codramo=ramos.codramo) inner join gruposproposta on seg_proposta.codigogrupo=gruposproposta.codigogrupo"
+        frompessoas = "from (((seg_parcelas inner join seg_proposta on seg_parcelas.chaveproposta=seg_proposta.chaveproposta) inner join seg_pasta on seg_pasta.chavepasta=seg_proposta.chavepasta) inner join ramos on seg_pasta.codramo=ramos.codramo) inner join gruposproposta on seg_proposta.codigogrupo=gruposproposta.codigogrupo"
 
         If chkDataPessoas.Checked = True Then
-            sqlr1.CommandText = "select gruposproposta.codigogrupo,gruposproposta.descricaogrupo,sum(seg_parcelas.parcelacalculo) as valortotal " & from1 & " where seg_parcelas.vencimento >= @pinicio and seg_parcelas.vencimento <= @pfinal and " & where2 & " group by gruposproposta.codigogrupo,gruposproposta.descricaogrupo"
+            sqlrpessoas.CommandText = "select gruposproposta.codigogrupo,gruposproposta.descricaogrupo,sum(seg_parcelas.parcelacalculo) as valortotal " & frompessoas & " where seg_parcelas.vencimento >= @pinicio and seg_parcelas.vencimento <= @pfinal and " & whereparcelas & " group by gruposproposta.codigogrupo,gruposproposta.descricaogrupo"
         Else
             Select Case cmbData.SelectedIndex
                 Case Is = 0
-                    sqlr1.CommandText = "select gruposproposta.codigogrupo,gruposproposta.descricaogrupo,sum(seg_parcelas.parcelacalculo) as valortotal " & from1 & " where seg_proposta.dtemissao >= @pinicio and seg_proposta.dtemissao <= @pfinal and " & where2 & " group by gruposproposta.codigogrupo,gruposproposta.descricaogrupo"
+                    sqlrpessoas.CommandText = "select gruposproposta.codigogrupo,gruposproposta.descricaogrupo,sum(seg_parcelas.parcelacalculo) as valortotal " & frompessoas & " where seg_proposta.dtemissao >= @pinicio and seg_proposta.dtemissao <= @pfinal and " & whereparcelas & " group by gruposproposta.codigogrupo,gruposproposta.descricaogrupo"
                 Case Is = 1
-                    sqlr1.CommandText = "select gruposproposta.codigogrupo,gruposproposta.descricaogrupo,sum(seg_parcelas.parcelacalculo) as valortotal " & from1 & " where seg_proposta.dtiniciovig >= @pinicio and seg_proposta.dtiniciovig <= @pfinal and " & where2 & " group by gruposproposta.codigogrupo,gruposproposta.descricaogrupo"
+                    sqlrpessoas.CommandText = "select gruposproposta.codigogrupo,gruposproposta.descricaogrupo,sum(seg_parcelas.parcelacalculo) as valortotal " & frompessoas & " where seg_proposta.dtiniciovig >= @pinicio and seg_proposta.dtiniciovig <= @pfinal and " & whereparcelas & " group by gruposproposta.codigogrupo,gruposproposta.descricaogrupo"
             End Select
         End If
 
-        sqlr1.Parameters.Add("pinicio", OleDbType.Date)
-        sqlr1.Parameters.Add("pfinal", OleDbType.Date)
+        sqlrpessoas.Parameters.Add("pinicio", OleDbType.Date)
+        sqlrpessoas.Parameters.Add("pfinal", OleDbType.Date)
         If chkInicio.Checked Then
-            sqlr1.Parameters.Item("pinicio").Value = dteInicio.DateTime
+            sqlrpessoas.Parameters.Item("pinicio").Value = dteInicio.DateTime
         Else
-            sqlr1.Parameters.Item("pinicio").Value = CDate("01/01/1850")
+            sqlrpessoas.Parameters.Item("pinicio").Value = CDate("01/01/1850")
         End If
         If chkFinal.Checked Then
-            sqlr1.Parameters.Item("pfinal").Value = dteFinal.DateTime
+            sqlrpessoas.Parameters.Item("pfinal").Value = dteFinal.DateTime
         Else
-            sqlr1.Parameters.Item("pfinal").Value = CDate("31/12/2150")
+            sqlrpessoas.Parameters.Item("pfinal").Value = CDate("31/12/2150")
         End If
 
-        sqlr2 = New Data.OleDb.OleDbCommand
-        sqlr2.Connection = cn
+        sqlrrefatura = New Data.OleDb.OleDbCommand
+        sqlrrefatura.Connection = cn
 
-        where2 = "ramos.tiporamo='R' and seg_parcelas.status<>2 and premioliquido=0"
+        whereparcelas = "ramos.tiporamo='R' and seg_parcelas.status<>2 and premioliquido=0"
         If chkPrimeiraParcela.Checked = True Then
-            where2 = where2 & " and seg_parcelas.nparcela=1"
+            whereparcelas = whereparcelas & " and seg_parcelas.nparcela=1"
         End If
 
-        from2 = "from (((seg_parcelas inner join seg_proposta on seg_parcelas.chaveproposta=seg_proposta.chaveproposta) inner join seg_pasta on seg_pasta.chavepasta=seg_proposta.chavepasta) inner join ramos on seg_pasta.codramo=ramos.codramo) inner join gruposproposta on seg_proposta.codigogrupo=gruposproposta.codigogrupo"
+        fromrefatura = "from (((seg_parcelas inner join seg_proposta on seg_parcelas.chaveproposta=seg_proposta.chaveproposta) inner join seg_pasta on seg_pasta.chavepasta=seg_proposta.chavepasta) inner join ramos on seg_pasta.codramo=ramos.codramo) inner join gruposproposta on seg_proposta.codigogrupo=gruposproposta.codigogrupo"
 
         If chkDataPessoas.Checked = True Then
-            sqlr2.CommandText = "select gruposproposta.codigogrupo,gruposproposta.descricaogrupo,sum(seg_parcelas.parcelacalculo) as valortotal " & from2 & " where seg_parcelas.vencimento >= @pinicio and seg_parcelas.vencimento <= @pfinal and " & where2 & " group by gruposproposta.codigogrupo,gruposproposta.descricaogrupo"
+            sqlrrefatura.CommandText = "select gruposproposta.codigogrupo,gruposproposta.descricaogrupo,sum(seg_parcelas.parcelacalculo) as valortotal " & fromrefatura & " where seg_parcelas.vencimento >= @pinicio and seg_parcelas.vencimento <= @pfinal and " & whereparcelas & " group by gruposproposta.codigogrupo,gruposproposta.descricaogrupo"
         Else
             Select Case cmbData.SelectedIndex
                 Case Is = 0
-                    sqlr2.CommandText = "select gruposproposta.codigogrupo,gruposproposta.descricaogrupo,sum(seg_parcelas.parcelacalculo) as valortotal " & from2 & " where seg_proposta.dtemissao >= @pinicio and seg_proposta.dtemissao <= @pfinal and " & where2 & " group by gruposproposta.codigogrupo,gruposproposta.descricaogrupo"
+                    sqlrrefatura.CommandText = "select gruposproposta.codigogrupo,gruposproposta.descricaogrupo,sum(seg_parcelas.parcelacalculo) as valortotal " & fromrefatura & " where seg_proposta.dtemissao >= @pinicio and seg_proposta.dtemissao <= @pfinal and " & whereparcelas & " group by gruposproposta.codigogrupo,gruposproposta.descricaogrupo"
                 Case Is = 1
-                    sqlr2.CommandText = "select gruposproposta.codigogrupo,gruposproposta.descricaogrupo,sum(seg_parcelas.parcelacalculo) as valortotal " & from2 & " where seg_proposta.dtiniciovig >= @pinicio and seg_proposta.dtiniciovig <= @pfinal and " & where2 & " group by gruposproposta.codigogrupo,gruposproposta.descricaogrupo"
+                    sqlrrefatura.CommandText = "select gruposproposta.codigogrupo,gruposproposta.descricaogrupo,sum(seg_parcelas.parcelacalculo) as valortotal " & fromrefatura & " where seg_proposta.dtiniciovig >= @pinicio and seg_proposta.dtiniciovig <= @pfinal and " & whereparcelas & " group by gruposproposta.codigogrupo,gruposproposta.descricaogrupo"
             End Select
         End If
 
-        sqlr2.Parameters.Add("pinicio", OleDbType.Date)
-        sqlr2.Parameters.Add("pfinal", OleDbType.Date)
+        sqlrrefatura.Parameters.Add("pinicio", OleDbType.Date)
+        sqlrrefatura.Parameters.Add("pfinal", OleDbType.Date)
         If chkInicio.Checked Then
-            sqlr2.Parameters.Item("pinicio").Value = dteInicio.DateTime
+            sqlrrefatura.Parameters.Item("pinicio").Value = dteInicio.DateTime
         Else
-            sqlr2.Parameters.Item("pinicio").Value = CDate("01/01/1850")
+            sqlrrefatura.Parameters.Item("pinicio").Value = CDate("01/01/1850")
         End If
         If chkFinal.Checked Then
-            sqlr2.Parameters.Item("pfinal").Value = dteFinal.DateTime
+            sqlrrefatura.Parameters.Item("pfinal").Value = dteFinal.DateTime
         Else
-            sqlr2.Parameters.Item("pfinal").Value = CDate("31/12/2150")
+            sqlrrefatura.Parameters.Item("pfinal").Value = CDate("31/12/2150")
         End If
         abrir_cn()
 
@@ -817,9 +817,9 @@ Public Class frmGraficoProducao
         dar = New OleDbDataAdapter(sqlr)
         'Preeche Tabela vinda do SIC e salva no DataSet
         dar.Fill(ds.Tables("autore"))
-        dar = New OleDbDataAdapter(sqlr1)
+        dar = New OleDbDataAdapter(sqlrpessoas)
         dar.Fill(ds.Tables("pessoas"))
-        dar = New OleDbDataAdapter(sqlr2)
+        dar = New OleDbDataAdapter(sqlrrefatura)
         dar.Fill(ds.Tables("refatura"))
         carrega_tabela_cm("parametros", "parametros", "nome", ds, "select nome from parametros")
         cn.Close()
