@@ -230,15 +230,15 @@ Public Class frmGraficoProducao
         carrega_tabela_cm("parametros", "parametros", "nome", ds, "select nome from parametros")
         cn.Close()
 
-        Dim t8 As Integer
-        Dim tlinha8 As DataRow
-        Dim linhapos8 As Integer
-        Dim mudou8 As Boolean
+        Dim tpessoas As Integer
+        Dim tlinhapessoas As DataRow
+        Dim linhapospessoas As Integer
+        Dim mudoupessoas As Boolean
 
-        Dim t9 As Integer
-        Dim tlinha9 As DataRow
-        Dim linhapos9 As Integer
-        Dim mudou9 As Boolean
+        Dim trefatura As Integer
+        Dim tlinharefatura As DataRow
+        Dim linhaposrefatura As Integer
+        Dim mudourefatura As Boolean
 
         Dim percentual As Single
 
@@ -247,64 +247,64 @@ Public Class frmGraficoProducao
         ' the chart. A key already in autore adds to its VALORTOTAL, and a missing key gets a new
         ' row. DataTable column names are matched case-insensitively, so VALORTOTAL and valortotal
         ' address the same column.
-        For t8 = 0 To ds.Tables("pessoas").Rows.Count - 1
-            tlinha8 = ds.Tables("pessoas").Rows(t8)
-            mudou8 = False
-            For linhapos8 = 0 To ds.Tables("autore").Rows.Count - 1
-                If tlinha8("codramo") = ds.Tables("autore").Rows(linhapos8)("codramo") Then
-                    mudou8 = True
-                    ds.Tables("autore").Rows(linhapos8)("VALORTOTAL") = ds.Tables("autore").Rows(linhapos8)("VALORTOTAL") + tlinha8("VALORTOTAL")
+        For tpessoas = 0 To ds.Tables("pessoas").Rows.Count - 1
+            tlinhapessoas = ds.Tables("pessoas").Rows(tpessoas)
+            mudoupessoas = False
+            For linhapospessoas = 0 To ds.Tables("autore").Rows.Count - 1
+                If tlinhapessoas("codramo") = ds.Tables("autore").Rows(linhapospessoas)("codramo") Then
+                    mudoupessoas = True
+                    ds.Tables("autore").Rows(linhapospessoas)("VALORTOTAL") = ds.Tables("autore").Rows(linhapospessoas)("VALORTOTAL") + tlinhapessoas("VALORTOTAL")
                     Exit For
                 End If
             Next
-            If mudou8 = False Then
+            If mudoupessoas = False Then
                 ' Rows.Add() appends an empty row, so the new row is always the last one and is
                 ' filled through Count - 1.
                 ds.Tables("autore").Rows.Add()
-                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("codramo") = tlinha8("codramo")
-                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("NOMERAMO") = tlinha8("NOMERAMO")
-                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("valortotal") = tlinha8("valortotal")
+                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("codramo") = tlinhapessoas("codramo")
+                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("NOMERAMO") = tlinhapessoas("NOMERAMO")
+                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("valortotal") = tlinhapessoas("valortotal")
             End If
-            tlinha8 = Nothing
+            tlinhapessoas = Nothing
         Next
 
         ' Same merge for the refatura rows. They are added after pessoas, so a key new to both
         ' lists gets one row, not two.
-        For t9 = 0 To ds.Tables("refatura").Rows.Count - 1
-            tlinha9 = ds.Tables("refatura").Rows(t9)
-            mudou9 = False
-            For linhapos9 = 0 To ds.Tables("autore").Rows.Count - 1
-                If tlinha9("codramo") = ds.Tables("autore").Rows(linhapos9)("codramo") Then
-                    mudou9 = True
-                    ds.Tables("autore").Rows(linhapos9)("VALORTOTAL") = ds.Tables("autore").Rows(linhapos9)("VALORTOTAL") + tlinha9("VALORTOTAL")
+        For trefatura = 0 To ds.Tables("refatura").Rows.Count - 1
+            tlinharefatura = ds.Tables("refatura").Rows(trefatura)
+            mudourefatura = False
+            For linhaposrefatura = 0 To ds.Tables("autore").Rows.Count - 1
+                If tlinharefatura("codramo") = ds.Tables("autore").Rows(linhaposrefatura)("codramo") Then
+                    mudourefatura = True
+                    ds.Tables("autore").Rows(linhaposrefatura)("VALORTOTAL") = ds.Tables("autore").Rows(linhaposrefatura)("VALORTOTAL") + tlinharefatura("VALORTOTAL")
                     Exit For
                 End If
             Next
-            If mudou9 = False Then
+            If mudourefatura = False Then
                 ds.Tables("autore").Rows.Add()
-                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("codramo") = tlinha9("codramo")
-                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("NOMERAMO") = tlinha9("NOMERAMO")
-                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("valortotal") = tlinha9("valortotal")
+                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("codramo") = tlinharefatura("codramo")
+                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("NOMERAMO") = tlinharefatura("NOMERAMO")
+                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("valortotal") = tlinharefatura("valortotal")
             End If
-            tlinha9 = Nothing
+            tlinharefatura = Nothing
         Next
 
-        Dim t10 As Integer
-        Dim tlinha10 As DataRow
+        Dim tautore As Integer
+        Dim tlinhaautore As DataRow
         ' Copies the merged totals into comissoes, the table both the grid and the pie are bound
         ' to.
-        For t10 = 0 To ds.Tables("autore").Rows.Count - 1
-            tlinha10 = ds.Tables("autore").Rows(t10)
+        For tautore = 0 To ds.Tables("autore").Rows.Count - 1
+            tlinhaautore = ds.Tables("autore").Rows(tautore)
             ' percentual collects the grand total. Every percentage needs the complete total, so
             ' they are computed in a second pass below.
-            percentual = percentual + tlinha10("VALORTOTAL")
-            ' Rows(t10) is the row just added. This holds only because comissoes is empty when the
+            percentual = percentual + tlinhaautore("VALORTOTAL")
+            ' Rows(tautore) is the row just added. This holds only because comissoes is empty when the
             ' loop starts and rows are appended in order.
             DsGrafico.comissoes.Rows.Add()
-            DsGrafico.comissoes.Rows(t10).Item("descricao") = tlinha10("NOMERAMO")
-            DsGrafico.comissoes.Rows(t10).Item("descricaogrid") = tlinha10("NOMERAMO")
-            DsGrafico.comissoes.Rows(t10).Item("valor") = tlinha10("VALORTOTAL")
-            tlinha10 = Nothing
+            DsGrafico.comissoes.Rows(tautore).Item("descricao") = tlinhaautore("NOMERAMO")
+            DsGrafico.comissoes.Rows(tautore).Item("descricaogrid") = tlinhaautore("NOMERAMO")
+            DsGrafico.comissoes.Rows(tautore).Item("valor") = tlinhaautore("VALORTOTAL")
+            tlinhaautore = Nothing
         Next
 
         Dim t As Integer
@@ -441,69 +441,69 @@ Public Class frmGraficoProducao
         carrega_tabela_cm("parametros", "parametros", "nome", ds, "select nome from parametros")
         cn.Close()
 
-        Dim t8 As Integer
-        Dim tlinha8 As DataRow
-        Dim linhapos8 As Integer
-        Dim mudou8 As Boolean
+        Dim tpessoas As Integer
+        Dim tlinhapessoas As DataRow
+        Dim linhapospessoas As Integer
+        Dim mudoupessoas As Boolean
 
-        Dim t9 As Integer
-        Dim tlinha9 As DataRow
-        Dim linhapos9 As Integer
-        Dim mudou9 As Boolean
+        Dim trefatura As Integer
+        Dim tlinharefatura As DataRow
+        Dim linhaposrefatura As Integer
+        Dim mudourefatura As Boolean
 
         Dim percentual As Single
 
         percentual = 0
-        For t8 = 0 To ds.Tables("pessoas").Rows.Count - 1
-            tlinha8 = ds.Tables("pessoas").Rows(t8)
-            mudou8 = False
-            For linhapos8 = 0 To ds.Tables("autore").Rows.Count - 1
+        For tpessoas = 0 To ds.Tables("pessoas").Rows.Count - 1
+            tlinhapessoas = ds.Tables("pessoas").Rows(tpessoas)
+            mudoupessoas = False
+            For linhapospessoas = 0 To ds.Tables("autore").Rows.Count - 1
                 ' Rows are matched on codseg. A match adds to the existing total, and otherwise
                 ' the insurer is appended.
-                If tlinha8("codseg") = ds.Tables("autore").Rows(linhapos8)("codseg") Then
-                    mudou8 = True
-                    ds.Tables("autore").Rows(linhapos8)("VALORTOTAL") = ds.Tables("autore").Rows(linhapos8)("VALORTOTAL") + tlinha8("VALORTOTAL")
+                If tlinhapessoas("codseg") = ds.Tables("autore").Rows(linhapospessoas)("codseg") Then
+                    mudoupessoas = True
+                    ds.Tables("autore").Rows(linhapospessoas)("VALORTOTAL") = ds.Tables("autore").Rows(linhapospessoas)("VALORTOTAL") + tlinhapessoas("VALORTOTAL")
                     Exit For
                 End If
             Next
-            If mudou8 = False Then
+            If mudoupessoas = False Then
                 ds.Tables("autore").Rows.Add()
-                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("codseg") = tlinha8("codseg")
-                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("descricao") = tlinha8("descricao")
-                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("valortotal") = tlinha8("valortotal")
+                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("codseg") = tlinhapessoas("codseg")
+                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("descricao") = tlinhapessoas("descricao")
+                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("valortotal") = tlinhapessoas("valortotal")
             End If
-            tlinha8 = Nothing
+            tlinhapessoas = Nothing
         Next
 
-        For t9 = 0 To ds.Tables("refatura").Rows.Count - 1
-            tlinha9 = ds.Tables("refatura").Rows(t9)
-            mudou9 = False
-            For linhapos9 = 0 To ds.Tables("autore").Rows.Count - 1
-                If tlinha9("codseg") = ds.Tables("autore").Rows(linhapos9)("codseg") Then
-                    mudou9 = True
-                    ds.Tables("autore").Rows(linhapos9)("VALORTOTAL") = ds.Tables("autore").Rows(linhapos9)("VALORTOTAL") + tlinha9("VALORTOTAL")
+        For trefatura = 0 To ds.Tables("refatura").Rows.Count - 1
+            tlinharefatura = ds.Tables("refatura").Rows(trefatura)
+            mudourefatura = False
+            For linhaposrefatura = 0 To ds.Tables("autore").Rows.Count - 1
+                If tlinharefatura("codseg") = ds.Tables("autore").Rows(linhaposrefatura)("codseg") Then
+                    mudourefatura = True
+                    ds.Tables("autore").Rows(linhaposrefatura)("VALORTOTAL") = ds.Tables("autore").Rows(linhaposrefatura)("VALORTOTAL") + tlinharefatura("VALORTOTAL")
                     Exit For
                 End If
             Next
-            If mudou9 = False Then
+            If mudourefatura = False Then
                 ds.Tables("autore").Rows.Add()
-                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("codseg") = tlinha9("codseg")
-                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("descricao") = tlinha9("descricao")
-                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("valortotal") = tlinha9("valortotal")
+                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("codseg") = tlinharefatura("codseg")
+                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("descricao") = tlinharefatura("descricao")
+                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("valortotal") = tlinharefatura("valortotal")
             End If
-            tlinha9 = Nothing
+            tlinharefatura = Nothing
         Next
 
-        Dim t10 As Integer
-        Dim tlinha10 As DataRow
-        For t10 = 0 To ds.Tables("autore").Rows.Count - 1
-            tlinha10 = ds.Tables("autore").Rows(t10)
-            percentual = percentual + tlinha10("VALORTOTAL")
+        Dim tautore As Integer
+        Dim tlinhaautore As DataRow
+        For tautore = 0 To ds.Tables("autore").Rows.Count - 1
+            tlinhaautore = ds.Tables("autore").Rows(tautore)
+            percentual = percentual + tlinhaautore("VALORTOTAL")
             DsGrafico.comissoes.Rows.Add()
-            DsGrafico.comissoes.Rows(t10).Item("descricao") = tlinha10("descricao")
-            DsGrafico.comissoes.Rows(t10).Item("descricaogrid") = tlinha10("descricao")
-            DsGrafico.comissoes.Rows(t10).Item("valor") = tlinha10("VALORTOTAL")
-            tlinha10 = Nothing
+            DsGrafico.comissoes.Rows(tautore).Item("descricao") = tlinhaautore("descricao")
+            DsGrafico.comissoes.Rows(tautore).Item("descricaogrid") = tlinhaautore("descricao")
+            DsGrafico.comissoes.Rows(tautore).Item("valor") = tlinhaautore("VALORTOTAL")
+            tlinhaautore = Nothing
         Next
 
         Dim t As Integer
@@ -633,67 +633,67 @@ Public Class frmGraficoProducao
         carrega_tabela_cm("parametros", "parametros", "nome", ds, "select nome from parametros")
         cn.Close()
 
-        Dim t8 As Integer
-        Dim tlinha8 As DataRow
-        Dim linhapos8 As Integer
-        Dim mudou8 As Boolean
+        Dim tpessoas As Integer
+        Dim tlinhapessoas As DataRow
+        Dim linhapospessoas As Integer
+        Dim mudoupessoas As Boolean
 
-        Dim t9 As Integer
-        Dim tlinha9 As DataRow
-        Dim linhapos9 As Integer
-        Dim mudou9 As Boolean
+        Dim trefatura As Integer
+        Dim tlinharefatura As DataRow
+        Dim linhaposrefatura As Integer
+        Dim mudourefatura As Boolean
 
         Dim percentual As Single
 
         percentual = 0
-        For t8 = 0 To ds.Tables("pessoas").Rows.Count - 1
-            tlinha8 = ds.Tables("pessoas").Rows(t8)
-            mudou8 = False
-            For linhapos8 = 0 To ds.Tables("autore").Rows.Count - 1
-                If tlinha8("codprod") = ds.Tables("autore").Rows(linhapos8)("codprod") Then
-                    mudou8 = True
-                    ds.Tables("autore").Rows(linhapos8)("VALORTOTAL") = ds.Tables("autore").Rows(linhapos8)("VALORTOTAL") + tlinha8("VALORTOTAL")
+        For tpessoas = 0 To ds.Tables("pessoas").Rows.Count - 1
+            tlinhapessoas = ds.Tables("pessoas").Rows(tpessoas)
+            mudoupessoas = False
+            For linhapospessoas = 0 To ds.Tables("autore").Rows.Count - 1
+                If tlinhapessoas("codprod") = ds.Tables("autore").Rows(linhapospessoas)("codprod") Then
+                    mudoupessoas = True
+                    ds.Tables("autore").Rows(linhapospessoas)("VALORTOTAL") = ds.Tables("autore").Rows(linhapospessoas)("VALORTOTAL") + tlinhapessoas("VALORTOTAL")
                     Exit For
                 End If
             Next
-            If mudou8 = False Then
+            If mudoupessoas = False Then
                 ds.Tables("autore").Rows.Add()
-                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("codprod") = tlinha8("codprod")
-                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("nome") = tlinha8("nome")
-                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("valortotal") = tlinha8("valortotal")
+                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("codprod") = tlinhapessoas("codprod")
+                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("nome") = tlinhapessoas("nome")
+                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("valortotal") = tlinhapessoas("valortotal")
             End If
-            tlinha8 = Nothing
+            tlinhapessoas = Nothing
         Next
 
-        For t9 = 0 To ds.Tables("refatura").Rows.Count - 1
-            tlinha9 = ds.Tables("refatura").Rows(t9)
-            mudou9 = False
-            For linhapos9 = 0 To ds.Tables("autore").Rows.Count - 1
-                If tlinha9("codprod") = ds.Tables("autore").Rows(linhapos9)("codprod") Then
-                    mudou9 = True
-                    ds.Tables("autore").Rows(linhapos9)("VALORTOTAL") = ds.Tables("autore").Rows(linhapos9)("VALORTOTAL") + tlinha9("VALORTOTAL")
+        For trefatura = 0 To ds.Tables("refatura").Rows.Count - 1
+            tlinharefatura = ds.Tables("refatura").Rows(trefatura)
+            mudourefatura = False
+            For linhaposrefatura = 0 To ds.Tables("autore").Rows.Count - 1
+                If tlinharefatura("codprod") = ds.Tables("autore").Rows(linhaposrefatura)("codprod") Then
+                    mudourefatura = True
+                    ds.Tables("autore").Rows(linhaposrefatura)("VALORTOTAL") = ds.Tables("autore").Rows(linhaposrefatura)("VALORTOTAL") + tlinharefatura("VALORTOTAL")
                     Exit For
                 End If
             Next
-            If mudou9 = False Then
+            If mudourefatura = False Then
                 ds.Tables("autore").Rows.Add()
-                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("codprod") = tlinha9("codprod")
-                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("nome") = tlinha9("nome")
-                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("valortotal") = tlinha9("valortotal")
+                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("codprod") = tlinharefatura("codprod")
+                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("nome") = tlinharefatura("nome")
+                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("valortotal") = tlinharefatura("valortotal")
             End If
-            tlinha9 = Nothing
+            tlinharefatura = Nothing
         Next
 
-        Dim t10 As Integer
-        Dim tlinha10 As DataRow
-        For t10 = 0 To ds.Tables("autore").Rows.Count - 1
-            tlinha10 = ds.Tables("autore").Rows(t10)
-            percentual = percentual + tlinha10("VALORTOTAL")
+        Dim tautore As Integer
+        Dim tlinhaautore As DataRow
+        For tautore = 0 To ds.Tables("autore").Rows.Count - 1
+            tlinhaautore = ds.Tables("autore").Rows(tautore)
+            percentual = percentual + tlinhaautore("VALORTOTAL")
             DsGrafico.comissoes.Rows.Add()
-            DsGrafico.comissoes.Rows(t10).Item("descricao") = tlinha10("nome")
-            DsGrafico.comissoes.Rows(t10).Item("descricaogrid") = tlinha10("nome")
-            DsGrafico.comissoes.Rows(t10).Item("valor") = tlinha10("VALORTOTAL")
-            tlinha10 = Nothing
+            DsGrafico.comissoes.Rows(tautore).Item("descricao") = tlinhaautore("nome")
+            DsGrafico.comissoes.Rows(tautore).Item("descricaogrid") = tlinhaautore("nome")
+            DsGrafico.comissoes.Rows(tautore).Item("valor") = tlinhaautore("VALORTOTAL")
+            tlinhaautore = Nothing
         Next
 
         Dim t As Integer
@@ -824,67 +824,67 @@ Public Class frmGraficoProducao
         carrega_tabela_cm("parametros", "parametros", "nome", ds, "select nome from parametros")
         cn.Close()
 
-        Dim t8 As Integer
-        Dim tlinha8 As DataRow
-        Dim linhapos8 As Integer
-        Dim mudou8 As Boolean
+        Dim tpessoas As Integer
+        Dim tlinhapessoas As DataRow
+        Dim linhapospessoas As Integer
+        Dim mudoupessoas As Boolean
 
-        Dim t9 As Integer
-        Dim tlinha9 As DataRow
-        Dim linhapos9 As Integer
-        Dim mudou9 As Boolean
+        Dim trefatura As Integer
+        Dim tlinharefatura As DataRow
+        Dim linhaposrefatura As Integer
+        Dim mudourefatura As Boolean
 
         Dim percentual As Single
 
         percentual = 0
-        For t8 = 0 To ds.Tables("pessoas").Rows.Count - 1
-            tlinha8 = ds.Tables("pessoas").Rows(t8)
-            mudou8 = False
-            For linhapos8 = 0 To ds.Tables("autore").Rows.Count - 1
-                If tlinha8("codigogrupo") = ds.Tables("autore").Rows(linhapos8)("codigogrupo") Then
-                    mudou8 = True
-                    ds.Tables("autore").Rows(linhapos8)("VALORTOTAL") = ds.Tables("autore").Rows(linhapos8)("VALORTOTAL") + tlinha8("VALORTOTAL")
+        For tpessoas = 0 To ds.Tables("pessoas").Rows.Count - 1
+            tlinhapessoas = ds.Tables("pessoas").Rows(tpessoas)
+            mudoupessoas = False
+            For linhapospessoas = 0 To ds.Tables("autore").Rows.Count - 1
+                If tlinhapessoas("codigogrupo") = ds.Tables("autore").Rows(linhapospessoas)("codigogrupo") Then
+                    mudoupessoas = True
+                    ds.Tables("autore").Rows(linhapospessoas)("VALORTOTAL") = ds.Tables("autore").Rows(linhapospessoas)("VALORTOTAL") + tlinhapessoas("VALORTOTAL")
                     Exit For
                 End If
             Next
-            If mudou8 = False Then
+            If mudoupessoas = False Then
                 ds.Tables("autore").Rows.Add()
-                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("codigogrupo") = tlinha8("codigogrupo")
-                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("descricaogrupo") = tlinha8("descricaogrupo")
-                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("valortotal") = tlinha8("valortotal")
+                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("codigogrupo") = tlinhapessoas("codigogrupo")
+                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("descricaogrupo") = tlinhapessoas("descricaogrupo")
+                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("valortotal") = tlinhapessoas("valortotal")
             End If
-            tlinha8 = Nothing
+            tlinhapessoas = Nothing
         Next
 
-        For t9 = 0 To ds.Tables("refatura").Rows.Count - 1
-            tlinha9 = ds.Tables("refatura").Rows(t9)
-            mudou9 = False
-            For linhapos9 = 0 To ds.Tables("autore").Rows.Count - 1
-                If tlinha9("codigogrupo") = ds.Tables("autore").Rows(linhapos9)("codigogrupo") Then
-                    mudou9 = True
-                    ds.Tables("autore").Rows(linhapos9)("VALORTOTAL") = ds.Tables("autore").Rows(linhapos9)("VALORTOTAL") + tlinha9("VALORTOTAL")
+        For trefatura = 0 To ds.Tables("refatura").Rows.Count - 1
+            tlinharefatura = ds.Tables("refatura").Rows(trefatura)
+            mudourefatura = False
+            For linhaposrefatura = 0 To ds.Tables("autore").Rows.Count - 1
+                If tlinharefatura("codigogrupo") = ds.Tables("autore").Rows(linhaposrefatura)("codigogrupo") Then
+                    mudourefatura = True
+                    ds.Tables("autore").Rows(linhaposrefatura)("VALORTOTAL") = ds.Tables("autore").Rows(linhaposrefatura)("VALORTOTAL") + tlinharefatura("VALORTOTAL")
                     Exit For
                 End If
             Next
-            If mudou9 = False Then
+            If mudourefatura = False Then
                 ds.Tables("autore").Rows.Add()
-                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("codigogrupo") = tlinha9("codigogrupo")
-                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("descricaogrupo") = tlinha9("descricaogrupo")
-                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("valortotal") = tlinha9("valortotal")
+                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("codigogrupo") = tlinharefatura("codigogrupo")
+                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("descricaogrupo") = tlinharefatura("descricaogrupo")
+                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("valortotal") = tlinharefatura("valortotal")
             End If
-            tlinha9 = Nothing
+            tlinharefatura = Nothing
         Next
 
-        Dim t10 As Integer
-        Dim tlinha10 As DataRow
-        For t10 = 0 To ds.Tables("autore").Rows.Count - 1
-            tlinha10 = ds.Tables("autore").Rows(t10)
-            percentual = percentual + tlinha10("VALORTOTAL")
+        Dim tautore As Integer
+        Dim tlinhaautore As DataRow
+        For tautore = 0 To ds.Tables("autore").Rows.Count - 1
+            tlinhaautore = ds.Tables("autore").Rows(tautore)
+            percentual = percentual + tlinhaautore("VALORTOTAL")
             DsGrafico.comissoes.Rows.Add()
-            DsGrafico.comissoes.Rows(t10).Item("descricao") = tlinha10("descricaogrupo")
-            DsGrafico.comissoes.Rows(t10).Item("descricaogrid") = tlinha10("descricaogrupo")
-            DsGrafico.comissoes.Rows(t10).Item("valor") = tlinha10("VALORTOTAL")
-            tlinha10 = Nothing
+            DsGrafico.comissoes.Rows(tautore).Item("descricao") = tlinhaautore("descricaogrupo")
+            DsGrafico.comissoes.Rows(tautore).Item("descricaogrid") = tlinhaautore("descricaogrupo")
+            DsGrafico.comissoes.Rows(tautore).Item("valor") = tlinhaautore("VALORTOTAL")
+            tlinhaautore = Nothing
         Next
 
         Dim t As Integer
