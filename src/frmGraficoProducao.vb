@@ -240,9 +240,9 @@ Public Class frmGraficoProducao
         Dim linhaposrefatura As Integer
         Dim mudourefatura As Boolean
 
-        Dim percentual As Single
+        Dim totalgeral As Single
 
-        percentual = 0
+        totalgeral = 0
         ' Merges the installment totals into autore by codramo, so each line appears only once in
         ' the chart. A key already in autore adds to its VALORTOTAL, and a missing key gets a new
         ' row. DataTable column names are matched case-insensitively, so VALORTOTAL and valortotal
@@ -295,9 +295,9 @@ Public Class frmGraficoProducao
         ' to.
         For tautore = 0 To ds.Tables("autore").Rows.Count - 1
             tlinhaautore = ds.Tables("autore").Rows(tautore)
-            ' percentual collects the grand total. Every percentage needs the complete total, so
+            ' totalgeral collects the grand total. Every percentage needs the complete total, so
             ' they are computed in a second pass below.
-            percentual = percentual + tlinhaautore("VALORTOTAL")
+            totalgeral = totalgeral + tlinhaautore("VALORTOTAL")
             ' Rows(tautore) is the row just added. This holds only because comissoes is empty when the
             ' loop starts and rows are appended in order.
             DsGrafico.comissoes.Rows.Add()
@@ -311,7 +311,7 @@ Public Class frmGraficoProducao
         For t = 0 To DsGrafico.comissoes.Rows.Count - 1
             ' Example: values 300 and 100 give a total of 400, so the rows get 75 and 25. Each
             ' value is rounded to two places, so the column need not add up to exactly 100.
-            DsGrafico.comissoes.Rows(t).Item("PERCENTUAL") = Math.Round(DsGrafico.comissoes.Rows(t).Item("valor") * 100 / percentual, 2)
+            DsGrafico.comissoes.Rows(t).Item("PERCENTUAL") = Math.Round(DsGrafico.comissoes.Rows(t).Item("valor") * 100 / totalgeral, 2)
             ' descricao is the chart's argument field, so it gets the percentage and value
             ' appended for the pie labels. descricaogrid keeps the plain name for the grid. For
             ' 300 at 75 % the label reads "name = 75 % = 300,00" or "300.00", depending on the
@@ -451,9 +451,9 @@ Public Class frmGraficoProducao
         Dim linhaposrefatura As Integer
         Dim mudourefatura As Boolean
 
-        Dim percentual As Single
+        Dim totalgeral As Single
 
-        percentual = 0
+        totalgeral = 0
         For tpessoas = 0 To ds.Tables("pessoas").Rows.Count - 1
             tlinhapessoas = ds.Tables("pessoas").Rows(tpessoas)
             mudoupessoas = False
@@ -498,7 +498,7 @@ Public Class frmGraficoProducao
         Dim tlinhaautore As DataRow
         For tautore = 0 To ds.Tables("autore").Rows.Count - 1
             tlinhaautore = ds.Tables("autore").Rows(tautore)
-            percentual = percentual + tlinhaautore("VALORTOTAL")
+            totalgeral = totalgeral + tlinhaautore("VALORTOTAL")
             DsGrafico.comissoes.Rows.Add()
             DsGrafico.comissoes.Rows(tautore).Item("descricao") = tlinhaautore("descricao")
             DsGrafico.comissoes.Rows(tautore).Item("descricaogrid") = tlinhaautore("descricao")
@@ -508,7 +508,7 @@ Public Class frmGraficoProducao
 
         Dim t As Integer
         For t = 0 To DsGrafico.comissoes.Rows.Count - 1
-            DsGrafico.comissoes.Rows(t).Item("PERCENTUAL") = Math.Round(DsGrafico.comissoes.Rows(t).Item("valor") * 100 / percentual, 2)
+            DsGrafico.comissoes.Rows(t).Item("PERCENTUAL") = Math.Round(DsGrafico.comissoes.Rows(t).Item("valor") * 100 / totalgeral, 2)
             DsGrafico.comissoes.Rows(t).Item("descricao") = DsGrafico.comissoes.Rows(t).Item("descricao") & " = " & DsGrafico.comissoes.Rows(t).Item("PERCENTUAL") & " % = " & Format(DsGrafico.comissoes.Rows(t).Item("valor"), "###,###,##0.00")
         Next
         Return True
@@ -643,9 +643,9 @@ Public Class frmGraficoProducao
         Dim linhaposrefatura As Integer
         Dim mudourefatura As Boolean
 
-        Dim percentual As Single
+        Dim totalgeral As Single
 
-        percentual = 0
+        totalgeral = 0
         For tpessoas = 0 To ds.Tables("pessoas").Rows.Count - 1
             tlinhapessoas = ds.Tables("pessoas").Rows(tpessoas)
             mudoupessoas = False
@@ -688,7 +688,7 @@ Public Class frmGraficoProducao
         Dim tlinhaautore As DataRow
         For tautore = 0 To ds.Tables("autore").Rows.Count - 1
             tlinhaautore = ds.Tables("autore").Rows(tautore)
-            percentual = percentual + tlinhaautore("VALORTOTAL")
+            totalgeral = totalgeral + tlinhaautore("VALORTOTAL")
             DsGrafico.comissoes.Rows.Add()
             DsGrafico.comissoes.Rows(tautore).Item("descricao") = tlinhaautore("nome")
             DsGrafico.comissoes.Rows(tautore).Item("descricaogrid") = tlinhaautore("nome")
@@ -698,7 +698,7 @@ Public Class frmGraficoProducao
 
         Dim t As Integer
         For t = 0 To DsGrafico.comissoes.Rows.Count - 1
-            DsGrafico.comissoes.Rows(t).Item("PERCENTUAL") = Math.Round(DsGrafico.comissoes.Rows(t).Item("valor") * 100 / percentual, 2)
+            DsGrafico.comissoes.Rows(t).Item("PERCENTUAL") = Math.Round(DsGrafico.comissoes.Rows(t).Item("valor") * 100 / totalgeral, 2)
             DsGrafico.comissoes.Rows(t).Item("descricao") = DsGrafico.comissoes.Rows(t).Item("descricao") & " = " & DsGrafico.comissoes.Rows(t).Item("PERCENTUAL") & " % = " & Format(DsGrafico.comissoes.Rows(t).Item("valor"), "###,###,##0.00")
         Next
         Return True
@@ -834,9 +834,9 @@ Public Class frmGraficoProducao
         Dim linhaposrefatura As Integer
         Dim mudourefatura As Boolean
 
-        Dim percentual As Single
+        Dim totalgeral As Single
 
-        percentual = 0
+        totalgeral = 0
         For tpessoas = 0 To ds.Tables("pessoas").Rows.Count - 1
             tlinhapessoas = ds.Tables("pessoas").Rows(tpessoas)
             mudoupessoas = False
@@ -879,7 +879,7 @@ Public Class frmGraficoProducao
         Dim tlinhaautore As DataRow
         For tautore = 0 To ds.Tables("autore").Rows.Count - 1
             tlinhaautore = ds.Tables("autore").Rows(tautore)
-            percentual = percentual + tlinhaautore("VALORTOTAL")
+            totalgeral = totalgeral + tlinhaautore("VALORTOTAL")
             DsGrafico.comissoes.Rows.Add()
             DsGrafico.comissoes.Rows(tautore).Item("descricao") = tlinhaautore("descricaogrupo")
             DsGrafico.comissoes.Rows(tautore).Item("descricaogrid") = tlinhaautore("descricaogrupo")
@@ -889,7 +889,7 @@ Public Class frmGraficoProducao
 
         Dim t As Integer
         For t = 0 To DsGrafico.comissoes.Rows.Count - 1
-            DsGrafico.comissoes.Rows(t).Item("PERCENTUAL") = Math.Round(DsGrafico.comissoes.Rows(t).Item("valor") * 100 / percentual, 2)
+            DsGrafico.comissoes.Rows(t).Item("PERCENTUAL") = Math.Round(DsGrafico.comissoes.Rows(t).Item("valor") * 100 / totalgeral, 2)
             DsGrafico.comissoes.Rows(t).Item("descricao") = DsGrafico.comissoes.Rows(t).Item("descricao") & " = " & DsGrafico.comissoes.Rows(t).Item("PERCENTUAL") & " % = " & Format(DsGrafico.comissoes.Rows(t).Item("valor"), "###,###,##0.00")
         Next
         Return True
