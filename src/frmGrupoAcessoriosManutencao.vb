@@ -24,7 +24,7 @@ Public Class frmGrupoAcessoriosManutencao
         End If
 
         Dim mDatareader As OleDb.OleDbDataReader
-        Dim mDatareader1 As OleDb.OleDbCommand
+        Dim mComandoCodigo As OleDb.OleDbCommand
         Dim wn_cod As Integer = 0
         Dim wstr As OleDb.OleDbCommand
         Dim wtran As OleDb.OleDbTransaction
@@ -32,8 +32,8 @@ Public Class frmGrupoAcessoriosManutencao
         wstr = New OleDb.OleDbCommand
         wstr.Connection = cn
 
-        mDatareader1 = New OleDb.OleDbCommand
-        mDatareader1.Connection = cn
+        mComandoCodigo = New OleDb.OleDbCommand
+        mComandoCodigo.Connection = cn
 
         '*************************
         '* Monta instrucao SQL   *
@@ -46,7 +46,7 @@ Public Class frmGrupoAcessoriosManutencao
 
             wstr.Parameters("pdescr").Value = Trim(txtDescricao.Text)
 
-            mDatareader1.CommandText = "select top 1 codgrupoacessorio from apoiogrupoacessorio order by codgrupoacessorio desc"
+            mComandoCodigo.CommandText = "select top 1 codgrupoacessorio from apoiogrupoacessorio order by codgrupoacessorio desc"
 
         Else
             wstr.CommandText = "update apoiogrupoacessorio set descr=@pdescr where codgrupoacessorio=@pcodgrupoacessorio"
@@ -75,14 +75,14 @@ Public Class frmGrupoAcessoriosManutencao
         ' call.
         wtran = cn.BeginTransaction
         wstr.Transaction = wtran
-        mDatareader1.Transaction = wtran
+        mComandoCodigo.Transaction = wtran
 
         Try
             If wc_auxoperacao = "I" Then
                 ' The highest code is read inside the same transaction as the insert, so both
                 ' commit or roll back together. For example, a highest code of 7 gives 8, and an
                 ' empty table gives 1.
-                mDatareader = mDatareader1.ExecuteReader()
+                mDatareader = mComandoCodigo.ExecuteReader()
                 If mDatareader.Read() Then
                     wn_cod = mDatareader.GetInt32(0) + 1
                 Else
