@@ -26,11 +26,11 @@ Public Class frmGrupoAcessoriosManutencao
         Dim mDatareader As OleDb.OleDbDataReader
         Dim mComandoCodigo As OleDb.OleDbCommand
         Dim wn_cod As Integer = 0
-        Dim wstr As OleDb.OleDbCommand
+        Dim wcmd As OleDb.OleDbCommand
         Dim wtran As OleDb.OleDbTransaction
 
-        wstr = New OleDb.OleDbCommand
-        wstr.Connection = cn
+        wcmd = New OleDb.OleDbCommand
+        wcmd.Connection = cn
 
         mComandoCodigo = New OleDb.OleDbCommand
         mComandoCodigo.Connection = cn
@@ -40,26 +40,26 @@ Public Class frmGrupoAcessoriosManutencao
         '*************************
 
         If wc_auxoperacao = "I" Then
-            wstr.CommandText = "insert into apoiogrupoacessorio (codgrupoacessorio,descr) values (@pcodgrupoacessorio,@pdescr)"
-            wstr.Parameters.Add("pcodgrupoacessorio", OleDb.OleDbType.Integer)
-            wstr.Parameters.Add("pdescr", OleDb.OleDbType.VarChar)
+            wcmd.CommandText = "insert into apoiogrupoacessorio (codgrupoacessorio,descr) values (@pcodgrupoacessorio,@pdescr)"
+            wcmd.Parameters.Add("pcodgrupoacessorio", OleDb.OleDbType.Integer)
+            wcmd.Parameters.Add("pdescr", OleDb.OleDbType.VarChar)
 
-            wstr.Parameters("pdescr").Value = Trim(txtDescricao.Text)
+            wcmd.Parameters("pdescr").Value = Trim(txtDescricao.Text)
 
             mComandoCodigo.CommandText = "select top 1 codgrupoacessorio from apoiogrupoacessorio order by codgrupoacessorio desc"
 
         Else
-            wstr.CommandText = "update apoiogrupoacessorio set descr=@pdescr where codgrupoacessorio=@pcodgrupoacessorio"
+            wcmd.CommandText = "update apoiogrupoacessorio set descr=@pdescr where codgrupoacessorio=@pcodgrupoacessorio"
 
             ' OleDb binds parameters by position, not by name, so they must be added in
             ' placeholder order: description first here, code first in the insert.
-            wstr.Parameters.Add("pdescr", OleDb.OleDbType.VarChar)
-            wstr.Parameters.Add("pcodgrupoacessorio", OleDb.OleDbType.Integer)
+            wcmd.Parameters.Add("pdescr", OleDb.OleDbType.VarChar)
+            wcmd.Parameters.Add("pcodgrupoacessorio", OleDb.OleDbType.Integer)
 
-            wstr.Parameters("pdescr").Value = Trim(txtDescricao.Text)
+            wcmd.Parameters("pdescr").Value = Trim(txtDescricao.Text)
 
             With frmGrupoAcessorios
-                wstr.Parameters("pcodgrupoacessorio").Value = .DsetApoio.apoiogrupoacessorio.Rows(wn_linhadev(.GridView1))("codgrupoacessorio")
+                wcmd.Parameters("pcodgrupoacessorio").Value = .DsetApoio.apoiogrupoacessorio.Rows(wn_linhadev(.GridView1))("codgrupoacessorio")
             End With
 
         End If
@@ -74,7 +74,7 @@ Public Class frmGrupoAcessoriosManutencao
         ' BeginTransaction needs the open connection from abrir_cn, so it must come after that
         ' call.
         wtran = cn.BeginTransaction
-        wstr.Transaction = wtran
+        wcmd.Transaction = wtran
         mComandoCodigo.Transaction = wtran
 
         Try
@@ -89,9 +89,9 @@ Public Class frmGrupoAcessoriosManutencao
                     wn_cod = 1
                 End If
                 mDatareader.Close()
-                wstr.Parameters("pcodgrupoacessorio").Value = wn_cod
+                wcmd.Parameters("pcodgrupoacessorio").Value = wn_cod
             End If
-            wstr.ExecuteNonQuery()
+            wcmd.ExecuteNonQuery()
 
             wtran.Commit()
 
