@@ -106,46 +106,46 @@ Public Class frmFluxodeCaixa
             Exit Sub
         End If
 
-        Dim wl_str As String = ""
-        Dim wl_strextra As String = ""
-        Dim wl_lojaextra As String = ""
-        Dim wl_acharloja As String = ""
+        Dim wc_str As String = ""
+        Dim wc_strextra As String = ""
+        Dim wc_lojaextra As String = ""
+        Dim wc_acharloja As String = ""
 
         'Produtor
         If chkProdutor.Checked Then
             'busca cada item selecionados
-            For wl_item As Integer = 0 To cmbProdutor.Properties.Items.Count - 1
-                If cmbProdutor.Properties.Items(wl_item).CheckState = CheckState.Checked Then
-                    If wl_str = "" Then
+            For wn_item As Integer = 0 To cmbProdutor.Properties.Items.Count - 1
+                If cmbProdutor.Properties.Items(wn_item).CheckState = CheckState.Checked Then
+                    If wc_str = "" Then
                         ' Combo items were added in the same order as the rows of "produtores", so
                         ' the item index picks the matching row. Sorting or filtering either one
                         ' alone would select the wrong codprod.
-                        wl_str = ("com_rateio.codprod=" & ds.Tables("produtores").Rows(wl_item)("codprod"))
+                        wc_str = ("com_rateio.codprod=" & ds.Tables("produtores").Rows(wn_item)("codprod"))
                     Else
-                        wl_str = wl_str & " or com_rateio.codprod=" & ds.Tables("produtores").Rows(wl_item)("codprod")
+                        wc_str = wc_str & " or com_rateio.codprod=" & ds.Tables("produtores").Rows(wn_item)("codprod")
                     End If
-                    If wl_strextra = "" Then
-                        wl_strextra = ("com_parcelas.codprodextra=" & ds.Tables("produtores").Rows(wl_item)("codprod"))
+                    If wc_strextra = "" Then
+                        wc_strextra = ("com_parcelas.codprodextra=" & ds.Tables("produtores").Rows(wn_item)("codprod"))
                     Else
-                        wl_strextra = wl_strextra & " or com_parcelas.codprodextra=" & ds.Tables("produtores").Rows(wl_item)("codprod")
+                        wc_strextra = wc_strextra & " or com_parcelas.codprodextra=" & ds.Tables("produtores").Rows(wn_item)("codprod")
                     End If
-                    If wl_lojaextra = "" Then
-                        wl_lojaextra = ("com_extra.codprod=" & ds.Tables("produtores").Rows(wl_item)("codprod"))
+                    If wc_lojaextra = "" Then
+                        wc_lojaextra = ("com_extra.codprod=" & ds.Tables("produtores").Rows(wn_item)("codprod"))
                     Else
-                        wl_lojaextra = wl_lojaextra & " or com_extra.codprod=" & ds.Tables("produtores").Rows(wl_item)("codprod")
+                        wc_lojaextra = wc_lojaextra & " or com_extra.codprod=" & ds.Tables("produtores").Rows(wn_item)("codprod")
                     End If
                 End If
             Next
 
-            If wl_str <> "" Then
-                wl_str = " and (" & wl_str & ")"
+            If wc_str <> "" Then
+                wc_str = " and (" & wc_str & ")"
             End If
 
-            If wl_strextra <> "" Then
-                wl_strextra = " and (" & wl_strextra & ")"
+            If wc_strextra <> "" Then
+                wc_strextra = " and (" & wc_strextra & ")"
             End If
-            If wl_lojaextra <> "" Then
-                wl_lojaextra = " and (" & wl_lojaextra & ")"
+            If wc_lojaextra <> "" Then
+                wc_lojaextra = " and (" & wc_lojaextra & ")"
             End If
         End If
 
@@ -157,7 +157,7 @@ Public Class frmFluxodeCaixa
         ' com_parcelas alone, by cmdex.
         cmd.CommandText = "select data as dtprevista,valor as vlprevisto,porcentagem from com_rateio inner join com_parcelas " & _
                           "on com_rateio.chaveproposta=com_parcelas.chaveproposta and com_rateio.chavefatura=com_parcelas.chavefatura and com_rateio.seq=com_parcelas.seq " & _
-                          "where status=0 and rateioigual='S' and com_parcelas.data >= @pinicio and com_parcelas.data <= @pfinal" & wl_str
+                          "where status=0 and rateioigual='S' and com_parcelas.data >= @pinicio and com_parcelas.data <= @pfinal" & wc_str
         ' OleDb binds parameters by position, not by name. They must be added in the order
         ' @pinicio then @pfinal, as they appear in the SQL.
         cmd.Parameters.Add("pinicio", OleDbType.Date)
@@ -178,7 +178,7 @@ Public Class frmFluxodeCaixa
         Dim cmdex As New OleDbCommand
         cmdex.Connection = cn
         cmdex.CommandText = "select data as dtprevista,valor as vlprevisto from com_parcelas where status=0 and rateioigual='N' " & _
-                            "and com_parcelas.data >= @pinicio and com_parcelas.data <= @pfinal" & wl_strextra
+                            "and com_parcelas.data >= @pinicio and com_parcelas.data <= @pfinal" & wc_strextra
         cmdex.Parameters.Add("pinicio", OleDbType.Date)
         cmdex.Parameters.Add("pfinal", OleDbType.Date)
         If chkDe.Checked = True Then
@@ -195,7 +195,7 @@ Public Class frmFluxodeCaixa
         Dim cmdextra As New OleDbCommand
         cmdextra.Connection = cn
         cmdextra.CommandText = "select * from com_extra where status=0 " & _
-                            "and com_extra.data >= @pinicio and com_extra.data <= @pfinal" & wl_lojaextra
+                            "and com_extra.data >= @pinicio and com_extra.data <= @pfinal" & wc_lojaextra
         cmdextra.Parameters.Add("pinicio", OleDbType.Date)
         cmdextra.Parameters.Add("pfinal", OleDbType.Date)
         If chkDe.Checked = True Then
@@ -212,27 +212,27 @@ Public Class frmFluxodeCaixa
         'Lojas centros de custo
         If chkLoja.Checked Then
             'busca cada item selecionados
-            For wl_item As Integer = 0 To cmbLoja.Properties.Items.Count - 1
-                If cmbLoja.Properties.Items(wl_item).CheckState = CheckState.Checked Then
-                    If wl_acharloja = "" Then
+            For wn_item As Integer = 0 To cmbLoja.Properties.Items.Count - 1
+                If cmbLoja.Properties.Items(wn_item).CheckState = CheckState.Checked Then
+                    If wc_acharloja = "" Then
                         ' Same rule as for producers: the item index must line up with the row
                         ' order of "lojas".
-                        wl_acharloja = ("cabpagar.chavecusto=" & ds.Tables("lojas").Rows(wl_item)("chave"))
+                        wc_acharloja = ("cabpagar.chavecusto=" & ds.Tables("lojas").Rows(wn_item)("chave"))
                     Else
-                        wl_acharloja = wl_acharloja & " or cabpagar.chavecusto=" & ds.Tables("lojas").Rows(wl_item)("chave")
+                        wc_acharloja = wc_acharloja & " or cabpagar.chavecusto=" & ds.Tables("lojas").Rows(wn_item)("chave")
                     End If
                 End If
             Next
 
-            If wl_acharloja <> "" Then
-                wl_acharloja = " and (" & wl_acharloja & ")"
+            If wc_acharloja <> "" Then
+                wc_acharloja = " and (" & wc_acharloja & ")"
             End If
         End If
 
         Dim cmdpagar As New OleDbCommand
         cmdpagar.Connection = cn
         cmdpagar.CommandText = "select detpagar.dtvenc,detpagar.valord from detpagar inner join cabpagar on detpagar.chavecpagar=cabpagar.chavecpagar " & _
-                               "where detpagar.status = 'A' and detpagar.dtvenc >= @pinicio and detpagar.dtvenc <= @pfinal" & wl_acharloja
+                               "where detpagar.status = 'A' and detpagar.dtvenc >= @pinicio and detpagar.dtvenc <= @pfinal" & wc_acharloja
         cmdpagar.Parameters.Add("pinicio", OleDbType.Date)
         cmdpagar.Parameters.Add("pfinal", OleDbType.Date)
         If chkDe.Checked = True Then
@@ -279,18 +279,18 @@ Public Class frmFluxodeCaixa
 
         'Começa agrupar as datas e valores afinal
         Dim wl_achou As Boolean
-        Dim wl_linha As Integer
+        Dim wn_linha As Integer
 
-        For wl_item As Integer = 0 To ds.Tables("comissoes").Rows.Count - 1
-            Dim dr As DataRow = ds.Tables("comissoes").Rows(wl_item)
+        For wn_item As Integer = 0 To ds.Tables("comissoes").Rows.Count - 1
+            Dim dr As DataRow = ds.Tables("comissoes").Rows(wn_item)
             wl_achou = False
-            wl_linha = 0
-            For wl_wlinha As Integer = 0 To dsFluxo.fluxodecaixa.Rows.Count - 1
+            wn_linha = 0
+            For wn_linhafluxo As Integer = 0 To dsFluxo.fluxodecaixa.Rows.Count - 1
                 ' This is a linear search for an existing row with an equal date. Two values that
                 ' differ only in time of day end up as separate rows.
-                If dsFluxo.fluxodecaixa.Rows(wl_wlinha)("data") = dr("dtprevista") Then
+                If dsFluxo.fluxodecaixa.Rows(wn_linhafluxo)("data") = dr("dtprevista") Then
                     wl_achou = True
-                    wl_linha = wl_wlinha
+                    wn_linha = wn_linhafluxo
                     Exit For
                 End If
 
@@ -305,21 +305,21 @@ Public Class frmFluxodeCaixa
             Else
                 ' Receivables may add straight onto "receber". Every row that exists at this point
                 ' was created by a receivable loop, which always sets it.
-                dsFluxo.fluxodecaixa.Rows(wl_linha)("receber") += (dr("vlprevisto") * dr("porcentagem")) / 100
+                dsFluxo.fluxodecaixa.Rows(wn_linha)("receber") += (dr("vlprevisto") * dr("porcentagem")) / 100
 
             End If
 
             dr = Nothing
         Next
 
-        For wl_item As Integer = 0 To ds.Tables("comissoesextras").Rows.Count - 1
-            Dim dr As DataRow = ds.Tables("comissoesextras").Rows(wl_item)
+        For wn_item As Integer = 0 To ds.Tables("comissoesextras").Rows.Count - 1
+            Dim dr As DataRow = ds.Tables("comissoesextras").Rows(wn_item)
             wl_achou = False
-            wl_linha = 0
-            For wl_wlinha As Integer = 0 To dsFluxo.fluxodecaixa.Rows.Count - 1
-                If dsFluxo.fluxodecaixa.Rows(wl_wlinha)("data") = dr("dtprevista") Then
+            wn_linha = 0
+            For wn_linhafluxo As Integer = 0 To dsFluxo.fluxodecaixa.Rows.Count - 1
+                If dsFluxo.fluxodecaixa.Rows(wn_linhafluxo)("data") = dr("dtprevista") Then
                     wl_achou = True
-                    wl_linha = wl_wlinha
+                    wn_linha = wn_linhafluxo
                     Exit For
                 End If
 
@@ -330,21 +330,21 @@ Public Class frmFluxodeCaixa
                 dsFluxo.fluxodecaixa.Rows(dsFluxo.fluxodecaixa.Rows.Count - 1)("data") = dr("dtprevista")
                 dsFluxo.fluxodecaixa.Rows(dsFluxo.fluxodecaixa.Rows.Count - 1)("receber") = (dr("vlprevisto"))
             Else
-                dsFluxo.fluxodecaixa.Rows(wl_linha)("receber") += (dr("vlprevisto"))
+                dsFluxo.fluxodecaixa.Rows(wn_linha)("receber") += (dr("vlprevisto"))
 
             End If
 
             dr = Nothing
         Next
 
-        For wl_item As Integer = 0 To ds.Tables("extras").Rows.Count - 1
-            Dim dr As DataRow = ds.Tables("extras").Rows(wl_item)
+        For wn_item As Integer = 0 To ds.Tables("extras").Rows.Count - 1
+            Dim dr As DataRow = ds.Tables("extras").Rows(wn_item)
             wl_achou = False
-            wl_linha = 0
-            For wl_wlinha As Integer = 0 To dsFluxo.fluxodecaixa.Rows.Count - 1
-                If dsFluxo.fluxodecaixa.Rows(wl_wlinha)("data") = dr("data") Then
+            wn_linha = 0
+            For wn_linhafluxo As Integer = 0 To dsFluxo.fluxodecaixa.Rows.Count - 1
+                If dsFluxo.fluxodecaixa.Rows(wn_linhafluxo)("data") = dr("data") Then
                     wl_achou = True
-                    wl_linha = wl_wlinha
+                    wn_linha = wn_linhafluxo
                     Exit For
                 End If
 
@@ -355,7 +355,7 @@ Public Class frmFluxodeCaixa
                 dsFluxo.fluxodecaixa.Rows(dsFluxo.fluxodecaixa.Rows.Count - 1)("data") = dr("data")
                 dsFluxo.fluxodecaixa.Rows(dsFluxo.fluxodecaixa.Rows.Count - 1)("receber") = dr("valor")
             Else
-                dsFluxo.fluxodecaixa.Rows(wl_linha)("receber") += dr("valor")
+                dsFluxo.fluxodecaixa.Rows(wn_linha)("receber") += dr("valor")
 
             End If
 
@@ -364,14 +364,14 @@ Public Class frmFluxodeCaixa
 
         ' Payables must stay the last loop. Rows created here have no "receber", and a later += on
         ' that DBNull would fail.
-        For wl_item As Integer = 0 To ds.Tables("cabpagar").Rows.Count - 1
-            Dim dr As DataRow = ds.Tables("cabpagar").Rows(wl_item)
+        For wn_item As Integer = 0 To ds.Tables("cabpagar").Rows.Count - 1
+            Dim dr As DataRow = ds.Tables("cabpagar").Rows(wn_item)
             wl_achou = False
-            wl_linha = 0
-            For wl_wlinha As Integer = 0 To dsFluxo.fluxodecaixa.Rows.Count - 1
-                If dsFluxo.fluxodecaixa.Rows(wl_wlinha)("data") = dr("dtvenc") Then
+            wn_linha = 0
+            For wn_linhafluxo As Integer = 0 To dsFluxo.fluxodecaixa.Rows.Count - 1
+                If dsFluxo.fluxodecaixa.Rows(wn_linhafluxo)("data") = dr("dtvenc") Then
                     wl_achou = True
-                    wl_linha = wl_wlinha
+                    wn_linha = wn_linhafluxo
                     Exit For
                 End If
             Next
@@ -383,10 +383,10 @@ Public Class frmFluxodeCaixa
             Else
                 ' A date first created by a receivable has no "pagar" yet, so the first payable
                 ' for it is assigned rather than added.
-                If IsDBNull(dsFluxo.fluxodecaixa.Rows(wl_linha)("pagar")) Then
-                    dsFluxo.fluxodecaixa.Rows(wl_linha)("pagar") = dr("valord")
+                If IsDBNull(dsFluxo.fluxodecaixa.Rows(wn_linha)("pagar")) Then
+                    dsFluxo.fluxodecaixa.Rows(wn_linha)("pagar") = dr("valord")
                 Else
-                    dsFluxo.fluxodecaixa.Rows(wl_linha)("pagar") += dr("valord")
+                    dsFluxo.fluxodecaixa.Rows(wn_linha)("pagar") += dr("valord")
                 End If
             End If
 
@@ -395,14 +395,14 @@ Public Class frmFluxodeCaixa
 
         'Agora monta o Dbg
 
-        Dim wl_entrada, wl_saida, wl_saldo_acumulado, wl_totalreceber, wl_totalpagar As Double
+        Dim wn_entrada, wn_saida, wn_saldo_acumulado, wn_totalreceber, wn_totalpagar As Double
         Dim i As Integer
 
-        wl_entrada = 0
-        wl_saida = 0
-        wl_totalpagar = 0
-        wl_totalreceber = 0
-        wl_saldo_acumulado = 0
+        wn_entrada = 0
+        wn_saida = 0
+        wn_totalpagar = 0
+        wn_totalreceber = 0
+        wn_saldo_acumulado = 0
 
         Dim cellMenos As DataGridViewCellStyle = New DataGridViewCellStyle()
         cellMenos.ForeColor = Color.Red
@@ -415,30 +415,30 @@ Public Class frmFluxodeCaixa
 
             ' A day with only payables, or only receivables, counts the missing side as zero.
             If IsDBNull(dr("receber")) Then
-                wl_entrada = 0
+                wn_entrada = 0
             Else
-                wl_entrada = CDbl(dr("receber"))
+                wn_entrada = CDbl(dr("receber"))
             End If
 
             If IsDBNull(dr("pagar")) Then
-                wl_saida = 0
+                wn_saida = 0
             Else
-                wl_saida = CDbl(dr("pagar"))
+                wn_saida = CDbl(dr("pagar"))
             End If
 
-            wl_totalreceber += wl_entrada
-            wl_totalpagar += wl_saida
+            wn_totalreceber += wn_entrada
+            wn_totalpagar += wn_saida
 
             ' Amounts are shown with two decimals and group separators, for example 1234.5 as
             ' 1,234.50 in the current culture's symbols. The running balance later parses these
             ' strings back.
-            dbg.Item("receber", i).Value = Format(wl_entrada, "###,###,##0.00")
-            dbg.Item("pagar", i).Value = Format(wl_saida, "###,###,##0.00")
+            dbg.Item("receber", i).Value = Format(wn_entrada, "###,###,##0.00")
+            dbg.Item("pagar", i).Value = Format(wn_saida, "###,###,##0.00")
 
-            dbg.Item("saldodia", i).Value = Format(wl_entrada - wl_saida, "###,###,##0.00")
+            dbg.Item("saldodia", i).Value = Format(wn_entrada - wn_saida, "###,###,##0.00")
 
             ' A day whose income is less than its payables is shown in red.
-            If wl_entrada - wl_saida < 0 Then
+            If wn_entrada - wn_saida < 0 Then
                 dbg.Rows(i).DefaultCellStyle = cellMenos
             End If
 
@@ -455,13 +455,13 @@ Public Class frmFluxodeCaixa
             ' The total row is added only when at least one day exists.
             dbg.Rows.Add()
             dbg.Item("data", dbg.Rows.Count - 1).Value = "TOTAL"
-            dbg.Item("receber", dbg.Rows.Count - 1).Value = Format(wl_totalreceber, "###,###,##0.00")
-            dbg.Item("pagar", dbg.Rows.Count - 1).Value = Format(wl_totalpagar, "###,###,##0.00")
-            dbg.Item("saldodia", dbg.Rows.Count - 1).Value = Format(wl_totalreceber - wl_totalpagar, "###,###,##0.00")
+            dbg.Item("receber", dbg.Rows.Count - 1).Value = Format(wn_totalreceber, "###,###,##0.00")
+            dbg.Item("pagar", dbg.Rows.Count - 1).Value = Format(wn_totalpagar, "###,###,##0.00")
+            dbg.Item("saldodia", dbg.Rows.Count - 1).Value = Format(wn_totalreceber - wn_totalpagar, "###,###,##0.00")
             ' This key keeps the total row after every day's key when the sort runs.
             dbg.Item("dtos", dbg.Rows.Count - 1).Value = "99999999"
 
-            If wl_totalreceber - wl_totalpagar < 0 Then
+            If wn_totalreceber - wn_totalpagar < 0 Then
                 dbg.Rows(i).DefaultCellStyle = cellMenos
             End If
         End If
@@ -477,9 +477,9 @@ Public Class frmFluxodeCaixa
             ' receivable and subtracts its payable from the balance so far. For example, +500 −200
             ' then +0 −400 gives 300, then −100.
             If dbg.Item("dtos", i).Value <> "99999999" Then
-                wl_saldo_acumulado = wl_saldo_acumulado + valorn(dbg.Item("receber", i).Value) - valorn(dbg.Item("pagar", i).Value)
+                wn_saldo_acumulado = wn_saldo_acumulado + valorn(dbg.Item("receber", i).Value) - valorn(dbg.Item("pagar", i).Value)
 
-                dbg.Item("saldoacumulado", i).Value = Format(wl_saldo_acumulado, "###,###,##0.00")
+                dbg.Item("saldoacumulado", i).Value = Format(wn_saldo_acumulado, "###,###,##0.00")
             End If
 
             dbg.CurrentCell = dbg(0, 0)
@@ -496,21 +496,21 @@ Public Class frmFluxodeCaixa
     Function consiste_campos() As Boolean
         'Validar a entrada de dados  
 
-        Dim wl_cont As Integer
+        Dim wn_cont As Integer
 
         If chkProdutor.Checked Then
-            wl_cont = 0
+            wn_cont = 0
 
-            For wl_item As Integer = 0 To cmbProdutor.Properties.Items.Count - 1
+            For wn_item As Integer = 0 To cmbProdutor.Properties.Items.Count - 1
                 ' Only one ticked item is needed, so the search stops at the first.
-                If cmbProdutor.Properties.Items(wl_item).CheckState = CheckState.Checked Then
+                If cmbProdutor.Properties.Items(wn_item).CheckState = CheckState.Checked Then
                     'Conta os items selecionados
-                    wl_cont += 1
+                    wn_cont += 1
                     Exit For
                 End If
             Next
 
-            If wl_cont = 0 Then
+            If wn_cont = 0 Then
                 mensagem("Selecione pelo menos um produtor.")
                 cmbProdutor.Focus()
                 Return False
@@ -519,17 +519,17 @@ Public Class frmFluxodeCaixa
 
         If chkLoja.Checked Then
             'Verificar se existe pelo menos um centro de custo selecionado
-            wl_cont = 0
+            wn_cont = 0
 
-            For wl_item As Integer = 0 To cmbLoja.Properties.Items.Count - 1
-                If cmbLoja.Properties.Items(wl_item).CheckState = CheckState.Checked Then
+            For wn_item As Integer = 0 To cmbLoja.Properties.Items.Count - 1
+                If cmbLoja.Properties.Items(wn_item).CheckState = CheckState.Checked Then
                     'Conta os items selecionados
-                    wl_cont += 1
+                    wn_cont += 1
                     Exit For
                 End If
             Next
 
-            If wl_cont = 0 Then
+            If wn_cont = 0 Then
                 mensagem("Selecione pelo menos um centro de custo.")
                 cmbLoja.Focus()
                 Return False
