@@ -193,7 +193,7 @@ Public Class frmConsultaLancamento
         Dim wc_auxfiltro, wc_campos, wc_ordem As String
         Dim wcmd As OleDb.OleDbCommand
         Dim wdap As OleDb.OleDbDataAdapter
-        Dim wn_top As String = ""
+        Dim wc_top As String = ""
 
         wc_ordem = "asc"
         If consiste_filtros() = False Then Return (False)
@@ -238,13 +238,13 @@ Public Class frmConsultaLancamento
                 wc_ordem = "desc"
                 Select Case cmbUltimos.SelectedIndex
                     Case 0
-                        wn_top = "top 5 "
+                        wc_top = "top 5 "
                     Case 1
-                        wn_top = "top 10 "
+                        wc_top = "top 10 "
                     Case 2
-                        wn_top = "top 20 "
+                        wc_top = "top 20 "
                     Case 3
-                        wn_top = "top 50 "
+                        wc_top = "top 50 "
                 End Select
             End If
 
@@ -259,7 +259,7 @@ Public Class frmConsultaLancamento
         wcmd = New OleDb.OleDbCommand
         wdap = New OleDb.OleDbDataAdapter
         wcmd.Connection = cn
-        wcmd.CommandText = "select " & wn_top & wc_campos & _
+        wcmd.CommandText = "select " & wc_top & wc_campos & _
             " from ((((cabpagar inner join tipolanca on cabpagar.tipolanca=tipolanca.codigo) " & _
                 "inner join centrocusto on cabpagar.chavecusto=centrocusto.chave) " & _
                 "inner join grupoconta on cabpagar.chavegrupo=grupoconta.chavegrupo) " & _
