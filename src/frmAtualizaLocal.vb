@@ -110,7 +110,7 @@ Public Class frmAtualizaLocal
         Dim wc_origem As IO.FileInfo
         Dim wc_cmd As OleDbCommand
         Dim wl_atualiza, wl_resp As Boolean
-        Dim wn_0, wn_erros As Integer
+        Dim wn_linha, wn_erros As Integer
 
         ' This mode compares against an earlier local copy, so it requires off\DB\sfdb.mdb to
         ' exist.
@@ -191,11 +191,11 @@ Public Class frmAtualizaLocal
             cn.Close()
         End Try
 
-        For wn_0 = 0 To (ds.Tables("arquivos").Rows.Count - 1)
+        For wn_linha = 0 To (ds.Tables("arquivos").Rows.Count - 1)
             barra.Value += 1
             wl_atualiza = False
 
-            With ds.Tables("arquivos").Rows(wn_0)
+            With ds.Tables("arquivos").Rows(wn_linha)
                 ' Database-and-new-files mode always copies rows marked "N". It copies a digital
                 ' row only when its name is not already in the local list. The other two modes
                 ' copy every row.
@@ -233,16 +233,16 @@ Public Class frmAtualizaLocal
     End Sub
     Function ja_existe_arquivo(ByVal wc_nomearquivo As String) As Boolean
         Dim wl_existe As Boolean = False
-        Dim wn_0 As Integer
+        Dim wn_linha As Integer
 
-        For wn_0 = 0 To (ds.Tables("arquivosoff").Rows.Count - 1)
-            With ds.Tables("arquivosoff").Rows(wn_0)
+        For wn_linha = 0 To (ds.Tables("arquivosoff").Rows.Count - 1)
+            With ds.Tables("arquivosoff").Rows(wn_linha)
                 ' Names match after trimming and upper-casing, and the folder is ignored. The
                 ' matched row is then deleted, so a second server file with the same name (for
                 ' example in both Documentos and Imagens) is treated as new and copied.
                 If Trim(UCase(.Item("nome"))) = Trim(UCase(wc_nomearquivo)) Then
                     wl_existe = True
-                    ds.Tables("arquivosoff").Rows(wn_0).Delete()
+                    ds.Tables("arquivosoff").Rows(wn_linha).Delete()
                     ds.Tables("arquivosoff").AcceptChanges()
                     Exit For
                 End If
