@@ -108,7 +108,7 @@ Public Class frmAtualizaLocal
 
     Private Sub cmdAtualizar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAtualizar.Click
         Dim wc_origem As IO.FileInfo
-        Dim wc_cmd As OleDbCommand
+        Dim wcmd As OleDbCommand
         Dim wl_atualiza, wl_resp As Boolean
         Dim wn_linha, wn_erros As Integer
 
@@ -175,17 +175,17 @@ Public Class frmAtualizaLocal
         ' One step is taken per row, so the bar is full after the last row. With no rows the loop
         ' does not run.
         barra.Maximum = ds.Tables("arquivos").Rows.Count
-        wc_cmd = New OleDbCommand
-        wc_cmd.Connection = cn
+        wcmd = New OleDbCommand
+        wcmd.Connection = cn
         ' The local update date is written through cn before any file is copied. An error here is
         ' ignored and does not stop the copy.
-        wc_cmd.CommandText = "update padroesimpressao set " & _
+        wcmd.CommandText = "update padroesimpressao set " & _
                              "datalocal=@pdatalocal"
-        wc_cmd.Parameters.Add("pdatalocal", OleDbType.Date)
-        wc_cmd.Parameters.Item("pdatalocal").Value = Today
+        wcmd.Parameters.Add("pdatalocal", OleDbType.Date)
+        wcmd.Parameters.Item("pdatalocal").Value = Today
         Try
             Call abrir_cn()
-            wc_cmd.ExecuteNonQuery()
+            wcmd.ExecuteNonQuery()
         Catch ex As Exception
         Finally
             cn.Close()
