@@ -77,12 +77,12 @@ Public Class frmIncluirHistorico
         cmd_pen_t_prg.Parameters("pchavepedido").Value = wn_chavepedido
         cmd_pen_t_prg.Parameters("pdataresolucao").Value = dteProrrogar.DateTime
         ' fim da alteração da data de resolução do Pedido na opção prorogar
-        Dim cmd_hist_2 As New OleDb.OleDbCommand
-        cmd_hist_2.Connection = cn
-        cmd_hist_2.CommandText = "update pen_historico set descricao=@pdescricao where chavehistorico=@pchavehistorico"
-        cmd_hist_2.Parameters.Add("pdescricao", OleDb.OleDbType.VarChar)
-        cmd_hist_2.Parameters.Add("pchavehistorico", OleDb.OleDbType.Integer)
-        cmd_hist_2.Parameters("pdescricao").Value = Trim(txtHistorico.Text)
+        Dim cmd_hist_altera As New OleDb.OleDbCommand
+        cmd_hist_altera.Connection = cn
+        cmd_hist_altera.CommandText = "update pen_historico set descricao=@pdescricao where chavehistorico=@pchavehistorico"
+        cmd_hist_altera.Parameters.Add("pdescricao", OleDb.OleDbType.VarChar)
+        cmd_hist_altera.Parameters.Add("pchavehistorico", OleDb.OleDbType.Integer)
+        cmd_hist_altera.Parameters("pdescricao").Value = Trim(txtHistorico.Text)
         If wc_auxoperacao = "A" Then
         End If
         Dim cnTran As OleDb.OleDbTransaction
@@ -97,7 +97,7 @@ Public Class frmIncluirHistorico
         cmd_hist.Transaction = cnTran
         cmd_pend.Transaction = cnTran
         cmd_pen_t_prg.Transaction = cnTran
-        cmd_hist_2.Transaction = cnTran
+        cmd_hist_altera.Transaction = cnTran
         Try
             ' Closing wins over postponing if both are checked. Only one update to pen_pedido
             ' runs, inside the same transaction as the history insert.
@@ -109,7 +109,7 @@ Public Class frmIncluirHistorico
                     cmd_pen_t_prg.ExecuteNonQuery()
                 End If
             Else
-                cmd_hist_2.ExecuteNonQuery()
+                cmd_hist_altera.ExecuteNonQuery()
             End If
             cnTran.Commit()
             cn.Close()
