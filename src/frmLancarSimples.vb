@@ -725,7 +725,7 @@ Public Class frmLancarSimples
     ''' </summary>
     Function consiste_igual() As Boolean
         Dim cmdseek        As New OleDbCommand
-        Dim dtr_26         As OleDbDataReader
+        Dim dtr            As OleDbDataReader
         Dim wl_continua As Boolean
 
         cmdseek.Connection = cn
@@ -755,12 +755,12 @@ Public Class frmLancarSimples
 
         Try
             abrir_cn()
-            dtr_26 = cmdseek.ExecuteReader()
+            dtr = cmdseek.ExecuteReader()
 
-            If dtr_26.Read Then
+            If dtr.Read Then
                 wl_continua = False
             End If
-            dtr_26.Close()
+            dtr.Close()
             cn.Close()
         Catch ex As Exception
             If cn.State = ConnectionState.Open Then
@@ -777,7 +777,7 @@ Public Class frmLancarSimples
     ''' </summary>
     Function consiste_cheque() As Boolean
         Dim cmdseek        As New OleDbCommand
-        Dim dtr_26         As OleDbDataReader
+        Dim dtr            As OleDbDataReader
         Dim wl_continua As Boolean
 
         cmdseek.Connection = cn
@@ -797,12 +797,12 @@ Public Class frmLancarSimples
 
         abrir_cn()
 
-        dtr_26 = cmdseek.ExecuteReader()
+        dtr = cmdseek.ExecuteReader()
 
-        If dtr_26.Read Then
+        If dtr.Read Then
             wl_continua = False
         End If
-        dtr_26.Close()
+        dtr.Close()
         cn.Close()
 
         If Not wl_continua Then
