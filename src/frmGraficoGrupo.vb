@@ -159,22 +159,22 @@ Public Class frmGraficoGrupo
         Return True
     End Function
     Function carrega_grid_filtro()
-        Dim i As Integer, dr2 As DataRow, total As Single = 0
+        Dim i As Integer, drcab As DataRow, total As Single = 0
 
         dbg.Rows.Clear()
         DsRelatorios.pizza.Rows.Clear()
 
         For i = 0 To ds.Tables("cabpagar").Rows.Count - 1
-            dr2 = ds.Tables("cabpagar").Rows(i)
+            drcab = ds.Tables("cabpagar").Rows(i)
             dbg.Rows.Add()
-            dbg("valorpago", i).Value = dr2("totalpago")
+            dbg("valorpago", i).Value = drcab("totalpago")
 
             DsRelatorios.pizza.Rows.Add()
             ' Row i of pizza, dbg and cabpagar refer to the same group. Printing relies on this.
-            DsRelatorios.pizza.Rows(i)("valor") = dr2("totalpago")
-            total += dr2("totalpago")
+            DsRelatorios.pizza.Rows(i)("valor") = drcab("totalpago")
+            total += drcab("totalpago")
 
-            dr2 = Nothing
+            drcab = Nothing
         Next
 
         ' A second pass is needed because the percentage needs the total, which is only known
