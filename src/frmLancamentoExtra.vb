@@ -88,16 +88,16 @@ Public Class frmLancamentoExtra
         cmdsaldo.Parameters.Add("pcodprod", OleDbType.Integer)
         cmdsaldo.Parameters("pcodprod").Value = cmbProdutor.EditValue
 
-        Dim cmd2 As New OleDbCommand
-        cmd2.Connection = cn
-        cmd2.CommandText = "insert into com_extrato (codprod,dtlanca,descrlanca,vllanca,tipodc,vlsaldo,tipolancamento,origem,status) values (@pcodprod,@pdtlanca,@pdescrlanca,@pvllanca,@ptipodc,@pvlsaldo,'E',@porigem,'A')"
-        cmd2.Parameters.Add("pcodprod", OleDbType.Integer)
-        cmd2.Parameters.Add("pdtlanca", OleDbType.Date)
-        cmd2.Parameters.Add("pdescrlanca", OleDbType.VarChar)
-        cmd2.Parameters.Add("pvllanca", OleDbType.Single)
-        cmd2.Parameters.Add("ptipodc", OleDbType.VarChar)
-        cmd2.Parameters.Add("pvlsaldo", OleDbType.Single)
-        cmd2.Parameters.Add("porigem", OleDbType.Integer)
+        Dim cmdextrato As New OleDbCommand
+        cmdextrato.Connection = cn
+        cmdextrato.CommandText = "insert into com_extrato (codprod,dtlanca,descrlanca,vllanca,tipodc,vlsaldo,tipolancamento,origem,status) values (@pcodprod,@pdtlanca,@pdescrlanca,@pvllanca,@ptipodc,@pvlsaldo,'E',@porigem,'A')"
+        cmdextrato.Parameters.Add("pcodprod", OleDbType.Integer)
+        cmdextrato.Parameters.Add("pdtlanca", OleDbType.Date)
+        cmdextrato.Parameters.Add("pdescrlanca", OleDbType.VarChar)
+        cmdextrato.Parameters.Add("pvllanca", OleDbType.Single)
+        cmdextrato.Parameters.Add("ptipodc", OleDbType.VarChar)
+        cmdextrato.Parameters.Add("pvlsaldo", OleDbType.Single)
+        cmdextrato.Parameters.Add("porigem", OleDbType.Integer)
 
         ' Answering No leaves the database untouched, because the connection has not been opened
         ' yet.
@@ -119,7 +119,7 @@ Public Class frmLancamentoExtra
         ' atribuindo a transação aos objetos Command
         cmd.Transaction = Transacao
         cmdcodigo.Transaction = Transacao
-        cmd2.Transaction = Transacao
+        cmdextrato.Transaction = Transacao
         cmdsaldo.Transaction = Transacao
 
 
@@ -142,22 +142,22 @@ Public Class frmLancamentoExtra
                 Else
                     vlsaldo = calValor.Value
                 End If
-                ' The reader must be closed before cmd2 runs on the same connection.
+                ' The reader must be closed before cmdextrato runs on the same connection.
                 drd.Close()
 
-                cmd2.Parameters("pcodprod").Value = cmbProdutor.EditValue
+                cmdextrato.Parameters("pcodprod").Value = cmbProdutor.EditValue
                 ' The statement line is dated today, not on the due date.
-                cmd2.Parameters("pdtlanca").Value = Today
+                cmdextrato.Parameters("pdtlanca").Value = Today
                 ' A positive amount is posted as a credit ("C") and a negative one as a debit
                 ' ("D").
-                cmd2.Parameters("pdescrlanca").Value = IIf(calValor.Value > 0, "RECEBIMENTO EXTRA", "DESCONTO EXTRA")
-                cmd2.Parameters("pvllanca").Value = calValor.Value
-                cmd2.Parameters("ptipodc").Value = IIf(calValor.Value > 0, "C", "D")
+                cmdextrato.Parameters("pdescrlanca").Value = IIf(calValor.Value > 0, "RECEBIMENTO EXTRA", "DESCONTO EXTRA")
+                cmdextrato.Parameters("pvllanca").Value = calValor.Value
+                cmdextrato.Parameters("ptipodc").Value = IIf(calValor.Value > 0, "C", "D")
                 ' Single arithmetic can leave digits past the cents, so the balance is rounded to
                 ' 2 places before it is stored.
-                cmd2.Parameters("pvlsaldo").Value = Math.Round(CDbl(vlsaldo), 2)
-                cmd2.Parameters("porigem").Value = codextra
-                cmd2.ExecuteNonQuery()
+                cmdextrato.Parameters("pvlsaldo").Value = Math.Round(CDbl(vlsaldo), 2)
+                cmdextrato.Parameters("porigem").Value = codextra
+                cmdextrato.ExecuteNonQuery()
             End If
             'A transação é confirmada
             Transacao.Commit()
