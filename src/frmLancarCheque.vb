@@ -698,17 +698,17 @@ Public Class frmLancarCheque
         cmd.Parameters("pvalord").Value = DsGrid.LancaCheque.Rows(0)("valor")
         cmd.Parameters("pdtvenc").Value = DsGrid.LancaCheque.Rows(0)("vencimento")
 
-        Dim cmd2 As OleDbCommand = New OleDbCommand
-        cmd2.Connection = cn
+        Dim cmdcheque As OleDbCommand = New OleDbCommand
+        cmdcheque.Connection = cn
         If wc_auxoperacao = "I" Then
-            cmd2.CommandText = "select chaveppagar from pagpagar where contadebitada=@pcontadebitada and chequepagto=@pchavepagto"
+            cmdcheque.CommandText = "select chaveppagar from pagpagar where contadebitada=@pcontadebitada and chequepagto=@pchavepagto"
         Else
-            cmd2.CommandText = "select chaveppagar from pagpagar where contadebitada=@pcontadebitada and chequepagto=@pchavepagto and chaveppagar<>@pchaveppagar"
+            cmdcheque.CommandText = "select chaveppagar from pagpagar where contadebitada=@pcontadebitada and chequepagto=@pchavepagto and chaveppagar<>@pchaveppagar"
         End If
-        cmd2.Parameters.Add("pcontadebitada", OleDbType.Integer)
-        cmd2.Parameters.Add("pchavepagto", OleDbType.VarChar)
+        cmdcheque.Parameters.Add("pcontadebitada", OleDbType.Integer)
+        cmdcheque.Parameters.Add("pchavepagto", OleDbType.VarChar)
         If wc_auxoperacao = "A" Then
-            cmd2.Parameters.Add("pchaveppagar", OleDbType.Integer)
+            cmdcheque.Parameters.Add("pchaveppagar", OleDbType.Integer)
         End If
 
         Dim dr As OleDbDataReader
@@ -723,17 +723,17 @@ Public Class frmLancarCheque
             ' editing, the row's own payment is excluded through the detpagar row at the same
             ' position.
             For i As Integer = 0 To DsGrid.LancaCheque.Rows.Count - 1
-                cmd2.Parameters("pcontadebitada").Value = ds.Tables("contacorrente").Rows(DsGrid.LancaCheque.Rows(i)("indicecombo"))("chave")
-                cmd2.Parameters("pchavepagto").Value = DsGrid.LancaCheque.Rows(i)("documento")
+                cmdcheque.Parameters("pcontadebitada").Value = ds.Tables("contacorrente").Rows(DsGrid.LancaCheque.Rows(i)("indicecombo"))("chave")
+                cmdcheque.Parameters("pchavepagto").Value = DsGrid.LancaCheque.Rows(i)("documento")
                 If wc_auxoperacao = "A" Then
                     ' A cheque added by rebuilding has no saved row of its own to exclude.
                     If i < ds.Tables("detpagar").Rows.Count Then
-                        cmd2.Parameters("pchaveppagar").Value = ds.Tables("detpagar").Rows(i)("chaveppagar")
+                        cmdcheque.Parameters("pchaveppagar").Value = ds.Tables("detpagar").Rows(i)("chaveppagar")
                     Else
-                        cmd2.Parameters("pchaveppagar").Value = 0
+                        cmdcheque.Parameters("pchaveppagar").Value = 0
                     End If
                 End If
-                dr = cmd2.ExecuteReader()
+                dr = cmdcheque.ExecuteReader()
                 If dr.Read Then
                     wl_vazio = False
                 End If
