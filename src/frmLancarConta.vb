@@ -613,56 +613,56 @@ Public Class frmLancarConta
         ' ascending order.
         cmd.Parameters("pultimaparcela").Value = Me.DsGrid.LancaConta.Rows(Me.DsGrid.LancaConta.Rows.Count - 1).Item("numero")
 
-        Dim cmd2 As New Data.OleDb.OleDbCommand
+        Dim cmdid As New Data.OleDb.OleDbCommand
 
-        cmd2.Connection = cn
+        cmdid.Connection = cn
         ' Inside the same transaction, the key generated on this connection is read right after
         ' the insert to get the new entry's key.
-        cmd2.CommandText = "select @@identity"
+        cmdid.CommandText = "select @@identity"
 
-        Dim cmd3 As New Data.OleDb.OleDbCommand
+        Dim cmddet As New Data.OleDb.OleDbCommand
 
-        cmd3.Connection = cn
+        cmddet.Connection = cn
 
         ' Without paid instalments, the rows are deleted and reinserted with status 'A', which
         ' gives them new chavedpagar values. With paid ones, each row is updated by chavedpagar,
         ' so status and payment data stay untouched.
         If wc_auxoperacao = "I" Or wl_tempago = False Then
 
-            cmd3.CommandText = "insert into detpagar (chavecpagar,nparcela,ndocd,dtvenc,valord,recebido,status) values (@pchavecpagar,@pnparcela,@pndocd,@pdtvenc,@pvalord,@precebido,'A')"
+            cmddet.CommandText = "insert into detpagar (chavecpagar,nparcela,ndocd,dtvenc,valord,recebido,status) values (@pchavecpagar,@pnparcela,@pndocd,@pdtvenc,@pvalord,@precebido,'A')"
 
         Else
 
-            cmd3.CommandText = "update detpagar set chavecpagar=@pchavecpagar,nparcela=@pnparcela,ndocd=@pndocd,dtvenc=@pdtvenc,valord=@pvalord,recebido=@precebido where chavedpagar=@pchavedpagar"
+            cmddet.CommandText = "update detpagar set chavecpagar=@pchavecpagar,nparcela=@pnparcela,ndocd=@pndocd,dtvenc=@pdtvenc,valord=@pvalord,recebido=@precebido where chavedpagar=@pchavedpagar"
 
         End If
 
-        cmd3.Parameters.Add("pchavecpagar", OleDbType.Integer)
-        cmd3.Parameters.Add("pnparcela", OleDbType.Integer)
-        cmd3.Parameters.Add("pndocd", OleDbType.VarChar)
-        cmd3.Parameters.Add("pdtvenc", OleDbType.Date)
-        cmd3.Parameters.Add("pvalord", OleDbType.Double)
-        cmd3.Parameters.Add("precebido", OleDbType.VarChar)
+        cmddet.Parameters.Add("pchavecpagar", OleDbType.Integer)
+        cmddet.Parameters.Add("pnparcela", OleDbType.Integer)
+        cmddet.Parameters.Add("pndocd", OleDbType.VarChar)
+        cmddet.Parameters.Add("pdtvenc", OleDbType.Date)
+        cmddet.Parameters.Add("pvalord", OleDbType.Double)
+        cmddet.Parameters.Add("precebido", OleDbType.VarChar)
 
         ' Added last so its position matches the where clause.
         If wc_auxoperacao = "A" And wl_tempago Then
 
-            cmd3.Parameters.Add("pchavedpagar", OleDbType.Integer)
+            cmddet.Parameters.Add("pchavedpagar", OleDbType.Integer)
 
         End If
 
-        Dim cmd4 As New Data.OleDb.OleDbCommand
+        Dim cmddetdel As New Data.OleDb.OleDbCommand
 
-        cmd4.Connection = cn
-        cmd4.CommandText = "delete from detpagar where chavecpagar=@pchavecpagar"
-        cmd4.Parameters.Add("pchavecpagar", OleDbType.Integer)
-        cmd4.Parameters("pchavecpagar").Value = wn_auxchavecpagar
+        cmddetdel.Connection = cn
+        cmddetdel.CommandText = "delete from detpagar where chavecpagar=@pchavecpagar"
+        cmddetdel.Parameters.Add("pchavecpagar", OleDbType.Integer)
+        cmddetdel.Parameters("pchavecpagar").Value = wn_auxchavecpagar
 
-        Dim cmd5 As New Data.OleDb.OleDbCommand
+        Dim cmdparceladel As New Data.OleDb.OleDbCommand
 
-        cmd5.Connection = cn
-        cmd5.CommandText = "delete from detpagar where chavedpagar=@pchavedpagar"
-        cmd5.Parameters.Add("pchavedpagar", OleDbType.Integer)
+        cmdparceladel.Connection = cn
+        cmdparceladel.CommandText = "delete from detpagar where chavedpagar=@pchavedpagar"
+        cmdparceladel.Parameters.Add("pchavedpagar", OleDbType.Integer)
 
         Try
 
@@ -681,10 +681,10 @@ Public Class frmLancarConta
         Dim wn_numoperac As Integer
 
         cmd.Transaction = tr
-        cmd2.Transaction = tr
-        cmd3.Transaction = tr
-        cmd4.Transaction = tr
-        cmd5.Transaction = tr
+        cmdid.Transaction = tr
+        cmddet.Transaction = tr
+        cmddetdel.Transaction = tr
+        cmdparceladel.Transaction = tr
 
         Try
 
@@ -692,7 +692,7 @@ Public Class frmLancarConta
 
             If wc_auxoperacao = "I" Then
 
-                wn_numoperac = cmd2.ExecuteScalar()
+                wn_numoperac = cmdid.ExecuteScalar()
 
             Else
 
@@ -703,41 +703,41 @@ Public Class frmLancarConta
             ' This runs only in edit mode with nothing paid, just before the reinsert.
             If wc_auxoperacao = "A" And wl_tempago = False Then
 
-                cmd4.ExecuteNonQuery()
+                cmddetdel.ExecuteNonQuery()
 
             End If
 
-            cmd3.Parameters("pchavecpagar").Value = wn_numoperac
+            cmddet.Parameters("pchavecpagar").Value = wn_numoperac
 
             For x = 0 To Me.DsGrid.LancaConta.Rows.Count - 1
 
-                cmd3.Parameters("pnparcela").Value = Me.DsGrid.LancaConta.Rows(x).Item("numero")
+                cmddet.Parameters("pnparcela").Value = Me.DsGrid.LancaConta.Rows(x).Item("numero")
 
                 If IsDBNull(Me.DsGrid.LancaConta.Rows(x).Item("documento")) Then
 
-                    cmd3.Parameters("pndocd").Value = ""
+                    cmddet.Parameters("pndocd").Value = ""
 
                 Else
 
-                    cmd3.Parameters("pndocd").Value = Trim(Me.DsGrid.LancaConta.Rows(x).Item("DOCUMENTO"))
+                    cmddet.Parameters("pndocd").Value = Trim(Me.DsGrid.LancaConta.Rows(x).Item("DOCUMENTO"))
 
                 End If
 
-                cmd3.Parameters("pdtvenc").Value = Me.DsGrid.LancaConta.Rows(x).Item("VENCIMENTO")
-                cmd3.Parameters("pvalord").Value = Me.DsGrid.LancaConta.Rows(x).Item("VALOR")
-                cmd3.Parameters("precebido").Value = IIf(Me.DsGrid.LancaConta.Rows(x).Item("recebido") = True, "S", "N")
+                cmddet.Parameters("pdtvenc").Value = Me.DsGrid.LancaConta.Rows(x).Item("VENCIMENTO")
+                cmddet.Parameters("pvalord").Value = Me.DsGrid.LancaConta.Rows(x).Item("VALOR")
+                cmddet.Parameters("precebido").Value = IIf(Me.DsGrid.LancaConta.Rows(x).Item("recebido") = True, "S", "N")
 
                 If wc_auxoperacao = "A" And wl_tempago Then
 
-                    cmd3.Parameters("pchavedpagar").Value = Me.DsGrid.LancaConta.Rows(x).Item("chavedpagar")
+                    cmddet.Parameters("pchavedpagar").Value = Me.DsGrid.LancaConta.Rows(x).Item("chavedpagar")
 
                 End If
 
-                cmd3.ExecuteNonQuery()
+                cmddet.ExecuteNonQuery()
 
             Next
 
-            ' These are the rows removed with cmdExcluirLinha. When cmd4 has already deleted all
+            ' These are the rows removed with cmdExcluirLinha. When cmddetdel has already deleted all
             ' instalments, these deletes match nothing.
             If Me.dbgExcluiLinha.Rows.Count Then        '' exclui linhas
 
@@ -745,8 +745,8 @@ Public Class frmLancarConta
 
                     If Not IsDBNull(Me.dbgExcluiLinha("CHAVEDPAGAR", x).Value) Then
 
-                        cmd5.Parameters("pchavedpagar").Value = CInt(Me.dbgExcluiLinha("CHAVEDPAGAR", x).Value)
-                        cmd5.ExecuteNonQuery()
+                        cmdparceladel.Parameters("pchavedpagar").Value = CInt(Me.dbgExcluiLinha("CHAVEDPAGAR", x).Value)
+                        cmdparceladel.ExecuteNonQuery()
 
                     End If
 
