@@ -44,15 +44,13 @@ Public Class frmListarPlano
     End Function
 
     Function carrega_grid_grupos()
-        Dim cellst1 As New DataGridViewCellStyle, dr As DataRow, i As Integer, j As Integer, cellst As DataGridViewCellStyle
+        Dim cellst1 As New DataGridViewCellStyle, dr As DataRow, i As Integer, j As Integer
 
         ' Clearing first keeps repeated filtering from appending a second listing.
         dbg.Rows.Clear()
         cellst1.BackColor = Color.CadetBlue
         cellst1.Font = New Font("Tahoma", 8)
         cellst1.ForeColor = Color.White
-        cellst = New DataGridViewCellStyle
-        cellst.BackColor = Color.PaleGoldenrod
 
         For i = 0 To Me.ds.Tables("grupos").Rows.Count - 1
             dr = Me.ds.Tables("grupos").Rows(i)
