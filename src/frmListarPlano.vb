@@ -44,13 +44,13 @@ Public Class frmListarPlano
     End Function
 
     Function carrega_grid_grupos()
-        Dim cellst1 As New DataGridViewCellStyle, dr As DataRow, i As Integer, j As Integer
+        Dim cellstgrupo As New DataGridViewCellStyle, dr As DataRow, i As Integer, j As Integer
 
         ' Clearing first keeps repeated filtering from appending a second listing.
         dbg.Rows.Clear()
-        cellst1.BackColor = Color.CadetBlue
-        cellst1.Font = New Font("Tahoma", 8)
-        cellst1.ForeColor = Color.White
+        cellstgrupo.BackColor = Color.CadetBlue
+        cellstgrupo.Font = New Font("Tahoma", 8)
+        cellstgrupo.ForeColor = Color.White
 
         For i = 0 To Me.ds.Tables("grupos").Rows.Count - 1
             dr = Me.ds.Tables("grupos").Rows(i)
@@ -61,7 +61,7 @@ Public Class frmListarPlano
             ' Moving the current cell to the new group row lets the next line style only that
             ' group's first cell.
             dbg.CurrentCell = dbg.Item(0, dbg.Rows.Count - 1)
-            dbg.CurrentCell.Style = cellst1
+            dbg.CurrentCell.Style = cellstgrupo
             If Me.optContas.Checked = True Then
                 For j = 0 To ds.Tables("contas").Rows.Count - 1
                     ' Accounts follow their group in the order they appear in the contas table.
