@@ -947,16 +947,16 @@ Public Class frmAcompanhaSinistro
         ' Prints the whole grid as displayed, so no focused row is needed. The title needs the
         ' parametros row loaded by filtrar_processos.
         If GridView1.RowCount = 0 Then Exit Sub
-        Dim printableComponentLink1 As New DevExpress.XtraPrinting.PrintableComponentLink(New DevExpress.XtraPrinting.PrintingSystem)
-        printableComponentLink1.Component = Me.GridControl1
+        Dim printableComponentLink As New DevExpress.XtraPrinting.PrintableComponentLink(New DevExpress.XtraPrinting.PrintingSystem)
+        printableComponentLink.Component = Me.GridControl1
         wc_auxtitulogrid = "Relatório de Sinistros" & Chr(13) & Chr(10) & ds.Tables("parametros").Rows(0).Item("nome")
-        AddHandler printableComponentLink1.CreateMarginalHeaderArea, AddressOf VariaveisPublicas.Link_CreateMarginalHeaderArea
-        printableComponentLink1.Margins.Left = 40
-        printableComponentLink1.Margins.Right = 40
+        AddHandler printableComponentLink.CreateMarginalHeaderArea, AddressOf VariaveisPublicas.Link_CreateMarginalHeaderArea
+        printableComponentLink.Margins.Left = 40
+        printableComponentLink.Margins.Right = 40
         wl_landscape = True
-        printableComponentLink1.Landscape = True
-        printableComponentLink1.CreateDocument()
-        printableComponentLink1.ShowPreview()
+        printableComponentLink.Landscape = True
+        printableComponentLink.CreateDocument()
+        printableComponentLink.ShowPreview()
 
     End Sub
 
