@@ -126,17 +126,17 @@ Public Class frmExtratoDetalhado
 
     Private Sub cmdImprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdImprimir.Click
 
-        Dim printableComponentLink1 As New PrintableComponentLink(New PrintingSystem)
-        printableComponentLink1.Component = GridControl1
+        Dim printableComponentLink As New PrintableComponentLink(New PrintingSystem)
+        printableComponentLink.Component = GridControl1
         ' The title needs a selected producer and at least one row in parametros.
         wc_auxtitulogrid = "Extrato a Partir de " & formatdate(dteInicio.DateTime) & " - Produtor: " & DsetCadastro.produtores.Rows(cmbProdutor.ItemIndex).Item("nome") & vbCrLf & ds.Tables("parametros").Rows(0).Item("nome")
-        AddHandler printableComponentLink1.CreateMarginalHeaderArea, AddressOf Link_CreateMarginalHeaderArea
-        printableComponentLink1.Margins.Left = 40
-        printableComponentLink1.Margins.Right = 40
+        AddHandler printableComponentLink.CreateMarginalHeaderArea, AddressOf Link_CreateMarginalHeaderArea
+        printableComponentLink.Margins.Left = 40
+        printableComponentLink.Margins.Right = 40
         wl_landscape = True
-        printableComponentLink1.Landscape = True
-        printableComponentLink1.CreateDocument()
-        printableComponentLink1.ShowPreview()
+        printableComponentLink.Landscape = True
+        printableComponentLink.CreateDocument()
+        printableComponentLink.ShowPreview()
     End Sub
 
     Private Sub cmbPeriodo_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbPeriodo.SelectedIndexChanged
