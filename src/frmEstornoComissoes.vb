@@ -846,17 +846,17 @@ jump_comum:
     End Sub
 
     Private Sub cmdImprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdImprimir.Click
-        Dim link1 As New PrintableComponentLink(New PrintingSystem())
-        link1.Component = Me.GridControl1
+        Dim link As New PrintableComponentLink(New PrintingSystem())
+        link.Component = Me.GridControl1
         ' Needs at least one "parametros" row, loaded once in carrega_combos when the form loads.
         wc_auxtitulogrid = "Relatório de Estorno de Comissões" & vbCrLf & ds.Tables("parametros").Rows(0)("nome")
-        AddHandler link1.CreateMarginalHeaderArea, AddressOf Link_CreateMarginalHeaderArea
-        link1.Margins.Left = 40
-        link1.Margins.Right = 40
+        AddHandler link.CreateMarginalHeaderArea, AddressOf Link_CreateMarginalHeaderArea
+        link.Margins.Left = 40
+        link.Margins.Right = 40
         wl_landscape = True
-        link1.Landscape = True
-        link1.CreateDocument()
-        link1.ShowPreview()
+        link.Landscape = True
+        link.CreateDocument()
+        link.ShowPreview()
 
     End Sub
 
