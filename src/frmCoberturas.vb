@@ -200,17 +200,17 @@ Public Class frmCoberturas
         Try
             dadp.Fill(ds.Tables("ordem"))
 
-            Dim lil As DataRow
+            Dim dr As DataRow
 
             For lin = 0 To ds.Tables("ordem").Rows.Count - 1
-                lil = ds.Tables("ordem").Rows(lin)
+                dr = ds.Tables("ordem").Rows(lin)
                 ' Rows come back sorted by descr, so positions are renumbered from 1. For example,
                 ' three coverages get ordem 1, 2 and 3.
                 cx.Parameters("pordem").Value = lin + 1
-                cx.Parameters("pchavecobertura").Value = lil("chavecobertura")
+                cx.Parameters("pchavecobertura").Value = dr("chavecobertura")
                 cx.ExecuteNonQuery()
 
-                lil = Nothing
+                dr = Nothing
             Next
 
             tran.Commit()
