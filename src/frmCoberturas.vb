@@ -176,11 +176,11 @@ Public Class frmCoberturas
 
         dadp = New OleDbDataAdapter(cm)
 
-        Dim cx As New OleDbCommand
-        cx.Connection = cn
-        cx.CommandText = "update coberturas set ordem=@pordem where chavecobertura=@pchavecobertura"
-        cx.Parameters.Add("pordem", OleDbType.Integer)
-        cx.Parameters.Add("pchavecobertura", OleDbType.Integer)
+        Dim cmordem As New OleDbCommand
+        cmordem.Connection = cn
+        cmordem.CommandText = "update coberturas set ordem=@pordem where chavecobertura=@pchavecobertura"
+        cmordem.Parameters.Add("pordem", OleDbType.Integer)
+        cmordem.Parameters.Add("pchavecobertura", OleDbType.Integer)
 
         Try
             abrir_cn()
@@ -195,7 +195,7 @@ Public Class frmCoberturas
         tran = cn.BeginTransaction
 
         cm.Transaction = tran
-        cx.Transaction = tran
+        cmordem.Transaction = tran
 
         Try
             dadp.Fill(ds.Tables("ordem"))
@@ -206,9 +206,9 @@ Public Class frmCoberturas
                 dr = ds.Tables("ordem").Rows(lin)
                 ' Rows come back sorted by descr, so positions are renumbered from 1. For example,
                 ' three coverages get ordem 1, 2 and 3.
-                cx.Parameters("pordem").Value = lin + 1
-                cx.Parameters("pchavecobertura").Value = dr("chavecobertura")
-                cx.ExecuteNonQuery()
+                cmordem.Parameters("pordem").Value = lin + 1
+                cmordem.Parameters("pchavecobertura").Value = dr("chavecobertura")
+                cmordem.ExecuteNonQuery()
 
                 dr = Nothing
             Next
