@@ -204,62 +204,62 @@ Public Class frmAberturaSinistroRE
         If MsgBox("Confirma gravação do processo ?", MsgBoxStyle.YesNo, "Salvar") = MsgBoxResult.No Then
             Exit Sub
         End If
-        Dim cmIns As New OleDb.OleDbCommand
-        cmIns.Connection = cn
+        Dim cmGrava As New OleDb.OleDbCommand
+        cmGrava.Connection = cn
         If wc_auxoperacao = "I" Then
-            cmIns.CommandText = "insert into sinistro_processo (status,chaveproposta,chaveitem,dtsinistro,naturezasinistro,avisosinistro,vistoriasinistro,obssinistro,dtaviso,horasinistro,numerobo,localbo,descrsinistro,danossinistro,impactobonus) values (@pstatus,@pchaveproposta,@pchaveitem,@pdtsinistro,@pnaturezasinistro,@pavisosinistro,@pvistoriasinistro,@pobssinistrodtaviso,@pdtaviso,@phorasinistro,@pnumerobo,@plocalbo,@pdescrsinistro,@pdanossinistro,@pimpactobonus)"
+            cmGrava.CommandText = "insert into sinistro_processo (status,chaveproposta,chaveitem,dtsinistro,naturezasinistro,avisosinistro,vistoriasinistro,obssinistro,dtaviso,horasinistro,numerobo,localbo,descrsinistro,danossinistro,impactobonus) values (@pstatus,@pchaveproposta,@pchaveitem,@pdtsinistro,@pnaturezasinistro,@pavisosinistro,@pvistoriasinistro,@pobssinistrodtaviso,@pdtaviso,@phorasinistro,@pnumerobo,@plocalbo,@pdescrsinistro,@pdanossinistro,@pimpactobonus)"
         Else
-            cmIns.CommandText = "update sinistro_processo set status=@pstatus,chaveproposta=@pchaveproposta,chaveitem=@pchaveitem,dtsinistro=@pdtsinistro,naturezasinistro=@pnaturezasinistro,avisosinistro=@pavisosinistro,vistoriasinistro=@pvistoriasinistro,obssinistro=@pobssinistro,dtaviso=@pdtaviso,horasinistro=@phorasinistro,numerobo=@pnumerobo,localbo=@plocalbo,descrsinistro=@pdescrsinistro,danossinistro=@pdanossinistro,impactobonus=@pimpactobonus where chavesinistro=@pchavesinistro"
+            cmGrava.CommandText = "update sinistro_processo set status=@pstatus,chaveproposta=@pchaveproposta,chaveitem=@pchaveitem,dtsinistro=@pdtsinistro,naturezasinistro=@pnaturezasinistro,avisosinistro=@pavisosinistro,vistoriasinistro=@pvistoriasinistro,obssinistro=@pobssinistro,dtaviso=@pdtaviso,horasinistro=@phorasinistro,numerobo=@pnumerobo,localbo=@plocalbo,descrsinistro=@pdescrsinistro,danossinistro=@pdanossinistro,impactobonus=@pimpactobonus where chavesinistro=@pchavesinistro"
         End If
         ' OleDb binds parameters by position, not by name, so this Add order must follow the
         ' placeholder order in both SQL texts. pchavesinistro is added last to match the trailing
         ' WHERE of the update.
-        cmIns.Parameters.Add("pstatus", OleDb.OleDbType.Integer)
-        cmIns.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
-        cmIns.Parameters.Add("pchaveitem", OleDb.OleDbType.Integer)
-        cmIns.Parameters.Add("pdtsinistro", OleDb.OleDbType.Date)
-        cmIns.Parameters.Add("pnaturezasinistro", OleDb.OleDbType.Integer)
-        cmIns.Parameters.Add("pavisosinistro", OleDb.OleDbType.VarChar)
-        cmIns.Parameters.Add("pvistoriasinistro", OleDb.OleDbType.VarChar)
-        cmIns.Parameters.Add("pobssinistro", OleDb.OleDbType.VarChar)
-        cmIns.Parameters.Add("pdtaviso", OleDb.OleDbType.Date)
-        cmIns.Parameters.Add("phorasinistro", OleDb.OleDbType.VarChar)
-        cmIns.Parameters.Add("pnumerobo", OleDb.OleDbType.VarChar)
-        cmIns.Parameters.Add("plocalbo", OleDb.OleDbType.VarChar)
-        cmIns.Parameters.Add("pdescrsinistro", OleDb.OleDbType.VarChar)
-        cmIns.Parameters.Add("pdanossinistro", OleDb.OleDbType.VarChar)
-        cmIns.Parameters.Add("pimpactobonus", OleDb.OleDbType.Integer)
+        cmGrava.Parameters.Add("pstatus", OleDb.OleDbType.Integer)
+        cmGrava.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
+        cmGrava.Parameters.Add("pchaveitem", OleDb.OleDbType.Integer)
+        cmGrava.Parameters.Add("pdtsinistro", OleDb.OleDbType.Date)
+        cmGrava.Parameters.Add("pnaturezasinistro", OleDb.OleDbType.Integer)
+        cmGrava.Parameters.Add("pavisosinistro", OleDb.OleDbType.VarChar)
+        cmGrava.Parameters.Add("pvistoriasinistro", OleDb.OleDbType.VarChar)
+        cmGrava.Parameters.Add("pobssinistro", OleDb.OleDbType.VarChar)
+        cmGrava.Parameters.Add("pdtaviso", OleDb.OleDbType.Date)
+        cmGrava.Parameters.Add("phorasinistro", OleDb.OleDbType.VarChar)
+        cmGrava.Parameters.Add("pnumerobo", OleDb.OleDbType.VarChar)
+        cmGrava.Parameters.Add("plocalbo", OleDb.OleDbType.VarChar)
+        cmGrava.Parameters.Add("pdescrsinistro", OleDb.OleDbType.VarChar)
+        cmGrava.Parameters.Add("pdanossinistro", OleDb.OleDbType.VarChar)
+        cmGrava.Parameters.Add("pimpactobonus", OleDb.OleDbType.Integer)
         If wc_auxoperacao = "A" Then
-            cmIns.Parameters.Add("pchavesinistro", OleDb.OleDbType.Integer)
+            cmGrava.Parameters.Add("pchavesinistro", OleDb.OleDbType.Integer)
         End If
-        cmIns.Parameters("pstatus").Value = cmbStatus.EditValue
-        cmIns.Parameters("pchaveproposta").Value = wn_chavepropostasinistro
-        cmIns.Parameters("pchaveitem").Value = wn_chaveitemsinistro
-        cmIns.Parameters("pdtsinistro").Value = dteData.DateTime
-        cmIns.Parameters("pnaturezasinistro").Value = cmbNatureza.EditValue
-        cmIns.Parameters("pavisosinistro").Value = txtAviso.Text
-        cmIns.Parameters("pvistoriasinistro").Value = txtVistoria.Text
-        cmIns.Parameters("pobssinistro").Value = txtObs.Text
-        cmIns.Parameters("pdtaviso").Value = dteAviso.DateTime
+        cmGrava.Parameters("pstatus").Value = cmbStatus.EditValue
+        cmGrava.Parameters("pchaveproposta").Value = wn_chavepropostasinistro
+        cmGrava.Parameters("pchaveitem").Value = wn_chaveitemsinistro
+        cmGrava.Parameters("pdtsinistro").Value = dteData.DateTime
+        cmGrava.Parameters("pnaturezasinistro").Value = cmbNatureza.EditValue
+        cmGrava.Parameters("pavisosinistro").Value = txtAviso.Text
+        cmGrava.Parameters("pvistoriasinistro").Value = txtVistoria.Text
+        cmGrava.Parameters("pobssinistro").Value = txtObs.Text
+        cmGrava.Parameters("pdtaviso").Value = dteAviso.DateTime
         ' The time is stored as the editor's display text in a VarChar column. With no time
         ' chosen, this is an empty string.
-        cmIns.Parameters("phorasinistro").Value = timeSinistro.Text
-        cmIns.Parameters("pnumerobo").Value = txtNumeroBO.Text
-        cmIns.Parameters("plocalbo").Value = txtLocalBO.Text
-        cmIns.Parameters("pdescrsinistro").Value = txtDescricaoSinistro.Text
-        cmIns.Parameters("pdanossinistro").Value = txtDanosSinistro.Text
+        cmGrava.Parameters("phorasinistro").Value = timeSinistro.Text
+        cmGrava.Parameters("pnumerobo").Value = txtNumeroBO.Text
+        cmGrava.Parameters("plocalbo").Value = txtLocalBO.Text
+        cmGrava.Parameters("pdescrsinistro").Value = txtDescricaoSinistro.Text
+        cmGrava.Parameters("pdanossinistro").Value = txtDanosSinistro.Text
         ' The codes 0, 1 and 2 must stay in step with the Select in carrega_processo, which maps
         ' impactobonus back to the same options.
         Select Case True
             Case optAPSegurado.Checked
-                cmIns.Parameters("pimpactobonus").Value = 0
+                cmGrava.Parameters("pimpactobonus").Value = 0
             Case optAPTerceiro.Checked
-                cmIns.Parameters("pimpactobonus").Value = 1
+                cmGrava.Parameters("pimpactobonus").Value = 1
             Case optSemIndenizacao.Checked
-                cmIns.Parameters("pimpactobonus").Value = 2
+                cmGrava.Parameters("pimpactobonus").Value = 2
         End Select
         If wc_auxoperacao = "A" Then
-            cmIns.Parameters("pchavesinistro").Value = wn_chavesinistro
+            cmGrava.Parameters("pchavesinistro").Value = wn_chavesinistro
         End If
         Dim cmDel As New OleDb.OleDbCommand
         cmDel.Connection = cn
@@ -289,12 +289,12 @@ Public Class frmAberturaSinistroRE
         ' insert undoes the process row as well.
         Dim tr As OleDb.OleDbTransaction
         tr = cn.BeginTransaction
-        cmIns.Transaction = tr
+        cmGrava.Transaction = tr
         cmCh.Transaction = tr
         cmDel.Transaction = tr
         cmInsC.Transaction = tr
         Try
-            cmIns.ExecuteNonQuery()
+            cmGrava.ExecuteNonQuery()
             If wc_auxoperacao = "A" Then
                 ' In edit mode every stored coverage row for this process is removed and the
                 ' current grid is written again. A coverage left unchecked with zero amounts
