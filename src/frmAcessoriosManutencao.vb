@@ -53,36 +53,36 @@ Public Class frmAcessoriosManutencao
         End If
 
 
-        Dim inscmd As New OleDbCommand
+        Dim cmdgrava As New OleDbCommand
 
-        inscmd.Connection = cn
+        cmdgrava.Connection = cn
 
         'Rotina de inclusão
         If wc_auxoperacao = "I" Then
             ' OleDb binds parameters by position, not by name, so they must be added in the same
             ' order as the placeholders.
-            inscmd.CommandText = "insert into acessorios (descr,codgrupoacessorio) values (@pdescr,@pcodgrupoacessorio)"
-            inscmd.Parameters.Add("pdescr", OleDbType.VarChar)
-            inscmd.Parameters.Add("pcodgrupoacessorio", OleDbType.Integer)
-            inscmd.Parameters("pdescr").Value = txtDescricao.Text
-            inscmd.Parameters("pcodgrupoacessorio").Value = LookUpEdit1.EditValue
+            cmdgrava.CommandText = "insert into acessorios (descr,codgrupoacessorio) values (@pdescr,@pcodgrupoacessorio)"
+            cmdgrava.Parameters.Add("pdescr", OleDbType.VarChar)
+            cmdgrava.Parameters.Add("pcodgrupoacessorio", OleDbType.Integer)
+            cmdgrava.Parameters("pdescr").Value = txtDescricao.Text
+            cmdgrava.Parameters("pcodgrupoacessorio").Value = LookUpEdit1.EditValue
         Else
-            inscmd.CommandText = "update acessorios set descr=@pdescr,codgrupoacessorio=@pcodgrupoacessorio where chaveacessorio=@pchaveacessorio"
-            inscmd.Parameters.Add("pdescr", OleDbType.VarChar)
-            inscmd.Parameters.Add("pcodgrupoacessorio", OleDbType.Integer)
-            inscmd.Parameters.Add("pchaveacessorio", OleDbType.Integer)
-            inscmd.Parameters("pdescr").Value = txtDescricao.Text
-            inscmd.Parameters("pcodgrupoacessorio").Value = LookUpEdit1.EditValue
+            cmdgrava.CommandText = "update acessorios set descr=@pdescr,codgrupoacessorio=@pcodgrupoacessorio where chaveacessorio=@pchaveacessorio"
+            cmdgrava.Parameters.Add("pdescr", OleDbType.VarChar)
+            cmdgrava.Parameters.Add("pcodgrupoacessorio", OleDbType.Integer)
+            cmdgrava.Parameters.Add("pchaveacessorio", OleDbType.Integer)
+            cmdgrava.Parameters("pdescr").Value = txtDescricao.Text
+            cmdgrava.Parameters("pcodgrupoacessorio").Value = LookUpEdit1.EditValue
             ' The row is read again from the grid's current line, so that selection must not move
             ' while this dialog is open.
             Dim row As DataRow = frmAcessorios.DsetCadastro.acessorios.Rows(wn_linhadev(frmAcessorios.GridView1))
-            inscmd.Parameters("pchaveacessorio").Value = row("chaveacessorio")
+            cmdgrava.Parameters("pchaveacessorio").Value = row("chaveacessorio")
             row = Nothing
         End If
 
         Try
             Call abrir_cn()
-            inscmd.ExecuteNonQuery()
+            cmdgrava.ExecuteNonQuery()
             cn.Close()
             ' This is set only after the command succeeds, so a failed save leaves it unchanged.
             wl_confirma = True
