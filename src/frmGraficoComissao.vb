@@ -106,7 +106,7 @@ Public Class frmGraficoComissao
         End With
 
         If chkInicio.Checked Then
-            mcomando.Parameters("pinicio").Value = CDate(dteInicio.DateTime)
+            mcomando.Parameters("pinicio").Value = dteInicio.DateTime
         Else
             ' An unchecked bound is replaced by a far-off date so the same SQL serves both open
             ' and closed periods. Both literals are parsed with the current culture's date order,
@@ -115,7 +115,7 @@ Public Class frmGraficoComissao
         End If
 
         If chkFinal.Checked Then
-            mcomando.Parameters("pfinal").Value = CDate(dteFinal.DateTime)
+            mcomando.Parameters("pfinal").Value = dteFinal.DateTime
         Else
             mcomando.Parameters("pfinal").Value = CDate("31/12/2150")
         End If
@@ -205,13 +205,13 @@ Public Class frmGraficoComissao
         End With
 
         If chkInicio.Checked Then
-            mcomando.Parameters("pinicio").Value = CDate(dteInicio.DateTime)
+            mcomando.Parameters("pinicio").Value = dteInicio.DateTime
         Else
             mcomando.Parameters("pinicio").Value = CDate("01/01/1850")
         End If
 
         If chkFinal.Checked Then
-            mcomando.Parameters("pfinal").Value = CDate(dteFinal.DateTime)
+            mcomando.Parameters("pfinal").Value = dteFinal.DateTime
         Else
             mcomando.Parameters("pfinal").Value = CDate("31/12/2150")
         End If
@@ -300,13 +300,13 @@ Public Class frmGraficoComissao
         End With
 
         If chkInicio.Checked Then
-            mcomando.Parameters("pinicio").Value = CDate(dteInicio.DateTime)
+            mcomando.Parameters("pinicio").Value = dteInicio.DateTime
         Else
             mcomando.Parameters("pinicio").Value = CDate("01/01/1850")
         End If
 
         If chkFinal.Checked Then
-            mcomando.Parameters("pfinal").Value = CDate(dteFinal.DateTime)
+            mcomando.Parameters("pfinal").Value = dteFinal.DateTime
         Else
             mcomando.Parameters("pfinal").Value = CDate("31/12/2150")
         End If
@@ -343,13 +343,13 @@ Public Class frmGraficoComissao
         End With
 
         If chkInicio.Checked Then
-            mcomandoextra.Parameters("pinicio").Value = CDate(dteInicio.DateTime)
+            mcomandoextra.Parameters("pinicio").Value = dteInicio.DateTime
         Else
             mcomandoextra.Parameters("pinicio").Value = CDate("01/01/1850")
         End If
 
         If chkFinal.Checked Then
-            mcomandoextra.Parameters("pfinal").Value = CDate(dteFinal.DateTime)
+            mcomandoextra.Parameters("pfinal").Value = dteFinal.DateTime
         Else
             mcomandoextra.Parameters("pfinal").Value = CDate("31/12/2150")
         End If
@@ -468,13 +468,13 @@ Public Class frmGraficoComissao
         End With
 
         If chkInicio.Checked Then
-            mcomando.Parameters("pinicio").Value = CDate(dteInicio.DateTime)
+            mcomando.Parameters("pinicio").Value = dteInicio.DateTime
         Else
             mcomando.Parameters("pinicio").Value = CDate("01/01/1850")
         End If
 
         If chkFinal.Checked Then
-            mcomando.Parameters("pfinal").Value = CDate(dteFinal.DateTime)
+            mcomando.Parameters("pfinal").Value = dteFinal.DateTime
         Else
             mcomando.Parameters("pfinal").Value = CDate("31/12/2150")
         End If
