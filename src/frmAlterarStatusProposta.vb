@@ -107,96 +107,96 @@ Public Class frmAlterarStatusProposta
             End If
         End If
 
-        Dim ocm_3 As New OleDbCommand
-        ocm_3.Connection = cn
+        Dim ocm_status As New OleDbCommand
+        ocm_status.Connection = cn
 
         If optNaoRenovado.Checked Then
             If chkCancela.Checked Then ' Cancelar financeiro
                 ' Clearing the financials zeroes premium, commission and installment counts and
                 ' sets tipomovimento=3 along with status 4.
-                ocm_3.CommandText = "update seg_proposta set premioliquido=0,comissaotrab=0,impostoretido=0,qtdparccomissao=0,qtdparcseguro=0,tipomovimento=3,status=4,motivonaorenova=@pmotivonaorenova,prospect=@pprospect,dataprospect=@pdataprospect,obsprospect=@pobsprospect,dtparccomissao=@pdtparccomissao,statusprospect=1 where chaveproposta=@pchaveproposta"
+                ocm_status.CommandText = "update seg_proposta set premioliquido=0,comissaotrab=0,impostoretido=0,qtdparccomissao=0,qtdparcseguro=0,tipomovimento=3,status=4,motivonaorenova=@pmotivonaorenova,prospect=@pprospect,dataprospect=@pdataprospect,obsprospect=@pobsprospect,dtparccomissao=@pdtparccomissao,statusprospect=1 where chaveproposta=@pchaveproposta"
 
-                ocm_3.Parameters.Add("pmotivonaorenova", OleDbType.Integer)
-                ocm_3.Parameters.Add("pprospect", OleDbType.VarChar)
-                ocm_3.Parameters.Add("pdataprospect", OleDbType.Date)
-                ocm_3.Parameters.Add("pobsprospect", OleDbType.VarChar)
-                ocm_3.Parameters.Add("pdtparccomissao", OleDbType.Date)
-                ocm_3.Parameters.Add("pchaveproposta", OleDbType.Integer)
+                ocm_status.Parameters.Add("pmotivonaorenova", OleDbType.Integer)
+                ocm_status.Parameters.Add("pprospect", OleDbType.VarChar)
+                ocm_status.Parameters.Add("pdataprospect", OleDbType.Date)
+                ocm_status.Parameters.Add("pobsprospect", OleDbType.VarChar)
+                ocm_status.Parameters.Add("pdtparccomissao", OleDbType.Date)
+                ocm_status.Parameters.Add("pchaveproposta", OleDbType.Integer)
 
-                ocm_3.Parameters("pmotivonaorenova").Value = LookUpEdit1.EditValue
-                ocm_3.Parameters("pprospect").Value = IIf(optSim.Checked, "S", "N")
-                ocm_3.Parameters("pdataprospect").Value = IIf(optSim.Checked, dteData.DateTime, DBNull.Value)
-                ocm_3.Parameters("pobsprospect").Value = txtObs.Text
-                ocm_3.Parameters("pdtparccomissao").Value = DBNull.Value
-                ocm_3.Parameters("pchaveproposta").Value = wn_auxchaveproposta
+                ocm_status.Parameters("pmotivonaorenova").Value = LookUpEdit1.EditValue
+                ocm_status.Parameters("pprospect").Value = IIf(optSim.Checked, "S", "N")
+                ocm_status.Parameters("pdataprospect").Value = IIf(optSim.Checked, dteData.DateTime, DBNull.Value)
+                ocm_status.Parameters("pobsprospect").Value = txtObs.Text
+                ocm_status.Parameters("pdtparccomissao").Value = DBNull.Value
+                ocm_status.Parameters("pchaveproposta").Value = wn_auxchaveproposta
 
             Else
-                ocm_3.CommandText = "update seg_proposta set status=4,motivonaorenova=@pmotivonaorenova,prospect=@pprospect,dataprospect=@pdataprospect,obsprospect=@pobsprospect,statusprospect=1 where chaveproposta=@pchaveproposta"
+                ocm_status.CommandText = "update seg_proposta set status=4,motivonaorenova=@pmotivonaorenova,prospect=@pprospect,dataprospect=@pdataprospect,obsprospect=@pobsprospect,statusprospect=1 where chaveproposta=@pchaveproposta"
 
-                ocm_3.Parameters.Add("pmotivonaorenova", OleDbType.Integer)
-                ocm_3.Parameters.Add("pprospect", OleDbType.VarChar)
-                ocm_3.Parameters.Add("pdataprospect", OleDbType.Date)
-                ocm_3.Parameters.Add("pobsprospect", OleDbType.VarChar)
-                ocm_3.Parameters.Add("pchaveproposta", OleDbType.Integer)
+                ocm_status.Parameters.Add("pmotivonaorenova", OleDbType.Integer)
+                ocm_status.Parameters.Add("pprospect", OleDbType.VarChar)
+                ocm_status.Parameters.Add("pdataprospect", OleDbType.Date)
+                ocm_status.Parameters.Add("pobsprospect", OleDbType.VarChar)
+                ocm_status.Parameters.Add("pchaveproposta", OleDbType.Integer)
 
-                ocm_3.Parameters("pmotivonaorenova").Value = LookUpEdit1.EditValue
-                ocm_3.Parameters("pprospect").Value = IIf(optSim.Checked, "S", "N")
-                ocm_3.Parameters("pdataprospect").Value = IIf(optSim.Checked, dteData.DateTime, DBNull.Value)
-                ocm_3.Parameters("pobsprospect").Value = txtObs.Text
-                ocm_3.Parameters("pchaveproposta").Value = wn_auxchaveproposta
+                ocm_status.Parameters("pmotivonaorenova").Value = LookUpEdit1.EditValue
+                ocm_status.Parameters("pprospect").Value = IIf(optSim.Checked, "S", "N")
+                ocm_status.Parameters("pdataprospect").Value = IIf(optSim.Checked, dteData.DateTime, DBNull.Value)
+                ocm_status.Parameters("pobsprospect").Value = txtObs.Text
+                ocm_status.Parameters("pchaveproposta").Value = wn_auxchaveproposta
 
             End If
 
-            ocm_3.Parameters.Clear()
-            ocm_3.Parameters.Add("pmotivonaorenova", OleDbType.Integer)
-            ocm_3.Parameters.Add("pprospect", OleDbType.VarChar)
-            ocm_3.Parameters.Add("pdataprospect", OleDbType.Date)
-            ocm_3.Parameters.Add("pobsprospect", OleDbType.VarChar)
+            ocm_status.Parameters.Clear()
+            ocm_status.Parameters.Add("pmotivonaorenova", OleDbType.Integer)
+            ocm_status.Parameters.Add("pprospect", OleDbType.VarChar)
+            ocm_status.Parameters.Add("pdataprospect", OleDbType.Date)
+            ocm_status.Parameters.Add("pobsprospect", OleDbType.VarChar)
             If chkCancela.Checked Then
-                ocm_3.Parameters.Add("pdtparccomissao", OleDbType.Date)
+                ocm_status.Parameters.Add("pdtparccomissao", OleDbType.Date)
             End If
-            ocm_3.Parameters.Add("pchaveproposta", OleDbType.Integer)
+            ocm_status.Parameters.Add("pchaveproposta", OleDbType.Integer)
 
-            ocm_3.Parameters("pmotivonaorenova").Value = LookUpEdit1.EditValue
-            ocm_3.Parameters("pprospect").Value = IIf(optSim.Checked, "S", "N")
-            ocm_3.Parameters("pdataprospect").Value = IIf(optSim.Checked, dteData.DateTime, DBNull.Value)
-            ocm_3.Parameters("pobsprospect").Value = txtObs.Text
+            ocm_status.Parameters("pmotivonaorenova").Value = LookUpEdit1.EditValue
+            ocm_status.Parameters("pprospect").Value = IIf(optSim.Checked, "S", "N")
+            ocm_status.Parameters("pdataprospect").Value = IIf(optSim.Checked, dteData.DateTime, DBNull.Value)
+            ocm_status.Parameters("pobsprospect").Value = txtObs.Text
             If chkCancela.Checked Then
-                ocm_3.Parameters("pdtparccomissao").Value = DBNull.Value
+                ocm_status.Parameters("pdtparccomissao").Value = DBNull.Value
             End If
-            ocm_3.Parameters("pchaveproposta").Value = wn_auxchaveproposta
+            ocm_status.Parameters("pchaveproposta").Value = wn_auxchaveproposta
 
         Else ' caso nao tenha marcado como MORTA 
             ' Back to active: clears reason, follow-up flag, date and notes, and sets
             ' statusprospect back to 0.
-            ocm_3.CommandText = "update seg_proposta set status=1,motivonaorenova=0,prospect='N',dataprospect=@pdataprospect,obsprospect='',statusprospect=0 where chaveproposta=@pchaveproposta"
+            ocm_status.CommandText = "update seg_proposta set status=1,motivonaorenova=0,prospect='N',dataprospect=@pdataprospect,obsprospect='',statusprospect=0 where chaveproposta=@pchaveproposta"
 
-            ocm_3.Parameters.Add("pdataprospect", OleDbType.Date)
-            ocm_3.Parameters.Add("pchaveproposta", OleDbType.Integer)
+            ocm_status.Parameters.Add("pdataprospect", OleDbType.Date)
+            ocm_status.Parameters.Add("pchaveproposta", OleDbType.Integer)
 
-            ocm_3.Parameters("pdataprospect").Value = DBNull.Value
-            ocm_3.Parameters("pchaveproposta").Value = wn_auxchaveproposta
+            ocm_status.Parameters("pdataprospect").Value = DBNull.Value
+            ocm_status.Parameters("pchaveproposta").Value = wn_auxchaveproposta
 
         End If
 
-        Dim ocm_4 As New OleDbCommand  ' Parcelas do cliente
-        ocm_4.Connection = cn
-        ocm_4.CommandText = "delete from com_parcelas where chaveproposta=@pchaveproposta"
-        ocm_4.Parameters.Add("pchaveproposta", OleDbType.Integer)
-        ocm_4.Parameters("pchaveproposta").Value = wn_auxchaveproposta
+        Dim ocm_comparcelas As New OleDbCommand  ' Parcelas do cliente
+        ocm_comparcelas.Connection = cn
+        ocm_comparcelas.CommandText = "delete from com_parcelas where chaveproposta=@pchaveproposta"
+        ocm_comparcelas.Parameters.Add("pchaveproposta", OleDbType.Integer)
+        ocm_comparcelas.Parameters("pchaveproposta").Value = wn_auxchaveproposta
 
 
-        Dim ocm_5 As New OleDbCommand ' Rateio das comissões
-        ocm_5.Connection = cn
-        ocm_5.CommandText = "delete from com_rateio where chaveproposta=@pchaveproposta"
-        ocm_5.Parameters.Add("pchaveproposta", OleDbType.Integer)
-        ocm_5.Parameters("pchaveproposta").Value = wn_auxchaveproposta
+        Dim ocm_comrateio As New OleDbCommand ' Rateio das comissões
+        ocm_comrateio.Connection = cn
+        ocm_comrateio.CommandText = "delete from com_rateio where chaveproposta=@pchaveproposta"
+        ocm_comrateio.Parameters.Add("pchaveproposta", OleDbType.Integer)
+        ocm_comrateio.Parameters("pchaveproposta").Value = wn_auxchaveproposta
 
-        Dim ocm_6 As New OleDbCommand ' Parcelas das seguradoras
-        ocm_6.Connection = cn
-        ocm_6.CommandText = "delete from seg_parcelas where chaveproposta=@pchaveproposta"
-        ocm_6.Parameters.Add("pchaveproposta", OleDbType.Integer)
-        ocm_6.Parameters("pchaveproposta").Value = wn_auxchaveproposta
+        Dim ocm_segparcelas As New OleDbCommand ' Parcelas das seguradoras
+        ocm_segparcelas.Connection = cn
+        ocm_segparcelas.CommandText = "delete from seg_parcelas where chaveproposta=@pchaveproposta"
+        ocm_segparcelas.Parameters.Add("pchaveproposta", OleDbType.Integer)
+        ocm_segparcelas.Parameters("pchaveproposta").Value = wn_auxchaveproposta
 
 
         ' Commands are only built up to here; nothing reaches the database until the user answers
@@ -214,21 +214,21 @@ Public Class frmAlterarStatusProposta
         ' rolls back the status change too.
         Dim ora As OleDbTransaction = cn.BeginTransaction
 
-        ocm_3.Transaction = ora
-        ocm_4.Transaction = ora
-        ocm_5.Transaction = ora
-        ocm_6.Transaction = ora
+        ocm_status.Transaction = ora
+        ocm_comparcelas.Transaction = ora
+        ocm_comrateio.Transaction = ora
+        ocm_segparcelas.Transaction = ora
 
         Try
 
-            ocm_3.ExecuteNonQuery()
+            ocm_status.ExecuteNonQuery()
             ' The delete commands are always built but only run for an inactive proposal with
             ' chkCancela checked.
             If optNaoRenovado.Checked Then
                 If chkCancela.Checked Then
-                    ocm_4.ExecuteNonQuery()
-                    ocm_5.ExecuteNonQuery()
-                    ocm_6.ExecuteNonQuery()
+                    ocm_comparcelas.ExecuteNonQuery()
+                    ocm_comrateio.ExecuteNonQuery()
+                    ocm_segparcelas.ExecuteNonQuery()
                 End If
             End If
 
