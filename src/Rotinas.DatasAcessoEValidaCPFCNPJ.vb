@@ -254,7 +254,7 @@ Partial Module Rotinas
         cmdwk17.Connection = cn
 
         abrir_cn()
-        Dim wn_vers As String = CType(cmdwk17.ExecuteScalar(), String)
+        Dim wc_versao_banco As String = CType(cmdwk17.ExecuteScalar(), String)
         Dim rsQuery As OleDb.OleDbDataReader = cmd.ExecuteReader()
         Dim wl_acha As Boolean
 
@@ -266,7 +266,7 @@ Partial Module Rotinas
         rsQuery.Close()
         cn.Close()
 
-        If Trim(wc_versao) <> Trim(wn_vers) Then
+        If Trim(wc_versao) <> Trim(wc_versao_banco) Then
             'versao diferente do sistema
             Return 1
         End If
@@ -288,8 +288,8 @@ Partial Module Rotinas
     End Function
 
     Public Function Criptografa_Senha(ByVal wc_senha As String, ByVal wn_codaux As Long) As String
-        Dim wn_aux1 As String = ((Val(wc_senha) * wn_codaux + 1500) * 4 + 320) * 8
-        Return wn_aux1
+        Dim wc_aux1 As String = ((Val(wc_senha) * wn_codaux + 1500) * 4 + 320) * 8
+        Return wc_aux1
     End Function
 
     Public Function formatdate(ByVal wd_dataformat As System.DateTime) As String
@@ -494,22 +494,22 @@ Partial Module Rotinas
         strzero = wc_return + Trim(wc_var)
     End Function
 
-    Public Function strzeron(ByVal wc_var As Integer, ByVal wn_len As Byte)
+    Public Function strzeron(ByVal wn_var As Integer, ByVal wn_len As Byte)
         Dim wc_return As String = ""
         Dim wi As Byte
-        For wi = 1 To wn_len - Len(Trim(Str(wc_var)))
+        For wi = 1 To wn_len - Len(Trim(Str(wn_var)))
             wc_return = wc_return + "0"
         Next wi
-        strzeron = wc_return + Trim(wc_var)
+        strzeron = wc_return + Trim(wn_var)
     End Function
 
-    Public Function strzeronl(ByVal wc_var As Long, ByVal wn_len As Byte)
+    Public Function strzeronl(ByVal wn_var As Long, ByVal wn_len As Byte)
         Dim wc_return As String = ""
         Dim wi As Byte
-        For wi = 1 To wn_len - Len(Trim(Str(wc_var)))
+        For wi = 1 To wn_len - Len(Trim(Str(wn_var)))
             wc_return = wc_return + "0"
         Next wi
-        Return wc_return + Trim(wc_var)
+        Return wc_return + Trim(wn_var)
     End Function
 
     Public Function trava_grid(ByVal dbgPadrao As System.Windows.Forms.DataGridView) As Boolean

@@ -156,7 +156,7 @@ Partial Module Rotinas
                 Case 20 To 99
                     array2 = New String(7) {"Vinte", "Trinta", "Quarenta", "Cinquenta", "Sessenta", "Setenta", "Oitenta", _
                                           "Noventa"}
-                    If (((number Mod 10)) = 0) Then
+                    If ((number Mod 10) = 0) Then
                         ' The index is the tens digit minus two, so 20 maps to "Vinte" and 90 to
                         ' "Noventa".
                         str = array2((CType(number, Int64)) \ 10 - 2) & " "
@@ -171,7 +171,7 @@ Partial Module Rotinas
                 Case 101 To 999
                     array3 = New String(8) {"Cento", "Duzentos", "Trezentos", "Quatrocentos", "Quinhentos", "Seiscentos", _
                                           "Setecentos", "Oitocentos", "Novecentos"}
-                    If (((number Mod 100)) = 0) Then
+                    If ((number Mod 100) = 0) Then
                         ' The index is the hundreds digit minus one, so 345 picks "Trezentos" and
                         ' recurses on 45.
                         str = array3((CType(number, Int64)) \ 100 - 1) & " "
@@ -199,12 +199,12 @@ Partial Module Rotinas
                     If (resto = 0) Then
                         ' The thousands count is spelled by recursion, and every piece ends in a
                         ' space, so 25000 gives "Vinte e Cinco Mil ".
-                        str = getInteger(CType(number \ 1000, Int64)) & "Mil "
+                        str = getInteger(number \ 1000) & "Mil "
                     Else
                         If (resto <= 100) Then
-                            str = getInteger(CType(number \ 1000, Int64)) & "Mil e " & getInteger(number Mod 1000)
+                            str = getInteger(number \ 1000) & "Mil e " & getInteger(number Mod 1000)
                         Else
-                            str = getInteger(CType(number \ 1000, Int64)) & "Mil, " & getInteger(number Mod 1000)
+                            str = getInteger(number \ 1000) & "Mil, " & getInteger(number Mod 1000)
                         End If
                     End If
                 Case 1000000 To 1999999
@@ -215,20 +215,20 @@ Partial Module Rotinas
                         If (resto <= 100) Then
                             ' The millions count here is 1, so the recursion puts "Um " before
                             ' "Milhão".
-                            str = getInteger(CType(number \ 1000000, Int64)) & "Milhão e " & getInteger(number Mod 1000000)
+                            str = getInteger(number \ 1000000) & "Milhão e " & getInteger(number Mod 1000000)
                         Else
-                            str = getInteger(CType(number \ 1000000, Int64)) & "Milhão, " & getInteger(number Mod 1000000)
+                            str = getInteger(number \ 1000000) & "Milhão, " & getInteger(number Mod 1000000)
                         End If
                     End If
                 Case 2000000 To 999999999
                     resto = (number Mod 1000000)
                     If (resto = 0) Then
-                        str = getInteger(CType(number \ 1000000, Int64)) & "Milhões "
+                        str = getInteger(number \ 1000000) & "Milhões "
                     Else
                         If (resto <= 100) Then
-                            str = getInteger(CType(number \ 1000000, Int64)) & "Milhões e " & getInteger(number Mod 1000000)
+                            str = getInteger(number \ 1000000) & "Milhões e " & getInteger(number Mod 1000000)
                         Else
-                            str = getInteger(CType(number \ 1000000, Int64)) & "Milhões, " & getInteger(number Mod 1000000)
+                            str = getInteger(number \ 1000000) & "Milhões, " & getInteger(number Mod 1000000)
                         End If
                     End If
                 Case 1000000000 To 1999999999
@@ -237,20 +237,20 @@ Partial Module Rotinas
                         str = "Um Bilião "
                     Else
                         If (resto <= 100) Then
-                            str = getInteger(CType(number \ 1000000000, Int64)) & "Bilião e " & getInteger(number Mod 1000000000)
+                            str = getInteger(number \ 1000000000) & "Bilião e " & getInteger(number Mod 1000000000)
                         Else
-                            str = getInteger(CType(number \ 1000000000, Int64)) & "Bilião, " & getInteger(number Mod 1000000000)
+                            str = getInteger(number \ 1000000000) & "Bilião, " & getInteger(number Mod 1000000000)
                         End If
                     End If
                 Case Else
                     resto = (number Mod 1000000000)
                     If (resto = 0) Then
-                        str = getInteger(CType(number \ 1000000000, Int64)) & "Biliões "
+                        str = getInteger(number \ 1000000000) & "Biliões "
                     Else
                         If (resto <= 100) Then
-                            str = getInteger(CType(number \ 1000000000, Int64)) & "Biliões e " & getInteger(number Mod 1000000000)
+                            str = getInteger(number \ 1000000000) & "Biliões e " & getInteger(number Mod 1000000000)
                         Else
-                            str = getInteger(CType(number \ 1000000000, Int64)) & "Biliões, " & getInteger(number Mod 1000000000)
+                            str = getInteger(number \ 1000000000) & "Biliões, " & getInteger(number Mod 1000000000)
                         End If
                     End If
             End Select

@@ -109,25 +109,25 @@ Module Rotinas
     ''' shorter: 31/01/2023 gives 28/02/2023, 31/03 gives 30/04, and 15/12/2023 gives 15/01/2024.
     ''' </summary>
     Function maisummes(ByVal wd_data As Date) As Date
-        Dim wc_dataforamtada As String
+        Dim wc_dataformatada As String
         Dim wc_dianovo As String
-        wc_dataforamtada = formatdate(wd_data)
+        wc_dataformatada = formatdate(wd_data)
 
-        Dim wd_ano, wd_mes As Integer
+        Dim wn_ano, wn_mes As Integer
         Dim wc_ano, wc_mes, wc_dia As String
         ' The positions assume formatdate returns dd/MM/yyyy.
-        wd_ano = Mid(wc_dataforamtada, 7, 4)
-        wd_mes = Mid(wc_dataforamtada, 4, 2)
-        If wd_mes = 12 Then
-            wd_mes = 1
-            wd_ano = wd_ano + 1
+        wn_ano = Mid(wc_dataformatada, 7, 4)
+        wn_mes = Mid(wc_dataformatada, 4, 2)
+        If wn_mes = 12 Then
+            wn_mes = 1
+            wn_ano = wn_ano + 1
         Else
-            wd_mes = wd_mes + 1
+            wn_mes = wn_mes + 1
         End If
-        wc_dia = Mid(wc_dataforamtada, 1, 2)
-        wc_ano = Trim(Str(wd_ano))
+        wc_dia = Mid(wc_dataformatada, 1, 2)
+        wc_ano = Trim(Str(wn_ano))
         wc_ano = strzero(wc_ano, 4)
-        wc_mes = Trim(Str(wd_mes))
+        wc_mes = Trim(Str(wn_mes))
         wc_mes = strzero(wc_mes, 2)
         If (wc_dia = "29" Or wc_dia = "30" Or wc_dia = "31") And wc_mes = "02" Then
             If IsDate("29/02/" & wc_ano) Then
@@ -148,11 +148,11 @@ Module Rotinas
     End Function
 
     Function maisumano(ByVal wd_data As Date) As Date
-        Dim wd_ano As Integer
+        Dim wn_ano As Integer
         Dim wc_ano As String
-        wd_ano = Mid(Format(wd_data, "dd/MM/yyyy"), 7, 4)
-        wd_ano = wd_ano + 1
-        wc_ano = Trim(Str(wd_ano))
+        wn_ano = Mid(Format(wd_data, "dd/MM/yyyy"), 7, 4)
+        wn_ano = wn_ano + 1
+        wc_ano = Trim(Str(wn_ano))
         wc_ano = strzeron(wc_ano, 4)
 
         ' Only 29/02 can reach this branch. 29/02/2024 gives 28/02/2025.
@@ -182,53 +182,53 @@ Module Rotinas
             Return "0"
         End If
         wc_var = Trim(wc_var)
-        Dim am As String
-        Dim an As String
-        Dim ak As String = ""
-        Dim Aj As Integer = 1
-        Dim Ai As Boolean
-        Dim Ah As Byte
-        Dim Ag As Byte
-        Dim Af As Byte
-        Dim Ae As Double
-        Dim Ad As Byte
-        Dim Ac As Byte
+        Dim wc_decimal As String
+        Dim wc_inteiro As String
+        Dim wc_teste As String = ""
+        Dim wn_contador As Integer = 1
+        Dim wl_negativo As Boolean
+        Dim wn_tamint As Byte
+        Dim wn_tamdecimal As Byte
+        Dim wn_tambruto As Byte
+        Dim wn_div As Double
+        Dim wn_pos As Byte
+        Dim wn_casa As Byte
 
         ' The counters are Byte, so input longer than 255 characters overflows.
-        For Ad = Aj To Len(wc_var)
-            If (Mid(wc_var, Ad, 1) <> ".") Then
-                ak = ak & Mid(wc_var, Ad, 1)
+        For wn_pos = wn_contador To Len(wc_var)
+            If (Mid(wc_var, wn_pos, 1) <> ".") Then
+                wc_teste = wc_teste & Mid(wc_var, wn_pos, 1)
             End If
-        Next Ad
-        wc_var = ak
+        Next wn_pos
+        wc_var = wc_teste
         If (Mid(wc_var, 1, 1) = "-") Then
-            Ai = True
+            wl_negativo = True
         Else
-            Ai = False
+            wl_negativo = False
         End If
-        Ad = InStr(wc_var, ",")
-        If ((Ad = 0)) Then
+        wn_pos = InStr(wc_var, ",")
+        If (wn_pos = 0) Then
             Return (Trim(wc_var))
         End If
 
-        an = Mid(wc_var, 1, Ad - 1)
-        Af = Len(wc_var)
-        Ah = Len(an)
-        Ag = Af - Ah - 1I
-        If ((Ag = 0)) Then
-            Return (Trim(an))
+        wc_inteiro = Mid(wc_var, 1, wn_pos - 1)
+        wn_tambruto = Len(wc_var)
+        wn_tamint = Len(wc_inteiro)
+        wn_tamdecimal = wn_tambruto - wn_tamint - 1
+        If (wn_tamdecimal = 0) Then
+            Return (Trim(wc_inteiro))
         End If
-        am = Mid(wc_var, Ad + 1, Ag)
-        Ae = 1.0R
-        For Ac = 1 To Ag
-            Ae = Ae * 10.0R
-        Next Ac
-        If Ai Then
+        wc_decimal = Mid(wc_var, wn_pos + 1, wn_tamdecimal)
+        wn_div = 1.0
+        For wn_casa = 1 To wn_tamdecimal
+            wn_div = wn_div * 10.0
+        Next wn_casa
+        If wl_negativo Then
             ' The integer part already carries the sign, so the fraction is subtracted: "-1,5"
             ' gives -1 - 0.5.
-            Return CStr(Val(an) + (Val(am) / Ae) * -1)
+            Return CStr(Val(wc_inteiro) + (Val(wc_decimal) / wn_div) * -1)
         Else
-            Return CStr(Val(an) + (Val(am) / Ae))
+            Return CStr(Val(wc_inteiro) + (Val(wc_decimal) / wn_div))
         End If
 
     End Function

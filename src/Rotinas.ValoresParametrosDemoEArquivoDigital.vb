@@ -9,7 +9,7 @@ Partial Module Rotinas
 
         Dim wl_negativo As Boolean
         Dim wc_inteiro, wc_decimal As String
-        Dim wn_pos, wn_numcaracteres, wn_tambruto, wn_tamint, wn_tamdecimal As Byte
+        Dim wn_pos, wn_tambruto, wn_tamint, wn_tamdecimal As Byte
         Dim wn_div As Double
 
         If wc_var = "" Then
@@ -82,7 +82,7 @@ Partial Module Rotinas
 
         Dim wl_negativo As Boolean
         Dim wc_inteiro, wc_decimal As String
-        Dim wn_pos, wn_numcaracteres, wn_tambruto, wn_tamint, wn_tamdecimal As Byte
+        Dim wn_pos, wn_tambruto, wn_tamint, wn_tamdecimal As Byte
         Dim wn_div As Double
 
         If wc_var = "" Then
@@ -256,11 +256,9 @@ Partial Module Rotinas
         cmbAux.Text = ""
 
         Dim wdr As DataRow
-        Dim x As Integer = 0
 
         For Each wdr In dsAux.Tables(wc_tbds).Rows
             cmbAux.Properties.Items.Add(wdr(wc_campo))
-            x = x + 1
         Next
 
         cmbAux.SelectedIndex = 0
@@ -403,9 +401,9 @@ Partial Module Rotinas
             End If
 
             ' A tipodoc of 1 goes to the documentos folder and anything else to imagens.
-            Dim wc_file As New System.IO.FileInfo(wc_curdir & "\" & IIf(dr.GetByte(1) = 1, "documentos", "imagens") & "\" & wc_prefixo & wc_sequencial & "." & wc_ext)
-            If wc_file.Exists Then
-                wc_file.Delete()
+            Dim arquivo As New System.IO.FileInfo(wc_curdir & "\" & IIf(dr.GetByte(1) = 1, "documentos", "imagens") & "\" & wc_prefixo & wc_sequencial & "." & wc_ext)
+            If arquivo.Exists Then
+                arquivo.Delete()
             End If
 
         End While

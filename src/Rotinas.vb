@@ -5,7 +5,7 @@ Imports System.Data.OleDb
 Partial Module Rotinas
     Public Function verifica_usuario_produtor_cliente(ByVal wn_codigocliente As Integer, ByVal wn_codigoprodutor As Integer) As Boolean
         ' Only users of type 3 are checked; every other type is allowed.
-        If stUsuario.TIPOUSUARIO <> 3 Then 'Produtor.
+        If stUsuario.TIPOUSUARIO <> enumTipoPerfil.Produtor Then 'Produtor.
             Return True
         End If
         'Para consultor, verificar se ele é responsável pelo cliente/pasta/proposta.
@@ -51,7 +51,7 @@ Partial Module Rotinas
     End Function
     'Antes de abrir uma pasta exibir apenas sua pasta ou pasta de um cliente associado;
     Public Function verifica_usuario_produtor_pasta(ByVal wn_codigopasta As Integer, ByVal wn_codigoprodutor As Integer) As Boolean
-        If stUsuario.TIPOUSUARIO <> 3 Then 'Produtor.
+        If stUsuario.TIPOUSUARIO <> enumTipoPerfil.Produtor Then 'Produtor.
             Return True
         End If
         'Para consultor, verificar se ele é responsável pelo cliente/pasta/proposta.
@@ -94,7 +94,7 @@ Partial Module Rotinas
     End Function
     'Antes de abrir uma proposta exibir apenas sua proposta ou proposta de um cliente associado;
     Public Function verifica_usuario_produtor_proposta(ByVal wn_codigoproposta As Integer, ByVal wn_codigoprodutor As Integer) As Boolean
-        If stUsuario.TIPOUSUARIO <> 3 Then 'Produtor.
+        If stUsuario.TIPOUSUARIO <> enumTipoPerfil.Produtor Then 'Produtor.
             Return True
         End If
         'Para consultor, verificar se ele é responsável pelo cliente/pasta/proposta.
@@ -291,7 +291,6 @@ Partial Module Rotinas
             wc_linha = my_trim(txtBox)
             wc_texano1 = my_trim(wc_texto)
             wc_texano2 = my_trim(wc_texto2)
-            wc_linha = wc_linha.ToString
             Dim wn_tamanho, wn_comeco, i As Integer
             wn_tamanho = Len(wc_texto)
             wn_comeco = 0
@@ -427,20 +426,20 @@ TRIM2:
     ''' cleared. If none is checked, row 0 is checked, and an empty table is left as it is.
     ''' </summary>
     Public Function corrige_padrao(ByVal tbTabela As DataTable) As Boolean
-        Dim i, k, j As Integer
-        Dim wl_exesso As Boolean = False
+        Dim i As Integer
+        Dim wl_excesso As Boolean = False
         For i = 0 To tbTabela.Rows.Count - 1
             With tbTabela.Rows(i)
-                If wl_exesso Then
+                If wl_excesso Then
                     .Item("unb_check") = False
                 End If
                 If .Item("unb_check") = True Then
-                    wl_exesso = True
+                    wl_excesso = True
                 End If
             End With
 
         Next
-        If Not wl_exesso Then
+        If Not wl_excesso Then
             If tbTabela.Rows.Count <> 0 Then
                 tbTabela.Rows(0).Item("unb_check") = True
             End If
@@ -465,16 +464,16 @@ TRIM2:
     Public Function find_dataset_string(ByVal tbTabela As DataTable, ByVal wc_campoprocura As String, ByVal wc_camporetorno As String, ByVal wc_valor As String) As Integer
         Dim i As Integer
         ' -1 means not found, so -1 must never be a real value of the return column.
-        Dim wc_retorno As Integer = -1
+        Dim wn_retorno As Integer = -1
         For i = 0 To tbTabela.Rows.Count - 1
             With tbTabela.Rows(i)
                 If .Item(wc_campoprocura) = wc_valor Then
-                    wc_retorno = .Item(wc_camporetorno)
+                    wn_retorno = .Item(wc_camporetorno)
                     Exit For
                 End If
             End With
         Next
-        Return wc_retorno
+        Return wn_retorno
     End Function
     Public Function find_dataset_int(ByVal tbTabela As DataTable, ByVal wc_campoprocura As String, ByVal wc_camporetorno As String, ByVal wn_valor As Integer) As Integer
         Dim i As Integer

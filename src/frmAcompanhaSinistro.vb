@@ -80,7 +80,7 @@ Public Class frmAcompanhaSinistro
         Me.Sinistro_processoTableAdapter.Connection = cn
         ' Users of type 3 see only the claims of their own producer code; everyone else sees every
         ' claim in the period.
-        If stUsuario.TIPOUSUARIO = 3 Then
+        If stUsuario.TIPOUSUARIO = enumTipoPerfil.Produtor Then
             Me.Sinistro_processoTableAdapter.FillBy_produtor(Me.DsSinistro.sinistro_processo, wd_inicio, wd_final, stUsuario.CODPRODUTOR)
         Else
             Me.Sinistro_processoTableAdapter.Fill(Me.DsSinistro.sinistro_processo, wd_inicio, wd_final)
@@ -314,7 +314,7 @@ Public Class frmAcompanhaSinistro
         End With
         ' Same setup as cmdConsulta_Click except for this flag, N here and S there. Only this
         ' handler reloads the list afterwards.
-        wn_consultaproposta = "N"
+        wc_consultaproposta = "N"
         ' Branch type A opens the auto form; every other type, R or P, opens the RE form.
         If stRamo.tiporamo = "A" Then
             frmAberturaSinistro.ShowDialog()
@@ -340,7 +340,7 @@ Public Class frmAcompanhaSinistro
             stRamo.tiporamo = .Item("tiporamo")
             stRamo.tiporamoitem = .Item("tiporamoitem")
         End With
-        wn_consultaproposta = "S"
+        wc_consultaproposta = "S"
         If stRamo.tiporamo = "A" Then
             frmAberturaSinistro.ShowDialog()
         Else
@@ -947,21 +947,21 @@ Public Class frmAcompanhaSinistro
         ' Prints the whole grid as displayed, so no focused row is needed. The title needs the
         ' parametros row loaded by filtrar_processos.
         If GridView1.RowCount = 0 Then Exit Sub
-        Dim printableComponentLink1 As New DevExpress.XtraPrinting.PrintableComponentLink(New DevExpress.XtraPrinting.PrintingSystem)
-        printableComponentLink1.Component = Me.GridControl1
+        Dim printableComponentLink As New DevExpress.XtraPrinting.PrintableComponentLink(New DevExpress.XtraPrinting.PrintingSystem)
+        printableComponentLink.Component = Me.GridControl1
         wc_auxtitulogrid = "Relatório de Sinistros" & Chr(13) & Chr(10) & ds.Tables("parametros").Rows(0).Item("nome")
-        AddHandler printableComponentLink1.CreateMarginalHeaderArea, AddressOf VariaveisPublicas.Link_CreateMarginalHeaderArea
-        printableComponentLink1.Margins.Left = 40
-        printableComponentLink1.Margins.Right = 40
+        AddHandler printableComponentLink.CreateMarginalHeaderArea, AddressOf VariaveisPublicas.Link_CreateMarginalHeaderArea
+        printableComponentLink.Margins.Left = 40
+        printableComponentLink.Margins.Right = 40
         wl_landscape = True
-        printableComponentLink1.Landscape = True
-        printableComponentLink1.CreateDocument()
-        printableComponentLink1.ShowPreview()
+        printableComponentLink.Landscape = True
+        printableComponentLink.CreateDocument()
+        printableComponentLink.ShowPreview()
 
     End Sub
 
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 End Class

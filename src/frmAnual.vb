@@ -158,21 +158,17 @@ Public Class frmAnual
         Return True
     End Function
     Public Function carrega_grid_grupos()
-        Dim w_estilo1, w_estilo2 As DataGridViewCellStyle
+        Dim w_estilogrupo As DataGridViewCellStyle
         Dim w_row As DataRow
         Dim i, j, k As Integer
 
         dbg.Rows.Clear()
 
-        w_estilo1 = New DataGridViewCellStyle
-        With w_estilo1
+        w_estilogrupo = New DataGridViewCellStyle
+        With w_estilogrupo
             .BackColor = Color.CadetBlue
             .Font = New Font("Tahoma", 8)
             .ForeColor = Color.White
-        End With
-        w_estilo2 = New DataGridViewCellStyle
-        With w_estilo2
-            .BackColor = Color.PaleGoldenrod
         End With
         ' Grid layout rule: each group row has codconta = "" and is followed by its account rows,
         ' which carry a codconta key. Filling, totals and printing all tell group rows from
@@ -188,7 +184,7 @@ Public Class frmAnual
             ' columns current throws, so the loop must not reach them.
             For i = 0 To 13
                 dbg.CurrentCell = dbg.Item(i, dbg.Rows.Count - 1)
-                dbg.CurrentCell.Style = w_estilo1
+                dbg.CurrentCell.Style = w_estilogrupo
             Next
             If optContas.Checked = True Then
                 For k = 0 To ds.Tables("contas").Rows.Count - 1
@@ -409,7 +405,7 @@ Public Class frmAnual
         w_rpt.ShowPreview()
     End Sub
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
-        wc_formhelp = Trim(Me.Name.ToString())
+        wc_formhelp = Trim(Me.Name)
         My.Forms.frmHelp.Show()
     End Sub
 

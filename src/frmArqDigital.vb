@@ -36,7 +36,7 @@ Public Class frmArqDigital
             cmdIncluir.Enabled = True
             cmdAlterar.Enabled = True
             cmdScanner.Enabled = True
-            If wn_digitalorigem = 31 Then 'Seguros
+            If wn_digitalorigem = enumTipoDigital.EmissaoApolice Then 'Seguros
                 'Somente na tela de propostas pode manipular arquivo registros de seguros
                 If wc_formdigital = "frmSegPropostas" Then
                     cmdIncluir.Enabled = True
@@ -95,10 +95,8 @@ Public Class frmArqDigital
     End Function
 
     Function carrega_grid() As Boolean
-        Dim ds_str As String = ""
         lblTitulo.Text = wc_tituloarqdigital
         lblSubTitulo.Text = wc_subarqdigital
-        Dim comando As New OleDb.OleDbCommand
 
         'Carrega GridView1
         Select Case wn_digitalorigem
@@ -168,7 +166,7 @@ Public Class frmArqDigital
                 ' the same rule cmdIncluir_Click uses when choosing where to copy.
                 .Item("localarmazenamento") = wc_curdir + "\" & IIf(.Item("tipodoc") = 1, "documentos", "imagens")
                 ' This holds the proposal key returned by descricao_sinistro.
-                Dim wc_prefixosig As Integer
+                Dim wn_chaveproposta As Integer
                 If wn_digitalorigem = 100 Then
                     ' For origin 31, codorigem is a proposal key. For origin 5 it is looked up as
                     ' a chavesinistro and mapped to its proposal first.
@@ -176,8 +174,8 @@ Public Class frmArqDigital
                         Case 31
                             .Item("descricaoseguro") = descricao_seguro(.Item("codorigem"))
                         Case 5
-                            wc_prefixosig = descricao_sinistro(.Item("codorigem"))
-                            .Item("descricaoseguro") = descricao_seguro(wc_prefixosig)
+                            wn_chaveproposta = descricao_sinistro(.Item("codorigem"))
+                            .Item("descricaoseguro") = descricao_seguro(wn_chaveproposta)
                     End Select
                 End If
             End With
@@ -365,12 +363,12 @@ Public Class frmArqDigital
         wn_integrador = 2
         wc_auxdescricaodigital = ""
         wn_integrador = 3
-        wc_auxcodigodigital = 0
+        wn_auxcodigodigital = 0
         wn_integrador = 4
         wl_confirma = False
         wn_integrador = 5
         ' The description dialog exchanges data only through wc_auxoperacao,
-        ' wc_auxdescricaodigital, wc_auxcodigodigital and wl_confirma. They are reset first so
+        ' wc_auxdescricaodigital, wn_auxcodigodigital and wl_confirma. They are reset first so
         ' values from an earlier use don't carry over.
         frmDescricaoArquivoDigital.ShowDialog()
         wn_integrador = 6
@@ -404,7 +402,7 @@ Public Class frmArqDigital
             OpenFileDialog1.ShowDialog()
             wn_integrador = 17
             ' FileName was cleared above, so an empty value here means the user cancelled.
-            If OpenFileDialog1.FileName.ToString = "" Then
+            If OpenFileDialog1.FileName = "" Then
                 Exit Sub
             End If
             wn_integrador = 19
@@ -510,19 +508,19 @@ Public Class frmArqDigital
         wn_integrador = 64
         comando.Parameters.Item("pdata").Value = Today
         wn_integrador = 65
-        comando.Parameters.Item("pcoddoc").Value = wc_auxcodigodigital
+        comando.Parameters.Item("pcoddoc").Value = wn_auxcodigodigital
         wn_integrador = 66
         'Procura o codigo do digital incluido
         wn_integrador = 67
-        Dim comando1 As New OleDb.OleDbCommand
+        Dim comando_identity As New OleDb.OleDbCommand
         wn_integrador = 68
 
         wn_integrador = 69
         ' The key that the insert just generated on this connection. The file copy below is named
         ' after it, so it must run right after the insert on the same connection.
-        comando1.CommandText = "select @@IDENTITY"
+        comando_identity.CommandText = "select @@IDENTITY"
         wn_integrador = 70
-        comando1.Connection = cn
+        comando_identity.Connection = cn
         wn_integrador = 71
 
         wn_integrador = 72
@@ -536,7 +534,7 @@ Public Class frmArqDigital
             wn_integrador = 75
             comando.ExecuteNonQuery()
             wn_integrador = 76
-            resultado = comando1.ExecuteReader
+            resultado = comando_identity.ExecuteReader
             wn_integrador = 77
             ' If the key query returns no row, the file is copied under this fixed name instead.
             wc_erro = "erro.txt"
@@ -579,7 +577,7 @@ Public Class frmArqDigital
         wc_auxoperacao = "A"
 
         wc_auxdescricaodigital = CStr(DsDigital1.arquivodigital.Rows(wn_linhadev(GridView1)).Item("descricao"))
-        wc_auxcodigodigital = CInt(DsDigital1.arquivodigital.Rows(wn_linhadev(GridView1)).Item("coddoc"))
+        wn_auxcodigodigital = CInt(DsDigital1.arquivodigital.Rows(wn_linhadev(GridView1)).Item("coddoc"))
 
         wl_confirma = False
         frmDescricaoArquivoDigital.ShowDialog()
@@ -594,7 +592,7 @@ Public Class frmArqDigital
         comando.Parameters.Add("pcoddoc", OleDb.OleDbType.Integer)
         comando.Parameters.Add("pchave", OleDb.OleDbType.Integer)
         comando.Parameters.Item("pdescricao").Value = wc_auxdescricaodigital
-        comando.Parameters.Item("pcoddoc").Value = wc_auxcodigodigital
+        comando.Parameters.Item("pcoddoc").Value = wn_auxcodigodigital
         comando.Parameters.Item("pchave").Value = DsDigital1.arquivodigital.Rows(wn_linhadev(GridView1)).Item("chave")
 
         'Valores que serao alterados: coddoc,descricao
@@ -635,7 +633,7 @@ Public Class frmArqDigital
 
     Private Sub pctHelp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pctHelp.Click
         ' The help screen reads the form name from this global.
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 

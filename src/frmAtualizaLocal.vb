@@ -108,9 +108,9 @@ Public Class frmAtualizaLocal
 
     Private Sub cmdAtualizar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAtualizar.Click
         Dim wc_origem As IO.FileInfo
-        Dim wc_cmd As OleDbCommand
+        Dim wcmd As OleDbCommand
         Dim wl_atualiza, wl_resp As Boolean
-        Dim wn_0, wn_erros As Integer
+        Dim wn_linha, wn_erros As Integer
 
         ' This mode compares against an earlier local copy, so it requires off\DB\sfdb.mdb to
         ' exist.
@@ -175,27 +175,27 @@ Public Class frmAtualizaLocal
         ' One step is taken per row, so the bar is full after the last row. With no rows the loop
         ' does not run.
         barra.Maximum = ds.Tables("arquivos").Rows.Count
-        wc_cmd = New OleDbCommand
-        wc_cmd.Connection = cn
+        wcmd = New OleDbCommand
+        wcmd.Connection = cn
         ' The local update date is written through cn before any file is copied. An error here is
         ' ignored and does not stop the copy.
-        wc_cmd.CommandText = "update padroesimpressao set " & _
+        wcmd.CommandText = "update padroesimpressao set " & _
                              "datalocal=@pdatalocal"
-        wc_cmd.Parameters.Add("pdatalocal", OleDbType.Date)
-        wc_cmd.Parameters.Item("pdatalocal").Value = Today
+        wcmd.Parameters.Add("pdatalocal", OleDbType.Date)
+        wcmd.Parameters.Item("pdatalocal").Value = Today
         Try
             Call abrir_cn()
-            wc_cmd.ExecuteNonQuery()
+            wcmd.ExecuteNonQuery()
         Catch ex As Exception
         Finally
             cn.Close()
         End Try
 
-        For wn_0 = 0 To (ds.Tables("arquivos").Rows.Count - 1)
+        For wn_linha = 0 To (ds.Tables("arquivos").Rows.Count - 1)
             barra.Value += 1
             wl_atualiza = False
 
-            With ds.Tables("arquivos").Rows(wn_0)
+            With ds.Tables("arquivos").Rows(wn_linha)
                 ' Database-and-new-files mode always copies rows marked "N". It copies a digital
                 ' row only when its name is not already in the local list. The other two modes
                 ' copy every row.
@@ -233,16 +233,16 @@ Public Class frmAtualizaLocal
     End Sub
     Function ja_existe_arquivo(ByVal wc_nomearquivo As String) As Boolean
         Dim wl_existe As Boolean = False
-        Dim wn_0 As Integer
+        Dim wn_linha As Integer
 
-        For wn_0 = 0 To (ds.Tables("arquivosoff").Rows.Count - 1)
-            With ds.Tables("arquivosoff").Rows(wn_0)
+        For wn_linha = 0 To (ds.Tables("arquivosoff").Rows.Count - 1)
+            With ds.Tables("arquivosoff").Rows(wn_linha)
                 ' Names match after trimming and upper-casing, and the folder is ignored. The
                 ' matched row is then deleted, so a second server file with the same name (for
                 ' example in both Documentos and Imagens) is treated as new and copied.
                 If Trim(UCase(.Item("nome"))) = Trim(UCase(wc_nomearquivo)) Then
                     wl_existe = True
-                    ds.Tables("arquivosoff").Rows(wn_0).Delete()
+                    ds.Tables("arquivosoff").Rows(wn_linha).Delete()
                     ds.Tables("arquivosoff").AcceptChanges()
                     Exit For
                 End If
@@ -260,7 +260,7 @@ Public Class frmAtualizaLocal
     End Function
 
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 End Class

@@ -95,7 +95,7 @@ Public Class frmBackup
 
         FolderBrowserDialog1.Description = wc_titulo
         If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then
-            Return FolderBrowserDialog1.SelectedPath.ToString
+            Return FolderBrowserDialog1.SelectedPath
         Else
             ' Cancelling the dialog keeps the previous folder, and the file list is still rebuilt
             ' from it.
@@ -324,7 +324,7 @@ Public Class frmBackup
     End Function
 
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 

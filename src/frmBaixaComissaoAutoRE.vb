@@ -18,8 +18,6 @@ Public Class frmBaixaComissaoAutoRE
 
         With frmBaixaComissoes
             wn_tipovencimento = .DsDevFinanceiro.baixa_comissoes_tb.Rows(.wn_indicegrid).Item("tipovencimento")
-
-            wn_tipovencimento = .DsDevFinanceiro.baixa_comissoes_tb.Rows(.wn_indicegrid).Item("tipovencimento")
             wn_impostoretido = .DsDevFinanceiro.baixa_comissoes_tb.Rows(.wn_indicegrid).Item("impostoretido")
             wn_auxliquido = .DsDevFinanceiro.baixa_comissoes_tb.Rows(.wn_indicegrid).Item("vlprevisto")
             calImposto.Value = wn_impostoretido
@@ -464,7 +462,7 @@ Sair:
 
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
         ' The help content is chosen by this form's name.
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 End Class

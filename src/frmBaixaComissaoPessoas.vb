@@ -14,7 +14,7 @@ Public Class frmBaixaComissaoPessoas
         cm_consulta.Parameters.Add("pchaveproposta", OleDbType.Integer)
         cm_consulta.Parameters.Add("pchavefatura", OleDbType.Integer)
         cm_consulta.Parameters.Add("nparcela", OleDbType.Integer)
-        Dim ws_imposto As Single
+        Dim wn_imposto As Single
         ' All keys come from the frmBaixaComissoes grid row at wn_indicegrid. That index must
         ' point at the chosen row before this dialog loads.
         With frmBaixaComissoes
@@ -25,20 +25,20 @@ Public Class frmBaixaComissaoPessoas
         End With
         Try
             abrir_cn()
-            ws_imposto = cm_consulta.ExecuteScalar
+            wn_imposto = cm_consulta.ExecuteScalar
             cn.Close()
         Catch ex As Exception
             ' If the tax lookup fails, the error is reported and confirming is disabled.
-            ws_imposto = 0
+            wn_imposto = 0
             erro_comum()
             cmdConfirma.Enabled = False
         End Try
-        calImposto.Value = ws_imposto
+        calImposto.Value = wn_imposto
         calLiquido.Value = wn_auxliquido
         ' Setting calImposto and calLiquido first fires calcula_valores with a zero gross.
         ' calBruto must be set last so its change recomputes the net back to the expected value.
         ' Gross is the inverse of calcula_valores: net 90 with 10 tax gives 90 / 90 * 100 = 100.
-        calBruto.Value = (wn_auxliquido / (100 - ws_imposto)) * 100
+        calBruto.Value = (wn_auxliquido / (100 - wn_imposto)) * 100
     End Sub
 
     Private Sub cmdConfirma_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdConfirma.Click
@@ -56,29 +56,29 @@ Public Class frmBaixaComissaoPessoas
         If MsgBox("Confirma Baixa da Comissão ?", vbYesNo, "Baixar") = vbNo Then
             Exit Sub
         End If
-        Dim cm_gravacao0 As New OleDbCommand
-        cm_gravacao0.Connection = cn
-        cm_gravacao0.CommandText = "update com_parcelas set status=1,dtrecebimento=@pdtrecebimento,vlrecebido=@pvlrecebido where chavecomissao=@pchavecomissao"
-        cm_gravacao0.Parameters.Add("pdtrecebimento", OleDbType.Date)
-        cm_gravacao0.Parameters.Add("pvlrecebido", OleDbType.[Single])
-        cm_gravacao0.Parameters.Add("pchavecomissao", OleDbType.Integer)
+        Dim cm_baixa As New OleDbCommand
+        cm_baixa.Connection = cn
+        cm_baixa.CommandText = "update com_parcelas set status=1,dtrecebimento=@pdtrecebimento,vlrecebido=@pvlrecebido where chavecomissao=@pchavecomissao"
+        cm_baixa.Parameters.Add("pdtrecebimento", OleDbType.Date)
+        cm_baixa.Parameters.Add("pvlrecebido", OleDbType.[Single])
+        cm_baixa.Parameters.Add("pchavecomissao", OleDbType.Integer)
         With frmBaixaComissoes
-            cm_gravacao0.Parameters("pdtrecebimento").Value = dteData.DateTime
-            cm_gravacao0.Parameters("pvlrecebido").Value = Math.Round(calLiquido.Value, 2)
-            cm_gravacao0.Parameters("pchavecomissao").Value = .DsDevFinanceiro.baixa_comissoes_tb.Rows(.wn_indicegrid).Item("chavecomissao")
+            cm_baixa.Parameters("pdtrecebimento").Value = dteData.DateTime
+            cm_baixa.Parameters("pvlrecebido").Value = Math.Round(calLiquido.Value, 2)
+            cm_baixa.Parameters("pchavecomissao").Value = .DsDevFinanceiro.baixa_comissoes_tb.Rows(.wn_indicegrid).Item("chavecomissao")
         End With
 
-        Dim cm_gravacao1 As New OleDbCommand
-        cm_gravacao1.Connection = cn
+        Dim cm_imposto As New OleDbCommand
+        cm_imposto.Connection = cn
         ' Matched by invoice and instalment number only, without the proposal key.
-        cm_gravacao1.CommandText = "update seg_parcelas set impostoretido=@pimpostoretido where chavefatura=@pchavefatura and nparcela=@pnparcela"
-        cm_gravacao1.Parameters.Add("pimpostoretido", OleDbType.[Single])
-        cm_gravacao1.Parameters.Add("pchavefatura", OleDbType.Integer)
-        cm_gravacao1.Parameters.Add("nparcela", OleDbType.Integer)
+        cm_imposto.CommandText = "update seg_parcelas set impostoretido=@pimpostoretido where chavefatura=@pchavefatura and nparcela=@pnparcela"
+        cm_imposto.Parameters.Add("pimpostoretido", OleDbType.[Single])
+        cm_imposto.Parameters.Add("pchavefatura", OleDbType.Integer)
+        cm_imposto.Parameters.Add("nparcela", OleDbType.Integer)
         With frmBaixaComissoes
-            cm_gravacao1.Parameters("pimpostoretido").Value = Math.Round(calImposto.Value, 2)
-            cm_gravacao1.Parameters("pchavefatura").Value = .DsDevFinanceiro.baixa_comissoes_tb.Rows(.wn_indicegrid).Item("chavefatura")
-            cm_gravacao1.Parameters("nparcela").Value = .DsDevFinanceiro.baixa_comissoes_tb.Rows(.wn_indicegrid).Item("nparcela")
+            cm_imposto.Parameters("pimpostoretido").Value = Math.Round(calImposto.Value, 2)
+            cm_imposto.Parameters("pchavefatura").Value = .DsDevFinanceiro.baixa_comissoes_tb.Rows(.wn_indicegrid).Item("chavefatura")
+            cm_imposto.Parameters("nparcela").Value = .DsDevFinanceiro.baixa_comissoes_tb.Rows(.wn_indicegrid).Item("nparcela")
         End With
 
         Dim cm_faturas As New OleDbCommand
@@ -187,7 +187,7 @@ Public Class frmBaixaComissaoPessoas
 
         Dim ds_rateio As New DataSet
         Dim wn_tipo As Byte = 0
-        Dim wc_per30 As String = ""
+        Dim wc_automatica As String = ""
         criar_tabela("rateio", ds_rateio)
         Try
             abrir_cn()
@@ -199,8 +199,8 @@ Public Class frmBaixaComissaoPessoas
         ' Once a transaction is pending on cn, every command run on it needs this transaction
         ' assigned, or ADO.NET refuses to run it. Any command added below must be listed here too.
         tr_transacao = cn.BeginTransaction
-        cm_gravacao0.Transaction = tr_transacao
-        cm_gravacao1.Transaction = tr_transacao
+        cm_baixa.Transaction = tr_transacao
+        cm_imposto.Transaction = tr_transacao
         cm_faturas.Transaction = tr_transacao
         cm_parcelas.Transaction = tr_transacao
         cm_ultparcela.Transaction = tr_transacao
@@ -211,8 +211,8 @@ Public Class frmBaixaComissaoPessoas
         cm_saldo.Transaction = tr_transacao
         cm_chaveparcela.Transaction = tr_transacao
         Try
-            cm_gravacao0.ExecuteNonQuery() 'grava dados da baixa
-            cm_gravacao1.ExecuteNonQuery() 'grava imposto retido
+            cm_baixa.ExecuteNonQuery() 'grava dados da baixa
+            cm_imposto.ExecuteNonQuery() 'grava imposto retido
             Dim da_rateio As New OleDbDataAdapter(cm_rateio)
             da_rateio.Fill(ds_rateio.Tables("rateio"))
             Dim dr_faturas As OleDb.OleDbDataReader
@@ -220,11 +220,11 @@ Public Class frmBaixaComissaoPessoas
             If dr_faturas.Read Then
                 ' automatica = "S" marks an automatic invoice. When no invoice row is found, both
                 ' stay at their defaults and nothing new is created.
-                wc_per30 = dr_faturas.GetValue(0)
+                wc_automatica = dr_faturas.GetValue(0)
                 wn_tipo = dr_faturas.GetValue(1)
             End If
             dr_faturas.Close()
-            If wc_per30 = "S" Then
+            If wc_automatica = "S" Then
                 Dim dr_parcela As OleDb.OleDbDataReader
                 dr_parcela = cm_parcelas.ExecuteReader
                 If dr_parcela.Read Then
@@ -339,7 +339,7 @@ Public Class frmBaixaComissaoPessoas
 
     Private Sub pctHelp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pctHelp.Click
         ' wc_formhelp must be set before frmHelp opens.
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 End Class

@@ -115,7 +115,7 @@ Public Class frmBuscaCliente
         'Carrega combo produtores
         ProdutoresTableAdapter.Connection = cn
         ' Type 3 users can pick only their own producer. Everyone else gets the full list.
-        If stUsuario.TIPOUSUARIO = 3 Then
+        If stUsuario.TIPOUSUARIO = enumTipoPerfil.Produtor Then
             ProdutoresTableAdapter.Fill_codprod(DsetCadastro.produtores, stUsuario.CODPRODUTOR)
         Else
             ProdutoresTableAdapter.Fill(DsetCadastro.produtores)
@@ -279,7 +279,7 @@ Public Class frmBuscaCliente
                         mensagem("Não existem respostas cadastradas para o campo extra selecionado.")
                         Exit Sub
                     Else
-                        frmInicial.ClientesTableAdapter.Fill_ExtraCliente(frmInicial.DsDevClientes.clientes, Trim(CType(cmbConteudoCliente, DevExpress.XtraEditors.TextEdit).Text), ds.Tables("cliente").Rows(cmbExtraCliente.SelectedIndex).Item("codigo"))
+                        frmInicial.ClientesTableAdapter.Fill_ExtraCliente(frmInicial.DsDevClientes.clientes, Trim(cmbConteudoCliente.Text), ds.Tables("cliente").Rows(cmbExtraCliente.SelectedIndex).Item("codigo"))
                     End If
                 End If
             Case optExtraCapa.Checked
@@ -295,7 +295,7 @@ Public Class frmBuscaCliente
                         mensagem("Não existem respostas cadastradas para o campo extra selecionado.")
                         Exit Sub
                     Else
-                        frmInicial.ClientesTableAdapter.Fill_ExtraCapa(frmInicial.DsDevClientes.clientes, Trim(CType(cmbConteudoCapa, DevExpress.XtraEditors.TextEdit).Text), ds.Tables("capa").Rows(cmbExtraCapa.SelectedIndex).Item("chavecampo"))
+                        frmInicial.ClientesTableAdapter.Fill_ExtraCapa(frmInicial.DsDevClientes.clientes, Trim(cmbConteudoCapa.Text), ds.Tables("capa").Rows(cmbExtraCapa.SelectedIndex).Item("chavecampo"))
                     End If
                 End If
             Case optExtraItem.Checked
@@ -322,11 +322,11 @@ Public Class frmBuscaCliente
                     Else
                         Select Case ds.Tables("item").Rows(cmbExtraItem.SelectedIndex).Item("tiporamo")
                             Case "A"
-                                frmInicial.ClientesTableAdapter.Fill_ExtraAuto(frmInicial.DsDevClientes.clientes, Trim(CType(cmbConteudoItem, DevExpress.XtraEditors.TextEdit).Text), ds.Tables("item").Rows(cmbExtraItem.SelectedIndex).Item("chavecampo"))
+                                frmInicial.ClientesTableAdapter.Fill_ExtraAuto(frmInicial.DsDevClientes.clientes, Trim(cmbConteudoItem.Text), ds.Tables("item").Rows(cmbExtraItem.SelectedIndex).Item("chavecampo"))
                             Case "R"
-                                frmInicial.ClientesTableAdapter.Fill_ExtraRE(frmInicial.DsDevClientes.clientes, Trim(CType(cmbConteudoItem, DevExpress.XtraEditors.TextEdit).Text), ds.Tables("item").Rows(cmbExtraItem.SelectedIndex).Item("chavecampo"))
+                                frmInicial.ClientesTableAdapter.Fill_ExtraRE(frmInicial.DsDevClientes.clientes, Trim(cmbConteudoItem.Text), ds.Tables("item").Rows(cmbExtraItem.SelectedIndex).Item("chavecampo"))
                             Case "P"
-                                frmInicial.ClientesTableAdapter.Fill_ExtraPessoas(frmInicial.DsDevClientes.clientes, Trim(CType(cmbConteudoItem, DevExpress.XtraEditors.TextEdit).Text), ds.Tables("item").Rows(cmbExtraItem.SelectedIndex).Item("chavecampo"))
+                                frmInicial.ClientesTableAdapter.Fill_ExtraPessoas(frmInicial.DsDevClientes.clientes, Trim(cmbConteudoItem.Text), ds.Tables("item").Rows(cmbExtraItem.SelectedIndex).Item("chavecampo"))
                         End Select
                     End If
                 End If
@@ -334,7 +334,7 @@ Public Class frmBuscaCliente
 
         ' Grid filters are reapplied after every search, whatever option was used. A type 3 user
         ' sees only their own producer's clients unless option 160 is "S".
-        If stUsuario.TIPOUSUARIO = 3 Then
+        If stUsuario.TIPOUSUARIO = enumTipoPerfil.Produtor Then
             If confere_parametros_opcoes(160, True) = "S" Then
                 frmInicial.GridView1.Columns("produtor").ClearFilter()
             Else
@@ -577,7 +577,7 @@ Public Class frmBuscaCliente
     Function carrega_extra(ByVal wc_tabela As String, ByVal wc_tabelaconteudo As String, ByVal wn_linha As Integer, ByVal wc_nomecampo As String, ByRef cmbconteudo As DevExpress.XtraEditors.ComboBoxEdit, ByVal wc_tabelaconteudods As String)
 
         Dim cmAux As OleDb.OleDbCommand
-        Dim dr As OleDb.OleDbDataAdapter
+        Dim da As OleDb.OleDbDataAdapter
         Dim n As Integer
 
         cmAux = New OleDb.OleDbCommand
@@ -595,8 +595,8 @@ Public Class frmBuscaCliente
         ' field has no registered answers.
         Try
             abrir_cn()
-            dr = New OleDb.OleDbDataAdapter(cmAux)
-            dr.Fill(ds.Tables(wc_tabelaconteudods))
+            da = New OleDb.OleDbDataAdapter(cmAux)
+            da.Fill(ds.Tables(wc_tabelaconteudods))
         Catch ex As Exception
         Finally
             cn.Close()
@@ -609,7 +609,7 @@ Public Class frmBuscaCliente
         Else
             ' With no answers, the text is blanked. The confirm step detects this case through
             ' Items.Count = 0.
-            CType(cmbconteudo, DevExpress.XtraEditors.TextEdit).Text = ""
+            cmbconteudo.Text = ""
         End If
 
         Return True
@@ -618,7 +618,7 @@ Public Class frmBuscaCliente
 
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
         ' The form name is stored before frmHelp is shown.
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 

@@ -9,7 +9,7 @@ Public Class frmBuscaPlaca
         txtPlaca.Focus()
     End Sub
 
-    Private Sub frmBuscaCliente_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmBuscaPlaca_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The "pastas" table is cleared and refilled on every confirm, so it must exist before the
         ' first search.
         Call criar_tabela("pastas", ds)
@@ -250,7 +250,7 @@ final:
 
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
         'Carrega help do formulário
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 End Class

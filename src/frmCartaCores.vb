@@ -12,7 +12,7 @@ Public Class frmCartaCores
     ''' </summary>
     Dim wn_cori As Integer = 0, wn_core As Integer = 0
 
-    Private Sub frmCores_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmCartaCores_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Call criar_tabela("cartas_cores", ds)
         Call carrega_grid()
@@ -52,8 +52,8 @@ Public Class frmCartaCores
                 dbgCores.Item("DESCRICAO", wn_l).Value = .Item("descricao")
                 ' Grid rows are added in table order, so a grid row index is also the index into
                 ' the cartas_cores table; the other handlers rely on this.
-                dbgCores.Item("PADRAOIMP", wn_l).Value = IIf(wn_cori = .Item("codcor"), True, False)
-                dbgCores.Item("PADRAOEMAIL", wn_l).Value = IIf(wn_core = .Item("codcor"), True, False)
+                dbgCores.Item("PADRAOIMP", wn_l).Value = wn_cori = .Item("codcor")
+                dbgCores.Item("PADRAOEMAIL", wn_l).Value = wn_core = .Item("codcor")
             End With
         Next
         ' With no rows there is no current cell, and carrega_preview then leaves the colours
@@ -204,30 +204,30 @@ Public Class frmCartaCores
         Call acerta_grid(e.RowIndex, e.ColumnIndex)
     End Sub
     Public Function acerta_grid(ByVal wn_l As Integer, ByVal wn_c As Integer)
-        Dim cmdaux As New OleDbCommand
-        cmdaux.Connection = cn
+        Dim cmdauximp As New OleDbCommand
+        cmdauximp.Connection = cn
 
-        Dim cmdaux2 As New OleDbCommand
-        cmdaux2.Connection = cn
+        Dim cmdauxemail As New OleDbCommand
+        cmdauxemail.Connection = cn
 
         ' No WHERE clause, so every row of parametros gets the new code.
-        cmdaux.CommandText = "update parametros set corpadraoimp=@pcorpadraoimp"
+        cmdauximp.CommandText = "update parametros set corpadraoimp=@pcorpadraoimp"
 
-        cmdaux.Parameters.Add("pcorpadraoimp", OleDbType.Integer)
+        cmdauximp.Parameters.Add("pcorpadraoimp", OleDbType.Integer)
 
-        cmdaux2.CommandText = "update parametros set corpadraoemail=@pcorpadraoemail"
+        cmdauxemail.CommandText = "update parametros set corpadraoemail=@pcorpadraoemail"
 
-        cmdaux2.Parameters.Add("pcorpadraoemail", OleDbType.Integer)
+        cmdauxemail.Parameters.Add("pcorpadraoemail", OleDbType.Integer)
 
 
         ' Column 1 is PADRAOIMP and column 2 is PADRAOEMAIL; clicks on column 0 do nothing. One
         ' stored code per purpose makes each check column act like a radio button.
         Select Case wn_c
             Case 1
-                cmdaux.Parameters("pcorpadraoimp").Value = ds.Tables("cartas_cores").Rows(wn_l).Item("codcor")
+                cmdauximp.Parameters("pcorpadraoimp").Value = ds.Tables("cartas_cores").Rows(wn_l).Item("codcor")
 
                 Call abrir_cn()
-                cmdaux.ExecuteNonQuery()
+                cmdauximp.ExecuteNonQuery()
                 cn.Close()
 
                 ' The reload redraws the checks from the stored value and moves the current cell
@@ -238,10 +238,10 @@ Public Class frmCartaCores
                 Call carrega_preview()
 
             Case 2
-                cmdaux2.Parameters("pcorpadraoemail").Value = ds.Tables("cartas_cores").Rows(wn_l).Item("codcor")
+                cmdauxemail.Parameters("pcorpadraoemail").Value = ds.Tables("cartas_cores").Rows(wn_l).Item("codcor")
 
                 Call abrir_cn()
-                cmdaux2.ExecuteNonQuery()
+                cmdauxemail.ExecuteNonQuery()
                 cn.Close()
 
                 Call carrega_grid()
@@ -255,7 +255,7 @@ Public Class frmCartaCores
     End Function
 
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 End Class

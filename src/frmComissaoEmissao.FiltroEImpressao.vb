@@ -181,7 +181,7 @@ Partial Public Class frmComissaoEmissao
                 mensagem("Arquivo digital inexistente para este lançamento.")
                 Exit Sub
             End If
-            wn_digitalorigem = 31
+            wn_digitalorigem = enumTipoDigital.EmissaoApolice
             wn_digitalcodorigem = .Item("proposta")
             wn_auxchavepasta = .Item("pasta")
             wc_formdigital = Me.Name
@@ -229,7 +229,7 @@ Partial Public Class frmComissaoEmissao
     End Sub
 
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 

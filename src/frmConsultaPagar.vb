@@ -4,7 +4,7 @@ Public Class frmConsultaPagar
     Private wl_primeira As Boolean = True
     Private wn_tot As Decimal
 
-    Private Sub frmConsultaLancamento_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmConsultaPagar_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Only when wn_auxvarint is 1 are the settle and edit buttons offered. Otherwise the
         ' screen is query-only.
@@ -483,7 +483,7 @@ Public Class frmConsultaPagar
         ' though the same global is filled with chavecpagar by the edit button. The grid row index
         ' is used as the dataset row index. This holds only while the grid rows stay in the order
         ' carrega_grid_filtro added them.
-        wc_auxchavecpagar = ds.Tables("cabpagar").Rows(dbg.CurrentRow.Index)("chavedpagar")
+        wn_auxchavecpagar = ds.Tables("cabpagar").Rows(dbg.CurrentRow.Index)("chavedpagar")
         wl_confirma = False
         frmBaixarConta.ShowDialog()
         If wl_confirma = True Then
@@ -513,32 +513,32 @@ Public Class frmConsultaPagar
             Exit Sub
         End If
 
-        Dim ds1 As New dsRelatorios
+        Dim ds_rel As New dsRelatorios
         Dim wnx As Integer
 
         For wnx = 0 To dbg.Rows.Count - 1
-            ds1.lancamentos.Rows.Add()
-            ds1.lancamentos.Rows(wnx)("chavecpagar") = dbg.Item("chavecpagar", wnx).Value
-            ds1.lancamentos.Rows(wnx)("loja") = dbg.Item("loja", wnx).Value
-            ds1.lancamentos.Rows(wnx)("conta") = dbg.Item("conta", wnx).Value
-            ds1.lancamentos.Rows(wnx)("fornecedor") = dbg.Item("fornecedor", wnx).Value
-            ds1.lancamentos.Rows(wnx)("emissao") = dbg.Item("emissao", wnx).Value
-            ds1.lancamentos.Rows(wnx)("valor") = dbg.Item("valor", wnx).Value
-            ds1.lancamentos.Rows(wnx)("parcelas") = dbg.Item("parcela", wnx).Value
-            ds1.lancamentos.Rows(wnx)("vencimento") = dbg.Item("vencimento", wnx).Value
+            ds_rel.lancamentos.Rows.Add()
+            ds_rel.lancamentos.Rows(wnx)("chavecpagar") = dbg.Item("chavecpagar", wnx).Value
+            ds_rel.lancamentos.Rows(wnx)("loja") = dbg.Item("loja", wnx).Value
+            ds_rel.lancamentos.Rows(wnx)("conta") = dbg.Item("conta", wnx).Value
+            ds_rel.lancamentos.Rows(wnx)("fornecedor") = dbg.Item("fornecedor", wnx).Value
+            ds_rel.lancamentos.Rows(wnx)("emissao") = dbg.Item("emissao", wnx).Value
+            ds_rel.lancamentos.Rows(wnx)("valor") = dbg.Item("valor", wnx).Value
+            ds_rel.lancamentos.Rows(wnx)("parcelas") = dbg.Item("parcela", wnx).Value
+            ds_rel.lancamentos.Rows(wnx)("vencimento") = dbg.Item("vencimento", wnx).Value
         Next
 
 
         ' After the loop, wnx equals dbg.Rows.Count. With 3 data rows, the appended TOTAL row
         ' lands at index 3.
-        If ds1.lancamentos.Rows.Count <> 0 Then
-            ds1.lancamentos.Rows.Add()
-            ds1.lancamentos.Rows(wnx)("vencimento") = "TOTAL"
-            ds1.lancamentos.Rows(wnx)("valor") = Format(wn_tot, "###,###,##0.00")
+        If ds_rel.lancamentos.Rows.Count <> 0 Then
+            ds_rel.lancamentos.Rows.Add()
+            ds_rel.lancamentos.Rows(wnx)("vencimento") = "TOTAL"
+            ds_rel.lancamentos.Rows(wnx)("valor") = Format(wn_tot, "###,###,##0.00")
         End If
 
         Dim rpt As New rptPagar
-        rpt.DataSource = ds1
+        rpt.DataSource = ds_rel
         rpt.lblDataHora.Text = formatdate(Today()) & " - " & hora_atual() & " - Página:"
         ' The first parametros row supplies the report header name.
         rpt.lblNome.Text = ds.Tables("parametros").Rows(0)("nome")
@@ -589,7 +589,7 @@ Public Class frmConsultaPagar
 
         wc_auxoperacao = "A"
 
-        wc_auxchavecpagar = ds.Tables("cabpagar").Rows(dbg.CurrentRow.Index)("chavecpagar")
+        wn_auxchavecpagar = ds.Tables("cabpagar").Rows(dbg.CurrentRow.Index)("chavecpagar")
 
         wn_tipolanca = ds.Tables("cabpagar").Rows(dbg.CurrentRow.Index)("tipolanca")
 
@@ -617,7 +617,7 @@ Public Class frmConsultaPagar
     End Sub
 
     Private Sub pctHelp_Click(sender As System.Object, e As System.EventArgs) Handles pctHelp.Click
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 

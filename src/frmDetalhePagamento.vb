@@ -15,7 +15,7 @@ Public Class frmDetalhePagamento
         cm.CommandText = "select pagpagar.*,tipopagamento.descrtipo as nomepagamento from pagpagar inner join tipopagamento " & _
         "on pagpagar.codtipopagamento=tipopagamento.chavetipopagto where chavedpagar=@pchavedpagar"
         cm.Parameters.Add("pchavedpagar", OleDbType.Integer)
-        cm.Parameters("pchavedpagar").Value = wc_auxchavedpagar
+        cm.Parameters("pchavedpagar").Value = wn_auxchavedpagar
 
         Dim da As New OleDbDataAdapter(cm)
 
@@ -51,7 +51,7 @@ Public Class frmDetalhePagamento
 
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
         ' The help screen is chosen by this form's name.
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 End Class

@@ -31,7 +31,7 @@ Public Class frmEditarTopico
         Me.Dispose()
     End Sub
 
-    Private Sub cmbConfirma_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdConfirma.Click
+    Private Sub cmdConfirma_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdConfirma.Click
 
 
         ' Only an empty text is rejected; a description of just spaces passes.
@@ -77,7 +77,7 @@ Public Class frmEditarTopico
     End Sub
 
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 End Class

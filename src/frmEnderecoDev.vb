@@ -117,8 +117,8 @@ Public Class frmEnderecoDev
         Dim wc_cep2 As String = Mid(Trim(txtCEP.Text), 7, 3)
         Dim wl_cep_ok1, wl_cep_ok2 As Boolean
 
-        wl_cep_ok1 = IIf(InStr(wc_cep1, "_") = 0, True, False)
-        wl_cep_ok2 = IIf(InStr(wc_cep2, "_") = 0, True, False)
+        wl_cep_ok1 = InStr(wc_cep1, "_") = 0
+        wl_cep_ok2 = InStr(wc_cep2, "_") = 0
 
         If wl_cep_ok1 And wl_cep_ok2 Then
 
@@ -185,7 +185,7 @@ Public Class frmEnderecoDev
     End Sub
 
     Private Sub pctHelp_Click(sender As System.Object, e As System.EventArgs) Handles pctHelp.Click
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 End Class

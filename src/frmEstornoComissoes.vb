@@ -527,7 +527,7 @@ jump_comum:
             Return False
         End Try
     End Function
-    Private Sub cmdFiltar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFiltrar.Click
+    Private Sub cmdFiltrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFiltrar.Click
         filtrar_comissoes()
     End Sub
 
@@ -823,7 +823,7 @@ jump_comum:
         ' These shared variables must all be set before frmArqDigital opens, since it is shown
         ' with no arguments.
         wc_formdigital = Me.Name
-        wn_digitalorigem = 31
+        wn_digitalorigem = enumTipoDigital.EmissaoApolice
 
         If DsDevFinanceiro.baixa_comissoes(wn_linhadev(GridView1))("ds") = 1 Then
             With ds.Tables("comissoes").Rows(DsDevFinanceiro.baixa_comissoes(wn_linhadev(GridView1))("indice"))
@@ -846,22 +846,22 @@ jump_comum:
     End Sub
 
     Private Sub cmdImprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdImprimir.Click
-        Dim link1 As New PrintableComponentLink(New PrintingSystem())
-        link1.Component = Me.GridControl1
+        Dim link As New PrintableComponentLink(New PrintingSystem())
+        link.Component = Me.GridControl1
         ' Needs at least one "parametros" row, loaded once in carrega_combos when the form loads.
         wc_auxtitulogrid = "Relatório de Estorno de Comissões" & vbCrLf & ds.Tables("parametros").Rows(0)("nome")
-        AddHandler link1.CreateMarginalHeaderArea, AddressOf Link_CreateMarginalHeaderArea
-        link1.Margins.Left = 40
-        link1.Margins.Right = 40
+        AddHandler link.CreateMarginalHeaderArea, AddressOf Link_CreateMarginalHeaderArea
+        link.Margins.Left = 40
+        link.Margins.Right = 40
         wl_landscape = True
-        link1.Landscape = True
-        link1.CreateDocument()
-        link1.ShowPreview()
+        link.Landscape = True
+        link.CreateDocument()
+        link.ShowPreview()
 
     End Sub
 
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 End Class

@@ -65,13 +65,13 @@ Public Class frmExportarProposta
         Dim adapter As OleDb.OleDbDataAdapter
 
         Dim cmdPasta As New OleDb.OleDbCommand
-        Dim cmdPasta2 As New OleDb.OleDbCommand
+        Dim cmdUltimaPasta As New OleDb.OleDbCommand
         Dim cmdProposta As New OleDb.OleDbCommand
-        Dim cmdProposta2 As New OleDb.OleDbCommand
+        Dim cmdSelProposta As New OleDb.OleDbCommand
         Dim cmdOrigem As New OleDb.OleDbCommand
         Dim cmdAtualizaOrigem As New OleDb.OleDbCommand
         Dim cmdItensPessoas As New OleDb.OleDbCommand
-        Dim cmdItensPessoas2 As New OleDb.OleDbCommand
+        Dim cmdSelItensPessoas As New OleDb.OleDbCommand
         Dim cmdUltimoItem As New OleDb.OleDbCommand
         Dim cmdDependentes As New OleDb.OleDbCommand
         Dim cmdMovimento As New OleDb.OleDbCommand
@@ -81,13 +81,13 @@ Public Class frmExportarProposta
         Dim cmdBnf As New OleDb.OleDbCommand
 
         cmdPasta.Connection = cn
-        cmdPasta2.Connection = cn
+        cmdUltimaPasta.Connection = cn
         cmdProposta.Connection = cn
-        cmdProposta2.Connection = cn
+        cmdSelProposta.Connection = cn
         cmdOrigem.Connection = cn
         cmdAtualizaOrigem.Connection = cn
         cmdItensPessoas.Connection = cn
-        cmdItensPessoas2.Connection = cn
+        cmdSelItensPessoas.Connection = cn
         cmdUltimoItem.Connection = cn
         cmdDependentes.Connection = cn
         cmdMovimento.Connection = cn
@@ -103,7 +103,7 @@ Public Class frmExportarProposta
         cmdPasta.Parameters.Add("pcodramo", OleDb.OleDbType.Integer)
         cmdPasta.Parameters.Add("pcodcli", OleDb.OleDbType.Integer)
 
-        cmdPasta2.CommandText = "select top 1 chavepasta from seg_pasta order by chavepasta desc"
+        cmdUltimaPasta.CommandText = "select top 1 chavepasta from seg_pasta order by chavepasta desc"
 
         cmdProposta.CommandText = "insert into seg_proposta (chavepasta,codseg,tipoproposta,tipoendosso,cmpendosso,dtemissao,dtiniciovig,dtfinalvig,automatica,nproposta,napolice,nendosso,desccorretor,emitido,frota,obs,tipomovimento,tipovencimento,comissaotrab,numeropasta,codigogrupo,datacadastroproposta,codprod) " & _
                                        "values (@pchavepasta,@pcodseg,@ptipoproposta,@ptipoendosso,@pcmpendosso,@pdtemissao,@pdtiniciovig,@pdtfinalvig,@pautomatica,@pnproposta,@pnapolice,@pnendosso,@pdesccorretor,@pemitido,@pfrota,@pobs,@ptipomovimento,@ptipovencimento,@pcomissaotrab,@pnumeropasta,@pcodigogrupo,@pdatacadastroproposta,@pcodprod)"
@@ -131,9 +131,9 @@ Public Class frmExportarProposta
         cmdProposta.Parameters.Add("pdatacadastroproposta", OleDb.OleDbType.Date)
         cmdProposta.Parameters.Add("pcodprod", OleDb.OleDbType.Integer)
 
-        cmdProposta2.CommandText = "select * from seg_proposta where chaveproposta=@pchaveproposta"
-        cmdProposta2.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
-        cmdProposta2.Parameters("pchaveproposta").Value = wn_varproposta
+        cmdSelProposta.CommandText = "select * from seg_proposta where chaveproposta=@pchaveproposta"
+        cmdSelProposta.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
+        cmdSelProposta.Parameters("pchaveproposta").Value = wn_varproposta
 
         cmdOrigem.CommandText = "select top 1 chaveproposta from seg_proposta where chavepasta=@pchavepasta order by chaveproposta desc"
         cmdOrigem.Parameters.Add("pchavepasta", OleDb.OleDbType.Integer)
@@ -158,8 +158,8 @@ Public Class frmExportarProposta
         cmdItensPessoas.Parameters.Add("pobsitem", OleDb.OleDbType.VarChar)
         cmdItensPessoas.Parameters.Add("pcpftitular", OleDb.OleDbType.VarChar)
 
-        cmdItensPessoas2.CommandText = "select * from seg_itenspessoas where chaveproposta=@pchaveproposta"
-        cmdItensPessoas2.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
+        cmdSelItensPessoas.CommandText = "select * from seg_itenspessoas where chaveproposta=@pchaveproposta"
+        cmdSelItensPessoas.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
 
         cmdUltimoItem.CommandText = "select top 1 chaveitem from seg_itenspessoas where chaveproposta=@pchaveproposta order by chaveitem desc"
         cmdUltimoItem.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
@@ -209,13 +209,13 @@ Public Class frmExportarProposta
         ' command run on a connection with a pending transaction must carry it or it throws.
         wt_transacao = cn.BeginTransaction
         cmdPasta.Transaction = wt_transacao
-        cmdPasta2.Transaction = wt_transacao
+        cmdUltimaPasta.Transaction = wt_transacao
         cmdProposta.Transaction = wt_transacao
-        cmdProposta2.Transaction = wt_transacao
+        cmdSelProposta.Transaction = wt_transacao
         cmdOrigem.Transaction = wt_transacao
         cmdAtualizaOrigem.Transaction = wt_transacao
         cmdItensPessoas.Transaction = wt_transacao
-        cmdItensPessoas2.Transaction = wt_transacao
+        cmdSelItensPessoas.Transaction = wt_transacao
         cmdUltimoItem.Transaction = wt_transacao
         cmdDependentes.Transaction = wt_transacao
         cmdMovimento.Transaction = wt_transacao
@@ -232,11 +232,11 @@ Public Class frmExportarProposta
             cmdPasta.ExecuteNonQuery()
             ' Takes the highest chavepasta as the key of the folder just inserted. The result is
             ' kept in the outer wn_auxchavepasta, so it stays set after this method returns.
-            wn_auxchavepasta = CInt(cmdPasta2.ExecuteScalar)
+            wn_auxchavepasta = CInt(cmdUltimaPasta.ExecuteScalar)
 
             dset.Clear()
 
-            adapter = New OleDb.OleDbDataAdapter(cmdProposta2)
+            adapter = New OleDb.OleDbDataAdapter(cmdSelProposta)
             adapter.Fill(dset)
             ' Rows(0) throws when wn_varproposta matches no proposal, which ends in the rollback
             ' below.
@@ -299,17 +299,17 @@ Public Class frmExportarProposta
             ' source row is not updated.
             cmdAtualizaOrigem.ExecuteNonQuery()
 
-            cmdItensPessoas2.Parameters("pchaveproposta").Value = wn_varproposta
+            cmdSelItensPessoas.Parameters("pchaveproposta").Value = wn_varproposta
             ' Drops the proposal table so the items fill a fresh Tables(0). Filling the same
             ' DataSet again would otherwise merge item rows into the proposal's table.
             dset.Tables.Clear()
 
-            adapter = New OleDb.OleDbDataAdapter(cmdItensPessoas2)
+            adapter = New OleDb.OleDbDataAdapter(cmdSelItensPessoas)
             adapter.Fill(dset)
 
-            Dim t1 As DataTable
+            Dim tbItens As DataTable
 
-            t1 = dset.Tables(0)
+            tbItens = dset.Tables(0)
 
             ' The new proposal key is set once here; only the per-item values change inside the
             ' loop.
@@ -322,21 +322,21 @@ Public Class frmExportarProposta
 
             ' With no items the loop does nothing, and the proposal without items is still
             ' committed.
-            For I = 0 To t1.Rows.Count - 1
+            For I = 0 To tbItens.Rows.Count - 1
 
-                cmdItensPessoas.Parameters("ptitular").Value = t1.Rows(I).Item("titular")
-                cmdItensPessoas.Parameters("pnascimento").Value = t1.Rows(I).Item("nascimento")
-                cmdItensPessoas.Parameters("pecivil").Value = t1.Rows(I).Item("ecivil")
-                cmdItensPessoas.Parameters("psexo").Value = t1.Rows(I).Item("sexo")
-                cmdItensPessoas.Parameters("pdtinclusao").Value = t1.Rows(I).Item("dtinclusao")
-                cmdItensPessoas.Parameters("pdtiniciovig").Value = t1.Rows(I).Item("dtiniciovig")
-                cmdItensPessoas.Parameters("pdtexclusao").Value = t1.Rows(I).Item("dtexclusao")
-                cmdItensPessoas.Parameters("pdtfinalvig").Value = t1.Rows(I).Item("dtfinalvig")
-                cmdItensPessoas.Parameters("pnomemae").Value = t1.Rows(I).Item("nomemae")
-                cmdItensPessoas.Parameters("pstatus").Value = t1.Rows(I).Item("status")
-                cmdItensPessoas.Parameters("pci").Value = t1.Rows(I).Item("ci")
-                cmdItensPessoas.Parameters("pobsitem").Value = t1.Rows(I).Item("obsitem")
-                cmdItensPessoas.Parameters("pcpftitular").Value = t1.Rows(I).Item("cpftitular")
+                cmdItensPessoas.Parameters("ptitular").Value = tbItens.Rows(I).Item("titular")
+                cmdItensPessoas.Parameters("pnascimento").Value = tbItens.Rows(I).Item("nascimento")
+                cmdItensPessoas.Parameters("pecivil").Value = tbItens.Rows(I).Item("ecivil")
+                cmdItensPessoas.Parameters("psexo").Value = tbItens.Rows(I).Item("sexo")
+                cmdItensPessoas.Parameters("pdtinclusao").Value = tbItens.Rows(I).Item("dtinclusao")
+                cmdItensPessoas.Parameters("pdtiniciovig").Value = tbItens.Rows(I).Item("dtiniciovig")
+                cmdItensPessoas.Parameters("pdtexclusao").Value = tbItens.Rows(I).Item("dtexclusao")
+                cmdItensPessoas.Parameters("pdtfinalvig").Value = tbItens.Rows(I).Item("dtfinalvig")
+                cmdItensPessoas.Parameters("pnomemae").Value = tbItens.Rows(I).Item("nomemae")
+                cmdItensPessoas.Parameters("pstatus").Value = tbItens.Rows(I).Item("status")
+                cmdItensPessoas.Parameters("pci").Value = tbItens.Rows(I).Item("ci")
+                cmdItensPessoas.Parameters("pobsitem").Value = tbItens.Rows(I).Item("obsitem")
+                cmdItensPessoas.Parameters("pcpftitular").Value = tbItens.Rows(I).Item("cpftitular")
 
                 cmdItensPessoas.ExecuteNonQuery()
                 ' Must run right after each item insert. The highest chaveitem under the new
@@ -361,7 +361,7 @@ Public Class frmExportarProposta
                     If Not cmdDpt.Parameters.Contains("pchaveitem") Then
                         cmdDpt.Parameters.Add("pchaveitem", OleDb.OleDbType.Integer)
                     End If
-                    cmdDpt.Parameters("pchaveitem").Value = t1.Rows(I).Item("chaveitem")
+                    cmdDpt.Parameters("pchaveitem").Value = tbItens.Rows(I).Item("chaveitem")
 
                     dtr = cmdDpt.ExecuteReader
                     Try
@@ -420,7 +420,7 @@ Public Class frmExportarProposta
                     If Not cmdMvt.Parameters.Contains("pchaveitem") Then
                         cmdMvt.Parameters.Add("pchaveitem", OleDb.OleDbType.Integer)
                     End If
-                    cmdMvt.Parameters("pchaveitem").Value = t1.Rows(I).Item("chaveitem")
+                    cmdMvt.Parameters("pchaveitem").Value = tbItens.Rows(I).Item("chaveitem")
 
                     dtr = cmdMvt.ExecuteReader
                     Try
@@ -447,7 +447,7 @@ Public Class frmExportarProposta
                     If Not cmdBnf.Parameters.Contains("pchaveitem") Then
                         cmdBnf.Parameters.Add("pchaveitem", OleDb.OleDbType.Integer)
                     End If
-                    cmdBnf.Parameters("pchaveitem").Value = t1.Rows(I).Item("chaveitem")
+                    cmdBnf.Parameters("pchaveitem").Value = tbItens.Rows(I).Item("chaveitem")
 
                     dtr = cmdBnf.ExecuteReader
                     Try
@@ -473,7 +473,7 @@ Public Class frmExportarProposta
 
             Next I
 
-            t1 = Nothing
+            tbItens = Nothing
 
             ' Commit happens only after every item and its chosen children were copied.
             wt_transacao.Commit()
@@ -500,7 +500,7 @@ Public Class frmExportarProposta
 
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
         ' Tells frmHelp which form asked for help through the shared wc_formhelp.
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 

@@ -27,7 +27,7 @@ Public Class frmExtratoDetalhado
         abrir_cn()
         ProdutoresTableAdapter.Connection = cn
         ' Type 3 users see only their own producer, so they get a single item in the combo.
-        If stUsuario.TIPOUSUARIO = 3 Then
+        If stUsuario.TIPOUSUARIO = enumTipoPerfil.Produtor Then
             ProdutoresTableAdapter.Fill_codprod(DsetCadastro.produtores, stUsuario.CODPRODUTOR)
         Else
             ProdutoresTableAdapter.Fill(DsetCadastro.produtores)
@@ -39,7 +39,7 @@ Public Class frmExtratoDetalhado
         Return True
     End Function
 
-    Private Sub cmdFiltar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFiltrar.Click
+    Private Sub cmdFiltrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFiltrar.Click
         Dim cmdextrato As New OleDb.OleDbCommand
         Dim cmdsegurado As New OleDb.OleDbCommand
         Dim cmdcomplemento As New OleDb.OleDbCommand
@@ -126,17 +126,17 @@ Public Class frmExtratoDetalhado
 
     Private Sub cmdImprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdImprimir.Click
 
-        Dim printableComponentLink1 As New PrintableComponentLink(New PrintingSystem)
-        printableComponentLink1.Component = GridControl1
+        Dim printableComponentLink As New PrintableComponentLink(New PrintingSystem)
+        printableComponentLink.Component = GridControl1
         ' The title needs a selected producer and at least one row in parametros.
         wc_auxtitulogrid = "Extrato a Partir de " & formatdate(dteInicio.DateTime) & " - Produtor: " & DsetCadastro.produtores.Rows(cmbProdutor.ItemIndex).Item("nome") & vbCrLf & ds.Tables("parametros").Rows(0).Item("nome")
-        AddHandler printableComponentLink1.CreateMarginalHeaderArea, AddressOf Link_CreateMarginalHeaderArea
-        printableComponentLink1.Margins.Left = 40
-        printableComponentLink1.Margins.Right = 40
+        AddHandler printableComponentLink.CreateMarginalHeaderArea, AddressOf Link_CreateMarginalHeaderArea
+        printableComponentLink.Margins.Left = 40
+        printableComponentLink.Margins.Right = 40
         wl_landscape = True
-        printableComponentLink1.Landscape = True
-        printableComponentLink1.CreateDocument()
-        printableComponentLink1.ShowPreview()
+        printableComponentLink.Landscape = True
+        printableComponentLink.CreateDocument()
+        printableComponentLink.ShowPreview()
     End Sub
 
     Private Sub cmbPeriodo_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbPeriodo.SelectedIndexChanged
@@ -180,7 +180,7 @@ Public Class frmExtratoDetalhado
             ' Only commission entries with a proposal that was found (chavepasta not 0) can open
             ' documents.
             ElseIf .Item("origem") <> 0 AndAlso .Item("tipolancamento") = "C" AndAlso .Item("chavepasta") <> 0 Then
-                wn_digitalorigem = 31
+                wn_digitalorigem = enumTipoDigital.EmissaoApolice
                 wn_digitalcodorigem = .Item("origem")
                 wn_auxchavepasta = .Item("chavepasta")
                 wc_formdigital = Me.Name
@@ -313,7 +313,7 @@ Public Class frmExtratoDetalhado
     End Sub
 
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 End Class

@@ -4,10 +4,10 @@ Partial Public Class frmFaturaDetalhe
     ''' <summary>
     ''' Total of the six producer shares for a DataTable row index, with null or blank counted as 0.
     ''' </summary>
-    Public Function soma_percentuais_produtoes(ByVal wn_linha As Integer) As Double
-        soma_percentuais_produtoes = 0
+    Public Function soma_percentuais_produtores(ByVal wn_linha As Integer) As Double
+        soma_percentuais_produtores = 0
         With Me.DsDevSeguros.fatura_detalhe.Rows.Item(wn_linha)
-            soma_percentuais_produtoes = nulo_zero(.Item("prod01")) + nulo_zero(.Item("prod02")) + nulo_zero(.Item("prod03")) + nulo_zero(.Item("prod04")) + nulo_zero(.Item("prod05")) + nulo_zero(.Item("prod06"))
+            soma_percentuais_produtores = nulo_zero(.Item("prod01")) + nulo_zero(.Item("prod02")) + nulo_zero(.Item("prod03")) + nulo_zero(.Item("prod04")) + nulo_zero(.Item("prod05")) + nulo_zero(.Item("prod06"))
         End With
     End Function
 
@@ -78,7 +78,7 @@ Partial Public Class frmFaturaDetalhe
     End Sub
 
     Private Sub GridView1_CellValueChanged(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs) Handles GridView1.CellValueChanged
-        Dim i As Integer, wn_coluna_alterada As Integer, wn_primeira_vez As Integer = 0
+        Dim i As Integer, wn_coluna_alterada As Integer, wn_incremento As Integer = 0
 
         ' EndEdit pushes the just-edited cell into the DataTable first; otherwise the reads below
         ' would still see the old value.
@@ -90,19 +90,19 @@ Partial Public Class frmFaturaDetalhe
         Select Case wn_coluna_alterada
 
             Case 0 'parcela
-                Dim wn_linha As Integer = Me.DsDevSeguros.fatura_detalhe.Item(GridView1.FocusedRowHandle).Item("parcela")
+                Dim wn_parcela As Integer = Me.DsDevSeguros.fatura_detalhe.Item(GridView1.FocusedRowHandle).Item("parcela")
 
                 ' Paid rows are skipped and use up no number. Example: rows 2, 3 and 4, with row 3
                 ' paid, and row 2 set to 3: row 2 stays 3 and row 4 becomes 4.
                 For i = GridView1.FocusedRowHandle To GridView1.RowCount - 1
                     If nulo_ou_vazio(Me.DsDevSeguros.fatura_detalhe.Rows.Item(i).Item("dtpagto")) Then
-                        Me.DsDevSeguros.fatura_detalhe.Rows.Item(i).Item("parcela") = wn_linha + wn_primeira_vez
-                        wn_primeira_vez = wn_primeira_vez + 1
+                        Me.DsDevSeguros.fatura_detalhe.Rows.Item(i).Item("parcela") = wn_parcela + wn_incremento
+                        wn_incremento = wn_incremento + 1
                     End If
                 Next i
 
             Case 2 'dtvenc
-                Dim wn_dtvenc As Date = Me.DsDevSeguros.fatura_detalhe.Item(GridView1.FocusedRowHandle).Item("dtvenc")
+                Dim wd_dtvenc As Date = Me.DsDevSeguros.fatura_detalhe.Item(GridView1.FocusedRowHandle).Item("dtvenc")
 
                 ' Each unpaid row from the edited one down gets the running date, then the date
                 ' steps once by the chosen option. Paid rows keep their date and do not take a
@@ -110,26 +110,26 @@ Partial Public Class frmFaturaDetalhe
                 For i = GridView1.FocusedRowHandle To GridView1.RowCount - 1
                     If nulo_ou_vazio(Me.DsDevSeguros.fatura_detalhe.Rows.Item(i).Item("dtpagto")) Then
                         If Me.optMesmoDia.Checked Then
-                            Me.DsDevSeguros.fatura_detalhe.Rows.Item(i).Item("dtvenc") = wn_dtvenc
-                            wn_dtvenc = maisummes(wn_dtvenc)
+                            Me.DsDevSeguros.fatura_detalhe.Rows.Item(i).Item("dtvenc") = wd_dtvenc
+                            wd_dtvenc = maisummes(wd_dtvenc)
                         Else
-                            Me.DsDevSeguros.fatura_detalhe.Rows.Item(i).Item("dtvenc") = wn_dtvenc
-                            wn_dtvenc = mais30dias(wn_dtvenc)
+                            Me.DsDevSeguros.fatura_detalhe.Rows.Item(i).Item("dtvenc") = wd_dtvenc
+                            wd_dtvenc = mais30dias(wd_dtvenc)
                         End If
                     End If
                 Next i
 
             Case 3 'dtcomissao
-                Dim wn_dtcomissao As Date = Me.DsDevSeguros.fatura_detalhe.Item(GridView1.FocusedRowHandle).Item("dtcomissao")
+                Dim wd_dtcomissao As Date = Me.DsDevSeguros.fatura_detalhe.Item(GridView1.FocusedRowHandle).Item("dtcomissao")
 
                 For i = GridView1.FocusedRowHandle To GridView1.RowCount - 1
                     If nulo_ou_vazio(Me.DsDevSeguros.fatura_detalhe.Rows.Item(i).Item("dtpagto")) Then
                         If Me.optMesmoDia.Checked Then
-                            Me.DsDevSeguros.fatura_detalhe.Rows.Item(i).Item("dtcomissao") = wn_dtcomissao
-                            wn_dtcomissao = maisummes(wn_dtcomissao)
+                            Me.DsDevSeguros.fatura_detalhe.Rows.Item(i).Item("dtcomissao") = wd_dtcomissao
+                            wd_dtcomissao = maisummes(wd_dtcomissao)
                         Else
-                            Me.DsDevSeguros.fatura_detalhe.Rows.Item(i).Item("dtcomissao") = wn_dtcomissao
-                            wn_dtcomissao = mais30dias(wn_dtcomissao)
+                            Me.DsDevSeguros.fatura_detalhe.Rows.Item(i).Item("dtcomissao") = wd_dtcomissao
+                            wd_dtcomissao = mais30dias(wd_dtcomissao)
                         End If
                     End If
                 Next i
@@ -236,7 +236,7 @@ Partial Public Class frmFaturaDetalhe
     End Function
 
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 

@@ -14,17 +14,17 @@ Partial Public Class frmFichaAuto
     ''' </summary>
     Function imprime_ficha()
 
-        Dim ds1 As New dsSeguro
-        Dim r As CydeVel.rptPropostaAuto
-        Dim endereco As String
+        Dim dsrel As New dsSeguro
+        Dim rpt As CydeVel.rptPropostaAuto
+        Dim cnh As String
         Dim telefones As String
-        Dim contatos As String
-        Dim wd_banco As String
+        Dim clausulas As String
+        Dim wc_banco As String
         Dim tipofpag As String
-        Dim wd_numero_pasta As String = ""
+        Dim wc_numero_pasta As String = ""
 
-        ds1.capa.Rows.Add()
-        With ds1.capa.Rows(0)
+        dsrel.capa.Rows.Add()
+        With dsrel.capa.Rows(0)
 
             ' An automatic renewal ("S") prints only the start date, with no end date.
             If ds.Tables("seg_proposta").Rows(0).Item("automatica") = "S" Then
@@ -37,7 +37,7 @@ Partial Public Class frmFichaAuto
             ' end of the function.
             If Not IsDBNull(ds.Tables("seg_proposta").Rows(0).Item("numeropasta")) Then
                 If Trim(ds.Tables("seg_proposta").Rows(0).Item("numeropasta")) <> "" Then
-                    wd_numero_pasta = Trim(ds.Tables("seg_proposta").Rows(0).Item("numeropasta"))
+                    wc_numero_pasta = Trim(ds.Tables("seg_proposta").Rows(0).Item("numeropasta"))
                 End If
             End If
             ' A tipoendosso of 0 prints just the proposal type. Otherwise the endorsement type is
@@ -79,8 +79,8 @@ Partial Public Class frmFichaAuto
         ' Only one client detail section is filled, chosen by pessoa and then by its own checkbox.
         If ds.Tables("clientes").Rows(0).Item("pessoa") = "F" Then
             If chkClientePF.Checked Then
-                ds1.clientepf.Rows.Add()
-                With ds1.clientepf.Rows(0)
+                dsrel.clientepf.Rows.Add()
+                With dsrel.clientepf.Rows(0)
 
                     .Item("nascimento") = formatdatenull(ds.Tables("clientes").Rows(0).Item("nascimento"))
                     .Item("documento") = ds.Tables("clientes").Rows(0).Item("numdoc")
@@ -101,8 +101,8 @@ Partial Public Class frmFichaAuto
             End If
         Else
             If chkClientePJ.Checked Then
-                ds1.clientepj.Rows.Add()
-                With ds1.clientepj.Rows(0)
+                dsrel.clientepj.Rows.Add()
+                With dsrel.clientepj.Rows(0)
                     .Item("contato") = ds.Tables("clientes").Rows(0).Item("contato")
                 End With
             End If
@@ -113,23 +113,23 @@ Partial Public Class frmFichaAuto
         If optEnderecoNao.Checked = False Then
             For i = 0 To ds.Tables("enderecos").Rows.Count - 1
                 If (optEnderecoPadrao.Checked = True And ds.Tables("enderecos").Rows(i).Item("padrao") = "S") Or optEnderecoTodos.Checked = True Then
-                    Dim wd_endereco As String
+                    Dim wc_endereco As String
 
-                    ds1.contatos.Rows.Add()
-                    With ds1.contatos.Rows(ds1.contatos.Rows.Count - 1)
+                    dsrel.contatos.Rows.Add()
+                    With dsrel.contatos.Rows(dsrel.contatos.Rows.Count - 1)
                         .Item("literal") = "END. " & Trim(ds.Tables("enderecos").Rows(i).Item("descricao"))
                         ' Parts are joined with single spaces and only the ends are trimmed. An
                         ' empty part, such as a blank complemento, leaves a double space inside
                         ' the line.
-                        wd_endereco = Trim(ds.Tables("enderecos").Rows(i).Item("tipologradouro"))
-                        wd_endereco = wd_endereco & " " & Trim(ds.Tables("enderecos").Rows(i).Item("logradouro"))
-                        wd_endereco = wd_endereco & " " & Trim(ds.Tables("enderecos").Rows(i).Item("numero"))
-                        wd_endereco = wd_endereco & " " & Trim(ds.Tables("enderecos").Rows(i).Item("complemento"))
-                        wd_endereco = wd_endereco & " " & Trim(ds.Tables("enderecos").Rows(i).Item("bairro"))
-                        wd_endereco = wd_endereco & " " & Trim(ds.Tables("enderecos").Rows(i).Item("cidade"))
-                        wd_endereco = wd_endereco & " " & Trim(ds.Tables("enderecos").Rows(i).Item("estado"))
-                        wd_endereco = wd_endereco & " " & Trim(ds.Tables("enderecos").Rows(i).Item("cep"))
-                        .Item("descricao") = Trim(wd_endereco)
+                        wc_endereco = Trim(ds.Tables("enderecos").Rows(i).Item("tipologradouro"))
+                        wc_endereco = wc_endereco & " " & Trim(ds.Tables("enderecos").Rows(i).Item("logradouro"))
+                        wc_endereco = wc_endereco & " " & Trim(ds.Tables("enderecos").Rows(i).Item("numero"))
+                        wc_endereco = wc_endereco & " " & Trim(ds.Tables("enderecos").Rows(i).Item("complemento"))
+                        wc_endereco = wc_endereco & " " & Trim(ds.Tables("enderecos").Rows(i).Item("bairro"))
+                        wc_endereco = wc_endereco & " " & Trim(ds.Tables("enderecos").Rows(i).Item("cidade"))
+                        wc_endereco = wc_endereco & " " & Trim(ds.Tables("enderecos").Rows(i).Item("estado"))
+                        wc_endereco = wc_endereco & " " & Trim(ds.Tables("enderecos").Rows(i).Item("cep"))
+                        .Item("descricao") = Trim(wc_endereco)
                     End With
 
                 End If
@@ -144,8 +144,8 @@ Partial Public Class frmFichaAuto
                 telefones = telefones & ds.Tables("fones").Rows(i).Item("descricao") & ": " & ds.Tables("fones").Rows(i).Item("telefone") & "  "
             Next
             If telefones <> "" Then
-                ds1.contatos.Rows.Add()
-                With ds1.contatos.Rows(ds1.contatos.Rows.Count - 1)
+                dsrel.contatos.Rows.Add()
+                With dsrel.contatos.Rows(dsrel.contatos.Rows.Count - 1)
                     .Item("literal") = "TELEFONES"
                     .Item("descricao") = Trim(telefones)
                 End With
@@ -155,8 +155,8 @@ Partial Public Class frmFichaAuto
         If optInternetNao.Checked = False Then
             For i = 0 To ds.Tables("internet").Rows.Count - 1
                 If (optInternetPadrao.Checked = True And ds.Tables("internet").Rows(i).Item("padrao") = "S") Or optInternetTodos.Checked = True Then
-                    ds1.contatos.Rows.Add()
-                    With ds1.contatos.Rows(ds1.contatos.Rows.Count - 1)
+                    dsrel.contatos.Rows.Add()
+                    With dsrel.contatos.Rows(dsrel.contatos.Rows.Count - 1)
                         .Item("literal") = ds.Tables("internet").Rows(i).Item("descricao")
                         .Item("descricao") = ds.Tables("internet").Rows(i).Item("internet")
                     End With
@@ -165,11 +165,10 @@ Partial Public Class frmFichaAuto
         End If
 
         If chkParcelas.Checked Then
-            Dim wd_tipodado As String
-            wd_banco = ""
+            wc_banco = ""
             For i = 0 To ds.Tables("parcelas").Rows.Count - 1
-                ds1.parcelas.Rows.Add()
-                With ds1.parcelas.Rows(ds1.parcelas.Rows.Count - 1)
+                dsrel.parcelas.Rows.Add()
+                With dsrel.parcelas.Rows(dsrel.parcelas.Rows.Count - 1)
                     .Item("parcela") = ds.Tables("parcelas").Rows(i).Item("nparcela")
                     .Item("vencimento") = formatdatenull(ds.Tables("parcelas").Rows(i).Item("vencimento"))
                     .Item("valor") = Format(ds.Tables("parcelas").Rows(i).Item("valor"), "###,###,##0.00")
@@ -186,77 +185,76 @@ Partial Public Class frmFichaAuto
                     End If
                     ' Reset for each parcel so bank or card text from a previous parcel never
                     ' carries over.
-                    wd_banco = ""
-                    wd_tipodado = tipofpag
+                    wc_banco = ""
 
-                    Select Case wd_tipodado
+                    Select Case tipofpag
                         Case "B"
                             If ds.Tables("parcelas").Rows(i).Item("codbanco") <> 0 Then
-                                wd_banco = "Banco: " & Trim(find_dataset(ds.Tables("apoiobanco"), "codigo", "descricao", ds.Tables("parcelas").Rows(i).Item("codbanco")))
+                                wc_banco = "Banco: " & Trim(find_dataset(ds.Tables("apoiobanco"), "codigo", "descricao", ds.Tables("parcelas").Rows(i).Item("codbanco")))
                             End If
                             ' Each filled field is appended with " - " only when text already
                             ' precedes it. With a bank but a blank agency, the result is "Banco: X
                             ' - Conta: 123".
                             If Not IsDBNull(ds.Tables("parcelas").Rows(i).Item("agencia")) Then
                                 If Trim(ds.Tables("parcelas").Rows(i).Item("agencia")) <> "" Then
-                                    If Trim(wd_banco) <> "" Then
-                                        wd_banco = wd_banco & " - Agência: " & Trim(ds.Tables("parcelas").Rows(i).Item("agencia"))
+                                    If Trim(wc_banco) <> "" Then
+                                        wc_banco = wc_banco & " - Agência: " & Trim(ds.Tables("parcelas").Rows(i).Item("agencia"))
                                     Else
-                                        wd_banco = "Agência: " & Trim(ds.Tables("parcelas").Rows(i).Item("agencia"))
+                                        wc_banco = "Agência: " & Trim(ds.Tables("parcelas").Rows(i).Item("agencia"))
                                     End If
                                 End If
                             End If
                             If Not IsDBNull(ds.Tables("parcelas").Rows(i).Item("conta")) Then
                                 If Trim(ds.Tables("parcelas").Rows(i).Item("conta")) <> "" Then
-                                    If Trim(wd_banco) <> "" Then
-                                        wd_banco = wd_banco & " - Conta: " & Trim(ds.Tables("parcelas").Rows(i).Item("conta"))
+                                    If Trim(wc_banco) <> "" Then
+                                        wc_banco = wc_banco & " - Conta: " & Trim(ds.Tables("parcelas").Rows(i).Item("conta"))
                                     Else
-                                        wd_banco = "Conta: " & Trim(ds.Tables("parcelas").Rows(i).Item("conta"))
+                                        wc_banco = "Conta: " & Trim(ds.Tables("parcelas").Rows(i).Item("conta"))
                                     End If
                                 End If
                             End If
                             If Not IsDBNull(ds.Tables("parcelas").Rows(i).Item("cpfcnpj")) Then
                                 If Trim(ds.Tables("parcelas").Rows(i).Item("cpfcnpj")) <> "" Then
-                                    If Trim(wd_banco) <> "" Then
-                                        wd_banco = wd_banco & " - CPF/CNPJ: " & Trim(ds.Tables("parcelas").Rows(i).Item("cpfcnpj"))
+                                    If Trim(wc_banco) <> "" Then
+                                        wc_banco = wc_banco & " - CPF/CNPJ: " & Trim(ds.Tables("parcelas").Rows(i).Item("cpfcnpj"))
                                     Else
-                                        wd_banco = "CPF/CNPJ: " & Trim(ds.Tables("parcelas").Rows(i).Item("cpfcnpj"))
+                                        wc_banco = "CPF/CNPJ: " & Trim(ds.Tables("parcelas").Rows(i).Item("cpfcnpj"))
                                     End If
                                 End If
                             End If
                         Case "C"
                             If ds.Tables("parcelas").Rows(i).Item("codbandeira") <> 0 Then
-                                wd_banco = "Bandeira: " & Trim(find_dataset(ds.Tables("apoiobandeiracartao"), "codigo", "descricao", ds.Tables("parcelas").Rows(i).Item("codbandeira")))
+                                wc_banco = "Bandeira: " & Trim(find_dataset(ds.Tables("apoiobandeiracartao"), "codigo", "descricao", ds.Tables("parcelas").Rows(i).Item("codbandeira")))
                             End If
                             If Not IsDBNull(ds.Tables("parcelas").Rows(i).Item("ncartao")) Then
                                 If Trim(ds.Tables("parcelas").Rows(i).Item("ncartao")) <> "" Then
-                                    If Trim(wd_banco) <> "" Then
-                                        wd_banco = wd_banco & " - Nº Cartão: " & Trim(ds.Tables("parcelas").Rows(i).Item("ncartao"))
+                                    If Trim(wc_banco) <> "" Then
+                                        wc_banco = wc_banco & " - Nº Cartão: " & Trim(ds.Tables("parcelas").Rows(i).Item("ncartao"))
                                     Else
-                                        wd_banco = "Nº Cartão: " & Trim(ds.Tables("parcelas").Rows(i).Item("ncartao"))
+                                        wc_banco = "Nº Cartão: " & Trim(ds.Tables("parcelas").Rows(i).Item("ncartao"))
                                     End If
                                 End If
                             End If
                             If Not IsDBNull(ds.Tables("parcelas").Rows(i).Item("validadecartao")) Then
                                 If Trim(ds.Tables("parcelas").Rows(i).Item("validadecartao")) <> "" Then
-                                    If Trim(wd_banco) <> "" Then
-                                        wd_banco = wd_banco & " - Validade: " & Trim(ds.Tables("parcelas").Rows(i).Item("validadecartao"))
+                                    If Trim(wc_banco) <> "" Then
+                                        wc_banco = wc_banco & " - Validade: " & Trim(ds.Tables("parcelas").Rows(i).Item("validadecartao"))
                                     Else
-                                        wd_banco = "Validade: " & Trim(ds.Tables("parcelas").Rows(i).Item("validadecartao"))
+                                        wc_banco = "Validade: " & Trim(ds.Tables("parcelas").Rows(i).Item("validadecartao"))
                                     End If
                                 End If
                             End If
                             If Not IsDBNull(ds.Tables("parcelas").Rows(i).Item("obscartao")) Then
                                 If Trim(ds.Tables("parcelas").Rows(i).Item("obscartao")) <> "" Then
-                                    If Trim(wd_banco) <> "" Then
-                                        wd_banco = wd_banco & " - Obs: " & Trim(ds.Tables("parcelas").Rows(i).Item("obscartao"))
+                                    If Trim(wc_banco) <> "" Then
+                                        wc_banco = wc_banco & " - Obs: " & Trim(ds.Tables("parcelas").Rows(i).Item("obscartao"))
                                     Else
-                                        wd_banco = "Obs: " & Trim(ds.Tables("parcelas").Rows(i).Item("obscartao"))
+                                        wc_banco = "Obs: " & Trim(ds.Tables("parcelas").Rows(i).Item("obscartao"))
                                     End If
                                 End If
                             End If
                     End Select
-                    .Item("banco") = wd_banco
+                    .Item("banco") = wc_banco
                 End With
             Next
         End If
@@ -266,10 +264,10 @@ Partial Public Class frmFichaAuto
         If ds.Tables("seg_proposta").Rows(0).Item("tipomovimento") <> 3 And ds.Tables("seg_proposta").Rows(0).Item("tipomovimento") <> 4 Then
             If chkPremios.Checked Then
                 Dim vltotal As Double
-                ds1.premios.Rows.Add()
-                ' Rows(0) is safe because ds1 is new and this is the first row added to premios.
+                dsrel.premios.Rows.Add()
+                ' Rows(0) is safe because dsrel is new and this is the first row added to premios.
                 ' The same applies to capa, clientepf, clientepj, comissoes and obsproposta.
-                With ds1.premios.Rows(0)
+                With dsrel.premios.Rows(0)
                     .Item("premioliquido") = Format(ds.Tables("seg_proposta").Rows(0).Item("premioliquido"), "###,###,##0.00")
                     .Item("ca") = Format(ds.Tables("seg_proposta").Rows(0).Item("ca"), "###,###,##0.00")
                     .Item("adicional") = Format(ds.Tables("seg_proposta").Rows(0).Item("adicional"), "###,###,##0.00")
@@ -288,8 +286,8 @@ Partial Public Class frmFichaAuto
             End If
 
             If chkComissoes.Checked Then
-                ds1.comissoes.Rows.Add()
-                With ds1.comissoes.Rows(0)
+                dsrel.comissoes.Rows.Add()
+                With dsrel.comissoes.Rows(0)
 
                     .Item("desccorretor") = Format(ds.Tables("seg_proposta").Rows(0).Item("desccorretor"), "###,###,##0.00")
                     .Item("comissaotrab") = Format(ds.Tables("seg_proposta").Rows(0).Item("comissaotrab"), "###,###,##0.00")
@@ -297,15 +295,15 @@ Partial Public Class frmFichaAuto
                     .Item("qtdparccomissao") = ds.Tables("seg_proposta").Rows(0).Item("qtdparccomissao")
                     ' The total commission comes from wn_comissaototal rather than from
                     ' seg_proposta, so that value must be set before this function runs.
-                    .Item("comissaototal") = Format((wn_comissaototal), "###,###,##0.00")
+                    .Item("comissaototal") = Format(wn_comissaototal, "###,###,##0.00")
                 End With
             End If
         End If
 
         If chkExtraProposta.Checked Then
             For i = 0 To ds.Tables("camposcapa").Rows.Count - 1
-                ds1.extraproposta.Rows.Add()
-                With ds1.extraproposta.Rows(ds1.extraproposta.Rows.Count - 1)
+                dsrel.extraproposta.Rows.Add()
+                With dsrel.extraproposta.Rows(dsrel.extraproposta.Rows.Count - 1)
                     .Item("literal") = ds.Tables("camposcapa").Rows(i).Item("literal")
                     ' "T" rows print their text. Any other tipodado is treated as a date and read
                     ' from the data column.
@@ -321,8 +319,8 @@ Partial Public Class frmFichaAuto
         ' A row is added only when the note has more than blank spaces.
         If chkObsProposta.Checked Then
             If Not IsDBNull(ds.Tables("seg_proposta").Rows(0).Item("obs")) AndAlso Trim(ds.Tables("seg_proposta").Rows(0).Item("obs")) <> "" Then
-                ds1.obsproposta.Rows.Add()
-                With ds1.obsproposta.Rows(0)
+                dsrel.obsproposta.Rows.Add()
+                With dsrel.obsproposta.Rows(0)
                     .Item("descricao") = ds.Tables("seg_proposta").Rows(0).Item("obs")
                 End With
             End If
@@ -338,9 +336,9 @@ Partial Public Class frmFichaAuto
             ' fails.
             If DsetOutros.impressao_proposta.Rows(i).Item("imprimir") = True Then
 
-                ds1.itens.Rows.Add()
+                dsrel.itens.Rows.Add()
 
-                With ds1.itens.Rows(ds1.itens.Rows.Count - 1)
+                With dsrel.itens.Rows(dsrel.itens.Rows.Count - 1)
                     .Item("chaveitem") = ds.Tables("itens").Rows(i).Item("chaveitem")
                     .Item("nitem") = "ITEM Nº " & ds.Tables("itens").Rows(i).Item("nitem")
                     .Item("anofab") = ds.Tables("itens").Rows(i).Item("anofab")
@@ -358,16 +356,16 @@ Partial Public Class frmFichaAuto
                     End If
 
                     If chkSinistro.Checked Then
-                        Dim wd_sinistros As Integer = 0
+                        Dim wn_sinistros As Integer = 0
                         ' Claims are counted by matching chaveitem across all itens_sinistro rows.
                         ' The line is added only when the count is not zero.
                         For x = 0 To ds.Tables("itens_sinistro").Rows.Count - 1
                             If ds.Tables("itens_sinistro").Rows(x).Item("chaveitem") = ds.Tables("itens").Rows(i).Item("chaveitem") Then
-                                wd_sinistros = wd_sinistros + 1
+                                wn_sinistros = wn_sinistros + 1
                             End If
                         Next
-                        If wd_sinistros <> 0 Then
-                            .Item("descr") = .Item("descr") & vbNewLine & "Qtd.Sinistros: " & wd_sinistros
+                        If wn_sinistros <> 0 Then
+                            .Item("descr") = .Item("descr") & vbNewLine & "Qtd.Sinistros: " & wn_sinistros
                         End If
                     End If
 
@@ -408,8 +406,8 @@ Partial Public Class frmFichaAuto
         ' item print flag.
         If chkCoberturas.Checked Then
             For i = 0 To ds.Tables("coberturas").Rows.Count - 1
-                ds1.coberturas.Rows.Add()
-                With ds1.coberturas.Rows(ds1.coberturas.Rows.Count - 1)
+                dsrel.coberturas.Rows.Add()
+                With dsrel.coberturas.Rows(dsrel.coberturas.Rows.Count - 1)
                     .Item("chaveitem") = ds.Tables("coberturas").Rows(i).Item("chaveitem")
                     .Item("descricao") = ds.Tables("coberturas").Rows(i).Item("descr")
                     .Item("valorsegurado") = Format(ds.Tables("coberturas").Rows(i).Item("valorsegurado"), "###,###,##0.00")
@@ -419,7 +417,7 @@ Partial Public Class frmFichaAuto
 
         If chkClausulas.Checked Then
             Dim chave As Double
-            contatos = ""
+            clausulas = ""
             chave = 0
             ' Clauses are merged into one report row per run of equal chaveitem values, so the
             ' source rows must be grouped by item. With keys 1,1,2 and texts A,B,C the result is
@@ -427,30 +425,30 @@ Partial Public Class frmFichaAuto
             ' rows for item 1.
             If ds.Tables("clausulas").Rows.Count <> 0 Then
                 chave = ds.Tables("clausulas").Rows(0).Item("chaveitem")
-                contatos = ""
+                clausulas = ""
                 For i = 0 To ds.Tables("clausulas").Rows.Count - 1
                     If chave = ds.Tables("clausulas").Rows(i).Item("chaveitem") Then
-                        contatos = contatos & ds.Tables("clausulas").Rows(i).Item("descr") & "; "
+                        clausulas = clausulas & ds.Tables("clausulas").Rows(i).Item("descr") & "; "
                     Else
                         ' A change of key closes the previous run before the current clause starts
                         ' a new one.
-                        ds1.clausulas.Rows.Add()
-                        With ds1.clausulas.Rows(ds1.clausulas.Rows.Count - 1)
+                        dsrel.clausulas.Rows.Add()
+                        With dsrel.clausulas.Rows(dsrel.clausulas.Rows.Count - 1)
                             .Item("chaveitem") = chave
-                            .Item("descricao") = Trim(contatos)
+                            .Item("descricao") = Trim(clausulas)
                         End With
                         chave = ds.Tables("clausulas").Rows(i).Item("chaveitem")
-                        contatos = ""
-                        contatos = contatos & ds.Tables("clausulas").Rows(i).Item("descr") & "; "
+                        clausulas = ""
+                        clausulas = clausulas & ds.Tables("clausulas").Rows(i).Item("descr") & "; "
                     End If
                 Next
                 ' The last run is never written inside the loop, so it is flushed here. Trim
                 ' removes only the trailing space, so the final ";" stays.
-                If contatos <> "" Then
-                    ds1.clausulas.Rows.Add()
-                    With ds1.clausulas.Rows(ds1.clausulas.Rows.Count - 1)
+                If clausulas <> "" Then
+                    dsrel.clausulas.Rows.Add()
+                    With dsrel.clausulas.Rows(dsrel.clausulas.Rows.Count - 1)
                         .Item("chaveitem") = chave
-                        .Item("descricao") = Trim(contatos)
+                        .Item("descricao") = Trim(clausulas)
                     End With
                 End If
             End If
@@ -458,8 +456,8 @@ Partial Public Class frmFichaAuto
 
         If chkCondutores.Checked Then
             For i = 0 To ds.Tables("condutores").Rows.Count - 1
-                ds1.condutores.Rows.Add()
-                With ds1.condutores.Rows(ds1.condutores.Rows.Count - 1)
+                dsrel.condutores.Rows.Add()
+                With dsrel.condutores.Rows(dsrel.condutores.Rows.Count - 1)
                     .Item("chaveitem") = ds.Tables("condutores").Rows(i).Item("chaveitem")
                     ' Relation 0 means the insured person. Any other code is looked up in
                     ' apoiorelacao and stays unset when no code matches.
@@ -479,45 +477,45 @@ Partial Public Class frmFichaAuto
                     .Item("nascimento") = formatdatenull(ds.Tables("condutores").Rows(i).Item("nascimento"))
                     .Item("sexo") = IIf(ds.Tables("condutores").Rows(i).Item("sexo") = "M", "MASCULINO", "FEMININO")
                     .Item("ecivil") = ds.Tables("condutores").Rows(i).Item("descrecivil")
-                    ' The endereco variable is reused here to build the CNH summary line, with the
+                    ' The cnh variable is used here to build the CNH summary line, with the
                     ' pieces joined by " - ".
-                    endereco = ""
+                    cnh = ""
                     .Item("cnh1") = ""
                     If Not IsDBNull(ds.Tables("condutores").Rows(i).Item("numerocnh")) Then
-                        If Trim((ds.Tables("condutores").Rows(i).Item("numerocnh"))) <> "" Then
-                            If endereco = "" Then
-                                endereco = "Número CNH: " & Trim(ds.Tables("condutores").Rows(i).Item("numerocnh"))
+                        If Trim(ds.Tables("condutores").Rows(i).Item("numerocnh")) <> "" Then
+                            If cnh = "" Then
+                                cnh = "Número CNH: " & Trim(ds.Tables("condutores").Rows(i).Item("numerocnh"))
                             Else
-                                endereco = endereco & " - Número CNH: " & Trim(ds.Tables("condutores").Rows(i).Item("numerocnh"))
+                                cnh = cnh & " - Número CNH: " & Trim(ds.Tables("condutores").Rows(i).Item("numerocnh"))
                             End If
                         End If
                     End If
                     ' The validity date and first licence date are checked only for DBNull, while
                     ' number and category are also checked for blank text.
                     If Not IsDBNull(ds.Tables("condutores").Rows(i).Item("validadecnh")) Then
-                        If endereco = "" Then
-                            endereco = "Validade CNH: " & formatdate(ds.Tables("condutores").Rows(i).Item("validadecnh"))
+                        If cnh = "" Then
+                            cnh = "Validade CNH: " & formatdate(ds.Tables("condutores").Rows(i).Item("validadecnh"))
                         Else
-                            endereco = endereco & " - Validade CNH: " & formatdate(ds.Tables("condutores").Rows(i).Item("validadecnh"))
+                            cnh = cnh & " - Validade CNH: " & formatdate(ds.Tables("condutores").Rows(i).Item("validadecnh"))
                         End If
                     End If
                     If Not IsDBNull(ds.Tables("condutores").Rows(i).Item("categoriacnh")) Then
-                        If Trim((ds.Tables("condutores").Rows(i).Item("categoriacnh"))) <> "" Then
-                            If endereco = "" Then
-                                endereco = "Categoria CNH: " & Trim(ds.Tables("condutores").Rows(i).Item("categoriacnh"))
+                        If Trim(ds.Tables("condutores").Rows(i).Item("categoriacnh")) <> "" Then
+                            If cnh = "" Then
+                                cnh = "Categoria CNH: " & Trim(ds.Tables("condutores").Rows(i).Item("categoriacnh"))
                             Else
-                                endereco = endereco & " - Categoria CNH: " & Trim(ds.Tables("condutores").Rows(i).Item("categoriacnh"))
+                                cnh = cnh & " - Categoria CNH: " & Trim(ds.Tables("condutores").Rows(i).Item("categoriacnh"))
                             End If
                         End If
                     End If
                     If Not IsDBNull(ds.Tables("condutores").Rows(i).Item("primeiracnh")) Then
-                        If endereco = "" Then
-                            endereco = "Primeira CNH: " & formatdate(ds.Tables("condutores").Rows(i).Item("primeiracnh"))
+                        If cnh = "" Then
+                            cnh = "Primeira CNH: " & formatdate(ds.Tables("condutores").Rows(i).Item("primeiracnh"))
                         Else
-                            endereco = endereco & " - Primeira CNH: " & formatdate(ds.Tables("condutores").Rows(i).Item("primeiracnh"))
+                            cnh = cnh & " - Primeira CNH: " & formatdate(ds.Tables("condutores").Rows(i).Item("primeiracnh"))
                         End If
                     End If
-                    .Item("cnh1") = endereco
+                    .Item("cnh1") = cnh
                     .Item("cnh2") = ""
                     ' A non-null email prints even when it is blank, giving just "EMAIL: ".
                     If Not IsDBNull(ds.Tables("condutores").Rows(i).Item("email")) Then
@@ -531,8 +529,8 @@ Partial Public Class frmFichaAuto
             ' Profile answers come from the dbg grid rather than the dataset, so the sheet shows
             ' whatever the grid holds at this moment. chaveitem must convert to an integer.
             For i = 0 To dbg.Rows.Count - 1
-                ds1.perfil.Rows.Add()
-                With ds1.perfil.Rows(ds1.perfil.Rows.Count - 1)
+                dsrel.perfil.Rows.Add()
+                With dsrel.perfil.Rows(dsrel.perfil.Rows.Count - 1)
                     .Item("chaveitem") = CInt(dbg.Item("chaveitem", i).Value)
                     .Item("pergunta") = dbg.Item("pergunta", i).Value
                     .Item("resposta") = dbg.Item("resposta", i).Value
@@ -542,8 +540,8 @@ Partial Public Class frmFichaAuto
 
         If chkAcessorios.Checked Then
             For i = 0 To ds.Tables("acessorios").Rows.Count - 1
-                ds1.acessorios.Rows.Add()
-                With ds1.acessorios.Rows(ds1.acessorios.Rows.Count - 1)
+                dsrel.acessorios.Rows.Add()
+                With dsrel.acessorios.Rows(dsrel.acessorios.Rows.Count - 1)
                     .Item("chaveitem") = ds.Tables("acessorios").Rows(i).Item("chaveitem")
                     .Item("grupo") = ds.Tables("acessorios").Rows(i).Item("descrgrupo")
                     .Item("acessorio") = ds.Tables("acessorios").Rows(i).Item("descracessorio")
@@ -554,8 +552,8 @@ Partial Public Class frmFichaAuto
 
         If chkExtraItem.Checked Then
             For i = 0 To ds.Tables("campositem").Rows.Count - 1
-                ds1.extraitem.Rows.Add()
-                With ds1.extraitem.Rows(ds1.extraitem.Rows.Count - 1)
+                dsrel.extraitem.Rows.Add()
+                With dsrel.extraitem.Rows(dsrel.extraitem.Rows.Count - 1)
                     .Item("chaveitem") = ds.Tables("campositem").Rows(i).Item("chaveitem")
                     .Item("literal") = ds.Tables("campositem").Rows(i).Item("literal")
                     If ds.Tables("campositem").Rows(i).Item("tipodado") = "T" Then
@@ -571,8 +569,8 @@ Partial Public Class frmFichaAuto
             For i = 0 To ds.Tables("itens").Rows.Count - 1
                 ' Items whose note is blank after Trim get no obsitem row.
                 If Not IsDBNull(ds.Tables("itens").Rows(i).Item("obsitem")) AndAlso Trim(ds.Tables("itens").Rows(i).Item("obsitem")) <> "" Then
-                    ds1.obsitem.Rows.Add()
-                    With ds1.obsitem.Rows(ds1.obsitem.Rows.Count - 1)
+                    dsrel.obsitem.Rows.Add()
+                    With dsrel.obsitem.Rows(dsrel.obsitem.Rows.Count - 1)
                         .Item("chaveitem") = ds.Tables("itens").Rows(i).Item("chaveitem")
                         .Item("descricao") = ds.Tables("itens").Rows(i).Item("obsitem")
                     End With
@@ -581,8 +579,8 @@ Partial Public Class frmFichaAuto
         End If
 
         ' The signature row is always added. Removing the footer below is what hides it.
-        ds1.assina.Rows.Add()
-        With ds1.assina.Rows(ds1.assina.Rows.Count - 1)
+        dsrel.assina.Rows.Add()
+        With dsrel.assina.Rows(dsrel.assina.Rows.Count - 1)
             .Item("local") = ds.Tables("parametros").Rows(0).Item("cidade")
             ' The sheet's date is the day it is printed, not the proposal's issue date.
             .Item("data") = formatdate(Today)
@@ -593,76 +591,76 @@ Partial Public Class frmFichaAuto
             End If
         End With
 
-        r = New CydeVel.rptPropostaAuto
+        rpt = New CydeVel.rptPropostaAuto
 
         ' If the logo cannot be loaded, the error is ignored and the report prints without it.
         Try
-            r.pctLogo.Image = New Bitmap(logo_relatorio)
+            rpt.pctLogo.Image = New Bitmap(logo_relatorio)
         Catch ex As Exception
 
         End Try
 
-        r.lblTitulo.Text = Trim(txtTitulo.Text)
-        r.lblCorretora.Text = ds.Tables("parametros").Rows(0).Item("nome")
+        rpt.lblTitulo.Text = Trim(txtTitulo.Text)
+        rpt.lblCorretora.Text = ds.Tables("parametros").Rows(0).Item("nome")
 
         ' With chkCor ticked, these rows and cells lose their background fill.
         If chkCor.Checked Then
-            r.XrTableRow11.BackColor = Color.Transparent
-            r.XrTableRow13.BackColor = Color.Transparent
-            r.XrTableRow7.BackColor = Color.Transparent
-            r.XrTableRow3.BackColor = Color.Transparent
-            r.XrTableRow5.BackColor = Color.Transparent
-            r.XrTableRow10.BackColor = Color.Transparent
-            r.XrTableRow2.BackColor = Color.Transparent
-            r.XrTableRow1.BackColor = Color.Transparent
-            r.XrTableRow16.BackColor = Color.Transparent
-            r.XrTableRow19.BackColor = Color.Transparent
-            r.XrTableRow18.BackColor = Color.Transparent
-            r.XrTableRow45.BackColor = Color.Transparent
-            r.XrTableRow40.BackColor = Color.Transparent
-            r.XrTableRow43.BackColor = Color.Transparent
-            r.XrTableRow33.BackColor = Color.Transparent
-            r.XrTableRow35.BackColor = Color.Transparent
-            r.XrTableRow21.BackColor = Color.Transparent
-            r.XrTableRow32.BackColor = Color.Transparent
-            r.XrTableRow37.BackColor = Color.Transparent
-            r.XrTableRow23.BackColor = Color.Transparent
-            r.XrTableRow27.BackColor = Color.Transparent
-            r.XrTableRow28.BackColor = Color.Transparent
-            r.XrTableRow29.BackColor = Color.Transparent
-            r.XrTableRow42.BackColor = Color.Transparent
-            r.XrTableRow26.BackColor = Color.Transparent
+            rpt.XrTableRow11.BackColor = Color.Transparent
+            rpt.XrTableRow13.BackColor = Color.Transparent
+            rpt.XrTableRow7.BackColor = Color.Transparent
+            rpt.XrTableRow3.BackColor = Color.Transparent
+            rpt.XrTableRow5.BackColor = Color.Transparent
+            rpt.XrTableRow10.BackColor = Color.Transparent
+            rpt.XrTableRow2.BackColor = Color.Transparent
+            rpt.XrTableRow1.BackColor = Color.Transparent
+            rpt.XrTableRow16.BackColor = Color.Transparent
+            rpt.XrTableRow19.BackColor = Color.Transparent
+            rpt.XrTableRow18.BackColor = Color.Transparent
+            rpt.XrTableRow45.BackColor = Color.Transparent
+            rpt.XrTableRow40.BackColor = Color.Transparent
+            rpt.XrTableRow43.BackColor = Color.Transparent
+            rpt.XrTableRow33.BackColor = Color.Transparent
+            rpt.XrTableRow35.BackColor = Color.Transparent
+            rpt.XrTableRow21.BackColor = Color.Transparent
+            rpt.XrTableRow32.BackColor = Color.Transparent
+            rpt.XrTableRow37.BackColor = Color.Transparent
+            rpt.XrTableRow23.BackColor = Color.Transparent
+            rpt.XrTableRow27.BackColor = Color.Transparent
+            rpt.XrTableRow28.BackColor = Color.Transparent
+            rpt.XrTableRow29.BackColor = Color.Transparent
+            rpt.XrTableRow42.BackColor = Color.Transparent
+            rpt.XrTableRow26.BackColor = Color.Transparent
 
-            r.XrTableCell28.BackColor = Color.Transparent
-            r.XrTableCell84.BackColor = Color.Transparent
-            r.XrTableCell109.BackColor = Color.Transparent
+            rpt.XrTableCell28.BackColor = Color.Transparent
+            rpt.XrTableCell84.BackColor = Color.Transparent
+            rpt.XrTableCell109.BackColor = Color.Transparent
 
         End If
 
         ' The heading matches the document chosen for cpfcnpj above.
         If ds.Tables("clientes").Rows(0).Item("pessoa") = "F" Then
-            r.XrTableCell48.Text = "CPF"
+            rpt.XrTableCell48.Text = "CPF"
         Else
-            r.XrTableCell48.Text = "CNPJ"
+            rpt.XrTableCell48.Text = "CNPJ"
         End If
         ' The label is always assigned, so an empty folder number prints nothing.
-        If wd_numero_pasta <> "" Then
-            r.XrLabel1.Text = "Número da Pasta: " & wd_numero_pasta
+        If wc_numero_pasta <> "" Then
+            rpt.XrLabel1.Text = "Número da Pasta: " & wc_numero_pasta
         Else
-            r.XrLabel1.Text = ""
+            rpt.XrLabel1.Text = ""
         End If
 
         ' Disposing the footer removes the signature block from this report instance only.
         If chkAssina.Checked = False Then
-            r.ReportFooter.Dispose()
+            rpt.ReportFooter.Dispose()
         End If
 
-        r.lblDataHora.Text = formatdate(Today) & " - " & hora_atual() & " - Página:"
+        rpt.lblDataHora.Text = formatdate(Today) & " - " & hora_atual() & " - Página:"
 
-        ' Assigned only after every ds1 table is filled, just before the preview.
-        r.DataSource = ds1
+        ' Assigned only after every dsrel table is filled, just before the preview.
+        rpt.DataSource = dsrel
 
-        r.ShowPreview()
+        rpt.ShowPreview()
 
         imprime_ficha = True
 

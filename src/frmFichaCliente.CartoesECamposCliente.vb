@@ -79,7 +79,7 @@ Partial Public Class frmFichaCliente
         End If
     End Sub
 
-    Private Sub cmdLimparCampoCapa_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdLimparCampo.Click
+    Private Sub cmdLimparCampo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdLimparCampo.Click
         If GridView8.RowCount = 0 Then
             Exit Sub
         End If
@@ -178,8 +178,8 @@ Partial Public Class frmFichaCliente
 
     End Sub
 
-    Private Sub cmdNovoCampoCapa_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNovoCampo.Click
-        Dim wl_jatem As Boolean
+    Private Sub cmdNovoCampo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNovoCampo.Click
+        Dim wl_naotem As Boolean
 
         ' Reset before the dialog so a True left over from an earlier dialog is not read as a
         ' confirmation.
@@ -211,20 +211,20 @@ Partial Public Class frmFichaCliente
             With Ds.Tables(0)
                 For wi = 0 To .Rows.Count - 1
 
-                    ' wl_jatem stays True only when no row with this codigo is on screen yet, so
+                    ' wl_naotem stays True only when no row with this codigo is on screen yet, so
                     ' fields already shown and their entered values are left untouched.
-                    wl_jatem = True
+                    wl_naotem = True
 
                     With DsetCliente.apoiocamposcliente
                         For wj = 0 To .Rows.Count - 1
                             If Ds.Tables(0).Rows(wi).Item("codigo") = DsetCliente.apoiocamposcliente.Rows(wj).Item("codigo") Then
-                                wl_jatem = False
+                                wl_naotem = False
                                 Exit For
                             End If
                         Next
                     End With
 
-                    If wl_jatem Then
+                    If wl_naotem Then
 
                         With DsetCliente.apoiocamposcliente
                             w_linha = .NewRow
@@ -246,9 +246,9 @@ Partial Public Class frmFichaCliente
     End Sub
 
     Private Sub cmdVoltar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdVoltar.Click
-        ' When wn_consultaproposta is "S" the form closes without asking; otherwise the user must
+        ' When wc_consultaproposta is "S" the form closes without asking; otherwise the user must
         ' confirm, and closing drops the form's unsaved edits.
-        If wn_consultaproposta = "S" Then
+        If wc_consultaproposta = "S" Then
             Me.Dispose()
         Else
             If MsgBox("Pode cancelar operação ?", MsgBoxStyle.YesNo, "Sair") = MsgBoxResult.Yes Then

@@ -13,7 +13,7 @@ Partial Public Class frmFichaCliente
         Dim wn_i As Integer
         Dim wcom As OleDbCommand
         Dim wl_retorno As Boolean
-        Dim lerClientes As OleDbDataReader
+        Dim lerPropostas As OleDbDataReader
         Dim ex As Exception
 
         Try
@@ -142,8 +142,8 @@ Partial Public Class frmFichaCliente
                 ' save goes on.
                 Try
                     abrir_cn()
-                    lerClientes = wcom.ExecuteReader()
-                    wl_retorno = lerClientes.Read
+                    lerPropostas = wcom.ExecuteReader()
+                    wl_retorno = lerPropostas.Read
 
                 Catch ex
 
@@ -269,7 +269,7 @@ Partial Public Class frmFichaCliente
             ldr = wcom.ExecuteReader()
 
             If ldr.Read Then
-                wc_cpf_retorna = ldr.GetString(0).ToString
+                wc_cpf_retorna = ldr.GetString(0)
             Else
                 wc_cpf_retorna = ""
             End If
@@ -310,7 +310,7 @@ Partial Public Class frmFichaCliente
             ldr = wcom.ExecuteReader()
 
             If ldr.Read Then
-                wc_cnpj_retorna = ldr.GetString(0).ToString
+                wc_cnpj_retorna = ldr.GetString(0)
             Else
                 wc_cnpj_retorna = ""
             End If
@@ -322,7 +322,6 @@ Partial Public Class frmFichaCliente
     End Function
 
     Private Sub cmdImportarRelacionamento_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdImportarRelacionamento.Click
-        Dim wc_tabela_auxiliar As String
         Dim ex As Exception
         Dim dblocal As DataSet
         Dim dr As DataRow

@@ -210,8 +210,8 @@ Partial Public Class frmFichaRE
         '******************************************************
 
         '***Enderecos
-        Dim cmsel1 As New OleDbCommand
-        With cmsel1
+        Dim cmenderecos As New OleDbCommand
+        With cmenderecos
             .Connection = cn
             ' padrao descending lists default-flagged addresses ahead of the others, then by
             ' chave.
@@ -223,8 +223,8 @@ Partial Public Class frmFichaRE
         End With
 
         '***fones
-        Dim cmsel2 As New OleDbCommand
-        With cmsel2
+        Dim cmfones As New OleDbCommand
+        With cmfones
             .Connection = cn
             .CommandText = "select * from fonescliente " & _
             "inner join apoiofone on fonescliente.codtipotelefone=apoiofone.codigo " & _
@@ -233,8 +233,8 @@ Partial Public Class frmFichaRE
         End With
 
         '***internet
-        Dim cmsel3 As New OleDbCommand
-        With cmsel3
+        Dim cminternet As New OleDbCommand
+        With cminternet
             .Connection = cn
             .CommandText = "select * from internetcliente " & _
             "inner join apoiointernet on internetcliente.codtipointernet=apoiointernet.codigo " & _
@@ -264,8 +264,8 @@ Partial Public Class frmFichaRE
         End With
 
         '***camposcapa
-        Dim cmsel5 As New OleDbCommand
-        With cmsel5
+        Dim cmcamposcapa As New OleDbCommand
+        With cmcamposcapa
             .Connection = cn
             .CommandText = "select apoiocampossegurocapa.descricao as literal," & _
             "apoiocampossegurocapa.tipodado,campossegurocapa.* " & _
@@ -277,8 +277,8 @@ Partial Public Class frmFichaRE
         End With
 
         '***itens
-        Dim cmsel6 As New OleDbCommand
-        With cmsel6
+        Dim cmitens As New OleDbCommand
+        With cmitens
             .Connection = cn
             .CommandText = "select * from seg_itensre where " & _
             "seg_itensre.chaveproposta=@pchaveproposta order by nitem"
@@ -287,8 +287,8 @@ Partial Public Class frmFichaRE
         End With
 
         '***coberturas
-        Dim cmsel7 As New OleDbCommand
-        With cmsel7
+        Dim cmcoberturas As New OleDbCommand
+        With cmcoberturas
             .Connection = cn
             ' A table name cannot be a parameter, so wc_tabelaitens is concatenated into the text.
             ' It is read when this text is built, so it must be set before carrega_dataset runs,
@@ -308,8 +308,8 @@ Partial Public Class frmFichaRE
         End With
 
         '***clausulas
-        Dim cmsel9 As New OleDbCommand
-        With cmsel9
+        Dim cmclausulas As New OleDbCommand
+        With cmclausulas
             .Connection = cn
             .CommandText = "select seg_itensclausula.chaveitem,clausulas.descr from " & _
             "(seg_itensclausula inner join " & wc_tabelaitens & " on " & _
@@ -324,8 +324,8 @@ Partial Public Class frmFichaRE
         End With
 
         '***campositem
-        Dim cmsel8 As New OleDbCommand
-        With cmsel8
+        Dim cmcampositem As New OleDbCommand
+        With cmcampositem
             .Connection = cn
             .CommandText = "select apoiocamposseguroitem.descricao as literal," & _
             "apoiocamposseguroitem.tipodado,camposseguroitem.*,seg_itensre.chaveitem " & _
@@ -342,8 +342,8 @@ Partial Public Class frmFichaRE
         End With
 
         '***faturas
-        Dim cmsel11 As New OleDbCommand
-        With cmsel11
+        Dim cmfaturas As New OleDbCommand
+        With cmfaturas
             .Connection = cn
             .CommandText = "select * from faturas where chaveproposta=@pchaveproposta " & _
             "order by dtlancamento desc"
@@ -352,8 +352,8 @@ Partial Public Class frmFichaRE
         End With
 
         '***itens_sinistro
-        Dim cmsel12 As New OleDbCommand
-        With cmsel12
+        Dim cmsinistro As New OleDbCommand
+        With cmsinistro
             .Connection = cn
             .CommandText = "select chaveitem from sinistro_processo where " & _
             "chaveproposta=@pchaveproposta"
@@ -465,22 +465,22 @@ Partial Public Class frmFichaRE
         '*** para a proposta
         '******************************************************
         wn_comissaototal = 0
-        Dim dm1, dm2 As OleDbDataReader
-        dm1 = cmvlrareceber.ExecuteReader
+        Dim dmvlrareceber, dmvlrrecebido As OleDbDataReader
+        dmvlrareceber = cmvlrareceber.ExecuteReader
         ' SUM returns one row holding NULL when no installment matches, so the total then stays 0.
-        If dm1.Read() Then
-            If Not IsDBNull(dm1.GetValue(0)) Then
-                wn_comissaototal = dm1.GetValue(0)
+        If dmvlrareceber.Read() Then
+            If Not IsDBNull(dmvlrareceber.GetValue(0)) Then
+                wn_comissaototal = dmvlrareceber.GetValue(0)
             End If
         End If
-        dm1.Close()
-        dm2 = cmvlrrecebido.ExecuteReader
-        If dm2.Read() Then
-            If Not IsDBNull(dm2.GetValue(0)) Then
-                wn_comissaototal = wn_comissaototal + dm2.GetValue(0)
+        dmvlrareceber.Close()
+        dmvlrrecebido = cmvlrrecebido.ExecuteReader
+        If dmvlrrecebido.Read() Then
+            If Not IsDBNull(dmvlrrecebido.GetValue(0)) Then
+                wn_comissaototal = wn_comissaototal + dmvlrrecebido.GetValue(0)
             End If
         End If
-        dm2.Close()
+        dmvlrrecebido.Close()
 
         '*************************************************
         '***Preenchemos as tabelas que exigem tratamento
@@ -488,51 +488,51 @@ Partial Public Class frmFichaRE
         '*************************************************
 
         '***enderecos
-        cmsel1.Parameters("pcodcli").Value = _
+        cmenderecos.Parameters("pcodcli").Value = _
         ds.Tables("seg_pasta").Rows(0)("codcli")
         ' The client key is read from seg_pasta, the same source used to load clientes.
-        Dim da1 As New OleDbDataAdapter(cmsel1)
-        da1.Fill(ds.Tables("enderecos"))
+        Dim daenderecos As New OleDbDataAdapter(cmenderecos)
+        daenderecos.Fill(ds.Tables("enderecos"))
 
         '*** fones
-        cmsel2.Parameters("pcodcli").Value = _
+        cmfones.Parameters("pcodcli").Value = _
         ds.Tables("seg_pasta").Rows(0)("codcli")
-        Dim da2 As New OleDbDataAdapter(cmsel2)
-        da2.Fill(ds.Tables("fones"))
+        Dim dafones As New OleDbDataAdapter(cmfones)
+        dafones.Fill(ds.Tables("fones"))
 
         '*** internet
-        cmsel3.Parameters("pcodcli").Value = _
+        cminternet.Parameters("pcodcli").Value = _
         ds.Tables("seg_pasta").Rows(0)("codcli")
-        Dim da3 As New OleDbDataAdapter(cmsel3)
-        da3.Fill(ds.Tables("internet"))
+        Dim dainternet As New OleDbDataAdapter(cminternet)
+        dainternet.Fill(ds.Tables("internet"))
 
         '***camposcapa
-        Dim da5 As New OleDbDataAdapter(cmsel5)
-        da5.Fill(ds.Tables("camposcapa"))
+        Dim dacamposcapa As New OleDbDataAdapter(cmcamposcapa)
+        dacamposcapa.Fill(ds.Tables("camposcapa"))
 
         '***itens
-        Dim da6 As New OleDbDataAdapter(cmsel6)
-        da6.Fill(ds.Tables("itens"))
+        Dim daitens As New OleDbDataAdapter(cmitens)
+        daitens.Fill(ds.Tables("itens"))
 
         '***coberturas
-        Dim da7 As New OleDbDataAdapter(cmsel7)
-        da7.Fill(ds.Tables("coberturas"))
+        Dim dacoberturas As New OleDbDataAdapter(cmcoberturas)
+        dacoberturas.Fill(ds.Tables("coberturas"))
 
         '***clausulas
-        Dim da9 As New OleDbDataAdapter(cmsel9)
-        da9.Fill(ds.Tables("clausulas"))
+        Dim daclausulas As New OleDbDataAdapter(cmclausulas)
+        daclausulas.Fill(ds.Tables("clausulas"))
 
         '***campositem
-        Dim da8 As New OleDbDataAdapter(cmsel8)
-        da8.Fill(ds.Tables("campositem"))
+        Dim dacampositem As New OleDbDataAdapter(cmcampositem)
+        dacampositem.Fill(ds.Tables("campositem"))
 
         '***faturas
-        Dim da11 As New OleDbDataAdapter(cmsel11)
-        da11.Fill(ds.Tables("faturas"))
+        Dim dafaturas As New OleDbDataAdapter(cmfaturas)
+        dafaturas.Fill(ds.Tables("faturas"))
 
         '***itens_sinistro
-        Dim da18 As New OleDbDataAdapter(cmsel12)
-        da18.Fill(ds.Tables("itens_sinistro"))
+        Dim dasinistro As New OleDbDataAdapter(cmsinistro)
+        dasinistro.Fill(ds.Tables("itens_sinistro"))
 
         Finally
             ' After this point only the in-memory dataset is used.
@@ -545,44 +545,44 @@ Partial Public Class frmFichaRE
         '*********************************************
 
         '*** criamos os registros para a tabela de itens
-        Dim li_cont01 As Integer
+        Dim li_item As Integer
         ' Rows are addressed by the loop index, so impressao_proposta must be empty here. Every
         ' item starts marked for printing. The outer Trim drops leading and trailing blanks from
         ' empty parts: "Rua", "Flores", "10", "" gives "Rua Flores 10".
-        For li_cont01 = 0 To ds.Tables("itens").Rows.Count - 1
-            With ds.Tables("itens").Rows(li_cont01)
+        For li_item = 0 To ds.Tables("itens").Rows.Count - 1
+            With ds.Tables("itens").Rows(li_item)
                 DsetOutros.impressao_proposta.Rows.Add()
-                DsetOutros.impressao_proposta.Rows(li_cont01)("imprimir") = True
-                DsetOutros.impressao_proposta.Rows(li_cont01)("descricao") = _
-                Trim(Trim(Convert.ToString(ds.Tables("itens").Rows(li_cont01)("tipologradouro"))) & _
-                " " & Trim(Convert.ToString(ds.Tables("itens").Rows(li_cont01)("logradouro"))) & _
-                " " & Trim(Convert.ToString(ds.Tables("itens").Rows(li_cont01)("numero"))) & _
-                " " & Trim(Convert.ToString(ds.Tables("itens").Rows(li_cont01)("complemento"))))
+                DsetOutros.impressao_proposta.Rows(li_item)("imprimir") = True
+                DsetOutros.impressao_proposta.Rows(li_item)("descricao") = _
+                Trim(Trim(Convert.ToString(ds.Tables("itens").Rows(li_item)("tipologradouro"))) & _
+                " " & Trim(Convert.ToString(ds.Tables("itens").Rows(li_item)("logradouro"))) & _
+                " " & Trim(Convert.ToString(ds.Tables("itens").Rows(li_item)("numero"))) & _
+                " " & Trim(Convert.ToString(ds.Tables("itens").Rows(li_item)("complemento"))))
             End With
         Next
 
 
         '* criamos os registros para a tabela de faturas
-        Dim li_cont02 As Integer
+        Dim li_fatura As Integer
         ' Rows are addressed by the loop index, so impressao_proposta_fatura must be empty when
         ' this runs. Otherwise the values land on older rows and the index mapping used when
         ' printing no longer holds.
-        For li_cont02 = 0 To ds.Tables("faturas").Rows.Count - 1
-            With ds.Tables("faturas").Rows(li_cont02)
+        For li_fatura = 0 To ds.Tables("faturas").Rows.Count - 1
+            With ds.Tables("faturas").Rows(li_fatura)
                 DsetOutros.impressao_proposta_fatura.Rows.Add()
                 ' Faturas come newest first, so the newest one is pre-marked. By default exactly
                 ' one is marked, which is what the print check requires.
-                If li_cont02 = 0 Then
+                If li_fatura = 0 Then
                     DsetOutros.impressao_proposta_fatura. _
-                    Rows(li_cont02)("IMPRIMIR") = True
+                    Rows(li_fatura)("IMPRIMIR") = True
                 Else
                     DsetOutros.impressao_proposta_fatura. _
-                    Rows(li_cont02)("IMPRIMIR") = False
+                    Rows(li_fatura)("IMPRIMIR") = False
                 End If
 
                 DsetOutros.impressao_proposta_fatura. _
-                Rows(li_cont02)("DATA") = _
-                ds.Tables("faturas").Rows(li_cont02)("DTLANCAMENTO")
+                Rows(li_fatura)("DATA") = _
+                ds.Tables("faturas").Rows(li_fatura)("DTLANCAMENTO")
 
             End With
         Next

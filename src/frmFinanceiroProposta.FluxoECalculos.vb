@@ -151,10 +151,10 @@ Partial Public Class frmFinanceiroProposta
         Dim wn_comissaoparcelaliquida As Single
         Dim wn_resto As Single
         Dim wn_valor As Single
-        Dim wn_comissao_2 As Single = 0
-        Dim wn_marcador As Single
+        Dim wn_comissaoprimeira As Single = 0
+        Dim wn_marcador_ca As Single
         Dim wn_valor_marcador As Single
-        Dim wn_comissao_1 As Single
+        Dim wn_parcelacliente As Single
         Dim wn_marcador_iof As Single
         Dim wn_marcador_adicional As Single
 
@@ -208,7 +208,7 @@ Partial Public Class frmFinanceiroProposta
                             ' cmbFluxo needs at least one entry per commission instalment; they
                             ' apply to the taxed total and are rounded to cents, while the even
                             ' split is not rounded.
-                            wn_comissaoparcelaliquida = Round((wn_comissaototal * CSng(cmbFluxo.Properties.Items(wn_parcela)) / 100), 2)
+                            wn_comissaoparcelaliquida = Round(wn_comissaototal * CSng(cmbFluxo.Properties.Items(wn_parcela)) / 100, 2)
                             DsetFinanceiroProposta.com_parcelas_oficial.Rows(wn_parcela)("valor") = wn_comissaoparcelaliquida
                         Else
                             DsetFinanceiroProposta.com_parcelas_oficial.Rows(wn_parcela)("valor") = wn_comissaoparcela
@@ -222,15 +222,15 @@ Partial Public Class frmFinanceiroProposta
                     ' subtracted, then the commission rate applies. Example: 1210 in 2 instalments
                     ' gives 605; at 10% IOF that is 550, less CA 50 is 500, at 20% is 100, and a
                     ' 10% tax leaves 90.
-                    wn_comissao_2 = ((((((wn_comissaoparcela / (1 + (DsetCadastro.ramos.Rows(0)("iof") / 100)))) - calCA.Value) * calComissaoTrabalhada.Value) / 100))
+                    wn_comissaoprimeira = ((((((wn_comissaoparcela / (1 + (DsetCadastro.ramos.Rows(0)("iof") / 100)))) - calCA.Value) * calComissaoTrabalhada.Value) / 100))
 
-                    wn_comissao_2 = wn_comissao_2 * (1 - (calImposto.Value / 100))
+                    wn_comissaoprimeira = wn_comissaoprimeira * (1 - (calImposto.Value / 100))
 
                     If Rotinas.valor(cmbQtdParcelasComissao.Text) > 1 Then
                         ' The other instalments split evenly what is left of the taxed total after
                         ' the first; with a single instalment only the first is paid. Example:
                         ' taxed total 180, first 90, 3 instalments give 45 each.
-                        wn_comissaoparcela_pliquida = (wn_comissaototal - wn_comissao_2) / (Rotinas.valor(cmbQtdParcelasComissao.Text) - 1)
+                        wn_comissaoparcela_pliquida = (wn_comissaototal - wn_comissaoprimeira) / (Rotinas.valor(cmbQtdParcelasComissao.Text) - 1)
                     Else
                         wn_comissaoparcela_pliquida = 0
                     End If
@@ -250,11 +250,11 @@ Partial Public Class frmFinanceiroProposta
                         End If
 
                         If cmbFluxo.Properties.Items.Count <> 0 Then
-                            wn_comissaoparcelaliquida = Round((wn_comissaototal * CSng(cmbFluxo.Properties.Items(wn_parcela)) / 100), 2)
+                            wn_comissaoparcelaliquida = Round(wn_comissaototal * CSng(cmbFluxo.Properties.Items(wn_parcela)) / 100, 2)
                             DsetFinanceiroProposta.com_parcelas_oficial.Rows(wn_parcela)("valor") = wn_comissaoparcelaliquida
                         Else
                             If wn_parcela = 0 Then
-                                DsetFinanceiroProposta.com_parcelas_oficial.Rows(wn_parcela)("valor") = wn_comissao_2
+                                DsetFinanceiroProposta.com_parcelas_oficial.Rows(wn_parcela)("valor") = wn_comissaoprimeira
                             Else
                                 DsetFinanceiroProposta.com_parcelas_oficial.Rows(wn_parcela)("valor") = wn_comissaoparcela_pliquida
                             End If
@@ -282,7 +282,7 @@ Partial Public Class frmFinanceiroProposta
                 wn_valor = 0
                 wn_valor_marcador = 0
                 wn_marcador_iof = 0
-                wn_marcador = 0
+                wn_marcador_ca = 0
                 wn_marcador_adicional = 0
 
                 'SE FOR BRADESCO, VERIFICA SE o valor da parcela do cliente É LINEAR, como não sabemos, forçamos o calculo
@@ -290,7 +290,7 @@ Partial Public Class frmFinanceiroProposta
                 If DsetCadastro.seguradoras.Rows(0)("codseg") = wn_segbradesco Then
                     ' For the insurer matching wn_segbradesco every client instalment is taken as
                     ' equal: total premium divided by the client instalment count.
-                    wn_comissao_1 = calPremioTotal.Value / cmbParcelasCliente.Value
+                    wn_parcelacliente = calPremioTotal.Value / cmbParcelasCliente.Value
                 End If
 
                 ' Type 5 gets one instalment holding the whole taxed commission on the expected
@@ -308,7 +308,7 @@ Partial Public Class frmFinanceiroProposta
                         If wn_resto >= 0.1 Then
                             If DsetCadastro.seguradoras.Rows(0)("codseg") <> wn_segbradesco Then
                                 ' Other insurers use the value typed for this instalment.
-                                wn_comissao_1 = valor_da_parcela(wn_parcela + 1) 'Valor parcela integral com adicional
+                                wn_parcelacliente = valor_da_parcela(wn_parcela + 1) 'Valor parcela integral com adicional
                             End If
 
                             ' Share of this client instalment in the total premium, in percent,
@@ -316,18 +316,18 @@ Partial Public Class frmFinanceiroProposta
                             ' Example: total 1100 and instalment 550 give 50; with CA 40 and IOF
                             ' 60 the instalment loses 20 and 30, leaving 500, and a pliquida of 20
                             ' makes 100 of commission.
-                            wn_valor_marcador = (((wn_comissao_1) * 100) / CType(calPremioTotal.Value, Single))
+                            wn_valor_marcador = (((wn_parcelacliente) * 100) / CType(calPremioTotal.Value, Single))
 
-                            wn_marcador = ((CType(calCA.Value, Single) * wn_valor_marcador) / 100)
+                            wn_marcador_ca = ((CType(calCA.Value, Single) * wn_valor_marcador) / 100)
                             wn_marcador_iof = ((CType(calIOF.Value, Single) * wn_valor_marcador) / 100)
-                            wn_marcador_adicional = ((CType(calAdicional.Value, Single)) * wn_valor_marcador) / 100
+                            wn_marcador_adicional = (CType(calAdicional.Value, Single) * wn_valor_marcador) / 100
 
                             ' With esgotamentodiferente "N" the additional stays in the base;
                             ' otherwise its share is also removed.
                             If wc_esgotamentodiferente = "N" Then
-                                wn_comissaoparcelaliquida = valor_da_parcela(wn_parcela + 1) - (wn_marcador + wn_marcador_iof)
+                                wn_comissaoparcelaliquida = valor_da_parcela(wn_parcela + 1) - (wn_marcador_ca + wn_marcador_iof)
                             Else
-                                wn_comissaoparcelaliquida = valor_da_parcela(wn_parcela + 1) - (wn_marcador + wn_marcador_iof + wn_marcador_adicional)
+                                wn_comissaoparcelaliquida = valor_da_parcela(wn_parcela + 1) - (wn_marcador_ca + wn_marcador_iof + wn_marcador_adicional)
                             End If
 
                             wn_comissaoparcelaliquida = (wn_comissaoparcelaliquida * wn_pliquida) / 100
@@ -460,7 +460,7 @@ Partial Public Class frmFinanceiroProposta
                 End With
             Case 2
                 Dim wn_total As Single
-                Dim wn_linha As Single
+                Dim wn_valor As Single
                 Dim wn_porcentagem As Single
                 'atualiza o percentual
                 If wn_linhadev(GridView1) = 0 Then
@@ -468,22 +468,22 @@ Partial Public Class frmFinanceiroProposta
                     DsetFinanceiroProposta.com_rateio.Rows(0)("valor") = 0
                 End If
                 wn_index = wn_linhadev(GridView1)
-                wn_linha = DsetFinanceiroProposta.com_rateio.Rows(wn_index)("valor")
+                wn_valor = DsetFinanceiroProposta.com_rateio.Rows(wn_index)("valor")
                 ' The cap and the percentage use the column total, which already includes the
                 ' edited value. Example: 30 out of a total of 200 gives 15%.
                 wn_total = CType(GridView1.Columns("valor").SummaryItem.SummaryValue, Single)
-                If wn_linha > wn_total Then
+                If wn_valor > wn_total Then
                     mensagem("Valor da comissão para o produtor não pode ser maior que o valor total de comissão.")
-                    wn_linha = wn_total
+                    wn_valor = wn_total
                 End If
                 If wn_total = 0 Then
                     wn_porcentagem = 0
                 Else
-                    wn_porcentagem = wn_linha * 100 / wn_total
+                    wn_porcentagem = wn_valor * 100 / wn_total
                 End If
                 DsetFinanceiroProposta.com_rateio.Rows(wn_index)("porcentagem") = wn_porcentagem
 
-                DsetFinanceiroProposta.com_rateio.Rows(wn_index)("valor") = wn_linha
+                DsetFinanceiroProposta.com_rateio.Rows(wn_index)("valor") = wn_valor
                 atualiza_percentual_rateio()
 
         End Select
@@ -583,7 +583,7 @@ Partial Public Class frmFinanceiroProposta
 
                 With .Rows(.Rows.Count - 1)
                     .Item("codprod") = wn_auxcodprodutor
-                    .Item("nome") = wn_auxnomeprodutor
+                    .Item("nome") = wc_auxnomeprodutor
                     .Item("porcentagem") = wn_auxcomissaoprodutor
                     ' New producers start at value 0; their percentage comes from the selected
                     ' producer.

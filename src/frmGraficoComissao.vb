@@ -34,7 +34,7 @@ Public Class frmGraficoComissao
 
     End Sub
 
-    Private Sub cmdFiltar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFiltrar.Click
+    Private Sub cmdFiltrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFiltrar.Click
 
         If Not consiste_filtro() Then
             Exit Sub
@@ -106,7 +106,7 @@ Public Class frmGraficoComissao
         End With
 
         If chkInicio.Checked Then
-            mcomando.Parameters("pinicio").Value = CDate(dteInicio.DateTime)
+            mcomando.Parameters("pinicio").Value = dteInicio.DateTime
         Else
             ' An unchecked bound is replaced by a far-off date so the same SQL serves both open
             ' and closed periods. Both literals are parsed with the current culture's date order,
@@ -115,7 +115,7 @@ Public Class frmGraficoComissao
         End If
 
         If chkFinal.Checked Then
-            mcomando.Parameters("pfinal").Value = CDate(dteFinal.DateTime)
+            mcomando.Parameters("pfinal").Value = dteFinal.DateTime
         Else
             mcomando.Parameters("pfinal").Value = CDate("31/12/2150")
         End If
@@ -142,7 +142,7 @@ Public Class frmGraficoComissao
             lc_total = lc_total + rw("VALORTOTAL")
 
             ' The row added here is read back as Rows(vloop), so DsGrafico.comissoes must be empty
-            ' when the loop starts. cmdFiltar_Click clears it first.
+            ' when the loop starts. cmdFiltrar_Click clears it first.
             DsGrafico.comissoes.Rows.Add()
 
             DsGrafico.comissoes.Rows(vloop)("descricao") = rw("NOMERAMO")
@@ -205,13 +205,13 @@ Public Class frmGraficoComissao
         End With
 
         If chkInicio.Checked Then
-            mcomando.Parameters("pinicio").Value = CDate(dteInicio.DateTime)
+            mcomando.Parameters("pinicio").Value = dteInicio.DateTime
         Else
             mcomando.Parameters("pinicio").Value = CDate("01/01/1850")
         End If
 
         If chkFinal.Checked Then
-            mcomando.Parameters("pfinal").Value = CDate(dteFinal.DateTime)
+            mcomando.Parameters("pfinal").Value = dteFinal.DateTime
         Else
             mcomando.Parameters("pfinal").Value = CDate("31/12/2150")
         End If
@@ -300,13 +300,13 @@ Public Class frmGraficoComissao
         End With
 
         If chkInicio.Checked Then
-            mcomando.Parameters("pinicio").Value = CDate(dteInicio.DateTime)
+            mcomando.Parameters("pinicio").Value = dteInicio.DateTime
         Else
             mcomando.Parameters("pinicio").Value = CDate("01/01/1850")
         End If
 
         If chkFinal.Checked Then
-            mcomando.Parameters("pfinal").Value = CDate(dteFinal.DateTime)
+            mcomando.Parameters("pfinal").Value = dteFinal.DateTime
         Else
             mcomando.Parameters("pfinal").Value = CDate("31/12/2150")
         End If
@@ -314,44 +314,44 @@ Public Class frmGraficoComissao
         '------------------------------------------------------------------------------
         '   SEGUNDA PARTE --> PRODUTOR RECEBENDO POR QUALQUER OUTRO RATEIO
         '------------------------------------------------------------------------------
-        Dim mcomando1 As Data.OleDb.OleDbCommand
+        Dim mcomandoextra As Data.OleDb.OleDbCommand
         '--------------------------------------------------------------------------------------------------------------------
         mfrom = "from com_parcelas inner join produtores " & _
                 "on com_parcelas.codprodextra=produtores.codprod"
         '------
-        mcomando1 = New Data.OleDb.OleDbCommand
-        mcomando1.Connection = cn
+        mcomandoextra = New Data.OleDb.OleDbCommand
+        mcomandoextra.Connection = cn
 
         If optReceber.Checked Then
             mwhere = "com_parcelas.status=0"
             ' When the apportionment is not equal, only installments marked as extra count here,
             ' and the whole value goes to the producer in codprodextra.
-            mcomando1.CommandText = "select produtores.codprod,produtores.nome,sum(com_parcelas.valor) as valortotal " & mfrom & _
+            mcomandoextra.CommandText = "select produtores.codprod,produtores.nome,sum(com_parcelas.valor) as valortotal " & mfrom & _
                                    " where rateioigual='N' and parcelaextra='S' and com_parcelas.data >= @pinicio and com_parcelas.data <= @pfinal and " & mwhere & _
                                    " group by produtores.codprod,produtores.nome"
         Else
             mwhere = "com_parcelas.status=1"
-            mcomando1.CommandText = "select produtores.codprod,produtores.nome,sum(com_parcelas.vlrecebido) as valortotal " & mfrom & _
+            mcomandoextra.CommandText = "select produtores.codprod,produtores.nome,sum(com_parcelas.vlrecebido) as valortotal " & mfrom & _
                                    " where rateioigual='N' and parcelaextra='S' and com_parcelas.dtrecebimento >= @pinicio and com_parcelas.dtrecebimento <= @pfinal and " & mwhere & _
                                    " group by produtores.codprod,produtores.nome"
         End If
 
 
-        With mcomando1.Parameters
+        With mcomandoextra.Parameters
             .Add("pinicio", Data.OleDb.OleDbType.Date)
             .Add("pfinal", Data.OleDb.OleDbType.Date)
         End With
 
         If chkInicio.Checked Then
-            mcomando1.Parameters("pinicio").Value = CDate(dteInicio.DateTime)
+            mcomandoextra.Parameters("pinicio").Value = dteInicio.DateTime
         Else
-            mcomando1.Parameters("pinicio").Value = CDate("01/01/1850")
+            mcomandoextra.Parameters("pinicio").Value = CDate("01/01/1850")
         End If
 
         If chkFinal.Checked Then
-            mcomando1.Parameters("pfinal").Value = CDate(dteFinal.DateTime)
+            mcomandoextra.Parameters("pfinal").Value = dteFinal.DateTime
         Else
-            mcomando1.Parameters("pfinal").Value = CDate("31/12/2150")
+            mcomandoextra.Parameters("pfinal").Value = CDate("31/12/2150")
         End If
 
         Call abrir_cn()
@@ -361,7 +361,7 @@ Public Class frmGraficoComissao
         mdata = New Data.OleDb.OleDbDataAdapter(mcomando)
         mdata.Fill(ds.Tables("comissoes"))
 
-        mdata = New Data.OleDb.OleDbDataAdapter(mcomando1)
+        mdata = New Data.OleDb.OleDbDataAdapter(mcomandoextra)
         mdata.Fill(ds.Tables("extras"))
 
         Call carrega_tabela_cm("parametros", "parametros", "nome", ds, "select nome from parametros")
@@ -468,13 +468,13 @@ Public Class frmGraficoComissao
         End With
 
         If chkInicio.Checked Then
-            mcomando.Parameters("pinicio").Value = CDate(dteInicio.DateTime)
+            mcomando.Parameters("pinicio").Value = dteInicio.DateTime
         Else
             mcomando.Parameters("pinicio").Value = CDate("01/01/1850")
         End If
 
         If chkFinal.Checked Then
-            mcomando.Parameters("pfinal").Value = CDate(dteFinal.DateTime)
+            mcomando.Parameters("pfinal").Value = dteFinal.DateTime
         Else
             mcomando.Parameters("pfinal").Value = CDate("31/12/2150")
         End If
@@ -599,7 +599,7 @@ Public Class frmGraficoComissao
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
         ' The help form is keyed by this form's Name, so renaming the form changes which help
         ' entry opens.
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 End Class

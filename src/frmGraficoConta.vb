@@ -3,7 +3,7 @@ Imports System.Data.OleDb
 Public Class frmGraficoConta
     Public ds As New DataSet
 
-    Private Sub frmGraficoGrupo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmGraficoConta_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.Size = New System.Drawing.Point(wn_widthform, wn_heightform)
         Me.CenterToParent()
@@ -281,7 +281,7 @@ Public Class frmGraficoConta
 
     End Sub
     Private Sub pctHelp_Click(sender As Object, e As EventArgs) Handles pctHelp.Click
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 End Class

@@ -100,9 +100,9 @@ Public Class frmGraficoProducao
         ' Column 0 is the description column, and its caption follows the chosen grouping.
         GridView2.Columns(0).Caption = "Ramo"
 
-        Dim sqlr, sqlr1, sqlr2 As Data.OleDb.OleDbCommand
+        Dim sqlr, sqlrpessoas, sqlrrefatura As Data.OleDb.OleDbCommand
         Dim dar As Data.OleDb.OleDbDataAdapter
-        Dim from1, where1, from2, where2 As String
+        Dim frompessoas, whereautore, fromrefatura, whereparcelas As String
 
         ' Inner joins leave out any proposal without a matching seg_pasta or ramos row.
         Dim from_pro As String = "from (seg_proposta inner join seg_pasta on seg_pasta.chavepasta=seg_proposta.chavepasta) inner join ramos on seg_pasta.codramo=ramos.codramo"
@@ -113,14 +113,14 @@ Public Class frmGraficoProducao
 
         ' The first query covers every line whose tiporamo is not 'P', summed by net premium, and
         ' leaves out proposals with zero premium.
-        where1 = "ramos.tiporamo<>'P' and premioliquido<>0"
+        whereautore = "ramos.tiporamo<>'P' and premioliquido<>0"
 
         ' Index 0 is "Data de Emissão" and filters on dtemissao. Any other index filters on
         ' dtiniciovig.
         If cmbData.SelectedIndex = 0 Then
-            sqlr.CommandText = "select ramos.codramo,ramos.nomeramo,sum(seg_proposta.premioliquido) as valortotal " & from_pro & " where seg_proposta.dtemissao >= @pinicio and seg_proposta.dtemissao <= @pfinal and " & where1 & " group by ramos.codramo,ramos.nomeramo"
+            sqlr.CommandText = "select ramos.codramo,ramos.nomeramo,sum(seg_proposta.premioliquido) as valortotal " & from_pro & " where seg_proposta.dtemissao >= @pinicio and seg_proposta.dtemissao <= @pfinal and " & whereautore & " group by ramos.codramo,ramos.nomeramo"
         Else
-            sqlr.CommandText = "select ramos.codramo,ramos.nomeramo,sum(seg_proposta.premioliquido) as valortotal " & from_pro & " where seg_proposta.dtiniciovig >= @pinicio and seg_proposta.dtiniciovig <= @pfinal and " & where1 & " group by ramos.codramo,ramos.nomeramo"
+            sqlr.CommandText = "select ramos.codramo,ramos.nomeramo,sum(seg_proposta.premioliquido) as valortotal " & from_pro & " where seg_proposta.dtiniciovig >= @pinicio and seg_proposta.dtiniciovig <= @pfinal and " & whereautore & " group by ramos.codramo,ramos.nomeramo"
         End If
         ' OleDb binds parameters by position, not by name, so pinicio must be added before pfinal
         ' to match the order in which @pinicio and @pfinal appear in the command text.
@@ -140,78 +140,78 @@ Public Class frmGraficoProducao
         End If
 
         ' The second query covers tiporamo 'P' through its installments, summing parcelacalculo.
-        sqlr1 = New Data.OleDb.OleDbCommand
-        sqlr1.Connection = cn
+        sqlrpessoas = New Data.OleDb.OleDbCommand
+        sqlrpessoas.Connection = cn
 
         ' Installments with status 2 are excluded. The first-installment restriction is appended
         ' only when chkPrimeiraParcela is checked.
-        where2 = "ramos.tiporamo='P' and seg_parcelas.status<>2"
+        whereparcelas = "ramos.tiporamo='P' and seg_parcelas.status<>2"
         If chkPrimeiraParcela.Checked = True Then
-            where2 = where2 & " and seg_parcelas.nparcela=1"
+            whereparcelas = whereparcelas & " and seg_parcelas.nparcela=1"
         End If
 
-        from1 = "from ((seg_parcelas inner join seg_proposta on seg_parcelas.chaveproposta=seg_proposta.chaveproposta) inner join seg_pasta on seg_pasta.chavepasta=seg_proposta.chavepasta) inner join ramos on seg_pasta.codramo=ramos.codramo"
+        frompessoas = "from ((seg_parcelas inner join seg_proposta on seg_parcelas.chaveproposta=seg_proposta.chaveproposta) inner join seg_pasta on seg_pasta.chavepasta=seg_proposta.chavepasta) inner join ramos on seg_pasta.codramo=ramos.codramo"
 
         ' chkDataPessoas switches only the two installment queries to each installment's due date.
         ' The first query always filters on the proposal date chosen in cmbData.
         If chkDataPessoas.Checked = True Then
-            sqlr1.CommandText = "select ramos.codramo,ramos.nomeramo,sum(seg_parcelas.parcelacalculo) as valortotal " & from1 & " where seg_parcelas.vencimento >= @pinicio and seg_parcelas.vencimento <= @pfinal and " & where2 & " group by ramos.codramo,ramos.nomeramo"
+            sqlrpessoas.CommandText = "select ramos.codramo,ramos.nomeramo,sum(seg_parcelas.parcelacalculo) as valortotal " & frompessoas & " where seg_parcelas.vencimento >= @pinicio and seg_parcelas.vencimento <= @pfinal and " & whereparcelas & " group by ramos.codramo,ramos.nomeramo"
         Else
             Select Case cmbData.SelectedIndex
                 Case Is = 0
-                    sqlr1.CommandText = "select ramos.codramo,ramos.nomeramo,sum(seg_parcelas.parcelacalculo) as valortotal " & from1 & " where seg_proposta.dtemissao >= @pinicio and seg_proposta.dtemissao <= @pfinal and " & where2 & " group by ramos.codramo,ramos.nomeramo"
+                    sqlrpessoas.CommandText = "select ramos.codramo,ramos.nomeramo,sum(seg_parcelas.parcelacalculo) as valortotal " & frompessoas & " where seg_proposta.dtemissao >= @pinicio and seg_proposta.dtemissao <= @pfinal and " & whereparcelas & " group by ramos.codramo,ramos.nomeramo"
                 Case Is = 1
-                    sqlr1.CommandText = "select ramos.codramo,ramos.nomeramo,sum(seg_parcelas.parcelacalculo) as valortotal " & from1 & " where seg_proposta.dtiniciovig >= @pinicio and seg_proposta.dtiniciovig <= @pfinal and " & where2 & " group by ramos.codramo,ramos.nomeramo"
+                    sqlrpessoas.CommandText = "select ramos.codramo,ramos.nomeramo,sum(seg_parcelas.parcelacalculo) as valortotal " & frompessoas & " where seg_proposta.dtiniciovig >= @pinicio and seg_proposta.dtiniciovig <= @pfinal and " & whereparcelas & " group by ramos.codramo,ramos.nomeramo"
             End Select
         End If
 
-        sqlr1.Parameters.Add("pinicio", OleDbType.Date)
-        sqlr1.Parameters.Add("pfinal", OleDbType.Date)
+        sqlrpessoas.Parameters.Add("pinicio", OleDbType.Date)
+        sqlrpessoas.Parameters.Add("pfinal", OleDbType.Date)
         If chkInicio.Checked Then
-            sqlr1.Parameters.Item("pinicio").Value = dteInicio.DateTime
+            sqlrpessoas.Parameters.Item("pinicio").Value = dteInicio.DateTime
         Else
-            sqlr1.Parameters.Item("pinicio").Value = CDate("01/01/1850")
+            sqlrpessoas.Parameters.Item("pinicio").Value = CDate("01/01/1850")
         End If
         If chkFinal.Checked Then
-            sqlr1.Parameters.Item("pfinal").Value = dteFinal.DateTime
+            sqlrpessoas.Parameters.Item("pfinal").Value = dteFinal.DateTime
         Else
-            sqlr1.Parameters.Item("pfinal").Value = CDate("31/12/2150")
+            sqlrpessoas.Parameters.Item("pfinal").Value = CDate("31/12/2150")
         End If
 
-        sqlr2 = New Data.OleDb.OleDbCommand
-        sqlr2.Connection = cn
+        sqlrrefatura = New Data.OleDb.OleDbCommand
+        sqlrrefatura.Connection = cn
 
-        ' premioliquido=0 mirrors premioliquido<>0 in where1. A proposal is therefore summed
+        ' premioliquido=0 mirrors premioliquido<>0 in whereautore. A proposal is therefore summed
         ' either by its net premium in the first query or by its installments here, never both.
-        where2 = "ramos.tiporamo='R' and seg_parcelas.status<>2 and premioliquido=0"
+        whereparcelas = "ramos.tiporamo='R' and seg_parcelas.status<>2 and premioliquido=0"
         If chkPrimeiraParcela.Checked = True Then
-            where2 = where2 & " and seg_parcelas.nparcela=1"
+            whereparcelas = whereparcelas & " and seg_parcelas.nparcela=1"
         End If
 
-        from2 = "from ((seg_parcelas inner join seg_proposta on seg_parcelas.chaveproposta=seg_proposta.chaveproposta) inner join seg_pasta on seg_pasta.chavepasta=seg_proposta.chavepasta) inner join ramos on seg_pasta.codramo=ramos.codramo"
+        fromrefatura = "from ((seg_parcelas inner join seg_proposta on seg_parcelas.chaveproposta=seg_proposta.chaveproposta) inner join seg_pasta on seg_pasta.chavepasta=seg_proposta.chavepasta) inner join ramos on seg_pasta.codramo=ramos.codramo"
 
         If chkDataPessoas.Checked = True Then
-            sqlr2.CommandText = "select ramos.codramo,ramos.nomeramo,sum(seg_parcelas.parcelacalculo) as valortotal " & from2 & " where seg_parcelas.vencimento >= @pinicio and seg_parcelas.vencimento <= @pfinal and " & where2 & " group by ramos.codramo,ramos.nomeramo"
+            sqlrrefatura.CommandText = "select ramos.codramo,ramos.nomeramo,sum(seg_parcelas.parcelacalculo) as valortotal " & fromrefatura & " where seg_parcelas.vencimento >= @pinicio and seg_parcelas.vencimento <= @pfinal and " & whereparcelas & " group by ramos.codramo,ramos.nomeramo"
         Else
             Select Case cmbData.SelectedIndex
                 Case Is = 0
-                    sqlr2.CommandText = "select ramos.codramo,ramos.nomeramo,sum(seg_parcelas.parcelacalculo) as valortotal " & from2 & " where seg_proposta.dtemissao >= @pinicio and seg_proposta.dtemissao <= @pfinal and " & where2 & " group by ramos.codramo,ramos.nomeramo"
+                    sqlrrefatura.CommandText = "select ramos.codramo,ramos.nomeramo,sum(seg_parcelas.parcelacalculo) as valortotal " & fromrefatura & " where seg_proposta.dtemissao >= @pinicio and seg_proposta.dtemissao <= @pfinal and " & whereparcelas & " group by ramos.codramo,ramos.nomeramo"
                 Case Is = 1
-                    sqlr2.CommandText = "select ramos.codramo,ramos.nomeramo,sum(seg_parcelas.parcelacalculo) as valortotal " & from2 & " where seg_proposta.dtiniciovig >= @pinicio and seg_proposta.dtiniciovig <= @pfinal and " & where2 & " group by ramos.codramo,ramos.nomeramo"
+                    sqlrrefatura.CommandText = "select ramos.codramo,ramos.nomeramo,sum(seg_parcelas.parcelacalculo) as valortotal " & fromrefatura & " where seg_proposta.dtiniciovig >= @pinicio and seg_proposta.dtiniciovig <= @pfinal and " & whereparcelas & " group by ramos.codramo,ramos.nomeramo"
             End Select
         End If
 
-        sqlr2.Parameters.Add("pinicio", OleDbType.Date)
-        sqlr2.Parameters.Add("pfinal", OleDbType.Date)
+        sqlrrefatura.Parameters.Add("pinicio", OleDbType.Date)
+        sqlrrefatura.Parameters.Add("pfinal", OleDbType.Date)
         If chkInicio.Checked Then
-            sqlr2.Parameters.Item("pinicio").Value = dteInicio.DateTime
+            sqlrrefatura.Parameters.Item("pinicio").Value = dteInicio.DateTime
         Else
-            sqlr2.Parameters.Item("pinicio").Value = CDate("01/01/1850")
+            sqlrrefatura.Parameters.Item("pinicio").Value = CDate("01/01/1850")
         End If
         If chkFinal.Checked Then
-            sqlr2.Parameters.Item("pfinal").Value = dteFinal.DateTime
+            sqlrrefatura.Parameters.Item("pfinal").Value = dteFinal.DateTime
         Else
-            sqlr2.Parameters.Item("pfinal").Value = CDate("31/12/2150")
+            sqlrrefatura.Parameters.Item("pfinal").Value = CDate("31/12/2150")
         End If
         ' The three commands share cn. It is opened once for all fills and closed before the
         ' in-memory merge.
@@ -221,97 +221,97 @@ Public Class frmGraficoProducao
         dar = New OleDbDataAdapter(sqlr)
         'Preeche Tabela vinda do SIC e salva no DataSet
         dar.Fill(ds.Tables("autore"))
-        dar = New OleDbDataAdapter(sqlr1)
+        dar = New OleDbDataAdapter(sqlrpessoas)
         dar.Fill(ds.Tables("pessoas"))
-        dar = New OleDbDataAdapter(sqlr2)
+        dar = New OleDbDataAdapter(sqlrrefatura)
         dar.Fill(ds.Tables("refatura"))
         ' parametros is loaded here and in the other filtra_ functions. The print header reads
         ' its first row and loads the table itself when no filter has run yet.
         carrega_tabela_cm("parametros", "parametros", "nome", ds, "select nome from parametros")
         cn.Close()
 
-        Dim t8 As Integer
-        Dim tlinha8 As DataRow
-        Dim linhapos8 As Integer
-        Dim mudou8 As Boolean
+        Dim tpessoas As Integer
+        Dim tlinhapessoas As DataRow
+        Dim linhapospessoas As Integer
+        Dim mudoupessoas As Boolean
 
-        Dim t9 As Integer
-        Dim tlinha9 As DataRow
-        Dim linhapos9 As Integer
-        Dim mudou9 As Boolean
+        Dim trefatura As Integer
+        Dim tlinharefatura As DataRow
+        Dim linhaposrefatura As Integer
+        Dim mudourefatura As Boolean
 
-        Dim percentual As Single
+        Dim totalgeral As Single
 
-        percentual = 0
+        totalgeral = 0
         ' Merges the installment totals into autore by codramo, so each line appears only once in
         ' the chart. A key already in autore adds to its VALORTOTAL, and a missing key gets a new
         ' row. DataTable column names are matched case-insensitively, so VALORTOTAL and valortotal
         ' address the same column.
-        For t8 = 0 To ds.Tables("pessoas").Rows.Count - 1
-            tlinha8 = ds.Tables("pessoas").Rows(t8)
-            mudou8 = False
-            For linhapos8 = 0 To ds.Tables("autore").Rows.Count - 1
-                If tlinha8("codramo") = ds.Tables("autore").Rows(linhapos8)("codramo") Then
-                    mudou8 = True
-                    ds.Tables("autore").Rows(linhapos8)("VALORTOTAL") = ds.Tables("autore").Rows(linhapos8)("VALORTOTAL") + tlinha8("VALORTOTAL")
+        For tpessoas = 0 To ds.Tables("pessoas").Rows.Count - 1
+            tlinhapessoas = ds.Tables("pessoas").Rows(tpessoas)
+            mudoupessoas = False
+            For linhapospessoas = 0 To ds.Tables("autore").Rows.Count - 1
+                If tlinhapessoas("codramo") = ds.Tables("autore").Rows(linhapospessoas)("codramo") Then
+                    mudoupessoas = True
+                    ds.Tables("autore").Rows(linhapospessoas)("VALORTOTAL") = ds.Tables("autore").Rows(linhapospessoas)("VALORTOTAL") + tlinhapessoas("VALORTOTAL")
                     Exit For
                 End If
             Next
-            If mudou8 = False Then
+            If mudoupessoas = False Then
                 ' Rows.Add() appends an empty row, so the new row is always the last one and is
                 ' filled through Count - 1.
                 ds.Tables("autore").Rows.Add()
-                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("codramo") = tlinha8("codramo")
-                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("NOMERAMO") = tlinha8("NOMERAMO")
-                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("valortotal") = tlinha8("valortotal")
+                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("codramo") = tlinhapessoas("codramo")
+                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("NOMERAMO") = tlinhapessoas("NOMERAMO")
+                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("valortotal") = tlinhapessoas("valortotal")
             End If
-            tlinha8 = Nothing
+            tlinhapessoas = Nothing
         Next
 
         ' Same merge for the refatura rows. They are added after pessoas, so a key new to both
         ' lists gets one row, not two.
-        For t9 = 0 To ds.Tables("refatura").Rows.Count - 1
-            tlinha9 = ds.Tables("refatura").Rows(t9)
-            mudou9 = False
-            For linhapos9 = 0 To ds.Tables("autore").Rows.Count - 1
-                If tlinha9("codramo") = ds.Tables("autore").Rows(linhapos9)("codramo") Then
-                    mudou9 = True
-                    ds.Tables("autore").Rows(linhapos9)("VALORTOTAL") = ds.Tables("autore").Rows(linhapos9)("VALORTOTAL") + tlinha9("VALORTOTAL")
+        For trefatura = 0 To ds.Tables("refatura").Rows.Count - 1
+            tlinharefatura = ds.Tables("refatura").Rows(trefatura)
+            mudourefatura = False
+            For linhaposrefatura = 0 To ds.Tables("autore").Rows.Count - 1
+                If tlinharefatura("codramo") = ds.Tables("autore").Rows(linhaposrefatura)("codramo") Then
+                    mudourefatura = True
+                    ds.Tables("autore").Rows(linhaposrefatura)("VALORTOTAL") = ds.Tables("autore").Rows(linhaposrefatura)("VALORTOTAL") + tlinharefatura("VALORTOTAL")
                     Exit For
                 End If
             Next
-            If mudou9 = False Then
+            If mudourefatura = False Then
                 ds.Tables("autore").Rows.Add()
-                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("codramo") = tlinha9("codramo")
-                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("NOMERAMO") = tlinha9("NOMERAMO")
-                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("valortotal") = tlinha9("valortotal")
+                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("codramo") = tlinharefatura("codramo")
+                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("NOMERAMO") = tlinharefatura("NOMERAMO")
+                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("valortotal") = tlinharefatura("valortotal")
             End If
-            tlinha9 = Nothing
+            tlinharefatura = Nothing
         Next
 
-        Dim t10 As Integer
-        Dim tlinha10 As DataRow
+        Dim tautore As Integer
+        Dim tlinhaautore As DataRow
         ' Copies the merged totals into comissoes, the table both the grid and the pie are bound
         ' to.
-        For t10 = 0 To ds.Tables("autore").Rows.Count - 1
-            tlinha10 = ds.Tables("autore").Rows(t10)
-            ' percentual collects the grand total. Every percentage needs the complete total, so
+        For tautore = 0 To ds.Tables("autore").Rows.Count - 1
+            tlinhaautore = ds.Tables("autore").Rows(tautore)
+            ' totalgeral collects the grand total. Every percentage needs the complete total, so
             ' they are computed in a second pass below.
-            percentual = percentual + tlinha10("VALORTOTAL")
-            ' Rows(t10) is the row just added. This holds only because comissoes is empty when the
+            totalgeral = totalgeral + tlinhaautore("VALORTOTAL")
+            ' Rows(tautore) is the row just added. This holds only because comissoes is empty when the
             ' loop starts and rows are appended in order.
             DsGrafico.comissoes.Rows.Add()
-            DsGrafico.comissoes.Rows(t10).Item("descricao") = tlinha10("NOMERAMO")
-            DsGrafico.comissoes.Rows(t10).Item("descricaogrid") = tlinha10("NOMERAMO")
-            DsGrafico.comissoes.Rows(t10).Item("valor") = tlinha10("VALORTOTAL")
-            tlinha10 = Nothing
+            DsGrafico.comissoes.Rows(tautore).Item("descricao") = tlinhaautore("NOMERAMO")
+            DsGrafico.comissoes.Rows(tautore).Item("descricaogrid") = tlinhaautore("NOMERAMO")
+            DsGrafico.comissoes.Rows(tautore).Item("valor") = tlinhaautore("VALORTOTAL")
+            tlinhaautore = Nothing
         Next
 
         Dim t As Integer
         For t = 0 To DsGrafico.comissoes.Rows.Count - 1
             ' Example: values 300 and 100 give a total of 400, so the rows get 75 and 25. Each
             ' value is rounded to two places, so the column need not add up to exactly 100.
-            DsGrafico.comissoes.Rows(t).Item("PERCENTUAL") = Math.Round(DsGrafico.comissoes.Rows(t).Item("valor") * 100 / percentual, 2)
+            DsGrafico.comissoes.Rows(t).Item("PERCENTUAL") = Math.Round(DsGrafico.comissoes.Rows(t).Item("valor") * 100 / totalgeral, 2)
             ' descricao is the chart's argument field, so it gets the percentage and value
             ' appended for the pie labels. descricaogrid keeps the plain name for the grid. For
             ' 300 at 75 % the label reads "name = 75 % = 300,00" or "300.00", depending on the
@@ -330,9 +330,9 @@ Public Class frmGraficoProducao
     Public Function filtra_seguradora()
         GridView2.Columns(0).Caption = "Seguradora"
 
-        Dim sqlr, sqlr1, sqlr2 As Data.OleDb.OleDbCommand
+        Dim sqlr, sqlrpessoas, sqlrrefatura As Data.OleDb.OleDbCommand
         Dim dar As Data.OleDb.OleDbDataAdapter
-        Dim from1, where1, from2, where2 As String
+        Dim frompessoas, whereautore, fromrefatura, whereparcelas As String
 
         ' The extra inner join leaves out proposals whose codseg has no seguradoras row.
         Dim from_pro As String = "from ((seg_proposta inner join seg_pasta on seg_pasta.chavepasta=seg_proposta.chavepasta) inner join ramos on seg_pasta.codramo=ramos.codramo) inner join seguradoras on seg_proposta.codseg=seguradoras.codseg"
@@ -341,12 +341,12 @@ Public Class frmGraficoProducao
         sqlr = New Data.OleDb.OleDbCommand
         sqlr.Connection = cn
 
-        where1 = "ramos.tiporamo<>'P' and premioliquido<>0"
+        whereautore = "ramos.tiporamo<>'P' and premioliquido<>0"
 
         If cmbData.SelectedIndex = 0 Then
-            sqlr.CommandText = "select seguradoras.codseg,seguradoras.descricao,sum(seg_proposta.premioliquido) as valortotal " & from_pro & " where seg_proposta.dtemissao >= @pinicio and seg_proposta.dtemissao <= @pfinal and " & where1 & " group by seguradoras.codseg,seguradoras.descricao"
+            sqlr.CommandText = "select seguradoras.codseg,seguradoras.descricao,sum(seg_proposta.premioliquido) as valortotal " & from_pro & " where seg_proposta.dtemissao >= @pinicio and seg_proposta.dtemissao <= @pfinal and " & whereautore & " group by seguradoras.codseg,seguradoras.descricao"
         Else
-            sqlr.CommandText = "select seguradoras.codseg,seguradoras.descricao,sum(seg_proposta.premioliquido) as valortotal " & from_pro & " where seg_proposta.dtiniciovig >= @pinicio and seg_proposta.dtiniciovig <= @pfinal and " & where1 & " group by seguradoras.codseg,seguradoras.descricao"
+            sqlr.CommandText = "select seguradoras.codseg,seguradoras.descricao,sum(seg_proposta.premioliquido) as valortotal " & from_pro & " where seg_proposta.dtiniciovig >= @pinicio and seg_proposta.dtiniciovig <= @pfinal and " & whereautore & " group by seguradoras.codseg,seguradoras.descricao"
         End If
         sqlr.Parameters.Add("pinicio", OleDbType.Date)
         sqlr.Parameters.Add("pfinal", OleDbType.Date)
@@ -361,72 +361,72 @@ Public Class frmGraficoProducao
             sqlr.Parameters.Item("pfinal").Value = CDate("31/12/2150")
         End If
 
-        sqlr1 = New Data.OleDb.OleDbCommand
-        sqlr1.Connection = cn
+        sqlrpessoas = New Data.OleDb.OleDbCommand
+        sqlrpessoas.Connection = cn
 
-        where2 = "ramos.tiporamo='P' and seg_parcelas.status<>2"
+        whereparcelas = "ramos.tiporamo='P' and seg_parcelas.status<>2"
         If chkPrimeiraParcela.Checked = True Then
-            where2 = where2 & " and seg_parcelas.nparcela=1"
+            whereparcelas = whereparcelas & " and seg_parcelas.nparcela=1"
         End If
 
-        from1 = "from (((seg_parcelas inner join seg_proposta on seg_parcelas.chaveproposta=seg_proposta.chaveproposta) inner join seg_pasta on seg_pasta.chavepasta=seg_proposta.chavepasta) inner join ramos on seg_pasta.codramo=ramos.codramo) inner join seguradoras on seg_proposta.codseg=seguradoras.codseg"
+        frompessoas = "from (((seg_parcelas inner join seg_proposta on seg_parcelas.chaveproposta=seg_proposta.chaveproposta) inner join seg_pasta on seg_pasta.chavepasta=seg_proposta.chavepasta) inner join ramos on seg_pasta.codramo=ramos.codramo) inner join seguradoras on seg_proposta.codseg=seguradoras.codseg"
 
         If chkDataPessoas.Checked = True Then
-            sqlr1.CommandText = "select seguradoras.codseg,seguradoras.descricao,sum(seg_parcelas.parcelacalculo) as valortotal " & from1 & " where seg_parcelas.vencimento >= @pinicio and seg_parcelas.vencimento <= @pfinal and " & where2 & " group by seguradoras.codseg,seguradoras.descricao"
+            sqlrpessoas.CommandText = "select seguradoras.codseg,seguradoras.descricao,sum(seg_parcelas.parcelacalculo) as valortotal " & frompessoas & " where seg_parcelas.vencimento >= @pinicio and seg_parcelas.vencimento <= @pfinal and " & whereparcelas & " group by seguradoras.codseg,seguradoras.descricao"
         Else
             Select Case cmbData.SelectedIndex
                 Case Is = 0
-                    sqlr1.CommandText = "select seguradoras.codseg,seguradoras.descricao,sum(seg_parcelas.parcelacalculo) as valortotal " & from1 & " where seg_proposta.dtemissao >= @pinicio and seg_proposta.dtemissao <= @pfinal and " & where2 & " group by seguradoras.codseg,seguradoras.descricao"
+                    sqlrpessoas.CommandText = "select seguradoras.codseg,seguradoras.descricao,sum(seg_parcelas.parcelacalculo) as valortotal " & frompessoas & " where seg_proposta.dtemissao >= @pinicio and seg_proposta.dtemissao <= @pfinal and " & whereparcelas & " group by seguradoras.codseg,seguradoras.descricao"
                 Case Is = 1
-                    sqlr1.CommandText = "select seguradoras.codseg,seguradoras.descricao,sum(seg_parcelas.parcelacalculo) as valortotal " & from1 & " where seg_proposta.dtiniciovig >= @pinicio and seg_proposta.dtiniciovig <= @pfinal and " & where2 & " group by seguradoras.codseg,seguradoras.descricao"
+                    sqlrpessoas.CommandText = "select seguradoras.codseg,seguradoras.descricao,sum(seg_parcelas.parcelacalculo) as valortotal " & frompessoas & " where seg_proposta.dtiniciovig >= @pinicio and seg_proposta.dtiniciovig <= @pfinal and " & whereparcelas & " group by seguradoras.codseg,seguradoras.descricao"
             End Select
         End If
 
-        sqlr1.Parameters.Add("pinicio", OleDbType.Date)
-        sqlr1.Parameters.Add("pfinal", OleDbType.Date)
+        sqlrpessoas.Parameters.Add("pinicio", OleDbType.Date)
+        sqlrpessoas.Parameters.Add("pfinal", OleDbType.Date)
         If chkInicio.Checked Then
-            sqlr1.Parameters.Item("pinicio").Value = dteInicio.DateTime
+            sqlrpessoas.Parameters.Item("pinicio").Value = dteInicio.DateTime
         Else
-            sqlr1.Parameters.Item("pinicio").Value = CDate("01/01/1850")
+            sqlrpessoas.Parameters.Item("pinicio").Value = CDate("01/01/1850")
         End If
         If chkFinal.Checked Then
-            sqlr1.Parameters.Item("pfinal").Value = dteFinal.DateTime
+            sqlrpessoas.Parameters.Item("pfinal").Value = dteFinal.DateTime
         Else
-            sqlr1.Parameters.Item("pfinal").Value = CDate("31/12/2150")
+            sqlrpessoas.Parameters.Item("pfinal").Value = CDate("31/12/2150")
         End If
 
-        sqlr2 = New Data.OleDb.OleDbCommand
-        sqlr2.Connection = cn
+        sqlrrefatura = New Data.OleDb.OleDbCommand
+        sqlrrefatura.Connection = cn
 
-        where2 = "ramos.tiporamo='R' and seg_parcelas.status<>2 and premioliquido=0"
+        whereparcelas = "ramos.tiporamo='R' and seg_parcelas.status<>2 and premioliquido=0"
         If chkPrimeiraParcela.Checked = True Then
-            where2 = where2 & " and seg_parcelas.nparcela=1"
+            whereparcelas = whereparcelas & " and seg_parcelas.nparcela=1"
         End If
 
-        from2 = "from (((seg_parcelas inner join seg_proposta on seg_parcelas.chaveproposta=seg_proposta.chaveproposta) inner join seg_pasta on seg_pasta.chavepasta=seg_proposta.chavepasta) inner join ramos on seg_pasta.codramo=ramos.codramo) inner join seguradoras on seg_proposta.codseg=seguradoras.codseg"
+        fromrefatura = "from (((seg_parcelas inner join seg_proposta on seg_parcelas.chaveproposta=seg_proposta.chaveproposta) inner join seg_pasta on seg_pasta.chavepasta=seg_proposta.chavepasta) inner join ramos on seg_pasta.codramo=ramos.codramo) inner join seguradoras on seg_proposta.codseg=seguradoras.codseg"
 
         If chkDataPessoas.Checked = True Then
-            sqlr2.CommandText = "select seguradoras.codseg,seguradoras.descricao,sum(seg_parcelas.parcelacalculo) as valortotal " & from2 & " where seg_parcelas.vencimento >= @pinicio and seg_parcelas.vencimento <= @pfinal and " & where2 & " group by seguradoras.codseg,seguradoras.descricao"
+            sqlrrefatura.CommandText = "select seguradoras.codseg,seguradoras.descricao,sum(seg_parcelas.parcelacalculo) as valortotal " & fromrefatura & " where seg_parcelas.vencimento >= @pinicio and seg_parcelas.vencimento <= @pfinal and " & whereparcelas & " group by seguradoras.codseg,seguradoras.descricao"
         Else
             Select Case cmbData.SelectedIndex
                 Case Is = 0
-                    sqlr2.CommandText = "select seguradoras.codseg,seguradoras.descricao,sum(seg_parcelas.parcelacalculo) as valortotal " & from2 & " where seg_proposta.dtemissao >= @pinicio and seg_proposta.dtemissao <= @pfinal and " & where2 & " group by seguradoras.codseg,seguradoras.descricao"
+                    sqlrrefatura.CommandText = "select seguradoras.codseg,seguradoras.descricao,sum(seg_parcelas.parcelacalculo) as valortotal " & fromrefatura & " where seg_proposta.dtemissao >= @pinicio and seg_proposta.dtemissao <= @pfinal and " & whereparcelas & " group by seguradoras.codseg,seguradoras.descricao"
                 Case Is = 1
-                    sqlr2.CommandText = "select seguradoras.codseg,seguradoras.descricao,sum(seg_parcelas.parcelacalculo) as valortotal " & from2 & " where seg_proposta.dtiniciovig >= @pinicio and seg_proposta.dtiniciovig <= @pfinal and " & where2 & " group by seguradoras.codseg,seguradoras.descricao"
+                    sqlrrefatura.CommandText = "select seguradoras.codseg,seguradoras.descricao,sum(seg_parcelas.parcelacalculo) as valortotal " & fromrefatura & " where seg_proposta.dtiniciovig >= @pinicio and seg_proposta.dtiniciovig <= @pfinal and " & whereparcelas & " group by seguradoras.codseg,seguradoras.descricao"
             End Select
         End If
 
-        sqlr2.Parameters.Add("pinicio", OleDbType.Date)
-        sqlr2.Parameters.Add("pfinal", OleDbType.Date)
+        sqlrrefatura.Parameters.Add("pinicio", OleDbType.Date)
+        sqlrrefatura.Parameters.Add("pfinal", OleDbType.Date)
         If chkInicio.Checked Then
-            sqlr2.Parameters.Item("pinicio").Value = dteInicio.DateTime
+            sqlrrefatura.Parameters.Item("pinicio").Value = dteInicio.DateTime
         Else
-            sqlr2.Parameters.Item("pinicio").Value = CDate("01/01/1850")
+            sqlrrefatura.Parameters.Item("pinicio").Value = CDate("01/01/1850")
         End If
         If chkFinal.Checked Then
-            sqlr2.Parameters.Item("pfinal").Value = dteFinal.DateTime
+            sqlrrefatura.Parameters.Item("pfinal").Value = dteFinal.DateTime
         Else
-            sqlr2.Parameters.Item("pfinal").Value = CDate("31/12/2150")
+            sqlrrefatura.Parameters.Item("pfinal").Value = CDate("31/12/2150")
         End If
         abrir_cn()
 
@@ -434,81 +434,81 @@ Public Class frmGraficoProducao
         dar = New OleDbDataAdapter(sqlr)
         'Preeche Tabela vinda do SIC e salva no DataSet
         dar.Fill(ds.Tables("autore"))
-        dar = New OleDbDataAdapter(sqlr1)
+        dar = New OleDbDataAdapter(sqlrpessoas)
         dar.Fill(ds.Tables("pessoas"))
-        dar = New OleDbDataAdapter(sqlr2)
+        dar = New OleDbDataAdapter(sqlrrefatura)
         dar.Fill(ds.Tables("refatura"))
         carrega_tabela_cm("parametros", "parametros", "nome", ds, "select nome from parametros")
         cn.Close()
 
-        Dim t8 As Integer
-        Dim tlinha8 As DataRow
-        Dim linhapos8 As Integer
-        Dim mudou8 As Boolean
+        Dim tpessoas As Integer
+        Dim tlinhapessoas As DataRow
+        Dim linhapospessoas As Integer
+        Dim mudoupessoas As Boolean
 
-        Dim t9 As Integer
-        Dim tlinha9 As DataRow
-        Dim linhapos9 As Integer
-        Dim mudou9 As Boolean
+        Dim trefatura As Integer
+        Dim tlinharefatura As DataRow
+        Dim linhaposrefatura As Integer
+        Dim mudourefatura As Boolean
 
-        Dim percentual As Single
+        Dim totalgeral As Single
 
-        percentual = 0
-        For t8 = 0 To ds.Tables("pessoas").Rows.Count - 1
-            tlinha8 = ds.Tables("pessoas").Rows(t8)
-            mudou8 = False
-            For linhapos8 = 0 To ds.Tables("autore").Rows.Count - 1
+        totalgeral = 0
+        For tpessoas = 0 To ds.Tables("pessoas").Rows.Count - 1
+            tlinhapessoas = ds.Tables("pessoas").Rows(tpessoas)
+            mudoupessoas = False
+            For linhapospessoas = 0 To ds.Tables("autore").Rows.Count - 1
                 ' Rows are matched on codseg. A match adds to the existing total, and otherwise
                 ' the insurer is appended.
-                If tlinha8("codseg") = ds.Tables("autore").Rows(linhapos8)("codseg") Then
-                    mudou8 = True
-                    ds.Tables("autore").Rows(linhapos8)("VALORTOTAL") = ds.Tables("autore").Rows(linhapos8)("VALORTOTAL") + tlinha8("VALORTOTAL")
+                If tlinhapessoas("codseg") = ds.Tables("autore").Rows(linhapospessoas)("codseg") Then
+                    mudoupessoas = True
+                    ds.Tables("autore").Rows(linhapospessoas)("VALORTOTAL") = ds.Tables("autore").Rows(linhapospessoas)("VALORTOTAL") + tlinhapessoas("VALORTOTAL")
                     Exit For
                 End If
             Next
-            If mudou8 = False Then
+            If mudoupessoas = False Then
                 ds.Tables("autore").Rows.Add()
-                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("codseg") = tlinha8("codseg")
-                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("descricao") = tlinha8("descricao")
-                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("valortotal") = tlinha8("valortotal")
+                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("codseg") = tlinhapessoas("codseg")
+                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("descricao") = tlinhapessoas("descricao")
+                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("valortotal") = tlinhapessoas("valortotal")
             End If
-            tlinha8 = Nothing
+            tlinhapessoas = Nothing
         Next
 
-        For t9 = 0 To ds.Tables("refatura").Rows.Count - 1
-            tlinha9 = ds.Tables("refatura").Rows(t9)
-            mudou9 = False
-            For linhapos9 = 0 To ds.Tables("autore").Rows.Count - 1
-                If tlinha9("codseg") = ds.Tables("autore").Rows(linhapos9)("codseg") Then
-                    mudou9 = True
-                    ds.Tables("autore").Rows(linhapos9)("VALORTOTAL") = ds.Tables("autore").Rows(linhapos9)("VALORTOTAL") + tlinha9("VALORTOTAL")
+        For trefatura = 0 To ds.Tables("refatura").Rows.Count - 1
+            tlinharefatura = ds.Tables("refatura").Rows(trefatura)
+            mudourefatura = False
+            For linhaposrefatura = 0 To ds.Tables("autore").Rows.Count - 1
+                If tlinharefatura("codseg") = ds.Tables("autore").Rows(linhaposrefatura)("codseg") Then
+                    mudourefatura = True
+                    ds.Tables("autore").Rows(linhaposrefatura)("VALORTOTAL") = ds.Tables("autore").Rows(linhaposrefatura)("VALORTOTAL") + tlinharefatura("VALORTOTAL")
                     Exit For
                 End If
             Next
-            If mudou9 = False Then
+            If mudourefatura = False Then
                 ds.Tables("autore").Rows.Add()
-                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("codseg") = tlinha9("codseg")
-                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("descricao") = tlinha9("descricao")
-                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("valortotal") = tlinha9("valortotal")
+                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("codseg") = tlinharefatura("codseg")
+                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("descricao") = tlinharefatura("descricao")
+                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("valortotal") = tlinharefatura("valortotal")
             End If
-            tlinha9 = Nothing
+            tlinharefatura = Nothing
         Next
 
-        Dim t10 As Integer
-        Dim tlinha10 As DataRow
-        For t10 = 0 To ds.Tables("autore").Rows.Count - 1
-            tlinha10 = ds.Tables("autore").Rows(t10)
-            percentual = percentual + tlinha10("VALORTOTAL")
+        Dim tautore As Integer
+        Dim tlinhaautore As DataRow
+        For tautore = 0 To ds.Tables("autore").Rows.Count - 1
+            tlinhaautore = ds.Tables("autore").Rows(tautore)
+            totalgeral = totalgeral + tlinhaautore("VALORTOTAL")
             DsGrafico.comissoes.Rows.Add()
-            DsGrafico.comissoes.Rows(t10).Item("descricao") = tlinha10("descricao")
-            DsGrafico.comissoes.Rows(t10).Item("descricaogrid") = tlinha10("descricao")
-            DsGrafico.comissoes.Rows(t10).Item("valor") = tlinha10("VALORTOTAL")
-            tlinha10 = Nothing
+            DsGrafico.comissoes.Rows(tautore).Item("descricao") = tlinhaautore("descricao")
+            DsGrafico.comissoes.Rows(tautore).Item("descricaogrid") = tlinhaautore("descricao")
+            DsGrafico.comissoes.Rows(tautore).Item("valor") = tlinhaautore("VALORTOTAL")
+            tlinhaautore = Nothing
         Next
 
         Dim t As Integer
         For t = 0 To DsGrafico.comissoes.Rows.Count - 1
-            DsGrafico.comissoes.Rows(t).Item("PERCENTUAL") = Math.Round(DsGrafico.comissoes.Rows(t).Item("valor") * 100 / percentual, 2)
+            DsGrafico.comissoes.Rows(t).Item("PERCENTUAL") = Math.Round(DsGrafico.comissoes.Rows(t).Item("valor") * 100 / totalgeral, 2)
             DsGrafico.comissoes.Rows(t).Item("descricao") = DsGrafico.comissoes.Rows(t).Item("descricao") & " = " & DsGrafico.comissoes.Rows(t).Item("PERCENTUAL") & " % = " & Format(DsGrafico.comissoes.Rows(t).Item("valor"), "###,###,##0.00")
         Next
         Return True
@@ -522,9 +522,9 @@ Public Class frmGraficoProducao
     Public Function filtra_produtor()
         GridView2.Columns(0).Caption = "Produtor"
 
-        Dim sqlr, sqlr1, sqlr2 As Data.OleDb.OleDbCommand
+        Dim sqlr, sqlrpessoas, sqlrrefatura As Data.OleDb.OleDbCommand
         Dim dar As Data.OleDb.OleDbDataAdapter
-        Dim from1, where1, from2, where2 As String
+        Dim frompessoas, whereautore, fromrefatura, whereparcelas As String
 
         ' Proposals whose codprod has no produtores row are not counted in this grouping.
         Dim from_pro As String = "from ((seg_proposta inner join seg_pasta on seg_pasta.chavepasta=seg_proposta.chavepasta) inner join ramos on seg_pasta.codramo=ramos.codramo) inner join produtores on seg_proposta.codprod=produtores.codprod"
@@ -533,12 +533,12 @@ Public Class frmGraficoProducao
         sqlr = New Data.OleDb.OleDbCommand
         sqlr.Connection = cn
 
-        where1 = "ramos.tiporamo<>'P' and premioliquido<>0"
+        whereautore = "ramos.tiporamo<>'P' and premioliquido<>0"
 
         If cmbData.SelectedIndex = 0 Then
-            sqlr.CommandText = "select produtores.codprod,produtores.nome,sum(seg_proposta.premioliquido) as valortotal " & from_pro & " where seg_proposta.dtemissao >= @pinicio and seg_proposta.dtemissao <= @pfinal and " & where1 & " group by produtores.codprod,produtores.nome"
+            sqlr.CommandText = "select produtores.codprod,produtores.nome,sum(seg_proposta.premioliquido) as valortotal " & from_pro & " where seg_proposta.dtemissao >= @pinicio and seg_proposta.dtemissao <= @pfinal and " & whereautore & " group by produtores.codprod,produtores.nome"
         Else
-            sqlr.CommandText = "select produtores.codprod,produtores.nome,sum(seg_proposta.premioliquido) as valortotal " & from_pro & " where seg_proposta.dtiniciovig >= @pinicio and seg_proposta.dtiniciovig <= @pfinal and " & where1 & " group by produtores.codprod,produtores.nome"
+            sqlr.CommandText = "select produtores.codprod,produtores.nome,sum(seg_proposta.premioliquido) as valortotal " & from_pro & " where seg_proposta.dtiniciovig >= @pinicio and seg_proposta.dtiniciovig <= @pfinal and " & whereautore & " group by produtores.codprod,produtores.nome"
         End If
         sqlr.Parameters.Add("pinicio", OleDbType.Date)
         sqlr.Parameters.Add("pfinal", OleDbType.Date)
@@ -553,72 +553,72 @@ Public Class frmGraficoProducao
             sqlr.Parameters.Item("pfinal").Value = CDate("31/12/2150")
         End If
 
-        sqlr1 = New Data.OleDb.OleDbCommand
-        sqlr1.Connection = cn
+        sqlrpessoas = New Data.OleDb.OleDbCommand
+        sqlrpessoas.Connection = cn
 
-        where2 = "ramos.tiporamo='P' and seg_parcelas.status<>2"
+        whereparcelas = "ramos.tiporamo='P' and seg_parcelas.status<>2"
         If chkPrimeiraParcela.Checked = True Then
-            where2 = where2 & " and seg_parcelas.nparcela=1"
+            whereparcelas = whereparcelas & " and seg_parcelas.nparcela=1"
         End If
 
-        from1 = "from (((seg_parcelas inner join seg_proposta on seg_parcelas.chaveproposta=seg_proposta.chaveproposta) inner join seg_pasta on seg_pasta.chavepasta=seg_proposta.chavepasta) inner join ramos on seg_pasta.codramo=ramos.codramo) inner join produtores on seg_proposta.codprod=produtores.codprod"
+        frompessoas = "from (((seg_parcelas inner join seg_proposta on seg_parcelas.chaveproposta=seg_proposta.chaveproposta) inner join seg_pasta on seg_pasta.chavepasta=seg_proposta.chavepasta) inner join ramos on seg_pasta.codramo=ramos.codramo) inner join produtores on seg_proposta.codprod=produtores.codprod"
 
         If chkDataPessoas.Checked = True Then
-            sqlr1.CommandText = "select produtores.codprod,produtores.nome,sum(seg_parcelas.parcelacalculo) as valortotal " & from1 & " where seg_parcelas.vencimento >= @pinicio and seg_parcelas.vencimento <= @pfinal and " & where2 & " group by produtores.codprod,produtores.nome"
+            sqlrpessoas.CommandText = "select produtores.codprod,produtores.nome,sum(seg_parcelas.parcelacalculo) as valortotal " & frompessoas & " where seg_parcelas.vencimento >= @pinicio and seg_parcelas.vencimento <= @pfinal and " & whereparcelas & " group by produtores.codprod,produtores.nome"
         Else
             Select Case cmbData.SelectedIndex
                 Case Is = 0
-                    sqlr1.CommandText = "select produtores.codprod,produtores.nome,sum(seg_parcelas.parcelacalculo) as valortotal " & from1 & " where seg_proposta.dtemissao >= @pinicio and seg_proposta.dtemissao <= @pfinal and " & where2 & " group by produtores.codprod,produtores.nome"
+                    sqlrpessoas.CommandText = "select produtores.codprod,produtores.nome,sum(seg_parcelas.parcelacalculo) as valortotal " & frompessoas & " where seg_proposta.dtemissao >= @pinicio and seg_proposta.dtemissao <= @pfinal and " & whereparcelas & " group by produtores.codprod,produtores.nome"
                 Case Is = 1
-                    sqlr1.CommandText = "select produtores.codprod,produtores.nome,sum(seg_parcelas.parcelacalculo) as valortotal " & from1 & " where seg_proposta.dtiniciovig >= @pinicio and seg_proposta.dtiniciovig <= @pfinal and " & where2 & " group by produtores.codprod,produtores.nome"
+                    sqlrpessoas.CommandText = "select produtores.codprod,produtores.nome,sum(seg_parcelas.parcelacalculo) as valortotal " & frompessoas & " where seg_proposta.dtiniciovig >= @pinicio and seg_proposta.dtiniciovig <= @pfinal and " & whereparcelas & " group by produtores.codprod,produtores.nome"
             End Select
         End If
 
-        sqlr1.Parameters.Add("pinicio", OleDbType.Date)
-        sqlr1.Parameters.Add("pfinal", OleDbType.Date)
+        sqlrpessoas.Parameters.Add("pinicio", OleDbType.Date)
+        sqlrpessoas.Parameters.Add("pfinal", OleDbType.Date)
         If chkInicio.Checked Then
-            sqlr1.Parameters.Item("pinicio").Value = dteInicio.DateTime
+            sqlrpessoas.Parameters.Item("pinicio").Value = dteInicio.DateTime
         Else
-            sqlr1.Parameters.Item("pinicio").Value = CDate("01/01/1850")
+            sqlrpessoas.Parameters.Item("pinicio").Value = CDate("01/01/1850")
         End If
         If chkFinal.Checked Then
-            sqlr1.Parameters.Item("pfinal").Value = dteFinal.DateTime
+            sqlrpessoas.Parameters.Item("pfinal").Value = dteFinal.DateTime
         Else
-            sqlr1.Parameters.Item("pfinal").Value = CDate("31/12/2150")
+            sqlrpessoas.Parameters.Item("pfinal").Value = CDate("31/12/2150")
         End If
 
-        sqlr2 = New Data.OleDb.OleDbCommand
-        sqlr2.Connection = cn
+        sqlrrefatura = New Data.OleDb.OleDbCommand
+        sqlrrefatura.Connection = cn
 
-        where2 = "ramos.tiporamo='R' and seg_parcelas.status<>2 and premioliquido=0"
+        whereparcelas = "ramos.tiporamo='R' and seg_parcelas.status<>2 and premioliquido=0"
         If chkPrimeiraParcela.Checked = True Then
-            where2 = where2 & " and seg_parcelas.nparcela=1"
+            whereparcelas = whereparcelas & " and seg_parcelas.nparcela=1"
         End If
 
-        from2 = "from (((seg_parcelas inner join seg_proposta on seg_parcelas.chaveproposta=seg_proposta.chaveproposta) inner join seg_pasta on seg_pasta.chavepasta=seg_proposta.chavepasta) inner join ramos on seg_pasta.codramo=ramos.codramo) inner join produtores on seg_proposta.codprod=produtores.codprod"
+        fromrefatura = "from (((seg_parcelas inner join seg_proposta on seg_parcelas.chaveproposta=seg_proposta.chaveproposta) inner join seg_pasta on seg_pasta.chavepasta=seg_proposta.chavepasta) inner join ramos on seg_pasta.codramo=ramos.codramo) inner join produtores on seg_proposta.codprod=produtores.codprod"
 
         If chkDataPessoas.Checked = True Then
-            sqlr2.CommandText = "select produtores.codprod,produtores.nome,sum(seg_parcelas.parcelacalculo) as valortotal " & from2 & " where seg_parcelas.vencimento >= @pinicio and seg_parcelas.vencimento <= @pfinal and " & where2 & " group by produtores.codprod,produtores.nome"
+            sqlrrefatura.CommandText = "select produtores.codprod,produtores.nome,sum(seg_parcelas.parcelacalculo) as valortotal " & fromrefatura & " where seg_parcelas.vencimento >= @pinicio and seg_parcelas.vencimento <= @pfinal and " & whereparcelas & " group by produtores.codprod,produtores.nome"
         Else
             Select Case cmbData.SelectedIndex
                 Case Is = 0
-                    sqlr2.CommandText = "select produtores.codprod,produtores.nome,sum(seg_parcelas.parcelacalculo) as valortotal " & from2 & " where seg_proposta.dtemissao >= @pinicio and seg_proposta.dtemissao <= @pfinal and " & where2 & " group by produtores.codprod,produtores.nome"
+                    sqlrrefatura.CommandText = "select produtores.codprod,produtores.nome,sum(seg_parcelas.parcelacalculo) as valortotal " & fromrefatura & " where seg_proposta.dtemissao >= @pinicio and seg_proposta.dtemissao <= @pfinal and " & whereparcelas & " group by produtores.codprod,produtores.nome"
                 Case Is = 1
-                    sqlr2.CommandText = "select produtores.codprod,produtores.nome,sum(seg_parcelas.parcelacalculo) as valortotal " & from2 & " where seg_proposta.dtiniciovig >= @pinicio and seg_proposta.dtiniciovig <= @pfinal and " & where2 & " group by produtores.codprod,produtores.nome"
+                    sqlrrefatura.CommandText = "select produtores.codprod,produtores.nome,sum(seg_parcelas.parcelacalculo) as valortotal " & fromrefatura & " where seg_proposta.dtiniciovig >= @pinicio and seg_proposta.dtiniciovig <= @pfinal and " & whereparcelas & " group by produtores.codprod,produtores.nome"
             End Select
         End If
 
-        sqlr2.Parameters.Add("pinicio", OleDbType.Date)
-        sqlr2.Parameters.Add("pfinal", OleDbType.Date)
+        sqlrrefatura.Parameters.Add("pinicio", OleDbType.Date)
+        sqlrrefatura.Parameters.Add("pfinal", OleDbType.Date)
         If chkInicio.Checked Then
-            sqlr2.Parameters.Item("pinicio").Value = dteInicio.DateTime
+            sqlrrefatura.Parameters.Item("pinicio").Value = dteInicio.DateTime
         Else
-            sqlr2.Parameters.Item("pinicio").Value = CDate("01/01/1850")
+            sqlrrefatura.Parameters.Item("pinicio").Value = CDate("01/01/1850")
         End If
         If chkFinal.Checked Then
-            sqlr2.Parameters.Item("pfinal").Value = dteFinal.DateTime
+            sqlrrefatura.Parameters.Item("pfinal").Value = dteFinal.DateTime
         Else
-            sqlr2.Parameters.Item("pfinal").Value = CDate("31/12/2150")
+            sqlrrefatura.Parameters.Item("pfinal").Value = CDate("31/12/2150")
         End If
         abrir_cn()
 
@@ -626,79 +626,79 @@ Public Class frmGraficoProducao
         dar = New OleDbDataAdapter(sqlr)
         'Preeche Tabela vinda do SIC e salva no DataSet
         dar.Fill(ds.Tables("autore"))
-        dar = New OleDbDataAdapter(sqlr1)
+        dar = New OleDbDataAdapter(sqlrpessoas)
         dar.Fill(ds.Tables("pessoas"))
-        dar = New OleDbDataAdapter(sqlr2)
+        dar = New OleDbDataAdapter(sqlrrefatura)
         dar.Fill(ds.Tables("refatura"))
         carrega_tabela_cm("parametros", "parametros", "nome", ds, "select nome from parametros")
         cn.Close()
 
-        Dim t8 As Integer
-        Dim tlinha8 As DataRow
-        Dim linhapos8 As Integer
-        Dim mudou8 As Boolean
+        Dim tpessoas As Integer
+        Dim tlinhapessoas As DataRow
+        Dim linhapospessoas As Integer
+        Dim mudoupessoas As Boolean
 
-        Dim t9 As Integer
-        Dim tlinha9 As DataRow
-        Dim linhapos9 As Integer
-        Dim mudou9 As Boolean
+        Dim trefatura As Integer
+        Dim tlinharefatura As DataRow
+        Dim linhaposrefatura As Integer
+        Dim mudourefatura As Boolean
 
-        Dim percentual As Single
+        Dim totalgeral As Single
 
-        percentual = 0
-        For t8 = 0 To ds.Tables("pessoas").Rows.Count - 1
-            tlinha8 = ds.Tables("pessoas").Rows(t8)
-            mudou8 = False
-            For linhapos8 = 0 To ds.Tables("autore").Rows.Count - 1
-                If tlinha8("codprod") = ds.Tables("autore").Rows(linhapos8)("codprod") Then
-                    mudou8 = True
-                    ds.Tables("autore").Rows(linhapos8)("VALORTOTAL") = ds.Tables("autore").Rows(linhapos8)("VALORTOTAL") + tlinha8("VALORTOTAL")
+        totalgeral = 0
+        For tpessoas = 0 To ds.Tables("pessoas").Rows.Count - 1
+            tlinhapessoas = ds.Tables("pessoas").Rows(tpessoas)
+            mudoupessoas = False
+            For linhapospessoas = 0 To ds.Tables("autore").Rows.Count - 1
+                If tlinhapessoas("codprod") = ds.Tables("autore").Rows(linhapospessoas)("codprod") Then
+                    mudoupessoas = True
+                    ds.Tables("autore").Rows(linhapospessoas)("VALORTOTAL") = ds.Tables("autore").Rows(linhapospessoas)("VALORTOTAL") + tlinhapessoas("VALORTOTAL")
                     Exit For
                 End If
             Next
-            If mudou8 = False Then
+            If mudoupessoas = False Then
                 ds.Tables("autore").Rows.Add()
-                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("codprod") = tlinha8("codprod")
-                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("nome") = tlinha8("nome")
-                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("valortotal") = tlinha8("valortotal")
+                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("codprod") = tlinhapessoas("codprod")
+                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("nome") = tlinhapessoas("nome")
+                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("valortotal") = tlinhapessoas("valortotal")
             End If
-            tlinha8 = Nothing
+            tlinhapessoas = Nothing
         Next
 
-        For t9 = 0 To ds.Tables("refatura").Rows.Count - 1
-            tlinha9 = ds.Tables("refatura").Rows(t9)
-            mudou9 = False
-            For linhapos9 = 0 To ds.Tables("autore").Rows.Count - 1
-                If tlinha9("codprod") = ds.Tables("autore").Rows(linhapos9)("codprod") Then
-                    mudou9 = True
-                    ds.Tables("autore").Rows(linhapos9)("VALORTOTAL") = ds.Tables("autore").Rows(linhapos9)("VALORTOTAL") + tlinha9("VALORTOTAL")
+        For trefatura = 0 To ds.Tables("refatura").Rows.Count - 1
+            tlinharefatura = ds.Tables("refatura").Rows(trefatura)
+            mudourefatura = False
+            For linhaposrefatura = 0 To ds.Tables("autore").Rows.Count - 1
+                If tlinharefatura("codprod") = ds.Tables("autore").Rows(linhaposrefatura)("codprod") Then
+                    mudourefatura = True
+                    ds.Tables("autore").Rows(linhaposrefatura)("VALORTOTAL") = ds.Tables("autore").Rows(linhaposrefatura)("VALORTOTAL") + tlinharefatura("VALORTOTAL")
                     Exit For
                 End If
             Next
-            If mudou9 = False Then
+            If mudourefatura = False Then
                 ds.Tables("autore").Rows.Add()
-                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("codprod") = tlinha9("codprod")
-                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("nome") = tlinha9("nome")
-                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("valortotal") = tlinha9("valortotal")
+                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("codprod") = tlinharefatura("codprod")
+                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("nome") = tlinharefatura("nome")
+                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("valortotal") = tlinharefatura("valortotal")
             End If
-            tlinha9 = Nothing
+            tlinharefatura = Nothing
         Next
 
-        Dim t10 As Integer
-        Dim tlinha10 As DataRow
-        For t10 = 0 To ds.Tables("autore").Rows.Count - 1
-            tlinha10 = ds.Tables("autore").Rows(t10)
-            percentual = percentual + tlinha10("VALORTOTAL")
+        Dim tautore As Integer
+        Dim tlinhaautore As DataRow
+        For tautore = 0 To ds.Tables("autore").Rows.Count - 1
+            tlinhaautore = ds.Tables("autore").Rows(tautore)
+            totalgeral = totalgeral + tlinhaautore("VALORTOTAL")
             DsGrafico.comissoes.Rows.Add()
-            DsGrafico.comissoes.Rows(t10).Item("descricao") = tlinha10("nome")
-            DsGrafico.comissoes.Rows(t10).Item("descricaogrid") = tlinha10("nome")
-            DsGrafico.comissoes.Rows(t10).Item("valor") = tlinha10("VALORTOTAL")
-            tlinha10 = Nothing
+            DsGrafico.comissoes.Rows(tautore).Item("descricao") = tlinhaautore("nome")
+            DsGrafico.comissoes.Rows(tautore).Item("descricaogrid") = tlinhaautore("nome")
+            DsGrafico.comissoes.Rows(tautore).Item("valor") = tlinhaautore("VALORTOTAL")
+            tlinhaautore = Nothing
         Next
 
         Dim t As Integer
         For t = 0 To DsGrafico.comissoes.Rows.Count - 1
-            DsGrafico.comissoes.Rows(t).Item("PERCENTUAL") = Math.Round(DsGrafico.comissoes.Rows(t).Item("valor") * 100 / percentual, 2)
+            DsGrafico.comissoes.Rows(t).Item("PERCENTUAL") = Math.Round(DsGrafico.comissoes.Rows(t).Item("valor") * 100 / totalgeral, 2)
             DsGrafico.comissoes.Rows(t).Item("descricao") = DsGrafico.comissoes.Rows(t).Item("descricao") & " = " & DsGrafico.comissoes.Rows(t).Item("PERCENTUAL") & " % = " & Format(DsGrafico.comissoes.Rows(t).Item("valor"), "###,###,##0.00")
         Next
         Return True
@@ -712,9 +712,9 @@ Public Class frmGraficoProducao
     Public Function filtra_grupo()
         GridView2.Columns(0).Caption = "Grupo"
 
-        Dim sqlr, sqlr1, sqlr2 As Data.OleDb.OleDbCommand
+        Dim sqlr, sqlrpessoas, sqlrrefatura As Data.OleDb.OleDbCommand
         Dim dar As Data.OleDb.OleDbDataAdapter
-        Dim from1, where1, from2, where2 As String
+        Dim frompessoas, whereautore, fromrefatura, whereparcelas As String
 
         ' The inner join on gruposproposta leaves out proposals without a matching group, so this
         ' total can be lower than the totals by line.
@@ -724,12 +724,12 @@ Public Class frmGraficoProducao
         sqlr = New Data.OleDb.OleDbCommand
         sqlr.Connection = cn
 
-        where1 = "ramos.tiporamo<>'P' and premioliquido<>0"
+        whereautore = "ramos.tiporamo<>'P' and premioliquido<>0"
 
         If cmbData.SelectedIndex = 0 Then
-            sqlr.CommandText = "select gruposproposta.codigogrupo,gruposproposta.descricaogrupo,sum(seg_proposta.premioliquido) as valortotal " & from_pro & " where seg_proposta.dtemissao >= @pinicio and seg_proposta.dtemissao <= @pfinal and " & where1 & " group by gruposproposta.codigogrupo,gruposproposta.descricaogrupo"
+            sqlr.CommandText = "select gruposproposta.codigogrupo,gruposproposta.descricaogrupo,sum(seg_proposta.premioliquido) as valortotal " & from_pro & " where seg_proposta.dtemissao >= @pinicio and seg_proposta.dtemissao <= @pfinal and " & whereautore & " group by gruposproposta.codigogrupo,gruposproposta.descricaogrupo"
         Else
-            sqlr.CommandText = "select gruposproposta.codigogrupo,gruposproposta.descricaogrupo,sum(seg_proposta.premioliquido) as valortotal " & from_pro & " where seg_proposta.dtiniciovig >= @pinicio and seg_proposta.dtiniciovig <= @pfinal and " & where1 & " group by gruposproposta.codigogrupo,gruposproposta.descricaogrupo"
+            sqlr.CommandText = "select gruposproposta.codigogrupo,gruposproposta.descricaogrupo,sum(seg_proposta.premioliquido) as valortotal " & from_pro & " where seg_proposta.dtiniciovig >= @pinicio and seg_proposta.dtiniciovig <= @pfinal and " & whereautore & " group by gruposproposta.codigogrupo,gruposproposta.descricaogrupo"
         End If
         sqlr.Parameters.Add("pinicio", OleDbType.Date)
         sqlr.Parameters.Add("pfinal", OleDbType.Date)
@@ -744,72 +744,72 @@ Public Class frmGraficoProducao
             sqlr.Parameters.Item("pfinal").Value = CDate("31/12/2150")
         End If
 
-        sqlr1 = New Data.OleDb.OleDbCommand
-        sqlr1.Connection = cn
+        sqlrpessoas = New Data.OleDb.OleDbCommand
+        sqlrpessoas.Connection = cn
 
-        where2 = "ramos.tiporamo='P' and seg_parcelas.status<>2"
+        whereparcelas = "ramos.tiporamo='P' and seg_parcelas.status<>2"
         If chkPrimeiraParcela.Checked = True Then
-            where2 = where2 & " and seg_parcelas.nparcela=1"
+            whereparcelas = whereparcelas & " and seg_parcelas.nparcela=1"
         End If
 
-        from1 = "from (((seg_parcelas inner join seg_proposta on seg_parcelas.chaveproposta=seg_proposta.chaveproposta) inner join seg_pasta on seg_pasta.chavepasta=seg_proposta.chavepasta) inner join ramos on seg_pasta.codramo=ramos.codramo) inner join gruposproposta on seg_proposta.codigogrupo=gruposproposta.codigogrupo"
+        frompessoas = "from (((seg_parcelas inner join seg_proposta on seg_parcelas.chaveproposta=seg_proposta.chaveproposta) inner join seg_pasta on seg_pasta.chavepasta=seg_proposta.chavepasta) inner join ramos on seg_pasta.codramo=ramos.codramo) inner join gruposproposta on seg_proposta.codigogrupo=gruposproposta.codigogrupo"
 
         If chkDataPessoas.Checked = True Then
-            sqlr1.CommandText = "select gruposproposta.codigogrupo,gruposproposta.descricaogrupo,sum(seg_parcelas.parcelacalculo) as valortotal " & from1 & " where seg_parcelas.vencimento >= @pinicio and seg_parcelas.vencimento <= @pfinal and " & where2 & " group by gruposproposta.codigogrupo,gruposproposta.descricaogrupo"
+            sqlrpessoas.CommandText = "select gruposproposta.codigogrupo,gruposproposta.descricaogrupo,sum(seg_parcelas.parcelacalculo) as valortotal " & frompessoas & " where seg_parcelas.vencimento >= @pinicio and seg_parcelas.vencimento <= @pfinal and " & whereparcelas & " group by gruposproposta.codigogrupo,gruposproposta.descricaogrupo"
         Else
             Select Case cmbData.SelectedIndex
                 Case Is = 0
-                    sqlr1.CommandText = "select gruposproposta.codigogrupo,gruposproposta.descricaogrupo,sum(seg_parcelas.parcelacalculo) as valortotal " & from1 & " where seg_proposta.dtemissao >= @pinicio and seg_proposta.dtemissao <= @pfinal and " & where2 & " group by gruposproposta.codigogrupo,gruposproposta.descricaogrupo"
+                    sqlrpessoas.CommandText = "select gruposproposta.codigogrupo,gruposproposta.descricaogrupo,sum(seg_parcelas.parcelacalculo) as valortotal " & frompessoas & " where seg_proposta.dtemissao >= @pinicio and seg_proposta.dtemissao <= @pfinal and " & whereparcelas & " group by gruposproposta.codigogrupo,gruposproposta.descricaogrupo"
                 Case Is = 1
-                    sqlr1.CommandText = "select gruposproposta.codigogrupo,gruposproposta.descricaogrupo,sum(seg_parcelas.parcelacalculo) as valortotal " & from1 & " where seg_proposta.dtiniciovig >= @pinicio and seg_proposta.dtiniciovig <= @pfinal and " & where2 & " group by gruposproposta.codigogrupo,gruposproposta.descricaogrupo"
+                    sqlrpessoas.CommandText = "select gruposproposta.codigogrupo,gruposproposta.descricaogrupo,sum(seg_parcelas.parcelacalculo) as valortotal " & frompessoas & " where seg_proposta.dtiniciovig >= @pinicio and seg_proposta.dtiniciovig <= @pfinal and " & whereparcelas & " group by gruposproposta.codigogrupo,gruposproposta.descricaogrupo"
             End Select
         End If
 
-        sqlr1.Parameters.Add("pinicio", OleDbType.Date)
-        sqlr1.Parameters.Add("pfinal", OleDbType.Date)
+        sqlrpessoas.Parameters.Add("pinicio", OleDbType.Date)
+        sqlrpessoas.Parameters.Add("pfinal", OleDbType.Date)
         If chkInicio.Checked Then
-            sqlr1.Parameters.Item("pinicio").Value = dteInicio.DateTime
+            sqlrpessoas.Parameters.Item("pinicio").Value = dteInicio.DateTime
         Else
-            sqlr1.Parameters.Item("pinicio").Value = CDate("01/01/1850")
+            sqlrpessoas.Parameters.Item("pinicio").Value = CDate("01/01/1850")
         End If
         If chkFinal.Checked Then
-            sqlr1.Parameters.Item("pfinal").Value = dteFinal.DateTime
+            sqlrpessoas.Parameters.Item("pfinal").Value = dteFinal.DateTime
         Else
-            sqlr1.Parameters.Item("pfinal").Value = CDate("31/12/2150")
+            sqlrpessoas.Parameters.Item("pfinal").Value = CDate("31/12/2150")
         End If
 
-        sqlr2 = New Data.OleDb.OleDbCommand
-        sqlr2.Connection = cn
+        sqlrrefatura = New Data.OleDb.OleDbCommand
+        sqlrrefatura.Connection = cn
 
-        where2 = "ramos.tiporamo='R' and seg_parcelas.status<>2 and premioliquido=0"
+        whereparcelas = "ramos.tiporamo='R' and seg_parcelas.status<>2 and premioliquido=0"
         If chkPrimeiraParcela.Checked = True Then
-            where2 = where2 & " and seg_parcelas.nparcela=1"
+            whereparcelas = whereparcelas & " and seg_parcelas.nparcela=1"
         End If
 
-        from2 = "from (((seg_parcelas inner join seg_proposta on seg_parcelas.chaveproposta=seg_proposta.chaveproposta) inner join seg_pasta on seg_pasta.chavepasta=seg_proposta.chavepasta) inner join ramos on seg_pasta.codramo=ramos.codramo) inner join gruposproposta on seg_proposta.codigogrupo=gruposproposta.codigogrupo"
+        fromrefatura = "from (((seg_parcelas inner join seg_proposta on seg_parcelas.chaveproposta=seg_proposta.chaveproposta) inner join seg_pasta on seg_pasta.chavepasta=seg_proposta.chavepasta) inner join ramos on seg_pasta.codramo=ramos.codramo) inner join gruposproposta on seg_proposta.codigogrupo=gruposproposta.codigogrupo"
 
         If chkDataPessoas.Checked = True Then
-            sqlr2.CommandText = "select gruposproposta.codigogrupo,gruposproposta.descricaogrupo,sum(seg_parcelas.parcelacalculo) as valortotal " & from2 & " where seg_parcelas.vencimento >= @pinicio and seg_parcelas.vencimento <= @pfinal and " & where2 & " group by gruposproposta.codigogrupo,gruposproposta.descricaogrupo"
+            sqlrrefatura.CommandText = "select gruposproposta.codigogrupo,gruposproposta.descricaogrupo,sum(seg_parcelas.parcelacalculo) as valortotal " & fromrefatura & " where seg_parcelas.vencimento >= @pinicio and seg_parcelas.vencimento <= @pfinal and " & whereparcelas & " group by gruposproposta.codigogrupo,gruposproposta.descricaogrupo"
         Else
             Select Case cmbData.SelectedIndex
                 Case Is = 0
-                    sqlr2.CommandText = "select gruposproposta.codigogrupo,gruposproposta.descricaogrupo,sum(seg_parcelas.parcelacalculo) as valortotal " & from2 & " where seg_proposta.dtemissao >= @pinicio and seg_proposta.dtemissao <= @pfinal and " & where2 & " group by gruposproposta.codigogrupo,gruposproposta.descricaogrupo"
+                    sqlrrefatura.CommandText = "select gruposproposta.codigogrupo,gruposproposta.descricaogrupo,sum(seg_parcelas.parcelacalculo) as valortotal " & fromrefatura & " where seg_proposta.dtemissao >= @pinicio and seg_proposta.dtemissao <= @pfinal and " & whereparcelas & " group by gruposproposta.codigogrupo,gruposproposta.descricaogrupo"
                 Case Is = 1
-                    sqlr2.CommandText = "select gruposproposta.codigogrupo,gruposproposta.descricaogrupo,sum(seg_parcelas.parcelacalculo) as valortotal " & from2 & " where seg_proposta.dtiniciovig >= @pinicio and seg_proposta.dtiniciovig <= @pfinal and " & where2 & " group by gruposproposta.codigogrupo,gruposproposta.descricaogrupo"
+                    sqlrrefatura.CommandText = "select gruposproposta.codigogrupo,gruposproposta.descricaogrupo,sum(seg_parcelas.parcelacalculo) as valortotal " & fromrefatura & " where seg_proposta.dtiniciovig >= @pinicio and seg_proposta.dtiniciovig <= @pfinal and " & whereparcelas & " group by gruposproposta.codigogrupo,gruposproposta.descricaogrupo"
             End Select
         End If
 
-        sqlr2.Parameters.Add("pinicio", OleDbType.Date)
-        sqlr2.Parameters.Add("pfinal", OleDbType.Date)
+        sqlrrefatura.Parameters.Add("pinicio", OleDbType.Date)
+        sqlrrefatura.Parameters.Add("pfinal", OleDbType.Date)
         If chkInicio.Checked Then
-            sqlr2.Parameters.Item("pinicio").Value = dteInicio.DateTime
+            sqlrrefatura.Parameters.Item("pinicio").Value = dteInicio.DateTime
         Else
-            sqlr2.Parameters.Item("pinicio").Value = CDate("01/01/1850")
+            sqlrrefatura.Parameters.Item("pinicio").Value = CDate("01/01/1850")
         End If
         If chkFinal.Checked Then
-            sqlr2.Parameters.Item("pfinal").Value = dteFinal.DateTime
+            sqlrrefatura.Parameters.Item("pfinal").Value = dteFinal.DateTime
         Else
-            sqlr2.Parameters.Item("pfinal").Value = CDate("31/12/2150")
+            sqlrrefatura.Parameters.Item("pfinal").Value = CDate("31/12/2150")
         End If
         abrir_cn()
 
@@ -817,79 +817,79 @@ Public Class frmGraficoProducao
         dar = New OleDbDataAdapter(sqlr)
         'Preeche Tabela vinda do SIC e salva no DataSet
         dar.Fill(ds.Tables("autore"))
-        dar = New OleDbDataAdapter(sqlr1)
+        dar = New OleDbDataAdapter(sqlrpessoas)
         dar.Fill(ds.Tables("pessoas"))
-        dar = New OleDbDataAdapter(sqlr2)
+        dar = New OleDbDataAdapter(sqlrrefatura)
         dar.Fill(ds.Tables("refatura"))
         carrega_tabela_cm("parametros", "parametros", "nome", ds, "select nome from parametros")
         cn.Close()
 
-        Dim t8 As Integer
-        Dim tlinha8 As DataRow
-        Dim linhapos8 As Integer
-        Dim mudou8 As Boolean
+        Dim tpessoas As Integer
+        Dim tlinhapessoas As DataRow
+        Dim linhapospessoas As Integer
+        Dim mudoupessoas As Boolean
 
-        Dim t9 As Integer
-        Dim tlinha9 As DataRow
-        Dim linhapos9 As Integer
-        Dim mudou9 As Boolean
+        Dim trefatura As Integer
+        Dim tlinharefatura As DataRow
+        Dim linhaposrefatura As Integer
+        Dim mudourefatura As Boolean
 
-        Dim percentual As Single
+        Dim totalgeral As Single
 
-        percentual = 0
-        For t8 = 0 To ds.Tables("pessoas").Rows.Count - 1
-            tlinha8 = ds.Tables("pessoas").Rows(t8)
-            mudou8 = False
-            For linhapos8 = 0 To ds.Tables("autore").Rows.Count - 1
-                If tlinha8("codigogrupo") = ds.Tables("autore").Rows(linhapos8)("codigogrupo") Then
-                    mudou8 = True
-                    ds.Tables("autore").Rows(linhapos8)("VALORTOTAL") = ds.Tables("autore").Rows(linhapos8)("VALORTOTAL") + tlinha8("VALORTOTAL")
+        totalgeral = 0
+        For tpessoas = 0 To ds.Tables("pessoas").Rows.Count - 1
+            tlinhapessoas = ds.Tables("pessoas").Rows(tpessoas)
+            mudoupessoas = False
+            For linhapospessoas = 0 To ds.Tables("autore").Rows.Count - 1
+                If tlinhapessoas("codigogrupo") = ds.Tables("autore").Rows(linhapospessoas)("codigogrupo") Then
+                    mudoupessoas = True
+                    ds.Tables("autore").Rows(linhapospessoas)("VALORTOTAL") = ds.Tables("autore").Rows(linhapospessoas)("VALORTOTAL") + tlinhapessoas("VALORTOTAL")
                     Exit For
                 End If
             Next
-            If mudou8 = False Then
+            If mudoupessoas = False Then
                 ds.Tables("autore").Rows.Add()
-                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("codigogrupo") = tlinha8("codigogrupo")
-                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("descricaogrupo") = tlinha8("descricaogrupo")
-                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("valortotal") = tlinha8("valortotal")
+                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("codigogrupo") = tlinhapessoas("codigogrupo")
+                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("descricaogrupo") = tlinhapessoas("descricaogrupo")
+                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("valortotal") = tlinhapessoas("valortotal")
             End If
-            tlinha8 = Nothing
+            tlinhapessoas = Nothing
         Next
 
-        For t9 = 0 To ds.Tables("refatura").Rows.Count - 1
-            tlinha9 = ds.Tables("refatura").Rows(t9)
-            mudou9 = False
-            For linhapos9 = 0 To ds.Tables("autore").Rows.Count - 1
-                If tlinha9("codigogrupo") = ds.Tables("autore").Rows(linhapos9)("codigogrupo") Then
-                    mudou9 = True
-                    ds.Tables("autore").Rows(linhapos9)("VALORTOTAL") = ds.Tables("autore").Rows(linhapos9)("VALORTOTAL") + tlinha9("VALORTOTAL")
+        For trefatura = 0 To ds.Tables("refatura").Rows.Count - 1
+            tlinharefatura = ds.Tables("refatura").Rows(trefatura)
+            mudourefatura = False
+            For linhaposrefatura = 0 To ds.Tables("autore").Rows.Count - 1
+                If tlinharefatura("codigogrupo") = ds.Tables("autore").Rows(linhaposrefatura)("codigogrupo") Then
+                    mudourefatura = True
+                    ds.Tables("autore").Rows(linhaposrefatura)("VALORTOTAL") = ds.Tables("autore").Rows(linhaposrefatura)("VALORTOTAL") + tlinharefatura("VALORTOTAL")
                     Exit For
                 End If
             Next
-            If mudou9 = False Then
+            If mudourefatura = False Then
                 ds.Tables("autore").Rows.Add()
-                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("codigogrupo") = tlinha9("codigogrupo")
-                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("descricaogrupo") = tlinha9("descricaogrupo")
-                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("valortotal") = tlinha9("valortotal")
+                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("codigogrupo") = tlinharefatura("codigogrupo")
+                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("descricaogrupo") = tlinharefatura("descricaogrupo")
+                ds.Tables("autore").Rows(ds.Tables("autore").Rows.Count - 1).Item("valortotal") = tlinharefatura("valortotal")
             End If
-            tlinha9 = Nothing
+            tlinharefatura = Nothing
         Next
 
-        Dim t10 As Integer
-        Dim tlinha10 As DataRow
-        For t10 = 0 To ds.Tables("autore").Rows.Count - 1
-            tlinha10 = ds.Tables("autore").Rows(t10)
-            percentual = percentual + tlinha10("VALORTOTAL")
+        Dim tautore As Integer
+        Dim tlinhaautore As DataRow
+        For tautore = 0 To ds.Tables("autore").Rows.Count - 1
+            tlinhaautore = ds.Tables("autore").Rows(tautore)
+            totalgeral = totalgeral + tlinhaautore("VALORTOTAL")
             DsGrafico.comissoes.Rows.Add()
-            DsGrafico.comissoes.Rows(t10).Item("descricao") = tlinha10("descricaogrupo")
-            DsGrafico.comissoes.Rows(t10).Item("descricaogrid") = tlinha10("descricaogrupo")
-            DsGrafico.comissoes.Rows(t10).Item("valor") = tlinha10("VALORTOTAL")
-            tlinha10 = Nothing
+            DsGrafico.comissoes.Rows(tautore).Item("descricao") = tlinhaautore("descricaogrupo")
+            DsGrafico.comissoes.Rows(tautore).Item("descricaogrid") = tlinhaautore("descricaogrupo")
+            DsGrafico.comissoes.Rows(tautore).Item("valor") = tlinhaautore("VALORTOTAL")
+            tlinhaautore = Nothing
         Next
 
         Dim t As Integer
         For t = 0 To DsGrafico.comissoes.Rows.Count - 1
-            DsGrafico.comissoes.Rows(t).Item("PERCENTUAL") = Math.Round(DsGrafico.comissoes.Rows(t).Item("valor") * 100 / percentual, 2)
+            DsGrafico.comissoes.Rows(t).Item("PERCENTUAL") = Math.Round(DsGrafico.comissoes.Rows(t).Item("valor") * 100 / totalgeral, 2)
             DsGrafico.comissoes.Rows(t).Item("descricao") = DsGrafico.comissoes.Rows(t).Item("descricao") & " = " & DsGrafico.comissoes.Rows(t).Item("PERCENTUAL") & " % = " & Format(DsGrafico.comissoes.Rows(t).Item("valor"), "###,###,##0.00")
         Next
         Return True
@@ -918,7 +918,7 @@ Public Class frmGraficoProducao
 
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
         ' The form name is stored in wc_formhelp before frmHelp is shown.
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         Call frmHelp.Show()
     End Sub
 

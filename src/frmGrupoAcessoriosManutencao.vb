@@ -1,6 +1,6 @@
 Public Class frmGrupoAcessoriosManutencao
 
-    Private Sub frmTipoPendenciaManutencao_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmGrupoAcessoriosManutencao_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         With frmGrupoAcessorios
             If wc_auxoperacao = "I" Then
                 txtDescricao.Text = ""
@@ -24,42 +24,42 @@ Public Class frmGrupoAcessoriosManutencao
         End If
 
         Dim mDatareader As OleDb.OleDbDataReader
-        Dim mDatareader1 As OleDb.OleDbCommand
+        Dim mComandoCodigo As OleDb.OleDbCommand
         Dim wn_cod As Integer = 0
-        Dim wstr As OleDb.OleDbCommand
+        Dim wcmd As OleDb.OleDbCommand
         Dim wtran As OleDb.OleDbTransaction
 
-        wstr = New OleDb.OleDbCommand
-        wstr.Connection = cn
+        wcmd = New OleDb.OleDbCommand
+        wcmd.Connection = cn
 
-        mDatareader1 = New OleDb.OleDbCommand
-        mDatareader1.Connection = cn
+        mComandoCodigo = New OleDb.OleDbCommand
+        mComandoCodigo.Connection = cn
 
         '*************************
         '* Monta instrucao SQL   *
         '*************************
 
         If wc_auxoperacao = "I" Then
-            wstr.CommandText = "insert into apoiogrupoacessorio (codgrupoacessorio,descr) values (@pcodgrupoacessorio,@pdescr)"
-            wstr.Parameters.Add("pcodgrupoacessorio", OleDb.OleDbType.Integer)
-            wstr.Parameters.Add("pdescr", OleDb.OleDbType.VarChar)
+            wcmd.CommandText = "insert into apoiogrupoacessorio (codgrupoacessorio,descr) values (@pcodgrupoacessorio,@pdescr)"
+            wcmd.Parameters.Add("pcodgrupoacessorio", OleDb.OleDbType.Integer)
+            wcmd.Parameters.Add("pdescr", OleDb.OleDbType.VarChar)
 
-            wstr.Parameters("pdescr").Value = Trim(txtDescricao.Text)
+            wcmd.Parameters("pdescr").Value = Trim(txtDescricao.Text)
 
-            mDatareader1.CommandText = "select top 1 codgrupoacessorio from apoiogrupoacessorio order by codgrupoacessorio desc"
+            mComandoCodigo.CommandText = "select top 1 codgrupoacessorio from apoiogrupoacessorio order by codgrupoacessorio desc"
 
         Else
-            wstr.CommandText = "update apoiogrupoacessorio set descr=@pdescr where codgrupoacessorio=@pcodgrupoacessorio"
+            wcmd.CommandText = "update apoiogrupoacessorio set descr=@pdescr where codgrupoacessorio=@pcodgrupoacessorio"
 
             ' OleDb binds parameters by position, not by name, so they must be added in
             ' placeholder order: description first here, code first in the insert.
-            wstr.Parameters.Add("pdescr", OleDb.OleDbType.VarChar)
-            wstr.Parameters.Add("pcodgrupoacessorio", OleDb.OleDbType.Integer)
+            wcmd.Parameters.Add("pdescr", OleDb.OleDbType.VarChar)
+            wcmd.Parameters.Add("pcodgrupoacessorio", OleDb.OleDbType.Integer)
 
-            wstr.Parameters("pdescr").Value = Trim(txtDescricao.Text)
+            wcmd.Parameters("pdescr").Value = Trim(txtDescricao.Text)
 
             With frmGrupoAcessorios
-                wstr.Parameters("pcodgrupoacessorio").Value = .DsetApoio.apoiogrupoacessorio.Rows(wn_linhadev(.GridView1))("codgrupoacessorio")
+                wcmd.Parameters("pcodgrupoacessorio").Value = .DsetApoio.apoiogrupoacessorio.Rows(wn_linhadev(.GridView1))("codgrupoacessorio")
             End With
 
         End If
@@ -74,24 +74,24 @@ Public Class frmGrupoAcessoriosManutencao
         ' BeginTransaction needs the open connection from abrir_cn, so it must come after that
         ' call.
         wtran = cn.BeginTransaction
-        wstr.Transaction = wtran
-        mDatareader1.Transaction = wtran
+        wcmd.Transaction = wtran
+        mComandoCodigo.Transaction = wtran
 
         Try
             If wc_auxoperacao = "I" Then
                 ' The highest code is read inside the same transaction as the insert, so both
                 ' commit or roll back together. For example, a highest code of 7 gives 8, and an
                 ' empty table gives 1.
-                mDatareader = mDatareader1.ExecuteReader()
+                mDatareader = mComandoCodigo.ExecuteReader()
                 If mDatareader.Read() Then
                     wn_cod = mDatareader.GetInt32(0) + 1
                 Else
                     wn_cod = 1
                 End If
                 mDatareader.Close()
-                wstr.Parameters("pcodgrupoacessorio").Value = wn_cod
+                wcmd.Parameters("pcodgrupoacessorio").Value = wn_cod
             End If
-            wstr.ExecuteNonQuery()
+            wcmd.ExecuteNonQuery()
 
             wtran.Commit()
 
@@ -108,7 +108,7 @@ Public Class frmGrupoAcessoriosManutencao
 
     Private Sub pctHelp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pctHelp.Click
         ' The help screen is keyed by this form's Name.
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 End Class

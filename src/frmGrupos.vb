@@ -1,6 +1,6 @@
 Public Class frmGrupos
     Public ds As New DataSet
-    Private Sub frmClausulas_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmGrupos_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         criar_tabela("grupos", ds)
         carrega_tab()
         trava_grid(dbgApoio)
@@ -105,7 +105,7 @@ Public Class frmGrupos
         End If
     End Sub
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 End Class

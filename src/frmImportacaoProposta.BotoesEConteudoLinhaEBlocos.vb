@@ -11,8 +11,7 @@ Partial Public Class frmImportacaoProposta
 
     Private Sub cmdBucarProposta_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBucarProposta.Click
         Try
-            Dim wc_extensao, wc_cadeia As String
-            wc_cadeia = ""
+            Dim wc_extensao As String
 
             OpenFileDialog1.InitialDirectory = nome_pasta_digital()
             OpenFileDialog1.Filter = "Documentos|*.PDF"
@@ -22,7 +21,7 @@ Partial Public Class frmImportacaoProposta
             OpenFileDialog1.FileName = ""
             OpenFileDialog1.ShowDialog()
 
-            If OpenFileDialog1.FileName.ToString = "" Then Exit Sub
+            If OpenFileDialog1.FileName = "" Then Exit Sub
             wc_nomearquivo = my_trim(OpenFileDialog1.FileName)
 
             ' A three-letter extension has its dot fourth from the end. For example, "C:\a.pdf"
@@ -63,7 +62,7 @@ Partial Public Class frmImportacaoProposta
     End Sub
 
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
-        wc_formhelp = my_trim(Me.Name.ToString)
+        wc_formhelp = my_trim(Me.Name)
         frmHelp.Show()
     End Sub
     ''' <summary>

@@ -124,14 +124,12 @@ Partial Public Class frmImportacaoProposta
 
                 Dim cep As String
                 cep = numero
-                Dim numeroendereco As String = ""
-                Dim complementoendereco As String = ""
 
                 ' Any failure in the lookup or while filling the address is swallowed, so email
                 ' and phone are still read. A row added before the failure stays partly filled.
                 Try
                     DsetCEP.cepRUA.Rows.Clear()
-                    popular_tabela_cep(cep, 2, DsetCEP.cepRUA)
+                    popular_tabela_cep(cep, TIPO_PESQUISA_CEP.PESQUISA_DIRETA, DsetCEP.cepRUA)
                     ' No matching CEP means no endereco row at all; only the first match is used.
                     If DsetCEP.cepRUA.Rows.Count Then
                         Dim DRcep As DataRow
@@ -303,7 +301,6 @@ Partial Public Class frmImportacaoProposta
             '/ DADOS DE ENDEREÇO 
             NumeroLinha = verifica_linha_texto(TextBox1, "Logradouro Domicílio")
             If NumeroLinha <> 0 Then
-                Dim complemento As Boolean = False
 
                 Dim st, numero As String
                 Dim cep As String
@@ -322,7 +319,7 @@ Partial Public Class frmImportacaoProposta
 
                 Try
                     DsetCEP.cepRUA.Rows.Clear()
-                    popular_tabela_cep(cep, 2, DsetCEP.cepRUA)
+                    popular_tabela_cep(cep, TIPO_PESQUISA_CEP.PESQUISA_DIRETA, DsetCEP.cepRUA)
                     If DsetCEP.cepRUA.Rows.Count Then
                         Dim DRcep As DataRow
                         DRcep = DsetCEP.cepRUA.Rows(0)

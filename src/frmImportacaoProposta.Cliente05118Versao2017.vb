@@ -139,14 +139,13 @@ Partial Public Class frmImportacaoProposta
                 txt = conteudo_linha_apostexto(txt, "Cep:")
                 If Len(txt) = 9 Then
                     Dim cep As String = txt
-                    Dim tlog As String = "", logr As String = ""
                     Dim qtd_endereco As Integer = dsImportaMemoria.endereco.Rows.Count
 
                     ' A failed postal code lookup is swallowed, so the client is still imported,
                     ' without an address row.
                     Try
                         DsetCEP.cepRUA.Rows.Clear()
-                        popular_tabela_cep(cep, 2, DsetCEP.cepRUA)
+                        popular_tabela_cep(cep, TIPO_PESQUISA_CEP.PESQUISA_DIRETA, DsetCEP.cepRUA)
                         If DsetCEP.cepRUA.Rows.Count() <> 0 Then
                             With DsetCEP.cepRUA.Rows(0)
                                 'guardo cep para a tabela endereco

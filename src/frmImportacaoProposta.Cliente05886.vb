@@ -10,7 +10,6 @@ Partial Public Class frmImportacaoProposta
 
         Dim stnumerodoc As String
         Dim stcep As String
-        Dim stcomplemento As String
         Dim stnumero As String
         Dim stemail As String
 
@@ -175,13 +174,12 @@ Partial Public Class frmImportacaoProposta
             ' "01310-100".
             stcep = Mid(stnumerodoc, 1, 9)
             stnumero = ""
-            stcomplemento = ""
 
             ' Any failure here is swallowed so that phones and e-mail are still imported.
             Try
                 ' Cleared so that Rows(0) is this lookup's result and not a previous one.
                 DsetCEP.cepRUA.Rows.Clear()
-                Rotinas.popular_tabela_cep(stcep, 2, DsetCEP.cepRUA)
+                Rotinas.popular_tabela_cep(stcep, TIPO_PESQUISA_CEP.PESQUISA_DIRETA, DsetCEP.cepRUA)
 
                 If DsetCEP.cepRUA.Rows.Count <> 0 Then
 

@@ -184,8 +184,6 @@ Partial Public Class frmImportacaoProposta
                 Dim lin As Integer
                 Dim txt As String
                 Dim cep As String
-                Dim tip As String
-                Dim log As String
 
                 ' For NR the street, district, city and state come from the CEP lookup, not from
                 ' the text. An address row is added only when the lookup returns a row. Errors
@@ -196,13 +194,11 @@ Partial Public Class frmImportacaoProposta
                     txt = my_trim(conteudo_linha(Me.TextBox1, lin))
                     ' The first 9 characters fit a formatted CEP such as "00000-000".
                     cep = Mid(txt, 1, 9)
-                    tip = ""
-                    log = ""
                     Try
                         ' Cleared first so that row 0 holds this CEP's result and not an earlier
                         ' one.
                         Me.DsetCEP.cepRUA.Rows.Clear()
-                        popular_tabela_cep(cep, 2, Me.DsetCEP.cepRUA)
+                        popular_tabela_cep(cep, TIPO_PESQUISA_CEP.PESQUISA_DIRETA, Me.DsetCEP.cepRUA)
                         If Me.DsetCEP.cepRUA.Rows.Count <> 0 Then
                             With Me.DsetCEP.cepRUA.Rows(0)
                                 dsImportaMemoria.endereco.Rows.Add()

@@ -13,16 +13,8 @@ Partial Public Class frmImportacaoProposta
         Try
             Dim cpf As String
             Dim li1 As Integer
-            Dim agenda As String
-            Dim especiepessoa As String
-            Dim telemp As String
-            Dim celular As String
-            Dim morador As String
             Dim aux1 As String
             Dim aux2 As String
-            Dim dataaux As Date
-            Dim examedeveiculo As Boolean
-            Dim ali As Integer
             dsImportaMemoria.cliente.Rows.Add()
             ' Values go into Rows(0), not the row just added, so the cliente table must be empty
             ' before this call.
@@ -114,16 +106,12 @@ Partial Public Class frmImportacaoProposta
                 ' The lookup runs only for a 9-character postal code such as 12345-678.
                 If VB.Len(aux1) = 9 Then
                     Dim cep As String
-                    Dim messagem As String
-                    Dim campo As String
                     cep = aux1
-                    messagem = ""
-                    campo = ""
                     Try
                         ' Cleared first so that a row left by an earlier lookup is not taken as
                         ' this code's result.
                         DsetCEP.cepRUA.Rows.Clear()
-                        popular_tabela_cep(cep, 2, DsetCEP.cepRUA)
+                        popular_tabela_cep(cep, TIPO_PESQUISA_CEP.PESQUISA_DIRETA, DsetCEP.cepRUA)
                         ' No address row is created when the lookup returns nothing, even if
                         ' number and complement text exist.
                         If DsetCEP.cepRUA.Rows.Count <> 0 Then
@@ -440,7 +428,7 @@ Partial Public Class frmImportacaoProposta
 
                 .Item("tipouso") = ""
                 .Item("blindadovf") = False
-                .Item("rastreador") = 1
+                .Item("rastreador") = Rastreador.NaoFez
             End With
             'carregar os valores a serem cobrados
 

@@ -17,11 +17,10 @@ Partial Public Class frmImportacaoProposta
         Dim comissao As Single
         Dim total As Single
         Dim parcela As Single
-        Dim data2 As Date
+        Dim data_vencimento As Date
         Dim pos_vigencia As Integer
         Dim texto_inverso As Boolean
         Dim inicio As Integer
-        Dim id_banco As Integer
         Dim x As Integer
         Dim p As Integer
         Try
@@ -406,8 +405,8 @@ Partial Public Class frmImportacaoProposta
                             conteudo = conteudo_linha_enquanto_cadeia_inverso(conteudo, "0123456789/")
                             conteudo = conteudo_linha_enquanto_cadeia_inverso(conteudo, "0123456789/")
                             If IsDate(conteudo) Then
-                                data2 = CDate(conteudo)
-                                .Item("vencimento") = data2.AddMonths(p - 1)
+                                data_vencimento = CDate(conteudo)
+                                .Item("vencimento") = data_vencimento.AddMonths(p - 1)
                             End If
 
                         Case "21"
@@ -431,7 +430,6 @@ Partial Public Class frmImportacaoProposta
                     End Select
                 End With
             Next
-            id_banco = 1
             dsImportaMemoria.premios.Rows.Add()
             'verificações de prêmios
 
@@ -663,14 +661,11 @@ Partial Public Class frmImportacaoProposta
     ''' "1.234,56". Text without "R$" comes back trimmed only.
     ''' </summary>
     Public Function tirar_cifrao(wc_valor As String) As String
-        Dim valor As String
-        valor = ""
         wc_valor = Trim(wc_valor)
         If Mid(wc_valor, 1, 2) = "R$" Then
             wc_valor = Mid(wc_valor, 3, Len(wc_valor) - 2)
             wc_valor = Trim(wc_valor)
         End If
-        valor = Trim(wc_valor)
         Return wc_valor
 
     End Function

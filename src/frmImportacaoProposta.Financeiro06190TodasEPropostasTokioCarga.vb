@@ -20,8 +20,6 @@ Partial Public Class frmImportacaoProposta
     ''' </summary>
     Function carregar_financeiro_06190_todas() As Boolean
         Dim linha As String
-        Dim conteudo As String
-        Dim premiob As String
         Dim datab As Date
         Dim i As Integer
         Dim iof As Single
@@ -31,12 +29,9 @@ Partial Public Class frmImportacaoProposta
         Dim textob1 As String
         Dim digito As String
         Dim datab2 As String
-        Dim totparcelas As Integer
         Dim Fper_emp As Single
         Dim Fper_emp_demais As Single
         Dim i2 As Integer
-        Dim fvalor As Single
-        Dim wc_descontoparcelas As Single
         Dim esp_tipo_movimento As Integer
         Dim esp_tot_parcelas As Integer
 
@@ -54,7 +49,6 @@ Partial Public Class frmImportacaoProposta
             digito = ""
             datab2 = ""
             diapag = -1
-            premiob = ""
             esp_tot_parcelas = 1
             esp_tipo_movimento = 1
             If verifica_linha_texto(TextBox1, "Endosso sem cobrança ou restituição de prêmio") Then
@@ -148,8 +142,8 @@ Partial Public Class frmImportacaoProposta
                     esp_tipo_movimento = 2
 
                     ' TRAVA PARA INCLUIR PARCELA PREMIO A 0.00
-                    Fper_emp = CSng("0")
-                    Fper_emp_demais = CSng("0")
+                    Fper_emp = 0
+                    Fper_emp_demais = 0
                 End If
             End If
 
@@ -386,7 +380,7 @@ Partial Public Class frmImportacaoProposta
     ''' True when any of the three cargo phrases is found in TextBox1.
     ''' </summary>
     Public Function propostas_tokio_carga() As Boolean
-        Dim blocarga, obrigatorios_ok As Boolean
+        Dim blocarga As Boolean
 
         blocarga = False
 

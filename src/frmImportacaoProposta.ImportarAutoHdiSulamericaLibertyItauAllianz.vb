@@ -13,8 +13,6 @@ Partial Public Class frmImportacaoProposta
             Dim c1_segurado1 As String
             Dim c1_segurado2 As String
             Dim c1_segurado3 As String
-            Dim c1_segurado4 As String
-            Dim c1_segurado5 As String
             Dim coluna As String = "Segurado :"
 
             ' Insurer fields are set before any parsing, so they stay filled even if the Try block
@@ -51,8 +49,6 @@ Partial Public Class frmImportacaoProposta
                     ' The person type can also come from the third line after the label.
                     If c1_segurado3 = "CPF" Then stImporta.pessoa = "F"
                     If c1_segurado3 = "CNPJ" Then stImporta.pessoa = "J"
-                    c1_segurado4 = my_trim(conteudo_linha(TextBox1, v + 4))
-                    c1_segurado5 = my_trim(conteudo_linha(TextBox1, v + 5))
 
 
                 Else
@@ -106,7 +102,6 @@ Partial Public Class frmImportacaoProposta
         Try
             Dim c1_segurado1 As String = ""
             Dim c1_segurado2 As String = ""
-            Dim c1_segurado3 As String = ""
 
             stImporta.ramo = "AUTOMÓVEL" : stImporta.susepseguradora = "05118" : stImporta.seguradora = "SUL AMÉRICA" : stImporta.versao = "2017"
 
@@ -173,7 +168,6 @@ Partial Public Class frmImportacaoProposta
         Try
             Dim c1_segurado1 As String = ""
             Dim c1_segurado2 As String = ""
-            Dim c1_segurado3 As String = ""
 
             stImporta.ramo = "AUTOMÓVEL" : stImporta.susepseguradora = "05118" : stImporta.seguradora = "SUL AMÉRICA" : stImporta.versao = "VELHA"
 
@@ -304,7 +298,6 @@ Partial Public Class frmImportacaoProposta
         Try
             Dim c1_segurado1 As String = ""
             Dim c1_segurado2 As String = ""
-            Dim c1_segurado3 As String = ""
 
             stImporta.ramo = "AUTOMÓVEL" : stImporta.susepseguradora = "05118" : stImporta.seguradora = "SUL AMÉRICA" : stImporta.versao = "NOVA"
 
@@ -382,7 +375,6 @@ Partial Public Class frmImportacaoProposta
 
             Dim coluna1_segurado1 As String = ""
             Dim coluna1_segurado2 As String = ""
-            Dim coluna1_segurado3 As String = ""
 
             stImporta.ramo = "AUTOMÓVEL" : stImporta.susepseguradora = "05185" : stImporta.seguradora = "LIBERTY"
 
@@ -528,7 +520,6 @@ Partial Public Class frmImportacaoProposta
         Try
             Dim c1_segurado1 As String = ""
             Dim c1_segurado2 As String = ""
-            Dim c1_segurado3 As String = ""
 
             Dim veiculo As String
 

@@ -39,9 +39,9 @@ Public Class frmIncluirHistorico
         End If
     End Sub
     Private Sub chkProrrogar_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkProrrogar.CheckedChanged
-        fraProrroga.Visible = IIf(chkProrrogar.Checked, True, False)
+        fraProrroga.Visible = chkProrrogar.Checked
     End Sub
-    Private Sub cmbConfirma_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdConfirma.Click
+    Private Sub cmdConfirma_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdConfirma.Click
         If valida_campos_historico() = False Then Exit Sub
         Dim cmd_hist As New OleDb.OleDbCommand
         cmd_hist.Connection = cn
@@ -77,12 +77,12 @@ Public Class frmIncluirHistorico
         cmd_pen_t_prg.Parameters("pchavepedido").Value = wn_chavepedido
         cmd_pen_t_prg.Parameters("pdataresolucao").Value = dteProrrogar.DateTime
         ' fim da alteração da data de resolução do Pedido na opção prorogar
-        Dim cmd_hist_2 As New OleDb.OleDbCommand
-        cmd_hist_2.Connection = cn
-        cmd_hist_2.CommandText = "update pen_historico set descricao=@pdescricao where chavehistorico=@pchavehistorico"
-        cmd_hist_2.Parameters.Add("pdescricao", OleDb.OleDbType.VarChar)
-        cmd_hist_2.Parameters.Add("pchavehistorico", OleDb.OleDbType.Integer)
-        cmd_hist_2.Parameters("pdescricao").Value = Trim(txtHistorico.Text)
+        Dim cmd_hist_altera As New OleDb.OleDbCommand
+        cmd_hist_altera.Connection = cn
+        cmd_hist_altera.CommandText = "update pen_historico set descricao=@pdescricao where chavehistorico=@pchavehistorico"
+        cmd_hist_altera.Parameters.Add("pdescricao", OleDb.OleDbType.VarChar)
+        cmd_hist_altera.Parameters.Add("pchavehistorico", OleDb.OleDbType.Integer)
+        cmd_hist_altera.Parameters("pdescricao").Value = Trim(txtHistorico.Text)
         If wc_auxoperacao = "A" Then
         End If
         Dim cnTran As OleDb.OleDbTransaction
@@ -97,7 +97,7 @@ Public Class frmIncluirHistorico
         cmd_hist.Transaction = cnTran
         cmd_pend.Transaction = cnTran
         cmd_pen_t_prg.Transaction = cnTran
-        cmd_hist_2.Transaction = cnTran
+        cmd_hist_altera.Transaction = cnTran
         Try
             ' Closing wins over postponing if both are checked. Only one update to pen_pedido
             ' runs, inside the same transaction as the history insert.
@@ -109,7 +109,7 @@ Public Class frmIncluirHistorico
                     cmd_pen_t_prg.ExecuteNonQuery()
                 End If
             Else
-                cmd_hist_2.ExecuteNonQuery()
+                cmd_hist_altera.ExecuteNonQuery()
             End If
             cnTran.Commit()
             cn.Close()
@@ -163,7 +163,7 @@ Public Class frmIncluirHistorico
         End If
     End Sub
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 

@@ -73,7 +73,7 @@ Public Class frmIncluirProspect
         cmbStatus.ItemIndex = 0
         ProdutoresTableAdapter.Connection = cn
         ' Users of type 3 only get their own producer in the list.
-        If stUsuario.TIPOUSUARIO = 3 Then
+        If stUsuario.TIPOUSUARIO = enumTipoPerfil.Produtor Then
             ProdutoresTableAdapter.Fill_codprod(DsetCadastro.produtores, stUsuario.CODPRODUTOR)
         Else
             ProdutoresTableAdapter.Fill(DsetCadastro.produtores)
@@ -86,7 +86,7 @@ Public Class frmIncluirProspect
         ' current client unchanged. wn_auxvarint carries the producer filter in and the chosen
         ' client code back.
         wl_confirmanivel3 = False
-        If stUsuario.TIPOUSUARIO = 3 Then
+        If stUsuario.TIPOUSUARIO = enumTipoPerfil.Produtor Then
             wn_auxvarint = stUsuario.CODPRODUTOR
         Else
             wn_auxvarint = -1
@@ -209,7 +209,7 @@ Public Class frmIncluirProspect
         End Try
     End Sub
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 End Class

@@ -60,7 +60,7 @@ Partial Public Class frmInicial
         Else
             ClientesTableAdapter.Fill(DsDevClientes.clientes)
         End If
-        If stUsuario.TIPOUSUARIO = 3 Then
+        If stUsuario.TIPOUSUARIO = enumTipoPerfil.Produtor Then
             GridView1.Columns("produtor").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[produtor] = '" & stUsuario.CODPRODUTOR & "'")
         End If
         GridView1.FocusedRowHandle = 0
@@ -77,7 +77,7 @@ Partial Public Class frmInicial
     End Function
 
     Function abre_ficha(ByVal wc_consulta As String) As Boolean
-        wn_consultaproposta = wc_consulta
+        wc_consultaproposta = wc_consulta
         wl_confirma = False
         frmFichaCliente.Dispose()
         frmFichaCliente.ShowDialog()
@@ -113,7 +113,7 @@ Partial Public Class frmInicial
 
     Private Sub txtCliente_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtCliente.KeyPress
         ' Enter in the name box runs the search.
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = Convert.ToChar(Keys.Enter) Then
             carrega_clientes("FILTRO")
         End If
     End Sub
@@ -290,7 +290,7 @@ Partial Public Class frmInicial
                 If Not Libera_Acesso(10, 90) Then Exit Sub
                 frmAcompanhaSinistro.ShowDialog()
             Case "lstHelp"
-                wc_formhelp = Trim(Me.Name.ToString)
+                wc_formhelp = Trim(Me.Name)
                 frmHelp.Show()
             Case "lstImprimirFicha"
                 If Not Libera_Acesso(10, 55) Then Exit Sub

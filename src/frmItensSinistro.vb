@@ -66,7 +66,7 @@ Public Class frmItensSinistro
     Function abre_sinistro() As Boolean
         wn_chaveitemsinistro = DsSinistro.sinistro_itens.Rows(wn_linhadev(GridView1)).Item("chaveitem")
         wn_chavepropostasinistro = wn_chaveproposta
-        wn_consultaproposta = "N"
+        wc_consultaproposta = "N"
         wl_confirma = False
         If stRamo.tiporamo = "A" Then
             frmAberturaSinistro.ShowDialog()
@@ -104,7 +104,7 @@ Public Class frmItensSinistro
     End Sub
 
     Private Sub pctHelp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pctHelp.Click
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 End Class

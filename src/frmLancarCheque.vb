@@ -38,7 +38,7 @@ Public Class frmLancarCheque
             If wc_auxoperacao = "I" Then
                 lblNumero.Text = "Lançamento: NOVO"
             Else
-                lblNumero.Text = "Lançamento: " & wc_auxchavecpagar
+                lblNumero.Text = "Lançamento: " & wn_auxchavecpagar
                 carrega_lancamento()
             End If
             wl_primeira = False
@@ -76,7 +76,7 @@ Public Class frmLancarCheque
                 "detpagar.chavecpagar=@pchavecpagar"
 
         CMD.Parameters.Add("pchavecpagar", OleDbType.Integer)
-        CMD.Parameters("pchavecpagar").Value = wc_auxchavecpagar
+        CMD.Parameters("pchavecpagar").Value = wn_auxchavecpagar
 
         Dim da As OleDbDataAdapter = New OleDbDataAdapter(CMD)
 
@@ -94,7 +94,7 @@ Public Class frmLancarCheque
         carrega_tabela_cm("formas", "tipopagamento", "ordem", ds, "select chavetipopagto,descrtipo from tipopagamento where icheque='S' order by ordem")
 
         If wc_auxoperacao = "A" Then
-            carrega_tabela_pint("cabpagar", "cabpagar", "chavecpagar", ds, "chavecpagar", wc_auxchavecpagar)
+            carrega_tabela_pint("cabpagar", "cabpagar", "chavecpagar", ds, "chavecpagar", wn_auxchavecpagar)
             ' The table is cleared first so Fill does not append to rows from an earlier load.
             ds.Tables("detpagar").Clear()
             da.Fill(ds.Tables("detpagar"))
@@ -387,7 +387,7 @@ Public Class frmLancarCheque
         cmdcab.Parameters.Add("pultimaparcela", OleDbType.Integer)
         If wc_auxoperacao = "A" Then
             cmdcab.Parameters.Add("pchavecpagar", OleDbType.Integer)
-            cmdcab.Parameters("pchavecpagar").Value = wc_auxchavecpagar
+            cmdcab.Parameters("pchavecpagar").Value = wn_auxchavecpagar
         End If
         cmdcab.Parameters("pchavecusto").Value = ds.Tables("lojas").Rows(cmbLojas.SelectedIndex)("chave")
         cmdcab.Parameters("pchavegrupo").Value = ds.Tables("grupos").Rows(cmbGrupos.SelectedIndex)("chavegrupo")
@@ -443,7 +443,7 @@ Public Class frmLancarCheque
         CMDDETDEL.Connection = cn
         CMDDETDEL.CommandText = "delete from detpagar where chavecpagar=@pchavecpagar"
         CMDDETDEL.Parameters.Add("pchavecpagar", OleDbType.Integer)
-        CMDDETDEL.Parameters("pchavecpagar").Value = wc_auxchavecpagar
+        CMDDETDEL.Parameters("pchavecpagar").Value = wn_auxchavecpagar
 
         Dim CMDPAG As OleDbCommand = New OleDbCommand
         CMDPAG.Connection = cn
@@ -499,7 +499,7 @@ Public Class frmLancarCheque
                 ' linked to the wrong header.
                 wn_chavecentas = CMDCABK.ExecuteScalar
             Else
-                wn_chavecentas = wc_auxchavecpagar
+                wn_chavecentas = wn_auxchavecpagar
             End If
             ' For an edit with nothing paid, every old instalment is removed and rebuilt from the
             ' grid. pagpagar rows are deleted first, by the keys loaded with detpagar, and only
@@ -688,7 +688,7 @@ Public Class frmLancarCheque
         cmd.Parameters.Add("pdtvenc", OleDbType.Date)
         If wc_auxoperacao = "A" Then
             cmd.Parameters.Add("pchavecpagar", OleDbType.Integer)
-            cmd.Parameters("pchavecpagar").Value = wc_auxchavecpagar
+            cmd.Parameters("pchavecpagar").Value = wn_auxchavecpagar
         End If
 
         cmd.Parameters("pcodfor").Value = ds.Tables("fornecedores").Rows(cmbFornecedores.SelectedIndex)("codfor")
@@ -698,17 +698,17 @@ Public Class frmLancarCheque
         cmd.Parameters("pvalord").Value = DsGrid.LancaCheque.Rows(0)("valor")
         cmd.Parameters("pdtvenc").Value = DsGrid.LancaCheque.Rows(0)("vencimento")
 
-        Dim cmd2 As OleDbCommand = New OleDbCommand
-        cmd2.Connection = cn
+        Dim cmdcheque As OleDbCommand = New OleDbCommand
+        cmdcheque.Connection = cn
         If wc_auxoperacao = "I" Then
-            cmd2.CommandText = "select chaveppagar from pagpagar where contadebitada=@pcontadebitada and chequepagto=@pchavepagto"
+            cmdcheque.CommandText = "select chaveppagar from pagpagar where contadebitada=@pcontadebitada and chequepagto=@pchavepagto"
         Else
-            cmd2.CommandText = "select chaveppagar from pagpagar where contadebitada=@pcontadebitada and chequepagto=@pchavepagto and chaveppagar<>@pchaveppagar"
+            cmdcheque.CommandText = "select chaveppagar from pagpagar where contadebitada=@pcontadebitada and chequepagto=@pchavepagto and chaveppagar<>@pchaveppagar"
         End If
-        cmd2.Parameters.Add("pcontadebitada", OleDbType.Integer)
-        cmd2.Parameters.Add("pchavepagto", OleDbType.VarChar)
+        cmdcheque.Parameters.Add("pcontadebitada", OleDbType.Integer)
+        cmdcheque.Parameters.Add("pchavepagto", OleDbType.VarChar)
         If wc_auxoperacao = "A" Then
-            cmd2.Parameters.Add("pchaveppagar", OleDbType.Integer)
+            cmdcheque.Parameters.Add("pchaveppagar", OleDbType.Integer)
         End If
 
         Dim dr As OleDbDataReader
@@ -723,17 +723,17 @@ Public Class frmLancarCheque
             ' editing, the row's own payment is excluded through the detpagar row at the same
             ' position.
             For i As Integer = 0 To DsGrid.LancaCheque.Rows.Count - 1
-                cmd2.Parameters("pcontadebitada").Value = ds.Tables("contacorrente").Rows(DsGrid.LancaCheque.Rows(i)("indicecombo"))("chave")
-                cmd2.Parameters("pchavepagto").Value = DsGrid.LancaCheque.Rows(i)("documento")
+                cmdcheque.Parameters("pcontadebitada").Value = ds.Tables("contacorrente").Rows(DsGrid.LancaCheque.Rows(i)("indicecombo"))("chave")
+                cmdcheque.Parameters("pchavepagto").Value = DsGrid.LancaCheque.Rows(i)("documento")
                 If wc_auxoperacao = "A" Then
                     ' A cheque added by rebuilding has no saved row of its own to exclude.
                     If i < ds.Tables("detpagar").Rows.Count Then
-                        cmd2.Parameters("pchaveppagar").Value = ds.Tables("detpagar").Rows(i)("chaveppagar")
+                        cmdcheque.Parameters("pchaveppagar").Value = ds.Tables("detpagar").Rows(i)("chaveppagar")
                     Else
-                        cmd2.Parameters("pchaveppagar").Value = 0
+                        cmdcheque.Parameters("pchaveppagar").Value = 0
                     End If
                 End If
-                dr = cmd2.ExecuteReader()
+                dr = cmdcheque.ExecuteReader()
                 If dr.Read Then
                     wl_vazio = False
                 End If
@@ -850,7 +850,7 @@ Public Class frmLancarCheque
     End Sub
 
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
 
     End Sub

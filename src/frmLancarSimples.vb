@@ -36,7 +36,7 @@ Public Class frmLancarSimples
 
         If carrega_combos() Then
             ' "I" means a new entry. Otherwise the form edits the record whose key is
-            ' wc_auxchavecpagar.
+            ' wn_auxchavecpagar.
             If wc_auxoperacao = "I" Then
                 lblNumero.Text = "Lançamento: NOVO"
                 lblStatus.Text = ""
@@ -44,7 +44,7 @@ Public Class frmLancarSimples
                 ' Payments can only be recorded when inserting. In edit mode, payment data is
                 ' shown and never written.
                 chkBaixar.Enabled = False
-                lblNumero.Text = "Lançamento: " & wc_auxchavecpagar
+                lblNumero.Text = "Lançamento: " & wn_auxchavecpagar
                 carrega_lancamento()
                 If wl_tempago Then
                     lblStatus.Text = "Lançamento com pagamento efetuado em " & _
@@ -102,9 +102,9 @@ Public Class frmLancarSimples
         If wc_auxoperacao = "A" Then
             ' Edit mode loads the header, its detail and the accounts of its saved group, so
             ' cmbContas can be positioned before any group change.
-            carrega_tabela_pint("cabpagar", "cabpagar", "chavecpagar", ds, "chavecpagar", wc_auxchavecpagar)
-            carrega_tabela_pint("detpagar", "detpagar", "nparcela", ds, "chavecpagar", wc_auxchavecpagar)
-            ' Rows(0) assumes the key in wc_auxchavecpagar matched a header.
+            carrega_tabela_pint("cabpagar", "cabpagar", "chavecpagar", ds, "chavecpagar", wn_auxchavecpagar)
+            carrega_tabela_pint("detpagar", "detpagar", "nparcela", ds, "chavecpagar", wn_auxchavecpagar)
+            ' Rows(0) assumes the key in wn_auxchavecpagar matched a header.
             carrega_tabela_pint("contas", "conta", "descrconta", ds, "chavegrupo", ds.Tables("cabpagar").Rows(0).Item("chavegrupo"))
             ' A group with no accounts leaves cmbContas empty instead of filled.
             If ds.Tables("contas").Rows.Count = 0 Then
@@ -365,7 +365,7 @@ Public Class frmLancarSimples
 
         If wc_auxoperacao = "A" Then
             cmdcabpagar.Parameters.Add("pchavecpagar", OleDbType.Integer)
-            cmdcabpagar.Parameters("pchavecpagar").Value = wc_auxchavecpagar
+            cmdcabpagar.Parameters("pchavecpagar").Value = wn_auxchavecpagar
         End If
 
         cmdcabpagar.Parameters("pchavecusto").Value = ds.Tables("lojas").Rows(cmbLojas.SelectedIndex).Item("chave")
@@ -563,7 +563,7 @@ Public Class frmLancarSimples
                 ' key is taken to be the highest chavecpagar.
                 ln_chavecpagar = cmdseek_ultc.ExecuteScalar
             Else
-                ln_chavecpagar = wc_auxchavecpagar
+                ln_chavecpagar = wn_auxchavecpagar
             End If
             cmddetpagar.Parameters("pchavecpagar").Value = ln_chavecpagar
 
@@ -725,7 +725,7 @@ Public Class frmLancarSimples
     ''' </summary>
     Function consiste_igual() As Boolean
         Dim cmdseek        As New OleDbCommand
-        Dim dtr_26         As OleDbDataReader
+        Dim dtr            As OleDbDataReader
         Dim wl_continua As Boolean
 
         cmdseek.Connection = cn
@@ -742,7 +742,7 @@ Public Class frmLancarSimples
         cmdseek.Parameters.Add("pdtvenc", OleDbType.Date)
         If wc_auxoperacao = "A" Then
             cmdseek.Parameters.Add("pchavecpagar", OleDbType.Integer)
-            cmdseek.Parameters("pchavecpagar").Value = wc_auxchavecpagar
+            cmdseek.Parameters("pchavecpagar").Value = wn_auxchavecpagar
         End If
 
         cmdseek.Parameters("pcodfor").Value = ds.Tables("fornecedores").Rows(cmbFornecedores.SelectedIndex).Item("codfor")
@@ -755,12 +755,12 @@ Public Class frmLancarSimples
 
         Try
             abrir_cn()
-            dtr_26 = cmdseek.ExecuteReader()
+            dtr = cmdseek.ExecuteReader()
 
-            If dtr_26.Read Then
+            If dtr.Read Then
                 wl_continua = False
             End If
-            dtr_26.Close()
+            dtr.Close()
             cn.Close()
         Catch ex As Exception
             If cn.State = ConnectionState.Open Then
@@ -777,7 +777,7 @@ Public Class frmLancarSimples
     ''' </summary>
     Function consiste_cheque() As Boolean
         Dim cmdseek        As New OleDbCommand
-        Dim dtr_26         As OleDbDataReader
+        Dim dtr            As OleDbDataReader
         Dim wl_continua As Boolean
 
         cmdseek.Connection = cn
@@ -797,12 +797,12 @@ Public Class frmLancarSimples
 
         abrir_cn()
 
-        dtr_26 = cmdseek.ExecuteReader()
+        dtr = cmdseek.ExecuteReader()
 
-        If dtr_26.Read Then
+        If dtr.Read Then
             wl_continua = False
         End If
-        dtr_26.Close()
+        dtr.Close()
         cn.Close()
 
         If Not wl_continua Then
@@ -815,9 +815,9 @@ Public Class frmLancarSimples
     End Function
 
     Private Sub cmdDetalhar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDetalhar.Click
-        ' The detail key is passed through wc_auxchavedpagar. This button is shown only for paid
+        ' The detail key is passed through wn_auxchavedpagar. This button is shown only for paid
         ' entries.
-        wc_auxchavedpagar = ds.Tables("detpagar").Rows(0).Item("chavedpagar")
+        wn_auxchavedpagar = ds.Tables("detpagar").Rows(0).Item("chavedpagar")
         frmDetalhePagamento.ShowDialog()
     End Sub
 
@@ -883,7 +883,7 @@ Public Class frmLancarSimples
 
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
         ' The help form reads this form's name from wc_formhelp.
-        wc_formhelp = Trim(Me.Name.ToString())
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 

@@ -70,10 +70,8 @@ Public Class frmMalaNomeI
     End Sub
 
     Function filtrar_clientes()
-        Dim endereco As String = ""
-        Dim bairro As String
+        Dim bairro As String = ""
         Dim cidade As String = ""
-        Dim linha As String
         Dim estado As String = ""
         Dim cep As String = ""
         Dim cmdcli As OleDbCommand
@@ -107,7 +105,7 @@ Public Class frmMalaNomeI
         End If
 
         ' Users of type 3 see only clients whose produtor is their own CODPRODUTOR.
-        If stUsuario.TIPOUSUARIO = 3 Then
+        If stUsuario.TIPOUSUARIO = enumTipoPerfil.Produtor Then
             cmdcli.CommandText = "select clientes.codcli,clientes.nome,clientes.pessoa,produtores.nome as nomeprodutor from clientes inner join produtores on clientes.produtor=produtores.codprod where produtor=@pprodutor and " & pesquisa & " and " & condicaoativo & " order by clientes.nome"
             cmdcli.Parameters.Add("pprodutor", OleDbType.Integer)
             ' OleDb binds parameters by the order they are added, not by name, so pprodutor
@@ -133,7 +131,7 @@ Public Class frmMalaNomeI
         For i As Integer = 0 To ds.Tables("filtro").Rows.Count - 1
             Dim drFiltro As DataRow = ds.Tables("filtro").Rows(i)
             Dim enderecofiltro As String = ""
-            endereco = ""
+            bairro = ""
             cidade = ""
             estado = ""
             cep = ""
@@ -163,11 +161,11 @@ Public Class frmMalaNomeI
 
 
                     If Not IsDBNull(rsend.GetValue(4)) Then
-                        ' Despite its name, endereco receives column 4 (bairro), which is
+                        ' bairro receives column 4, which is
                         ' written to BAIRROF.
-                        endereco = Trim(rsend.GetString(4))
+                        bairro = Trim(rsend.GetString(4))
                     Else
-                        endereco = ""
+                        bairro = ""
                     End If
 
                     If Not IsDBNull(rsend.GetValue(5)) Then
@@ -201,7 +199,7 @@ Public Class frmMalaNomeI
                 ' "(NÃO CADASTRADO)" is a marker that the include routines compare against
                 ' literally, so the text must match exactly in all three places.
                 dbgFiltro.Item("ENDERECOF", dbgFiltro.Rows.Count - 1).Value = IIf(enderecofiltro <> "", enderecofiltro, "(NÃO CADASTRADO)")
-                dbgFiltro.Item("BAIRROF", dbgFiltro.Rows.Count - 1).Value = endereco
+                dbgFiltro.Item("BAIRROF", dbgFiltro.Rows.Count - 1).Value = bairro
                 dbgFiltro.Item("CIDADEF", dbgFiltro.Rows.Count - 1).Value = cidade
                 dbgFiltro.Item("ESTADOF", dbgFiltro.Rows.Count - 1).Value = estado
                 dbgFiltro.Item("CEPF", dbgFiltro.Rows.Count - 1).Value = cep
@@ -427,7 +425,7 @@ Public Class frmMalaNomeI
 
     End Sub
 
-    Private Sub cmbEnvelope_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEnvelope.Click
+    Private Sub cmdEnvelope_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEnvelope.Click
         Dim posend As Integer
 
         If dbgEnvio.Rows.Count = 0 Then
@@ -545,7 +543,7 @@ Public Class frmMalaNomeI
 
     Private Sub txtCliente_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtCliente.KeyPress
         ' Enter in the name box runs the search.
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = Convert.ToChar(Keys.Enter) Then
             filtrar_clientes()
         End If
     End Sub
@@ -556,12 +554,12 @@ Public Class frmMalaNomeI
 
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
         ' frmHelp reads wc_formhelp to know which form's help to show.
-        VariaveisPublicas.wc_formhelp = Trim(Me.Name.ToString)
+        VariaveisPublicas.wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 
     Private Sub pctHelp2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp2.Click
-        VariaveisPublicas.wc_formhelp = Trim(Me.Name.ToString)
+        VariaveisPublicas.wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 

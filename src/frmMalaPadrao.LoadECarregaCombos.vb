@@ -96,11 +96,11 @@ Partial Public Class frmMalaPadrao
         If dtrc.Read Then
 
             If Not IsDBNull(dtrc.GetValue(0)) Then
-                wc_AssinaturaCorretora = dtrc.GetString(0).ToString
+                wc_AssinaturaCorretora = dtrc.GetString(0)
             End If
 
             If Not IsDBNull(dtrc.GetValue(1)) Then
-                wc_NomeAssinaturaCorretora = dtrc.GetString(1).ToString
+                wc_NomeAssinaturaCorretora = dtrc.GetString(1)
             End If
 
         End If
@@ -125,7 +125,7 @@ Partial Public Class frmMalaPadrao
         carrega_tabela("licenciamento", "licenciamento", "final", ds)
 
         'Carrega os dados da tabela produtor, para uso dentro do programa
-        If stUsuario.TIPOUSUARIO = 3 Then
+        If stUsuario.TIPOUSUARIO = enumTipoPerfil.Produtor Then
             carrega_tabela_pint("produtores", "produtores", "ordem", ds, "codprod", stUsuario.CODPRODUTOR)
         Else
             carrega_tabela("produtores", "produtores", "ordem", ds)

@@ -51,8 +51,8 @@ Partial Public Class frmMalaPersonalizada
         chkRamo.Checked = False
         chkRamoNao.Checked = False
         chkSeguradora.Checked = False
-        chkProdutor.Checked = (stUsuario.TIPOUSUARIO = 3)
-        chkProdutor.Enabled = (stUsuario.TIPOUSUARIO <> 3)
+        chkProdutor.Checked = (stUsuario.TIPOUSUARIO = enumTipoPerfil.Produtor)
+        chkProdutor.Enabled = (stUsuario.TIPOUSUARIO <> enumTipoPerfil.Produtor)
         chkStatus.Checked = False
         chkSexo.Checked = False
         chkPessoa.Checked = False
@@ -159,8 +159,8 @@ Partial Public Class frmMalaPersonalizada
             If cmbBase.SelectedIndex <> 0 Then
                 cmdrelacao.Parameters("pcodcli").Value = dr("codcli")
                 ds.Tables("filtrorelacao").Clear()
-                Dim da2 As New OleDb.OleDbDataAdapter(cmdrelacao)
-                da2.Fill(ds.Tables("filtrorelacao"))
+                Dim darelacao As New OleDb.OleDbDataAdapter(cmdrelacao)
+                darelacao.Fill(ds.Tables("filtrorelacao"))
                 For Each rel As DataRow In ds.Tables("filtrorelacao").Rows
                     inclui_filtro(dr, rel("nome"), rel("email") & "", -rel("chave"))
                 Next
@@ -230,15 +230,15 @@ Partial Public Class frmMalaPersonalizada
         wc_RemetenteCorretora = ds.Tables("parametros").Rows(0).Item("email")
         prepara_carta(ds, chkLogo.Checked, cmbCor.SelectedIndex, chkMoldura.Checked, cmbCarta.SelectedIndex)
         wc_data = ds.Tables("parametros").Rows(0).Item("cidade") & ", " & formatdate(Today)
-        Dim wc_qtde As Integer = 0
+        Dim wn_qtde As Integer = 0
         For i As Integer = 0 To dbgEnvio.Rows.Count - 1
-            If dbgEnvio.Item("STATUS", i).Value <> "ENVIADO" Then wc_qtde += 1
+            If dbgEnvio.Item("STATUS", i).Value <> "ENVIADO" Then wn_qtde += 1
         Next
-        If wc_qtde = 0 Then
+        If wn_qtde = 0 Then
             mensagem("Todos os emails já foram enviado. Para fazer um novo envio, filtre os clientes novamente.")
             Exit Sub
         End If
-        ProgressBar1.Maximum = wc_qtde
+        ProgressBar1.Maximum = wn_qtde
         For i As Integer = 0 To dbgEnvio.Rows.Count - 1
             If dbgEnvio.Item("STATUS", i).Value = "ENVIADO" Then Continue For
             wc_Assinatura = ""
@@ -272,7 +272,7 @@ Partial Public Class frmMalaPersonalizada
     End Sub
 
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click, pctHelp2.Click
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 

@@ -52,8 +52,8 @@ Partial Public Class frmMalaPersonalizadaI
         chkRamo.Checked = False
         chkRamoNao.Checked = False
         chkSeguradora.Checked = False
-        chkProdutor.Checked = (stUsuario.TIPOUSUARIO = 3)
-        chkProdutor.Enabled = (stUsuario.TIPOUSUARIO <> 3)
+        chkProdutor.Checked = (stUsuario.TIPOUSUARIO = enumTipoPerfil.Produtor)
+        chkProdutor.Enabled = (stUsuario.TIPOUSUARIO <> enumTipoPerfil.Produtor)
         chkStatus.Checked = False
         chkSexo.Checked = False
         chkPessoa.Checked = False
@@ -163,8 +163,8 @@ Partial Public Class frmMalaPersonalizadaI
             If cmbBase.SelectedIndex <> 0 Then
                 cmdrelacao.Parameters("pcodcli").Value = dr("codcli")
                 ds.Tables("filtrorelacao").Clear()
-                Dim da2 As New OleDb.OleDbDataAdapter(cmdrelacao)
-                da2.Fill(ds.Tables("filtrorelacao"))
+                Dim darelacao As New OleDb.OleDbDataAdapter(cmdrelacao)
+                darelacao.Fill(ds.Tables("filtrorelacao"))
                 For Each rel As DataRow In ds.Tables("filtrorelacao").Rows
                     inclui_filtro(dr, rel("nome"), rel, -rel("chave"))
                 Next
@@ -262,7 +262,7 @@ Partial Public Class frmMalaPersonalizadaI
     End Sub
 
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click, pctHelp2.Click
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 

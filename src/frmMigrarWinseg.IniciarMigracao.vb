@@ -12,11 +12,11 @@ Partial Public Class frmMigrarWinseg
     ''' or when any exception occurs inside the main Try.
     ''' </summary>
     Public Function iniciar_migracao()
-        Dim wps_anterior As String
-        Dim wpc_razao As Boolean
+        Dim wc_mensagemerro As String
+        Dim wl_mesmoprodutor As Boolean
         Dim wc_syswin_prop As String
         Dim wc_obs As String
-        Dim wpc_final As Integer
+        Dim wn_produtor As Integer
         ' Default for clients with no pessoa value, which is read again for each people policy.
         Dim tp_pessoa As String = "F"
         Dim wc_obs_clie As String = ""
@@ -26,11 +26,6 @@ Partial Public Class frmMigrarWinseg
         ' Jet 4.0 is a 32-bit provider, so this connection opens only in a 32-bit process. The
         ' file dados.mdb is read from the folder in wc_pasta.
         ccn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + wc_pasta + "\dados.mdb"
-
-        'so serve para verificar se ja foi migrado
-        Dim cmd_verifica_migra As OleDb.OleDbCommand = New OleDb.OleDbCommand
-        cmd_verifica_migra.Connection = cn
-        cmd_verifica_migra.CommandText = "select seguradora from seguros group by seguradora"
 
         'AREA DE COMANDOS DO DATABASE WINSEG
         Try
@@ -612,7 +607,7 @@ Partial Public Class frmMigrarWinseg
                         End If
                     End If
 
-                    Dim wc_email_migra As Boolean = False
+                    Dim wl_email_migra As Boolean = False
                     Dim wc_email_grava As String = ""
 
                     'configurar cliente sem EMAIL para o sistema
@@ -623,7 +618,7 @@ Partial Public Class frmMigrarWinseg
                             ' the raw trimmed address goes into the notes.
                             wc_email_grava = valida_email(Trim(.Item("email")))
                             If wc_email_grava <> "" Then
-                                wc_email_migra = True
+                                wl_email_migra = True
                             Else
                                 wc_email_grava = Trim(.Item("email"))
                             End If
@@ -689,14 +684,14 @@ Partial Public Class frmMigrarWinseg
                     cmd_cli_finaliza.ExecuteNonQuery()
 
                     'transfere o registro de NET do cliente
-                    If wc_email_migra Then
+                    If wl_email_migra Then
                         cmd_cli_grava_net.Parameters("pcodcli").Value = wn_codcli
                         cmd_cli_grava_net.Parameters("pinternet").Value = LCase(wc_email_grava)
                         cmd_cli_grava_net.ExecuteNonQuery()
                     End If
 
-                    Dim tl_endereco1 As String = ""
-                    Dim tl_endereco2 As String = ""
+                    Dim tl_tipologradouro As String = ""
+                    Dim tl_logradouro As String = ""
                     Dim tl_bairro As String = ""
                     Dim tl_cidade As String = ""
                     Dim tl_estado As String = ""
@@ -713,13 +708,13 @@ Partial Public Class frmMigrarWinseg
                             If separa_endereco(.Item("endereco")) = True Then
                                 cmd_cli_grava_end.Parameters("ptipologradouro").Value = Trim(wc_endparte1)
                                 cmd_cli_grava_end.Parameters("plogradouro").Value = Trim(wc_endparte2)
-                                tl_endereco1 = Trim(wc_endparte1)
-                                tl_endereco2 = Trim(wc_endparte2)
+                                tl_tipologradouro = Trim(wc_endparte1)
+                                tl_logradouro = Trim(wc_endparte2)
                             Else
                                 cmd_cli_grava_end.Parameters("ptipologradouro").Value = "RUA"
                                 cmd_cli_grava_end.Parameters("plogradouro").Value = Trim(.Item("endereco"))
-                                tl_endereco1 = "RUA"
-                                tl_endereco2 = Trim(.Item("endereco"))
+                                tl_tipologradouro = "RUA"
+                                tl_logradouro = Trim(.Item("endereco"))
                             End If
 
                             'aqui a situacao, queria garantir que o tipo do endereco, x fisica e x juridica esteja batendo certinho
@@ -778,22 +773,22 @@ Partial Public Class frmMigrarWinseg
                             ' Records whether the first address gave a street. The second address
                             ' feeds the tl_ values, used later for home policy items, only when
                             ' the first one did not.
-                            Dim wl_sem_endereco As Boolean = (tl_endereco2 = "")
+                            Dim wl_sem_endereco As Boolean = (tl_logradouro = "")
                             cmd_cli_grava_end.Parameters("pcodcli").Value = wn_codcli
                             If separa_endereco(.Item("oendereco")) = True Then
                                 cmd_cli_grava_end.Parameters("ptipologradouro").Value = Trim(wc_endparte1)
                                 cmd_cli_grava_end.Parameters("plogradouro").Value = Trim(wc_endparte2)
                                 If wl_sem_endereco Then
-                                    tl_endereco1 = Trim(wc_endparte1)
-                                    tl_endereco2 = Trim(wc_endparte2)
+                                    tl_tipologradouro = Trim(wc_endparte1)
+                                    tl_logradouro = Trim(wc_endparte2)
                                 End If
 
                             Else
                                 cmd_cli_grava_end.Parameters("ptipologradouro").Value = "RUA"
                                 cmd_cli_grava_end.Parameters("plogradouro").Value = Trim(.Item("oendereco"))
                                 If wl_sem_endereco Then
-                                    tl_endereco1 = "RUA"
-                                    tl_endereco2 = Trim(.Item("oendereco"))
+                                    tl_tipologradouro = "RUA"
+                                    tl_logradouro = Trim(.Item("oendereco"))
                                 End If
                             End If
 
@@ -1007,10 +1002,10 @@ Partial Public Class frmMigrarWinseg
                         ' Only ativo = 1 gives status 1 with motivonaorenova 0. Every other value
                         ' gives status 4 with motivonaorenova 6.
                         If dsWinSeg.Tables("seguros").Rows(wn_cont_seg).Item("ativo") = 1 Then
-                            cmd_prop_grava.Parameters("pstatus").Value = 1
+                            cmd_prop_grava.Parameters("pstatus").Value = enumStatusProposta.Ativa
                             cmd_prop_grava.Parameters("pmotivonaorenova").Value = 0
                         Else
-                            cmd_prop_grava.Parameters("pstatus").Value = 4
+                            cmd_prop_grava.Parameters("pstatus").Value = enumStatusProposta.Inativada
                             cmd_prop_grava.Parameters("pmotivonaorenova").Value = 6
                         End If
 
@@ -1168,7 +1163,7 @@ Partial Public Class frmMigrarWinseg
                                     End Select
                                 End If
 
-                                cmd_itemauto_grava.Parameters("prastreador").Value = 1
+                                cmd_itemauto_grava.Parameters("prastreador").Value = Rastreador.NaoFez
 
                                 cmd_itemauto_grava.Parameters("pblindadovf").Value = 0
 
@@ -1398,10 +1393,10 @@ Partial Public Class frmMigrarWinseg
                                 ' Home-type items copy the client's first usable address, taken
                                 ' from endereco or else oendereco. Without one, the item gets only
                                 ' modelo as its street, or "NÃO INFORMADO".
-                                If tl_endereco2 <> "" Then
+                                If tl_logradouro <> "" Then
                                     cmd_itemre_grava.Parameters("pcep").Value = tl_cep
-                                    cmd_itemre_grava.Parameters("ptipologradouro").Value = tl_endereco1
-                                    cmd_itemre_grava.Parameters("plogradouro").Value = tl_endereco2
+                                    cmd_itemre_grava.Parameters("ptipologradouro").Value = tl_tipologradouro
+                                    cmd_itemre_grava.Parameters("plogradouro").Value = tl_logradouro
                                     cmd_itemre_grava.Parameters("pnumero").Value = ""
                                     cmd_itemre_grava.Parameters("pcomplemento").Value = ""
                                     cmd_itemre_grava.Parameters("pbairro").Value = tl_bairro
@@ -1570,16 +1565,16 @@ Partial Public Class frmMigrarWinseg
                     ' migrated in this run, that is the literal 1 written by the insert.
                     If dsWinSeg.Tables("produtorespossiveis").Rows.Count <> 0 Then
 
-                        wpc_razao = True
-                        wpc_final = dsWinSeg.Tables("produtorespossiveis").Rows(0).Item("codprod")
+                        wl_mesmoprodutor = True
+                        wn_produtor = dsWinSeg.Tables("produtorespossiveis").Rows(0).Item("codprod")
                         For wn_cont_veic = 0 To dsWinSeg.Tables("produtorespossiveis").Rows.Count - 1
-                            If wpc_final <> dsWinSeg.Tables("produtorespossiveis").Rows(wn_cont_veic).Item("codprod") Then
-                                wpc_razao = False
+                            If wn_produtor <> dsWinSeg.Tables("produtorespossiveis").Rows(wn_cont_veic).Item("codprod") Then
+                                wl_mesmoprodutor = False
                                 Exit For
                             End If
                         Next
-                        If wpc_razao Then
-                            cmd_atuaprodcliente.Parameters("pprodutor").Value = wpc_final
+                        If wl_mesmoprodutor Then
+                            cmd_atuaprodcliente.Parameters("pprodutor").Value = wn_produtor
                             cmd_atuaprodcliente.Parameters("pcodcli").Value = .Item("codcli")
                             cmd_atuaprodcliente.ExecuteNonQuery()
                         End If
@@ -1600,7 +1595,7 @@ Partial Public Class frmMigrarWinseg
             Me.Dispose()
             Return True
         Catch ex As Exception
-            wps_anterior = ""
+            wc_mensagemerro = ""
             ' Rollback undoes only database writes. Rows appended to dbgSeguradoras and
             ' dbgProdutores during the run, and the cleared or refilled dsParametros tables, stay
             ' as they are in memory.
@@ -1609,12 +1604,12 @@ Partial Public Class frmMigrarWinseg
                 cn.Close()
             End If
             ccn.Close()
-            wps_anterior = "Não foi possível fazer a migração dos dados. Entre em contato com nosso suporte via email (suporte@empresa.example) ou pelo nosso chat em www.empresa.example que estaremos a disposição para fazer a migração em nosso servidor."
+            wc_mensagemerro = "Não foi possível fazer a migração dos dados. Entre em contato com nosso suporte via email (suporte@empresa.example) ou pelo nosso chat em www.empresa.example que estaremos a disposição para fazer a migração em nosso servidor."
             ' In this Catch, Err.Description carries the message of the exception that ended the
             ' migration.
-            wps_anterior += vbCrLf + vbCrLf + "O erro gerado pelo sistema foi:" + vbCrLf + vbCrLf + Err.Description
+            wc_mensagemerro += vbCrLf + vbCrLf + "O erro gerado pelo sistema foi:" + vbCrLf + vbCrLf + Err.Description
 
-            mensagem(wps_anterior)
+            mensagem(wc_mensagemerro)
             Return False
 
         End Try

@@ -34,14 +34,14 @@ Partial Public Class frmMultiplos
         End If
         If MsgBox("Confirma Baixa ?", vbYesNo, "Confirmar") = vbNo Then Exit Sub
         'A BAIXA TAMBÉM REALIZA A INCLUSÃO DA CONTA
-        Dim cmdupdatecpagar As New OleDbCommand
-        cmdupdatecpagar.Connection = cn
-        cmdupdatecpagar.CommandText = "update detpagar set dtpagto=@pdtpagto,vlpago=@pvlpago,status='P' where chavedpagar=@pchavedpagar"
+        Dim cmdupdatedpagar As New OleDbCommand
+        cmdupdatedpagar.Connection = cn
+        cmdupdatedpagar.CommandText = "update detpagar set dtpagto=@pdtpagto,vlpago=@pvlpago,status='P' where chavedpagar=@pchavedpagar"
         ' OleDb binds parameters by position, not by name, so each Parameters.Add must follow the
         ' order of the placeholders in the SQL. The same holds for every command below.
-        cmdupdatecpagar.Parameters.Add("pdtpagto", OleDbType.Date)
-        cmdupdatecpagar.Parameters.Add("pvlpago", OleDbType.Double)
-        cmdupdatecpagar.Parameters.Add("pchavedpagar", OleDbType.Integer)
+        cmdupdatedpagar.Parameters.Add("pdtpagto", OleDbType.Date)
+        cmdupdatedpagar.Parameters.Add("pvlpago", OleDbType.Double)
+        cmdupdatedpagar.Parameters.Add("pchavedpagar", OleDbType.Integer)
 
 
         'INSERT TABELA PAGAR
@@ -113,7 +113,7 @@ Partial Public Class frmMultiplos
         ' A command on a connection with a pending OleDb transaction must have its Transaction
         ' set, or it throws. That is why every command is enlisted here.
         tran = cn.BeginTransaction
-        cmdupdatecpagar.Transaction = tran
+        cmdupdatedpagar.Transaction = tran
         cmdpagar.Transaction = tran
         cmdcselect.Transaction = tran
         cmddselect.Transaction = tran
@@ -126,10 +126,10 @@ Partial Public Class frmMultiplos
         For la = 0 To dbg2.Rows.Count - 1
             '1º - LOCALIZAR O DPAGAR
             '2º - PARA CADA REGISTRO ENCONTRADO: ATUALIZAR O DPAGAR, INSERIR NO PAGAR 
-            cmdupdatecpagar.Parameters.Item("pdtpagto").Value = dtePagto.DateTime
-            cmdupdatecpagar.Parameters.Item("pvlpago").Value = Rotinas.valorc(dbg2.Item("VALORPAGO", la).Value)
-            cmdupdatecpagar.Parameters.Item("pchavedpagar").Value = CInt(dbg2.Item("CHAVECONTA2", la).Value)
-            cmdupdatecpagar.ExecuteNonQuery()
+            cmdupdatedpagar.Parameters.Item("pdtpagto").Value = dtePagto.DateTime
+            cmdupdatedpagar.Parameters.Item("pvlpago").Value = Rotinas.valorc(dbg2.Item("VALORPAGO", la).Value)
+            cmdupdatedpagar.Parameters.Item("pchavedpagar").Value = CInt(dbg2.Item("CHAVECONTA2", la).Value)
+            cmdupdatedpagar.ExecuteNonQuery()
 
             cmdpagar.Parameters.Item("pchavedpagar").Value = CInt(dbg2.Item("CHAVECONTA2", la).Value)
             ' SelectedIndex is used as a row index, so the combo items must be in the same order
@@ -283,15 +283,15 @@ Partial Public Class frmMultiplos
             cmdachacheque.Parameters.Item("pcontadebitada").Value = ds.Tables("contacorrente").Rows(cmbContaDebitada.SelectedIndex).Item("chave")
             cmdachacheque.Parameters.Item("pchavepagto").Value = txtCheque.Text
             dr = cmdachacheque.ExecuteReader
-            Dim wltemp As Boolean
-            wltemp = False
+            Dim wl_chequelivre As Boolean
+            wl_chequelivre = False
             If dr.Read Then
-                wltemp = False
+                wl_chequelivre = False
             Else
-                wltemp = True
+                wl_chequelivre = True
             End If
             dr.Close()
-            If wltemp = False Then
+            If wl_chequelivre = False Then
                 cn.Close()
                 Rotinas.mensagem("Cheque " & txtCheque.Text & " da conta " & ds.Tables("contacorrente").Rows(cmbContaDebitada.SelectedIndex).Item("nome") & " já foi emitido. Não pode ser emitido novamente.")
                 Return False
@@ -318,7 +318,7 @@ Partial Public Class frmMultiplos
 
         ' Enter reloads the filtered list. A single match is marked at once and focus moves to
         ' cmdIncluir to speed up entry.
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = Convert.ToChar(Keys.Enter) Then
             carrega_dataset_filtro()
             carrega_grid_filtro()
             If dbg.Rows.Count = 1 Then
@@ -344,7 +344,7 @@ Partial Public Class frmMultiplos
         acerto_total_marcado()
     End Sub
     Private Sub pctHelp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pctHelp.Click
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 End Class

@@ -73,7 +73,7 @@ Public Class frmPreferencias
 
                 ' The grid's "ok" checkbox is derived from valor: "S" is true, anything else is
                 ' false. The save writes it back as "S" or "N".
-                .Item("ok") = IIf(.Item("valor") = "S", True, False)
+                .Item("ok") = (.Item("valor") = "S")
 
             End With
         Next
@@ -164,7 +164,7 @@ Public Class frmPreferencias
             txtPorta.Text = .Item("porta")
 
             ' ssl is stored as an integer; any nonzero value means SSL on.
-            chkSSL.Checked = IIf(.Item("ssl") = 0, False, True)
+            chkSSL.Checked = (.Item("ssl") <> 0)
 
             If .Item("chkconfirmaemail") = 0 Then
                 chkConfirmacao.Checked = False
@@ -512,7 +512,7 @@ Public Class frmPreferencias
         ofdLogoI.ShowDialog()
         ' FileName was cleared before the dialog opened, so an empty value here means the user
         ' cancelled.
-        If ofdLogoI.FileName.ToString() = "" Then
+        If ofdLogoI.FileName = "" Then
             Exit Sub
         End If
         txtArqI.Text = Trim(ofdLogoI.FileName)
@@ -528,7 +528,7 @@ Public Class frmPreferencias
         ofdLogoI.FilterIndex = 2
         ofdLogoI.FileName = ""
         ofdLogoI.ShowDialog()
-        If ofdLogoI.FileName.ToString() = "" Then
+        If ofdLogoI.FileName = "" Then
             Exit Sub
         End If
         txtLogoEmail.Text = Trim(ofdLogoI.FileName)
@@ -573,7 +573,7 @@ Public Class frmPreferencias
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
         ' wc_formhelp must be set before frmHelp is shown, so the help form knows which form
         ' called it.
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 

@@ -182,12 +182,12 @@ Public Class frmProdutores
                 End If
                 If MsgBox("Pode excluir o produtor " & Trim(Me.DsetCadastro.produtores.Rows(wn_linhadev(GridView2))("nome").ToString) & " ?", MsgBoxStyle.YesNo, "Excluir Produtor") = MsgBoxResult.No Then Exit Sub
 
-                Dim cmExcEmail As New System.Data.OleDb.OleDbCommand
-                cmExcEmail.Connection = cn
+                Dim cmExcDigital As New System.Data.OleDb.OleDbCommand
+                cmExcDigital.Connection = cn
                 ' Origem 4 is the same value the digital archive option below uses for producers.
-                cmExcEmail.CommandText = "delete from digital where origem=4 and codorigem=@pcodorigem"
-                cmExcEmail.Parameters.Add("pcodorigem", OleDb.OleDbType.Integer)
-                cmExcEmail.Parameters("pcodorigem").Value = wn_codaux
+                cmExcDigital.CommandText = "delete from digital where origem=4 and codorigem=@pcodorigem"
+                cmExcDigital.Parameters.Add("pcodorigem", OleDb.OleDbType.Integer)
+                cmExcDigital.Parameters("pcodorigem").Value = wn_codaux
 
                 ' cm gets no text here; it only carries the connection and, below, the transaction
                 ' when it is passed to excluir_arquivo_digital.
@@ -228,7 +228,7 @@ Public Class frmProdutores
                 ' that command's Transaction is set, so every command, including cm, is enlisted
                 ' here.
                 Dim transacao As System.Data.OleDb.OleDbTransaction = cn.BeginTransaction
-                cmExcEmail.Transaction = transacao
+                cmExcDigital.Transaction = transacao
                 cm.Transaction = transacao
                 cmExcProdutor.Transaction = transacao
                 cmExcEnder.Transaction = transacao
@@ -236,7 +236,7 @@ Public Class frmProdutores
                 cmExcInternet.Transaction = transacao
                 Try
                     excluir_arquivo_digital(cm, 4, wn_codaux)
-                    cmExcEmail.ExecuteNonQuery()
+                    cmExcDigital.ExecuteNonQuery()
                     cmExcProdutor.ExecuteNonQuery()
                     cmExcEnder.ExecuteNonQuery()
                     cmExcFone.ExecuteNonQuery()
@@ -247,11 +247,11 @@ Public Class frmProdutores
                     cn.Close()
                     ' excluir arquivos de logotipo e assinatura digital
                     Try
-                        Dim arq As System.IO.FileInfo
-                        Dim arq1 As New System.IO.FileInfo(wc_curdir + "\AssinaturaProdutor\" + Trim(Me.DsetCadastro.produtores.Rows(wn_linhadev(GridView2))("logoi").ToString))
-                        If arq1.Exists Then arq1.Delete()
-                        arq = New System.IO.FileInfo(wc_curdir + "\AssinaturaProdutor\" + Trim(Me.DsetCadastro.produtores.Rows(wn_linhadev(GridView2))("logoe").ToString))
-                        If arq.Exists Then arq.Delete()
+                        Dim arqlogoe As System.IO.FileInfo
+                        Dim arqlogoi As New System.IO.FileInfo(wc_curdir + "\AssinaturaProdutor\" + Trim(Me.DsetCadastro.produtores.Rows(wn_linhadev(GridView2))("logoi").ToString))
+                        If arqlogoi.Exists Then arqlogoi.Delete()
+                        arqlogoe = New System.IO.FileInfo(wc_curdir + "\AssinaturaProdutor\" + Trim(Me.DsetCadastro.produtores.Rows(wn_linhadev(GridView2))("logoe").ToString))
+                        If arqlogoe.Exists Then arqlogoe.Delete()
                     Catch ex As Exception
                     End Try
                     carrega_produtores()
@@ -288,11 +288,11 @@ Public Class frmProdutores
         cm.Connection = cn
         cm.CommandText = "select * from produtores order by nome"
         Dim da As New System.Data.OleDb.OleDbDataAdapter(cm)
-        Dim cm1 As New System.Data.OleDb.OleDbCommand
-        cm1.Connection = cn
-        cm1.CommandText = "update produtores set ordem=@pordem where codprod=@pcodprod"
-        cm1.Parameters.Add("pordem", OleDb.OleDbType.Integer)
-        cm1.Parameters.Add("pcodprod", OleDb.OleDbType.Integer)
+        Dim cmOrdem As New System.Data.OleDb.OleDbCommand
+        cmOrdem.Connection = cn
+        cmOrdem.CommandText = "update produtores set ordem=@pordem where codprod=@pcodprod"
+        cmOrdem.Parameters.Add("pordem", OleDb.OleDbType.Integer)
+        cmOrdem.Parameters.Add("pcodprod", OleDb.OleDbType.Integer)
         Try
             abrir_cn()
         Catch ex As Exception
@@ -301,7 +301,7 @@ Public Class frmProdutores
         End Try
         Dim transacao As System.Data.OleDb.OleDbTransaction = cn.BeginTransaction
         cm.Transaction = transacao
-        cm1.Transaction = transacao
+        cmOrdem.Transaction = transacao
         Dim wn_i As Integer
         Try
             ' Fill runs inside the transaction because cm is enlisted and the connection is
@@ -312,9 +312,9 @@ Public Class frmProdutores
             ' producers they get 1, 2 and 3.
             For wn_i = 0 To dstw.Tables(0).Rows.Count - 1
                 dr = dstw.Tables(0).Rows(wn_i)
-                cm1.Parameters("pordem").Value = wn_i + 1
-                cm1.Parameters("pcodprod").Value = dr("codprod")
-                cm1.ExecuteNonQuery()
+                cmOrdem.Parameters("pordem").Value = wn_i + 1
+                cmOrdem.Parameters("pcodprod").Value = dr("codprod")
+                cmOrdem.ExecuteNonQuery()
                 dr = Nothing
             Next
             transacao.Commit()
@@ -330,7 +330,7 @@ Public Class frmProdutores
     End Sub
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As EventArgs) Handles pctHelp.Click
         ' The help form receives this form's name through wc_formhelp.
-        wc_formhelp = Trim(Me.Name.ToString())
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 End Class

@@ -99,7 +99,7 @@ Public Class frmProdutoresLogotipo
         ofdLogoI.FileName = ""
         ofdLogoI.ShowDialog()
 
-        If ofdLogoI.FileName.ToString = "" Then
+        If ofdLogoI.FileName = "" Then
             Exit Sub
         Else
             txtArqI.Text = Trim(ofdLogoI.FileName)
@@ -113,7 +113,7 @@ Public Class frmProdutoresLogotipo
         ofdLogoI.FileName = ""
         ofdLogoI.ShowDialog()
 
-        If ofdLogoI.FileName.ToString = "" Then
+        If ofdLogoI.FileName = "" Then
             Exit Sub
         Else
             txtLogoEmail.Text = Trim(ofdLogoI.FileName)
@@ -263,7 +263,7 @@ Public Class frmProdutoresLogotipo
     End Sub
 
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 End Class

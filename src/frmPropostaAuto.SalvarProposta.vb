@@ -15,10 +15,10 @@ Partial Public Class frmPropostaAuto
         ' With As New, each name in the list gets its own command instance.
         Dim IncluirPastaCmd, VerificarPropostaCmd, IncluirPropostaCmd As New OleDbCommand
         Dim VerificarPastaCmd, ExcluirCapaCmd, IncluirCapaCmd As New OleDbCommand
-        Dim VerificarAutoCmd, IncluirAutoCmd, AlterarAutoCmd, VerificarItemCmd, ExcluirCoberturasCmd As New OleDbCommand
+        Dim VerificarAutoCmd, IncluirAutoCmd, AlterarAutoCmd, ExcluirCoberturasCmd As New OleDbCommand
         Dim IncluirCoberturasCmd, ExcluirClausulasCmd, IncluirClausulasCmd, ExcluirCondutoresCmd As New OleDbCommand
         Dim IncluirCondutoresCmd, ExcluirAcessoriosCmd, IncluirAcessoriosCmd, ExcluirPerfilCmd, IncluirPerfilCmd As New OleDbCommand
-        Dim ZerarOrigemCmd, AlterarOrigemCmd, ExcluirItemCapaCmd, IncluiritemCapaCmd, RenovadaCmd As New OleDbCommand
+        Dim AlterarOrigemCmd, ExcluirItemCapaCmd, IncluiritemCapaCmd, RenovadaCmd As New OleDbCommand
         Dim CorrespondentesCmd, CancelarParcelasCmd, CancelarSeguroCmd As New OleDbCommand
         Dim SelectPropostaCmd As OleDbCommand
 
@@ -59,7 +59,7 @@ Partial Public Class frmPropostaAuto
         ExcluirAcessoriosCmd.Connection = cn
         ExcluirPerfilCmd.Connection = cn
         ExcluirItemCapaCmd.Connection = cn
-        ZerarOrigemCmd.Connection = cn
+        AlterarOrigemCmd.Connection = cn
         RenovadaCmd.Connection = cn
         CancelarSeguroCmd.Connection = cn
         CancelarParcelasCmd.Connection = cn
@@ -179,10 +179,10 @@ Partial Public Class frmPropostaAuto
 
         End With
 
-        'ZerarOrigemCmd
-        ZerarOrigemCmd.CommandText = "update seg_proposta set origem=@porigem where chaveproposta=@pchaveproposta"
-        ZerarOrigemCmd.Parameters.Add("porigem", OleDbType.Integer)
-        ZerarOrigemCmd.Parameters.Add("pchaveproposta", OleDbType.Integer)
+        'AlterarOrigemCmd
+        AlterarOrigemCmd.CommandText = "update seg_proposta set origem=@porigem where chaveproposta=@pchaveproposta"
+        AlterarOrigemCmd.Parameters.Add("porigem", OleDbType.Integer)
+        AlterarOrigemCmd.Parameters.Add("pchaveproposta", OleDbType.Integer)
 
         'RenovadaCmd
         RenovadaCmd.CommandText = "update seg_proposta set status=3 where origem=@porigem"
@@ -418,15 +418,15 @@ Partial Public Class frmPropostaAuto
         ExcluirProcessoCmd.Parameters.Add("pchaveitem", OleDbType.Integer)
         ExcluirProcessoCmd.Parameters("pchaveproposta").Value = wn_auxchaveproposta
 
-        Dim ExcluirHistoricoCmd1 As New OleDbCommand
-        ExcluirHistoricoCmd1.Connection = cn
-        ExcluirHistoricoCmd1.CommandText = "delete from sinistro_historico where chavesinistro=@pchavesinistro"
-        ExcluirHistoricoCmd1.Parameters.Add("pchavesinistro", OleDbType.Integer)
+        Dim ExcluirHistoricoCmd As New OleDbCommand
+        ExcluirHistoricoCmd.Connection = cn
+        ExcluirHistoricoCmd.CommandText = "delete from sinistro_historico where chavesinistro=@pchavesinistro"
+        ExcluirHistoricoCmd.Parameters.Add("pchavesinistro", OleDbType.Integer)
 
-        Dim ExcluirBensCmd1 As New OleDbCommand
-        ExcluirBensCmd1.Connection = cn
-        ExcluirBensCmd1.CommandText = "delete from seg_itensauto where chaveitem=@pchaveitem"
-        ExcluirBensCmd1.Parameters.Add("pchaveitem", OleDbType.Integer)
+        Dim ExcluirBensCmd As New OleDbCommand
+        ExcluirBensCmd.Connection = cn
+        ExcluirBensCmd.CommandText = "delete from seg_itensauto where chaveitem=@pchaveitem"
+        ExcluirBensCmd.Parameters.Add("pchaveitem", OleDbType.Integer)
 
         'abre a conexao com o banco de dados antes de iniciar a transacao abaixo.
         abrir_cn()
@@ -455,7 +455,7 @@ Partial Public Class frmPropostaAuto
         ExcluirAcessoriosCmd.Transaction = MinhaTransacao
         ExcluirPerfilCmd.Transaction = MinhaTransacao
         ExcluirItemCapaCmd.Transaction = MinhaTransacao
-        ZerarOrigemCmd.Transaction = MinhaTransacao
+        AlterarOrigemCmd.Transaction = MinhaTransacao
         CancelarParcelasCmd.Transaction = MinhaTransacao
         CorrespondentesCmd.Transaction = MinhaTransacao
         RenovadaCmd.Transaction = MinhaTransacao
@@ -464,8 +464,8 @@ Partial Public Class frmPropostaAuto
         ExcluirPerdasCmd.Transaction = MinhaTransacao
         SelectSinistroCmd.Transaction = MinhaTransacao
         ExcluirProcessoCmd.Transaction = MinhaTransacao
-        ExcluirHistoricoCmd1.Transaction = MinhaTransacao
-        ExcluirBensCmd1.Transaction = MinhaTransacao
+        ExcluirHistoricoCmd.Transaction = MinhaTransacao
+        ExcluirBensCmd.Transaction = MinhaTransacao
 
 
         Try
@@ -497,19 +497,19 @@ Partial Public Class frmPropostaAuto
                 codproposta = wn_auxchaveproposta
             End If
             If wn_auxtipoproposta <> 2 Then
-                ZerarOrigemCmd.Parameters("pchaveproposta").Value = codproposta
+                AlterarOrigemCmd.Parameters("pchaveproposta").Value = codproposta
                 ' Types 1, 3 and 4 start their own chain, with origem set to their own key. Types
                 ' 5 and 6 join the chain of the origem held in the dataset row.
                 Select Case wn_auxtipoproposta
                     Case 1, 3, 4 'inclusao
-                        ZerarOrigemCmd.Parameters("porigem").Value = codproposta
+                        AlterarOrigemCmd.Parameters("porigem").Value = codproposta
                     Case 5, 6 'renovacao e reintegro
-                        ZerarOrigemCmd.Parameters("porigem").Value = DsetPropostas.proposta.Rows(0).Item("origem")
+                        AlterarOrigemCmd.Parameters("porigem").Value = DsetPropostas.proposta.Rows(0).Item("origem")
                 End Select
-                ZerarOrigemCmd.ExecuteNonQuery()
+                AlterarOrigemCmd.ExecuteNonQuery()
             End If
             If wn_auxtipoproposta = 6 Then 'renovacao
-                ' RenovadaCmd runs after ZerarOrigemCmd, so the proposal just saved already
+                ' RenovadaCmd runs after AlterarOrigemCmd, so the proposal just saved already
                 ' carries this origem and gets status 3 together with the rest of the chain.
                 RenovadaCmd.Parameters("porigem").Value = DsetPropostas.proposta.Rows(0).Item("origem")
                 RenovadaCmd.ExecuteNonQuery()
@@ -583,14 +583,14 @@ Partial Public Class frmPropostaAuto
                             ' ExcluirProcessoCmd runs on the same connection.
                             DReader = SelectSinistroCmd.ExecuteReader
                             Do While DReader.Read()
-                                ExcluirHistoricoCmd1.Parameters("pchavesinistro").Value = DReader.GetInt32(0)
-                                ExcluirHistoricoCmd1.ExecuteNonQuery()
+                                ExcluirHistoricoCmd.Parameters("pchavesinistro").Value = DReader.GetInt32(0)
+                                ExcluirHistoricoCmd.ExecuteNonQuery()
                             Loop
                             DReader.Close()
                             ExcluirProcessoCmd.ExecuteNonQuery()
                             'excluir bens
-                            ExcluirBensCmd1.Parameters("pchaveitem").Value = .Item("chaveitem")
-                            ExcluirBensCmd1.ExecuteNonQuery()
+                            ExcluirBensCmd.Parameters("pchaveitem").Value = .Item("chaveitem")
+                            ExcluirBensCmd.ExecuteNonQuery()
                         End If
                     End With
                 Next

@@ -67,9 +67,6 @@ Partial Public Class frmPropostaPessoas
     End Sub
 
     Private Sub chkAutomatica_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkAutomatica.CheckedChanged
-        Dim row As DataRow
-        row = DsetPropostas.proposta.Rows(0)
-
         If chkAutomatica.Checked Then
             dteFinal.Visible = False
             lblFinal.Visible = False
@@ -77,7 +74,6 @@ Partial Public Class frmPropostaPessoas
             dteFinal.Visible = True
             lblFinal.Visible = True
         End If
-        row = Nothing
     End Sub
 
     Private Sub GridView4_FocusedRowChanged(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles GridView4.FocusedRowChanged
@@ -235,7 +231,7 @@ Partial Public Class frmPropostaPessoas
 
         Dim scm As OleDbCommand
         Dim dsApoiocampossegurocapa As New DataSet
-        Dim ApoiocampossegurocapaTableAdapter As New OleDbDataAdapter
+        Dim daApoiocampossegurocapa As New OleDbDataAdapter
         scm = New OleDbCommand
         scm.Connection = cn
         ' OleDb binds parameters by position, not by name, so this single parameter fills the one
@@ -245,8 +241,8 @@ Partial Public Class frmPropostaPessoas
         scm.Parameters("pcodramo").Value = DsetCadastro.ramos(0)("codramo")
 
         abrir_cn()
-        ApoiocampossegurocapaTableAdapter = New System.Data.OleDb.OleDbDataAdapter(scm)
-        ApoiocampossegurocapaTableAdapter.Fill(dsApoiocampossegurocapa)
+        daApoiocampossegurocapa = New System.Data.OleDb.OleDbDataAdapter(scm)
+        daApoiocampossegurocapa.Fill(dsApoiocampossegurocapa)
         cn.Close()
 
         Dim wn_linha As Integer

@@ -116,9 +116,9 @@ Public Class frmQuinzenal
     End Function
     Public Function carrega_dataset_filtro()
         Dim wc_consiste As String
-        Dim wc_fitros As String
+        Dim wc_filtros As String
         Dim cm As OleDb.OleDbCommand
-        Dim dt As OleDb.OleDbDataAdapter
+        Dim da As OleDb.OleDbDataAdapter
         Dim wc_sql As String
 
         ' Only installments with status 'A' are counted.
@@ -126,28 +126,28 @@ Public Class frmQuinzenal
         If Not consiste_filtros() Then
             Return False
         End If
-        wc_fitros = wc_consiste
+        wc_filtros = wc_consiste
 
         If chkLoja.Checked = True Then
-            wc_fitros = wc_fitros & " and cabpagar.chavecusto=@pcusto"
+            wc_filtros = wc_filtros & " and cabpagar.chavecusto=@pcusto"
         End If
 
 
         If chkFornecedor.Checked Then
-            wc_fitros = wc_fitros & " and cabpagar.codfor=@pcodfor"
+            wc_filtros = wc_filtros & " and cabpagar.codfor=@pcodfor"
         End If
 
         wc_sql = "detpagar.dtvenc,detpagar.valord,grupoconta.nomegrupo,conta.descrconta,grupoconta.chavegrupo,conta.chaveconta"
 
 
         cm = New OleDb.OleDbCommand
-        dt = New OleDb.OleDbDataAdapter
+        da = New OleDb.OleDbDataAdapter
 
 
         cm.Connection = cn
 
 
-        cm.CommandText = "select " & wc_sql & " from ((((detpagar inner join cabpagar on detpagar.chavecpagar=cabpagar.chavecpagar) inner join centrocusto on cabpagar.chavecusto=centrocusto.chave) inner join grupoconta on cabpagar.chavegrupo=grupoconta.chavegrupo) inner join conta on cabpagar.chaveconta=conta.chaveconta) inner join fornecedor on cabpagar.codfor=fornecedor.codfor where detpagar.dtvenc >= @pinicio and detpagar.dtvenc <= @pfinal and " & wc_fitros & " order by detpagar.dtvenc"
+        cm.CommandText = "select " & wc_sql & " from ((((detpagar inner join cabpagar on detpagar.chavecpagar=cabpagar.chavecpagar) inner join centrocusto on cabpagar.chavecusto=centrocusto.chave) inner join grupoconta on cabpagar.chavegrupo=grupoconta.chavegrupo) inner join conta on cabpagar.chaveconta=conta.chaveconta) inner join fornecedor on cabpagar.codfor=fornecedor.codfor where detpagar.dtvenc >= @pinicio and detpagar.dtvenc <= @pfinal and " & wc_filtros & " order by detpagar.dtvenc"
         ' OleDb binds parameters by position, not by name. They are added in the order the
         ' placeholders appear in the SQL, with the optional cost centre before the optional
         ' supplier, and that order must be kept.
@@ -176,8 +176,8 @@ Public Class frmQuinzenal
             If optContas.Checked Then
                 carrega_tabela("contas", "conta", "descrconta", ds)
             End If
-            dt = New OleDb.OleDbDataAdapter(cm)
-            dt.Fill(ds.Tables("cabpagar"))
+            da = New OleDb.OleDbDataAdapter(cm)
+            da.Fill(ds.Tables("cabpagar"))
             cn.Close()
         Catch ex As Exception
             cn.Close()
@@ -188,7 +188,7 @@ Public Class frmQuinzenal
     End Function
     Public Function carrega_grid_grupos()
         Dim wi_lin As Integer
-        Dim wi_lin2 As Integer
+        Dim wi_linconta As Integer
         Dim wi_col As Integer
 
         dbg.Rows.Clear()
@@ -196,16 +196,14 @@ Public Class frmQuinzenal
         wstst_grupo.BackColor = Color.CadetBlue
         wstst_grupo.Font = New Font("Tahoma", 8)
         wstst_grupo.ForeColor = Color.White
-        Dim wstst_conta As New DataGridViewCellStyle 'Total por conta no grupo
-        wstst_conta.BackColor = Color.PaleGoldenrod
 
         For wi_lin = 0 To ds.Tables("grupos").Rows.Count - 1
-            Dim wd_grupo As DataRow = ds.Tables("grupos").Rows(wi_lin)
+            Dim wr_grupo As DataRow = ds.Tables("grupos").Rows(wi_lin)
             dbg.Rows.Add()
             ' Each group row is followed directly by the accounts that share its chavegrupo. The
             ' empty codconta written below is what later code uses to recognise a group row.
-            dbg.Item("grupo", dbg.Rows.Count - 1).Value = wd_grupo.Item("nomegrupo")
-            dbg.Item("codgrupo", dbg.Rows.Count - 1).Value = wd_grupo.Item("chavegrupo")
+            dbg.Item("grupo", dbg.Rows.Count - 1).Value = wr_grupo.Item("nomegrupo")
+            dbg.Item("codgrupo", dbg.Rows.Count - 1).Value = wr_grupo.Item("chavegrupo")
             dbg.Item("codconta", dbg.Rows.Count - 1).Value = ""
             For wi_col = 0 To 16
                 ' A cell style is applied through CurrentCell, so this loop moves the current cell
@@ -214,12 +212,12 @@ Public Class frmQuinzenal
                 dbg.CurrentCell.Style = wstst_grupo
             Next
             If optContas.Checked Then
-                For wi_lin2 = 0 To ds.Tables("contas").Rows.Count - 1
-                    If ds.Tables("grupos").Rows(wi_lin).Item("chavegrupo") = ds.Tables("contas").Rows(wi_lin2).Item("chavegrupo") Then
+                For wi_linconta = 0 To ds.Tables("contas").Rows.Count - 1
+                    If ds.Tables("grupos").Rows(wi_lin).Item("chavegrupo") = ds.Tables("contas").Rows(wi_linconta).Item("chavegrupo") Then
                         dbg.Rows.Add()
-                        dbg.Item("grupo", dbg.Rows.Count - 1).Value = ds.Tables("contas").Rows(wi_lin2).Item("descrconta")
-                        dbg.Item("codgrupo", dbg.Rows.Count - 1).Value = wd_grupo.Item("chavegrupo")
-                        dbg.Item("codconta", dbg.Rows.Count - 1).Value = ds.Tables("contas").Rows(wi_lin2).Item("chaveconta")
+                        dbg.Item("grupo", dbg.Rows.Count - 1).Value = ds.Tables("contas").Rows(wi_linconta).Item("descrconta")
+                        dbg.Item("codgrupo", dbg.Rows.Count - 1).Value = wr_grupo.Item("chavegrupo")
+                        dbg.Item("codconta", dbg.Rows.Count - 1).Value = ds.Tables("contas").Rows(wi_linconta).Item("chaveconta")
                     End If
                 Next
 
@@ -237,25 +235,25 @@ Public Class frmQuinzenal
         Dim wi_lichave As Integer
 
         For wi_li = 0 To ds.Tables("cabpagar").Rows.Count - 1
-            Dim wd_canc As DataRow = ds.Tables("cabpagar").Rows(wi_li)
+            Dim wr_parcela As DataRow = ds.Tables("cabpagar").Rows(wi_li)
 
-            wb_coluna = qual_coluna(wd_canc.Item("dtvenc"))
+            wb_coluna = qual_coluna(wr_parcela.Item("dtvenc"))
 
             For wi_lichave = 0 To dbg.Rows.Count - 1
                 If Trim(dbg.Item("codconta", wi_lichave).Value) = "" Then
                     ' Group rows are marked by an empty codconta. A bill is added to its group row
                     ' here and, in the accounts view, also to its account row below, so each value
                     ' appears twice in the grid.
-                    If wd_canc.Item("chavegrupo") = CInt(dbg.Item("codgrupo", wi_lichave).Value) Then
+                    If wr_parcela.Item("chavegrupo") = CInt(dbg.Item("codgrupo", wi_lichave).Value) Then
                         ' Cells accumulate as "##0.00" strings and are parsed back on the next
                         ' addition, so two bills of 10.50 on the same day leave "21.00".
-                        dbg.Item(wb_coluna, wi_lichave).Value = Format(valorc(dbg.Item(wb_coluna, wi_lichave).Value) + wd_canc.Item("valord"), "##0.00")
+                        dbg.Item(wb_coluna, wi_lichave).Value = Format(valorc(dbg.Item(wb_coluna, wi_lichave).Value) + wr_parcela.Item("valord"), "##0.00")
                     End If
                 End If
                 If optContas.Checked Then
                     If Trim(dbg.Item("codconta", wi_lichave).Value) <> "" Then
-                        If wd_canc.Item("chaveconta") = CInt(dbg.Item("codconta", wi_lichave).Value) Then
-                            dbg.Item(wb_coluna, wi_lichave).Value = Format(valorc(dbg.Item(wb_coluna, wi_lichave).Value) + wd_canc.Item("valord"), "##0.00")
+                        If wr_parcela.Item("chaveconta") = CInt(dbg.Item("codconta", wi_lichave).Value) Then
+                            dbg.Item(wb_coluna, wi_lichave).Value = Format(valorc(dbg.Item(wb_coluna, wi_lichave).Value) + wr_parcela.Item("valord"), "##0.00")
                         End If
                     End If
                 End If
@@ -477,7 +475,7 @@ Public Class frmQuinzenal
     End Sub
 
     Private Sub pctHelp_Click(sender As System.Object, e As System.EventArgs) Handles pctHelp.Click
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
 
         frmHelp.Show()
     End Sub

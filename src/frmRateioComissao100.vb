@@ -3,14 +3,14 @@ Public Class frmRateioComissao100
     Dim wn_comissao As Double
 
     Private Sub frmRateioComissao100_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim wl_produtores As DataTable = frmFaturaDetalhe.ds.Tables("produtores")
+        Dim wtab_produtores As DataTable = frmFaturaDetalhe.ds.Tables("produtores")
         wtab.Columns.Add("nome", GetType(String))
         wtab.Columns.Add("percentual", GetType(Double))
         With frmFaturaDetalhe.DsDevSeguros.fatura_detalhe.Rows(wn_linhadev(frmFaturaDetalhe.GridView1))
             wn_comissao = nulo_zero(.Item("comissao"))
             lblComissao.Text = "Comissão da parcela: " & Format(wn_comissao, "0.00") & " %"
-            For i = 0 To Math.Min(wl_produtores.Rows.Count, 6) - 1
-                wtab.Rows.Add(New Object() {wl_produtores.Rows(i)("nome"), Math.Round(nulo_zero(.Item("prod0" & (i + 1))) / wn_comissao * 100, 2)})
+            For i = 0 To Math.Min(wtab_produtores.Rows.Count, 6) - 1
+                wtab.Rows.Add(New Object() {wtab_produtores.Rows(i)("nome"), Math.Round(nulo_zero(.Item("prod0" & (i + 1))) / wn_comissao * 100, 2)})
             Next
         End With
         GridControl1.DataSource = wtab
@@ -42,13 +42,13 @@ Public Class frmRateioComissao100
         Me.Dispose()
     End Sub
 
-    Private Function nulo_zero(ByVal wc_obj As Object) As Double
-        If IsDBNull(wc_obj) OrElse wc_obj Is Nothing Then Return 0
-        Return CDbl(wc_obj)
+    Private Function nulo_zero(ByVal wo_obj As Object) As Double
+        If IsDBNull(wo_obj) OrElse wo_obj Is Nothing Then Return 0
+        Return CDbl(wo_obj)
     End Function
 
     Private Sub pctHelp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pctHelp.Click
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 End Class

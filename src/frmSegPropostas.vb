@@ -95,18 +95,18 @@ Public Class frmSegPropostas
         cmd.Parameters("pchavepasta").Value = wn_auxchavepasta
         cmd.Connection = cn
 
-        Dim cmd1 As New OleDb.OleDbCommand
-        cmd1.Connection = cn
-        cmd1.CommandText = "select ramos.codramo,ramos.tiporamo,ramos.tiporamoitem,ramos.nomeramo from ramos inner join seg_pasta on ramos.codramo=seg_pasta.codramo where chavepasta=@pchavepasta"
-        cmd1.Parameters.Add("pchavepasta", OleDb.OleDbType.Integer)
-        cmd1.Parameters("pchavepasta").Value = wn_auxchavepasta
+        Dim cmdRamo As New OleDb.OleDbCommand
+        cmdRamo.Connection = cn
+        cmdRamo.CommandText = "select ramos.codramo,ramos.tiporamo,ramos.tiporamoitem,ramos.nomeramo from ramos inner join seg_pasta on ramos.codramo=seg_pasta.codramo where chavepasta=@pchavepasta"
+        cmdRamo.Parameters.Add("pchavepasta", OleDb.OleDbType.Integer)
+        cmdRamo.Parameters("pchavepasta").Value = wn_auxchavepasta
 
         Try
             ' Cleared first so that a reload does not append to the old rows.
             dsPropostas.Clear()
             Dim da As New OleDb.OleDbDataAdapter(cmd)
             da.Fill(dsPropostas)
-            dr = cmd1.ExecuteReader
+            dr = cmdRamo.ExecuteReader
             dr.Read()
             stRamo.codramo = dr.Item(0)
             stRamo.tiporamo = dr.Item(1)
@@ -268,13 +268,13 @@ Public Class frmSegPropostas
     ''' 31/12/2070. Bounds are taken from the DTINICIOVIG text in the display table, so they depend
     ''' on formatdate output converting back to Date.
     ''' </summary>
-    Public Function verifica_vigencia(ByVal wc_tipoproposta As Byte) As Boolean
+    Public Function verifica_vigencia(ByVal wn_tipoproposta As Byte) As Boolean
         Dim wd_data As Date
         Dim wn_linhaaux As Integer = GridView1.FocusedRowHandle
         ' Type 2 (view or edit) keeps the date between its neighbours. Example: with three rows
         ' starting 2023, 2022 and 2021, focused row 1 gets 2021 as the minimum and 2023 as the
         ' maximum.
-        Select Case wc_tipoproposta
+        Select Case wn_tipoproposta
             Case 2
                 Select Case GridView1.RowCount
                     Case 1
@@ -381,21 +381,21 @@ Public Class frmSegPropostas
             Case 2
                 verifica_status = dsPropostas.Tables(0).Rows(wn_linhaaux).Item("status")
             Case 3
-                verifica_status = 2
+                verifica_status = enumStatusProposta.Cancelada
             Case 4
                 If wn_linhaaux = 0 Then
-                    verifica_status = 1
+                    verifica_status = enumStatusProposta.Ativa
                 Else
-                    verifica_status = 2
+                    verifica_status = enumStatusProposta.Cancelada
                 End If
             Case 5
                 If wn_linhaaux = 0 Then
-                    verifica_status = 1
+                    verifica_status = enumStatusProposta.Ativa
                 Else
-                    verifica_status = 2
+                    verifica_status = enumStatusProposta.Cancelada
                 End If
             Case 6
-                verifica_status = 3
+                verifica_status = enumStatusProposta.Renovada_Endossada
         End Select
     End Function
     ''' <summary>
@@ -404,15 +404,15 @@ Public Class frmSegPropostas
     ''' It returns False only when the type 4 update fails.
     ''' </summary>
     Public Function acerto_status()
-        Dim wr_linhaaux As Integer = GridView1.FocusedRowHandle
-        Dim wn_tipoproposta As Object = dsPropostas.Tables(0).Rows(wr_linhaaux).Item("tipoproposta")
+        Dim wn_linhaaux As Integer = GridView1.FocusedRowHandle
+        Dim wn_tipoproposta As Object = dsPropostas.Tables(0).Rows(wn_linhaaux).Item("tipoproposta")
         Select Case wn_tipoproposta
             Case 3
-                Select Case dsPropostas.Tables(0).Rows(wr_linhaaux).Item("status")
-                    Case 1
-                        ativar_proposta(dsPropostas.Tables(0).Rows(wr_linhaaux + 1).Item("chaveproposta"))
-                    Case 4
-                        If wr_linhaaux = 0 Then ativar_proposta(dsPropostas.Tables(0).Rows(wr_linhaaux + 1).Item("chaveproposta"))
+                Select Case dsPropostas.Tables(0).Rows(wn_linhaaux).Item("status")
+                    Case enumStatusProposta.Ativa
+                        ativar_proposta(dsPropostas.Tables(0).Rows(wn_linhaaux + 1).Item("chaveproposta"))
+                    Case enumStatusProposta.Inativada
+                        If wn_linhaaux = 0 Then ativar_proposta(dsPropostas.Tables(0).Rows(wn_linhaaux + 1).Item("chaveproposta"))
                 End Select
             Case 4
                 Dim cmd As New OleDb.OleDbCommand
@@ -422,7 +422,7 @@ Public Class frmSegPropostas
                 ' it shares that origem, so keep this order.
                 cmd.CommandText = "update seg_proposta set status=2 where origem=@porigem"
                 cmd.Parameters.Add("porigem", OleDb.OleDbType.Integer)
-                cmd.Parameters("porigem").Value = dsPropostas.Tables(0).Rows(wr_linhaaux).Item("origem")
+                cmd.Parameters("porigem").Value = dsPropostas.Tables(0).Rows(wn_linhaaux).Item("origem")
                 Try
                     abrir_cn()
                     cmd.ExecuteNonQuery()
@@ -431,7 +431,7 @@ Public Class frmSegPropostas
                     erro_comum()
                     Return False
                 End Try
-                If wr_linhaaux = 0 Then ativar_proposta(dsPropostas.Tables(0).Rows(wr_linhaaux + 1).Item("chaveproposta"))
+                If wn_linhaaux = 0 Then ativar_proposta(dsPropostas.Tables(0).Rows(wn_linhaaux + 1).Item("chaveproposta"))
         End Select
         Return True
     End Function
@@ -440,12 +440,12 @@ Public Class frmSegPropostas
     ''' connection itself, so the caller must not hold it open.
     ''' </summary>
     Public Function ativar_proposta(ByVal wn_chave As Integer)
-        Dim wr_linhaaux As Integer = GridView1.FocusedRowHandle
+        Dim wn_linhaaux As Integer = GridView1.FocusedRowHandle
         Dim cmd As New OleDb.OleDbCommand
         cmd.Connection = cn
         cmd.CommandText = "update seg_proposta set status=1 where chaveproposta=@pchaveproposta"
         cmd.Parameters.Add("pchaveproposta", OleDb.OleDbType.Integer)
-        cmd.Parameters("pchaveproposta").Value = dsPropostas.Tables(0).Rows(wr_linhaaux + 1).Item("chaveproposta")
+        cmd.Parameters("pchaveproposta").Value = dsPropostas.Tables(0).Rows(wn_linhaaux + 1).Item("chaveproposta")
         Try
             abrir_cn()
             cmd.ExecuteNonQuery()
@@ -464,7 +464,7 @@ Public Class frmSegPropostas
     End Sub
     Private Sub cmdPAjuda_LinkClicked(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles cmdPAjuda.LinkClicked, NavBarItem23.LinkClicked, NavBarItem21.LinkClicked
         ' The help form picks its topic from this form's name.
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
     ''' <summary>
@@ -489,7 +489,7 @@ Public Class frmSegPropostas
         wn_statusproposta = verifica_status(2)
         wc_baixacomissaoproposta = "N"
         ' "S" opens the dialog read-only. Every other action passes "N".
-        wn_consultaproposta = "S"
+        wc_consultaproposta = "S"
         stProposta.nomecliente = frmSegurosPastas.lblCliente.Text
         stProposta.nomeformulario = Me.Name
         Select Case stRamo.tiporamo
@@ -526,7 +526,7 @@ Public Class frmSegPropostas
         wn_auxtipoproposta = 2
         wn_statusproposta = verifica_status(2)
         wc_baixacomissaoproposta = "N"
-        wn_consultaproposta = "N"
+        wc_consultaproposta = "N"
         stProposta.nomecliente = frmSegurosPastas.lblCliente.Text
         stProposta.nomeformulario = Me.Name
         Select Case stRamo.tiporamo
@@ -574,7 +574,7 @@ Public Class frmSegPropostas
         wc_baixacomissaoproposta = "N"
         stProposta.nomecliente = frmSegurosPastas.lblCliente.Text
         stProposta.nomeformulario = Me.Name
-        wn_consultaproposta = "N"
+        wc_consultaproposta = "N"
         Select Case stRamo.tiporamo
             Case "A"
                 frmPropostaAuto.Dispose()
@@ -614,12 +614,12 @@ Public Class frmSegPropostas
             Exit Sub
         End If
 
-        If dsPropostas.Tables(0).Rows(wn_linhaaux).Item("STATUS") = 4 Then
+        If dsPropostas.Tables(0).Rows(wn_linhaaux).Item("STATUS") = enumStatusProposta.Inativada Then
             mensagem("Propostas não renovadas não podem ser endossadas.")
             Exit Sub
         End If
 
-        If dsPropostas.Tables(0).Rows(wn_linhaaux).Item("STATUS") = 2 Then
+        If dsPropostas.Tables(0).Rows(wn_linhaaux).Item("STATUS") = enumStatusProposta.Cancelada Then
             mensagem("Propostas inativas não podem ser endossadas.")
             Exit Sub
         End If
@@ -637,7 +637,7 @@ Public Class frmSegPropostas
         wn_auxtipoproposta = 5
         wn_statusproposta = verifica_status(5)
         wc_baixacomissaoproposta = "N"
-        wn_consultaproposta = "N"
+        wc_consultaproposta = "N"
         stProposta.nomecliente = frmSegurosPastas.lblCliente.Text
         stProposta.nomeformulario = Me.Name
         Select Case stRamo.tiporamo
@@ -672,12 +672,12 @@ Public Class frmSegPropostas
             Exit Sub
         End If
 
-        If dsPropostas.Tables(0).Rows(wn_linhaaux).Item("STATUS") = 4 Then
+        If dsPropostas.Tables(0).Rows(wn_linhaaux).Item("STATUS") = enumStatusProposta.Inativada Then
             mensagem("Propostas não renovadas não podem ser canceladas.")
             Exit Sub
         End If
 
-        If dsPropostas.Tables(0).Rows(wn_linhaaux).Item("STATUS") = 2 Then
+        If dsPropostas.Tables(0).Rows(wn_linhaaux).Item("STATUS") = enumStatusProposta.Cancelada Then
             mensagem("Propostas inativas não podem ser canceladas.")
             Exit Sub
         End If
@@ -692,7 +692,7 @@ Public Class frmSegPropostas
         wn_auxtipoproposta = 6
         wn_statusproposta = verifica_status(6)
         wc_baixacomissaoproposta = "N"
-        wn_consultaproposta = "N"
+        wc_consultaproposta = "N"
         stProposta.nomecliente = frmSegurosPastas.lblCliente.Text
         stProposta.nomeformulario = Me.Name
         Select Case stRamo.tiporamo
@@ -729,7 +729,7 @@ Public Class frmSegPropostas
         ' state is handed over.
         If Not verifica_vigencia(3) Then Exit Sub
         wn_statusproposta = verifica_status(3)
-        wn_consultaproposta = "N"
+        wc_consultaproposta = "N"
         stProposta.nomecliente = frmSegurosPastas.lblCliente.Text
         stProposta.nomeformulario = Me.Name
         Select Case stRamo.tiporamo
@@ -755,9 +755,9 @@ Public Class frmSegPropostas
         Dim wn_linhaaux As Integer = GridView1.FocusedRowHandle
         If proposta_bloqueada(wn_linhaaux) Then Exit Sub
         ' These are raw database statuses. Only 1, 2 and 4 may be changed.
-        If dsPropostas.Tables(0).Rows(wn_linhaaux).Item("STATUS") <> 1 And _
-        dsPropostas.Tables(0).Rows(wn_linhaaux).Item("STATUS") <> 2 And _
-        dsPropostas.Tables(0).Rows(wn_linhaaux).Item("STATUS") <> 4 Then
+        If dsPropostas.Tables(0).Rows(wn_linhaaux).Item("STATUS") <> enumStatusProposta.Ativa And _
+        dsPropostas.Tables(0).Rows(wn_linhaaux).Item("STATUS") <> enumStatusProposta.Cancelada And _
+        dsPropostas.Tables(0).Rows(wn_linhaaux).Item("STATUS") <> enumStatusProposta.Inativada Then
             mensagem("Só pode ser mudado o Status de propostas ATIVAS, INATIVAS ou NÃO RENOVADAS")
             Exit Sub
         End If
@@ -915,7 +915,7 @@ Public Class frmSegPropostas
     Private Sub NavBarItem12_LinkClicked(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles NavBarItem12.LinkClicked
         If dsPropostas.Tables(0).Rows.Count = 0 Then Exit Sub
         Dim wn_linhaaux As Integer = GridView1.FocusedRowHandle
-        wn_digitalorigem = 31
+        wn_digitalorigem = enumTipoDigital.EmissaoApolice
         wn_digitalcodorigem = dsPropostas.Tables(0).Rows(wn_linhaaux).Item("chaveproposta")
         wc_formdigital = Me.Name
         wc_tituloarqdigital = frmInicial.DsDevClientes.clientes.Rows(wn_linhadev(frmInicial.GridView1)).Item("nome")

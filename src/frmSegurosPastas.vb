@@ -215,7 +215,7 @@ Public Class frmSegurosPastas
         Dim ln_codramo As Integer = 0
         Dim ln_contgrupos As Integer = 0
         Dim ln_contitens As Integer = -1 + wn_totitensfixo
-        Dim ls_cd_status_icone As Byte
+        Dim ln_cd_status_icone As Byte
 
         With ds_pasta.Tables(0)
             For i = 0 To .Rows.Count - 1
@@ -233,30 +233,30 @@ Public Class frmSegurosPastas
                 ' An inactive folder adds 6 to the icon index. This moves from images 3–8 to their
                 ' "g" versions at 9–14. Example: codramo 1 is 3 (iAuto.png) when active and 9
                 ' (iAutog.png) when inactive.
-                ls_cd_status_icone = 0
+                ln_cd_status_icone = 0
 
                 If Not status_pasta_ativa(ln_chavepasta) Then
-                    ls_cd_status_icone = 6
+                    ln_cd_status_icone = 6
                 End If
 
                 ' Codes 1–4 have fixed icons. Any other line takes its icon from tiporamo.
                 Select Case .Rows(i).Item("codramo")
                     Case 1
-                        lstView.Items.Add(gerar_nome_pastaproposta(CStr(.Rows(i).Item("tiporamo")), ln_chavepasta, True, True), 3 + ls_cd_status_icone)
+                        lstView.Items.Add(gerar_nome_pastaproposta(CStr(.Rows(i).Item("tiporamo")), ln_chavepasta, True, True), 3 + ln_cd_status_icone)
                     Case 2
-                        lstView.Items.Add(gerar_nome_pastaproposta(CStr(.Rows(i).Item("tiporamo")), ln_chavepasta, True, True), 8 + ls_cd_status_icone)
+                        lstView.Items.Add(gerar_nome_pastaproposta(CStr(.Rows(i).Item("tiporamo")), ln_chavepasta, True, True), 8 + ln_cd_status_icone)
                     Case 3
-                        lstView.Items.Add(gerar_nome_pastaproposta(CStr(.Rows(i).Item("tiporamo")), ln_chavepasta, True, True), 5 + ls_cd_status_icone)
+                        lstView.Items.Add(gerar_nome_pastaproposta(CStr(.Rows(i).Item("tiporamo")), ln_chavepasta, True, True), 5 + ln_cd_status_icone)
                     Case 4
-                        lstView.Items.Add(gerar_nome_pastaproposta(CStr(.Rows(i).Item("tiporamo")), ln_chavepasta, True, True), 4 + ls_cd_status_icone)
+                        lstView.Items.Add(gerar_nome_pastaproposta(CStr(.Rows(i).Item("tiporamo")), ln_chavepasta, True, True), 4 + ln_cd_status_icone)
                     Case Else
                         Select Case .Rows(i).Item("tiporamo")
                             Case "A"
-                                lstView.Items.Add(gerar_nome_pastaproposta(CStr(.Rows(i).Item("tiporamo")), ln_chavepasta, True, True), 3 + ls_cd_status_icone)
+                                lstView.Items.Add(gerar_nome_pastaproposta(CStr(.Rows(i).Item("tiporamo")), ln_chavepasta, True, True), 3 + ln_cd_status_icone)
                             Case "R"
-                                lstView.Items.Add(gerar_nome_pastaproposta(CStr(.Rows(i).Item("tiporamo")), ln_chavepasta, True, True), 7 + ls_cd_status_icone)
+                                lstView.Items.Add(gerar_nome_pastaproposta(CStr(.Rows(i).Item("tiporamo")), ln_chavepasta, True, True), 7 + ln_cd_status_icone)
                             Case "P"
-                                lstView.Items.Add(gerar_nome_pastaproposta(CStr(.Rows(i).Item("tiporamo")), ln_chavepasta, True, True), 6 + ls_cd_status_icone)
+                                lstView.Items.Add(gerar_nome_pastaproposta(CStr(.Rows(i).Item("tiporamo")), ln_chavepasta, True, True), 6 + ln_cd_status_icone)
                         End Select
                 End Select
 
@@ -276,16 +276,16 @@ Public Class frmSegurosPastas
     End Function
 
     Private Sub lstView_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lstView.MouseClick
-        Dim ln_auxiliar As String = ""
-        Dim ln_ehpastavazia As Boolean = False
+        Dim ls_auxiliar As String = ""
+        Dim ll_ehpastavazia As Boolean = False
         Dim i As Integer
 
         ' Only the first selected item counts.
         For i = 0 To lstView.Items.Count - 1
             If lstView.Items(i).Selected Then
-                ln_auxiliar = CStr(lstView.Items(i).Tag)
+                ls_auxiliar = CStr(lstView.Items(i).Tag)
                 If lstView.Items(i).Text = "Pasta Vazia" Then
-                    ln_ehpastavazia = True
+                    ll_ehpastavazia = True
                     Exit For
                 Else
                     Exit For
@@ -293,7 +293,7 @@ Public Class frmSegurosPastas
             End If
         Next
 
-        Select Case ln_auxiliar
+        Select Case ls_auxiliar
 
             Case "lstSeguroNovo"
 
@@ -319,8 +319,8 @@ Public Class frmSegurosPastas
                     wn_auxtipoproposta = 1
                     wd_vigenciaminima = "01/01/1900"
                     wd_vigenciamaxima = "31/12/2070"
-                    wn_statusproposta = 1
-                    wn_consultaproposta = "N"
+                    wn_statusproposta = enumStatusProposta.Ativa
+                    wc_consultaproposta = "N"
                     wc_baixacomissaoproposta = "N"
                     stProposta.nomecliente = Me.lblCliente.Text()
                     stProposta.nomeformulario = Me.Name
@@ -350,10 +350,10 @@ Public Class frmSegurosPastas
 
             Case Else
 
-                If Not ln_ehpastavazia Then
+                If Not ll_ehpastavazia Then
                     ' Val of a non-numeric or empty tag gives 0. Clicking empty space therefore
                     ' does nothing.
-                    wn_auxchavepasta = Val(ln_auxiliar)
+                    wn_auxchavepasta = Val(ls_auxiliar)
                     If wn_auxchavepasta = 0 Then
                         Exit Sub
                     End If
@@ -386,31 +386,31 @@ Public Class frmSegurosPastas
 
     Private Sub cmdExcluirProposta_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExcluirProposta.Click
         Dim i As Integer
-        Dim cm_delete_proposta As OleDb.OleDbCommand
-        Dim LN_AUXILIAR As String
+        Dim cm_delete_pasta As OleDb.OleDbCommand
+        Dim ls_auxiliar As String
         Dim cm_select_pasta As OleDb.OleDbCommand
         Dim dr_pasta As OleDb.OleDbDataReader
         Dim ex As Exception
 
-        LN_AUXILIAR = ""
+        ls_auxiliar = ""
 
         'Verifica se existe item selecionado
         For i = 0 To lstView.Items.Count - 1
             If lstView.Items(i).Selected Then
-                LN_AUXILIAR = CStr(lstView.Items(i).Tag)
+                ls_auxiliar = CStr(lstView.Items(i).Tag)
                 Exit For
             End If
         Next
 
         ' The new-policy item and an empty selection cannot be deleted.
-        If LN_AUXILIAR = "lstSeguroNovo" Or LN_AUXILIAR = "" Then
+        If ls_auxiliar = "lstSeguroNovo" Or ls_auxiliar = "" Then
             Exit Sub
         End If
 
         'Zera variável Iclui item para receber valor da variável auxiliar
-        wn_auxchavepasta = Val(LN_AUXILIAR)
+        wn_auxchavepasta = Val(ls_auxiliar)
 
-        cm_delete_proposta = New OleDb.OleDbCommand
+        cm_delete_pasta = New OleDb.OleDbCommand
         cm_select_pasta = New OleDb.OleDbCommand
 
         cm_select_pasta.Connection = cn
@@ -447,15 +447,15 @@ Public Class frmSegurosPastas
         End If
 
 
-        cm_delete_proposta.Connection = cn
-        cm_delete_proposta.CommandText = "delete from seg_pasta where chavepasta=@pchavepasta"
-        cm_delete_proposta.Parameters.Add("pchavepasta", OleDb.OleDbType.Integer)
-        cm_delete_proposta.Parameters("pchavepasta").Value = wn_auxchavepasta
+        cm_delete_pasta.Connection = cn
+        cm_delete_pasta.CommandText = "delete from seg_pasta where chavepasta=@pchavepasta"
+        cm_delete_pasta.Parameters.Add("pchavepasta", OleDb.OleDbType.Integer)
+        cm_delete_pasta.Parameters("pchavepasta").Value = wn_auxchavepasta
 
         'Abre Conexão
         Try
             abrir_cn()
-            cm_delete_proposta.ExecuteNonQuery()
+            cm_delete_pasta.ExecuteNonQuery()
             cn.Close()
             ' Reloading rebuilds groups and item indexes without the deleted folder.
             iniciar_listview()
@@ -510,7 +510,7 @@ Public Class frmSegurosPastas
     End Sub
 
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 End Class

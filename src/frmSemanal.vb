@@ -112,25 +112,25 @@ Public Class frmSemanal
     End Function
 
     Function nome_semana(ByVal wd_data As Date, ByVal wn_soma As Byte) As String
-        Dim wd_data1 As Date
-        wd_data1 = wd_data.AddDays(wn_soma)
+        Dim wd_dia As Date
+        wd_dia = wd_data.AddDays(wn_soma)
         ' Weekday numbers Sunday as 1 by default, and the header puts the date on a second line
         ' under the name.
-        Select Case Weekday(wd_data1)
+        Select Case Weekday(wd_dia)
             Case 1
-                Return "DOMINGO" & vbNewLine & wd_data1
+                Return "DOMINGO" & vbNewLine & wd_dia
             Case 2
-                Return "SEGUNDA" & vbNewLine & wd_data1
+                Return "SEGUNDA" & vbNewLine & wd_dia
             Case 3
-                Return "TERÇA" & vbNewLine & wd_data1
+                Return "TERÇA" & vbNewLine & wd_dia
             Case 4
-                Return "QUARTA" & vbNewLine & wd_data1
+                Return "QUARTA" & vbNewLine & wd_dia
             Case 5
-                Return "QUINTA" & vbNewLine & wd_data1
+                Return "QUINTA" & vbNewLine & wd_dia
             Case 6
-                Return "SEXTA" & vbNewLine & wd_data1
+                Return "SEXTA" & vbNewLine & wd_dia
             Case 7
-                Return "SÁBADO" & vbNewLine & wd_data1
+                Return "SÁBADO" & vbNewLine & wd_dia
         End Select
         Return ""
 
@@ -139,13 +139,13 @@ Public Class frmSemanal
         If consiste_filtros() = False Then
             Return False
         End If
-        Dim wl_where As String = "detpagar.status = 'A'"
+        Dim wc_where As String = "detpagar.status = 'A'"
         Dim wc_campos As String
         If chkLoja.Checked Then
-            wl_where = wl_where & " and cabpagar.chavecusto=@pcusto"
+            wc_where = wc_where & " and cabpagar.chavecusto=@pcusto"
         End If
         If chkFornecedor.Checked Then
-            wl_where = wl_where & " and cabpagar.codfor=@pcodfor"
+            wc_where = wc_where & " and cabpagar.codfor=@pcodfor"
         End If
 
         wc_campos = "detpagar.dtvenc,detpagar.valord,grupoconta.nomegrupo,conta.descrconta,grupoconta.chavegrupo,conta.chaveconta"
@@ -162,7 +162,7 @@ Public Class frmSemanal
                                                               "inner join fornecedor on cabpagar.codfor=fornecedor.codfor " & _
                                                                "where detpagar.dtvenc >= @pinicio" & _
                                                                " and detpagar.dtvenc <= @pfinal" & _
-                                                               " and " & wl_where & _
+                                                               " and " & wc_where & _
                                                                " order by detpagar.dtvenc"
         oCmd.Parameters.Add("pinicio", OleDb.OleDbType.Date)
         oCmd.Parameters.Add("pfinal", OleDb.OleDbType.Date)
@@ -211,12 +211,8 @@ Public Class frmSemanal
             .ForeColor = Color.White
         End With
 
-        Dim w_style_conta As New DataGridViewCellStyle
-        With w_style_conta
-            .BackColor = Color.PaleGoldenrod
-        End With
-        For w_col As Integer = 0 To ds.Tables("grupos").Rows.Count - 1
-            With ds.Tables("grupos").Rows(w_col)
+        For w_grupo As Integer = 0 To ds.Tables("grupos").Rows.Count - 1
+            With ds.Tables("grupos").Rows(w_grupo)
                 dbg.Rows.Add()
                 dbg.Item("grupo", dbg.Rows.Count - 1).Value = .Item("nomegrupo")
                 dbg.Item("codgrupo", dbg.Rows.Count - 1).Value = .Item("chavegrupo")
@@ -230,12 +226,12 @@ Public Class frmSemanal
                     dbg.CurrentCell.Style = w_style_grupo
                 Next
                 If optContas.Checked Then
-                    For w_col1 As Integer = 0 To ds.Tables("contas").Rows.Count - 1
-                        If ds.Tables("grupos").Rows(w_col).Item("chavegrupo") = ds.Tables("contas").Rows(w_col1).Item("chavegrupo") Then
+                    For w_conta As Integer = 0 To ds.Tables("contas").Rows.Count - 1
+                        If ds.Tables("grupos").Rows(w_grupo).Item("chavegrupo") = ds.Tables("contas").Rows(w_conta).Item("chavegrupo") Then
                             dbg.Rows.Add()
-                            dbg.Item("grupo", dbg.Rows.Count - 1).Value = ds.Tables("contas").Rows(w_col1).Item("descrconta")
+                            dbg.Item("grupo", dbg.Rows.Count - 1).Value = ds.Tables("contas").Rows(w_conta).Item("descrconta")
                             dbg.Item("codgrupo", dbg.Rows.Count - 1).Value = .Item("chavegrupo")
-                            dbg.Item("codconta", dbg.Rows.Count - 1).Value = ds.Tables("contas").Rows(w_col1).Item("chaveconta")
+                            dbg.Item("codconta", dbg.Rows.Count - 1).Value = ds.Tables("contas").Rows(w_conta).Item("chaveconta")
                         End If
 
                     Next
@@ -454,7 +450,7 @@ Public Class frmSemanal
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
         ' The help form identifies the calling screen through wc_formhelp, so it is set before the
         ' form is shown.
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 

@@ -58,19 +58,19 @@ Public Class frmSinistro
         cmSearchGrid.Parameters("pchavepasta").Value = wn_auxchavepasta
         cmSearchGrid.Connection = cn
 
-        Dim sqlCommand As New OleDb.OleDbCommand
-        sqlCommand.Connection = cn
-        sqlCommand.CommandText = "select ramos.codramo,ramos.tiporamo,ramos.tiporamoitem,ramos.nomeramo from ramos inner join seg_pasta on ramos.codramo=seg_pasta.codramo where chavepasta=@pchavepasta"
-        sqlCommand.Parameters.Add("pchavepasta", OleDb.OleDbType.Integer)
-        sqlCommand.Parameters("pchavepasta").Value = wn_auxchavepasta
+        Dim cmRamo As New OleDb.OleDbCommand
+        cmRamo.Connection = cn
+        cmRamo.CommandText = "select ramos.codramo,ramos.tiporamo,ramos.tiporamoitem,ramos.nomeramo from ramos inner join seg_pasta on ramos.codramo=seg_pasta.codramo where chavepasta=@pchavepasta"
+        cmRamo.Parameters.Add("pchavepasta", OleDb.OleDbType.Integer)
+        cmRamo.Parameters("pchavepasta").Value = wn_auxchavepasta
 
         Try
             dsPropostas.Clear()
-            Dim adapterHistorico As New OleDb.OleDbDataAdapter(cmSearchGrid)
-            adapterHistorico.Fill(dsPropostas)
+            Dim adapterPropostas As New OleDb.OleDbDataAdapter(cmSearchGrid)
+            adapterPropostas.Fill(dsPropostas)
 
             'RAMOS_COBERTURAS
-            dataReaderGeral = sqlCommand.ExecuteReader
+            dataReaderGeral = cmRamo.ExecuteReader
             dataReaderGeral.Read()
 
             ' Only the first row is read. With no row, or a null field, the getters throw and the
@@ -214,7 +214,7 @@ Public Class frmSinistro
 
     Private Sub cmdPAjuda_LinkClicked(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles cmdPAjuda.LinkClicked, NavBarItem21.LinkClicked, NavBarItem23.LinkClicked
         ' The help screen reads this name, so it must be set before Show.
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 

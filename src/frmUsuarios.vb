@@ -36,7 +36,7 @@ Public Class frmUsuarios
         Select Case wn_tipo
             Case 1
                 Return "ADMINISTRADOR"
-            Case 3
+            Case enumTipoPerfil.Produtor
                 Return "PRODUTOR"
             Case Else
                 Return "USUÁRIO"
@@ -103,7 +103,7 @@ Public Class frmUsuarios
     End Sub
 
     Private Sub pctHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pctHelp.Click
-        wc_formhelp = Trim(Me.Name.ToString)
+        wc_formhelp = Trim(Me.Name)
         frmHelp.Show()
     End Sub
 End Class
