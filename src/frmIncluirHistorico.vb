@@ -84,6 +84,7 @@ Public Class frmIncluirHistorico
         cmd_hist_altera.Parameters.Add("pchavehistorico", OleDb.OleDbType.Integer)
         cmd_hist_altera.Parameters("pdescricao").Value = Trim(txtHistorico.Text)
         If wc_auxoperacao = "A" Then
+            cmd_hist_altera.Parameters("pchavehistorico").Value = frmConsultaPendencia.DsetPendencia.pen_historico.Rows(wn_linhadev(frmConsultaPendencia.GridView2))("chavehistorico")
         End If
         Dim cnTran As OleDb.OleDbTransaction
         Try : abrir_cn()

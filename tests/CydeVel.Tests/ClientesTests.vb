@@ -143,6 +143,7 @@ Public Class ClientesTests
         Assert.AreEqual(1, CInt(Valor("select count(*) from pen_pedido where status=1")), String.Join("|", Mensagens))
         StringAssert.Contains("1", ini.tcmdResolver.Text)
         Dim historico As Integer = -1
+        Dim gravado As Object = Nothing
         AoAbrir("frmConsultaPendencia", Sub(f)
                                             Dim c As frmConsultaPendencia = CType(f, frmConsultaPendencia)
                                             Assert.AreEqual(1, c.GridView1.RowCount)
@@ -152,11 +153,20 @@ Public Class ClientesTests
                                                                            End Sub)
                                             c.cmdHistorico.PerformClick()
                                             historico = c.DsetPendencia.pen_historico.Rows.Count
+                                            gravado = Valor("select descricao from pen_historico")
+                                            ' The entry focused below the request is edited in place.
+                                            wc_auxoperacao = "A"
+                                            AoAbrir("frmIncluirHistorico", Sub(h)
+                                                                               CType(h, frmIncluirHistorico).txtHistorico.Text = "Cliente avisado por e-mail"
+                                                                               CType(h, frmIncluirHistorico).cmdConfirma.PerformClick()
+                                                                           End Sub)
+                                            Telas.frmIncluirHistorico.ShowDialog()
                                             c.cmdVoltar.PerformClick()
                                         End Sub)
         ini.tcmdResolver.PerformClick()
         Assert.AreEqual(1, historico, String.Join("|", Mensagens))
-        Assert.AreEqual("Cliente avisado", Valor("select descricao from pen_historico"))
+        Assert.AreEqual("Cliente avisado", gravado)
+        Assert.AreEqual("Cliente avisado por e-mail", Valor("select descricao from pen_historico"), String.Join("|", Mensagens))
     End Sub
 
     <Test>
