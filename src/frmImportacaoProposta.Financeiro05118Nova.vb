@@ -168,7 +168,7 @@ Partial Public Class frmImportacaoProposta
             End If
 
             ' The later-instalment method and its bank data are read only when there is more than
-            ' one instalment. A single instalment reads bank data only when the entry is debit.
+            ' one instalment. A debit entry reads the bank data too, whatever the later method.
             If wn_qtd_parcelas > 1 Then
 
                 'BUSCANDO FORMA DE PAGAMENTO DAS DEMAIS PARCELAS
@@ -237,49 +237,48 @@ Partial Public Class frmImportacaoProposta
                         End If
                     End If
                 End If
-            Else
-                If wn_id_formadepagamento_entrada = 1 Then
+            End If
+            If wn_id_formadepagamento_entrada = 1 Then
 
-                    wn_linha_dtvigencia = verifica_linha_texto(TextBox1, "Banco:")
+                wn_linha_dtvigencia = verifica_linha_texto(TextBox1, "Banco:")
+                If wn_linha_dtvigencia <> 0 Then
+                    wc_linha = my_trim(conteudo_linha(TextBox1, wn_linha_dtvigencia))
+                    wc_linha = my_trim(conteudo_linha_apostexto(wc_linha, "Banco:"))
+                    wc_linha = bloco_da_linha(wc_linha, 1)
+                    If IsNumeric(wc_linha) = True Then
+                        wc_banco = Val(wc_linha)
+                    End If
+                End If
+
+                wn_linha_dtvigencia = verifica_linha_texto(TextBox1, "Agência:")
+                If wn_linha_dtvigencia <> 0 Then
+                    wc_linha = my_trim(conteudo_linha(TextBox1, wn_linha_dtvigencia))
+                    campo = my_trim(conteudo_linha_entretexto(wc_linha, "Agência:", "Conta"))
+                    If campo <> "" And Len(campo) <= 10 Then
+                        wc_agencia = campo
+                    End If
+                    campo = my_trim(conteudo_linha_entretexto(wc_linha, " Corrente:", "Melhor"))
+                    If campo <> "" And Len(campo) <= 15 Then
+                        wc_conta = campo
+                    End If
+                End If
+
+                wc_pessoa = stImporta.pessoa
+                If stImporta.pessoa = "F" Then
+                    wn_linha_dtvigencia = verifica_linha_texto(TextBox1, "CPF:")
                     If wn_linha_dtvigencia <> 0 Then
                         wc_linha = my_trim(conteudo_linha(TextBox1, wn_linha_dtvigencia))
-                        wc_linha = my_trim(conteudo_linha_apostexto(wc_linha, "Banco:"))
+                        wc_linha = my_trim(conteudo_linha_apostexto(wc_linha, "CPF:"))
                         wc_linha = bloco_da_linha(wc_linha, 1)
-                        If IsNumeric(wc_linha) = True Then
-                            wc_banco = Val(wc_linha)
-                        End If
+                        wc_cpfcnpj = wc_linha
                     End If
-
-                    wn_linha_dtvigencia = verifica_linha_texto(TextBox1, "Agência:")
+                Else
+                    wn_linha_dtvigencia = verifica_linha_texto(TextBox1, "CNPJ:")
                     If wn_linha_dtvigencia <> 0 Then
                         wc_linha = my_trim(conteudo_linha(TextBox1, wn_linha_dtvigencia))
-                        campo = my_trim(conteudo_linha_entretexto(wc_linha, "Agência:", "Conta"))
-                        If campo <> "" And Len(campo) <= 10 Then
-                            wc_agencia = campo
-                        End If
-                        campo = my_trim(conteudo_linha_entretexto(wc_linha, " Corrente:", "Melhor"))
-                        If campo <> "" And Len(campo) <= 15 Then
-                            wc_conta = campo
-                        End If
-                    End If
-
-                    wc_pessoa = stImporta.pessoa
-                    If stImporta.pessoa = "F" Then
-                        wn_linha_dtvigencia = verifica_linha_texto(TextBox1, "CPF:")
-                        If wn_linha_dtvigencia <> 0 Then
-                            wc_linha = my_trim(conteudo_linha(TextBox1, wn_linha_dtvigencia))
-                            wc_linha = my_trim(conteudo_linha_apostexto(wc_linha, "CPF:"))
-                            wc_linha = bloco_da_linha(wc_linha, 1)
-                            wc_cpfcnpj = wc_linha
-                        End If
-                    Else
-                        wn_linha_dtvigencia = verifica_linha_texto(TextBox1, "CNPJ:")
-                        If wn_linha_dtvigencia <> 0 Then
-                            wc_linha = my_trim(conteudo_linha(TextBox1, wn_linha_dtvigencia))
-                            wc_linha = my_trim(conteudo_linha_apostexto(wc_linha, "CNPJ:"))
-                            wc_linha = bloco_da_linha(wc_linha, 1)
-                            wc_cpfcnpj = wc_linha
-                        End If
+                        wc_linha = my_trim(conteudo_linha_apostexto(wc_linha, "CNPJ:"))
+                        wc_linha = bloco_da_linha(wc_linha, 1)
+                        wc_cpfcnpj = wc_linha
                     End If
                 End If
             End If

@@ -498,6 +498,34 @@ Public Class PropostasTests
         Assert.AreEqual({168.75D, 168.75D}, Enumerable.Range(1, 2).Select(Function(n) CDec(Valor("select valor from com_parcelas where parcelaextra='N' and nparcela=" & n))).ToArray(), m)
     End Sub
 
+    ' A 05118 proposal read into the Prêmios, its entry paid by debit and its later instalments by
+    ' carnê: the entry keeps the bank, branch, account and CPF of the debit. The text is put in the
+    ' import form's box as "Carregar" does, since the X clipboard loses the accents.
+    <Test>
+    Public Sub PremioImportadoComEntradaNoDebitoEDemaisNoCarneGuardaOBancoDaEntrada()
+        Dim ini As frmInicial = AbrirComPropostaAuto()
+        Dim lido As Boolean
+        NosPremios(ini, Sub(f)
+                            Dim ip As frmImportacaoProposta = Telas.frmImportacaoProposta
+                            ip.TextBox1.Text = String.Join(vbCrLf, {"Vigência: 10/01/2026 a 10/01/2027", "1 + 3 100 200 700", "Pagamento Entrada: DEBITO EM CONTA",
+                                "Dados de Cobrança Demais Parcelas: CARNÊ", "Banco: 341 ITAU", "Agência: 1234 Conta Corrente: 56789-0 Melhor dia: 10", "CPF: 123.456.789-09"})
+                            stImporta.pessoa = "F"
+                            dsImportaMemoria.Clear()
+                            lido = ip.carregar_financeiro_05118_nova()
+                            ip.Dispose()
+                        End Sub)
+        Assert.IsTrue(lido)
+        Assert.AreEqual(4, dsImportaMemoria.parcelas.Rows.Count)
+        With dsImportaMemoria.parcelas.Rows(0)
+            Assert.AreEqual(1, CInt(.Item("id_formapag")))
+            Assert.AreEqual("341", .Item("codbanco").ToString)
+            Assert.AreEqual("1234", .Item("agencia").ToString)
+            Assert.AreEqual("56789-0", .Item("conta").ToString)
+            Assert.AreEqual("123.456.789-09", .Item("cpfcnpj").ToString)
+        End With
+        Assert.AreEqual(3, CInt(dsImportaMemoria.parcelas.Rows(1).Item("id_formapag")))
+    End Sub
+
     <Test>
     Public Sub FaturaDaPropostaREGravaParcelasEComissaoRateadaEntreOsProdutores()
         Dim ini As frmInicial = SegurosTests.Abrir()
