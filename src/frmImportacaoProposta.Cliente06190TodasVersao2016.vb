@@ -163,13 +163,14 @@ Partial Public Class frmImportacaoProposta
                                 .Item("tipodoc") = 3
                             End If
 
-                            ' In NR, the line three below the label supplies both the issue date,
-                            ' if it parses, and the issuing body from its first block.
+                            ' In NR, the line three below the label supplies the issue date, if it
+                            ' parses, or else the issuing body from its first block.
                             texto = my_trim(conteudo_linha(TextBox1, linha + 3))
                             If IsDate(texto) Then
                                 ' The issue date is stored as the text read, while nascimento is
                                 ' converted with CDate.
                                 .Item("emissaodoc") = texto
+                                texto = ""
                             End If
                             bloco = bloco_da_linha(texto, 1)
                             .Item("orgaodoc") = Mid(bloco, 1, 10)

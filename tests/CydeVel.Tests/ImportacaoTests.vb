@@ -88,4 +88,24 @@ Public Class ImportacaoTests
         Assert.AreEqual("EMPRESA EXEMPLO LTDA", stImporta.nomecliente)
     End Sub
 
+    ' A new-or-renewal proposal of the 2016 layout (06190) whose line three below "Órgão Exp" holds
+    ' only the document's issue date: the date is the issue date, not the issuing body. The text is
+    ' put in the form's box as "Carregar" does, since the X clipboard loses the accents.
+    <Test>
+    Public Sub PropostaNRComDataDeEmissaoNaoAPoeNoOrgaoEmissor()
+        Dim ip As frmImportacaoProposta = Telas.frmImportacaoProposta
+        ip.TextBox1.Text = String.Join(vbCrLf, {"CARTEIRA DE IDENTIDADE", "12345678", "Órgão Exp", "RG", "Data de Emissão", "10/05/2000"})
+        stImporta.pessoa = "F"
+        stImporta.tipoproposta = "NR"
+        stImporta.nomecliente = "JOAO EXEMPLO"
+        dsImportaMemoria.Clear()
+        Assert.IsTrue(ip.carregar_cliente_06190_todas_2016())
+        ip.Dispose()
+        With dsImportaMemoria.cliente.Rows(0)
+            Assert.AreEqual("12345678", .Item("numerodoc"))
+            Assert.IsFalse(IsDBNull(.Item("emissaodoc")))
+            Assert.AreEqual("", .Item("orgaodoc"))
+        End With
+    End Sub
+
 End Class
